@@ -1,0 +1,6 @@
+Option Compare Text
+
+Partial Class Bilans_Budget_Folmurari
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class Bilans_Budget_Folmurari
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,3 @@
+Public Class DG_POSShitje
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class Fin_Bilans_DBVP_DB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents d36 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d35 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d34 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d33 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d32 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d31 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d30 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d29 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d28 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d27 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel692 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel693 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel694 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel695 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel696 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel697 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel698 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel699 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel700 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel701 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel702 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel703 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel704 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel705 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel706 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel707 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel708 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel709 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel710 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel711 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel712 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel713 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents d54 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel903 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel904 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents d53 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel905 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel906 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents d52 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel907 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel908 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents d51 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d50 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel909 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel910 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel911 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel912 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents d49 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d48 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d47 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d46 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d45 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d44 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel714 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel715 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel716 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel717 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel718 As Infragistics.Win.Misc.UltraLabel
+
+End Class

@@ -1,0 +1,63 @@
+Partial Class Fin_Bilans_ORG_DB
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents UltraTabControl1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Ultratabkontrola1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage2 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents d16 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d15 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d14 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d13 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d12 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d11 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d10 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d09 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d08 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d07 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d06 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d05 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d04 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d03 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d01 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d02 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel76 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel75 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel74 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel73 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel72 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel71 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel70 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel69 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel68 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel67 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel49 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel48 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel47 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel46 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel45 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel44 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraTabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents d37 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d36 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d35 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+End Class

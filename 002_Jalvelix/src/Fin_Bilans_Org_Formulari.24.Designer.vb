@@ -1,0 +1,56 @@
+Partial Class Fin_Bilans_Org_Formulari
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents c618 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c617 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c616 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c615 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c639 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c638 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c636 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c635 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c634 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c633 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c630 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents c629 As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraTabPageControl16 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabControl5 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage5 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl23 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Ultratabkontrola1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage6 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl24 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents d16 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d15 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d14 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d13 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d12 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d11 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d10 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d09 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d08 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d07 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d06 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d05 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d04 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d03 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d01 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents d02 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel637 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel646 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel665 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel666 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel667 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel668 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel669 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel670 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel671 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel672 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel673 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel674 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel675 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel676 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel677 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel678 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel679 As Infragistics.Win.Misc.UltraLabel
+End Class

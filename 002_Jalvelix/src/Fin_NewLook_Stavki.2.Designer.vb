@@ -1,0 +1,60 @@
+Partial Class Fin_NewLook_Stavki
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents UltraFormManager1 As Infragistics.Win.UltraWinForm.UltraFormManager
+    Friend WithEvents txt_raz_pod As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_raz_dolzi As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_pobaruva As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_dolzi As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_analemri As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraButton5 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton3 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_print As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_Snimi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents _Fin_Nov_Nalog_Stavki_UltraFormManager_Dock_Area_Left As Infragistics.Win.UltraWinForm.UltraFormDockArea
+    Friend WithEvents _Fin_Nov_Nalog_Stavki_UltraFormManager_Dock_Area_Right As Infragistics.Win.UltraWinForm.UltraFormDockArea
+    Friend WithEvents _Fin_Nov_Nalog_Stavki_UltraFormManager_Dock_Area_Top As Infragistics.Win.UltraWinForm.UltraFormDockArea
+    Friend WithEvents _Fin_Nov_Nalog_Stavki_UltraFormManager_Dock_Area_Bottom As Infragistics.Win.UltraWinForm.UltraFormDockArea
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_tipNalog As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_nalogbr As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_tipnalogime As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents lbl_kontoemri As System.Windows.Forms.Label
+    Friend WithEvents lbl_konto As System.Windows.Forms.Label
+    Friend WithEvents b_DnevenPromet As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_Datum As Infragistics.Win.UltraWinMaskedEdit.UltraMaskedEdit
+    Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel
+    Friend WithEvents txt_subanalEmri As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents lbl_Sub As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton7 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton6 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As Infragistics.Win.UltraDataGridView.UltraDateTimeEditorColumn
+    Friend WithEvents Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ИзмениИмеНаКонтоToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ИзмениИмеНаСубКонтоToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+    Public Property Par_Data_Table As System.Data.DataTable
+End Class

@@ -1,0 +1,51 @@
+Partial Class Jalvelix_New_Start
+    Inherits Telerik.WinControls.UI.RadRibbonForm
+
+    Friend WithEvents RadButtonElement42 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup11 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup16 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement43 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup12 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup13 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement44 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement45 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement46 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup14 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup15 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement49 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement50 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement51 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup15 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup17 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement52 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup16 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup18 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement54 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement55 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup17 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup19 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement56 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup20 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement57 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement58 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup21 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement47 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement48 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup13 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup14 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement59 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup22 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement60 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement61 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup23 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement62 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement63 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup24 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement64 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement65 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement66 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup18 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup25 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement67 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup26 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+End Class

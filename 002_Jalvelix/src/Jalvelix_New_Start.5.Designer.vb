@@ -1,0 +1,49 @@
+Partial Class Jalvelix_New_Start
+    Inherits Telerik.WinControls.UI.RadRibbonForm
+
+    Friend WithEvents RadButtonElement121 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup36 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup52 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement122 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement123 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement124 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement125 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement126 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement128 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup54 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement129 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement127 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement130 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement133 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement134 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarGroup38 As Telerik.WinControls.UI.RadRibbonBarGroup
+    Friend WithEvents RadRibbonBarButtonGroup55 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement136 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement137 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement138 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement139 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement140 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement53 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement141 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup56 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement142 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement143 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement145 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement146 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement147 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup57 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement148 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement149 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement150 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadRibbonBarButtonGroup58 As Telerik.WinControls.UI.RadRibbonBarButtonGroup
+    Friend WithEvents RadButtonElement151 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement27 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement13 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement28 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents RadButtonElement95 As Telerik.WinControls.UI.RadButtonElement
+    Friend WithEvents UltraTabControl1 As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents RLV2 As Telerik.WinControls.UI.RadListView
+End Class

@@ -1,0 +1,137 @@
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+
+''' <summary>
+''' Four 52.5 mm columns with zero margins fill the 210 mm A4 width; 29.7 mm rows fit ten per page,
+''' 40 labels per sheet.
+''' </summary>
+Public Class MatEX_PLT_Ticket_Print_Barcode_40_0_0_0_0_0
+    Inherits Telerik.Reporting.Report
+    Friend WithEvents RPT_SQL As Telerik.Reporting.SqlDataSource
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents PictureBox1 As Telerik.Reporting.PictureBox
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    ''' <summary>
+    ''' Barcode text is hidden because TextBox2 prints the number.
+    ''' </summary>
+    Friend WithEvents Barcode1 As Telerik.Reporting.Barcode
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    'Required by the Telerik Reporting Designer
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'NOTE: The following procedure is required by the telerik Reporting Designer
+    'It can be modified using the telerik Reporting Designer.  
+    'Do not modify it using the code editor.
+    Private Sub InitializeComponent()
+        Me.RPT_SQL = New Telerik.Reporting.SqlDataSource
+        Me.detail = New Telerik.Reporting.DetailSection
+        Me.TextBox4 = New Telerik.Reporting.TextBox
+        Me.PictureBox1 = New Telerik.Reporting.PictureBox
+        Me.TextBox1 = New Telerik.Reporting.TextBox
+        Me.Barcode1 = New Telerik.Reporting.Barcode
+        Me.TextBox2 = New Telerik.Reporting.TextBox
+        Me.TextBox3 = New Telerik.Reporting.TextBox
+        Me.TextBox5 = New Telerik.Reporting.TextBox
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'RPT_SQL
+        '
+        Me.RPT_SQL.ConnectionString = "Jalvelix.My.MySettings.developtestfirma3"
+        Me.RPT_SQL.Name = "RPT_SQL"
+        Me.RPT_SQL.SelectCommand = "SELECT     art_tiket.*" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "FROM         art_tiket"
+        '
+        'detail
+        '
+        Me.detail.Height = Telerik.Reporting.Drawing.Unit.Mm(29.700000762939453R)
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox4, Me.PictureBox1, Me.TextBox1, Me.Barcode1, Me.TextBox2, Me.TextBox3, Me.TextBox5})
+        Me.detail.Name = "detail"
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(45.49699783325195R), Telerik.Reporting.Drawing.Unit.Mm(14.999998092651367R))
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(3.5009994506835938R), Telerik.Reporting.Drawing.Unit.Mm(4.999999523162842R))
+        Me.TextBox4.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(5.0R)
+        Me.TextBox4.Value = "ден" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "den"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Inch(0.19677169620990753R), Telerik.Reporting.Drawing.Unit.Inch(0.3937007486820221R))
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(11.00200080871582R), Telerik.Reporting.Drawing.Unit.Mm(7.999998092651367R))
+        Me.PictureBox1.Sizing = CType(3, Telerik.Reporting.Drawing.ImageSizeMode)
+        '
+        'TextBox1
+        '
+        Me.TextBox1.CanGrow = False
+        Me.TextBox1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(4.998007297515869R), Telerik.Reporting.Drawing.Unit.Mm(4.0R))
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(42.99999237060547R), Telerik.Reporting.Drawing.Unit.Mm(5.998001575469971R))
+        Me.TextBox1.Style.Font.Bold = True
+        Me.TextBox1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox1.Value = "= Fields.ArtTik_Emri"
+        '
+        'Barcode1
+        '
+        Me.Barcode1.BarAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
+        Me.Barcode1.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(4.998007297515869R), Telerik.Reporting.Drawing.Unit.Mm(17.999998092651367R))
+        Me.Barcode1.Name = "Barcode1"
+        Me.Barcode1.ShowText = False
+        Me.Barcode1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(43.999996185302734R), Telerik.Reporting.Drawing.Unit.Mm(3.9980037212371826R))
+        Me.Barcode1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.Barcode1.Symbology = CType(8, Telerik.Reporting.Barcode.SymbologyType)
+        Me.Barcode1.Value = "= Fields.ArtTik_Barcode"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(19.99799919128418R), Telerik.Reporting.Drawing.Unit.Mm(21.999998092651367R))
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(24.000001907348633R), Telerik.Reporting.Drawing.Unit.Mm(2.9979939460754395R))
+        Me.TextBox2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
+        Me.TextBox2.Value = "= Fields.ArtTik_Barcode"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Format = "{0:N0}"
+        Me.TextBox3.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(17.999998092651367R), Telerik.Reporting.Drawing.Unit.Mm(12.999999046325684R))
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(26.998003005981445R), Telerik.Reporting.Drawing.Unit.Mm(4.998000621795654R))
+        Me.TextBox3.Style.Font.Bold = True
+        Me.TextBox3.Style.Font.Name = "Tahoma"
+        Me.TextBox3.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(12.0R)
+        Me.TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.TextBox3.Value = "= Fields.ArtTik_Cmimi"
+        '
+        'TextBox5
+        '
+        Me.TextBox5.CanGrow = False
+        Me.TextBox5.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(16.001998901367188R), Telerik.Reporting.Drawing.Unit.Mm(9.999999046325684R))
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(31.996004104614258R), Telerik.Reporting.Drawing.Unit.Mm(3.9999990463256836R))
+        Me.TextBox5.Style.Font.Bold = True
+        Me.TextBox5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.TextBox5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox5.Value = "= Fields.ArtTik_Model"
+        '
+        'MatEX_PLT_Ticket_Print_Barcode_40_0_0_0_0_0
+        '
+        Me.DataSource = Me.RPT_SQL
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail})
+        Me.Name = "Report1"
+        Me.PageSettings.ColumnCount = 4
+        Me.PageSettings.Landscape = False
+        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.Style.BackgroundColor = System.Drawing.Color.White
+        Me.UnitOfMeasure = Telerik.Reporting.Drawing.UnitType.Mm
+        Me.Width = Telerik.Reporting.Drawing.Unit.Mm(52.5R)
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+End Class

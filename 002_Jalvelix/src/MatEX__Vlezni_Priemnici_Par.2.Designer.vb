@@ -1,0 +1,53 @@
+Partial Class MatEX__Vlezni_Priemnici_Par
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_Dobavuvac As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_rokplacanje As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents cmb_data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents txt_fakturabr As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents cmb_Dobavuvac As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_vrsta_Dok As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_usluga As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel22 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btn_stavki As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraGroupBox2 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents cmb_transport As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txt_transport_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel19 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel23 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel24 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_osig_brfakture As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_transport_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents cmb_osiguruvanje As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txt_Osig_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraButton7 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_TrosociVkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraButton9 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel25 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel26 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmb_Drugo As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel28 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel27 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Transport_DDV18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Transport_DDV5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Osig_Iznos_DDV18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Osig_Iznos_DDV5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_iznos_DDV18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_iznos_DDV5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel29 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_BrDok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents plateno_Opt_Box As Infragistics.Win.UltraWinEditors.UltraOptionSet
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+End Class

@@ -1,0 +1,4 @@
+Partial Class Mat_Izlezni_Ispratnica_Print_Frm_Stavki
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,72 @@
+Partial Class Mat_VlezniFakt_Stavki_663660
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txt_Iznos_faktura_Bez_DDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Vlezen_5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Vlezen_18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_PR1_konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_Pr1_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents cmb_Data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_tt5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_tt18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents V_Vred_BezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Nab_Vred As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Marza As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Vkalk5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Vkalk18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents V_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_t18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents A_Cena As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents a_CenaBezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_IznosDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_CenaSoDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel17 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel19 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents A_CenaSoDDV2 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_Marzha_Per As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_Prod_cenabezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_Prod_IznosDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents A_Prod_Iznos_SoDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel21 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel22 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel23 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel24 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel25 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_t5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Iznos_Faktura_SoDDB As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel27 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents GRP_BOX As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UltraLabel29 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel28 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Dob_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_Dob_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_Faktura_BR As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel31 As Infragistics.Win.Misc.UltraLabel
+
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Br_Kalk As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+
+    Friend WithEvents Btn_Snimi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Btn_Print As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_Otkazi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents Vkup_Osn5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents vkup_Osn18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents lbl_osn5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_osn18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents t_vlDDV5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+End Class

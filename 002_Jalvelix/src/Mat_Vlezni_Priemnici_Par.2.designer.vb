@@ -1,0 +1,57 @@
+Partial Class Mat_Vlezni_Priemnici_Par
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_Dobavuvac As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_Kamata As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_kamata As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents btn_prodolzi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_Nab_VredBezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraGroupBox1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents cmb_Kamata As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Osn_18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Pren_DDV18 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Osn_5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Pren_DDV_5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_rokplacanje As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_IznosFaktura As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents cmb_data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents txt_fakturabr As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents cmb_Dobavuvac As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_vrsta_Dok As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_usluga As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel17 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel21 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel22 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btn_stavki As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraGroupBox2 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents cmb_transport As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txt_transport_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel19 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel23 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel24 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_osig_brfakture As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_transport_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents cmb_osiguruvanje As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents txt_Osig_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+End Class

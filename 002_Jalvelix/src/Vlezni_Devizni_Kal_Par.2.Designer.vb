@@ -1,0 +1,60 @@
+Partial Class Vlezni_Devizni_Kal_Par
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_usluga As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmb_PrimenoVo As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel22 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmb_dobavuvac As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraButton1 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton2 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton3 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmb_SpediterskiTroshoci As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_Spediter As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton4 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton5 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmb_transport As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_DDV As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton6 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraButton7 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmb_carinskaTaksa As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cmb_osiguruvanje As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraButton9 As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents cmb_Drugo As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_drugo_iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_taksa_iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_Osig_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_transport_Iznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_drugo_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_taksa_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_osig_brfakture As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_transport_brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraGroupBox1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_brojFakt As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmb_data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
+    Friend WithEvents UltraLabel13 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel14 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_UCDbroj As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_kurs As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel18 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_SpediterFraBroj As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents txt_SpedFaturaIznos As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_SpedTroshociVkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_DDV_vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel20 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Iznoscarina232 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel21 As Infragistics.Win.Misc.UltraLabel
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class rpt_Fin_Pren_Stavki_SUB
+
+End Class

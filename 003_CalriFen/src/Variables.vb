@@ -1,0 +1,35 @@
+Module Variables
+
+    Friend DB_Conn_srv_zalsatec_net_zalsatec As String = "server=db.example;Port=3306;User Id=DB_USER_PLACEHOLDER;password=DB_PASSWORD_PLACEHOLDER;respect binary flags=false;Persist Security Info=True;SslMode=none;database=2018_shop_tp"
+
+    ''' <summary>
+    ''' Read once, when the module is first initialised.
+    ''' </summary>
+    Friend AppStartup As String = Application.StartupPath
+    Friend shitje_kerkim_art_ID As String
+
+    'SEKCIONI POS
+
+
+    Friend _POS_U_Shtyp_Isp_Fak As Integer
+
+    ''' <summary>
+    ''' VB array bounds are upper indices, so this holds 201 rows by 4 columns, indexed 0-200 and
+    ''' 0-3.
+    ''' </summary>
+    Friend Pos_Isp_Faktura_Values(200, 3) As Double
+    Friend Nacin_Print As String
+    Friend Nacin_Print_KontoKup As String
+    Friend Nacin_Print_Fid As String
+    Friend Nacin_Print_IspratnicaBr As Integer
+
+    Friend AABrowse, AABarkodBrowse As String
+
+    'String Variables
+    Friend _OD_Org_Edinica_660 As String
+    Friend Fin_Konto As String
+    Friend Fin_Konto_Emri As String
+
+
+    Friend _Server_OK As Boolean
+End Module
