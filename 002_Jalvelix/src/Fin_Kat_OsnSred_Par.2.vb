@@ -8,11 +8,9 @@ Partial Public Class Fin_Kat_OsnSred_Par
     ''' <summary>
     ''' Id of the asset to load when Par_Lloj_Forme is "Update".
     ''' </summary>
-    Public Property Par_ID As Integer
     ''' <summary>
     ''' "Insert" or "Update", set before the form is shown.
     ''' </summary>
-    Public Property Par_Lloj_Forme As String
 
     Public Sub New()
         InitializeComponent()

@@ -6,8 +6,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fin_Osn_Presmetka_browse_Par
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_AmortID As Integer
-    Public Property Par_PresID As Integer
 
     Sub mbushTedhenatAmortID(ByVal maortID As Integer)
         Dim strSql As String

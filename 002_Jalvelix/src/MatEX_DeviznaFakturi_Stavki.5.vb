@@ -12,7 +12,6 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
     ''' <summary>
     ''' Document number used by Delete_MatStavki_Old in its filter.
     ''' </summary>
-    Public Property Par_BrDok As Integer
 
     ''' <summary>
     ''' Writes one invoice line into mat_stavki_Out. The weight, pallet, plate, terms and carrier

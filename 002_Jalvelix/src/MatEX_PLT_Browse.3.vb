@@ -10,7 +10,6 @@ Imports Telerik.ReportViewer.WinForms
 Partial Public Class MatEX_PLT_Browse
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_TipDok As String
 
     Public Sub Key_Delete()
 

@@ -19,18 +19,6 @@ Partial Public Class MatEX_PLT_Stavki
     ''' The caller sets these before the form loads. MatEX_PLT_Stavki_Load picks the setup path from
     ''' Par_llojFormulari and Par_llojforme.
     ''' </summary>
-    Public Property Par_llojFormulari As String
-    Public Property Par_DobDDV As Integer
-    Public Property Par_Plateno As Integer
-    Public Property Par_OldFid As String
-    Public Property Par_TipDok As String
-    Public Property Par_Pr1 As String
-    Public Property Par_dobavuvac As String
-    Public Property Par_llojforme As String
-    Public Property Par_FakturaBr As String
-    Public Property Par_Datanal As DateTime
-    Public Property Par_BrDok As Integer
-    Public Property Par_RokDena As Integer
 
     Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs)
 

@@ -15,20 +15,14 @@ Imports DunaComputers.Fiscal.Razvigorec
 Partial Public Class MatEX_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_DatumPLateno As Date
     ''' <summary>
     ''' Selects the save path in _SNIMI; Par_TipDok "663130" is tested before it in the click
     ''' handler.
     ''' </summary>
-    Public Property Par_llojFormulari As String
     ''' <summary>
     ''' FID whose earlier ledger entries and financial order are deleted before this save writes new
     ''' ones.
     ''' </summary>
-    Public Property Par_OldFid As String
-    Public Property Par_TipDok As String
-    Public Property Par_llojforme As String
-    Public Property Par_BrDok As Integer
 
     ''' <summary>
     ''' Inserts one mat_stavki_in row per call without checking for an existing one, so calling it

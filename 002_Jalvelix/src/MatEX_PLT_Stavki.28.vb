@@ -5,10 +5,6 @@ Partial Public Class MatEX_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
 #Region "Properties"
-    Public Property Par_llojFormulari() As String
-    Public Property Par_Pr1() As String
-    Public Property Par_dobavuvac() As String
-    Public Property Par_llojforme() As String
 #End Region
 
     ''' <summary>

@@ -7,7 +7,6 @@ Imports Telerik.WinControls.UI
 Partial Public Class MatEX_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_TipDok As String
     ''' <summary>
     ''' Fills the current DG row from the item whose Art_NrIntern equals artikulli_ID. Source prices
     ''' go to columns 5-14, 28 and 29 and follow the first three characters of txt_PR1_konto. Target

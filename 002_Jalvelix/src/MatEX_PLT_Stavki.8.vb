@@ -379,6 +379,5 @@ Partial Public Class MatEX_PLT_Stavki
     ''' <summary>
     ''' Set by the caller before F9 is used; it selects the save path in DG_KeyDown.
     ''' </summary>
-    Public Property Par_TipDok As String
 
 End Class

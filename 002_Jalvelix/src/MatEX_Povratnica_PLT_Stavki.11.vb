@@ -3,9 +3,6 @@ Option Compare Text
 Partial Public Class MatEX_Povratnica_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_OldFid As String
-    Public Property Par_TipDok As String
-    Public Property Par_llojforme As String
     Dim Stavki_FID As String
     Dim NewFID As String
 

@@ -5,8 +5,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class MatEX_Povratnica_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_OldFid As String
-    Public Property Par_llojforme As String
 
     Dim PLT_Tip As String
 

@@ -26,7 +26,6 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
     Dim M_DDVEdinCena_Izlez As Double
     Dim M_DDV_Iznos_Izlez As Double
     Dim M_Cena_SO_DDV As Double
-    Public Property Par_Pr1 As String
     ''' <summary>
     ''' Recalculates one row of DG from quantity (cell 4), net price (5), discount percent (7), VAT
     ''' rate (15) and markup percent (16), writes the results to cells 4 to 14 and 17 to 22, and

@@ -9,8 +9,6 @@ Imports System.Net.Mail
 Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_llojForme() As String
-    Public Property Par_OldFID As String
 
     Private Sub Btn_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Print.Click
         ' The stored setting is overridden only for this print, so the checkbox choice does not

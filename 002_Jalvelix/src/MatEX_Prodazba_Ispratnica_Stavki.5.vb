@@ -13,7 +13,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Dim M_cena_bezDDV As Double, M_cena_soDDV As Double, M_RabatPosto As Double, M_Rabat_den As Double
     Dim M_ProdCena_bezDDV As Double, M_ProdCena_soDDV As Double, M_Iznos_bezDDV As Double, M_Iznos_soDDV As Double, M_DDV As Double, M_DDVStapka As Double
     Dim M_Gar_Cena As Double
-    Property Par_Kurs As Double
     ''' <summary>
     ''' Fills grid row i from the article with this internal number. It keeps the price (column 6),
     ''' discount percent (column 7) and quantity (column 4) already typed in the row. If no article

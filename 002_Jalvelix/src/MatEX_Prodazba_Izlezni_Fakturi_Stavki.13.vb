@@ -12,12 +12,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Dim fin_konto0, fin_Konto5, fin_Konto10, fin_konto18 As String ' pomosni varijabli za vo fin_dok  
     Dim fin_usl0konto, fin_usl5konto, fin_usl10konto, fin_usl18konto As String ' prodazba usluga prometna rez. so ddv
     'POLINJA
-    Public Property Par_ArhivBr As String
 
-    Public Property Par_MultiOE As Integer
-    Public Property Par_VetUsluga As Byte
-    Public Property Par_TipDok As String
-    Public Property Par_OldFID As String
     ''' <summary>
     ''' Loads the invoice totals for one sales point, VAT rate and service flag into
     ''' _Nab_Iznos_Bez_DDV, _Nab_Iznos_So_DDV and _Plan_Iznos. Rate and flag are both filtered and

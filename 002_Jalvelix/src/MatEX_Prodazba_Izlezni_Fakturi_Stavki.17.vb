@@ -7,9 +7,6 @@ Imports Infragistics.Win.UltraWinToolbars
 Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_MultiOE As Integer
-    Public Property Par_VetUsluga As Byte
-    Public Property Par_Kupuvac As String
 
     Private Sub Btn_Snimi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Snimi.Click
         _F9()

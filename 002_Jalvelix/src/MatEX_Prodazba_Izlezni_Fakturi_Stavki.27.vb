@@ -12,26 +12,12 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     ''' The caller sets these before calling incizo_Fin_Dok_Faktura_Out. They are stored as they
     ''' stand, with no check here for empty or missing values.
     ''' </summary>
-    Public Property Par_PrMest_Sub As String
-    Public Property Par_ArhivBr As String
-    Public Property Par_MultiOE As Integer
 
-    Public Property Par_Kont7_18 As String
-    Public Property Par_Kont7_10 As String
-    Public Property Par_Kont7_5 As String
-    Public Property Par_Kont7_0 As String
 
-    Public Property Par_Par_KontU_5 As String
-    Public Property Par_Par_KontU_10 As String
-    Public Property Par_Par_KontU_18 As String
-    Public Property Par_Par_KontU_0 As String
 
     ''' <summary>
     ''' A value of 1 selects the service-only insert, and any other value selects the goods insert.
     ''' </summary>
-    Public Property Par_VetUsluga As Byte
-    Public Property Par_Analitic As String
-    Public Property Par_TipDok As String
 
 #End Region
 

@@ -9,11 +9,6 @@ Partial Public Class MatEX_Prodazba_Print
     Inherits System.Windows.Forms.Form
 
     Public Property Par_MultiOE As Integer
-    Public Property Par_ZaostanatDolg As Integer
-    Public Property Par_Deviza As Integer
-    Public Property Par_Clen32 As Integer
-    Public Property Par_LlojDokumenti As String
-    Public Property Par_FID As String
 
     ''' <summary>
     ''' Builds the invoice report for Par_FID and shows it in ReportViewer1 as a print preview.

@@ -13,11 +13,6 @@ Partial Public Class MatEX_Prodazba_Print
     ''' Public inputs the caller fills before calling one of the Print methods. Each method reads
     ''' only its own subset.
     ''' </summary>
-    Public Par_RPT_SQL As String
-    Public Par_OE As String
-    Public par_DatumOD, par_DatumDO As Date
-    Public Par_FID As String
-    Public Par_BrDOk As Integer
 
     ''' <summary>
     ''' Builds the stock report over par_DatumOD to par_DatumDO from Par_RPT_SQL and shows it in

@@ -21,7 +21,6 @@ Partial Public Class MatEX_Prodazba_Print
     Public Property Par_OE As String
     Public Property par_DatumOD As DateTime
     Public Property par_DatumDO As DateTime
-    Public Property Par_FID As String
     Public Property Par_BrDOk As Integer
     Public Property Par_Mesec As String
     Public Property Par_Godina As String

@@ -30,8 +30,6 @@ Partial Public Class MatEX_Prodazba_Print
     ''' <summary>
     ''' Shown only in the report header. No query in this form filters by these dates.
     ''' </summary>
-    Public Property par_DatumOD As DateTime
-    Public Property par_DatumDO As DateTime
 
 #End Region
 

@@ -17,11 +17,9 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' Read during Load. In Insert mode it is copied into txt_Sifra; in Update mode it selects the
     ''' item to load.
     ''' </summary>
-    Public Property Art_ID As String
     ''' <summary>
     ''' Must be "Insert" or "Update" before the form loads. Otherwise Load closes the form.
     ''' </summary>
-    Public Property Lloj_Forme As String
 
 
     ''' <summary>

@@ -14,7 +14,6 @@ Partial Public Class Mat_Kat_Art_NewPar
     Friend WithEvents t_opis_SQ As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents t_opis_mk As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
-    Public Property Art_ID As String
 
     ''' <summary>
     ''' Inserts a new art row from the form fields. ArtID, artMK, usluga, sopstvenp and fotoID are

@@ -14,9 +14,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' Lloj_Forme is "Insert" or "Update". It is passed on to the bill-of-materials editor and
     ''' decides whether a barcode is built.
     ''' </summary>
-    Public Property Art_ID As String
 
-    Public Property Lloj_Forme As String
 
     ''' <summary>
     ''' These barcode parts are kept between Leave events, because each part is entered in a

@@ -19,10 +19,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     Friend WithEvents txt_tezina As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents t_kon_golemina As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
-    Public Property Art_ID As String
     Private kon_Sifra As String
     Private kon_barkod_ID As String
-    Public Property Lloj_Forme As String
 
     Private Sub Mat_Kat_Art_NewPar_Load(sender As Object, e As EventArgs)
         ' Only "Insert" and "Update" open the form. With Option Compare Text, case does not

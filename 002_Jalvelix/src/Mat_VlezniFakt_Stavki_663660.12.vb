@@ -2,7 +2,6 @@ Option Compare Text
 Partial Public Class Mat_VlezniFakt_Stavki_663660
     Inherits System.Windows.Forms.Form
 
-    Property Pr1 As String
 
 
     ''' <summary>

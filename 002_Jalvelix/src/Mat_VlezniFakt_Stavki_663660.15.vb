@@ -7,22 +7,17 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' Must be within 0..255. Both insert methods convert it with CByte before opening the
     ''' connection, so any other value throws before anything is written.
     ''' </summary>
-    Public Property Par_PlatenoKesh As Integer
-    Public Property Par_669Konto As String
     ''' <summary>
     ''' Written to Mat_FinDok_Analitika by both insert methods.
     ''' </summary>
-    Public Property Par_Analitika As String
     ''' <summary>
     ''' Written to Mat_FinDok_Dena.
     ''' </summary>
-    Public Property Par_Rok As Integer
 
     ''' <summary>
     ''' This value is written to Mat_FinDok_TipDok by both insert methods and is read at call time,
     ''' so set it before either insert runs.
     ''' </summary>
-    Public Property TipDok As String
 
     ''' <summary>
     ''' Writes one mat_findok row for the invoice on this form. It reads the totals, bases and VAT

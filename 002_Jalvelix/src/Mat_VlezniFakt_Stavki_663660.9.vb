@@ -5,7 +5,6 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' <summary>
     ''' Expense account. Only its first three characters are compared.
     ''' </summary>
-    Public Property Pr1 As String
 
     ''' <summary>
     ''' Recomputes one grid row in place. It reads quantity (4), discount percent (7), amount (12),

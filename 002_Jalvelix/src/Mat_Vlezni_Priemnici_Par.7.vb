@@ -6,7 +6,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Mat_Vlezni_Priemnici_Par
     Inherits System.Windows.Forms.Form
 
-    Public Property llojforme As String
     ''' <summary>
     ''' Fills the insurance-partner combo. Its source depends on the subanalytics setting.
     ''' </summary>

@@ -2,24 +2,6 @@ Option Compare Text
 Partial Public Class Mat_Vlezni_Priemnici_Stavki
     Inherits System.Windows.Forms.Form
 
-    Public Property Par_Analitika As String
-    Public Property Par_PlatenoKesh As Integer
-    Public Property Par_Rok As Integer
-    Public Property Par_TransportIznos As Double
-    Public Property Par_TransportIznos_DDV5 As Double
-    Public Property Par_TransportIznos_DDV18 As Double
-    Public Property Par_OsigIznos As Double
-    Public Property Par_OsigIznos_DDV18 As Double
-    Public Property Par_OsigIznos_DDV5 As Double
-    Public Property Par_DrugoIznos As Double
-    Public Property Par_DrugoIznos_DDV18 As Double
-    Public Property Par_DrugoIznos_DDV5 As Double
-    Public Property Par_TransportKonto As String
-    Public Property Par_TransportBrdok As String
-    Public Property Par_OsigKonto As String
-    Public Property Par_OsigBrdok As String
-    Public Property Par_DrugoBrDok As String
-    Public Property Par_DrugoKonto As String
     Public Property Usluga As String
     Public Property Kamata As Double
 

@@ -34,7 +34,6 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     Private M_Prod_IznosBezDDV As Double
     Dim M_plan_razlika As Double, M_Plan_Pro_Razlika As Double
 
-    Public Property Par_DobDDVMK As Integer
     ''' <summary>
     ''' This recalculates every grid row in place. Account 660 allows a real margin on the entered
     ''' selling price, depending on Prg_Odluka_Zadolzenie. Every other account prices at cost.

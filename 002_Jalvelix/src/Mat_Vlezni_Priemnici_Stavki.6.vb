@@ -6,7 +6,6 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' <summary>
     ''' A value of 1 suppresses input VAT in both recalculation methods.
     ''' </summary>
-    Public Property Par_DobDDVMK As Integer
 
 #Region "DDV Malo Kasa"
 

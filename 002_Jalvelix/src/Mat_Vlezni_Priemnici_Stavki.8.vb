@@ -14,13 +14,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' These are form-level fields shared by all rows. Any value not reassigned inside the loop
     ''' carries over from the previous row or the previous call.
     ''' </summary>
-    Private M_cena_bez_DDV, M_kolicina, M_Rabatposto, M_Rabatden, M_Edin_Cena_Bez_DDV, _
-M_Iznos_BezDDV, M_DDV_Ed_Cena_Vlezen, M_DDV_Iznos_Vlezen, M_Stapka_DDV, M_EdinTrosak, M_Marza_Den, _
-M_Planska_Cena, M_Planski_Iznos, M_Planska_Prod_Cena, M_Planska_Prod_Iznos, _
-M_ProdCenaBezDDV, M_Prod_CenaSODDV, M_Prod_IznosSoDDV, M_Marza_Pos, M_Cena_SO_DDV, M_Edin_Cena_So_DDV, _
-M_Iznos_So_DDV, M_Prod_IznosBezDDV, M_plan_razlika, M_Plan_Pro_Razlika As Double
+    Private M_cena_bez_DDV As Double
 
-    Public Property Par_DobDDVMK As Integer
     ''' <summary>
     ''' Recalculates every numeric grid row in place. Accounts starting with "660" may keep an
     ''' entered sale price and margin. All other accounts always set the sale price to cost with a

@@ -4,8 +4,6 @@ Partial Public Class Mat_Vlezni_trosoci_Par
     Inherits System.Windows.Forms.Form
 
     Dim DDVMK As Boolean
-    Public Property Dok_ID As Integer
-    Public Property llojforme As String
 
 
     ''' <summary>

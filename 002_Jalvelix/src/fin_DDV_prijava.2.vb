@@ -7,7 +7,6 @@ Partial Public Class fin_DDV_prijava
 
     Public Property Par_Llojforme As String
     Public Property Par_Godina As String
-    Public Property Par_Kvartal As String
     Public Property Par_DokID As Integer
     Public Property Par_OLDFID As String
 

@@ -30,7 +30,7 @@ Partial Class Mat_VlezniFakturi_Art_Browse
         Me.btn_otkazi = New Infragistics.Win.Misc.UltraButton()
         Me.txt_sifra = New System.Windows.Forms.TextBox()
         Me.btn_Insert = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New CalriFen.Driveddrv()
+        Me.DG = New Jalvelix.Driveddrv()
         Me.UltraPanel1.ClientArea.SuspendLayout()
         Me.UltraPanel1.SuspendLayout()
         CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()

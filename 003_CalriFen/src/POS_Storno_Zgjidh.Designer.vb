@@ -32,7 +32,7 @@ Partial Class POS_Storno_Zgjidh
         '
         'b_Kesh
         '
-        Appearance1.Image = Global.CalriFen.My.Resources.Resources._money_Pari_48
+        Appearance1.Image = Global.Jalvelix.My.Resources.Resources._money_Pari_48
         Me.b_Kesh.Appearance = Appearance1
         Me.b_Kesh.ButtonStyle = Infragistics.Win.UIElementButtonStyle.VisualStudio2005Button
         Me.b_Kesh.ImageSize = New System.Drawing.Size(32, 32)
@@ -46,7 +46,7 @@ Partial Class POS_Storno_Zgjidh
         '
         'b_kart
         '
-        Appearance2.Image = Global.CalriFen.My.Resources.Resources.credit_card_24
+        Appearance2.Image = Global.Jalvelix.My.Resources.Resources.credit_card_24
         Me.b_kart.Appearance = Appearance2
         Me.b_kart.ButtonStyle = Infragistics.Win.UIElementButtonStyle.VisualStudio2005Button
         Me.b_kart.ImageSize = New System.Drawing.Size(32, 32)
@@ -60,7 +60,7 @@ Partial Class POS_Storno_Zgjidh
         '
         'b_otkazi
         '
-        Appearance3.Image = Global.CalriFen.My.Resources.Resources.Close_24
+        Appearance3.Image = Global.Jalvelix.My.Resources.Resources.Close_24
         Me.b_otkazi.Appearance = Appearance3
         Me.b_otkazi.ButtonStyle = Infragistics.Win.UIElementButtonStyle.VisualStudio2005Button
         Me.b_otkazi.ImageSize = New System.Drawing.Size(32, 32)

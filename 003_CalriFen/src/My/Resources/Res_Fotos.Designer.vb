@@ -23,7 +23,7 @@ Namespace My.Resources
         Friend Shared ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("CalriFen.Res_Fotos", GetType(Res_Fotos).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("Jalvelix.Res_Fotos", GetType(Res_Fotos).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
