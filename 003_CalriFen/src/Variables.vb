@@ -32,4 +32,10 @@ Module Variables
 
 
     Friend _Server_OK As Boolean
+    ''' <summary>
+    ''' The date range that Rregullojdata_browse and the browse windows set (Forma_*) and that the
+    ''' reports and postings read (glob*).
+    ''' </summary>
+    Friend Forma_Prej_date, Forma_Deri_date As Date
+    Friend globDataPrej, globDataDeri As Date
 End Module

@@ -1700,5 +1700,162 @@ Namespace My
                 Me("Prg_Local_Pass") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_OnLine_Server() As Byte
+            Get
+                Return CType(Me("Prg_OnLine_Server"),Byte)
+            End Get
+            Set
+                Me("Prg_OnLine_Server") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_Beckup_15() As Byte
+            Get
+                Return CType(Me("Prg_Beckup_15"),Byte)
+            End Get
+            Set
+                Me("Prg_Beckup_15") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2000-01-01")>  _
+        Public Property Prg_BeckupData() As Date
+            Get
+                Return CType(Me("Prg_BeckupData"),Date)
+            End Get
+            Set
+                Me("Prg_BeckupData") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("G")>  _
+        Public Property Prg_Browse_Sot() As String
+            Get
+                Return CType(Me("Prg_Browse_Sot"),String)
+            End Get
+            Set
+                Me("Prg_Browse_Sot") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_Odluka_Zadolzenie() As Byte
+            Get
+                Return CType(Me("Prg_Odluka_Zadolzenie"),Byte)
+            End Get
+            Set
+                Me("Prg_Odluka_Zadolzenie") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_Opt_Art_Paket() As String
+            Get
+                Return CType(Me("Prg_Opt_Art_Paket"),String)
+            End Get
+            Set
+                Me("Prg_Opt_Art_Paket") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_Opt_FI_Rok() As String
+            Get
+                Return CType(Me("Prg_Opt_FI_Rok"),String)
+            End Get
+            Set
+                Me("Prg_Opt_FI_Rok") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Prg_Opt_FI_Serija() As String
+            Get
+                Return CType(Me("Prg_Opt_FI_Serija"),String)
+            End Get
+            Set
+                Me("Prg_Opt_FI_Serija") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("25")>  _
+        Public Property Prg_SMTP_Port() As String
+            Get
+                Return CType(Me("Prg_SMTP_Port"),String)
+            End Get
+            Set
+                Me("Prg_SMTP_Port") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Prg_SMTP_SSL() As Boolean
+            Get
+                Return CType(Me("Prg_SMTP_SSL"),Boolean)
+            End Get
+            Set
+                Me("Prg_SMTP_SSL") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property Firma_Ist_Knig() As String
+            Get
+                Return CType(Me("Firma_Ist_Knig"),String)
+            End Get
+            Set
+                Me("Firma_Ist_Knig") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("6")>  _
+        Public Property Firma_AnalitikaBrKar() As String
+            Get
+                Return CType(Me("Firma_AnalitikaBrKar"),String)
+            End Get
+            Set
+                Me("Firma_AnalitikaBrKar") = value
+            End Set
+        End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.Jalvelix.My.MySettings
+            Get
+                Return Global.Jalvelix.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

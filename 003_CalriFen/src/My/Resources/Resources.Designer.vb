@@ -499,6 +499,16 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
+        Friend ReadOnly Property F9_lanvitec_24() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("F9_lanvitec_24", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
         Friend ReadOnly Property if_arrow_shuffle_216094() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("if_arrow-shuffle_216094", resourceCulture)
