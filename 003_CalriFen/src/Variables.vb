@@ -38,4 +38,6 @@ Module Variables
     ''' </summary>
     Friend Forma_Prej_date, Forma_Deri_date As Date
     Friend globDataPrej, globDataDeri As Date
+    ''' <summary>The preparer's ID for the payroll returns, kept for the session once entered.</summary>
+    Friend UJP_EDBG_Knig As String = ""
 End Module
