@@ -57,17 +57,24 @@ Namespace Telerik.WinControls.UI
         Friend Sub SyncPages()
             _syncing = True
             Try
-                Dim selected = _tabs.SelectedTab
-                _tabs.SuspendLayout()
-                _tabs.TabPages.Clear()
+                Dim shown As New List(Of TabPage)
                 For Each item In CommandTabs
                     Dim tab = TryCast(item, RibbonTab)
                     If tab Is Nothing Then Continue For
                     tab.Bar = Me
-                    If tab.Visibility = ElementVisibility.Visible Then _tabs.TabPages.Add(tab.Page)
+                    If tab.Visibility = ElementVisibility.Visible Then shown.Add(tab.Page)
                 Next
-                If selected IsNot Nothing AndAlso _tabs.TabPages.Contains(selected) Then _tabs.SelectedTab = selected
-                _tabs.ResumeLayout()
+                ' pages are taken out and put in one by one (clearing all of them while one holds
+                ' the focus fails under Mono)
+                For Each page In _tabs.TabPages.Cast(Of TabPage)().ToList()
+                    If Not shown.Contains(page) Then _tabs.TabPages.Remove(page)
+                Next
+                For i = 0 To shown.Count - 1
+                    If i >= _tabs.TabPages.Count OrElse _tabs.TabPages(i) IsNot shown(i) Then
+                        If _tabs.TabPages.Contains(shown(i)) Then _tabs.TabPages.Remove(shown(i))
+                        _tabs.TabPages.Insert(i, shown(i))
+                    End If
+                Next
             Finally
                 _syncing = False
             End Try
@@ -143,14 +150,23 @@ Namespace Telerik.WinControls.UI
     Public Class RadRibbonBarGroup
         Inherits RadItem
 
-        Private ReadOnly _box As New GroupBox With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Padding = New Padding(3, 3, 3, 3)}
-        Private ReadOnly _flow As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Dock = DockStyle.Fill}
+        Private ReadOnly _box As New GroupBox
+        Private ReadOnly _flow As New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False, .Location = New Point(4, 18)}
 
         Public ReadOnly Property Items As RadItemOwnerCollection
 
         Public Sub New()
             Items = New RadItemOwnerCollection(Me, Sub() RibbonViews.Fill(_flow, Items))
             _box.Controls.Add(_flow)
+            ' the box is as large as the buttons it holds, and at least as wide as its caption
+            AddHandler _flow.SizeChanged, AddressOf FitBox
+            AddHandler _box.TextChanged, AddressOf FitBox
+            FitBox(Nothing, EventArgs.Empty)
+        End Sub
+
+        Private Sub FitBox(sender As Object, e As EventArgs)
+            Dim caption = TextRenderer.MeasureText(_box.Text, _box.Font).Width + 16
+            _box.Size = New Size(Math.Max(_flow.Width + 8, caption), _flow.Height + 24)
         End Sub
 
         Friend Overrides Function GetView() As Control
