@@ -75,6 +75,10 @@ Namespace Telerik.WinControls.UI
                         _tabs.TabPages.Insert(i, shown(i))
                     End If
                 Next
+                For Each page In shown
+                    Dim tab = DirectCast(page.Tag, RibbonTab)
+                    If tab.Pending Then tab.Pending = False : _tabs.SelectedTab = page
+                Next
             Finally
                 _syncing = False
             End Try
@@ -115,6 +119,7 @@ Namespace Telerik.WinControls.UI
         Friend ReadOnly Page As New TabPage
         Private ReadOnly _flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
         Friend Bar As RadRibbonBar
+        Friend Pending As Boolean
 
         Public ReadOnly Property Items As RadItemOwnerCollection
 
@@ -129,6 +134,8 @@ Namespace Telerik.WinControls.UI
                 Return Bar IsNot Nothing AndAlso Bar.IsSelected(Me)
             End Get
             Set(value As Boolean)
+                ' a tab not yet on a bar is selected once it gets there
+                Pending = value AndAlso Bar Is Nothing
                 If value AndAlso Bar IsNot Nothing Then Bar.SelectTab(Me)
             End Set
         End Property
