@@ -89,7 +89,7 @@ Namespace Telerik.Reporting
         ''' A connection string as written, or the name of one: an entry of the program's
         ''' connectionStrings, or a setting of the program's My.Settings ("Ns.My.MySettings.Name").
         ''' </summary>
-        Public Shared Function ResolveConnectionString(value As String) As String
+        Friend Shared Function ResolveConnectionString(value As String) As String
             If String.IsNullOrEmpty(value) OrElse value.Contains("=") Then Return value
             Dim entry = ConfigurationManager.ConnectionStrings(value)
             If entry IsNot Nothing Then Return entry.ConnectionString

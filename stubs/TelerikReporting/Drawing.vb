@@ -41,41 +41,6 @@ Namespace Telerik.Reporting.Drawing
         Public Shared Function Pixel(value As Double) As Unit
             Return New Unit(value, UnitType.Pixel)
         End Function
-
-        ''' <summary>The length in millimetres (pixels at 96 per inch).</summary>
-        Private Function ToMm() As Double
-            Select Case Type
-                Case UnitType.Mm : Return Value
-                Case UnitType.Cm : Return Value * 10.0R
-                Case UnitType.Inch : Return Value * 25.4R
-                Case UnitType.Point : Return Value * 25.4R / 72.0R
-                Case Else : Return Value * 25.4R / 96.0R
-            End Select
-        End Function
-
-        ''' <summary>This length expressed in another unit.</summary>
-        Public Function ConvertTo(target As UnitType) As Unit
-            Dim mmValue = ToMm()
-            Select Case target
-                Case UnitType.Mm : Return New Unit(mmValue, target)
-                Case UnitType.Cm : Return New Unit(mmValue / 10.0R, target)
-                Case UnitType.Inch : Return New Unit(mmValue / 25.4R, target)
-                Case UnitType.Point : Return New Unit(mmValue * 72.0R / 25.4R, target)
-                Case Else : Return New Unit(mmValue * 96.0R / 25.4R, target)
-            End Select
-        End Function
-
-        Public Shared Operator +(a As Unit, b As Unit) As Unit
-            Return New Unit(a.Value + b.ConvertTo(a.Type).Value, a.Type)
-        End Operator
-
-        Public Shared Operator -(a As Unit, b As Unit) As Unit
-            Return New Unit(a.Value - b.ConvertTo(a.Type).Value, a.Type)
-        End Operator
-
-        Public Overrides Function ToString() As String
-            Return Value.ToString(Globalization.CultureInfo.InvariantCulture) & Type.ToString().ToLowerInvariant()
-        End Function
     End Structure
 
     Public Structure PointU

@@ -10,7 +10,7 @@ Imports System.Text
 Namespace Telerik.Reporting.Processing
 
     ''' <summary>The rows a report's data source gives, as one table.</summary>
-    Public NotInheritable Class ReportData
+    Friend NotInheritable Class ReportData
         Private Sub New()
         End Sub
 

@@ -56,12 +56,6 @@ Namespace Telerik.Reporting
     Public MustInherit Class ReportItemBase
         Inherits Component
 
-        Private ReadOnly _items As ItemCollection
-
-        Protected Sub New()
-            _items = New ItemCollection(Me)
-        End Sub
-
         Public Property Name As String = ""
         Public Property Location As PointU
         Public Property Size As SizeU
@@ -70,13 +64,7 @@ Namespace Telerik.Reporting
         Public Property StyleName As String = ""
         Public ReadOnly Property Style As New Style()
         Public ReadOnly Property ConditionalFormatting As New FormattingRuleCollection()
-        Public Property Parent As ReportItemBase
-
-        Public ReadOnly Property Items As ItemCollection
-            Get
-                Return _items
-            End Get
-        End Property
+        Public ReadOnly Property Items As New ItemCollection()
 
         Public Property Width As Unit
             Get
@@ -96,54 +84,19 @@ Namespace Telerik.Reporting
             End Set
         End Property
 
-        ''' <summary>The report this item belongs to (Nothing until it is placed in one).</summary>
-        Public ReadOnly Property Report As Report
-            Get
-                Dim p As ReportItemBase = Me
-                While p IsNot Nothing AndAlso TypeOf p IsNot Report
-                    p = p.Parent
-                End While
-                Return DirectCast(p, Report)
-            End Get
-        End Property
-
-        Public Overrides Function ToString() As String
-            Return Name
-        End Function
-
         Public Class ItemCollection
             Inherits System.Collections.ObjectModel.Collection(Of ReportItemBase)
-
-            Private ReadOnly _owner As ReportItemBase
-
-            Friend Sub New(owner As ReportItemBase)
-                _owner = owner
-            End Sub
 
             Public Sub AddRange(items As IEnumerable(Of ReportItemBase))
                 For Each child In items
                     Add(child)
                 Next
             End Sub
-
-            Protected Overrides Sub InsertItem(index As Integer, item As ReportItemBase)
-                MyBase.InsertItem(index, item)
-                If item IsNot Nothing Then item.Parent = _owner
-            End Sub
-
-            Protected Overrides Sub SetItem(index As Integer, item As ReportItemBase)
-                MyBase.SetItem(index, item)
-                If item IsNot Nothing Then item.Parent = _owner
-            End Sub
         End Class
     End Class
 
-    Public MustInherit Class ReportItem
-        Inherits ReportItemBase
-    End Class
-
     Public MustInherit Class TextItemBase
-        Inherits ReportItem
+        Inherits ReportItemBase
 
         Public Property Value As String = ""
         Public Property Format As String = ""
@@ -151,10 +104,6 @@ Namespace Telerik.Reporting
         Public Property CanShrink As Boolean
         Public Property Multiline As Boolean = True
         Public Property TextWrap As Boolean = True
-
-        Public Overrides Function ToString() As String
-            Return Value
-        End Function
     End Class
 
     Public Class TextBox
@@ -166,11 +115,11 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class Panel
-        Inherits ReportItem
+        Inherits ReportItemBase
     End Class
 
     Public Class PictureBox
-        Inherits ReportItem
+        Inherits ReportItemBase
 
         ''' <summary>An Image, a file name or an expression.</summary>
         Public Property Value As Object
@@ -179,7 +128,7 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class Barcode
-        Inherits ReportItem
+        Inherits ReportItemBase
 
         Public Enum SymbologyType
             Code39
@@ -208,7 +157,7 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class SubReport
-        Inherits ReportItem
+        Inherits ReportItemBase
 
         Public Property ReportSource As ReportSource
     End Class
