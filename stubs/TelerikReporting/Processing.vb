@@ -64,7 +64,7 @@ Namespace Telerik.Reporting.Processing
         ''' <summary>The report as a plain text document: title, parameters, then one line per row.</summary>
         Public Shared Function ToText(report As Telerik.Reporting.Report, rows As DataTable) As String
             Dim sb As New StringBuilder()
-            Dim title = If(report Is Nothing, "", If(String.IsNullOrEmpty(report.DocumentName), report.Name, report.DocumentName))
+            Dim title = If(report Is Nothing, "", report.Name)
             sb.AppendLine(title)
             If report IsNot Nothing Then
                 For Each p In report.ReportParameters

@@ -285,7 +285,6 @@ Namespace Telerik.Reporting
         Implements ISupportInitialize
 
         Public Property DataSource As Object
-        Public Property DocumentName As String = ""
         Public Property PageNumberingStyle As PageNumberingStyle
         Public Property UnitOfMeasure As UnitType = UnitType.Inch
         Public ReadOnly Property PageSettings As New PageSettings()

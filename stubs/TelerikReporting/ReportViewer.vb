@@ -110,8 +110,14 @@ Namespace Telerik.ReportViewer.WinForms
                 _grid.DataSource = Nothing
                 Return
             End If
-            _title.Text = If(String.IsNullOrEmpty(rpt.DocumentName), rpt.Name, rpt.DocumentName)
-            _grid.DataSource = ReportData.GetRows(rpt)
+            _title.Text = rpt.Name
+            ' Like a viewer, it shows a failing query's message in its own area instead of throwing.
+            Try
+                _grid.DataSource = ReportData.GetRows(rpt)
+            Catch ex As Exception
+                _title.Text &= ": " & ex.Message
+                _grid.DataSource = Nothing
+            End Try
         End Sub
     End Class
 
