@@ -1,0 +1,90 @@
+Imports System.IO
+Imports System.Net
+Imports System.Threading
+Imports Xunit
+
+Public Class DownUpdateTests
+    ' Update: Form1 downloads the eight files of GetTable from the update server (the stand-in,
+    ' reached through http_proxy as in 001_DownUpdate/run.sh), puts each in its place and starts jalvelix.exe.
+    <Fact>
+    Public Sub UpdateDownloadsPlacesTheFilesAndStartsJalvelix()
+        Dim root As String = Path.Combine(Path.GetTempPath(), "downupdate-" & Guid.NewGuid().ToString("N"))
+        Dim served As String = Path.Combine(root, "server")
+        Dim app As String = Path.Combine(root, "app")
+        Directory.CreateDirectory(app)
+        Dim standIn As String = Path.Combine(Path.GetDirectoryName(GetType(DownUpdateTests).Assembly.Location), "JalvelixStandIn.exe")
+        ' file on the server -> where DownUpdate keeps it
+        Dim places As New Dictionary(Of String, String) From {
+            {"prg/DownUpdate.exe", "OnLineUpdate/DownUpdate.exe"},
+            {"prg/Jalvelix.exe", "jalvelix.exe"},
+            {"prg/mysql.exe", "OnLineUpdate/mysql.exe"},
+            {"prg/newfirma.sql", "OnLineUpdate/newfirma.sql"},
+            {"prg/sq/Jalvelix.resources.dll", "sq/Jalvelix.resources.dll"},
+            {"prg/mk/Jalvelix.resources.dll", "mk/Jalvelix.resources.dll"},
+            {"prg/mk-MK/Jalvelix.resources.dll", "mk-MK/Jalvelix.resources.dll"},
+            {"prg/itextsharp.dll", "itextsharp.dll"}}
+        Dim n As Integer = 0
+        For Each name As String In places.Keys
+            Dim file As String = Path.Combine(served, name)
+            Directory.CreateDirectory(Path.GetDirectoryName(file))
+            If name = "prg/Jalvelix.exe" Then
+                IO.File.Copy(standIn, file)
+            Else
+                n += 1
+                IO.File.WriteAllBytes(file, Enumerable.Range(0, 9000 + n * 1000).Select(Function(i) CByte((i * n) Mod 251)).ToArray())
+            End If
+        Next
+
+        Dim server As New UpdateServer.ProxyServer(0, served)
+        server.Start()
+        Dim oldProxyVariable As String = Environment.GetEnvironmentVariable("http_proxy")
+        Dim oldProxy As IWebProxy = WebRequest.DefaultWebProxy
+        Try
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & server.Port)
+            WebRequest.DefaultWebProxy = WebRequest.GetSystemWebProxy() ' read http_proxy again, in case it was read before
+            Dim failure As Exception = Nothing
+            ' the window runs on its own thread, so that an error box that nobody closes fails the test instead of hanging it
+            Dim ui As New Thread(
+                Sub()
+                    Try
+                        Dim form As New DownUpdate.Form1()
+                        form.AppStartup = app
+                        form.Show()
+                        System.Windows.Forms.Application.DoEvents()
+                        form.btnDownload.PerformClick()
+                        Assert.True(form.IsDisposed, "Form1 closes when the update is done")
+                    Catch ex As Exception
+                        failure = ex
+                    End Try
+                End Sub)
+            ui.IsBackground = True
+            ui.Start()
+            Assert.True(ui.Join(TimeSpan.FromSeconds(60)), "the update did not end")
+            If failure IsNot Nothing Then Throw New Exception("Update failed", failure)
+
+            For Each kv As KeyValuePair(Of String, String) In places
+                Dim placed As String = Path.Combine(app, kv.Value)
+                Assert.True(IO.File.Exists(placed), kv.Value & " not placed")
+                Assert.Equal(IO.File.ReadAllBytes(Path.Combine(served, kv.Key)), IO.File.ReadAllBytes(placed))
+            Next
+            For Each temporary As String In {"OnLineUpdate/DownUpdate1.exe", "OnLineUpdate/mysql1.exe", "OnLineUpdate/newfirma1.sql", "dll/itextsharp.dll"}
+                Assert.False(IO.File.Exists(Path.Combine(app, temporary)), temporary & " left behind")
+            Next
+            Dim marker As String = Path.Combine(app, "jalvelix-started.txt")
+            Dim waited As Integer = 0
+            While Not IO.File.Exists(marker) AndAlso waited < 30000
+                Thread.Sleep(200)
+                waited += 200
+            End While
+            Assert.True(IO.File.Exists(marker), "jalvelix.exe was not started")
+        Finally
+            server.Stop()
+            Environment.SetEnvironmentVariable("http_proxy", oldProxyVariable)
+            WebRequest.DefaultWebProxy = oldProxy
+        End Try
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+End Class
