@@ -72,7 +72,12 @@ Public Class ProxyServer
             End If
             Using body As FileStream = IO.File.OpenRead(file)
                 WriteHead(stream, "200 OK", body.Length)
-                body.CopyTo(stream)
+                Try
+                    body.CopyTo(stream)
+                Catch ex As IOException
+                    Console.WriteLine("cut " & url.ToString()) ' the client stopped the download (Cancel)
+                    Return
+                End Try
             End Using
             Console.WriteLine("200 " & url.ToString())
         End Using
