@@ -1,6 +1,8 @@
 Module Variables
 
-    Friend DB_Conn_srv_zalsatec_net_zalsatec As String = "server=db.example;Port=3306;User Id=DB_USER_PLACEHOLDER;password=DB_PASSWORD_PLACEHOLDER;respect binary flags=false;Persist Security Info=True;SslMode=none;database=2018_shop_tp"
+    ' The vendor's register (debt check, licence register): app.config's connection string of this
+    ' name points it at a database on this machine's server (002_Jalvelix/db/vendor.sql).
+    Friend DB_Conn_srv_zalsatec_net_zalsatec As String = Global.System.Configuration.ConfigurationManager.ConnectionStrings("Jalvelix.My.MySettings.DB_Conn_srv_zalsatec_net_zalsatec")?.ConnectionString
 
     ''' <summary>
     ''' Read once, when the module is first initialised.

@@ -46,7 +46,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("server=localhost;Port=3306;User Id=appuser;password=<password>;database=2017_demo_mivira;respect binary flags=false;Persist Security Info=True;SslMode=none")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;respect binary flags=false;Persist Security Info=True;SslMode=none")>  _
         Public Property DBConnStr() As String
             Get
                 Return CType(Me("DBConnStr"),String)
@@ -526,7 +526,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
         Public Property Prg_Server() As String
             Get
                 Return CType(Me("Prg_Server"),String)
@@ -550,7 +550,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("jalvelix")>  _
         Public Property Prg_Password() As String
             Get
                 Return CType(Me("Prg_Password"),String)
