@@ -91,7 +91,7 @@ CREATE TABLE `art` (
   `Art_desc_SQ` varchar(150) DEFAULT '',
   `Art_Emri` varchar(150) DEFAULT '',
   `Art_Foto` longblob,
-  `Art_Foto_ID` longblob,
+  `Art_Foto_ID` varchar(50) DEFAULT '',
   `Art_Grup_ID` int(11) DEFAULT '0',
   `Art_HScode` varchar(50) DEFAULT '',
   `Art_ime_DE` varchar(50) DEFAULT '',
@@ -134,14 +134,14 @@ CREATE TABLE `artgrup` (
 
 CREATE TABLE `bilans_bs` (
   `Bil_BS_ID` int(11) NOT NULL AUTO_INCREMENT,
-  `Bil_BS_AOP` varchar(100) DEFAULT '',
+  `Bil_BS_AOP` int(11) DEFAULT '0',
   `Bil_BS_Vlera_Tek` double DEFAULT '0',
   PRIMARY KEY (`Bil_BS_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `bilans_bu` (
   `Bil_BU_ID` int(11) NOT NULL AUTO_INCREMENT,
-  `Bil_BU_AOP` varchar(100) DEFAULT '',
+  `Bil_BU_AOP` int(11) DEFAULT '0',
   `Bil_BU_Vlera_Tek` double DEFAULT '0',
   PRIMARY KEY (`Bil_BU_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
@@ -155,7 +155,7 @@ CREATE TABLE `bilans_marza` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `bilans_pospod` (
-  `Bil_PP_AOP` varchar(100) DEFAULT '',
+  `Bil_PP_AOP` int(11) DEFAULT '0',
   `Bil_PP_Vlera_Tek` double DEFAULT '0'
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
@@ -165,7 +165,7 @@ CREATE TABLE `bilans_spd` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `dan_bilans` (
-  `DB_AOP` varchar(100) DEFAULT '',
+  `DB_AOP` int(11) DEFAULT '0',
   `DB_Vlera` double DEFAULT '0'
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
@@ -256,7 +256,7 @@ CREATE TABLE `fin_ddv_prijavi` (
 
 CREATE TABLE `fin_formula` (
   `For_ID` int(11) NOT NULL AUTO_INCREMENT,
-  `For_AOP` varchar(100) DEFAULT '',
+  `For_AOP` int(11) DEFAULT '0',
   `For_Formula` varchar(255) DEFAULT '',
   `For_TIP` varchar(50) DEFAULT '',
   PRIMARY KEY (`For_ID`)
@@ -275,7 +275,7 @@ CREATE TABLE `fin_stav` (
   `Fin_Stav_DevKurs` double DEFAULT '0',
   `Fin_Stav_DevValuta` varchar(150) DEFAULT '',
   `Fin_Stav_Dolzi` double DEFAULT '0',
-  `Fin_Stav_DP` int(11) DEFAULT '0',
+  `Fin_Stav_DP` varchar(2) DEFAULT '',
   `Fin_Stav_Edit` int(11) DEFAULT '0',
   `Fin_Stav_Godina` int(11) DEFAULT '0',
   `Fin_Stav_Iznos` double DEFAULT '0',
@@ -307,6 +307,8 @@ CREATE TABLE `fin_stav_presaldo` (
   `Fin_Stav_PocSaldo_SubAnal` varchar(6) DEFAULT '',
   `Fin_Stav_PocSaldo_tip_nal_ID` int(11) DEFAULT '0',
   `Fin_Stav_PocSaldo_tip_nal_emri` varchar(100) DEFAULT '',
+  `Fin_Stav_PocSaldo_Nr_rend` int(11) DEFAULT '0',
+  `Fin_Stav_PocSaldo_Datum_nal` date DEFAULT NULL,
   PRIMARY KEY (`Fin_Stav_PocSaldo_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
@@ -444,7 +446,7 @@ CREATE TABLE `kat_opstina` (
 
 CREATE TABLE `klient` (
   `Klient_ID` int(11) NOT NULL AUTO_INCREMENT,
-  `Klient_AfatPagese` varchar(100) DEFAULT '',
+  `Klient_AfatPagese` int(11) DEFAULT '0',
   `Klient_Clean` int(11) DEFAULT '0',
   `Klient_DataRacanje` date DEFAULT NULL,
   `Klient_Deponen1` varchar(50) DEFAULT '',
@@ -536,7 +538,7 @@ CREATE TABLE `mat_findok` (
   `Mat_FinDok_Analitika_Dev` varchar(6) DEFAULT '',
   `Mat_FinDok_Arhiv_Br` varchar(50) DEFAULT '',
   `Mat_FinDok_BrDok` int(11) DEFAULT '0',
-  `Mat_FinDok_BrFakturaIzlez` varchar(50) DEFAULT '',
+  `Mat_FinDok_BrFakturaIzlez` double DEFAULT '0',
   `Mat_FinDok_BrFakturaVlez` varchar(50) DEFAULT '',
   `Mat_FinDok_DataDok` date DEFAULT NULL,
   `Mat_FinDok_Dena` double DEFAULT '0',
@@ -544,7 +546,7 @@ CREATE TABLE `mat_findok` (
   `Mat_FinDok_DevCartaksFra` varchar(100) DEFAULT '',
   `Mat_FinDok_DevCartaksIznos` double DEFAULT '0',
   `Mat_FinDok_DevCartaksKonto` varchar(10) DEFAULT '',
-  `Mat_FinDok_DevDrugoFra` double DEFAULT '0',
+  `Mat_FinDok_DevDrugoFra` varchar(100) DEFAULT '',
   `Mat_FinDok_DevDrugoIznos` double DEFAULT '0',
   `Mat_FinDok_DevDrugoKonto` varchar(10) DEFAULT '',
   `Mat_FinDok_DevKurs` double DEFAULT '0',
@@ -563,7 +565,7 @@ CREATE TABLE `mat_findok` (
   `Mat_FinDok_DevTransFra` varchar(100) DEFAULT '',
   `Mat_FinDok_DevTransIznos` double DEFAULT '0',
   `Mat_FinDok_DevTransKonto` varchar(10) DEFAULT '',
-  `Mat_FinDok_DevUcd` double DEFAULT '0',
+  `Mat_FinDok_DevUcd` varchar(100) DEFAULT '',
   `Mat_FinDok_DevValuta` varchar(50) DEFAULT '',
   `Mat_FinDok_Dob_NEDDV` double DEFAULT '0',
   `Mat_FinDok_Dobavuvac` varchar(50) DEFAULT '',
@@ -581,15 +583,15 @@ CREATE TABLE `mat_findok` (
   `Mat_FinDok_Kamata_Suma` double DEFAULT '0',
   `Mat_FinDok_KontoPr1` varchar(10) DEFAULT '',
   `Mat_FinDok_KontoPr2` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr2_0` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr2_18` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr2_5` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr2Vkupno` varchar(10) DEFAULT '',
+  `Mat_FinDok_KontoPr2_0` double DEFAULT '0',
+  `Mat_FinDok_KontoPr2_18` double DEFAULT '0',
+  `Mat_FinDok_KontoPr2_5` double DEFAULT '0',
+  `Mat_FinDok_KontoPr2Vkupno` double DEFAULT '0',
   `Mat_FinDok_KontoPr3` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr3_0` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr3_18` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr3_5` varchar(10) DEFAULT '',
-  `Mat_FinDok_KontoPr3Vkupno` varchar(10) DEFAULT '',
+  `Mat_FinDok_KontoPr3_0` double DEFAULT '0',
+  `Mat_FinDok_KontoPr3_18` double DEFAULT '0',
+  `Mat_FinDok_KontoPr3_5` double DEFAULT '0',
+  `Mat_FinDok_KontoPr3Vkupno` double DEFAULT '0',
   `Mat_FinDok_Marza` double DEFAULT '0',
   `Mat_FinDok_Opis` varchar(255) DEFAULT '',
   `Mat_FinDok_Orig_DDV18` double DEFAULT '0',
@@ -633,7 +635,7 @@ CREATE TABLE `mat_findok_out` (
   `Mat_FinDok_Out_MultiOE` int(11) DEFAULT '0',
   `Mat_FinDok_Out_Opis` varchar(100) DEFAULT '',
   `Mat_FinDok_Out_Plateno` double DEFAULT '0',
-  `Mat_FinDok_Out_ProdMesto` varchar(50) DEFAULT '',
+  `Mat_FinDok_Out_ProdMesto` varchar(255) DEFAULT '',
   `Mat_FinDok_Out_ProdMesto_Sub` varchar(9) DEFAULT '',
   `Mat_FinDok_Out_ProdVred0` int(11) DEFAULT '0',
   `Mat_FinDok_Out_ProdVred0konto` varchar(50) DEFAULT '',
@@ -650,10 +652,10 @@ CREATE TABLE `mat_findok_out` (
   `Mat_Findok_Out_Usluga10` double DEFAULT '0',
   `Mat_FinDok_Out_Usluga10ddv` double DEFAULT '0',
   `Mat_FinDok_Out_Usluga10konto` varchar(6) DEFAULT '',
-  `Mat_FinDok_Out_Usluga18` varchar(100) DEFAULT '',
+  `Mat_FinDok_Out_Usluga18` double DEFAULT '0',
   `Mat_FinDok_Out_Usluga18ddv` double DEFAULT '0',
   `Mat_Findok_Out_Usluga18konto` varchar(10) DEFAULT '',
-  `Mat_FinDok_Out_Usluga5` varchar(100) DEFAULT '',
+  `Mat_FinDok_Out_Usluga5` double DEFAULT '0',
   `Mat_FinDok_Out_Usluga5ddv` double DEFAULT '0',
   `Mat_FinDok_Out_Usluga5konto` varchar(10) DEFAULT '',
   `Mat_FinDok_Out_UslugaDDV` double DEFAULT '0',
@@ -674,12 +676,12 @@ CREATE TABLE `mat_knig_etu` (
   `Mat_Knig_ETnabvredSoDDV` double DEFAULT '0',
   `Mat_Knig_ETprodvredsoDDV` double DEFAULT '0',
   `Mat_Knig_ETUnazivusl` varchar(255) DEFAULT '',
-  `Mat_Knig_ETUVredBezDDV` varchar(50) DEFAULT '',
+  `Mat_Knig_ETUVredBezDDV` double DEFAULT '0',
   `Mat_Knig_ETUVredDDV` double DEFAULT '0',
   `Mat_Knig_ETUVredsoDDV` double DEFAULT '0',
   `Mat_Knig_FID` varchar(50) DEFAULT '',
-  `Mat_Knig_ProdMesto` varchar(50) DEFAULT '',
-  `Mat_Knig_tip` varchar(50) DEFAULT '',
+  `Mat_Knig_ProdMesto` varchar(255) DEFAULT '',
+  `Mat_Knig_tip` int(11) DEFAULT '0',
   `Mat_knig_TipDok` varchar(50) DEFAULT '',
   PRIMARY KEY (`Mat_Knig_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
@@ -749,17 +751,17 @@ CREATE TABLE `mat_nivelacija` (
   `Nivel_Data` date DEFAULT NULL,
   `Nivel_DDV` double DEFAULT '0',
   `Nivel_FID` varchar(50) DEFAULT '',
-  `Nivel_N_BrKart` varchar(100) DEFAULT '',
+  `Nivel_N_BrKart` int(11) DEFAULT '0',
   `Nivel_N_CenasoDDV` double DEFAULT '0',
   `Nivel_N_EdMera` varchar(50) DEFAULT '',
   `Nivel_N_Iznos` double DEFAULT '0',
   `Nivel_N_Kolicina` double DEFAULT '0',
-  `Nivel_NivBr` varchar(100) DEFAULT '',
+  `Nivel_NivBr` int(11) DEFAULT '0',
   `Nivel_Odobri` varchar(100) DEFAULT '',
   `Nivel_OE` varchar(50) DEFAULT '',
   `Nivel_Proc` double DEFAULT '0',
   `Nivel_Proc_Pokac` double DEFAULT '0',
-  `Nivel_S_BrKart` varchar(100) DEFAULT '',
+  `Nivel_S_BrKart` int(11) DEFAULT '0',
   `Nivel_S_CenasoDDV` double DEFAULT '0',
   `Nivel_S_EdMera` varchar(50) DEFAULT '',
   `Nivel_S_Iznos` double DEFAULT '0',
@@ -775,15 +777,15 @@ CREATE TABLE `mat_promet` (
   `MatProm_DateTime` datetime DEFAULT NULL,
   `MatProm_Dena` int(11) DEFAULT '0',
   `MatProm_Dolzi` double DEFAULT '0',
-  `MatProm_DP` int(11) DEFAULT '0',
+  `MatProm_DP` varchar(2) DEFAULT '',
   `MatProm_FID` varchar(100) DEFAULT '',
-  `MatProm_IntBr` varchar(100) DEFAULT '',
+  `MatProm_IntBr` int(11) DEFAULT '0',
   `MatProm_Klient` varchar(50) DEFAULT '',
   `MatProm_Klient_ID` int(11) DEFAULT '0',
   `MatProm_Komercialist` varchar(6) DEFAULT '',
   `MatProm_Opis` varchar(255) DEFAULT '',
   `MatProm_Pobaruva` double DEFAULT '0',
-  `MatProm_ProdMesto` varchar(50) DEFAULT '',
+  `MatProm_ProdMesto` varchar(255) DEFAULT '',
   `MatProm_Rest_Reg` int(11) DEFAULT '0',
   `MatProm_Rest_Tav` int(11) DEFAULT '0',
   `MatProm_TipDok` varchar(50) DEFAULT '',
@@ -858,7 +860,7 @@ CREATE TABLE `mat_stavki_in` (
   `Mat_ST_IN_MarzaPer` double DEFAULT '0',
   `Mat_ST_IN_Merena_Kolicina` double DEFAULT '0',
   `Mat_ST_IN_Opis` varchar(300) DEFAULT '',
-  `Mat_ST_IN_Oprema` varchar(100) DEFAULT '',
+  `Mat_ST_IN_Oprema` int(11) DEFAULT '0',
   `Mat_ST_IN_Osnovica0` double DEFAULT '0',
   `Mat_ST_IN_Osnovica18` double DEFAULT '0',
   `Mat_ST_IN_Osnovica5` double DEFAULT '0',
@@ -887,9 +889,9 @@ CREATE TABLE `mat_stavki_in` (
   `Mat_ST_IN_Sifra` varchar(50) DEFAULT '',
   `Mat_ST_IN_TipDok` varchar(50) DEFAULT '',
   `Mat_ST_IN_Troshoci` double DEFAULT '0',
-  `Mat_ST_IN_User` int(11) DEFAULT '0',
+  `Mat_ST_IN_User` varchar(100) DEFAULT '',
   `Mat_St_In_Usluga` int(11) DEFAULT '0',
-  `Mat_ST_IN_VI` int(11) DEFAULT '0',
+  `Mat_ST_IN_VI` varchar(1) DEFAULT '',
   PRIMARY KEY (`Mat_Stavki_In_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
@@ -1044,7 +1046,7 @@ CREATE TABLE `mat_stavki_out` (
   `Mat_Stavki_Out_PresDDV` double DEFAULT '0',
   `Mat_Stavki_Out_ProCenaBezDDV` double DEFAULT '0',
   `Mat_Stavki_Out_ProCenaSoDDV` double DEFAULT '0',
-  `Mat_Stavki_Out_ProdMesto` varchar(50) DEFAULT '',
+  `Mat_Stavki_Out_ProdMesto` varchar(255) DEFAULT '',
   `Mat_Stavki_Out_RabatDen` double DEFAULT '0',
   `Mat_Stavki_Out_RabatPos` double DEFAULT '0',
   `Mat_Stavki_Out_Rbr` int(11) DEFAULT '0',
@@ -1113,11 +1115,11 @@ CREATE TABLE `mat_stavki_out_kasa` (
 
 CREATE TABLE `njesia_pune` (
   `NjesiaPune_Konto` varchar(10) NOT NULL DEFAULT '',
-  `NjesiaPune_Adresa` varchar(50) DEFAULT '',
-  `NjesiaPune_delete` varchar(50) DEFAULT '',
+  `NjesiaPune_Adresa` varchar(255) DEFAULT '',
+  `NjesiaPune_delete` int(11) DEFAULT '0',
   `NjesiaPune_Emri` varchar(255) DEFAULT '',
   `NjesiaPune_Tel` varchar(50) DEFAULT '',
-  `NjesiaPune_Vendi` varchar(50) DEFAULT '',
+  `NjesiaPune_Vendi` varchar(255) DEFAULT '',
   PRIMARY KEY (`NjesiaPune_Konto`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
