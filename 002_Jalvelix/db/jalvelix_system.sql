@@ -4,13 +4,13 @@
 -- start-mariadb.sh loads this file into jalvelix_system.
 
 CREATE TABLE `plt_epdd_id` (
-  `EPDD_ID` int(11) NOT NULL AUTO_INCREMENT,
+  `EPDD_ID` varchar(4) NOT NULL DEFAULT '',
   `EPDD_Ime` varchar(255) DEFAULT '',
   PRIMARY KEY (`EPDD_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `plt_epdd_id_2019` (
-  `EPDD_ID` int(11) NOT NULL AUTO_INCREMENT,
+  `EPDD_ID` varchar(4) NOT NULL DEFAULT '',
   `EPDD_Ime` varchar(255) DEFAULT '',
   PRIMARY KEY (`EPDD_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
@@ -48,10 +48,10 @@ CREATE TABLE `plt_epdd_pres` (
 
 CREATE TABLE `plt_epdd_sub` (
   `e_pdd_sub_id` int(11) NOT NULL AUTO_INCREMENT,
-  `e_pdd_id` int(11) DEFAULT '0',
+  `e_pdd_id` varchar(4) DEFAULT NULL,
   `e_pdd_oslob_posto` double DEFAULT '0',
   `e_pdd_posto` double DEFAULT '0',
-  `e_pdd_sub_ime` varchar(255) DEFAULT '',
+  `e_pdd_sub_ime` varchar(255) DEFAULT NULL,
   PRIMARY KEY (`e_pdd_sub_id`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
@@ -78,7 +78,7 @@ CREATE TABLE `plt_firma` (
   `Firma_Maticen` varchar(50) DEFAULT '',
   `Firma_Mesto` varchar(255) DEFAULT '',
   `Firma_NjesiPune` varchar(50) DEFAULT '',
-  `Firma_OznakaZO` double DEFAULT '0',
+  `Firma_OznakaZO` varchar(10) DEFAULT '',
   `Firma_Pov_Br` varchar(100) DEFAULT '',
   `Firma_SifOpstina` varchar(100) DEFAULT '',
   `Firma_Tel` varchar(50) DEFAULT '',
@@ -212,7 +212,7 @@ CREATE TABLE `plt_opstina` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `plt_oznaka_zo` (
-  `Oznaka_ZO` double DEFAULT '0' NOT NULL,
+  `Oznaka_ZO` varchar(10) NOT NULL DEFAULT '',
   `Oznaka_Zo_Ime` varchar(255) DEFAULT '',
   PRIMARY KEY (`Oznaka_ZO`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
@@ -345,8 +345,9 @@ CREATE TABLE `plt_vid_obvrznik` (
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `plt_vid_organ_subjekt` (
-  `Nad_Organ_ID_S` varchar(100) DEFAULT '',
-  `Nad_Organ_Ime_S` varchar(100) DEFAULT ''
+  `Nad_Organ_ID_S` varchar(3) NOT NULL DEFAULT '',
+  `Nad_Organ_Ime_S` varchar(250) DEFAULT '',
+  PRIMARY KEY (`Nad_Organ_ID_S`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
 CREATE TABLE `plt_vraboteni` (
@@ -370,14 +371,14 @@ CREATE TABLE `plt_vraboteni` (
   `Vrb_F_OdBruto` double DEFAULT '0',
   `Vrb_F_Osl_PDD` varchar(100) DEFAULT '',
   `Vrb_F_Osl_PDD_Oznaka` varchar(100) DEFAULT '',
-  `Vrb_F_OznZO` double DEFAULT '0',
+  `Vrb_F_OznZO` varchar(10) DEFAULT '',
   `Vrb_F_PatniTros` double DEFAULT '0',
   `Vrb_F_Vrs_Dejnost` varchar(100) DEFAULT '',
-  `Vrb_Firma` varchar(100) DEFAULT '',
+  `Vrb_Firma` int(11) DEFAULT '0',
   `Vrb_Funkcija` varchar(100) DEFAULT '',
   `Vrb_G_Casa` varchar(100) DEFAULT '',
   `Vrb_G_Klas_Rak` varchar(100) DEFAULT '',
-  `Vrb_G_Koeficient` double DEFAULT '0',
+  `Vrb_G_Koeficient` int(11) DEFAULT '0',
   `Vrb_G_Komb_Par` varchar(100) DEFAULT '',
   `Vrb_G_NocRabCas` varchar(100) DEFAULT '',
   `Vrb_G_NocRabProc` double DEFAULT '0',
