@@ -1,5 +1,7 @@
 ' What Firma's files use and none declares: the controls that its InitializeComponent
-' (Firma.Designer.vb) creates, and the chart of accounts for type O (non-profit).
+' (Firma.Designer.vb) creates, the designer's mark that makes its constructor call
+' InitializeComponent, and the chart of accounts for type O (non-profit).
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Firma
 
     Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
