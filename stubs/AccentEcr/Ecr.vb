@@ -57,8 +57,8 @@ Namespace Accent.Ecr
         End Sub
 
         Public Sub WriteCommand(ByVal command As Byte, ByVal data As String)
-            Dim name As String = If([Enum].IsDefined(GetType(CommandCode), command), [Enum].GetName(GetType(CommandCode), command), "")
-            Log("WriteCommand " & command & " " & name & " data=" & Visible(data))
+            Dim name As String = If([Enum].IsDefined(GetType(CommandCode), command), " " & [Enum].GetName(GetType(CommandCode), command), "")
+            Log("WriteCommand " & command & name & " data=" & Visible(data))
         End Sub
 
         Public Sub WriteCommand(ByVal command As Byte, ByVal data As Byte())
