@@ -44,7 +44,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Krijo_Art_Tiket_Bazen()
                 ' Every row with a numeric quantity goes to the label table, including zero or
                 ' negative ones. The last argument is fixed at 1, whatever column 4 holds.
-                For x = 0 To DG.Rows.Count - 1
+                For x As Integer = 0 To DG.Rows.Count - 1
                     If IsNumeric(DG.Rows(x).Cells(4).Value) Then
                         Incizo_Tiket_Artikujt(DG.Rows(x).Cells(1).Value, DG.Rows(x).Cells(2).Value, DG.Rows(x).Cells(19).Value, DG.Rows(x).Cells(27).Value, 1)
                     End If
@@ -62,7 +62,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Incizo_BTN_F9()
                 print_Stavki()
                 Krijo_Art_Tiket_Bazen()
-                For x = 0 To DG.Rows.Count - 1
+                For x As Integer = 0 To DG.Rows.Count - 1
                     If IsNumeric(DG.Rows(x).Cells(4).Value) Then
                         Incizo_Tiket_Artikujt(DG.Rows(x).Cells(1).Value, DG.Rows(x).Cells(2).Value, DG.Rows(x).Cells(19).Value, DG.Rows(x).Cells(27).Value, 1)
                     End If
@@ -82,7 +82,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Incizo_BTN_F9()
 
                 Krijo_Art_Tiket_Bazen()
-                For x = 0 To DG.Rows.Count - 1
+                For x As Integer = 0 To DG.Rows.Count - 1
                     If IsNumeric(DG.Rows(x).Cells(4).Value) Then
                         Incizo_Tiket_Artikujt(DG.Rows(x).Cells(1).Value, DG.Rows(x).Cells(2).Value, DG.Rows(x).Cells(19).Value, DG.Rows(x).Cells(27).Value, 1)
                     End If
@@ -100,7 +100,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Art_Ndrim_Cmim()
                 Incizo_BTN_F9()
                 Krijo_Art_Tiket_Bazen()
-                For x = 0 To DG.Rows.Count - 1
+                For x As Integer = 0 To DG.Rows.Count - 1
                     If IsNumeric(DG.Rows(x).Cells(4).Value) Then
                         Incizo_Tiket_Artikujt(DG.Rows(x).Cells(1).Value, DG.Rows(x).Cells(2).Value, DG.Rows(x).Cells(19).Value, DG.Rows(x).Cells(27).Value, 1)
                     End If
@@ -133,7 +133,7 @@ Partial Public Class MatEX_PLT_Stavki
                     Art_Kon_Select.Rows.Clear()
                 End If
 
-                For x = 0 To DG.Rows.Count - 1
+                For x As Integer = 0 To DG.Rows.Count - 1
                     ' Unlike the label loops, only rows with a quantity above zero become barcode
                     ' rows.
                     If IsNumeric(DG.Rows(x).Cells(4).Value) AndAlso DG.Rows(x).Cells(4).Value > 0 Then

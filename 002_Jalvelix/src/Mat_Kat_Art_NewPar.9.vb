@@ -106,7 +106,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             conn.Close()
             Dim pom As Integer = 0
             If dt.Rows.Count > 0 Then
-                For x = 0 To dt.Rows.Count - 1
+                For x As Integer = 0 To dt.Rows.Count - 1
                     ' Rows go in at increasing positions, so the grid keeps the query's row order.
                     oe_DG.Rows.Insert(pom)
                     oe_DG.Item(0, pom).Value = dt.Rows(x).Item(0)   '0 - ID

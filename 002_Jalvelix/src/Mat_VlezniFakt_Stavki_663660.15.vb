@@ -282,7 +282,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma(ByVal kolona As Byte, ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 ' Rows flagged in column 23 or 24 are excluded here. Kolona_Shuma_010 and
                 ' Kolona_Shuma_Usl sum those rows instead.
                 If DG.Item(23, X).Value = False AndAlso DG.Item(24, X).Value = False AndAlso DG.Item(15, X).Value = tatimi Then
@@ -300,7 +300,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma_010(ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 If DG.Item(23, X).Value = True AndAlso DG.Item(15, X).Value = tatimi Then
                     ' The cell values are multiplied without CDbl, so the product depends on late
                     ' binding of whatever types the cells hold.
@@ -317,7 +317,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma_Usl(ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 If DG.Item(24, X).Value = True AndAlso DG.Item(15, X).Value = tatimi Then
                     l += CDbl(DG.Item(4, X).Value) * CDbl(DG.Item(9, X).Value)
                 End If
