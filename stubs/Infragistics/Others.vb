@@ -492,6 +492,7 @@ Namespace Infragistics.Win.UltraWinProgressBar
     Public Class UltraProgressBar
         Inherits ProgressBar
         Public Event ValueChanged As EventHandler
+        Public Shadows Property Style As ProgressBarStyle
         Public Shadows Property Value As Integer
             Get
                 Return MyBase.Value
@@ -508,22 +509,32 @@ End Namespace
 Namespace Infragistics.Win.UltraDataGridView
     Public Class UltraDateTimeEditorColumn
         Inherits DataGridViewTextBoxColumn
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
         Public Property DefaultNewRowValue As Object
         Public Property DisplayStyle As EmbeddableElementDisplayStyle
         Public Property DropDownCalendarAlignment As DropDownListAlignment
         Public Property MaskInput As String
         Public Property PromptChar As Char
-        Public Property SpinButtonAlignment As Integer
+        Public Property SpinButtonAlignment As SpinButtonDisplayStyle
     End Class
 
     Public Class UltraMaskEditorColumn
         Inherits DataGridViewTextBoxColumn
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
         Public Property DefaultNewRowValue As Object
         Public Property DisplayStyle As EmbeddableElementDisplayStyle
         Public Property MaskInput As String
         Public Property PadChar As Char
         Public Property PromptChar As Char
-        Public Property SpinButtonAlignment As Integer
+        Public Property SpinButtonAlignment As SpinButtonDisplayStyle
     End Class
 End Namespace
 

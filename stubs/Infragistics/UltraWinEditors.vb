@@ -124,6 +124,7 @@ Namespace Infragistics.Win.UltraWinEditors
             If [ReadOnly] OrElse Not Enabled Then Return
             Dim content = CreateDropDownContent()
             If content Is Nothing Then Return
+            If _popup IsNot Nothing Then _popup.Dispose()
             _popup = New ToolStripDropDown With {.Padding = Padding.Empty, .AutoClose = True}
             _popup.Items.Add(New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = content.Size})
             _popup.Show(Me, New Point(0, Height))
@@ -131,11 +132,8 @@ Namespace Infragistics.Win.UltraWinEditors
         End Sub
 
         Protected Sub CloseDropDown()
-            If _popup IsNot Nothing Then
-                _popup.Close()
-                _popup.Dispose()
-                _popup = Nothing
-            End If
+            ' closed, not disposed: the drop-down may still be handling the click that closes it
+            If _popup IsNot Nothing Then _popup.Close()
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
@@ -215,7 +213,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Property Nullable As Boolean
         Public Property NullText As String
         Public Property AlwaysInEditMode As Boolean
-        Public Property SpinButtonDisplayStyle As SpinButtonDisplayStyle
+        Public Property SpinButtonDisplayStyle As ButtonDisplayStyle
 
         Private ReadOnly Property Decimals As Integer
             Get
@@ -600,6 +598,15 @@ Namespace Infragistics.Win.UltraWinEditors
                 BackColor = value
             End Set
         End Property
+        ''' <summary>Any border but none is drawn as a single line.</summary>
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+            Get
+                Return If(MyBase.BorderStyle = System.Windows.Forms.BorderStyle.None, UIElementBorderStyle.None, UIElementBorderStyle.Solid)
+            End Get
+            Set(value As UIElementBorderStyle)
+                MyBase.BorderStyle = If(value = UIElementBorderStyle.None OrElse value = UIElementBorderStyle.Default, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
+            End Set
+        End Property
         Public Property ItemOrigin As Point
         Public Property ItemSpacingHorizontal As Integer
         Public Property ItemSpacingVertical As Integer
@@ -677,6 +684,15 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(value As Appearance)
                 Infragistics.Win.Appearance.Attach(Me, _appearance, value)
+            End Set
+        End Property
+        ''' <summary>Any border but none is drawn as a single line.</summary>
+        Public Shadows Property BorderStyle As UIElementBorderStyle
+            Get
+                Return If(MyBase.BorderStyle = System.Windows.Forms.BorderStyle.None, UIElementBorderStyle.None, UIElementBorderStyle.Solid)
+            End Get
+            Set(value As UIElementBorderStyle)
+                MyBase.BorderStyle = If(value = UIElementBorderStyle.None OrElse value = UIElementBorderStyle.Default, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
         Public Property BorderShadowColor As Color

@@ -108,7 +108,6 @@ Namespace Infragistics.Win
 
     Public Enum SpinButtonDisplayStyle
         None
-        OnRight
     End Enum
 
     Public Enum Alpha
@@ -302,7 +301,11 @@ Namespace Infragistics.Win
                     Items.Add(o)
                 Next
             End If
-            _props = ListBindingHelper.GetListItemProperties(dataSource, If(dataMember, ""), Nothing)
+            If TypeOf list Is ITypedList Then
+                _props = DirectCast(list, ITypedList).GetItemProperties(Nothing)
+            ElseIf Items.Count > 0 Then
+                _props = TypeDescriptor.GetProperties(Items(0))
+            End If
         End Sub
 
         Public Function GetValue(item As Object, member As String) As Object
