@@ -20,8 +20,6 @@ Namespace Infragistics.Win.UltraWinForm
     Public Class UltraFormManager
         Inherits Component
         Implements ISupportInitialize
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
@@ -97,8 +95,6 @@ Namespace Infragistics.Win.UltraWinToolbars
     End Class
 
     Public Class UltraToolbar
-        Public Sub New()
-        End Sub
         Public Sub New(key As String)
             Me.Key = key
         End Sub
@@ -134,8 +130,6 @@ Namespace Infragistics.Win.UltraWinToolbars
 
         Public Event ToolClick As EventHandler(Of ToolClickEventArgs)
 
-        Public Sub New()
-        End Sub
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
@@ -311,11 +305,6 @@ Namespace Infragistics.Win.UltraWinListBar
     Public Class ItemsCollection
         Inherits System.Collections.ObjectModel.Collection(Of Item)
         Friend Owner As Group
-        Public Overloads Function Add(key As String, text As String) As Item
-            Dim i As New Item(key, text)
-            Add(i)
-            Return i
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As Item)
             MyBase.InsertItem(index, item)
             Owner.ItemAdded(item)
@@ -364,11 +353,6 @@ Namespace Infragistics.Win.UltraWinListBar
         Friend Sub New(owner As UltraListBar)
             _owner = owner
         End Sub
-        Public Overloads Function Add(key As String, text As String) As Group
-            Dim g As New Group(key, text)
-            Add(g)
-            Return g
-        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As Group)
             MyBase.InsertItem(index, item)
             item.Owner = _owner

@@ -21,12 +21,6 @@ Namespace Infragistics.Win.UltraWinEditors
     Public Class EditorButton
         Friend Control As Button
         Private _text As String
-        Public Sub New()
-        End Sub
-        Public Sub New(key As String)
-            Me.Key = key
-        End Sub
-        Public Property Key As String
         Public Property ButtonStyle As UIElementButtonStyle
         Public Property Text As String
             Get
@@ -41,10 +35,6 @@ Namespace Infragistics.Win.UltraWinEditors
 
     Public Class EditorButtonEventArgs
         Inherits EventArgs
-        Public Sub New(button As EditorButton)
-            Me.Button = button
-        End Sub
-        Public ReadOnly Property Button As EditorButton
     End Class
 
     ''' <summary>The editor buttons of an editor, each shown as a small button docked at its right.</summary>
@@ -59,7 +49,7 @@ Namespace Infragistics.Win.UltraWinEditors
             Dim b As New Button With {.Dock = DockStyle.Right, .Width = 22, .Cursor = Cursors.Default, .TabStop = False,
                                       .Text = If(String.IsNullOrEmpty(item.Text), "...", item.Text)}
             item.Control = b
-            AddHandler b.Click, Sub() _owner.OnEditorButtonClick(New EditorButtonEventArgs(item))
+            AddHandler b.Click, Sub() _owner.OnEditorButtonClick(New EditorButtonEventArgs())
             _owner.Controls.Add(b)
         End Sub
     End Class
@@ -450,7 +440,7 @@ Namespace Infragistics.Win.UltraWinEditors
             End Set
         End Property
 
-        Public ReadOnly Property SelectedItem As ValueListItem
+        Private ReadOnly Property SelectedItem As ValueListItem
             Get
                 Return If(_selectedIndex >= 0 AndAlso _selectedIndex < Items.Count, Items(_selectedIndex), Nothing)
             End Get

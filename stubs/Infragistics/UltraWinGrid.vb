@@ -38,7 +38,6 @@ Namespace Infragistics.Win.UltraWinGrid
         [Default]
         None
         Ascending
-        Descending
     End Enum
     Public Enum ViewStyle
         MultiBand

@@ -82,11 +82,6 @@ Namespace Infragistics.Win.UltraWinTabControl
         Friend Sub New(owner As UltraTabControl)
             _owner = owner
         End Sub
-        Default Public Overloads ReadOnly Property Item(key As String) As UltraTab
-            Get
-                Return Me.FirstOrDefault(Function(t) String.Equals(t.Key, key, StringComparison.OrdinalIgnoreCase))
-            End Get
-        End Property
         Public Sub AddRange(tabs As UltraTab())
             For Each t In tabs
                 Add(t)
@@ -101,12 +96,6 @@ Namespace Infragistics.Win.UltraWinTabControl
 
     Public Class SelectedTabChangedEventArgs
         Inherits EventArgs
-        Public Sub New(previous As UltraTab, tab As UltraTab)
-            PreviousSelectedTab = previous
-            Me.Tab = tab
-        End Sub
-        Public ReadOnly Property PreviousSelectedTab As UltraTab
-        Public ReadOnly Property Tab As UltraTab
     End Class
 
     ''' <summary>The page of one tab.</summary>
@@ -152,12 +141,11 @@ Namespace Infragistics.Win.UltraWinTabControl
             End Get
             Set(value As UltraTab)
                 If value Is _selected Then Return
-                Dim previous = _selected
                 _selected = value
                 If value IsNot Nothing Then value.Header.Checked = True
                 MoveSharedControls()
                 PerformLayout()
-                RaiseEvent SelectedTabChanged(Me, New SelectedTabChangedEventArgs(previous, value))
+                RaiseEvent SelectedTabChanged(Me, New SelectedTabChangedEventArgs())
             End Set
         End Property
         Private ReadOnly _sharedOnPage As New List(Of Control)

@@ -51,7 +51,6 @@ Namespace Infragistics.Win
 
     Public Enum GradientStyle
         [Default]
-        None
         Horizontal
         Vertical
         VerticalBump
@@ -89,9 +88,7 @@ Namespace Infragistics.Win
 
     Public Enum VAlign
         [Default]
-        Top
         Middle
-        Bottom
     End Enum
 
     Public Enum HeaderStyle
@@ -232,15 +229,6 @@ Namespace Infragistics.Win
 
     ''' <summary>An item of a value list: a value and the text shown for it.</summary>
     Public Class ValueListItem
-        Public Sub New()
-        End Sub
-        Public Sub New(dataValue As Object)
-            Me.DataValue = dataValue
-        End Sub
-        Public Sub New(dataValue As Object, displayText As String)
-            Me.DataValue = dataValue
-            Me.DisplayText = displayText
-        End Sub
         Public Property DataValue As Object
         Private _displayText As String
         Public Property DisplayText As String
@@ -263,11 +251,9 @@ Namespace Infragistics.Win
     Public Class ValueListItemsCollection
         Inherits System.Collections.ObjectModel.Collection(Of ValueListItem)
         Friend Changed As Action
-        Public Overloads Function Add(dataValue As Object, displayText As String) As ValueListItem
-            Dim item As New ValueListItem(dataValue, displayText)
-            Add(item)
-            Return item
-        End Function
+        Friend Overloads Sub Add(dataValue As Object, displayText As String)
+            Add(New ValueListItem With {.DataValue = dataValue, .DisplayText = displayText})
+        End Sub
         Public Sub AddRange(newItems As ValueListItem())
             For Each i In newItems
                 Items.Add(i)
