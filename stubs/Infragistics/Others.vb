@@ -266,6 +266,7 @@ Namespace Infragistics.Win.UltraWinStatusBar
 
     Public Class UltraStatusBar
         Inherits StatusStrip
+        Implements ISupportInitialize
         Private _appearance As Appearance
         Public Sub New()
             Panels = New StatusPanelsCollection(Me)
@@ -280,6 +281,10 @@ Namespace Infragistics.Win.UltraWinStatusBar
                 Infragistics.Win.Appearance.Attach(Me, _appearance, value)
             End Set
         End Property
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 End Namespace
 
@@ -578,8 +583,9 @@ Namespace Infragistics.Win.UltraWinChart
             Dim n = _table.Rows.Count
             Dim colors = {Color.SteelBlue, Color.IndianRed, Color.SeaGreen, Color.DarkOrange}
             For ci = 0 To numCols.Count - 1
+                Dim col = numCols(ci)
                 Dim pts = Enumerable.Range(0, n).Select(Function(i)
-                                                            Dim r = _table.Rows(i)(numCols(ci))
+                                                            Dim r = _table.Rows(i)(col)
                                                             Dim v = If(IsDBNull(r), 0.0, Convert.ToDouble(r))
                                                             Return New PointF(area.Left + If(n = 1, area.Width / 2.0F, CSng(i * area.Width / (n - 1))), CSng(area.Bottom - (v - min) / (max - min) * area.Height))
                                                         End Function).ToArray()
