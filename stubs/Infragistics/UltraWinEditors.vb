@@ -89,8 +89,11 @@ Namespace Infragistics.Win.UltraWinEditors
             RaiseEvent EditorButtonClick(Me, e)
         End Sub
 
+        Private _initializing As Boolean
+
+        ''' <summary>Raised when the value changes, but not while the form sets the editor up (BeginInit to EndInit).</summary>
         Protected Overridable Sub OnValueChanged(e As EventArgs)
-            RaiseEvent ValueChanged(Me, e)
+            If Not _initializing Then RaiseEvent ValueChanged(Me, e)
         End Sub
 
         ''' <summary>Adds the arrow button that opens the drop-down.</summary>
@@ -135,8 +138,10 @@ Namespace Infragistics.Win.UltraWinEditors
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _initializing = False
         End Sub
     End Class
 
@@ -277,10 +282,9 @@ Namespace Infragistics.Win.UltraWinEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             Dim v = Value
-            If Not Object.Equals(v, _last) Then
-                _last = v
-                OnValueChanged(e)
-            End If
+            Dim same = If(IsDBNull(v) OrElse IsDBNull(_last) OrElse _last Is Nothing, Object.Equals(v, _last), Convert.ToDecimal(v) = Convert.ToDecimal(_last))
+            _last = v
+            If Not same Then OnValueChanged(e)
         End Sub
 
         Protected Overrides Sub OnEnter(e As EventArgs)
@@ -557,7 +561,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Private ReadOnly _items As New ValueListItemsCollection
         Private _appearance As Appearance
         Private _checkedIndex As Integer = -1
-        Private _building As Boolean
+        Private _building, _initializing As Boolean
 
         Public Event ValueChanged As EventHandler
 
@@ -633,12 +637,13 @@ Namespace Infragistics.Win.UltraWinEditors
         Private Sub SetChecked(i As Integer)
             If i = _checkedIndex Then Return
             _checkedIndex = i
-            If Not _building Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            If Not _building AndAlso Not _initializing Then RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>One radio button per item, laid out top to bottom, then in further columns.</summary>
         Private Sub BuildButtons()
             _building = True
+            If _checkedIndex >= _items.Count Then _checkedIndex = -1
             Controls.Clear()
             Dim y = ItemOrigin.Y, x = ItemOrigin.X
             For k = 0 To _items.Count - 1
@@ -647,7 +652,7 @@ Namespace Infragistics.Win.UltraWinEditors
                 Dim index = k
                 AddHandler rb.CheckedChanged, Sub() If rb.Checked Then SetChecked(index)
                 Controls.Add(rb)
-                If item.CheckState = CheckState.Checked Then rb.Checked = True
+                If item.CheckState = CheckState.Checked OrElse k = _checkedIndex Then rb.Checked = True
                 y += rb.PreferredSize.Height + ItemSpacingVertical
                 If y + rb.PreferredSize.Height > Height AndAlso Height > 0 Then
                     y = ItemOrigin.Y : x += rb.PreferredSize.Width + ItemSpacingHorizontal + 8
@@ -657,8 +662,10 @@ Namespace Infragistics.Win.UltraWinEditors
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _initializing = False
             BuildButtons()
         End Sub
     End Class

@@ -145,7 +145,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                 If value IsNot Nothing Then value.Header.Checked = True
                 MoveSharedControls()
                 PerformLayout()
-                RaiseEvent SelectedTabChanged(Me, New SelectedTabChangedEventArgs())
+                If Not _initializing Then RaiseEvent SelectedTabChanged(Me, New SelectedTabChangedEventArgs())
             End Set
         End Property
         Private ReadOnly _sharedOnPage As New List(Of Control)
@@ -186,9 +186,13 @@ Namespace Infragistics.Win.UltraWinTabControl
             Next
         End Sub
 
+        Private _initializing As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _initializing = False
             PerformLayout()
         End Sub
     End Class
