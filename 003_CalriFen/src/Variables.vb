@@ -42,4 +42,12 @@ Module Variables
     Friend globDataPrej, globDataDeri As Date
     ''' <summary>The preparer's ID for the payroll returns, kept for the session once entered.</summary>
     Friend UJP_EDBG_Knig As String = ""
+    ''' <summary>The sub-account that the account search hands to the journal-entry grid, and its name.</summary>
+    Friend Fin_Sub_Konto, Fin_Sub_Konto_Emri As String
+    ''' <summary>1 when the chosen account must carry a sub-account.</summary>
+    Friend fin_Konto_Mora_Sub As Integer
+    ''' <summary>1 stops the posting of a journal entry that a check refused.</summary>
+    Friend _Global_Nalog_STOP As Integer
+    ''' <summary>The report that FRM_Report_Print shows: its name, query and connection.</summary>
+    Friend RPT_REPORT, RPT_SQL, RPT_CONNSTR As String
 End Module
