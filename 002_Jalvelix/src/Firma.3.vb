@@ -354,12 +354,12 @@ Partial Public Class Firma
 
         End Try
     End Sub
-    Private Sub UltraButton1_Click(sender As Object, e As EventArgs)
+    Private Sub UltraButton1_Click(sender As Object, e As EventArgs) Handles UltraButton1.Click
 
         OpenImage()
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         If kontrollo() = True Then
             ' Saves only when opt_MK and Opt_Mesecen_DDV agree, both zero or both non-zero. A

@@ -37,7 +37,7 @@ Partial Public Class Firma
     ''' Leaves without writing anything to My.Settings or the INI file, so edits made on the form
     ''' are dropped.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Dispose()
         Me.Close()
     End Sub

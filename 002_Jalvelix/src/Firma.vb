@@ -43,7 +43,7 @@ Partial Public Class Firma
     Friend WithEvents UltraGroupBox30 As Infragistics.Win.Misc.UltraGroupBox
     Friend WithEvents opt_AnalitikaBrKar As Infragistics.Win.UltraWinEditors.UltraOptionSet
 
-    Private Sub Firma_Load(sender As Object, e As EventArgs)
+    Private Sub Firma_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim str_tocno_mesto_slika As String
             str_tocno_mesto_slika = AppStartup & "\" & My.Settings.Firma_Emri & ".jpg"
