@@ -50,4 +50,10 @@ Module Variables
     Friend _Global_Nalog_STOP As Integer
     ''' <summary>The report that FRM_Report_Print shows: its name, query and connection.</summary>
     Friend RPT_REPORT, RPT_SQL, RPT_CONNSTR As String
+    ''' <summary>The amount of the other payment that the invoice windows compare with the total.</summary>
+    Friend _Iznos_Drugi As Double
+    ''' <summary>The articles of the waybill (Kthe_Tovaren_Tabelen gives its columns).</summary>
+    Friend TovarenList_Artikli As DataTable
+    ''' <summary>The organisational unit picked for a document line, and its name.</summary>
+    Friend MatEX_Org_Ed, MatEX_Org_Ed_Emri As String
 End Module
