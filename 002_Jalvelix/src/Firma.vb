@@ -72,6 +72,8 @@ Partial Public Class Firma
             lbl_promeni_Konten_plan.Visible = False
             btn_AnalitikaBudzet.Visible = False
         End If
+        ' The activity register (dejnost) is made by regullo_Dejnost, which nothing else calls.
+        regullo_Dejnost()
         mbush_Dejnost()
         lexodb_Print()
     End Sub
