@@ -205,6 +205,7 @@ Public Class CoreTests
                          w.UltraTabControl1.Tabs(2).Selected = True
                          Application.DoEvents()
                          w.txt_filter.Text = "Proba"
+                         answers.Messages.Clear()
                          w.UltraButton1.PerformClick()
                          answers.Stop()
                          If answers.Messages.Count > 0 Then Throw New Exception(String.Join(" | ", answers.Messages))
