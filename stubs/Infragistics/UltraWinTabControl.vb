@@ -186,6 +186,12 @@ Namespace Infragistics.Win.UltraWinTabControl
             Next
         End Sub
 
+        ' A size set while the form suspends its layout (designer code) is laid out when the control is shown.
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            PerformLayout()
+        End Sub
+
         Private _initializing As Boolean
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
