@@ -81,8 +81,8 @@ Public Class Par_Restorant
                 .AddWithValue("@konobar", If(chk_Prom_Konobar.Checked, 1, 0))
                 .AddWithValue("@regioni", If(chk_Masa_Regioni.Checked, 1, 0))
                 .AddWithValue("@storno", If(chk_Storno.Checked, 1, 0))
-                .AddWithValue("@cmimi", Left(txt_Cmimi.Text.Trim, 1))
-                .AddWithValue("@tip", Left(txt_Kampanja_Tip.Text.Trim, 1))
+                .AddWithValue("@cmimi", Strings.Left(txt_Cmimi.Text.Trim, 1))
+                .AddWithValue("@tip", Strings.Left(txt_Kampanja_Tip.Text.Trim, 1))
                 .AddWithValue("@procent", Val(num_Kampanja_Procent.Value))
                 .AddWithValue("@muzika", CInt(Val(num_Muzika_Art.Value)))
             End With
