@@ -22,9 +22,9 @@ Public Class MatEX_Prod_ZatDnevProm
         cmb_ProdMesto.DataSource = dtOE
         cmb_ProdMesto.ValueMember = "NjesiaPune_Konto"
         cmb_ProdMesto.DisplayMember = "EMRI"
-        cmb_ProdMesto.DisplayLayout.Bands(0).Columns(0).Hidden = True
-        cmb_ProdMesto.DisplayLayout.Bands(0).Columns(1).Hidden = True
-        cmb_ProdMesto.DisplayLayout.Bands(0).Columns(2).Width = 400
+        cmb_ProdMesto.DisplayLayout.Bands(0).Columns("NjesiaPune_Konto").Hidden = True
+        cmb_ProdMesto.DisplayLayout.Bands(0).Columns("NjesiaPune_Emri").Hidden = True
+        cmb_ProdMesto.DisplayLayout.Bands(0).Columns("EMRI").Width = 400
         cmb_ProdMesto.Value = My.Settings.Firma_NjesiPune
         Mbush_Promet()
     End Sub

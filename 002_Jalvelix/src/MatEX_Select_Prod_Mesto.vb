@@ -23,10 +23,10 @@ Public Class MatEX_Select_Prod_Mesto
         cmb_OE.DataSource = Tabela
         cmb_OE.ValueMember = "NjesiaPune_Konto"
         cmb_OE.DisplayMember = "EMRI"
-        cmb_OE.DisplayLayout.Bands(0).Columns(0).Hidden = True
-        cmb_OE.DisplayLayout.Bands(0).Columns(1).Hidden = True
-        cmb_OE.DisplayLayout.Bands(0).Columns(2).Width = 450
-        cmb_OE.DisplayLayout.Bands(0).Columns(2).Header.Caption = "Име / Emri"
+        cmb_OE.DisplayLayout.Bands(0).Columns("NjesiaPune_Konto").Hidden = True
+        cmb_OE.DisplayLayout.Bands(0).Columns("NjesiaPune_Emri").Hidden = True
+        cmb_OE.DisplayLayout.Bands(0).Columns("EMRI").Width = 450
+        cmb_OE.DisplayLayout.Bands(0).Columns("EMRI").Header.Caption = "Име / Emri"
     End Sub
 
     Private Sub MatEX_Select_Prod_Mesto_Load(sender As Object, e As EventArgs) Handles MyBase.Load

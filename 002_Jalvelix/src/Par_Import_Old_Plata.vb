@@ -26,11 +26,11 @@ Public Class Par_Import_Old_Plata
         cmb_Od.DataSource = dt1
         cmb_Od.ValueMember = "Firma_ID"
         cmb_Od.DisplayMember = "EMRI"
-        cmb_Od.DisplayLayout.Bands(0).Columns(0).Hidden = True
+        cmb_Od.DisplayLayout.Bands(0).Columns("Firma_ID").Hidden = True
         cmb_Vo.DataSource = dt2
         cmb_Vo.ValueMember = "Firma_ID"
         cmb_Vo.DisplayMember = "EMRI"
-        cmb_Vo.DisplayLayout.Bands(0).Columns(0).Hidden = True
+        cmb_Vo.DisplayLayout.Bands(0).Columns("Firma_ID").Hidden = True
     End Sub
 
     ''' <summary>

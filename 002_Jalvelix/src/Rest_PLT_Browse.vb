@@ -23,7 +23,7 @@ Public Class Rest_PLT_Browse
         cmb_Magacin.DataSource = dtMag
         cmb_Magacin.ValueMember = "IntMag_ID"
         cmb_Magacin.DisplayMember = "EMRI"
-        cmb_Magacin.DisplayLayout.Bands(0).Columns(0).Hidden = True
+        cmb_Magacin.DisplayLayout.Bands(0).Columns("IntMag_ID").Hidden = True
         cmb_Magacin.Value = 99
         refreshGrid()
     End Sub

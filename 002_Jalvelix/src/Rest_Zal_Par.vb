@@ -28,12 +28,12 @@ Public Class Rest_Zal_Par
         cmb_ProdMesto.DataSource = dtOE
         cmb_ProdMesto.ValueMember = "NjesiaPune_Konto"
         cmb_ProdMesto.DisplayMember = "EMRI"
-        cmb_ProdMesto.DisplayLayout.Bands(0).Columns(0).Hidden = True
+        cmb_ProdMesto.DisplayLayout.Bands(0).Columns("NjesiaPune_Konto").Hidden = True
         cmb_ProdMesto.Value = My.Settings.Firma_NjesiPune
         cmb_Magacin.DataSource = dtMag
         cmb_Magacin.ValueMember = "IntMag_ID"
         cmb_Magacin.DisplayMember = "EMRI"
-        cmb_Magacin.DisplayLayout.Bands(0).Columns(0).Hidden = True
+        cmb_Magacin.DisplayLayout.Bands(0).Columns("IntMag_ID").Hidden = True
         cmb_Magacin.Value = 99
     End Sub
 
