@@ -10,16 +10,18 @@ Public Class par_Export_Import
     Shared ReadOnly Tabeli As String() = {"art", "artgrup", "klient", "llojtatimesh", "njesia_pune"}
 
     Private Sub par_Export_Import_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        txt_Fajl.Text = Path.Combine(AppStartup, "art.csv")
         cmb_Tabela.Items.Clear()
         For Each t As String In Tabeli
             cmb_Tabela.Items.Add(t)
         Next
         cmb_Tabela.SelectedIndex = 0
-        txt_Fajl.Text = Path.Combine(AppStartup, "art.csv")
     End Sub
 
     Private Sub cmb_Tabela_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Tabela.SelectedIndexChanged
-        txt_Fajl.Text = Path.Combine(Path.GetDirectoryName(txt_Fajl.Text & ""), cmb_Tabela.Text & ".csv")
+        ' The file keeps its folder and takes the name of the chosen catalogue.
+        Dim Folder As String = If(txt_Fajl.Text.Trim = "", AppStartup, Path.GetDirectoryName(txt_Fajl.Text))
+        txt_Fajl.Text = Path.Combine(Folder, cmb_Tabela.Text & ".csv")
     End Sub
 
     Private Shared Function Navodnici(ByVal s As String) As String
