@@ -15,7 +15,7 @@ Partial Class Pos_Shitje
 
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 
-    Private Sub btn_F10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_F10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_F10.Click
 
         ' Nothing happens when the grid holds exactly one row.
         If DG.Rows.Count - 1 = 0 Then Exit Sub
@@ -58,7 +58,7 @@ Partial Class Pos_Shitje
         End If
     End Sub
 
-    Private Sub btn_F11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_F11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_F11.Click
 
         If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "KONX" Or My.Settings.Prg_llojProgrami = "BUTIK" Or My.Settings.Prg_llojProgrami = "KNIG" Then
             If DG.Rows.Count - 1 = 0 Then Exit Sub
@@ -92,7 +92,7 @@ Partial Class Pos_Shitje
 
     End Sub
 
-    Private Sub btn_F6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_F6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_F6.Click
 
         ' Unlike F11, KNIG is not accepted here, and other program types do nothing.
         If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "KONX" Or My.Settings.Prg_llojProgrami = "BUTIK" Then
@@ -240,7 +240,7 @@ Partial Class Pos_Shitje
         _Fshi_temp()
     End Sub
 
-    Private Sub btn_F8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_F8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_F8.Click
 
         '------------Para ne DORE
         Dim DOR_Delivered, DOR_Creditcard As Double

@@ -119,7 +119,7 @@ Partial Public Class Pos_Shitje
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Printing happens only when llog_Print_POJO is non-zero. Otherwise the page is left
         ' empty.
         If My.Settings.llog_Print_POJO = 0 Then
@@ -285,7 +285,7 @@ Partial Public Class Pos_Shitje
         Return srr
     End Function
 
-    Private Sub t_rabat_komplet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub t_rabat_komplet_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles t_rabat_komplet.KeyDown
         Dim ky As Keys
         ky = e.KeyCode
         Select Case ky
@@ -296,7 +296,7 @@ Partial Public Class Pos_Shitje
         End Select
     End Sub
 
-    Private Sub t_rabat_komplet_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub t_rabat_komplet_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_rabat_komplet.ValueChanged
 
         For t = 0 To DG.Rows.Count - 1
 
@@ -357,7 +357,7 @@ Partial Public Class Pos_Shitje
         mbush_Gjithsejt()
     End Sub
 
-    Private Sub btn_ESC_Click_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btn_ESC_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_ESC.Click
         DILEXIT()
     End Sub
 
@@ -413,7 +413,7 @@ Partial Public Class Pos_Shitje
 
 
 
-    Private Sub btn_Kupuvac_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_Kupuvac_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Kupuvac.Click
 
         Dim frm_Kont_New As Mat_Kat_Kupuvac_Par
 

@@ -189,12 +189,12 @@ Partial Public Class Pos_Shitje
         End If
     End Sub
     '*****************************************************************************************************************************************************
-    Private Sub btn_ClubCard_Click(sender As Object, e As EventArgs)
+    Private Sub btn_ClubCard_Click(sender As Object, e As EventArgs) Handles btn_ClubCard.Click
         _F12_CluBcARD()
     End Sub
 
     '*****************************************************************************************************************************************************
-    Private Sub cmb_Kupuvac_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub cmb_Kupuvac_KeyDown(sender As Object, e As KeyEventArgs) Handles cmb_Kupuvac.KeyDown
 
         ' The function keys act only when the grid has at least one row. Escape, F12 and Enter
         ' also work on an empty grid.
@@ -235,13 +235,13 @@ Partial Public Class Pos_Shitje
         End Select
     End Sub
 
-    Private Sub cmb_Kupuvac_RowSelected(sender As Object, e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs)
+    Private Sub cmb_Kupuvac_RowSelected(sender As Object, e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cmb_Kupuvac.RowSelected
         ' The combo value is passed as the account, so it must hold the same account kind that
         ' kthe_Klient_ID matches on.
         kthe_Klient_ID(cmb_Kupuvac.Value)
     End Sub
 
-    Private Sub UltraButton1_Click(sender As Object, e As EventArgs)
+    Private Sub UltraButton1_Click(sender As Object, e As EventArgs) Handles UltraButton1.Click
         ' The tablet display is cleared before the question is asked, so it is cleared even when
         ' the cashier answers No.
         If My.Settings.Prg_Client_Tablet_Display = 1 Then
@@ -541,7 +541,7 @@ Partial Public Class Pos_Shitje
     End Sub
 
 
-    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
         ' Shows the day first with dots as separators and the time in 24-hour format.
         t_data.Value = String.Format("{0:dd.MM.yyyy HH:mm:ss}", Now)
     End Sub
@@ -564,7 +564,7 @@ Partial Public Class Pos_Shitje
     ''' element, Item(0) is Nothing and reading InnerText throws.
     ''' </summary>
     Public Function ReadXmlString_Scale(ByVal strXml As String) As Double
-        Dim xmlDoc As New Xml.XmlDocument()
+        Dim xmlDoc As New System.Xml.XmlDocument()
 
         xmlDoc.LoadXml(strXml)
         Dim Rezultati = xmlDoc.DocumentElement.GetElementsByTagName("weight").Item(0).InnerText
@@ -614,6 +614,19 @@ Partial Public Class Pos_Shitje
     ''' processed. From 0, the first event sets it to 1 and is skipped, the second is processed and
     ''' sets it to 2, the third sets it back to 1, and so on.
     ''' </summary>
+    ''' <summary>
+    ''' Puts the barcode just scanned (_ScanBarcodi, decoded by ShowBarcodeLabel) on a new line of the
+    ''' sale and looks it up as a barcode typed into the code column is.
+    ''' </summary>
+    Private Sub SCANERRI1()
+        If String.IsNullOrEmpty(_ScanBarcodi) Then Exit Sub
+        Dim red As Integer = DG.Rows.Add()
+        DG.CurrentCell = DG.Item(1, red)
+        DG.Item(1, red).Value = _ScanBarcodi
+        ArtID_Kerko_Barkod(_ScanBarcodi)
+        mbush_Gjithsejt()
+    End Sub
+
     Public Sub OnBarcodeEvent(ByVal eventType As Short, ByRef pscanData As String)
 
         If My.Settings.Prg_Kasa_F7 = 1 Then

@@ -343,7 +343,7 @@ Partial Public Class Pos_Shitje
             Next
         End If
     End Sub
-    Private Sub btn_F9_Click(sender As Object, e As EventArgs)
+    Private Sub btn_F9_Click(sender As Object, e As EventArgs) Handles btn_F9.Click
         _Buttoni_F9()
     End Sub
     ''' <summary>

@@ -24,7 +24,7 @@ Partial Public Class Pos_Shitje
     Friend WithEvents btn_ESC As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_F11 As Infragistics.Win.Misc.UltraButton
 
-    Private Sub DG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DG.KeyDown
         If e.KeyCode = Keys.PageDown Then
             e.Handled = True
         ElseIf e.KeyCode = Keys.PageUp Then
@@ -318,7 +318,7 @@ Partial Public Class Pos_Shitje
         End If
     End Function
 
-    Private Sub btn_F5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btn_F5_Click(sender As System.Object, e As System.EventArgs) Handles btn_F5.Click
         If Kontrollo() = False Then
             If _gjuha() = "mk" Then
                 MsgBox(" Проверете ги внесените податоци.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")

@@ -26,7 +26,7 @@ Partial Public Class Pos_Shitje
 
     Private _Artikli_U_Gjet As Byte
 
-    Private Sub Pos_Shitje_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Pos_Shitje_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Timer2.Start()
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         fillimi_Formes()
@@ -129,7 +129,7 @@ Partial Public Class Pos_Shitje
     End Sub
 
 
-    Private Sub DG_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DG_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellEnter
         ' Keeps the code as it was before editing so that a quantity typed over it can be undone.
         __BarCodi = DG.Item(1, DG.CurrentRow.Index).Value
     End Sub
@@ -138,13 +138,13 @@ Partial Public Class Pos_Shitje
     ''' Renumbers every row on each row entry, so numbers stay consecutive after inserts and
     ''' removals.
     ''' </summary>
-    Private Sub DG_RowEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DG_RowEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.RowEnter
         For i = 0 To DG.Rows.Count - 1
             DG.Item(0, i).Value = i + 1
         Next
     End Sub
 
-    Private Sub DG_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+    Private Sub DG_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DG.CellEndEdit
         Try
             Dim __ArtID As String
 
