@@ -246,7 +246,7 @@ Partial Public Class Bilans_Budget_Folmurari
 
     End Sub
 
-    Private Sub Bilans_Budget_Folmurari_Load(sender As Object, e As EventArgs)
+    Private Sub Bilans_Budget_Folmurari_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the current-year column is filled on load. The prior-year column stays as it is
         ' until Mbush_BS_Pred is called.
         Call Mbush_BS_Tek()

@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fin_Bilans_DBVP_DB
     Inherits System.Windows.Forms.Form
 
-    Private Sub Fin_Bilans_DBVP_DB_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Fin_Bilans_DBVP_DB_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' dan_bilans is emptied before anything is computed, so the lines saved by UltraButton1
         ' replace the earlier set for every AOP rather than adding to it.

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Fin_Bilans_Formulari
     Inherits System.Windows.Forms.Form
 

@@ -374,7 +374,7 @@ Partial Public Class Fin_Bilans_ORG_DB
 
     End Function
 
-    Private Sub Fin_Bilans_ORG_DB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Fin_Bilans_ORG_DB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Empties dan_bilans on opening, so rows saved earlier are gone even if the form closes
         ' without saving.

@@ -253,7 +253,7 @@ Partial Public Class Fin_Bilans_form
 
     End Sub
 
-    Private Sub Fin_Bilans_form_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Fin_Bilans_form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TP_dan_Oslob.Value = 9038
         formastart()
     End Sub

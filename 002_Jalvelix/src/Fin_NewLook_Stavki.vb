@@ -108,7 +108,7 @@ Partial Public Class Fin_NewLook_Stavki
 
         End Select
     End Sub
-    Private Sub Fin_NewLook_Stavki_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Fin_NewLook_Stavki_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Select Case Par_LlojForme
             Case "Update"
                 If IsNumeric(txt_nalogbr.Text) And IsNumeric(txt_tipNalog.Text) Then
@@ -120,7 +120,7 @@ Partial Public Class Fin_NewLook_Stavki
                 End If
         End Select
     End Sub
-    Private Sub Fin_Nov_Nalog_Stavki_Load(sender As Object, e As EventArgs)
+    Private Sub Fin_Nov_Nalog_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         ' With "6" the designer's maximum input length is kept.
         If My.Settings.Firma_AnalitikaBrKAr = "6" Then

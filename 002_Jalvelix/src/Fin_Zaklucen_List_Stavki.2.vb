@@ -4,7 +4,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     Inherits System.Windows.Forms.Form
 
     Dim sqlSubanal As String
-    Private Sub Fin_Zaklucen_List_Stavki_Load(sender As Object, e As EventArgs)
+    Private Sub Fin_Zaklucen_List_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Par_SubAnal = Nothing Or Par_SubAnal = "" Then
             ' With no filter, LIKE '%' plus the null test keeps every sub-account row, including
             ' rows without one. With a filter, only sub-accounts starting with the value are kept.

@@ -86,7 +86,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     ''' has no Handles clause. If a grid has focus, the form sees the key only when KeyPreview is
     ''' True.
     ''' </summary>
-    Private Sub Fin_Zaklucen_List_Stavki_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Fin_Zaklucen_List_Stavki_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' Close disposes a form shown with Show, but only hides one shown with ShowDialog, so
             ' a dialog caller can still read the properties after Escape.

@@ -51,7 +51,7 @@ Partial Public Class fin_DDV_prijava
 
     End Sub
 
-    Private Sub fin_DDV_prijava_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub fin_DDV_prijava_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         globDataPrej = cmb_OD.Value
         globDataDeri = cmb_Do.Value
 
