@@ -13,6 +13,11 @@ Partial Module Variables
     ''' <summary>1 when the account picked in Fin_NewLook_Konto_search must carry a sub-account (konplan_anal.Anal_Sub).</summary>
     Friend fin_Konto_Mora_Sub As Integer
 
+    'PRINT (FRM_Report_Print): the report by name, its query and the connection it runs on
+    Friend RPT_REPORT As String
+    Friend RPT_SQL As String
+    Friend RPT_CONNSTR As String
+
     'ZAKLUCEN LIST (MOD_Krijo_zaklucen_List)
     ''' <summary>The closing-sheet rows that MOD_Krijo_zaklucen_List built last, for its report.</summary>
     Friend _Fin_Zak_List_final As DataTable
