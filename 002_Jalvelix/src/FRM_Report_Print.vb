@@ -9,22 +9,29 @@ Imports Telerik.Reporting
 Partial Public Class FRM_Report_Print
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>A report the caller built and filled itself; shown as it is, in place of RPT_REPORT.</summary>
+    Public Property Par_Report As Report
+
     Private Sub FRM_Report_Print_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Izvor As New InstanceReportSource()
-        Select Case RPT_REPORT
-            Case "NalogStavki"
-                If My.Settings.Prg_Fin_Subanalitika <> 0 Then
-                    Dim Rpt As New rpt_Fin_Nalog_Stavki_Sub
-                    Vendos_SQL(Rpt.RptSQL)
-                    Izvor.ReportDocument = Rpt
-                Else
-                    Dim Rpt As New rpt_Fin_Nalog_Stavki
-                    Vendos_SQL(Rpt.RptSQL)
-                    Izvor.ReportDocument = Rpt
-                End If
-            Case Else
-                Exit Sub
-        End Select
+        If Par_Report IsNot Nothing Then
+            Izvor.ReportDocument = Par_Report
+        Else
+            Select Case RPT_REPORT
+                Case "NalogStavki"
+                    If My.Settings.Prg_Fin_Subanalitika <> 0 Then
+                        Dim Rpt As New rpt_Fin_Nalog_Stavki_Sub
+                        Vendos_SQL(Rpt.RptSQL)
+                        Izvor.ReportDocument = Rpt
+                    Else
+                        Dim Rpt As New rpt_Fin_Nalog_Stavki
+                        Vendos_SQL(Rpt.RptSQL)
+                        Izvor.ReportDocument = Rpt
+                    End If
+                Case Else
+                    Exit Sub
+            End Select
+        End If
         For Each P As ReportParameter In Izvor.ReportDocument.ReportParameters
             If P.Name = "par_EmriFirme" Then P.Value = My.Settings.Firma_Emri
         Next
