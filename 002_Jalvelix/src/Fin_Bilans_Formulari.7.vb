@@ -11,7 +11,7 @@ Imports Telerik.Reporting.Processing
 Partial Public Class Fin_Bilans_Formulari
     Inherits Form
 
-    Private Sub UltraButton6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraButton6_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton6.Click
         kontrollaPredG()
     End Sub
     ''' <summary>

@@ -42,6 +42,8 @@ Partial Module Variables
     Friend Bilans_Proizvodstvo As String = ""
     Friend Bilans_Shuma701 As Double
     Friend Bilans_Shuma702 As Double
+    ''' <summary>The profit tax that the closing entries post on 233000 (AOP 252).</summary>
+    Friend Bilans_Danok_Dobivka_aop_252 As Double
     ''' <summary>Totals of class 4 (expenses) and class 7 (income) that the closing entries post.</summary>
     Friend Bilans_shuma4 As Double
     Friend Bilans_shuma7 As Double
