@@ -127,7 +127,7 @@ Partial Public Class fin_DDV_prijava
     End Sub
 
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Exiti()
     End Sub
 
@@ -455,7 +455,7 @@ Partial Public Class fin_DDV_prijava
     ''' <summary>
     ''' The message is shown only when the check fails. Nothing is saved here either way.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If Me.kontrollo_Stavki() = False Then
             If _gjuha() = "mk" Then
                 MsgBox("Проверете ги Податоците ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")

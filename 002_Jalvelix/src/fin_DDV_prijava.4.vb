@@ -249,7 +249,7 @@ Partial Public Class fin_DDV_prijava
     ''' write the three schedules. Deleting first means saving again replaces the rows instead of
     ''' duplicating them.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Option Compare Text makes this test case-insensitive, so "Insert" also takes this
         ' branch.
         If Par_Llojforme = "insert" Then
