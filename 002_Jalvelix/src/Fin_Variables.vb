@@ -1,22 +1,8 @@
 ''' <summary>
-''' The finance forms' shared values (journal entry, closing sheet, annual accounts), kept in
+''' The finance forms' shared values (closing sheet, annual accounts), kept in
 ''' Variables beside the others, as the callers name them (Variables.Bilans_MarzaDok633 and the like).
 ''' </summary>
 Partial Module Variables
-
-    'NALOG (Fin_NewLook_Stavki and its search windows)
-    ''' <summary>1 stops a journal entry's posting or closing run once the user has left the entry.</summary>
-    Friend _Global_Nalog_STOP As Integer
-    ''' <summary>The sub-account that Fin_NewLook_Subanal_search picked, with its name.</summary>
-    Friend Fin_Sub_Konto As String = ""
-    Friend Fin_Sub_Konto_Emri As String = ""
-    ''' <summary>1 when the account picked in Fin_NewLook_Konto_search must carry a sub-account (konplan_anal.Anal_Sub).</summary>
-    Friend fin_Konto_Mora_Sub As Integer
-
-    'PRINT (FRM_Report_Print): the report by name, its query and the connection it runs on
-    Friend RPT_REPORT As String
-    Friend RPT_SQL As String
-    Friend RPT_CONNSTR As String
 
     'ZAKLUCEN LIST (MOD_Krijo_zaklucen_List)
     ''' <summary>The closing-sheet rows that MOD_Krijo_zaklucen_List built last, for its report.</summary>

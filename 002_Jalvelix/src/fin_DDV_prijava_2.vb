@@ -11,6 +11,7 @@ Imports System.Text
 Partial Public Class fin_DDV_prijava
     Inherits System.Windows.Forms.Form
 
+    Public Property Par_Kvartal As String
     ''' <summary>
     ''' Writes the return to a fixed temp file, then copies it to a folder the user picks.
     ''' Par_Kvartal must be set before this is called, because it is part of both file names.
