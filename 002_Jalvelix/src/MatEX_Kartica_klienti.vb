@@ -11,6 +11,10 @@ Imports MySql.Data.MySqlClient
 Partial Public Class MatEX_Kartica_klienti
     Inherits System.Windows.Forms.Form
 
+    ' The customers' document types, as the customers' list reads them, and foreign-currency
+    ' invoices; the cash-book rows of a payment stay out of the card.
+    Public Const Tipovi_Kupuvac As String = "'663550', '663660', '663552', '663556', '663700'"
+
     Private Sub MatEX_Kartica_klienti_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmb_OD.Value = _DataMin_Out()
         cmb_Do.Value = "31.12." & Now.Year
@@ -42,12 +46,12 @@ Partial Public Class MatEX_Kartica_klienti
         Try
             Dim conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
-            Dim cmd As New MySqlCommand("SELECT IFNULL(SUM(MatProm_Dolzi) - SUM(MatProm_Pobaruva), 0) FROM mat_promet WHERE MatProm_Klient_ID = @klient AND DATE(MatProm_DataEvd) < @od", conn)
+            Dim cmd As New MySqlCommand("SELECT IFNULL(SUM(MatProm_Dolzi) - SUM(MatProm_Pobaruva), 0) FROM mat_promet WHERE MatProm_Klient_ID = @klient AND MatProm_TipDok IN (" & Tipovi_Kupuvac & ") AND DATE(MatProm_DataEvd) < @od", conn)
             cmd.Parameters.AddWithValue("@klient", Klient)
             cmd.Parameters.AddWithValue("@od", Format(DataPrej, "yyyy-MM-dd"))
             saldoPrej = CDbl(cmd.ExecuteScalar())
             Dim da As New MySqlDataAdapter("SELECT MatProm_DataEvd, MatProm_TipDok, MatProm_ProdMesto, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva FROM mat_promet " & _
-                                           " WHERE MatProm_Klient_ID = @klient AND DATE(MatProm_DataEvd) BETWEEN @od AND @do ORDER BY MatProm_DataEvd, MatProm_ID", conn)
+                                           " WHERE MatProm_Klient_ID = @klient AND MatProm_TipDok IN (" & Tipovi_Kupuvac & ") AND DATE(MatProm_DataEvd) BETWEEN @od AND @do ORDER BY MatProm_DataEvd, MatProm_ID", conn)
             da.SelectCommand.Parameters.AddWithValue("@klient", Klient)
             da.SelectCommand.Parameters.AddWithValue("@od", Format(DataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@do", Format(DataDeri, "yyyy-MM-dd"))
@@ -93,7 +97,7 @@ Partial Public Class MatEX_Kartica_klienti
         frm.Par_llojPrint = "Finansisko"
         frm.Par_RPT_SQL = " SELECT mat_promet.MatProm_ProdMesto, mat_promet.MatProm_DataEvd, mat_promet.MatProm_TipDok, matprom_klient_ID as MatProm_Klient, klient.Klient_Emri  as KlientEmri , " & _
                 " mat_promet.MatProm_Opis, mat_promet.MatProm_Dolzi, mat_promet.MatProm_Pobaruva, 0, mat_promet.MatProm_FID, mat_promet.MatProm_ID,  MatProm_Klient_ID " & _
-                " FROM mat_promet , klient WHERE mat_promet.MatProm_Klient_ID = klient.Klient_ID AND mat_promet.MatProm_Klient_ID = " & CInt(cmb_kupuvac.Value) & _
+                " FROM mat_promet , klient WHERE mat_promet.MatProm_Klient_ID = klient.Klient_ID AND mat_promet.MatProm_TipDok IN (" & Tipovi_Kupuvac & ") AND mat_promet.MatProm_Klient_ID = " & CInt(cmb_kupuvac.Value) & _
                 " AND DATE(mat_promet.MatProm_DataEvd) BETWEEN '" & Format(CDate(cmb_OD.Value), "yyyy-MM-dd") & "' AND '" & Format(CDate(cmb_Do.Value), "yyyy-MM-dd") & "' ORDER BY mat_promet.MatProm_DataEvd "
         frm.par_DatumOD = cmb_OD.Value
         frm.par_DatumDO = cmb_Do.Value
