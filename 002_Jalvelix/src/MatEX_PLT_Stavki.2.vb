@@ -32,7 +32,7 @@ Partial Public Class MatEX_PLT_Stavki
     Public Property Par_BrDok As Integer
     Public Property Par_RokDena As Integer
 
-    Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs)
+    Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If Par_llojFormulari = "ONLINEprenos" Then
             chkTovaren.Visible = True

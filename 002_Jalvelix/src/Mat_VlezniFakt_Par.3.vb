@@ -187,7 +187,7 @@ Partial Public Class Mat_VlezniFakt_Par
 
     End Sub
 
-    Private Sub btn_stavki_Click(sender As Object, e As EventArgs)
+    Private Sub btn_stavki_Click(sender As Object, e As EventArgs) Handles btn_stavki.Click
 
         ' Nothing opens until the check passes; only the message language differs between
         ' branches.
@@ -366,7 +366,7 @@ Partial Public Class Mat_VlezniFakt_Par
 
     End Sub
 
-    Private Sub txt_rokplacanje_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_rokplacanje_Leave(sender As Object, e As EventArgs) Handles txt_rokplacanje.Leave
         If IsNumeric(txt_rokplacanje.Value) = True Then
             Dim dt As DateTime = CDate(cmb_data.Value)
             Dim newDate As DateTime
@@ -383,7 +383,7 @@ Partial Public Class Mat_VlezniFakt_Par
         End If
     End Sub
 
-    Private Sub cmb_datado_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmb_datado_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_datado.Leave
 
         Dim d1 As DateTime
         Dim d2 As DateTime
@@ -400,7 +400,7 @@ Partial Public Class Mat_VlezniFakt_Par
 
     End Sub
 
-    Private Sub btn_otkazi_Click(sender As Object, e As EventArgs)
+    Private Sub btn_otkazi_Click(sender As Object, e As EventArgs) Handles btn_otkazi.Click
 
         ' Passing 0 clears the edit lock on both the document header and its items for the loaded
         ' document before closing.
@@ -410,7 +410,7 @@ Partial Public Class Mat_VlezniFakt_Par
     End Sub
 
 
-    Private Sub cmb_ProdMesto1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmb_ProdMesto1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_ProdMesto1.Leave
 
         ' da gi spravam site dopolnitelni uslovi koi gi zema podatoci za finansiskiot dokument
 
@@ -469,7 +469,7 @@ Partial Public Class Mat_VlezniFakt_Par
         End If
     End Sub
 
-    Private Sub txt_Pren_DDV_5_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_Pren_DDV_5_Leave(sender As Object, e As EventArgs) Handles txt_Pren_DDV_5.Leave
         Try
             If txt_Pren_DDV_5.Value > 0 Then
                 ' Net base derived from the VAT paid at 5%: VAT / 5 * 100, e.g. 25 VAT gives 500.
@@ -537,12 +537,12 @@ Partial Public Class Mat_VlezniFakt_Par
         _Kalkulo_Nab_Vrednost_BezDDV()
     End Sub
 
-    Private Sub txt_nab_marzha_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_nab_marzha_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nab_marzha.Leave
         _Kalkulo_Marza_Posto()
 
     End Sub
 
-    Private Sub txt_nab_5_1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txt_nab_5_1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_nab_5_1.Leave
         _Kalkulo_Nab_Vrednost_BezDDV()
     End Sub
 

@@ -22,7 +22,7 @@ Partial Public Class Mat_VlezniFakt_Par
     Friend WithEvents M_18_1 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents M_5_1 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
 
-    Private Sub txt_nab_18_1_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_nab_18_1_Leave(sender As Object, e As EventArgs) Handles txt_nab_18_1.Leave
         _Kalkulo_Nab_Vrednost_BezDDV()
     End Sub
 
@@ -218,7 +218,7 @@ Partial Public Class Mat_VlezniFakt_Par
 
     End Sub
 
-    Private Sub M_0_4_Leave(sender As Object, e As EventArgs)
+    Private Sub M_0_4_Leave(sender As Object, e As EventArgs) Handles M_0_4.Leave
         ' When the checkbox is cleared, an edited 0% gross becomes the selling price directly.
         ' When it is checked, every rate is split from its gross instead.
         If (chk_Dobavuvac_NeeDDV.Checked = False) Then

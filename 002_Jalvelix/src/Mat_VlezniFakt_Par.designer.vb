@@ -1313,4 +1313,38 @@ Partial Class Mat_VlezniFakt_Par
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel12 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txt_Nab_VredBezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents txt_opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
+    Friend WithEvents btn_Dobavuvac As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents UltraLabel19 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl53 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl183 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl02 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Grp_Marza1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UltraLabel26 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel25 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel24 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel23 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel17 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents lbl_669 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btn_prodolzi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_stavki As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txt_rokplacanje As Infragistics.Win.UltraWinEditors.UltraNumericEditor
+    Friend WithEvents UltraLabel15 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel21 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel27 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents t_Brdok As Infragistics.Win.UltraWinEditors.UltraTextEditor
 End Class

@@ -95,13 +95,13 @@ Partial Public Class Mat_VlezniFakt_Par
     ''' Clears the edit flags that Load sets to 1 in update mode, for both the document and its
     ''' items. This also runs for insert forms, using whatever Par_OldFID holds.
     ''' </summary>
-    Private Sub Mat_VlezniFakt_Par_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Mat_VlezniFakt_Par_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         _MatFinDok_IN_Edit_mode(Par_OldFID, 0)
         _MatStavki_IN_Edit_mode(Par_OldFID, 0)
 
     End Sub
 
-    Private Sub Mat_VlezniFakt_Par_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Mat_VlezniFakt_Par_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Zgolemi Font
         Me.Font = New Font(Me.Font.FontFamily, (My.Settings.Prg_MadhsiaFont))
         ' Now.Date drops the time, so both date pickers default to today at midnight.
@@ -401,7 +401,7 @@ Partial Public Class Mat_VlezniFakt_Par
         Dim filter As New IComboFilter(Me.cmb_Dobavuvac, "EMRI")
     End Sub
 
-    Private Sub btn_Dobavuvac_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btn_Dobavuvac_Click(sender As System.Object, e As System.EventArgs) Handles btn_Dobavuvac.Click
 
 
         ' Opens the client/supplier form in insert mode with "DZ" preset for both fields.

@@ -289,7 +289,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' Par_OldFID, whichever mode the form was opened in. This releases the lock that Load sets in
     ''' the "Update" branch.
     ''' </summary>
-    Private Sub Mat_VlezniFakt_Stavki_663660_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Mat_VlezniFakt_Stavki_663660_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The document flag and the line-item flag are cleared separately. Both calls are needed,
         ' or the line items stay marked as being edited after the header is released.
         Funkcionet_Perbashketa._MatFinDok_IN_Edit_mode(Par_OldFID, 0)
@@ -299,7 +299,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' The shortcuts only work while the grid has at least one row. With an empty grid, F5 and F9
     ''' do nothing and only Escape is handled.
     ''' </summary>
-    Private Sub Mat_VlezniFakt_Stavki_663660_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Mat_VlezniFakt_Stavki_663660_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If DG.Rows.Count > 0 Then
             Select Case e.KeyCode
                 Case Keys.F5
@@ -322,7 +322,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' Callers must set llojforme, Par_OldFID and Par_Dobavuvac_DDV before the form is shown,
     ''' because Load reads all three.
     ''' </summary>
-    Private Sub Mat_VlezniFakt_Stavki_663660_Load(sender As Object, e As System.EventArgs)
+    Private Sub Mat_VlezniFakt_Stavki_663660_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' The form's font size comes from the user setting, and only the family of the designer
         ' font is kept. Controls that inherit the form font are resized with it.
         Me.Font = New System.Drawing.Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)

@@ -129,7 +129,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
     End Sub
 
-    Private Sub Mat_Vlezni_Priemnici_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Mat_Vlezni_Priemnici_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Funkcionet_Perbashketa.krijo_Proceduren_AddColumnUnlessExists()
 

@@ -15,7 +15,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
     Private _PrenOSN18DDV As Double
     Dim DDVMK As Boolean
 
-    Private Sub Mat_Vlezni_Priemnici_Stavki_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Mat_Vlezni_Priemnici_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Columns 33 to 38 are shown only when this setting is 3. The totals still read columns
         ' 34, 37 and 38 while they are hidden.

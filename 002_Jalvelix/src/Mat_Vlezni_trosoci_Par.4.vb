@@ -79,7 +79,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
     End Sub
 
-    Private Sub Mat_Vlezni_trosoci_Par_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Vlezni_trosoci_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         ' Both dates start on today, so the due date matches a payment term of 0 days.
         cmb_data.Value = Now.Date

@@ -370,7 +370,7 @@ Partial Public Class Mat_Zal_Browse
 
     End Sub
 
-    Private Sub Mat_Zal_Browse_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Mat_Zal_Browse_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.Escape Then
             Me.Close()
@@ -381,7 +381,7 @@ Partial Public Class Mat_Zal_Browse
     ''' Columns 15 and 16 are positioned before LexoFillimi. Later DisplayIndex changes made there
     ''' and in _regullo_Shikimin shift them again.
     ''' </summary>
-    Private Sub Mat_Zal_Browse_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Zal_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Sets the default choice of cmb_PoKol before the first load, which is passed to
             ' mbush_Fillim as its last argument.

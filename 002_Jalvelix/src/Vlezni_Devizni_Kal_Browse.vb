@@ -41,14 +41,14 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
     Friend WithEvents ОслободиПромениНаДокументToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    Private Sub Vlezni_Devizni_Kal_Browse_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Vlezni_Devizni_Kal_Browse_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Escape closes the browse screen.
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If
     End Sub
 
-    Private Sub Vlezni_Devizni_Kal_Browse_Load(sender As Object, e As EventArgs)
+    Private Sub Vlezni_Devizni_Kal_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The form font keeps its family and takes its size from the program setting.
         Me.Font = New Font(Me.Font.FontFamily, CSng(My.Settings.Prg_MadhsiaFont))
         Fillimi_Formes()

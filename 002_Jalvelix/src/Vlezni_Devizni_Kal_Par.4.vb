@@ -159,7 +159,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
     ''' <summary>
     ''' This handler has no Handles clause, so only code that attaches it explicitly can run it.
     ''' </summary>
-    Private Sub UltraButton10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UltraButton10_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton10.Click
         Dim I As Mat_VlezniFak_NewKonto
 
         I = New Mat_VlezniFak_NewKonto

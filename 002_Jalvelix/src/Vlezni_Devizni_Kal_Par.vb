@@ -72,12 +72,12 @@ Partial Public Class Vlezni_Devizni_Kal_Par
     ''' Runs on every close, in either mode, and passes 0 to clear the edit mark that the Update
     ''' branch sets with 1.
     ''' </summary>
-    Private Sub Vlezni_Devizni_Kal_Par_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Vlezni_Devizni_Kal_Par_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         _MatFinDok_IN_Edit_mode(OldFID, 0)
     End Sub
 
 
-    Private Sub Vlezni_Devizni_Kal_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Vlezni_Devizni_Kal_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The font size comes from settings and is applied before any control is filled, so every
         ' dropdown uses the configured size.
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
