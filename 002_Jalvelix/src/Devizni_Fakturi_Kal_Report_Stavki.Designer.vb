@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Devizni_Fakturi_Kal_Report_Stavki
     Inherits Telerik.Reporting.Report
     Private Sub InitializeComponent()

@@ -10,7 +10,7 @@ Partial Public Class MatEX_PLT_Stavki
     ''' Loads one input document's lines, selected by type, number and FID, into DG ordered by
     ''' Mat_ST_IN_Rbr, with amounts as stored.
     ''' </summary>
-    Public Sub Update_Mbushe_DG_Prenos(ByVal tipdoki As String, ByVal brdoki As Integer, ByVal Oldfidja As String)
+    Public Sub Update_Mbushe_DG(ByVal tipdoki As String, ByVal brdoki As Integer, ByVal Oldfidja As String)
         ' The grid is cleared first, so a document with no lines leaves it empty and no progress
         ' window opens.
         DG.Rows.Clear()

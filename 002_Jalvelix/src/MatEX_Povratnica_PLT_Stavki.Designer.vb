@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatEX_Povratnica_PLT_Stavki
     Inherits System.Windows.Forms.Form
 

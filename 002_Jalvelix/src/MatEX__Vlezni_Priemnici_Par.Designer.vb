@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatEX__Vlezni_Priemnici_Par
     Inherits System.Windows.Forms.Form
 

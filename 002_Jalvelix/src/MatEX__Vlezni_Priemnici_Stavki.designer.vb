@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatEX__Vlezni_Priemnici_Stavki
     Inherits System.Windows.Forms.Form
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_VlezniFakt_Par
     Inherits System.Windows.Forms.Form
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_Vlezni_Priemnici_Par
     Inherits System.Windows.Forms.Form
 

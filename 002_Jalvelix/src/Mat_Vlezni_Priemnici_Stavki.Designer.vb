@@ -1,6 +1,9 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_Vlezni_Priemnici_Stavki
     Inherits System.Windows.Forms.Form
 
+
+    Private components As System.ComponentModel.IContainer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_Vlezni_trosoci_Par
     Inherits System.Windows.Forms.Form
 

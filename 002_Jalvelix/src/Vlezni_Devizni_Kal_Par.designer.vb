@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Vlezni_Devizni_Kal_Par
     Inherits System.Windows.Forms.Form
 
