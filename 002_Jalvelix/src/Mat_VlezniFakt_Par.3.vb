@@ -500,7 +500,7 @@ Partial Public Class Mat_VlezniFakt_Par
         _Kalkulo_Nab_Vrednost_BezDDV()
     End Sub
 
-    Private Sub txt_Pren_DDV18_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_Pren_DDV18_Leave(sender As Object, e As EventArgs) Handles txt_Pren_DDV_18.Leave
         ' Ja kalkulira Nab Vrednost bez DDV vo prva verzija za 18% od daniok od promet 
         Try
             If txt_Pren_DDV_18.Value > 0 Then
