@@ -383,7 +383,7 @@ Partial Public Class Kooperant_main
     ''' <summary>
     ''' Empty filters on load list every farmer that is not deleted.
     ''' </summary>
-    Private Sub Kooperant_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Kooperant_main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call Lexo_Fillim()
         mbush_DG("", "", "", "")
 

@@ -188,7 +188,7 @@ Partial Public Class MatEX_Poracka_Stavki
         cmb_komercialist.MaxDropDownItems = 20
         Dim FCombnoKom As New IComboFilter(cmb_komercialist, "EMRI")
     End Sub
-    Private Sub MatEX_Poracka_Stavki_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub MatEX_Poracka_Stavki_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         Try
             Select Case e.KeyCode
                 Case Keys.F12
@@ -226,7 +226,7 @@ Partial Public Class MatEX_Poracka_Stavki
         End If
     End Sub
 
-    Private Sub Mat_Ispratnica_Stavki_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Ispratnica_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Lexo_Fillim must run first, because selecting cell (1, 0) needs row 0 to exist in DG.
         Lexo_Fillim()
         DG.Focus()

@@ -90,7 +90,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     ''' waste, 7 expenses, 12 margin percent, 14 price without VAT, 15 price with VAT. Totals are
     ''' recomputed after every edit.
     ''' </summary>
-    Private Sub DG_CellEndEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DG_CellEndEdit1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellEndEdit
 
         Dim n As Integer
         n = DG.CurrentRow.Index
@@ -322,7 +322,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     ''' changes the total quantity and so the unit cost of every other row. Any exception raised
     ''' here is caught and dropped without a message.
     ''' </summary>
-    Private Sub DG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DG.KeyDown
 
         If DG.Rows.Count > 0 Then
             Try

@@ -15,7 +15,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
             End If
         Next
     End Function
-    Private Sub DG2_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DG2_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG2.CellEndEdit
         Dim Red_Br_Stav As Integer = DG2.CurrentRow.Index
         Select Case DG2.CurrentCell.ColumnIndex
             Case 0

@@ -146,7 +146,7 @@ Vazhdo:
         Kolona_Shuma = rumb(Kolona_Shuma)
     End Function
 
-    Private Sub btn_Otkazi_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btn_Otkazi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Otkazi.Click
         DILEXIT()
     End Sub
 
@@ -264,7 +264,7 @@ Vazhdo:
 
     End Sub
 
-    Private Sub Btn_Print_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Btn_Print_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Btn_Print.Click
 
         ' Validation runs before any price update or save, so a failed check writes nothing.
         If Not Kontrollo() Then

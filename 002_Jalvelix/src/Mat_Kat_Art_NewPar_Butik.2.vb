@@ -19,12 +19,10 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     Friend WithEvents txt_tezina As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents t_kon_golemina As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
-    Public Property Art_ID As String
     Private kon_Sifra As String
     Private kon_barkod_ID As String
-    Public Property Lloj_Forme As String
 
-    Private Sub Mat_Kat_Art_NewPar_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Kat_Art_NewPar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only "Insert" and "Update" open the form. With Option Compare Text, case does not
         ' matter. Any other value closes the form at once.
         If Lloj_Forme = "Insert" Or Lloj_Forme = "Update" Then
@@ -141,7 +139,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
         Return True
     End Function
-    Private Sub txt_Tarifa_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_Tarifa_Leave(sender As Object, e As EventArgs) Handles txt_Tarifa.Leave
         ' With Firma_EdbMK = 0, the rate is set to 0 without a lookup, so gross and net prices
         ' come out equal.
         If My.Settings.Firma_EdbMK = 0 Then
@@ -180,7 +178,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         End If
     End Sub
 
-    Private Sub txt_cena_malo_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub txt_cena_malo_ValueChanged(sender As Object, e As EventArgs) Handles txt_cena_malo.ValueChanged
         Try
             If txt_Tarifa.Value = 0 Then
                 txt_Cena_malo_SoDDV.Value = txt_cena_malo.Value
@@ -193,7 +191,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         End Try
     End Sub
 
-    Private Sub txt_nabCena_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub txt_nabCena_ValueChanged(sender As Object, e As EventArgs) Handles txt_nabCena.ValueChanged
         Try
             If txt_Tarifa.Value = 0 Then
                 txt_nabCenaSoDDV.Value = txt_nabCena.Value
@@ -205,7 +203,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub txt_Cena_malo_SoDDV_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub txt_Cena_malo_SoDDV_ValueChanged(sender As Object, e As EventArgs) Handles txt_Cena_malo_SoDDV.ValueChanged
         Try
             If txt_Tarifa.Value = 0 Then
                 txt_cena_malo.Value = txt_Cena_malo_SoDDV.Value
@@ -222,7 +220,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     ''' The purchase side recomputes the net price only when editing of the gross field ends, while
     ''' the sale side reacts to every value change.
     ''' </summary>
-    Private Sub txt_nabCenaSoDDV_AfterExitEditMode(sender As Object, e As EventArgs)
+    Private Sub txt_nabCenaSoDDV_AfterExitEditMode(sender As Object, e As EventArgs) Handles txt_nabCenaSoDDV.AfterExitEditMode
         Try
             If txt_Tarifa.Value = 0 Then
                 txt_nabCena.Value = txt_nabCenaSoDDV.Value
@@ -233,7 +231,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         End Try
     End Sub
 
-    Private Sub BTN_PRODOLZI_Click(sender As Object, e As EventArgs)
+    Private Sub BTN_PRODOLZI_Click(sender As Object, e As EventArgs) Handles BTN_PRODOLZI.Click
         If kontrollo() = False Then
             Select Case _gjuha()
                 Case "mk"

@@ -424,13 +424,13 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub btn_Odberi_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Odberi_Click(sender As Object, e As EventArgs) Handles btn_Odberi.Click
 
         OpenImage()
 
     End Sub
 
-    Private Sub btn_Brish_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Brish_Click(sender As Object, e As EventArgs) Handles btn_Brish.Click
         Pic_Box.Image = Nothing
     End Sub
 
@@ -543,7 +543,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     End Function
 
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         ' FileName is cleared so the dialog does not offer the previously chosen file.
         OpenFileDialog1.FileName = ""
 
@@ -556,7 +556,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         OpenFileDialog1.FileName = ""
 
         If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
@@ -567,7 +567,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         OpenFileDialog1.FileName = ""
 
         If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
@@ -578,7 +578,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs)
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
         OpenFileDialog1.FileName = ""
 
         If OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
@@ -589,19 +589,19 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         PictureBox1.Image = Nothing
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         PictureBox2.Image = Nothing
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         PictureBox3.Image = Nothing
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         PictureBox4.Image = Nothing
     End Sub
 End Class

@@ -221,12 +221,12 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         End Try
     End Sub
 
-    Private Sub t_kon_grupa_Leave(sender As Object, e As EventArgs)
+    Private Sub t_kon_grupa_Leave(sender As Object, e As EventArgs) Handles t_kon_grupa.Leave
         ' CInt turns an empty selection (Nothing) into 0.
         Kthe_NUmrat_Sipas_Grupes(CInt(t_kon_grupa.Value))
     End Sub
 
-    Private Sub t_kon_Sifra_Leave(sender As Object, e As EventArgs)
+    Private Sub t_kon_Sifra_Leave(sender As Object, e As EventArgs) Handles t_kon_Sifra.Leave
         ' Only numeric text is padded and used for the barcode. Otherwise kon_Sifra and txt_Bkode
         ' keep their earlier values.
         If IsNumeric(t_kon_Sifra.Text) = True Then
@@ -249,7 +249,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         End If
     End Sub
 
-    Private Sub UltraLabel13_Click(sender As Object, e As EventArgs)
+    Private Sub UltraLabel13_Click(sender As Object, e As EventArgs) Handles UltraLabel13.Click
 
     End Sub
 End Class

@@ -190,7 +190,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     ''' six digits and rejects one already used by another article. Because of Option Compare Text,
     ''' the mode names match in any letter case, and any other mode skips the check.
     ''' </summary>
-    Private Sub txt_Sifra_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub txt_Sifra_Leave(sender As System.Object, e As System.EventArgs) Handles txt_Sifra.Leave
         'kontrollo nese artikulli egziston
         Select Case Lloj_Forme
             Case "Insert"
@@ -256,7 +256,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     ''' Runs when the barcode field loses focus. Barcodes are looked up as Art_ID, so the barcode
     ''' doubles as the article key.
     ''' </summary>
-    Private Sub txt_Bkode_Leave(sender As System.Object, e As System.EventArgs)
+    Private Sub txt_Bkode_Leave(sender As System.Object, e As System.EventArgs) Handles txt_Bkode.Leave
 
         Select Case Lloj_Forme
 
@@ -521,7 +521,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         txt_Tarifa.MaxDropDownItems = 20
     End Sub
 
-    Private Sub btn_Otkazi_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btn_Otkazi_Click(sender As System.Object, e As System.EventArgs) Handles btn_Otkazi.Click
         Me.Close()
     End Sub
 

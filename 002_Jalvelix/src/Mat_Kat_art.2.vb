@@ -402,7 +402,7 @@ Partial Public Class Mat_Kat_art
         End Try
     End Sub
 
-    Private Sub Mat_Kat_art_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Mat_Kat_art_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         ' Insert adds, Delete removes, Home edits and PrintScreen prints.
         Select Case e.KeyCode
             Case Keys.Insert
@@ -416,7 +416,7 @@ Partial Public Class Mat_Kat_art
         End Select
     End Sub
 
-    Private Sub Mat_Kat_art_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Kat_art_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The combos are filled before the first load because the fill methods read cmb_Grupa and
         ' cmb_Proiz.
         mbush_cmb_grupa()
