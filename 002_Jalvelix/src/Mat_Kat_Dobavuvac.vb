@@ -2,7 +2,7 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' Lists the suppliers (klient rows of type D) and opens Mat_Kat_Kupuvac_Par for a new supplier or the chosen one.
+''' Lists the suppliers (klient rows whose Klient_KD is D) and opens Mat_Kat_Kupuvac_Par for a new supplier or the chosen one.
 ''' </summary>
 Partial Public Class Mat_Kat_Dobavuvac
     Inherits System.Windows.Forms.Form
@@ -16,7 +16,7 @@ Partial Public Class Mat_Kat_Dobavuvac
     Friend Sub Mbush()
         Dim DT As New DataTable
         Try
-            Dim Cmd As New MySqlCommand("SELECT Klient_ID AS Шифра, Klient_Konto AS Конто, Klient_Konto_Sub AS Подсметка, Klient_Emri AS Назив, Klient_Vendi AS Место, Klient_Rruga AS Адреса, Klient_Tel AS Телефон, Klient_NrTatimor AS ЕДБ, Klient_ZiroLlog1 AS `Жиро сметка` FROM klient WHERE (@KupDob = '' OR Klient_Kup_Dob = @KupDob OR (@KupDob = 'K' AND Klient_Kup_Dob = 'R')) ORDER BY Klient_Emri", New MySqlConnection(My.Settings.DBConnStr))
+            Dim Cmd As New MySqlCommand("SELECT Klient_ID AS Шифра, Klient_Konto AS Конто, Klient_Konto_Sub AS Подсметка, Klient_Emri AS Назив, Klient_Vendi AS Место, Klient_Rruga AS Адреса, Klient_Tel AS Телефон, Klient_NrTatimor AS ЕДБ, Klient_ZiroLlog1 AS `Жиро сметка` FROM klient WHERE (@KupDob = '' OR Klient_KD = @KupDob OR (@KupDob = 'K' AND Klient_KD = 'R')) ORDER BY Klient_Emri", New MySqlConnection(My.Settings.DBConnStr))
             Cmd.Parameters.AddWithValue("@KupDob", "D")
             Dim DA As New MySqlDataAdapter(Cmd)
             DA.Fill(DT)

@@ -2,7 +2,7 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' Lists the customers (klient rows of type K and R) and opens Mat_Kat_Kupuvac_Par for a new customer or the chosen
+''' Lists the customers (klient rows whose Klient_KD is K or R) and opens Mat_Kat_Kupuvac_Par for a new customer or the chosen
 ''' one. With Par_llojForme "SubAnal" every partner is listed with its account and sub-account, customers and
 ''' suppliers alike.
 ''' </summary>
@@ -18,7 +18,7 @@ Partial Public Class Mat_Kat_Kupuvac
     Friend Sub Mbush()
         Dim DT As New DataTable
         Try
-            Dim Cmd As New MySqlCommand("SELECT Klient_ID AS Шифра, Klient_Konto AS Конто, Klient_Konto_Sub AS Подсметка, Klient_Emri AS Назив, Klient_Vendi AS Место, Klient_Rruga AS Адреса, Klient_Tel AS Телефон, Klient_NrTatimor AS ЕДБ, Klient_ZiroLlog1 AS `Жиро сметка` FROM klient WHERE (@KupDob = '' OR Klient_Kup_Dob = @KupDob OR (@KupDob = 'K' AND Klient_Kup_Dob = 'R')) ORDER BY Klient_Emri", New MySqlConnection(My.Settings.DBConnStr))
+            Dim Cmd As New MySqlCommand("SELECT Klient_ID AS Шифра, Klient_Konto AS Конто, Klient_Konto_Sub AS Подсметка, Klient_Emri AS Назив, Klient_Vendi AS Место, Klient_Rruga AS Адреса, Klient_Tel AS Телефон, Klient_NrTatimor AS ЕДБ, Klient_ZiroLlog1 AS `Жиро сметка` FROM klient WHERE (@KupDob = '' OR Klient_KD = @KupDob OR (@KupDob = 'K' AND Klient_KD = 'R')) ORDER BY Klient_Emri", New MySqlConnection(My.Settings.DBConnStr))
             Cmd.Parameters.AddWithValue("@KupDob", If(Par_llojForme = "SubAnal", "", "K"))
             Dim DA As New MySqlDataAdapter(Cmd)
             DA.Fill(DT)
