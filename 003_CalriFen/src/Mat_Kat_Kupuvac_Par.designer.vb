@@ -818,7 +818,7 @@ Partial Class Mat_Kat_Kupuvac_Par
         '
         'btn_Otkazi
         '
-        Appearance28.Image = Global.CalriFen.My.Resources.Resources.Close_24
+        Appearance28.Image = Global.Jalvelix.My.Resources.Resources.Close_24
         Me.btn_Otkazi.Appearance = Appearance28
         Me.btn_Otkazi.ButtonStyle = Infragistics.Win.UIElementButtonStyle.AutoCompleteEditor
         Me.btn_Otkazi.ImageSize = New System.Drawing.Size(24, 24)
@@ -828,7 +828,7 @@ Partial Class Mat_Kat_Kupuvac_Par
         '
         'BTN_PRODOLZI
         '
-        Appearance29.Image = Global.CalriFen.My.Resources.Resources.F9_incizo_24
+        Appearance29.Image = Global.Jalvelix.My.Resources.Resources.F9_incizo_24
         Me.BTN_PRODOLZI.Appearance = Appearance29
         Me.BTN_PRODOLZI.ButtonStyle = Infragistics.Win.UIElementButtonStyle.AutoCompleteEditor
         Me.BTN_PRODOLZI.ImageSize = New System.Drawing.Size(24, 24)

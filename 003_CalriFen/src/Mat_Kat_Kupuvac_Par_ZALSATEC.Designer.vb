@@ -428,7 +428,7 @@ Partial Class Mat_Kat_Kupuvac_Par_ZALSATEC
         '
         'btn_Otkazi
         '
-        Appearance18.Image = Global.CalriFen.My.Resources.Resources.Close_24
+        Appearance18.Image = Global.Jalvelix.My.Resources.Resources.Close_24
         Me.btn_Otkazi.Appearance = Appearance18
         Me.btn_Otkazi.ButtonStyle = CType(20, Infragistics.Win.UIElementButtonStyle)
         Me.btn_Otkazi.ImageSize = New System.Drawing.Size(24, 24)
@@ -438,7 +438,7 @@ Partial Class Mat_Kat_Kupuvac_Par_ZALSATEC
         '
         'BTN_PRODOLZI
         '
-        Appearance20.Image = Global.CalriFen.My.Resources.Resources.F9_incizo_24
+        Appearance20.Image = Global.Jalvelix.My.Resources.Resources.F9_incizo_24
         Me.BTN_PRODOLZI.Appearance = Appearance20
         Me.BTN_PRODOLZI.ButtonStyle = CType(20, Infragistics.Win.UIElementButtonStyle)
         Me.BTN_PRODOLZI.ImageSize = New System.Drawing.Size(24, 24)
