@@ -2,7 +2,7 @@ Option Compare Text
 
 ''' <summary>
 ''' Asks for one charge (date, reason, amount) that Kooperant_main books as a deduction for every cooperant of the
-''' chosen year, month and article. Prodolzi hands it back through Kooperant_main._Datum, _Obrazlozenie and _Iznos;
+''' chosen year, month and article. Prodolzi hands it back through _Datum, _Obrazlozenie and _Iznos (Mod_Kat_Vrednosti);
 ''' Otkazi leaves them as the caller reset them, so nothing is booked.
 ''' </summary>
 Partial Public Class Kooperant_Shto_shpenzime_all
@@ -26,9 +26,9 @@ Partial Public Class Kooperant_Shto_shpenzime_all
             MsgBox("Проверете ги полињата... ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
             Exit Sub
         End If
-        Kooperant_main._Datum = dtp_Data.Value.Date
-        Kooperant_main._Obrazlozenie = Trim(t_Obrazlozenie.Text)
-        Kooperant_main._Iznos = Iznos
+        _Datum = dtp_Data.Value.Date
+        _Obrazlozenie = Trim(t_Obrazlozenie.Text)
+        _Iznos = Iznos
         Me.Close()
     End Sub
 

@@ -1,0 +1,11 @@
+''' <summary>
+''' Values that a dialog of the catalogues and cooperants hands back to the form that opened it: the cost of an
+''' article's normative (Mat_Kat_Art_Normativ to Mat_Kat_Art_NewPar, _Iznos) and the charge that
+''' Kooperant_Shto_shpenzime_all gives Kooperant_main to book for every cooperant (_Datum, _Obrazlozenie, _Iznos).
+''' The opener resets them before ShowDialog, so a dialog closed without a choice hands back nothing.
+''' </summary>
+Module Mod_Kat_Vrednosti
+    Friend _Iznos As Double
+    Friend _Datum As DateTime
+    Friend _Obrazlozenie As String
+End Module
