@@ -3,9 +3,12 @@
 ''' article's normative (Mat_Kat_Art_Normativ to Mat_Kat_Art_NewPar, _Iznos) and the charge that
 ''' Kooperant_Shto_shpenzime_all gives Kooperant_main to book for every cooperant (_Datum, _Obrazlozenie, _Iznos).
 ''' The opener resets them before ShowDialog, so a dialog closed without a choice hands back nothing.
+''' Art_Kon_Select is the list of articles (Kthe_Art_Tabelen: barcode, code, name, quantity, price, model) that a
+''' calculation hands to the label print (Mat_Kat_Art_Barcode) and the scales (Mat_Kat_Vaga).
 ''' </summary>
 Module Mod_Kat_Vrednosti
     Friend _Iznos As Double
     Friend _Datum As DateTime
     Friend _Obrazlozenie As String
+    Friend Art_Kon_Select As DataTable
 End Module
