@@ -4,8 +4,9 @@ Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' Lists the production calculations that MatEX__Proizvod_Presm_Stavki saves in mat_stavki_in, one row per document:
 ''' Par_llojformeProiz "Normativ" (by normative, kind 633001) or "Kolicina" (by quantity, kind 633010, entered in
-''' MatEX__Proizvod_Presm_Stavki_Kolicina); opens that form for a new one (the organisational unit, supplier and date
-''' chosen above, the next number) or for the chosen one.
+''' MatEX__Proizvod_Presm_Stavki_Kolicina); opens that form for a new one (the organisational unit and date
+''' chosen above, the next number) or for the chosen one. Production names no partner: its lines carry the
+''' organisational unit as their account.
 ''' </summary>
 Partial Public Class MatEX__Proizvod_Presm_Browse
     Inherits System.Windows.Forms.Form
@@ -20,7 +21,9 @@ Partial Public Class MatEX__Proizvod_Presm_Browse
 
     Private Sub MatEX__Proizvod_Presm_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Mbush_Combo(cmb_OrgEd, "SELECT NjesiaPune_Konto AS ID, CONCAT(NjesiaPune_Konto, ' - ', NjesiaPune_Emri) AS EMRI FROM njesia_pune ORDER BY NjesiaPune_Konto")
-        Mbush_Combo(cmb_Partner, "SELECT Klient_ID AS ID, Klient_Emri AS EMRI FROM klient ORDER BY Klient_Emri")
+        ' Production names no partner: the lines carry the organisational unit as their account (Mat_ST_IN_Dobavuvac).
+        lbl_Partner.Visible = False
+        cmb_Partner.Visible = False
         dtp_Datum.Value = Now.Date
         Mbush()
     End Sub
@@ -43,7 +46,7 @@ Partial Public Class MatEX__Proizvod_Presm_Browse
     Friend Sub Mbush()
         Dim DT As New DataTable
         Try
-            Dim Cmd As New MySqlCommand("SELECT Mat_ST_IN_Pr1 AS ОЕ, Mat_ST_IN_Datum AS Датум, Mat_ST_IN_BrDok AS Број, Mat_ST_IN_Dobavuvac AS Партнер, Mat_ST_IN_BrFaktura AS Документ, COUNT(*) AS Ставки, SUM(Mat_ST_IN_KIznosSoDDV) AS Износ, Mat_ST_IN_FID AS FID FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = @TipDok GROUP BY Mat_ST_IN_FID, Mat_ST_IN_BrDok ORDER BY Mat_ST_IN_Datum DESC, Mat_ST_IN_BrDok DESC", New MySqlConnection(My.Settings.DBConnStr))
+            Dim Cmd As New MySqlCommand("SELECT Mat_ST_IN_Pr1 AS ОЕ, Mat_ST_IN_Datum AS Датум, Mat_ST_IN_BrDok AS Број, Mat_ST_IN_Dobavuvac AS Конто, Mat_ST_IN_BrFaktura AS Документ, COUNT(*) AS Ставки, SUM(Mat_ST_IN_KIznosSoDDV) AS Износ, Mat_ST_IN_FID AS FID FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = @TipDok GROUP BY Mat_ST_IN_FID, Mat_ST_IN_BrDok ORDER BY Mat_ST_IN_Datum DESC, Mat_ST_IN_BrDok DESC", New MySqlConnection(My.Settings.DBConnStr))
             Cmd.Parameters.AddWithValue("@TipDok", TipDok())
             Dim DA As New MySqlDataAdapter(Cmd)
             DA.Fill(DT)
@@ -70,23 +73,26 @@ Partial Public Class MatEX__Proizvod_Presm_Browse
     End Function
 
     Private Sub btn_Nov_Click(sender As Object, e As EventArgs) Handles btn_Nov.Click
-        If cmb_OrgEd.SelectedValue Is Nothing OrElse cmb_Partner.SelectedValue Is Nothing Then
-            MsgBox("Ве молиме одберете организациона единица и партнер.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
+        If cmb_OrgEd.SelectedValue Is Nothing Then
+            MsgBox("Ве молиме одберете организациона единица.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
             Exit Sub
         End If
         Dim OrgEd As String = cmb_OrgEd.SelectedValue.ToString
-        Dim Partner As String = cmb_Partner.SelectedValue.ToString
         Dim Datum As Date = dtp_Datum.Value.Date
         If Par_llojformeProiz = "Kolicina" Then
             Dim frmK As New MatEX__Proizvod_Presm_Stavki_Kolicina
+            frmK.llojforme = "Insert"
             frmK.TipDok = TipDok()
+            frmK.Pr1 = OrgEd
+            frmK.Datanal = Datum
+            frmK.BrDok = Sleden_BrDok()
             frmK.ShowDialog()
         Else
             Dim frm As New MatEX__Proizvod_Presm_Stavki
             frm.llojforme = "Insert"
             frm.TipDok = TipDok()
             frm.Pr1 = OrgEd
-            frm.dobavuvac = Partner
+            frm.dobavuvac = OrgEd
             frm.Datanal = Datum
             frm.BrDok = Sleden_BrDok()
             frm.FakturaBr = ""
@@ -102,13 +108,25 @@ Partial Public Class MatEX__Proizvod_Presm_Browse
             Exit Sub
         End If
         Dim R As DataGridViewRow = DG.CurrentRow
+        If Par_llojformeProiz = "Kolicina" Then
+            Dim frmK As New MatEX__Proizvod_Presm_Stavki_Kolicina
+            frmK.llojforme = "Update"
+            frmK.TipDok = TipDok()
+            frmK.Par_Old_FID = R.Cells("FID").Value.ToString
+            frmK.BrDok = CInt(R.Cells("Број").Value)
+            frmK.Pr1 = R.Cells("ОЕ").Value.ToString
+            frmK.Datanal = CDate(R.Cells("Датум").Value)
+            frmK.ShowDialog()
+            Mbush()
+            Exit Sub
+        End If
         Dim frm As New MatEX__Proizvod_Presm_Stavki
         frm.llojforme = "Update"
         frm.TipDok = TipDok()
         frm.Par_Old_FID = R.Cells("FID").Value.ToString
         frm.BrDok = CInt(R.Cells("Број").Value)
         frm.Pr1 = R.Cells("ОЕ").Value.ToString
-        frm.dobavuvac = R.Cells("Партнер").Value.ToString
+        frm.dobavuvac = R.Cells("Конто").Value.ToString
         frm.Datanal = CDate(R.Cells("Датум").Value)
         frm.FakturaBr = R.Cells("Документ").Value.ToString
         frm.ShowDialog()
