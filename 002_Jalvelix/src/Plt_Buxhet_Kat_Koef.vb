@@ -1,0 +1,115 @@
+Option Compare Text
+
+Imports MySql.Data.MySqlClient
+
+''' <summary>
+''' Catalogue of the budget coefficients (plt_g_koeficient). plt_Buxhet_Vraboteni picks an
+''' employee's coefficient from this list (Vrb_G_Koeficient = Koef_ID).
+''' </summary>
+Partial Public Class Plt_Buxhet_Kat_Koef
+    Inherits System.Windows.Forms.Form
+
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & _
+                              ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
+
+    Private Sub Plt_Buxhet_Kat_Koef_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        mbush_DG()
+    End Sub
+
+    Public Sub mbush_DG()
+        DG.Rows.Clear()
+        Dim sSql As String = "SELECT Koef_ID, Koef_Ime, Koef_Koeficient FROM plt_g_koeficient ORDER BY Koef_ID ASC"
+        Try
+            Dim conn As New MySqlConnection(sqlserver)
+            Dim dt As New DataTable
+            conn.Open()
+            Dim da As New MySqlDataAdapter(sSql, conn)
+            da.Fill(dt)
+            conn.Close()
+            For i As Integer = 0 To dt.Rows.Count - 1
+                DG.Rows.Insert(i, New Object() {})
+                DG.Item(0, i).Value = dt.Rows(i).Item(0)
+                DG.Item(1, i).Value = dt.Rows(i).Item(1)
+                DG.Item(2, i).Value = dt.Rows(i).Item(2)
+            Next
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
+    Private Sub DG_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DG.CellClick
+        If DG.Rows.Count = 0 OrElse DG.CurrentRow Is Nothing Then Exit Sub
+        t_sifra.Text = DG.Item(0, DG.CurrentRow.Index).Value
+        t_naziv.Text = NotNull(DG.Item(1, DG.CurrentRow.Index).Value, "")
+        t_koef.Value = NotNull(DG.Item(2, DG.CurrentRow.Index).Value, 0)
+    End Sub
+
+    Private Sub btn_NovUpis_Click(sender As Object, e As EventArgs) Handles btn_NovUpis.Click
+        t_sifra.Text = ""
+        t_naziv.Text = ""
+        t_koef.Value = 0
+        t_naziv.Focus()
+    End Sub
+
+    Function kontrollo() As Boolean
+        If t_naziv.Text = Nothing OrElse t_naziv.Text.Trim = "" Then
+            MsgBox("Внесете назив на коефициентот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
+            Return False
+        End If
+        If NotNull(t_koef.Value, 0) <= 0 Then
+            MsgBox("Коефициентот мора да биде поголем од нула", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' An empty code inserts a new row with the next free Koef_ID; otherwise the shown row is
+    ''' updated.
+    ''' </summary>
+    Private Sub btn_Snimi_Click(sender As Object, e As EventArgs) Handles btn_Snimi.Click
+        If kontrollo() = False Then Exit Sub
+        Dim sSql As String
+        If t_sifra.Text = "" Then
+            sSql = "INSERT INTO plt_g_koeficient (Koef_ID, Koef_Ime, Koef_Koeficient) " & _
+                   "SELECT IFNULL(MAX(Koef_ID), 0) + 1, @Koef_Ime, @Koef_Koeficient FROM plt_g_koeficient"
+        Else
+            sSql = "UPDATE plt_g_koeficient SET Koef_Ime=@Koef_Ime, Koef_Koeficient=@Koef_Koeficient WHERE Koef_ID=@Koef_ID"
+        End If
+        Try
+            Dim conn As New MySqlConnection(sqlserver)
+            conn.Open()
+            Dim cmd As New MySqlCommand(sSql, conn)
+            cmd.Parameters.AddWithValue("@Koef_ID", t_sifra.Text)
+            cmd.Parameters.AddWithValue("@Koef_Ime", t_naziv.Text)
+            cmd.Parameters.AddWithValue("@Koef_Koeficient", t_koef.Value)
+            cmd.ExecuteNonQuery()
+            conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+        mbush_DG()
+    End Sub
+
+    Private Sub btn_Brisi_Click(sender As Object, e As EventArgs) Handles btn_Brisi.Click
+        If t_sifra.Text = "" Then Exit Sub
+        If MessageBox.Show("Дали сте сигурни дека сакате да го избришете коефициентот", "Внимание", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) <> DialogResult.Yes Then Exit Sub
+        Try
+            Dim conn As New MySqlConnection(sqlserver)
+            conn.Open()
+            Dim cmd As New MySqlCommand("DELETE FROM plt_g_koeficient WHERE Koef_ID=@Koef_ID", conn)
+            cmd.Parameters.AddWithValue("@Koef_ID", t_sifra.Text)
+            cmd.ExecuteNonQuery()
+            conn.Close()
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+        btn_NovUpis_Click(sender, e)
+        mbush_DG()
+    End Sub
+
+    Private Sub btn_izlez_Click(sender As Object, e As EventArgs) Handles btn_izlez.Click
+        Me.Close()
+    End Sub
+
+End Class
