@@ -111,7 +111,6 @@ Partial Public Class Plt_Pod_Mesec_Par
             End With
             cmd.ExecuteNonQuery()
             conn.Close()
-            MsgBox("Податоците за месецот се снимени", MsgBoxStyle.Information, "")
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
