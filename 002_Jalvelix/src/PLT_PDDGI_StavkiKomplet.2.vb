@@ -5,7 +5,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Plt_PDDGI_StavkiKomplet
     Inherits System.Windows.Forms.Form
 
-    Private Sub btn_SnimiDrugi_Click(sender As Object, e As EventArgs)
+    Private Sub btn_SnimiDrugi_Click(sender As Object, e As EventArgs) Handles btn_SnimiDrugi.Click
         If DG2.Rows.Count > 0 Then
             For i = 0 To DG2.Rows.Count - 1
                 ' Every row that already holds a numeric ID in column 10 is deleted before the
@@ -140,7 +140,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' Only rows that carry a stored numeric ID are deleted from the database and removed from DG2.
     ''' Any exception in this handler is ignored.
     ''' </summary>
-    Private Sub DG2_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DG2_KeyDown(sender As Object, e As KeyEventArgs) Handles DG2.KeyDown
         Try
             If Not DG2.CurrentRow.IsNewRow Then
                 Select Case e.KeyCode
@@ -171,7 +171,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         mbush_Gjithsejt = 0
     End Function
 
-    Private Sub btn_Print_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Print_Click(sender As Object, e As EventArgs) Handles btn_Print.Click
         kontrollo_kaSifra(t_EDB.Text)
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         End If
     End Sub
 
-    Private Sub Btn_SnimiDisk_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_SnimiDisk_Click(sender As Object, e As EventArgs) Handles Btn_SnimiDisk.Click
         Dim DatumOD, DatumDO As Date
         DatumOD = CDate("01." & Par_M_Start & "." & Par_G_Start)
         DatumDO = CDate("01." & Par_M_Stop & "." & Par_G_Stop)

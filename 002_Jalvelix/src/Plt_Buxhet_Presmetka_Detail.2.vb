@@ -106,7 +106,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     End Function
 
 
-    Private Sub Plt_Buxhet_Presmetka_Detail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Plt_Buxhet_Presmetka_Detail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         mbush_c_vidStaz()
         mbush_c_pddOrgan()

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Plt_Firma
     Inherits System.Windows.Forms.Form
 

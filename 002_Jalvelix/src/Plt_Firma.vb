@@ -200,7 +200,7 @@ Partial Public Class Plt_Firma
         End Try
     End Sub
 
-    Private Sub Plt_Firma_Load(sender As Object, e As EventArgs)
+    Private Sub Plt_Firma_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' The lookup combos are filled before the grid so their lists exist when a row sets their
         ' values.

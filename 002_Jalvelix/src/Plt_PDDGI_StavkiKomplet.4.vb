@@ -109,7 +109,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' Column 2 holds the employee EMBG. The detail form gets the form-level range, and the grid is
     ''' reloaded after it closes so changes show.
     ''' </summary>
-    Private Sub DG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DG_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DG.DoubleClick
 
         If DG.Rows.Count > 1 Then
             If DG.Item(2, DG.CurrentRow.Index).Value = Nothing Then
@@ -133,7 +133,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' Prints one statement per grid row whose column 2 is numeric. Other rows are skipped but
     ''' still advance the progress bar.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
 
         Dim datstart As DateTime
@@ -207,7 +207,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' Saves one PDF per employee into the chosen folder, using the same query and row filter as
     ''' printing.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Dim datastart As DateTime
         Dim datastop As DateTime

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Plt_PDDGI_StavkiKomplet
     Inherits System.Windows.Forms.Form
 

@@ -33,8 +33,48 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     Friend WithEvents UltraLabel11 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents btn_Print As System.Windows.Forms.Button
     Friend WithEvents Btn_SnimiDisk As System.Windows.Forms.Button
+    Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents UltraLabel10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents Column10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column11 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column12 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column13 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column15 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column18 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column19 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
 
-    Dim sqlserver As String
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & _
+                              ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
+
+    ' The firm and the months the return covers, set by Plt_PDDGI_Par before the form opens.
+    Public Property Par_EDB As String
+    Public Property Par_M_Start As Integer
+    Public Property Par_G_Start As Integer
+    Public Property Par_M_Stop As Integer
+    Public Property Par_G_Stop As Integer
     ''' <summary>
     ''' datastart and datastop are set in Load and passed to mbush_DG as the period bounds.
     ''' </summary>
@@ -142,7 +182,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
 
     End Sub
 
-    Private Sub Plt_PDDGI_StavkiKomplet_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Plt_PDDGI_StavkiKomplet_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The string "1.M.Y" becomes a Date through the current culture, so this relies on
         ' day.month.year order. Month M and year Y give the first day of that month. The stop
         ' bound is also a first day, so records in the stop month match only if they are dated on
@@ -164,7 +204,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' <summary>
     ''' Switches the form from the summed view to the editable list of other incomes.
     ''' </summary>
-    Private Sub btn_Drugi_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btn_Drugi_Click(sender As System.Object, e As System.EventArgs) Handles btn_Drugi.Click
         UltraLabel11.Visible = False
         t_bturo.Visible = False
         t_odbitoci.Visible = False
@@ -314,7 +354,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' Runs after each DG2 cell edit. Column 0 looks up the income code, column 2 looks up the
     ''' person, and columns 5 to 8 recompute column 9. Edits in columns 1, 3 and 4 trigger nothing.
     ''' </summary>
-    Private Sub DG2_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DG2_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DG2.CellEndEdit
 
         Dim indexaerror As Integer
 

@@ -26,7 +26,7 @@ Partial Public Class plt_Buxhet_elkNalozi
     Public Property Par_DataValuta As Date
     Public Property Par_TipObrazec As String
 
-    Private Sub plt_Buxhet_elkNalozi_Load(sender As Object, e As System.EventArgs)
+    Private Sub plt_Buxhet_elkNalozi_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Order matters: mbush_tedhenat fills the VF_ fields and binds C_Smetka, and both are used
         ' below.

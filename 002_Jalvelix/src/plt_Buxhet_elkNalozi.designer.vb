@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class plt_Buxhet_elkNalozi
     Inherits System.Windows.Forms.Form
 

@@ -229,7 +229,7 @@ Partial Public Class plt_EPDD_Par_Firma
         Return Nothing
 
     End Function
-    Private Sub plt_EPDD_Par_Firma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub plt_EPDD_Par_Firma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The treasury orders button is shown only when the program type setting is PLTB.
         If My.Settings.Prg_llojProgrami = "PLTB" Then

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class plt_RPT_G_ObrazecF1
     Inherits Telerik.Reporting.Report
 

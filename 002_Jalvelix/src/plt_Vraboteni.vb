@@ -35,7 +35,7 @@ Partial Public Class plt_Vraboteni
     ''' Runs on form load. The three Rregullo_Baza_ calls come first, so any later fill that reads
     ''' their tables sees the freshly written rows.
     ''' </summary>
-    Private Sub plt_Vraboteni_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub plt_Vraboteni_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Each rebuild catches and shows its own error, so one failing rebuild does not stop the
         ' others or the list fills that follow.
         Rregullo_Baza_VrstDejn()
