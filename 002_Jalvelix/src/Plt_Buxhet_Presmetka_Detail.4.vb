@@ -9,10 +9,9 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     Inherits System.Windows.Forms.Form
 
 ''' <summary>
-''' Must hold the MySQL connection string before incizo runs; otherwise Open throws and the error is
-''' shown.
+''' The payroll database (jalvelix_system), as every query of the form reads it.
 ''' </summary>
-Dim sqlserver As String
+Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     ''' <summary>
     ''' Overwrites every listed column of one plt_presmetki row with the given figures, so callers

@@ -9,7 +9,7 @@ Partial Public Class plt_Buxhet_Vraboteni
     ''' Connection string used by every pick-list loader except mbush_c_opstina, which builds its
     ''' own.
     ''' </summary>
-    Dim sqlserver As String
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     ''' <summary>
     ''' Fills the municipality list. It connects to the jalvelix_system database with the program

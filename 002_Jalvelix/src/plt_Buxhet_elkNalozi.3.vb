@@ -10,7 +10,7 @@ Imports Telerik.WinControls
 Partial Public Class plt_Buxhet_elkNalozi
     Inherits System.Windows.Forms.Form
 
-    Dim sqlserver As String
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     Private NAL_EDB As String
     Private NAL_Ziro1 As String

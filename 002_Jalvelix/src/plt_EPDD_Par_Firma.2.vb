@@ -8,7 +8,7 @@ Partial Public Class plt_EPDD_Par_Firma
     ''' <summary>
     ''' Connection string for all lookups on this form except the table rebuild.
     ''' </summary>
-    Dim sqlserver As String
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     ''' <summary>
     ''' Fills the income type list from plt_epdd_id_2019, showing "ID - name" with the ID column

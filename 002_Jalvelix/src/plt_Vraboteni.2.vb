@@ -12,7 +12,7 @@ Imports Infragistics.Win.Misc
 Partial Public Class plt_Vraboteni
     Inherits System.Windows.Forms.Form
 
-    Private sqlserver As String
+    Private sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     Public Sub mbush_c_opstina()
 

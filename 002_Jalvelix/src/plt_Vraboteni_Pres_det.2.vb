@@ -8,7 +8,7 @@ Partial Public Class plt_Vraboteni_Pres_det
     ''' The connection string used by the three rebuild methods and by every fill method except
     ''' mbush_c_opstina.
     ''' </summary>
-    Private sqlserver As String
+    Private sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
 
     ''' <summary>
