@@ -220,7 +220,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         DatumDO = CDate("01." & Par_M_Stop & "." & Par_G_Stop)
 
 
-        Dim fr As New PLT_Par_Input_Custom
+        Dim fr As New Par_Input_Custom
         Dim rezu As String
         Dim knigovoditelEDBG As String = ""
         Me.Text = ""

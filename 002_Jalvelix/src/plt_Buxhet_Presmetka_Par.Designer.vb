@@ -37,6 +37,7 @@ Partial Class plt_Buxhet_Presmetka_Par
         Me.DG = New System.Windows.Forms.DataGridView()
         Me.btn_Otvori = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Print = New Infragistics.Win.Misc.UltraButton()
+        Me.btn_F1 = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Brisi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_izlez = New Infragistics.Win.Misc.UltraButton()
         Me.ReportViewer1 = New Telerik.ReportViewer.WinForms.ReportViewer()
@@ -175,12 +176,20 @@ Partial Class plt_Buxhet_Presmetka_Par
         Me.btn_Print.TabIndex = 6
         Me.btn_Print.Text = "Печати"
         '
+        'btn_F1
+        '
+        Me.btn_F1.Location = New System.Drawing.Point(250, 505)
+        Me.btn_F1.Name = "btn_F1"
+        Me.btn_F1.Size = New System.Drawing.Size(110, 36)
+        Me.btn_F1.TabIndex = 7
+        Me.btn_F1.Text = "Образец Ф1"
+        '
         'btn_Brisi
         '
-        Me.btn_Brisi.Location = New System.Drawing.Point(250, 505)
+        Me.btn_Brisi.Location = New System.Drawing.Point(370, 505)
         Me.btn_Brisi.Name = "btn_Brisi"
         Me.btn_Brisi.Size = New System.Drawing.Size(110, 36)
-        Me.btn_Brisi.TabIndex = 7
+        Me.btn_Brisi.TabIndex = 8
         Me.btn_Brisi.Text = "Бриши"
         '
         'btn_izlez
@@ -188,7 +197,7 @@ Partial Class plt_Buxhet_Presmetka_Par
         Me.btn_izlez.Location = New System.Drawing.Point(760, 505)
         Me.btn_izlez.Name = "btn_izlez"
         Me.btn_izlez.Size = New System.Drawing.Size(110, 36)
-        Me.btn_izlez.TabIndex = 8
+        Me.btn_izlez.TabIndex = 9
         Me.btn_izlez.Text = "Излез"
         '
         'ReportViewer1
@@ -196,7 +205,7 @@ Partial Class plt_Buxhet_Presmetka_Par
         Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
         Me.ReportViewer1.Name = "ReportViewer1"
         Me.ReportViewer1.Size = New System.Drawing.Size(880, 500)
-        Me.ReportViewer1.TabIndex = 9
+        Me.ReportViewer1.TabIndex = 10
         '
         'plt_Buxhet_Presmetka_Par
         '
@@ -212,6 +221,7 @@ Partial Class plt_Buxhet_Presmetka_Par
         Me.Controls.Add(Me.DG)
         Me.Controls.Add(Me.btn_Otvori)
         Me.Controls.Add(Me.btn_Print)
+        Me.Controls.Add(Me.btn_F1)
         Me.Controls.Add(Me.btn_Brisi)
         Me.Controls.Add(Me.btn_izlez)
         Me.Controls.Add(Me.ReportViewer1)
@@ -244,6 +254,7 @@ Partial Class plt_Buxhet_Presmetka_Par
     Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents btn_Otvori As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Print As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_F1 As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Brisi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_izlez As Infragistics.Win.Misc.UltraButton
     Friend WithEvents ReportViewer1 As Telerik.ReportViewer.WinForms.ReportViewer
