@@ -13,6 +13,8 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     Dim Pod_VrbPos As Double
     Dim Pod_PDDpos As Double
     Dim Pod_minOsnovica As Double
+    Dim Pod_ProsPLata As Double
+    Dim Pod_PDpos As Double
     Dim Pod_Oslobod As Double
     Dim Pod_Casovi As Double
     Dim neto_Plata_Global As Double
@@ -46,6 +48,27 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     Dim K_Pdd As Double
     Dim Bruto_BezPrid As Double
     Dim K_Bruto As Double
+    ''' <summary>
+    ''' Results of Bone_matematiken (gross from the coefficient and point value), shown in the
+    ''' tm_ fields after the call.
+    ''' </summary>
+    Dim K_KoefzaPresmetka As Double
+    Dim K_OsnBrutoPlata As Double
+    Dim K_nocnaIznos As Double
+    Dim K_MinatTrudVred As Double
+    Dim K_usloviRabotaVred As Double
+    Dim K_KlasenRak As Double
+    Dim K_KomParalel As Double
+    Dim K_CasaPrekuvrVred As Double
+    Dim K_BrutoPlata As Double
+    Dim K_VkupPrid As Double
+    Dim K_brutoBezPrid As Double
+    Dim K_OsnzaPersonalec As Double
+    Dim K_PD As Double
+    Dim K_VkPridiPD As Double
+    Dim K_NetoPlata As Double
+    Dim K_OdbVkupno As Double
+    Dim K_NetoIsplata As Double
 
     Private Sub T_PddCasovi_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_PddCasovi.Leave
         Dim C_PdD_Presmetaj_Casovi As Integer

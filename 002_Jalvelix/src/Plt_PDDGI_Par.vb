@@ -89,6 +89,7 @@ Partial Public Class Plt_PDDGI_Par
             Exit Sub
         End If
         Dim frm As New Plt_PDDGI_StavkiKomplet
+        frm.Par_FirmaID = c_firma.Value
         frm.Par_EDB = edb
         frm.Par_M_Start = t_MesecOd.Value
         frm.Par_G_Start = t_GodinaOd.Value

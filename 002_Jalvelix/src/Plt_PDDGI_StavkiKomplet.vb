@@ -70,6 +70,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                               ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     ' The firm and the months the return covers, set by Plt_PDDGI_Par before the form opens.
+    Public Property Par_FirmaID As Integer
     Public Property Par_EDB As String
     Public Property Par_M_Start As Integer
     Public Property Par_G_Start As Integer

@@ -68,6 +68,20 @@ Partial Public Class plt_Buxhet_elkNalozi
 
     Dim VF_ActiveZiro As String
     Dim VF_ActiveDepo As String
+    ' The active firm's data from plt_firma, filled by mbush_tedhenat.
+    Dim VF_ID As Integer
+    Dim VF_EDB As String
+    Dim VF_Ziro1 As String
+    Dim VF_Ziro2 As String
+    Dim VF_Ziro3 As String
+    Dim VF_Depo1 As String
+    Dim VF_Depo2 As String
+    Dim VF_Depo3 As String
+    Dim VF_Emri As String
+    Dim VF_Programa As String
+    Dim VF_RKB As String
+    Dim VF_Razdel As String
+    Dim VF_Mesto As String
 
     Public Sub mbush_tedhenat()
         Dim DTVendi As DataTable = New DataTable

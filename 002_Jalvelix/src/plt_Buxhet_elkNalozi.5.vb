@@ -6,7 +6,6 @@ Imports MySql.Data.MySqlClient
 Imports Telerik.Reporting
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win
-Imports Infragistics.Win.UltraWinGrid.CellClickAction
 Imports Infragistics.Win.UltraWinToolbars
 Imports Telerik.Reporting.Drawing
 Imports Telerik.ReportViewer.WinForms
