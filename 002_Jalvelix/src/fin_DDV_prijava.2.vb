@@ -7,7 +7,6 @@ Partial Public Class fin_DDV_prijava
 
     Public Property Par_Llojforme As String
     Public Property Par_Godina As String
-    Public Property Par_Kvartal As String
     Public Property Par_DokID As Integer
     Public Property Par_OLDFID As String
 
@@ -51,7 +50,7 @@ Partial Public Class fin_DDV_prijava
 
     End Sub
 
-    Private Sub fin_DDV_prijava_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub fin_DDV_prijava_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         globDataPrej = cmb_OD.Value
         globDataDeri = cmb_Do.Value
 
