@@ -8,7 +8,7 @@ Partial Public Class plt_EPDD_Par_Firma
     ''' <summary>
     ''' Connection string for all lookups on this form except the table rebuild.
     ''' </summary>
-    Dim sqlserver As String
+    Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
 
     ''' <summary>
     ''' Fills the income type list from plt_epdd_id_2019, showing "ID - name" with the ID column
@@ -229,7 +229,7 @@ Partial Public Class plt_EPDD_Par_Firma
         Return Nothing
 
     End Function
-    Private Sub plt_EPDD_Par_Firma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub plt_EPDD_Par_Firma_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The treasury orders button is shown only when the program type setting is PLTB.
         If My.Settings.Prg_llojProgrami = "PLTB" Then
