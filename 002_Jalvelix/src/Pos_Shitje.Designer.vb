@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Pos_Shitje
     Inherits System.Windows.Forms.Form
 
@@ -95,6 +96,7 @@ Partial Class Pos_Shitje
         Me.UltraPanel11 = New Infragistics.Win.Misc.UltraPanel()
         Me.UltraPanel12 = New Infragistics.Win.Misc.UltraPanel()
         Me.UltraButton1 = New Infragistics.Win.Misc.UltraButton()
+        Me.btn_refresh_Art = New Infragistics.Win.Misc.UltraButton()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.txt_KlientEmri = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.pic_logo = New System.Windows.Forms.PictureBox()
@@ -139,6 +141,7 @@ Partial Class Pos_Shitje
         Me.UltraStatusBar1 = New Infragistics.Win.UltraWinStatusBar.UltraStatusBar()
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.TimerConnection = New System.Windows.Forms.Timer(Me.components)
         Me.PrintDocument2 = New System.Drawing.Printing.PrintDocument()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -494,6 +497,7 @@ Partial Class Pos_Shitje
         'UltraPanel12.ClientArea
         '
         Me.UltraPanel12.ClientArea.Controls.Add(Me.UltraButton1)
+        Me.UltraPanel12.ClientArea.Controls.Add(Me.btn_refresh_Art)
         resources.ApplyResources(Me.UltraPanel12, "UltraPanel12")
         Me.UltraPanel12.Name = "UltraPanel12"
         '
@@ -506,6 +510,12 @@ Partial Class Pos_Shitje
         resources.ApplyResources(Me.UltraButton1, "UltraButton1")
         Me.UltraButton1.Name = "UltraButton1"
         Me.UltraButton1.UseOsThemes = Infragistics.Win.DefaultableBoolean.[False]
+        '
+        'btn_refresh_Art
+        '
+        Me.btn_refresh_Art.Appearance = New Infragistics.Win.Appearance() With {.Image = My.Resources.Resources.refresh_32}
+        Me.btn_refresh_Art.ImageSize = New System.Drawing.Size(32, 32)
+        Me.btn_refresh_Art.Name = "btn_refresh_Art"
         '
         'UltraLabel1
         '
@@ -865,6 +875,11 @@ Partial Class Pos_Shitje
         'Timer2
         '
         Me.Timer2.Interval = 59000
+        '
+        'TimerConnection
+        '
+        Me.TimerConnection.Enabled = True
+        Me.TimerConnection.Interval = 300000
         '
         'DataGridViewTextBoxColumn1
         '
