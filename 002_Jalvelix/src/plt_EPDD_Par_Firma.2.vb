@@ -260,6 +260,8 @@ Partial Public Class plt_EPDD_Par_Firma
         End If
         ' Left empty so that the income date has to be entered explicitly.
         c_data_Prihod.Value = Nothing
+        ' The entries made in this window form one return; they are saved and listed under this id.
+        NewFID = Guid.NewGuid().ToString("N")
 
     End Sub
 
