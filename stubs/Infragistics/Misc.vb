@@ -14,7 +14,7 @@ Namespace Infragistics.Win.Misc
         Private _appearance As Appearance
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -29,7 +29,7 @@ Namespace Infragistics.Win.Misc
         Private _appearance As Appearance
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -48,7 +48,7 @@ Namespace Infragistics.Win.Misc
         Private _appearance As Appearance
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -76,7 +76,7 @@ Namespace Infragistics.Win.Misc
 
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)

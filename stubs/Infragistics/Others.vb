@@ -274,7 +274,7 @@ Namespace Infragistics.Win.UltraWinStatusBar
         Public ReadOnly Property Panels As StatusPanelsCollection
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -441,7 +441,7 @@ Namespace Infragistics.Win.UltraWinMaskedEdit
         Private _appearance As Appearance
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)

@@ -68,7 +68,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -526,7 +526,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Shadows Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -577,7 +577,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
@@ -676,7 +676,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Private _appearance As Appearance
         Public Property Appearance As Appearance
             Get
-                If _appearance Is Nothing Then Appearance = New Appearance()
+                If _appearance Is Nothing Then Me.Appearance = New Appearance()
                 Return _appearance
             End Get
             Set(value As Appearance)
