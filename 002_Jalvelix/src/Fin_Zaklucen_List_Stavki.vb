@@ -82,8 +82,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
 
     ''' <summary>
-    ''' Escape closes the form only if this method is attached to the form's KeyDown event, since it
-    ''' has no Handles clause. If a grid has focus, the form sees the key only when KeyPreview is
+    ''' Escape closes the form. If a grid has focus, the form sees the key because KeyPreview is
     ''' True.
     ''' </summary>
     Private Sub Fin_Zaklucen_List_Stavki_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
