@@ -7,22 +7,17 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     ''' Must be within 0..255. Both insert methods convert it with CByte before opening the
     ''' connection, so any other value throws before anything is written.
     ''' </summary>
-    Public Property Par_PlatenoKesh As Integer
-    Public Property Par_669Konto As String
     ''' <summary>
     ''' Written to Mat_FinDok_Analitika by both insert methods.
     ''' </summary>
-    Public Property Par_Analitika As String
     ''' <summary>
     ''' Written to Mat_FinDok_Dena.
     ''' </summary>
-    Public Property Par_Rok As Integer
 
     ''' <summary>
     ''' This value is written to Mat_FinDok_TipDok by both insert methods and is read at call time,
     ''' so set it before either insert runs.
     ''' </summary>
-    Public Property TipDok As String
 
     ''' <summary>
     ''' Writes one mat_findok row for the invoice on this form. It reads the totals, bases and VAT
@@ -282,7 +277,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma(ByVal kolona As Byte, ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 ' Rows flagged in column 23 or 24 are excluded here. Kolona_Shuma_010 and
                 ' Kolona_Shuma_Usl sum those rows instead.
                 If DG.Item(23, X).Value = False AndAlso DG.Item(24, X).Value = False AndAlso DG.Item(15, X).Value = tatimi Then
@@ -300,7 +295,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma_010(ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 If DG.Item(23, X).Value = True AndAlso DG.Item(15, X).Value = tatimi Then
                     ' The cell values are multiplied without CDbl, so the product depends on late
                     ' binding of whatever types the cells hold.
@@ -317,7 +312,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
     Public Function Kolona_Shuma_Usl(ByVal tatimi As Double)
         Dim l As Double = 0
         If DG.Rows.Count > 0 Then
-            For X = 0 To DG.Rows.Count - 1
+            For X As Integer = 0 To DG.Rows.Count - 1
                 If DG.Item(24, X).Value = True AndAlso DG.Item(15, X).Value = tatimi Then
                     l += CDbl(DG.Item(4, X).Value) * CDbl(DG.Item(9, X).Value)
                 End If
