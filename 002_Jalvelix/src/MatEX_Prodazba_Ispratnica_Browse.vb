@@ -10,6 +10,8 @@ Imports Infragistics.Win.UltraWinEditors
 Partial Public Class MatEX_Prodazba_Ispratnica_Browse
     Inherits System.Windows.Forms.Form
 
+    Private DDVMK As Boolean
+
     Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents cmb_subKupuvac As Infragistics.Win.UltraWinGrid.UltraCombo

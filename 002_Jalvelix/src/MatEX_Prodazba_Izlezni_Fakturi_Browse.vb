@@ -13,6 +13,8 @@ Imports Telerik.Reporting.Processing
 Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     Inherits System.Windows.Forms.Form
 
+    Private DDVMK As Boolean
+
     Friend WithEvents ОзначиНЕПлатеноToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DataGridViewTextBoxColumn19 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn

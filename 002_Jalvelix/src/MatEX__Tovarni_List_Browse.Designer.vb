@@ -36,6 +36,8 @@ Partial Class MatEX__Tovarni_List_Browse
         Me.DG_Col6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DG_Col7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DG_Col8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DG_Col9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DG_Col10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.btn_new = New Infragistics.Win.Misc.UltraButton()
         Me.btn_update = New Infragistics.Win.Misc.UltraButton()
         Me.btn_delete = New Infragistics.Win.Misc.UltraButton()
@@ -99,7 +101,7 @@ Partial Class MatEX__Tovarni_List_Browse
         Me.DG.AllowUserToAddRows = False
         Me.DG.AllowUserToDeleteRows = False
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DG_Col0, Me.DG_Col1, Me.DG_Col2, Me.DG_Col3, Me.DG_Col4, Me.DG_Col5, Me.DG_Col6, Me.DG_Col7, Me.DG_Col8})
+        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DG_Col0, Me.DG_Col1, Me.DG_Col2, Me.DG_Col3, Me.DG_Col4, Me.DG_Col5, Me.DG_Col6, Me.DG_Col7, Me.DG_Col8, Me.DG_Col9, Me.DG_Col10})
         Me.DG.ReadOnly = True
         Me.DG.RowHeadersVisible = False
         Me.DG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
@@ -135,6 +137,14 @@ Partial Class MatEX__Tovarni_List_Browse
         Me.DG_Col8.Name = "DG_Col8"
         Me.DG_Col8.Width = 10
         Me.DG_Col8.Visible = False
+        Me.DG_Col9.HeaderText = "FID"
+        Me.DG_Col9.Name = "DG_Col9"
+        Me.DG_Col9.Width = 10
+        Me.DG_Col9.Visible = False
+        Me.DG_Col10.HeaderText = "OdDo"
+        Me.DG_Col10.Name = "DG_Col10"
+        Me.DG_Col10.Width = 10
+        Me.DG_Col10.Visible = False
         '
         'btn_new
         '
@@ -208,6 +218,8 @@ Partial Class MatEX__Tovarni_List_Browse
     Friend WithEvents DG_Col6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DG_Col7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DG_Col8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DG_Col9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DG_Col10 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents btn_new As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_update As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_delete As Infragistics.Win.Misc.UltraButton

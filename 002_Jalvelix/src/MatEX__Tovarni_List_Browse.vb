@@ -46,8 +46,8 @@ Partial Public Class MatEX__Tovarni_List_Browse
         DG.Rows.Clear()
         If cmb_OD.Value Is Nothing Or cmb_Do.Value Is Nothing Then Exit Sub
         Dim SQLCmd As String = "SELECT mat_tovlist_OE, mat_tovlist_DataUtovar, mat_tovlist_brdok, mat_tovlist_brfak, " & _
-                " IFNULL((SELECT Klient_Emri FROM klient WHERE Klient_ID = mat_tovlist_Klient LIMIT 1), mat_tovlist_Klient), " & _
-                " IFNULL((SELECT Trans_Ime FROM kat_trans WHERE Trans_ID = mat_tovlist_Transport LIMIT 1), ''), mat_tovlist_regtab, COUNT(*), CONCAT(mat_tovlist_OE, '/', mat_tovlist_brdok) " & _
+                " IFNULL((SELECT Klient_Emri FROM klient WHERE Klient_ID = mat_tovlist_klient_ID LIMIT 1), (SELECT NjesiaPune_Emri FROM njesia_pune WHERE NjesiaPune_Konto = mat_tovlist_Klient LIMIT 1)), " & _
+                " IFNULL((SELECT Trans_Ime FROM kat_trans WHERE Trans_ID = mat_tovlist_Transport LIMIT 1), ''), mat_tovlist_regtab, COUNT(*), CONCAT(mat_tovlist_OE, '/', mat_tovlist_brdok), MAX(mat_tovlist_FID), IF(MAX(IFNULL(mat_tovlist_klient_ID, 0)) = 0, 1, 0) " & _
                 " FROM mat_tovarenlist WHERE mat_tovlist_OE LIKE CONCAT(@oe, '%') AND mat_tovlist_DataUtovar BETWEEN @od AND @do " & _
                 " GROUP BY mat_tovlist_OE, mat_tovlist_brdok ORDER BY mat_tovlist_DataUtovar DESC, mat_tovlist_brdok DESC"
         Try
@@ -85,6 +85,7 @@ Partial Public Class MatEX__Tovarni_List_Browse
         forma.Par_llojforme = "Update"
         forma.Par_OE = DG.Item(0, r).Value
         forma.Par_BrDOk = DG.Item(2, r).Value
+        forma.Par_OdDoORGED = NotNull(DG.Item(10, r).Value, 0)
         forma.ShowDialog()
         refreshGrid()
     End Sub
@@ -111,6 +112,8 @@ Partial Public Class MatEX__Tovarni_List_Browse
         frm.Par_llojPrint = "TovarenList"
         frm.Par_OE = DG.Item(0, DG.CurrentRow.Index).Value
         frm.Par_BrDOk = DG.Item(2, DG.CurrentRow.Index).Value
+        frm.Par_FID = NotNull(DG.Item(9, DG.CurrentRow.Index).Value, "")
+        frm.par_OdDO_OrgED = NotNull(DG.Item(10, DG.CurrentRow.Index).Value, 0)
         frm.ShowDialog()
     End Sub
 

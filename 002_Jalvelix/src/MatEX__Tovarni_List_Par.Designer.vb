@@ -47,6 +47,7 @@ Partial Class MatEX__Tovarni_List_Par
         Me.DG_Col1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DG_Col2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DG_Col3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DG_Col4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.btn_save = New Infragistics.Win.Misc.UltraButton()
         Me.btn_exit = New Infragistics.Win.Misc.UltraButton()
         CType(Me.cmb_OE, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -231,7 +232,7 @@ Partial Class MatEX__Tovarni_List_Par
         Me.DG.AllowUserToAddRows = True
         Me.DG.AllowUserToDeleteRows = True
         Me.DG.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DG_Col0, Me.DG_Col1, Me.DG_Col2, Me.DG_Col3})
+        Me.DG.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DG_Col0, Me.DG_Col1, Me.DG_Col2, Me.DG_Col3, Me.DG_Col4})
         Me.DG.ReadOnly = False
         Me.DG.RowHeadersVisible = False
         Me.DG.Location = New System.Drawing.Point(12, 165)
@@ -250,6 +251,10 @@ Partial Class MatEX__Tovarni_List_Par
         Me.DG_Col3.HeaderText = "Зафатнина"
         Me.DG_Col3.Name = "DG_Col3"
         Me.DG_Col3.Width = 110
+        Me.DG_Col4.HeaderText = "Шифра"
+        Me.DG_Col4.Name = "DG_Col4"
+        Me.DG_Col4.Width = 10
+        Me.DG_Col4.Visible = False
         '
         'btn_save
         '
@@ -313,6 +318,7 @@ Partial Class MatEX__Tovarni_List_Par
     Friend WithEvents DG_Col1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DG_Col2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DG_Col3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DG_Col4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents btn_save As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_exit As Infragistics.Win.Misc.UltraButton
 End Class

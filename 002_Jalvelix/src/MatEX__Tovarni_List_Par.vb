@@ -5,8 +5,10 @@ Imports MySql.Data.MySqlClient
 ''' <summary>
 ''' One waybill (mat_tovarenlist, one row per line): unit, number, customer, invoice, carrier
 ''' (kat_trans), plate, loading and unloading dates and place, and the goods lines. The delivery
-''' note and purchase forms open it for a new waybill after saving ("Insert"); the waybill list
-''' opens it for a chosen one ("Update", Par_OE and Par_BrDOk), whose lines are rewritten on save.
+''' note, invoice, work order and purchase forms open it for a new waybill ("Insert") after they
+''' have put the document's goods into TovarenList_Artikli; the waybill list opens it for a chosen
+''' one ("Update", Par_OE and Par_BrDOk), whose lines are rewritten on save. A new waybill is
+''' printed once saved (MatEX_Prodazba_Print, "TovarenList").
 ''' </summary>
 Partial Public Class MatEX__Tovarni_List_Par
     Inherits System.Windows.Forms.Form
@@ -17,6 +19,7 @@ Partial Public Class MatEX__Tovarni_List_Par
     ' 1 when the goods go from one unit of the firm to another (online transfer): the receiver is
     ' then chosen among the units.
     Public Par_OdDoORGED As Integer = 0
+    Dim Par_FID As String = ""
 
     Private Sub MatEX__Tovarni_List_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         mbush_cmb(cmb_OE, "SELECT NjesiaPune_Konto, CONCAT(NjesiaPune_Konto,'  -  ',NjesiaPune_Emri) AS EMRI FROM njesia_pune")
@@ -34,8 +37,48 @@ Partial Public Class MatEX__Tovarni_List_Par
             d_utovar.Value = Today
             d_istovar.Value = Today
             t_brdok.Value = Kthe_BrDok(My.Settings.Firma_NjesiPune)
+            Mbush_Od_Dokumentot()
         End If
     End Sub
+
+    ''' <summary>
+    ''' Fills the unit, the receiver and the lines from the goods that the calling document put in
+    ''' TovarenList_Artikli (article, name, unit, quantity, unit, customer's account, date).
+    ''' </summary>
+    Sub Mbush_Od_Dokumentot()
+        If TovarenList_Artikli Is Nothing OrElse TovarenList_Artikli.Rows.Count = 0 Then Exit Sub
+        Dim r0 As DataRow = TovarenList_Artikli.Rows(0)
+        If TovarenList_Artikli.Columns.Count > 4 AndAlso CStr(NotNull(r0.Item(4), "")) <> "" Then
+            cmb_OE.Value = CStr(r0.Item(4))
+            t_brdok.Value = Kthe_BrDok(CStr(r0.Item(4)))
+        End If
+        If TovarenList_Artikli.Columns.Count > 5 AndAlso CStr(NotNull(r0.Item(5), "")) <> "" Then
+            If Par_OdDoORGED = 1 Then
+                cmb_Klient.Value = CStr(r0.Item(5))
+            Else
+                Dim id As Integer = Kthe_Klient_ID(CStr(r0.Item(5)))
+                If id <> 0 Then cmb_Klient.Value = id
+            End If
+        End If
+        For Each r As DataRow In TovarenList_Artikli.Rows
+            DG.Rows.Add(NotNull(r.Item(1), ""), NotNull(r.Item(3), 0.0), "", "", NotNull(r.Item(0), ""))
+        Next
+    End Sub
+
+    Function Kthe_Klient_ID(ByVal Konto As String) As Integer
+        Try
+            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            conn.Open()
+            Dim cmd As New MySqlCommand("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @konto LIMIT 1", conn)
+            cmd.Parameters.AddWithValue("@konto", Konto)
+            Dim r As Object = cmd.ExecuteScalar()
+            conn.Close()
+            If r IsNot Nothing AndAlso Not IsDBNull(r) Then Return CInt(r)
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+        Return 0
+    End Function
 
     Sub mbush_cmb(ByVal cmb As Infragistics.Win.UltraWinGrid.UltraCombo, ByVal sql As String)
         Dim DS As New DataSet
@@ -79,8 +122,8 @@ Partial Public Class MatEX__Tovarni_List_Par
         Try
             Dim conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
-            Dim da As New MySqlDataAdapter("SELECT mat_tovlist_Klient, mat_tovlist_Transport, mat_tovlist_regtab, mat_tovlist_brfak, mat_tovlist_DataUtovar, mat_tovlist_DataIstovar, " & _
-                                           " mat_tovlist_mestoIstovar, mat_tovlist_Zabel, mat_tovlist_prevzema, mat_tovlist_ImeArt, mat_tovlist_kolicina, mat_tovlist_Bruto, mat_tovlist_Zafat " & _
+            Dim da As New MySqlDataAdapter("SELECT IF(IFNULL(mat_tovlist_klient_ID, 0) = 0, mat_tovlist_Klient, mat_tovlist_klient_ID), mat_tovlist_Transport, mat_tovlist_regtab, mat_tovlist_brfak, mat_tovlist_DataUtovar, mat_tovlist_DataIstovar, " & _
+                                           " mat_tovlist_mestoIstovar, mat_tovlist_Zabel, mat_tovlist_prevzema, mat_tovlist_ImeArt, mat_tovlist_kolicina, mat_tovlist_Bruto, mat_tovlist_Zafat, mat_tovlist_artShifra, mat_tovlist_FID " & _
                                            " FROM mat_tovarenlist WHERE mat_tovlist_OE = @oe AND mat_tovlist_brdok = @brdok ORDER BY mat_tovlist_rbr", conn)
             da.SelectCommand.Parameters.AddWithValue("@oe", OE)
             da.SelectCommand.Parameters.AddWithValue("@brdok", BrDok)
@@ -94,7 +137,12 @@ Partial Public Class MatEX__Tovarni_List_Par
         DG.Rows.Clear()
         If DT.Rows.Count = 0 Then Exit Sub
         Dim r0 As DataRow = DT.Rows(0)
-        If IsNumeric(r0.Item(0)) Then cmb_Klient.Value = CInt(r0.Item(0))
+        If Par_OdDoORGED = 1 Then
+            cmb_Klient.Value = CStr(NotNull(r0.Item(0), ""))
+        ElseIf IsNumeric(r0.Item(0)) Then
+            cmb_Klient.Value = CInt(r0.Item(0))
+        End If
+        Par_FID = NotNull(r0.Item(14), "")
         cmb_Trans.Value = NotNull(r0.Item(1), 0)
         t_regtab.Text = NotNull(r0.Item(2), "")
         t_brfak.Text = NotNull(r0.Item(3), "")
@@ -104,7 +152,7 @@ Partial Public Class MatEX__Tovarni_List_Par
         t_zabel.Text = NotNull(r0.Item(7), "")
         t_prevzema.Text = NotNull(r0.Item(8), "")
         For Each r As DataRow In DT.Rows
-            DG.Rows.Add(NotNull(r.Item(9), ""), NotNull(r.Item(10), 0.0), NotNull(r.Item(11), ""), NotNull(r.Item(12), ""))
+            DG.Rows.Add(NotNull(r.Item(9), ""), NotNull(r.Item(10), 0.0), NotNull(r.Item(11), ""), NotNull(r.Item(12), ""), NotNull(r.Item(13), ""))
         Next
     End Sub
 
@@ -114,7 +162,7 @@ Partial Public Class MatEX__Tovarni_List_Par
     ''' </summary>
     Function kontrollo_Stavki() As Boolean
         If cmb_OE.Value Is Nothing OrElse CStr(cmb_OE.Value) = "" Then Return False
-        If cmb_Klient.Value Is Nothing OrElse Not IsNumeric(cmb_Klient.Value) Then Return False
+        If cmb_Klient.Value Is Nothing OrElse CStr(cmb_Klient.Value) = "" Then Return False
         If cmb_Trans.Value Is Nothing OrElse Not IsNumeric(cmb_Trans.Value) Then Return False
         If d_utovar.Value Is Nothing Then Return False
         For Each r As DataGridViewRow In DG.Rows
@@ -129,6 +177,7 @@ Partial Public Class MatEX__Tovarni_List_Par
             MsgBox("Проверете ги Податоците ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
             Exit Sub
         End If
+        If Par_FID = "" Then Par_FID = Format(Now, "yyyyMMddHHmmss") & My.Settings.App_user_id
         Try
             Dim conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
@@ -143,10 +192,13 @@ Partial Public Class MatEX__Tovarni_List_Par
                 If r.IsNewRow OrElse CStr(NotNull(r.Cells(0).Value, "")) = "" Then Continue For
                 rbr = rbr + 1
                 Dim cmd As New MySqlCommand("INSERT INTO mat_tovarenlist (mat_tovlist_OE, mat_tovlist_Klient, mat_tovlist_Transport, mat_tovlist_regtab, mat_tovlist_brdok, mat_tovlist_brfak, " & _
-                    " mat_tovlist_DataUtovar, mat_tovlist_DataIstovar, mat_tovlist_mestoIstovar, mat_tovlist_Zabel, mat_tovlist_rbr, mat_tovlist_ImeArt, mat_tovlist_kolicina, mat_tovlist_prevzema, mat_tovlist_Bruto, mat_tovlist_Zafat) " & _
-                    " VALUES (@oe, @klient, @trans, @regtab, @brdok, @brfak, @utovar, @istovar, @mesto, @zabel, @rbr, @art, @kol, @prevzema, @bruto, @zafat)", conn)
+                    " mat_tovlist_DataUtovar, mat_tovlist_DataIstovar, mat_tovlist_mestoIstovar, mat_tovlist_Zabel, mat_tovlist_rbr, mat_tovlist_ImeArt, mat_tovlist_kolicina, mat_tovlist_prevzema, mat_tovlist_Bruto, mat_tovlist_Zafat, mat_tovlist_klient_ID, mat_tovlist_artShifra, mat_tovlist_FID) " & _
+                    " VALUES (@oe, @klient, @trans, @regtab, @brdok, @brfak, @utovar, @istovar, @mesto, @zabel, @rbr, @art, @kol, @prevzema, @bruto, @zafat, @klient_id, @sifra, @fid)", conn)
                 cmd.Parameters.AddWithValue("@oe", CStr(cmb_OE.Value))
                 cmd.Parameters.AddWithValue("@klient", CStr(cmb_Klient.Value))
+                cmd.Parameters.AddWithValue("@klient_id", If(Par_OdDoORGED = 1, 0, CInt(cmb_Klient.Value)))
+                cmd.Parameters.AddWithValue("@sifra", CStr(NotNull(r.Cells(4).Value, "")))
+                cmd.Parameters.AddWithValue("@fid", Par_FID)
                 cmd.Parameters.AddWithValue("@trans", CInt(cmb_Trans.Value))
                 cmd.Parameters.AddWithValue("@regtab", t_regtab.Text)
                 cmd.Parameters.AddWithValue("@brdok", CInt(t_brdok.Value))
@@ -168,6 +220,15 @@ Partial Public Class MatEX__Tovarni_List_Par
             MsgBox(ex.ToString)
             Exit Sub
         End Try
+        If Par_llojforme = "Insert" Then
+            Dim frm As New MatEX_Prodazba_Print
+            frm.Par_llojPrint = "TovarenList"
+            frm.Par_OE = CStr(cmb_OE.Value)
+            frm.Par_BrDOk = CInt(t_brdok.Value)
+            frm.Par_FID = Par_FID
+            frm.par_OdDO_OrgED = Par_OdDoORGED
+            frm.ShowDialog()
+        End If
         Me.Close()
     End Sub
 

@@ -12,6 +12,12 @@ Imports Telerik.WinControls
 Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     Inherits System.Windows.Forms.Form
 
+    Private _Par_DatumDO As Date
+    Private _Par_Datum As Date
+    Private _Par_rokdena As Integer
+    Private _Par_Godina As Integer
+    Private _Par_Mesec As Integer
+
     Friend WithEvents t_rokdena As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents c_DataDo As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
     Friend WithEvents c_Data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor

@@ -13,10 +13,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
     ''' <summary>
     ''' Writes one ledger line to fin_stav. "D" puts the amount in Dolzi and "P" in Pobaruva. Any
-    ''' other DP leaves both at zero, while Fin_Stav_Iznos still gets the full amount.
+    ''' other DP leaves both at zero, while Fin_Stav_Iznos still gets the full amount. The posting
+    ''' pieces that name no sub-account or value date leave them empty.
     ''' </summary>
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As DateTime, _
-                            ByVal datumevd As DateTime, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal SubAnalitika As String, ByVal DatumValuta As String)
+                            ByVal datumevd As DateTime, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, Optional ByVal SubAnalitika As String = "", Optional ByVal DatumValuta As String = "")
 
         Try
 

@@ -3,6 +3,12 @@ Option Compare Text
 Partial Public Class Mat_Izlezni_Fakturi_Par
     Inherits System.Windows.Forms.Form
 
+    Private _Par_OldFID As String
+    Private _Par_BrDok As Integer
+    Private _Par_Dok_ID As Integer
+    Private _Par_llojForme As String
+    Private _Par_Stavki As Byte
+
     Friend WithEvents txt_Opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel29 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents chk_multiOE As Infragistics.Win.UltraWinEditors.UltraCheckEditor

@@ -4,6 +4,8 @@ Imports MySql.Data.MySqlClient
 Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
     Inherits System.Windows.Forms.Form
 
+    Dim pr1_Tip As String
+
     Friend WithEvents txt_ProdVredBezDDV10 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents cmb_7_0 As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents UltraLabel30 As Infragistics.Win.Misc.UltraLabel
