@@ -124,7 +124,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         ' Option Compare Text makes this Select Case and the "=" string tests in this file
         ' case-insensitive.
         Select Case Me.Par_llojforme
-            Case "insertPOS"
+            Case "insertPOS", "insert"
                 Me.cmb_data.Value = Today
 
                 Me.txt_brdok.Text = Funkcionet_Perbashketa.Krijo_BrojDok_Isprat_OUT _
@@ -385,11 +385,12 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             Me.cmb_ProdMesto.Focus()
 
         Else
-            If Me.Par_llojforme = "insertPOS" Then
+            ' The delivery-note and pro-forma lists start a new document with "insert", the POS with "insertPOS".
+            If Me.Par_llojforme = "insertPOS" Or Me.Par_llojforme = "insert" Then
                 ' The "999999" placeholder opens nothing and leaves this form open.
                 If Not Me.cmb_Vrsta_Dok.Value = "999999" Then
                     Dim ff As New MatEX_Prodazba_Ispratnica_Stavki
-                    ff.Par_llojForme = "insertPOS"
+                    ff.Par_llojForme = Me.Par_llojforme
                     ff.Par_TipDok = Me.cmb_Vrsta_Dok.Value
                     ff.Par_OldFID = Me.Par_OldFID
                     ff.Par_BrDok = Me.txt_brdok.Value
@@ -532,7 +533,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             End Select
 
             Select Case Me.Par_llojforme
-                Case "insertPOS"
+                Case "insertPOS", "insert"
                     data1 = Me.cmb_data.Value
                     MuajkaPOs = data1.Month
 
@@ -662,7 +663,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             End If
 
             Select Case Me.Par_llojforme
-                Case "insertPOS"
+                Case "insertPOS", "insert"
                     data1 = Me.cmb_data.Value
                     MuajkaPOs = data1.Month
 

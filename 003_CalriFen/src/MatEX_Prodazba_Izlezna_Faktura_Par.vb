@@ -298,13 +298,20 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         ' can check it.
         chk_multi_OE.Enabled = False
 
+        ' A new invoice, one made from delivery notes, purchases or pro-formas (the lists pass
+        ' Par_TipDok, the unit, the customer and the description) or a stored one to change or show.
+        Dim tipDok As String = If(Par_TipDok = Nothing, "663550", Par_TipDok)
         Select Case Par_llojforme
-            Case "insertPOS"
+            Case "Update", "Display"
+                lexo_Update(Par_ProdMesto, Par_TipDok, Par_OldFID)
+            Case "insertPOS", "Insert", "faktura", "faktura-plt", "profaktura"
                 cmb_data.Value = Today
-                cmb_ProdMesto.Value = My.Settings.Firma_NjesiPune
+                cmb_ProdMesto.Value = If(Par_ProdMesto = Nothing, My.Settings.Firma_NjesiPune, Par_ProdMesto)
+                If Par_Klient <> Nothing Then cmb_Kupuvac.Value = Par_Klient
+                If Par_Opis <> Nothing Then txt_Opis.Text = Par_Opis
                 ' The document number depends on the document type, point of sale, date and
                 ' Par_MultiOE. It must be computed after cmb_data and cmb_ProdMesto are set.
-                txt_brdok.Value = Krijo_BrojDok_OUT("663550", cmb_ProdMesto.Value, cmb_data.Value, Par_MultiOE)
+                txt_brdok.Value = Krijo_BrojDok_OUT(tipDok, cmb_ProdMesto.Value, cmb_data.Value, Par_MultiOE)
                 Dim datumFakt As Date = cmb_data.Value
                 ' _kthe_Br_Fakture reads txt_brdok and cmb_data, so it must run after the document
                 ' number is filled.
@@ -314,7 +321,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
                 ' dated the 1st of a 31-day month is due on the 31st.
                 d = datumFakt.AddDays(txt_rokplacanje.Value)
                 cmb_DataDo.Value = d
-                cmb_vrsta_Dok.Value = "663550"
+                cmb_vrsta_Dok.Value = tipDok
 
         End Select
 
@@ -444,9 +451,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         My.Settings.Prg_Dev_Valuta = cmb_Valuta.Value
 
         Select Case Par_llojforme
-            Case "insertPOS"
+            Case Else
                 Dim fForma As New MatEX_Prodazba_Izlezni_Fakturi_Stavki
-                fForma.Par_llojForme = "insertPOS"
+                ' The line form takes the same mode; a customer return (663552) is its storno mode.
+                fForma.Par_llojForme = Par_llojforme
+                If cmb_vrsta_Dok.Value = "663552" And Par_llojforme = "Insert" Then fForma.Par_llojForme = "InsertStorno"
+                If cmb_vrsta_Dok.Value = "663552" And Par_llojforme = "Update" Then fForma.Par_llojForme = "StornoUpdate"
+                fForma.Par_OldFID = Par_OldFID
+                fForma.Par_IspFakt = Par_ispfakt
                 fForma.Par_ProdaznoMesto = cmb_ProdMesto.Value
                 fForma.Par_Kupuvac = cmb_Kupuvac.Value
                 fForma.Par_TipDok = cmb_vrsta_Dok.Value
