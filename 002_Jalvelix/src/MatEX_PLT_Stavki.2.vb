@@ -20,7 +20,7 @@ Partial Public Class MatEX_PLT_Stavki
     ''' Par_llojFormulari and Par_llojforme.
     ''' </summary>
 
-    Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs)
+    Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         If Par_llojFormulari = "ONLINEprenos" Then
             chkTovaren.Visible = True
