@@ -217,7 +217,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     End Sub
 
 
-    Private Sub txt_Dev_Nab_AfterExitEditMode(sender As Object, e As EventArgs)
+    Private Sub txt_Dev_Nab_AfterExitEditMode(sender As Object, e As EventArgs) Handles txt_Dev_Nab.AfterExitEditMode
         Try
             ' This is the reverse of the conversion above. The foreign price is multiplied by the
             ' rate to give the gross price, and the net price is derived from that. For example,

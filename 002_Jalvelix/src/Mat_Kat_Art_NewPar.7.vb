@@ -364,7 +364,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     End Sub
 
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
         ' The file name is cleared so the dialog opens without the previous choice.
         Me.OpenFileDialog1.FileName = ""
@@ -376,7 +376,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
 
         Me.OpenFileDialog1.FileName = ""
 
@@ -388,7 +388,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
     End Sub
 
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Me.OpenFileDialog1.FileName = ""
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
@@ -399,7 +399,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         Me.OpenFileDialog1.FileName = ""
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
@@ -409,19 +409,19 @@ Partial Public Class Mat_Kat_Art_NewPar
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PictureBox1.Image = Nothing
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PictureBox2.Image = Nothing
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         PictureBox3.Image = Nothing
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         PictureBox4.Image = Nothing
     End Sub
 

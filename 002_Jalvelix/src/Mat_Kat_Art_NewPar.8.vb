@@ -128,7 +128,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' &amp; "01" &amp; "05" &amp; "42" gives "123010542". A non-numeric colour leaves both the
     ''' previous colour and the key unchanged.
     ''' </summary>
-    Private Sub t_Kon_Boja_Leave1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub t_Kon_Boja_Leave1(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_Kon_Boja.Leave
 
         If IsNumeric(t_Kon_Boja.Value) Then
             kon_boja = t_Kon_Boja.Value
@@ -143,7 +143,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' price is derived from it. Any exception is swallowed, so fields assigned before it keep
     ''' their new values and the rest stay as they were.
     ''' </summary>
-    Private Sub txt_dev_prod_660_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_dev_prod_660_Leave(sender As Object, e As EventArgs) Handles txt_dev_prod_660.Leave
         Try
 
             ' Mode 2 keeps wholesale and retail prices identical and copies this foreign price
@@ -197,7 +197,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' Retail counterpart of txt_dev_prod_660_Leave. It follows the same rate, tariff and mode
     ''' rules but starts from the retail foreign price.
     ''' </summary>
-    Private Sub txt_Dev_Prod_663_Leave(sender As Object, e As EventArgs)
+    Private Sub txt_Dev_Prod_663_Leave(sender As Object, e As EventArgs) Handles txt_Dev_Prod_663.Leave
         Try
 
             If My.Settings.Prg_Odluka_Zadolzenie = 2 Then
@@ -359,7 +359,7 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim s As New IComboFilter(cmb_ProdMesto, "EMRI")
     End Sub
 
-    Private Sub oe_plus_Click(sender As Object, e As EventArgs)
+    Private Sub oe_plus_Click(sender As Object, e As EventArgs) Handles oe_plus.Click
         Call oe_Plusklick()
     End Sub
 End Class

@@ -72,7 +72,7 @@ Partial Public Class Mat_Kat_Art_NewPar
         txt_Naziv_Pc.Text = txt_naziv.Text
     End Sub
 
-    Private Sub oe_DG_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub oe_DG_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles oe_DG.CellMouseClick
         ' A row with no id in column 0 clears the fields, so the next save inserts instead of
         ' updating.
         If IsDBNull(oe_DG.Item(0, oe_DG.CurrentRow.Index).Value) Then
@@ -146,7 +146,7 @@ Partial Public Class Mat_Kat_Art_NewPar
     End Sub
 #End Region
 
-    Private Sub oe_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub oe_minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles oe_minus.Click
         ' Exits when no grid row with an id is selected.
         If oe_id.Value = 0 Or oe_id.Text = Nothing Then
             Exit Sub

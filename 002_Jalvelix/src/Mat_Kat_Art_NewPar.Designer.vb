@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_Kat_Art_NewPar
     Inherits System.Windows.Forms.Form
 
