@@ -8,7 +8,7 @@ dotnet build Jalvelix.slnx -v q -clp:NoSummary -nologo
 if [ -x 002_Jalvelix/db/start-mariadb.sh ]; then 002_Jalvelix/db/start-mariadb.sh; fi
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 rc=0
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Tests.dll -xml tests/bin/results.xml -noshadow || rc=$?
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Tests.dll -xml tests/bin/results.xml -noshadow -parallel none || rc=$?
 total=$(grep -o '<assembly [^>]*' tests/bin/results.xml | grep -o ' total="[0-9]*"' | grep -o '[0-9]*' || echo 0)
 failed=$(grep -o '<assembly [^>]*' tests/bin/results.xml | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*' || echo 0)
 echo "Tests: $((total - failed)) passed, $failed failed"
