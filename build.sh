@@ -8,8 +8,14 @@ dotnet build Jalvelix.slnx -v q -clp:NoSummary -nologo
 if [ -x 002_Jalvelix/db/start-mariadb.sh ]; then 002_Jalvelix/db/start-mariadb.sh; fi
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 rc=0
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Tests.dll -xml tests/bin/results.xml -noshadow -parallel none || rc=$?
-total=$(grep -o '<assembly [^>]*' tests/bin/results.xml | grep -o ' total="[0-9]*"' | grep -o '[0-9]*' || echo 0)
-failed=$(grep -o '<assembly [^>]*' tests/bin/results.xml | grep -o ' failed="[0-9]*"' | grep -o '[0-9]*' || echo 0)
-echo "Tests: $((total - failed)) passed, $failed failed"
+# each test class runs in a Mono process of its own: Mono's WinForms does not take windows from one class's
+# threads after another's in one process
+rm -f tests/bin/results-*.xml
+for f in tests/*Tests.vb; do
+  cls=Tests.$(basename "$f" .vb)
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/Tests.dll -class "$cls" -xml "tests/bin/results-$cls.xml" -noshadow -parallel none || rc=$?
+done
+count() { cat tests/bin/results-*.xml | grep -o '<assembly [^>]*' | grep -o " $1=\"[0-9]*\"" | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}'; }
+total=$(count total); failed=$(count failed); skipped=$(count skipped)
+echo "Tests: $((total - failed - skipped)) passed, $failed failed, $skipped skipped"
 exit $rc
