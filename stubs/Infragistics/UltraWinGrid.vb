@@ -302,7 +302,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim rows = Math.Max(1, Math.Min(_list.Items.Count, MaxDropDownItems))
             grid.Size = New Size(Math.Max(Width, 320), grid.ColumnHeadersHeight + rows * grid.RowTemplate.Height + 4)
             grid.BindingContext = New BindingContext()
-            grid.DataSource = New BindingSource(_dataSource, If(_dataMember, ""))
+            grid.DataSource = _list.Source
             AddHandler grid.DataBindingComplete, Sub()
                                                       ApplyColumns(grid)
                                                       If _row >= 0 AndAlso _row < grid.Rows.Count Then

@@ -274,14 +274,17 @@ Namespace Infragistics.Win
         End Sub
     End Class
 
-    ''' <summary>Reads the rows of a bound data source (DataTable, DataView, DataSet + member, list).</summary>
+    ''' <summary>Reads the rows of a bound data source (DataTable, DataView, DataSet + member, list); a DataSet with no member gives its first table.</summary>
     Friend Class BoundList
         Public ReadOnly Items As New List(Of Object)
+        Public ReadOnly Source As Object
         Private ReadOnly _props As PropertyDescriptorCollection
 
         Public Sub New(dataSource As Object, dataMember As String)
             If dataSource Is Nothing Then Return
+            If TypeOf dataSource Is DataSet AndAlso String.IsNullOrEmpty(dataMember) AndAlso DirectCast(dataSource, DataSet).Tables.Count > 0 Then dataSource = DirectCast(dataSource, DataSet).Tables(0)
             Dim list = ListBindingHelper.GetList(dataSource, If(dataMember, ""))
+            Source = list
             If TypeOf list Is IEnumerable Then
                 For Each o In DirectCast(list, IEnumerable)
                     Items.Add(o)
