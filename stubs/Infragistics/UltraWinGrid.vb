@@ -66,7 +66,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Property SortIndicator As SortIndicator
     End Class
 
-    ''' <summary>Columns by key; a key not yet known is added, so its settings apply when the data has it.</summary>
+    ''' <summary>Columns by key or by position; a key not yet known is added, so its settings apply when the data has it.
+    ''' Binding puts the data's columns first, in the data's order.</summary>
     Public Class ColumnsCollection
         Inherits System.Collections.ObjectModel.KeyedCollection(Of String, UltraGridColumn)
         Public Sub New()
@@ -81,6 +82,14 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return MyBase.Item(key)
             End Get
         End Property
+        ''' <summary>Puts the columns of the bound data at their positions, keeping the settings made by key.</summary>
+        Friend Sub Bind(keys As IList(Of String))
+            For i = 0 To keys.Count - 1
+                Dim c = Item(keys(i))
+                Remove(c)
+                Insert(i, c)
+            Next
+        End Sub
         Public Sub AddRange(columns As Object())
             For Each c As UltraGridColumn In columns
                 If Not Contains(c.Key) Then Add(c)
@@ -220,6 +229,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub Rebind()
             Dim keep = If(_row >= 0, CurrentValue(), Nothing)
             _list = New BoundList(_dataSource, _dataMember)
+            DisplayLayout.Bands(0).Columns.Bind(_list.Members())
             _row = -1
             If keep IsNot Nothing Then
                 Dim i = _list.IndexOfValue(keep, _valueMember)

@@ -305,6 +305,12 @@ Namespace Infragistics.Win
             Return p.GetValue(item)
         End Function
 
+        ''' <summary>The names of the rows' fields (the data's columns), in order.</summary>
+        Public Function Members() As List(Of String)
+            If _props Is Nothing Then Return New List(Of String)
+            Return _props.Cast(Of PropertyDescriptor).Select(Function(p) p.Name).ToList()
+        End Function
+
         Public Function IndexOfValue(value As Object, member As String) As Integer
             For i = 0 To Items.Count - 1
                 If SameValue(GetValue(Items(i), member), value) Then Return i
