@@ -251,9 +251,11 @@ Namespace Infragistics.Win
     Public Class ValueListItemsCollection
         Inherits System.Collections.ObjectModel.Collection(Of ValueListItem)
         Friend Changed As Action
-        Friend Overloads Sub Add(dataValue As Object, displayText As String)
-            Add(New ValueListItem With {.DataValue = dataValue, .DisplayText = displayText})
-        End Sub
+        Public Overloads Function Add(dataValue As Object, Optional displayText As String = Nothing) As ValueListItem
+            Dim item As New ValueListItem With {.DataValue = dataValue, .DisplayText = displayText}
+            Add(item)
+            Return item
+        End Function
         Public Sub AddRange(newItems As ValueListItem())
             For Each i In newItems
                 Items.Add(i)
