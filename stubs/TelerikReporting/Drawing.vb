@@ -99,6 +99,10 @@ Namespace Telerik.Reporting.Drawing
         Bottom
     End Enum
 
+    Public Enum BackgroundRepeat
+        Repeat
+    End Enum
+
     Public Enum ImageSizeMode
         AutoSize
         Center

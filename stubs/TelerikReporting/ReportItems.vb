@@ -108,6 +108,9 @@ Namespace Telerik.Reporting
 
     Public Class TextBox
         Inherits TextItemBase
+
+        ''' <summary>Turn of the text in degrees (kept, not drawn).</summary>
+        Public Property Angle As Double
     End Class
 
     Public Class HtmlTextBox
@@ -265,6 +268,7 @@ Namespace Telerik.Reporting
     Public Class PageBackgroundImage
         Public Property ImageData As System.Drawing.Image
         Public Property MimeType As String = ""
+        Public Property Repeat As BackgroundRepeat
     End Class
 
     Public Class PageSettings
