@@ -420,17 +420,34 @@ Namespace Infragistics.Win.UltraWinEditors
                 LoadBound()
             End Set
         End Property
+        Private _valueMember, _displayMember As String
         Public Property ValueMember As String
+            Get
+                Return _valueMember
+            End Get
+            Set(value As String)
+                _valueMember = value
+                LoadBound()
+            End Set
+        End Property
         Public Property DisplayMember As String
+            Get
+                Return _displayMember
+            End Get
+            Set(value As String)
+                _displayMember = value
+                LoadBound()
+            End Set
+        End Property
         Public Property MaxDropDownItems As Integer = 8
 
-        ''' <summary>Fills the item list from the bound rows.</summary>
+        ''' <summary>Fills the item list from the bound rows (again when a member is set after the data source).</summary>
         Private Sub LoadBound()
             If _dataSource Is Nothing Then Return
             Dim list As New BoundList(_dataSource, Nothing)
             Items.Clear()
             For Each row In list.Items
-                Items.Add(list.GetValue(row, ValueMember), Convert.ToString(list.GetValue(row, DisplayMember)))
+                Items.Add(list.GetValue(row, ValueMember), Convert.ToString(list.GetValue(row, If(String.IsNullOrEmpty(DisplayMember), ValueMember, DisplayMember))))
             Next
             SelectIndex(-1, False)
         End Sub

@@ -301,7 +301,8 @@ Namespace Infragistics.Win
 
         Public Function GetValue(item As Object, member As String) As Object
             If item Is Nothing Then Return Nothing
-            If String.IsNullOrEmpty(member) OrElse _props Is Nothing Then Return item
+            If _props Is Nothing Then Return item
+            If String.IsNullOrEmpty(member) Then Return If(_props.Count > 0, _props(0).GetValue(item), item)
             Dim p = _props.Find(member, True)
             If p Is Nothing Then Return item
             Return p.GetValue(item)
