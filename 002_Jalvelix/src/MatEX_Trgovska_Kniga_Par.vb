@@ -106,10 +106,16 @@ Partial Public Class MatEX_Trgovska_Kniga_Par
     Public Shared Sub Presmetaj_Saldo(ByVal Grid As DataGridView, ByVal colVlez As Integer, ByVal colIzlez As Integer, ByVal colSaldo As Integer)
         Dim Saldo As Double = 0
         For Each red As DataGridViewRow In Grid.Rows
-            Saldo = Saldo + CDbl(NotNull(red.Cells(colVlez).Value, 0)) - CDbl(NotNull(red.Cells(colIzlez).Value, 0))
+            Saldo = Saldo + Iznos(red.Cells(colVlez).Value) - Iznos(red.Cells(colIzlez).Value)
             red.Cells(colSaldo).Value = Saldo
         Next
     End Sub
+
+    ''' <summary>An amount of the grid; an empty cell counts as 0.</summary>
+    Private Shared Function Iznos(ByVal Vrednost As Object) As Double
+        If Vrednost Is Nothing OrElse IsDBNull(Vrednost) Then Return 0
+        Return CDbl(Vrednost)
+    End Function
 
     Private Sub btn_exit_Click(sender As Object, e As EventArgs) Handles btn_exit.Click
         Me.Close()
