@@ -58,9 +58,9 @@ Partial Public Class MatEX_PLT_Par
             .DataMember = ""
             .ValueMember = "Anal_konto"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_ProdMesto, "EMRI")
@@ -93,9 +93,9 @@ Partial Public Class MatEX_PLT_Par
             .DataMember = ""
             .ValueMember = "Anal_konto"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(ds.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_Dobavuvac, "EMRI")

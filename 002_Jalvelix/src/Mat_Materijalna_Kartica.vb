@@ -41,9 +41,9 @@ Partial Public Class Mat_Materijalna_Kartica
             .DataMember = ""
             .ValueMember = "NjesiaPune_Konto"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_ProdMesto, "EMRI")
@@ -70,9 +70,9 @@ Partial Public Class Mat_Materijalna_Kartica
             .DataMember = ""
             .ValueMember = "Art_NrIntern"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_Art, "EMRI")

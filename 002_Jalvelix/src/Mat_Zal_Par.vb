@@ -43,9 +43,9 @@ Partial Public Class Mat_Zal_Par
             .DataMember = ""
             .ValueMember = "NjesiaPune_Konto"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_ProdMesto, "EMRI")
@@ -74,9 +74,9 @@ Partial Public Class Mat_Zal_Par
             .DataMember = ""
             .ValueMember = "ArtGrup_ID"
             .DisplayMember = "EMRI"
-            .DisplayLayout.Bands(0).Columns(0).Hidden = True
-            .DisplayLayout.Bands(0).Columns(1).Hidden = True
-            .DisplayLayout.Bands(0).Columns(2).Width = 450
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(0).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(1).ColumnName).Hidden = True
+            .DisplayLayout.Bands(0).Columns(objDataSet.Tables(0).Columns(2).ColumnName).Width = 450
             .MaxDropDownItems = 20
         End With
         Dim filter As New IComboFilter(cmb_GrupaArt, "EMRI")
