@@ -4,7 +4,7 @@ Imports Telerik.Reporting.Drawing
 ''' <summary>
 ''' Book of the daily fiscal reports (KDFI): per till closing (mat_knig_kdfi) the till, the number of the fiscal
 ''' closing, the turnover, the tax and the tax of the MK rate, with their totals, under the firm's name, place and
-''' tax number and the period. MatEX_Prodazba_Print.Print_KDFI sets the query and the header.
+''' tax number and the period. MatEX_Prodazba_Print.Print_KDFI sets the query and the header (with the till and the org unit).
 ''' </summary>
 Public Class Rpt_MatEX_KDFI_print
     Inherits Telerik.Reporting.Report
@@ -26,6 +26,8 @@ Public Class Rpt_MatEX_KDFI_print
     Friend WithEvents t_edb As Telerik.Reporting.TextBox
     Friend WithEvents T_od As Telerik.Reporting.TextBox
     Friend WithEvents T_DO As Telerik.Reporting.TextBox
+    Friend WithEvents t_kasa As Telerik.Reporting.TextBox
+    Friend WithEvents t_Org_ED As Telerik.Reporting.TextBox
     Friend WithEvents th_0 As Telerik.Reporting.TextBox
     Friend WithEvents td_0 As Telerik.Reporting.TextBox
     Friend WithEvents th_1 As Telerik.Reporting.TextBox
@@ -54,6 +56,8 @@ Public Class Rpt_MatEX_KDFI_print
         Me.t_edb = New Telerik.Reporting.TextBox()
         Me.T_od = New Telerik.Reporting.TextBox()
         Me.T_DO = New Telerik.Reporting.TextBox()
+        Me.t_kasa = New Telerik.Reporting.TextBox()
+        Me.t_Org_ED = New Telerik.Reporting.TextBox()
         Me.th_0 = New Telerik.Reporting.TextBox()
         Me.td_0 = New Telerik.Reporting.TextBox()
         Me.th_1 = New Telerik.Reporting.TextBox()
@@ -78,8 +82,8 @@ Public Class Rpt_MatEX_KDFI_print
         '
         'reportHeader
         '
-        Me.reportHeader.Height = Telerik.Reporting.Drawing.Unit.Mm(70R)
-        Me.reportHeader.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pictureBox1, Me.T_emriFirme, Me.t_Naslov, Me.t_mesto, Me.t_edb, Me.T_od, Me.T_DO})
+        Me.reportHeader.Height = Telerik.Reporting.Drawing.Unit.Mm(86R)
+        Me.reportHeader.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pictureBox1, Me.T_emriFirme, Me.t_Naslov, Me.t_mesto, Me.t_edb, Me.T_od, Me.T_DO, Me.t_kasa, Me.t_Org_ED})
         Me.reportHeader.Name = "reportHeader"
         '
         'pictureBox1
@@ -132,6 +136,20 @@ Public Class Rpt_MatEX_KDFI_print
         Me.T_DO.Name = "T_DO"
         Me.T_DO.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(40R), Telerik.Reporting.Drawing.Unit.Mm(7R))
         Me.T_DO.Value = ""
+        '
+        't_kasa
+        '
+        Me.t_kasa.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(48R))
+        Me.t_kasa.Name = "t_kasa"
+        Me.t_kasa.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(60R), Telerik.Reporting.Drawing.Unit.Mm(7R))
+        Me.t_kasa.Value = ""
+        '
+        't_Org_ED
+        '
+        Me.t_Org_ED.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(56R))
+        Me.t_Org_ED.Name = "t_Org_ED"
+        Me.t_Org_ED.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(80R), Telerik.Reporting.Drawing.Unit.Mm(7R))
+        Me.t_Org_ED.Value = ""
         '
         'pageHeader
         '
