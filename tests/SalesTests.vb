@@ -1,0 +1,446 @@
+#If JALVELIX Then
+Imports System.Threading
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Xunit
+
+' Sales, payments and ObveLix (issue: sales), through the program's own forms, created as the main
+' window's handlers create them, against the MariaDB of 002_Jalvelix/db (the program's default
+' settings point at it). Each test writes rows of its own, marked by a code no other row holds,
+' and removes them. Compiled once the test project references Jalvelix.vbproj (JALVELIX defined).
+Public Class SalesTests
+
+    Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+
+    Private Shared Sub Sql(text As String, ParamArray values As Object())
+        Using con As New MySqlConnection(Db)
+            con.Open()
+            Dim cmd As New MySqlCommand(text, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(text As String, ParamArray values As Object()) As Object
+        Using con As New MySqlConnection(Db)
+            con.Open()
+            Dim cmd As New MySqlCommand(text, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Runs the windows on an STA thread; message boxes the code opens are noted and closed.</summary>
+    Private Shared Function OnUi(body As Action) As List(Of String)
+        Dim failure As Exception = Nothing
+        Dim messages As New List(Of String)
+        Dim t As New Thread(Sub()
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
+                                AddHandler timer.Tick, Sub()
+                                                           For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                               If f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then
+                                                                   Dim tf = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                                   messages.Add(If(tf Is Nothing, f.Text, CStr(tf.GetValue(f))))
+                                                                   f.Close()
+                                                               End If
+                                                           Next
+                                                       End Sub
+                                timer.Start()
+                                Try
+                                    Jalvelix.My.Settings.Reset()
+                                    body()
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
+                                timer.Stop()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Assert.True(t.Join(120000), "the windows answered within two minutes")
+        If failure IsNot Nothing Then Throw New Exception("on the window thread: " & failure.Message, failure)
+        Return messages
+    End Function
+
+    Private Shared Function NewClient(name As String) As Integer
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Vendi, Klient_Rruga, Klient_RrugaNr) VALUES (@p0, @p1, 'K', 'Skopje', 'Partizanska', '1')", name, name.Substring(0, Math.Min(name.Length, 10)))
+        Return CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Emri = @p0", name))
+    End Function
+
+    Private Shared Function Cells(dg As DataGridView, col As Integer) As String()
+        Return dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(If(r.Cells(col).Value, ""))).ToArray()
+    End Function
+
+    ' Job 41, cash book (RB136): a receipt and a payout saved through MatEX_Financii_Blagajna_Par are
+    ' listed by MatEX_Financii_Blagajna_Browse with the balance; an amount of 0 is refused with the
+    ' code's message and saves nothing.
+    <Fact>
+    Public Sub CashBookSavesReceiptsAndPayoutsAndShowsTheBalance()
+        Dim klient = NewClient("SalesBlag" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Try
+            Dim msgs = OnUi(Sub()
+                                For Each pair In {Tuple.Create("V", 1500.0), Tuple.Create("I", 400.0), Tuple.Create("V", 0.0)}
+                                    Dim frm As New Jalvelix.MatEX_Financii_Blagajna_Par
+                                    frm.Par_VI = pair.Item1
+                                    frm.Par_llojforme = "Insert"
+                                    frm.Show()
+                                    frm.cmb_OE.Value = "663000"
+                                    frm.cmb_Kupuvac.Value = klient
+                                    frm.cmb_data.Value = New Date(2001, 5, 5)
+                                    frm.t_opis.Text = "SalesTest"
+                                    frm.t_iznos.Value = pair.Item2
+                                    frm.btn_save.PerformClick()
+                                    Application.DoEvents()
+                                    If Not frm.IsDisposed Then frm.Close()
+                                Next
+                                Dim b As New Jalvelix.MatEX_Financii_Blagajna_Browse
+                                b.Show()
+                                b.cmb_OE.Value = "663000"
+                                b.mbush_DG_Filter("663000", New Date(2001, 5, 5), New Date(2001, 5, 5))
+                                Assert.Equal({"SalesTest", "SalesTest"}, Cells(b.DG, 5))
+                                Assert.Equal(1500.0, CDbl(b.t_dolz.Value))
+                                Assert.Equal(1100.0, CDbl(b.t_saldo.Value))
+                                b.Close()
+                            End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+            Assert.Equal(1500.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+            Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only.
+    <Fact>
+    Public Sub GiroAccountListsOnlyBankEntries()
+        Dim klient = NewClient("SalesZiro" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', NOW(), 'SalesZ', 700, 0, @p0), ('000102', '663000', 'G', NOW(), 'SalesG', 300, 0, @p0)", klient)
+            OnUi(Sub()
+                     Dim z As New Jalvelix.MatEX_Financii_ZSmetka_Browse
+                     z.Show()
+                     z.mbush_DG_Filter("663000", Today, Today)
+                     Dim opis = Cells(z.DG, 5)
+                     Assert.Contains("SalesZ", opis)
+                     Assert.DoesNotContain("SalesG", opis)
+                     z.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 41, customer payments (RB138): a payment saved through MatEX_Financii_Kupuvaci_Par is a
+    ' credit of the customer under the invoice type, and the amount is handed back.
+    <Fact>
+    Public Sub CustomerPaymentIsCreditedToTheCustomer()
+        Dim klient = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Try
+            OnUi(Sub()
+                     Dim frm As New Jalvelix.MatEX_Financii_Kupuvaci_Par
+                     frm.Par_llojforme = "Insert"
+                     frm.Par_Kupuvac = CStr(klient)
+                     frm.Show()
+                     frm.cmb_OE.Value = "663000"
+                     frm.cmb_data.Value = Today
+                     frm.t_iznos.Value = 250.0
+                     frm.btn_save.PerformClick()
+                     Assert.Equal(250.0, Jalvelix.Variables._Iznos_Drugi)
+                 End Sub)
+            Assert.Equal(250.0, CDbl(Scalar("SELECT MatProm_Pobaruva FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 40, customer card (RB87): the opening balance of what came before the period, then the
+    ' period's entries with the running balance; the cash-book rows stay out.
+    <Fact>
+    Public Sub CustomerCardCarriesTheRunningBalance()
+        Dim klient = NewClient("SalesKart" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES " &
+                "('663550', '663000', 'D', '2020-01-10', 1000, 0, @p0), ('663550', '663000', 'D', '2020-02-10', 500, 0, @p0), " &
+                "('663550', '663000', 'G', '2020-02-11', 0, 300, @p0), ('000102', '663000', 'G', '2020-02-11', 300, 0, @p0)", klient)
+            OnUi(Sub()
+                     Dim k As New Jalvelix.MatEX_Kartica_klienti
+                     k.Show()
+                     k.mbush_DG(klient, New Date(2020, 2, 1), New Date(2020, 2, 28))
+                     Assert.Equal(3, k.DG.Rows.Count)
+                     Assert.Equal(1000.0, CDbl(k.DG.Item(6, 0).Value))
+                     Assert.Equal(1500.0, CDbl(k.DG.Item(6, 1).Value))
+                     Assert.Equal(1200.0, CDbl(k.DG.Item(6, 2).Value))
+                     Assert.Equal(1200.0, CDbl(k.t_saldo.Value))
+                     k.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 39, turnover report (RB124): the period's invoice lines summed per article.
+    <Fact>
+    Public Sub TurnoverSumsTheInvoiceLinesPerArticle()
+        Dim fid = "SalesProm" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_FID) VALUES " &
+                "('999001', '663550', '2021-03-05', 'T9001', 'Art A', 2, 236, @p0), ('999001', '663550', '2021-03-06', 'T9001', 'Art A', 3, 354, @p0), ('999001', '663550', '2021-03-06', 'T9002', 'Art B', 1, 50, @p0)", fid)
+            OnUi(Sub()
+                     Dim p As New Jalvelix.MatEX_Promet_Par
+                     p.Par_LlojForme = "FIN"
+                     Dim dt = p.Kthe_Prometin("999001", New Date(2021, 3, 1), New Date(2021, 3, 31), Nothing, "G")
+                     Dim a = dt.Select("Mat_Stavki_Out_Sifra = 'T9001'")(0)
+                     Assert.Equal(5.0, CDbl(a.Item(3)))
+                     Assert.Equal(590.0, CDbl(a.Item(4)))
+                     Assert.Equal(2, dt.Rows.Count)
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 38, daily turnover (RB31): the day's invoices as mat_promet holds them, with the total.
+    <Fact>
+    Public Sub DailyTurnoverListsTheDaysInvoices()
+        Dim fid = "SalesDn" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_FID, MatProm_IntBr) VALUES ('663550', '999002', 'D', '2021-04-07 10:00:00', 1180, 0, @p0, 7)", fid)
+            OnUi(Sub()
+                     Dim d As New Jalvelix.MatEX_Izves_DnevenPromet
+                     d.Show()
+                     d.mbush_DG("999002", New Date(2021, 4, 7))
+                     Assert.Equal(1, d.DG.Rows.Count)
+                     Assert.Equal(fid, CStr(d.DG.Item(8, 0).Value))
+                     Assert.Equal(1180.0, CDbl(d.t_vkupno.Value))
+                     d.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 30, waybills (RB133): two lines saved through MatEX__Tovarni_List_Par, listed as one
+    ' waybill; a waybill without a carrier is refused with the code's message.
+    <Fact>
+    Public Sub WaybillSavesItsLinesAndNeedsACarrier()
+        Dim klient = NewClient("SalesTov" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Sql("INSERT INTO kat_trans (Trans_Ime, Trans_Mesto) VALUES ('SalesPrevoznik', 'Skopje')")
+        Dim trans = CInt(Scalar("SELECT MAX(Trans_ID) FROM kat_trans WHERE Trans_Ime = 'SalesPrevoznik'"))
+        Try
+            Dim msgs = OnUi(Sub()
+                                Jalvelix.Variables.TovarenList_Artikli = Nothing
+                                For Each withCarrier In {False, True}
+                                    Dim f As New Jalvelix.MatEX__Tovarni_List_Par
+                                    f.Par_llojforme = "Update"
+                                    f.Par_OE = "663000"
+                                    f.Par_BrDOk = 990001
+                                    f.Show()
+                                    f.cmb_Klient.Value = klient
+                                    If withCarrier Then f.cmb_Trans.Value = trans
+                                    f.d_utovar.Value = New Date(2001, 6, 6)
+                                    f.DG.Rows.Clear()
+                                    f.DG.Rows.Add("Art A", 2.0, "10", "", "T9001")
+                                    f.DG.Rows.Add("Art B", 3.0, "20", "", "T9002")
+                                    f.btn_save.PerformClick()
+                                    Application.DoEvents()
+                                    If Not f.IsDisposed Then f.Close()
+                                Next
+                                Dim b As New Jalvelix.MatEX__Tovarni_List_Browse
+                                b.Show()
+                                b.cmb_ProdMesto.Value = "663000"
+                                b.cmb_OD.Value = New Date(2001, 6, 6)
+                                b.cmb_Do.Value = New Date(2001, 6, 6)
+                                b.refreshGrid()
+                                Assert.Equal(1, b.DG.Rows.Count)
+                                Assert.Equal("2", CStr(b.DG.Item(7, 0).Value))
+                                b.Close()
+                            End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_tovarenlist WHERE mat_tovlist_brdok = 990001 AND mat_tovlist_Transport = @p0", trans)))
+        Finally
+            Sql("DELETE FROM mat_tovarenlist WHERE mat_tovlist_brdok = 990001")
+            Sql("DELETE FROM kat_trans WHERE Trans_ID = @p0", trans)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Jobs 22, 27, 28, 29 and 30 (RB130, RB18, RB145, RB127, RB112): the document lists show the
+    ' documents of their own type only, one row per document with its totals.
+    <Theory>
+    <InlineData("663700")>
+    <InlineData("663556")>
+    <InlineData("663552")>
+    <InlineData("663450")>
+    Public Sub DocumentListsShowTheirOwnType(tip As String)
+        Dim fid = "SalesDok" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_FID) VALUES " &
+                "('663000', @p1, '2001-07-07', 1, 'T9001', 1, 100, 118, @p0), ('663000', @p1, '2001-07-07', 1, 'T9002', 1, 200, 236, @p0), ('663000', '663550', '2001-07-07', 2, 'T9001', 1, 100, 118, @p2)", fid, tip, fid & "x")
+            OnUi(Sub()
+                     Dim f As Form = Nothing
+                     Select Case tip
+                         Case "663700" : f = New Jalvelix.MatEX_DeviznaFakturi_Browse
+                         Case "663556" : f = New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
+                         Case "663552" : f = New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
+                         Case "663450" : f = New Jalvelix.MatEX_Izlezna_Popratnica_Browse
+                     End Select
+                     f.Show()
+                     Dim dg = DirectCast(f.Controls("DG"), DataGridView)
+                     DirectCast(f.Controls("cmb_ProdMesto"), Infragistics.Win.UltraWinGrid.UltraCombo).Value = "663000"
+                     DirectCast(f.Controls("cmb_OD"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 7, 7)
+                     DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 7, 7)
+                     CallByName(f, "refreshGrid", CallType.Method)
+                     Assert.Equal(1, dg.Rows.Count)
+                     Assert.Equal(fid, CStr(dg.Item(10, 0).Value))
+                     Assert.Equal(354.0, CDbl(dg.Item(9, 0).Value))
+                     f.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID IN (@p0, @p1)", fid, fid & "x")
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): the invoice header opened as the invoice list opens it for a
+    ' new invoice numbers it after the unit's last invoice and dates its due date by the term.
+    <Fact>
+    Public Sub NewInvoiceHeaderNumbersAndDatesTheInvoice()
+        Dim fid = "SalesFak" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_FID) VALUES ('663000', '663556', NOW(), 9041, @p0)", fid)
+            OnUi(Sub()
+                     Dim forma As New Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par
+                     forma.Par_llojforme = "Insert"
+                     forma.Par_TipDok = "663556"
+                     forma.Show()
+                     Assert.Equal(9042, CInt(forma.txt_brdok.Value))
+                     Assert.Equal("663556", CStr(forma.cmb_vrsta_Dok.Value))
+                     Assert.Equal(Today.AddDays(CDbl(forma.txt_rokplacanje.Value)), CDate(forma.cmb_DataDo.Value))
+                     forma.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges, each with
+    ' the client's debt so far and posted to the client; the same month is not invoiced twice.
+    <Fact>
+    Public Sub ObveLixMonthIsInvoicedOnceWithTheDebt()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Dim klient = CInt(0)
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD) VALUES ('SalesObv', @p0, 'K')", konto)
+        klient = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto))
+        Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'D', '2019-12-01', 300, 100, @p0)", klient)
+            Sql("INSERT INTO mat_clean_art_par (mat_out_Clean_Zgrada, mat_out_Clean_Konto, mat_out_Clean_Emri, mat_out_Clean_IznosBezDDV, mat_out_Clean_IznosSoDDV, mat_out_Clean_DDVIzlez, mat_out_Clean_Mesec, mat_out_Clean_Godina) VALUES ('Z999', @p0, 'SalesObv', 1000, 1180, 180, 1, 2020)", konto)
+            Dim msgs = OnUi(Sub()
+                                Dim b As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Browse_ObveLix
+                                Assert.Equal(1, b.Presmetaj("Z999", 1, 2020, "663000"))
+                                Assert.Equal(0, b.Presmetaj("Z999", 1, 2020, "663000"))
+                            End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("веќе пресметани"))
+            Assert.Equal(200.0, CDbl(Scalar("SELECT mat_clean_fakt_Dolg FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)))
+            Assert.Equal(1380.0, CDbl(Scalar("SELECT mat_clean_fakt_Vkupno FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)))
+            Assert.Equal(18.0, CDbl(Scalar("SELECT mat_clean_fakt_DDVStapka FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)))
+            Assert.Equal(1480.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+        Finally
+            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)
+            Sql("DELETE FROM mat_clean_art_par WHERE mat_out_Clean_Konto = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Jobs 59 and 60, ObveLix debtors and reminders (O RB31, O RB3): a client of the building whose
+    ' balance is above the amount is listed for the print and gets a reminder with his debt.
+    <Fact>
+    Public Sub ObveLixDebtorsAreListedAndReminded()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Rruga, Klient_RrugaNr, Klient_Vendi) VALUES ('SalesDolz', @p0, 'K', 'Ilindenska', '5', 'Tetovo')", konto)
+        Dim klient = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto))
+        Try
+            Sql("INSERT INTO mat_clean_faktura (mat_clean_fakt_Zgrada, mat_clean_fakt_Konto, mat_clean_fakt_BrStan, mat_clean_fakt_FID) VALUES ('Z998', @p0, 4, @p0)", konto)
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'D', '2020-01-01', 900, 150, @p0)", klient)
+            OnUi(Sub()
+                     Dim d As New Jalvelix.ObveLix_Doloznici_po_Objekti_Par
+                     Assert.Equal(1, d.Krijo_Listata("Z998", New Date(2020, 12, 31), 500))
+                     Assert.Equal(0, d.Krijo_Listata("Z998", New Date(2020, 12, 31), 800))
+                     d.Krijo_Listata("Z998", New Date(2020, 12, 31), 500)
+                     Dim dt = Jalvelix.ObveLix_Doloznici_po_Objekti_Par.Kthe_Dolznici("Z998", New Date(2020, 12, 31), 500)
+                     Dim o As New Jalvelix.MatEX_Obvelix_Opomena_Par
+                     Dim rpt = DirectCast(o.Krijo_Opomena("O", dt.Rows(0), New Date(2020, 12, 31)), Jalvelix.RPT_ObveLix_Opomena)
+                     Assert.Equal("SalesDolz", rpt.t_Emri.Value)
+                     Assert.Equal("Стан 4", rpt.t_Stan.Value)
+                     Assert.Equal(Format(750.0, "#,##0.00"), rpt.t_borxh1.Value)
+                 End Sub)
+            Assert.Equal(750.0, CDbl(Scalar("SELECT dolz_Dolzi FROM obvelix_listadolzinici WHERE dolz_KlientID = @p0", klient)))
+        Finally
+            Sql("DELETE FROM obvelix_listadolzinici")
+            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 61, ObveLix cash receipts (O RB10): the clients' payments of the monthly invoices are listed.
+    <Fact>
+    Public Sub ObveLixCashReceiptsAreListed()
+        Dim klient = NewClient("SalesKasa" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'G', '2001-08-08', 'SalesUplata', 0, 640, @p0), ('663556', '663000', 'D', '2001-08-08', 'SalesFaktura', 640, 0, @p0)", klient)
+            OnUi(Sub()
+                     Dim k As New Jalvelix.ObveLix_Kasa_Primi_Browse
+                     k.Show()
+                     k.cmb_ProdMesto.Value = "663000"
+                     k.cmb_OD.Value = New Date(2001, 8, 8)
+                     k.cmb_Do.Value = New Date(2001, 8, 8)
+                     k.refreshGrid()
+                     Assert.Equal({"SalesUplata"}, Cells(k.DG, 5))
+                     Assert.Equal(640.0, CDbl(k.DG.Item(6, 0).Value))
+                     k.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' The FIFO layers of a sale: what was sold before uses up the oldest receipts, the rest of the
+    ' quantity is split over the next ones at their prices.
+    <Fact>
+    Public Sub FifoSplitsTheQuantityOverTheOldestReceipts()
+        Try
+            Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999007', 'T9101', 10, 100, '2021-01-01'), ('999007', 'T9101', 10, 120, '2021-02-01'), ('999007', 'T9101', 10, 150, '2021-03-01')")
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_TipDok) VALUES ('999007', 'T9101', 8, '663550')")
+            OnUi(Sub()
+                     Dim t = Jalvelix.Mat_EX_Prodazba_FIFО_ceni.Presmetaj_FIFO("999007", "T9101", 7)
+                     Assert.Equal(2, t.Rows.Count)
+                     Assert.Equal(2.0, CDbl(t.Rows(0)(0)))
+                     Assert.Equal(100.0, CDbl(t.Rows(0)(1)))
+                     Assert.Equal(5.0, CDbl(t.Rows(1)(0)))
+                     Assert.Equal(120.0, CDbl(t.Rows(1)(1)))
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999007'")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_ProdMesto = '999007'")
+        End Try
+    End Sub
+
+    ' The Cyrillic copies of names on invoices: Latin letter pairs first, case kept.
+    <Fact>
+    Public Sub LatinNamesGetTheirCyrillicCopy()
+        Assert.Equal("Љубљана Скопје ЏЏ", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Ljubljana Skopje DŽDž"))
+        Assert.Equal("Ѓорѓи Ќосе 12", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Gjorgji Kjose 12"))
+    End Sub
+
+End Class
+#End If
