@@ -1,12 +1,16 @@
-''' <summary>
-''' The depreciation calculation (amort_pres): per asset group and account the purchase value, rate,
-''' months, monthly and total depreciation and the present value, with the totals.
-''' </summary>
-Partial Public Class Fin_Amort_Presmet
-    Inherits Telerik.Reporting.Report
+Option Compare Text
 
-    Public Sub New()
-        InitializeComponent()
-    End Sub
+''' <summary>
+''' The depreciation report that MatEX_Prodazba_Print.Print_Amortizacija prints under this name:
+''' Rpt_Amortizacija (amortizim_pres), whose data source it calls RptSQL.
+''' </summary>
+Public Class Fin_Amort_Presmet
+    Inherits Rpt_Amortizacija
+
+    Friend ReadOnly Property RptSQL As Telerik.Reporting.SqlDataSource
+        Get
+            Return RPT_SQL
+        End Get
+    End Property
 
 End Class

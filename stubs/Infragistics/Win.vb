@@ -251,9 +251,11 @@ Namespace Infragistics.Win
     Public Class ValueListItemsCollection
         Inherits System.Collections.ObjectModel.Collection(Of ValueListItem)
         Friend Changed As Action
-        Friend Overloads Sub Add(dataValue As Object, displayText As String)
-            Add(New ValueListItem With {.DataValue = dataValue, .DisplayText = displayText})
-        End Sub
+        Public Overloads Function Add(dataValue As Object, Optional displayText As String = Nothing) As ValueListItem
+            Dim item As New ValueListItem With {.DataValue = dataValue, .DisplayText = displayText}
+            Add(item)
+            Return item
+        End Function
         Public Sub AddRange(newItems As ValueListItem())
             For Each i In newItems
                 Items.Add(i)
@@ -274,14 +276,17 @@ Namespace Infragistics.Win
         End Sub
     End Class
 
-    ''' <summary>Reads the rows of a bound data source (DataTable, DataView, DataSet + member, list).</summary>
+    ''' <summary>Reads the rows of a bound data source (DataTable, DataView, DataSet + member, list); a DataSet with no member gives its first table.</summary>
     Friend Class BoundList
         Public ReadOnly Items As New List(Of Object)
+        Public ReadOnly Source As Object
         Private ReadOnly _props As PropertyDescriptorCollection
 
         Public Sub New(dataSource As Object, dataMember As String)
             If dataSource Is Nothing Then Return
+            If TypeOf dataSource Is DataSet AndAlso String.IsNullOrEmpty(dataMember) AndAlso DirectCast(dataSource, DataSet).Tables.Count > 0 Then dataSource = DirectCast(dataSource, DataSet).Tables(0)
             Dim list = ListBindingHelper.GetList(dataSource, If(dataMember, ""))
+            Source = list
             If TypeOf list Is IEnumerable Then
                 For Each o In DirectCast(list, IEnumerable)
                     Items.Add(o)
@@ -296,10 +301,17 @@ Namespace Infragistics.Win
 
         Public Function GetValue(item As Object, member As String) As Object
             If item Is Nothing Then Return Nothing
-            If String.IsNullOrEmpty(member) OrElse _props Is Nothing Then Return item
+            If _props Is Nothing Then Return item
+            If String.IsNullOrEmpty(member) Then Return If(_props.Count > 0, _props(0).GetValue(item), item)
             Dim p = _props.Find(member, True)
             If p Is Nothing Then Return item
             Return p.GetValue(item)
+        End Function
+
+        ''' <summary>The names of the rows' fields (the data's columns), in order.</summary>
+        Public Function Members() As List(Of String)
+            If _props Is Nothing Then Return New List(Of String)
+            Return _props.Cast(Of PropertyDescriptor).Select(Function(p) p.Name).ToList()
         End Function
 
         Public Function IndexOfValue(value As Object, member As String) As Integer
