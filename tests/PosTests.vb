@@ -1,0 +1,387 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Xunit
+
+' POS, fiscal printer, restaurant and administration (issue 13): the jobs through the program's own
+' forms, each on a company database of its own loaded from 002_Jalvelix/db/company.sql, under Xvfb.
+' The fiscal printer is the Accent.Ecr stand-in, which writes fiscal.log beside the program.
+<Collection("Jalvelix forms")>
+Public Class PosTests
+    Implements IDisposable
+
+    Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
+    Private ReadOnly Db As String = "2019_pos" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Private ReadOnly Poraki As New List(Of String)
+    ' What the cashier does in a dialog the form opens (by the dialog's class name), once.
+    Private ReadOnly Odgovori As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly Zatvorac As New Timer With {.Interval = 100}
+    Private ReadOnly Jalvelix As Assembly = GetType(Global.Jalvelix.Par_Beckup).Assembly
+
+    Public Sub New()
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Call New MySqlCommand("CREATE DATABASE `" & Db & "` CHARACTER SET utf8", admin).ExecuteNonQuery()
+        End Using
+        Using conn As New MySqlConnection(Server & ";database=" & Db)
+            conn.Open()
+            Call New MySqlScript(conn, File.ReadAllText(SchemaFile("company.sql"))).Execute()
+        End Using
+        Postavi("Prg_Server", "127.0.0.1")
+        Postavi("Prg_Username", "appuser")
+        Postavi("Prg_Password", "jalvelix")
+        Postavi("Prg_Database", Db)
+        Postavi("Prg_Rabotna_Godina", "2019")
+        Postavi("DBConnStr", Server & ";database=" & Db)
+        Postavi("Firma_NjesiPune", "663000")
+        Postavi("App_user_id", "1")
+        ' Message boxes are read and answered Yes/OK, so a refused entry shows its message here.
+        AddHandler Zatvorac.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If Odgovori.ContainsKey(f.GetType.Name) AndAlso f.Visible Then
+                                              Dim odg = Odgovori(f.GetType.Name)
+                                              Odgovori.Remove(f.GetType.Name)
+                                              odg(f)
+                                          ElseIf f.GetType.FullName.Contains("MessageBox") Then
+                                              Poraki.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                              f.DialogResult = DialogResult.Yes
+                                              f.Close()
+                                          End If
+                                      Next
+                                  End Sub
+        Zatvorac.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Zatvorac.Stop()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Call New MySqlCommand("DROP DATABASE IF EXISTS `" & Db & "`", admin).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function SchemaFile(name As String) As String
+        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", name))
+            dir = dir.Parent
+        End While
+        Return Path.Combine(dir.FullName, "002_Jalvelix", "db", name)
+    End Function
+
+    ' My.Settings and the Variables module are Friend in the program: reached by name.
+    Private Function Podesuvanja() As Object
+        Return Jalvelix.GetType("Jalvelix.My.MySettings").GetProperty("Default", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Nothing)
+    End Function
+    Private Sub Postavi(ime As String, vrednost As Object)
+        Dim s = Podesuvanja()
+        Dim p = s.GetType.GetProperty(ime)
+        p.SetValue(s, Convert.ChangeType(vrednost, p.PropertyType))
+    End Sub
+    Private Function Procitaj(ime As String) As Object
+        Dim s = Podesuvanja()
+        Return s.GetType.GetProperty(ime).GetValue(s)
+    End Function
+    Private Sub Globalna(ime As String, vrednost As Object)
+        Jalvelix.GetType("Jalvelix.Variables").GetField(ime, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Nothing, vrednost)
+    End Sub
+
+    Private Shared Function Ctl(Of T As Control)(f As Form, ime As String) As T
+        Return CType(f.Controls.Find(ime, True).Single(), T)
+    End Function
+    Private Shared Sub Klik(f As Form, ime As String)
+        Ctl(Of Button)(f, ime).PerformClick()
+        Application.DoEvents()
+    End Sub
+    Private Shared Function Otvori(Of F As {Form, New})(Optional podesi As Action(Of F) = Nothing) As F
+        Dim forma As New F
+        If podesi IsNot Nothing Then podesi(forma)
+        forma.Show()
+        Application.DoEvents()
+        Return forma
+    End Function
+
+    Private Function Q(sql As String) As Object
+        Using c As New MySqlConnection(Server & ";database=" & Db)
+            c.Open()
+            Return New MySqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+    Private Sub X(sql As String)
+        Using c As New MySqlConnection(Server & ";database=" & Db)
+            c.Open()
+            Call New MySqlCommand(sql, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Sub Smetki_Na_Kasa()
+        X("INSERT INTO mat_stavki_out_kasa (Mat_Stavki_Out_Kasa_ProdMesto,Mat_Stavki_Out_Kasa_BrKasa,Mat_Stavki_Out_Kasa_User,Mat_Stavki_Out_Kasa_BrDok,Mat_Stavki_Out_Kasa_Datum,Mat_Stavki_Out_Kasa_Rbr,Mat_Stavki_Out_Kasa_Sifra,Mat_Stavki_Out_Kasa_Naziv,Mat_Stavki_Out_Kasa_Kolicina,Mat_Stavki_Out_Kasa_ProCenaSoDDV,Mat_Stavki_Out_Kasa_IznosSoDDV,Mat_Stavki_Out_Kasa_IznosBezDDV,mat_stavki_out_kasa_DDVStapka,Mat_Stavki_Out_Kasa_TipDok) VALUES " &
+          "('663000',1,1,1,NOW(),1,'000001','Kafe',2,50,100,84.75,18,'000005'),('663000',1,1,1,NOW(),2,'000002','Caj',1,40,40,33.9,18,'000005'),('663000',1,1,2,NOW(),1,'000002','Caj',1,40,40,33.9,18,'000005')")
+    End Sub
+
+    <Fact>
+    Public Sub Close_of_the_days_turnover_moves_the_open_till_lines_of_the_sale_point()
+        Smetki_Na_Kasa()
+        Dim lista = Otvori(Of Global.Jalvelix.POS_Smetki_list)(Sub(f)
+                                                                  f.Par_Kasa = "1" : f.Par_OE = "663000" : f.Par_User = "1" : f.Par_User_Text = "Ana"
+                                                              End Sub)
+        Assert.Equal(2, Ctl(Of DataGridView)(lista, "DG").Rows.Count)
+        Assert.Equal((180.0).ToString("N2"), Ctl(Of Control)(lista, "t_vkupno").Text)
+        lista.Close()
+        Dim z = Otvori(Of Global.Jalvelix.MatEX_Prod_ZatDnevProm)()
+        Assert.Equal((180.0).ToString("N2"), Ctl(Of Control)(z, "t_vkupno").Text)
+        Klik(z, "btn_zatvori_promet")
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out_kasa")))
+        Assert.Equal(3, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_ProdMesto='663000'")))
+        Assert.Equal(180.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out")))
+        Poraki.Clear()
+        Klik(z, "btn_zatvori_promet")
+        Assert.Single(Poraki)
+    End Sub
+
+    <Fact>
+    Public Sub Fiscal_reports_cash_deposit_and_clock_go_to_the_printer()
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Postavi("Fiskalna_tip", 1) : Postavi("Fiskalna_ComPort", 3) : Postavi("Fiskalna_Speed", 9600)
+        Klik(Otvori(Of Global.Jalvelix.MatEX_Fiscal_Izveshtaj)(), "btn_stavki")
+        Dim s = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Skraten_Izveshtaj)(Sub(f) f.Par_llojforme = "Skraten")
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(s, "c_od").Value = New Date(2026, 1, 1)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(s, "c_do").Value = New Date(2026, 1, 31)
+        Klik(s, "b_prodolzi")
+        Dim d = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Skraten_Izveshtaj)(Sub(f) f.Par_llojforme = "Detalen")
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(d, "c_od").Value = New Date(2026, 2, 1)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(d, "c_do").Value = New Date(2026, 2, 28)
+        Klik(d, "b_prodolzi")
+        Dim v = Otvori(Of Global.Jalvelix.MatEX_Fiscal_SluzbenVlezPari)()
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(v, "t_iznos").Value = 1500
+        Klik(v, "btn_prodolzi")
+        Dim o = Otvori(Of Global.Jalvelix.MatEX_Fiscal_DataOra)()
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(o, "c_data").Value = New Date(2026, 12, 14)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraDateTimeEditor)(o, "c_Cas").Value = New Date(2026, 12, 14, 9, 5, 0)
+        Klik(o, "btn_stavki")
+        Dim lg = File.ReadAllText(log)
+        Assert.Contains("WriteCommand 69 data=3", lg)
+        Assert.Contains("WriteCommand 79 data=010126,310126", lg)
+        Assert.Contains("WriteCommand 94 data=010226,280226", lg)
+        Assert.Contains("WriteCommand 70 data=1500", lg)
+        Assert.Contains("WriteCommand 61 data=14-12-26 09:05:00", lg)
+    End Sub
+
+    <Fact>
+    Public Sub Change_and_card_split_are_computed_and_a_card_above_the_total_is_refused()
+        Postavi("Firma_RumbDec", "2")
+        Dim k = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k, "t_uplata").Value = 100
+        Assert.Equal(26.5, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k, "t_kusur").Value))
+        Dim c = Otvori(Of Global.Jalvelix.POS_CC_Par)(Sub(f) f.Par_BrDOk = 1000)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(c, "t_cc").Value = 700
+        Assert.Equal(300.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(c, "t_pari").Value))
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(c, "t_cc").Value = 1200
+        Klik(c, "btn_prodolzi")
+        Assert.NotEqual(DialogResult.OK, c.DialogResult)
+    End Sub
+
+    <Fact>
+    Public Sub Users_are_saved_and_a_password_of_another_user_is_refused()
+        Dim k = Otvori(Of Global.Jalvelix.Par_Korisnici_Browse)()
+        Ctl(Of Control)(k, "txt_Emri").Text = "Ana" : Ctl(Of Control)(k, "txt_Pass").Text = "1111"
+        Assert.True(k.Snimi_Korisnik())
+        k.Nov_Korisnik()
+        Ctl(Of Control)(k, "txt_Emri").Text = "Bojan" : Ctl(Of Control)(k, "txt_Pass").Text = "2222"
+        Assert.True(k.Snimi_Korisnik())
+        Assert.Equal(2, Ctl(Of DataGridView)(k, "DG").Rows.Count)
+        k.Nov_Korisnik()
+        Ctl(Of Control)(k, "txt_Emri").Text = "Cveta" : Ctl(Of Control)(k, "txt_Pass").Text = "2222"
+        Poraki.Clear()
+        Assert.False(k.Snimi_Korisnik())
+        Assert.Single(Poraki)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM prg_user")))
+    End Sub
+
+    <Fact>
+    Public Sub Restaurant_store_stock_counts_what_came_in_and_went_out_of_the_store()
+        X("INSERT INTO kat_intermag VALUES (99,'ALL','ALL')")
+        Dim m = Otvori(Of Global.Jalvelix.Rest_Kat_IntMagacin)()
+        Dim dt As DataTable = Ctl(Of DataGridView)(m, "DG").DataSource
+        dt.Rows.Add(Nothing, "Kujna", "")
+        Assert.True(m.Snimi())
+        Dim kujna = CInt(Q("SELECT IntMag_ID FROM kat_intermag WHERE IntMag_Emri='Kujna'"))
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Cmimi_Pakic_DDV) VALUES ('1','000011','Kafe',50),('2','000020','Caj',40)")
+        X("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1,Mat_ST_IN_Datum,Mat_ST_IN_TipDok,Mat_ST_IN_BrDok,Mat_ST_IN_Sifra,Mat_ST_IN_Kol,Mat_ST_IN_IntMagacin,Mat_ST_IN_FID) VALUES ('663000',NOW(),'663001',1,'000011',10," & kujna & ",'F1'),('663000',NOW(),'663001',1,'000020',4," & kujna & ",'F1'),('663000',NOW(),'663001',2,'000020',9,0,'F2')")
+        X("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto,Mat_Stavki_Out_Datum,Mat_Stavki_Out_Sifra,Mat_Stavki_Out_Kolicina,Mat_Stavki_IntMagacin) VALUES ('663000',NOW(),'000011',2," & kujna & ")")
+        Dim z = Otvori(Of Global.Jalvelix.Rest_Zal_Par)()
+        Assert.Equal(2, z.Presmetaj_Zaliha(Today.AddDays(-1), Today, "663000", kujna))
+        Assert.Equal(8.0, CDbl(Q("SELECT Zal_Zaliha FROM mat_zaliha WHERE Zal_Art_Sifra='000011'")))
+        Assert.Equal(4.0, CDbl(Q("SELECT Zal_Zaliha FROM mat_zaliha WHERE Zal_Art_Sifra='000020'")))
+        Assert.Equal(8 * 50.0 + 4 * 40.0, CDbl(Q("SELECT SUM(Zal_Vrednost) FROM mat_zaliha")))
+        Poraki.Clear()
+        Assert.Equal(-1, z.Presmetaj_Zaliha(Today, Today.AddDays(-1), "663000", kujna))
+        Assert.Single(Poraki)
+    End Sub
+
+    <Fact>
+    Public Sub A_new_company_database_takes_the_tables_and_users_and_becomes_the_working_one()
+        X("INSERT INTO prg_user (User_Emri, User_Pass) VALUES ('Ana','1111')")
+        Dim ime = "t" & Db.Substring(8)
+        Dim p = Otvori(Of Global.Jalvelix.Par_Promena_Firme)()
+        Try
+            Assert.Equal("2020_" & ime, p.Krijo_Baza("2020", ime))
+            Using c As New MySqlConnection(Server & ";database=2020_" & ime)
+                c.Open()
+                Assert.Equal(1, CInt(New MySqlCommand("SELECT COUNT(*) FROM prg_user", c).ExecuteScalar()))
+                Assert.Equal(0, CInt(New MySqlCommand("SELECT COUNT(*) FROM art", c).ExecuteScalar()))
+            End Using
+            Poraki.Clear()
+            Assert.Equal("", p.Krijo_Baza("2020", ime))
+            Assert.Single(Poraki)
+            p.Izberi_Baza("2020_" & ime)
+            Assert.Equal("2020", Procitaj("Prg_Rabotna_Godina"))
+            Assert.EndsWith("database=2020_" & ime, CStr(Procitaj("DBConnStr")))
+        Finally
+            Using admin As New MySqlConnection(Server)
+                admin.Open()
+                Call New MySqlCommand("DROP DATABASE IF EXISTS `2020_" & ime & "`", admin).ExecuteNonQuery()
+            End Using
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Backup_writes_the_dump_and_its_date()
+        ' The program starts mysqldump.exe from its own folder: here the Linux mysqldump under that name.
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "mysqldump.exe"), "#!/bin/sh" & vbLf & "exec mysqldump ""$@""" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(folder, "mysqldump.exe")).WaitForExit()
+        Globalna("AppStartup", folder)
+        Postavi("Prg_BeckupData", New Date(2000, 1, 1))
+        Dim b = Otvori(Of Global.Jalvelix.Par_Beckup)()
+        Dim fajl = b.Napravi_Beckup(Path.Combine(folder, "Beckup"))
+        Assert.True(File.Exists(fajl))
+        Assert.Contains("CREATE TABLE `prg_user`", File.ReadAllText(fajl))
+        Assert.Equal(Today, CDate(Procitaj("Prg_BeckupData")))
+        Poraki.Clear()
+        Assert.Equal("", b.Napravi_Beckup(""))
+        Assert.Single(Poraki)
+    End Sub
+
+    <Fact>
+    Public Sub Catalogue_export_and_import_round_trip()
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Kafe; ""dupla""'),('2','000020','Caj')")
+        Dim e = Otvori(Of Global.Jalvelix.par_Export_Import)()
+        Dim fajl = Path.Combine(Path.GetTempPath(), Db & ".csv")
+        Assert.Equal(2, e.Izvezi("art", fajl))
+        X("DELETE FROM art")
+        Assert.Equal(2, e.Uvezi("art", fajl))
+        Assert.Equal("Kafe; ""dupla""", CStr(Q("SELECT Art_Emri FROM art WHERE Art_NrIntern='000011'")))
+    End Sub
+
+    ' The program reads the company logo as AppStartup & "\" & name & ".jpg"; Mono's GDI+ takes that
+    ' name as it is written, so the picture is also put there under that literal name.
+    Private Sub Logo_I_Art(folder As String)
+        Directory.CreateDirectory(folder)
+        Globalna("AppStartup", folder)
+        Postavi("Firma_Emri", "Demo")
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
+        ' art_zaliha is made by the schema upgrade at start (Mod_Ndrime_Ne_Baze), as there.
+        X("CREATE TABLE IF NOT EXISTS `art_zaliha` (`Zaliha_ID` int(6) NOT NULL AUTO_INCREMENT,`Zaliha_PrMesto` double DEFAULT '0',`Zaliha_Sifra` varchar(6) DEFAULT '',`Zaliha_Kol` double DEFAULT '0',PRIMARY KEY (`Zaliha_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8")
+        X("INSERT INTO llojtatimesh (Tatim_ID, Tatim_Perqin) VALUES (1, 18)")
+        X("INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Pijalaci')")
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Njesia,Art_Cmimi_Pakic,Art_Cmimi_Pakic_DDV,Art_Tatim_ID,Art_Grup_ID,Art_Cmim_Shites_Gar) VALUES ('5310000000011','000011','Kafe','kom',42.37,50,1,1,48),('5310000000020','000020','Caj','kom',33.90,40,1,1,0)")
+        Postavi("Fiskalna_tip", 1) : Postavi("Prg_arka_kusur", "0") : Postavi("Prg_Zaliha_Kasa", 0) : Postavi("Prg_llojProgrami", "ALL")
+        Postavi("Firma_Arka", 1) : Postavi("App_User_login", "Ana") : Postavi("Prg_MadhsiaFont", "9") : Postavi("Prg_Cena_Org_ED", "0")
+    End Sub
+
+    ' A line is typed as the cashier does: on a line of the grid, into the cell's editor, then Enter.
+    Private Shared Sub Vnesi(f As Form, kolona As Integer, tekst As String)
+        Dim dg = Ctl(Of DataGridView)(f, "DG")
+        If kolona = 1 Then
+            dg.CurrentCell = dg.Item(1, dg.Rows.Add())
+        Else
+            dg.CurrentCell = dg.Item(kolona, dg.CurrentCell.RowIndex)
+        End If
+        dg.BeginEdit(True)
+        dg.EditingControl.Text = tekst
+        dg.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Pos_sale_by_code_and_barcode_prints_the_fiscal_receipt_and_saves_the_till_lines()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fiscal_limit", "50000")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 3, "2")
+        Vnesi(f, 1, "5310000000020")
+        Assert.Equal(140.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Klik(f, "btn_F5")
+        Dim lg = File.ReadAllText(log)
+        Assert.Contains("Sell data=КАФЕ\tC50*2", lg)
+        Assert.Contains("Sell data=ЦАЈ\tC40*1", lg)
+        Assert.Contains("CloseReceipt", lg)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out_kasa")))
+        Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa")))
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fiscal_limit", "100")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 3, "2")
+        Vnesi(f, 1, "000020")
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_rabat_komplet").Value = 10
+        Application.DoEvents()
+        ' 10% off: Kafe would be 45 but stays at its floor 48 (2 x 48), Caj 36.
+        Assert.Equal(2 * 48.0 + 36.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Poraki.Clear()
+        Klik(f, "btn_F5")
+        Assert.Single(Poraki)
+        Assert.False(File.Exists(log))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out_kasa")))
+    End Sub
+
+    <Fact>
+    Public Sub Pos_card_payment_and_storno_go_to_the_fiscal_printer_and_the_till()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fiscal_limit", "50000")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 3, "2")
+        Vnesi(f, 1, "000020")
+        ' 100 of the 140 by card, the rest in cash
+        Odgovori("POS_CC_Par") = Sub(d)
+                                     Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(d, "t_cc").Value = 100
+                                     Klik(d, "btn_prodolzi")
+                                 End Sub
+        Klik(f, "btn_F8")
+        Dim lg = File.ReadAllText(log)
+        Assert.Contains("Total data=\tC100", lg)
+        Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa")))
+        File.Delete(log)
+        Vnesi(f, 1, "000011")
+        Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+        Klik(f, "btn_F10")
+        lg = File.ReadAllText(log)
+        Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
+        Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
+        Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
+    End Sub
+End Class
