@@ -53,11 +53,3 @@ Public Class MatEX_Select_Prod_Mesto
     End Sub
 End Class
 
-''' <summary>
-''' The organisational unit picked in MatEX_Select_Prod_Mesto, read by the invoice and delivery-note
-''' lines after the picker closes.
-''' </summary>
-Friend Module MatEX_Select_Prod_Mesto_Izbor
-    Friend MatEX_Org_Ed As String = ""
-    Friend MatEX_Org_Ed_Emri As String = ""
-End Module
