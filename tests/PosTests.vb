@@ -384,4 +384,27 @@ Public Class PosTests
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
     End Sub
+
+    <Fact>
+    Public Sub Weight_from_the_scale_becomes_the_quantity_of_the_line()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Kasa_F7", "1")
+        ' The scanner-scale stand-in weighs what scale-weight.txt beside the program says.
+        Dim vaga = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "scale-weight.txt")
+        File.WriteAllText(vaga, "1.250")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            Vnesi(f, 1, "000011")
+            Dim dg = Ctl(Of DataGridView)(f, "DG")
+            dg.CurrentCell = dg.Item(3, 0)
+            ' F7 on the quantity, as the grid's KeyDown handler receives it
+            f.GetType.GetMethod("DG_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {dg, New KeyEventArgs(Keys.F7)})
+            Application.DoEvents()
+            Assert.Equal(1.25, CDbl(dg.Item(3, 0).Value))
+            Assert.Equal(62.5, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Finally
+            File.Delete(vaga)
+        End Try
+    End Sub
 End Class
