@@ -407,4 +407,15 @@ Public Class PosTests
             File.Delete(vaga)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Admin_and_licence_parameters_close_after_a_wrong_password()
+        Odgovori("Par_Input_Pass") = Sub(d)
+                                         Ctl(Of TextBox)(d, "txt_Pass").Text = "not-the-password"
+                                         Klik(d, "btn_OK")
+                                     End Sub
+        Dim p = Otvori(Of Global.Jalvelix.Par_Program_Par)()
+        Assert.False(Odgovori.ContainsKey("Par_Input_Pass"))
+        Assert.True(p.IsDisposed OrElse Not p.Visible)
+    End Sub
 End Class
