@@ -418,4 +418,24 @@ Public Class PosTests
         Assert.False(Odgovori.ContainsKey("Par_Input_Pass"))
         Assert.True(p.IsDisposed OrElse Not p.Visible)
     End Sub
+
+    <Fact>
+    Public Sub Client_settings_store_server_fiscal_port_and_mail_and_refuse_an_empty_password()
+        Dim c = Otvori(Of Global.Jalvelix.Pomos_Par_Prog)()
+        Assert.Equal(Db, Ctl(Of Control)(c, "txt_Database").Text)
+        Ctl(Of Control)(c, "txt_Password").Text = ""
+        Poraki.Clear()
+        Klik(c, "btn_ok")
+        Assert.Single(Poraki)
+        Assert.True(c.Visible)
+        Ctl(Of Control)(c, "txt_Password").Text = "jalvelix"
+        Ctl(Of Control)(c, "Email_Server").Text = "127.0.0.1"
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraOptionSet)(c, "opt_Fiskalna").Value = 1
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraComboEditor)(c, "cmb_port").Value = 4
+        Klik(c, "btn_ok")
+        Assert.Equal("127.0.0.1", CStr(Procitaj("Prg_SMTP_Server")))
+        Assert.Equal(1, CInt(Procitaj("Fiskalna_tip")))
+        Assert.Equal(4, CInt(Procitaj("Fiskalna_ComPort")))
+        Assert.Contains("database=" & Db, CStr(Procitaj("DBConnStr")))
+    End Sub
 End Class
