@@ -438,4 +438,18 @@ Public Class PosTests
         Assert.Equal(4, CInt(Procitaj("Fiskalna_ComPort")))
         Assert.Contains("database=" & Db, CStr(Procitaj("DBConnStr")))
     End Sub
+
+    <Fact>
+    Public Sub Receipt_layout_is_stored_and_read_back()
+        Dim l = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
+        Ctl(Of TextBox)(l, "t_titulli1").Text = "DEMO DOO"
+        Ctl(Of TextBox)(l, "t_llogaria").Text = "Smetka br."
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(l, "t_lloggjat").Value = 42
+        Klik(l, "Button2")
+        Klik(l, "UltraButton1")
+        Assert.Equal("DEMO DOO", CStr(Procitaj("llog_titulli1")))
+        Assert.Equal(42, CInt(Procitaj("llog_gjatsia")))
+        Dim l2 = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
+        Assert.Equal("Smetka br.", Ctl(Of TextBox)(l2, "t_llogaria").Text)
+    End Sub
 End Class
