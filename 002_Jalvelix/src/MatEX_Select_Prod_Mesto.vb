@@ -52,4 +52,3 @@ Public Class MatEX_Select_Prod_Mesto
         Me.Close()
     End Sub
 End Class
-
