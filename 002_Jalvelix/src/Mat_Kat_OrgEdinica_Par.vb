@@ -51,14 +51,14 @@ Partial Public Class Mat_Kat_OrgEdinica_Par
     ''' <summary>The code and the name are required; a new code must not be taken already.</summary>
     Public Function kontrollo() As Boolean
         kontrollo = True
-        t_id.BackColor = Color.White
-        t_emri.BackColor = Color.White
+        t_id.Appearance.BackColor = Color.White
+        t_emri.Appearance.BackColor = Color.White
         If Trim(t_id.Text) = "" OrElse (Lloj_Forme = "Insert" AndAlso Egziston(Trim(t_id.Text))) Then
-            t_id.BackColor = Color.LightSalmon
+            t_id.Appearance.BackColor = Color.LightSalmon
             kontrollo = False
         End If
         If Trim(t_emri.Text) = "" Then
-            t_emri.BackColor = Color.LightSalmon
+            t_emri.Appearance.BackColor = Color.LightSalmon
             kontrollo = False
         End If
     End Function
