@@ -5,16 +5,16 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' Catalogues, orders, production and cooperants: the program's own forms (Jalvelix.exe, loaded from its build
-' folder) against a database of their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB
-' that build.sh starts. Each window runs on a thread of its own; the message boxes it shows are read and closed.
+' Catalogues, orders, production and cooperants: the program's own forms (Jalvelix.exe, which the test project
+' references; their members are Friend, so they are reached by reflection) against a database of their own with
+' the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a thread of its own; the message boxes it shows are read and closed.
 Public Class CatalogueTests
 
     Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
     Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Private Shared ReadOnly Root As String = FindRoot()
-    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+    Private Shared ReadOnly Program As Assembly = Assembly.Load("Jalvelix")
 
     ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
     ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
@@ -120,6 +120,12 @@ Public Class CatalogueTests
                     failure = ex
                 Finally
                     watch.Stop()
+                    watch.Dispose()
+                    ' Every window of this thread goes before the thread ends: Mono keeps one window list for all threads.
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Close()
+                        f.Dispose()
+                    Next
                 End Try
             End Sub)
         ui.SetApartmentState(ApartmentState.STA)
