@@ -7,7 +7,8 @@ Imports Xunit
 
 ' Catalogues, orders, production and cooperants: the program's own forms (Jalvelix.exe, which the test project
 ' references; their members are Friend, so they are reached by reflection) against a database of their own with
-' the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a thread of its own; the message boxes it shows are read and closed.
+' the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a
+' thread of its own; the message boxes it shows are read and closed.
 Public Class CatalogueTests
 
     Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
