@@ -96,7 +96,7 @@ Public Class CatalogueTests
     ''' Runs the steps on a window thread; every message box shown meanwhile is closed and its texts are kept in
     ''' <paramref name="boxes"/>. An error box that nobody expects fails the test instead of hanging it.
     ''' </summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional culture As String = Nothing)
         Dim failure As Exception = Nothing
         Dim ui As New Thread(
             Sub()
@@ -129,6 +129,8 @@ Public Class CatalogueTests
                     Next
                 End Try
             End Sub)
+        ' The program was written for Macedonian regional settings: some forms read back dates as dd.MM.yyyy text.
+        If culture IsNot Nothing Then ui.CurrentCulture = New Globalization.CultureInfo(culture)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
@@ -335,6 +337,79 @@ Public Class CatalogueTests
         Dim id = CStr(Scalar(conn, "SELECT Vaga_ID FROM kat_vaga WHERE Vaga_IP_Address = '127.0.0.1'"))
         Assert.Equal({"1;000022;Кашкавал;620.50", "2;000021;Сирење;350.00"}, File.ReadAllLines(Path.Combine(dir, "vaga_" & id & ".plu")))
         Assert.Contains(boxes, Function(b) b.Contains("нема IP адреса"))
+    End Sub
+
+    Private Const Waits As String = "waits until Funkcionet_Perbashketa (core) and the forms of this job are in the build; passes against the discovery build"
+
+    ' Job 44: a new article on its card (Mat_Kat_art, Нов -> Mat_Kat_Art_NewPar "Insert") is saved with its code, name,
+    ' unit and VAT rate; a card without a barcode is refused with the message.
+    <Fact(Skip:=Waits)>
+    Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+                   "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 For Each a In {({"5310001", "000001", "Леб"}), ({"5310002", "000002", "Кифла"}), ({"", "000003", "Бурек"})}
+                     Dim f = Make("Mat_Kat_Art_NewPar")
+                     SetM(f, "Lloj_Forme", "Insert")
+                     SetM(f, "Art_ID", "")
+                     f.Show()
+                     CType(GetM(f, "txt_Bkode"), Control).Text = a(0)
+                     CType(GetM(f, "txt_Sifra"), Control).Text = a(1)
+                     CType(GetM(f, "txt_naziv"), Control).Text = a(2)
+                     CType(GetM(f, "txt_EdMera"), Control).Text = "парче"
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                     f.Close()
+                 Next
+             End Sub, boxes)
+        Assert.Equal("5310001|000001|Леб|парче|1,5310002|000002|Кифла|парче|1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) ORDER BY Art_NrIntern) FROM art")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
+    End Sub
+
+    ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
+    ' with quantity times price with VAT, and the orders' list shows it with its total.
+    <Fact(Skip:=Waits)>
+    Public Sub A_customer_order_is_saved_and_listed_with_its_total()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (5, 'Купувач АД', 'K', '120', '0005');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 50, 59, 1), ('2', '000012', 'Шеќер', 'кг', 40, 47.2, 1)")
+        Dim listed As DataTable = Nothing
+        OnUi(Sub()
+                 Dim f = Make("MatEX_Poracka_Stavki")
+                 SetM(f, "Par_llojForme", "insert")
+                 SetM(f, "Par_TipDok", "000222")
+                 SetM(f, "Par_ProdaznoMesto", "310010")
+                 SetM(f, "Par_Kupuvac", "5")
+                 SetM(f, "Par_DatumOD", Date.Today)
+                 SetM(f, "Par_DatumOD_Porosia", Date.Today)
+                 SetM(f, "Par_BrDok", 1)
+                 SetM(f, "Par_komercialist", "")
+                 SetM(f, "Par_Opis", "")
+                 SetM(f, "Par_PorackaBR", "")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 Dim r = 0
+                 For Each a In {({"000011", "10"}), ({"000012", "4"})}
+                     dg.Rows.Insert(r)
+                     dg.Item(0, r).Value = r + 1
+                     dg.Item(1, r).Value = a(0)
+                     dg.CurrentCell = dg.Item(1, r)
+                     CallM(f, "ArtID_Kerko", a(0), "S", "310010", "000222")
+                     dg.Item(6, r).Value = CDbl(a(1))
+                     CallM(f, "Matematika_DDVMK_6", r)
+                     r += 1
+                 Next
+                 CallM(f, "_Snimi")
+                 Dim list = Make("MatEX_Naracka")
+                 list.Show()
+                 listed = Table(list, "DG")
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal("000011|10|590,000012|4|188.8", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_ProdIznosSoDDV) ORDER BY Mat_Isprat_Out_Rbr) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000222' AND Mat_Isprat_Out_Kupuvac_ID = 5")))
+        Assert.Equal(1, listed.Rows.Count)
+        Assert.Equal(778.8, CDbl(listed.Rows(0)("Износ")), 2)
+        Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
 End Class
