@@ -412,4 +412,47 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
+    ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
+    ' line by line and the requisitions' list shows it with its lines.
+    <Fact(Skip:=Waits)>
+    Public Sub A_requisition_is_saved_and_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (5, 'Купувач АД', 'K', '120', '0005');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 50, 59, 1), ('2', '000012', 'Шеќер', 'кг', 40, 47.2, 1)")
+        Dim listed As DataTable = Nothing
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Dim f = Make("Mat_Trebuvanje_Stavki")
+                 SetM(f, "Par_llojForme", "insert")
+                 SetM(f, "Par_TipDok", "000150")
+                 SetM(f, "Par_ProdaznoMesto", "310010")
+                 SetM(f, "Par_Kupuvac", "5")
+                 SetM(f, "Par_DatumOD", Date.Today)
+                 SetM(f, "Par_BrDok", 1)
+                 SetM(f, "Par_FakturaBr", "")
+                 SetM(f, "Par_vIDCeni", "P")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 Dim r = 0
+                 For Each a In {({"000011", "10"}), ({"000012", "4"})}
+                     If dg.Rows.Count <= r + 1 Then dg.Rows.Insert(r)
+                     dg.Item(0, r).Value = r + 1
+                     dg.Item(1, r).Value = a(0)
+                     dg.CurrentCell = dg.Item(1, r)
+                     CallM(f, "ArtID_Kerko", a(0))
+                     dg.Item(4, r).Value = CDbl(a(1))
+                     CallM(f, "Matematika_DDVMK_4", r)
+                     r += 1
+                 Next
+                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                 Dim list = Make("Mat_trebuvanje_Browse")
+                 list.Show()
+                 listed = Table(list, "DG")
+             End Sub, boxes, "mk-MK")
+        Assert.Equal(1, listed.Rows.Count)
+        Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
+        Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
+    End Sub
+
 End Class
