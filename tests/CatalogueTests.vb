@@ -455,4 +455,33 @@ Public Class CatalogueTests
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
     End Sub
 
+    ' Cooperant purchases (Kooperant_main): a cooperant's daily litres for a month and article are saved with their
+    ' total and value; a month with litres and no price is refused with the message.
+    <Fact(Skip:=Waits)>
+    Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
+                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Dim f = Make("Kooperant_main")
+                 f.Show()
+                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
+                 SetM(GetM(f, "c_viti"), "Value", 2024)
+                 SetM(GetM(f, "c_muaji"), "Value", 3)
+                 SetM(GetM(f, "c_art"), "Value", "000031")
+                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
+                 SetM(GetM(f, "d1"), "Value", 10)
+                 SetM(GetM(f, "d2"), "Value", 12)
+                 CallM(f, "matematika")
+                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                 SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
+                 CallM(f, "matematika")
+                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
+             End Sub, boxes, "mk-MK")
+        Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
+    End Sub
+
 End Class
