@@ -81,7 +81,8 @@ Public Class CatalogueTests
     End Function
 
     Private Shared Sub SetM(o As Object, name As String, value As Object)
-        o.GetType().GetProperty(name, Any).SetValue(o, value)
+        Dim p = o.GetType().GetProperty(name, Any)
+        If p IsNot Nothing Then p.SetValue(o, value) Else o.GetType().GetField(name, Any).SetValue(o, value)
     End Sub
 
     Private Shared Function CallM(o As Object, name As String, ParamArray args As Object()) As Object
@@ -482,6 +483,50 @@ Public Class CatalogueTests
              End Sub, boxes, "mk-MK")
         Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
+    End Sub
+
+    ' Row 32, production by quantity (MatEX__Proizvod_Presm_Browse "Kolicina" -> MatEX__Proizvod_Presm_Stavki_Kolicina):
+    ' the materials used leave their organisational unit at their purchase price, the product comes in with their
+    ' value spread over its quantity; a document without materials is refused with the message.
+    <Fact(Skip:=Waits)>
+    Public Sub Production_by_quantity_moves_the_materials_value_into_the_product()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1), ('41', '000041', 'Леб', 'парче', 0, 30, 1)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 For Each withMaterial In {False, True}
+                     Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
+                     SetM(f, "llojforme", "Insert")
+                     SetM(f, "TipDok", "633010")
+                     SetM(f, "Pr1", "633010")
+                     SetM(f, "Datanal", Date.Today)
+                     SetM(f, "BrDok", 1)
+                     f.Show()
+                     Dim dg2 = CType(GetM(f, "DG2"), DataGridView)
+                     If withMaterial Then
+                         dg2.Rows.Insert(0)
+                         dg2.CurrentCell = dg2.Item(2, 0)
+                         dg2.Item(0, 0).Value = "310010"
+                         CallM(f, "ArtID_Kerko", "000011")
+                         dg2.Item(6, 0).Value = 10
+                         dg2.Item(8, 0).Value = 10 * CDbl(dg2.Item(7, 0).Value)
+                         SetM(f, "Nab_Cena_Iznos", CallM(f, "Kthe_nab_Cena_Iznos"))
+                     End If
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     dg.Rows.Insert(0)
+                     dg.CurrentCell = dg.Item(0, 0)
+                     CallM(f, "ArtID_Kerko_Proizvod", "000041")
+                     dg.Item(3, 0).Value = 40
+                     CallM(f, "Matematika_DG_3")
+                     CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                     f.Close()
+                 Next
+             End Sub, boxes, "mk-MK")
+        Assert.Equal("000011|10|200|310010", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_ProdMesto) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633010'")))
+        Assert.Equal("000041|40|5|200", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_KIznosBezDDV) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
     End Sub
 
 End Class
