@@ -529,4 +529,36 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
     End Sub
 
+    ' Job 45: a customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
+    ' customer and the customers' list shows it, not the suppliers'; a card without a name is refused with the message.
+    <Fact(Skip:=Waits)>
+    Public Sub A_customer_is_saved_and_listed_and_a_nameless_one_is_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim customers As DataTable = Nothing, suppliers As DataTable = Nothing
+        OnUi(Sub()
+                 For Each name In {"Маркет ДООЕЛ", ""}
+                     Dim f = Make("Mat_Kat_Kupuvac_Par")
+                     SetM(f, "Lloj_Forme", "Insert")
+                     SetM(f, "Par_KupDob", "K")
+                     SetM(GetM(f, "t_zemja"), "Value", "D")
+                     f.Show()
+                     CType(GetM(f, "t_emri"), Control).Text = name
+                     CType(GetM(f, "t_Vendi"), Control).Text = "Скопје"
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                     f.Close()
+                 Next
+                 Dim k = Make("Mat_Kat_Kupuvac")
+                 k.Show()
+                 customers = Table(k, "DG")
+                 Dim d = Make("Mat_Kat_Dobavuvac")
+                 d.Show()
+                 suppliers = Table(d, "DG")
+             End Sub, boxes, "mk-MK")
+        Assert.Equal("Маркет ДООЕЛ|Скопје|K", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Klient_Emri, Klient_Vendi, Klient_KD) FROM klient")))
+        Assert.Equal({"Маркет ДООЕЛ"}, customers.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Назив"))).ToArray())
+        Assert.Equal(0, suppliers.Rows.Count)
+        Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
+    End Sub
+
 End Class
