@@ -561,4 +561,39 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
+    ' Row 32, production by normative (MatEX__Proizvod_Presm_Browse "Normativ" -> MatEX__Proizvod_Presm_Stavki, kind
+    ' 633001): the product comes in and the components of its normative go out of their unit in proportion to it.
+    <Fact(Skip:=Waits)>
+    Public Sub Production_by_normative_takes_the_components_out()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID, Art_Prodhim) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1, 0), ('12', '000012', 'Квасец', 'кг', 100, 120, 1, 0), ('41', '000041', 'Леб', 'парче', 0, 30, 1, 1);" &
+                   "INSERT INTO mat_normativ (normativ_nrintern, normativ_rbr, normativ_sifra, normativ_naziv, normativ_edmera, normativ_kolicina, normativ_cena, normativ_OrgEd) VALUES ('000041', 1, '000011', 'Брашно', 'кг', 0.5, 20, '310010'), ('000041', 2, '000012', 'Квасец', 'кг', 0.01, 100, '310010')")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Dim f = Make("MatEX__Proizvod_Presm_Stavki")
+                 SetM(f, "llojforme", "Insert")
+                 SetM(f, "TipDok", "633001")
+                 SetM(f, "Pr1", "633010")
+                 SetM(f, "dobavuvac", "633010")
+                 SetM(f, "Datanal", Date.Today)
+                 SetM(f, "BrDok", 1)
+                 SetM(f, "FakturaBr", "")
+                 SetM(f, "Usluga", "")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 If dg.Rows.Count = 0 OrElse dg.AllowUserToAddRows Then dg.Rows.Insert(0)
+                 dg.Item(0, 0).Value = 1
+                 dg.Item(1, 0).Value = "000041"
+                 dg.CurrentCell = dg.Item(1, 0)
+                 CallM(f, "ArtID_Kerko", "000041")
+                 dg.Item(4, 0).Value = 40
+                 CallM(f, "Matematika_DDVMK_4")
+                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+             End Sub, boxes, "mk-MK")
+        Assert.Equal("000041|40", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633001'")))
+        Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
+    End Sub
+
 End Class
