@@ -410,7 +410,12 @@ Partial Public Class Mat_Zal_Browse
             End If
 
 
-            Art_Grupa = Par_ArtGrup
+            ' "999" is the all-groups row, passed on as an empty string as the refresh does.
+            If Par_ArtGrup = 999 Then
+                Art_Grupa = ""
+            Else
+                Art_Grupa = Par_ArtGrup
+            End If
             If My.Settings.Prg_Opt_Art_Paket = 1 Then
                 DG.Columns(17).Visible = True
                 DG.Columns(17).DisplayIndex = 6
