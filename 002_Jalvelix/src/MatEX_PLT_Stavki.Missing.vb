@@ -2,8 +2,9 @@ Option Compare Text
 
 ''' <summary>
 ''' Members of the incoming calculation that its pieces call and none of them held: the per-rate
-''' base and output VAT read from the rate grids, the financial order of a saved calculation and
-''' the save of a weighbridge note's lines.
+''' base and output VAT read from the rate grids, the financial order of a saved calculation, the
+''' save of a weighbridge note's lines, and the handlers of the all-lines label button and the
+''' article-details menu item.
 ''' </summary>
 Partial Public Class MatEX_PLT_Stavki
     Inherits System.Windows.Forms.Form
@@ -77,6 +78,67 @@ Partial Public Class MatEX_PLT_Stavki
                 End If
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Labels for every line of the calculation: the lines with a quantity above zero go to
+    ''' Art_Kon_Select (barcode, code, name, quantity, sale price, model), as UltraButton3 hands them to
+    ''' the scales, and the label window (Mat_Kat_Art_Barcode) prints them, as UltraButton4 does for
+    ''' the current line.
+    ''' </summary>
+    Private Sub UltraButton1_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton1.Click
+        Art_Kon_Select = Kthe_Art_Tabelen()
+        If Art_Kon_Select.Rows.Count > 0 Then
+            Art_Kon_Select.Rows.Clear()
+        End If
+        For n As Integer = 0 To DG.Rows.Count - 1
+            If IsNumeric(DG.Item(4, n).Value) Then
+                If DG.Item(4, n).Value > 0 Then
+                    Dim dRow As DataRow = Art_Kon_Select.NewRow
+                    Call _Kthe_Art_Emri(DG.Item(1, n).Value)
+                    dRow(0) = DG.Item(27, n).Value 'Barkodi
+                    dRow(1) = DG.Item(1, n).Value 'Kodi Artikull
+                    dRow(2) = _Art_Emri
+                    dRow(3) = DG.Item(4, n).Value 'Sasia
+                    dRow(4) = DG.Item(19, n).Value 'Cmimi shitjes
+                    dRow(5) = _Art_Model
+                    Art_Kon_Select.Rows.Add(dRow)
+                End If
+            End If
+        Next
+        Dim F As New Mat_Kat_Art_Barcode
+        F.Par_llojforme = "KEB"
+        F.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the article card of the current line for a change, then reads the article into the line
+    ''' again keeping its quantity (column 4) and purchase price (column 5), as the invoice lines do.
+    ''' </summary>
+    Private Sub ПромениДеталиНаАртикалToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ПромениДеталиНаАртикалToolStripMenuItem.Click
+        If DG.RowCount = 0 OrElse DG.CurrentRow Is Nothing Then Exit Sub
+        If IsNumeric(DG.Item(4, DG.CurrentRow.Index).Value) = False Then Exit Sub
+
+        Dim ArtNr As String = Convert.ToString(DG.Item(1, DG.CurrentRow.Index).Value)
+        Dim TableLoc As New DataTable
+        Using ConnLoc As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Dim AdapterLoc As New MySql.Data.MySqlClient.MySqlDataAdapter("SELECT Art_ID FROM art WHERE Art_NrIntern = @Art_NrIntern;", ConnLoc)
+            AdapterLoc.SelectCommand.Parameters.AddWithValue("@Art_NrIntern", ArtNr)
+            AdapterLoc.Fill(TableLoc)
+        End Using
+        Dim Kol As Object = DG.Item(4, DG.CurrentRow.Index).Value
+        Dim NabCena As Object = DG.Item(5, DG.CurrentRow.Index).Value
+        If TableLoc.Rows.Count = 1 Then
+            Dim ArtForma As New Mat_Kat_Art_NewPar
+            ArtForma.Lloj_Forme = "Update"
+            ArtForma.Art_ID = TableLoc.Rows(0).Item(0)
+            ArtForma.ShowDialog()
+        End If
+        ArtID_Kerko(ArtNr)
+        DG.Item(4, DG.CurrentRow.Index).Value = Kol
+        DG.Item(5, DG.CurrentRow.Index).Value = NabCena
+        Matematika_DDVMK_4_5_7(DG.CurrentRow.Index)
+        mat_Shumat_Gjithsej()
     End Sub
 
 End Class
