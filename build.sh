@@ -18,4 +18,5 @@ done
 count() { cat tests/bin/results-*.xml | grep -o '<assembly [^>]*' | grep -o " $1=\"[0-9]*\"" | grep -o '[0-9]*' | awk '{s+=$1} END {print s+0}'; }
 total=$(count total); failed=$(count failed); skipped=$(count skipped)
 echo "Tests: $((total - failed - skipped)) passed, $failed failed, $skipped skipped"
+[ "$failed" -eq 0 ] || rc=1
 exit $rc

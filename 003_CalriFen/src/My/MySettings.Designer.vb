@@ -1844,6 +1844,16 @@ Namespace My
                 Me("Firma_AnalitikaBrKar") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;respect binary flags=false;Persist Security Info=True;SslMode=none")>  _
+        Public ReadOnly Property Lokal_Test_Firma() As String
+            Get
+                Return CType(Me("Lokal_Test_Firma"),String)
+            End Get
+        End Property
     End Class
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
