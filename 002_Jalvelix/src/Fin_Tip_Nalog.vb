@@ -20,6 +20,12 @@ Partial Public Class Fin_Tip_Nalog
         Try
             DA = New MySqlDataAdapter("SELECT Fin_tip_nal_ID, Fin_tip_nal_sifra, Fin_tip_nal_Emri FROM fin_tip_nal ORDER BY Fin_tip_nal_ID", My.Settings.DBConnStr)
             Dim CB As New MySqlCommandBuilder(DA)
+            ' The type numbers are the user's (the code keeps 998 for the closing entries), so the
+            ' insert writes the number as given rather than leaving it to AUTO_INCREMENT.
+            DA.InsertCommand = New MySqlCommand("INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_sifra, Fin_tip_nal_Emri) VALUES (@id, @sifra, @emri)", DA.SelectCommand.Connection)
+            DA.InsertCommand.Parameters.Add("@id", MySqlDbType.Int32, 0, "Fin_tip_nal_ID")
+            DA.InsertCommand.Parameters.Add("@sifra", MySqlDbType.VarChar, 10, "Fin_tip_nal_sifra")
+            DA.InsertCommand.Parameters.Add("@emri", MySqlDbType.VarChar, 255, "Fin_tip_nal_Emri")
             DA.Fill(DT)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

@@ -1,0 +1,231 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Xunit
+
+' Finance: the program's own forms and modules (Jalvelix.exe, loaded from its build folder) against a database of
+' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Windows run
+' on a thread of their own; the message boxes they show are read and closed.
+Public Class FinanceTests
+
+    Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
+    Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+    Private Const BadKonto As String = "Ве молиме напишете валиден Конто број од контен План."
+
+    Private Shared ReadOnly Root As String = FindRoot()
+    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+
+    Private Shared Function FindRoot() As String
+        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
+            dir = dir.Parent
+        End While
+        Return dir.FullName
+    End Function
+
+    ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
+    Private Shared Function NewDatabase() As String
+        Dim db = "fin_" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Call New MySqlCommand("CREATE DATABASE `" & db & "` CHARACTER SET utf8", admin).ExecuteNonQuery()
+        End Using
+        Dim conn = Server & ";database=" & db
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql"))).Execute()
+        End Using
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("DBConnStr") = conn
+        Return conn
+    End Function
+
+    Private Shared Sub Drop(conn As String)
+        Dim db = New MySqlConnectionStringBuilder(conn).Database
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Call New MySqlCommand("DROP DATABASE `" & db & "`", admin).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Sub Exec(conn As String, sql As String)
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Call New MySqlCommand(sql, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Query(conn As String, sql As String) As DataTable
+        Dim t As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter(sql, c).Fill(t)
+        End Using
+        Return t
+    End Function
+
+    Private Shared Function Make(name As String) As Form
+        Return CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name, True)), Form)
+    End Function
+
+    Private Shared Function GetM(o As Object, name As String) As Object
+        Dim f = o.GetType().GetField("_" & name, Any)
+        If f Is Nothing Then f = o.GetType().GetField(name, Any)
+        Return f.GetValue(o)
+    End Function
+
+    Private Shared Function CallM(o As Object, name As String, ParamArray args As Object()) As Object
+        Return o.GetType().GetMethod(name, Any).Invoke(o, args)
+    End Function
+
+    Private Shared Function CallShared(type As String, name As String, ParamArray args As Object()) As Object
+        Return Program.GetType("Jalvelix." & type, True).GetMethod(name, Any).Invoke(Nothing, args)
+    End Function
+
+    ''' <summary>Runs the steps on a window thread; every message box shown meanwhile is closed and its texts kept in boxes.</summary>
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+        Dim failure As Exception = Nothing
+        Dim ui As New Thread(
+            Sub()
+                Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler watch.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            If f.GetType().FullName.Contains("MessageBox") Then
+                                Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
+                                    Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
+                                SyncLock boxes
+                                    boxes.Add(f.Text & " | " & String.Join(" | ", texts))
+                                End SyncLock
+                                f.Close()
+                            End If
+                        Next
+                    End Sub
+                watch.Start()
+                Try
+                    steps()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    watch.Stop()
+                End Try
+            End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish")
+        If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
+    End Sub
+
+    ' Job 1: chart of accounts (RB10). Two analytic accounts are saved and read back; a row without an account
+    ' number is refused with the code's message and nothing of it is written.
+    <Fact>
+    Public Sub Analytic_accounts_are_saved_and_one_without_a_number_is_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim saved As Boolean = False, refused As Boolean = True
+            OnUi(Sub()
+                     Dim f = Make("Fin_KontenPlan_Anal")
+                     f.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("100000", "Жиро сметка", 0, 0)
+                     t.Rows.Add("120000", "Купувачи", 1, 0)
+                     saved = CBool(CallM(f, "Snimi"))
+                     t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add(DBNull.Value, "Без конто", 0, 0)
+                     refused = CBool(CallM(f, "Snimi"))
+                     f.Close()
+                 End Sub, boxes)
+            Assert.True(saved)
+            Assert.False(refused)
+            Dim rows = Query(conn, "SELECT Anal_konto, Anal_Emri, Anal_Sub FROM konplan_anal ORDER BY Anal_konto")
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal("120000", rows.Rows(1)(0))
+            Assert.Equal(1, CInt(rows.Rows(1)(2)))
+            Assert.Contains(boxes, Function(b) b.Contains(BadKonto))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 6: account balances (RB49). The list's query sums the opening balances and the entries of the period per
+    ' account; an entry outside the period is left out and the balance is debit less credit.
+    <Fact>
+    Public Sub Account_balances_sum_the_opening_balances_and_the_period()
+        Dim conn = NewDatabase()
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '2024-01-01', 500, 0)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '2024-02-01', 300, 0), (10, 1, '740000', '2024-02-01', 0, 300), (10, 2, '100000', '2024-03-01', 0, 100), (10, 3, '100000', '2025-01-10', 999, 0)")
+            Dim sql = CStr(Program.GetType("Jalvelix.Saldo_NewLook_Konti_par").GetField("SQL_Saldo", Any).GetValue(Nothing))
+            Dim t As New DataTable
+            Using c As New MySqlConnection(conn)
+                Dim da As New MySqlDataAdapter(sql, c)
+                da.SelectCommand.Parameters.AddWithValue("@prej", New Date(2024, 1, 1))
+                da.SelectCommand.Parameters.AddWithValue("@deri", New Date(2024, 12, 31))
+                da.SelectCommand.Parameters.AddWithValue("@konto", "")
+                da.Fill(t)
+            End Using
+            Assert.Equal(2, t.Rows.Count)
+            Assert.Equal("100000", t.Rows(0)("Fin_Stav_PocSaldo_KonPlan_Anal_ID"))
+            Assert.Equal(800.0, CDbl(t.Rows(0)("Dolzi")))
+            Assert.Equal(100.0, CDbl(t.Rows(0)("Pobaruva")))
+            Assert.Equal(700.0, CDbl(t.Rows(0)("Saldo")))
+            Assert.Equal(-300.0, CDbl(t.Rows(1)("Saldo")))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 16: account change (RB115). The postings of one account move to another, the entries and the opening
+    ' balances alike; the others stay. An account that isn't in the chart is not taken.
+    <Fact>
+    Public Sub An_account_change_moves_its_postings()
+        Dim conn = NewDatabase()
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('100100', 'Нова сметка')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi) VALUES ('100000', 500)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi) VALUES (10, 1, '100000', 300), (10, 1, '740000', 0)")
+            Assert.Equal(2, CInt(CallShared("Par_Promena_Konto", "Promeni_Konto", "100000", "100100", "")))
+            Assert.Equal(0L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '100000'").Rows(0)(0)))
+            Assert.Equal(1L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav_presaldo WHERE Fin_Stav_PocSaldo_KonPlan_Anal_ID = '100100'").Rows(0)(0)))
+            Assert.Equal(1L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '740000'").Rows(0)(0)))
+            Assert.True(CBool(CallShared("Par_Promena_Konto", "Konto_Postoi", "100100")))
+            Assert.False(CBool(CallShared("Par_Promena_Konto", "Konto_Postoi", "999999")))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 2 and 17: entry types are saved; a payment order without a payee is refused with the code's message.
+    <Fact>
+    Public Sub Entry_types_are_saved_and_a_payment_order_needs_a_payee()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim saved As Boolean = False
+            OnUi(Sub()
+                     Dim f = Make("Fin_Tip_Nalog")
+                     f.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add(10, "10", "Извод")
+                     t.Rows.Add(20, "20", "Фактури")
+                     saved = CBool(CallM(f, "Snimi"))
+                     f.Close()
+                     Dim pp = Make("PP_10")
+                     pp.Show() : Application.DoEvents()
+                     CType(GetM(pp, "btn_Pecati"), Button).PerformClick()
+                     pp.Close()
+                 End Sub, boxes)
+            Assert.True(saved)
+            Assert.Equal("Фактури", Query(conn, "SELECT Fin_tip_nal_Emri FROM fin_tip_nal WHERE Fin_tip_nal_ID = 20").Rows(0)(0))
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете примач."))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+End Class
