@@ -228,4 +228,27 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 12: annual accounts, the checks before the closing entries. The period's postings (fin_bilans) are summed
+    ' per account for the accounts of a step (cash: 10...), and the posted accounts that the chart lacks are listed.
+    <Fact>
+    Public Sub Annual_account_checks_sum_the_postings_and_list_accounts_missing_from_the_chart()
+        Dim conn = NewDatabase()
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('102000', 'Благајна'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_bilans (Bilans_Konto, Bilans_Dolzi, Bilans_Pobaruva) VALUES ('100000', 500, 0), ('100000', 0, 120), ('102000', 40, 0), ('740000', 0, 420), ('639000', 0, 75)")
+            Dim cash = CType(CallShared("Fin_Bilans_Kontrola", "Salda_Konti", New Object() {New String() {"10"}}), DataTable)
+            Assert.Equal(2, cash.Rows.Count)
+            Assert.Equal("100000", cash.Rows(0)(0))
+            Assert.Equal(380.0, CDbl(cash.Rows(0)(4)))
+            Assert.Equal(40.0, CDbl(cash.Rows(1)(4)))
+            ' the margin the closing entries propose for products is the credit balance of 639
+            Assert.Equal(75.0, CDbl(CallShared("Fin_Bilans_Marza", "Saldo_Pobaruva", "639")))
+            Dim missing = Query(conn, CStr(Program.GetType("Jalvelix.Fin_Bilans_Konti").GetField("SQL_Konti", Any).GetValue(Nothing)))
+            Assert.Equal(1, missing.Rows.Count)
+            Assert.Equal("639000", missing.Rows(0)(0))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
 End Class
