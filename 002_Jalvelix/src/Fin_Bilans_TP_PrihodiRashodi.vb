@@ -71,7 +71,7 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
 
     End Sub
 
-    Private Sub SPD_EMRI1_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub SPD_EMRI1_ValueChanged(sender As Object, e As EventArgs) Handles SPD_EMRI1.ValueChanged
         SPD_ID1.Text = SPD_EMRI1.Value
 
     End Sub
