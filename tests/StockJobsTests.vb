@@ -1,0 +1,521 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports MySql.Data.MySqlClient
+Imports Xunit
+
+' Purchases and stock, the jobs whose forms wait for Funkcionet_Perbashketa to be in the build (rename this file to
+' StockJobsTests.vb when they join): the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
+' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window
+' runs on a thread of its own; the message boxes it shows are read and closed.
+Public Class StockJobsTests
+
+    Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
+    Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Private Shared ReadOnly Root As String = FindRoot()
+    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+
+    Private Shared Function FindRoot() As String
+        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
+            dir = dir.Parent
+        End While
+        Return dir.FullName
+    End Function
+
+    ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
+    Private Shared Function NewDatabase() As String
+        Dim db = "stock_" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Call New MySqlCommand("CREATE DATABASE `" & db & "` CHARACTER SET utf8", admin).ExecuteNonQuery()
+        End Using
+        Dim conn = Server & ";database=" & db
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql"))).Execute()
+        End Using
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("DBConnStr") = conn
+        settings("Prg_Database") = db
+        Return conn
+    End Function
+
+    ''' <summary>The schema upgrade that the program runs at login (Mod_Ndrime_Ne_Baze.Ndro_Databazat): the tables it creates itself.</summary>
+    Private Shared Sub Upgrade()
+        Program.GetType("Jalvelix.Mod_Ndrime_Ne_Baze").GetMethod("Ndro_Databazat", Any).Invoke(Nothing, Nothing)
+    End Sub
+
+    Private Shared Sub Exec(conn As String, sql As String)
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Call New MySqlCommand(sql, c).ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(conn As String, sql As String) As Object
+        Using c As New MySqlConnection(conn)
+            c.Open()
+            Return New MySqlCommand(sql, c).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Make(name As String) As Form
+        Return CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name)), Form)
+    End Function
+
+    Private Shared Function GetM(o As Object, name As String) As Object
+        Dim p = o.GetType().GetProperty(name, Any)
+        If p IsNot Nothing Then Return p.GetValue(o)
+        Return o.GetType().GetField(name, Any).GetValue(o)
+    End Function
+
+    Private Shared Sub SetM(o As Object, name As String, value As Object)
+        o.GetType().GetProperty(name, Any).SetValue(o, value)
+    End Sub
+
+    Private Shared Sub SetValue(f As Form, control As String, value As Object)
+        Dim c = GetM(f, control)
+        c.GetType().GetProperty("Value").SetValue(c, value)
+    End Sub
+
+    Private Shared Sub Click(f As Form, button As String)
+        CType(GetM(f, button), Button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the steps on a window thread; every message box shown meanwhile is closed and its texts are kept in
+    ''' <paramref name="boxes"/>.
+    ''' </summary>
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+        Dim failure As Exception = Nothing
+        Dim ui As New Thread(
+            Sub()
+                Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler watch.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            If f.GetType().FullName.Contains("MessageBox") Then
+                                Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
+                                    Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
+                                SyncLock boxes
+                                    boxes.Add(f.Text & " | " & String.Join(" | ", texts))
+                                End SyncLock
+                                f.Close()
+                            End If
+                        Next
+                    End Sub
+                watch.Start()
+                Try
+                    steps()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    watch.Stop()
+                End Try
+            End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish")
+        If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
+    End Sub
+
+    Private Shared Function Grid(f As Form) As DataGridView
+        Return CType(GetM(f, "DG"), DataGridView)
+    End Function
+
+
+    Private Shared Function Rows(f As Form) As List(Of Object())
+        Dim l As New List(Of Object())
+        For Each r As DataGridViewRow In Grid(f).Rows
+            If r.IsNewRow Then Continue For
+            l.Add(r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray())
+        Next
+        Return l
+    End Function
+
+    ' Job 36: material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
+    ' out) come in date order with the quantity and value balances after each; an article not chosen is refused.
+    <Fact>
+    Public Sub Material_card_lists_the_movements_with_their_balances()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 5)")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_PCenaBezDDV, Mat_St_In_Usluga) VALUES " &
+                   "('663001', 1, '2026-03-01', '663100', '000011', 10, 4, 7, 0), ('663001', 2, '2026-03-10', '663100', '000011', 5, 6, 7, 0), ('663001', 3, '2026-03-02', '663200', '000011', 99, 1, 1, 0)")
+        Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_CenaBezDDV, Mat_Stavki_Out_Nab_Cena_BezDDV, Mat_Stavki_Out_Usluga) VALUES " &
+                   "('663600', 7, '2026-03-05', '663100', '000011', 3, 7, 4, 0)")
+        Exec(conn, "INSERT INTO mat_stavki_out_kasa (Mat_Stavki_Out_Kasa_TipDok, Mat_Stavki_Out_Kasa_BrDok, Mat_Stavki_Out_Kasa_Datum, Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_Kolicina, Mat_Stavki_Out_Kasa_ProCenaBezDDV, Mat_Stavki_Out_Kasa_Usluga) VALUES " &
+                   "('663700', 1, '2026-03-12', '663100', '000011', 2, 7, 0)")
+        Dim boxes As New List(Of String)
+        Dim card As List(Of Object()) = Nothing
+        Dim zal As Object = Nothing
+        OnUi(Sub()
+                 Dim p = Make("Mat_Materijalna_Kartica")
+                 p.Show()
+                 SetValue(p, "cmb_Art", Nothing)
+                 Click(p, "btn_prodolzi")
+                 p.Close()
+                 Dim f = Make("Mat_Materijalna_Kartica_Browse")
+                 SetM(f, "Par_Art", "000011")
+                 SetM(f, "Par_ProdMesto", "663100")
+                 SetM(f, "Par_DataPrej", New Date(2026, 1, 1))
+                 SetM(f, "Par_DataDeri", New Date(2026, 12, 31))
+                 SetM(f, "Par_TipDokIN", "")
+                 SetM(f, "Par_TipDokOUT", "")
+                 f.Show()
+                 card = Rows(f)
+                 zal = GetM(GetM(f, "txt_Zal"), "Value")
+                 f.Close()
+             End Sub, boxes)
+        Assert.Equal(4, card.Count)
+        Assert.Equal({10.0, 7.0, 12.0, 10.0}, card.Select(Function(r) CDbl(r(7))).ToArray())
+        Assert.Equal({40.0, 28.0, 58.0, 48.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
+        Assert.Equal(10.0, CDbl(zal))
+        Assert.Single(boxes.Where(Function(b) b.Contains("Провберете ги полињата")))
+    End Sub
+
+    ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
+    ' customs and the costs are spread by value and the lines and the document are saved; a line without a quantity
+    ' is refused with the message.
+    <Fact>
+    Public Sub Foreign_currency_calculation_spreads_customs_and_costs_and_is_saved()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 200), ('4000000000012', '000012', 'Вода', 'ком', 1, 300)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Dim f = Make("Vlezni_Devizni_Kal_Stavki")
+                 For Each kv In {({"Par_LlojForme", "Insert"}), ({"Par_PrimenoVo1", "663100"}), ({"Par_Dobavuvac", "220001"}), ({"Par_BrFakturaDev", "INV-9"}), ({"Par_Valuta", "EUR"}), ({"Par_FID", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datum", New Date(2026, 5, 4))
+                 SetM(f, "Par_Kurs", 61.5)
+                 SetM(f, "Par_Iznoscarina232", 123.0)
+                 SetM(f, "Par_TransportIznos", 100.0)
+                 SetM(f, "Par_OsigIznos", 50.0)
+                 f.Show()
+                 Dim g = Grid(f)
+                 g.Rows.Add("000011", Nothing, Nothing, 10, 2)
+                 g.Rows.Add("000012", Nothing, Nothing, 0, 4)
+                 Assert.False(CBool(f.GetType().GetMethod("Snimi").Invoke(f, Nothing)))
+                 g.Item(3, 1).Value = 5
+                 f.GetType().GetMethod("Artikal_Vo_Red", Any).Invoke(f, {0})
+                 f.GetType().GetMethod("Artikal_Vo_Red", Any).Invoke(f, {1})
+                 Assert.True(CBool(f.GetType().GetMethod("Snimi").Invoke(f, Nothing)))
+                 f.Close()
+             End Sub, boxes)
+        Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоците")))
+        Dim t As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_ST_IN_Sifra, Mat_ST_IN_DevIznos, Mat_ST_IN_DevCarina, Mat_ST_IN_DevTrosoci, Mat_ST_IN_KIznosBezDDV, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_DDVStapka, Mat_ST_IN_BrDok FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000007' ORDER BY Mat_ST_IN_Rbr", c).Fill(t)
+        End Using
+        Assert.Equal(2, t.Rows.Count)
+        Assert.Equal({20.0, 20.0}, t.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(1))).ToArray())
+        Assert.Equal({61.5, 61.5}, t.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(2))).ToArray())
+        Assert.Equal({75.0, 75.0}, t.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(3))).ToArray())
+        Assert.Equal({1366.5, 1366.5}, t.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(4))).ToArray())
+        Assert.Equal({136.65, 273.3}, t.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(5))).ToArray())
+        Assert.Equal(18.0, CDbl(t.Rows(0)(6)))
+        Assert.Equal(1, CInt(t.Rows(0)(7)))
+        Assert.Equal(2733.0, CDbl(Scalar(conn, "SELECT Mat_FinDok_IznosBezDDV FROM mat_findok WHERE Mat_FinDok_TipDok = '000007'")))
+        Assert.Equal("EUR", CStr(Scalar(conn, "SELECT Mat_FinDok_DevValuta FROM mat_findok WHERE Mat_FinDok_TipDok = '000007'")))
+    End Sub
+
+    ' Jobs 23 and 24: goods receipts (RB128) and cost invoices (LBFin 14). The receipts list shows one row per
+    ' document with its total; the cost invoices list shows the cost documents of the period and not the others; a
+    ' receipt header without its fields is refused with the message.
+    <Fact>
+    Public Sub Receipts_and_cost_invoices_are_listed_and_an_empty_receipt_header_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Sifra, Mat_ST_IN_KIznosSoDDV) VALUES " &
+                   "('000005', 1, NOW(), '310100', '220001', 'P-1', 'F1', '000011', 100), ('000005', 1, NOW(), '310100', '220001', 'P-1', 'F1', '000012', 50), ('000005', 2, NOW(), '310100', '220001', 'P-2', 'F2', '000011', 70)")
+        Exec(conn, "INSERT INTO mat_findok (Mat_FinDok_TipDok, Mat_FinDok_BrDok, Mat_FinDok_DataDok, Mat_FinDok_Dobavuvac, Mat_FinDok_BrFakturaVlez, Mat_FinDok_IznosSoDDV, Mat_FinDok_FID) VALUES " &
+                   "('000003', 1, CURDATE(), '220001', 'T-1', 118, 'C1'), ('000003', 2, CURDATE(), '220001', 'T-2', 59, 'C2'), ('000001', 1, CURDATE(), '220001', 'K-1', 10, 'K1')")
+        Dim boxes As New List(Of String)
+        Dim priem As List(Of Object()) = Nothing
+        Dim tros As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim b = Make("MatEX__Priemnici_Browse")
+                 b.Show()
+                 priem = Rows(b)
+                 b.Close()
+                 Dim t = Make("Mat_Vlezni_Trosoci_Browse")
+                 t.Show()
+                 tros = Rows(t)
+                 t.Close()
+                 Dim p = Make("MatEX__Vlezni_Priemnici_Par")
+                 SetM(p, "Par_llojforme", "Insert")
+                 p.Show()
+                 Click(p, "btn_stavki")
+                 p.Close()
+             End Sub, boxes)
+        Assert.Equal(2, priem.Count)
+        Assert.Equal({70.0, 150.0}, priem.Select(Function(r) CDbl(r(8))).ToArray())
+        Assert.Equal(2, tros.Count)
+        Assert.Equal({"T-2", "T-1"}, tros.Select(Function(r) CStr(r(6))).ToArray())
+        Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
+    End Sub
+
+    ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
+    ' their totals; a calculation header without a supplier is refused with the message.
+    <Fact>
+    Public Sub Calculations_are_listed_and_a_header_without_supplier_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KIznosBezDDV, Mat_ST_IN_KIznosSoDDV) VALUES " &
+                   "('663001', 1, NOW(), '663100', '220001', 'F-1', 'P1', '000011', 2, 100, 118), ('663001', 1, NOW(), '663100', '220001', 'F-1', 'P1', '000012', 1, 50, 59), ('663001', 2, NOW(), '663100', '220001', 'F-2', 'P2', '000011', 1, 10, 11.8)")
+        Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim b = Make("MatEX_PLT_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 SetValue(b, "Cmb_OE", Nothing)
+                 b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
+                 lista = Rows(b)
+                 b.Close()
+                 Dim p = Make("MatEX_PLT_Par")
+                 SetM(p, "Par_llojforme", "Insert")
+                 p.Show()
+                 SetValue(p, "cmb_ProdMesto", "663100")
+                 CType(GetM(p, "txt_fakturabr"), Control).Text = "F-3"
+                 Click(p, "btn_stavki")
+                 p.Close()
+             End Sub, boxes)
+        Assert.Equal(2, lista.Count)
+        Assert.Equal({2, 1}, lista.Select(Function(r) CInt(r(3))).ToArray())
+        Assert.Equal({11.8, 177.0}, lista.Select(Function(r) CDbl(r(9))).ToArray())
+        Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
+    End Sub
+
+    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out.
+    <Fact>
+    Public Sub Stock_report_gives_what_came_in_less_what_went_out()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1)")
+        Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663100', '000011', 5, 0)")
+        Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0)")
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim z = Make("Mat_Zal_Browse")
+                 SetM(z, "Par_ProdMesto", "999")
+                 SetM(z, "Par_ArtGrup", "999")
+                 SetM(z, "Par_DataPrej", Now.Date.AddDays(-1))
+                 SetM(z, "Par_DataDeri", Now.Date.AddDays(1))
+                 SetM(z, "Par_PoTezina", "0")
+                 z.Show()
+                 lista = Rows(z)
+                 z.Close()
+             End Sub, New List(Of String))
+        Assert.Single(lista)
+        Assert.Equal("000011", CStr(lista(0)(1)))
+        Assert.Equal(11.0, CDbl(lista(0)(5)))
+    End Sub
+
+    ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
+    ' by its code comes in with its prices; with a quantity and a purchase price the calculation is saved with its number
+    ' and read back by the list.
+    <Fact>
+    Public Sub A_calculation_is_entered_saved_and_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_PLT_Stavki")
+                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-77"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 SetM(f, "Par_DatumPLateno", Now.Date)
+                 SetM(f, "Par_DobDDV", 1)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                 g.Rows.Add()
+                 g.CurrentCell = g.Item(1, 0)
+                 g.Item(1, 0).Value = "11"
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
+                 g.CurrentCell = g.Item(4, 0)
+                 g.Item(4, 0).Value = 10
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                 Click(f, "Btn_Snimi")
+                 Dim b = Make("MatEX_PLT_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 SetValue(b, "Cmb_OE", Nothing)
+                 b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
+                 lista = Rows(b)
+                 b.Close()
+             End Sub, boxes)
+        Assert.True(lista.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.Equal(10.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.Equal(1, CInt(lista(0)(3)))
+    End Sub
+
+    ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
+    ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
+    <Fact>
+    Public Sub A_cost_invoice_is_saved_and_listed_and_one_without_supplier_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('412000', 'Електрична енергија')")
+        Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        ' The working year that the login sets; the invoice is dated today.
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("Prg_Rabotna_Godina") = CStr(Now.Year)
+        OnUi(Sub()
+                 Upgrade()
+                 For Each dob In {Nothing, "220001"}
+                     Dim p = Make("Mat_Vlezni_trosoci_Par")
+                     SetM(p, "llojforme", "insert")
+                     p.Show()
+                     SetValue(p, "cmb_vrsta_Dok", "000003")
+                     SetValue(p, "cmb_usluga", "412000")
+                     SetValue(p, "cmb_Dobavuvac", dob)
+                     CType(GetM(p, "txt_fakturabr"), Control).Text = "T-55"
+                     SetValue(p, "txt_IznosFaktura", 1180.0)
+                     Click(p, "btn_prodolzi")
+                     p.Close()
+                 Next
+                 Dim b = Make("Mat_Vlezni_Trosoci_Browse")
+                 b.Show()
+                 lista = Rows(b)
+                 b.Close()
+             End Sub, boxes)
+        Assert.Single(lista)
+        Assert.Equal("T-55", CStr(lista(0)(6)))
+        Assert.Equal(1, CInt(lista(0)(2)))
+        Assert.Equal("412000", CStr(Scalar(conn, "SELECT Mat_FinDok_KontoPr3 FROM mat_findok WHERE Mat_FinDok_TipDok = '000003'")))
+        Assert.Single(boxes.Where(Function(x) x.Contains("Проверете ги Податоците")))
+    End Sub
+
+    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). An article typed by
+    ' its code and a quantity are saved as a return with the supplier and the number of the return.
+    <Fact>
+    Public Sub A_return_to_the_supplier_is_entered_and_saved()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_Povratnica_PLT_Stavki")
+                 For Each kv In {({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663201"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "R-1"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                 g.Rows.Add()
+                 g.CurrentCell = g.Item(1, 0)
+                 g.Item(1, 0).Value = "11"
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
+                 g.CurrentCell = g.Item(4, 0)
+                 g.Item(4, 0).Value = 3
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                 Click(f, "Btn_Snimi")
+             End Sub, boxes)
+        ' A return leaves the stock: its lines go to mat_stavki_out, with the supplier in the customer's place.
+        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Sifra FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        ' (the form stores the quantities of a return with their sign turned, as its save writes them)
+        Assert.Equal(3.0, Math.Abs(CDbl(Scalar(conn, "SELECT Mat_Stavki_Out_Kolicina FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'"))))
+        Assert.Equal("220001", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Kupuvac FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+    End Sub
+
+    ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
+    ' one row per document with the counted less the booked quantity; a stocktaking list asked without a sales point is refused.
+    <Fact>
+    Public Sub Stocktaking_lines_and_control_counts_are_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri) VALUES ('4000000000011', '000011', 'Сок'), ('4000000000012', '000012', 'Вода')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KolicinaPopis, Mat_ST_IN_PredZaliha, Mat_ST_IN_FID) VALUES " &
+                   "('663300', 1, NOW(), '663100', 1, '000011', 8, 0, 0, 'P1'), ('663300', 1, NOW(), '663100', 2, '000012', 4, 0, 0, 'P1'), " &
+                   "('663800', 1, NOW(), '663100', 1, '000011', 0, 7, 8, 'K1'), ('663800', 1, NOW(), '663100', 2, '000012', 0, 5, 4, 'K1')")
+        Dim boxes As New List(Of String)
+        Dim popis As List(Of Object()) = Nothing
+        Dim kontrolen As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim p = Make("MatEX_Popis_Stavki_Par")
+                 p.Show()
+                 Click(p, "btn_Prikazi")
+                 SetValue(p, "cmb_ProdMesto", "663100")
+                 SetValue(p, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(p, "cmb_Do", Now.Date.AddDays(1))
+                 Click(p, "btn_Prikazi")
+                 popis = Rows(p)
+                 p.Close()
+                 Dim k = Make("Mat_EX_Kontrolen_Popis_Browse")
+                 k.Show()
+                 SetValue(k, "cmb_ProdMesto", "663100")
+                 SetValue(k, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(k, "cmb_Do", Now.Date.AddDays(1))
+                 Click(k, "btn_Prikazi")
+                 kontrolen = Rows(k)
+                 k.Close()
+             End Sub, boxes)
+        Assert.Equal({"000011", "000012"}, popis.Select(Function(r) CStr(r(1))).ToArray())
+        Assert.Equal({8.0, 4.0}, popis.Select(Function(r) CDbl(r(4))).ToArray())
+        Assert.Single(kontrolen)
+        Assert.Equal(2L, CLng(kontrolen(0)(3)))
+        Assert.Equal(0.0, CDbl(kontrolen(0)(4)))
+        Assert.Single(boxes.Where(Function(x) x.Contains("Провберете ги полињата")))
+    End Sub
+
+    ' Job 23: goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
+    ' An article typed by its code and a quantity are saved as a receipt of the warehouse and the receipts list shows it.
+    <Fact>
+    Public Sub A_goods_receipt_is_entered_saved_and_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX__Vlezni_Priemnici_Stavki")
+                 For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-9"}), ({"Par_Old_FID", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Datanal", Now)
+                 SetM(f, "Par_DatumPlateno", Now.Date)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
+                 g.Rows.Add()
+                 g.CurrentCell = g.Item(1, 0)
+                 g.Item(1, 0).Value = "11"
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
+                 g.CurrentCell = g.Item(4, 0)
+                 g.Item(4, 0).Value = 6
+                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                 Click(f, "Btn_Snimi")
+                 Dim b = Make("MatEX__Priemnici_Browse")
+                 b.Show()
+                 lista = Rows(b)
+                 b.Close()
+             End Sub, boxes)
+        Assert.True(lista.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
+        Assert.Equal(6.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
+        Assert.Equal("P-9", CStr(lista(0)(7)))
+    End Sub
+
+End Class
