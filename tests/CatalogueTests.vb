@@ -10,6 +10,7 @@ Imports Xunit
 ' the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a
 ' thread of its own; the message boxes it shows are read and closed.
 Public Class CatalogueTests
+    Implements IDisposable
 
     Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
     Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
@@ -51,10 +52,20 @@ Public Class CatalogueTests
             c.Open()
             Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql")) & CodeTables).Execute()
         End Using
-        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
-        settings("DBConnStr") = conn
+        Settings()("DBConnStr") = conn
         Return conn
     End Function
+
+    Private Shared Function Settings() As Configuration.ApplicationSettingsBase
+        Return CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+    End Function
+
+    ' The program's own connection setting, given back after each test for the tests of the other areas.
+    Private ReadOnly ConnBefore As Object = Settings()("DBConnStr")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Settings()("DBConnStr") = ConnBefore
+    End Sub
 
     Private Shared Sub Exec(conn As String, sql As String)
         Using c As New MySqlConnection(conn)
@@ -230,7 +241,7 @@ Public Class CatalogueTests
 
     ' Cooperants (Kooperant_main, b_shto_ndales): the charge for every cooperant is handed back only when its reason
     ' and an amount above 0 are given.
-    <Fact(Skip:="Kooperant_Shto_shpenzime_all hands the date back through Variables._Datum (Variables.2.vb), which is not in the build yet")>
+    <Fact>
     Public Sub A_charge_for_all_cooperants_is_handed_back_only_when_valid()
         NewDatabase()
         Dim boxes As New List(Of String)
@@ -320,19 +331,25 @@ Public Class CatalogueTests
         Exec(conn, "INSERT INTO kat_vaga (Vaga_IP_Address, Vaga_Pershkrim) VALUES ('127.0.0.1', 'Вага 1'), ('', 'Вага без адреса')")
         Dim dir = Path.Combine(Path.GetTempPath(), "vaga-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, dir)
+        Dim startup = Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any)
+        Dim oldStartup = startup.GetValue(Nothing)
+        startup.SetValue(Nothing, dir)
         Dim boxes As New List(Of String)
         Dim sent, refused As Boolean
-        OnUi(Sub()
-                 Dim f = Make("Mat_Kat_Vaga")
-                 f.Show()
-                 Dim dg = CType(GetM(f, "DG"), DataGridView)
-                 dg.CurrentCell = dg.Item(1, 0)
-                 sent = CBool(CallM(f, "Isprati"))
-                 dg.CurrentCell = dg.Item(1, 1)
-                 refused = Not CBool(CallM(f, "Isprati"))
-                 f.Close()
-             End Sub, boxes)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_Vaga")
+                     f.Show()
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     dg.CurrentCell = dg.Item(1, 0)
+                     sent = CBool(CallM(f, "Isprati"))
+                     dg.CurrentCell = dg.Item(1, 1)
+                     refused = Not CBool(CallM(f, "Isprati"))
+                     f.Close()
+                 End Sub, boxes)
+        Finally
+            startup.SetValue(Nothing, oldStartup)
+        End Try
         Assert.True(sent)
         Assert.True(refused)
         Dim id = CStr(Scalar(conn, "SELECT Vaga_ID FROM kat_vaga WHERE Vaga_IP_Address = '127.0.0.1'"))
@@ -340,11 +357,9 @@ Public Class CatalogueTests
         Assert.Contains(boxes, Function(b) b.Contains("нема IP адреса"))
     End Sub
 
-    Private Const Waits As String = "waits until Funkcionet_Perbashketa (core) and the forms of this job are in the build; passes against the discovery build"
-
     ' Job 44: a new article on its card (Mat_Kat_art, Нов -> Mat_Kat_Art_NewPar "Insert") is saved with its code, name,
     ' unit and VAT rate; a card without a barcode is refused with the message.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
         Dim conn = NewDatabase()
         Exec(conn, "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
@@ -370,7 +385,7 @@ Public Class CatalogueTests
 
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
     ' with quantity times price with VAT, and the orders' list shows it with its total.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub A_customer_order_is_saved_and_listed_with_its_total()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
@@ -415,7 +430,7 @@ Public Class CatalogueTests
 
     ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
     ' line by line and the requisitions' list shows it with its lines.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub A_requisition_is_saved_and_listed()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
@@ -458,7 +473,7 @@ Public Class CatalogueTests
 
     ' Cooperant purchases (Kooperant_main): a cooperant's daily litres for a month and article are saved with their
     ' total and value; a month with litres and no price is refused with the message.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
@@ -488,7 +503,7 @@ Public Class CatalogueTests
     ' Row 32, production by quantity (MatEX__Proizvod_Presm_Browse "Kolicina" -> MatEX__Proizvod_Presm_Stavki_Kolicina):
     ' the materials used leave their organisational unit at their purchase price, the product comes in with their
     ' value spread over its quantity; a document without materials is refused with the message.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub Production_by_quantity_moves_the_materials_value_into_the_product()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
@@ -531,7 +546,7 @@ Public Class CatalogueTests
 
     ' Job 45: a customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
     ' customer and the customers' list shows it, not the suppliers'; a card without a name is refused with the message.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub A_customer_is_saved_and_listed_and_a_nameless_one_is_refused()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
@@ -563,7 +578,7 @@ Public Class CatalogueTests
 
     ' Row 32, production by normative (MatEX__Proizvod_Presm_Browse "Normativ" -> MatEX__Proizvod_Presm_Stavki, kind
     ' 633001): the product comes in and the components of its normative go out of their unit in proportion to it.
-    <Fact(Skip:=Waits)>
+    <Fact>
     Public Sub Production_by_normative_takes_the_components_out()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
