@@ -452,4 +452,21 @@ Public Class PosTests
         Dim l2 = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
         Assert.Equal("Smetka br.", Ctl(Of TextBox)(l2, "t_llogaria").Text)
     End Sub
+
+    <Fact>
+    Public Sub Main_window_buttons_open_the_pos_and_administration_windows()
+        Dim otvoreni As New List(Of String)
+        For Each ime In {"MatEX_Prod_ZatDnevProm", "Par_Korisnici_Browse", "Par_Beckup", "Pomos_Avtor", "Rest_Kat_IntMagacin"}
+            Dim n = ime
+            Odgovori(n) = Sub(d)
+                              otvoreni.Add(n)
+                              d.Close()
+                          End Sub
+        Next
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        For Each h In {"RadButtonElement41_Click", "RadButtonElement82_Click", "RadButtonElement85_Click", "RadButtonElement92_Click", "RadButtonElement9_Click"}
+            glaven.GetType.GetMethod(h, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Next
+        Assert.Equal({"MatEX_Prod_ZatDnevProm", "Par_Korisnici_Browse", "Par_Beckup", "Pomos_Avtor", "Rest_Kat_IntMagacin"}, otvoreni.ToArray())
+    End Sub
 End Class
