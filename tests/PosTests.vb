@@ -19,6 +19,10 @@ Public Class PosTests
     Private ReadOnly Zatvorac As New Timer With {.Interval = 100}
     Private ReadOnly Jalvelix As Assembly = GetType(Global.Jalvelix.Par_Beckup).Assembly
 
+    ' The forms under test save the settings (My.Settings.Save): every setting is put back and saved as
+    ' it was when the test ends, so no other test starts from this test's company database.
+    Private ReadOnly SettingsBefore As New Dictionary(Of String, Object)
+
     Public Sub New()
         Using admin As New MySqlConnection(Server)
             admin.Open()
@@ -28,6 +32,10 @@ Public Class PosTests
             conn.Open()
             Call New MySqlScript(conn, File.ReadAllText(SchemaFile("company.sql"))).Execute()
         End Using
+        Dim nastavki = CType(Podesuvanja(), Configuration.ApplicationSettingsBase)
+        For Each p As Configuration.SettingsProperty In nastavki.Properties
+            SettingsBefore(p.Name) = nastavki(p.Name)
+        Next
         Postavi("Prg_Server", "127.0.0.1")
         Postavi("Prg_Username", "appuser")
         Postavi("Prg_Password", "jalvelix")
@@ -58,6 +66,11 @@ Public Class PosTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
+        Dim s = CType(Podesuvanja(), Configuration.ApplicationSettingsBase)
+        For Each kv In SettingsBefore
+            s(kv.Key) = kv.Value
+        Next
+        s.Save()
         Using admin As New MySqlConnection(Server)
             admin.Open()
             Call New MySqlCommand("DROP DATABASE IF EXISTS `" & Db & "`", admin).ExecuteNonQuery()
@@ -390,6 +403,8 @@ Public Class PosTests
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
         Postavi("Prg_Kasa_F7", "1")
+        ' totals kept to two decimals (the company's rounding)
+        Postavi("Firma_RumbDec", "2")
         ' The scanner-scale stand-in weighs what scale-weight.txt beside the program says.
         Dim vaga = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "scale-weight.txt")
         File.WriteAllText(vaga, "1.250")
