@@ -2,10 +2,8 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' Kept as tests/PayrollTests.vb.pending until the test project can compile it: it needs
-' <ProjectReference Include="..\002_Jalvelix\src\Jalvelix.vbproj" /> in tests/Tests.vbproj, the payroll
-' files in Jalvelix.vbproj's payroll block, and the MySQL provider of Jalvelix's app.config in the tests'
-' config (Telerik's SqlDataSource opens it by name). Then it is renamed to tests/PayrollTests.vb.
+' The test run reads the program's app.config (Tests.vbproj's AppConfig): the report data sources open
+' the MySQL provider and the connection names that it registers.
 '
 ' Payroll: the jobs of the payroll companies and of the budget users (PLTB), run through the program's
 ' own forms against jalvelix_system on the MariaDB that build.sh starts (002_Jalvelix/db). The payroll
