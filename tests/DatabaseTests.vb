@@ -1,9 +1,15 @@
 Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
 ' The shipped schema (002_Jalvelix/db) against the MariaDB that 002_Jalvelix/db/start-mariadb.sh starts
-' (build.sh runs it before the tests). Each test loads company.sql into a database of its own.
+' (build.sh runs it before the tests): company.sql goes into a database of the test's own, and the program's
+' own login (Jalvelix_Start_Login.logini) and start (lexodb, which first runs the upgrade
+' Mod_Ndrime_Ne_Baze.Ndro_Databazat) run against it. The program connects as an account of the test's own,
+' so the server's log of failed statements (sql_errlog, which start-mariadb.sh loads) shows its errors alone.
 Public Class DatabaseTests
 
     Private Const Server As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;respect binary flags=false;Persist Security Info=True;SslMode=none;Connection Timeout=5"
@@ -17,60 +23,120 @@ Public Class DatabaseTests
         Return Path.Combine(dir.FullName, "002_Jalvelix", "db", name)
     End Function
 
+    Private Shared Sub Exec(conn As MySqlConnection, sql As String)
+        Call New MySqlCommand(sql, conn).ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>Runs the steps on a window thread; the message boxes shown meanwhile are closed and their texts kept.</summary>
+    Private Shared Function OnUi(steps As Action) As List(Of String)
+        Dim boxes As New List(Of String)
+        Dim failure As Exception = Nothing
+        Dim ui As New Thread(
+            Sub()
+                Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
+                AddHandler watch.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                            If f.GetType().FullName.Contains("MessageBox") Then
+                                boxes.Add(String.Join(" | ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
+                                    Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
+                                f.Close()
+                            End If
+                        Next
+                    End Sub
+                watch.Start()
+                Try
+                    steps()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    watch.Stop()
+                    watch.Dispose()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Close()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Assert.True(ui.Join(TimeSpan.FromSeconds(120)), "the login and the start did not finish")
+        If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
+        Return boxes
+    End Function
+
+    ' Login and start on a fresh company database: logini finds the user a test added by password, the upgrade
+    ' runs every step with no failed statement and stores the last version, lexodb reads firma row 1 into the settings.
     <Fact>
-    Public Sub Schema_loads_and_the_login_and_lexodb_queries_read_it()
-        Dim db = "test_" & Guid.NewGuid().ToString("N").Substring(0, 12)
+    Public Sub Login_upgrade_and_lexodb_run_against_the_schema()
+        Dim db = "dbt_" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim account = db
+        Dim logFile As String
         Using admin As New MySqlConnection(Server)
             admin.Open()
-            Call New MySqlCommand("CREATE DATABASE `" & db & "` CHARACTER SET utf8", admin).ExecuteNonQuery()
+            Dim logVars As New DataTable
+            Call New MySqlDataAdapter("SELECT @@datadir, @@sql_error_log_filename", admin).Fill(logVars)
+            logFile = Path.Combine(CStr(logVars.Rows(0)(0)), CStr(logVars.Rows(0)(1)))
+            Exec(admin, "CREATE DATABASE `" & db & "` CHARACTER SET utf8")
+            Exec(admin, "CREATE USER '" & account & "'@'%' IDENTIFIED BY 'proba'")
+            ' the rights of the settings' account (the connector reads mysql.proc for the procedures' parameters)
+            Exec(admin, "GRANT ALL PRIVILEGES ON *.* TO '" & account & "'@'%'")
             Try
-                Using conn As New MySqlConnection(Server & ";database=" & db)
-                    conn.Open()
-                    Dim script As New MySqlScript(conn, File.ReadAllText(SchemaFile("company.sql")))
-                    script.Execute()
-
-                    Dim ins As New MySqlCommand("INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Edit, User_OE, User_Pass) VALUES (@e, @m, 7, 1, @oe, @p)", conn)
-                    ins.Parameters.AddWithValue("@e", "Ana")
-                    ins.Parameters.AddWithValue("@m", "Test")
-                    ins.Parameters.AddWithValue("@oe", "663000")
-                    ins.Parameters.AddWithValue("@p", "4321")
-                    ins.ExecuteNonQuery()
-
-                    ' The query text of Jalvelix_Start_Login.logini (003_CalriFen/src/Jalvelix_Start_Login.vb).
-                    Dim sql As String = " SELECT prg_user.User_ID, prg_user.User_Emri, prg_user.User_Mbiemri " & _
-                                        ", prg_user.User_Level, prg_user.User_Edit, User_OE " & _
-                                        "FROM prg_user WHERE prg_user.User_Pass = @pass;"
-                    Dim login As New DataTable
-                    Dim adp As New MySqlDataAdapter(sql, conn)
-                    adp.SelectCommand.Parameters.AddWithValue("@pass", "4321")
-                    adp.Fill(login)
-                    Assert.Equal(1, login.Rows.Count)
-                    Assert.Equal("Ana", login.Rows(0)(1))
-                    Assert.Equal("Test", login.Rows(0)(2))
-                    Assert.Equal(7, CInt(login.Rows(0)(3)))
-                    Assert.Equal(1, CInt(login.Rows(0)(4)))
-                    Assert.Equal("663000", login.Rows(0)(5))
-
-                    Call New MySqlCommand("UPDATE firma SET Firma_Emri = 'Proba', Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1", conn).ExecuteNonQuery()
-                    ' The query text of lexodb (002_Jalvelix/src/Funkcionet_Perbashketa.9.vb), which reads
-                    ' the row by position into typed settings: a NULL in any column it reads throws there.
-                    Dim sSQL As String = "SELECT Firma.Firma_ID, Firma.Firma_Emri, Firma.Firma_EmriShkurt,Firma.Firma_ArkaNr, Firma.Firma_EDBMK, Firma.Firma_Adresa, Firma.Firma_AdresaBr,Firma.Firma_zip,Firma.Firma_Mesto,Firma.Firma_VidSop, Firma.Firma_Dejnost_ID, Firma.Firma_email, Firma.Firma_web, Firma.Firma_Tel, Firma.Firma_TelFax, Firma.Firma_Maticen, Firma.Firma_Ziro1, Firma.Firma_Depo1, Firma.Firma_Ziro2, Firma.Firma_Depo2, Firma.Firma_Ziro3, Firma.Firma_Depo3, Firma.Firma_Ziro4, Firma.Firma_Depo4, Firma.Firma_NjesiPune, Firma.Firma_EDB, Firma.Firma_Tip, firma.Firma_Odluka_SubAnalitika, firma.Firma_Odluka_Ceni, Firma_Odluka_FinStavki, Firma_Faktura_Barcode, Firma_Opt_Maloprodazba, Firma_Opt_ArtPaket, Firma_Opt_ArtOpis, Firma_Print_Jazik, Firma_Print_Text_Faktura, Firma_Print_Text_Ispratnica, Firma_Print_ZaostanatDolg, Firma_Kusur, Firma_OptClubCardVkupno, Firma_Opt_IspratSlika, Firma_Opt_PromDok, Firma_Opt_ArtBarkodChar, Firma_Print_Text_Faktura2, Firma_Print_Text_Ispratnica2, Firma_Opt_MemoFaktIsp, Firma_Opt_PrintKlientPozita, Firma_Opt_CenaIsprat, Firma_Opt_FinStavki_DolziPobaruva, Firma_DB_Version ,  Firma_Opt_FI_Rok, Firma_Opt_FI_Serija, Firma_Opt_FK_Br_Interna, Firma_Odluka_FifoLifo, Firma_Email_Info, Firma_Memo_Fakt_cm , Firma_Memo_Isp_cm, Firma_Print_Footer, Firma_Valuta, Firma_Cena_OrgED, Firma_Rabnal_Zaliha, Firma_RumbDec, Firma_Odluka_DDV, Firma_IspToFaktGrup , Firma_Grup_Art_Fakt, Firma_Knig_Ista_Programa, Firma_AnalitikaBrKar " +
-                                        "  FROM Firma WHERE Firma_ID=1;"
-                    Dim Ds As New DataSet
-                    Call New MySqlDataAdapter(sSQL, conn).Fill(Ds, "Firma")
-                    Dim row = Ds.Tables(0).Rows(0)
-                    Assert.Equal(67, Ds.Tables(0).Columns.Count)
-                    For i = 0 To 66
-                        Assert.False(IsDBNull(row(i)), Ds.Tables(0).Columns(i).ColumnName & " is NULL")
-                    Next
-                    Assert.Equal("Proba", row(1))
-                    Assert.Equal(4.5, CDbl(row(55)))
-                    ' Numeric settings (Prg_Fin_Subanalitika As Byte, Prg_Print_Memo_Isp_Cm As Double ...) take these.
-                    Assert.Equal(0, CByte(row(27)))
-                    Assert.Equal(3.5, CDbl(row(56)))
+                Dim conn = "server=127.0.0.1;Port=3306;User Id=" & account & ";password=proba;database=" & db & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+                Using c As New MySqlConnection(Server & ";database=" & db)
+                    c.Open()
+                    Call New MySqlScript(c, File.ReadAllText(SchemaFile("company.sql"))).Execute()
+                    Exec(c, "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Edit, User_OE, User_Pass) VALUES ('Ana', 'Test', 7, 1, '663001', '4321')")
+                    Exec(c, "UPDATE firma SET Firma_Emri = 'Proba', Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1")
                 End Using
+                Dim dir = Path.Combine(Path.GetTempPath(), db)
+                Directory.CreateDirectory(dir)
+                Jalvelix.My.Settings.Reset()
+                Jalvelix.My.Settings.DBConnStr = conn
+                Jalvelix.My.Settings.Prg_Database = db
+                Jalvelix.Variables.AppStartup = dir
+                Dim logStart = If(File.Exists(logFile), New FileInfo(logFile).Length, 0L)
+
+                Dim boxes = OnUi(Sub()
+                                     Dim login As New Jalvelix.Jalvelix_Start_Login()
+                                     login.t_Pass.Text = "4321"
+                                     login.logini()
+                                     Jalvelix.Funkcionet_Perbashketa.lexodb()
+                                 End Sub)
+                ' The one box this machine gives: the upgrade installs saldonew_oddo_sub by running a Windows batch
+                ' file (mysql.exe), which cannot start here; company.sql ships that procedure.
+                boxes.RemoveAll(Function(b) b.Contains("Win32Exception") AndAlso b.Contains("krijo_Proceduren_SaldoKonto_sub"))
+                Assert.True(boxes.Count = 0, String.Join(vbLf, boxes))
+
+                With Jalvelix.My.Settings
+                    Assert.Equal("Ana Test", .App_User_login)
+                    Assert.Equal(7, CInt(.Prg_Nivo))
+                    Assert.Equal("DA", .Prg_Prom_Cena)
+                    Assert.Equal("663001", .Firma_NjesiPune)
+                    Assert.Equal("Proba", .Firma_Emri)
+                    Assert.Equal(4.5, .Prg_Print_Memo_Fakt_Cm)
+                    Assert.Equal("24.02.14.01", .Prg_DB_Version)
+                End With
+
+                ' The statements that failed on the program's account while it ran (warnings left aside). The upgrade
+                ' inserts journal type 210 twice (Shto_Tip_Nal_200, then Shto_Tip_Nal_210) and lets the second fail.
+                Dim failed As New List(Of String)
+                Using s As New FileStream(logFile, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+                    s.Seek(logStart, SeekOrigin.Begin)
+                    Using r As New StreamReader(s)
+                        Dim line = r.ReadLine()
+                        While line IsNot Nothing
+                            If line.Contains(" " & account & "[") AndAlso line.Contains("] ERROR ") AndAlso
+                               Not line.Contains("ERROR 1062: Duplicate entry '210' for key 'PRIMARY' : INSERT INTO `fin_tip_nal` VALUES ('210'") Then failed.Add(line)
+                            line = r.ReadLine()
+                        End While
+                    End Using
+                End Using
+                Assert.True(failed.Count = 0, String.Join(vbLf, failed))
             Finally
-                Call New MySqlCommand("DROP DATABASE `" & db & "`", admin).ExecuteNonQuery()
+                Exec(admin, "DROP USER '" & account & "'@'%'")
+                Exec(admin, "DROP DATABASE `" & db & "`")
             End Try
         End Using
     End Sub

@@ -60,8 +60,8 @@ root=(mariadb --socket="$sock" -uroot)
 "${root[@]}" <<SQL
 CREATE USER IF NOT EXISTS '$user'@'%' IDENTIFIED BY '$pass';
 CREATE USER IF NOT EXISTS '$user'@'localhost' IDENTIFIED BY '$pass';
-GRANT ALL PRIVILEGES ON *.* TO '$user'@'%';
-GRANT ALL PRIVILEGES ON *.* TO '$user'@'localhost';
+GRANT ALL PRIVILEGES ON *.* TO '$user'@'%' WITH GRANT OPTION;
+GRANT ALL PRIVILEGES ON *.* TO '$user'@'localhost' WITH GRANT OPTION;
 DROP DATABASE IF EXISTS \`$company\`;
 DROP DATABASE IF EXISTS jalvelix_system;
 DROP DATABASE IF EXISTS \`$vendor\`;
