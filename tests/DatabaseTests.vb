@@ -73,6 +73,7 @@ Public Class DatabaseTests
         Dim db = "dbt_" & Guid.NewGuid().ToString("N").Substring(0, 12)
         Dim account = db
         Dim logFile As String
+        Dim dir = Path.Combine(Path.GetTempPath(), db)
         Using admin As New MySqlConnection(Server)
             admin.Open()
             Dim logVars As New DataTable
@@ -90,7 +91,6 @@ Public Class DatabaseTests
                     Exec(c, "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Edit, User_OE, User_Pass) VALUES ('Ana', 'Test', 7, 1, '663001', '4321')")
                     Exec(c, "UPDATE firma SET Firma_Emri = 'Proba', Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1")
                 End Using
-                Dim dir = Path.Combine(Path.GetTempPath(), db)
                 Directory.CreateDirectory(dir)
                 Jalvelix.My.Settings.Reset()
                 Jalvelix.My.Settings.DBConnStr = conn
@@ -137,6 +137,7 @@ Public Class DatabaseTests
             Finally
                 Exec(admin, "DROP USER '" & account & "'@'%'")
                 Exec(admin, "DROP DATABASE `" & db & "`")
+                If Directory.Exists(dir) Then Directory.Delete(dir, True)
             End Try
         End Using
     End Sub
