@@ -273,13 +273,14 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 22, 27, 28, 29 and 30 (RB130, RB18, RB145, RB127, RB112): the document lists show the
+    ' Jobs 22, 28, 29, 30 and 42 (RB130, RB145, RB127, RB112, RB143): the document lists show the
     ' documents of their own type only, one row per document with its totals.
     <Theory>
     <InlineData("663700")>
     <InlineData("663556")>
     <InlineData("663552")>
     <InlineData("663450")>
+    <InlineData("663444")>
     Public Sub DocumentListsShowTheirOwnType(tip As String)
         Dim fid = "SalesDok" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
@@ -292,6 +293,7 @@ Public Class SalesTests
                          Case "663556" : f = New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
                          Case "663552" : f = New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
                          Case "663450" : f = New Jalvelix.MatEX_Izlezna_Popratnica_Browse
+                         Case "663444" : f = New Jalvelix.MatEX_PrenosOnline_Browse
                      End Select
                      f.Show()
                      Dim dg = DirectCast(f.Controls("DG"), DataGridView)
@@ -306,6 +308,58 @@ Public Class SalesTests
                  End Sub)
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID IN (@p0, @p1)", fid, fid & "x")
+        End Try
+    End Sub
+
+    ' Jobs 27 and 31 (RB18, RB95): pro-formas and work orders, listed from the delivery-note lines of
+    ' their own type, one row per document with its total.
+    <Theory>
+    <InlineData("000111")>
+    <InlineData("663665")>
+    Public Sub DeliveryTypeListsShowTheirOwnType(tip As String)
+        Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_ProdIznosSoDDV, Mat_Isprat_Out_FID) VALUES " &
+                "('663000', @p1, '2001-09-09', 3, 'T9001', 118, @p0), ('663000', @p1, '2001-09-09', 3, 'T9002', 59, @p0), ('663000', '663660', '2001-09-09', 4, 'T9001', 118, @p2)", fid, tip, fid & "x")
+            OnUi(Sub()
+                     Dim f As Form
+                     If tip = "000111" Then f = New Jalvelix.MatEX_Prodazba_ProFaktura_Browse Else f = New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Browse
+                     f.Show()
+                     Dim dg = DirectCast(f.Controls("DG"), DataGridView)
+                     DirectCast(f.Controls("cmb_ProdMesto"), Infragistics.Win.UltraWinGrid.UltraCombo).Value = "663000"
+                     DirectCast(f.Controls("cmb_OD"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
+                     DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
+                     CallByName(f, "refreshGrid", CallType.Method)
+                     Assert.Equal(1, dg.Rows.Count)
+                     Assert.Equal(fid, CStr(dg.Item(8, 0).Value))
+                     Assert.Equal(177.0, CDbl(dg.Item(7, 0).Value))
+                     f.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID IN (@p0, @p1)", fid, fid & "x")
+        End Try
+    End Sub
+
+    ' Job 30, carriers (RB134): a carrier typed into the list is saved; one without a name is
+    ' refused with the code's message.
+    <Fact>
+    Public Sub CarriersAreSavedWithTheirName()
+        Try
+            Dim msgs = OnUi(Sub()
+                                Dim t As New Jalvelix.MatEX__Torvarni_Transporteri
+                                t.Show()
+                                Dim dt = DirectCast(t.DG.DataSource, DataTable)
+                                dt.Rows.Add(DBNull.Value, "", "Bul. Partizanski 1", "SalesMesto", "SK-1234-AB", "02/3123")
+                                t.btn_save.PerformClick()
+                                dt = DirectCast(t.DG.DataSource, DataTable)
+                                dt.Select("Trans_Mesto = 'SalesMesto'")(0)("Trans_Ime") = "SalesPrevoz"
+                                t.btn_save.PerformClick()
+                                t.Close()
+                            End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("превозникот"))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM kat_trans WHERE Trans_Mesto = 'SalesMesto' AND Trans_Ime = 'SalesPrevoz'")))
+        Finally
+            Sql("DELETE FROM kat_trans WHERE Trans_Mesto = 'SalesMesto'")
         End Try
     End Sub
 

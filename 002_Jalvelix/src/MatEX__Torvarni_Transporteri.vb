@@ -17,19 +17,25 @@ Partial Public Class MatEX__Torvarni_Transporteri
     End Sub
 
     ''' <summary>
-    ''' Reads the catalogue into the grid; rows added, changed or deleted there are written back by
-    ''' Save through the adapter's own INSERT, UPDATE and DELETE.
+    ''' Reads the catalogue into the grid (again into the same table once it is bound); rows added,
+    ''' changed or deleted there are written back by Save through the adapter's own INSERT, UPDATE and
+    ''' DELETE.
     ''' </summary>
     Sub mbush_DG()
-        DT = New DataTable
         Try
-            dataAdapter = New MySqlDataAdapter("SELECT Trans_ID, Trans_Ime, Trans_Adresa, Trans_Mesto, Trans_Tablica, Trans_Tel FROM kat_trans ORDER BY Trans_Ime", My.Settings.DBConnStr)
-            Dim builder As New MySqlCommandBuilder(dataAdapter)
-            dataAdapter.Fill(DT)
+            If dataAdapter Is Nothing Then
+                dataAdapter = New MySqlDataAdapter("SELECT Trans_ID, Trans_Ime, Trans_Adresa, Trans_Mesto, Trans_Tablica, Trans_Tel FROM kat_trans ORDER BY Trans_Ime", My.Settings.DBConnStr)
+                Dim builder As New MySqlCommandBuilder(dataAdapter)
+                dataAdapter.Fill(DT)
+                DG.DataSource = DT
+            Else
+                DG.CurrentCell = Nothing
+                DT.Clear()
+                dataAdapter.Fill(DT)
+            End If
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
-        DG.DataSource = DT
         DG.Columns("Trans_ID").HeaderText = "Шифра"
         DG.Columns("Trans_Ime").HeaderText = "Превозник"
         DG.Columns("Trans_Adresa").HeaderText = "Адреса"
@@ -42,14 +48,17 @@ Partial Public Class MatEX__Torvarni_Transporteri
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
         DG.EndEdit()
         Me.BindingContext(DT).EndCurrentEdit()
-        For Each r As DataRow In DT.Rows
+        ' The grid's empty row for a new entry is not an entry: it is neither checked nor saved.
+        Dim promeni As DataRow() = DT.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted).
+            Where(Function(r) Not (r.RowState = DataRowState.Added AndAlso r.ItemArray.Skip(1).All(Function(v) IsDBNull(v) OrElse CStr(v).Trim = ""))).ToArray()
+        For Each r As DataRow In promeni
             If r.RowState <> DataRowState.Deleted AndAlso (IsDBNull(r("Trans_Ime")) OrElse CStr(r("Trans_Ime")).Trim = "") Then
                 MsgBox("Внесете го името на превозникот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                 Exit Sub
             End If
         Next
         Try
-            dataAdapter.Update(DT)
+            dataAdapter.Update(promeni)
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

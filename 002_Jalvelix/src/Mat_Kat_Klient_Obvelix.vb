@@ -17,19 +17,25 @@ Partial Public Class Mat_Kat_Klient_Obvelix
     End Sub
 
     ''' <summary>
-    ''' Reads the catalogue into the grid; rows added, changed or deleted there are written back by
-    ''' Save through the adapter's own INSERT, UPDATE and DELETE.
+    ''' Reads the catalogue into the grid (again into the same table once it is bound); rows added,
+    ''' changed or deleted there are written back by Save through the adapter's own INSERT, UPDATE and
+    ''' DELETE.
     ''' </summary>
     Sub mbush_DG()
-        DT = New DataTable
         Try
-            dataAdapter = New MySqlDataAdapter("SELECT Klient_ID, Klient_Konto_Sub, Klient_Emri, Klient_Rruga, Klient_RrugaNr, Klient_Vendi, Klient_NrTatimor, Klient_ZiroLlog1, Klient_Tel, Klient_Email, Klient_KD FROM klient WHERE Klient_KD = 'K' ORDER BY Klient_Emri", My.Settings.DBConnStr)
-            Dim builder As New MySqlCommandBuilder(dataAdapter)
-            dataAdapter.Fill(DT)
+            If dataAdapter Is Nothing Then
+                dataAdapter = New MySqlDataAdapter("SELECT Klient_ID, Klient_Konto_Sub, Klient_Emri, Klient_Rruga, Klient_RrugaNr, Klient_Vendi, Klient_NrTatimor, Klient_ZiroLlog1, Klient_Tel, Klient_Email, Klient_KD FROM klient WHERE Klient_KD = 'K' ORDER BY Klient_Emri", My.Settings.DBConnStr)
+                Dim builder As New MySqlCommandBuilder(dataAdapter)
+                dataAdapter.Fill(DT)
+                DG.DataSource = DT
+            Else
+                DG.CurrentCell = Nothing
+                DT.Clear()
+                dataAdapter.Fill(DT)
+            End If
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
-        DG.DataSource = DT
         DG.Columns("Klient_ID").HeaderText = "ID"
         DG.Columns("Klient_Konto_Sub").HeaderText = "Конто"
         DG.Columns("Klient_Emri").HeaderText = "Име"
@@ -47,17 +53,20 @@ Partial Public Class Mat_Kat_Klient_Obvelix
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
         DG.EndEdit()
         Me.BindingContext(DT).EndCurrentEdit()
-        For Each r As DataRow In DT.Rows
+        ' The grid's empty row for a new entry is not an entry: it is neither checked nor saved.
+        Dim promeni As DataRow() = DT.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted).
+            Where(Function(r) Not (r.RowState = DataRowState.Added AndAlso r.ItemArray.Skip(1).All(Function(v) IsDBNull(v) OrElse CStr(v).Trim = ""))).ToArray()
+        For Each r As DataRow In promeni
             If r.RowState = DataRowState.Added AndAlso IsDBNull(r("Klient_KD")) Then r("Klient_KD") = "K"
         Next
-        For Each r As DataRow In DT.Rows
+        For Each r As DataRow In promeni
             If r.RowState <> DataRowState.Deleted AndAlso (IsDBNull(r("Klient_Emri")) OrElse CStr(r("Klient_Emri")).Trim = "") Then
                 MsgBox("Внесете го името на клиентот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                 Exit Sub
             End If
         Next
         Try
-            dataAdapter.Update(DT)
+            dataAdapter.Update(promeni)
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
