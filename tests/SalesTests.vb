@@ -385,6 +385,39 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
+    ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
+    <Fact>
+    Public Sub InvoiceLineComputesDiscountAndVat()
+        OnUi(Sub()
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 f.DG.Rows.Add()
+                 For Each c In {5, 8, 9, 10, 11, 12, 13, 17, 19, 31, 36}
+                     f.DG.Item(c, 0).Value = 0
+                 Next
+                 f.DG.CurrentCell = f.DG.Item(4, 0)
+                 f.DG.Item(4, 0).Value = 2
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 10.0
+                 f.DG.Item(15, 0).Value = 18.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(100.0, CDbl(f.DG.Item(5, 0).Value), 6)
+                 Assert.Equal(20.0, CDbl(f.DG.Item(8, 0).Value), 6)
+                 Assert.Equal(90.0, CDbl(f.DG.Item(9, 0).Value), 6)
+                 Assert.Equal(106.2, CDbl(f.DG.Item(10, 0).Value), 6)
+                 Assert.Equal(180.0, CDbl(f.DG.Item(11, 0).Value), 6)
+                 Assert.Equal(212.4, CDbl(f.DG.Item(12, 0).Value), 6)
+                 Assert.Equal(32.4, CDbl(f.DG.Item(13, 0).Value), 6)
+                 f.chkbox_clen32.Checked = True
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 0.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(236.0, CDbl(f.DG.Item(11, 0).Value), 6)
+                 Assert.Equal(0.0, CDbl(f.DG.Item(13, 0).Value), 6)
+                 f.Dispose()
+             End Sub)
+    End Sub
+
     ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges, each with
     ' the client's debt so far and posted to the client; the same month is not invoiced twice.
     <Fact>
