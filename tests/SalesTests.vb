@@ -385,6 +385,28 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17): the header opened as the delivery-note list opens it for a new
+    ' note numbers it after the unit's last note and marks its number as a delivery note.
+    <Fact>
+    Public Sub NewDeliveryNoteHeaderIsNumbered()
+        Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_MultiOE, Mat_Isprat_Out_FID) VALUES ('663000', '663660', NOW(), 8071, 0, @p0)", fid)
+            OnUi(Sub()
+                     Dim forma As New Jalvelix.MatEX_Prodazba_Ispratnica_Par
+                     forma.Par_llojforme = "insert"
+                     forma.Par_llojDok = "663660"
+                     forma.Show()
+                     Assert.Equal("8072", forma.txt_brdok.Text)
+                     Assert.StartsWith("8072", forma.txt_BrFakt.Text)
+                     Assert.EndsWith(" I", forma.txt_BrFakt.Text)
+                     forma.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
     ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
     <Fact>
