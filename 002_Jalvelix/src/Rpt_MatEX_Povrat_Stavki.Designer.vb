@@ -81,7 +81,7 @@ Partial Class Rpt_MatEX_Povrat_Stavki
         '
         'RptSQL
         '
-        Me.RptSQL.ConnectionString = Global.Jalvelix.My.MySettings.Default.Lokal_Test_Firma
+        Me.RptSQL.ConnectionString = "Jalvelix.My.MySettings.Lokal_Test_Firma"
         Me.RptSQL.Name = "RptSQL"
         Me.RptSQL.SelectCommand = resources.GetString("RptSQL.SelectCommand")
         '
