@@ -75,6 +75,62 @@ Public Class SalesTests
         Return dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(If(r.Cells(col).Value, ""))).ToArray()
     End Function
 
+    ''' <summary>Clicks a main-window button and returns the type of the window it opened (closed again).</summary>
+    Private Shared Function Opens(click As Action) As String
+        Dim opened As String = ""
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Visible AndAlso Not f.GetType().Name.StartsWith("Jalvelix_New_Start") Then
+                                           If f.GetType().FullName.Contains("MessageBox") Then Continue For
+                                           If opened = "" Then opened = f.GetType().Name
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        click()
+        Dim until = Now.AddSeconds(10)
+        While opened = "" AndAlso Now < until
+            Application.DoEvents()
+            Thread.Sleep(50)
+        End While
+        timer.Stop()
+        Return opened
+    End Function
+
+    ' The main windows' sales buttons (shared/JOBS.md rows 22, 25-31, 38-42, 58-61) open the windows of
+    ' their jobs.
+    <Fact>
+    Public Sub MainWindowButtonsOpenTheSalesWindows()
+        OnUi(Sub()
+                 Dim w As New Jalvelix.Jalvelix_New_Start()
+                 Dim expected As New Dictionary(Of Telerik.WinControls.UI.RadButtonElement, String) From {
+                     {w.RadButtonElement16, "MatEX_Prodazba_Izlezni_Fakturi_Browse"}, {w.RadButtonElement17, "MatEX_Prodazba_Ispratnica_Browse"},
+                     {w.RadButtonElement18, "MatEX_Prodazba_ProFaktura_Browse"}, {w.RadButtonElement145, "Mat_EX_Mesecna_Faktura_Browse"},
+                     {w.RadButtonElement127, "MatEX__Povrat_Kupuvaci_Browse"}, {w.RadButtonElement130, "MatEX_DeviznaFakturi_Browse"},
+                     {w.RadButtonElement112, "MatEX_Izlezna_Popratnica_Browse"}, {w.RadButtonElement133, "MatEX__Tovarni_List_Browse"},
+                     {w.RadButtonElement134, "MatEX__Torvarni_Transporteri"}, {w.RadButtonElement95, "MatEX_Prodazba_Raboten_Nalog_Browse"},
+                     {w.RadButtonElement31, "MatEX_Izves_DnevenPromet"}, {w.RadButtonElement124, "MatEX_Promet_Par"},
+                     {w.RadButtonElement87, "MatEX_Kartica_klienti"}, {w.RadButtonElement136, "MatEX_Financii_Blagajna_Browse"},
+                     {w.RadButtonElement137, "MatEX_Financii_ZSmetka_Browse"}, {w.RadButtonElement138, "MatEX_Financii_Kupuvaci_Browse"},
+                     {w.RadButtonElement139, "MatEX_Financii_Dobavuvaci_Browse"}, {w.RadButtonElement143, "MatEX_PrenosOnline_Browse"}}
+                 For Each pair In expected
+                     Assert.Equal(pair.Value, Opens(Sub() pair.Key.PerformClick()))
+                 Next
+                 w.Dispose()
+                 Dim o As New Jalvelix.Jalvelix_New_Start_ObveLix()
+                 Dim obvelix As New Dictionary(Of Telerik.WinControls.UI.RadButtonElement, String) From {
+                     {o.RadButtonElement1, "Mat_Kat_Klient_Obvelix"}, {o.RadButtonElement121, "Mat_Kat_Objekt"},
+                     {o.RadButtonElement2, "MatEX_Prodazba_Izlezni_Fakturi_Browse_ObveLix"}, {o.RadButtonElement31, "ObveLix_Doloznici_po_Objekti_Par"},
+                     {o.RadButtonElement3, "MatEX_Obvelix_Opomena_Par"}, {o.RadButtonElement10, "ObveLix_Kasa_Primi_Browse"}}
+                 For Each pair In obvelix
+                     Assert.Equal(pair.Value, Opens(Sub() pair.Key.PerformClick()))
+                 Next
+                 o.Dispose()
+             End Sub)
+    End Sub
+
     ' Job 41, cash book (RB136): a receipt and a payout saved through MatEX_Financii_Blagajna_Par are
     ' listed by MatEX_Financii_Blagajna_Browse with the balance; an amount of 0 is refused with the
     ' code's message and saves nothing.
