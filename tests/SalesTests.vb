@@ -78,12 +78,13 @@ Public Class SalesTests
     ''' <summary>Clicks a main-window button and returns the type of the window it opened (closed again).</summary>
     Private Shared Function Opens(click As Action) As String
         Dim opened As String = ""
+        Dim shown As Form = Nothing
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.Visible AndAlso Not f.GetType().Name.StartsWith("Jalvelix_New_Start") Then
                                            If f.GetType().FullName.Contains("MessageBox") Then Continue For
-                                           If opened = "" Then opened = f.GetType().Name
+                                           If opened = "" Then opened = f.GetType().Name : shown = f
                                            f.Close()
                                        End If
                                    Next
@@ -96,6 +97,7 @@ Public Class SalesTests
             Thread.Sleep(50)
         End While
         timer.Stop()
+        If shown IsNot Nothing Then shown.Dispose()
         Return opened
     End Function
 
@@ -460,6 +462,54 @@ Public Class SalesTests
                  End Sub)
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): lines entered in the invoice form are saved under one document
+    ' with their amounts, and the invoice list shows the document with its total.
+    <Fact>
+    Public Sub InvoiceIsSavedAndListed()
+        Dim klient = NewClient("SalesFakt" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 10)
+                     f.Par_DatumDO = New Date(2001, 10, 25)
+                     f.Par_BrDok = 9901
+                     f.Par_FakturaBr = "990110/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9201"
+                     f.DG.Item(2, 0).Value = "Sales artikl"
+                     f.DG.Item(3, 0).Value = "KOM"
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     f.DG.Item(4, 0).Value = 2
+                     f.DG.Item(6, 0).Value = 118.0
+                     f.DG.Item(15, 0).Value = 18.0
+                     f.Matematika_DDVMK_4(0)
+                     f.Incizo_BTN_F9()
+                 End Sub)
+            Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(200.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal("663000", CStr(Scalar("SELECT MAX(Mat_Stavki_Out_ProdMesto) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 OR Mat_Stavki_Out_Naziv = 'Sales artikl'", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatEX_DeviznaFakturi_Stavki
     Inherits System.Windows.Forms.Form
 

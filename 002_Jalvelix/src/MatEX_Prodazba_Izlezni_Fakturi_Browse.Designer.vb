@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     Inherits System.Windows.Forms.Form
     Private components As System.ComponentModel.IContainer

@@ -66,10 +66,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' Option Compare Text makes these string cases case-insensitive. Only "insertPOS" with
         ' type "663550" saves anything; every other mode only opens and closes the progress
         ' window.
+        ' Every mode that saves a document writes its lines; a changed document's old lines give way
+        ' to the ones in the grid first.
         Select Case Par_llojForme
-            Case "insertPOS"
+            Case "insertPOS", "Insert", "Update", "faktura", "faktura-plt", "profaktura", "InsertStorno", "StornoUpdate", "InsertFakturaNOMAT"
+                If Par_llojForme = "Update" Or Par_llojForme = "StornoUpdate" Then Delete_MatStavki_Old(Par_OldFID)
                 Select Case Par_TipDok
-                    Case "663550"
+                    Case "663550", "663552", "663450", "663556"
 
                         ' Both branches below perform the same steps, so a change to one usually
                         ' needs the same change in the other.

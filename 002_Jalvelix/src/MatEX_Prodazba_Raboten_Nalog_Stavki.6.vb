@@ -223,7 +223,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
         End Try
     End Sub
 
-    Private Sub MatEX_Prodazba_Raboten_Nalog_Stavki_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub MatEX_Prodazba_Raboten_Nalog_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         DG2.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         DG2.Columns(0).Width = 90

@@ -303,7 +303,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     ''' Fills every account combo first, then copies Par_Datum, Par_DatumDO, Par_rokdena, Par_Mesec
     ''' and Par_Godina into the editors.
     ''' </summary>
-    Private Sub Mat_EX_Mesecna_Faktura_Fin_Par_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_EX_Mesecna_Faktura_Fin_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         mbush_cmb_7_0()
         mbush_cmb_7_18()
         mbush_cmb_7_5()

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_EX_Mesecna_Faktura_Fin_Par
     Inherits System.Windows.Forms.Form
 

@@ -183,7 +183,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     End Sub
 
 
-    Private Sub Mat_Izlezni_Fakturi_Par_Load(sender As Object, e As EventArgs)
+    Private Sub Mat_Izlezni_Fakturi_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Font = New Drawing.Font(Me.Font.FontFamily, CSng(My.Settings.Prg_MadhsiaFont))
         cmb_data.Value = Now.Date
 

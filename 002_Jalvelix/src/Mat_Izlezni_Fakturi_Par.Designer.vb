@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Mat_Izlezni_Fakturi_Par
     Inherits System.Windows.Forms.Form
 
