@@ -1,4 +1,3 @@
-#If JALVELIX Then
 Imports System.Threading
 Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
@@ -7,7 +6,7 @@ Imports Xunit
 ' Sales, payments and ObveLix (issue: sales), through the program's own forms, created as the main
 ' window's handlers create them, against the MariaDB of 002_Jalvelix/db (the program's default
 ' settings point at it). Each test writes rows of its own, marked by a code no other row holds,
-' and removes them. Compiled once the test project references Jalvelix.vbproj (JALVELIX defined).
+' and removes them. Compiled with the test project, which references Jalvelix.vbproj.
 Public Class SalesTests
 
     Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
@@ -62,7 +61,7 @@ Public Class SalesTests
         t.IsBackground = True
         t.Start()
         Assert.True(t.Join(120000), "the windows answered within two minutes")
-        If failure IsNot Nothing Then Throw New Exception("on the window thread: " & failure.Message, failure)
+        If failure IsNot Nothing Then Throw New Exception("on the window thread: " & failure.Message & If(messages.Count = 0, "", " (messages: " & String.Join(" | ", messages) & ")"), failure)
         Return messages
     End Function
 
@@ -658,4 +657,3 @@ Public Class SalesTests
     End Sub
 
 End Class
-#End If
