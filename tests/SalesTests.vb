@@ -11,6 +11,10 @@ Public Class SalesTests
 
     Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
 
+    Public Sub New()
+        Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
+    End Sub
+
     Private Shared Sub Sql(text As String, ParamArray values As Object())
         Using con As New MySqlConnection(Db)
             con.Open()
@@ -51,6 +55,8 @@ Public Class SalesTests
                                 timer.Start()
                                 Try
                                     Jalvelix.My.Settings.Reset()
+                                    ' the settings file is shared with the other test classes, which point it at databases of their own
+                                    Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
                                     body()
                                 Catch ex As Exception
                                     failure = ex
