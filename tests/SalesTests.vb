@@ -11,6 +11,16 @@ Public Class SalesTests
 
     Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
 
+    ' The program registers MySql.Data for the report data sources in its app.config, which the test run
+    ' does not read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim getTable = GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        Dim table = TryCast(getTable?.Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
+
     Public Sub New()
         Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
     End Sub
@@ -478,6 +488,8 @@ Public Class SalesTests
         Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
         Try
             Dim msgs = OnUi(Sub()
+                     ' the client is kept by its sub-account (klient.Klient_Konto_Sub), the firm's analytic setting
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                      Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
                      f.Par_llojForme = "Insert"
                      f.Par_TipDok = "663550"
@@ -510,6 +522,25 @@ Public Class SalesTests
             Assert.Equal(200.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
             Assert.Equal("663000", CStr(Scalar("SELECT MAX(Mat_Stavki_Out_ProdMesto) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
             Assert.Empty(msgs)
+            ' printed as the invoice list's print item prints it: the report lists the line
+            Dim fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Dim lines As DataTable = Nothing
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_Clen32 = 0
+                     frm.Par_LlojDokumenti = "FKISP"
+                     frm.Par_FID = fid
+                     frm.Par_llojPrint = "Faktura"
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Faktura)
+                     lines = rpt.RPT_SQL.GetData()
+                     frm.Close()
+                 End Sub)
+            Assert.Equal({"Sales artikl"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mat_Stavki_Out_Naziv"))).ToArray())
+            Assert.Equal(236.0, CDbl(lines.Rows(0)("Mat_Stavki_Out_IznosSoDDV")), 2)
+            Assert.Equal(klient, CInt(Scalar("SELECT MAX(Mat_Stavki_Out_Kupuvac_ID) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 OR Mat_Stavki_Out_Naziv = 'Sales artikl'", konto)
             Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
