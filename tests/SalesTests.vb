@@ -549,6 +549,75 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
+    ' both as stock lines and as the note's own lines, and the note's print lists them.
+    <Fact>
+    Public Sub DeliveryNoteIsSavedAndPrinted()
+        Dim klient = NewClient("SalesIspr" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_TipDok = "663660"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_BrDok = 9902
+                     f.Par_FakturaBr = "9902 I"
+                     f.Par_Opis = "SalesTest"
+                     ' the currency and rate as the header form takes them
+                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+                     f.Par_Valuta = kursi(0)
+                     f.Par_Kurs = kursi(1)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 2)
+                         f.DG.Item(2, r).Value = "Sales ispratnica " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.Incizo_BTN_F9()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     f.Close()
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_llojPrint = "Ispratnica"
+                     frm.Par_PrintCeniIsp = 0
+                     frm.Par_Deviza = 0
+                     frm.Par_FID = fid
+                     frm.Par_Pr1 = "663000"
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Ispratnica)
+                     Dim lines = rpt.RPT_SQL.GetData()
+                     Assert.Equal({"Sales ispratnica 1", "Sales ispratnica 2"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mat_Isprat_Out_Naziv"))).OrderBy(Function(n) n).ToArray())
+                     frm.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal(177.0, CDbl(Scalar("SELECT SUM(Mat_Isprat_Out_ProdIznosSoDDV) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)), 2)
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
     ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
     <Fact>
