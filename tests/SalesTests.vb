@@ -81,8 +81,9 @@ Public Class SalesTests
         Return messages
     End Function
 
+    ' A client of its own: a name and a sub-account (six characters) no other row holds.
     Private Shared Function NewClient(name As String) As Integer
-        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Vendi, Klient_Rruga, Klient_RrugaNr) VALUES (@p0, @p1, 'K', 'Skopje', 'Partizanska', '1')", name, name.Substring(0, Math.Min(name.Length, 10)))
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Vendi, Klient_Rruga, Klient_RrugaNr) VALUES (@p0, @p1, 'K', 'Skopje', 'Partizanska', '1')", name, "S" & New Random().Next(10000, 99999))
         Return CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Emri = @p0", name))
     End Function
 
@@ -614,6 +615,63 @@ Public Class SalesTests
                 Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
             End If
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
+    ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceIsSavedInBothCurrencies()
+        Dim klient = NewClient("SalesDev" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_BrDok = 9903
+                     f.Par_FakturaBr = "9903/2001"
+                     f.Par_Valuta = "EUR"
+                     f.Par_Kurs = 61.5
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T930" & r
+                         f.DG.Item(2, r).Value = "Sales devizna " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = 3
+                         f.DG.Item(5, r).Value = 100.0
+                         f.DG.Item(6, r).Value = 10.0 * r
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     ' 100 less 10% is 90 a piece: 1.4634 EUR at 61.5
+                     Assert.Equal(1.4634, CDbl(f.DG.Item(9, 1).Value), 4)
+                     Assert.Equal(270.0, CDbl(f.DG.Item(10, 1).Value), 4)
+                     f.mat_Shumat_Gjithsej()
+                     Assert.Equal(570.0, CDbl(f.VV_Vkupno.Value), 2)
+                     f.Incizo_BTN_F9()
+                     f.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663700'", konto)))
+            Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(9.2683, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Dev_Iznos) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 3)
+            Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663700'", konto)), 2)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient = @p0 OR MatProm_Klient_ID = @p1", konto, klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
