@@ -8,6 +8,8 @@ dotnet build Jalvelix.slnx -v q -clp:NoSummary -nologo
 if [ -x 002_Jalvelix/db/start-mariadb.sh ]; then 002_Jalvelix/db/start-mariadb.sh; fi
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 rc=0
+# the programs' user settings (Mono keeps them under XDG_DATA_HOME) stay with this tree's test run
+export XDG_DATA_HOME="$PWD/tests/bin/settings"
 # each test class runs in a Mono process of its own: Mono's WinForms does not take windows from one class's
 # threads after another's in one process
 rm -f tests/bin/results-*.xml

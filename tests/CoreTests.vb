@@ -85,6 +85,11 @@ Public Class CoreTests
                     login.b_login.PerformClick()
                     ' a wrong password leaves the dialog open: the next password is typed again
                     If Not login.IsDisposed AndAlso login.Visible Then _answered.Remove(f)
+                ElseIf TypeOf f Is Jalvelix.Jalvelix_Start_Login Then
+                    ' no password left: the login is refused and the dialog closed, so the test ends
+                    _answered.Add(f)
+                    Messages.Add("login refused")
+                    f.Close()
                 ElseIf f.GetType().FullName.Contains("MessageBox") Then
                     _answered.Add(f)
                     Dim textField = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
