@@ -1,4 +1,3 @@
-#If JALVELIX Then
 Imports System.Threading
 Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
@@ -7,10 +6,24 @@ Imports Xunit
 ' Sales, payments and ObveLix (issue: sales), through the program's own forms, created as the main
 ' window's handlers create them, against the MariaDB of 002_Jalvelix/db (the program's default
 ' settings point at it). Each test writes rows of its own, marked by a code no other row holds,
-' and removes them. Compiled once the test project references Jalvelix.vbproj (JALVELIX defined).
+' and removes them. Compiled with the test project, which references Jalvelix.vbproj.
 Public Class SalesTests
 
     Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+
+    ' The program registers MySql.Data for the report data sources in its app.config, which the test run
+    ' does not read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim getTable = GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        Dim table = TryCast(getTable?.Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
+
+    Public Sub New()
+        Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
+    End Sub
 
     Private Shared Sub Sql(text As String, ParamArray values As Object())
         Using con As New MySqlConnection(Db)
@@ -52,6 +65,8 @@ Public Class SalesTests
                                 timer.Start()
                                 Try
                                     Jalvelix.My.Settings.Reset()
+                                    ' the settings file is shared with the other test classes, which point it at databases of their own
+                                    Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
                                     body()
                                 Catch ex As Exception
                                     failure = ex
@@ -62,18 +77,77 @@ Public Class SalesTests
         t.IsBackground = True
         t.Start()
         Assert.True(t.Join(120000), "the windows answered within two minutes")
-        If failure IsNot Nothing Then Throw New Exception("on the window thread: " & failure.Message, failure)
+        If failure IsNot Nothing Then Throw New Exception("on the window thread: " & failure.Message & If(messages.Count = 0, "", " (messages: " & String.Join(" | ", messages) & ")"), failure)
         Return messages
     End Function
 
+    ' A client of its own: a name and a sub-account (six characters) no other row holds.
     Private Shared Function NewClient(name As String) As Integer
-        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Vendi, Klient_Rruga, Klient_RrugaNr) VALUES (@p0, @p1, 'K', 'Skopje', 'Partizanska', '1')", name, name.Substring(0, Math.Min(name.Length, 10)))
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Vendi, Klient_Rruga, Klient_RrugaNr) VALUES (@p0, @p1, 'K', 'Skopje', 'Partizanska', '1')", name, "S" & New Random().Next(10000, 99999))
         Return CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Emri = @p0", name))
     End Function
 
     Private Shared Function Cells(dg As DataGridView, col As Integer) As String()
         Return dg.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(If(r.Cells(col).Value, ""))).ToArray()
     End Function
+
+    ''' <summary>Clicks a main-window button and returns the type of the window it opened (closed again).</summary>
+    Private Shared Function Opens(click As Action) As String
+        Dim opened As String = ""
+        Dim shown As Form = Nothing
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Visible AndAlso Not f.GetType().Name.StartsWith("Jalvelix_New_Start") Then
+                                           If f.GetType().FullName.Contains("MessageBox") Then Continue For
+                                           If opened = "" Then opened = f.GetType().Name : shown = f
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        click()
+        Dim until = Now.AddSeconds(10)
+        While opened = "" AndAlso Now < until
+            Application.DoEvents()
+            Thread.Sleep(50)
+        End While
+        timer.Stop()
+        If shown IsNot Nothing Then shown.Dispose()
+        Return opened
+    End Function
+
+    ' The main windows' sales buttons (shared/JOBS.md rows 22, 25-31, 38-42, 58-61) open the windows of
+    ' their jobs.
+    <Fact>
+    Public Sub MainWindowButtonsOpenTheSalesWindows()
+        OnUi(Sub()
+                 Dim w As New Jalvelix.Jalvelix_New_Start()
+                 Dim expected As New Dictionary(Of Telerik.WinControls.UI.RadButtonElement, String) From {
+                     {w.RadButtonElement16, "MatEX_Prodazba_Izlezni_Fakturi_Browse"}, {w.RadButtonElement17, "MatEX_Prodazba_Ispratnica_Browse"},
+                     {w.RadButtonElement18, "MatEX_Prodazba_ProFaktura_Browse"}, {w.RadButtonElement145, "Mat_EX_Mesecna_Faktura_Browse"},
+                     {w.RadButtonElement127, "MatEX__Povrat_Kupuvaci_Browse"}, {w.RadButtonElement130, "MatEX_DeviznaFakturi_Browse"},
+                     {w.RadButtonElement112, "MatEX_Izlezna_Popratnica_Browse"}, {w.RadButtonElement133, "MatEX__Tovarni_List_Browse"},
+                     {w.RadButtonElement134, "MatEX__Torvarni_Transporteri"}, {w.RadButtonElement95, "MatEX_Prodazba_Raboten_Nalog_Browse"},
+                     {w.RadButtonElement31, "MatEX_Izves_DnevenPromet"}, {w.RadButtonElement124, "MatEX_Promet_Par"},
+                     {w.RadButtonElement87, "MatEX_Kartica_klienti"}, {w.RadButtonElement136, "MatEX_Financii_Blagajna_Browse"},
+                     {w.RadButtonElement137, "MatEX_Financii_ZSmetka_Browse"}, {w.RadButtonElement138, "MatEX_Financii_Kupuvaci_Browse"},
+                     {w.RadButtonElement139, "MatEX_Financii_Dobavuvaci_Browse"}, {w.RadButtonElement143, "MatEX_PrenosOnline_Browse"}}
+                 For Each pair In expected
+                     Assert.Equal(pair.Value, Opens(Sub() pair.Key.PerformClick()))
+                 Next
+                 w.Dispose()
+                 Dim o As New Jalvelix.Jalvelix_New_Start_ObveLix()
+                 Dim obvelix As New Dictionary(Of Telerik.WinControls.UI.RadButtonElement, String) From {
+                     {o.RadButtonElement1, "Mat_Kat_Klient_Obvelix"}, {o.RadButtonElement121, "Mat_Kat_Objekt"},
+                     {o.RadButtonElement2, "MatEX_Prodazba_Izlezni_Fakturi_Browse_ObveLix"}, {o.RadButtonElement31, "ObveLix_Doloznici_po_Objekti_Par"},
+                     {o.RadButtonElement3, "MatEX_Obvelix_Opomena_Par"}, {o.RadButtonElement10, "ObveLix_Kasa_Primi_Browse"}}
+                 For Each pair In obvelix
+                     Assert.Equal(pair.Value, Opens(Sub() pair.Key.PerformClick()))
+                 Next
+                 o.Dispose()
+             End Sub)
+    End Sub
 
     ' Job 41, cash book (RB136): a receipt and a payout saved through MatEX_Financii_Blagajna_Par are
     ' listed by MatEX_Financii_Blagajna_Browse with the balance; an amount of 0 is refused with the
@@ -273,13 +347,14 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 22, 27, 28, 29 and 30 (RB130, RB18, RB145, RB127, RB112): the document lists show the
+    ' Jobs 22, 28, 29, 30 and 42 (RB130, RB145, RB127, RB112, RB143): the document lists show the
     ' documents of their own type only, one row per document with its totals.
     <Theory>
     <InlineData("663700")>
     <InlineData("663556")>
     <InlineData("663552")>
     <InlineData("663450")>
+    <InlineData("663444")>
     Public Sub DocumentListsShowTheirOwnType(tip As String)
         Dim fid = "SalesDok" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
@@ -292,6 +367,7 @@ Public Class SalesTests
                          Case "663556" : f = New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
                          Case "663552" : f = New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
                          Case "663450" : f = New Jalvelix.MatEX_Izlezna_Popratnica_Browse
+                         Case "663444" : f = New Jalvelix.MatEX_PrenosOnline_Browse
                      End Select
                      f.Show()
                      Dim dg = DirectCast(f.Controls("DG"), DataGridView)
@@ -306,6 +382,58 @@ Public Class SalesTests
                  End Sub)
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID IN (@p0, @p1)", fid, fid & "x")
+        End Try
+    End Sub
+
+    ' Jobs 27 and 31 (RB18, RB95): pro-formas and work orders, listed from the delivery-note lines of
+    ' their own type, one row per document with its total.
+    <Theory>
+    <InlineData("000111")>
+    <InlineData("663665")>
+    Public Sub DeliveryTypeListsShowTheirOwnType(tip As String)
+        Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_ProdIznosSoDDV, Mat_Isprat_Out_FID) VALUES " &
+                "('663000', @p1, '2001-09-09', 3, 'T9001', 118, @p0), ('663000', @p1, '2001-09-09', 3, 'T9002', 59, @p0), ('663000', '663660', '2001-09-09', 4, 'T9001', 118, @p2)", fid, tip, fid & "x")
+            OnUi(Sub()
+                     Dim f As Form
+                     If tip = "000111" Then f = New Jalvelix.MatEX_Prodazba_ProFaktura_Browse Else f = New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Browse
+                     f.Show()
+                     Dim dg = DirectCast(f.Controls("DG"), DataGridView)
+                     DirectCast(f.Controls("cmb_ProdMesto"), Infragistics.Win.UltraWinGrid.UltraCombo).Value = "663000"
+                     DirectCast(f.Controls("cmb_OD"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
+                     DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
+                     CallByName(f, "refreshGrid", CallType.Method)
+                     Assert.Equal(1, dg.Rows.Count)
+                     Assert.Equal(fid, CStr(dg.Item(8, 0).Value))
+                     Assert.Equal(177.0, CDbl(dg.Item(7, 0).Value))
+                     f.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID IN (@p0, @p1)", fid, fid & "x")
+        End Try
+    End Sub
+
+    ' Job 30, carriers (RB134): a carrier typed into the list is saved; one without a name is
+    ' refused with the code's message.
+    <Fact>
+    Public Sub CarriersAreSavedWithTheirName()
+        Try
+            Dim msgs = OnUi(Sub()
+                                Dim t As New Jalvelix.MatEX__Torvarni_Transporteri
+                                t.Show()
+                                Dim dt = DirectCast(t.DG.DataSource, DataTable)
+                                dt.Rows.Add(DBNull.Value, "", "Bul. Partizanski 1", "SalesMesto", "SK-1234-AB", "02/3123")
+                                t.btn_save.PerformClick()
+                                dt = DirectCast(t.DG.DataSource, DataTable)
+                                dt.Select("Trans_Mesto = 'SalesMesto'")(0)("Trans_Ime") = "SalesPrevoz"
+                                t.btn_save.PerformClick()
+                                t.Close()
+                            End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("превозникот"))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM kat_trans WHERE Trans_Mesto = 'SalesMesto' AND Trans_Ime = 'SalesPrevoz'")))
+        Finally
+            Sql("DELETE FROM kat_trans WHERE Trans_Mesto = 'SalesMesto'")
         End Try
     End Sub
 
@@ -329,6 +457,256 @@ Public Class SalesTests
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
         End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17): the header opened as the delivery-note list opens it for a new
+    ' note numbers it after the unit's last note and marks its number as a delivery note.
+    <Fact>
+    Public Sub NewDeliveryNoteHeaderIsNumbered()
+        Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_MultiOE, Mat_Isprat_Out_FID) VALUES ('663000', '663660', NOW(), 8071, 0, @p0)", fid)
+            OnUi(Sub()
+                     Dim forma As New Jalvelix.MatEX_Prodazba_Ispratnica_Par
+                     forma.Par_llojforme = "insert"
+                     forma.Par_llojDok = "663660"
+                     forma.Show()
+                     Assert.Equal("8072", forma.txt_brdok.Text)
+                     Assert.StartsWith("8072", forma.txt_BrFakt.Text)
+                     Assert.EndsWith(" I", forma.txt_BrFakt.Text)
+                     forma.Close()
+                 End Sub)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): lines entered in the invoice form are saved under one document
+    ' with their amounts, and the invoice list shows the document with its total.
+    <Fact>
+    Public Sub InvoiceIsSavedAndListed()
+        Dim klient = NewClient("SalesFakt" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     ' the client is kept by its sub-account (klient.Klient_Konto_Sub), the firm's analytic setting
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 10)
+                     f.Par_DatumDO = New Date(2001, 10, 25)
+                     f.Par_BrDok = 9901
+                     f.Par_FakturaBr = "990110/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9201"
+                     f.DG.Item(2, 0).Value = "Sales artikl"
+                     f.DG.Item(3, 0).Value = "KOM"
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     f.DG.Item(4, 0).Value = 2
+                     f.DG.Item(6, 0).Value = 118.0
+                     f.DG.Item(15, 0).Value = 18.0
+                     f.Matematika_DDVMK_4(0)
+                     f.Incizo_BTN_F9()
+                 End Sub)
+            Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(200.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal("663000", CStr(Scalar("SELECT MAX(Mat_Stavki_Out_ProdMesto) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Empty(msgs)
+            ' printed as the invoice list's print item prints it: the report lists the line
+            Dim fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Dim lines As DataTable = Nothing
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_Clen32 = 0
+                     frm.Par_LlojDokumenti = "FKISP"
+                     frm.Par_FID = fid
+                     frm.Par_llojPrint = "Faktura"
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Faktura)
+                     lines = rpt.RPT_SQL.GetData()
+                     frm.Close()
+                 End Sub)
+            Assert.Equal({"Sales artikl"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mat_Stavki_Out_Naziv"))).ToArray())
+            Assert.Equal(236.0, CDbl(lines.Rows(0)("Mat_Stavki_Out_IznosSoDDV")), 2)
+            Assert.Equal(klient, CInt(Scalar("SELECT MAX(Mat_Stavki_Out_Kupuvac_ID) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 OR Mat_Stavki_Out_Naziv = 'Sales artikl'", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
+    ' both as stock lines and as the note's own lines, and the note's print lists them.
+    <Fact>
+    Public Sub DeliveryNoteIsSavedAndPrinted()
+        Dim klient = NewClient("SalesIspr" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_TipDok = "663660"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_BrDok = 9902
+                     f.Par_FakturaBr = "9902 I"
+                     f.Par_Opis = "SalesTest"
+                     ' the currency and rate as the header form takes them
+                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+                     f.Par_Valuta = kursi(0)
+                     f.Par_Kurs = kursi(1)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 2)
+                         f.DG.Item(2, r).Value = "Sales ispratnica " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.Incizo_BTN_F9()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     f.Close()
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_llojPrint = "Ispratnica"
+                     frm.Par_PrintCeniIsp = 0
+                     frm.Par_Deviza = 0
+                     frm.Par_FID = fid
+                     frm.Par_Pr1 = "663000"
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Ispratnica)
+                     Dim lines = rpt.RPT_SQL.GetData()
+                     Assert.Equal({"Sales ispratnica 1", "Sales ispratnica 2"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mat_Isprat_Out_Naziv"))).OrderBy(Function(n) n).ToArray())
+                     frm.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal(177.0, CDbl(Scalar("SELECT SUM(Mat_Isprat_Out_ProdIznosSoDDV) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)), 2)
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
+    ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceIsSavedInBothCurrencies()
+        Dim klient = NewClient("SalesDev" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_BrDok = 9903
+                     f.Par_FakturaBr = "9903/2001"
+                     f.Par_Valuta = "EUR"
+                     f.Par_Kurs = 61.5
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T930" & r
+                         f.DG.Item(2, r).Value = "Sales devizna " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = 3
+                         f.DG.Item(5, r).Value = 100.0
+                         f.DG.Item(6, r).Value = 10.0 * r
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     ' 100 less 10% is 90 a piece: 1.4634 EUR at 61.5
+                     Assert.Equal(1.4634, CDbl(f.DG.Item(9, 1).Value), 4)
+                     Assert.Equal(270.0, CDbl(f.DG.Item(10, 1).Value), 4)
+                     f.mat_Shumat_Gjithsej()
+                     Assert.Equal(570.0, CDbl(f.VV_Vkupno.Value), 2)
+                     f.Incizo_BTN_F9()
+                     f.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663700'", konto)))
+            Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(9.2683, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Dev_Iznos) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 3)
+            Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663700'", konto)), 2)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient = @p0 OR MatProm_Klient_ID = @p1", konto, klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
+    ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
+    <Fact>
+    Public Sub InvoiceLineComputesDiscountAndVat()
+        OnUi(Sub()
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 f.DG.Rows.Add()
+                 For Each c In {5, 8, 9, 10, 11, 12, 13, 17, 19, 31, 36}
+                     f.DG.Item(c, 0).Value = 0
+                 Next
+                 f.DG.CurrentCell = f.DG.Item(4, 0)
+                 f.DG.Item(4, 0).Value = 2
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 10.0
+                 f.DG.Item(15, 0).Value = 18.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(100.0, CDbl(f.DG.Item(5, 0).Value), 6)
+                 Assert.Equal(20.0, CDbl(f.DG.Item(8, 0).Value), 6)
+                 Assert.Equal(90.0, CDbl(f.DG.Item(9, 0).Value), 6)
+                 Assert.Equal(106.2, CDbl(f.DG.Item(10, 0).Value), 6)
+                 Assert.Equal(180.0, CDbl(f.DG.Item(11, 0).Value), 6)
+                 Assert.Equal(212.4, CDbl(f.DG.Item(12, 0).Value), 6)
+                 Assert.Equal(32.4, CDbl(f.DG.Item(13, 0).Value), 6)
+                 f.chkbox_clen32.Checked = True
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 0.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(236.0, CDbl(f.DG.Item(11, 0).Value), 6)
+                 Assert.Equal(0.0, CDbl(f.DG.Item(13, 0).Value), 6)
+                 f.Dispose()
+             End Sub)
     End Sub
 
     ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges, each with
@@ -443,4 +821,3 @@ Public Class SalesTests
     End Sub
 
 End Class
-#End If
