@@ -72,20 +72,91 @@ Partial Public Class MatEX_Prodazba_Print
     '''Print
     '/////
     Private Sub MatEX_Prodazba_Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Chooses the layout. A value other than the two names, including Nothing, leaves the
-        ' viewer empty, and only the E-Mail button works.
+        ' Chooses the layout by the name the calling form gives; a name no layout has, including
+        ' Nothing, leaves the viewer empty, and only the E-Mail button works.
         Select Case Par_llojPrint
-
             Case "Ispratnica"
                 Call Print_Ispratnica()
-                Exit Select
             Case "Faktura"
                 Call Print_Faktura()
-                Exit Select
+            Case "FakturaFis"
+                Call Print_Faktura_Fiskalna()
+            Case "FakturaNgaIspratnica"
+                Call Print_Faktura_Nga_Ispratnica()
+            Case "FakturaPP30"
+                Call Faktura_PP30()
+            Case "FakturaPP30Blanco"
+                Call Faktura_PP30Blanco()
+            Case "ProFaktura", "DevProFaktura"
+                Call Print_Pro_Faktura()
+            Case "StornoFaktura"
+                Call Print_PovratFaktura()
+            Case "Presmetka-Faktura"
+                Call Print_Mat_Presmetka_Faktura()
+            Case "DeviznaFaktura"
+                Call Print_DeviznaFaktura()
+            Case "IspratnicaBezPopust"
+                Call Print_IspratnicaBezPopust()
+            Case "Mat_Ispratnici_Print"
+                Call Print_Mat_Ispratnica()
+            Case "Povratnica"
+                Call Print_Povratnica()
+            Case "PovratnicaDob"
+                Call Print_PovratDobavuvac()
+            Case "RabotenNalog"
+                Call Print_Raboten_Nalog()
+            Case "Proizvok_Kalk_RabNal"
+                Call Print_Proizvod_Kalk_RabNal()
+            Case "TovarenList"
+                Call Print_TovarenList()
+            Case "OnlinePrenosMeCmime"
+                Call Print_OnLine_Me_Cmime()
+            Case "Finansisko"
+                Call Print_Finansisko()
+            Case "KasaPrimi"
+                Call Print_KasaPrimi()
+            Case "KasaIsplati"
+                Call Print_KasaIsplati()
+            Case "KasaPrimiOBVELIX"
+                Call Print_KasaPrimiOBVELIX()
+            Case "ObveLixFaktura"
+                Call Print_ObveLixFaktura()
+            Case "ObveLix_DolzPoZgradi"
+                Call Print_ObveLix_DolzPoZgradi()
+            Case "Art_Promet"
+                Call Print_Art_Promet()
+            Case "Poracka"
+                Call Print_Poracka()
+            Case "PorackaKratko"
+                Call Print_Poracka_Kratko()
+            Case "Priemnica310PLancena"
+                Call Print_Priemnica_310_PlanCena()
+            Case "Mat_Kalkulacija_Devizna"
+                Call Print_Mat_Kalkulacija_Devizna()
+            Case "Mat_KantarskaBeleshka"
+                Call Print_Kantarska_Beleshka()
+            Case "Zaliha_Na_Artikli"
+                Call Print_Zaliha_Na_Artikli()
+            Case "Zaliha_Na_Artikli_Rest"
+                Call Print_Zaliha_Na_Artikli_Rest()
+            Case "Katalog_Artikli"
+                Call Katalog_artikli_Print()
+            Case "Fin_Kartica_Konto"
+                Call Print_Kartica_Konto()
+            Case "Kooperant_Poedinecno"
+                Call Print_Kooperant_Poedinecni()
+            Case "Kooperant_Mesecno"
+                Call Print_Kooperant_Mesecno()
+            Case "Kooperant_Odbitoci"
+                Call Print_Kooperant_Odbitoci()
+            Case "TiketS"
+                Call Print_TiketaS()
+            Case "TiketB"
+                Call Print_TiketaB()
             Case Else
                 Exit Select
         End Select
-        ' Both print routines bring the docked viewer to the front, and it fills the whole form.
+        ' The print routines bring the docked viewer to the front, and it fills the whole form.
         ' The button must be raised again afterwards or the viewer would cover it.
         Button1.BringToFront()
     End Sub
