@@ -5,8 +5,7 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' Purchases and stock, the jobs whose forms wait for Funkcionet_Perbashketa to be in the build (rename this file to
-' StockJobsTests.vb when they join): the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
+' Purchases and stock, the jobs' forms: the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
 ' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window
 ' runs on a thread of its own; the message boxes it shows are read and closed.
 Public Class StockJobsTests
