@@ -16,6 +16,15 @@ Public Class StockJobsTests
     Private Shared ReadOnly Root As String = FindRoot()
     Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
 
+    ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
+    ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim table = TryCast(GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Any).Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
+
     Private Shared Function FindRoot() As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
@@ -86,10 +95,12 @@ Public Class StockJobsTests
 
     ''' <summary>
     ''' Runs the steps on a window thread; every message box shown meanwhile is closed and its texts are kept in
-    ''' <paramref name="boxes"/>.
+    ''' <paramref name="boxes"/>; a window the steps open modally whose class <paramref name="dialogs"/> names is
+    ''' handed, once, to its action (which closes it).
     ''' </summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
+        Dim handled As New HashSet(Of Form)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -103,6 +114,13 @@ Public Class StockJobsTests
                                     boxes.Add(f.Text & " | " & String.Join(" | ", texts))
                                 End SyncLock
                                 f.Close()
+                            ElseIf dialogs IsNot Nothing AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso f.Visible AndAlso handled.Add(f) Then
+                                Try
+                                    dialogs(f.GetType().Name)(f)
+                                Catch ex As Exception
+                                    failure = ex
+                                    f.Close()
+                                End Try
                             End If
                         Next
                     End Sub
@@ -126,6 +144,30 @@ Public Class StockJobsTests
         Return CType(GetM(f, "DG"), DataGridView)
     End Function
 
+
+    ''' <summary>The rows that a print window's report viewer shows.</summary>
+    Private Shared Function Printed(f As Form) As DataTable
+        Dim viewer = CType(GetM(f, "ReportViewer1"), Control)
+        Dim t = CType(GetM(viewer, "Rows"), DataTable)
+        Assert.True(t IsNot Nothing, String.Join(" ", viewer.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+        Return t.Copy()
+    End Function
+
+    ''' <summary>
+    ''' The company logo that the label prints read as AppStartup & "\" & Firma_Emri & ".jpg"; Mono's GDI+ takes that
+    ''' name as it is written, so the picture is put there under that literal name too.
+    ''' </summary>
+    Private Shared Sub Logo()
+        Dim folder = Path.Combine(Path.GetTempPath(), "stock-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(folder)
+        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, folder)
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("Firma_Emri") = "Demo"
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
+    End Sub
 
     Private Shared Function Rows(f As Form) As List(Of Object())
         Dim l As New List(Of Object())
@@ -292,16 +334,19 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
-    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out.
+    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
+    ' print lists the same rows.
     <Fact>
     Public Sub Stock_report_gives_what_came_in_less_what_went_out()
         Dim conn = NewDatabase()
+        Logo()
         Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1)")
         Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
         Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663100', '000011', 5, 0)")
         Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0)")
         Dim lista As List(Of Object()) = Nothing
+        Dim izvestaj As DataTable = Nothing
         OnUi(Sub()
                  Dim z = Make("Mat_Zal_Browse")
                  SetM(z, "Par_ProdMesto", "999")
@@ -311,11 +356,20 @@ Public Class StockJobsTests
                  SetM(z, "Par_PoTezina", "0")
                  z.Show()
                  lista = Rows(z)
+                 SetValue(z, "cmb_ProdMesto", "663100")
+                 Click(z, "UltraButton1")
                  z.Close()
-             End Sub, New List(Of String))
+             End Sub, New List(Of String), New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                                     izvestaj = Printed(p)
+                                                                                                                     p.Close()
+                                                                                                                 End Sub}})
         Assert.Single(lista)
         Assert.Equal("000011", CStr(lista(0)(1)))
         Assert.Equal(11.0, CDbl(lista(0)(5)))
+        ' The print (UltraButton1, MatEX_Prodazba_Print "Zaliha_Na_Artikli") lists the rows the browser lists.
+        Assert.Equal(1, izvestaj.Rows.Count)
+        Assert.Equal("000011", CStr(izvestaj.Rows(0)("Zal_Art_Sifra")))
+        Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
     End Sub
 
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
@@ -362,6 +416,67 @@ Public Class StockJobsTests
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(10.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(1, CInt(lista(0)(3)))
+    End Sub
+
+    ' Job 19, its prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists
+    ' its lines and the label print (MatEX_Prodazba_Print "TiketS") lists the labels of its articles with their prices.
+    <Fact>
+    Public Sub A_calculation_prints_its_lines_and_the_labels_of_its_articles()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        ' the supplier as a partner: the print reads the lines with their supplier's data
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20)")
+        Dim kalk As DataTable = Nothing
+        Dim labels As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEx_PLT_Print_mode", Sub(m) Click(m, "b_PecatiTiketS")},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   kalk = Printed(p)
+                                                   p.Close()
+                                               End Sub},
+            {"MatEX_Prodazba_Print", Sub(p)
+                                         labels = Printed(p)
+                                         p.Close()
+                                     End Sub}}
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_PLT_Stavki")
+                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-78"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 SetM(f, "Par_DatumPLateno", Now.Date)
+                 SetM(f, "Par_DobDDV", 1)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                 For Each line In {({"11", 10}), ({"12", 4})}
+                     Dim r = g.Rows.Add()
+                     g.CurrentCell = g.Item(1, r)
+                     g.Item(1, r).Value = line(0)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
+                     g.CurrentCell = g.Item(4, r)
+                     g.Item(4, r).Value = line(1)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
+                 Next
+                 Click(f, "Btn_Print")
+             End Sub, boxes, dialogs)
+        Assert.True(kalk IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, kalk.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.True(labels IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, labels.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ArtTik_Sifra"))).ToArray())
+        ' each label carries the sale price with VAT that the calculation gave its line
+        Dim prices As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_ST_IN_PCenaSoDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001' ORDER BY Mat_ST_IN_Rbr", c).Fill(prices)
+        End Using
+        Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
     End Sub
 
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
