@@ -100,13 +100,15 @@ Public Class StockJobsTests
     ''' </summary>
     Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
-        Dim handled As New HashSet(Of Form)
+        Dim seen As New Dictionary(Of Form, Date)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler watch.Tick,
                     Sub()
-                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        Dim open = Application.OpenForms.Cast(Of Form).ToList()
+                        Dim boxOpen = open.Any(Function(x) x.GetType().FullName.Contains("MessageBox"))
+                        For Each f As Form In open
                             If f.GetType().FullName.Contains("MessageBox") Then
                                 Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
                                     Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
@@ -114,7 +116,11 @@ Public Class StockJobsTests
                                     boxes.Add(f.Text & " | " & String.Join(" | ", texts))
                                 End SyncLock
                                 f.Close()
-                            ElseIf dialogs IsNot Nothing AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso f.Visible AndAlso handled.Add(f) Then
+                            ElseIf dialogs IsNot Nothing AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso f.Visible Then
+                                ' a window is handed on once it has loaded: seen for a while with no message box over it
+                                If Not seen.ContainsKey(f) Then seen(f) = Now
+                                If boxOpen OrElse seen(f) = Date.MinValue OrElse Now - seen(f) < TimeSpan.FromMilliseconds(300) Then Continue For
+                                seen(f) = Date.MinValue
                                 Try
                                     dialogs(f.GetType().Name)(f)
                                 Catch ex As Exception
@@ -177,6 +183,42 @@ Public Class StockJobsTests
         Next
         Return l
     End Function
+
+    ' Jobs 19-21, 23, 24, 33-37 start from the main window: each stock button's handler opens its job's window (in the
+    ' KNIG edition the calculation button opens Mat_Kalkulacija and RB96 the cost invoices).
+    <Fact>
+    Public Sub The_main_windows_stock_buttons_open_their_jobs_windows()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim buttons = {({"", "RadButtonElement20", "MatEX_PLT_Browse"}), ({"", "RadButtonElement22", "Vlezni_Devizni_Kal_Browse"}),
+                       ({"", "RadButtonElement21", "MatEX_Vlezni_Priemnici_Browse"}), ({"", "RadButtonElement128", "MatEX__Priemnici_Browse"}),
+                       ({"", "RadButtonElement36", "MatEX_Nivelacija_Browse"}), ({"", "RadButtonElement34", "MatEX_Popis_Stavki_Par"}),
+                       ({"", "RadButtonElement35", "Mat_EX_Kontrolen_Popis_Browse"}), ({"", "RadButtonElement29", "Mat_Zal_Par"}),
+                       ({"", "RadButtonElement30", "Mat_Materijalna_Kartica"}), ({"", "RadButtonElement11", "MatEX_Trgovska_Kniga_Par"}),
+                       ({"KNIG", "RadButtonElement20", "Mat_Kalkulacija"}), ({"KNIG", "RadButtonElement96", "Mat_Vlezni_Trosoci_Browse"})}
+        Dim opened As New List(Of String)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form))
+        For Each b In buttons
+            dialogs(b(2)) = Sub(f)
+                                opened.Add(f.GetType().Name)
+                                f.Close()
+                            End Sub
+        Next
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 ' the program runs in its own language's culture (README: LANG=mk_MK.UTF-8); its windows build dates from text
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Dim w = Make("Jalvelix_New_Start")
+                 For Each b In buttons
+                     settings("Prg_llojProgrami") = If(b(0) = "", "ALL", b(0))
+                     Dim button = GetM(w, b(1))
+                     button.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(button, Nothing)
+                 Next
+                 w.Dispose()
+             End Sub, boxes, dialogs)
+        Assert.Equal(buttons.Select(Function(b) b(2)).ToArray(), opened.ToArray())
+        Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
+    End Sub
 
     ' Job 36: material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
     ' out) come in date order with the quantity and value balances after each; an article not chosen is refused.
