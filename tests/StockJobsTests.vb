@@ -196,15 +196,16 @@ Public Class StockJobsTests
                        ({"", "RadButtonElement35", "Mat_EX_Kontrolen_Popis_Browse"}), ({"", "RadButtonElement29", "Mat_Zal_Par"}),
                        ({"", "RadButtonElement30", "Mat_Materijalna_Kartica"}), ({"", "RadButtonElement11", "MatEX_Trgovska_Kniga_Par"}),
                        ({"KNIG", "RadButtonElement20", "Mat_Kalkulacija"}), ({"KNIG", "RadButtonElement96", "Mat_Vlezni_Trosoci_Browse"})}
-        Dim opened As New List(Of String)
+        Dim opened As New List(Of Form)
         Dim dialogs As New Dictionary(Of String, Action(Of Form))
         For Each b In buttons
             dialogs(b(2)) = Sub(f)
-                                opened.Add(f.GetType().Name)
+                                opened.Add(f)
                                 f.Close()
                             End Sub
         Next
         Dim boxes As New List(Of String)
+        Dim edition = settings("Prg_llojProgrami")
         OnUi(Sub()
                  ' the program runs in its own language's culture (README: LANG=mk_MK.UTF-8); its windows build dates from text
                  Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
@@ -214,9 +215,14 @@ Public Class StockJobsTests
                      Dim button = GetM(w, b(1))
                      button.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(button, Nothing)
                  Next
+                 ' (disposed here on their own thread: a modal window is not disposed by closing it)
+                 For Each f In opened
+                     f.Dispose()
+                 Next
                  w.Dispose()
+                 settings("Prg_llojProgrami") = edition
              End Sub, boxes, dialogs)
-        Assert.Equal(buttons.Select(Function(b) b(2)).ToArray(), opened.ToArray())
+        Assert.Equal(buttons.Select(Function(b) b(2)).ToArray(), opened.Select(Function(f) f.GetType().Name).ToArray())
         Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
     End Sub
 
