@@ -564,15 +564,24 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(x) x.Contains("Проверете ги Податоците")))
     End Sub
 
-    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). An article typed by
-    ' its code and a quantity are saved as a return with the supplier and the number of the return.
+    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). Articles typed by
+    ' their code and quantities are saved as a return with the supplier and the number of the return, and its print
+    ' (Btn_Print, MatEX_Prodazba_Print "Povratnica") lists the lines with the supplier.
     <Fact>
-    Public Sub A_return_to_the_supplier_is_entered_and_saved()
+    Public Sub A_return_to_the_supplier_is_entered_saved_and_printed()
         Dim conn = NewDatabase()
+        Logo()
         Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
-        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20, 23.6)")
         Dim boxes As New List(Of String)
+        Dim pecaten As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                        pecaten = Printed(p)
+                                                                                                        p.Close()
+                                                                                                    End Sub}}
         OnUi(Sub()
                  Upgrade()
                  Dim f = Make("MatEX_Povratnica_PLT_Stavki")
@@ -583,21 +592,29 @@ Public Class StockJobsTests
                  f.Show()
                  Dim g = Grid(f)
                  Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
-                 g.Rows.Add()
-                 g.CurrentCell = g.Item(1, 0)
-                 g.Item(1, 0).Value = "11"
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
-                 g.CurrentCell = g.Item(4, 0)
-                 g.Item(4, 0).Value = 3
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
-                 Click(f, "Btn_Snimi")
-             End Sub, boxes)
+                 For Each line In {({"11", 3}), ({"12", 2})}
+                     Dim r = g.Rows.Add()
+                     g.CurrentCell = g.Item(1, r)
+                     g.Item(1, r).Value = line(0)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
+                     g.CurrentCell = g.Item(4, r)
+                     g.Item(4, r).Value = line(1)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
+                 Next
+                 Click(f, "Btn_Print")
+             End Sub, boxes, dialogs)
         ' A return leaves the stock: its lines go to mat_stavki_out, with the supplier in the customer's place.
-        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
-        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Sifra FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        Dim t As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Kupuvac FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201' ORDER BY Mat_Stavki_Out_Rbr", c).Fill(t)
+        End Using
+        Assert.Equal({"000011", "000012"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
         ' (the form stores the quantities of a return with their sign turned, as its save writes them)
-        Assert.Equal(3.0, Math.Abs(CDbl(Scalar(conn, "SELECT Mat_Stavki_Out_Kolicina FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'"))))
-        Assert.Equal("220001", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Kupuvac FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        Assert.Equal({3.0, 2.0}, t.Rows.Cast(Of DataRow).Select(Function(r) Math.Abs(CDbl(r(1)))).ToArray())
+        Assert.Equal({"220001", "220001"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(2))).ToArray())
+        Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Sifra"))).ToArray())
+        Assert.Equal({"Добавувач 1", "Добавувач 1"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Klient_Emri"))).ToArray())
     End Sub
 
     ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
