@@ -267,14 +267,17 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
-    ' customs and the costs are spread by value and the lines and the document are saved; a line without a quantity
-    ' is refused with the message.
+    ' customs and the costs are spread by value and the lines and the document are saved, listed and printed; a line
+    ' without a quantity is refused with the message.
     <Fact>
-    Public Sub Foreign_currency_calculation_spreads_customs_and_costs_and_is_saved()
+    Public Sub Foreign_currency_calculation_spreads_customs_and_costs_and_is_saved_listed_and_printed()
         Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 200), ('4000000000012', '000012', 'Вода', 'ком', 1, 300)")
         Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        Dim pecaten As DataTable = Nothing
         OnUi(Sub()
                  Dim f = Make("Vlezni_Devizni_Kal_Stavki")
                  For Each kv In {({"Par_LlojForme", "Insert"}), ({"Par_PrimenoVo1", "663100"}), ({"Par_Dobavuvac", "220001"}), ({"Par_BrFakturaDev", "INV-9"}), ({"Par_Valuta", "EUR"}), ({"Par_FID", ""})}
@@ -295,7 +298,22 @@ Public Class StockJobsTests
                  f.GetType().GetMethod("Artikal_Vo_Red", Any).Invoke(f, {1})
                  Assert.True(CBool(f.GetType().GetMethod("Snimi").Invoke(f, Nothing)))
                  f.Close()
-             End Sub, boxes)
+                 Dim b = Make("Vlezni_Devizni_Kal_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", New Date(2026, 1, 1))
+                 SetValue(b, "cmb_Do", New Date(2026, 12, 31))
+                 Click(b, "btn_Osvezi")
+                 lista = Rows(b)
+                 Click(b, "btn_print")
+                 b.Close()
+             End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                             pecaten = Printed(p)
+                                                                                                             p.Close()
+                                                                                                         End Sub}})
+        ' the list shows the calculation and its print (btn_print, MatEX_Prodazba_Print "Mat_Kalkulacija_Devizna") lists it
+        Assert.Single(lista)
+        Assert.Equal("INV-9", CStr(lista(0)(6)))
+        Assert.Single(pecaten.Rows)
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоците")))
         Dim t As New DataTable
         Using c As New MySqlConnection(conn)
