@@ -676,15 +676,25 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 23: goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
-    ' An article typed by its code and a quantity are saved as a receipt of the warehouse and the receipts list shows it.
+    ' An article typed by its code and a quantity are saved as a receipt of the warehouse, its print (Btn_Print) lists the
+    ' line and the receipts list shows it.
     <Fact>
-    Public Sub A_goods_receipt_is_entered_saved_and_listed()
+    Public Sub A_goods_receipt_is_entered_printed_and_listed()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
         Dim boxes As New List(Of String)
         Dim lista As List(Of Object()) = Nothing
+        Dim pecaten As DataTable = Nothing
+        ' the print shows the query in an input box first (as the code does), then the receipt
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"Form", Sub(x) x.Close()},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   pecaten = Printed(p)
+                                                   p.Close()
+                                               End Sub}}
         OnUi(Sub()
                  Upgrade()
                  Dim f = Make("MatEX__Vlezni_Priemnici_Stavki")
@@ -703,16 +713,18 @@ Public Class StockJobsTests
                  g.CurrentCell = g.Item(4, 0)
                  g.Item(4, 0).Value = 6
                  edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
-                 Click(f, "Btn_Snimi")
+                 Click(f, "Btn_Print")
                  Dim b = Make("MatEX__Priemnici_Browse")
                  b.Show()
                  lista = Rows(b)
                  b.Close()
-             End Sub, boxes)
+             End Sub, boxes, dialogs)
         Assert.True(lista.Count = 1, String.Join(" // ", boxes))
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
         Assert.Equal(6.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
         Assert.Equal("P-9", CStr(lista(0)(7)))
+        Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
     End Sub
 
 End Class
