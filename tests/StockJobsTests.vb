@@ -5,8 +5,7 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' Purchases and stock, the jobs whose forms wait for Funkcionet_Perbashketa to be in the build (rename this file to
-' StockJobsTests.vb when they join): the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
+' Purchases and stock, the jobs' forms: the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
 ' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window
 ' runs on a thread of its own; the message boxes it shows are read and closed.
 Public Class StockJobsTests
@@ -16,6 +15,15 @@ Public Class StockJobsTests
 
     Private Shared ReadOnly Root As String = FindRoot()
     Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+
+    ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
+    ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim table = TryCast(GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Any).Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
 
     Private Shared Function FindRoot() As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
@@ -87,16 +95,20 @@ Public Class StockJobsTests
 
     ''' <summary>
     ''' Runs the steps on a window thread; every message box shown meanwhile is closed and its texts are kept in
-    ''' <paramref name="boxes"/>.
+    ''' <paramref name="boxes"/>; a window the steps open modally whose class <paramref name="dialogs"/> names is
+    ''' handed, once, to its action (which closes it).
     ''' </summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
+        Dim seen As New Dictionary(Of Form, Date)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler watch.Tick,
                     Sub()
-                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        Dim open = Application.OpenForms.Cast(Of Form).ToList()
+                        Dim boxOpen = open.Any(Function(x) x.GetType().FullName.Contains("MessageBox"))
+                        For Each f As Form In open
                             If f.GetType().FullName.Contains("MessageBox") Then
                                 Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
                                     Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))
@@ -104,6 +116,17 @@ Public Class StockJobsTests
                                     boxes.Add(f.Text & " | " & String.Join(" | ", texts))
                                 End SyncLock
                                 f.Close()
+                            ElseIf dialogs IsNot Nothing AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso f.Visible Then
+                                ' a window is handed on once it has loaded: seen for a while with no message box over it
+                                If Not seen.ContainsKey(f) Then seen(f) = Now
+                                If boxOpen OrElse seen(f) = Date.MinValue OrElse Now - seen(f) < TimeSpan.FromMilliseconds(300) Then Continue For
+                                seen(f) = Date.MinValue
+                                Try
+                                    dialogs(f.GetType().Name)(f)
+                                Catch ex As Exception
+                                    failure = ex
+                                    f.Close()
+                                End Try
                             End If
                         Next
                     End Sub
@@ -128,6 +151,30 @@ Public Class StockJobsTests
     End Function
 
 
+    ''' <summary>The rows that a print window's report viewer shows.</summary>
+    Private Shared Function Printed(f As Form) As DataTable
+        Dim viewer = CType(GetM(f, "ReportViewer1"), Control)
+        Dim t = CType(GetM(viewer, "Rows"), DataTable)
+        Assert.True(t IsNot Nothing, String.Join(" ", viewer.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+        Return t.Copy()
+    End Function
+
+    ''' <summary>
+    ''' The company logo that the label prints read as AppStartup & "\" & Firma_Emri & ".jpg"; Mono's GDI+ takes that
+    ''' name as it is written, so the picture is put there under that literal name too.
+    ''' </summary>
+    Private Shared Sub Logo()
+        Dim folder = Path.Combine(Path.GetTempPath(), "stock-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(folder)
+        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, folder)
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("Firma_Emri") = "Demo"
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
+    End Sub
+
     Private Shared Function Rows(f As Form) As List(Of Object())
         Dim l As New List(Of Object())
         For Each r As DataGridViewRow In Grid(f).Rows
@@ -136,6 +183,48 @@ Public Class StockJobsTests
         Next
         Return l
     End Function
+
+    ' Jobs 19-21, 23, 24, 33-37 start from the main window: each stock button's handler opens its job's window (in the
+    ' KNIG edition the calculation button opens Mat_Kalkulacija and RB96 the cost invoices).
+    <Fact>
+    Public Sub The_main_windows_stock_buttons_open_their_jobs_windows()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim buttons = {({"", "RadButtonElement20", "MatEX_PLT_Browse"}), ({"", "RadButtonElement22", "Vlezni_Devizni_Kal_Browse"}),
+                       ({"", "RadButtonElement21", "MatEX_Vlezni_Priemnici_Browse"}), ({"", "RadButtonElement128", "MatEX__Priemnici_Browse"}),
+                       ({"", "RadButtonElement36", "MatEX_Nivelacija_Browse"}), ({"", "RadButtonElement34", "MatEX_Popis_Stavki_Par"}),
+                       ({"", "RadButtonElement35", "Mat_EX_Kontrolen_Popis_Browse"}), ({"", "RadButtonElement29", "Mat_Zal_Par"}),
+                       ({"", "RadButtonElement30", "Mat_Materijalna_Kartica"}), ({"", "RadButtonElement11", "MatEX_Trgovska_Kniga_Par"}),
+                       ({"KNIG", "RadButtonElement20", "Mat_Kalkulacija"}), ({"KNIG", "RadButtonElement96", "Mat_Vlezni_Trosoci_Browse"})}
+        Dim opened As New List(Of Form)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form))
+        For Each b In buttons
+            dialogs(b(2)) = Sub(f)
+                                opened.Add(f)
+                                f.Close()
+                            End Sub
+        Next
+        Dim boxes As New List(Of String)
+        Dim edition = settings("Prg_llojProgrami")
+        OnUi(Sub()
+                 ' the program runs in its own language's culture (README: LANG=mk_MK.UTF-8); its windows build dates from text
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Dim w = Make("Jalvelix_New_Start")
+                 For Each b In buttons
+                     settings("Prg_llojProgrami") = If(b(0) = "", "ALL", b(0))
+                     Dim button = GetM(w, b(1))
+                     button.GetType().GetMethod("PerformClick", Type.EmptyTypes).Invoke(button, Nothing)
+                 Next
+                 ' (disposed here on their own thread: a modal window is not disposed by closing it)
+                 For Each f In opened
+                     f.Dispose()
+                 Next
+                 w.Dispose()
+                 settings("Prg_llojProgrami") = edition
+             End Sub, boxes, dialogs)
+        Assert.Equal(buttons.Select(Function(b) b(2)).ToArray(), opened.Select(Function(f) f.GetType().Name).ToArray())
+        Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
+    End Sub
 
     ' Job 36: material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
     ' out) come in date order with the quantity and value balances after each; an article not chosen is refused.
@@ -178,14 +267,17 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
-    ' customs and the costs are spread by value and the lines and the document are saved; a line without a quantity
-    ' is refused with the message.
+    ' customs and the costs are spread by value and the lines and the document are saved, listed and printed; a line
+    ' without a quantity is refused with the message.
     <Fact>
-    Public Sub Foreign_currency_calculation_spreads_customs_and_costs_and_is_saved()
+    Public Sub Foreign_currency_calculation_spreads_customs_and_costs_and_is_saved_listed_and_printed()
         Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 200), ('4000000000012', '000012', 'Вода', 'ком', 1, 300)")
         Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        Dim pecaten As DataTable = Nothing
         OnUi(Sub()
                  Dim f = Make("Vlezni_Devizni_Kal_Stavki")
                  For Each kv In {({"Par_LlojForme", "Insert"}), ({"Par_PrimenoVo1", "663100"}), ({"Par_Dobavuvac", "220001"}), ({"Par_BrFakturaDev", "INV-9"}), ({"Par_Valuta", "EUR"}), ({"Par_FID", ""})}
@@ -206,7 +298,22 @@ Public Class StockJobsTests
                  f.GetType().GetMethod("Artikal_Vo_Red", Any).Invoke(f, {1})
                  Assert.True(CBool(f.GetType().GetMethod("Snimi").Invoke(f, Nothing)))
                  f.Close()
-             End Sub, boxes)
+                 Dim b = Make("Vlezni_Devizni_Kal_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", New Date(2026, 1, 1))
+                 SetValue(b, "cmb_Do", New Date(2026, 12, 31))
+                 Click(b, "btn_Osvezi")
+                 lista = Rows(b)
+                 Click(b, "btn_print")
+                 b.Close()
+             End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                             pecaten = Printed(p)
+                                                                                                             p.Close()
+                                                                                                         End Sub}})
+        ' the list shows the calculation and its print (btn_print, MatEX_Prodazba_Print "Mat_Kalkulacija_Devizna") lists it
+        Assert.Single(lista)
+        Assert.Equal("INV-9", CStr(lista(0)(6)))
+        Assert.Single(pecaten.Rows)
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоците")))
         Dim t As New DataTable
         Using c As New MySqlConnection(conn)
@@ -293,16 +400,19 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
-    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out.
+    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
+    ' print lists the same rows.
     <Fact>
     Public Sub Stock_report_gives_what_came_in_less_what_went_out()
         Dim conn = NewDatabase()
+        Logo()
         Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1)")
         Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
         Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663100', '000011', 5, 0)")
         Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0)")
         Dim lista As List(Of Object()) = Nothing
+        Dim izvestaj As DataTable = Nothing
         OnUi(Sub()
                  Dim z = Make("Mat_Zal_Browse")
                  SetM(z, "Par_ProdMesto", "999")
@@ -312,11 +422,20 @@ Public Class StockJobsTests
                  SetM(z, "Par_PoTezina", "0")
                  z.Show()
                  lista = Rows(z)
+                 SetValue(z, "cmb_ProdMesto", "663100")
+                 Click(z, "UltraButton1")
                  z.Close()
-             End Sub, New List(Of String))
+             End Sub, New List(Of String), New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                                     izvestaj = Printed(p)
+                                                                                                                     p.Close()
+                                                                                                                 End Sub}})
         Assert.Single(lista)
         Assert.Equal("000011", CStr(lista(0)(1)))
         Assert.Equal(11.0, CDbl(lista(0)(5)))
+        ' The print (UltraButton1, MatEX_Prodazba_Print "Zaliha_Na_Artikli") lists the rows the browser lists.
+        Assert.Equal(1, izvestaj.Rows.Count)
+        Assert.Equal("000011", CStr(izvestaj.Rows(0)("Zal_Art_Sifra")))
+        Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
     End Sub
 
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
@@ -365,6 +484,67 @@ Public Class StockJobsTests
         Assert.Equal(1, CInt(lista(0)(3)))
     End Sub
 
+    ' Job 19, its prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists
+    ' its lines and the label print (MatEX_Prodazba_Print "TiketS") lists the labels of its articles with their prices.
+    <Fact>
+    Public Sub A_calculation_prints_its_lines_and_the_labels_of_its_articles()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        ' the supplier as a partner: the print reads the lines with their supplier's data
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20)")
+        Dim kalk As DataTable = Nothing
+        Dim labels As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEx_PLT_Print_mode", Sub(m) Click(m, "b_PecatiTiketS")},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   kalk = Printed(p)
+                                                   p.Close()
+                                               End Sub},
+            {"MatEX_Prodazba_Print", Sub(p)
+                                         labels = Printed(p)
+                                         p.Close()
+                                     End Sub}}
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_PLT_Stavki")
+                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-78"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 SetM(f, "Par_DatumPLateno", Now.Date)
+                 SetM(f, "Par_DobDDV", 1)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                 For Each line In {({"11", 10}), ({"12", 4})}
+                     Dim r = g.Rows.Add()
+                     g.CurrentCell = g.Item(1, r)
+                     g.Item(1, r).Value = line(0)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
+                     g.CurrentCell = g.Item(4, r)
+                     g.Item(4, r).Value = line(1)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
+                 Next
+                 Click(f, "Btn_Print")
+             End Sub, boxes, dialogs)
+        Assert.True(kalk IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, kalk.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.True(labels IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, labels.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("ArtTik_Sifra"))).ToArray())
+        ' each label carries the sale price with VAT that the calculation gave its line
+        Dim prices As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_ST_IN_PCenaSoDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001' ORDER BY Mat_ST_IN_Rbr", c).Fill(prices)
+        End Using
+        Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
@@ -402,15 +582,24 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(x) x.Contains("Проверете ги Податоците")))
     End Sub
 
-    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). An article typed by
-    ' its code and a quantity are saved as a return with the supplier and the number of the return.
+    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). Articles typed by
+    ' their code and quantities are saved as a return with the supplier and the number of the return, and its print
+    ' (Btn_Print, MatEX_Prodazba_Print "Povratnica") lists the lines with the supplier.
     <Fact>
-    Public Sub A_return_to_the_supplier_is_entered_and_saved()
+    Public Sub A_return_to_the_supplier_is_entered_saved_and_printed()
         Dim conn = NewDatabase()
+        Logo()
         Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
-        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20, 23.6)")
         Dim boxes As New List(Of String)
+        Dim pecaten As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                        pecaten = Printed(p)
+                                                                                                        p.Close()
+                                                                                                    End Sub}}
         OnUi(Sub()
                  Upgrade()
                  Dim f = Make("MatEX_Povratnica_PLT_Stavki")
@@ -421,21 +610,29 @@ Public Class StockJobsTests
                  f.Show()
                  Dim g = Grid(f)
                  Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
-                 g.Rows.Add()
-                 g.CurrentCell = g.Item(1, 0)
-                 g.Item(1, 0).Value = "11"
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
-                 g.CurrentCell = g.Item(4, 0)
-                 g.Item(4, 0).Value = 3
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
-                 Click(f, "Btn_Snimi")
-             End Sub, boxes)
+                 For Each line In {({"11", 3}), ({"12", 2})}
+                     Dim r = g.Rows.Add()
+                     g.CurrentCell = g.Item(1, r)
+                     g.Item(1, r).Value = line(0)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
+                     g.CurrentCell = g.Item(4, r)
+                     g.Item(4, r).Value = line(1)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
+                 Next
+                 Click(f, "Btn_Print")
+             End Sub, boxes, dialogs)
         ' A return leaves the stock: its lines go to mat_stavki_out, with the supplier in the customer's place.
-        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
-        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Sifra FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        Dim t As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Kupuvac FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201' ORDER BY Mat_Stavki_Out_Rbr", c).Fill(t)
+        End Using
+        Assert.Equal({"000011", "000012"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
         ' (the form stores the quantities of a return with their sign turned, as its save writes them)
-        Assert.Equal(3.0, Math.Abs(CDbl(Scalar(conn, "SELECT Mat_Stavki_Out_Kolicina FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'"))))
-        Assert.Equal("220001", CStr(Scalar(conn, "SELECT Mat_Stavki_Out_Kupuvac FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663201'")))
+        Assert.Equal({3.0, 2.0}, t.Rows.Cast(Of DataRow).Select(Function(r) Math.Abs(CDbl(r(1)))).ToArray())
+        Assert.Equal({"220001", "220001"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(2))).ToArray())
+        Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Sifra"))).ToArray())
+        Assert.Equal({"Добавувач 1", "Добавувач 1"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Klient_Emri"))).ToArray())
     End Sub
 
     ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
@@ -479,15 +676,25 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 23: goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
-    ' An article typed by its code and a quantity are saved as a receipt of the warehouse and the receipts list shows it.
+    ' An article typed by its code and a quantity are saved as a receipt of the warehouse, its print (Btn_Print) lists the
+    ' line and the receipts list shows it.
     <Fact>
-    Public Sub A_goods_receipt_is_entered_saved_and_listed()
+    Public Sub A_goods_receipt_is_entered_printed_and_listed()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
         Dim boxes As New List(Of String)
         Dim lista As List(Of Object()) = Nothing
+        Dim pecaten As DataTable = Nothing
+        ' the print shows the query in an input box first (as the code does), then the receipt
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"Form", Sub(x) x.Close()},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   pecaten = Printed(p)
+                                                   p.Close()
+                                               End Sub}}
         OnUi(Sub()
                  Upgrade()
                  Dim f = Make("MatEX__Vlezni_Priemnici_Stavki")
@@ -506,16 +713,18 @@ Public Class StockJobsTests
                  g.CurrentCell = g.Item(4, 0)
                  g.Item(4, 0).Value = 6
                  edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
-                 Click(f, "Btn_Snimi")
+                 Click(f, "Btn_Print")
                  Dim b = Make("MatEX__Priemnici_Browse")
                  b.Show()
                  lista = Rows(b)
                  b.Close()
-             End Sub, boxes)
+             End Sub, boxes, dialogs)
         Assert.True(lista.Count = 1, String.Join(" // ", boxes))
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
         Assert.Equal(6.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
         Assert.Equal("P-9", CStr(lista(0)(7)))
+        Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
     End Sub
 
 End Class
