@@ -619,6 +619,134 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
+    ' type are saved as the note's lines only (no stock lines, nothing owed), and the
+    ' pro-forma list shows the document with its total.
+    <Fact>
+    Public Sub ProFormaIsSavedAndListed()
+        Dim klient = NewClient("SalesPF" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_TipDok = "000111"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 12)
+                     f.Par_BrDok = 9904
+                     f.Par_FakturaBr = "9904 PF"
+                     f.Par_Opis = "SalesTest"
+                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+                     f.Par_Valuta = kursi(0)
+                     f.Par_Kurs = kursi(1)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 4)
+                         f.DG.Item(2, r).Value = "Sales profaktura " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.Incizo_BTN_F9()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     f.Close()
+                     Dim b As New Jalvelix.MatEX_Prodazba_ProFaktura_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 12)
+                     b.cmb_Do.Value = New Date(2001, 11, 12)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(8).Value) = fid)
+                     Assert.Equal(177.0, CDbl(row.Cells(7).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '000111'", fid)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
+    ' header opens it (storno) and saved with its Save button are kept under one document, the returns
+    ' list shows it with its total and the customer's debt is reduced by it.
+    <Fact>
+    Public Sub CustomerReturnIsSavedAndListed()
+        Dim klient = NewClient("SalesPov" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 14)
+                     f.Par_DatumDO = New Date(2001, 11, 14)
+                     f.Par_BrDok = 9905
+                     f.Par_FakturaBr = "9905/2001"
+                     f.Par_RokDena = 0
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 6)
+                         f.DG.Item(2, r).Value = "Sales povrat " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     f.Btn_Snimi.PerformClick()
+                     Dim b As New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 14)
+                     b.cmb_Do.Value = New Date(2001, 11, 14)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = konto)
+                     Assert.Equal(354.0, CDbl(row.Cells(9).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663552'", konto)))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(DISTINCT Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663552'", konto)), 2)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
