@@ -747,6 +747,72 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
+    ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
+    ' Save button under the work-order type and listed with its total.
+    <Fact>
+    Public Sub WorkOrderIsSavedAndListed()
+        Dim klient = NewClient("SalesRN" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.Variables.Nacin_Print_Fid = Nothing
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "663665"
+                     f.Par_ProdMesto = "663000"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9906
+                     f.Par_Kupuvac = konto
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T921" & r
+                         f.DG.Item(2, r).Value = "Sales nalog " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.DG.Item(8, 1).Value = Double.NaN
+                     f.Btn_Snimi.PerformClick()
+                     Assert.False(f.IsDisposed)
+                     Assert.Null(Jalvelix.Variables.Nacin_Print_Fid)
+                     f.DG.Item(8, 1).Value = 0
+                     f.Matematika_DDVMK_4(1)
+                     f.Btn_Snimi.PerformClick()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     Dim b As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 16)
+                     b.cmb_Do.Value = New Date(2001, 11, 16)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(8).Value) = fid)
+                     Assert.Equal(177.0, CDbl(row.Cells(7).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоци"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '663665'", fid)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
