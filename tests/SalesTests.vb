@@ -813,6 +813,46 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 28, monthly invoicing (RB145): the month's posting, started from the monthly-invoice list's
+    ' New button for the month of its last day, posts each of the month's two invoices to the customer
+    ' under journal type 146.
+    <Fact>
+    Public Sub MonthlyInvoicesArePostedForTheListsMonth()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Dim gui = "SalesMes" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Mesec, Mat_Stavki_Out_Godina, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_BrFakt, Mat_Stavki_Out_Kupuvac, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_PresDDV, Mat_Stavki_Out_Usluga, Mat_Stavki_Out_DDVStapka, Mat_Stavki_Out_GUI, Mat_Stavki_Out_FID) VALUES " &
+                "('663000', '663556', '1999-03-31', 3, 1999, 1, '1/1999', @p0, 'T9301', 1, 100, 118, 18, 0, 18, @p1, @p1), ('663000', '663556', '1999-03-31', 3, 1999, 2, '2/1999', @p0, 'T9301', 2, 200, 236, 36, 0, 18, @p2, @p2)", konto, gui & "a", gui & "b")
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim b As New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
+                     b.Show()
+                     b.cmb_OD.Value = New Date(1999, 3, 1)
+                     b.cmb_Do.Value = New Date(1999, 3, 31)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each f In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par)().ToList()
+                                                    timer.Stop()
+                                                    f.cmb_ProdMesto.Value = "663000"
+                                                    f.cmb_subAnal.Value = "120000"
+                                                    f.cmb_7_18.Value = "740018"
+                                                    f.btn_prodolzi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     b.btn_new.PerformClick()
+                     timer.Stop()
+                     b.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)))
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)), 2)
+            Assert.Equal(300.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740018'", konto)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>

@@ -75,6 +75,12 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Browse
 
     Private Sub btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
         Dim forma As New Mat_EX_Mesecna_Faktura_Fin_Par
+        ' the month posted is the one of the list's last day
+        Dim datum As Date = cmb_Do.Value
+        forma.Par_Datum = datum
+        forma.Par_DatumDO = datum
+        forma.Par_Mesec = datum.Month
+        forma.Par_Godina = datum.Year
         forma.ShowDialog()
         refreshGrid()
     End Sub
