@@ -853,6 +853,69 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 42, online transfer (RB143): a transfer of two lines from the list's unit to the receiving
+    ' unit, started from the list's New button, is refused with the code's message while a cell holds
+    ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
+    ' and the sending unit's list shows it with its total.
+    <Fact>
+    Public Sub OnlineTransferIssuesAndReceivesTheGoods()
+        Dim prima = "6639" & New Random().Next(10, 99)
+        Sql("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES (@p0, 'SalesOE')", prima)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim b As New Jalvelix.MatEX_PrenosOnline_Browse
+                     b.Show()
+                     Application.DoEvents()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_Prima.Value = prima
+                     b.cmb_OD.Value = Today
+                     b.cmb_Do.Value = Today
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each f In Application.OpenForms.OfType(Of Jalvelix.MatEX_PLT_Stavki)().ToList()
+                                                    timer.Stop()
+                                                    f.DG.Rows.Clear()
+                                                    For r = 0 To 1
+                                                        f.DG.Rows.Add()
+                                                        For c = 0 To f.DG.Columns.Count - 1
+                                                            f.DG.Item(c, r).Value = 0
+                                                        Next
+                                                        f.DG.Item(0, r).Value = r + 1
+                                                        f.DG.Item(1, r).Value = "T931" & r
+                                                        f.DG.Item(2, r).Value = "Sales prenos " & (r + 1)
+                                                        f.DG.Item(3, r).Value = "KOM"
+                                                        f.DG.Item(4, r).Value = r + 2
+                                                        f.DG.Item(5, r).Value = 100.0
+                                                        f.DG.Item(9, r).Value = 100.0
+                                                        f.DG.Item(11, r).Value = 100.0 * (r + 2)
+                                                        f.DG.Item(12, r).Value = 118.0 * (r + 2)
+                                                        f.DG.Item(15, r).Value = 18.0
+                                                    Next
+                                                    f.DG.Item(8, 1).Value = Double.NaN
+                                                    f.Btn_Snimi.PerformClick()
+                                                    f.DG.Item(8, 1).Value = 0
+                                                    f.Btn_Snimi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     b.btn_new.PerformClick()
+                     timer.Stop()
+                     b.refreshGrid()
+                     Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow)().Count(Function(x) CStr(x.Cells(5).Value) = prima))
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = prima)
+                     Assert.Equal(590.0, CDbl(row.Cells(9).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_ProdMesto = '663000' AND Mat_Stavki_Out_Kupuvac = @p0", prima)))
+            Assert.Equal(5.0, CDbl(Scalar("SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_Kupuvac = @p0", prima)
+            Sql("DELETE FROM njesia_pune WHERE NjesiaPune_Konto = @p0", prima)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>

@@ -82,8 +82,9 @@ Partial Public Class MatEX_PrenosOnline_Browse
         forma.Par_llojFormulari = "ONLINEprenos"
         forma.Par_llojforme = "Insert"
         forma.Par_TipDok = "663444"
-        forma.Par_dobavuvac = CStr(cmb_ProdMesto.Value)
-        forma.Par_Pr1 = CStr(cmb_Prima.Value)
+        ' the form issues the goods from Par_Pr1 and receives them into Par_dobavuvac (as an update reads them back)
+        forma.Par_dobavuvac = CStr(cmb_Prima.Value)
+        forma.Par_Pr1 = CStr(cmb_ProdMesto.Value)
         forma.Par_Datanal = Now
         forma.Par_FakturaBr = ""
         forma.ShowDialog()
