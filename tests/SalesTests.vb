@@ -829,10 +829,12 @@ Public Class SalesTests
                      b.Show()
                      b.cmb_OD.Value = New Date(1999, 3, 1)
                      b.cmb_Do.Value = New Date(1999, 3, 31)
+                     Dim dialogs As New List(Of Form)
                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
                      AddHandler timer.Tick, Sub()
                                                 For Each f In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par)().ToList()
                                                     timer.Stop()
+                                                    dialogs.Add(f)
                                                     f.cmb_ProdMesto.Value = "663000"
                                                     f.cmb_subAnal.Value = "120000"
                                                     f.cmb_7_18.Value = "740018"
@@ -842,6 +844,7 @@ Public Class SalesTests
                      timer.Start()
                      b.btn_new.PerformClick()
                      timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
                      b.Close()
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)))
@@ -870,10 +873,12 @@ Public Class SalesTests
                      b.cmb_Prima.Value = prima
                      b.cmb_OD.Value = Today
                      b.cmb_Do.Value = Today
+                     Dim dialogs As New List(Of Form)
                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
                      AddHandler timer.Tick, Sub()
                                                 For Each f In Application.OpenForms.OfType(Of Jalvelix.MatEX_PLT_Stavki)().ToList()
                                                     timer.Stop()
+                                                    dialogs.Add(f)
                                                     f.DG.Rows.Clear()
                                                     For r = 0 To 1
                                                         f.DG.Rows.Add()
@@ -900,6 +905,7 @@ Public Class SalesTests
                      timer.Start()
                      b.btn_new.PerformClick()
                      timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
                      b.refreshGrid()
                      Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow)().Count(Function(x) CStr(x.Cells(5).Value) = prima))
                      Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = prima)
@@ -913,6 +919,156 @@ Public Class SalesTests
             Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_Kupuvac = @p0", prima)
             Sql("DELETE FROM njesia_pune WHERE NjesiaPune_Konto = @p0", prima)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): an invoice of two lines saved with the form's Print button asks how
+    ' to print, shows the print, and then is posted: the customer owes the total and the till has it.
+    <Fact>
+    Public Sub InvoiceSavedFromItsPrintButtonIsPosted()
+        Dim klient = NewClient("SalesPrn" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim opened As New List(Of String)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 20)
+                     f.Par_DatumDO = New Date(2001, 11, 30)
+                     f.Par_BrDok = 9907
+                     f.Par_FakturaBr = "9907/2001"
+                     f.Par_RokDena = 10
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T932" & r
+                         f.DG.Item(2, r).Value = "Sales pecati " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        opened.Add(w.GetType().Name)
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Pecati.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Prodazba_Print Then
+                                                        opened.Add(w.GetType().Name)
+                                                        dialogs.Add(w)
+                                                        w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal({"MatEX_Prodazba_Select_PrintFisk", "MatEX_Prodazba_Print"}, opened.ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663550'", konto)))
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '102550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): an invoice saved (Print button, save only) and opened again as the
+    ' invoice list opens it for an update shows its two lines; a quantity changed and saved again
+    ' replaces the lines and the customer's debt instead of adding to them.
+    <Fact>
+    Public Sub UpdatedInvoiceReplacesItsLinesAndDebt()
+        Dim klient = NewClient("SalesUpd" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Paket_Sasia, Art_Cmimi_Plan_Furn, Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('T9330', 'T9330', 'Sales update 1', 'KOM', 0, 0, 118, 100, 0, 0), ('T9331', 'T9331', 'Sales update 2', 'KOM', 0, 0, 118, 100, 0, 0)")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.MatEX_Prodazba_Select_PrintFisk)().ToList()
+                                                    If w.Visible Then dialogs.Add(w) : w.b_Snimi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     Dim fid As String = Nothing
+                     For Each mode In {"Insert", "Update"}
+                         Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                         f.Par_llojForme = mode
+                         f.Par_OldFID = fid
+                         f.Par_TipDok = "663550"
+                         f.Par_ProdaznoMesto = "663000"
+                         f.Par_Kupuvac = konto
+                         f.Par_DatumOD = New Date(2001, 11, 22)
+                         f.Par_DatumDO = New Date(2001, 11, 30)
+                         f.Par_BrDok = 9908
+                         f.Par_FakturaBr = "9908/2001"
+                         f.Par_RokDena = 8
+                         f.Par_Opis = "SalesTest"
+                         f.Show()
+                         Application.DoEvents()
+                         If mode = "Insert" Then
+                             f.DG.Rows.Clear()
+                             For r = 0 To 1
+                                 f.DG.Rows.Add()
+                                 For c = 0 To f.DG.Columns.Count - 1
+                                     f.DG.Item(c, r).Value = 0
+                                 Next
+                                 f.DG.Item(0, r).Value = r + 1
+                                 f.DG.Item(1, r).Value = "T933" & r
+                                 f.DG.Item(2, r).Value = "Sales update " & (r + 1)
+                                 f.DG.Item(3, r).Value = "KOM"
+                                 f.DG.Item(22, r).Value = ""
+                                 f.DG.CurrentCell = f.DG.Item(4, r)
+                                 f.DG.Item(4, r).Value = r + 1
+                                 f.DG.Item(6, r).Value = 118.0
+                                 f.DG.Item(15, r).Value = 18.0
+                                 f.Matematika_DDVMK_4(r)
+                             Next
+                         Else
+                             Assert.Equal({"T9330", "T9331"}, Cells(f.DG, 1))
+                             f.DG.CurrentCell = f.DG.Item(4, 1)
+                             f.DG.Item(4, 1).Value = 3
+                             f.Matematika_DDVMK_4(1)
+                         End If
+                         f.mat_Shumat_Gjithsej()
+                         f.Btn_Print.PerformClick()
+                         fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+                     Next
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(472.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(472.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9330', 'T9331')")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
 
