@@ -1072,6 +1072,82 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25 with job 41, outgoing invoice paid in cash (RB16): an invoice of two lines saved from its
+    ' Print button as paid in cash opens the cash-book entry with the invoice's amount and customer;
+    ' saved, the cash book has the receipt, the invoice is marked paid and the customer owes nothing.
+    <Fact>
+    Public Sub InvoicePaidInCashAtSaveGoesToTheCashBook()
+        Dim klient = NewClient("SalesGot" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 24)
+                     f.Par_DatumDO = New Date(2001, 11, 24)
+                     f.Par_BrDok = 9909
+                     f.Par_FakturaBr = "9909/2001"
+                     f.Par_RokDena = 0
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T934" & r
+                         f.DG.Item(2, r).Value = "Sales gotovina " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Deviza.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Financii_Blagajna_Par Then
+                                                        dialogs.Add(w)
+                                                        Dim blg = DirectCast(w, Jalvelix.MatEX_Financii_Blagajna_Par)
+                                                        Assert.Equal(354.0, CDbl(blg.t_iznos.Value), 2)
+                                                        blg.btn_save.PerformClick()
+                                                        If w.Visible Then w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                     fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+                 End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_TipDok = '663801' AND MatProm_FID = @p0", fid)), 2)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0 AND Mat_Stavki_Out_Plateno = 1", fid)))
+            Assert.Equal(0.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi - MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_promet WHERE MatProm_FID = @p0", fid)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>

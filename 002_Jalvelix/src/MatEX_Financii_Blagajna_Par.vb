@@ -49,7 +49,7 @@ Partial Public Class MatEX_Financii_Blagajna_Par
     Public Sub mbush_cmb_Klient()
         If _Napolneto And cmb_Kupuvac.DataSource IsNot Nothing Then Exit Sub
         Dim DS As New DataSet
-        Dim SQL As String = " SELECT Klient_ID , CONCAT(Klient_ID, ' - ', klient.Klient_Emri, ' - ' ,  klient.Klient_Vendi ) as EMRI FROM klient ORDER BY Klient_Emri"
+        Dim SQL As String = " SELECT Klient_ID , CONCAT(Klient_ID, ' - ', klient.Klient_Emri, ' - ' ,  klient.Klient_Vendi ) as EMRI, Klient_Konto_Sub FROM klient ORDER BY Klient_Emri"
         Try
             Dim MyConn2 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn2.Open()
@@ -66,6 +66,7 @@ Partial Public Class MatEX_Financii_Blagajna_Par
         cmb_Kupuvac.DisplayMember = "EMRI"
         cmb_Kupuvac.DisplayLayout.Bands(0).Columns(0).Hidden = True
         cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Width = 350
+        cmb_Kupuvac.DisplayLayout.Bands(0).Columns(2).Hidden = True
         cmb_Kupuvac.Value = v
     End Sub
 
@@ -74,6 +75,13 @@ Partial Public Class MatEX_Financii_Blagajna_Par
         mbush_cmb_Klient()
         _Napolneto = True
         Variables._Iznos_Drugi = 0
+        ' the invoice hands its customer by the sub-account (klient.Klient_Konto_Sub), the others by Klient_ID
+        Dim klienti = DirectCast(cmb_Kupuvac.DataSource, DataSet).Tables(0)
+        If cmb_Kupuvac.Value IsNot Nothing AndAlso klienti.Select("Klient_ID = " & If(IsNumeric(cmb_Kupuvac.Value), CStr(CLng(cmb_Kupuvac.Value)), "-1")).Length = 0 Then
+            For Each r As DataRow In klienti.Rows
+                If NotNull(r("Klient_Konto_Sub"), "") = CStr(cmb_Kupuvac.Value) Then cmb_Kupuvac.Value = r("Klient_ID") : Exit For
+            Next
+        End If
         If cmb_data.Value Is Nothing Then
             cmb_data.Value = Par_Datum.Date
         End If
