@@ -620,7 +620,8 @@ Public Class SalesTests
     End Sub
 
     ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
-    ' type are saved as the note's lines only (no stock lines, nothing owed), and the
+    ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
+    ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
     ' pro-forma list shows the document with its total.
     <Fact>
     Public Sub ProFormaIsSavedAndListed()
@@ -659,9 +660,15 @@ Public Class SalesTests
                          f.DG.CurrentCell = f.DG.Item(4, r)
                          f.Matematika_DDVMK_4(r)
                      Next
-                     f.Incizo_BTN_F9()
+                     Jalvelix.Variables.Nacin_Print_Fid = Nothing
+                     f.DG.Item(8, 1).Value = Double.NaN
+                     f.Btn_Snimi.PerformClick()
+                     Assert.Null(Jalvelix.Variables.Nacin_Print_Fid)
+                     f.DG.Item(8, 1).Value = 0
+                     f.Matematika_DDVMK_4(1)
+                     f.Btn_Snimi.PerformClick()
                      fid = Jalvelix.Variables.Nacin_Print_Fid
-                     f.Close()
+                     If Not f.IsDisposed Then f.Close()
                      Dim b As New Jalvelix.MatEX_Prodazba_ProFaktura_Browse
                      b.Show()
                      b.cmb_ProdMesto.Value = "663000"
@@ -672,6 +679,7 @@ Public Class SalesTests
                      Assert.Equal(177.0, CDbl(row.Cells(7).Value), 2)
                      b.Close()
                  End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверетеги податоците"))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '000111'", fid)))
             Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
             Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)))
