@@ -619,6 +619,543 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
+    ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
+    ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
+    ' pro-forma list shows the document with its total.
+    <Fact>
+    Public Sub ProFormaIsSavedAndListed()
+        Dim klient = NewClient("SalesPF" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_TipDok = "000111"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 12)
+                     f.Par_BrDok = 9904
+                     f.Par_FakturaBr = "9904 PF"
+                     f.Par_Opis = "SalesTest"
+                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+                     f.Par_Valuta = kursi(0)
+                     f.Par_Kurs = kursi(1)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 4)
+                         f.DG.Item(2, r).Value = "Sales profaktura " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     Jalvelix.Variables.Nacin_Print_Fid = Nothing
+                     f.DG.Item(8, 1).Value = Double.NaN
+                     f.Btn_Snimi.PerformClick()
+                     Assert.Null(Jalvelix.Variables.Nacin_Print_Fid)
+                     f.DG.Item(8, 1).Value = 0
+                     f.Matematika_DDVMK_4(1)
+                     f.Btn_Snimi.PerformClick()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     If Not f.IsDisposed Then f.Close()
+                     Dim b As New Jalvelix.MatEX_Prodazba_ProFaktura_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 12)
+                     b.cmb_Do.Value = New Date(2001, 11, 12)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(8).Value) = fid)
+                     Assert.Equal(177.0, CDbl(row.Cells(7).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверетеги податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '000111'", fid)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
+    ' header opens it (storno) and saved with its Save button are kept under one document, the returns
+    ' list shows it with its total and the customer's debt is reduced by it.
+    <Fact>
+    Public Sub CustomerReturnIsSavedAndListed()
+        Dim klient = NewClient("SalesPov" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 14)
+                     f.Par_DatumDO = New Date(2001, 11, 14)
+                     f.Par_BrDok = 9905
+                     f.Par_FakturaBr = "9905/2001"
+                     f.Par_RokDena = 0
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T920" & (r + 6)
+                         f.DG.Item(2, r).Value = "Sales povrat " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     f.Btn_Snimi.PerformClick()
+                     Dim b As New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 14)
+                     b.cmb_Do.Value = New Date(2001, 11, 14)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = konto)
+                     Assert.Equal(354.0, CDbl(row.Cells(9).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663552'", konto)))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(DISTINCT Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663552'", konto)), 2)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
+    ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
+    ' Save button under the work-order type and listed with its total.
+    <Fact>
+    Public Sub WorkOrderIsSavedAndListed()
+        Dim klient = NewClient("SalesRN" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.Variables.Nacin_Print_Fid = Nothing
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "663665"
+                     f.Par_ProdMesto = "663000"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9906
+                     f.Par_Kupuvac = konto
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T921" & r
+                         f.DG.Item(2, r).Value = "Sales nalog " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 59.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.DG.Item(8, 1).Value = Double.NaN
+                     f.Btn_Snimi.PerformClick()
+                     Assert.False(f.IsDisposed)
+                     Assert.Null(Jalvelix.Variables.Nacin_Print_Fid)
+                     f.DG.Item(8, 1).Value = 0
+                     f.Matematika_DDVMK_4(1)
+                     f.Btn_Snimi.PerformClick()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     Dim b As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Browse
+                     b.Show()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 11, 16)
+                     b.cmb_Do.Value = New Date(2001, 11, 16)
+                     b.refreshGrid()
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(8).Value) = fid)
+                     Assert.Equal(177.0, CDbl(row.Cells(7).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоци"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '663665'", fid)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 28, monthly invoicing (RB145): the month's posting, started from the monthly-invoice list's
+    ' New button for the month of its last day, posts each of the month's two invoices to the customer
+    ' under journal type 146.
+    <Fact>
+    Public Sub MonthlyInvoicesArePostedForTheListsMonth()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Dim gui = "SalesMes" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Mesec, Mat_Stavki_Out_Godina, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_BrFakt, Mat_Stavki_Out_Kupuvac, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_PresDDV, Mat_Stavki_Out_Usluga, Mat_Stavki_Out_DDVStapka, Mat_Stavki_Out_GUI, Mat_Stavki_Out_FID) VALUES " &
+                "('663000', '663556', '1999-03-31', 3, 1999, 1, '1/1999', @p0, 'T9301', 1, 100, 118, 18, 0, 18, @p1, @p1), ('663000', '663556', '1999-03-31', 3, 1999, 2, '2/1999', @p0, 'T9301', 2, 200, 236, 36, 0, 18, @p2, @p2)", konto, gui & "a", gui & "b")
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim b As New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
+                     b.Show()
+                     b.cmb_OD.Value = New Date(1999, 3, 1)
+                     b.cmb_Do.Value = New Date(1999, 3, 31)
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each f In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par)().ToList()
+                                                    timer.Stop()
+                                                    dialogs.Add(f)
+                                                    f.cmb_ProdMesto.Value = "663000"
+                                                    f.cmb_subAnal.Value = "120000"
+                                                    f.cmb_7_18.Value = "740018"
+                                                    f.btn_prodolzi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     b.btn_new.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                     b.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)))
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)), 2)
+            Assert.Equal(300.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740018'", konto)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+        End Try
+    End Sub
+
+    ' Job 42, online transfer (RB143): a transfer of two lines from the list's unit to the receiving
+    ' unit, started from the list's New button, is refused with the code's message while a cell holds
+    ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
+    ' and the sending unit's list shows it with its total.
+    <Fact>
+    Public Sub OnlineTransferIssuesAndReceivesTheGoods()
+        Dim prima = "6639" & New Random().Next(10, 99)
+        Sql("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES (@p0, 'SalesOE')", prima)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim b As New Jalvelix.MatEX_PrenosOnline_Browse
+                     b.Show()
+                     Application.DoEvents()
+                     b.cmb_ProdMesto.Value = "663000"
+                     b.cmb_Prima.Value = prima
+                     b.cmb_OD.Value = Today
+                     b.cmb_Do.Value = Today
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each f In Application.OpenForms.OfType(Of Jalvelix.MatEX_PLT_Stavki)().ToList()
+                                                    timer.Stop()
+                                                    dialogs.Add(f)
+                                                    f.DG.Rows.Clear()
+                                                    For r = 0 To 1
+                                                        f.DG.Rows.Add()
+                                                        For c = 0 To f.DG.Columns.Count - 1
+                                                            f.DG.Item(c, r).Value = 0
+                                                        Next
+                                                        f.DG.Item(0, r).Value = r + 1
+                                                        f.DG.Item(1, r).Value = "T931" & r
+                                                        f.DG.Item(2, r).Value = "Sales prenos " & (r + 1)
+                                                        f.DG.Item(3, r).Value = "KOM"
+                                                        f.DG.Item(4, r).Value = r + 2
+                                                        f.DG.Item(5, r).Value = 100.0
+                                                        f.DG.Item(9, r).Value = 100.0
+                                                        f.DG.Item(11, r).Value = 100.0 * (r + 2)
+                                                        f.DG.Item(12, r).Value = 118.0 * (r + 2)
+                                                        f.DG.Item(15, r).Value = 18.0
+                                                    Next
+                                                    f.DG.Item(8, 1).Value = Double.NaN
+                                                    f.Btn_Snimi.PerformClick()
+                                                    f.DG.Item(8, 1).Value = 0
+                                                    f.Btn_Snimi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     b.btn_new.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                     b.refreshGrid()
+                     Assert.Equal(1, b.DG.Rows.Cast(Of DataGridViewRow)().Count(Function(x) CStr(x.Cells(5).Value) = prima))
+                     Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = prima)
+                     Assert.Equal(590.0, CDbl(row.Cells(9).Value), 2)
+                     b.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_ProdMesto = '663000' AND Mat_Stavki_Out_Kupuvac = @p0", prima)))
+            Assert.Equal(5.0, CDbl(Scalar("SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_Kupuvac = @p0", prima)
+            Sql("DELETE FROM njesia_pune WHERE NjesiaPune_Konto = @p0", prima)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): an invoice of two lines saved with the form's Print button asks how
+    ' to print, shows the print, and then is posted: the customer owes the total and the till has it.
+    <Fact>
+    Public Sub InvoiceSavedFromItsPrintButtonIsPosted()
+        Dim klient = NewClient("SalesPrn" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim opened As New List(Of String)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 20)
+                     f.Par_DatumDO = New Date(2001, 11, 30)
+                     f.Par_BrDok = 9907
+                     f.Par_FakturaBr = "9907/2001"
+                     f.Par_RokDena = 10
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T932" & r
+                         f.DG.Item(2, r).Value = "Sales pecati " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        opened.Add(w.GetType().Name)
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Pecati.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Prodazba_Print Then
+                                                        opened.Add(w.GetType().Name)
+                                                        dialogs.Add(w)
+                                                        w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal({"MatEX_Prodazba_Select_PrintFisk", "MatEX_Prodazba_Print"}, opened.ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663550'", konto)))
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '102550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): an invoice saved (Print button, save only) and opened again as the
+    ' invoice list opens it for an update shows its two lines; a quantity changed and saved again
+    ' replaces the lines and the customer's debt instead of adding to them.
+    <Fact>
+    Public Sub UpdatedInvoiceReplacesItsLinesAndDebt()
+        Dim klient = NewClient("SalesUpd" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Paket_Sasia, Art_Cmimi_Plan_Furn, Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('T9330', 'T9330', 'Sales update 1', 'KOM', 0, 0, 118, 100, 0, 0), ('T9331', 'T9331', 'Sales update 2', 'KOM', 0, 0, 118, 100, 0, 0)")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.MatEX_Prodazba_Select_PrintFisk)().ToList()
+                                                    If w.Visible Then dialogs.Add(w) : w.b_Snimi.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     Dim fid As String = Nothing
+                     For Each mode In {"Insert", "Update"}
+                         Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                         f.Par_llojForme = mode
+                         f.Par_OldFID = fid
+                         f.Par_TipDok = "663550"
+                         f.Par_ProdaznoMesto = "663000"
+                         f.Par_Kupuvac = konto
+                         f.Par_DatumOD = New Date(2001, 11, 22)
+                         f.Par_DatumDO = New Date(2001, 11, 30)
+                         f.Par_BrDok = 9908
+                         f.Par_FakturaBr = "9908/2001"
+                         f.Par_RokDena = 8
+                         f.Par_Opis = "SalesTest"
+                         f.Show()
+                         Application.DoEvents()
+                         If mode = "Insert" Then
+                             f.DG.Rows.Clear()
+                             For r = 0 To 1
+                                 f.DG.Rows.Add()
+                                 For c = 0 To f.DG.Columns.Count - 1
+                                     f.DG.Item(c, r).Value = 0
+                                 Next
+                                 f.DG.Item(0, r).Value = r + 1
+                                 f.DG.Item(1, r).Value = "T933" & r
+                                 f.DG.Item(2, r).Value = "Sales update " & (r + 1)
+                                 f.DG.Item(3, r).Value = "KOM"
+                                 f.DG.Item(22, r).Value = ""
+                                 f.DG.CurrentCell = f.DG.Item(4, r)
+                                 f.DG.Item(4, r).Value = r + 1
+                                 f.DG.Item(6, r).Value = 118.0
+                                 f.DG.Item(15, r).Value = 18.0
+                                 f.Matematika_DDVMK_4(r)
+                             Next
+                         Else
+                             Assert.Equal({"T9330", "T9331"}, Cells(f.DG, 1))
+                             f.DG.CurrentCell = f.DG.Item(4, 1)
+                             f.DG.Item(4, 1).Value = 3
+                             f.Matematika_DDVMK_4(1)
+                         End If
+                         f.mat_Shumat_Gjithsej()
+                         f.Btn_Print.PerformClick()
+                         fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+                     Next
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(472.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(472.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9330', 'T9331')")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25 with job 41, outgoing invoice paid in cash (RB16): an invoice of two lines saved from its
+    ' Print button as paid in cash opens the cash-book entry with the invoice's amount and customer;
+    ' saved, the cash book has the receipt, the invoice is marked paid and the customer owes nothing.
+    <Fact>
+    Public Sub InvoicePaidInCashAtSaveGoesToTheCashBook()
+        Dim klient = NewClient("SalesGot" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 24)
+                     f.Par_DatumDO = New Date(2001, 11, 24)
+                     f.Par_BrDok = 9909
+                     f.Par_FakturaBr = "9909/2001"
+                     f.Par_RokDena = 0
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     For r = 0 To 1
+                         f.DG.Rows.Add()
+                         For c = 0 To f.DG.Columns.Count - 1
+                             f.DG.Item(c, r).Value = 0
+                         Next
+                         f.DG.Item(1, r).Value = "T934" & r
+                         f.DG.Item(2, r).Value = "Sales gotovina " & (r + 1)
+                         f.DG.Item(3, r).Value = "KOM"
+                         f.DG.CurrentCell = f.DG.Item(4, r)
+                         f.DG.Item(4, r).Value = r + 1
+                         f.DG.Item(6, r).Value = 118.0
+                         f.DG.Item(15, r).Value = 18.0
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Deviza.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Financii_Blagajna_Par Then
+                                                        dialogs.Add(w)
+                                                        Dim blg = DirectCast(w, Jalvelix.MatEX_Financii_Blagajna_Par)
+                                                        Assert.Equal(354.0, CDbl(blg.t_iznos.Value), 2)
+                                                        blg.btn_save.PerformClick()
+                                                        If w.Visible Then w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                     fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+                 End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_TipDok = '663801' AND MatProm_FID = @p0", fid)), 2)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0 AND Mat_Stavki_Out_Plateno = 1", fid)))
+            Assert.Equal(0.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi - MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663550'", konto)), 2)
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_promet WHERE MatProm_FID = @p0", fid)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
