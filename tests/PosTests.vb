@@ -484,4 +484,33 @@ Public Class PosTests
         Next
         Assert.Equal({"MatEX_Prod_ZatDnevProm", "Par_Korisnici_Browse", "Par_Beckup", "Pomos_Avtor", "Rest_Kat_IntMagacin"}, otvoreni.ToArray())
     End Sub
+
+    <Fact>
+    Public Sub Old_data_import_copies_the_previous_years_articles_and_keeps_those_already_there()
+        Dim stara = "2018_" & Db.Substring(5)
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Kafe')")
+        X("CREATE DATABASE `" & stara & "` CHARACTER SET utf8")
+        Try
+            X("CREATE TABLE `" & stara & "`.art LIKE art")
+            X("INSERT INTO `" & stara & "`.art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Stara kafe'),('2','000020','Caj')")
+            Odgovori("Par_Import_Old") = Sub(d)
+                                             Dim l = Ctl(Of CheckedListBox)(d, "lst_Tabeli")
+                                             For i = 0 To l.Items.Count - 1
+                                                 l.SetItemChecked(i, l.Items(i).ToString = "art")
+                                             Next
+                                             ' Clicked after the tick, so the next tick can answer the report's message box.
+                                             d.BeginInvoke(Sub()
+                                                               Klik(d, "btn_Uvezi")
+                                                               d.Close()
+                                                           End Sub)
+                                         End Sub
+            Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+            glaven.GetType.GetMethod("RadButtonElement86_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+            Assert.Equal("Kafe", CStr(Q("SELECT Art_Emri FROM art WHERE Art_ID='1'")))
+            Assert.Equal("Caj", CStr(Q("SELECT Art_Emri FROM art WHERE Art_ID='2'")))
+            Assert.Single(Poraki)
+        Finally
+            X("DROP DATABASE IF EXISTS `" & stara & "`")
+        End Try
+    End Sub
 End Class
