@@ -513,4 +513,32 @@ Public Class PosTests
             X("DROP DATABASE IF EXISTS `" & stara & "`")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub A_memo_added_on_the_main_window_is_shared_in_the_system_database_and_removed_again()
+        Dim memo = "Memo " & Db
+        Dim sistem = Function(sql As String)
+                         Using c As New MySqlConnection(Server & ";database=jalvelix_system")
+                             c.Open()
+                             Dim cmd As New MySqlCommand(sql, c)
+                             cmd.Parameters.AddWithValue("@m", memo)
+                             Return cmd.ExecuteScalar()
+                         End Using
+                     End Function
+        Postavi("Prg_llojProgrami", "ALL")
+        Odgovori("Par_Input_Custom") = Sub(d)
+                                           Ctl(Of TextBox)(d, "txt_Pass").Text = memo
+                                           Klik(d, "btn_OK")
+                                       End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim t = glaven.GetType
+        t.GetMethod("MemoPlus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Dim id = CInt(sistem("SELECT memo_ID FROM prg_memo WHERE memo_memo = @m"))
+        Dim lista = CType(t.GetField("_RLV2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(glaven), Telerik.WinControls.UI.RadListView)
+        Assert.Equal(id.ToString, lista.Items(0).Key)
+        ' The memo the user clicked (RLV2_MouseClick keeps its key) is the one the minus button removes.
+        t.GetField("_RLVIndex", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(glaven, id)
+        t.GetMethod("MemoMinus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Assert.Equal(0L, CLng(sistem("SELECT COUNT(*) FROM prg_memo WHERE memo_memo = @m")))
+    End Sub
 End Class
