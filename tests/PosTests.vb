@@ -541,4 +541,25 @@ Public Class PosTests
         t.GetMethod("MemoMinus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
         Assert.Equal(0L, CLng(sistem("SELECT COUNT(*) FROM prg_memo WHERE memo_memo = @m")))
     End Sub
+
+    <Fact>
+    Public Sub Program_update_starts_DownUpdate_beside_the_program_and_closes_the_main_window()
+        ' DownUpdate.exe beside the program is here the stand-in that notes its start in jalvelix-started.txt.
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(PosTests).Assembly.Location), "JalvelixStandIn.exe"), Path.Combine(folder, "DownUpdate.exe"))
+        Globalna("AppStartup", folder)
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim zatvoren = False
+        AddHandler glaven.FormClosed, Sub() zatvoren = True
+        glaven.Show()
+        glaven.GetType.GetMethod("RadButtonElement84_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Dim znak = Path.Combine(folder, "jalvelix-started.txt")
+        Dim kraj = Now.AddSeconds(20)
+        While Not File.Exists(znak) AndAlso Now < kraj
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.True(File.Exists(znak))
+        Assert.True(zatvoren)
+    End Sub
 End Class
