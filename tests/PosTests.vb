@@ -493,7 +493,11 @@ Public Class PosTests
         Try
             X("CREATE TABLE `" & stara & "`.art LIKE art")
             X("INSERT INTO `" & stara & "`.art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Stara kafe'),('2','000020','Caj')")
+            ' The program leaves its dialogs undisposed: Mono's finalizer of a dialog whose owner is gone
+            ' kills the test process, so the test disposes it.
+            Dim dijalog As Form = Nothing
             Odgovori("Par_Import_Old") = Sub(d)
+                                             dijalog = d
                                              Dim l = Ctl(Of CheckedListBox)(d, "lst_Tabeli")
                                              For i = 0 To l.Items.Count - 1
                                                  l.SetItemChecked(i, l.Items(i).ToString = "art")
@@ -506,6 +510,7 @@ Public Class PosTests
                                          End Sub
             Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
             glaven.GetType.GetMethod("RadButtonElement86_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+            dijalog.Dispose()
             Assert.Equal("Kafe", CStr(Q("SELECT Art_Emri FROM art WHERE Art_ID='1'")))
             Assert.Equal("Caj", CStr(Q("SELECT Art_Emri FROM art WHERE Art_ID='2'")))
             Assert.Single(Poraki)
@@ -526,13 +531,16 @@ Public Class PosTests
                          End Using
                      End Function
         Postavi("Prg_llojProgrami", "ALL")
+        Dim dijalog As Form = Nothing
         Odgovori("Par_Input_Custom") = Sub(d)
+                                           dijalog = d
                                            Ctl(Of TextBox)(d, "txt_Pass").Text = memo
                                            Klik(d, "btn_OK")
                                        End Sub
         Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
         Dim t = glaven.GetType
         t.GetMethod("MemoPlus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        dijalog.Dispose()
         Dim id = CInt(sistem("SELECT memo_ID FROM prg_memo WHERE memo_memo = @m"))
         Dim lista = CType(t.GetField("_RLV2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(glaven), Telerik.WinControls.UI.RadListView)
         Assert.Equal(id.ToString, lista.Items(0).Key)
@@ -561,5 +569,59 @@ Public Class PosTests
         End While
         Assert.True(File.Exists(znak))
         Assert.True(zatvoren)
+    End Sub
+
+    <Fact>
+    Public Sub Help_on_legal_regulations_lists_the_documents_kept_beside_the_program()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Directory.CreateDirectory(Path.Combine(folder, "Pravna_Regulativa"))
+        File.WriteAllText(Path.Combine(folder, "Pravna_Regulativa", "Zakon za DDV.pdf"), "%PDF-1.4")
+        Globalna("AppStartup", folder)
+        Dim dokumenti As String() = Nothing
+        Dim dijalog As Form = Nothing
+        Odgovori("Pomos_Pravna_Regulativa") = Sub(d)
+                                                  dijalog = d
+                                                  dokumenti = Ctl(Of ListBox)(d, "lst_Dokumenti").Items.Cast(Of Object).Select(Function(o) o.ToString).ToArray()
+                                                  d.Close()
+                                              End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        glaven.GetType.GetMethod("RadButtonElement93_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        dijalog.Dispose()
+        Assert.Equal({"Zakon za DDV.pdf"}, dokumenti)
+    End Sub
+
+    <Fact>
+    Public Sub Old_payroll_import_copies_the_employees_of_one_payroll_company_to_another()
+        Dim sistem = Function(sql As String)
+                         Using c As New MySqlConnection(Server & ";database=jalvelix_system")
+                             c.Open()
+                             Dim cmd As New MySqlCommand(sql, c)
+                             cmd.Parameters.AddWithValue("@db", Db)
+                             Return cmd.ExecuteScalar()
+                         End Using
+                     End Function
+        Dim od = CInt(sistem("INSERT INTO plt_firma (Firma_Emri) VALUES (@db); SELECT LAST_INSERT_ID()"))
+        Dim vo = CInt(sistem("INSERT INTO plt_firma (Firma_Emri) VALUES (@db); SELECT LAST_INSERT_ID()"))
+        Try
+            sistem("INSERT INTO plt_vraboteni (Vrb_Firma, Vrb_EMBG) VALUES (" & od & ", @db)")
+            Dim dijalog As Form = Nothing
+            Odgovori("Par_Import_Old_Plata") = Sub(d)
+                                                   dijalog = d
+                                                   Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Od").Value = od
+                                                   Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Vo").Value = vo
+                                                   d.BeginInvoke(Sub()
+                                                                     Klik(d, "btn_Uvezi")
+                                                                     d.Close()
+                                                                 End Sub)
+                                               End Sub
+            Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+            glaven.GetType.GetMethod("RadButtonElement135_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+            dijalog.Dispose()
+            Assert.Equal(1L, CLng(sistem("SELECT COUNT(*) FROM plt_vraboteni WHERE Vrb_Firma = " & vo & " AND Vrb_EMBG = @db")))
+            Assert.Single(Poraki)
+        Finally
+            sistem("DELETE FROM plt_vraboteni WHERE Vrb_EMBG = @db")
+            sistem("DELETE FROM plt_firma WHERE Firma_Emri = @db")
+        End Try
     End Sub
 End Class
