@@ -84,13 +84,33 @@ Public Class FinanceTests
     End Function
 
     ''' <summary>Runs the steps on a window thread; every message box shown meanwhile is closed and its texts kept in boxes.</summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+    ''' <remarks>A window named in dialogs (by class) gets its action once it is shown: the steps of a window that
+    ''' another opens with ShowDialog.</remarks>
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
+        Dim handled As New HashSet(Of Form)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler watch.Tick,
                     Sub()
+                        If dialogs IsNot Nothing Then
+                            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                If f.Visible AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso handled.Add(f) Then
+                                    ' posted, so that the boxes it shows are closed by the next ticks
+                                    Dim shown = f
+                                    f.BeginInvoke(New MethodInvoker(
+                                        Sub()
+                                            Try
+                                                dialogs(shown.GetType().Name)(shown)
+                                            Catch ex As Exception
+                                                failure = ex
+                                                shown.Close()
+                                            End Try
+                                        End Sub))
+                                End If
+                            Next
+                        End If
                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                             If f.GetType().FullName.Contains("MessageBox") Then
                                 Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
@@ -111,10 +131,11 @@ Public Class FinanceTests
                     watch.Stop()
                 End Try
             End Sub)
+        ui.CurrentCulture = New Globalization.CultureInfo("mk-MK") ' the program's dates are Macedonian (dd.MM.yyyy)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish")
+        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish: " & String.Join(", ", handled.Select(Function(f) f.GetType().Name)) & " | " & String.Join(" / ", boxes) & " | " & If(failure Is Nothing, "", failure.ToString()))
         If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
     End Sub
 
@@ -246,6 +267,100 @@ Public Class FinanceTests
             Dim missing = Query(conn, CStr(Program.GetType("Jalvelix.Fin_Bilans_Konti").GetField("SQL_Konti", Any).GetValue(Nothing)))
             Assert.Equal(1, missing.Rows.Count)
             Assert.Equal("639000", missing.Rows(0)(0))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    Private Shared Sub SetSetting(name As String, value As Object)
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings(name) = value
+    End Sub
+
+    ''' <summary>Types a value in a cell of the form's grid DG and ends the edit, as the user does.</summary>
+    Private Shared Sub Typed(f As Form, row As Integer, col As Integer, value As Object)
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        dg.CurrentCell = dg(col, row)
+        dg(col, row).Value = value
+        CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(col, row))
+    End Sub
+
+    ''' <summary>A line of a journal entry typed in Fin_NewLook_Stavki: date, account, description, debit or credit.</summary>
+    Private Shared Sub Line(f As Form, konto As String, opis As String, dolzi As Double, pobaruva As Double)
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        Dim row = dg.Rows.Add()
+        dg(0, row).Value = row + 1
+        Typed(f, row, 1, Today)
+        Typed(f, row, 2, konto)
+        If opis IsNot Nothing Then Typed(f, row, 3, opis)
+        If dolzi > 0 Then Typed(f, row, 5, 0.0) : Typed(f, row, 4, dolzi) Else Typed(f, row, 4, 0.0) : Typed(f, row, 5, pobaruva)
+    End Sub
+
+    ' Jobs 3, 4 and 5: journal entries. Two entries are entered through the new-entry form; the second is first
+    ' saved with a line without description, which the code refuses, and is then saved unbalanced: the list of
+    ' unbalanced entries shows it. Corrected through the correction form, it leaves the list.
+    <Fact>
+    Public Sub Journal_entries_are_entered_corrected_and_the_unbalanced_listed()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri, Anal_Sub) VALUES ('100000', 'Жиро сметка', 0), ('740000', 'Приходи', 0)")
+            Exec(conn, "INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_Emri) VALUES (10, 'Извод')")
+            SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+            Dim entries As New Queue(Of Action(Of Form))
+            entries.Enqueue(Sub(s)
+                                Line(s, "100000", "уплата", 300, 0)
+                                Line(s, "740000", "уплата", 0, 300)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            entries.Enqueue(Sub(s)
+                                Line(s, "100000", Nothing, 50, 0)
+                                Line(s, "740000", "услуга", 0, 40)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                                Assert.True(s.Visible)
+                                Typed(s, 0, 3, "услуга")
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            entries.Enqueue(Sub(s)
+                                Dim dg = CType(GetM(s, "DG"), DataGridView)
+                                Assert.Equal(2, dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                                Typed(s, 1, 5, 50.0)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(s) entries.Dequeue()(s)}}
+            Dim unbalanced As DataTable = Nothing, after As DataTable = Nothing
+            OnUi(Sub()
+                     For n = 1 To 2
+                         Dim p = Make("Fin_NewLook_Nov_Par")
+                         p.Show() : Application.DoEvents()
+                         Assert.Equal(CStr(n), CType(GetM(p, "txt_nalogbr"), Control).Text)
+                         CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     Next
+                     Dim b = Make("Fin_NewLook_Nebalansirani_Nalozi_Browse")
+                     b.Show() : Application.DoEvents()
+                     unbalanced = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                     Dim i = Make("Fin_NewLook_ispravka_par")
+                     i.Show() : Application.DoEvents()
+                     CType(GetM(i, "txt_nalogbr"), Control).Text = "2"
+                     CallM(i, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     b = Make("Fin_NewLook_Nebalansirani_Nalozi_Browse")
+                     b.Show() : Application.DoEvents()
+                     after = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                 End Sub, boxes, dialogs)
+            Assert.Equal(0, entries.Count)
+            Assert.Contains(boxes, Function(x) x.Contains("Снимањето нее извршено"))
+            Dim rows = Query(conn, "SELECT Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva, Fin_Stav_dp FROM fin_stav ORDER BY Fin_Stav_Br_nalog, Fin_Stav_nr_rend")
+            Assert.Equal(4, rows.Rows.Count)
+            Assert.Equal("УПЛАТА", rows.Rows(0)(2))
+            Assert.Equal(300.0, CDbl(rows.Rows(1)(4)))
+            Assert.Equal("D", rows.Rows(2)(5))
+            Assert.Equal(50.0, CDbl(rows.Rows(3)(4)))
+            Assert.Equal(1, unbalanced.Rows.Count)
+            Assert.Equal(2, CInt(unbalanced.Rows(0)("Налог")))
+            Assert.Equal(10.0, CDbl(unbalanced.Rows(0)("Разлика")))
+            Assert.Equal(0, after.Rows.Count)
         Finally
             Drop(conn)
         End Try
