@@ -17,6 +17,15 @@ Public Class FinanceTests
     Private Shared ReadOnly Root As String = FindRoot()
     Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
 
+    ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
+    ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim table = TryCast(GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Any).Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
+
     Private Shared Function FindRoot() As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
@@ -65,8 +74,14 @@ Public Class FinanceTests
         Return t
     End Function
 
+    ' The windows a test made or handled; OnUi disposes them on their thread (left to Mono's finalizers at exit, a
+    ' window's layout meets fonts already finalized and the run ends before its results are written).
+    Private Shared ReadOnly Made As New List(Of Form)
+
     Private Shared Function Make(name As String) As Form
-        Return CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name, True)), Form)
+        Dim f = CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name, True)), Form)
+        Made.Add(f)
+        Return f
     End Function
 
     Private Shared Function GetM(o As Object, name As String) As Object
@@ -129,6 +144,10 @@ Public Class FinanceTests
                     failure = ex
                 Finally
                     watch.Stop()
+                    For Each f In Made.Concat(handled).Distinct().ToList()
+                        f.Dispose()
+                    Next
+                    Made.Clear()
                 End Try
             End Sub)
         ui.CurrentCulture = New Globalization.CultureInfo("mk-MK") ' the program's dates are Macedonian (dd.MM.yyyy)
@@ -277,6 +296,11 @@ Public Class FinanceTests
         settings(name) = value
     End Sub
 
+    Private Shared Function GetSetting(name As String) As Object
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Return settings(name)
+    End Function
+
     ''' <summary>Types a value in a cell of the form's grid DG and ends the edit, as the user does.</summary>
     Private Shared Sub Typed(f As Form, row As Integer, col As Integer, value As Object)
         Dim dg = CType(GetM(f, "DG"), DataGridView)
@@ -361,6 +385,190 @@ Public Class FinanceTests
             Assert.Equal(2, CInt(unbalanced.Rows(0)("Налог")))
             Assert.Equal(10.0, CDbl(unbalanced.Rows(0)("Разлика")))
             Assert.Equal(0, after.Rows.Count)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ''' <summary>The company logo the reports read as AppStartup & "\" & Firma_Emri & ".jpg" (under that literal name on Mono).</summary>
+    Private Shared Sub Logo()
+        Dim folder = Path.Combine(Path.GetTempPath(), "fin_logo")
+        Directory.CreateDirectory(folder)
+        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, folder)
+        SetSetting("Firma_Emri", "Demo")
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+            bmp.Save(folder & "\Demo.jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+    End Sub
+
+    ' Jobs 7 and 8: the account card lists the opening balance and the postings of one account with the running
+    ' balance; the general ledger lists the postings of the period. A card without an account number and a ledger
+    ' whose period starts after it ends are refused with the code's messages.
+    <Fact>
+    Public Sub Account_card_and_general_ledger_list_the_postings()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Logo()
+            Dim y = Today.Year
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-01-02', 'уплата', 300, 0), (10, 1, '740000', '" & y & "-01-02', 'уплата', 0, 300), (10, 2, '100000', '" & y & "-01-03', 'исплата', 0, 100)")
+            Dim card As DataTable = Nothing, ledger As DataTable = Nothing
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_NewLook_stavki_Kartica", Sub(k)
+                                                   card = CType(CType(GetM(k, "DG"), DataGridView).DataSource, DataTable)
+                                                   k.Close()
+                                               End Sub},
+                {"MatEX_Prodazba_Print", Sub(p)
+                                             ledger = CType(GetM(p, "ReportViewer1"), Object).Rows
+                                             p.Close()
+                                         End Sub}}
+            OnUi(Sub()
+                     Dim k = Make("Fin_Kartica_Par")
+                     k.Show() : Application.DoEvents()
+                     CType(GetM(k, "t_konto"), Control).Text = "жиро"
+                     CallM(k, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(k, "t_konto"), Control).Text = "100000"
+                     CallM(k, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     k.Close()
+                     Dim g = Make("Fin_Glavna_Kniga")
+                     g.Show() : Application.DoEvents()
+                     CType(GetM(g, "data_prej"), DateTimePicker).Value = Today.AddDays(1)
+                     CallM(g, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(g, "data_prej"), DateTimePicker).Value = New Date(y, 1, 1)
+                     CallM(g, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     g.Close()
+                 End Sub, boxes, dialogs)
+            Assert.Contains(boxes, Function(b) b.Contains(BadKonto))
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
+            Assert.Equal(3, card.Rows.Count)
+            Assert.Equal(New Double() {500, 800, 700}, card.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Салдо"))).ToArray())
+            Assert.Equal(4, ledger.Rows.Count)
+            Assert.Equal(3, ledger.Rows.Cast(Of DataRow).Count(Function(r) CStr(r("Fin_Stav_PocSaldo_KonPlan_Anal_ID")) = "100000"))
+            Assert.Equal(300.0, ledger.Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r("Fin_Stav_PocSaldo_Pobaruva"))) - 100.0)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
+    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts into the next year's
+    ' database as its opening balances (the income account stays). A reversed period and a carry-over without the
+    ' new year's database are refused with the code's messages.
+    <Fact>
+    Public Sub Closing_sheet_balances_are_carried_over_to_the_next_year()
+        Dim nextYear = NewDatabase()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim y = Today.Year
+            SetSetting("Prg_Rabotna_Godina", CStr(y))
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
+            Dim listed As Integer = -1
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Zaklucen_List_Stavki", Sub(s)
+                                                 listed = CType(GetM(s, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                                 s.Close()
+                                             End Sub}}
+            OnUi(Sub()
+                     Dim p = Make("Fin_Zaklucen_List_par")
+                     p.Show() : Application.DoEvents()
+                     CType(GetM(p, "data_prej"), DateTimePicker).Value = New Date(y + 1, 1, 1)
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(p, "data_prej"), DateTimePicker).Value = New Date(y, 1, 1)
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     Dim c = Make("Fin_Prenos_Godina")
+                     c.Show() : Application.DoEvents()
+                     CType(GetM(c, "t_baza"), Control).Text = ""
+                     CallM(c, "btn_Prenesi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(c, "t_baza"), Control).Text = New MySqlConnectionStringBuilder(nextYear).Database
+                     CallM(c, "btn_Prenesi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes, dialogs)
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете ја базата на новата година."))
+            Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 1"))
+            Assert.True(listed >= 2, "closing sheet rows: " & listed)
+            Dim sheet = Query(conn, "SELECT Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob FROM zaklucen_list WHERE Zakl_List_konto IN ('100000', '740000') ORDER BY Zakl_List_konto")
+            Assert.Equal(2, sheet.Rows.Count)
+            Assert.Equal(700.0, CDbl(sheet.Rows(0)(1)))
+            Assert.Equal(300.0, CDbl(sheet.Rows(1)(2)))
+            Dim opening = Query(nextYear, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Datum_evid FROM fin_stav_presaldo")
+            Assert.Equal(1, opening.Rows.Count)
+            Assert.Equal("100000", opening.Rows(0)(0))
+            Assert.Equal(700.0, CDbl(opening.Rows(0)(1)))
+            Assert.Equal(New Date(y + 1, 1, 1), CDate(opening.Rows(0)(2)).Date)
+        Finally
+            Drop(conn)
+            Drop(nextYear)
+        End Try
+    End Sub
+
+    ' Job 10: opening balances are typed in their list and saved; an unbalanced list is refused with the code's
+    ' message and writes nothing.
+    <Fact>
+    Public Sub Opening_balances_are_saved_and_an_unbalanced_list_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('900000', 'Капитал')")
+            Dim refused = 0L
+            OnUi(Sub()
+                     Dim f = Make("Fin_Preneseni_salda_Stavki")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "txt_Datum"), DateTimePicker).Value = New Date(2024, 1, 1)
+                     Dim t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("100000", "", "Жиро сметка", 500, 0)
+                     t.Rows.Add("900000", "", "Капитал", 0, 450)
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     refused = CLng(Query(CStr(GetSetting("DBConnStr")), "SELECT COUNT(*) FROM fin_stav_presaldo").Rows(0)(0))
+                     t.Rows(1)("Побарува") = 500
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Налогот не е балансиран"))
+            Assert.Equal(0L, refused)
+            Dim rows = Query(conn, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva, Fin_Stav_PocSaldo_Datum_evid FROM fin_stav_presaldo ORDER BY Fin_Stav_PocSaldo_Nr_rend")
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal(500.0, CDbl(rows.Rows(0)(1)))
+            Assert.Equal("900000", rows.Rows(1)(0))
+            Assert.Equal(500.0, CDbl(rows.Rows(1)(2)))
+            Assert.Equal(New Date(2024, 1, 1), CDate(rows.Rows(1)(3)).Date)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 13: depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
+    ' from its current value (cost plus revaluation less what earlier years wrote off), in whole amounts; an asset
+    ' put in use in a later year is left out.
+    <Fact>
+    Public Sub Depreciation_of_the_year_writes_off_the_current_value_at_the_rate()
+        Dim conn = NewDatabase()
+        Try
+            SetSetting("Prg_Rabotna_Godina", "2024")
+            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun) VALUES " &
+                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01'), (2, '022000', 'Компјутер', 5500, 500, 20, NULL), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01')")
+            Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     Dim f = Make("Fin_Osn_Presmetka_amort_Par")
+                     f.Show() : Application.DoEvents()
+                     CallM(f, "btn_Presmetaj_Click", Nothing, EventArgs.Empty)
+                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     f.Close()
+                 End Sub, New List(Of String))
+            Assert.Equal(2, listed.Rows.Count)
+            Assert.Equal("Возило", listed.Rows(0)("Назив"))
+            Assert.Equal(100.0, CDbl(listed.Rows(0)("Месечно")))
+            Assert.Equal(1200.0, CDbl(listed.Rows(0)("Амортизација")))
+            Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
+            Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
+            Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))
         Finally
             Drop(conn)
         End Try
