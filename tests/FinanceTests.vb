@@ -574,4 +574,94 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 15: foreign-currency bank statements. Each line is valued in denars at the document's and at the bank's rate;
+    ' the difference is the exchange difference and the bank's fee is valued at the bank's rate. Two statements are
+    ' saved and listed; a line without the bank's rate is refused with the code's message.
+    <Fact>
+    Public Sub Bank_statements_value_their_lines_and_one_without_a_rate_is_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     CallShared("Mod_Ndrime_Ne_Baze", "Ndro_Databazat") ' the program's schema upgrade at login makes fin_dev_izvod
+                     Dim f = Make("fin_DevIzvodi_Browse")
+                     f.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(f, "DG_Stavki"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("Ф-12", "Наплата", 1000, 61.5, 1000, Nothing, 5, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     t.Rows(0)("КурсБанка") = 61.7
+                     t.Rows.Add("Ф-13", "Наплата", 500, 61.5, 500, 61.3, 0, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     CallM(f, "btn_Nov_Click", Nothing, EventArgs.Empty)
+                     Assert.Equal("2", CType(GetM(f, "t_izvodbr"), Control).Text)
+                     t = CType(CType(GetM(f, "DG_Stavki"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("Ф-20", "Наплата", 100, 61.5, 100, 61.5, 0, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете курс на документот и курс на банката."))
+            Assert.Equal(2, listed.Rows.Count)
+            Assert.Equal(1, CInt(listed.Rows(1)("Извод")))
+            Assert.Equal(100.0, CDbl(listed.Rows(1)("КурснаРазлика")), 2)
+            Assert.Equal(92350.0, CDbl(listed.Rows(1)("Денари")), 2)
+            Dim first = Query(conn, "SELECT Dev_Dok_Den_Iznos, Dev_Banka_Den_Prov, Dev_Zad_103, Dev_Kursna_Razlika FROM fin_dev_izvod WHERE Dev_Dok_FID = 'Ф-12'")
+            Assert.Equal(61500.0, CDbl(first.Rows(0)(0)), 2)
+            Assert.Equal(308.5, CDbl(first.Rows(0)(1)), 2)
+            Assert.Equal(62008.5, CDbl(first.Rows(0)(2)), 2)
+            Assert.Equal(200.0, CDbl(first.Rows(0)(3)), 2)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 14: the VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
+    ' and the part of the closing sheet, e.g. "230TP" the credit of the period on 230...) over the quarter's
+    ' postings, and is saved and listed. The schema holds no DDV formulas; the test writes its own.
+    <Fact>
+    Public Sub Vat_returns_take_their_fields_from_the_quarters_postings()
+        Dim conn = NewDatabase()
+        Try
+            Dim y = Today.Year
+            SetSetting("Prg_Rabotna_Godina", CStr(y))
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('130000', 'Претходен ДДВ'), ('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
+            ' the return has 32 fields, each read through its formula ("0" where nothing is taken)
+            Exec(conn, "INSERT INTO fin_formula (For_AOP, For_Formula, For_TIP) VALUES (1, '230TP', 'DDV'), (2, '130TD', 'DDV'), " &
+                 String.Join(", ", Enumerable.Range(3, 30).Select(Function(n) "(" & n & ", '0', 'DDV')")))
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_nal, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '230000', '" & y & "-02-10', '" & y & "-02-10', 0, 180), (10, 1, '130000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), (10, 1, '100000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), " &
+                 "(10, 2, '230000', '" & y & "-05-10', '" & y & "-05-10', 0, 36), (10, 2, '100000', '" & y & "-05-10', '" & y & "-05-10', 36, 0)")
+            Dim fields As New List(Of Double())
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"fin_DDV_prijava", Sub(d)
+                                        fields.Add({CDbl(CType(GetM(d, "a1"), Object).Value), CDbl(CType(GetM(d, "a2"), Object).Value)})
+                                        CallM(d, "Button2_Click", Nothing, EventArgs.Empty)
+                                    End Sub}}
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     Dim b = Make("fin_DDV_prijava_Browse")
+                     b.Show() : Application.DoEvents()
+                     CType(GetM(b, "t_godina"), NumericUpDown).Value = y
+                     For q = 0 To 1
+                         CType(GetM(b, "cmb_kvartal"), ComboBox).SelectedIndex = q
+                         CallM(b, "btn_Nova_Click", Nothing, EventArgs.Empty)
+                     Next
+                     listed = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                 End Sub, New List(Of String), dialogs)
+            Assert.Equal(2, fields.Count)
+            Assert.Equal({180.0, 90.0}, fields(0))
+            Assert.Equal({36.0, 0.0}, fields(1))
+            Assert.Equal(2, listed.Rows.Count)
+            Dim saved = Query(conn, "SELECT ddv_kvartal, ddv_OD, ddv_1, ddv_2 FROM fin_ddv_prijavi ORDER BY ddv_OD")
+            Assert.Equal(New Date(y, 4, 1), CDate(saved.Rows(1)(1)).Date)
+            Assert.Equal(180.0, CDbl(saved.Rows(0)(2)))
+            Assert.Equal(90.0, CDbl(saved.Rows(0)(3)))
+            Assert.Equal(36.0, CDbl(saved.Rows(1)(2)))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
 End Class
