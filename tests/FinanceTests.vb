@@ -17,6 +17,15 @@ Public Class FinanceTests
     Private Shared ReadOnly Root As String = FindRoot()
     Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
 
+    ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
+    ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
+    Shared Sub New()
+        Dim table = TryCast(GetType(Common.DbProviderFactories).GetMethod("GetProviderTable", Any).Invoke(Nothing, Nothing), DataTable)
+        If table IsNot Nothing AndAlso table.Select("InvariantName = 'MySql.Data.MySqlClient'").Length = 0 Then
+            table.Rows.Add("MySQL Data Provider", ".Net Framework Data Provider for MySQL", "MySql.Data.MySqlClient", GetType(MySqlClientFactory).AssemblyQualifiedName)
+        End If
+    End Sub
+
     Private Shared Function FindRoot() As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
@@ -65,8 +74,14 @@ Public Class FinanceTests
         Return t
     End Function
 
+    ' The windows a test made or handled; OnUi disposes them on their thread (left to Mono's finalizers at exit, a
+    ' window's layout meets fonts already finalized and the run ends before its results are written).
+    Private Shared ReadOnly Made As New List(Of Form)
+
     Private Shared Function Make(name As String) As Form
-        Return CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name, True)), Form)
+        Dim f = CType(Activator.CreateInstance(Program.GetType("Jalvelix." & name, True)), Form)
+        Made.Add(f)
+        Return f
     End Function
 
     Private Shared Function GetM(o As Object, name As String) As Object
@@ -84,13 +99,33 @@ Public Class FinanceTests
     End Function
 
     ''' <summary>Runs the steps on a window thread; every message box shown meanwhile is closed and its texts kept in boxes.</summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String))
+    ''' <remarks>A window named in dialogs (by class) gets its action once it is shown: the steps of a window that
+    ''' another opens with ShowDialog.</remarks>
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
+        Dim handled As New HashSet(Of Form)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler watch.Tick,
                     Sub()
+                        If dialogs IsNot Nothing Then
+                            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                If f.Visible AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso handled.Add(f) Then
+                                    ' posted, so that the boxes it shows are closed by the next ticks
+                                    Dim shown = f
+                                    f.BeginInvoke(New MethodInvoker(
+                                        Sub()
+                                            Try
+                                                dialogs(shown.GetType().Name)(shown)
+                                            Catch ex As Exception
+                                                failure = ex
+                                                shown.Close()
+                                            End Try
+                                        End Sub))
+                                End If
+                            Next
+                        End If
                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                             If f.GetType().FullName.Contains("MessageBox") Then
                                 Dim texts = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).
@@ -109,12 +144,17 @@ Public Class FinanceTests
                     failure = ex
                 Finally
                     watch.Stop()
+                    For Each f In Made.Concat(handled).Distinct().ToList()
+                        f.Dispose()
+                    Next
+                    Made.Clear()
                 End Try
             End Sub)
+        ui.CurrentCulture = New Globalization.CultureInfo("mk-MK") ' the program's dates are Macedonian (dd.MM.yyyy)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish")
+        Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish: " & String.Join(", ", handled.Select(Function(f) f.GetType().Name)) & " | " & String.Join(" / ", boxes) & " | " & If(failure Is Nothing, "", failure.ToString()))
         If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
     End Sub
 
@@ -246,6 +286,379 @@ Public Class FinanceTests
             Dim missing = Query(conn, CStr(Program.GetType("Jalvelix.Fin_Bilans_Konti").GetField("SQL_Konti", Any).GetValue(Nothing)))
             Assert.Equal(1, missing.Rows.Count)
             Assert.Equal("639000", missing.Rows(0)(0))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    Private Shared Sub SetSetting(name As String, value As Object)
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings(name) = value
+    End Sub
+
+    Private Shared Function GetSetting(name As String) As Object
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Return settings(name)
+    End Function
+
+    ''' <summary>Types a value in a cell of the form's grid DG and ends the edit, as the user does.</summary>
+    Private Shared Sub Typed(f As Form, row As Integer, col As Integer, value As Object)
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        dg.CurrentCell = dg(col, row)
+        dg(col, row).Value = value
+        CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(col, row))
+    End Sub
+
+    ''' <summary>A line of a journal entry typed in Fin_NewLook_Stavki: date, account, description, debit or credit.</summary>
+    Private Shared Sub Line(f As Form, konto As String, opis As String, dolzi As Double, pobaruva As Double)
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        Dim row = dg.Rows.Add()
+        dg(0, row).Value = row + 1
+        Typed(f, row, 1, Today)
+        Typed(f, row, 2, konto)
+        If opis IsNot Nothing Then Typed(f, row, 3, opis)
+        If dolzi > 0 Then Typed(f, row, 5, 0.0) : Typed(f, row, 4, dolzi) Else Typed(f, row, 4, 0.0) : Typed(f, row, 5, pobaruva)
+    End Sub
+
+    ' Jobs 3, 4 and 5: journal entries. Two entries are entered through the new-entry form; the second is first
+    ' saved with a line without description, which the code refuses, and is then saved unbalanced: the list of
+    ' unbalanced entries shows it. Corrected through the correction form, it leaves the list.
+    <Fact>
+    Public Sub Journal_entries_are_entered_corrected_and_the_unbalanced_listed()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri, Anal_Sub) VALUES ('100000', 'Жиро сметка', 0), ('740000', 'Приходи', 0)")
+            Exec(conn, "INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_Emri) VALUES (10, 'Извод')")
+            SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+            Dim entries As New Queue(Of Action(Of Form))
+            entries.Enqueue(Sub(s)
+                                Line(s, "100000", "уплата", 300, 0)
+                                Line(s, "740000", "уплата", 0, 300)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            entries.Enqueue(Sub(s)
+                                Line(s, "100000", Nothing, 50, 0)
+                                Line(s, "740000", "услуга", 0, 40)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                                Assert.True(s.Visible)
+                                Typed(s, 0, 3, "услуга")
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            entries.Enqueue(Sub(s)
+                                Dim dg = CType(GetM(s, "DG"), DataGridView)
+                                Assert.Equal(2, dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                                Typed(s, 1, 5, 50.0)
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(s) entries.Dequeue()(s)}}
+            Dim unbalanced As DataTable = Nothing, after As DataTable = Nothing
+            OnUi(Sub()
+                     For n = 1 To 2
+                         Dim p = Make("Fin_NewLook_Nov_Par")
+                         p.Show() : Application.DoEvents()
+                         Assert.Equal(CStr(n), CType(GetM(p, "txt_nalogbr"), Control).Text)
+                         CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     Next
+                     Dim b = Make("Fin_NewLook_Nebalansirani_Nalozi_Browse")
+                     b.Show() : Application.DoEvents()
+                     unbalanced = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                     Dim i = Make("Fin_NewLook_ispravka_par")
+                     i.Show() : Application.DoEvents()
+                     CType(GetM(i, "txt_nalogbr"), Control).Text = "2"
+                     CallM(i, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     b = Make("Fin_NewLook_Nebalansirani_Nalozi_Browse")
+                     b.Show() : Application.DoEvents()
+                     after = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                 End Sub, boxes, dialogs)
+            Assert.Equal(0, entries.Count)
+            Assert.Contains(boxes, Function(x) x.Contains("Снимањето нее извршено"))
+            Dim rows = Query(conn, "SELECT Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva, Fin_Stav_dp FROM fin_stav ORDER BY Fin_Stav_Br_nalog, Fin_Stav_nr_rend")
+            Assert.Equal(4, rows.Rows.Count)
+            Assert.Equal("УПЛАТА", rows.Rows(0)(2))
+            Assert.Equal(300.0, CDbl(rows.Rows(1)(4)))
+            Assert.Equal("D", rows.Rows(2)(5))
+            Assert.Equal(50.0, CDbl(rows.Rows(3)(4)))
+            Assert.Equal(1, unbalanced.Rows.Count)
+            Assert.Equal(2, CInt(unbalanced.Rows(0)("Налог")))
+            Assert.Equal(10.0, CDbl(unbalanced.Rows(0)("Разлика")))
+            Assert.Equal(0, after.Rows.Count)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ''' <summary>The company logo the reports read as AppStartup & "\" & Firma_Emri & ".jpg" (under that literal name on Mono).</summary>
+    Private Shared Sub Logo()
+        Dim folder = Path.Combine(Path.GetTempPath(), "fin_logo")
+        Directory.CreateDirectory(folder)
+        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, folder)
+        SetSetting("Firma_Emri", "Demo")
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+            bmp.Save(folder & "\Demo.jpg", Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+    End Sub
+
+    ' Jobs 7 and 8: the account card lists the opening balance and the postings of one account with the running
+    ' balance; the general ledger lists the postings of the period. A card without an account number and a ledger
+    ' whose period starts after it ends are refused with the code's messages.
+    <Fact>
+    Public Sub Account_card_and_general_ledger_list_the_postings()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Logo()
+            Dim y = Today.Year
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-01-02', 'уплата', 300, 0), (10, 1, '740000', '" & y & "-01-02', 'уплата', 0, 300), (10, 2, '100000', '" & y & "-01-03', 'исплата', 0, 100)")
+            Dim card As DataTable = Nothing, ledger As DataTable = Nothing
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_NewLook_stavki_Kartica", Sub(k)
+                                                   card = CType(CType(GetM(k, "DG"), DataGridView).DataSource, DataTable)
+                                                   k.Close()
+                                               End Sub},
+                {"MatEX_Prodazba_Print", Sub(p)
+                                             ledger = CType(GetM(p, "ReportViewer1"), Object).Rows
+                                             p.Close()
+                                         End Sub}}
+            OnUi(Sub()
+                     Dim k = Make("Fin_Kartica_Par")
+                     k.Show() : Application.DoEvents()
+                     CType(GetM(k, "t_konto"), Control).Text = "жиро"
+                     CallM(k, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(k, "t_konto"), Control).Text = "100000"
+                     CallM(k, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     k.Close()
+                     Dim g = Make("Fin_Glavna_Kniga")
+                     g.Show() : Application.DoEvents()
+                     CType(GetM(g, "data_prej"), DateTimePicker).Value = Today.AddDays(1)
+                     CallM(g, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(g, "data_prej"), DateTimePicker).Value = New Date(y, 1, 1)
+                     CallM(g, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     g.Close()
+                 End Sub, boxes, dialogs)
+            Assert.Contains(boxes, Function(b) b.Contains(BadKonto))
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
+            Assert.Equal(3, card.Rows.Count)
+            Assert.Equal(New Double() {500, 800, 700}, card.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Салдо"))).ToArray())
+            Assert.Equal(4, ledger.Rows.Count)
+            Assert.Equal(3, ledger.Rows.Cast(Of DataRow).Count(Function(r) CStr(r("Fin_Stav_PocSaldo_KonPlan_Anal_ID")) = "100000"))
+            Assert.Equal(300.0, ledger.Rows.Cast(Of DataRow).Sum(Function(r) CDbl(r("Fin_Stav_PocSaldo_Pobaruva"))) - 100.0)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
+    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts into the next year's
+    ' database as its opening balances (the income account stays). A reversed period and a carry-over without the
+    ' new year's database are refused with the code's messages.
+    <Fact>
+    Public Sub Closing_sheet_balances_are_carried_over_to_the_next_year()
+        Dim nextYear = NewDatabase()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim y = Today.Year
+            SetSetting("Prg_Rabotna_Godina", CStr(y))
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
+            Dim listed As Integer = -1
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Zaklucen_List_Stavki", Sub(s)
+                                                 listed = CType(GetM(s, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                                 s.Close()
+                                             End Sub}}
+            OnUi(Sub()
+                     Dim p = Make("Fin_Zaklucen_List_par")
+                     p.Show() : Application.DoEvents()
+                     CType(GetM(p, "data_prej"), DateTimePicker).Value = New Date(y + 1, 1, 1)
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(p, "data_prej"), DateTimePicker).Value = New Date(y, 1, 1)
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     Dim c = Make("Fin_Prenos_Godina")
+                     c.Show() : Application.DoEvents()
+                     CType(GetM(c, "t_baza"), Control).Text = ""
+                     CallM(c, "btn_Prenesi_Click", Nothing, EventArgs.Empty)
+                     CType(GetM(c, "t_baza"), Control).Text = New MySqlConnectionStringBuilder(nextYear).Database
+                     CallM(c, "btn_Prenesi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes, dialogs)
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете ја базата на новата година."))
+            Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 1"))
+            Assert.True(listed >= 2, "closing sheet rows: " & listed)
+            Dim sheet = Query(conn, "SELECT Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob FROM zaklucen_list WHERE Zakl_List_konto IN ('100000', '740000') ORDER BY Zakl_List_konto")
+            Assert.Equal(2, sheet.Rows.Count)
+            Assert.Equal(700.0, CDbl(sheet.Rows(0)(1)))
+            Assert.Equal(300.0, CDbl(sheet.Rows(1)(2)))
+            Dim opening = Query(nextYear, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Datum_evid FROM fin_stav_presaldo")
+            Assert.Equal(1, opening.Rows.Count)
+            Assert.Equal("100000", opening.Rows(0)(0))
+            Assert.Equal(700.0, CDbl(opening.Rows(0)(1)))
+            Assert.Equal(New Date(y + 1, 1, 1), CDate(opening.Rows(0)(2)).Date)
+        Finally
+            Drop(conn)
+            Drop(nextYear)
+        End Try
+    End Sub
+
+    ' Job 10: opening balances are typed in their list and saved; an unbalanced list is refused with the code's
+    ' message and writes nothing.
+    <Fact>
+    Public Sub Opening_balances_are_saved_and_an_unbalanced_list_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('900000', 'Капитал')")
+            Dim refused = 0L
+            OnUi(Sub()
+                     Dim f = Make("Fin_Preneseni_salda_Stavki")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "txt_Datum"), DateTimePicker).Value = New Date(2024, 1, 1)
+                     Dim t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("100000", "", "Жиро сметка", 500, 0)
+                     t.Rows.Add("900000", "", "Капитал", 0, 450)
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     refused = CLng(Query(CStr(GetSetting("DBConnStr")), "SELECT COUNT(*) FROM fin_stav_presaldo").Rows(0)(0))
+                     t.Rows(1)("Побарува") = 500
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Налогот не е балансиран"))
+            Assert.Equal(0L, refused)
+            Dim rows = Query(conn, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva, Fin_Stav_PocSaldo_Datum_evid FROM fin_stav_presaldo ORDER BY Fin_Stav_PocSaldo_Nr_rend")
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal(500.0, CDbl(rows.Rows(0)(1)))
+            Assert.Equal("900000", rows.Rows(1)(0))
+            Assert.Equal(500.0, CDbl(rows.Rows(1)(2)))
+            Assert.Equal(New Date(2024, 1, 1), CDate(rows.Rows(1)(3)).Date)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 13: depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
+    ' from its current value (cost plus revaluation less what earlier years wrote off), in whole amounts; an asset
+    ' put in use in a later year is left out.
+    <Fact>
+    Public Sub Depreciation_of_the_year_writes_off_the_current_value_at_the_rate()
+        Dim conn = NewDatabase()
+        Try
+            SetSetting("Prg_Rabotna_Godina", "2024")
+            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun) VALUES " &
+                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01'), (2, '022000', 'Компјутер', 5500, 500, 20, NULL), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01')")
+            Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     Dim f = Make("Fin_Osn_Presmetka_amort_Par")
+                     f.Show() : Application.DoEvents()
+                     CallM(f, "btn_Presmetaj_Click", Nothing, EventArgs.Empty)
+                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     f.Close()
+                 End Sub, New List(Of String))
+            Assert.Equal(2, listed.Rows.Count)
+            Assert.Equal("Возило", listed.Rows(0)("Назив"))
+            Assert.Equal(100.0, CDbl(listed.Rows(0)("Месечно")))
+            Assert.Equal(1200.0, CDbl(listed.Rows(0)("Амортизација")))
+            Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
+            Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
+            Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 15: foreign-currency bank statements. Each line is valued in denars at the document's and at the bank's rate;
+    ' the difference is the exchange difference and the bank's fee is valued at the bank's rate. Two statements are
+    ' saved and listed; a line without the bank's rate is refused with the code's message.
+    <Fact>
+    Public Sub Bank_statements_value_their_lines_and_one_without_a_rate_is_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     CallShared("Mod_Ndrime_Ne_Baze", "Ndro_Databazat") ' the program's schema upgrade at login makes fin_dev_izvod
+                     Dim f = Make("fin_DevIzvodi_Browse")
+                     f.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(f, "DG_Stavki"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("Ф-12", "Наплата", 1000, 61.5, 1000, Nothing, 5, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     t.Rows(0)("КурсБанка") = 61.7
+                     t.Rows.Add("Ф-13", "Наплата", 500, 61.5, 500, 61.3, 0, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     CallM(f, "btn_Nov_Click", Nothing, EventArgs.Empty)
+                     Assert.Equal("2", CType(GetM(f, "t_izvodbr"), Control).Text)
+                     t = CType(CType(GetM(f, "DG_Stavki"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("Ф-20", "Наплата", 100, 61.5, 100, 61.5, 0, "120000", "100000")
+                     CallM(f, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете курс на документот и курс на банката."))
+            Assert.Equal(2, listed.Rows.Count)
+            Assert.Equal(1, CInt(listed.Rows(1)("Извод")))
+            Assert.Equal(100.0, CDbl(listed.Rows(1)("КурснаРазлика")), 2)
+            Assert.Equal(92350.0, CDbl(listed.Rows(1)("Денари")), 2)
+            Dim first = Query(conn, "SELECT Dev_Dok_Den_Iznos, Dev_Banka_Den_Prov, Dev_Zad_103, Dev_Kursna_Razlika FROM fin_dev_izvod WHERE Dev_Dok_FID = 'Ф-12'")
+            Assert.Equal(61500.0, CDbl(first.Rows(0)(0)), 2)
+            Assert.Equal(308.5, CDbl(first.Rows(0)(1)), 2)
+            Assert.Equal(62008.5, CDbl(first.Rows(0)(2)), 2)
+            Assert.Equal(200.0, CDbl(first.Rows(0)(3)), 2)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 14: the VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
+    ' and the part of the closing sheet, e.g. "230TP" the credit of the period on 230...) over the quarter's
+    ' postings, and is saved and listed. The schema holds no DDV formulas; the test writes its own.
+    <Fact>
+    Public Sub Vat_returns_take_their_fields_from_the_quarters_postings()
+        Dim conn = NewDatabase()
+        Try
+            Dim y = Today.Year
+            SetSetting("Prg_Rabotna_Godina", CStr(y))
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('130000', 'Претходен ДДВ'), ('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
+            ' the return has 32 fields, each read through its formula ("0" where nothing is taken)
+            Exec(conn, "INSERT INTO fin_formula (For_AOP, For_Formula, For_TIP) VALUES (1, '230TP', 'DDV'), (2, '130TD', 'DDV'), " &
+                 String.Join(", ", Enumerable.Range(3, 30).Select(Function(n) "(" & n & ", '0', 'DDV')")))
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_nal, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '230000', '" & y & "-02-10', '" & y & "-02-10', 0, 180), (10, 1, '130000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), (10, 1, '100000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), " &
+                 "(10, 2, '230000', '" & y & "-05-10', '" & y & "-05-10', 0, 36), (10, 2, '100000', '" & y & "-05-10', '" & y & "-05-10', 36, 0)")
+            Dim fields As New List(Of Double())
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"fin_DDV_prijava", Sub(d)
+                                        fields.Add({CDbl(CType(GetM(d, "a1"), Object).Value), CDbl(CType(GetM(d, "a2"), Object).Value)})
+                                        CallM(d, "Button2_Click", Nothing, EventArgs.Empty)
+                                    End Sub}}
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     Dim b = Make("fin_DDV_prijava_Browse")
+                     b.Show() : Application.DoEvents()
+                     CType(GetM(b, "t_godina"), NumericUpDown).Value = y
+                     For q = 0 To 1
+                         CType(GetM(b, "cmb_kvartal"), ComboBox).SelectedIndex = q
+                         CallM(b, "btn_Nova_Click", Nothing, EventArgs.Empty)
+                     Next
+                     listed = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
+                     b.Close()
+                 End Sub, New List(Of String), dialogs)
+            Assert.Equal(2, fields.Count)
+            Assert.Equal({180.0, 90.0}, fields(0))
+            Assert.Equal({36.0, 0.0}, fields(1))
+            Assert.Equal(2, listed.Rows.Count)
+            Dim saved = Query(conn, "SELECT ddv_kvartal, ddv_OD, ddv_1, ddv_2 FROM fin_ddv_prijavi ORDER BY ddv_OD")
+            Assert.Equal(New Date(y, 4, 1), CDate(saved.Rows(1)(1)).Date)
+            Assert.Equal(180.0, CDbl(saved.Rows(0)(2)))
+            Assert.Equal(90.0, CDbl(saved.Rows(0)(3)))
+            Assert.Equal(36.0, CDbl(saved.Rows(1)(2)))
         Finally
             Drop(conn)
         End Try
