@@ -93,11 +93,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     ''' line items and then for the document. Both calls use Par_OldFID, so it must be set before
     ''' the form closes.
     ''' </summary>
-    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Call _MatStavki_OUT_Edit_mode(Par_OldFID, 0)
         Call _MatFinDok_IN_Edit_mode(Par_OldFID, 0)
     End Sub
-    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
             ' Only F12, F9 and F5 do anything. F6, F7, F8, F10 and F11 are caught here so they
             ' take no other branch, but they have no action.
