@@ -664,4 +664,93 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 16b: account conversion (RB115). Each row of the grid moves an old account's postings to its new account;
+    ' a row whose new account isn't in the chart is refused before anything moves.
+    <Fact>
+    Public Sub An_account_conversion_moves_each_row_and_refuses_an_account_outside_the_chart()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100100', 'Жиро сметка'), ('120100', 'Купувачи')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi) VALUES (10, 1, '100000', 300), (10, 1, '120000', 0), (10, 2, '140000', 5)")
+            OnUi(Sub()
+                     Dim f = Make("Par_Konverzija_Konto")
+                     f.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("100000", "100100")
+                     t.Rows.Add("120000", "120100")
+                     CallM(f, "btn_Konvertiraj_Click", Nothing, EventArgs.Empty)
+                     t.Rows.Clear()
+                     t.Rows.Add("140000", "149999")
+                     CallM(f, "btn_Konvertiraj_Click", Nothing, EventArgs.Empty)
+                     f.Close()
+                 End Sub, boxes)
+            Dim rows = Query(conn, "SELECT Fin_Stav_KonPlan_Anal_ID FROM fin_stav ORDER BY Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID")
+            Assert.Equal({"100100", "120100", "140000"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Assert.Contains(boxes, Function(b) b.Contains("Променети ставки : 2"))
+            Assert.Contains(boxes, Function(b) b.Contains(BadKonto) AndAlso b.Contains("140000 -> 149999"))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 4b: the correction form refuses an entry type and number that has no lines, and opens nothing.
+    <Fact>
+    Public Sub The_correction_form_refuses_an_entry_that_does_not_exist()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_Emri) VALUES (10, 'Извод')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi) VALUES (10, 1, '100000', 300)")
+            Dim opened = False
+            OnUi(Sub()
+                     Dim i = Make("Fin_NewLook_ispravka_par")
+                     i.Show() : Application.DoEvents()
+                     CType(GetM(i, "txt_nalogbr"), Control).Text = "7"
+                     CallM(i, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     opened = Application.OpenForms.Cast(Of Form).Any(Function(x) x.GetType().Name = "Fin_NewLook_Stavki")
+                     i.Close()
+                 End Sub, boxes)
+            Assert.False(opened)
+            Assert.Contains(boxes, Function(b) b.Contains("Налог со овој тип и број не постои."))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 18: fixed assets (RB98/RB147). Two assets are entered through the list's "new" window and listed; one
+    ' without a name is refused with the code's message and the window stays open until it has one.
+    <Fact>
+    Public Sub Fixed_assets_are_entered_and_listed_and_one_without_a_name_is_refused()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+            Dim names As New Queue(Of String)({"Компјутер", "Возило"})
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Kat_OsnSred_Par", Sub(d)
+                                            CType(GetM(d, "t_dataupot"), Object).Value = New Date(Today.Year, 1, 15)
+                                            CType(GetM(d, "t_nabvred"), Object).Value = 1000.0
+                                            If names.Count = 1 Then CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
+                                            CType(GetM(d, "t_emri"), Control).Text = names.Dequeue()
+                                            CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
+                                        End Sub}}
+            Dim listed As DataTable = Nothing
+            OnUi(Sub()
+                     Dim f = Make("Fin_Kat_OsnSred")
+                     f.Show() : Application.DoEvents()
+                     CallM(f, "btn_Nov_Click", Nothing, EventArgs.Empty)
+                     CallM(f, "btn_Nov_Click", Nothing, EventArgs.Empty)
+                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     f.Close()
+                 End Sub, boxes, dialogs)
+            Assert.Equal(2, listed.Rows.Count)
+            Assert.Equal("Компјутер", listed.Rows(0)("Назив"))
+            Assert.Equal(1000.0, CDbl(listed.Rows(1)("НабавнаВредност")))
+            Assert.Equal(1, boxes.Where(Function(b) b.Contains("Проверете ги полињата")).Count())
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
 End Class

@@ -315,6 +315,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
         Select Case Par_Lloj_Forme
             Case "Insert"
 
+                t_id.Text = "0" ' a new asset has no id yet; the yearly amount below reads it as a number
                 t_id.ReadOnly = True
             Case "Update"
 
