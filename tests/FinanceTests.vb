@@ -268,6 +268,49 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 17: payment orders (RB67-73). Two payees are saved in D_Upis (Nalozi.ini), PP_10 offers them, and each of
+    ' two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
+    <Fact>
+    Public Sub Payment_orders_take_the_saved_payees_and_print_and_one_without_an_amount_is_refused()
+        Dim ini = CStr(CallShared("Fin_Nalozi", "Nalozi_Pateka"))
+        Dim boxes As New List(Of String)
+        Dim printed As New List(Of String)
+        Dim read As New List(Of String)
+        Try
+            If File.Exists(ini) Then File.Delete(ini)
+            Dim preview As New Dictionary(Of String, Action(Of Form)) From {
+                {"PrintPreviewDialog", Sub(d)
+                                           printed.Add(CType(d, PrintPreviewDialog).Document.DocumentName)
+                                           d.Close()
+                                       End Sub}}
+            OnUi(Sub()
+                     Dim du = Make("D_Upis")
+                     du.Show() : Application.DoEvents()
+                     Dim t = CType(CType(GetM(du, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add("Телеком", "300000000000011", "Комерцијална банка")
+                     t.Rows.Add("Водовод", "210000000000022", "Стопанска банка")
+                     CType(GetM(du, "btn_Snimi"), Button).PerformClick()
+                     Dim pp = Make("PP_10")
+                     pp.Show() : Application.DoEvents()
+                     Dim cmb = CType(GetM(pp, "cmb_primac"), ComboBox)
+                     For i = 0 To 1
+                         cmb.SelectedIndex = i
+                         CType(GetM(pp, "t_iznos"), NumericUpDown).Value = 100 * (i + 1)
+                         read.Add(CType(GetM(pp, "t_smetka_pri"), TextBox).Text & "/" & CType(GetM(pp, "t_banka_pri"), TextBox).Text)
+                         CType(GetM(pp, "btn_Pecati"), Button).PerformClick()
+                     Next
+                     CType(GetM(pp, "t_iznos"), NumericUpDown).Value = 0
+                     CType(GetM(pp, "btn_Pecati"), Button).PerformClick()
+                     pp.Close()
+                 End Sub, boxes, preview)
+            Assert.Equal({"300000000000011/Комерцијална банка", "210000000000022/Стопанска банка"}, read)
+            Assert.Equal({"ПП 10", "ПП 10"}, printed)
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете износ."))
+        Finally
+            If File.Exists(ini) Then File.Delete(ini)
+        End Try
+    End Sub
+
     ' Job 12: annual accounts, the checks before the closing entries. The period's postings (fin_bilans) are summed
     ' per account for the accounts of a step (cash: 10...), and the posted accounts that the chart lacks are listed.
     <Fact>
