@@ -48,6 +48,7 @@ Public Class FinanceTests
         End Using
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         settings("DBConnStr") = conn
+        settings("Prg_Database") = db
         Return conn
     End Function
 
@@ -329,6 +330,32 @@ Public Class FinanceTests
             Dim missing = Query(conn, CStr(Program.GetType("Jalvelix.Fin_Bilans_Konti").GetField("SQL_Konti", Any).GetValue(Nothing)))
             Assert.Equal(1, missing.Rows.Count)
             Assert.Equal("639000", missing.Rows(0)(0))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12: annual accounts, the statements window (Fin_Bilans_Formulari). It fills the balance-sheet lines from
+    ' the closing sheet's balances (less the write-offs), and Снима АОП stores every line in bilans_bs.
+    <Fact>
+    Public Sub Annual_statements_fill_from_the_closing_sheet_and_store_their_lines()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            OnUi(Sub()
+                     Dim f = Make("Fin_Bilans_Formulari")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "UltraButton1"), Button).PerformClick()
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
+            Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
+            Assert.Equal(3, rows.Rows.Count)
+            Assert.Equal(900.0, CDbl(rows.Rows(0)(1)))
+            Assert.Equal(700.0, CDbl(rows.Rows(1)(1)))
+            Assert.Equal(200.0, CDbl(rows.Rows(2)(1)))
+            Assert.Equal(112, CInt(Query(conn, "SELECT COUNT(*) FROM bilans_bs").Rows(0)(0)))
         Finally
             Drop(conn)
         End Try
