@@ -335,7 +335,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12: annual accounts, the statements window (Fin_Bilans_Formulari). It fills the balance-sheet lines from
+    ' Job 12: annual accounts, the statements that the annual-accounts window opens (Fin_Bilans_Formulari). It fills the balance-sheet lines from
     ' the closing sheet's balances (less the write-offs), and Снима АОП stores every line in bilans_bs.
     <Fact>
     Public Sub Annual_statements_fill_from_the_closing_sheet_and_store_their_lines()
@@ -343,12 +343,18 @@ Public Class FinanceTests
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            Dim statements As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_Formulari", Sub(d)
+                                             CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                             d.Close()
+                                         End Sub}}
             OnUi(Sub()
-                     Dim f = Make("Fin_Bilans_Formulari")
+                     ' the annual-accounts window (RB52), statements only: it opens Fin_Bilans_Formulari
+                     Dim f = Make("Fin_Bilans_form")
                      f.Show() : Application.DoEvents()
-                     CType(GetM(f, "UltraButton1"), Button).PerformClick()
-                     f.Close()
-                 End Sub, boxes)
+                     CType(GetM(f, "Chk_Zak_Klizenja"), CheckBox).Checked = True
+                     CType(GetM(f, "btn_prodolzi"), Button).PerformClick()
+                 End Sub, boxes, statements)
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
             Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
             Assert.Equal(3, rows.Rows.Count)
