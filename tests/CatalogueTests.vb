@@ -108,8 +108,9 @@ Public Class CatalogueTests
     ''' Runs the steps on a window thread; every message box shown meanwhile is closed and its texts are kept in
     ''' <paramref name="boxes"/>. An error box that nobody expects fails the test instead of hanging it.
     ''' </summary>
-    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional culture As String = Nothing)
+    Private Shared Sub OnUi(steps As Action, boxes As List(Of String), Optional culture As String = Nothing, Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim failure As Exception = Nothing
+        Dim handed As New HashSet(Of Form)
         Dim ui As New Thread(
             Sub()
                 Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -122,6 +123,14 @@ Public Class CatalogueTests
                                 SyncLock boxes
                                     boxes.Add(f.Text & " | " & String.Join(" | ", texts))
                                 End SyncLock
+                                f.Close()
+                            ElseIf dialogs IsNot Nothing AndAlso dialogs.ContainsKey(f.GetType().Name) AndAlso f.Visible AndAlso handed.Add(f) Then
+                                ' a window the program shows as a dialog is read and closed by the test's step for it
+                                Try
+                                    dialogs(f.GetType().Name)(f)
+                                Catch ex As Exception
+                                    failure = ex
+                                End Try
                                 f.Close()
                             End If
                         Next
@@ -148,6 +157,35 @@ Public Class CatalogueTests
         ui.Start()
         Assert.True(ui.Join(TimeSpan.FromSeconds(90)), "the window did not finish")
         If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
+    End Sub
+
+    ''' <summary>The rows that the print window's report read from its query.</summary>
+    Private Shared Function Printed(f As Form) As DataTable
+        Dim viewer = CType(GetM(f, "ReportViewer1"), Control)
+        Dim t = CType(GetM(viewer, "Rows"), DataTable)
+        Assert.True(t IsNot Nothing, String.Join(" ", viewer.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+        Return t.Copy()
+    End Function
+
+    ''' <summary>The rows that a sub-report of the printed report reads from its data source.</summary>
+    Private Shared Function SubPrinted(f As Form, report As String, source As String) As DataTable
+        Dim document = GetM(GetM(GetM(f, "ReportViewer1"), "ReportSource"), "ReportDocument")
+        Return CType(CallM(GetM(GetM(document, report), source), "GetData"), DataTable)
+    End Function
+
+    ''' <summary>
+    ''' The company logo that the prints read as AppStartup & "\" & Firma_Emri & ".jpg"; Mono's GDI+ takes that name as
+    ''' it is written, so the picture is put there under that literal name.
+    ''' </summary>
+    Private Shared Sub Logo()
+        Dim folder = Path.Combine(Path.GetTempPath(), "cat-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(folder)
+        Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any).SetValue(Nothing, folder)
+        Settings()("Firma_Emri") = "Demo"
+        Using bmp As New Drawing.Bitmap(10, 10)
+            bmp.Save(Path.Combine(folder, "Demo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
     End Sub
 
     Private Shared Function Table(f As Form, grid As String) As DataTable
@@ -609,6 +647,41 @@ Public Class CatalogueTests
              End Sub, boxes, "mk-MK")
         Assert.Equal("000041|40", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633001'")))
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
+    End Sub
+
+    ' Cooperant prints (Kooperant_main -> MatEX_Prodazba_Print): the month's report lists each cooperant's litres, the
+    ' deductions report each cooperant's deductions, the single cooperant's print his month with its deductions.
+    <Fact>
+    Public Sub Cooperant_prints_list_the_month_and_the_deductions()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('31', '000031', 'Млеко', 'лит');" &
+                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0);" &
+                   "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30), (8, '310010', 2024, 3, '000031', 10, 10, 30);" &
+                   "INSERT INTO kat_kompenzim (Kompenzim_KlientID, Kompenzim_Viti, Kompenzim_Muaji, Kompenzim_Art, Kompenzim_Vlera, Kompenzim_Shkaku, Kompenzim_Data) VALUES (7, 2024, 3, '000031', 100, 'Сточна храна', '2024-03-10'), (7, 2024, 3, '000031', 50, 'Превоз', '2024-03-20'), (8, 2024, 3, '000031', 40, 'Превоз', '2024-03-20')")
+        Dim prints As New List(Of DataTable)
+        OnUi(Sub()
+                 Dim f = Make("Kooperant_main")
+                 f.Show()
+                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
+                 SetM(GetM(f, "c_viti"), "Value", 2024)
+                 SetM(GetM(f, "c_muaji"), "Value", 3)
+                 SetM(GetM(f, "c_art"), "Value", "000031")
+                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
+                 SetM(GetM(f, "t_v_kompenzim"), "Value", 150)
+                 ' the buttons sit on tabs that are not shown, so their handlers are called as their clicks call them
+                 For Each b In {"UltraButton2_Click_1", "UltraButton4_Click", "UltraButton6_Click"}
+                     CallM(f, b, f, EventArgs.Empty)
+                 Next
+             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                                                 prints.Add(Printed(p))
+                                                                                                                                 If prints.Count = 3 Then prints.Add(SubPrinted(p, "Koop_Detal_Odbitoci1", "RPT_SQL"))
+                                                                                                                             End Sub}})
+        Assert.Equal(4, prints.Count)
+        Assert.Equal({"22|660|150", "10|300|40"}, prints(0).Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("KOL")) & "|" & CDbl(r("VRED")) & "|" & CDbl(r("ODB"))).ToArray())
+        Assert.Equal({"7|150", "8|40"}, prints(1).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_KlientID")) & "|" & CDbl(r("VLERA"))).ToArray())
+        Assert.Equal({"(7) Петре Петров|22|150"}, prints(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("EMRI")) & "|" & CDbl(r("Koop_VkupnoLitri")) & "|" & CDbl(r("ODB"))).ToArray())
+        Assert.Equal({"Сточна храна|100", "Превоз|50"}, prints(3).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_Shkaku")) & "|" & CDbl(r("Kompenzim_Vlera"))).ToArray())
     End Sub
 
 End Class
