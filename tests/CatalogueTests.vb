@@ -684,4 +684,55 @@ Public Class CatalogueTests
         Assert.Equal({"Сточна храна|100", "Превоз|50"}, prints(3).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_Shkaku")) & "|" & CDbl(r("Kompenzim_Vlera"))).ToArray())
     End Sub
 
+    ' Row 32, the production print (MatEX__Proizvod_Presm_Stavki_Kolicina, Печати -> MatEX_Prodazba_Print
+    ' "Proizvok_Kalk_RabNal"): the document is saved and its print lists the products that came in (costing
+    ' sub-report, Rpt_Mat_Proizvod_Presmetka) and the materials that went out (work-order sub-report).
+    <Fact>
+    Public Sub The_production_print_lists_the_products_and_the_materials()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1), ('12', '000012', 'Квасец', 'кг', 100, 120, 1), ('41', '000041', 'Леб', 'парче', 0, 30, 1), ('42', '000042', 'Кифла', 'парче', 0, 15, 1)")
+        Dim prints As New List(Of DataTable)
+        OnUi(Sub()
+                 Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
+                 SetM(f, "llojforme", "Insert")
+                 SetM(f, "TipDok", "633010")
+                 SetM(f, "Pr1", "633010")
+                 SetM(f, "Datanal", Date.Today)
+                 SetM(f, "BrDok", 1)
+                 f.Show()
+                 Dim dg2 = CType(GetM(f, "DG2"), DataGridView)
+                 For Each m In {New Object() {"000011", 10}, New Object() {"000012", 1}}
+                     Dim i = dg2.Rows.Count - If(dg2.AllowUserToAddRows, 1, 0)
+                     dg2.Rows.Insert(i)
+                     dg2.CurrentCell = dg2.Item(2, i)
+                     dg2.Item(0, i).Value = "310010"
+                     CallM(f, "ArtID_Kerko", m(0))
+                     dg2.Item(6, i).Value = m(1)
+                     dg2.Item(8, i).Value = CDbl(m(1)) * CDbl(dg2.Item(7, i).Value)
+                 Next
+                 SetM(f, "Nab_Cena_Iznos", CallM(f, "Kthe_nab_Cena_Iznos"))
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 For Each p In {New Object() {"000041", 40}, New Object() {"000042", 20}}
+                     Dim i = dg.Rows.Count - If(dg.AllowUserToAddRows, 1, 0)
+                     dg.Rows.Insert(i)
+                     dg.CurrentCell = dg.Item(0, i)
+                     CallM(f, "ArtID_Kerko_Proizvod", p(0))
+                     dg.Item(3, i).Value = p(1)
+                     CallM(f, "Matematika_DG_3")
+                 Next
+                 CType(GetM(f, "Btn_Print"), Button).PerformClick()
+             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                                                 prints.Add(Printed(p))
+                                                                                                                                 prints.Add(SubPrinted(p, "Rpt_Mat_Proizvod_Presmetka1", "RptSQL_Presmetka"))
+                                                                                                                                 prints.Add(SubPrinted(p, "Rpt_Mat_Proizvod_RabNal1", "RptSQL_Presmetka"))
+                                                                                                                             End Sub}})
+        Assert.Equal(3, prints.Count)
+        Assert.Equal({"1|Производство"}, prints(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_BrDok")) & "|" & CStr(r("Anal_Emri"))).ToArray())
+        Assert.Equal({"Леб|40", "Кифла|20"}, prints(1).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Art_Emri")) & "|" & CDbl(r("Mat_ST_IN_Kol"))).ToArray())
+        Assert.Equal({"000011|10|200", "000012|1|100"}, prints(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Sifra")) & "|" & CDbl(r("Mat_Stavki_Out_Kolicina")) & "|" & CDbl(r("Mat_Stavki_Out_IznosBezDDV"))).ToArray())
+    End Sub
+
 End Class
