@@ -735,4 +735,40 @@ Public Class CatalogueTests
         Assert.Equal({"000011|10|200", "000012|1|100"}, prints(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Sifra")) & "|" & CDbl(r("Mat_Stavki_Out_Kolicina")) & "|" & CDbl(r("Mat_Stavki_Out_IznosBezDDV"))).ToArray())
     End Sub
 
+    ' Work orders (MatEX_Prodazba_Raboten_Nalog_Stavki opened from its list to change, Печати -> MatEX_Prodazba_Print
+    ' "RabotenNalog"): the order is saved again and its print lists its articles (RPT_Raboten_Nalog_Artikli) and its
+    ' works (RPT_Raboten_Nalog_Raboti).
+    <Fact>
+    Public Sub The_work_order_print_lists_its_articles_and_works()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Сервис');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Tatim_ID) VALUES ('11', '000011', 'Филтер', 'парче', 300, 1), ('12', '000012', 'Масло', 'лит', 500, 1);" &
+                   "INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Kupuvac, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_EdMera, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_DDVStapka, Mat_Isprat_Out_Rabnal, Mat_Isprat_Out_Rabnal_DataOD, Mat_Isprat_Out_Rabnal_DataDO, Mat_Isprat_Out_Rabnal_Rabota, Mat_Isprat_Out_Rabnal_Rabotnici) VALUES " &
+                   "('RN1', '000212', 1, NOW(), '663100', '', 1, '000011', 'Филтер', 'парче', 1, 18, 0, NULL, NULL, '', ''), ('RN1', '000212', 1, NOW(), '663100', '', 2, '000012', 'Масло', 'лит', 4, 18, 0, NULL, NULL, '', '')," &
+                   "('RN1', '000212', 1, NOW(), '663100', '', 1, '', '', '', 0, 0, 1, CURDATE(), CURDATE(), 'Замена на филтер', 'Марко'), ('RN1', '000212', 1, NOW(), '663100', '', 2, '', '', '', 0, 0, 1, CURDATE(), CURDATE(), 'Замена на масло', 'Марко')")
+        Dim prints As New List(Of DataTable)
+        OnUi(Sub()
+                 Dim f = Make("MatEX_Prodazba_Raboten_Nalog_Stavki")
+                 SetM(f, "Par_llojforme", "update")
+                 SetM(f, "Par_llojDok", "000212")
+                 SetM(f, "Par_ProdMesto", "663100")
+                 SetM(f, "Par_Data", Date.Today)
+                 SetM(f, "Par_BrDok", 1)
+                 SetM(f, "Par_Kupuvac", "")
+                 SetM(f, "Par_OldFID", "RN1")
+                 SetM(f, "Par_Opis", "")
+                 f.Show()
+                 CType(GetM(f, "Btn_Print"), Button).PerformClick()
+             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                                                 prints.Add(Printed(p))
+                                                                                                                                 prints.Add(SubPrinted(p, "RpT_Raboten_Nalog_Artikli1", "RPT_SQL2"))
+                                                                                                                                 prints.Add(SubPrinted(p, "RpT_Raboten_Nalog_Raboti1", "RPT_SQL3"))
+                                                                                                                             End Sub}})
+        Assert.Equal(3, prints.Count)
+        Assert.Equal({"1|Сервис"}, prints(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Isprat_Out_BrDok")) & "|" & CStr(r("OE_Emri"))).ToArray())
+        Assert.Equal({"000011|1", "000012|4"}, prints(1).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Isprat_Out_Sifra")) & "|" & CDbl(r("Mat_Isprat_Out_Kolicina"))).ToArray())
+        Assert.Equal({"Замена на филтер|Марко", "Замена на масло|Марко"}, prints(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Isprat_Out_Rabnal_Rabota")) & "|" & CStr(r("Mat_Isprat_Out_Rabnal_Rabotnici"))).ToArray())
+    End Sub
+
 End Class

@@ -389,7 +389,7 @@ Public Class SalesTests
     ' their own type, one row per document with its total.
     <Theory>
     <InlineData("000111")>
-    <InlineData("663665")>
+    <InlineData("000212")>
     Public Sub DeliveryTypeListsShowTheirOwnType(tip As String)
         Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
@@ -768,7 +768,7 @@ Public Class SalesTests
                      Jalvelix.Variables.Nacin_Print_Fid = Nothing
                      Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
                      f.Par_llojForme = "insert"
-                     f.Par_llojDok = "663665"
+                     f.Par_llojDok = "000212"
                      f.Par_ProdMesto = "663000"
                      f.Par_Data = New Date(2001, 11, 16)
                      f.Par_BrDok = 9906
@@ -810,7 +810,7 @@ Public Class SalesTests
                      b.Close()
                  End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоци"))
-            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '663665'", fid)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_TipDok = '000212'", fid)))
         Finally
             If fid IsNot Nothing Then
                 Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)

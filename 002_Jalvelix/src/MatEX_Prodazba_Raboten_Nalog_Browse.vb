@@ -4,9 +4,9 @@ Imports MySql.Data.MySqlClient
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' Work orders (mat_stavki_isprat_out rows of type 663665, the second delivery type that the
-''' delivery-note list shows): new and chosen orders open in MatEX_Prodazba_Raboten_Nalog_Stavki,
-''' which writes them under Par_llojDok.
+''' Work orders (mat_stavki_isprat_out rows of type 000212, "Raboten Nalog" in llojdokumenti, the type that
+''' MatEX_Prodazba_Raboten_Nalog_Stavki reloads and prints): new and chosen orders open in that form, which writes
+''' them under Par_llojDok.
 ''' </summary>
 Partial Public Class MatEX_Prodazba_Raboten_Nalog_Browse
     Inherits System.Windows.Forms.Form
@@ -49,7 +49,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Browse
         Dim SQLCmd As String = "SELECT Mat_Isprat_Out_ProdMesto, DATE(Mat_Isprat_Out_Datum), Mat_Isprat_Out_TipDok, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_IspBr, Mat_Isprat_Out_Kupuvac, " & _
                 " IFNULL((SELECT Klient_Emri FROM klient WHERE Klient_Konto_Sub = Mat_Isprat_Out_Kupuvac LIMIT 1), Mat_Isprat_Out_Kupuvac_Ime), " & _
                 " SUM(Mat_Isprat_Out_ProdIznosSoDDV), Mat_Isprat_Out_FID, Mat_Isprat_Out_Opis, Mat_Isprat_Out_Kurs, Mat_Isprat_Out_Valuta, Mat_Isprat_Out_KlientSub " & _
-                " FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '663665' AND Mat_Isprat_Out_ProdMesto LIKE CONCAT(@oe, '%') " & _
+                " FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000212' AND Mat_Isprat_Out_ProdMesto LIKE CONCAT(@oe, '%') " & _
                 " AND DATE(Mat_Isprat_Out_Datum) BETWEEN @od AND @do GROUP BY Mat_Isprat_Out_FID ORDER BY Mat_Isprat_Out_Datum DESC, Mat_Isprat_Out_BrDok DESC"
         Try
             Dim conndb As New MySqlConnection(My.Settings.DBConnStr)
@@ -75,10 +75,10 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Browse
     Private Sub btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
         Dim forma As New MatEX_Prodazba_Raboten_Nalog_Stavki
         forma.Par_llojForme = "insert"
-        forma.Par_llojDok = "663665"
+        forma.Par_llojDok = "000212"
         forma.Par_ProdMesto = NotNull(cmb_ProdMesto.Value, My.Settings.Firma_NjesiPune)
         forma.Par_Data = Today
-        forma.Par_BrDok = Krijo_BrojDok_OUT("663665", forma.Par_ProdMesto, Today, 0)
+        forma.Par_BrDok = Krijo_BrojDok_OUT("000212", forma.Par_ProdMesto, Today, 0)
         forma.Par_Kupuvac = ""
         forma.Par_Opis = ""
         forma.ShowDialog()
