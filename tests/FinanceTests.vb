@@ -336,7 +336,7 @@ Public Class FinanceTests
     End Sub
 
     ' Job 12: annual accounts, the statements that the annual-accounts window opens (Fin_Bilans_Formulari). It fills the balance-sheet lines from
-    ' the closing sheet's balances (less the write-offs), and Снима АОП stores every line in bilans_bs.
+    ' the closing sheet's balances (less the write-offs), and Снима АОП stores every line in bilans_bs and the income statement's in bilans_bu.
     <Fact>
     Public Sub Annual_statements_fill_from_the_closing_sheet_and_store_their_lines()
         Dim conn = NewDatabase()
@@ -345,6 +345,7 @@ Public Class FinanceTests
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
             Dim statements As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_Formulari", Sub(d)
+                                             CType(GetM(d, "bu201"), Object).Value = 1500.0
                                              CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              d.Close()
                                          End Sub}}
@@ -362,6 +363,9 @@ Public Class FinanceTests
             Assert.Equal(700.0, CDbl(rows.Rows(1)(1)))
             Assert.Equal(200.0, CDbl(rows.Rows(2)(1)))
             Assert.Equal(112, CInt(Query(conn, "SELECT COUNT(*) FROM bilans_bs").Rows(0)(0)))
+            ' the income statement's lines go to bilans_bu, which the AOP report reads
+            Assert.Equal(1500.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
+            Assert.Equal(93, CInt(Query(conn, "SELECT COUNT(*) FROM bilans_bu").Rows(0)(0)))
         Finally
             Drop(conn)
         End Try

@@ -92,6 +92,15 @@ Partial Public Class Fin_Bilans_Formulari
         End Try
     End Sub
 
+    ''' <summary>Writes the income-statement lines (bu201 to bu293) into the rows that kontrollo_UPDINST_BU keeps.</summary>
+    Sub incizodb_BU()
+        kontrollo_UPDINST_BU()
+        For aop As Integer = 201 To 293
+            Dim found() As Control = Me.Controls.Find("bu" & aop, True)
+            If found.Length > 0 Then Ekzekuto("UPDATE bilans_bu SET Bil_BU_Vlera_Tek = @p1 WHERE Bil_BU_AOP = @p0", aop, CType(found(0), Infragistics.Win.UltraWinEditors.UltraNumericEditor).Value)
+        Next
+    End Sub
+
     ''' <summary>Writes one statistical-form AOP line, current and previous year.</summary>
     Sub Incizo_PP(ByVal aop As Integer, ByVal vlera As Double, ByVal vleraPred As Double)
         Try
@@ -135,6 +144,7 @@ Partial Public Class Fin_Bilans_Formulari
     'СНИМИ АОП
     Private Sub UltraButton1_Click(sender As Object, e As EventArgs) Handles UltraButton1.Click
         incizodb_BS()
+        incizodb_BU()
         incizodb_PP()
         MsgBox("Податоците се снимени.", MsgBoxStyle.Information)
     End Sub
