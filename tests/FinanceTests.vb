@@ -371,6 +371,39 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 12, budget users (RB52 with Firma_Tip "B"): the start window builds the closing sheet of the period and the
+    ' budget balance sheet shows its totals per group, assets against liabilities; a reversed period is refused.
+    <Fact>
+    Public Sub Budget_balance_sheet_shows_the_closing_sheets_totals()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim y = Today.Year
+            SetSetting("Prg_Rabotna_Godina", CStr(y))
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('900000', 'Извори')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-03-01', 800, 0), (10, 1, '900000', '" & y & "-03-01', 0, 800)")
+            Dim shown As Double() = Nothing
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Bilans_Budget_Folmurari", Sub(d)
+                                                shown = {"bs126", "bs162", "tvkupaktiva", "tvkuppas", "trazlika"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
+                                                d.Close()
+                                            End Sub}}
+            OnUi(Sub()
+                     Dim f = Make("Bilans_Budget_Start")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "data_prej"), DateTimePicker).Value = New Date(y + 1, 1, 1)
+                     CType(GetM(f, "btn_Prodolzi"), Button).PerformClick()
+                     CType(GetM(f, "data_prej"), DateTimePicker).Value = New Date(y, 1, 1)
+                     CType(GetM(f, "btn_Prodolzi"), Button).PerformClick()
+                 End Sub, boxes, dialogs)
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
+            Assert.Equal({800.0, 800.0, 800.0, 800.0, 0.0}, shown)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
     Private Shared Sub SetSetting(name As String, value As Object)
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         settings(name) = value
