@@ -378,9 +378,7 @@ Public Class FinanceTests
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
-            Dim y = Today.Year
-            SetSetting("Prg_Rabotna_Godina", CStr(y))
-            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('900000', 'Извори')")
+            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('900000', 'Извори')")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '100000', '" & y & "-03-01', 800, 0), (10, 1, '900000', '" & y & "-03-01', 0, 800)")
             Dim shown As Double() = Nothing
@@ -403,6 +401,61 @@ Public Class FinanceTests
             Drop(conn)
         End Try
     End Sub
+
+    ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
+    ' through 800 ... 826 into 296 in entry 998, which is shown for review (saved as it stands); the profit-tax form
+    ' (Fin_Bilans_ORG_DB) and the organisations' statements (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu.
+    <Fact>
+    Public Sub Organisations_closing_entries_book_the_surplus_and_their_statements_are_saved()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim tip = GetSetting("Firma_Tip")
+        Try
+            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('400000', 'Материјали'), ('740000', 'Приходи')")
+            SetSetting("Firma_Tip", "O")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '100000', '" & y & "-02-01', 'уплата', 1000, 0), (10, 1, '740000', '" & y & "-02-01', 'уплата', 0, 1000), " &
+                 "(10, 2, '400000', '" & y & "-03-01', 'материјал', 600, 0), (10, 2, '100000', '" & y & "-03-01', 'материјал', 0, 600)")
+            Dim reviewed = 0
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Zaklucen_List_Stavki", Sub(d) d.Close()},
+                {"Fin_NewLook_Stavki", Sub(d)
+                                           reviewed += 1
+                                           CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                                       End Sub},
+                {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
+                {"Fin_Bilans_Org_Formulari", Sub(d)
+                                                 CType(GetM(d, "bu201"), Object).Value = 1000.0
+                                                 CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                             End Sub}}
+            OnUi(Sub()
+                     Dim f = Make("Fin_Bilans_form")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "UltraButton7"), Button).PerformClick() ' the period's postings and its closing sheet
+                     CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty) ' reached through the checks btn1 ... btn7
+                 End Sub, boxes, dialogs)
+            Assert.Equal(2, reviewed)
+            Dim saldo = Query(conn, "SELECT Fin_Stav_KonPlan_Anal_ID, SUM(Fin_Stav_Dolzi - Fin_Stav_Pobaruva) FROM fin_stav GROUP BY Fin_Stav_KonPlan_Anal_ID").
+                Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
+            Assert.Equal(0.0, saldo("400000"))
+            Assert.Equal(0.0, saldo("740000"))
+            Assert.Equal(0.0, saldo("790000"))
+            Assert.Equal(-400.0, saldo("296000"))
+            Assert.Equal(400.0, saldo("100000"))
+            Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
+            Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)
+        Finally
+            SetSetting("Firma_Tip", tip)
+            Drop(conn)
+        End Try
+    End Sub
+
+    ''' <summary>The working year is this year and the chart holds the accounts given as SQL rows (number, name); returns the year.</summary>
+    Private Shared Function OfThisYear(conn As String, accounts As String) As Integer
+        SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES " & accounts)
+        Return Today.Year
+    End Function
 
     Private Shared Sub SetSetting(name As String, value As Object)
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
@@ -577,9 +630,7 @@ Public Class FinanceTests
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
-            Dim y = Today.Year
-            SetSetting("Prg_Rabotna_Godina", CStr(y))
-            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
+            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('740000', 'Приходи')")
             Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
