@@ -59,6 +59,10 @@ Partial Public Class Fin_Bilans_form
                     SQLSLEKTO = "INSERT INTO konplan_anal (konplan_anal.Anal_konto, konplan_anal.Anal_Emri) VALUES ('630001','Производи на залиха')"
                 Case "639000"
                     SQLSLEKTO = "INSERT INTO konplan_anal (konplan_anal.Anal_konto, konplan_anal.Anal_Emri) VALUES ('639000','Отстапување од стандардните (плански) цени на производите')"
+                Case "951000"
+                    SQLSLEKTO = "INSERT INTO konplan_anal (konplan_anal.Anal_konto, konplan_anal.Anal_Emri) VALUES ('951000','Добивка за финансиска Година')"
+                Case "961000"
+                    SQLSLEKTO = "INSERT INTO konplan_anal (konplan_anal.Anal_konto, konplan_anal.Anal_Emri) VALUES ('961000','Загуба за тековната година')"
 
             End Select
 
