@@ -169,6 +169,14 @@ CREATE TABLE `dan_bilans` (
   `DB_Vlera` double DEFAULT '0'
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
+-- The activity register that the statements' pickers read; Firma's Load (regullo_Dejnost) fills it.
+CREATE TABLE `dejnost` (
+  `Dejnost_ID` int(11) NOT NULL AUTO_INCREMENT,
+  `Dejnost_Sifra` varchar(20) DEFAULT NULL,
+  `Dejnost_emri` varchar(255) DEFAULT NULL,
+  PRIMARY KEY (`Dejnost_ID`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8;
+
 CREATE TABLE `fin_bilans` (
   `Bilans_ID` int(11) NOT NULL AUTO_INCREMENT,
   `Bilans_BrNalog` varchar(100) DEFAULT '',
