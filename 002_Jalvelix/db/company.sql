@@ -1421,3 +1421,6 @@ VALUES (1, 'Demo', 'Demo', 'Adresa', 'Skopje', '663000', 'F', 'MK', '', '', '', 
 INSERT INTO `njesia_pune` (`NjesiaPune_Konto`, `NjesiaPune_Emri`, `NjesiaPune_Adresa`, `NjesiaPune_Vendi`, `NjesiaPune_Tel`, `NjesiaPune_delete`)
 VALUES ('663000', 'Demo', 'Adresa', 'Skopje', '', 0);
 
+-- The 32 fields of the VAT return: fin_DDV_prijava reads them in order as f1 ... f32 (For_TIP 'DDV') and its
+-- formula editor stores a field's formula by UPDATE only, so each row is here, '0' (nothing taken) until set there.
+INSERT INTO `fin_formula` (`For_AOP`, `For_Formula`, `For_TIP`) VALUES (1, '0', 'DDV'), (2, '0', 'DDV'), (3, '0', 'DDV'), (4, '0', 'DDV'), (5, '0', 'DDV'), (6, '0', 'DDV'), (7, '0', 'DDV'), (8, '0', 'DDV'), (9, '0', 'DDV'), (10, '0', 'DDV'), (11, '0', 'DDV'), (12, '0', 'DDV'), (13, '0', 'DDV'), (14, '0', 'DDV'), (15, '0', 'DDV'), (16, '0', 'DDV'), (17, '0', 'DDV'), (18, '0', 'DDV'), (19, '0', 'DDV'), (20, '0', 'DDV'), (21, '0', 'DDV'), (22, '0', 'DDV'), (23, '0', 'DDV'), (24, '0', 'DDV'), (25, '0', 'DDV'), (26, '0', 'DDV'), (27, '0', 'DDV'), (28, '0', 'DDV'), (29, '0', 'DDV'), (30, '0', 'DDV'), (31, '0', 'DDV'), (32, '0', 'DDV');
