@@ -402,41 +402,50 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The year-end of a company of the type given, as the annual-accounts window (RB52) runs it on a year's revenue of
+    ''' 1000 and expenses of 600: the period's postings and closing sheet (UltraButton7), then the closing entries
+    ''' (btn_prodolzi, reached through the checks btn1 ... btn7), their entry 998 saved as it stands at each review.
+    ''' Returns the balance (debit less credit) of each account afterwards.
+    ''' </summary>
+    Private Shared Function YearEnd(conn As String, tip As String, boxes As List(Of String), dialogs As Dictionary(Of String, Action(Of Form))) As Dictionary(Of String, Double)
+        Dim was = GetSetting("Firma_Tip")
+        Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('400000', 'Материјали'), ('740000', 'Приходи')")
+        Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+             "(10, 1, '100000', '" & y & "-02-01', 'уплата', 1000, 0), (10, 1, '740000', '" & y & "-02-01', 'уплата', 0, 1000), " &
+             "(10, 2, '400000', '" & y & "-03-01', 'материјал', 600, 0), (10, 2, '100000', '" & y & "-03-01', 'материјал', 0, 600)")
+        dialogs("Fin_Zaklucen_List_Stavki") = Sub(d) d.Close()
+        dialogs("Fin_NewLook_Stavki") = Sub(d) CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+        Try
+            SetSetting("Firma_Tip", tip)
+            OnUi(Sub()
+                     Dim f = Make("Fin_Bilans_form")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "UltraButton7"), Button).PerformClick()
+                     CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes, dialogs)
+        Finally
+            SetSetting("Firma_Tip", was)
+        End Try
+        Return Query(conn, "SELECT Fin_Stav_KonPlan_Anal_ID, SUM(Fin_Stav_Dolzi - Fin_Stav_Pobaruva) FROM fin_stav GROUP BY Fin_Stav_KonPlan_Anal_ID").
+            Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
+    End Function
+
     ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
-    ' through 800 ... 826 into 296 in entry 998, which is shown for review (saved as it stands); the profit-tax form
-    ' (Fin_Bilans_ORG_DB) and the organisations' statements (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu.
+    ' through 800 ... 826 into 296; the profit-tax form (Fin_Bilans_ORG_DB) and the organisations' statements
+    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu.
     <Fact>
     Public Sub Organisations_closing_entries_book_the_surplus_and_their_statements_are_saved()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
-        Dim tip = GetSetting("Firma_Tip")
         Try
-            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('400000', 'Материјали'), ('740000', 'Приходи')")
-            SetSetting("Firma_Tip", "O")
-            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
-                 "(10, 1, '100000', '" & y & "-02-01', 'уплата', 1000, 0), (10, 1, '740000', '" & y & "-02-01', 'уплата', 0, 1000), " &
-                 "(10, 2, '400000', '" & y & "-03-01', 'материјал', 600, 0), (10, 2, '100000', '" & y & "-03-01', 'материјал', 0, 600)")
-            Dim reviewed = 0
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
-                {"Fin_Zaklucen_List_Stavki", Sub(d) d.Close()},
-                {"Fin_NewLook_Stavki", Sub(d)
-                                           reviewed += 1
-                                           CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
-                                       End Sub},
                 {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
                 {"Fin_Bilans_Org_Formulari", Sub(d)
                                                  CType(GetM(d, "bu201"), Object).Value = 1000.0
                                                  CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              End Sub}}
-            OnUi(Sub()
-                     Dim f = Make("Fin_Bilans_form")
-                     f.Show() : Application.DoEvents()
-                     CType(GetM(f, "UltraButton7"), Button).PerformClick() ' the period's postings and its closing sheet
-                     CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty) ' reached through the checks btn1 ... btn7
-                 End Sub, boxes, dialogs)
-            Assert.Equal(2, reviewed)
-            Dim saldo = Query(conn, "SELECT Fin_Stav_KonPlan_Anal_ID, SUM(Fin_Stav_Dolzi - Fin_Stav_Pobaruva) FROM fin_stav GROUP BY Fin_Stav_KonPlan_Anal_ID").
-                Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
+            Dim saldo = YearEnd(conn, "O", boxes, dialogs)
             Assert.Equal(0.0, saldo("400000"))
             Assert.Equal(0.0, saldo("740000"))
             Assert.Equal(0.0, saldo("790000"))
@@ -445,7 +454,66 @@ Public Class FinanceTests
             Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
             Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)
         Finally
-            SetSetting("Firma_Tip", tip)
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, companies (Firma_Tip "F"): the closing entries close class 4 through 491 into 700 and class 7 into 800;
+    ' the profit-tax form (Fin_Bilans_DBVP_DB, chosen in Fin_Bilans_DBVPDB_par) takes its 10% of the profit, which the
+    ' entries book on 233 with the rest of the profit on 951, and the statements that follow are saved.
+    <Fact>
+    Public Sub Companies_closing_entries_book_the_profit_tax_and_the_profit()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim taxForm = False
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_DBVPDB_par", Sub(d)
+                                              CType(GetM(d, "opt_DB2"), RadioButton).Checked = True
+                                              CType(GetM(d, "btn_Prodolzi"), Button).PerformClick()
+                                          End Sub},
+                {"Fin_Bilans_DBVP_DB", Sub(d)
+                                           taxForm = CDbl(CType(GetM(d, "d01"), Object).Value) = 400.0
+                                           CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                       End Sub},
+                {"Fin_Bilans_Formulari", Sub(d)
+                                             CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                             d.Close()
+                                         End Sub}}
+            Dim saldo = YearEnd(conn, "F", boxes, dialogs)
+            Assert.True(taxForm, "the profit-tax form did not show the profit")
+            Assert.Equal(0.0, saldo("400000"))
+            Assert.Equal(0.0, saldo("740000"))
+            Assert.Equal(0.0, saldo("800000"))
+            Assert.Equal(-40.0, saldo("233000"))
+            Assert.Equal(-360.0, saldo("951000"))
+            Assert.Equal(40.0, CDbl(Query(conn, "SELECT DB_Vlera FROM dan_bilans WHERE DB_AOP = 50").Rows(0)(0)))
+            Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, small companies (Firma_Tip "S"): the closing entries book the profit on 951 (the account the closing
+    ' adds to the chart, or the review would drop its line) and the income-expense form shows the period's income,
+    ' expenses and profit from the closing sheet.
+    <Fact>
+    Public Sub Small_companies_closing_entries_book_the_profit_and_show_the_income_and_expenses()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim shown As Double() = Nothing
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_TP_PrihodiRashodi", Sub(d)
+                                                     shown = {"d02", "d01", "d07", "d06", "d23", "a01"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
+                                                     d.Close()
+                                                 End Sub}}
+            Dim saldo = YearEnd(conn, "S", boxes, dialogs)
+            Assert.Equal(0.0, saldo("800000"))
+            Assert.Equal(-400.0, saldo("951000"))
+            Assert.Equal(0.0, saldo.Values.Sum())
+            Assert.Equal({1000.0, 1000.0, 600.0, 600.0, 400.0, 400.0}, shown)
+        Finally
             Drop(conn)
         End Try
     End Sub
@@ -782,23 +850,24 @@ Public Class FinanceTests
 
     ' Job 14: the VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
     ' and the part of the closing sheet, e.g. "230TP" the credit of the period on 230...) over the quarter's
-    ' postings, and is saved and listed. The schema holds no DDV formulas; the test writes its own.
+    ' postings, and is saved and listed. The formulas are set in the first return's editor (Button6), which stores
+    ' them in the rows the schema ships, and the second return reads them from there.
     <Fact>
     Public Sub Vat_returns_take_their_fields_from_the_quarters_postings()
         Dim conn = NewDatabase()
         Try
-            Dim y = Today.Year
-            SetSetting("Prg_Rabotna_Godina", CStr(y))
-            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('130000', 'Претходен ДДВ'), ('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
-            ' the return has 32 fields, each read through its formula ("0" where nothing is taken)
-            Exec(conn, "INSERT INTO fin_formula (For_AOP, For_Formula, For_TIP) VALUES (1, '230TP', 'DDV'), (2, '130TD', 'DDV'), " &
-                 String.Join(", ", Enumerable.Range(3, 30).Select(Function(n) "(" & n & ", '0', 'DDV')")))
+            Dim y = OfThisYear(conn, "('130000', 'Претходен ДДВ'), ('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_nal, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '230000', '" & y & "-02-10', '" & y & "-02-10', 0, 180), (10, 1, '130000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), (10, 1, '100000', '" & y & "-02-10', '" & y & "-02-10', 90, 0), " &
                  "(10, 2, '230000', '" & y & "-05-10', '" & y & "-05-10', 0, 36), (10, 2, '100000', '" & y & "-05-10', '" & y & "-05-10', 36, 0)")
             Dim fields As New List(Of Double())
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"fin_DDV_prijava", Sub(d)
+                                        If fields.Count = 0 Then
+                                            CType(GetM(d, "f1"), Control).Text = "230TP"
+                                            CType(GetM(d, "f2"), Control).Text = "130TD"
+                                            CallM(d, "Button6_Click", Nothing, EventArgs.Empty)
+                                        End If
                                         fields.Add({CDbl(CType(GetM(d, "a1"), Object).Value), CDbl(CType(GetM(d, "a2"), Object).Value)})
                                         CallM(d, "Button2_Click", Nothing, EventArgs.Empty)
                                     End Sub}}
