@@ -504,6 +504,28 @@ CREATE TABLE `konplan_anal` (
   PRIMARY KEY (`Anal_konto`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
+-- The chart's groups, classes and synthetic accounts (the closing sheet's levels, the annual accounts' check);
+-- Firma's chart button (_Mbush_Konto_Firma) fills them.
+CREATE TABLE `konplan_grupa` (
+  `Grupa_konto` varchar(2) NOT NULL DEFAULT '',
+  `Grupa_Emri` varchar(150) DEFAULT NULL,
+  PRIMARY KEY (`Grupa_konto`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8;
+
+CREATE TABLE `konplan_klasa` (
+  `Klasa_Konto` varchar(1) NOT NULL,
+  `Klasa_Emri` varchar(150) NOT NULL,
+  PRIMARY KEY (`Klasa_Konto`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8;
+
+CREATE TABLE `konplan_sint` (
+  `Sint_ID` int(11) NOT NULL AUTO_INCREMENT,
+  `Sint_ID_Kod` varchar(3) DEFAULT '',
+  `Sint_Emri` varchar(150) DEFAULT '',
+  `Sint_Delete` tinyint(3) unsigned zerofill DEFAULT '000',
+  PRIMARY KEY (`Sint_ID`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8;
+
 CREATE TABLE `llojtatimesh` (
   `Tatim_ID` int(11) NOT NULL AUTO_INCREMENT,
   `Tatim_Emri` varchar(255) DEFAULT '',
