@@ -694,12 +694,16 @@ Public Class SalesTests
     End Sub
 
     ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
-    ' header opens it (storno) and saved with its Save button are kept under one document, the returns
-    ' list shows it with its total and the customer's debt is reduced by it.
+    ' header opens it (storno) and saved with its Save button are kept under one document with the
+    ' opposite sign, the returns list shows it with its total and the customer's debt is reduced by it.
+    ' Opened again as the list opens it, the return shows the lines as they were entered; saved again
+    ' from its Print button it is stored and posted as before, once.
     <Fact>
     Public Sub CustomerReturnIsSavedAndListed()
         Dim klient = NewClient("SalesPov" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Paket_Sasia, Art_Cmimi_Plan_Furn, Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('T9206', 'T9206', 'Sales povrat 1', 'KOM', 0, 0, 118, 100, 0, 0), ('T9207', 'T9207', 'Sales povrat 2', 'KOM', 0, 0, 118, 100, 0, 0)")
+        Dim opened As New List(Of String)
         Try
             Dim msgs = OnUi(Sub()
                      Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
@@ -740,14 +744,46 @@ Public Class SalesTests
                      b.cmb_Do.Value = New Date(2001, 11, 14)
                      b.refreshGrid()
                      Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = konto)
-                     Assert.Equal(354.0, CDbl(row.Cells(9).Value), 2)
+                     Assert.Equal(-354.0, CDbl(row.Cells(9).Value), 2)
+                     Assert.Equal(-3.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+                     ' reopened as the list's update button opens it
+                     Dim u As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     u.Par_llojForme = "StornoUpdate"
+                     u.Par_ProdaznoMesto = row.Cells(0).Value
+                     u.Par_DatumOD = row.Cells(1).Value
+                     u.Par_DatumDO = row.Cells(1).Value
+                     u.Par_TipDok = row.Cells(2).Value
+                     u.Par_BrDok = row.Cells(3).Value
+                     u.Par_FakturaBr = row.Cells(4).Value
+                     u.Par_Kupuvac = row.Cells(5).Value
+                     u.Par_OldFID = row.Cells(10).Value
+                     u.Par_Opis = row.Cells(11).Value
                      b.Close()
+                     u.Show()
+                     Application.DoEvents()
+                     Assert.Equal({"1", "2"}, Cells(u.DG, 4))
+                     Assert.Equal(354.0, CDbl(u.VV_Vkupno.Value), 2)
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.MatEX_Prodazba_Print)().ToList()
+                                                    If w.Visible Then opened.Add(w.GetType().Name) : dialogs.Add(w) : w.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     u.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
                  End Sub)
+            Assert.Contains("MatEX_Prodazba_Print", opened)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663552'", konto)))
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(DISTINCT Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(-3.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
             Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663552'", konto)), 2)
             Assert.Empty(msgs)
         Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9206', 'T9207')")
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)

@@ -95,7 +95,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ElseIf Par_llojForme = "StornoUpdate" Then
             ' The cancellation posts the same pair as a sale but with the total negated, the first
             ' line under "663552" with type "Z". A total of 1200 gives (-1200, 0) and (0, -1200).
+            ' The return's earlier posting gives way first, as on the Save button.
             Incizo_BTN_F9()
+            Call Promet_Delete_Old(Par_OldFID, txt_PR1_konto.Text)
             Dim Clen32 As Integer
             If chkbox_clen32.Checked = True Then
                 Clen32 = 1

@@ -133,6 +133,12 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                               ByVal Out_Serija As String, ByVal Out_RokUpot As String, ByVal plan_Cena As Double, ByVal plan_Iznos As Double, ByVal Klient_ID As Integer, _
                               ByVal MultiOE As Integer, ByVal SubKupuvac As String, ByVal Mat_Stavki_Out_Nab_Cena_BezDDV As Double, ByVal Mat_Stavki_Out_Nab_Cena_SoDDV As Double)
 
+        ' A customer return (663552) is entered with positive lines and kept with the opposite sign,
+        ' the sign Update_Storno_Mbushe_DG turns back when it reopens the return.
+        If Out_TipDok = "663552" Then
+            Out_Kolicina = -Out_Kolicina : Out_CenaBezDDV = -Out_CenaBezDDV : Out_CenaSoDDV = -Out_CenaSoDDV : Out_RabatPos = -Out_RabatPos : Out_RabatDen = -Out_RabatDen
+            Out_ProCenaBezDDV = -Out_ProCenaBezDDV : Out_ProCenaSoDDV = -Out_ProCenaSoDDV : Out_IznosBezDDV = -Out_IznosBezDDV : Out_IznosSoDDV = -Out_IznosSoDDV : Out_PresDDV = -Out_PresDDV : plan_Iznos = -plan_Iznos
+        End If
 
         Try
             Dim thisConnection As New MySqlConnection(My.Settings.DBConnStr)
