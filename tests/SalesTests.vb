@@ -459,6 +459,43 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>A new document of the delivery-note form (delivery note 663660, pro-forma 000111) opened as its list opens one, with two lines of 59 a piece (quantities 1 and 2).</summary>
+    Private Shared Function NoteOfTwoLines(tipDok As String, konto As String, datum As Date, brDok As Integer, naziv As String) As Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+        Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+        Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+        f.Par_llojForme = "insert"
+        f.Par_TipDok = tipDok
+        f.Par_ProdaznoMesto = "663000"
+        f.Par_Kupuvac = konto
+        f.Par_DatumOD = datum
+        f.Par_BrDok = brDok
+        f.Par_FakturaBr = CStr(brDok)
+        f.Par_Opis = "SalesTest"
+        ' the currency and rate as the header form takes them
+        Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+        f.Par_Valuta = kursi(0)
+        f.Par_Kurs = kursi(1)
+        f.Show()
+        Application.DoEvents()
+        f.DG.Rows.Clear()
+        For r = 0 To 1
+            f.DG.Rows.Add()
+            For c = 0 To f.DG.Columns.Count - 1
+                f.DG.Item(c, r).Value = 0
+            Next
+            f.DG.Item(0, r).Value = r + 1
+            f.DG.Item(1, r).Value = "T92" & brDok Mod 100 & r
+            f.DG.Item(2, r).Value = naziv & (r + 1)
+            f.DG.Item(3, r).Value = "KOM"
+            f.DG.Item(4, r).Value = r + 1
+            f.DG.Item(6, r).Value = 59.0
+            f.DG.Item(15, r).Value = 18.0
+            f.DG.CurrentCell = f.DG.Item(4, r)
+            f.Matematika_DDVMK_4(r)
+        Next
+        Return f
+    End Function
+
     ' Job 26, delivery note (RB17): the header opened as the delivery-note list opens it for a new
     ' note numbers it after the unit's last note and marks its number as a delivery note.
     <Fact>
@@ -559,37 +596,7 @@ Public Class SalesTests
         Dim fid As String = Nothing
         Try
             Dim msgs = OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
-                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
-                     f.Par_llojForme = "insert"
-                     f.Par_TipDok = "663660"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_Kupuvac = konto
-                     f.Par_DatumOD = New Date(2001, 10, 12)
-                     f.Par_BrDok = 9902
-                     f.Par_FakturaBr = "9902 I"
-                     f.Par_Opis = "SalesTest"
-                     ' the currency and rate as the header form takes them
-                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
-                     f.Par_Valuta = kursi(0)
-                     f.Par_Kurs = kursi(1)
-                     f.Show()
-                     Application.DoEvents()
-                     f.DG.Rows.Clear()
-                     For r = 0 To 1
-                         f.DG.Rows.Add()
-                         For c = 0 To f.DG.Columns.Count - 1
-                             f.DG.Item(c, r).Value = 0
-                         Next
-                         f.DG.Item(1, r).Value = "T920" & (r + 2)
-                         f.DG.Item(2, r).Value = "Sales ispratnica " & (r + 1)
-                         f.DG.Item(3, r).Value = "KOM"
-                         f.DG.Item(4, r).Value = r + 1
-                         f.DG.Item(6, r).Value = 59.0
-                         f.DG.Item(15, r).Value = 18.0
-                         f.DG.CurrentCell = f.DG.Item(4, r)
-                         f.Matematika_DDVMK_4(r)
-                     Next
+                     Dim f = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), 9902, "Sales ispratnica ")
                      f.Incizo_BTN_F9()
                      fid = Jalvelix.Variables.Nacin_Print_Fid
                      f.Close()
@@ -630,36 +637,7 @@ Public Class SalesTests
         Dim fid As String = Nothing
         Try
             Dim msgs = OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
-                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
-                     f.Par_llojForme = "insert"
-                     f.Par_TipDok = "000111"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_Kupuvac = konto
-                     f.Par_DatumOD = New Date(2001, 11, 12)
-                     f.Par_BrDok = 9904
-                     f.Par_FakturaBr = "9904 PF"
-                     f.Par_Opis = "SalesTest"
-                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
-                     f.Par_Valuta = kursi(0)
-                     f.Par_Kurs = kursi(1)
-                     f.Show()
-                     Application.DoEvents()
-                     f.DG.Rows.Clear()
-                     For r = 0 To 1
-                         f.DG.Rows.Add()
-                         For c = 0 To f.DG.Columns.Count - 1
-                             f.DG.Item(c, r).Value = 0
-                         Next
-                         f.DG.Item(1, r).Value = "T920" & (r + 4)
-                         f.DG.Item(2, r).Value = "Sales profaktura " & (r + 1)
-                         f.DG.Item(3, r).Value = "KOM"
-                         f.DG.Item(4, r).Value = r + 1
-                         f.DG.Item(6, r).Value = 59.0
-                         f.DG.Item(15, r).Value = 18.0
-                         f.DG.CurrentCell = f.DG.Item(4, r)
-                         f.Matematika_DDVMK_4(r)
-                     Next
+                     Dim f = NoteOfTwoLines("000111", konto, New Date(2001, 11, 12), 9904, "Sales profaktura ")
                      Jalvelix.Variables.Nacin_Print_Fid = Nothing
                      f.DG.Item(8, 1).Value = Double.NaN
                      f.Btn_Snimi.PerformClick()
@@ -689,6 +667,50 @@ Public Class SalesTests
                 Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
             End If
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 27, pro-forma invoice (RB18): two lines saved with the form's Print button (print chosen) open
+    ' the pro-forma's print, which lists both lines of the document with their amounts.
+    <Fact>
+    Public Sub ProFormaPrintListsItsLines()
+        Dim klient = NewClient("SalesPFp" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Dim printed As New List(Of String)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f = NoteOfTwoLines("000111", konto, New Date(2001, 11, 12), 9914, "Sales pf pecati ")
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible OrElse dialogs.Contains(w) Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Pecati.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Prodazba_Print Then
+                                                        dialogs.Add(w)
+                                                        Dim rpt = DirectCast(DirectCast(DirectCast(w, Jalvelix.MatEX_Prodazba_Print).ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Ispratnica)
+                                                        For Each line As DataRow In rpt.RPT_SQL.GetData().Rows
+                                                            printed.Add(CStr(line("Mat_Isprat_Out_Naziv")) & " " & CDbl(line("Mat_Isprat_Out_ProdIznosSoDDV")).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+                                                        Next
+                                                        w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     For Each d In dialogs : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal({"Sales pf pecati 1 59.00", "Sales pf pecati 2 118.00"}, printed.ToArray())
+            Assert.Empty(msgs)
+        Finally
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
