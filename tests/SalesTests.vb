@@ -190,6 +190,56 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 41, supplier payments (RB139): two payments entered from the supplier list's New button are
+    ' saved for the supplier and listed there with their total, while a customer's entry is not; one
+    ' entered without a supplier is refused with the code's message.
+    <Fact>
+    Public Sub SupplierPaymentsAreListedForSuppliersOnly()
+        Dim dob = NewClient("SalesDob" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Sql("UPDATE klient SET Klient_KD = 'D' WHERE Klient_ID = @p0", dob)
+        Dim kup = NewClient("SalesNeDob" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', '2001-05-07', 'SalesKupuvac', 300, 0, @p0)", kup)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim b As New Jalvelix.MatEX_Financii_Dobavuvaci_Browse
+                     b.Show()
+                     b.cmb_OE.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 5, 7)
+                     b.cmb_Do.Value = New Date(2001, 5, 7)
+                     Dim entries = {Tuple.Create(CObj(dob), 800.0), Tuple.Create(CObj(dob), 200.0), Tuple.Create(CObj(Nothing), 100.0)}
+                     Dim k = 0
+                     Dim seen As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Blagajna_Par)().ToList()
+                                                    If Not frm.Visible OrElse seen.Contains(frm) Then Continue For
+                                                    seen.Add(frm)
+                                                    frm.cmb_Kupuvac.Value = entries(k).Item1
+                                                    frm.cmb_data.Value = New Date(2001, 5, 7)
+                                                    frm.t_opis.Text = "SalesDobavuvac"
+                                                    frm.t_iznos.Value = entries(k).Item2
+                                                    frm.btn_save.PerformClick()
+                                                    If Not frm.IsDisposed Then frm.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     For k = 0 To 2
+                         b.btn_primi.PerformClick()
+                     Next
+                     timer.Stop()
+                     Assert.Equal({"SalesDobavuvac", "SalesDobavuvac"}, Cells(b.DG, 5))
+                     Assert.Equal(1000.0, CDbl(b.t_dolz.Value))
+                     b.Close()
+                     For Each frm In seen : frm.Dispose() : Next
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_VidPlac = 'Z'", dob)))
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1) OR MatProm_Opis = 'SalesDobavuvac'", dob, kup)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", dob, kup)
+        End Try
+    End Sub
+
     ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only.
     <Fact>
     Public Sub GiroAccountListsOnlyBankEntries()
@@ -1214,7 +1264,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
+    ' Job 22, foreign-currency invoice (RB130): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
     Public Sub ForeignCurrencyInvoiceIsSavedInBothCurrencies()
@@ -1330,6 +1380,45 @@ Public Class SalesTests
             Sql("DELETE FROM mat_clean_art_par WHERE mat_out_Clean_Konto = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 58, ObveLix clients and buildings (O RB1, O RB121): two rows typed into each catalogue's grid
+    ' are saved with its Save button (the clients as customers); a building without its code and a
+    ' client without a name are refused with the code's messages and saved not.
+    <Fact>
+    Public Sub ObveLixClientsAndBuildingsAreSavedFromTheirGrids()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 5)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim o As New Jalvelix.Mat_Kat_Objekt
+                     o.Show()
+                     Dim zgradi = DirectCast(o.DG.DataSource, DataTable)
+                     Dim bezSifra = zgradi.Rows.Add(Nothing, "", "SalesZgrada" & tag & "0", "Partizanska 1", "Skopje")
+                     o.btn_save.PerformClick()
+                     bezSifra("Objekt_Konto") = "Z" & tag
+                     zgradi.Rows.Add(Nothing, "Y" & tag, "SalesZgrada" & tag & "1", "Partizanska 2", "Skopje")
+                     o.btn_save.PerformClick()
+                     Assert.Equal(2, DirectCast(o.DG.DataSource, DataTable).Select("Objekt_Opis LIKE 'SalesZgrada" & tag & "%'").Length)
+                     o.Close()
+                     Dim c As New Jalvelix.Mat_Kat_Klient_Obvelix
+                     c.Show()
+                     Dim klienti = DirectCast(c.DG.DataSource, DataTable)
+                     Dim bezIme = klienti.Rows.Add(Nothing, "K" & tag, "", "Ilindenska", "3", "Skopje")
+                     c.btn_save.PerformClick()
+                     bezIme("Klient_Emri") = "SalesStanar" & tag & "0"
+                     klienti.Rows.Add(Nothing, "L" & tag, "SalesStanar" & tag & "1", "Ilindenska", "4", "Skopje")
+                     c.btn_save.PerformClick()
+                     Assert.Equal(2, DirectCast(c.DG.DataSource, DataTable).Select("Klient_Emri LIKE 'SalesStanar" & tag & "%'").Length)
+                     c.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Внесете ја шифрата на објектот"))
+            Assert.Contains(msgs, Function(m) m.Contains("Внесете го името на клиентот"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM kat_objekt WHERE Objekt_Opis LIKE CONCAT('SalesZgrada', @p0, '%')", tag)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM klient WHERE Klient_Emri LIKE CONCAT('SalesStanar', @p0, '%') AND Klient_KD = 'K'", tag)))
+        Finally
+            Sql("DELETE FROM kat_objekt WHERE Objekt_Opis LIKE CONCAT('SalesZgrada', @p0, '%')", tag)
+            Sql("DELETE FROM klient WHERE Klient_Emri LIKE CONCAT('SalesStanar', @p0, '%')", tag)
         End Try
     End Sub
 
