@@ -1321,6 +1321,51 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
+    ' article starts with opens the article list on the catalogue's matches; the one picked there
+    ' goes into the line.
+    <Fact>
+    Public Sub InvoiceLineFindsTheArticleByName()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT IGNORE INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (9901, 'SalesTest')")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Grup_ID) VALUES ('T9951', 'T9951', 'SalesBarano 1', 'KOM', 9901, 9901), ('T9952', 'T9952', 'SalesBarano 2', 'KOM', 9901, 9901)")
+        Dim listed As String() = Nothing
+        Try
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_DatumOD = New Date(2001, 11, 24)
+                     f.Par_DatumDO = New Date(2001, 11, 24)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     f.DG.CurrentCell = f.DG.Item(1, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_VlezniFakturi_Art_Browse)().ToList()
+                                                    If Not w.Visible OrElse listed IsNot Nothing Then Continue For
+                                                    listed = Cells(w.DG, 2)
+                                                    w.DG.CurrentCell = w.DG.Item(1, w.DG.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "T9952").Index)
+                                                    GetType(Jalvelix.Mat_VlezniFakturi_Art_Browse).GetMethod("DG_MouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {w.DG, Nothing})
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Art_Emri_Nuk_Egziston("SalesBarano")
+                     timer.Stop()
+                     Assert.Equal("T9952", CStr(f.DG.Item(1, 0).Value))
+                     f.Close()
+                 End Sub)
+            Assert.Equal({"SalesBarano 1", "SalesBarano 2"}, listed.OrderBy(Function(n) n).ToArray())
+        Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
+            Sql("DELETE FROM artgrup WHERE ArtGrup_ID = 9901")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
     ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
     <Fact>

@@ -215,6 +215,8 @@ Public Class Mat_VlezniFakturi_Art_Browse
         ' objDV is bound to Par_DT only inside mbush_Fillim, so the filter is applied again there
         ' after binding.
         txt_sifra.Text = T_Art
+        ' A form that hands over no article list (every caller but the till) gets the catalogue.
+        If Par_DT Is Nothing Then Par_DT = New DataTable : Lexo_Artikli()
         mbush_Fillim(T_Art)
     End Sub
 
@@ -285,6 +287,15 @@ Public Class Mat_VlezniFakturi_Art_Browse
         If f.DialogResult = DialogResult.OK Then
             ' Rows are cleared before the query runs, so if the reload fails the list stays empty.
             Par_DT.Rows.Clear()
+            Lexo_Artikli()
+            ' Reapplies the column layout and filters with AABrowse as the search text.
+            mbush_Fillim(AABrowse)
+        End If
+
+    End Sub
+
+    ''' <summary>Reads every article with its tax rate and group into Par_DT.</summary>
+    Sub Lexo_Artikli()
             Try
                 Dim MyConn As New MySqlConnection
                 MyConn.ConnectionString = My.Settings.DBConnStr
@@ -307,13 +318,9 @@ Public Class Mat_VlezniFakturi_Art_Browse
                 Dim da As New MySqlDataAdapter(Myquery, MyConn)
                 da.Fill(Par_DT)
                 MyConn.Close()
-                ' Reapplies the column layout and filters with AABrowse as the search text.
-                mbush_Fillim(AABrowse)
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
-        End If
-
     End Sub
 
 End Class
