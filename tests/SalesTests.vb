@@ -488,7 +488,8 @@ Public Class SalesTests
     End Sub
 
     ' Job 25, outgoing invoice (RB16): the invoice header opened as the invoice list opens it for a
-    ' new invoice numbers it after the unit's last invoice and dates its due date by the term.
+    ' new invoice numbers it after the unit's last invoice and dates its due date by the term; its
+    ' Cancel button closes it.
     <Fact>
     Public Sub NewInvoiceHeaderNumbersAndDatesTheInvoice()
         Dim fid = "SalesFak" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -502,7 +503,8 @@ Public Class SalesTests
                      Assert.Equal(9042, CInt(forma.txt_brdok.Value))
                      Assert.Equal("663556", CStr(forma.cmb_vrsta_Dok.Value))
                      Assert.Equal(Today.AddDays(CDbl(forma.txt_rokplacanje.Value)), CDate(forma.cmb_DataDo.Value))
-                     forma.Close()
+                     forma.btn_otkazi.PerformClick()
+                     Assert.True(forma.IsDisposed)
                  End Sub)
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)

@@ -608,6 +608,10 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         End Select
     End Sub
 
+    Private Sub btn_otkazi_Click(sender As Object, e As EventArgs) Handles btn_otkazi.Click
+        Me.Close()
+    End Sub
+
     Private Sub btn_Kupuvac_Click(sender As Object, e As EventArgs) Handles btn_Kupuvac.Click
         Dim Mat_Kat = New Mat_Kat_Kupuvac_Par
         Mat_Kat.Lloj_Forme = "Insert"
