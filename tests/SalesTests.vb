@@ -190,6 +190,56 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 41, supplier payments (RB139): two payments entered from the supplier list's New button are
+    ' saved for the supplier and listed there with their total, while a customer's entry is not; one
+    ' entered without a supplier is refused with the code's message.
+    <Fact>
+    Public Sub SupplierPaymentsAreListedForSuppliersOnly()
+        Dim dob = NewClient("SalesDob" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Sql("UPDATE klient SET Klient_KD = 'D' WHERE Klient_ID = @p0", dob)
+        Dim kup = NewClient("SalesNeDob" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', '2001-05-07', 'SalesKupuvac', 300, 0, @p0)", kup)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim b As New Jalvelix.MatEX_Financii_Dobavuvaci_Browse
+                     b.Show()
+                     b.cmb_OE.Value = "663000"
+                     b.cmb_OD.Value = New Date(2001, 5, 7)
+                     b.cmb_Do.Value = New Date(2001, 5, 7)
+                     Dim entries = {Tuple.Create(CObj(dob), 800.0), Tuple.Create(CObj(dob), 200.0), Tuple.Create(CObj(Nothing), 100.0)}
+                     Dim k = 0
+                     Dim seen As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Blagajna_Par)().ToList()
+                                                    If Not frm.Visible OrElse seen.Contains(frm) Then Continue For
+                                                    seen.Add(frm)
+                                                    frm.cmb_Kupuvac.Value = entries(k).Item1
+                                                    frm.cmb_data.Value = New Date(2001, 5, 7)
+                                                    frm.t_opis.Text = "SalesDobavuvac"
+                                                    frm.t_iznos.Value = entries(k).Item2
+                                                    frm.btn_save.PerformClick()
+                                                    If Not frm.IsDisposed Then frm.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     For k = 0 To 2
+                         b.btn_primi.PerformClick()
+                     Next
+                     timer.Stop()
+                     Assert.Equal({"SalesDobavuvac", "SalesDobavuvac"}, Cells(b.DG, 5))
+                     Assert.Equal(1000.0, CDbl(b.t_dolz.Value))
+                     b.Close()
+                     For Each frm In seen : frm.Dispose() : Next
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_VidPlac = 'Z'", dob)))
+        Finally
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1) OR MatProm_Opis = 'SalesDobavuvac'", dob, kup)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", dob, kup)
+        End Try
+    End Sub
+
     ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only.
     <Fact>
     Public Sub GiroAccountListsOnlyBankEntries()
@@ -438,7 +488,8 @@ Public Class SalesTests
     End Sub
 
     ' Job 25, outgoing invoice (RB16): the invoice header opened as the invoice list opens it for a
-    ' new invoice numbers it after the unit's last invoice and dates its due date by the term.
+    ' new invoice numbers it after the unit's last invoice and dates its due date by the term; its
+    ' Cancel button closes it.
     <Fact>
     Public Sub NewInvoiceHeaderNumbersAndDatesTheInvoice()
         Dim fid = "SalesFak" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -452,12 +503,50 @@ Public Class SalesTests
                      Assert.Equal(9042, CInt(forma.txt_brdok.Value))
                      Assert.Equal("663556", CStr(forma.cmb_vrsta_Dok.Value))
                      Assert.Equal(Today.AddDays(CDbl(forma.txt_rokplacanje.Value)), CDate(forma.cmb_DataDo.Value))
-                     forma.Close()
+                     forma.btn_otkazi.PerformClick()
+                     Assert.True(forma.IsDisposed)
                  End Sub)
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
         End Try
     End Sub
+
+    ''' <summary>A new document of the delivery-note form (delivery note 663660, pro-forma 000111) opened as its list opens one, with two lines of 59 a piece (quantities 1 and 2).</summary>
+    Private Shared Function NoteOfTwoLines(tipDok As String, konto As String, datum As Date, brDok As Integer, naziv As String) As Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+        Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+        Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
+        f.Par_llojForme = "insert"
+        f.Par_TipDok = tipDok
+        f.Par_ProdaznoMesto = "663000"
+        f.Par_Kupuvac = konto
+        f.Par_DatumOD = datum
+        f.Par_BrDok = brDok
+        f.Par_FakturaBr = CStr(brDok)
+        f.Par_Opis = "SalesTest"
+        ' the currency and rate as the header form takes them
+        Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
+        f.Par_Valuta = kursi(0)
+        f.Par_Kurs = kursi(1)
+        f.Show()
+        Application.DoEvents()
+        f.DG.Rows.Clear()
+        For r = 0 To 1
+            f.DG.Rows.Add()
+            For c = 0 To f.DG.Columns.Count - 1
+                f.DG.Item(c, r).Value = 0
+            Next
+            f.DG.Item(0, r).Value = r + 1
+            f.DG.Item(1, r).Value = "T92" & brDok Mod 100 & r
+            f.DG.Item(2, r).Value = naziv & (r + 1)
+            f.DG.Item(3, r).Value = "KOM"
+            f.DG.Item(4, r).Value = r + 1
+            f.DG.Item(6, r).Value = 59.0
+            f.DG.Item(15, r).Value = 18.0
+            f.DG.CurrentCell = f.DG.Item(4, r)
+            f.Matematika_DDVMK_4(r)
+        Next
+        Return f
+    End Function
 
     ' Job 26, delivery note (RB17): the header opened as the delivery-note list opens it for a new
     ' note numbers it after the unit's last note and marks its number as a delivery note.
@@ -559,37 +648,7 @@ Public Class SalesTests
         Dim fid As String = Nothing
         Try
             Dim msgs = OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
-                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
-                     f.Par_llojForme = "insert"
-                     f.Par_TipDok = "663660"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_Kupuvac = konto
-                     f.Par_DatumOD = New Date(2001, 10, 12)
-                     f.Par_BrDok = 9902
-                     f.Par_FakturaBr = "9902 I"
-                     f.Par_Opis = "SalesTest"
-                     ' the currency and rate as the header form takes them
-                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
-                     f.Par_Valuta = kursi(0)
-                     f.Par_Kurs = kursi(1)
-                     f.Show()
-                     Application.DoEvents()
-                     f.DG.Rows.Clear()
-                     For r = 0 To 1
-                         f.DG.Rows.Add()
-                         For c = 0 To f.DG.Columns.Count - 1
-                             f.DG.Item(c, r).Value = 0
-                         Next
-                         f.DG.Item(1, r).Value = "T920" & (r + 2)
-                         f.DG.Item(2, r).Value = "Sales ispratnica " & (r + 1)
-                         f.DG.Item(3, r).Value = "KOM"
-                         f.DG.Item(4, r).Value = r + 1
-                         f.DG.Item(6, r).Value = 59.0
-                         f.DG.Item(15, r).Value = 18.0
-                         f.DG.CurrentCell = f.DG.Item(4, r)
-                         f.Matematika_DDVMK_4(r)
-                     Next
+                     Dim f = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), 9902, "Sales ispratnica ")
                      f.Incizo_BTN_F9()
                      fid = Jalvelix.Variables.Nacin_Print_Fid
                      f.Close()
@@ -630,36 +689,7 @@ Public Class SalesTests
         Dim fid As String = Nothing
         Try
             Dim msgs = OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
-                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
-                     f.Par_llojForme = "insert"
-                     f.Par_TipDok = "000111"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_Kupuvac = konto
-                     f.Par_DatumOD = New Date(2001, 11, 12)
-                     f.Par_BrDok = 9904
-                     f.Par_FakturaBr = "9904 PF"
-                     f.Par_Opis = "SalesTest"
-                     Dim kursi = Jalvelix.Funkcionet_Perbashketa.Kthe_Kursin()
-                     f.Par_Valuta = kursi(0)
-                     f.Par_Kurs = kursi(1)
-                     f.Show()
-                     Application.DoEvents()
-                     f.DG.Rows.Clear()
-                     For r = 0 To 1
-                         f.DG.Rows.Add()
-                         For c = 0 To f.DG.Columns.Count - 1
-                             f.DG.Item(c, r).Value = 0
-                         Next
-                         f.DG.Item(1, r).Value = "T920" & (r + 4)
-                         f.DG.Item(2, r).Value = "Sales profaktura " & (r + 1)
-                         f.DG.Item(3, r).Value = "KOM"
-                         f.DG.Item(4, r).Value = r + 1
-                         f.DG.Item(6, r).Value = 59.0
-                         f.DG.Item(15, r).Value = 18.0
-                         f.DG.CurrentCell = f.DG.Item(4, r)
-                         f.Matematika_DDVMK_4(r)
-                     Next
+                     Dim f = NoteOfTwoLines("000111", konto, New Date(2001, 11, 12), 9904, "Sales profaktura ")
                      Jalvelix.Variables.Nacin_Print_Fid = Nothing
                      f.DG.Item(8, 1).Value = Double.NaN
                      f.Btn_Snimi.PerformClick()
@@ -693,13 +723,61 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 27, pro-forma invoice (RB18): two lines saved with the form's Print button (print chosen) open
+    ' the pro-forma's print, which lists both lines of the document with their amounts.
+    <Fact>
+    Public Sub ProFormaPrintListsItsLines()
+        Dim klient = NewClient("SalesPFp" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Dim printed As New List(Of String)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f = NoteOfTwoLines("000111", konto, New Date(2001, 11, 12), 9914, "Sales pf pecati ")
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                    If Not w.Visible OrElse dialogs.Contains(w) Then Continue For
+                                                    If TypeOf w Is Jalvelix.MatEX_Prodazba_Select_PrintFisk Then
+                                                        dialogs.Add(w)
+                                                        DirectCast(w, Jalvelix.MatEX_Prodazba_Select_PrintFisk).b_Pecati.PerformClick()
+                                                    ElseIf TypeOf w Is Jalvelix.MatEX_Prodazba_Print Then
+                                                        dialogs.Add(w)
+                                                        Dim rpt = DirectCast(DirectCast(DirectCast(w, Jalvelix.MatEX_Prodazba_Print).ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Ispratnica)
+                                                        For Each line As DataRow In rpt.RPT_SQL.GetData().Rows
+                                                            printed.Add(CStr(line("Mat_Isprat_Out_Naziv")) & " " & CDbl(line("Mat_Isprat_Out_ProdIznosSoDDV")).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
+                                                        Next
+                                                        w.Close()
+                                                    End If
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Btn_Print.PerformClick()
+                     timer.Stop()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     For Each d In dialogs : d.Dispose() : Next
+                 End Sub)
+            Assert.Equal({"Sales pf pecati 1 59.00", "Sales pf pecati 2 118.00"}, printed.ToArray())
+            Assert.Empty(msgs)
+        Finally
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
-    ' header opens it (storno) and saved with its Save button are kept under one document, the returns
-    ' list shows it with its total and the customer's debt is reduced by it.
+    ' header opens it (storno) and saved with its Save button are kept under one document with the
+    ' opposite sign, the returns list shows it with its total and the customer's debt is reduced by it.
+    ' Opened again as the list opens it, the return shows the lines as they were entered; saved again
+    ' from its Print button it is stored and posted as before, once.
     <Fact>
     Public Sub CustomerReturnIsSavedAndListed()
         Dim klient = NewClient("SalesPov" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Paket_Sasia, Art_Cmimi_Plan_Furn, Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('T9206', 'T9206', 'Sales povrat 1', 'KOM', 0, 0, 118, 100, 0, 0), ('T9207', 'T9207', 'Sales povrat 2', 'KOM', 0, 0, 118, 100, 0, 0)")
+        Dim opened As New List(Of String)
         Try
             Dim msgs = OnUi(Sub()
                      Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
@@ -740,14 +818,46 @@ Public Class SalesTests
                      b.cmb_Do.Value = New Date(2001, 11, 14)
                      b.refreshGrid()
                      Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = konto)
-                     Assert.Equal(354.0, CDbl(row.Cells(9).Value), 2)
+                     Assert.Equal(-354.0, CDbl(row.Cells(9).Value), 2)
+                     Assert.Equal(-3.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+                     ' reopened as the list's update button opens it
+                     Dim u As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     u.Par_llojForme = "StornoUpdate"
+                     u.Par_ProdaznoMesto = row.Cells(0).Value
+                     u.Par_DatumOD = row.Cells(1).Value
+                     u.Par_DatumDO = row.Cells(1).Value
+                     u.Par_TipDok = row.Cells(2).Value
+                     u.Par_BrDok = row.Cells(3).Value
+                     u.Par_FakturaBr = row.Cells(4).Value
+                     u.Par_Kupuvac = row.Cells(5).Value
+                     u.Par_OldFID = row.Cells(10).Value
+                     u.Par_Opis = row.Cells(11).Value
                      b.Close()
+                     u.Show()
+                     Application.DoEvents()
+                     Assert.Equal({"1", "2"}, Cells(u.DG, 4))
+                     Assert.Equal(354.0, CDbl(u.VV_Vkupno.Value), 2)
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.MatEX_Prodazba_Print)().ToList()
+                                                    If w.Visible Then opened.Add(w.GetType().Name) : dialogs.Add(w) : w.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     u.Btn_Print.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
                  End Sub)
+            Assert.Contains("MatEX_Prodazba_Print", opened)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663552'", konto)))
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(DISTINCT Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(-3.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
+            Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
             Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663552'", konto)), 2)
             Assert.Empty(msgs)
         Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9206', 'T9207')")
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
@@ -1156,7 +1266,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 30, foreign-currency invoice (RB41): each line's price after discount is carried into the
+    ' Job 22, foreign-currency invoice (RB130): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
     Public Sub ForeignCurrencyInvoiceIsSavedInBothCurrencies()
@@ -1210,6 +1320,51 @@ Public Class SalesTests
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient = @p0 OR MatProm_Klient_ID = @p1", konto, klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
+    ' article starts with opens the article list on the catalogue's matches; the one picked there
+    ' goes into the line.
+    <Fact>
+    Public Sub InvoiceLineFindsTheArticleByName()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT IGNORE INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (9901, 'SalesTest')")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Grup_ID) VALUES ('T9951', 'T9951', 'SalesBarano 1', 'KOM', 9901, 9901), ('T9952', 'T9952', 'SalesBarano 2', 'KOM', 9901, 9901)")
+        Dim listed As String() = Nothing
+        Try
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_DatumOD = New Date(2001, 11, 24)
+                     f.Par_DatumDO = New Date(2001, 11, 24)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     f.DG.CurrentCell = f.DG.Item(1, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_VlezniFakturi_Art_Browse)().ToList()
+                                                    If Not w.Visible OrElse listed IsNot Nothing Then Continue For
+                                                    listed = Cells(w.DG, 2)
+                                                    w.DG.CurrentCell = w.DG.Item(1, w.DG.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "T9952").Index)
+                                                    GetType(Jalvelix.Mat_VlezniFakturi_Art_Browse).GetMethod("DG_MouseDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(w, {w.DG, Nothing})
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     f.Art_Emri_Nuk_Egziston("SalesBarano")
+                     timer.Stop()
+                     Assert.Equal("T9952", CStr(f.DG.Item(1, 0).Value))
+                     f.Close()
+                 End Sub)
+            Assert.Equal({"SalesBarano 1", "SalesBarano 2"}, listed.OrderBy(Function(n) n).ToArray())
+        Finally
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
+            Sql("DELETE FROM artgrup WHERE ArtGrup_ID = 9901")
         End Try
     End Sub
 
@@ -1272,6 +1427,45 @@ Public Class SalesTests
             Sql("DELETE FROM mat_clean_art_par WHERE mat_out_Clean_Konto = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 58, ObveLix clients and buildings (O RB1, O RB121): two rows typed into each catalogue's grid
+    ' are saved with its Save button (the clients as customers); a building without its code and a
+    ' client without a name are refused with the code's messages and saved not.
+    <Fact>
+    Public Sub ObveLixClientsAndBuildingsAreSavedFromTheirGrids()
+        Dim tag = Guid.NewGuid().ToString("N").Substring(0, 5)
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim o As New Jalvelix.Mat_Kat_Objekt
+                     o.Show()
+                     Dim zgradi = DirectCast(o.DG.DataSource, DataTable)
+                     Dim bezSifra = zgradi.Rows.Add(Nothing, "", "SalesZgrada" & tag & "0", "Partizanska 1", "Skopje")
+                     o.btn_save.PerformClick()
+                     bezSifra("Objekt_Konto") = "Z" & tag
+                     zgradi.Rows.Add(Nothing, "Y" & tag, "SalesZgrada" & tag & "1", "Partizanska 2", "Skopje")
+                     o.btn_save.PerformClick()
+                     Assert.Equal(2, DirectCast(o.DG.DataSource, DataTable).Select("Objekt_Opis LIKE 'SalesZgrada" & tag & "%'").Length)
+                     o.Close()
+                     Dim c As New Jalvelix.Mat_Kat_Klient_Obvelix
+                     c.Show()
+                     Dim klienti = DirectCast(c.DG.DataSource, DataTable)
+                     Dim bezIme = klienti.Rows.Add(Nothing, "K" & tag, "", "Ilindenska", "3", "Skopje")
+                     c.btn_save.PerformClick()
+                     bezIme("Klient_Emri") = "SalesStanar" & tag & "0"
+                     klienti.Rows.Add(Nothing, "L" & tag, "SalesStanar" & tag & "1", "Ilindenska", "4", "Skopje")
+                     c.btn_save.PerformClick()
+                     Assert.Equal(2, DirectCast(c.DG.DataSource, DataTable).Select("Klient_Emri LIKE 'SalesStanar" & tag & "%'").Length)
+                     c.Close()
+                 End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Внесете ја шифрата на објектот"))
+            Assert.Contains(msgs, Function(m) m.Contains("Внесете го името на клиентот"))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM kat_objekt WHERE Objekt_Opis LIKE CONCAT('SalesZgrada', @p0, '%')", tag)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM klient WHERE Klient_Emri LIKE CONCAT('SalesStanar', @p0, '%') AND Klient_KD = 'K'", tag)))
+        Finally
+            Sql("DELETE FROM kat_objekt WHERE Objekt_Opis LIKE CONCAT('SalesZgrada', @p0, '%')", tag)
+            Sql("DELETE FROM klient WHERE Klient_Emri LIKE CONCAT('SalesStanar', @p0, '%')", tag)
         End Try
     End Sub
 
