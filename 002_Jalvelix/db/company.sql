@@ -341,7 +341,7 @@ CREATE TABLE `firma` (
   `Firma_Depo3` varchar(50) DEFAULT '',
   `Firma_Depo4` varchar(50) DEFAULT '',
   `Firma_EDB` varchar(50) DEFAULT '',
-  `Firma_EDBMK` varchar(50) DEFAULT '',
+  `Firma_EDBMK` varchar(50) DEFAULT '0',
   `Firma_email` varchar(50) DEFAULT '',
   `Firma_Email_Info` varchar(150) DEFAULT '',
   `Firma_Emri` varchar(255) DEFAULT '',
