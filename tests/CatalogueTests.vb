@@ -192,6 +192,48 @@ Public Class CatalogueTests
         Return CType(CType(GetM(f, grid), DataGridView).DataSource, DataTable)
     End Function
 
+    ''' <summary>
+    ''' Opens the cooperant purchases as the program does: the main window's cooperants button (RadButtonElement105)
+    ''' opens the cooperants' list (Mat_Kat_KooperantKat), whose Откуп opens Kooperant_main as a dialog. The steps run
+    ''' on that window, which is closed after them.
+    ''' </summary>
+    Private Shared Sub OnPurchases(steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+        Dim ran = False
+        Dim failure As Exception = Nothing
+        OnUi(Sub()
+                 Dim list = Make("Mat_Kat_KooperantKat")
+                 list.Show()
+                 Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler wait.Tick,
+                     Sub()
+                         Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "Kooperant_main" AndAlso x.Visible)
+                         If f Is Nothing Then Return
+                         wait.Stop()
+                         Try
+                             steps(f)
+                             ran = True
+                         Catch ex As Exception
+                             failure = ex
+                         End Try
+                         f.Close()
+                     End Sub
+                 wait.Start()
+                 CType(GetM(list, "btn_Otkup"), Button).PerformClick()
+                 wait.Dispose()
+                 If failure IsNot Nothing Then Throw New Exception("in Kooperant_main", failure)
+             End Sub, boxes, "mk-MK", dialogs)
+        Assert.True(ran, "Kooperant_main did not open")
+    End Sub
+
+    ''' <summary>Kooperant_main: unit 310010, March 2024, article 000031 (milk), cooperant 7.</summary>
+    Private Shared Sub ChooseMonth(f As Form)
+        SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
+        SetM(GetM(f, "c_viti"), "Value", 2024)
+        SetM(GetM(f, "c_muaji"), "Value", 3)
+        SetM(GetM(f, "c_art"), "Value", "000031")
+        CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
+    End Sub
+
     ' Job 44: article groups (RB4). Two groups are saved and read back; one without a name is refused with the message.
     <Fact>
     Public Sub Article_groups_are_saved_and_a_nameless_one_is_refused()
@@ -509,7 +551,30 @@ Public Class CatalogueTests
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
     End Sub
 
-    ' Cooperant purchases (Kooperant_main): a cooperant's daily litres for a month and article are saved with their
+    ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
+    ' window it opens (Откуп -> Kooperant_main) lists them; one without a name is refused with the message.
+    <Fact>
+    Public Sub Cooperants_are_saved_and_the_purchases_window_lists_them()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim listed As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_KooperantKat")
+                 f.Show()
+                 For Each c In {({"Петре", "Петров", "Велес"}), ({"Јана", "Јанева", "Штип"}), ({"", "Без име", "Велес"})}
+                     Dim r = Table(f, "DG").NewRow() : r("Klient_Emri") = c(0) : r("Klient_Mbiemri") = c(1) : r("Klient_Vendi") = c(2)
+                     Table(f, "DG").Rows.Add(r)
+                     Assert.Equal(c(0) <> "", CBool(CallM(f, "Snimi")))
+                 Next
+                 f.Close()
+             End Sub, boxes)
+        OnPurchases(Sub(f) listed = CType(GetM(f, "DG"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value) & "|" & CStr(r.Cells(2).Value)).ToArray(), boxes)
+        Assert.Equal({"Петре Петров|Велес", "Јана Јанева|Штип"}, listed)
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM kat_koop")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("име на кооперантот")))
+    End Sub
+
+    ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a month and article are saved with their
     ' total and value; a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
@@ -518,22 +583,16 @@ Public Class CatalogueTests
                    "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
                    "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
         Dim boxes As New List(Of String)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_main")
-                 f.Show()
-                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
-                 SetM(GetM(f, "c_viti"), "Value", 2024)
-                 SetM(GetM(f, "c_muaji"), "Value", 3)
-                 SetM(GetM(f, "c_art"), "Value", "000031")
-                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
-                 SetM(GetM(f, "d1"), "Value", 10)
-                 SetM(GetM(f, "d2"), "Value", 12)
-                 CallM(f, "matematika")
-                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
-                 SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
-                 CallM(f, "matematika")
-                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
-             End Sub, boxes, "mk-MK")
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        SetM(GetM(f, "d1"), "Value", 10)
+                        SetM(GetM(f, "d2"), "Value", 12)
+                        CallM(f, "matematika")
+                        CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                        SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
+                        CallM(f, "matematika")
+                        CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                    End Sub, boxes)
         Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
     End Sub
@@ -649,8 +708,9 @@ Public Class CatalogueTests
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
     End Sub
 
-    ' Cooperant prints (Kooperant_main -> MatEX_Prodazba_Print): the month's report lists each cooperant's litres, the
-    ' deductions report each cooperant's deductions, the single cooperant's print his month with its deductions.
+    ' Cooperant prints (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main -> MatEX_Prodazba_Print): the month's
+    ' report lists each cooperant's litres, the deductions report each cooperant's deductions, the single cooperant's
+    ' print his month with its deductions.
     <Fact>
     Public Sub Cooperant_prints_list_the_month_and_the_deductions()
         Dim conn = NewDatabase()
@@ -660,20 +720,14 @@ Public Class CatalogueTests
                    "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30), (8, '310010', 2024, 3, '000031', 10, 10, 30);" &
                    "INSERT INTO kat_kompenzim (Kompenzim_KlientID, Kompenzim_Viti, Kompenzim_Muaji, Kompenzim_Art, Kompenzim_Vlera, Kompenzim_Shkaku, Kompenzim_Data) VALUES (7, 2024, 3, '000031', 100, 'Сточна храна', '2024-03-10'), (7, 2024, 3, '000031', 50, 'Превоз', '2024-03-20'), (8, 2024, 3, '000031', 40, 'Превоз', '2024-03-20')")
         Dim prints As New List(Of DataTable)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_main")
-                 f.Show()
-                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
-                 SetM(GetM(f, "c_viti"), "Value", 2024)
-                 SetM(GetM(f, "c_muaji"), "Value", 3)
-                 SetM(GetM(f, "c_art"), "Value", "000031")
-                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
-                 SetM(GetM(f, "t_v_kompenzim"), "Value", 150)
-                 ' the buttons sit on tabs that are not shown, so their handlers are called as their clicks call them
-                 For Each b In {"UltraButton2_Click_1", "UltraButton4_Click", "UltraButton6_Click"}
-                     CallM(f, b, f, EventArgs.Empty)
-                 Next
-             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        SetM(GetM(f, "t_v_kompenzim"), "Value", 150)
+                        ' the buttons sit on tabs that are not shown, so their handlers are called as their clicks call them
+                        For Each b In {"UltraButton2_Click_1", "UltraButton4_Click", "UltraButton6_Click"}
+                            CallM(f, b, f, EventArgs.Empty)
+                        Next
+                    End Sub, New List(Of String), New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
                                                                                                                                  prints.Add(Printed(p))
                                                                                                                                  If prints.Count = 3 Then prints.Add(SubPrinted(p, "Koop_Detal_Odbitoci1", "RPT_SQL"))
                                                                                                                              End Sub}})

@@ -7,6 +7,7 @@ Partial Class Mat_Kat_KooperantKat
         Me.DG = New System.Windows.Forms.DataGridView()
         Me.btn_Snimi = New System.Windows.Forms.Button()
         Me.btn_Izlez = New System.Windows.Forms.Button()
+        Me.btn_Otkup = New System.Windows.Forms.Button()
         CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -39,12 +40,22 @@ Partial Class Mat_Kat_KooperantKat
         Me.btn_Izlez.TabIndex = 2
         Me.btn_Izlez.Text = "Излез"
         '
+        'btn_Otkup
+        '
+        Me.btn_Otkup.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.btn_Otkup.Location = New System.Drawing.Point(12, 422)
+        Me.btn_Otkup.Name = "btn_Otkup"
+        Me.btn_Otkup.Size = New System.Drawing.Size(110, 30)
+        Me.btn_Otkup.TabIndex = 3
+        Me.btn_Otkup.Text = "Откуп"
+        '
         'Mat_Kat_KooperantKat
         '
         Me.ClientSize = New System.Drawing.Size(684, 462)
         Me.Controls.Add(Me.DG)
         Me.Controls.Add(Me.btn_Snimi)
         Me.Controls.Add(Me.btn_Izlez)
+        Me.Controls.Add(Me.btn_Otkup)
         Me.Name = "Mat_Kat_KooperantKat"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Кооперанти"
@@ -55,4 +66,5 @@ Partial Class Mat_Kat_KooperantKat
     Friend WithEvents DG As System.Windows.Forms.DataGridView
     Friend WithEvents btn_Snimi As System.Windows.Forms.Button
     Friend WithEvents btn_Izlez As System.Windows.Forms.Button
+    Friend WithEvents btn_Otkup As System.Windows.Forms.Button
 End Class

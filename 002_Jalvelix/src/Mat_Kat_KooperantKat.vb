@@ -3,7 +3,9 @@ Imports MySql.Data.MySqlClient
 
 ''' <summary>
 ''' Lists the cooperants (kat_koop) whose purchases Kooperant_main enters, for adding, changing and removing rows in
-''' the grid; Snimi writes the changes back (MySqlCommandBuilder, parameterised).
+''' the grid; Snimi writes the changes back (MySqlCommandBuilder, parameterised). The main window's cooperants button
+''' (RadButtonElement105) opens this list, and Откуп opens the purchases (Kooperant_main), which nothing else starts;
+''' opened from Kooperant_main itself, the list leaves Откуп out.
 ''' </summary>
 Partial Public Class Mat_Kat_KooperantKat
     Inherits System.Windows.Forms.Form
@@ -12,6 +14,7 @@ Partial Public Class Mat_Kat_KooperantKat
     Dim DT As DataTable
 
     Private Sub Mat_Kat_KooperantKat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        btn_Otkup.Visible = Not Application.OpenForms.OfType(Of Kooperant_main)().Any()
         Mbush()
     End Sub
 
@@ -21,6 +24,11 @@ Partial Public Class Mat_Kat_KooperantKat
             DA = New MySqlDataAdapter("SELECT Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Emri_MK, Klient_Mbiemri_MK, Klient_Vendi, Klient_Vendi_MK, Klient_Opshtina, Klient_Linija, Klient_NrTatimor, Klient_ZiroLlog1, Klient_delete FROM kat_koop ORDER BY Klient_ID", My.Settings.DBConnStr)
             Dim CB As New MySqlCommandBuilder(DA)
             DA.Fill(DT)
+            ' a row added in the grid gets the table's defaults ('' and 0): Kooperant_main lists only rows whose fields
+            ' are not NULL (LIKE on place, municipality and line, Klient_delete = 0)
+            For Each C As DataColumn In DT.Columns
+                If C.ColumnName <> "Klient_ID" Then C.DefaultValue = If(C.DataType Is GetType(String), CObj(""), CObj(0))
+            Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
         End Try
@@ -60,6 +68,11 @@ Partial Public Class Mat_Kat_KooperantKat
 
     Private Sub btn_Snimi_Click(sender As Object, e As EventArgs) Handles btn_Snimi.Click
         Snimi()
+    End Sub
+
+    Private Sub btn_Otkup_Click(sender As Object, e As EventArgs) Handles btn_Otkup.Click
+        Dim F1 As Kooperant_main = New Kooperant_main
+        F1.ShowDialog()
     End Sub
 
     Private Sub btn_Izlez_Click(sender As Object, e As EventArgs) Handles btn_Izlez.Click
