@@ -38,7 +38,10 @@ Public Class CatalogueTests
     ' The tables of this area that the program creates itself at login (Mod_Ndrime_Ne_Baze), as it creates them.
     Private Const CodeTables As String =
         "CREATE TABLE `mat_normativ` ( `normativ_ID` int(11) NOT NULL AUTO_INCREMENT, `normativ_nrintern` varchar(6) DEFAULT '', `normativ_barcode` varchar(15) DEFAULT '', `normativ_nabcena` varchar(1) DEFAULT '', `normativ_rbr` int(11) DEFAULT '0', `normativ_sifra` varchar(6) DEFAULT '', `normativ_naziv` varchar(150) DEFAULT '', `normativ_edmera` varchar(10) DEFAULT '', `normativ_kolicina` double DEFAULT '0', `normativ_Kalo` double DEFAULT '0',  `normativ_fid` varchar(50) DEFAULT '', `normativ_IntMagacin` int(11) DEFAULT '0', `normativ_OrgEd` varchar(6) DEFAULT '', `normativ_cena` double DEFAULT '0', PRIMARY KEY (`normativ_ID`)  ) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
-        "CREATE TABLE `kat_vaga` (`Vaga_ID` int(11) NOT NULL AUTO_INCREMENT,`Vaga_IP_Address` varchar(255) DEFAULT NULL,`Vaga_Pershkrim` varchar(255) DEFAULT NULL,PRIMARY KEY (`Vaga_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;"
+        "CREATE TABLE `kat_vaga` (`Vaga_ID` int(11) NOT NULL AUTO_INCREMENT,`Vaga_IP_Address` varchar(255) DEFAULT NULL,`Vaga_Pershkrim` varchar(255) DEFAULT NULL,PRIMARY KEY (`Vaga_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `kat_boja` (  `Kon_Boja_ID` varchar(2) NOT NULL,  `Kon_Boja_Ime` varchar(250) DEFAULT '',  PRIMARY KEY (`Kon_Boja_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `llojdokumenti` (`Dok_Sifra` varchar(6) NOT NULL DEFAULT '',`Dok_Emri` varchar(50) DEFAULT '',`Dok_Pershkrim` varchar(150) DEFAULT '',`Dok_Delete` tinyint(4) DEFAULT '0',  PRIMARY KEY (`Dok_Sifra`) USING BTREE  ) ENGINE=InnoDB DEFAULT CHARSET=utf8 ROW_FORMAT=DYNAMIC;" &
+        "CREATE TABLE `klient_sub`(`KlientSub_ID` int(11) NOT NULL AUTO_INCREMENT,`KlientSub_Emri` varchar(100) DEFAULT '',`KlientSub_Vendi` varchar(50) DEFAULT '',`KlientSub_Rruga` varchar(50) DEFAULT '',`KlientSub_Tel` varchar(100) DEFAULT '',`KlientSub_PersonKontakt` varchar(50) DEFAULT '',`KlientSub_PersonKontaktTel` varchar(100) DEFAULT '',`KlientSub_Pershkrim` varchar(200) DEFAULT '',`KlientSub_Email` varchar(100) DEFAULT '',PRIMARY KEY (`KlientSub_ID`)) ENGINE=InnoDB AUTO_INCREMENT=1 DEFAULT CHARSET=utf8;"
 
     ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
     Private Shared Function NewDatabase() As String
@@ -257,6 +260,42 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM artgrup")))
         Assert.Equal("Храна", CStr(Scalar(conn, "SELECT ArtGrup_Emri FROM artgrup ORDER BY ArtGrup_ID DESC LIMIT 1")))
         Assert.Contains(boxes, Function(b) b.Contains("назив на групата"))
+    End Sub
+
+    ' Jobs 44 and 45, the catalogues kept in a grid: VAT rates (RB75), colours (RB121), document kinds (RB8), sales reps
+    ' (RB148), customer sub-accounts (RB106). Two rows entered are saved and read back as the program's lists read them
+    ' (document kinds and sales reps not marked deleted); a row without its required field is refused with the message.
+    <Theory>
+    <InlineData("Mat_Kat_DDVTarifa", "Tatim_Emri|Tatim_Perqin", "ДДВ 18|18;ДДВ 5|5;|10", "назив на тарифата", "SELECT GROUP_CONCAT(CONCAT_WS('|', Tatim_Emri, Tatim_Perqin) ORDER BY Tatim_ID) FROM llojtatimesh")>
+    <InlineData("Mat_Kat_Kon_Boja", "Kon_Boja_ID|Kon_Boja_Ime", "10|Бела;11|Зелена;|Сина", "шифра на бојата", "SELECT GROUP_CONCAT(CONCAT_WS('|', Kon_Boja_ID, Kon_Boja_Ime) ORDER BY Kon_Boja_ID) FROM kat_boja")>
+    <InlineData("Mat_Kat_VidDok", "Dok_Sifra|Dok_Emri", "000150|Требување;000222|Нарачка;|Без шифра", "шифра на документот", "SELECT GROUP_CONCAT(CONCAT_WS('|', Dok_Sifra, Dok_Emri) ORDER BY Dok_Sifra) FROM llojdokumenti WHERE Dok_Delete = 0")>
+    <InlineData("Mat_Kat_Komercialist", "Komerc_Emri|Komerc_Mbiemri", "Марко|Марков;Ана|Анева;|Без име", "име на комерцијалистот", "SELECT GROUP_CONCAT(CONCAT_WS('|', Komerc_Emri, Komerc_Mbiemri) ORDER BY Komerc_ID) FROM komerc WHERE Komerc_delete = 0")>
+    <InlineData("Mat_Kat_KupuvacSub", "KlientSub_Emri|KlientSub_Vendi", "Објект Центар|Скопје;Објект Аеродром|Скопје;|Битола", "напишете назив.", "SELECT GROUP_CONCAT(CONCAT_WS('|', KlientSub_Emri, KlientSub_Vendi) ORDER BY KlientSub_ID) FROM klient_sub")>
+    Public Sub A_grid_catalogue_saves_its_rows_and_refuses_one_without_its_required_field(form As String, columns As String, rows As String, message As String, check As String)
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim reread As Integer
+        Dim entered = rows.Split(";"c)
+        OnUi(Sub()
+                 Dim f = Make(form)
+                 f.Show()
+                 For Each line In entered
+                     Dim r = Table(f, "DG").NewRow()
+                     Dim values = line.Split("|"c)
+                     For i = 0 To values.Length - 1
+                         r(columns.Split("|"c)(i)) = values(i)
+                     Next
+                     Table(f, "DG").Rows.Add(r)
+                     Assert.Equal(values(0) <> "", CBool(CallM(f, "Snimi")))
+                 Next
+                 f.Close()
+                 Dim g = Make(form)
+                 g.Show()
+                 reread = Table(g, "DG").Rows.Count
+             End Sub, boxes)
+        Assert.Equal(2, reread)
+        Assert.Equal(entered(0) & "," & entered(1), CStr(Scalar(conn, check)))
+        Assert.Single(boxes.Where(Function(b) b.Contains(message)))
     End Sub
 
     ' Job 45: organisational units (RB80). Two units are entered on their card and the list shows them; a code that is

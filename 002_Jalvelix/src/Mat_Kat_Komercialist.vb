@@ -21,6 +21,9 @@ Partial Public Class Mat_Kat_Komercialist
             DA = New MySqlDataAdapter("SELECT Komerc_ID, Komerc_Emri, Komerc_Mbiemri, Komerc_Tel, Komerc_delete FROM komerc ORDER BY Komerc_ID", My.Settings.DBConnStr)
             Dim CB As New MySqlCommandBuilder(DA)
             DA.Fill(DT)
+            ' a row added in the grid is not deleted (the table's default), not NULL: the program lists only the
+            ' sales reps with Komerc_delete = 0
+            DT.Columns("Komerc_delete").DefaultValue = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
         End Try

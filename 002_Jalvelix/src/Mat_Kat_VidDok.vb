@@ -21,6 +21,9 @@ Partial Public Class Mat_Kat_VidDok
             DA = New MySqlDataAdapter("SELECT Dok_Sifra, Dok_Emri, Dok_Pershkrim, Dok_Delete FROM llojdokumenti ORDER BY Dok_Sifra", My.Settings.DBConnStr)
             Dim CB As New MySqlCommandBuilder(DA)
             DA.Fill(DT)
+            ' a row added in the grid is not deleted (the table's default), not NULL: the program lists only the
+            ' document kinds with Dok_Delete = 0
+            DT.Columns("Dok_Delete").DefaultValue = 0
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
         End Try
