@@ -196,20 +196,17 @@ Public Class CatalogueTests
     End Function
 
     ''' <summary>
-    ''' Opens the cooperant purchases as the program does: the main window's cooperants button (RadButtonElement105)
-    ''' opens the cooperants' list (Mat_Kat_KooperantKat), whose Откуп opens Kooperant_main as a dialog. The steps run
-    ''' on that window, which is closed after them.
+    ''' Runs the opener on a window thread; when it shows the window named <paramref name="dialog"/> (as a dialog), the
+    ''' steps run on that window, with the message boxes they raise read and closed, and the window is closed after them.
     ''' </summary>
-    Private Shared Sub OnPurchases(steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+    Private Shared Sub OnDialog(opener As Action, dialog As String, steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
         Dim ran = False
         Dim failure As Exception = Nothing
         OnUi(Sub()
-                 Dim list = Make("Mat_Kat_KooperantKat")
-                 list.Show()
                  Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
                  AddHandler wait.Tick,
                      Sub()
-                         Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "Kooperant_main" AndAlso x.Visible)
+                         Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
                          If f Is Nothing Then Return
                          wait.Stop()
                          Try
@@ -221,11 +218,23 @@ Public Class CatalogueTests
                          f.Close()
                      End Sub
                  wait.Start()
-                 CType(GetM(list, "btn_Otkup"), Button).PerformClick()
+                 opener()
                  wait.Dispose()
-                 If failure IsNot Nothing Then Throw New Exception("in Kooperant_main", failure)
+                 If failure IsNot Nothing Then Throw New Exception("in " & dialog, failure)
              End Sub, boxes, "mk-MK", dialogs)
-        Assert.True(ran, "Kooperant_main did not open")
+        Assert.True(ran, dialog & " did not open")
+    End Sub
+
+    ''' <summary>
+    ''' Opens the cooperant purchases as the program does: the main window's cooperants button (RadButtonElement105)
+    ''' opens the cooperants' list (Mat_Kat_KooperantKat), whose Откуп opens Kooperant_main as a dialog.
+    ''' </summary>
+    Private Shared Sub OnPurchases(steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+        OnDialog(Sub()
+                     Dim list = Make("Mat_Kat_KooperantKat")
+                     list.Show()
+                     CType(GetM(list, "btn_Otkup"), Button).PerformClick()
+                 End Sub, "Kooperant_main", steps, boxes, dialogs)
     End Sub
 
     ''' <summary>Kooperant_main: unit 310010, March 2024, article 000031 (milk), cooperant 7.</summary>
@@ -502,6 +511,23 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
+    ''' <summary>An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved.</summary>
+    Private Shared Sub EnterOrder(f As Form, tipDok As String)
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        Dim r = 0
+        For Each a In {({"000011", "10"}), ({"000012", "4"})}
+            dg.Rows.Insert(r)
+            dg.Item(0, r).Value = r + 1
+            dg.Item(1, r).Value = a(0)
+            dg.CurrentCell = dg.Item(1, r)
+            CallM(f, "ArtID_Kerko", a(0), "S", "310010", tipDok)
+            dg.Item(6, r).Value = CDbl(a(1))
+            CallM(f, "Matematika_DDVMK_6", r)
+            r += 1
+        Next
+        CallM(f, "_Snimi")
+    End Sub
+
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
     ' with quantity times price with VAT, and the orders' list shows it with its total.
     <Fact>
@@ -524,19 +550,7 @@ Public Class CatalogueTests
                  SetM(f, "Par_Opis", "")
                  SetM(f, "Par_PorackaBR", "")
                  f.Show()
-                 Dim dg = CType(GetM(f, "DG"), DataGridView)
-                 Dim r = 0
-                 For Each a In {({"000011", "10"}), ({"000012", "4"})}
-                     dg.Rows.Insert(r)
-                     dg.Item(0, r).Value = r + 1
-                     dg.Item(1, r).Value = a(0)
-                     dg.CurrentCell = dg.Item(1, r)
-                     CallM(f, "ArtID_Kerko", a(0), "S", "310010", "000222")
-                     dg.Item(6, r).Value = CDbl(a(1))
-                     CallM(f, "Matematika_DDVMK_6", r)
-                     r += 1
-                 Next
-                 CallM(f, "_Snimi")
+                 EnterOrder(f, "000222")
                  Dim list = Make("MatEX_Naracka")
                  list.Show()
                  listed = Table(list, "DG")
@@ -545,6 +559,34 @@ Public Class CatalogueTests
         Assert.Equal(1, listed.Rows.Count)
         Assert.Equal(778.8, CDbl(listed.Rows(0)("Износ")), 2)
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
+    End Sub
+
+    ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
+    ' supplier's prices, saved line by line, and the orders' list shows it; Нов without unit and supplier is refused.
+    <Fact>
+    Public Sub A_supplier_order_is_saved_at_supplier_prices_and_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (6, 'Мелница ДООЕЛ', 'D', '220', '0006');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 30, 35.4, 50, 59, 1), ('2', '000012', 'Шеќер', 'кг', 25, 29.5, 40, 47.2, 1)")
+        Dim boxes As New List(Of String)
+        Dim list As Form = Nothing
+        Dim listed As DataTable = Nothing
+        OnDialog(Sub()
+                     list = Make("MatEX_Poracka")
+                     list.Show()
+                     CType(GetM(list, "btn_Nov"), Button).PerformClick()
+                     CType(GetM(list, "cmb_OrgEd"), ComboBox).SelectedValue = "310010"
+                     CType(GetM(list, "cmb_Partner"), ComboBox).SelectedValue = 6
+                     CType(GetM(list, "btn_Nov"), Button).PerformClick()
+                     listed = Table(list, "DG")
+                 End Sub, "MatEX_Poracka_Stavki",
+                 Sub(f) EnterOrder(f, "000333"), boxes)
+        Assert.Equal("000011|10|354,000012|4|118", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_ProdIznosSoDDV) ORDER BY Mat_Isprat_Out_Rbr) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000333' AND Mat_Isprat_Out_Kupuvac_ID = 6")))
+        Assert.Equal(1, listed.Rows.Count)
+        Assert.Equal("Мелница ДООЕЛ", CStr(listed.Rows(0)("Назив")))
+        Assert.Equal(472.0, CDbl(listed.Rows(0)("Износ")), 2)
+        Assert.Single(boxes.Where(Function(b) b.Contains("организациона единица и партнер")))
     End Sub
 
     ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
@@ -613,8 +655,8 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("име на кооперантот")))
     End Sub
 
-    ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a month and article are saved with their
-    ' total and value; a month with litres and no price is refused with the message.
+    ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a
+    ' month and article are saved with their total and value; a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
         Dim conn = NewDatabase()
