@@ -377,6 +377,7 @@ Partial Public Class Kooperant_main
 
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
         Dim frapageronit As New Mat_Kat_KooperantKat
+        frapageronit.btn_Otkup.Visible = False
         Call frapageronit.ShowDialog()
     End Sub
 

@@ -5,7 +5,7 @@ Imports MySql.Data.MySqlClient
 ''' Lists the cooperants (kat_koop) whose purchases Kooperant_main enters, for adding, changing and removing rows in
 ''' the grid; Snimi writes the changes back (MySqlCommandBuilder, parameterised). The main window's cooperants button
 ''' (RadButtonElement105) opens this list, and Откуп opens the purchases (Kooperant_main), which nothing else starts;
-''' opened from Kooperant_main itself, the list leaves Откуп out.
+''' Kooperant_main hides Откуп when it opens this list itself.
 ''' </summary>
 Partial Public Class Mat_Kat_KooperantKat
     Inherits System.Windows.Forms.Form
@@ -14,7 +14,6 @@ Partial Public Class Mat_Kat_KooperantKat
     Dim DT As DataTable
 
     Private Sub Mat_Kat_KooperantKat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        btn_Otkup.Visible = Not Application.OpenForms.OfType(Of Kooperant_main)().Any()
         Mbush()
     End Sub
 
