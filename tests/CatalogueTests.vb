@@ -39,6 +39,7 @@ Public Class CatalogueTests
     Private Const CodeTables As String =
         "CREATE TABLE `mat_normativ` ( `normativ_ID` int(11) NOT NULL AUTO_INCREMENT, `normativ_nrintern` varchar(6) DEFAULT '', `normativ_barcode` varchar(15) DEFAULT '', `normativ_nabcena` varchar(1) DEFAULT '', `normativ_rbr` int(11) DEFAULT '0', `normativ_sifra` varchar(6) DEFAULT '', `normativ_naziv` varchar(150) DEFAULT '', `normativ_edmera` varchar(10) DEFAULT '', `normativ_kolicina` double DEFAULT '0', `normativ_Kalo` double DEFAULT '0',  `normativ_fid` varchar(50) DEFAULT '', `normativ_IntMagacin` int(11) DEFAULT '0', `normativ_OrgEd` varchar(6) DEFAULT '', `normativ_cena` double DEFAULT '0', PRIMARY KEY (`normativ_ID`)  ) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
         "CREATE TABLE `kat_vaga` (`Vaga_ID` int(11) NOT NULL AUTO_INCREMENT,`Vaga_IP_Address` varchar(255) DEFAULT NULL,`Vaga_Pershkrim` varchar(255) DEFAULT NULL,PRIMARY KEY (`Vaga_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
         "CREATE TABLE `kat_boja` (  `Kon_Boja_ID` varchar(2) NOT NULL,  `Kon_Boja_Ime` varchar(250) DEFAULT '',  PRIMARY KEY (`Kon_Boja_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
         "CREATE TABLE `llojdokumenti` (`Dok_Sifra` varchar(6) NOT NULL DEFAULT '',`Dok_Emri` varchar(50) DEFAULT '',`Dok_Pershkrim` varchar(150) DEFAULT '',`Dok_Delete` tinyint(4) DEFAULT '0',  PRIMARY KEY (`Dok_Sifra`) USING BTREE  ) ENGINE=InnoDB DEFAULT CHARSET=utf8 ROW_FORMAT=DYNAMIC;" &
         "CREATE TABLE `klient_sub`(`KlientSub_ID` int(11) NOT NULL AUTO_INCREMENT,`KlientSub_Emri` varchar(100) DEFAULT '',`KlientSub_Vendi` varchar(50) DEFAULT '',`KlientSub_Rruga` varchar(50) DEFAULT '',`KlientSub_Tel` varchar(100) DEFAULT '',`KlientSub_PersonKontakt` varchar(50) DEFAULT '',`KlientSub_PersonKontaktTel` varchar(100) DEFAULT '',`KlientSub_Pershkrim` varchar(200) DEFAULT '',`KlientSub_Email` varchar(100) DEFAULT '',PRIMARY KEY (`KlientSub_ID`)) ENGINE=InnoDB AUTO_INCREMENT=1 DEFAULT CHARSET=utf8;"
@@ -490,8 +491,7 @@ Public Class CatalogueTests
     <Fact>
     Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
         Dim conn = NewDatabase()
-        Exec(conn, "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
-                   "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
+        Exec(conn, "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
         Dim boxes As New List(Of String)
         OnUi(Sub()
                  For Each a In {({"5310001", "000001", "Леб"}), ({"5310002", "000002", "Кифла"}), ({"", "000003", "Бурек"})}
@@ -526,6 +526,53 @@ Public Class CatalogueTests
             r += 1
         Next
         CallM(f, "_Snimi")
+    End Sub
+
+    ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
+    ' catalogue lists are printed with their prices.
+    <Fact>
+    Public Sub The_price_list_prints_the_listed_articles_with_their_prices()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пекара');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Леб', 'парче', 25.42, 30, 1, 1), ('5310002', '000002', 'Кифла', 'парче', 12.71, 15, 1, 1)")
+        Dim rows As DataTable = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 CallM(f, "_print")
+             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
+        Assert.Equal({"000001|Леб|30", "000002|Кифла|15"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("art_kat_print_art_nrintern")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("art_kat_print_art_ProcenaDDV"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+    ' Job 44, barcodes (Mat_Kat_art, Bar Code -> Mat_Kat_Art_Barcode): articles are added by code or barcode, an unknown
+    ' code is refused with the message, and each article prints as many labels as asked.
+    <Fact>
+    Public Sub Barcode_labels_are_printed_as_many_as_asked_and_an_unknown_code_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18);" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('5310001', '000001', 'Леб', 'парче', 30, 1), ('5310002', '000002', 'Кифла', 'парче', 15, 1)")
+        Dim boxes As New List(Of String)
+        Dim labels As Integer
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_Art_Barcode")
+                 f.Show()
+                 For Each code In {"000001", "5310002", "999999"}
+                     CType(GetM(f, "t_Sifra"), Control).Text = code
+                     CType(GetM(f, "btn_Dodaj"), Button).PerformClick()
+                 Next
+                 Table(f, "DG").Rows(0)("Art_Sasia") = 2
+                 ' there is no printer here: the pages are drawn on a picture by the handler that prints them
+                 Using bmp As New Drawing.Bitmap(400, 200), g = Drawing.Graphics.FromImage(bmp)
+                     Dim page As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(0, 0, 400, 200), New Drawing.Rectangle(0, 0, 400, 200), Nothing)
+                     Do
+                         CallM(f, "Print_Label_PrintPage", f, page)
+                         labels += 1
+                     Loop While page.HasMorePages AndAlso labels < 10
+                 End Using
+             End Sub, boxes)
+        Assert.Equal(3, labels)
+        Assert.Single(boxes.Where(Function(b) b.Contains("999999 не постои")))
     End Sub
 
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
