@@ -637,7 +637,7 @@ Public Class CatalogueTests
     End Sub
 
     ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
-    ' line by line and the requisitions' list shows it with its lines.
+    ' line by line and the requisitions' list shows it with its lines; articles out of stock are warned of.
     <Fact>
     Public Sub A_requisition_is_saved_and_listed()
         Dim conn = NewDatabase()
@@ -677,6 +677,8 @@ Public Class CatalogueTests
         Assert.Equal(1, listed.Rows.Count)
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
+        ' nothing is in stock: each article is warned of as it is chosen, and the requisition is still taken
+        Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
     End Sub
 
     ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
