@@ -197,33 +197,38 @@ Public Class CatalogueTests
     End Function
 
     ''' <summary>
-    ''' Runs the opener on a window thread; when it shows the window named <paramref name="dialog"/> (as a dialog), the
-    ''' steps run on that window, with the message boxes they raise read and closed, and the window is closed after them.
+    ''' Runs the opener on the window thread; when it shows the window named <paramref name="dialog"/> (as a dialog),
+    ''' the steps run on that window, with the message boxes they raise read and closed, and the window is closed after
+    ''' them.
     ''' </summary>
-    Private Shared Sub OnDialog(opener As Action, dialog As String, steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+    Private Shared Sub RunOnDialog(opener As Action, dialog As String, steps As Action(Of Form))
         Dim ran = False
         Dim failure As Exception = Nothing
-        OnUi(Sub()
-                 Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
-                 AddHandler wait.Tick,
-                     Sub()
-                         Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
-                         If f Is Nothing Then Return
-                         wait.Stop()
-                         Try
-                             steps(f)
-                             ran = True
-                         Catch ex As Exception
-                             failure = ex
-                         End Try
-                         f.Close()
-                     End Sub
-                 wait.Start()
-                 opener()
-                 wait.Dispose()
-                 If failure IsNot Nothing Then Throw New Exception("in " & dialog, failure)
-             End Sub, boxes, "mk-MK", dialogs)
+        Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler wait.Tick,
+            Sub()
+                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
+                If f Is Nothing Then Return
+                wait.Stop()
+                Try
+                    steps(f)
+                    ran = True
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                f.Close()
+            End Sub
+        wait.Start()
+        opener()
+        wait.Stop()
+        wait.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("in " & dialog, failure)
         Assert.True(ran, dialog & " did not open")
+    End Sub
+
+    ''' <summary>The same on a window thread of its own (<see cref="OnUi"/>).</summary>
+    Private Shared Sub OnDialog(opener As Action, dialog As String, steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+        OnUi(Sub() RunOnDialog(opener, dialog, steps), boxes, "mk-MK", dialogs)
     End Sub
 
     ''' <summary>
@@ -237,6 +242,15 @@ Public Class CatalogueTests
                      CType(GetM(list, "btn_Otkup"), Button).PerformClick()
                  End Sub, "Kooperant_main", steps, boxes, dialogs)
     End Sub
+
+    ''' <summary>A database with a unit, milk (000031) and the cooperants 7 and 8.</summary>
+    Private Shared Function Cooperants() As String
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
+                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
+        Return conn
+    End Function
 
     ''' <summary>Kooperant_main: unit 310010, March 2024, article 000031 (milk), cooperant 7.</summary>
     Private Shared Sub ChooseMonth(f As Form)
@@ -342,56 +356,52 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
-    ' Cooperants (Kooperant_main, b_odbitoci): one cooperant's deductions for a month and article are saved with the
-    ' cooperant, year, month and article; one without a reason is refused with the message.
+    ' Cooperant deductions (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main, b_odbitoci ->
+    ' Kooperant_kompenzacii): the chosen cooperant's deductions for the month and article are saved with the cooperant,
+    ' year, month and article, one without a reason is refused with the message, and the month shows their total.
     <Fact>
     Public Sub Cooperant_deductions_are_saved_for_the_month_and_a_reasonless_one_is_refused()
-        Dim conn = NewDatabase()
+        Dim conn = Cooperants()
+        Exec(conn, "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30)")
         Dim boxes As New List(Of String)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_kompenzacii")
-                 SetM(f, "Par_KlientID", 7)
-                 SetM(f, "Par_Godina", 2024)
-                 SetM(f, "Par_Mesec", 3)
-                 SetM(f, "Par_Artikal", "000001")
-                 f.Show()
-                 Dim dt = Table(f, "DG")
-                 Dim r1 = dt.NewRow() : r1("Kompenzim_Shkaku") = "Превоз" : r1("Kompenzim_Vlera") = 150.5 : dt.Rows.Add(r1)
-                 Dim r2 = dt.NewRow() : r2("Kompenzim_Shkaku") = "Аванс" : r2("Kompenzim_Vlera") = 1000 : dt.Rows.Add(r2)
-                 Assert.True(CBool(CallM(f, "Snimi")))
-                 Dim r3 = Table(f, "DG").NewRow() : r3("Kompenzim_Vlera") = 10 : Table(f, "DG").Rows.Add(r3)
-                 Assert.False(CBool(CallM(f, "Snimi")))
-                 f.Close()
-             End Sub, boxes)
-        Assert.Equal(1150.5, CDbl(Scalar(conn, "SELECT SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE Kompenzim_KlientID = 7 AND Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000001'")))
+        Dim total As Object = Nothing
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        RunOnDialog(Sub() CType(GetM(f, "b_odbitoci"), Button).PerformClick(), "Kooperant_kompenzacii",
+                                    Sub(k)
+                                        Dim dt = Table(k, "DG")
+                                        Dim r1 = dt.NewRow() : r1("Kompenzim_Shkaku") = "Превоз" : r1("Kompenzim_Vlera") = 150 : dt.Rows.Add(r1)
+                                        Dim r2 = dt.NewRow() : r2("Kompenzim_Shkaku") = "Аванс" : r2("Kompenzim_Vlera") = 1000 : dt.Rows.Add(r2)
+                                        Assert.True(CBool(CallM(k, "Snimi")))
+                                        Dim r3 = Table(k, "DG").NewRow() : r3("Kompenzim_Vlera") = 10 : Table(k, "DG").Rows.Add(r3)
+                                        Assert.False(CBool(CallM(k, "Snimi")))
+                                    End Sub)
+                        total = GetM(GetM(f, "t_v_kompenzim"), "Value")
+                    End Sub, boxes)
+        Assert.Equal(1150.0, CDbl(Scalar(conn, "SELECT SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE Kompenzim_KlientID = 7 AND Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000031'")))
         Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM kat_kompenzim")))
+        Assert.Equal(1150.0, CDbl(total))
         Assert.Contains(boxes, Function(b) b.Contains("образложение и износ"))
     End Sub
 
-    ' Cooperants (Kooperant_main, b_shto_ndales): the charge for every cooperant is handed back only when its reason
-    ' and an amount above 0 are given.
+    ' Cooperants (Kooperant_main, b_shto_ndales -> Kooperant_Shto_shpenzime_all): one charge is booked as a deduction
+    ' for every cooperant listed, once its reason and an amount above 0 are given.
     <Fact>
-    Public Sub A_charge_for_all_cooperants_is_handed_back_only_when_valid()
-        NewDatabase()
+    Public Sub A_charge_for_all_cooperants_is_booked_for_each_only_when_valid()
+        Dim conn = Cooperants()
         Dim boxes As New List(Of String)
-        Dim bad, good As Double
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_Shto_shpenzime_all")
-                 SetM(f, "Par_Godina", 2024)
-                 SetM(f, "Par_Mesec", 3)
-                 SetM(f, "Par_Artikal", "000001")
-                 f.Show()
-                 CType(GetM(f, "t_Obrazlozenie"), Control).Text = "Анализа"
-                 CType(GetM(f, "t_Iznos"), Control).Text = "-5"
-                 CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
-                 bad = CDbl(ModuleField("_Iznos"))
-                 CType(GetM(f, "t_Iznos"), Control).Text = "40"
-                 CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
-                 good = CDbl(ModuleField("_Iznos"))
-             End Sub, boxes)
-        Assert.Equal(0.0, bad)
-        Assert.Equal(40.0, good)
-        Assert.Equal("Анализа", CStr(ModuleField("_Obrazlozenie")))
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        RunOnDialog(Sub() CType(GetM(f, "b_shto_ndales"), Button).PerformClick(), "Kooperant_Shto_shpenzime_all",
+                                    Sub(d)
+                                        CType(GetM(d, "t_Obrazlozenie"), Control).Text = "Анализа"
+                                        CType(GetM(d, "t_Iznos"), Control).Text = "-5"
+                                        CType(GetM(d, "BTN_PRODOLZI"), Button).PerformClick()
+                                        CType(GetM(d, "t_Iznos"), Control).Text = "40"
+                                        CType(GetM(d, "BTN_PRODOLZI"), Button).PerformClick()
+                                    End Sub)
+                    End Sub, boxes)
+        Assert.Equal("7|40|Анализа,8|40|Анализа", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Kompenzim_KlientID, Kompenzim_Vlera, Kompenzim_Shkaku) ORDER BY Kompenzim_KlientID) FROM kat_kompenzim WHERE Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000031'")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
@@ -708,10 +718,7 @@ Public Class CatalogueTests
     ' month and article are saved with their total and value; a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
-        Dim conn = NewDatabase()
-        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
-                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
-                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
+        Dim conn = Cooperants()
         Dim boxes As New List(Of String)
         OnPurchases(Sub(f)
                         ChooseMonth(f)
