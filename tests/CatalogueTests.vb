@@ -521,8 +521,11 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
-    ''' <summary>An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved.</summary>
-    Private Shared Sub EnterOrder(f As Form, tipDok As String)
+    ''' <summary>
+    ''' An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved by
+    ''' <paramref name="finish"/> (_Snimi, or a print, which saves first).
+    ''' </summary>
+    Private Shared Sub EnterOrder(f As Form, tipDok As String, Optional finish As String = "_Snimi")
         Dim dg = CType(GetM(f, "DG"), DataGridView)
         Dim r = 0
         For Each a In {({"000011", "10"}), ({"000012", "4"})}
@@ -535,7 +538,7 @@ Public Class CatalogueTests
             CallM(f, "Matematika_DDVMK_6", r)
             r += 1
         Next
-        CallM(f, "_Snimi")
+        CallM(f, finish)
     End Sub
 
     ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
@@ -619,16 +622,19 @@ Public Class CatalogueTests
     End Sub
 
     ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
-    ' supplier's prices, saved line by line, and the orders' list shows it; Нов without unit and supplier is refused.
+    ' supplier's prices, saved line by line by its short print (Rpt_Poracka_Od_Klienti), which lists its lines, and the
+    ' orders' list shows it; Нов without unit and supplier is refused.
     <Fact>
     Public Sub A_supplier_order_is_saved_at_supplier_prices_and_listed()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
                    "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (6, 'Мелница ДООЕЛ', 'D', '220', '0006');" &
                    "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 30, 35.4, 50, 59, 1), ('2', '000012', 'Шеќер', 'кг', 25, 29.5, 40, 47.2, 1)")
+        Logo()
         Dim boxes As New List(Of String)
         Dim list As Form = Nothing
         Dim listed As DataTable = Nothing
+        Dim rows As DataTable = Nothing
         OnDialog(Sub()
                      list = Make("MatEX_Poracka")
                      list.Show()
@@ -638,7 +644,8 @@ Public Class CatalogueTests
                      CType(GetM(list, "btn_Nov"), Button).PerformClick()
                      listed = Table(list, "DG")
                  End Sub, "MatEX_Poracka_Stavki",
-                 Sub(f) EnterOrder(f, "000333"), boxes)
+                 Sub(f) EnterOrder(f, "000333", "_Print_Kratko"), boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
+        Assert.Equal({"000011|Брашно|10", "000012|Шеќер|4"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Isprat_Out_Sifra")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("Kolicina"))).ToArray())
         Assert.Equal("000011|10|354,000012|4|118", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_ProdIznosSoDDV) ORDER BY Mat_Isprat_Out_Rbr) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000333' AND Mat_Isprat_Out_Kupuvac_ID = 6")))
         Assert.Equal(1, listed.Rows.Count)
         Assert.Equal("Мелница ДООЕЛ", CStr(listed.Rows(0)("Назив")))
