@@ -148,6 +148,11 @@ Public Class CatalogueTests
                     watch.Stop()
                     watch.Dispose()
                     ' Every window of this thread goes before the thread ends: Mono keeps one window list for all threads.
+                    ' The dialogs read here are closed but not disposed (ShowDialog leaves that to its caller); left to
+                    ' the finalizer, they lay out their disposed owners and Mono's GDI+ ends the run.
+                    For Each f In handed
+                        f.Dispose()
+                    Next
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         f.Close()
                         f.Dispose()
@@ -202,26 +207,29 @@ Public Class CatalogueTests
     ''' them.
     ''' </summary>
     Private Shared Sub RunOnDialog(opener As Action, dialog As String, steps As Action(Of Form))
+        Dim shown As Form = Nothing
         Dim ran = False
         Dim failure As Exception = Nothing
         Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler wait.Tick,
             Sub()
-                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
-                If f Is Nothing Then Return
+                shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
+                If shown Is Nothing Then Return
                 wait.Stop()
                 Try
-                    steps(f)
+                    steps(shown)
                     ran = True
                 Catch ex As Exception
                     failure = ex
                 End Try
-                f.Close()
+                shown.Close()
             End Sub
         wait.Start()
         opener()
         wait.Stop()
         wait.Dispose()
+        ' closed by ShowDialog's end but not disposed: it goes while its owner is still there
+        shown?.Dispose()
         If failure IsNot Nothing Then Throw New Exception("in " & dialog, failure)
         Assert.True(ran, dialog & " did not open")
     End Sub
