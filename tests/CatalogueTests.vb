@@ -38,7 +38,11 @@ Public Class CatalogueTests
     ' The tables of this area that the program creates itself at login (Mod_Ndrime_Ne_Baze), as it creates them.
     Private Const CodeTables As String =
         "CREATE TABLE `mat_normativ` ( `normativ_ID` int(11) NOT NULL AUTO_INCREMENT, `normativ_nrintern` varchar(6) DEFAULT '', `normativ_barcode` varchar(15) DEFAULT '', `normativ_nabcena` varchar(1) DEFAULT '', `normativ_rbr` int(11) DEFAULT '0', `normativ_sifra` varchar(6) DEFAULT '', `normativ_naziv` varchar(150) DEFAULT '', `normativ_edmera` varchar(10) DEFAULT '', `normativ_kolicina` double DEFAULT '0', `normativ_Kalo` double DEFAULT '0',  `normativ_fid` varchar(50) DEFAULT '', `normativ_IntMagacin` int(11) DEFAULT '0', `normativ_OrgEd` varchar(6) DEFAULT '', `normativ_cena` double DEFAULT '0', PRIMARY KEY (`normativ_ID`)  ) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
-        "CREATE TABLE `kat_vaga` (`Vaga_ID` int(11) NOT NULL AUTO_INCREMENT,`Vaga_IP_Address` varchar(255) DEFAULT NULL,`Vaga_Pershkrim` varchar(255) DEFAULT NULL,PRIMARY KEY (`Vaga_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;"
+        "CREATE TABLE `kat_vaga` (`Vaga_ID` int(11) NOT NULL AUTO_INCREMENT,`Vaga_IP_Address` varchar(255) DEFAULT NULL,`Vaga_Pershkrim` varchar(255) DEFAULT NULL,PRIMARY KEY (`Vaga_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `kat_boja` (  `Kon_Boja_ID` varchar(2) NOT NULL,  `Kon_Boja_Ime` varchar(250) DEFAULT '',  PRIMARY KEY (`Kon_Boja_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `llojdokumenti` (`Dok_Sifra` varchar(6) NOT NULL DEFAULT '',`Dok_Emri` varchar(50) DEFAULT '',`Dok_Pershkrim` varchar(150) DEFAULT '',`Dok_Delete` tinyint(4) DEFAULT '0',  PRIMARY KEY (`Dok_Sifra`) USING BTREE  ) ENGINE=InnoDB DEFAULT CHARSET=utf8 ROW_FORMAT=DYNAMIC;" &
+        "CREATE TABLE `klient_sub`(`KlientSub_ID` int(11) NOT NULL AUTO_INCREMENT,`KlientSub_Emri` varchar(100) DEFAULT '',`KlientSub_Vendi` varchar(50) DEFAULT '',`KlientSub_Rruga` varchar(50) DEFAULT '',`KlientSub_Tel` varchar(100) DEFAULT '',`KlientSub_PersonKontakt` varchar(50) DEFAULT '',`KlientSub_PersonKontaktTel` varchar(100) DEFAULT '',`KlientSub_Pershkrim` varchar(200) DEFAULT '',`KlientSub_Email` varchar(100) DEFAULT '',PRIMARY KEY (`KlientSub_ID`)) ENGINE=InnoDB AUTO_INCREMENT=1 DEFAULT CHARSET=utf8;"
 
     ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
     Private Shared Function NewDatabase() As String
@@ -144,6 +148,11 @@ Public Class CatalogueTests
                     watch.Stop()
                     watch.Dispose()
                     ' Every window of this thread goes before the thread ends: Mono keeps one window list for all threads.
+                    ' The dialogs read here are closed but not disposed (ShowDialog leaves that to its caller); left to
+                    ' the finalizer, they lay out their disposed owners and Mono's GDI+ ends the run.
+                    For Each f In handed
+                        f.Dispose()
+                    Next
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         f.Close()
                         f.Dispose()
@@ -192,6 +201,74 @@ Public Class CatalogueTests
         Return CType(CType(GetM(f, grid), DataGridView).DataSource, DataTable)
     End Function
 
+    ''' <summary>
+    ''' Runs the opener on the window thread; when it shows the window named <paramref name="dialog"/> (as a dialog),
+    ''' the steps run on that window, with the message boxes they raise read and closed, and the window is closed after
+    ''' them.
+    ''' </summary>
+    Private Shared Sub RunOnDialog(opener As Action, dialog As String, steps As Action(Of Form))
+        Dim shown As Form = Nothing
+        Dim ran = False
+        Dim failure As Exception = Nothing
+        Dim wait As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler wait.Tick,
+            Sub()
+                shown = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = dialog AndAlso x.Visible)
+                If shown Is Nothing Then Return
+                wait.Stop()
+                Try
+                    steps(shown)
+                    ran = True
+                Catch ex As Exception
+                    failure = ex
+                End Try
+                shown.Close()
+            End Sub
+        wait.Start()
+        opener()
+        wait.Stop()
+        wait.Dispose()
+        ' closed by ShowDialog's end but not disposed: it goes while its owner is still there
+        shown?.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("in " & dialog, failure)
+        Assert.True(ran, dialog & " did not open")
+    End Sub
+
+    ''' <summary>The same on a window thread of its own (<see cref="OnUi"/>).</summary>
+    Private Shared Sub OnDialog(opener As Action, dialog As String, steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+        OnUi(Sub() RunOnDialog(opener, dialog, steps), boxes, "mk-MK", dialogs)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the cooperant purchases as the program does: the main window's cooperants button (RadButtonElement105)
+    ''' opens the cooperants' list (Mat_Kat_KooperantKat), whose Откуп opens Kooperant_main as a dialog.
+    ''' </summary>
+    Private Shared Sub OnPurchases(steps As Action(Of Form), boxes As List(Of String), Optional dialogs As Dictionary(Of String, Action(Of Form)) = Nothing)
+        OnDialog(Sub()
+                     Dim list = Make("Mat_Kat_KooperantKat")
+                     list.Show()
+                     CType(GetM(list, "btn_Otkup"), Button).PerformClick()
+                 End Sub, "Kooperant_main", steps, boxes, dialogs)
+    End Sub
+
+    ''' <summary>A database with a unit, milk (000031) and the cooperants 7 and 8.</summary>
+    Private Shared Function Cooperants() As String
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
+                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
+        Return conn
+    End Function
+
+    ''' <summary>Kooperant_main: unit 310010, March 2024, article 000031 (milk), cooperant 7.</summary>
+    Private Shared Sub ChooseMonth(f As Form)
+        SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
+        SetM(GetM(f, "c_viti"), "Value", 2024)
+        SetM(GetM(f, "c_muaji"), "Value", 3)
+        SetM(GetM(f, "c_art"), "Value", "000031")
+        CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
+    End Sub
+
     ' Job 44: article groups (RB4). Two groups are saved and read back; one without a name is refused with the message.
     <Fact>
     Public Sub Article_groups_are_saved_and_a_nameless_one_is_refused()
@@ -215,6 +292,42 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM artgrup")))
         Assert.Equal("Храна", CStr(Scalar(conn, "SELECT ArtGrup_Emri FROM artgrup ORDER BY ArtGrup_ID DESC LIMIT 1")))
         Assert.Contains(boxes, Function(b) b.Contains("назив на групата"))
+    End Sub
+
+    ' Jobs 44 and 45, the catalogues kept in a grid: VAT rates (RB75), colours (RB121), document kinds (RB8), sales reps
+    ' (RB148), customer sub-accounts (RB106). Two rows entered are saved and read back as the program's lists read them
+    ' (document kinds and sales reps not marked deleted); a row without its required field is refused with the message.
+    <Theory>
+    <InlineData("Mat_Kat_DDVTarifa", "Tatim_Emri|Tatim_Perqin", "ДДВ 18|18;ДДВ 5|5;|10", "назив на тарифата", "SELECT GROUP_CONCAT(CONCAT_WS('|', Tatim_Emri, Tatim_Perqin) ORDER BY Tatim_ID) FROM llojtatimesh")>
+    <InlineData("Mat_Kat_Kon_Boja", "Kon_Boja_ID|Kon_Boja_Ime", "10|Бела;11|Зелена;|Сина", "шифра на бојата", "SELECT GROUP_CONCAT(CONCAT_WS('|', Kon_Boja_ID, Kon_Boja_Ime) ORDER BY Kon_Boja_ID) FROM kat_boja")>
+    <InlineData("Mat_Kat_VidDok", "Dok_Sifra|Dok_Emri", "000150|Требување;000222|Нарачка;|Без шифра", "шифра на документот", "SELECT GROUP_CONCAT(CONCAT_WS('|', Dok_Sifra, Dok_Emri) ORDER BY Dok_Sifra) FROM llojdokumenti WHERE Dok_Delete = 0")>
+    <InlineData("Mat_Kat_Komercialist", "Komerc_Emri|Komerc_Mbiemri", "Марко|Марков;Ана|Анева;|Без име", "име на комерцијалистот", "SELECT GROUP_CONCAT(CONCAT_WS('|', Komerc_Emri, Komerc_Mbiemri) ORDER BY Komerc_ID) FROM komerc WHERE Komerc_delete = 0")>
+    <InlineData("Mat_Kat_KupuvacSub", "KlientSub_Emri|KlientSub_Vendi", "Објект Центар|Скопје;Објект Аеродром|Скопје;|Битола", "напишете назив.", "SELECT GROUP_CONCAT(CONCAT_WS('|', KlientSub_Emri, KlientSub_Vendi) ORDER BY KlientSub_ID) FROM klient_sub")>
+    Public Sub A_grid_catalogue_saves_its_rows_and_refuses_one_without_its_required_field(form As String, columns As String, rows As String, message As String, check As String)
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim reread As Integer
+        Dim entered = rows.Split(";"c)
+        OnUi(Sub()
+                 Dim f = Make(form)
+                 f.Show()
+                 For Each line In entered
+                     Dim r = Table(f, "DG").NewRow()
+                     Dim values = line.Split("|"c)
+                     For i = 0 To values.Length - 1
+                         r(columns.Split("|"c)(i)) = values(i)
+                     Next
+                     Table(f, "DG").Rows.Add(r)
+                     Assert.Equal(values(0) <> "", CBool(CallM(f, "Snimi")))
+                 Next
+                 f.Close()
+                 Dim g = Make(form)
+                 g.Show()
+                 reread = Table(g, "DG").Rows.Count
+             End Sub, boxes)
+        Assert.Equal(2, reread)
+        Assert.Equal(entered(0) & "," & entered(1), CStr(Scalar(conn, check)))
+        Assert.Single(boxes.Where(Function(b) b.Contains(message)))
     End Sub
 
     ' Job 45: organisational units (RB80). Two units are entered on their card and the list shows them; a code that is
@@ -251,56 +364,52 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
-    ' Cooperants (Kooperant_main, b_odbitoci): one cooperant's deductions for a month and article are saved with the
-    ' cooperant, year, month and article; one without a reason is refused with the message.
+    ' Cooperant deductions (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main, b_odbitoci ->
+    ' Kooperant_kompenzacii): the chosen cooperant's deductions for the month and article are saved with the cooperant,
+    ' year, month and article, one without a reason is refused with the message, and the month shows their total.
     <Fact>
     Public Sub Cooperant_deductions_are_saved_for_the_month_and_a_reasonless_one_is_refused()
-        Dim conn = NewDatabase()
+        Dim conn = Cooperants()
+        Exec(conn, "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30)")
         Dim boxes As New List(Of String)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_kompenzacii")
-                 SetM(f, "Par_KlientID", 7)
-                 SetM(f, "Par_Godina", 2024)
-                 SetM(f, "Par_Mesec", 3)
-                 SetM(f, "Par_Artikal", "000001")
-                 f.Show()
-                 Dim dt = Table(f, "DG")
-                 Dim r1 = dt.NewRow() : r1("Kompenzim_Shkaku") = "Превоз" : r1("Kompenzim_Vlera") = 150.5 : dt.Rows.Add(r1)
-                 Dim r2 = dt.NewRow() : r2("Kompenzim_Shkaku") = "Аванс" : r2("Kompenzim_Vlera") = 1000 : dt.Rows.Add(r2)
-                 Assert.True(CBool(CallM(f, "Snimi")))
-                 Dim r3 = Table(f, "DG").NewRow() : r3("Kompenzim_Vlera") = 10 : Table(f, "DG").Rows.Add(r3)
-                 Assert.False(CBool(CallM(f, "Snimi")))
-                 f.Close()
-             End Sub, boxes)
-        Assert.Equal(1150.5, CDbl(Scalar(conn, "SELECT SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE Kompenzim_KlientID = 7 AND Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000001'")))
+        Dim total As Object = Nothing
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        RunOnDialog(Sub() CType(GetM(f, "b_odbitoci"), Button).PerformClick(), "Kooperant_kompenzacii",
+                                    Sub(k)
+                                        Dim dt = Table(k, "DG")
+                                        Dim r1 = dt.NewRow() : r1("Kompenzim_Shkaku") = "Превоз" : r1("Kompenzim_Vlera") = 150 : dt.Rows.Add(r1)
+                                        Dim r2 = dt.NewRow() : r2("Kompenzim_Shkaku") = "Аванс" : r2("Kompenzim_Vlera") = 1000 : dt.Rows.Add(r2)
+                                        Assert.True(CBool(CallM(k, "Snimi")))
+                                        Dim r3 = Table(k, "DG").NewRow() : r3("Kompenzim_Vlera") = 10 : Table(k, "DG").Rows.Add(r3)
+                                        Assert.False(CBool(CallM(k, "Snimi")))
+                                    End Sub)
+                        total = GetM(GetM(f, "t_v_kompenzim"), "Value")
+                    End Sub, boxes)
+        Assert.Equal(1150.0, CDbl(Scalar(conn, "SELECT SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE Kompenzim_KlientID = 7 AND Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000031'")))
         Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM kat_kompenzim")))
+        Assert.Equal(1150.0, CDbl(total))
         Assert.Contains(boxes, Function(b) b.Contains("образложение и износ"))
     End Sub
 
-    ' Cooperants (Kooperant_main, b_shto_ndales): the charge for every cooperant is handed back only when its reason
-    ' and an amount above 0 are given.
+    ' Cooperants (Kooperant_main, b_shto_ndales -> Kooperant_Shto_shpenzime_all): one charge is booked as a deduction
+    ' for every cooperant listed, once its reason and an amount above 0 are given.
     <Fact>
-    Public Sub A_charge_for_all_cooperants_is_handed_back_only_when_valid()
-        NewDatabase()
+    Public Sub A_charge_for_all_cooperants_is_booked_for_each_only_when_valid()
+        Dim conn = Cooperants()
         Dim boxes As New List(Of String)
-        Dim bad, good As Double
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_Shto_shpenzime_all")
-                 SetM(f, "Par_Godina", 2024)
-                 SetM(f, "Par_Mesec", 3)
-                 SetM(f, "Par_Artikal", "000001")
-                 f.Show()
-                 CType(GetM(f, "t_Obrazlozenie"), Control).Text = "Анализа"
-                 CType(GetM(f, "t_Iznos"), Control).Text = "-5"
-                 CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
-                 bad = CDbl(ModuleField("_Iznos"))
-                 CType(GetM(f, "t_Iznos"), Control).Text = "40"
-                 CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
-                 good = CDbl(ModuleField("_Iznos"))
-             End Sub, boxes)
-        Assert.Equal(0.0, bad)
-        Assert.Equal(40.0, good)
-        Assert.Equal("Анализа", CStr(ModuleField("_Obrazlozenie")))
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        RunOnDialog(Sub() CType(GetM(f, "b_shto_ndales"), Button).PerformClick(), "Kooperant_Shto_shpenzime_all",
+                                    Sub(d)
+                                        CType(GetM(d, "t_Obrazlozenie"), Control).Text = "Анализа"
+                                        CType(GetM(d, "t_Iznos"), Control).Text = "-5"
+                                        CType(GetM(d, "BTN_PRODOLZI"), Button).PerformClick()
+                                        CType(GetM(d, "t_Iznos"), Control).Text = "40"
+                                        CType(GetM(d, "BTN_PRODOLZI"), Button).PerformClick()
+                                    End Sub)
+                    End Sub, boxes)
+        Assert.Equal("7|40|Анализа,8|40|Анализа", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Kompenzim_KlientID, Kompenzim_Vlera, Kompenzim_Shkaku) ORDER BY Kompenzim_KlientID) FROM kat_kompenzim WHERE Kompenzim_Viti = 2024 AND Kompenzim_Muaji = 3 AND Kompenzim_Art = '000031'")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
@@ -400,8 +509,7 @@ Public Class CatalogueTests
     <Fact>
     Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
         Dim conn = NewDatabase()
-        Exec(conn, "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
-                   "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
+        Exec(conn, "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
         Dim boxes As New List(Of String)
         OnUi(Sub()
                  For Each a In {({"5310001", "000001", "Леб"}), ({"5310002", "000002", "Кифла"}), ({"", "000003", "Бурек"})}
@@ -419,6 +527,73 @@ Public Class CatalogueTests
              End Sub, boxes)
         Assert.Equal("5310001|000001|Леб|парче|1,5310002|000002|Кифла|парче|1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) ORDER BY Art_NrIntern) FROM art")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
+    End Sub
+
+    ''' <summary>
+    ''' An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved by
+    ''' <paramref name="finish"/> (_Snimi, or a print, which saves first).
+    ''' </summary>
+    Private Shared Sub EnterOrder(f As Form, tipDok As String, Optional finish As String = "_Snimi")
+        Dim dg = CType(GetM(f, "DG"), DataGridView)
+        Dim r = 0
+        For Each a In {({"000011", "10"}), ({"000012", "4"})}
+            dg.Rows.Insert(r)
+            dg.Item(0, r).Value = r + 1
+            dg.Item(1, r).Value = a(0)
+            dg.CurrentCell = dg.Item(1, r)
+            CallM(f, "ArtID_Kerko", a(0), "S", "310010", tipDok)
+            dg.Item(6, r).Value = CDbl(a(1))
+            CallM(f, "Matematika_DDVMK_6", r)
+            r += 1
+        Next
+        CallM(f, finish)
+    End Sub
+
+    ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
+    ' catalogue lists are printed with their prices.
+    <Fact>
+    Public Sub The_price_list_prints_the_listed_articles_with_their_prices()
+        Dim conn = NewDatabase()
+        Logo()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пекара');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Леб', 'парче', 25.42, 30, 1, 1), ('5310002', '000002', 'Кифла', 'парче', 12.71, 15, 1, 1)")
+        Dim rows As DataTable = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 CallM(f, "_print")
+             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
+        Assert.Equal({"000001|Леб|30", "000002|Кифла|15"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("art_kat_print_art_nrintern")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("art_kat_print_art_ProcenaDDV"))).OrderBy(Function(x) x).ToArray())
+    End Sub
+
+    ' Job 44, barcodes (Mat_Kat_art, Bar Code -> Mat_Kat_Art_Barcode): articles are added by code or barcode, an unknown
+    ' code is refused with the message, and each article prints as many labels as asked.
+    <Fact>
+    Public Sub Barcode_labels_are_printed_as_many_as_asked_and_an_unknown_code_is_refused()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18);" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('5310001', '000001', 'Леб', 'парче', 30, 1), ('5310002', '000002', 'Кифла', 'парче', 15, 1)")
+        Dim boxes As New List(Of String)
+        Dim labels As Integer
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_Art_Barcode")
+                 f.Show()
+                 For Each code In {"000001", "5310002", "999999"}
+                     CType(GetM(f, "t_Sifra"), Control).Text = code
+                     CType(GetM(f, "btn_Dodaj"), Button).PerformClick()
+                 Next
+                 Table(f, "DG").Rows(0)("Art_Sasia") = 2
+                 ' there is no printer here: the pages are drawn on a picture by the handler that prints them
+                 Using bmp As New Drawing.Bitmap(400, 200), g = Drawing.Graphics.FromImage(bmp)
+                     Dim page As New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(0, 0, 400, 200), New Drawing.Rectangle(0, 0, 400, 200), Nothing)
+                     Do
+                         CallM(f, "Print_Label_PrintPage", f, page)
+                         labels += 1
+                     Loop While page.HasMorePages AndAlso labels < 10
+                 End Using
+             End Sub, boxes)
+        Assert.Equal(3, labels)
+        Assert.Single(boxes.Where(Function(b) b.Contains("999999 не постои")))
     End Sub
 
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
@@ -443,19 +618,7 @@ Public Class CatalogueTests
                  SetM(f, "Par_Opis", "")
                  SetM(f, "Par_PorackaBR", "")
                  f.Show()
-                 Dim dg = CType(GetM(f, "DG"), DataGridView)
-                 Dim r = 0
-                 For Each a In {({"000011", "10"}), ({"000012", "4"})}
-                     dg.Rows.Insert(r)
-                     dg.Item(0, r).Value = r + 1
-                     dg.Item(1, r).Value = a(0)
-                     dg.CurrentCell = dg.Item(1, r)
-                     CallM(f, "ArtID_Kerko", a(0), "S", "310010", "000222")
-                     dg.Item(6, r).Value = CDbl(a(1))
-                     CallM(f, "Matematika_DDVMK_6", r)
-                     r += 1
-                 Next
-                 CallM(f, "_Snimi")
+                 EnterOrder(f, "000222")
                  Dim list = Make("MatEX_Naracka")
                  list.Show()
                  listed = Table(list, "DG")
@@ -466,8 +629,40 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
+    ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
+    ' supplier's prices, saved line by line by its short print (Rpt_Poracka_Od_Klienti), which lists its lines, and the
+    ' orders' list shows it; Нов without unit and supplier is refused.
+    <Fact>
+    Public Sub A_supplier_order_is_saved_at_supplier_prices_and_listed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (6, 'Мелница ДООЕЛ', 'D', '220', '0006');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 30, 35.4, 50, 59, 1), ('2', '000012', 'Шеќер', 'кг', 25, 29.5, 40, 47.2, 1)")
+        Logo()
+        Dim boxes As New List(Of String)
+        Dim list As Form = Nothing
+        Dim listed As DataTable = Nothing
+        Dim rows As DataTable = Nothing
+        OnDialog(Sub()
+                     list = Make("MatEX_Poracka")
+                     list.Show()
+                     CType(GetM(list, "btn_Nov"), Button).PerformClick()
+                     CType(GetM(list, "cmb_OrgEd"), ComboBox).SelectedValue = "310010"
+                     CType(GetM(list, "cmb_Partner"), ComboBox).SelectedValue = 6
+                     CType(GetM(list, "btn_Nov"), Button).PerformClick()
+                     listed = Table(list, "DG")
+                 End Sub, "MatEX_Poracka_Stavki",
+                 Sub(f) EnterOrder(f, "000333", "_Print_Kratko"), boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
+        Assert.Equal({"000011|Брашно|10", "000012|Шеќер|4"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Isprat_Out_Sifra")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("Kolicina"))).ToArray())
+        Assert.Equal("000011|10|354,000012|4|118", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_ProdIznosSoDDV) ORDER BY Mat_Isprat_Out_Rbr) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000333' AND Mat_Isprat_Out_Kupuvac_ID = 6")))
+        Assert.Equal(1, listed.Rows.Count)
+        Assert.Equal("Мелница ДООЕЛ", CStr(listed.Rows(0)("Назив")))
+        Assert.Equal(472.0, CDbl(listed.Rows(0)("Износ")), 2)
+        Assert.Single(boxes.Where(Function(b) b.Contains("организациона единица и партнер")))
+    End Sub
+
     ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
-    ' line by line and the requisitions' list shows it with its lines.
+    ' line by line and the requisitions' list shows it with its lines; articles out of stock are warned of.
     <Fact>
     Public Sub A_requisition_is_saved_and_listed()
         Dim conn = NewDatabase()
@@ -507,33 +702,49 @@ Public Class CatalogueTests
         Assert.Equal(1, listed.Rows.Count)
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
+        ' nothing is in stock: each article is warned of as it is chosen, and the requisition is still taken
+        Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
     End Sub
 
-    ' Cooperant purchases (Kooperant_main): a cooperant's daily litres for a month and article are saved with their
-    ' total and value; a month with litres and no price is refused with the message.
+    ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
+    ' window it opens (Откуп -> Kooperant_main) lists them; one without a name is refused with the message.
+    <Fact>
+    Public Sub Cooperants_are_saved_and_the_purchases_window_lists_them()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim listed As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_KooperantKat")
+                 f.Show()
+                 For Each c In {({"Петре", "Петров", "Велес"}), ({"Јана", "Јанева", "Штип"}), ({"", "Без име", "Велес"})}
+                     Dim r = Table(f, "DG").NewRow() : r("Klient_Emri") = c(0) : r("Klient_Mbiemri") = c(1) : r("Klient_Vendi") = c(2)
+                     Table(f, "DG").Rows.Add(r)
+                     Assert.Equal(c(0) <> "", CBool(CallM(f, "Snimi")))
+                 Next
+                 f.Close()
+             End Sub, boxes)
+        OnPurchases(Sub(f) listed = CType(GetM(f, "DG"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value) & "|" & CStr(r.Cells(2).Value)).ToArray(), boxes)
+        Assert.Equal({"Петре Петров|Велес", "Јана Јанева|Штип"}, listed)
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM kat_koop")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("име на кооперантот")))
+    End Sub
+
+    ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a
+    ' month and article are saved with their total and value; a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
-        Dim conn = NewDatabase()
-        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Откуп');" &
-                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('31', '000031', 'Млеко', 'лит', 1);" &
-                   "INSERT INTO kat_koop (Klient_ID, Klient_Emri, Klient_Mbiemri, Klient_Vendi, Klient_delete) VALUES (7, 'Петре', 'Петров', 'Велес', 0), (8, 'Јана', 'Јанева', 'Велес', 0)")
+        Dim conn = Cooperants()
         Dim boxes As New List(Of String)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_main")
-                 f.Show()
-                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
-                 SetM(GetM(f, "c_viti"), "Value", 2024)
-                 SetM(GetM(f, "c_muaji"), "Value", 3)
-                 SetM(GetM(f, "c_art"), "Value", "000031")
-                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
-                 SetM(GetM(f, "d1"), "Value", 10)
-                 SetM(GetM(f, "d2"), "Value", 12)
-                 CallM(f, "matematika")
-                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
-                 SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
-                 CallM(f, "matematika")
-                 CType(GetM(f, "B_Snimi"), Button).PerformClick()
-             End Sub, boxes, "mk-MK")
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        SetM(GetM(f, "d1"), "Value", 10)
+                        SetM(GetM(f, "d2"), "Value", 12)
+                        CallM(f, "matematika")
+                        CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                        SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
+                        CallM(f, "matematika")
+                        CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                    End Sub, boxes)
         Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
     End Sub
@@ -649,8 +860,9 @@ Public Class CatalogueTests
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
     End Sub
 
-    ' Cooperant prints (Kooperant_main -> MatEX_Prodazba_Print): the month's report lists each cooperant's litres, the
-    ' deductions report each cooperant's deductions, the single cooperant's print his month with its deductions.
+    ' Cooperant prints (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main -> MatEX_Prodazba_Print): the month's
+    ' report lists each cooperant's litres, the deductions report each cooperant's deductions, the single cooperant's
+    ' print his month with its deductions.
     <Fact>
     Public Sub Cooperant_prints_list_the_month_and_the_deductions()
         Dim conn = NewDatabase()
@@ -660,20 +872,14 @@ Public Class CatalogueTests
                    "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30), (8, '310010', 2024, 3, '000031', 10, 10, 30);" &
                    "INSERT INTO kat_kompenzim (Kompenzim_KlientID, Kompenzim_Viti, Kompenzim_Muaji, Kompenzim_Art, Kompenzim_Vlera, Kompenzim_Shkaku, Kompenzim_Data) VALUES (7, 2024, 3, '000031', 100, 'Сточна храна', '2024-03-10'), (7, 2024, 3, '000031', 50, 'Превоз', '2024-03-20'), (8, 2024, 3, '000031', 40, 'Превоз', '2024-03-20')")
         Dim prints As New List(Of DataTable)
-        OnUi(Sub()
-                 Dim f = Make("Kooperant_main")
-                 f.Show()
-                 SetM(GetM(f, "cmb_ProdMesto"), "Value", "310010")
-                 SetM(GetM(f, "c_viti"), "Value", 2024)
-                 SetM(GetM(f, "c_muaji"), "Value", 3)
-                 SetM(GetM(f, "c_art"), "Value", "000031")
-                 CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
-                 SetM(GetM(f, "t_v_kompenzim"), "Value", 150)
-                 ' the buttons sit on tabs that are not shown, so their handlers are called as their clicks call them
-                 For Each b In {"UltraButton2_Click_1", "UltraButton4_Click", "UltraButton6_Click"}
-                     CallM(f, b, f, EventArgs.Empty)
-                 Next
-             End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        SetM(GetM(f, "t_v_kompenzim"), "Value", 150)
+                        ' the buttons sit on tabs that are not shown, so their handlers are called as their clicks call them
+                        For Each b In {"UltraButton2_Click_1", "UltraButton4_Click", "UltraButton6_Click"}
+                            CallM(f, b, f, EventArgs.Empty)
+                        Next
+                    End Sub, New List(Of String), New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
                                                                                                                                  prints.Add(Printed(p))
                                                                                                                                  If prints.Count = 3 Then prints.Add(SubPrinted(p, "Koop_Detal_Odbitoci1", "RPT_SQL"))
                                                                                                                              End Sub}})
