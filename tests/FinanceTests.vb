@@ -192,10 +192,12 @@ Public Class FinanceTests
     End Sub
 
     ' Job 6: account balances (RB49). The list's query sums the opening balances and the entries of the period per
-    ' account; an entry outside the period is left out and the balance is debit less credit.
+    ' account; an entry outside the period is left out and the balance is debit less credit. A period that starts
+    ' after it ends is refused with the code's message.
     <Fact>
     Public Sub Account_balances_sum_the_opening_balances_and_the_period()
         Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('740000', 'Приходи')")
             Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '2024-01-01', 500, 0)")
@@ -216,16 +218,26 @@ Public Class FinanceTests
             Assert.Equal(100.0, CDbl(t.Rows(0)("Pobaruva")))
             Assert.Equal(700.0, CDbl(t.Rows(0)("Saldo")))
             Assert.Equal(-300.0, CDbl(t.Rows(1)("Saldo")))
+            OnUi(Sub()
+                     Dim f = Make("Saldo_NewLook_Konti_par")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "data_prej"), DateTimePicker).Value = Today.AddDays(1)
+                     CallM(f, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
         Finally
             Drop(conn)
         End Try
     End Sub
 
     ' Job 16: account change (RB115). The postings of one account move to another, the entries and the opening
-    ' balances alike; the others stay. An account that isn't in the chart is not taken.
+    ' balances alike; the others stay. A new account that isn't in the chart is refused by the change window with the
+    ' code's message, and nothing moves.
     <Fact>
     Public Sub An_account_change_moves_its_postings()
         Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('100000', 'Жиро сметка'), ('100100', 'Нова сметка')")
             Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi) VALUES ('100000', 500)")
@@ -235,19 +247,29 @@ Public Class FinanceTests
             Assert.Equal(1L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav_presaldo WHERE Fin_Stav_PocSaldo_KonPlan_Anal_ID = '100100'").Rows(0)(0)))
             Assert.Equal(1L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '740000'").Rows(0)(0)))
             Assert.True(CBool(CallShared("Par_Promena_Konto", "Konto_Postoi", "100100")))
-            Assert.False(CBool(CallShared("Par_Promena_Konto", "Konto_Postoi", "999999")))
+            OnUi(Sub()
+                     Dim f = Make("Par_Promena_Konto")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "t_staro"), Control).Text = "100100"
+                     CType(GetM(f, "t_novo"), Control).Text = "999999"
+                     CallM(f, "btn_Promeni_Click", Nothing, EventArgs.Empty)
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Contains(boxes, Function(b) b.Contains(BadKonto))
+            Assert.Equal(0L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '999999'").Rows(0)(0)))
         Finally
             Drop(conn)
         End Try
     End Sub
 
-    ' Job 2 and 17: entry types are saved; a payment order without a payee is refused with the code's message.
+    ' Job 2 and 17: entry types are saved, a type without its number is refused; a payment order without a payee is
+    ' refused with the code's message.
     <Fact>
     Public Sub Entry_types_are_saved_and_a_payment_order_needs_a_payee()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
-            Dim saved As Boolean = False
+            Dim saved As Boolean = False, refused As Boolean = True
             OnUi(Sub()
                      Dim f = Make("Fin_Tip_Nalog")
                      f.Show() : Application.DoEvents()
@@ -255,6 +277,9 @@ Public Class FinanceTests
                      t.Rows.Add(10, "10", "Извод")
                      t.Rows.Add(20, "20", "Фактури")
                      saved = CBool(CallM(f, "Snimi"))
+                     t = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     t.Rows.Add(DBNull.Value, "30", "Без тип")
+                     refused = CBool(CallM(f, "Snimi"))
                      f.Close()
                      Dim pp = Make("PP_10")
                      pp.Show() : Application.DoEvents()
@@ -262,7 +287,10 @@ Public Class FinanceTests
                      pp.Close()
                  End Sub, boxes)
             Assert.True(saved)
+            Assert.False(refused)
             Assert.Equal("Фактури", Query(conn, "SELECT Fin_tip_nal_Emri FROM fin_tip_nal WHERE Fin_tip_nal_ID = 20").Rows(0)(0))
+            Assert.Equal(2L, CLng(Query(conn, "SELECT COUNT(*) FROM fin_tip_nal").Rows(0)(0)))
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме напишете тип на налог."))
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете примач."))
         Finally
             Drop(conn)
@@ -556,7 +584,8 @@ Public Class FinanceTests
 
     ' Jobs 3, 4 and 5: journal entries. Two entries are entered through the new-entry form; the second is first
     ' saved with a line without description, which the code refuses, and is then saved unbalanced: the list of
-    ' unbalanced entries shows it. Corrected through the correction form, it leaves the list.
+    ' unbalanced entries shows it. Corrected through the correction form, it leaves the list; the first entry is
+    ' corrected too.
     <Fact>
     Public Sub Journal_entries_are_entered_corrected_and_the_unbalanced_listed()
         Dim conn = NewDatabase()
@@ -585,6 +614,10 @@ Public Class FinanceTests
                                 Typed(s, 1, 5, 50.0)
                                 CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
                             End Sub)
+            entries.Enqueue(Sub(s)
+                                Typed(s, 0, 3, "наплата")
+                                CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                            End Sub)
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(s) entries.Dequeue()(s)}}
             Dim unbalanced As DataTable = Nothing, after As DataTable = Nothing
             OnUi(Sub()
@@ -598,10 +631,12 @@ Public Class FinanceTests
                      b.Show() : Application.DoEvents()
                      unbalanced = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
                      b.Close()
-                     Dim i = Make("Fin_NewLook_ispravka_par")
-                     i.Show() : Application.DoEvents()
-                     CType(GetM(i, "txt_nalogbr"), Control).Text = "2"
-                     CallM(i, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     For Each n In {"2", "1"}
+                         Dim i = Make("Fin_NewLook_ispravka_par")
+                         i.Show() : Application.DoEvents()
+                         CType(GetM(i, "txt_nalogbr"), Control).Text = n
+                         CallM(i, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                     Next
                      b = Make("Fin_NewLook_Nebalansirani_Nalozi_Browse")
                      b.Show() : Application.DoEvents()
                      after = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
@@ -611,7 +646,8 @@ Public Class FinanceTests
             Assert.Contains(boxes, Function(x) x.Contains("Снимањето нее извршено"))
             Dim rows = Query(conn, "SELECT Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva, Fin_Stav_dp FROM fin_stav ORDER BY Fin_Stav_Br_nalog, Fin_Stav_nr_rend")
             Assert.Equal(4, rows.Rows.Count)
-            Assert.Equal("УПЛАТА", rows.Rows(0)(2))
+            Assert.Equal("НАПЛАТА", rows.Rows(0)(2))
+            Assert.Equal("УПЛАТА", rows.Rows(1)(2))
             Assert.Equal(300.0, CDbl(rows.Rows(1)(4)))
             Assert.Equal("D", rows.Rows(2)(5))
             Assert.Equal(50.0, CDbl(rows.Rows(3)(4)))
@@ -689,8 +725,8 @@ Public Class FinanceTests
     End Sub
 
     ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
-    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts into the next year's
-    ' database as its opening balances (the income account stays). A reversed period and a carry-over without the
+    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts (two here) into the next
+    ' year's database as its opening balances (the income account stays). A reversed period and a carry-over without the
     ' new year's database are refused with the code's messages.
     <Fact>
     Public Sub Closing_sheet_balances_are_carried_over_to_the_next_year()
@@ -698,8 +734,8 @@ Public Class FinanceTests
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
-            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('740000', 'Приходи')")
-            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0)")
+            Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('740000', 'Приходи'), ('900000', 'Капитал')")
+            Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0), ('900000', '" & y & "-01-01', 0, 500)")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
             Dim listed As Integer = -1
@@ -724,17 +760,18 @@ Public Class FinanceTests
                  End Sub, boxes, dialogs)
             Assert.Contains(boxes, Function(b) b.Contains("Почетниот датум е поголем од крајниот датум."))
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете ја базата на новата година."))
-            Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 1"))
+            Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 2"))
             Assert.True(listed >= 2, "closing sheet rows: " & listed)
             Dim sheet = Query(conn, "SELECT Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob FROM zaklucen_list WHERE Zakl_List_konto IN ('100000', '740000') ORDER BY Zakl_List_konto")
             Assert.Equal(2, sheet.Rows.Count)
             Assert.Equal(700.0, CDbl(sheet.Rows(0)(1)))
             Assert.Equal(300.0, CDbl(sheet.Rows(1)(2)))
-            Dim opening = Query(nextYear, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Datum_evid FROM fin_stav_presaldo")
-            Assert.Equal(1, opening.Rows.Count)
+            Dim opening = Query(nextYear, "SELECT Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Pobaruva FROM fin_stav_presaldo ORDER BY Fin_Stav_PocSaldo_KonPlan_Anal_ID")
+            Assert.Equal(2, opening.Rows.Count)
             Assert.Equal("100000", opening.Rows(0)(0))
             Assert.Equal(700.0, CDbl(opening.Rows(0)(1)))
             Assert.Equal(New Date(y + 1, 1, 1), CDate(opening.Rows(0)(2)).Date)
+            Assert.Equal(500.0, CDbl(opening.Rows(1)(3)))
         Finally
             Drop(conn)
             Drop(nextYear)
@@ -851,10 +888,12 @@ Public Class FinanceTests
     ' Job 14: the VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
     ' and the part of the closing sheet, e.g. "230TP" the credit of the period on 230...) over the quarter's
     ' postings, and is saved and listed. The formulas are set in the first return's editor (Button6), which stores
-    ' them in the rows the schema ships, and the second return reads them from there.
+    ' them in the rows the schema ships, and the second return reads them from there. The first return's check
+    ' (Button1) finds its tax out of line with its base and says so; the second's passes.
     <Fact>
     Public Sub Vat_returns_take_their_fields_from_the_quarters_postings()
         Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
         Try
             Dim y = OfThisYear(conn, "('130000', 'Претходен ДДВ'), ('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_nal, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
@@ -869,6 +908,7 @@ Public Class FinanceTests
                                             CallM(d, "Button6_Click", Nothing, EventArgs.Empty)
                                         End If
                                         fields.Add({CDbl(CType(GetM(d, "a1"), Object).Value), CDbl(CType(GetM(d, "a2"), Object).Value)})
+                                        CallM(d, "Button1_Click", Nothing, EventArgs.Empty)
                                         CallM(d, "Button2_Click", Nothing, EventArgs.Empty)
                                     End Sub}}
             Dim listed As DataTable = Nothing
@@ -882,8 +922,9 @@ Public Class FinanceTests
                      Next
                      listed = CType(CType(GetM(b, "DG"), DataGridView).DataSource, DataTable)
                      b.Close()
-                 End Sub, New List(Of String), dialogs)
+                 End Sub, boxes, dialogs)
             Assert.Equal(2, fields.Count)
+            Assert.Equal(1, boxes.Where(Function(b) b.Contains("Проверете ги Податоците")).Count())
             Assert.Equal({180.0, 90.0}, fields(0))
             Assert.Equal({36.0, 0.0}, fields(1))
             Assert.Equal(2, listed.Rows.Count)
