@@ -52,7 +52,8 @@ Public Class PosTests
                                               Odgovori.Remove(f.GetType.Name)
                                               odg(f)
                                           ElseIf f.GetType.FullName.Contains("MessageBox") Then
-                                              Poraki.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                              Dim tekst = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                              Poraki.Add(If(tekst Is Nothing, f.Text, CStr(tekst.GetValue(f))))
                                               f.DialogResult = DialogResult.Yes
                                               f.Close()
                                           End If
@@ -315,7 +316,9 @@ Public Class PosTests
     Private Shared Sub Vnesi(f As Form, kolona As Integer, tekst As String)
         Dim dg = Ctl(Of DataGridView)(f, "DG")
         If kolona = 1 Then
-            dg.CurrentCell = dg.Item(1, dg.Rows.Add())
+            ' on the empty line the grid moved to after the last one, else on a new line
+            Dim red = If(dg.CurrentCell IsNot Nothing AndAlso Not dg.CurrentRow.IsNewRow AndAlso dg.Item(1, dg.CurrentCell.RowIndex).Value Is Nothing, dg.CurrentCell.RowIndex, dg.Rows.Add())
+            dg.CurrentCell = dg.Item(1, red)
         Else
             dg.CurrentCell = dg.Item(kolona, dg.CurrentCell.RowIndex)
         End If
@@ -396,6 +399,48 @@ Public Class PosTests
         Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub A_sale_becomes_a_delivery_note_for_the_chosen_customer_with_its_lines()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fin_Subanalitika", 0)
+        X("INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_KD, Klient_Vendi) VALUES (7, 'Kupuvac', '120007', '120007', 'K', 'Skopje')")
+        ' The tables the delivery note reads (klient_sub, kurs) are made by the schema upgrade of the first login, as there.
+        Jalvelix.GetType("Jalvelix.Mod_Ndrime_Ne_Baze").GetMethod("Ndro_Databazat", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, Nothing)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 3, "2")
+        Dim linii As String() = Nothing
+        Dim dijalozi As New List(Of Form)
+        Odgovori("MatEX_POS_Select_PrintFisk") = Sub(d) d.BeginInvoke(Sub() Klik(d, "B_Ispratnica"))
+        Odgovori("MatEX_Prodazba_Ispratnica_Par") = Sub(d)
+                                                        dijalozi.Add(d)
+                                                        ' first without a customer: the code's check keeps the form open
+                                                        d.BeginInvoke(Sub()
+                                                                          Klik(d, "btn_prodolzi")
+                                                                          Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Kupuvac").Value = "120007"
+                                                                          Klik(d, "btn_prodolzi")
+                                                                      End Sub)
+                                                    End Sub
+        Odgovori("MatEX_Prodazba_Ispratnica_Stavki") = Sub(d)
+                                                           dijalozi.Add(d)
+                                                           Dim dg = Ctl(Of DataGridView)(d, "DG")
+                                                           linii = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing).Select(Function(r) r.Cells(1).Value.ToString & "*" & r.Cells(4).Value.ToString).ToArray()
+                                                           d.BeginInvoke(Sub() Klik(d, "Btn_Snimi"))
+                                                       End Sub
+        Poraki.Clear()
+        Klik(f, "btn_F1")
+        For Each d In dijalozi
+            d.Dispose()
+        Next
+        Assert.Equal({"Проверетеги податоците / Kontrollonı të dhënat / Bilgileri kontrol edin "}, Poraki.ToArray())
+        Assert.Equal({"000020*1", "000011*2"}, linii)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok='663660' AND Mat_Isprat_Out_Kupuvac='120007'")))
+        Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Isprat_Out_ProdIznosSoDDV) FROM mat_stavki_isprat_out")))
+        Assert.Equal(0, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing))
     End Sub
 
     <Fact>
