@@ -402,6 +402,32 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Pos_sale_by_name_takes_the_only_match_or_the_article_picked_in_the_browser()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Njesia,Art_Cmimi_Pakic,Art_Cmimi_Pakic_DDV,Art_Tatim_ID,Art_Grup_ID) VALUES ('5310000000037','000037','Sok','kom',50.85,60,1,1)")
+        Dim ponudeni As String() = Nothing
+        Dim dijalog As Form = Nothing
+        Odgovori("Mat_VlezniFakturi_Art_Browse") = Sub(d)
+                                                       dijalog = d
+                                                       Dim dg = Ctl(Of DataGridView)(d, "DG")
+                                                       ponudeni = dg.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(n) n).ToArray()
+                                                       Dim kafe = dg.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = "000011")
+                                                       If kafe Is Nothing Then d.Close() : Return
+                                                       dg.CurrentCell = kafe.Cells(1)
+                                                       d.GetType.GetMethod("DG_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, New Object() {dg, New KeyEventArgs(Keys.Enter)})
+                                                   End Sub
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "ca")
+        Vnesi(f, 1, "a")
+        dijalog.Dispose()
+        Assert.Equal({"Caj", "Kafe"}, ponudeni)
+        Dim dgf = Ctl(Of DataGridView)(f, "DG")
+        Assert.Equal({"Caj", "Kafe"}, dgf.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(2).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
+        Assert.Equal(90.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+    End Sub
+
+    <Fact>
     Public Sub A_sale_becomes_a_delivery_note_for_the_chosen_customer_with_its_lines()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)

@@ -314,6 +314,7 @@ Partial Public Class Pos_Shitje
             Dim _Browse_art As New Mat_VlezniFakturi_Art_Browse
             _Browse_art.Par_OE = t_ProdMesto.Text
             _Browse_art.T_Art = artikulli_emri
+            _Browse_art.Par_DT = DT_Art
             _Browse_art.ShowDialog()
             DG.Item(1, DG.CurrentRow.Index).Value = Variables.AABrowse
         ElseIf dbDataSet.Rows.Count = 1 Then
@@ -322,6 +323,7 @@ Partial Public Class Pos_Shitje
         Else
             Dim _Browse_art As New Mat_VlezniFakturi_Art_Browse
             _Browse_art.T_Art = artikulli_emri
+            _Browse_art.Par_DT = DT_Art
             _Browse_art.Par_OE = t_ProdMesto.Text
             _Browse_art.ShowDialog()
             DG.Item(1, DG.CurrentRow.Index).Value = Variables.AABrowse

@@ -36,6 +36,7 @@ Partial Public Class Pos_Shitje
         If My.Settings.Prg_Zaliha_Kasa = 1 Then
             Call _Krijo_Zaliha_Art(t_ProdMesto.Text, t_data.Text)
         End If
+        DT_Art = Mbush_DT_art()
 
         If My.Settings.Prg_Zaliha_Kasa = 0 Then
             DG.Columns(16).Visible = False
