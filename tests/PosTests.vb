@@ -238,6 +238,87 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Restaurant_setup_opens_for_an_administrator_and_saves_the_parameters_and_devices()
+        X("INSERT INTO prg_user (User_Emri, User_Level, User_Pass) VALUES ('Ana', 9, '9999'), ('Bojan', 3, '3333')")
+        Dim otvoreni As New List(Of Form)
+        Dim lozinka = "3333"
+        Odgovori("Par_Input_Custom") = Sub(d)
+                                           otvoreni.Add(d)
+                                           Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
+                                           Klik(d, "btn_OK")
+                                       End Sub
+        Odgovori("Par_Restorant") = Sub(d)
+                                        otvoreni.Add(d)
+                                        d.Close()
+                                    End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim rb12 = glaven.GetType.GetMethod("RadButtonElement12_Click_1", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ' a user below level 9: the setup does not open
+        rb12.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Assert.Equal({"Par_Input_Custom"}, otvoreni.Select(Function(o) o.GetType.Name).ToArray())
+        lozinka = "9999"
+        Odgovori("Par_Input_Custom") = Sub(d)
+                                           otvoreni.Add(d)
+                                           Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
+                                           Klik(d, "btn_OK")
+                                       End Sub
+        Odgovori("Par_Restorant") = Sub(d)
+                                        otvoreni.Add(d)
+                                        Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_Storno").Checked = True
+                                        Ctl(Of Control)(d, "txt_Cmimi").Text = "V"
+                                        Dim uredi As DataTable = Ctl(Of DataGridView)(d, "DG").DataSource
+                                        uredi.Rows.Add(Nothing, "KUJNA-1", "Kujna", 1, 0, 1)
+                                        uredi.Rows.Add(Nothing, "", "Shank", 0, 1, 1)
+                                        d.BeginInvoke(Sub()
+                                                          ' a device without its id: refused with the code's message
+                                                          Klik(d, "btn_Snimi")
+                                                          uredi.Rows(1)("Rest_DevId") = "SHANK-1"
+                                                          Klik(d, "btn_Snimi")
+                                                      End Sub)
+                                    End Sub
+        Poraki.Clear()
+        rb12.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        Assert.Equal(1, Poraki.Count)
+        Assert.Equal("1V", CStr(Q("SELECT CONCAT(Firma_rest_Storno, Firma_rest_cmimi) FROM firma WHERE Firma_ID = 1")))
+        Assert.Equal("KUJNA-1,SHANK-1", CStr(Q("SELECT GROUP_CONCAT(Rest_DevId ORDER BY Rest_ID) FROM restorant")))
+        ' the saved setup is read back when it opens again
+        Dim r = Otvori(Of Global.Jalvelix.Par_Restorant)()
+        Assert.True(Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(r, "chk_Storno").Checked)
+        Assert.Equal(2, CType(Ctl(Of DataGridView)(r, "DG").DataSource, DataTable).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Restaurant_incoming_goods_list_the_documents_of_the_chosen_internal_store()
+        X("INSERT INTO kat_intermag VALUES (1,'Kujna',''),(2,'Shank',''),(99,'ALL','ALL')")
+        X("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1,Mat_ST_IN_Datum,Mat_ST_IN_TipDok,Mat_ST_IN_BrDok,Mat_ST_IN_Sifra,Mat_ST_IN_Kol,Mat_ST_IN_KIznosSoDDV,Mat_ST_IN_PCenaSoDDV,Mat_ST_IN_IntMagacin,Mat_ST_IN_FID) VALUES " &
+          "('663000',NOW(),'663001',1,'000011',10,300,50,1,'F1'),('663000',NOW(),'663001',1,'000020',4,100,40,1,'F1'),('663000',NOW(),'663001',2,'000020',9,200,40,2,'F2'),('663000',NOW(),'663001',3,'000020',9,200,40,0,'F3')")
+        Dim lista As Form = Nothing
+        Dim site, kujna As String() : site = Nothing : kujna = Nothing
+        Dim vrednosti As Double() = Nothing
+        Dim fid = Function(d As Form) Ctl(Of DataGridView)(d, "DG").Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(9).Value)).ToArray()
+        Odgovori("Rest_PLT_Browse") = Sub(d)
+                                          lista = d
+                                          site = fid(d)
+                                          Dim red = Ctl(Of DataGridView)(d, "DG").Rows(0)
+                                          vrednosti = {CDbl(red.Cells(7).Value), CDbl(red.Cells(8).Value)}
+                                          Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Magacin").Value = 2
+                                          Klik(d, "btn_Prikazi")
+                                          kujna = fid(d)
+                                          d.Close()
+                                      End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        glaven.GetType.GetMethod("RadButtonElement15_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        lista.Dispose()
+        ' every internal store (99), not the goods of the main store (0)
+        Assert.Equal({"F1", "F2"}, site)
+        Assert.Equal({400.0, 10 * 50.0 + 4 * 40.0}, vrednosti)
+        Assert.Equal({"F2"}, kujna)
+    End Sub
+
+    <Fact>
     Public Sub A_new_company_database_takes_the_tables_and_users_and_becomes_the_working_one()
         X("INSERT INTO prg_user (User_Emri, User_Pass) VALUES ('Ana','1111')")
         Dim ime = "t" & Db.Substring(8)
