@@ -242,11 +242,12 @@ Public Class PosTests
         X("INSERT INTO prg_user (User_Emri, User_Level, User_Pass) VALUES ('Ana', 9, '9999'), ('Bojan', 3, '3333')")
         Dim otvoreni As New List(Of Form)
         Dim lozinka = "3333"
-        Odgovori("Par_Input_Custom") = Sub(d)
-                                           otvoreni.Add(d)
-                                           Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
-                                           Klik(d, "btn_OK")
-                                       End Sub
+        Dim vnesi_lozinka = Sub(d As Form)
+                                otvoreni.Add(d)
+                                Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
+                                Klik(d, "btn_OK")
+                            End Sub
+        Odgovori("Par_Input_Custom") = vnesi_lozinka
         Odgovori("Par_Restorant") = Sub(d)
                                         otvoreni.Add(d)
                                         d.Close()
@@ -257,11 +258,8 @@ Public Class PosTests
         rb12.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
         Assert.Equal({"Par_Input_Custom"}, otvoreni.Select(Function(o) o.GetType.Name).ToArray())
         lozinka = "9999"
-        Odgovori("Par_Input_Custom") = Sub(d)
-                                           otvoreni.Add(d)
-                                           Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
-                                           Klik(d, "btn_OK")
-                                       End Sub
+        Odgovori.Clear()
+        Odgovori("Par_Input_Custom") = vnesi_lozinka
         Odgovori("Par_Restorant") = Sub(d)
                                         otvoreni.Add(d)
                                         Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_Storno").Checked = True
