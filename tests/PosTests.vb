@@ -362,6 +362,86 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Backup_reminder_opens_the_backup_after_more_than_fifteen_days()
+        Postavi("Prg_Beckup_15", 1)
+        Dim otvoreni As New List(Of Form)
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        For Each denovi In {15, 16}
+            Postavi("Prg_BeckupData", Today.AddDays(-denovi))
+            Odgovori("Par_Beckup") = Sub(d)
+                                         otvoreni.Add(d)
+                                         d.Close()
+                                     End Sub
+            glaven.Kontrollo_Beckup()
+        Next
+        Odgovori.Clear()
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        Assert.Single(otvoreni)
+    End Sub
+
+    <Fact>
+    Public Sub Local_copy_settings_point_the_program_at_the_local_server_and_back()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Directory.CreateDirectory(folder)
+        Globalna("AppStartup", folder)
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim rb1 = glaven.GetType.GetMethod("RadButtonElement1_Click_1", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim otvoreni As New List(Of Form)
+        Dim lokalen As String = Nothing
+        Odgovori("Pomos_Settings") = Sub(d)
+                                         otvoreni.Add(d)
+                                         Ctl(Of TextBox)(d, "l_server").Text = "localhost"
+                                         Ctl(Of TextBox)(d, "l_User").Text = "appuser"
+                                         Ctl(Of TextBox)(d, "l_pass").Text = "jalvelix"
+                                         Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_localServ").Checked = True
+                                         Klik(d, "UltraButton1")
+                                     End Sub
+        rb1.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Assert.Equal("1", CStr(Procitaj("Prg_Work_Local_Server")))
+        Assert.StartsWith("server=localhost;Port=3306;User Id=appuser;password=jalvelix;database=" & Db & ";", CStr(Procitaj("DBConnStr")))
+        ' the program writes AppStartup & "\AppSetting.ini": one file of that name here
+        Assert.Contains("DBConnStrLocal=" & CStr(Procitaj("DBConnStr")), File.ReadAllText(folder & "\AppSetting.ini"))
+        ' opened again it shows the local server and switches back to the main one
+        Odgovori("Pomos_Settings") = Sub(d)
+                                         otvoreni.Add(d)
+                                         lokalen = Ctl(Of TextBox)(d, "l_server").Text
+                                         Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_localServ").Checked = False
+                                         Klik(d, "UltraButton1")
+                                     End Sub
+        rb1.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        File.Delete(folder & "\AppSetting.ini")
+        Assert.Equal("localhost", lokalen)
+        Assert.Equal("0", CStr(Procitaj("Prg_Work_Local_Server")))
+        Assert.StartsWith("server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=" & Db & ";", CStr(Procitaj("DBConnStr")))
+    End Sub
+
+    <Fact>
+    Public Sub Web_access_saves_the_ticks_of_the_filtered_articles()
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Model,Art_WebPoracka) VALUES ('1','000011','Kafe','',0),('2','000012','Kafe dupla','',0),('3','000020','Caj','',1)")
+        Dim zapisani As Integer = -1
+        Dim dijalog As Form = Nothing
+        Odgovori("Par_WebAccess") = Sub(d)
+                                        dijalog = d
+                                        Ctl(Of TextBox)(d, "txt_Filter").Text = "kafe"
+                                        Klik(d, "btn_Site")
+                                        Ctl(Of TextBox)(d, "txt_Filter").Text = "caj"
+                                        Klik(d, "btn_Nitu")
+                                        zapisani = CType(d, Global.Jalvelix.Par_WebAccess).Snimi()
+                                        d.Close()
+                                    End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        glaven.GetType.GetMethod("RadButtonElement150_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        dijalog.Dispose()
+        Assert.Equal("000011,000012", CStr(Q("SELECT GROUP_CONCAT(Art_NrIntern ORDER BY Art_NrIntern) FROM art WHERE Art_WebPoracka = 1")))
+        Assert.Equal(3, zapisani)
+    End Sub
+
+    <Fact>
     Public Sub Catalogue_export_and_import_round_trip()
         X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Kafe; ""dupla""'),('2','000020','Caj')")
         Dim e = Otvori(Of Global.Jalvelix.par_Export_Import)()

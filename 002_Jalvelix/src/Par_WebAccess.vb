@@ -56,6 +56,8 @@ Public Class Par_WebAccess
     Private Sub Site(ByVal Vrednost As Boolean)
         For Each v As DataRowView In dt.DefaultView
             v.Item("Web") = Vrednost
+            ' ended here, or the grid's current row drops the change when the filter changes
+            v.EndEdit()
         Next
     End Sub
 
