@@ -666,6 +666,8 @@ Namespace Infragistics.Win.UltraWinEditors
             For k = 0 To _items.Count - 1
                 Dim item = _items(k)
                 Dim rb As New RadioButton With {.Text = item.DisplayText, .AutoSize = True, .Location = New Point(x, y), .Font = Font}
+                ' Mono keeps a new button at its default 104x24 until it is laid out, covering its neighbours
+                rb.Size = rb.PreferredSize
                 Dim index = k
                 AddHandler rb.CheckedChanged, Sub() If rb.Checked Then SetChecked(index)
                 Controls.Add(rb)
