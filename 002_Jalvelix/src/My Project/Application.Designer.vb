@@ -18,6 +18,8 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            ' The language the client settings keep (Prg_Jazik: mk, sq, tr) is the UI culture that _gjuha reads
+            Global.System.Threading.Thread.CurrentThread.CurrentUICulture = New Global.System.Globalization.CultureInfo(Global.Jalvelix.My.Settings.Prg_Jazik)
             If Global.Jalvelix.My.Settings.Prg_llojProgrami = "OBVELIX" Then
                 Me.MainForm = Global.Jalvelix.Jalvelix_New_Start_ObveLix
             Else
