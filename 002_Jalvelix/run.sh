@@ -4,7 +4,7 @@
 # (d.M.yyyy), so Mono runs with the mk-MK culture. Builds the program first when it isn't built.
 # No user ships: make one before the first login (the login keypad asks for User_Pass), e.g.
 #   mariadb --protocol=tcp -h127.0.0.1 -uappuser -pjalvelix 2019_demo_web -e \
-#     "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Pass, User_Edit, User_OE) VALUES ('Ana', 'Proba', 9, '4321', 0, '')"
+#     "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Pass, User_Edit, User_OE) VALUES ('Ana', 'Proba', 9, '4321', 0, '663000')"
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all LANG=mk_MK.UTF-8
