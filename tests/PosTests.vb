@@ -52,7 +52,8 @@ Public Class PosTests
                                               Odgovori.Remove(f.GetType.Name)
                                               odg(f)
                                           ElseIf f.GetType.FullName.Contains("MessageBox") Then
-                                              Poraki.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                              Dim tekst = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                              Poraki.Add(If(tekst Is Nothing, f.Text, CStr(tekst.GetValue(f))))
                                               f.DialogResult = DialogResult.Yes
                                               f.Close()
                                           End If
@@ -237,6 +238,85 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Restaurant_setup_opens_for_an_administrator_and_saves_the_parameters_and_devices()
+        X("INSERT INTO prg_user (User_Emri, User_Level, User_Pass) VALUES ('Ana', 9, '9999'), ('Bojan', 3, '3333')")
+        Dim otvoreni As New List(Of Form)
+        Dim lozinka = "3333"
+        Dim vnesi_lozinka = Sub(d As Form)
+                                otvoreni.Add(d)
+                                Ctl(Of TextBox)(d, "txt_Pass").Text = lozinka
+                                Klik(d, "btn_OK")
+                            End Sub
+        Odgovori("Par_Input_Custom") = vnesi_lozinka
+        Odgovori("Par_Restorant") = Sub(d)
+                                        otvoreni.Add(d)
+                                        d.Close()
+                                    End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim rb12 = glaven.GetType.GetMethod("RadButtonElement12_Click_1", BindingFlags.NonPublic Or BindingFlags.Instance)
+        ' a user below level 9: the setup does not open
+        rb12.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Assert.Equal({"Par_Input_Custom"}, otvoreni.Select(Function(o) o.GetType.Name).ToArray())
+        lozinka = "9999"
+        Odgovori.Clear()
+        Odgovori("Par_Input_Custom") = vnesi_lozinka
+        Odgovori("Par_Restorant") = Sub(d)
+                                        otvoreni.Add(d)
+                                        Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_Storno").Checked = True
+                                        Ctl(Of Control)(d, "txt_Cmimi").Text = "V"
+                                        Dim uredi As DataTable = Ctl(Of DataGridView)(d, "DG").DataSource
+                                        uredi.Rows.Add(Nothing, "KUJNA-1", "Kujna", 1, 0, 1)
+                                        uredi.Rows.Add(Nothing, "", "Shank", 0, 1, 1)
+                                        d.BeginInvoke(Sub()
+                                                          ' a device without its id: refused with the code's message
+                                                          Klik(d, "btn_Snimi")
+                                                          uredi.Rows(1)("Rest_DevId") = "SHANK-1"
+                                                          Klik(d, "btn_Snimi")
+                                                      End Sub)
+                                    End Sub
+        Poraki.Clear()
+        rb12.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        Assert.Equal(1, Poraki.Count)
+        Assert.Equal("1V", CStr(Q("SELECT CONCAT(Firma_rest_Storno, Firma_rest_cmimi) FROM firma WHERE Firma_ID = 1")))
+        Assert.Equal("KUJNA-1,SHANK-1", CStr(Q("SELECT GROUP_CONCAT(Rest_DevId ORDER BY Rest_ID) FROM restorant")))
+        ' the saved setup is read back when it opens again
+        Dim r = Otvori(Of Global.Jalvelix.Par_Restorant)()
+        Assert.True(Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(r, "chk_Storno").Checked)
+        Assert.Equal(2, CType(Ctl(Of DataGridView)(r, "DG").DataSource, DataTable).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Restaurant_incoming_goods_list_the_documents_of_the_chosen_internal_store()
+        X("INSERT INTO kat_intermag VALUES (1,'Kujna',''),(2,'Shank',''),(99,'ALL','ALL')")
+        X("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1,Mat_ST_IN_Datum,Mat_ST_IN_TipDok,Mat_ST_IN_BrDok,Mat_ST_IN_Sifra,Mat_ST_IN_Kol,Mat_ST_IN_KIznosSoDDV,Mat_ST_IN_PCenaSoDDV,Mat_ST_IN_IntMagacin,Mat_ST_IN_FID) VALUES " &
+          "('663000',NOW(),'663001',1,'000011',10,300,50,1,'F1'),('663000',NOW(),'663001',1,'000020',4,100,40,1,'F1'),('663000',NOW(),'663001',2,'000020',9,200,40,2,'F2'),('663000',NOW(),'663001',3,'000020',9,200,40,0,'F3')")
+        Dim lista As Form = Nothing
+        Dim site, kujna As String() : site = Nothing : kujna = Nothing
+        Dim vrednosti As Double() = Nothing
+        Dim fid = Function(d As Form) Ctl(Of DataGridView)(d, "DG").Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(9).Value)).ToArray()
+        Odgovori("Rest_PLT_Browse") = Sub(d)
+                                          lista = d
+                                          site = fid(d)
+                                          Dim red = Ctl(Of DataGridView)(d, "DG").Rows(0)
+                                          vrednosti = {CDbl(red.Cells(7).Value), CDbl(red.Cells(8).Value)}
+                                          Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Magacin").Value = 2
+                                          Klik(d, "btn_Prikazi")
+                                          kujna = fid(d)
+                                          d.Close()
+                                      End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        glaven.GetType.GetMethod("RadButtonElement15_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        lista.Dispose()
+        ' every internal store (99), not the goods of the main store (0)
+        Assert.Equal({"F1", "F2"}, site)
+        Assert.Equal({400.0, 10 * 50.0 + 4 * 40.0}, vrednosti)
+        Assert.Equal({"F2"}, kujna)
+    End Sub
+
+    <Fact>
     Public Sub A_new_company_database_takes_the_tables_and_users_and_becomes_the_working_one()
         X("INSERT INTO prg_user (User_Emri, User_Pass) VALUES ('Ana','1111')")
         Dim ime = "t" & Db.Substring(8)
@@ -282,6 +362,86 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Backup_reminder_opens_the_backup_after_more_than_fifteen_days()
+        Postavi("Prg_Beckup_15", 1)
+        Dim otvoreni As New List(Of Form)
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        For Each denovi In {15, 16}
+            Postavi("Prg_BeckupData", Today.AddDays(-denovi))
+            Odgovori("Par_Beckup") = Sub(d)
+                                         otvoreni.Add(d)
+                                         d.Close()
+                                     End Sub
+            glaven.Kontrollo_Beckup()
+        Next
+        Odgovori.Clear()
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        Assert.Single(otvoreni)
+    End Sub
+
+    <Fact>
+    Public Sub Local_copy_settings_point_the_program_at_the_local_server_and_back()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Directory.CreateDirectory(folder)
+        Globalna("AppStartup", folder)
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        Dim rb1 = glaven.GetType.GetMethod("RadButtonElement1_Click_1", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim otvoreni As New List(Of Form)
+        Dim lokalen As String = Nothing
+        Odgovori("Pomos_Settings") = Sub(d)
+                                         otvoreni.Add(d)
+                                         Ctl(Of TextBox)(d, "l_server").Text = "localhost"
+                                         Ctl(Of TextBox)(d, "l_User").Text = "appuser"
+                                         Ctl(Of TextBox)(d, "l_pass").Text = "jalvelix"
+                                         Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_localServ").Checked = True
+                                         Klik(d, "UltraButton1")
+                                     End Sub
+        rb1.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        Assert.Equal("1", CStr(Procitaj("Prg_Work_Local_Server")))
+        Assert.StartsWith("server=localhost;Port=3306;User Id=appuser;password=jalvelix;database=" & Db & ";", CStr(Procitaj("DBConnStr")))
+        ' the program writes AppStartup & "\AppSetting.ini": one file of that name here
+        Assert.Contains("DBConnStrLocal=" & CStr(Procitaj("DBConnStr")), File.ReadAllText(folder & "\AppSetting.ini"))
+        ' opened again it shows the local server and switches back to the main one
+        Odgovori("Pomos_Settings") = Sub(d)
+                                         otvoreni.Add(d)
+                                         lokalen = Ctl(Of TextBox)(d, "l_server").Text
+                                         Ctl(Of Infragistics.Win.UltraWinEditors.UltraCheckEditor)(d, "chk_localServ").Checked = False
+                                         Klik(d, "UltraButton1")
+                                     End Sub
+        rb1.Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        For Each d In otvoreni
+            d.Dispose()
+        Next
+        File.Delete(folder & "\AppSetting.ini")
+        Assert.Equal("localhost", lokalen)
+        Assert.Equal("0", CStr(Procitaj("Prg_Work_Local_Server")))
+        Assert.StartsWith("server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=" & Db & ";", CStr(Procitaj("DBConnStr")))
+    End Sub
+
+    <Fact>
+    Public Sub Web_access_saves_the_ticks_of_the_filtered_articles()
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Model,Art_WebPoracka) VALUES ('1','000011','Kafe','',0),('2','000012','Kafe dupla','',0),('3','000020','Caj','',1)")
+        Dim zapisani As Integer = -1
+        Dim dijalog As Form = Nothing
+        Odgovori("Par_WebAccess") = Sub(d)
+                                        dijalog = d
+                                        Ctl(Of TextBox)(d, "txt_Filter").Text = "kafe"
+                                        Klik(d, "btn_Site")
+                                        Ctl(Of TextBox)(d, "txt_Filter").Text = "caj"
+                                        Klik(d, "btn_Nitu")
+                                        zapisani = CType(d, Global.Jalvelix.Par_WebAccess).Snimi()
+                                        d.Close()
+                                    End Sub
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+        glaven.GetType.GetMethod("RadButtonElement150_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+        dijalog.Dispose()
+        Assert.Equal("000011,000012", CStr(Q("SELECT GROUP_CONCAT(Art_NrIntern ORDER BY Art_NrIntern) FROM art WHERE Art_WebPoracka = 1")))
+        Assert.Equal(3, zapisani)
+    End Sub
+
+    <Fact>
     Public Sub Catalogue_export_and_import_round_trip()
         X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri) VALUES ('1','000011','Kafe; ""dupla""'),('2','000020','Caj')")
         Dim e = Otvori(Of Global.Jalvelix.par_Export_Import)()
@@ -315,7 +475,9 @@ Public Class PosTests
     Private Shared Sub Vnesi(f As Form, kolona As Integer, tekst As String)
         Dim dg = Ctl(Of DataGridView)(f, "DG")
         If kolona = 1 Then
-            dg.CurrentCell = dg.Item(1, dg.Rows.Add())
+            ' on the empty line the grid moved to after the last one, else on a new line
+            Dim red = If(dg.CurrentCell IsNot Nothing AndAlso Not dg.CurrentRow.IsNewRow AndAlso dg.Item(1, dg.CurrentCell.RowIndex).Value Is Nothing, dg.CurrentCell.RowIndex, dg.Rows.Add())
+            dg.CurrentCell = dg.Item(1, red)
         Else
             dg.CurrentCell = dg.Item(kolona, dg.CurrentCell.RowIndex)
         End If
@@ -396,6 +558,74 @@ Public Class PosTests
         Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Pos_sale_by_name_takes_the_only_match_or_the_article_picked_in_the_browser()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Njesia,Art_Cmimi_Pakic,Art_Cmimi_Pakic_DDV,Art_Tatim_ID,Art_Grup_ID) VALUES ('5310000000037','000037','Sok','kom',50.85,60,1,1)")
+        Dim ponudeni As String() = Nothing
+        Dim dijalog As Form = Nothing
+        Odgovori("Mat_VlezniFakturi_Art_Browse") = Sub(d)
+                                                       dijalog = d
+                                                       Dim dg = Ctl(Of DataGridView)(d, "DG")
+                                                       ponudeni = dg.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).OrderBy(Function(n) n).ToArray()
+                                                       Dim kafe = dg.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = "000011")
+                                                       If kafe Is Nothing Then d.Close() : Return
+                                                       dg.CurrentCell = kafe.Cells(1)
+                                                       d.GetType.GetMethod("DG_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, New Object() {dg, New KeyEventArgs(Keys.Enter)})
+                                                   End Sub
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "ca")
+        Vnesi(f, 1, "a")
+        dijalog.Dispose()
+        Assert.Equal({"Caj", "Kafe"}, ponudeni)
+        Dim dgf = Ctl(Of DataGridView)(f, "DG")
+        Assert.Equal({"Caj", "Kafe"}, dgf.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(2).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
+        Assert.Equal(90.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+    End Sub
+
+    <Fact>
+    Public Sub A_sale_becomes_a_delivery_note_for_the_chosen_customer_with_its_lines()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fin_Subanalitika", 0)
+        X("INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_KD, Klient_Vendi) VALUES (7, 'Kupuvac', '120007', '120007', 'K', 'Skopje')")
+        ' The tables the delivery note reads (klient_sub, kurs) are made by the schema upgrade of the first login, as there.
+        Jalvelix.GetType("Jalvelix.Mod_Ndrime_Ne_Baze").GetMethod("Ndro_Databazat", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, Nothing)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 3, "2")
+        Dim linii As String() = Nothing
+        Dim dijalozi As New List(Of Form)
+        Odgovori("MatEX_POS_Select_PrintFisk") = Sub(d) d.BeginInvoke(Sub() Klik(d, "B_Ispratnica"))
+        Odgovori("MatEX_Prodazba_Ispratnica_Par") = Sub(d)
+                                                        dijalozi.Add(d)
+                                                        ' first without a customer: the code's check keeps the form open
+                                                        d.BeginInvoke(Sub()
+                                                                          Klik(d, "btn_prodolzi")
+                                                                          Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Kupuvac").Value = "120007"
+                                                                          Klik(d, "btn_prodolzi")
+                                                                      End Sub)
+                                                    End Sub
+        Odgovori("MatEX_Prodazba_Ispratnica_Stavki") = Sub(d)
+                                                           dijalozi.Add(d)
+                                                           Dim dg = Ctl(Of DataGridView)(d, "DG")
+                                                           linii = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing).Select(Function(r) r.Cells(1).Value.ToString & "*" & r.Cells(4).Value.ToString).ToArray()
+                                                           d.BeginInvoke(Sub() Klik(d, "Btn_Snimi"))
+                                                       End Sub
+        Poraki.Clear()
+        Klik(f, "btn_F1")
+        For Each d In dijalozi
+            d.Dispose()
+        Next
+        Assert.Equal({"Проверетеги податоците / Kontrollonı të dhënat / Bilgileri kontrol edin "}, Poraki.ToArray())
+        Assert.Equal({"000020*1", "000011*2"}, linii)
+        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok='663660' AND Mat_Isprat_Out_Kupuvac='120007'")))
+        Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Isprat_Out_ProdIznosSoDDV) FROM mat_stavki_isprat_out")))
+        Assert.Equal(0, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing))
     End Sub
 
     <Fact>
