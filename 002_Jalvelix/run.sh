@@ -7,7 +7,7 @@
 #     "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Pass, User_Edit, User_OE) VALUES ('Ana', 'Proba', 9, '4321', 0, '663000')"
 set -euo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all LANG=mk_MK.UTF-8
+export LANG=mk_MK.UTF-8
 [ -f src/bin/Debug/Jalvelix.exe ] || dotnet build src/Jalvelix.vbproj -v q -clp:NoSummary -nologo
 db/start-mariadb.sh
 cd src/bin/Debug
