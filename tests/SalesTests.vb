@@ -286,7 +286,8 @@ Public Class SalesTests
     End Sub
 
     ' Job 40, customer card (RB87): the opening balance of what came before the period, then the
-    ' period's entries with the running balance; the cash-book rows stay out.
+    ' period's entries with the running balance; the cash-book rows stay out. Printed with no client
+    ' chosen, it is refused with the code's message.
     <Fact>
     Public Sub CustomerCardCarriesTheRunningBalance()
         Dim klient = NewClient("SalesKart" & Guid.NewGuid().ToString("N").Substring(0, 6))
@@ -294,9 +295,10 @@ Public Class SalesTests
             Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES " &
                 "('663550', '663000', 'D', '2020-01-10', 1000, 0, @p0), ('663550', '663000', 'D', '2020-02-10', 500, 0, @p0), " &
                 "('663550', '663000', 'G', '2020-02-11', 0, 300, @p0), ('000102', '663000', 'G', '2020-02-11', 300, 0, @p0)", klient)
-            OnUi(Sub()
+            Dim msgs = OnUi(Sub()
                      Dim k As New Jalvelix.MatEX_Kartica_klienti
                      k.Show()
+                     k.btn_Print.PerformClick()
                      k.mbush_DG(klient, New Date(2020, 2, 1), New Date(2020, 2, 28))
                      Assert.Equal(3, k.DG.Rows.Count)
                      Assert.Equal(1000.0, CDbl(k.DG.Item(6, 0).Value))
@@ -305,50 +307,56 @@ Public Class SalesTests
                      Assert.Equal(1200.0, CDbl(k.t_saldo.Value))
                      k.Close()
                  End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Изберете клиент"))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
 
-    ' Job 39, turnover report (RB124): the period's invoice lines summed per article.
+    ' Job 39, turnover report (RB124): the period's invoice lines summed per article; printed with no
+    ' start date, it is refused with the code's message.
     <Fact>
     Public Sub TurnoverSumsTheInvoiceLinesPerArticle()
         Dim fid = "SalesProm" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
             Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_FID) VALUES " &
                 "('999001', '663550', '2021-03-05', 'T9001', 'Art A', 2, 236, @p0), ('999001', '663550', '2021-03-06', 'T9001', 'Art A', 3, 354, @p0), ('999001', '663550', '2021-03-06', 'T9002', 'Art B', 1, 50, @p0)", fid)
-            OnUi(Sub()
+            Dim msgs = OnUi(Sub()
                      Dim p As New Jalvelix.MatEX_Promet_Par
                      p.Par_LlojForme = "FIN"
+                     p.Show()
+                     p.cmb_OD.Value = Nothing
+                     p.btn_Print.PerformClick()
+                     p.Close()
                      Dim dt = p.Kthe_Prometin("999001", New Date(2021, 3, 1), New Date(2021, 3, 31), Nothing, "G")
                      Dim a = dt.Select("Mat_Stavki_Out_Sifra = 'T9001'")(0)
                      Assert.Equal(5.0, CDbl(a.Item(3)))
                      Assert.Equal(590.0, CDbl(a.Item(4)))
                      Assert.Equal(2, dt.Rows.Count)
                  End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
         End Try
     End Sub
 
-    ' Job 38, daily turnover (RB31): the day's invoices as mat_promet holds them, with the total.
+    ' Job 38, daily turnover (RB31): the day's two invoices as mat_promet holds them, with the total.
     <Fact>
     Public Sub DailyTurnoverListsTheDaysInvoices()
         Dim fid = "SalesDn" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
-            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_FID, MatProm_IntBr) VALUES ('663550', '999002', 'D', '2021-04-07 10:00:00', 1180, 0, @p0, 7)", fid)
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_FID, MatProm_IntBr) VALUES ('663550', '999002', 'D', '2021-04-07 10:00:00', 1180, 0, @p0, 7), ('663550', '999002', 'D', '2021-04-07 11:00:00', 590, 0, @p1, 8)", fid, fid & "x")
             OnUi(Sub()
                      Dim d As New Jalvelix.MatEX_Izves_DnevenPromet
                      d.Show()
                      d.mbush_DG("999002", New Date(2021, 4, 7))
-                     Assert.Equal(1, d.DG.Rows.Count)
-                     Assert.Equal(fid, CStr(d.DG.Item(8, 0).Value))
-                     Assert.Equal(1180.0, CDbl(d.t_vkupno.Value))
+                     Assert.Equal({fid, fid & "x"}, Cells(d.DG, 8).OrderBy(Function(x) x).ToArray())
+                     Assert.Equal(1770.0, CDbl(d.t_vkupno.Value))
                      d.Close()
                  End Sub)
         Finally
-            Sql("DELETE FROM mat_promet WHERE MatProm_FID = @p0", fid)
+            Sql("DELETE FROM mat_promet WHERE MatProm_FID IN (@p0, @p1)", fid, fid & "x")
         End Try
     End Sub
 
@@ -398,7 +406,9 @@ Public Class SalesTests
     End Sub
 
     ' Jobs 22, 28, 29, 30 and 42 (RB130, RB145, RB127, RB112, RB143): the document lists show the
-    ' documents of their own type only, one row per document with its totals.
+    ' documents of their own type only, one row per document with its totals. The header that the
+    ' New button of the foreign-currency, returns and shipping lists opens refuses to go on without a
+    ' customer, with the code's message.
     <Theory>
     <InlineData("663700")>
     <InlineData("663556")>
@@ -409,8 +419,8 @@ Public Class SalesTests
         Dim fid = "SalesDok" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
             Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_FID) VALUES " &
-                "('663000', @p1, '2001-07-07', 1, 'T9001', 1, 100, 118, @p0), ('663000', @p1, '2001-07-07', 1, 'T9002', 1, 200, 236, @p0), ('663000', '663550', '2001-07-07', 2, 'T9001', 1, 100, 118, @p2)", fid, tip, fid & "x")
-            OnUi(Sub()
+                "('663000', @p1, '2001-07-07', 1, 'T9001', 1, 100, 118, @p0), ('663000', @p1, '2001-07-07', 1, 'T9002', 1, 200, 236, @p0), ('663000', '663550', '2001-07-07', 2, 'T9001', 1, 100, 118, @p2), ('663000', @p1, '2001-07-07', 3, 'T9002', 1, 50, 59, @p3)", fid, tip, fid & "x", fid & "y")
+            Dim msgs = OnUi(Sub()
                      Dim f As Form = Nothing
                      Select Case tip
                          Case "663700" : f = New Jalvelix.MatEX_DeviznaFakturi_Browse
@@ -425,13 +435,30 @@ Public Class SalesTests
                      DirectCast(f.Controls("cmb_OD"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 7, 7)
                      DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 7, 7)
                      CallByName(f, "refreshGrid", CallType.Method)
-                     Assert.Equal(1, dg.Rows.Count)
-                     Assert.Equal(fid, CStr(dg.Item(10, 0).Value))
-                     Assert.Equal(354.0, CDbl(dg.Item(9, 0).Value))
+                     Assert.Equal({fid, fid & "y"}, Cells(dg, 10).OrderBy(Function(x) x).ToArray())
+                     Assert.Equal(354.0, CDbl(dg.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(10).Value) = fid).Cells(9).Value))
+                     If tip = "663700" Or tip = "663552" Or tip = "663450" Then
+                         Dim dialogs As New List(Of Form)
+                         Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                         AddHandler timer.Tick, Sub()
+                                                    For Each h In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso (TypeOf x Is Jalvelix.MatEX_DeviznaFakturi_Par OrElse TypeOf x Is Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par)).ToList()
+                                                        timer.Stop()
+                                                        dialogs.Add(h)
+                                                        DirectCast(h.Controls.Find("cmb_Kupuvac", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = Nothing
+                                                        DirectCast(h.Controls.Find("btn_prodolzi", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
+                                                        h.Close()
+                                                    Next
+                                                End Sub
+                         timer.Start()
+                         DirectCast(f.Controls.Find("btn_new", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
+                         timer.Stop()
+                         For Each d In dialogs : d.Dispose() : Next
+                     End If
                      f.Close()
                  End Sub)
+            If tip = "663700" Or tip = "663552" Or tip = "663450" Then Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
         Finally
-            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID IN (@p0, @p1)", fid, fid & "x")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID IN (@p0, @p1, @p2)", fid, fid & "x", fid & "y")
         End Try
     End Sub
 
@@ -768,8 +795,9 @@ Public Class SalesTests
     End Sub
 
     ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
-    ' header opens it (storno) and saved with its Save button are kept under one document with the
-    ' opposite sign, the returns list shows it with its total and the customer's debt is reduced by it.
+    ' header opens it (storno) are refused by its Save button with the code's message while a cell holds
+    ' no number (NaN); saved, they are kept under one document with the opposite sign, the returns
+    ' list shows it with its total and the customer's debt is reduced by it.
     ' Opened again as the list opens it, the return shows the lines as they were entered; saved again
     ' from its Print button it is stored and posted as before, once.
     <Fact>
@@ -809,6 +837,11 @@ Public Class SalesTests
                          f.DG.Item(15, r).Value = 18.0
                          f.Matematika_DDVMK_4(r)
                      Next
+                     f.DG.Item(8, 1).Value = Double.NaN
+                     f.Btn_Snimi.PerformClick()
+                     Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+                     f.DG.Item(8, 1).Value = 0
+                     f.Matematika_DDVMK_4(1)
                      f.mat_Shumat_Gjithsej()
                      f.Btn_Snimi.PerformClick()
                      Dim b As New Jalvelix.MatEX__Povrat_Kupuvaci_Browse
@@ -855,7 +888,8 @@ Public Class SalesTests
             Assert.Equal(-3.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
             Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
             Assert.Equal(-354.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663552'", konto)), 2)
-            Assert.Empty(msgs)
+            Assert.Equal(1, msgs.Count)
+            Assert.Contains("Проверете ги внесените податоци", msgs(0))
         Finally
             Sql("DELETE FROM art WHERE Art_ID IN ('T9206', 'T9207')")
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
@@ -1469,19 +1503,34 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 59 and 60, ObveLix debtors and reminders (O RB31, O RB3): a client of the building whose
-    ' balance is above the amount is listed for the print and gets a reminder with his debt.
+    ' Jobs 59 and 60, ObveLix debtors and reminders (O RB31, O RB3): the clients of the building whose
+    ' balance is above the amount are listed for the print and get a reminder with their debt; both
+    ' windows refuse to print without a date, and the reminders with no debtors, with the code's messages.
     <Fact>
     Public Sub ObveLixDebtorsAreListedAndReminded()
         Dim konto = "S" & New Random().Next(10000, 99999)
         Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Rruga, Klient_RrugaNr, Klient_Vendi) VALUES ('SalesDolz', @p0, 'K', 'Ilindenska', '5', 'Tetovo')", konto)
         Dim klient = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto))
+        Dim konto2 = konto.Substring(0, 5) & "X"
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD) VALUES ('SalesDolz2', @p0, 'K')", konto2)
+        Dim klient2 = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto2))
         Try
-            Sql("INSERT INTO mat_clean_faktura (mat_clean_fakt_Zgrada, mat_clean_fakt_Konto, mat_clean_fakt_BrStan, mat_clean_fakt_FID) VALUES ('Z998', @p0, 4, @p0)", konto)
-            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'D', '2020-01-01', 900, 150, @p0)", klient)
-            OnUi(Sub()
+            Sql("INSERT INTO mat_clean_faktura (mat_clean_fakt_Zgrada, mat_clean_fakt_Konto, mat_clean_fakt_BrStan, mat_clean_fakt_FID) VALUES ('Z998', @p0, 4, @p0), ('Z998', @p1, 5, @p1)", konto, konto2)
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'D', '2020-01-01', 900, 150, @p0), ('663556', '663000', 'D', '2020-01-01', 600, 0, @p1)", klient, klient2)
+            Dim msgs = OnUi(Sub()
                      Dim d As New Jalvelix.ObveLix_Doloznici_po_Objekti_Par
-                     Assert.Equal(1, d.Krijo_Listata("Z998", New Date(2020, 12, 31), 500))
+                     d.Show()
+                     d.cmb_DatumDo.Value = Nothing
+                     d.btn_Print.PerformClick()
+                     d.Close()
+                     Dim o1 As New Jalvelix.MatEX_Obvelix_Opomena_Par
+                     o1.Show()
+                     o1.t_DoPari.Value = 1000000000
+                     o1.btn_Print.PerformClick()
+                     o1.cmb_DatumDo.Value = Nothing
+                     o1.btn_Print.PerformClick()
+                     o1.Close()
+                     Assert.Equal(2, d.Krijo_Listata("Z998", New Date(2020, 12, 31), 500))
                      Assert.Equal(0, d.Krijo_Listata("Z998", New Date(2020, 12, 31), 800))
                      d.Krijo_Listata("Z998", New Date(2020, 12, 31), 500)
                      Dim dt = Jalvelix.ObveLix_Doloznici_po_Objekti_Par.Kthe_Dolznici("Z998", New Date(2020, 12, 31), 500)
@@ -1491,32 +1540,55 @@ Public Class SalesTests
                      Assert.Equal("Стан 4", rpt.t_Stan.Value)
                      Assert.Equal(Format(750.0, "#,##0.00"), rpt.t_borxh1.Value)
                  End Sub)
+            Assert.Equal(2, msgs.Where(Function(m) m.Contains("Проверете ги Податоците")).Count())
+            Assert.Contains(msgs, Function(m) m.Contains("Нема должници"))
             Assert.Equal(750.0, CDbl(Scalar("SELECT dolz_Dolzi FROM obvelix_listadolzinici WHERE dolz_KlientID = @p0", klient)))
+            Assert.Equal(600.0, CDbl(Scalar("SELECT dolz_Dolzi FROM obvelix_listadolzinici WHERE dolz_KlientID = @p0", klient2)))
         Finally
             Sql("DELETE FROM obvelix_listadolzinici")
-            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)
-            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
-            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto IN (@p0, @p1)", konto, konto2)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1)", klient, klient2)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", klient, klient2)
         End Try
     End Sub
 
-    ' Job 61, ObveLix cash receipts (O RB10): the clients' payments of the monthly invoices are listed.
+    ' Job 61, ObveLix cash receipts (O RB10): the clients' payments of the monthly invoices are listed;
+    ' a receipt of 0 entered from the list's New button is refused with the code's message.
     <Fact>
     Public Sub ObveLixCashReceiptsAreListed()
         Dim klient = NewClient("SalesKasa" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
-            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'G', '2001-08-08', 'SalesUplata', 0, 640, @p0), ('663556', '663000', 'D', '2001-08-08', 'SalesFaktura', 640, 0, @p0)", klient)
-            OnUi(Sub()
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'G', '2001-08-08', 'SalesUplata', 0, 640, @p0), ('663556', '663000', 'G', '2001-08-08', 'SalesUplata', 0, 360, @p0), ('663556', '663000', 'D', '2001-08-08', 'SalesFaktura', 640, 0, @p0)", klient)
+            Dim msgs = OnUi(Sub()
                      Dim k As New Jalvelix.ObveLix_Kasa_Primi_Browse
                      k.Show()
                      k.cmb_ProdMesto.Value = "663000"
                      k.cmb_OD.Value = New Date(2001, 8, 8)
                      k.cmb_Do.Value = New Date(2001, 8, 8)
                      k.refreshGrid()
-                     Assert.Equal({"SalesUplata"}, Cells(k.DG, 5))
-                     Assert.Equal(640.0, CDbl(k.DG.Item(6, 0).Value))
+                     Assert.Equal({"SalesUplata", "SalesUplata"}, Cells(k.DG, 5))
+                     Assert.Equal({"360", "640"}, Cells(k.DG, 6))
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Kupuvaci_Par)().ToList()
+                                                    If Not frm.Visible Then Continue For
+                                                    timer.Stop()
+                                                    dialogs.Add(frm)
+                                                    frm.cmb_Kupuvac.Value = klient
+                                                    frm.t_iznos.Value = 0.0
+                                                    frm.btn_save.PerformClick()
+                                                    frm.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     k.btn_new.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs : d.Dispose() : Next
                      k.Close()
                  End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(3L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
