@@ -240,21 +240,42 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only.
+    ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only; an
+    ' inflow entered from its New button without a partner is refused with the code's message.
     <Fact>
     Public Sub GiroAccountListsOnlyBankEntries()
         Dim klient = NewClient("SalesZiro" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
-            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', NOW(), 'SalesZ', 700, 0, @p0), ('000102', '663000', 'G', NOW(), 'SalesG', 300, 0, @p0)", klient)
-            OnUi(Sub()
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', NOW(), 'SalesZ', 700, 0, @p0), ('000102', '663000', 'Z', NOW(), 'SalesZ2', 0, 200, @p0), ('000102', '663000', 'G', NOW(), 'SalesG', 300, 0, @p0)", klient)
+            Dim msgs = OnUi(Sub()
                      Dim z As New Jalvelix.MatEX_Financii_ZSmetka_Browse
                      z.Show()
                      z.mbush_DG_Filter("663000", Today, Today)
                      Dim opis = Cells(z.DG, 5)
                      Assert.Contains("SalesZ", opis)
+                     Assert.Contains("SalesZ2", opis)
                      Assert.DoesNotContain("SalesG", opis)
+                     Dim dialogs As New List(Of Form)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Blagajna_Par)().ToList()
+                                                    If Not frm.Visible Then Continue For
+                                                    timer.Stop()
+                                                    dialogs.Add(frm)
+                                                    frm.t_opis.Text = "SalesZ3"
+                                                    frm.t_iznos.Value = 100.0
+                                                    frm.btn_save.PerformClick()
+                                                    frm.Close()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     z.btn_primi.PerformClick()
+                     timer.Stop()
+                     For Each d In dialogs : d.Dispose() : Next
                      z.Close()
                  End Sub)
+            Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Opis = 'SalesZ3'")))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
