@@ -117,6 +117,25 @@ Public Class SalesTests
         Return opened
     End Function
 
+    ''' <summary>Clicks a button that opens a dialog of type T, has answer fill it in and press its buttons, then closes and disposes it.</summary>
+    Private Shared Sub Answer(Of T As Form)(click As Action, answer As Action(Of T))
+        Dim dialogs As New List(Of Form)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   For Each frm In Application.OpenForms.OfType(Of T)().ToList()
+                                       If Not frm.Visible Then Continue For
+                                       timer.Stop()
+                                       dialogs.Add(frm)
+                                       answer(frm)
+                                       frm.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        click()
+        timer.Stop()
+        For Each d In dialogs : d.Dispose() : Next
+    End Sub
+
     ' The main windows' sales buttons (shared/JOBS.md rows 22, 25-31, 38-42, 58-61) open the windows of
     ' their jobs.
     <Fact>
@@ -255,23 +274,12 @@ Public Class SalesTests
                      Assert.Contains("SalesZ", opis)
                      Assert.Contains("SalesZ2", opis)
                      Assert.DoesNotContain("SalesG", opis)
-                     Dim dialogs As New List(Of Form)
-                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
-                     AddHandler timer.Tick, Sub()
-                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Blagajna_Par)().ToList()
-                                                    If Not frm.Visible Then Continue For
-                                                    timer.Stop()
-                                                    dialogs.Add(frm)
-                                                    frm.t_opis.Text = "SalesZ3"
-                                                    frm.t_iznos.Value = 100.0
-                                                    frm.btn_save.PerformClick()
-                                                    frm.Close()
-                                                Next
-                                            End Sub
-                     timer.Start()
-                     z.btn_primi.PerformClick()
-                     timer.Stop()
-                     For Each d In dialogs : d.Dispose() : Next
+                     Answer(Of Jalvelix.MatEX_Financii_Blagajna_Par)(Sub() z.btn_primi.PerformClick(),
+                                                                    Sub(frm)
+                                                                        frm.t_opis.Text = "SalesZ3"
+                                                                        frm.t_iznos.Value = 100.0
+                                                                        frm.btn_save.PerformClick()
+                                                                    End Sub)
                      z.Close()
                  End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
@@ -458,23 +466,13 @@ Public Class SalesTests
                      CallByName(f, "refreshGrid", CallType.Method)
                      Assert.Equal({fid, fid & "y"}, Cells(dg, 10).OrderBy(Function(x) x).ToArray())
                      Assert.Equal(354.0, CDbl(dg.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(10).Value) = fid).Cells(9).Value))
-                     If tip = "663700" Or tip = "663552" Or tip = "663450" Then
-                         Dim dialogs As New List(Of Form)
-                         Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
-                         AddHandler timer.Tick, Sub()
-                                                    For Each h In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso (TypeOf x Is Jalvelix.MatEX_DeviznaFakturi_Par OrElse TypeOf x Is Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par)).ToList()
-                                                        timer.Stop()
-                                                        dialogs.Add(h)
-                                                        DirectCast(h.Controls.Find("cmb_Kupuvac", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = Nothing
-                                                        DirectCast(h.Controls.Find("btn_prodolzi", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
-                                                        h.Close()
-                                                    Next
-                                                End Sub
-                         timer.Start()
-                         DirectCast(f.Controls.Find("btn_new", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
-                         timer.Stop()
-                         For Each d In dialogs : d.Dispose() : Next
-                     End If
+                     Dim novo As Action = Sub() DirectCast(f.Controls.Find("btn_new", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
+                     Dim bezKupuvac As Action(Of Form) = Sub(h)
+                                                             DirectCast(h.Controls.Find("cmb_Kupuvac", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = Nothing
+                                                             DirectCast(h.Controls.Find("btn_prodolzi", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
+                                                         End Sub
+                     If tip = "663700" Then Answer(Of Jalvelix.MatEX_DeviznaFakturi_Par)(novo, bezKupuvac)
+                     If tip = "663552" Or tip = "663450" Then Answer(Of Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par)(novo, bezKupuvac)
                      f.Close()
                  End Sub)
             If tip = "663700" Or tip = "663552" Or tip = "663450" Then Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
@@ -1589,23 +1587,12 @@ Public Class SalesTests
                      k.refreshGrid()
                      Assert.Equal({"SalesUplata", "SalesUplata"}, Cells(k.DG, 5))
                      Assert.Equal({"360", "640"}, Cells(k.DG, 6))
-                     Dim dialogs As New List(Of Form)
-                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
-                     AddHandler timer.Tick, Sub()
-                                                For Each frm In Application.OpenForms.OfType(Of Jalvelix.MatEX_Financii_Kupuvaci_Par)().ToList()
-                                                    If Not frm.Visible Then Continue For
-                                                    timer.Stop()
-                                                    dialogs.Add(frm)
-                                                    frm.cmb_Kupuvac.Value = klient
-                                                    frm.t_iznos.Value = 0.0
-                                                    frm.btn_save.PerformClick()
-                                                    frm.Close()
-                                                Next
-                                            End Sub
-                     timer.Start()
-                     k.btn_new.PerformClick()
-                     timer.Stop()
-                     For Each d In dialogs : d.Dispose() : Next
+                     Answer(Of Jalvelix.MatEX_Financii_Kupuvaci_Par)(Sub() k.btn_new.PerformClick(),
+                                                                    Sub(frm)
+                                                                        frm.cmb_Kupuvac.Value = klient
+                                                                        frm.t_iznos.Value = 0.0
+                                                                        frm.btn_save.PerformClick()
+                                                                    End Sub)
                      k.Close()
                  End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
