@@ -290,24 +290,27 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 41, customer payments (RB138): a payment saved through MatEX_Financii_Kupuvaci_Par is a
-    ' credit of the customer under the invoice type, and the amount is handed back.
+    ' Job 41, customer payments (RB138): each of two payments saved through MatEX_Financii_Kupuvaci_Par
+    ' is a credit of the customer under the invoice type, and its amount is handed back.
     <Fact>
     Public Sub CustomerPaymentIsCreditedToTheCustomer()
         Dim klient = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
             OnUi(Sub()
-                     Dim frm As New Jalvelix.MatEX_Financii_Kupuvaci_Par
-                     frm.Par_llojforme = "Insert"
-                     frm.Par_Kupuvac = CStr(klient)
-                     frm.Show()
-                     frm.cmb_OE.Value = "663000"
-                     frm.cmb_data.Value = Today
-                     frm.t_iznos.Value = 250.0
-                     frm.btn_save.PerformClick()
-                     Assert.Equal(250.0, Jalvelix.Variables._Iznos_Drugi)
+                     For Each iznos In {250.0, 150.0}
+                         Dim frm As New Jalvelix.MatEX_Financii_Kupuvaci_Par
+                         frm.Par_llojforme = "Insert"
+                         frm.Par_Kupuvac = CStr(klient)
+                         frm.Show()
+                         frm.cmb_OE.Value = "663000"
+                         frm.cmb_data.Value = Today
+                         frm.t_iznos.Value = iznos
+                         frm.btn_save.PerformClick()
+                         Assert.Equal(iznos, Jalvelix.Variables._Iznos_Drugi)
+                     Next
                  End Sub)
-            Assert.Equal(250.0, CDbl(Scalar("SELECT MatProm_Pobaruva FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550' AND MatProm_Dolzi = 0", klient)))
+            Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
@@ -482,7 +485,7 @@ Public Class SalesTests
     End Sub
 
     ' Jobs 27 and 31 (RB18, RB95): pro-formas and work orders, listed from the delivery-note lines of
-    ' their own type, one row per document with its total.
+    ' their own type, one row per document (two here) with its total.
     <Theory>
     <InlineData("000111")>
     <InlineData("000212")>
@@ -490,7 +493,7 @@ Public Class SalesTests
         Dim fid = "SalesIsp" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
             Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_ProdIznosSoDDV, Mat_Isprat_Out_FID) VALUES " &
-                "('663000', @p1, '2001-09-09', 3, 'T9001', 118, @p0), ('663000', @p1, '2001-09-09', 3, 'T9002', 59, @p0), ('663000', '663660', '2001-09-09', 4, 'T9001', 118, @p2)", fid, tip, fid & "x")
+                "('663000', @p1, '2001-09-09', 3, 'T9001', 118, @p0), ('663000', @p1, '2001-09-09', 3, 'T9002', 59, @p0), ('663000', '663660', '2001-09-09', 4, 'T9001', 118, @p2), ('663000', @p1, '2001-09-09', 5, 'T9002', 59, @p3)", fid, tip, fid & "x", fid & "y")
             OnUi(Sub()
                      Dim f As Form
                      If tip = "000111" Then f = New Jalvelix.MatEX_Prodazba_ProFaktura_Browse Else f = New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Browse
@@ -500,17 +503,16 @@ Public Class SalesTests
                      DirectCast(f.Controls("cmb_OD"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
                      DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 9, 9)
                      CallByName(f, "refreshGrid", CallType.Method)
-                     Assert.Equal(1, dg.Rows.Count)
-                     Assert.Equal(fid, CStr(dg.Item(8, 0).Value))
-                     Assert.Equal(177.0, CDbl(dg.Item(7, 0).Value))
+                     Assert.Equal({fid, fid & "y"}, Cells(dg, 8).OrderBy(Function(x) x).ToArray())
+                     Assert.Equal(177.0, CDbl(dg.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(8).Value) = fid).Cells(7).Value))
                      f.Close()
                  End Sub)
         Finally
-            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID IN (@p0, @p1)", fid, fid & "x")
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID IN (@p0, @p1, @p2)", fid, fid & "x", fid & "y")
         End Try
     End Sub
 
-    ' Job 30, carriers (RB134): a carrier typed into the list is saved; one without a name is
+    ' Job 30, carriers (RB134): two carriers typed into the list are saved; one without a name is
     ' refused with the code's message.
     <Fact>
     Public Sub CarriersAreSavedWithTheirName()
@@ -523,11 +525,13 @@ Public Class SalesTests
                                 t.btn_save.PerformClick()
                                 dt = DirectCast(t.DG.DataSource, DataTable)
                                 dt.Select("Trans_Mesto = 'SalesMesto'")(0)("Trans_Ime") = "SalesPrevoz"
+                                dt.Rows.Add(DBNull.Value, "SalesPrevoz2", "Bul. Partizanski 2", "SalesMesto", "SK-5678-AB", "02/3124")
                                 t.btn_save.PerformClick()
                                 t.Close()
                             End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("превозникот"))
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM kat_trans WHERE Trans_Mesto = 'SalesMesto' AND Trans_Ime = 'SalesPrevoz'")))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM kat_trans WHERE Trans_Mesto = 'SalesMesto'")))
         Finally
             Sql("DELETE FROM kat_trans WHERE Trans_Mesto = 'SalesMesto'")
         End Try
@@ -1454,20 +1458,23 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges, each with
-    ' the client's debt so far and posted to the client; the same month is not invoiced twice.
+    ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges (two clients),
+    ' each with the client's debt so far and posted to the client; the same month is not invoiced twice.
     <Fact>
     Public Sub ObveLixMonthIsInvoicedOnceWithTheDebt()
         Dim konto = "S" & New Random().Next(10000, 99999)
         Dim klient = CInt(0)
         Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD) VALUES ('SalesObv', @p0, 'K')", konto)
         klient = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto))
+        Dim konto2 = konto.Substring(0, 5) & "X"
+        Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD) VALUES ('SalesObv2', @p0, 'K')", konto2)
+        Dim klient2 = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto2))
         Try
             Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663556', '663000', 'D', '2019-12-01', 300, 100, @p0)", klient)
-            Sql("INSERT INTO mat_clean_art_par (mat_out_Clean_Zgrada, mat_out_Clean_Konto, mat_out_Clean_Emri, mat_out_Clean_IznosBezDDV, mat_out_Clean_IznosSoDDV, mat_out_Clean_DDVIzlez, mat_out_Clean_Mesec, mat_out_Clean_Godina) VALUES ('Z999', @p0, 'SalesObv', 1000, 1180, 180, 1, 2020)", konto)
+            Sql("INSERT INTO mat_clean_art_par (mat_out_Clean_Zgrada, mat_out_Clean_Konto, mat_out_Clean_Emri, mat_out_Clean_IznosBezDDV, mat_out_Clean_IznosSoDDV, mat_out_Clean_DDVIzlez, mat_out_Clean_Mesec, mat_out_Clean_Godina) VALUES ('Z999', @p0, 'SalesObv', 1000, 1180, 180, 1, 2020), ('Z999', @p1, 'SalesObv2', 500, 590, 90, 1, 2020)", konto, konto2)
             Dim msgs = OnUi(Sub()
                                 Dim b As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Browse_ObveLix
-                                Assert.Equal(1, b.Presmetaj("Z999", 1, 2020, "663000"))
+                                Assert.Equal(2, b.Presmetaj("Z999", 1, 2020, "663000"))
                                 Assert.Equal(0, b.Presmetaj("Z999", 1, 2020, "663000"))
                             End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("веќе пресметани"))
@@ -1475,11 +1482,13 @@ Public Class SalesTests
             Assert.Equal(1380.0, CDbl(Scalar("SELECT mat_clean_fakt_Vkupno FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)))
             Assert.Equal(18.0, CDbl(Scalar("SELECT mat_clean_fakt_DDVStapka FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)))
             Assert.Equal(1480.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+            Assert.Equal(590.0, CDbl(Scalar("SELECT mat_clean_fakt_Vkupno FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto2)))
+            Assert.Equal(590.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient2)))
         Finally
-            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto = @p0", konto)
-            Sql("DELETE FROM mat_clean_art_par WHERE mat_out_Clean_Konto = @p0", konto)
-            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
-            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+            Sql("DELETE FROM mat_clean_faktura WHERE mat_clean_fakt_Konto IN (@p0, @p1)", konto, konto2)
+            Sql("DELETE FROM mat_clean_art_par WHERE mat_out_Clean_Konto IN (@p0, @p1)", konto, konto2)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1)", klient, klient2)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", klient, klient2)
         End Try
     End Sub
 
