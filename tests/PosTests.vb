@@ -587,7 +587,7 @@ Public Class PosTests
     End Sub
 
     <Fact>
-    Public Sub A_sale_becomes_a_delivery_note_for_the_chosen_customer_with_its_lines()
+    Public Sub A_sale_becomes_a_delivery_note_or_an_invoice_for_the_chosen_customer_with_its_lines()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
         Postavi("Prg_Fin_Subanalitika", 0)
@@ -610,12 +610,14 @@ Public Class PosTests
                                                                           Klik(d, "btn_prodolzi")
                                                                       End Sub)
                                                     End Sub
-        Odgovori("MatEX_Prodazba_Ispratnica_Stavki") = Sub(d)
-                                                           dijalozi.Add(d)
-                                                           Dim dg = Ctl(Of DataGridView)(d, "DG")
-                                                           linii = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing).Select(Function(r) r.Cells(1).Value.ToString & "*" & r.Cells(4).Value.ToString).ToArray()
-                                                           d.BeginInvoke(Sub() Klik(d, "Btn_Snimi"))
-                                                       End Sub
+        ' The document's form: its lines (code*quantity) are read, then it is saved.
+        Dim snimi = Sub(d As Form)
+                        dijalozi.Add(d)
+                        Dim dg = Ctl(Of DataGridView)(d, "DG")
+                        linii = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing).Select(Function(r) r.Cells(1).Value.ToString & "*" & r.Cells(4).Value.ToString).ToArray()
+                        d.BeginInvoke(Sub() Klik(d, "Btn_Snimi"))
+                    End Sub
+        Odgovori("MatEX_Prodazba_Ispratnica_Stavki") = snimi
         Poraki.Clear()
         Klik(f, "btn_F1")
         For Each d In dijalozi
@@ -623,9 +625,29 @@ Public Class PosTests
         Next
         Assert.Equal({"Проверетеги податоците / Kontrollonı të dhënat / Bilgileri kontrol edin "}, Poraki.ToArray())
         Assert.Equal({"000020*1", "000011*2"}, linii)
-        Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok='663660' AND Mat_Isprat_Out_Kupuvac='120007'")))
+        Assert.Equal("1:000020*1,2:000011*2", CStr(Q("SELECT GROUP_CONCAT(Mat_Isprat_Out_Rbr, ':', Mat_Isprat_Out_Sifra, '*', Mat_Isprat_Out_Kolicina ORDER BY Mat_Isprat_Out_Rbr) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok='663660' AND Mat_Isprat_Out_Kupuvac='120007'")))
         Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Isprat_Out_ProdIznosSoDDV) FROM mat_stavki_isprat_out")))
         Assert.Equal(0, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing))
+
+        ' The next sale becomes an invoice (F1, Фактура) for the same customer, saved in mat_stavki_out.
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 3, "3")
+        linii = Nothing
+        Odgovori("MatEX_POS_Select_PrintFisk") = Sub(d) d.BeginInvoke(Sub() Klik(d, "b_Faktura"))
+        Odgovori("MatEX_Prodazba_Izlezna_Faktura_Par") = Sub(d)
+                                                             dijalozi.Add(d)
+                                                             Ctl(Of Infragistics.Win.UltraWinGrid.UltraCombo)(d, "cmb_Kupuvac").Value = "120007"
+                                                             d.BeginInvoke(Sub() Klik(d, "btn_prodolzi"))
+                                                         End Sub
+        Odgovori("MatEX_Prodazba_Izlezni_Fakturi_Stavki") = snimi
+        Klik(f, "btn_F1")
+        For Each d In dijalozi
+            d.Dispose()
+        Next
+        Assert.Equal({"000011*1", "000020*3"}, linii)
+        Assert.Equal("1:000011*1,2:000020*3", CStr(Q("SELECT GROUP_CONCAT(Mat_Stavki_Out_Rbr, ':', Mat_Stavki_Out_Sifra, '*', Mat_Stavki_Out_Kolicina ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok='663550' AND Mat_Stavki_Out_Kupuvac='120007'")))
+        Assert.Equal(170.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok='663550'")))
     End Sub
 
     <Fact>

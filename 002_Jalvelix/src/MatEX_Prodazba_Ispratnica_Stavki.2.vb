@@ -418,6 +418,8 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
                 Else
 
                     DG.Rows.Insert(i)
+                    ' The line number (column 0, saved as Rbr), as DG_RowEnter gives it.
+                    DG(0, i).Value = i + 1
                     ' Slot column 0 goes to grid column 1, 1 to 4, 2 to 6 and 3 to 7.
                     For x = 0 To 3
                         Select Case x

@@ -97,6 +97,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     GoTo vazhdo
                 End If
                 DG.Rows.Insert(i)
+                ' The line number (column 0, saved as Rbr), as DG_RowEnter gives it.
+                DG.Item(0, i).Value = i + 1
                 For j = 0 To 3
                     Select Case j
                         Case 0
