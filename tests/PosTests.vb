@@ -319,22 +319,36 @@ Public Class PosTests
     <Fact>
     Public Sub A_new_company_database_takes_the_tables_and_users_and_becomes_the_working_one()
         X("INSERT INTO prg_user (User_Emri, User_Pass) VALUES ('Ana','1111')")
+        X("UPDATE firma SET Firma_Emri = 'Nova' WHERE Firma_ID = 1")
         Dim ime = "t" & Db.Substring(8)
-        Dim p = Otvori(Of Global.Jalvelix.Par_Promena_Firme)()
+        ' The dialog that the main window's button opens: the company 2020_<ime> is made, made again
+        ' (refused: it exists), then chosen from the list.
+        Odgovori("Par_Promena_Firme") = Sub(d)
+                                            Ctl(Of Control)(d, "txt_Godina").Text = "2020"
+                                            Ctl(Of Control)(d, "txt_Ime").Text = ime
+                                            d.BeginInvoke(Sub()
+                                                              Klik(d, "btn_nova")
+                                                              Klik(d, "btn_nova")
+                                                              Klik(d, "btn_izberi")
+                                                          End Sub)
+                                        End Sub
+        Poraki.Clear()
+        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
         Try
-            Assert.Equal("2020_" & ime, p.Krijo_Baza("2020", ime))
+            glaven.GetType.GetMethod("RadButtonElement81_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
             Using c As New MySqlConnection(Server & ";database=2020_" & ime)
                 c.Open()
                 Assert.Equal(1, CInt(New MySqlCommand("SELECT COUNT(*) FROM prg_user", c).ExecuteScalar()))
                 Assert.Equal(0, CInt(New MySqlCommand("SELECT COUNT(*) FROM art", c).ExecuteScalar()))
             End Using
-            Poraki.Clear()
-            Assert.Equal("", p.Krijo_Baza("2020", ime))
-            Assert.Single(Poraki)
-            p.Izberi_Baza("2020_" & ime)
+            ' (the schema upgrade of the new database adds the sql.bat message that the README names)
+            Assert.Contains("Базата 2020_" & ime & " веќе постои.", Poraki)
             Assert.Equal("2020", Procitaj("Prg_Rabotna_Godina"))
             Assert.EndsWith("database=2020_" & ime, CStr(Procitaj("DBConnStr")))
+            ' the main window then reads the company of the chosen database (lexodb)
+            Assert.Equal("Nova", Procitaj("Firma_Emri"))
         Finally
+            glaven.Dispose()
             Using admin As New MySqlConnection(Server)
                 admin.Open()
                 Call New MySqlCommand("DROP DATABASE IF EXISTS `2020_" & ime & "`", admin).ExecuteNonQuery()
