@@ -25,14 +25,6 @@ Public Class StockJobsTests
         End If
     End Sub
 
-    Private Shared Function FindRoot() As String
-        Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", "company.sql"))
-            dir = dir.Parent
-        End While
-        Return dir.FullName
-    End Function
-
     ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
     Private Shared Function NewDatabase() As String
         Dim db = "stock_" & Guid.NewGuid().ToString("N").Substring(0, 12)
