@@ -1436,10 +1436,10 @@ DELIMITER ;
 -- Firma_DB_Version '' (the column's default in the code) makes the first login's upgrade
 -- (Mod_Ndrime_Ne_Baze.Ndro_Databazat) run every step; it then stores 24.02.14.01.
 -- The pictures are empty, not NULL: Firma's lexodb_Print reads them as bytes; the logo is a plain white
--- 8x8 JPEG, which the login writes to <company>.jpg and the POS shows (it ends without one). Firma_EDBMK is the
--- company form's 0/1 choice (opt_MK), which the POS reads as a number.
-INSERT INTO `firma` (`Firma_ID`, `Firma_Emri`, `Firma_EmriShkurt`, `Firma_EDBMK`, `Firma_Adresa`, `Firma_Mesto`, `Firma_NjesiPune`, `Firma_Tip`, `Firma_Print_Jazik`, `Firma_DB_Version`, `Firma_Logo`, `Firma_Logo_Memo`, `Firma_Logo_Pecat`, `Firma_Odluka_Foto`)
-VALUES (1, 'Demo', 'Demo', '0', 'Adresa', 'Skopje', '663000', 'F', 'MK', '', 0xffd8ffe000104a46494600010100000100010000ffdb004300100b0c0e0c0a100e0d0e1211101318281a181616183123251d283a333d3c3933383740485c4e404457453738506d51575f626768673e4d71797064785c656763ffc0000b080008000801011100ffc40014000100000000000000000000000000000007ffc40014100100000000000000000000000000000000ffda0008010100003f00407fffd9, '', '', '');
+-- 8x8 JPEG, which the login writes to <company>.jpg and the POS shows (it ends without one). Firma_EDBMK (the
+-- company form's 0/1 choice, opt_MK, which the POS reads as a number) takes its column's default 0.
+INSERT INTO `firma` (`Firma_ID`, `Firma_Emri`, `Firma_EmriShkurt`, `Firma_Adresa`, `Firma_Mesto`, `Firma_NjesiPune`, `Firma_Tip`, `Firma_Print_Jazik`, `Firma_DB_Version`, `Firma_Logo`, `Firma_Logo_Memo`, `Firma_Logo_Pecat`, `Firma_Odluka_Foto`)
+VALUES (1, 'Demo', 'Demo', 'Adresa', 'Skopje', '663000', 'F', 'MK', '', 0xffd8ffe000104a46494600010100000100010000ffdb004300100b0c0e0c0a100e0d0e1211101318281a181616183123251d283a333d3c3933383740485c4e404457453738506d51575f626768673e4d71797064785c656763ffc0000b080008000801011100ffc40014000100000000000000000000000000000007ffc40014100100000000000000000000000000000000ffda0008010100003f00407fffd9, '', '', '');
 
 -- The work unit that the settings' default (Firma_NjesiPune, prg_user.User_OE) name.
 INSERT INTO `njesia_pune` (`NjesiaPune_Konto`, `NjesiaPune_Emri`, `NjesiaPune_Adresa`, `NjesiaPune_Vendi`, `NjesiaPune_Tel`, `NjesiaPune_delete`)
