@@ -323,7 +323,9 @@ Public Class PosTests
         Dim ime = "t" & Db.Substring(8)
         ' The dialog that the main window's button opens: the company 2020_<ime> is made, made again
         ' (refused: it exists), then chosen from the list.
+        Dim dijalog As Form = Nothing
         Odgovori("Par_Promena_Firme") = Sub(d)
+                                            dijalog = d
                                             Ctl(Of Control)(d, "txt_Godina").Text = "2020"
                                             Ctl(Of Control)(d, "txt_Ime").Text = ime
                                             d.BeginInvoke(Sub()
@@ -348,6 +350,8 @@ Public Class PosTests
             ' the main window then reads the company of the chosen database (lexodb)
             Assert.Equal("Nova", Procitaj("Firma_Emri"))
         Finally
+            ' the dialog too: one left to the finalizer makes Mono's GDI+ throw when the process ends
+            If dijalog IsNot Nothing Then dijalog.Dispose()
             glaven.Dispose()
             Using admin As New MySqlConnection(Server)
                 admin.Open()
