@@ -28,8 +28,6 @@ Public Class PayrollTests
             X("DELETE FROM " & t)
         Next
         X("DELETE FROM plt_vraboteni")
-        X("DELETE FROM plt_opstina") : X("INSERT INTO plt_opstina (Opstina_ID, Opstina_Ime) VALUES (1, 'Центар')")
-        X("DELETE FROM plt_oznaka_zo") : X("INSERT INTO plt_oznaka_zo VALUES ('1', 'Задолжително')")
         X("DELETE FROM plt_firma")
         X("INSERT INTO plt_firma (Firma_ID, Firma_Emri, Firma_EDB, Firma_Mesto, Firma_Adresa, Firma_Ziro1, Firma_Depo1, Firma_G_TrzorSmetka) VALUES " & _
           "(1, 'Општина Тест', '4030000000001', 'Скопје', 'Илинденска', '300000000000099', 'Стопанска', '100000000063095')")
@@ -139,7 +137,7 @@ Public Class PayrollTests
 
     <Fact>
     Public Sub Payroll_company_is_saved_and_listed()
-        X("DELETE FROM plt_vid_obvrznik") : X("INSERT INTO plt_vid_obvrznik (Vid_Obvrz_ID, Vid_Obvrznik_Ime) VALUES (1, 'Правно лице')")
+        ' the municipality, health-insurance mark and taxpayer type are the shipped rows (jalvelix_system.sql)
         Dim f = Open(New Jalvelix.Plt_Firma)
         Click(f, "btn_NovUpis")
         For Each kv In {({"t_naziv", "Трговија ДООЕЛ"}), ({"t_edb", "4030999123456"}), ({"t_matbr", "1234567"}), ({"t_grad", "Скопје"}), ({"t_TelKontakt", "070123456"}), ({"t_posta", "1000"}), ({"t_adresa", "Партизанска"}), ({"t_adresabr", "5"})}
@@ -181,7 +179,6 @@ Public Class PayrollTests
 
     <Fact>
     Public Sub Budget_user_and_its_employee_are_saved()
-        X("DELETE FROM plt_vid_obvrznik") : X("INSERT INTO plt_vid_obvrznik (Vid_Obvrz_ID, Vid_Obvrznik_Ime) VALUES (1, 'Буџетски корисник')")
         Dim f = Open(New Jalvelix.Plt_Buxhet_Firma)
         Click(f, "btn_NovUpis")
         For Each kv In {({"t_naziv", "ООУ Браќа Миладиновци"}), ({"t_edb", "4030888000111"}), ({"t_matbr", "7654321"}), ({"t_grad", "Струга"}), ({"t_TelKontakt", "046123456"}), ({"t_posta", "6330"})}

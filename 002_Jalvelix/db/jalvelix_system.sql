@@ -417,3 +417,14 @@ CREATE TABLE `prg_memo` (
   PRIMARY KEY (`memo_ID`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
+
+-- The payroll reference lists (no form fills them). plt_pddgisifri holds the PDD-GI income codes that the
+-- return's XML export writes (Plt_PDDGI_StavkiKomplet), plt_epdd_id_2019 the e-PDD income types that the
+-- code's own plt_epdd_sub_2019 rows belong to; their names are not in the code and stay empty. The official
+-- codes of municipalities, health-insurance marks and taxpayer types are not known here: each list holds one
+-- row, code 1 without a name, the fewest that let the payroll company and employee forms save (README).
+INSERT INTO plt_opstina (Opstina_ID, Opstina_Ime) VALUES (1, '');
+INSERT INTO plt_oznaka_zo (Oznaka_ZO, Oznaka_Zo_Ime) VALUES ('1', '');
+INSERT INTO plt_vid_obvrznik (Vid_Obvrz_ID, Vid_Obvrznik_Ime) VALUES (1, '');
+INSERT INTO plt_pddgisifri (pddgi_sifra_Id) VALUES ('01'), ('1a'), ('1b'), ('1v'), ('1g'), ('02'), ('03'), ('04'), ('05'), ('06'), ('07'), ('08'), ('09'), ('10'), ('11'), ('12'), ('13'), ('14');
+INSERT INTO plt_epdd_id_2019 (EPDD_ID) VALUES ('T1'), ('T3'), ('T4'), ('T5'), ('T6'), ('T7'), ('T9'), ('T10'), ('T11');
