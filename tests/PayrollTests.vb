@@ -18,6 +18,8 @@ Public Class PayrollTests
     Private ReadOnly _messages As New List(Of String)
     Private ReadOnly _closer As New Timer With {.Interval = 50}
     Private ReadOnly _forms As New List(Of Form)
+    ' Answers the next dialog that the code shows (ShowDialog) in place of a user.
+    Private _answer As Action(Of Form)
 
     Public Sub New()
         ' The code writes and reads its dates as d.M.yyyy, the date format of the Macedonian settings.
@@ -52,6 +54,10 @@ Public Class PayrollTests
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 _messages.Add(If(text Is Nothing, f.Text, Convert.ToString(text.GetValue(f))))
                 f.Close()
+            ElseIf f.Modal AndAlso _answer IsNot Nothing Then
+                Dim a = _answer
+                _answer = Nothing
+                a(f)
             End If
         Next
     End Sub
@@ -427,18 +433,28 @@ Public Class PayrollTests
 
     <Fact>
     Public Sub Annual_tax_return_lists_each_person_and_refuses_a_reversed_period()
-        Dim komplet As New Jalvelix.Plt_PDDGI_StavkiKomplet
-        For Each row In {({"01", "0101980450001", "Петар", "Петровски", "1", "40000", "8788", "2000", "29000"}), ({"01", "0101980450001", "Петар", "Петровски", "2", "40000", "8788", "2000", "29000"}), ({"01", "0202985455002", "Ана", "Анова", "1", "30000", "8788", "1200", "21000"})}
-            komplet.Incizo_Stavki_Drugi(1, "4030000000001", "Општина Тест", "2024", "Илинденска", "1", "Скопје", "Центар", "", "", "", row(0), row(1), row(2), row(3), row(4), "2024", CDbl(row(5)), 0, CDbl(row(6)), CDbl(row(7)), CDbl(row(8)), New Date(2024, CInt(row(4)), 1))
-        Next
-        X("DELETE FROM plt_pddgisifri") : X("INSERT INTO plt_pddgisifri VALUES ('01', 'Плата')")
-
         Dim par = Open(New Jalvelix.Plt_PDDGI_Par)
         Ctl(par, "c_firma").Value = 1
         Ctl(par, "t_MesecOd").Value = 12 : Ctl(par, "t_GodinaOd").Value = 2024
         Ctl(par, "t_MesecDo").Value = 1 : Ctl(par, "t_GodinaDo").Value = 2024
         Click(par, "btn_Ok")
         Assert.Contains("Почетниот месец е после крајниот", _messages)
+        ' the firm's first return (no rows stored yet): the items form's header is the firm chosen here
+        Ctl(par, "t_MesecOd").Value = 1 : Ctl(par, "t_MesecDo").Value = 12
+        Dim header As String() = Nothing, prva As Form = Nothing
+        _answer = Sub(f)
+                      prva = f
+                      header = {"t_EDB", "t_Subjekt", "t_God"}.Select(Function(n) DirectCast(Ctl(f, n), Control).Text).ToArray()
+                      f.Close()
+                  End Sub
+        Click(par, "btn_Ok")
+        prva.Dispose()
+        Assert.Equal({"4030000000001", "Општина Тест", "2024"}, header)
+
+        Dim komplet As New Jalvelix.Plt_PDDGI_StavkiKomplet
+        For Each row In {({"01", "0101980450001", "Петар", "Петровски", "1", "40000", "8788", "2000", "29000"}), ({"01", "0101980450001", "Петар", "Петровски", "2", "40000", "8788", "2000", "29000"}), ({"01", "0202985455002", "Ана", "Анова", "1", "30000", "8788", "1200", "21000"})}
+            komplet.Incizo_Stavki_Drugi(1, "4030000000001", "Општина Тест", "2024", "Илинденска", "1", "Скопје", "Центар", "", "", "", row(0), row(1), row(2), row(3), row(4), "2024", CDbl(row(5)), 0, CDbl(row(6)), CDbl(row(7)), CDbl(row(8)), New Date(2024, CInt(row(4)), 1))
+        Next
 
         Dim k = Open(New Jalvelix.Plt_PDDGI_StavkiKomplet With {.Par_FirmaID = 1, .Par_EDB = "4030000000001", .Par_M_Start = 1, .Par_G_Start = 2024, .Par_M_Stop = 12, .Par_G_Stop = 2024})
         Dim people = Rows(k, "DG").Where(Function(r) r(2) IsNot Nothing).ToList()

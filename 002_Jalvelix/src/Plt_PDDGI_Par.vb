@@ -95,6 +95,10 @@ Partial Public Class Plt_PDDGI_Par
         frm.Par_G_Start = t_GodinaOd.Value
         frm.Par_M_Stop = t_MesecDo.Value
         frm.Par_G_Stop = t_GodinaDo.Value
+        ' The items form reads its header from the firm's stored rows; the firm's first return takes it from here.
+        frm.t_EDB.Text = edb
+        frm.t_Subjekt.Text = c_firma.Text
+        frm.t_God.Text = t_GodinaDo.Value
         frm.ShowDialog()
     End Sub
 
