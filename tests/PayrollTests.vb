@@ -393,6 +393,8 @@ Public Class PayrollTests
             Click(n, "btn_smimi")
         Next
         Assert.Equal(2, Rows(n, "DG").Count)
+        ' the orders' Latin copies hold Latin letters only
+        Assert.Equal("OPŠTINA TEST", Q("SELECT DISTINCT Trz_Firma_Lat FROM plt_g_trezor").Rows(0)(0))
         n.Close()
         br.mbush_DG()
         Dim req = Rows(br, "DG")

@@ -557,7 +557,7 @@ Partial Module Funkcionet_Perbashketa
 
         source = Nothing
 
-        source = original_1.Replace("A", "A")
+        source = original_1.Replace("А", "A")
         original_1 = source
 
         source = original_1.Replace("Б", "B")
@@ -575,7 +575,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Ж", "Ž")
         original_1 = source
 
-        source = original_1.Replace("E", "Е")
+        source = original_1.Replace("Е", "E")
         original_1 = source
 
         source = original_1.Replace("Ч", "Č")
