@@ -342,6 +342,8 @@ Public Class PosTests
                 c.Open()
                 Assert.Equal(1, CInt(New MySqlCommand("SELECT COUNT(*) FROM prg_user", c).ExecuteScalar()))
                 Assert.Equal(0, CInt(New MySqlCommand("SELECT COUNT(*) FROM art", c).ExecuteScalar()))
+                ' and the source's stored routines (saldonew ... that the balances call)
+                Assert.Equal(4, CInt(New MySqlCommand("SELECT COUNT(*) FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = DATABASE()", c).ExecuteScalar()))
             End Using
             ' (the schema upgrade of the new database adds the sql.bat message that the README names)
             Assert.Contains("Базата 2020_" & ime & " веќе постои.", Poraki)

@@ -96,7 +96,8 @@ Public Class Par_Promena_Firme
         Dim Baza As String = Godina & "_" & Ime
         Dim Izvor As String = My.Settings.Prg_Database
         Try
-            Dim conn As New MySqlConnection(Server_Konekcija())
+            ' User variables pass through: the routines' bodies copied below use them (@ddl).
+            Dim conn As New MySqlConnection(Server_Konekcija() & ";Allow User Variables=True")
             conn.Open()
             Dim cmdEg As New MySqlCommand("SELECT COUNT(*) FROM information_schema.SCHEMATA WHERE SCHEMA_NAME = @baza ;", conn)
             cmdEg.Parameters.AddWithValue("@baza", Baza)
@@ -125,6 +126,26 @@ Public Class Par_Promena_Firme
                     cmd.CommandText = "INSERT INTO " & q(Baza) & "." & q(tb) & " SELECT * FROM " & q(Izvor) & "." & q(tb) & " ;"
                     cmd.ExecuteNonQuery()
                 End If
+            Next
+            ' The stored routines (saldonew, ...) go with the tables: each one's CREATE statement, as the
+            ' source gives it, runs in the new database.
+            Dim Rutini As New List(Of String)
+            Dim cmdRt As New MySqlCommand("SELECT ROUTINE_TYPE, ROUTINE_NAME FROM information_schema.ROUTINES WHERE ROUTINE_SCHEMA = @izvor ;", conn)
+            cmdRt.Parameters.AddWithValue("@izvor", Izvor)
+            rd = cmdRt.ExecuteReader()
+            While rd.Read()
+                Rutini.Add("SHOW CREATE " & rd.GetString(0) & " " & q(Izvor) & "." & q(rd.GetString(1)) & " ;")
+            End While
+            rd.Close()
+            conn.ChangeDatabase(Baza)
+            For Each rt As String In Rutini
+                cmd.CommandText = rt
+                rd = cmd.ExecuteReader()
+                rd.Read()
+                Dim Krijo As String = rd.GetString(2)
+                rd.Close()
+                cmd.CommandText = Krijo
+                cmd.ExecuteNonQuery()
             Next
             conn.Close()
         Catch ex As Exception
