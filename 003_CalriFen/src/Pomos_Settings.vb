@@ -55,6 +55,12 @@ Public Class Pomos_Settings
     End Sub
 
     Private Sub UltraButton3_Click(sender As Object, e As EventArgs) Handles UltraButton3.Click
+        ' The typed local server, user and password are stored first: the check, the new database and
+        ' the restore below connect with them.
+        My.Settings.Prg_Local_User = l_User.Text
+        My.Settings.Prg_Local_Server = l_server.Text
+        My.Settings.Prg_Local_Pass = l_pass.Text
+
         '''''Kontrollo a osht krijuar Databaza ne localhost, nese jo krijo nje te re dhe backuo te dhenat nga serveri kryesor 
         If _Kontrollo_a_Egziston_Baza() = False Then
             _Krijo_Databazen()
@@ -154,11 +160,7 @@ Public Class Pomos_Settings
         DeleteFile("prg_user")
         DeleteFile("komerc")
 
-        ' Same saving steps as UltraButton1_Click, run after the copy.
-        My.Settings.Prg_Local_User = l_User.Text
-        My.Settings.Prg_Local_Server = l_server.Text
-        My.Settings.Prg_Local_Pass = l_pass.Text
-
+        ' The rest of UltraButton1_Click's saving steps, run after the copy.
         If chk_localServ.Checked Then
             My.Settings.Prg_Work_Local_Server = 1
             My.Settings.DBConnStr = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
