@@ -40,15 +40,16 @@ Partial Public Class MatEX_DeviznaFakturi_Browse
 
     ''' <summary>
     ''' Lists the documents of the chosen unit (every unit when it is empty) and period, newest
-    ''' first, one row per document.
+    ''' first, one row per document. The foreign invoice's save keeps a line's value in denars
+    ''' without VAT (posted so to the customer, VAT-free) and its currency in Dev_Valuta.
     ''' </summary>
     Public Sub refreshGrid()
         DG.Rows.Clear()
         If cmb_OD.Value Is Nothing Or cmb_Do.Value Is Nothing Then Exit Sub
         Dim SQLCmd As String = "SELECT Mat_Stavki_Out_ProdMesto, DATE(Mat_Stavki_Out_Datum), Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_BrFakt, Mat_Stavki_Out_Kupuvac, " & _
                 " IFNULL((SELECT Klient_Emri FROM klient WHERE Klient_Konto_Sub = Mat_Stavki_Out_Kupuvac LIMIT 1), Mat_Stavki_Out_Klient_Emri), " & _
-                " SUM(Mat_Stavki_Out_IznosBezDDV), SUM(Mat_Stavki_Out_IznosSoDDV - Mat_Stavki_Out_IznosBezDDV), SUM(Mat_Stavki_Out_IznosSoDDV), Mat_Stavki_Out_FID, Mat_Stavki_Out_Opis, " & _
-                " Mat_Stavki_Out_MultiOE, Mat_Stavki_Out_KlientSub, Mat_Stavki_Out_GUI, Mat_Stavki_Out_Kurs, Mat_Stavki_Out_Valuta " & _
+                " SUM(Mat_Stavki_Out_IznosBezDDV), 0, SUM(Mat_Stavki_Out_IznosBezDDV), Mat_Stavki_Out_FID, Mat_Stavki_Out_Opis, " & _
+                " Mat_Stavki_Out_MultiOE, Mat_Stavki_Out_KlientSub, Mat_Stavki_Out_GUI, Mat_Stavki_Out_Kurs, Mat_Stavki_Out_Dev_Valuta " & _
                 " FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663700' AND Mat_Stavki_Out_ProdMesto LIKE CONCAT(@oe, '%') " & _
                 " AND DATE(Mat_Stavki_Out_Datum) BETWEEN @od AND @do GROUP BY Mat_Stavki_Out_FID ORDER BY Mat_Stavki_Out_Datum DESC, Mat_Stavki_Out_BrDok DESC"
         Try
