@@ -67,6 +67,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             chk_32 = 0
         End If
         Incizo_BTN_F9()
+        ' A new monthly invoice (663556), once written, is posted as the monthly mode posts it:
+        ' by the month's posting of the monthly-invoice list, not here.
+        If Par_TipDok = "663556" Then Par_llojForme = "Mesecno"
 
         ' Nivelacija is created only when the setting is 1, and never for "StornoUpdate".
         If Par_llojForme = "StornoUpdate" Then

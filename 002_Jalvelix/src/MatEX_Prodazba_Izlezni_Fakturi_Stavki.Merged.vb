@@ -69,8 +69,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' Every mode that saves a document writes its lines; a changed document's old lines give way
         ' to the ones in the grid first.
         Select Case Par_llojForme
-            Case "insertPOS", "Insert", "Update", "faktura", "faktura-plt", "profaktura", "InsertStorno", "StornoUpdate", "InsertFakturaNOMAT"
+            Case "insertPOS", "Insert", "Update", "faktura", "faktura-plt", "profaktura", "InsertStorno", "StornoUpdate", "InsertFakturaNOMAT", "Mesecno"
                 If Par_llojForme = "Update" Or Par_llojForme = "StornoUpdate" Then Delete_MatStavki_Old(Par_OldFID)
+                ' A monthly invoice, read by its GUI, is written again under that GUI and its unit.
+                If Par_llojForme = "Mesecno" Then
+                    Delete_MatStavki_Old_GUI(Par_OldFIDGUI)
+                    Dokument = Par_OldFIDGUI
+                    txt_PR1_konto.Text = Par_ProdaznoMesto
+                End If
                 Select Case Par_TipDok
                     Case "663550", "663552", "663450", "663556"
 

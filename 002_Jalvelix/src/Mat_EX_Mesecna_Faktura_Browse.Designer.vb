@@ -47,6 +47,7 @@ Partial Class Mat_EX_Mesecna_Faktura_Browse
         Me.btn_new = New Infragistics.Win.Misc.UltraButton()
         Me.btn_update = New Infragistics.Win.Misc.UltraButton()
         Me.btn_delete = New Infragistics.Win.Misc.UltraButton()
+        Me.btn_post = New Infragistics.Win.Misc.UltraButton()
         Me.btn_exit = New Infragistics.Win.Misc.UltraButton()
         CType(Me.cmb_ProdMesto, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cmb_OD, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -196,6 +197,14 @@ Partial Class Mat_EX_Mesecna_Faktura_Browse
         Me.btn_delete.TabIndex = 9
         Me.btn_delete.Text = "Бриши"
         '
+        'btn_post
+        '
+        Me.btn_post.Location = New System.Drawing.Point(357, 545)
+        Me.btn_post.Name = "btn_post"
+        Me.btn_post.Size = New System.Drawing.Size(110, 35)
+        Me.btn_post.TabIndex = 11
+        Me.btn_post.Text = "Книжи"
+        '
         'btn_exit
         '
         Me.btn_exit.Location = New System.Drawing.Point(858, 545)
@@ -209,7 +218,7 @@ Partial Class Mat_EX_Mesecna_Faktura_Browse
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(980, 600)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.UltraLabel1, Me.cmb_ProdMesto, Me.UltraLabel2, Me.cmb_OD, Me.UltraLabel3, Me.cmb_Do, Me.DG, Me.btn_new, Me.btn_update, Me.btn_delete, Me.btn_exit})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.UltraLabel1, Me.cmb_ProdMesto, Me.UltraLabel2, Me.cmb_OD, Me.UltraLabel3, Me.cmb_Do, Me.DG, Me.btn_new, Me.btn_update, Me.btn_delete, Me.btn_post, Me.btn_exit})
         Me.Name = "Mat_EX_Mesecna_Faktura_Browse"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Месечни фактури"
@@ -247,5 +256,6 @@ Partial Class Mat_EX_Mesecna_Faktura_Browse
     Friend WithEvents btn_new As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_update As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_delete As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btn_post As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_exit As Infragistics.Win.Misc.UltraButton
 End Class

@@ -4,9 +4,10 @@ Imports MySql.Data.MySqlClient
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' Monthly invoices (type 663556 in mat_stavki_out): a new run of the month's invoices starts in
-''' Mat_EX_Mesecna_Faktura_Fin_Par, a chosen invoice opens in MatEX_Prodazba_Izlezni_Fakturi_Stavki
-''' in its monthly mode, which reads the invoice by its GUI.
+''' Monthly invoices (type 663556 in mat_stavki_out): a new one is made through the invoice header
+''' and lines (MatEX_Prodazba_Izlezna_Faktura_Par) as type 663556, a chosen invoice opens in
+''' MatEX_Prodazba_Izlezni_Fakturi_Stavki in its monthly mode, which reads the invoice by its GUI, and
+''' the month's invoices are posted in Mat_EX_Mesecna_Faktura_Fin_Par.
 ''' </summary>
 Partial Public Class Mat_EX_Mesecna_Faktura_Browse
     Inherits System.Windows.Forms.Form
@@ -74,6 +75,15 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Browse
     End Sub
 
     Private Sub btn_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_new.Click
+        Dim forma As New MatEX_Prodazba_Izlezna_Faktura_Par
+        forma.Par_llojforme = "Insert"
+        forma.Par_TipDok = "663556"
+        forma.Par_ProdMesto = NotNull(cmb_ProdMesto.Value, "")
+        forma.ShowDialog()
+        refreshGrid()
+    End Sub
+
+    Private Sub btn_post_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_post.Click
         Dim forma As New Mat_EX_Mesecna_Faktura_Fin_Par
         ' the month posted is the one of the list's last day
         Dim datum As Date = cmb_Do.Value
