@@ -49,7 +49,8 @@ Partial Public Class MatEX_Promet_Par
     Public Function Kthe_Prometin(ByVal OE As String, ByVal od As Date, ByVal doo As Date, ByVal grupa As Object, ByVal nacin As String) As DataTable
         Dim t As String = "mat_stavki_out"
         Dim p As String = "Mat_Stavki_Out_"
-        Dim iznos As String = "Mat_Stavki_Out_IznosSoDDV"
+        ' A foreign invoice (663700) keeps its lines' value in denars without VAT; its IznosSoDDV stays 0.
+        Dim iznos As String = "IF(Mat_Stavki_Out_TipDok = '663700', Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV)"
         Dim tipovi As String = "'663550','663552','663556','663700'"
         If Par_LlojForme = "МАТ" Or Par_LlojForme = "MAT" Then
             t = "mat_stavki_isprat_out"
@@ -64,7 +65,7 @@ Partial Public Class MatEX_Promet_Par
             opis = "CONCAT(" & p & "TipDok, ' ', " & p & "BrDok, ' ', DATE_FORMAT(" & p & "Datum, '%d.%m.%Y'))"
         End If
         Dim sql As String = "SELECT " & p & "ProdMesto, " & p & "Sifra, " & p & "Naziv, SUM(" & p & "Kolicina), SUM(" & iznos & "), " & p & "TipDok, " & opis & _
-                            " FROM " & t & " LEFT JOIN art ON art.Art_ID = " & p & "Sifra " & _
+                            " FROM " & t & " LEFT JOIN art ON art.Art_NrIntern = " & p & "Sifra " & _
                             " WHERE " & p & "TipDok IN (" & tipovi & ") AND " & p & "ProdMesto LIKE CONCAT(@oe, '%') " & _
                             " AND DATE(" & p & "Datum) BETWEEN @od AND @do AND (@grupa = '' OR art.Art_Grup_ID = @grupa) " & _
                             " GROUP BY " & grupiraj & " ORDER BY " & p & "Sifra"
