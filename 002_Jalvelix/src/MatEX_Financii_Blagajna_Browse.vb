@@ -13,9 +13,11 @@ Partial Public Class MatEX_Financii_Blagajna_Browse
     Inherits System.Windows.Forms.Form
 
     ' The giro account (MatEX_Financii_ZSmetka_Browse) is the same list with "Z"; the suppliers'
-    ' list (MatEX_Financii_Dobavuvaci_Browse) selects by partner instead of by payment.
+    ' list (MatEX_Financii_Dobavuvaci_Browse) selects by partner instead of by payment. The book's
+    ' own entries are those of the types its entry form writes (MatEX_Financii_Blagajna_Par's
+    ' cmb_tip); the invoices post their debts with the same payment marks.
     Protected Par_VidPlac As String = "G"
-    Protected Par_Filter As String = " mat_promet.MatProm_VidPlac = @vidplac "
+    Protected Par_Filter As String = " mat_promet.MatProm_VidPlac = @vidplac AND mat_promet.MatProm_TipDok IN ('000102', '663800', '663801') "
 
     Private Sub MatEX_Financii_Blagajna_Browse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cmb_OD.Value = _DataMin_Out()
