@@ -20,6 +20,9 @@ Partial Public Class MatEX_Financii_Blagajna_Par
     Public Par_Datum As Date = Now
     ' Cash ("G") for the cash book; MatEX_Financii_ZSmetka_Browse opens it with "Z" (giro account).
     Public Par_VidPlac As String = "G"
+    ' MatProm_Klient holds the partner's account as the invoices post it (the sub-account with
+    ' Prg_Fin_Subanalitika 1, else the account), which kthe_Borxhin and the customer list look up.
+    Public Const Klient_Konto As String = "(SELECT IF(@sub = 1, Klient_Konto_Sub, Klient_Konto) FROM klient WHERE Klient_ID = @klient)"
 
     Dim _Napolneto As Boolean = False
 
@@ -190,13 +193,13 @@ Partial Public Class MatEX_Financii_Blagajna_Par
             Dim cmd As New MySqlCommand
             cmd.Connection = conn
             If Par_llojforme = "Update" Then
-                cmd.CommandText = "UPDATE mat_promet SET MatProm_ProdMesto=@oe, MatProm_Klient=@klient, MatProm_Klient_ID=@klient, MatProm_DataEvd=@data, MatProm_TipDok=@tip, " & _
+                cmd.CommandText = "UPDATE mat_promet SET MatProm_ProdMesto=@oe, MatProm_Klient=" & Klient_Konto & ", MatProm_Klient_ID=@klient, MatProm_DataEvd=@data, MatProm_TipDok=@tip, " & _
                                   " MatProm_Opis=@opis, MatProm_Dolzi=@dolzi, MatProm_Pobaruva=@pobaruva, MatProm_DP=@dp, MatProm_User=@user, MatProm_DateTime=@now WHERE MatProm_ID=@id"
                 cmd.Parameters.AddWithValue("@id", Par_RecID)
             Else
                 cmd.CommandText = "INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_IntBr, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, " & _
                                   " MatProm_FID, MatProm_User, MatProm_DateTime, MatProm_Klient, MatProm_DP, MatProm_Dena, MatProm_Komercialist, MatProm_Klient_ID) VALUES " & _
-                                  " (@tip, @oe, @vidplac, @data, @brdok, @opis, @dolzi, @pobaruva, @fid, @user, @now, @klient, @dp, 0, '', @klient)"
+                                  " (@tip, @oe, @vidplac, @data, @brdok, @opis, @dolzi, @pobaruva, @fid, @user, @now, " & Klient_Konto & ", @dp, 0, '', @klient)"
                 cmd.Parameters.AddWithValue("@vidplac", Par_VidPlac)
                 cmd.Parameters.AddWithValue("@brdok", Par_BrDok)
                 cmd.Parameters.AddWithValue("@fid", FID)
@@ -204,6 +207,7 @@ Partial Public Class MatEX_Financii_Blagajna_Par
             cmd.Parameters.AddWithValue("@tip", NotNull(cmb_tip.Value, "000102"))
             cmd.Parameters.AddWithValue("@oe", CStr(cmb_OE.Value))
             cmd.Parameters.AddWithValue("@klient", CInt(cmb_Kupuvac.Value))
+            cmd.Parameters.AddWithValue("@sub", My.Settings.Prg_Fin_Subanalitika)
             cmd.Parameters.AddWithValue("@data", Format(CDate(cmb_data.Value), "yyyy-MM-dd HH:mm:ss"))
             cmd.Parameters.AddWithValue("@opis", t_opis.Text)
             cmd.Parameters.AddWithValue("@dolzi", dolzi)

@@ -186,13 +186,13 @@ Partial Public Class MatEX_Financii_Kupuvaci_Par
             Dim cmd As New MySqlCommand
             cmd.Connection = conn
             If Par_llojforme = "Update" Or Par_llojforme = "UpdateCon" Then
-                cmd.CommandText = "UPDATE mat_promet SET MatProm_ProdMesto=@oe, MatProm_Klient=@klient, MatProm_Klient_ID=@klient, MatProm_DataEvd=@data, MatProm_TipDok=@tip, MatProm_VidPlac=@vidplac, " & _
+                cmd.CommandText = "UPDATE mat_promet SET MatProm_ProdMesto=@oe, MatProm_Klient=" & MatEX_Financii_Blagajna_Par.Klient_Konto & ", MatProm_Klient_ID=@klient, MatProm_DataEvd=@data, MatProm_TipDok=@tip, MatProm_VidPlac=@vidplac, " & _
                                   " MatProm_Opis=@opis, MatProm_Dolzi=@dolzi, MatProm_Pobaruva=@pobaruva, MatProm_DP=@dp, MatProm_User=@user, MatProm_DateTime=@now WHERE MatProm_ID=@id"
                 cmd.Parameters.AddWithValue("@id", Par_RecID)
             Else
                 cmd.CommandText = "INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_IntBr, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, " & _
                                   " MatProm_FID, MatProm_User, MatProm_DateTime, MatProm_Klient, MatProm_DP, MatProm_Dena, MatProm_Komercialist, MatProm_Klient_ID) VALUES " & _
-                                  " (@tip, @oe, @vidplac, @data, @brdok, @opis, @dolzi, @pobaruva, @fid, @user, @now, @klient, @dp, 0, '', @klient)"
+                                  " (@tip, @oe, @vidplac, @data, @brdok, @opis, @dolzi, @pobaruva, @fid, @user, @now, " & MatEX_Financii_Blagajna_Par.Klient_Konto & ", @dp, 0, '', @klient)"
                 cmd.Parameters.AddWithValue("@brdok", Par_BrDok)
                 cmd.Parameters.AddWithValue("@fid", FID)
             End If
@@ -200,6 +200,7 @@ Partial Public Class MatEX_Financii_Kupuvaci_Par
             cmd.Parameters.AddWithValue("@tip", NotNull(cmb_tip.Value, "663550"))
             cmd.Parameters.AddWithValue("@oe", CStr(cmb_OE.Value))
             cmd.Parameters.AddWithValue("@klient", CInt(cmb_Kupuvac.Value))
+            cmd.Parameters.AddWithValue("@sub", My.Settings.Prg_Fin_Subanalitika)
             cmd.Parameters.AddWithValue("@data", Format(CDate(cmb_data.Value), "yyyy-MM-dd HH:mm:ss"))
             cmd.Parameters.AddWithValue("@opis", t_opis.Text)
             cmd.Parameters.AddWithValue("@dolzi", dolzi)
