@@ -29,7 +29,7 @@ Partial Public Class MatEX__Tovarni_List_Par
         Else
             mbush_cmb(cmb_Klient, "SELECT Klient_ID, CONCAT(Klient_ID, ' - ', Klient_Emri, ' - ', Klient_Vendi) AS EMRI FROM klient ORDER BY Klient_Emri")
         End If
-        mbush_cmb(cmb_Trans, "SELECT Trans_ID, CONCAT(Trans_Ime, ' - ', Trans_Mesto) AS EMRI FROM kat_trans ORDER BY Trans_Ime")
+        mbush_cmb(cmb_Trans, "SELECT Trans_ID, CONCAT(Trans_Ime, ' - ', IFNULL(Trans_Mesto, '')) AS EMRI FROM kat_trans ORDER BY Trans_Ime")
         If Par_llojforme = "Update" Then
             lexo_Update(Par_OE, Par_BrDOk)
         Else
