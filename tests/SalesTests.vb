@@ -176,6 +176,7 @@ Public Class SalesTests
         Dim klient = NewClient("SalesBlag" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
             Dim msgs = OnUi(Sub()
+                                Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                                 For Each pair In {Tuple.Create("V", 1500.0), Tuple.Create("I", 400.0), Tuple.Create("V", 0.0)}
                                     Dim frm As New Jalvelix.MatEX_Financii_Blagajna_Par
                                     frm.Par_VI = pair.Item1
@@ -203,6 +204,7 @@ Public Class SalesTests
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
             Assert.Equal(1500.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
             Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet m JOIN klient k ON k.Klient_Konto_Sub = m.MatProm_Klient WHERE k.Klient_ID = @p0", klient)))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
@@ -265,7 +267,7 @@ Public Class SalesTests
     Public Sub GiroAccountListsOnlyBankEntries()
         Dim klient = NewClient("SalesZiro" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
-            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', NOW(), 'SalesZ', 700, 0, @p0), ('000102', '663000', 'Z', NOW(), 'SalesZ2', 0, 200, @p0), ('000102', '663000', 'G', NOW(), 'SalesG', 300, 0, @p0)", klient)
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Opis, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('000102', '663000', 'Z', NOW(), 'SalesZ', 700, 0, @p0), ('000102', '663000', 'Z', NOW(), 'SalesZ2', 0, 200, @p0), ('000102', '663000', 'G', NOW(), 'SalesG', 300, 0, @p0), ('663550', '663000', 'Z', NOW(), 'SalesFaktura', 446, 0, @p0)", klient)
             Dim msgs = OnUi(Sub()
                      Dim z As New Jalvelix.MatEX_Financii_ZSmetka_Browse
                      z.Show()
@@ -274,6 +276,7 @@ Public Class SalesTests
                      Assert.Contains("SalesZ", opis)
                      Assert.Contains("SalesZ2", opis)
                      Assert.DoesNotContain("SalesG", opis)
+                     Assert.DoesNotContain("SalesFaktura", opis)
                      Answer(Of Jalvelix.MatEX_Financii_Blagajna_Par)(Sub() z.btn_primi.PerformClick(),
                                                                     Sub(frm)
                                                                         frm.t_opis.Text = "SalesZ3"
@@ -297,6 +300,7 @@ Public Class SalesTests
         Dim klient = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
             OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                      For Each iznos In {250.0, 150.0}
                          Dim frm As New Jalvelix.MatEX_Financii_Kupuvaci_Par
                          frm.Par_llojforme = "Insert"
@@ -311,6 +315,8 @@ Public Class SalesTests
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550' AND MatProm_Dolzi = 0", klient)))
             Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
+            ' under the customer's sub-account, where the invoices post the debt it pays
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet m JOIN klient k ON k.Klient_Konto_Sub = m.MatProm_Klient WHERE k.Klient_ID = @p0", klient)))
         Finally
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
@@ -346,14 +352,17 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 39, turnover report (RB124): the period's invoice lines summed per article; printed with no
-    ' start date, it is refused with the code's message.
+    ' Job 39, turnover report (RB124): the period's invoice lines summed per article, a foreign
+    ' invoice's at its value in denars; one article group takes its articles by their code; printed
+    ' with no start date, it is refused with the code's message.
     <Fact>
     Public Sub TurnoverSumsTheInvoiceLinesPerArticle()
         Dim fid = "SalesProm" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Try
-            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_FID) VALUES " &
-                "('999001', '663550', '2021-03-05', 'T9001', 'Art A', 2, 236, @p0), ('999001', '663550', '2021-03-06', 'T9001', 'Art A', 3, 354, @p0), ('999001', '663550', '2021-03-06', 'T9002', 'Art B', 1, 50, @p0)", fid)
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_FID) VALUES " &
+                "('999001', '663550', '2021-03-05', 'T9001', 'Art A', 2, 236, 200, @p0), ('999001', '663550', '2021-03-06', 'T9001', 'Art A', 3, 354, 300, @p0), ('999001', '663550', '2021-03-06', 'T9002', 'Art B', 1, 50, 42, @p0), " &
+                "('999001', '663700', '2021-03-07', 'T9002', 'Art B', 2, 0, 100, @p0)", fid)
+            Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('T9911', 'T9001', 'Art A', 9911)")
             Dim msgs = OnUi(Sub()
                      Dim p As New Jalvelix.MatEX_Promet_Par
                      p.Par_LlojForme = "FIN"
@@ -365,11 +374,14 @@ Public Class SalesTests
                      Dim a = dt.Select("Mat_Stavki_Out_Sifra = 'T9001'")(0)
                      Assert.Equal(5.0, CDbl(a.Item(3)))
                      Assert.Equal(590.0, CDbl(a.Item(4)))
+                     Assert.Equal(150.0, CDbl(dt.Select("Mat_Stavki_Out_Sifra = 'T9002'")(0).Item(4)))
                      Assert.Equal(2, dt.Rows.Count)
+                     Assert.Equal({"T9001"}, p.Kthe_Prometin("999001", New Date(2021, 3, 1), New Date(2021, 3, 31), 9911, "G").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r.Item(1))).ToArray())
                  End Sub)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги Податоците"))
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            Sql("DELETE FROM art WHERE Art_ID = 'T9911'")
         End Try
     End Sub
 
@@ -397,7 +409,7 @@ Public Class SalesTests
     <Fact>
     Public Sub WaybillSavesItsLinesAndNeedsACarrier()
         Dim klient = NewClient("SalesTov" & Guid.NewGuid().ToString("N").Substring(0, 6))
-        Sql("INSERT INTO kat_trans (Trans_Ime, Trans_Mesto) VALUES ('SalesPrevoznik', 'Skopje')")
+        Sql("INSERT INTO kat_trans (Trans_Ime, Trans_Mesto) VALUES ('SalesPrevoznik', NULL)")
         Dim trans = CInt(Scalar("SELECT MAX(Trans_ID) FROM kat_trans WHERE Trans_Ime = 'SalesPrevoznik'"))
         Try
             Dim msgs = OnUi(Sub()
@@ -409,7 +421,7 @@ Public Class SalesTests
                                     f.Par_BrDOk = 990001
                                     f.Show()
                                     f.cmb_Klient.Value = klient
-                                    If withCarrier Then f.cmb_Trans.Value = trans
+                                    If withCarrier Then f.cmb_Trans.Value = trans : Assert.Equal("SalesPrevoznik - ", f.cmb_Trans.Text)
                                     f.d_utovar.Value = New Date(2001, 6, 6)
                                     f.DG.Rows.Clear()
                                     f.DG.Rows.Add("Art A", 2.0, "10", "", "T9001")
@@ -468,7 +480,8 @@ Public Class SalesTests
                      DirectCast(f.Controls("cmb_Do"), Infragistics.Win.UltraWinEditors.UltraDateTimeEditor).Value = New Date(2001, 7, 7)
                      CallByName(f, "refreshGrid", CallType.Method)
                      Assert.Equal({fid, fid & "y"}, Cells(dg, 10).OrderBy(Function(x) x).ToArray())
-                     Assert.Equal(354.0, CDbl(dg.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(10).Value) = fid).Cells(9).Value))
+                     ' a foreign invoice's lines are VAT-free: its value without VAT is its total
+                     Assert.Equal(If(tip = "663700", 300.0, 354.0), CDbl(dg.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(10).Value) = fid).Cells(9).Value))
                      Dim novo As Action = Sub() DirectCast(f.Controls.Find("btn_new", True)(0), Infragistics.Win.Misc.UltraButton).PerformClick()
                      Dim bezKupuvac As Action(Of Form) = Sub(h)
                                                              DirectCast(h.Controls.Find("cmb_Kupuvac", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo).Value = Nothing
@@ -620,6 +633,23 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>The invoice form's grid holds one line of the article at 118 with VAT (18 %) a piece.</summary>
+    Private Shared Sub OneLine(f As Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki, sifra As String, naziv As String, kolicina As Integer)
+        f.DG.Rows.Clear()
+        f.DG.Rows.Add()
+        For c = 0 To f.DG.Columns.Count - 1
+            f.DG.Item(c, 0).Value = 0
+        Next
+        f.DG.Item(1, 0).Value = sifra
+        f.DG.Item(2, 0).Value = naziv
+        f.DG.Item(3, 0).Value = "KOM"
+        f.DG.CurrentCell = f.DG.Item(4, 0)
+        f.DG.Item(4, 0).Value = kolicina
+        f.DG.Item(6, 0).Value = 118.0
+        f.DG.Item(15, 0).Value = 18.0
+        f.Matematika_DDVMK_4(0)
+    End Sub
+
     ' Job 25, outgoing invoice (RB16): lines entered in the invoice form are saved under one document
     ' with their amounts, and the invoice list shows the document with its total.
     <Fact>
@@ -643,19 +673,7 @@ Public Class SalesTests
                      f.Par_Opis = "SalesTest"
                      f.Show()
                      Application.DoEvents()
-                     f.DG.Rows.Clear()
-                     f.DG.Rows.Add()
-                     For c = 0 To f.DG.Columns.Count - 1
-                         f.DG.Item(c, 0).Value = 0
-                     Next
-                     f.DG.Item(1, 0).Value = "T9201"
-                     f.DG.Item(2, 0).Value = "Sales artikl"
-                     f.DG.Item(3, 0).Value = "KOM"
-                     f.DG.CurrentCell = f.DG.Item(4, 0)
-                     f.DG.Item(4, 0).Value = 2
-                     f.DG.Item(6, 0).Value = 118.0
-                     f.DG.Item(15, 0).Value = 18.0
-                     f.Matematika_DDVMK_4(0)
+                     OneLine(f, "T9201", "Sales artikl", 2)
                      f.Incizo_BTN_F9()
                  End Sub)
             Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
@@ -988,46 +1006,68 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 28, monthly invoicing (RB145): the month's posting, started from the monthly-invoice list's
-    ' New button for the month of its last day, posts each of the month's two invoices to the customer
-    ' under journal type 146.
+    ' Job 28, monthly invoicing (RB145): the list's New button makes a monthly invoice (663556) for
+    ' each of two customers through the invoice header and lines; one opened from the list is changed
+    ' (quantity 1 to 2) and saved; Книжи posts the month of the list's last day: each invoice to its
+    ' customer under journal type 146. None of them is posted as an invoice of its own.
     <Fact>
-    Public Sub MonthlyInvoicesArePostedForTheListsMonth()
-        Dim konto = "S" & New Random().Next(10000, 99999)
-        Dim gui = "SalesMes" & Guid.NewGuid().ToString("N").Substring(0, 6)
+    Public Sub MonthlyInvoicesAreMadeChangedAndPostedForTheListsMonth()
+        Dim konta = {"9" & New Random().Next(10000, 99999), "8" & New Random().Next(10000, 99999)}
+        For Each konto In konta
+            Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD, Klient_Konto_Zemja, Klient_Vendi) VALUES (@p0, @p0, 'K', 'D', 'Skopje')", konto)
+        Next
         Try
-            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Mesec, Mat_Stavki_Out_Godina, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_BrFakt, Mat_Stavki_Out_Kupuvac, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_PresDDV, Mat_Stavki_Out_Usluga, Mat_Stavki_Out_DDVStapka, Mat_Stavki_Out_GUI, Mat_Stavki_Out_FID) VALUES " &
-                "('663000', '663556', '1999-03-31', 3, 1999, 1, '1/1999', @p0, 'T9301', 1, 100, 118, 18, 0, 18, @p1, @p1), ('663000', '663556', '1999-03-31', 3, 1999, 2, '2/1999', @p0, 'T9301', 2, 200, 236, 36, 0, 18, @p2, @p2)", konto, gui & "a", gui & "b")
-            OnUi(Sub()
+            Dim msgs = OnUi(Sub()
                      Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                      Dim b As New Jalvelix.Mat_EX_Mesecna_Faktura_Browse
                      b.Show()
                      b.cmb_OD.Value = New Date(1999, 3, 1)
                      b.cmb_Do.Value = New Date(1999, 3, 31)
-                     Dim dialogs As New List(Of Form)
-                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
-                     AddHandler timer.Tick, Sub()
-                                                For Each f In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par)().ToList()
-                                                    timer.Stop()
-                                                    dialogs.Add(f)
-                                                    f.cmb_ProdMesto.Value = "663000"
-                                                    f.cmb_subAnal.Value = "120000"
-                                                    f.cmb_7_18.Value = "740018"
-                                                    f.btn_prodolzi.PerformClick()
-                                                Next
-                                            End Sub
-                     timer.Start()
-                     b.btn_new.PerformClick()
-                     timer.Stop()
-                     For Each d In dialogs.Distinct().ToList() : d.Dispose() : Next
+                     For Each konto In konta
+                         Answer(Of Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par)(Sub() b.btn_new.PerformClick(),
+                             Sub(h)
+                                 h.cmb_ProdMesto.Value = "663000"
+                                 h.cmb_Kupuvac.Value = konto
+                                 h.cmb_data.Value = New Date(1999, 3, 15)
+                                 Answer(Of Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki)(Sub() h.btn_prodolzi.PerformClick(),
+                                     Sub(f)
+                                         OneLine(f, "T9301", "Sales mesecno", 1)
+                                         f.mat_Shumat_Gjithsej()
+                                         f.Btn_Snimi.PerformClick()
+                                     End Sub)
+                             End Sub)
+                     Next
+                     Assert.Equal(2, b.DG.Rows.Cast(Of DataGridViewRow)().Count(Function(r) konta.Contains(CStr(r.Cells(5).Value))))
+                     b.DG.CurrentCell = b.DG.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(5).Value) = konta(0)).Cells(1)
+                     Answer(Of Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki)(Sub() b.btn_update.PerformClick(),
+                         Sub(f)
+                             Assert.Equal(1.0, CDbl(f.DG.Item(4, 0).Value))
+                             f.DG.CurrentCell = f.DG.Item(4, 0)
+                             f.DG.Item(4, 0).Value = 2
+                             f.Matematika_DDVMK_4(0)
+                             f.mat_Shumat_Gjithsej()
+                             f.Btn_Snimi.PerformClick()
+                         End Sub)
+                     Answer(Of Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par)(Sub() b.btn_post.PerformClick(),
+                         Sub(f)
+                             f.cmb_ProdMesto.Value = "663000"
+                             f.cmb_subAnal.Value = "120000"
+                             f.cmb_7_18.Value = "740018"
+                             f.btn_prodolzi.PerformClick()
+                         End Sub)
                      b.Close()
                  End Sub)
-            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)))
-            Assert.Equal(354.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konto)), 2)
-            Assert.Equal(300.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740018'", konto)), 2)
+            Assert.Empty(msgs)
+            Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosSoDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663556' AND Mat_Stavki_Out_ProdMesto = '663000'", konta(0))), 2)
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient IN (@p0, @p1)", konta(0), konta(1))))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal IN (@p0, @p1) AND Fin_Stav_KonPlan_Anal_ID = '120000'", konta(0), konta(1))))
+            Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konta(0))), 2)
+            Assert.Equal(300.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal IN (@p0, @p1) AND Fin_Stav_KonPlan_Anal_ID = '740018'", konta(0), konta(1))), 2)
         Finally
             Sql("DELETE FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")
-            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_knig_TipDok = '663556' AND YEAR(Mat_Knig_Datum) = 1999")
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac IN (@p0, @p1)", konta(0), konta(1))
+            Sql("DELETE FROM klient WHERE Klient_Konto_Sub IN (@p0, @p1)", konta(0), konta(1))
         End Try
     End Sub
 
@@ -1367,6 +1407,16 @@ Public Class SalesTests
                      Assert.Equal(570.0, CDbl(f.VV_Vkupno.Value), 2)
                      f.Incizo_BTN_F9()
                      f.Close()
+                     ' the list shows it with its currency, VAT-free
+                     Dim b As New Jalvelix.MatEX_DeviznaFakturi_Browse
+                     b.Show()
+                     b.cmb_OD.Value = New Date(2001, 10, 15)
+                     b.cmb_Do.Value = New Date(2001, 10, 15)
+                     b.refreshGrid()
+                     Dim red = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = konto)
+                     Assert.Equal({0.0, 570.0}, {CDbl(red.Cells(8).Value), Math.Round(CDbl(red.Cells(9).Value), 2)})
+                     Assert.Equal("EUR", CStr(red.Cells(16).Value))
+                     b.Close()
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_TipDok = '663700'", konto)))
             Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_IznosBezDDV) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 2)
