@@ -717,9 +717,10 @@ Public Class FinanceTests
     End Sub
 
     ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
-    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts (two here) into the next
-    ' year's database as its opening balances (the income account stays). A reversed period and a carry-over without the
-    ' new year's database are refused with the code's messages.
+    ' lists them, and each of its views prints the listed rows (RadMenuItem3); the year-end carry-over writes the
+    ' balances of the balance-sheet accounts (two here) into the next year's database as its opening balances (the
+    ' income account stays). A reversed period and a carry-over without the new year's database are refused with the
+    ' code's messages.
     <Fact>
     Public Sub Closing_sheet_balances_are_carried_over_to_the_next_year()
         Dim nextYear = NewDatabase()
@@ -730,12 +731,22 @@ Public Class FinanceTests
             Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0), ('900000', '" & y & "-01-01', 0, 500)")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
+            Logo()
             Dim listed As Integer = -1
+            Dim printed As New List(Of Integer)
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Zaklucen_List_Stavki", Sub(s)
                                                  listed = CType(GetM(s, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                                 For Each view In {"0", "1", "2", "3", "10", "11", "12", "13"}
+                                                     CType(s, Object).Par_llojzaklucni = view
+                                                     CallM(s, "RadMenuItem3_Click", Nothing, EventArgs.Empty)
+                                                 Next
                                                  s.Close()
-                                             End Sub}}
+                                             End Sub},
+                {"MatEX_Prodazba_Print", Sub(p)
+                                             printed.Add(CType(GetM(p, "ReportViewer1"), Object).Rows.Rows.Count)
+                                             p.Close()
+                                         End Sub}}
             OnUi(Sub()
                      Dim p = Make("Fin_Zaklucen_List_par")
                      p.Show() : Application.DoEvents()
@@ -754,6 +765,7 @@ Public Class FinanceTests
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете ја базата на новата година."))
             Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 2"))
             Assert.True(listed >= 2, "closing sheet rows: " & listed)
+            Assert.Equal(Enumerable.Repeat(listed - 1, 8), printed) ' all but the total row
             Dim sheet = Query(conn, "SELECT Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob FROM zaklucen_list WHERE Zakl_List_konto IN ('100000', '740000') ORDER BY Zakl_List_konto")
             Assert.Equal(2, sheet.Rows.Count)
             Assert.Equal(700.0, CDbl(sheet.Rows(0)(1)))

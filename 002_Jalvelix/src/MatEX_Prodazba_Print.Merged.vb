@@ -154,6 +154,22 @@ Partial Public Class MatEX_Prodazba_Print
                 Call Print_TiketaS()
             Case "TiketB"
                 Call Print_TiketaB()
+            Case "ZaklAnalitika"
+                Call Print_Zaklucni_Analitika()
+            Case "ZaklKlasa"
+                Call Print_Zaklucni_Klasa()
+            Case "ZaklGrupa"
+                Call Print_Zaklucni_Grupa()
+            Case "ZaklSintetik"
+                Call Print_Zaklucni_Sintetika()
+            Case "ZaklAnalSint"
+                Call Print_Zaklucni_AnalSint()
+            Case "ZaklAnalGrupa"
+                Call Print_Zaklucni_AnalGrupa()
+            Case "ZaklSintGrupa"
+                Call Print_Zaklucni_SintGrupa()
+            Case "ZaklKlasaSint"
+                Call Print_Zaklucni_KlasaSint()
             Case Else
                 Exit Select
         End Select
