@@ -363,8 +363,18 @@ Public Class FinanceTests
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            Dim checks As New List(Of String())
             Dim statements As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_Formulari", Sub(d)
+                                             ' the current year's check (UltraButton4): assets against liabilities, then balanced
+                                             For Each pasiva In {7800.0, 6800.0}
+                                                 CType(GetM(d, "bs063"), Object).Value = 6800.0
+                                                 CType(GetM(d, "bs111"), Object).Value = pasiva
+                                                 CType(GetM(d, "bu258"), Object).Value = 12.0
+                                                 boxes.Clear()
+                                                 CType(GetM(d, "UltraButton4"), Button).PerformClick()
+                                                 checks.Add(boxes.ToArray())
+                                             Next
                                              CType(GetM(d, "bu201"), Object).Value = 1500.0
                                              CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              d.Close()
@@ -376,6 +386,9 @@ Public Class FinanceTests
                      CType(GetM(f, "Chk_Zak_Klizenja"), CheckBox).Checked = True
                      CType(GetM(f, "btn_prodolzi"), Button).PerformClick()
                  End Sub, boxes, statements)
+            Assert.Equal(2, checks.Count)
+            Assert.True(checks(0).Length = 1 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800"), String.Join(" / ", checks(0)))
+            Assert.Empty(checks(1))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
             Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
             Assert.Equal(3, rows.Rows.Count)

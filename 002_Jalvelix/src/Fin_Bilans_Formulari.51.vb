@@ -162,9 +162,9 @@ Partial Public Class Fin_Bilans_Formulari
         mbush_DE_Tek()
     End Sub
 
-    'Математичка контрола, тековна година
+    'Математичка контрола, тековна година: kontrolla marks the fields, then runs the check that reads the marks
     Private Sub UltraButton4_Click(sender As Object, e As EventArgs) Handles UltraButton4.Click
-        _kontrolloMatematika_KUC_Tekovno()
+        kontrolla()
     End Sub
 
     ''' <summary>
