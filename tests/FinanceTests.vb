@@ -466,15 +466,24 @@ Public Class FinanceTests
 
     ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
     ' through 800 ... 826 into 296; the profit-tax form (Fin_Bilans_ORG_DB) and the organisations' statements
-    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu.
+    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu. The statements open with the activities and,
+    ' on each special-data line, the accounts its label names (730д: 730...), whose balance fills the line.
     <Fact>
     Public Sub Organisations_closing_entries_book_the_surplus_and_their_statements_are_saved()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
+            Exec(conn, "INSERT INTO dejnost (Dejnost_Sifra, Dejnost_emri) VALUES ('94.99', 'Здруженија'), ('85.59', 'Образование')")
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('730100', 'Членарини'), ('230000', 'Обврски')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 3, '730100', '" & Today.Year & "-04-01', 'поврат', 50, 0), (10, 3, '230000', '" & Today.Year & "-04-01', 'поврат', 0, 50)")
+            Dim lists As Integer() = Nothing, line As Double = -1
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
                 {"Fin_Bilans_Org_Formulari", Sub(d)
+                                                 lists = {"SPD_EMRI1", "c612", "c633"}.Select(Function(n) CType(CType(GetM(d, n), Object).DataSource, DataSet).Tables(0).Rows.Count).ToArray()
+                                                 CType(GetM(d, "c633"), Object).Value = "730100"
+                                                 line = CDbl(CType(GetM(d, "pp633"), Object).Value)
                                                  CType(GetM(d, "bu201"), Object).Value = 1000.0
                                                  CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              End Sub}}
@@ -483,6 +492,8 @@ Public Class FinanceTests
             Assert.Equal(0.0, saldo("740000"))
             Assert.Equal(0.0, saldo("790000"))
             Assert.Equal(-400.0, saldo("296000"))
+            Assert.Equal({2, 0, 1}, lists)
+            Assert.Equal(50.0, line)
             Assert.Equal(400.0, saldo("100000"))
             Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
             Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)

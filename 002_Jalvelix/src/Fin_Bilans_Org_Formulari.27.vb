@@ -8,6 +8,21 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fin_Bilans_Org_Formulari
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The activity pickers and the account pickers c612 ... c639, each with the accounts that the
+    ''' label on its line names (407д, 414д, ... 750д); choosing one fills the line from the books.
+    ''' </summary>
+    Private Sub Fin_Bilans_Org_Formulari_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        SPD_Mbushformat()
+        For Each kv In New Dictionary(Of String, String) From {
+                {"612", "407"}, {"613", "407"}, {"614", "408"}, {"615", "414"}, {"616", "414"}, {"617", "414"}, {"618", "414"},
+                {"619", "414"}, {"620", "417"}, {"621", "417"}, {"622", "450"}, {"623", "451"}, {"624", "455"}, {"625", "460"},
+                {"626", "460"}, {"627", "460"}, {"628", "461"}, {"629", "461"}, {"630", "461"}, {"633", "730"}, {"634", "730"},
+                {"635", "730"}, {"636", "730"}, {"638", "750"}, {"639", "750"}}
+            mbush_cmb(kv.Value, kv.Key)
+        Next
+    End Sub
+
     ''' <summary>Debit balance of the accounts that start with konto (closing sheet).</summary>
     Function Shuma(ByVal konto As String) As Double
         Return rumb(ShumaPTS(konto, "SD"))
