@@ -848,8 +848,8 @@ Public Class FinanceTests
         Dim conn = NewDatabase()
         Try
             SetSetting("Prg_Rabotna_Godina", "2024")
-            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun) VALUES " &
-                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01'), (2, '022000', 'Компјутер', 5500, 500, 20, NULL), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01')")
+            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun, Amort_Llog_Shuma, Amort_PoslGodAmort) VALUES " &
+                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01', 3000, 2023), (2, '022000', 'Компјутер', 5500, 500, 20, NULL, 0, 0), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01', 0, 0)")
             Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
             Dim listed As DataTable = Nothing
             OnUi(Sub()
@@ -861,8 +861,10 @@ Public Class FinanceTests
                  End Sub, New List(Of String))
             Assert.Equal(2, listed.Rows.Count)
             Assert.Equal("Возило", listed.Rows(0)("Назив"))
-            Assert.Equal(100.0, CDbl(listed.Rows(0)("Месечно")))
-            Assert.Equal(1200.0, CDbl(listed.Rows(0)("Амортизација")))
+            Assert.Equal(3000.0, CDbl(listed.Rows(0)("Отпишано")))
+            Assert.Equal(9000.0, CDbl(listed.Rows(0)("Тековна")))
+            Assert.Equal(75.0, CDbl(listed.Rows(0)("Месечно")))
+            Assert.Equal(900.0, CDbl(listed.Rows(0)("Амортизација")))
             Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
             Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
             Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))

@@ -28,12 +28,12 @@ Partial Public Class Fin_Osn_Presmetka_amort_Par
         Return New Double() {tekovna, mesecno, rumb(mesecno * meseci)}
     End Function
 
-    ''' <summary>Rebuilds amortizim_pres for godina from the assets; depreciation booked so far is last year's amortgod figure, else Amort_PoslGodAmort.</summary>
+    ''' <summary>Rebuilds amortizim_pres for godina from the assets; depreciation booked so far is last year's amortgod figure, else the card's total (Amort_Llog_Shuma).</summary>
     Friend Shared Sub Presmetaj_Godina(ByVal godina As Integer)
         Dim DT As New DataTable
         Using CONN As New MySqlConnection(My.Settings.DBConnStr)
             Dim DA As New MySqlDataAdapter("SELECT Amort_ID, Amort_Konto, Amort_Konto_Sub, Amort_Konto_Pop, Amort_Konto_Pop_Sub, Amort_Kto_Grupa, Amort_CmimiFurn, " &
-                                           "Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, IFNULL((SELECT AmortGod_Vlera FROM amortgod WHERE AmortGod_AmortID = Amort_ID AND AmortGod = @pred LIMIT 1), Amort_PoslGodAmort) " &
+                                           "Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, IFNULL((SELECT AmortGod_Vlera FROM amortgod WHERE AmortGod_AmortID = Amort_ID AND AmortGod = @pred LIMIT 1), Amort_Llog_Shuma) " &
                                            "FROM amortizim WHERE Amort_Data_Pun IS NULL OR YEAR(Amort_Data_Pun) <= @godina", CONN)
             DA.SelectCommand.Parameters.AddWithValue("@pred", godina - 1)
             DA.SelectCommand.Parameters.AddWithValue("@godina", godina)
