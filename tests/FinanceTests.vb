@@ -289,8 +289,9 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 17: payment orders (RB67-73). Two payees are saved in D_Upis (Nalozi.ini), PP_10 offers them, and each of
-    ' two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
+    ' Job 17: payment orders (RB67-73). The payer (F_Upis, refused without an account) and two payees (D_Upis), opened
+    ' from the main window's Финансии tab, are saved in Nalozi.ini; PP_10 takes the payer and offers the payees, and each
+    ' of two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
     <Fact>
     Public Sub Payment_orders_take_the_saved_payees_and_print_and_one_without_an_amount_is_refused()
         Dim ini = CStr(CallShared("Fin_Nalozi", "Nalozi_Pateka"))
@@ -303,16 +304,33 @@ Public Class FinanceTests
                 {"PrintPreviewDialog", Sub(d)
                                            printed.Add(CType(d, PrintPreviewDialog).Document.DocumentName)
                                            d.Close()
-                                       End Sub}}
+                                       End Sub},
+                {"F_Upis", Sub(fu)
+                               CType(GetM(fu, "t_smetka"), Control).Text = ""
+                               CType(GetM(fu, "btn_Snimi"), Button).PerformClick()
+                               CType(GetM(fu, "t_emri"), Control).Text = "Демо ДООЕЛ"
+                               CType(GetM(fu, "t_smetka"), Control).Text = "300000000000099"
+                               CType(GetM(fu, "btn_Snimi"), Button).PerformClick()
+                           End Sub},
+                {"D_Upis", Sub(du)
+                               Dim t = CType(CType(GetM(du, "DG"), DataGridView).DataSource, DataTable)
+                               t.Rows.Add("Телеком", "300000000000011", "Комерцијална банка")
+                               t.Rows.Add("Водовод", "210000000000022", "Стопанска банка")
+                               CType(GetM(du, "btn_Snimi"), Button).PerformClick()
+                           End Sub}}
             OnUi(Sub()
-                     Dim du = Make("D_Upis")
-                     du.Show() : Application.DoEvents()
-                     Dim t = CType(CType(GetM(du, "DG"), DataGridView).DataSource, DataTable)
-                     t.Rows.Add("Телеком", "300000000000011", "Комерцијална банка")
-                     t.Rows.Add("Водовод", "210000000000022", "Стопанска банка")
-                     CType(GetM(du, "btn_Snimi"), Button).PerformClick()
+                     Dim w = Make("Jalvelix_New_Start")
+                     For Each rb In {"RadButtonElement71", "RadButtonElement72"}
+                         Dim tab = GetM(w, rb)
+                         Do While tab IsNot Nothing AndAlso tab IsNot GetM(w, "RibbonTab6")
+                             tab = tab.Parent
+                         Loop
+                         Assert.True(tab IsNot Nothing, rb & " is not on the Финансии tab")
+                         GetM(w, rb).PerformClick()
+                     Next
                      Dim pp = Make("PP_10")
                      pp.Show() : Application.DoEvents()
+                     read.Add(CType(GetM(pp, "t_nalogodavac"), TextBox).Text & "/" & CType(GetM(pp, "t_smetka_nal"), TextBox).Text)
                      Dim cmb = CType(GetM(pp, "cmb_primac"), ComboBox)
                      For i = 0 To 1
                          cmb.SelectedIndex = i
@@ -324,7 +342,8 @@ Public Class FinanceTests
                      CType(GetM(pp, "btn_Pecati"), Button).PerformClick()
                      pp.Close()
                  End Sub, boxes, preview)
-            Assert.Equal({"300000000000011/Комерцијална банка", "210000000000022/Стопанска банка"}, read)
+            Assert.Equal({"Демо ДООЕЛ/300000000000099", "300000000000011/Комерцијална банка", "210000000000022/Стопанска банка"}, read)
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете налогодавач и сметка."))
             Assert.Equal({"ПП 10", "ПП 10"}, printed)
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете износ."))
         Finally
@@ -841,8 +860,8 @@ Public Class FinanceTests
     End Sub
 
     ' Job 13: depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
-    ' from its current value (cost plus revaluation less what earlier years wrote off), in whole amounts; an asset
-    ' put in use in a later year is left out.
+    ' from its current value (cost plus revaluation less what earlier years wrote off: last year's figure, else the
+    ' card's total, not its year), in whole amounts; an asset put in use in a later year is left out.
     <Fact>
     Public Sub Depreciation_of_the_year_writes_off_the_current_value_at_the_rate()
         Dim conn = NewDatabase()

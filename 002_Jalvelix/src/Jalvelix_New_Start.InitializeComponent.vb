@@ -379,6 +379,10 @@ Partial Class Jalvelix_New_Start
         Me.RadButtonElement69.Text = "ПП 40"
         Me.RadButtonElement70.Name = "RadButtonElement70"
         Me.RadButtonElement70.Text = "ПП 50"
+        Me.RadButtonElement71.Name = "RadButtonElement71"
+        Me.RadButtonElement71.Text = "Налогодавач"
+        Me.RadButtonElement72.Name = "RadButtonElement72"
+        Me.RadButtonElement72.Text = "Примачи"
         Me.RadButtonElement73.Name = "RadButtonElement73"
         Me.RadButtonElement73.Text = "Параметри Налози"
         Me.RadButtonElement74.Name = "RadButtonElement74"
@@ -683,11 +687,13 @@ Partial Class Jalvelix_New_Start
         Me.RadRibbonBarButtonGroup27.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadButtonElement69})
         Me.RadRibbonBarButtonGroup28.Name = "RadRibbonBarButtonGroup28"
         Me.RadRibbonBarButtonGroup28.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadButtonElement70})
+        Me.RadRibbonBarButtonGroup29.Name = "RadRibbonBarButtonGroup29"
+        Me.RadRibbonBarButtonGroup29.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadButtonElement71, Me.RadButtonElement72})
         Me.RadRibbonBarButtonGroup30.Name = "RadRibbonBarButtonGroup30"
         Me.RadRibbonBarButtonGroup30.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadButtonElement73})
         Me.RadRibbonBarGroup18.Name = "RadRibbonBarGroup18"
         Me.RadRibbonBarGroup18.Text = "Платни Налози"
-        Me.RadRibbonBarGroup18.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadRibbonBarButtonGroup25, Me.RadRibbonBarButtonGroup26, Me.RadRibbonBarButtonGroup27, Me.RadRibbonBarButtonGroup28, Me.RadRibbonBarButtonGroup30})
+        Me.RadRibbonBarGroup18.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadRibbonBarButtonGroup25, Me.RadRibbonBarButtonGroup26, Me.RadRibbonBarButtonGroup27, Me.RadRibbonBarButtonGroup28, Me.RadRibbonBarButtonGroup29, Me.RadRibbonBarButtonGroup30})
         Me.RibbonTab6.Name = "RibbonTab6"
         Me.RibbonTab6.Text = "Финансии"
         Me.RibbonTab6.Items.AddRange(New Telerik.WinControls.RadItem() {Me.RadRibbonBarGroup1, Me.RadRibbonBarGroup18})
