@@ -289,8 +289,9 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 17: payment orders (RB67-73). Two payees are saved in D_Upis (Nalozi.ini), PP_10 offers them, and each of
-    ' two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
+    ' Job 17: payment orders (RB67-73). The payer (F_Upis, refused without an account) and two payees (D_Upis), opened
+    ' from the main window's Финансии tab, are saved in Nalozi.ini; PP_10 takes the payer and offers the payees, and each
+    ' of two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
     <Fact>
     Public Sub Payment_orders_take_the_saved_payees_and_print_and_one_without_an_amount_is_refused()
         Dim ini = CStr(CallShared("Fin_Nalozi", "Nalozi_Pateka"))
@@ -303,16 +304,33 @@ Public Class FinanceTests
                 {"PrintPreviewDialog", Sub(d)
                                            printed.Add(CType(d, PrintPreviewDialog).Document.DocumentName)
                                            d.Close()
-                                       End Sub}}
+                                       End Sub},
+                {"F_Upis", Sub(fu)
+                               CType(GetM(fu, "t_smetka"), Control).Text = ""
+                               CType(GetM(fu, "btn_Snimi"), Button).PerformClick()
+                               CType(GetM(fu, "t_emri"), Control).Text = "Демо ДООЕЛ"
+                               CType(GetM(fu, "t_smetka"), Control).Text = "300000000000099"
+                               CType(GetM(fu, "btn_Snimi"), Button).PerformClick()
+                           End Sub},
+                {"D_Upis", Sub(du)
+                               Dim t = CType(CType(GetM(du, "DG"), DataGridView).DataSource, DataTable)
+                               t.Rows.Add("Телеком", "300000000000011", "Комерцијална банка")
+                               t.Rows.Add("Водовод", "210000000000022", "Стопанска банка")
+                               CType(GetM(du, "btn_Snimi"), Button).PerformClick()
+                           End Sub}}
             OnUi(Sub()
-                     Dim du = Make("D_Upis")
-                     du.Show() : Application.DoEvents()
-                     Dim t = CType(CType(GetM(du, "DG"), DataGridView).DataSource, DataTable)
-                     t.Rows.Add("Телеком", "300000000000011", "Комерцијална банка")
-                     t.Rows.Add("Водовод", "210000000000022", "Стопанска банка")
-                     CType(GetM(du, "btn_Snimi"), Button).PerformClick()
+                     Dim w = Make("Jalvelix_New_Start")
+                     For Each rb In {"RadButtonElement71", "RadButtonElement72"}
+                         Dim tab = GetM(w, rb)
+                         Do While tab IsNot Nothing AndAlso tab IsNot GetM(w, "RibbonTab6")
+                             tab = tab.Parent
+                         Loop
+                         Assert.True(tab IsNot Nothing, rb & " is not on the Финансии tab")
+                         GetM(w, rb).PerformClick()
+                     Next
                      Dim pp = Make("PP_10")
                      pp.Show() : Application.DoEvents()
+                     read.Add(CType(GetM(pp, "t_nalogodavac"), TextBox).Text & "/" & CType(GetM(pp, "t_smetka_nal"), TextBox).Text)
                      Dim cmb = CType(GetM(pp, "cmb_primac"), ComboBox)
                      For i = 0 To 1
                          cmb.SelectedIndex = i
@@ -324,7 +342,8 @@ Public Class FinanceTests
                      CType(GetM(pp, "btn_Pecati"), Button).PerformClick()
                      pp.Close()
                  End Sub, boxes, preview)
-            Assert.Equal({"300000000000011/Комерцијална банка", "210000000000022/Стопанска банка"}, read)
+            Assert.Equal({"Демо ДООЕЛ/300000000000099", "300000000000011/Комерцијална банка", "210000000000022/Стопанска банка"}, read)
+            Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете налогодавач и сметка."))
             Assert.Equal({"ПП 10", "ПП 10"}, printed)
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете износ."))
         Finally
@@ -363,8 +382,18 @@ Public Class FinanceTests
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            Dim checks As New List(Of String())
             Dim statements As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_Formulari", Sub(d)
+                                             ' the current year's check (UltraButton4): assets against liabilities, then balanced
+                                             For Each pasiva In {7800.0, 6800.0}
+                                                 CType(GetM(d, "bs063"), Object).Value = 6800.0
+                                                 CType(GetM(d, "bs111"), Object).Value = pasiva
+                                                 CType(GetM(d, "bu258"), Object).Value = 12.0
+                                                 boxes.Clear()
+                                                 CType(GetM(d, "UltraButton4"), Button).PerformClick()
+                                                 checks.Add(boxes.ToArray())
+                                             Next
                                              CType(GetM(d, "bu201"), Object).Value = 1500.0
                                              CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              d.Close()
@@ -376,6 +405,9 @@ Public Class FinanceTests
                      CType(GetM(f, "Chk_Zak_Klizenja"), CheckBox).Checked = True
                      CType(GetM(f, "btn_prodolzi"), Button).PerformClick()
                  End Sub, boxes, statements)
+            Assert.Equal(2, checks.Count)
+            Assert.True(checks(0).Length = 1 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800"), String.Join(" / ", checks(0)))
+            Assert.Empty(checks(1))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
             Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
             Assert.Equal(3, rows.Rows.Count)
@@ -453,15 +485,24 @@ Public Class FinanceTests
 
     ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
     ' through 800 ... 826 into 296; the profit-tax form (Fin_Bilans_ORG_DB) and the organisations' statements
-    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu.
+    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu. The statements open with the activities and,
+    ' on each special-data line, the accounts its label names (730д: 730...), whose balance fills the line.
     <Fact>
     Public Sub Organisations_closing_entries_book_the_surplus_and_their_statements_are_saved()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
+            Exec(conn, "INSERT INTO dejnost (Dejnost_Sifra, Dejnost_emri) VALUES ('94.99', 'Здруженија'), ('85.59', 'Образование')")
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('730100', 'Членарини'), ('230000', 'Обврски')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 3, '730100', '" & Today.Year & "-04-01', 'поврат', 50, 0), (10, 3, '230000', '" & Today.Year & "-04-01', 'поврат', 0, 50)")
+            Dim lists As Integer() = Nothing, line As Double = -1
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
                 {"Fin_Bilans_Org_Formulari", Sub(d)
+                                                 lists = {"SPD_EMRI1", "c612", "c633"}.Select(Function(n) CType(CType(GetM(d, n), Object).DataSource, DataSet).Tables(0).Rows.Count).ToArray()
+                                                 CType(GetM(d, "c633"), Object).Value = "730100"
+                                                 line = CDbl(CType(GetM(d, "pp633"), Object).Value)
                                                  CType(GetM(d, "bu201"), Object).Value = 1000.0
                                                  CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              End Sub}}
@@ -470,6 +511,8 @@ Public Class FinanceTests
             Assert.Equal(0.0, saldo("740000"))
             Assert.Equal(0.0, saldo("790000"))
             Assert.Equal(-400.0, saldo("296000"))
+            Assert.Equal({2, 0, 1}, lists)
+            Assert.Equal(50.0, line)
             Assert.Equal(400.0, saldo("100000"))
             Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
             Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)
@@ -717,9 +760,10 @@ Public Class FinanceTests
     End Sub
 
     ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
-    ' lists them; the year-end carry-over writes the balances of the balance-sheet accounts (two here) into the next
-    ' year's database as its opening balances (the income account stays). A reversed period and a carry-over without the
-    ' new year's database are refused with the code's messages.
+    ' lists them, and each of its views prints the listed rows (RadMenuItem3); the year-end carry-over writes the
+    ' balances of the balance-sheet accounts (two here) into the next year's database as its opening balances (the
+    ' income account stays). A reversed period and a carry-over without the new year's database are refused with the
+    ' code's messages.
     <Fact>
     Public Sub Closing_sheet_balances_are_carried_over_to_the_next_year()
         Dim nextYear = NewDatabase()
@@ -730,12 +774,22 @@ Public Class FinanceTests
             Exec(conn, "INSERT INTO fin_stav_presaldo (Fin_Stav_PocSaldo_KonPlan_Anal_ID, Fin_Stav_PocSaldo_Datum_evid, Fin_Stav_PocSaldo_Dolzi, Fin_Stav_PocSaldo_Pobaruva) VALUES ('100000', '" & y & "-01-01', 500, 0), ('900000', '" & y & "-01-01', 0, 500)")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
                  "(10, 1, '100000', '" & y & "-01-02', 300, 0), (10, 1, '740000', '" & y & "-01-02', 0, 300), (10, 2, '100000', '" & y & "-01-03', 0, 100)")
+            Logo()
             Dim listed As Integer = -1
+            Dim printed As New List(Of Integer)
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Zaklucen_List_Stavki", Sub(s)
                                                  listed = CType(GetM(s, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow)
+                                                 For Each view In {"0", "1", "2", "3", "10", "11", "12", "13"}
+                                                     CType(s, Object).Par_llojzaklucni = view
+                                                     CallM(s, "RadMenuItem3_Click", Nothing, EventArgs.Empty)
+                                                 Next
                                                  s.Close()
-                                             End Sub}}
+                                             End Sub},
+                {"MatEX_Prodazba_Print", Sub(p)
+                                             printed.Add(CType(GetM(p, "ReportViewer1"), Object).Rows.Rows.Count)
+                                             p.Close()
+                                         End Sub}}
             OnUi(Sub()
                      Dim p = Make("Fin_Zaklucen_List_par")
                      p.Show() : Application.DoEvents()
@@ -754,6 +808,7 @@ Public Class FinanceTests
             Assert.Contains(boxes, Function(b) b.Contains("Ве молиме внесете ја базата на новата година."))
             Assert.Contains(boxes, Function(b) b.Contains("Пренесени салда : 2"))
             Assert.True(listed >= 2, "closing sheet rows: " & listed)
+            Assert.Equal(Enumerable.Repeat(listed - 1, 8), printed) ' all but the total row
             Dim sheet = Query(conn, "SELECT Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob FROM zaklucen_list WHERE Zakl_List_konto IN ('100000', '740000') ORDER BY Zakl_List_konto")
             Assert.Equal(2, sheet.Rows.Count)
             Assert.Equal(700.0, CDbl(sheet.Rows(0)(1)))
@@ -805,15 +860,15 @@ Public Class FinanceTests
     End Sub
 
     ' Job 13: depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
-    ' from its current value (cost plus revaluation less what earlier years wrote off), in whole amounts; an asset
-    ' put in use in a later year is left out.
+    ' from its current value (cost plus revaluation less what earlier years wrote off: last year's figure, else the
+    ' card's total, not its year), in whole amounts; an asset put in use in a later year is left out.
     <Fact>
     Public Sub Depreciation_of_the_year_writes_off_the_current_value_at_the_rate()
         Dim conn = NewDatabase()
         Try
             SetSetting("Prg_Rabotna_Godina", "2024")
-            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun) VALUES " &
-                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01'), (2, '022000', 'Компјутер', 5500, 500, 20, NULL), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01')")
+            Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun, Amort_Llog_Shuma, Amort_PoslGodAmort) VALUES " &
+                 "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01', 3000, 2023), (2, '022000', 'Компјутер', 5500, 500, 20, NULL, 0, 0), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01', 0, 0)")
             Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
             Dim listed As DataTable = Nothing
             OnUi(Sub()
@@ -825,8 +880,10 @@ Public Class FinanceTests
                  End Sub, New List(Of String))
             Assert.Equal(2, listed.Rows.Count)
             Assert.Equal("Возило", listed.Rows(0)("Назив"))
-            Assert.Equal(100.0, CDbl(listed.Rows(0)("Месечно")))
-            Assert.Equal(1200.0, CDbl(listed.Rows(0)("Амортизација")))
+            Assert.Equal(3000.0, CDbl(listed.Rows(0)("Отпишано")))
+            Assert.Equal(9000.0, CDbl(listed.Rows(0)("Тековна")))
+            Assert.Equal(75.0, CDbl(listed.Rows(0)("Месечно")))
+            Assert.Equal(900.0, CDbl(listed.Rows(0)("Амортизација")))
             Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
             Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
             Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))
