@@ -474,6 +474,8 @@ Public Class StockJobsTests
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(10.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(1, CInt(lista(0)(3)))
+        ' the trade book's row carries the calculation's purchase and sale values, which its totals give
+        Assert.Equal("500 / 1000", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_Knig_ETnabvredSoDDV), ' / ', ROUND(Mat_Knig_ETprodvredsoDDV)) FROM mat_knig_etu")))
     End Sub
 
     ' Job 19, its prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists

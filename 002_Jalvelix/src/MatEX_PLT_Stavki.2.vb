@@ -21,6 +21,8 @@ Partial Public Class MatEX_PLT_Stavki
     ''' </summary>
 
     Private Sub MatEX_PLT_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The VAT rates that mat_Shumat_Gjithsej sums the lines by, as the other item forms read them.
+        DT_TatIN = DT_Tatime()
 
         If Par_llojFormulari = "ONLINEprenos" Then
             chkTovaren.Visible = True
