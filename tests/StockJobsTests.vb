@@ -219,7 +219,8 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 36: material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
-    ' out) come in date order with the quantity and value balances after each; an article not chosen is refused.
+    ' out) come in date order with the quantity and value balances after each, for the article picked from the list; an
+    ' article not chosen is refused.
     <Fact>
     Public Sub Material_card_lists_the_movements_with_their_balances()
         Dim conn = NewDatabase()
@@ -233,24 +234,24 @@ Public Class StockJobsTests
         Dim boxes As New List(Of String)
         Dim card As List(Of Object()) = Nothing
         Dim zal As Object = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Mat_Materijalna_Kartica_Browse", Sub(f)
+                                                                                                                 card = Rows(f)
+                                                                                                                 zal = GetM(GetM(f, "txt_Zal"), "Value")
+                                                                                                                 f.Close()
+                                                                                                             End Sub}}
         OnUi(Sub()
                  Dim p = Make("Mat_Materijalna_Kartica")
                  p.Show()
                  SetValue(p, "cmb_Art", Nothing)
                  Click(p, "btn_prodolzi")
+                 ' the article picked from the list (it has no model)
+                 SetValue(p, "cmb_Art", "000011")
+                 SetValue(p, "cmb_ProdMesto", "663100")
+                 SetValue(p, "cmb_dataOD", New Date(2026, 1, 1))
+                 SetValue(p, "cmb_DataDo", New Date(2026, 12, 31))
+                 Click(p, "btn_prodolzi")
                  p.Close()
-                 Dim f = Make("Mat_Materijalna_Kartica_Browse")
-                 SetM(f, "Par_Art", "000011")
-                 SetM(f, "Par_ProdMesto", "663100")
-                 SetM(f, "Par_DataPrej", New Date(2026, 1, 1))
-                 SetM(f, "Par_DataDeri", New Date(2026, 12, 31))
-                 SetM(f, "Par_TipDokIN", "")
-                 SetM(f, "Par_TipDokOUT", "")
-                 f.Show()
-                 card = Rows(f)
-                 zal = GetM(GetM(f, "txt_Zal"), "Value")
-                 f.Close()
-             End Sub, boxes)
+             End Sub, boxes, dialogs)
         Assert.Equal(4, card.Count)
         Assert.Equal({10.0, 7.0, 12.0, 10.0}, card.Select(Function(r) CDbl(r(7))).ToArray())
         Assert.Equal({40.0, 28.0, 58.0, 48.0}, card.Select(Function(r) CDbl(r(12))).ToArray())

@@ -50,10 +50,11 @@ Partial Public Class Mat_Materijalna_Kartica
     End Sub
 
     ''' <summary>
-    ''' Articles by their internal code (Art_NrIntern, the code the stock lines carry).
+    ''' Articles by their internal code (Art_NrIntern, the code the stock lines carry). The shown text is trimmed: the
+    ''' combo's filter compares it without its trailing blanks, so a text ending in one (no model) lost the pick.
     ''' </summary>
     Sub mbush_cmb_Art()
-        Dim TxtSQLQuery As String = " SELECT art.Art_NrIntern, art.Art_Emri, CONCAT(art.Art_NrIntern, ' - ', art.Art_Emri, ' ', IFNULL(art.Art_Model,'')) AS EMRI FROM art ORDER BY art.Art_Emri "
+        Dim TxtSQLQuery As String = " SELECT art.Art_NrIntern, art.Art_Emri, TRIM(CONCAT(art.Art_NrIntern, ' - ', art.Art_Emri, ' ', IFNULL(art.Art_Model,''))) AS EMRI FROM art ORDER BY art.Art_Emri "
         Dim objDataSet As New DataSet
         Try
             Dim objConn As New MySqlConnection(My.Settings.DBConnStr)
