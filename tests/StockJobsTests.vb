@@ -176,6 +176,21 @@ Public Class StockJobsTests
         Return l
     End Function
 
+    ''' <summary>Types each line's article code and quantity into a new row of an items form's grid, each cell ended as the
+    ''' form's CellEndEdit ends it.</summary>
+    Private Shared Sub TypeLines(f As Form, lines As Object()())
+        Dim g = Grid(f)
+        Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+        For Each line In lines
+            Dim r = g.Rows.Add()
+            For Each c In {1, 4}
+                g.CurrentCell = g.Item(c, r)
+                g.Item(c, r).Value = line(If(c = 1, 0, 1))
+                edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+            Next
+        Next
+    End Sub
+
     ' Jobs 19-21, 23, 24, 33-37 start from the main window: each stock button's handler opens its job's window (in the
     ' KNIG edition the calculation button opens Mat_Kalkulacija and RB96 the cost invoices).
     <Fact>
@@ -452,15 +467,7 @@ Public Class StockJobsTests
                  SetM(f, "Par_DatumPLateno", Now.Date)
                  SetM(f, "Par_DobDDV", 1)
                  f.Show()
-                 Dim g = Grid(f)
-                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
-                 g.Rows.Add()
-                 g.CurrentCell = g.Item(1, 0)
-                 g.Item(1, 0).Value = "11"
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, 0)})
-                 g.CurrentCell = g.Item(4, 0)
-                 g.Item(4, 0).Value = 10
-                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                 TypeLines(f, {({"11", 10})})
                  Click(f, "Btn_Snimi")
                  Dim b = Make("MatEX_PLT_Browse")
                  b.Show()
@@ -514,17 +521,7 @@ Public Class StockJobsTests
                  SetM(f, "Par_DatumPLateno", Now.Date)
                  SetM(f, "Par_DobDDV", 1)
                  f.Show()
-                 Dim g = Grid(f)
-                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
-                 For Each line In {({"11", 10}), ({"12", 4})}
-                     Dim r = g.Rows.Add()
-                     g.CurrentCell = g.Item(1, r)
-                     g.Item(1, r).Value = line(0)
-                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
-                     g.CurrentCell = g.Item(4, r)
-                     g.Item(4, r).Value = line(1)
-                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
-                 Next
+                 TypeLines(f, {({"11", 10}), ({"12", 4})})
                  Click(f, "Btn_Print")
              End Sub, boxes, dialogs)
         Assert.True(kalk IsNot Nothing, String.Join(" // ", boxes))
@@ -577,8 +574,8 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(x) x.Contains("Проверете ги Податоците")))
     End Sub
 
-    ' Job 20: return to supplier (LBMat 15, MatEX_PLT_Par with 663201 → MatEX_Povratnica_PLT_Stavki). Articles typed by
-    ' their code and quantities are saved as a return with the supplier and the number of the return, and its print
+    ' Return to supplier of the KNIG edition (Mat_VlezniFakt_Par with 663201 → MatEX_Povratnica_PLT_Stavki). Articles typed
+    ' by their code and quantities are saved as a return with the supplier and the number of the return, and its print
     ' (Btn_Print, MatEX_Prodazba_Print "Povratnica") lists the lines with the supplier.
     <Fact>
     Public Sub A_return_to_the_supplier_is_entered_saved_and_printed()
@@ -603,17 +600,7 @@ Public Class StockJobsTests
                  Next
                  SetM(f, "Par_Datanal", Now.Date)
                  f.Show()
-                 Dim g = Grid(f)
-                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
-                 For Each line In {({"11", 3}), ({"12", 2})}
-                     Dim r = g.Rows.Add()
-                     g.CurrentCell = g.Item(1, r)
-                     g.Item(1, r).Value = line(0)
-                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(1, r)})
-                     g.CurrentCell = g.Item(4, r)
-                     g.Item(4, r).Value = line(1)
-                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(4, r)})
-                 Next
+                 TypeLines(f, {({"11", 3}), ({"12", 2})})
                  Click(f, "Btn_Print")
              End Sub, boxes, dialogs)
         ' A return leaves the stock: its lines go to mat_stavki_out, with the supplier in the customer's place.
@@ -628,6 +615,82 @@ Public Class StockJobsTests
         Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
         Assert.Equal({"000011", "000012"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Sifra"))).ToArray())
         Assert.Equal({"Добавувач 1", "Добавувач 1"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Klient_Emri"))).ToArray())
+    End Sub
+
+    ' Job 20: return to supplier (LBMat 15: MatEX_PLT_Browse of 663201, New → MatEX_PLT_Par → MatEX_PLT_Stavki). The
+    ' return's lines go to mat_stavki_in with their signs turned, so the stock falls; the list shows it, Change reopens
+    ' it with the quantities as typed, and its print saves it again (signs kept) and lists its lines. The material card
+    ' gives the article's balance after the calculation and after the return, in quantity and value. (A window that an
+    ' answer opens is opened after the answer, so that the answers' timer sees it.)
+    <Fact>
+    Public Sub A_return_from_the_list_lowers_the_stock_and_is_listed_reopened_and_printed()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20)")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_St_In_Usluga) VALUES " &
+                   "('663001', 1, NOW() - INTERVAL 1 HOUR, '663100', '000011', 10, 50, 0)")
+        Dim boxes As New List(Of String)
+        Dim lista As List(Of Object()) = Nothing
+        Dim reopened As Double() = Nothing
+        Dim pecaten As DataTable = Nothing
+        Dim card As List(Of Object()) = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEX_PLT_Par", Sub(h)
+                                  If CStr(GetM(h, "Par_llojforme")) = "Insert" Then
+                                      SetValue(h, "cmb_ProdMesto", "663100")
+                                      SetValue(h, "cmb_Dobavuvac", "220001")
+                                      CType(GetM(h, "txt_fakturabr"), Control).Text = "R-1"
+                                  End If
+                                  h.BeginInvoke(New MethodInvoker(Sub() Click(h, "btn_stavki")))
+                              End Sub},
+            {"MatEX_PLT_Stavki", Sub(f)
+                                     If CStr(GetM(f, "Par_llojforme")) = "Update" Then
+                                         reopened = Grid(f).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow AndAlso r.Cells(1).Value IsNot Nothing).Select(Function(r) CDbl(r.Cells(4).Value)).ToArray()
+                                         f.BeginInvoke(New MethodInvoker(Sub() Click(f, "Btn_Print")))
+                                         Return
+                                     End If
+                                     TypeLines(f, {({"11", 3}), ({"12", 2})})
+                                     f.BeginInvoke(New MethodInvoker(Sub() Click(f, "Btn_Snimi")))
+                                 End Sub},
+            {"MatEx_PLT_Print_mode", Sub(m) Click(m, "b_Pecati")},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   pecaten = Printed(p)
+                                                   p.Close()
+                                               End Sub}}
+        OnUi(Sub()
+                 Upgrade()
+                 Dim b = Make("MatEX_PLT_Browse")
+                 SetM(b, "Par_TipDok", "663201")
+                 b.Show()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 SetValue(b, "Cmb_OE", Nothing)
+                 Click(b, "btn_new")
+                 lista = Rows(b)
+                 Click(b, "btn_update")
+                 b.Close()
+                 Dim k = Make("Mat_Materijalna_Kartica_Browse")
+                 For Each kv In {({"Par_Art", "000011"}), ({"Par_ProdMesto", "663100"}), ({"Par_TipDokIN", ""}), ({"Par_TipDokOUT", ""})}
+                     SetM(k, kv(0), kv(1))
+                 Next
+                 SetM(k, "Par_DataPrej", Now.Date.AddDays(-1))
+                 SetM(k, "Par_DataDeri", Now.Date.AddDays(1))
+                 k.Show()
+                 card = Rows(k)
+                 k.Close()
+             End Sub, boxes, dialogs)
+        Assert.True(lista.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal("663201", CStr(lista(0)(2)))
+        Assert.Equal({3.0, 2.0}, reopened)
+        Assert.Equal("-3,-2", CStr(Scalar(conn, "SELECT GROUP_CONCAT(ROUND(Mat_ST_IN_Kol) ORDER BY Mat_ST_IN_Rbr) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663201'")))
+        Assert.Equal(7.0, CDbl(Scalar(conn, "SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = '000011'")))
+        Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
+        Assert.Equal({"000011", "000012"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
+        Assert.Equal({10.0, 7.0}, card.Select(Function(r) CDbl(r(7))).ToArray())
+        Assert.Equal({500.0, 350.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
     End Sub
 
     ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts

@@ -27,29 +27,31 @@ Partial Public Class Mat_Materijalna_Kartica_Browse
     ''' The card's query, with the field names of Mat_Materijalna_Kartica_Print_FRM. Goods in are the
     ''' lines of mat_stavki_in, goods out the lines of mat_stavki_out and of the till
     ''' (mat_stavki_out_kasa, valued at the article's purchase price); services are left out, as in
-    ''' Mat_Zal_Browse. The balances are running sums in date order.
+    ''' Mat_Zal_Browse. The balances are running sums in date and time order. A storno or a return to the supplier
+    ''' stores its lines in mat_stavki_in with quantity and prices negated: its value in is the quantity times the
+    ''' price's size.
     ''' </summary>
     Public Const Kartica_SQL As String =
-        " SELECT ROW_NUMBER() OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_BrDok) AS Art_Kart_Rbr, k.Art_Kart_Datum, k.Art_Kart_TipDok, k.Art_Kart_BrDok, k.Art_Kart_BrFakt, " &
-        " k.Art_Kart_Vlez, k.Art_Kart_Izlez, SUM(k.Art_Kart_Vlez - k.Art_Kart_Izlez) OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_BrDok ROWS UNBOUNDED PRECEDING) AS Art_Kart_Sostojba, " &
+        " SELECT ROW_NUMBER() OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_Vreme, k.Art_Kart_BrDok) AS Art_Kart_Rbr, k.Art_Kart_Datum, k.Art_Kart_TipDok, k.Art_Kart_BrDok, k.Art_Kart_BrFakt, " &
+        " k.Art_Kart_Vlez, k.Art_Kart_Izlez, SUM(k.Art_Kart_Vlez - k.Art_Kart_Izlez) OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_Vreme, k.Art_Kart_BrDok ROWS UNBOUNDED PRECEDING) AS Art_Kart_Sostojba, " &
         " k.Art_Kart_Cena, k.Art_Kart_NabProdCena, k.Art_Kart_FinVlez, k.Art_Kart_FinIzlez, " &
-        " SUM(k.Art_Kart_FinVlez - k.Art_Kart_FinIzlez) OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_BrDok ROWS UNBOUNDED PRECEDING) AS Art_Kart_FinSaldo, " &
+        " SUM(k.Art_Kart_FinVlez - k.Art_Kart_FinIzlez) OVER (ORDER BY k.Art_Kart_Datum, k.Red, k.Art_Kart_Vreme, k.Art_Kart_BrDok ROWS UNBOUNDED PRECEDING) AS Art_Kart_FinSaldo, " &
         " (SELECT art.Art_Njesia FROM art WHERE art.Art_NrIntern = @sifra LIMIT 1) AS Art_EdMera " &
         " FROM ( " &
         "  SELECT 1 AS Red, DATE(Mat_ST_IN_Datum) AS Art_Kart_Datum, Mat_ST_IN_TipDok AS Art_Kart_TipDok, Mat_ST_IN_BrDok AS Art_Kart_BrDok, Mat_ST_IN_BrFaktura AS Art_Kart_BrFakt, " &
         "   Mat_ST_IN_Kol AS Art_Kart_Vlez, 0 AS Art_Kart_Izlez, Mat_ST_IN_KEdinCenBezDDV AS Art_Kart_Cena, Mat_ST_IN_PCenaBezDDV AS Art_Kart_NabProdCena, " &
-        "   Mat_ST_IN_Kol * Mat_ST_IN_KEdinCenBezDDV AS Art_Kart_FinVlez, 0 AS Art_Kart_FinIzlez " &
+        "   Mat_ST_IN_Kol * ABS(Mat_ST_IN_KEdinCenBezDDV) AS Art_Kart_FinVlez, 0 AS Art_Kart_FinIzlez, Mat_ST_IN_Datum AS Art_Kart_Vreme " &
         "  FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = @sifra AND Mat_ST_IN_Pr1 LIKE CONCAT(@prodmesto, '%') AND Mat_St_In_Usluga = 0 " &
         "   AND Mat_ST_IN_TipDok LIKE CONCAT(@tipdokIn, '%') AND DATE(Mat_ST_IN_Datum) BETWEEN @od AND @do " &
         "  UNION ALL " &
         "  SELECT 2, DATE(Mat_Stavki_Out_Datum), Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_BrFakt, " &
-        "   0, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_CenaBezDDV, Mat_Stavki_Out_Nab_Cena_BezDDV, 0, Mat_Stavki_Out_Kolicina * Mat_Stavki_Out_Nab_Cena_BezDDV " &
+        "   0, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_CenaBezDDV, Mat_Stavki_Out_Nab_Cena_BezDDV, 0, Mat_Stavki_Out_Kolicina * Mat_Stavki_Out_Nab_Cena_BezDDV, Mat_Stavki_Out_Datum " &
         "  FROM mat_stavki_out WHERE Mat_Stavki_Out_Sifra = @sifra AND Mat_Stavki_Out_ProdMesto LIKE CONCAT(@prodmesto, '%') AND Mat_Stavki_Out_Usluga = 0 " &
         "   AND Mat_Stavki_Out_TipDok LIKE CONCAT(@tipdokOut, '%') AND DATE(Mat_Stavki_Out_Datum) BETWEEN @od AND @do " &
         "  UNION ALL " &
         "  SELECT 3, DATE(Mat_Stavki_Out_Kasa_Datum), Mat_Stavki_Out_Kasa_TipDok, Mat_Stavki_Out_Kasa_BrDok, '', " &
         "   0, Mat_Stavki_Out_Kasa_Kolicina, Mat_Stavki_Out_Kasa_ProCenaBezDDV, (SELECT art.Art_Cmimi_Furnizues FROM art WHERE art.Art_NrIntern = @sifra LIMIT 1), 0, " &
-        "   Mat_Stavki_Out_Kasa_Kolicina * (SELECT art.Art_Cmimi_Furnizues FROM art WHERE art.Art_NrIntern = @sifra LIMIT 1) " &
+        "   Mat_Stavki_Out_Kasa_Kolicina * (SELECT art.Art_Cmimi_Furnizues FROM art WHERE art.Art_NrIntern = @sifra LIMIT 1), Mat_Stavki_Out_Kasa_Datum " &
         "  FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Sifra = @sifra AND Mat_Stavki_Out_Kasa_ProdMesto LIKE CONCAT(@prodmesto, '%') AND Mat_Stavki_Out_Kasa_Usluga = 0 " &
         "   AND Mat_Stavki_Out_Kasa_TipDok LIKE CONCAT(@tipdokOut, '%') AND DATE(Mat_Stavki_Out_Kasa_Datum) BETWEEN @od AND @do " &
         " ) AS k ORDER BY Art_Kart_Rbr "

@@ -6,8 +6,8 @@ Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' Header of an incoming goods calculation: document type, sales point, supplier, invoice, date, payment term,
 ''' the supplier's VAT status and payment. Continue hands them to the items form: MatEX_PLT_Stavki for a
-''' calculation (PLT), a receipt from an org unit (PriemOE), a storno calculation (StornoPLT) or a
-''' weighbridge note; MatEX_Povratnica_PLT_Stavki for a return to the supplier (663201).
+''' calculation (PLT), a receipt from an org unit (PriemOE), a storno calculation or a return to the
+''' supplier (StornoPLT) or a weighbridge note.
 ''' The KNIG edition also takes the invoice total and its VAT per rate, which the items form sets beside
 ''' the VAT it computes (Par_FakturasoDDV, Par_T_DDV5/10/18).
 ''' </summary>
@@ -193,27 +193,13 @@ Partial Public Class matex_PLT_Knig_par
         Dim TipDok As String = cmb_lloj_Dokumenti.Value.ToString
         Dim DatumPlateno As Date = If(chk_Plateno.Checked, CDate(cmb_datumPLateno.Value), CDate(cmb_data.Value))
 
-        If TipDok = "663201" Then
-            Dim Povratnica As New MatEX_Povratnica_PLT_Stavki
-            Povratnica.Par_llojforme = Par_llojforme
-            Povratnica.Par_TipDok = TipDok
-            Povratnica.Par_Pr1 = cmb_ProdMesto.Value
-            Povratnica.Par_dobavuvac = cmb_Dobavuvac.Value
-            Povratnica.Par_FakturaBr = txt_fakturabr.Text
-            Povratnica.Par_Datanal = cmb_data.Value
-            Povratnica.Par_BrDok = Par_BrDok
-            Povratnica.Par_RokDena = CInt(txt_rokplacanje.Value)
-            Povratnica.Par_OldFid = Par_OldFID
-            Povratnica.ShowDialog()
-            Me.Close()
-            Exit Sub
-        End If
-
         Dim FormaTransfer As New MatEX_PLT_Stavki
         Select Case TipDok
             Case "663010"
                 FormaTransfer.Par_llojFormulari = "PriemOE"
-            Case "663020"
+            Case "663020", "663201"
+                ' A storno and a return to the supplier (663201, "ПЛТ Сторно") are stored with their signs turned
+                ' in mat_stavki_in, which the calculations list reads; StornoPLT turns them back when reopened.
                 FormaTransfer.Par_llojFormulari = "StornoPLT"
             Case Else
                 FormaTransfer.Par_llojFormulari = "PLT"
