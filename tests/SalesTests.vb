@@ -1024,6 +1024,8 @@ Public Class SalesTests
                      b.cmb_OD.Value = New Date(1999, 3, 1)
                      b.cmb_Do.Value = New Date(1999, 3, 31)
                      For Each konto In konta
+                         ' an invoice's FID is the second it is saved in (Krijo_FID): the two are made a second apart
+                         Threading.Thread.Sleep(1000)
                          Answer(Of Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par)(Sub() b.btn_new.PerformClick(),
                              Sub(h)
                                  h.cmb_ProdMesto.Value = "663000"
