@@ -189,6 +189,12 @@ Public Class CatalogueTests
         Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
     End Sub
 
+    ''' <summary>A new row of a list kept in a grid, as the user adds it: the list's Нов button, then its cells typed.</summary>
+    Private Shared Sub NewRow(f As Form, ParamArray cells As String())
+        CType(f.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+        TypeCells(CType(GetM(f, "DG"), DataGridView), cells)
+    End Sub
+
     Private Shared Function Table(f As Form, grid As String) As DataTable
         Return CType(CType(GetM(f, grid), DataGridView).DataSource, DataTable)
     End Function
@@ -269,15 +275,14 @@ Public Class CatalogueTests
         OnUi(Sub()
                  Dim f = Make("Mat_Kat_ArtGrupa")
                  f.Show()
-                 Dim dt = Table(f, "DG")
-                 dt.Rows.Add(Nothing, "Пијалоци")
-                 dt.Rows.Add(Nothing, "Храна")
+                 NewRow(f, "ArtGrup_Emri=Пијалоци")
+                 NewRow(f, "ArtGrup_Emri=Храна")
                  Assert.True(CBool(CallM(f, "Snimi")))
                  f.Close()
                  Dim g = Make("Mat_Kat_ArtGrupa")
                  g.Show()
                  Assert.Equal(2, Table(g, "DG").Rows.Count)
-                 Table(g, "DG").Rows.Add(Nothing, "")
+                 NewRow(g, "ArtGrup_Posto=5")
                  Assert.False(CBool(CallM(g, "Snimi")))
                  g.Close()
              End Sub, boxes)
@@ -304,12 +309,8 @@ Public Class CatalogueTests
                  Dim f = Make(form)
                  f.Show()
                  For Each line In entered
-                     Dim r = Table(f, "DG").NewRow()
                      Dim values = line.Split("|"c)
-                     For i = 0 To values.Length - 1
-                         r(columns.Split("|"c)(i)) = values(i)
-                     Next
-                     Table(f, "DG").Rows.Add(r)
+                     NewRow(f, columns.Split("|"c).Zip(values, Function(c, v) c & "=" & v).ToArray())
                      Assert.Equal(values(0) <> "", CBool(CallM(f, "Snimi")))
                  Next
                  f.Close()
@@ -461,13 +462,12 @@ Public Class CatalogueTests
         Assert.Equal({"Брашно", "Квасец"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Naziv"))).ToArray())
     End Sub
 
-    ' Scales (Mat_Kat_art, Вага): the scale articles go to the chosen scale by position; a scale without an address is
-    ' refused with the message.
+    ' Scales (Mat_Kat_art, Вага): two scales added with Нов are saved, the scale articles go to the chosen scale by
+    ' position; a scale without an address is refused with the message.
     <Fact>
     Public Sub Scale_articles_are_sent_to_the_chosen_scale()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Cmimi_Pakic_DDV, Art_Vaga, Art_Rest_Poz, Art_Tatim_ID) VALUES ('1', '000021', 'Сирење', 350, 1, 2, 1), ('2', '000022', 'Кашкавал', 620.5, 1, 1, 1), ('3', '000023', 'Сок', 80, 0, 0, 1)")
-        Exec(conn, "INSERT INTO kat_vaga (Vaga_IP_Address, Vaga_Pershkrim) VALUES ('127.0.0.1', 'Вага 1'), ('', 'Вага без адреса')")
         Dim dir = Path.Combine(Path.GetTempPath(), "vaga-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim startup = Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any)
@@ -479,6 +479,9 @@ Public Class CatalogueTests
             OnUi(Sub()
                      Dim f = Make("Mat_Kat_Vaga")
                      f.Show()
+                     NewRow(f, "Vaga_IP_Address=127.0.0.1", "Vaga_Pershkrim=Вага 1")
+                     NewRow(f, "Vaga_IP_Address=", "Vaga_Pershkrim=Вага без адреса")
+                     CType(GetM(f, "btn_Snimi"), Button).PerformClick()
                      Dim dg = CType(GetM(f, "DG"), DataGridView)
                      dg.CurrentCell = dg.Item(1, 0)
                      sent = CBool(CallM(f, "Isprati"))
@@ -709,8 +712,7 @@ Public Class CatalogueTests
                  Dim f = Make("Mat_Kat_KooperantKat")
                  f.Show()
                  For Each c In {({"Петре", "Петров", "Велес"}), ({"Јана", "Јанева", "Штип"}), ({"", "Без име", "Велес"})}
-                     Dim r = Table(f, "DG").NewRow() : r("Klient_Emri") = c(0) : r("Klient_Mbiemri") = c(1) : r("Klient_Vendi") = c(2)
-                     Table(f, "DG").Rows.Add(r)
+                     NewRow(f, "Klient_Emri=" & c(0), "Klient_Mbiemri=" & c(1), "Klient_Vendi=" & c(2))
                      Assert.Equal(c(0) <> "", CBool(CallM(f, "Snimi")))
                  Next
                  f.Close()

@@ -1492,8 +1492,8 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 58, ObveLix clients and buildings (O RB1, O RB121): two rows typed into each catalogue's grid
-    ' are saved with its Save button (the clients as customers); a building without its code and a
+    ' Job 58, ObveLix clients and buildings (O RB1, O RB121): two rows added with Нов and typed into each
+    ' catalogue's grid are saved with its Save button (the clients as customers); a building without its code and a
     ' client without a name are refused with the code's messages and saved not.
     <Fact>
     Public Sub ObveLixClientsAndBuildingsAreSavedFromTheirGrids()
@@ -1502,21 +1502,23 @@ Public Class SalesTests
             Dim msgs = OnUi(Sub()
                      Dim o As New Jalvelix.Mat_Kat_Objekt
                      o.Show()
-                     Dim zgradi = DirectCast(o.DG.DataSource, DataTable)
-                     Dim bezSifra = zgradi.Rows.Add(Nothing, "", "SalesZgrada" & tag & "0", "Partizanska 1", "Skopje")
+                     CType(o.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+                     TypeCells(o.DG, "Objekt_Opis=SalesZgrada" & tag & "0", "Objekt_Adresa=Partizanska 1", "Objekt_Mesto=Skopje")
                      o.btn_save.PerformClick()
-                     bezSifra("Objekt_Konto") = "Z" & tag
-                     zgradi.Rows.Add(Nothing, "Y" & tag, "SalesZgrada" & tag & "1", "Partizanska 2", "Skopje")
+                     TypeCells(o.DG, "Objekt_Konto=Z" & tag)
+                     CType(o.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+                     TypeCells(o.DG, "Objekt_Konto=Y" & tag, "Objekt_Opis=SalesZgrada" & tag & "1", "Objekt_Adresa=Partizanska 2", "Objekt_Mesto=Skopje")
                      o.btn_save.PerformClick()
                      Assert.Equal(2, DirectCast(o.DG.DataSource, DataTable).Select("Objekt_Opis LIKE 'SalesZgrada" & tag & "%'").Length)
                      o.Close()
                      Dim c As New Jalvelix.Mat_Kat_Klient_Obvelix
                      c.Show()
-                     Dim klienti = DirectCast(c.DG.DataSource, DataTable)
-                     Dim bezIme = klienti.Rows.Add(Nothing, "K" & tag, "", "Ilindenska", "3", "Skopje")
+                     CType(c.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+                     TypeCells(c.DG, "Klient_Konto_Sub=K" & tag, "Klient_Rruga=Ilindenska", "Klient_RrugaNr=3", "Klient_Vendi=Skopje")
                      c.btn_save.PerformClick()
-                     bezIme("Klient_Emri") = "SalesStanar" & tag & "0"
-                     klienti.Rows.Add(Nothing, "L" & tag, "SalesStanar" & tag & "1", "Ilindenska", "4", "Skopje")
+                     TypeCells(c.DG, "Klient_Emri=SalesStanar" & tag & "0")
+                     CType(c.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+                     TypeCells(c.DG, "Klient_Konto_Sub=L" & tag, "Klient_Emri=SalesStanar" & tag & "1", "Klient_Rruga=Ilindenska", "Klient_RrugaNr=4", "Klient_Vendi=Skopje")
                      c.btn_save.PerformClick()
                      Assert.Equal(2, DirectCast(c.DG.DataSource, DataTable).Select("Klient_Emri LIKE 'SalesStanar" & tag & "%'").Length)
                      c.Close()

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ' Where the tests find the project's own files (the schema, the program's folder): the folder above the test
-' binaries that holds 002_Jalvelix/db/company.sql.
+' binaries that holds 002_Jalvelix/db/company.sql. And how they type into a grid.
 Friend Module TestFiles
 
     Function FindRoot() As String
@@ -11,5 +11,19 @@ Friend Module TestFiles
         End While
         Return dir.FullName
     End Function
+
+    ''' <summary>
+    ''' Types each "column=value" into the grid's current row as the user does: the cell is entered, its editor takes
+    ''' the text and the cell is left.
+    ''' </summary>
+    Sub TypeCells(dg As System.Windows.Forms.DataGridView, ParamArray cells As String())
+        For Each c In cells
+            Dim kv = c.Split("="c)
+            dg.CurrentCell = dg.CurrentRow.Cells(kv(0))
+            dg.BeginEdit(True)
+            dg.EditingControl.Text = kv(1)
+            dg.EndEdit()
+        Next
+    End Sub
 
 End Module

@@ -13,6 +13,7 @@ Partial Public Class Mat_Kat_ArtGrupa
     Dim DT As DataTable
 
     Private Sub Mat_Kat_ArtGrupa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Snimi)
         Mbush()
     End Sub
 

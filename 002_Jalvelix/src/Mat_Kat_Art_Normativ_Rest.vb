@@ -19,6 +19,7 @@ Partial Public Class Mat_Kat_Art_Normativ_Rest
     Dim DT As DataTable
 
     Private Sub Mat_Kat_Art_Normativ_Rest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Snimi)
         lbl_Artikal.Text = Art_Sifra & " - " & Art_Naziv & " (" & Art_Edmera & ")"
         Mbush()
     End Sub

@@ -12,6 +12,7 @@ Partial Public Class Mat_Kat_DDVTarifa
     Dim DT As DataTable
 
     Private Sub Mat_Kat_DDVTarifa_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Snimi)
         Mbush()
     End Sub
 

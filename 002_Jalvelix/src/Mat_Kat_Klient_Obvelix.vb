@@ -13,6 +13,7 @@ Partial Public Class Mat_Kat_Klient_Obvelix
     Dim dataAdapter As MySqlDataAdapter
 
     Private Sub Mat_Kat_Klient_Obvelix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_exit)
         mbush_DG()
     End Sub
 
@@ -53,7 +54,7 @@ Partial Public Class Mat_Kat_Klient_Obvelix
     Private Sub btn_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_save.Click
         DG.EndEdit()
         Me.BindingContext(DT).EndCurrentEdit()
-        ' The grid's empty row for a new entry is not an entry: it is neither checked nor saved.
+        ' A row added with Нов and left empty is not an entry: it is neither checked nor saved.
         Dim promeni As DataRow() = DT.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted).
             Where(Function(r) Not (r.RowState = DataRowState.Added AndAlso r.ItemArray.Skip(1).All(Function(v) IsDBNull(v) OrElse CStr(v).Trim = ""))).ToArray()
         For Each r As DataRow In promeni

@@ -14,6 +14,7 @@ Partial Public Class Mat_Kat_KooperantKat
     Dim DT As DataTable
 
     Private Sub Mat_Kat_KooperantKat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Snimi)
         Mbush()
     End Sub
 

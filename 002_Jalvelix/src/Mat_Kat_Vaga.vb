@@ -17,6 +17,7 @@ Partial Public Class Mat_Kat_Vaga
     Dim DT As DataTable
 
     Private Sub Mat_Kat_Vaga_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Isprati)
         Mbush()
         Mbush_Artikli()
     End Sub
