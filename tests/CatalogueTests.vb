@@ -406,8 +406,10 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
-    ' Normatives (Mat_Kat_Art_NewPar, btn_normativ): the components are saved under the product's code and the cost of
-    ' one unit, quantity times purchase price summed, is handed back; a component without a quantity is refused.
+    ' Normatives (Mat_Kat_Art_NewPar, btn_normativ): the components typed by code are saved under the product's code,
+    ' with their catalogue price and the user's org unit that production takes them from, and the cost of one unit,
+    ' quantity times purchase price summed, is handed back; a quantity changed in the grid is what is saved; a component
+    ' without a quantity is refused.
     <Fact>
     Public Sub A_normative_is_saved_and_hands_back_its_cost()
         Dim conn = NewDatabase()
@@ -419,26 +421,23 @@ Public Class CatalogueTests
                  SetM(f, "Art_Sifra", "000099")
                  SetM(f, "Art_Naziv", "Леб")
                  f.Show()
-                 Dim dt = Table(f, "DG")
-                 For Each c In {({"000011", "2"}), ({"000012", "4"})}
-                     Dim r = dt.NewRow()
-                     r("normativ_sifra") = c(0)
-                     r("normativ_kolicina") = CDbl(c(1))
-                     r("normativ_cena") = If(c(0) = "000011", 10.0, 2.5)
-                     dt.Rows.Add(r)
-                 Next
+                 NewRow(f, "normativ_sifra=000011", "normativ_kolicina=2")
+                 NewRow(f, "normativ_sifra=000012", "normativ_kolicina=3")
                  Assert.True(CBool(CallM(f, "Snimi")))
                  cost = CDbl(ModuleField("_Iznos"))
                  Dim g = Make("Mat_Kat_Art_Normativ")
                  SetM(g, "Art_Sifra", "000099")
                  g.Show()
-                 Assert.Equal(2, Table(g, "DG").Rows.Count)
-                 Dim z = Table(g, "DG").NewRow() : z("normativ_sifra") = "000011" : z("normativ_kolicina") = 0 : Table(g, "DG").Rows.Add(z)
+                 Dim dg = CType(GetM(g, "DG"), DataGridView)
+                 dg.CurrentCell = dg.Rows(0).Cells("normativ_kolicina")
+                 TypeCells(dg, "normativ_kolicina=4")
+                 dg.CurrentCell = dg.Rows(0).Cells("normativ_Kalo")
+                 Assert.True(CBool(CallM(g, "Snimi")))
+                 NewRow(g, "normativ_sifra=000011", "normativ_kolicina=0")
                  Assert.False(CBool(CallM(g, "Snimi")))
              End Sub, boxes)
-        Assert.Equal(30.0, cost)
-        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_normativ WHERE normativ_nrintern = '000099'")))
-        Assert.Equal("1,2", CStr(Scalar(conn, "SELECT GROUP_CONCAT(normativ_rbr ORDER BY normativ_rbr) FROM mat_normativ")))
+        Assert.Equal(27.5, cost)
+        Assert.Equal("1|000011|Брашно|4|10|663000,2|000012|Квасец|3|2.5|663000", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', normativ_rbr, normativ_sifra, normativ_naziv, normativ_kolicina, normativ_cena, normativ_OrgEd) ORDER BY normativ_rbr) FROM mat_normativ WHERE normativ_nrintern = '000099'")))
         Assert.Contains(boxes, Function(b) b.Contains("количина на секоја ставка"))
     End Sub
 

@@ -43,6 +43,7 @@ Partial Public Class Mat_Kat_ArtGrupa
     ''' <summary>Writes the grid's changes. A row without ArtGrup_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("ArtGrup_Emri")) OrElse Trim(R("ArtGrup_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете назив на групата.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

@@ -6,6 +6,8 @@ Imports MySql.Data.MySqlClient
 ''' prices that mat_normativ holds under the article's code. Snimi hands the cost of one unit, the sum of quantity
 ''' times price, back to Mat_Kat_Art_NewPar through _Iznos (Mod_Kat_Vrednosti).
 ''' A component is entered by its code; its name and unit and purchase price come from the article catalogue (art).
+''' Each component carries the org unit that production takes it out of and prices it in (normativ_OrgEd): the
+''' user's work unit unless another is typed.
 ''' </summary>
 Partial Public Class Mat_Kat_Art_Normativ
     Inherits System.Windows.Forms.Form
@@ -28,7 +30,7 @@ Partial Public Class Mat_Kat_Art_Normativ
     Private Sub Mbush()
         DT = New DataTable
         Try
-            DA = New MySqlDataAdapter("SELECT normativ_ID, normativ_nrintern, normativ_barcode, normativ_rbr, normativ_sifra, normativ_naziv, normativ_edmera, normativ_kolicina, normativ_Kalo, normativ_cena FROM mat_normativ WHERE normativ_nrintern = @nrintern ORDER BY normativ_rbr, normativ_ID", My.Settings.DBConnStr)
+            DA = New MySqlDataAdapter("SELECT normativ_ID, normativ_nrintern, normativ_barcode, normativ_rbr, normativ_sifra, normativ_naziv, normativ_edmera, normativ_kolicina, normativ_Kalo, normativ_cena, normativ_OrgEd FROM mat_normativ WHERE normativ_nrintern = @nrintern ORDER BY normativ_rbr, normativ_ID", My.Settings.DBConnStr)
             DA.SelectCommand.Parameters.AddWithValue("@nrintern", Art_Sifra)
             Dim CB As New MySqlCommandBuilder(DA)
             DA.Fill(DT)
@@ -40,6 +42,7 @@ Partial Public Class Mat_Kat_Art_Normativ
             DT.Columns("normativ_barcode").DefaultValue = Art_Barcode
             DT.Columns("normativ_kolicina").DefaultValue = 0
             DT.Columns("normativ_Kalo").DefaultValue = 0
+            DT.Columns("normativ_OrgEd").DefaultValue = My.Settings.Firma_NjesiPune
         End If
         DG.DataSource = DT
         If DG.Columns.Count > 0 Then
@@ -52,6 +55,7 @@ Partial Public Class Mat_Kat_Art_Normativ
             DG.Columns("normativ_kolicina").HeaderText = "Количина"
             DG.Columns("normativ_Kalo").HeaderText = "Кало %"
             DG.Columns("normativ_cena").HeaderText = "Наб. цена"
+            DG.Columns("normativ_OrgEd").HeaderText = "Орг. единица"
         End If
     End Sub
 
@@ -85,6 +89,7 @@ Partial Public Class Mat_Kat_Art_Normativ
     ''' </summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         Dim Rbr As Integer = 0
         For Each R As DataRow In DT.Rows
             If R.RowState = DataRowState.Deleted Then Continue For

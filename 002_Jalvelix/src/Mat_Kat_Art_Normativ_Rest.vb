@@ -82,6 +82,7 @@ Partial Public Class Mat_Kat_Art_Normativ_Rest
     ''' </summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         Dim Rbr As Integer = 0
         For Each R As DataRow In DT.Rows
             If R.RowState = DataRowState.Deleted Then Continue For

@@ -34,6 +34,7 @@ Partial Public Class Mat_Kat_DDVTarifa
     ''' <summary>Writes the grid's changes. A row without Tatim_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Tatim_Emri")) OrElse Trim(R("Tatim_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете назив на тарифата.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

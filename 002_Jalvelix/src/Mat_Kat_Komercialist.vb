@@ -39,6 +39,7 @@ Partial Public Class Mat_Kat_Komercialist
     ''' <summary>Writes the grid's changes. A row without Komerc_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Komerc_Emri")) OrElse Trim(R("Komerc_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете име на комерцијалистот.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

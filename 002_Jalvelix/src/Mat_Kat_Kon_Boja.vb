@@ -33,6 +33,7 @@ Partial Public Class Mat_Kat_Kon_Boja
     ''' <summary>Writes the grid's changes. A row without Kon_Boja_ID is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Kon_Boja_ID")) OrElse Trim(R("Kon_Boja_ID").ToString) = "") Then
                 MsgBox("Ве молиме напишете шифра на бојата.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

@@ -50,6 +50,7 @@ Partial Public Class Mat_Kat_KooperantKat
     ''' <summary>Writes the grid's changes. A row without Klient_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Klient_Emri")) OrElse Trim(R("Klient_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете име на кооперантот.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

@@ -40,6 +40,7 @@ Partial Public Class Mat_Kat_KupuvacSub
     ''' <summary>Writes the grid's changes. A row without KlientSub_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("KlientSub_Emri")) OrElse Trim(R("KlientSub_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете назив.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")

@@ -66,6 +66,7 @@ Partial Public Class Mat_Kat_Vaga
 
     Private Sub btn_Snimi_Click(sender As Object, e As EventArgs) Handles btn_Snimi.Click
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         Try
             DA.Update(DT)
         Catch ex As Exception

@@ -38,6 +38,7 @@ Partial Public Class Mat_Kat_VidDok
     ''' <summary>Writes the grid's changes. A row without Dok_Sifra is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Dok_Sifra")) OrElse Trim(R("Dok_Sifra").ToString) = "") Then
                 MsgBox("Ве молиме напишете шифра на документот.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
