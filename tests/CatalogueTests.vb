@@ -323,8 +323,9 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains(message)))
     End Sub
 
-    ' Job 45: organisational units (RB80). Two units are entered on their card and the list shows them; a code that is
-    ' taken already is refused with the message; Update changes the chosen unit.
+    ' Job 45: organisational units (RB80). Two units are entered on their card, the list shows them and each is an
+    ' account, where the documents look a unit up; a code that is taken already is refused with the message; Update
+    ' changes the chosen unit.
     <Fact>
     Public Sub Org_units_are_entered_listed_and_a_taken_code_is_refused()
         Dim conn = NewDatabase()
@@ -354,6 +355,7 @@ Public Class CatalogueTests
              End Sub, boxes)
         Assert.Equal("Магацин", CStr(Scalar(conn, "SELECT NjesiaPune_Emri FROM njesia_pune WHERE NjesiaPune_Konto = '310010'")))
         Assert.Equal("Продавница 2", CStr(Scalar(conn, "SELECT NjesiaPune_Emri FROM njesia_pune WHERE NjesiaPune_Konto = '310020'")))
+        Assert.Equal("Магацин", CStr(Scalar(conn, "SELECT Anal_Emri FROM konplan_anal WHERE Anal_konto = '310010'")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 

@@ -42,7 +42,10 @@ Partial Public Class Mat_Kat_OrgEdinica_Par
         End If
         Select Case Lloj_Forme
             Case "Insert"
-                If Snimi("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri, NjesiaPune_Adresa, NjesiaPune_Vendi, NjesiaPune_Tel, NjesiaPune_delete) VALUES (@Konto, @Emri, @Adresa, @Vendi, @Tel, 0)") Then Me.Close()
+                ' the unit is also an analytic account (konplan_anal), as a partner's card makes one: the documents look a
+                ' unit up there (Kthe_Emrin_Konto); an account of that number already in the chart stays as it is
+                If Snimi("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri, NjesiaPune_Adresa, NjesiaPune_Vendi, NjesiaPune_Tel, NjesiaPune_delete) VALUES (@Konto, @Emri, @Adresa, @Vendi, @Tel, 0)") _
+                    AndAlso Snimi("INSERT IGNORE INTO konplan_anal (Anal_konto, Anal_Emri) VALUES (@Konto, @Emri)") Then Me.Close()
             Case "Update"
                 If Snimi("UPDATE njesia_pune SET NjesiaPune_Emri=@Emri, NjesiaPune_Adresa=@Adresa, NjesiaPune_Vendi=@Vendi, NjesiaPune_Tel=@Tel WHERE NjesiaPune_Konto=@Konto") Then Me.Close()
         End Select
