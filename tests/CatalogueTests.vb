@@ -546,7 +546,7 @@ Public Class CatalogueTests
     End Sub
 
     ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
-    ' catalogue lists are printed with their prices.
+    ' catalogue lists are printed with their prices; the list's toolbar is not covered by its grids.
     <Fact>
     Public Sub The_price_list_prints_the_listed_articles_with_their_prices()
         Dim conn = NewDatabase()
@@ -557,6 +557,10 @@ Public Class CatalogueTests
         OnUi(Sub()
                  Dim f = Make("Mat_Kat_art")
                  f.Show()
+                 ' the toolbar's buttons are on top, where a click reaches them
+                 Dim bar = CType(GetM(f, "_Mat_Kat_art_Toolbars_Dock_Area_Top"), Control)
+                 Dim first = bar.Controls(0)
+                 Assert.Same(bar, f.GetChildAtPoint(New Drawing.Point(bar.Left + first.Left + first.Width \ 2, bar.Top + first.Top + first.Height \ 2)))
                  CallM(f, "_print")
              End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
         Assert.Equal({"000001|Леб|30", "000002|Кифла|15"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("art_kat_print_art_nrintern")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("art_kat_print_art_ProcenaDDV"))).OrderBy(Function(x) x).ToArray())
