@@ -1,7 +1,7 @@
 ' Stand-in for the Infragistics WinForms control library (Infragistics.Win.UltraWinTabControl), which can't be had here.
 ' A small working replacement written from this program's callers: a row of tab buttons over the
-' pages; choosing a tab shows its UltraTabPageControl and raises SelectedTabChanged. The controls
-' of the shared-controls page are shown on whichever page is selected.
+' pages; choosing a tab shows its UltraTabPageControl and raises SelectedTabChanged, a click on a tab raises the
+' control's MouseClick. The controls of the shared-controls page are shown on whichever page is selected.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -29,6 +29,7 @@ Namespace Infragistics.Win.UltraWinTabControl
 
         Public Sub New()
             AddHandler Header.CheckedChanged, Sub() If Header.Checked AndAlso Owner IsNot Nothing Then Owner.SelectedTab = Me
+            AddHandler Header.MouseClick, Sub(s, e) If Owner IsNot Nothing Then Owner.HeaderClicked(Header, e)
         End Sub
 
         Public Property Key As String
@@ -163,6 +164,12 @@ Namespace Infragistics.Win.UltraWinTabControl
             For Each c In _sharedOnPage
                 If c.Parent IsNot _selected.TabPage Then _selected.TabPage.Controls.Add(c)
             Next
+        End Sub
+
+        ''' <summary>A click on a tab's button is a click on the control (MouseClick), the tab chosen by then.</summary>
+        Friend Sub HeaderClicked(header As Control, e As MouseEventArgs)
+            Dim p = PointToClient(header.PointToScreen(e.Location))
+            OnMouseClick(New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, e.Delta))
         End Sub
 
         Friend Sub SelectFirstVisible()
