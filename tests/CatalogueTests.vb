@@ -189,6 +189,12 @@ Public Class CatalogueTests
         Process.Start("cp", "'" & Path.Combine(folder, "Demo.jpg") & "' '" & folder & "\Demo.jpg'").WaitForExit()
     End Sub
 
+    ''' <summary>A new row of a list kept in a grid, as the user adds it: the list's Нов button, then its cells typed.</summary>
+    Private Shared Sub NewRow(f As Form, ParamArray cells As String())
+        CType(f.Controls.Find("btn_Nov", True)(0), Button).PerformClick()
+        TypeCells(CType(GetM(f, "DG"), DataGridView), cells)
+    End Sub
+
     Private Shared Function Table(f As Form, grid As String) As DataTable
         Return CType(CType(GetM(f, grid), DataGridView).DataSource, DataTable)
     End Function
@@ -269,15 +275,14 @@ Public Class CatalogueTests
         OnUi(Sub()
                  Dim f = Make("Mat_Kat_ArtGrupa")
                  f.Show()
-                 Dim dt = Table(f, "DG")
-                 dt.Rows.Add(Nothing, "Пијалоци")
-                 dt.Rows.Add(Nothing, "Храна")
+                 NewRow(f, "ArtGrup_Emri=Пијалоци")
+                 NewRow(f, "ArtGrup_Emri=Храна")
                  Assert.True(CBool(CallM(f, "Snimi")))
                  f.Close()
                  Dim g = Make("Mat_Kat_ArtGrupa")
                  g.Show()
                  Assert.Equal(2, Table(g, "DG").Rows.Count)
-                 Table(g, "DG").Rows.Add(Nothing, "")
+                 NewRow(g, "ArtGrup_Posto=5")
                  Assert.False(CBool(CallM(g, "Snimi")))
                  g.Close()
              End Sub, boxes)
@@ -304,12 +309,8 @@ Public Class CatalogueTests
                  Dim f = Make(form)
                  f.Show()
                  For Each line In entered
-                     Dim r = Table(f, "DG").NewRow()
                      Dim values = line.Split("|"c)
-                     For i = 0 To values.Length - 1
-                         r(columns.Split("|"c)(i)) = values(i)
-                     Next
-                     Table(f, "DG").Rows.Add(r)
+                     NewRow(f, columns.Split("|"c).Zip(values, Function(c, v) c & "=" & v).ToArray())
                      Assert.Equal(values(0) <> "", CBool(CallM(f, "Snimi")))
                  Next
                  f.Close()
@@ -322,8 +323,9 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains(message)))
     End Sub
 
-    ' Job 45: organisational units (RB80). Two units are entered on their card and the list shows them; a code that is
-    ' taken already is refused with the message; Update changes the chosen unit.
+    ' Job 45: organisational units (RB80). Two units are entered on their card, the list shows them and each is an
+    ' account, where the documents look a unit up; a code that is taken already is refused with the message; Update
+    ' changes the chosen unit.
     <Fact>
     Public Sub Org_units_are_entered_listed_and_a_taken_code_is_refused()
         Dim conn = NewDatabase()
@@ -353,6 +355,7 @@ Public Class CatalogueTests
              End Sub, boxes)
         Assert.Equal("Магацин", CStr(Scalar(conn, "SELECT NjesiaPune_Emri FROM njesia_pune WHERE NjesiaPune_Konto = '310010'")))
         Assert.Equal("Продавница 2", CStr(Scalar(conn, "SELECT NjesiaPune_Emri FROM njesia_pune WHERE NjesiaPune_Konto = '310020'")))
+        Assert.Equal("Магацин", CStr(Scalar(conn, "SELECT Anal_Emri FROM konplan_anal WHERE Anal_konto = '310010'")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
@@ -405,8 +408,10 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
-    ' Normatives (Mat_Kat_Art_NewPar, btn_normativ): the components are saved under the product's code and the cost of
-    ' one unit, quantity times purchase price summed, is handed back; a component without a quantity is refused.
+    ' Normatives (Mat_Kat_Art_NewPar, btn_normativ): the components typed by code are saved under the product's code,
+    ' with their catalogue price and the user's org unit that production takes them from, and the cost of one unit,
+    ' quantity times purchase price summed, is handed back; a quantity changed in the grid is what is saved; a component
+    ' without a quantity is refused.
     <Fact>
     Public Sub A_normative_is_saved_and_hands_back_its_cost()
         Dim conn = NewDatabase()
@@ -418,26 +423,23 @@ Public Class CatalogueTests
                  SetM(f, "Art_Sifra", "000099")
                  SetM(f, "Art_Naziv", "Леб")
                  f.Show()
-                 Dim dt = Table(f, "DG")
-                 For Each c In {({"000011", "2"}), ({"000012", "4"})}
-                     Dim r = dt.NewRow()
-                     r("normativ_sifra") = c(0)
-                     r("normativ_kolicina") = CDbl(c(1))
-                     r("normativ_cena") = If(c(0) = "000011", 10.0, 2.5)
-                     dt.Rows.Add(r)
-                 Next
+                 NewRow(f, "normativ_sifra=000011", "normativ_kolicina=2")
+                 NewRow(f, "normativ_sifra=000012", "normativ_kolicina=3")
                  Assert.True(CBool(CallM(f, "Snimi")))
                  cost = CDbl(ModuleField("_Iznos"))
                  Dim g = Make("Mat_Kat_Art_Normativ")
                  SetM(g, "Art_Sifra", "000099")
                  g.Show()
-                 Assert.Equal(2, Table(g, "DG").Rows.Count)
-                 Dim z = Table(g, "DG").NewRow() : z("normativ_sifra") = "000011" : z("normativ_kolicina") = 0 : Table(g, "DG").Rows.Add(z)
+                 Dim dg = CType(GetM(g, "DG"), DataGridView)
+                 dg.CurrentCell = dg.Rows(0).Cells("normativ_kolicina")
+                 TypeCells(dg, "normativ_kolicina=4")
+                 dg.CurrentCell = dg.Rows(0).Cells("normativ_Kalo")
+                 Assert.True(CBool(CallM(g, "Snimi")))
+                 NewRow(g, "normativ_sifra=000011", "normativ_kolicina=0")
                  Assert.False(CBool(CallM(g, "Snimi")))
              End Sub, boxes)
-        Assert.Equal(30.0, cost)
-        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_normativ WHERE normativ_nrintern = '000099'")))
-        Assert.Equal("1,2", CStr(Scalar(conn, "SELECT GROUP_CONCAT(normativ_rbr ORDER BY normativ_rbr) FROM mat_normativ")))
+        Assert.Equal(27.5, cost)
+        Assert.Equal("1|000011|Брашно|4|10|663000,2|000012|Квасец|3|2.5|663000", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', normativ_rbr, normativ_sifra, normativ_naziv, normativ_kolicina, normativ_cena, normativ_OrgEd) ORDER BY normativ_rbr) FROM mat_normativ WHERE normativ_nrintern = '000099'")))
         Assert.Contains(boxes, Function(b) b.Contains("количина на секоја ставка"))
     End Sub
 
@@ -461,13 +463,12 @@ Public Class CatalogueTests
         Assert.Equal({"Брашно", "Квасец"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_Stavki_Out_Naziv"))).ToArray())
     End Sub
 
-    ' Scales (Mat_Kat_art, Вага): the scale articles go to the chosen scale by position; a scale without an address is
-    ' refused with the message.
+    ' Scales (Mat_Kat_art, Вага): two scales added with Нов are saved, the scale articles go to the chosen scale by
+    ' position; a scale without an address is refused with the message.
     <Fact>
     Public Sub Scale_articles_are_sent_to_the_chosen_scale()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Cmimi_Pakic_DDV, Art_Vaga, Art_Rest_Poz, Art_Tatim_ID) VALUES ('1', '000021', 'Сирење', 350, 1, 2, 1), ('2', '000022', 'Кашкавал', 620.5, 1, 1, 1), ('3', '000023', 'Сок', 80, 0, 0, 1)")
-        Exec(conn, "INSERT INTO kat_vaga (Vaga_IP_Address, Vaga_Pershkrim) VALUES ('127.0.0.1', 'Вага 1'), ('', 'Вага без адреса')")
         Dim dir = Path.Combine(Path.GetTempPath(), "vaga-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Dim startup = Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any)
@@ -479,6 +480,9 @@ Public Class CatalogueTests
             OnUi(Sub()
                      Dim f = Make("Mat_Kat_Vaga")
                      f.Show()
+                     NewRow(f, "Vaga_IP_Address=127.0.0.1", "Vaga_Pershkrim=Вага 1")
+                     NewRow(f, "Vaga_IP_Address=", "Vaga_Pershkrim=Вага без адреса")
+                     CType(GetM(f, "btn_Snimi"), Button).PerformClick()
                      Dim dg = CType(GetM(f, "DG"), DataGridView)
                      dg.CurrentCell = dg.Item(1, 0)
                      sent = CBool(CallM(f, "Isprati"))
@@ -542,7 +546,7 @@ Public Class CatalogueTests
     End Sub
 
     ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
-    ' catalogue lists are printed with their prices.
+    ' catalogue lists are printed with their prices; the list's toolbar is not covered by its grids.
     <Fact>
     Public Sub The_price_list_prints_the_listed_articles_with_their_prices()
         Dim conn = NewDatabase()
@@ -553,6 +557,10 @@ Public Class CatalogueTests
         OnUi(Sub()
                  Dim f = Make("Mat_Kat_art")
                  f.Show()
+                 ' the toolbar's buttons are on top, where a click reaches them
+                 Dim bar = CType(GetM(f, "_Mat_Kat_art_Toolbars_Dock_Area_Top"), Control)
+                 Dim first = bar.Controls(0)
+                 Assert.Same(bar, f.GetChildAtPoint(New Drawing.Point(bar.Left + first.Left + first.Width \ 2, bar.Top + first.Top + first.Height \ 2)))
                  CallM(f, "_print")
              End Sub, New List(Of String), "mk-MK", New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p) rows = Printed(p)}})
         Assert.Equal({"000001|Леб|30", "000002|Кифла|15"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("art_kat_print_art_nrintern")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("art_kat_print_art_ProcenaDDV"))).OrderBy(Function(x) x).ToArray())
@@ -709,8 +717,7 @@ Public Class CatalogueTests
                  Dim f = Make("Mat_Kat_KooperantKat")
                  f.Show()
                  For Each c In {({"Петре", "Петров", "Велес"}), ({"Јана", "Јанева", "Штип"}), ({"", "Без име", "Велес"})}
-                     Dim r = Table(f, "DG").NewRow() : r("Klient_Emri") = c(0) : r("Klient_Mbiemri") = c(1) : r("Klient_Vendi") = c(2)
-                     Table(f, "DG").Rows.Add(r)
+                     NewRow(f, "Klient_Emri=" & c(0), "Klient_Mbiemri=" & c(1), "Klient_Vendi=" & c(2))
                      Assert.Equal(c(0) <> "", CBool(CallM(f, "Snimi")))
                  Next
                  f.Close()
@@ -722,11 +729,13 @@ Public Class CatalogueTests
     End Sub
 
     ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a
-    ' month and article are saved with their total and value; a month with litres and no price is refused with the message.
+    ' month and article are saved with their total and value, and a click on the payouts tab lists them per cooperant;
+    ' a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
         Dim conn = Cooperants()
         Dim boxes As New List(Of String)
+        Dim payouts As String() = Nothing
         OnPurchases(Sub(f)
                         ChooseMonth(f)
                         SetM(GetM(f, "d1"), "Value", 10)
@@ -736,8 +745,14 @@ Public Class CatalogueTests
                         SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
                         CallM(f, "matematika")
                         CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                        ' a click on the header of the payouts tab: the tab is chosen, then the control's MouseClick
+                        Dim header = CType(GetM(CType(GetM(GetM(f, "UltraTabControl1"), "Tabs"), IList)(1), "Header"), RadioButton)
+                        CallM(header, "OnClick", EventArgs.Empty)
+                        CallM(header, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+                        payouts = CType(GetM(f, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value) & "|" & CStr(r.Cells(1).Value) & "|" & CStr(r.Cells(2).Value)).ToArray()
                     End Sub, boxes)
         Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
+        Assert.Equal({"Петре Петров-Велес|22|660"}, payouts)
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
     End Sub
 

@@ -12,6 +12,7 @@ Partial Public Class Mat_Kat_Komercialist
     Dim DT As DataTable
 
     Private Sub Mat_Kat_Komercialist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Nov_Red_Kopce(DG, btn_Snimi)
         Mbush()
     End Sub
 
@@ -38,6 +39,7 @@ Partial Public Class Mat_Kat_Komercialist
     ''' <summary>Writes the grid's changes. A row without Komerc_Emri is refused with the message and nothing is written.</summary>
     Friend Function Snimi() As Boolean
         DG.EndEdit()
+        Me.BindingContext(DT).EndCurrentEdit()
         For Each R As DataRow In DT.Rows
             If R.RowState <> DataRowState.Deleted AndAlso (IsDBNull(R("Komerc_Emri")) OrElse Trim(R("Komerc_Emri").ToString) = "") Then
                 MsgBox("Ве молиме напишете име на комерцијалистот.", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!!")
