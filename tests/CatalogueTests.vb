@@ -800,6 +800,34 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
     End Sub
 
+    ' Row 32, production by quantity: an organisational unit that does not exist, typed into the materials grid and
+    ' ended with Enter (which the grid, Driveddrv, turns into a move to the next cell), is refused with the message
+    ' and its row removed; the form goes on.
+    <Fact>
+    Public Sub Production_by_quantity_refuses_an_unknown_unit_and_removes_its_row()
+        NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim left As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
+                 SetM(f, "llojforme", "Insert")
+                 SetM(f, "Pr1", "633010")
+                 SetM(f, "Datanal", Date.Today)
+                 f.Show()
+                 Dim dg2 = CType(GetM(f, "DG2"), DataGridView)
+                 dg2.Rows.Insert(0)
+                 dg2.CurrentCell = dg2.Item(0, 0)
+                 dg2.BeginEdit(False)
+                 dg2.EditingControl.Text = "999999"
+                 CallM(dg2.EditingControl, "ProcessDialogKey", Keys.Enter)
+                 Application.DoEvents()
+                 left = dg2.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.IsNewRow & "|" & CStr(r.Cells(0).Value)).ToArray()
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.Single(boxes.Where(Function(b) b.Contains("НЕПОСТОИ Орг. Единица 999999")))
+        Assert.Equal({"True|"}, left)
+    End Sub
+
     ' Job 45: a customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
     ' customer and the customers' list shows it, not the suppliers'; a card without a name is refused with the message.
     <Fact>

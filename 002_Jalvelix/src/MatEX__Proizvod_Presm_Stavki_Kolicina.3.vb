@@ -22,9 +22,9 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                 If IsNumeric(DG2.Item(0, DG2.CurrentRow.Index).Value) Then
                     If Kthe_Emrin_Konto(DG2.Item(0, DG2.CurrentRow.Index).Value) = "" Then
                         MsgBox("НЕПОСТОИ Орг. Единица " & DG2.Item(0, DG2.CurrentRow.Index).Value & " Ве молиме одберете валидна Организациона Единица")
-                        ' An unknown code removes the whole row. A non-numeric code only shows a
-                        ' warning, and the row stays with no name filled in.
-                        DG2.Rows.Remove(DG2.CurrentRow)
+                        ' An unknown code removes the whole row, once the grid has ended the edit and moved on. A
+                        ' non-numeric code only shows a warning, and the row stays with no name filled in.
+                        Me.BeginInvoke(New Action(Of DataGridViewRow)(AddressOf DG2.Rows.Remove), DG2.CurrentRow)
                     Else
                         DG2.Item(1, DG2.CurrentRow.Index).Value = Kthe_Emrin_Konto(DG2.Item(0, DG2.CurrentRow.Index).Value)
                     End If
