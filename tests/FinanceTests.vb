@@ -485,24 +485,27 @@ Public Class FinanceTests
 
     ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
     ' through 800 ... 826 into 296; the profit-tax form (Fin_Bilans_ORG_DB) and the organisations' statements
-    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans and bilans_bu. The statements open with the activities and,
-    ' on each special-data line, the accounts its label names (730д: 730...), whose balance fills the line.
+    ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans, bilans_bu and bilans_pospod. The statements open with the
+    ' activities and, on each special-data line, the accounts its label names (407д: 407..., 730д: 730...), whose
+    ' year's expense or revenue fills the line, though the closing entries have brought their balances to 0.
     <Fact>
     Public Sub Organisations_closing_entries_book_the_surplus_and_their_statements_are_saved()
         Dim conn = NewDatabase()
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO dejnost (Dejnost_Sifra, Dejnost_emri) VALUES ('94.99', 'Здруженија'), ('85.59', 'Образование')")
-            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('730100', 'Членарини'), ('230000', 'Обврски')")
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('730100', 'Членарини'), ('230000', 'Обврски'), ('407000', 'Патни трошоци')")
             Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
-                 "(10, 3, '730100', '" & Today.Year & "-04-01', 'поврат', 50, 0), (10, 3, '230000', '" & Today.Year & "-04-01', 'поврат', 0, 50)")
-            Dim lists As Integer() = Nothing, line As Double = -1
+                 "(10, 3, '230000', '" & Today.Year & "-04-01', 'членарина', 50, 0), (10, 3, '730100', '" & Today.Year & "-04-01', 'членарина', 0, 50), " &
+                 "(10, 4, '407000', '" & Today.Year & "-04-02', 'патување', 30, 0), (10, 4, '230000', '" & Today.Year & "-04-02', 'патување', 0, 30)")
+            Dim lists As Integer() = Nothing, lines As Double() = Nothing
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
                 {"Fin_Bilans_Org_Formulari", Sub(d)
                                                  lists = {"SPD_EMRI1", "c612", "c633"}.Select(Function(n) CType(CType(GetM(d, n), Object).DataSource, DataSet).Tables(0).Rows.Count).ToArray()
+                                                 CType(GetM(d, "c612"), Object).Value = "407000"
                                                  CType(GetM(d, "c633"), Object).Value = "730100"
-                                                 line = CDbl(CType(GetM(d, "pp633"), Object).Value)
+                                                 lines = {"pp612", "pp633"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
                                                  CType(GetM(d, "bu201"), Object).Value = 1000.0
                                                  CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              End Sub}}
@@ -510,9 +513,10 @@ Public Class FinanceTests
             Assert.Equal(0.0, saldo("400000"))
             Assert.Equal(0.0, saldo("740000"))
             Assert.Equal(0.0, saldo("790000"))
-            Assert.Equal(-400.0, saldo("296000"))
-            Assert.Equal({2, 0, 1}, lists)
-            Assert.Equal(50.0, line)
+            Assert.Equal(-420.0, saldo("296000"))
+            Assert.Equal({2, 1, 1}, lists)
+            Assert.Equal({30.0, 50.0}, lines)
+            Assert.Equal({30.0, 50.0}, Query(conn, "SELECT Bil_PP_Vlera_Tek FROM bilans_pospod WHERE Bil_PP_AOP IN (612, 633) ORDER BY Bil_PP_AOP").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray())
             Assert.Equal(400.0, saldo("100000"))
             Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
             Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)

@@ -23,9 +23,12 @@ Partial Public Class Fin_Bilans_Org_Formulari
         Next
     End Sub
 
-    ''' <summary>Debit balance of the accounts that start with konto (closing sheet).</summary>
+    ''' <summary>
+    ''' The year's total of the accounts that start with konto (closing sheet): the debits of an expense account
+    ''' (class 4), the credits of a revenue account (class 7), as the closing order 998 leaves their balances at 0.
+    ''' </summary>
     Function Shuma(ByVal konto As String) As Double
-        Return rumb(ShumaPTS(konto, "SD"))
+        Return rumb(ShumaPTS(konto, If(konto.StartsWith("7"), "VP", "VD")))
     End Function
 
     ''' <summary>Asset (debit) balance of the accounts that start with konto.</summary>
