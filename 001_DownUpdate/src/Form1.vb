@@ -7,7 +7,9 @@ Public Class Form1
     Public Sub DownloadComplete(ByVal cancelled As Boolean)
         btnDownload.Enabled = True
         btnCancel.Enabled = False
+        Label4.Text = ""
         If cancelled Then
+            downloadAborted = True
             Label4.Text = "Cancelled"
             MessageBox.Show("Download aborted", "Aborted", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
@@ -18,11 +20,10 @@ Public Class Form1
         Label6.Text = "Save to: "
         Label3.Text = "File size: "
         Label2.Text = "Download speed: "
-        Label4.Text = ""
     End Sub
     Public Sub ChangeTexts(ByVal length As Long, ByVal position As Integer, ByVal percent As Short, ByVal speed As Double)
         Label3.Text = "File Size: " & Math.Round(length / 1024, 2) & " KB"
-        Label4.Text = "Downloaded " & Math.Round(position / 1024, 2) & " KB of " & Math.Round(length / 1024, 2) & "KB (" & ProgressBar1.Value & "%)"
+        Label4.Text = "Downloaded " & Math.Round(position / 1024, 2) & " KB of " & Math.Round(length / 1024, 2) & "KB (" & percent & "%)"
         If speed = -1 Then
             Label2.Text = "Speed: calculating..."
         Else
@@ -36,6 +37,7 @@ Public Class Form1
 
    
     Private whereToSave As String
+    Private downloadAborted As Boolean
     Friend AppStartup As String = Application.StartupPath
     Public Delegate Sub DownloadCompleteSafe(ByVal cancelled As Boolean)
     Public Delegate Sub ChangeTextsSafe(ByVal length As Long, ByVal position As Integer, ByVal percent As Integer, ByVal speed As Double)
@@ -93,6 +95,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -106,7 +109,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -126,8 +129,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -142,6 +147,7 @@ Public Class Form1
     Private Sub btnDownload_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         Dim file As String
         Dim file1 As String
+        downloadAborted = False
 
         If Not System.IO.Directory.Exists(AppStartup & "\OnLineUpdate\") Then
             System.IO.Directory.CreateDirectory(AppStartup & "\OnLineUpdate\")
@@ -169,6 +175,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(1).Selected() = True
         whereToSave = AppStartup & "\jalvelix1.exe"
         Label6.Text = "Save to: " & AppStartup & "\"
@@ -181,6 +188,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(2).Selected() = True
         whereToSave = AppStartup & "\OnLineUpdate\mysql1.exe"
         Label6.Text = "Save to: " & AppStartup & "\"
@@ -193,6 +201,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(3).Selected() = True
         whereToSave = AppStartup & "\OnLineUpdate\newfirma1.sql"
         Label6.Text = "Save to: " & AppStartup & "\"
@@ -205,6 +214,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(4).Selected() = True
         whereToSave = AppStartup & "\" & DG(1, 4).Value
         Label6.Text = "Save to: " & whereToSave
@@ -217,6 +227,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(5).Selected() = True
         whereToSave = AppStartup & "\" & DG(1, 5).Value
         Label6.Text = "Save to: " & whereToSave
@@ -229,6 +240,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(6).Selected() = True
         whereToSave = AppStartup & "\" & DG(1, 6).Value
         Label6.Text = "Save to: " & whereToSave
@@ -241,6 +253,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         DG.Rows(7).Selected() = True
         whereToSave = AppStartup & "\" & DG(1, 7).Value
         Label6.Text = "Save to: " & whereToSave
@@ -253,6 +266,7 @@ Public Class Form1
             Application.DoEvents()
 
         End While
+        If downloadAborted Then Me.Close() : Exit Sub
         Try
             file = AppStartup & "\jalvelix1.exe"
             file1 = AppStartup & "\jalvelix.exe"
@@ -281,6 +295,7 @@ Public Class Form1
 
             Process.Start(AppStartup & "\jalvelix.exe")
         Catch ex As System.Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Me.Close()
     End Sub
@@ -304,6 +319,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -317,7 +333,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -337,8 +353,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -367,6 +385,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -380,7 +399,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -400,8 +419,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -431,6 +452,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -444,7 +466,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -464,8 +486,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -494,6 +518,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -507,7 +532,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -527,8 +552,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -557,6 +584,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -570,7 +598,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -590,8 +618,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -620,6 +650,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -633,7 +664,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -653,8 +684,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
@@ -874,6 +907,7 @@ Public Class Form1
         Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, 0, 0, 0)
 
         Dim writeStream As New FileStream(whereToSave, FileMode.Create)
+        Try
 
         Dim watch As New Stopwatch
         Dim speed As Double = -1
@@ -887,7 +921,7 @@ Public Class Form1
             Dim buffer As Byte() = New [Byte](4095) {}
             Dim read As Integer = response.GetResponseStream.Read(buffer, 0, 4096)
             totalRead += read
-            Dim percent As Short = totalRead / fileSize * 100
+            Dim percent As Short = If(fileSize > 0, totalRead / fileSize * 100, 0)
             Invoke(New ChangeTextsSafe(AddressOf ChangeTexts), fileSize, totalRead, percent, speed)
 
 
@@ -907,8 +941,10 @@ Public Class Form1
 
         Loop
 
+        Finally
         response.GetResponseStream.Close()
         writeStream.Close()
+        End Try
 
 
         If _taskJalvelix.CancellationPending Then
