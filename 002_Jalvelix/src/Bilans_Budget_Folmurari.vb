@@ -67,14 +67,15 @@ Partial Public Class Bilans_Budget_Folmurari
         conn = New MySqlConnection(My.Settings.DBConnStr)
         ds = New DataSet
         conn.Open()
-
-        Dim comm As New MySqlCommand
-        da = New MySqlDataAdapter(tekst1, conn)
-        ' A Nothing konto becomes an empty prefix, which matches every account.
-        da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
-        da.Fill(ds, "fin_bilans")
-
-        conn.Close()
+        Try
+            Dim comm As New MySqlCommand
+            da = New MySqlDataAdapter(tekst1, conn)
+            ' A Nothing konto becomes an empty prefix, which matches every account.
+            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+            da.Fill(ds, "fin_bilans")
+        Finally
+            conn.Close()
+        End Try
 
         ' An aggregate with no GROUP BY always yields one row. When no account matches, every sum
         ' is NULL, so each branch maps DBNull to 0.
@@ -161,12 +162,14 @@ Partial Public Class Bilans_Budget_Folmurari
         conn = New MySqlConnection(My.Settings.DBConnStr)
         ds = New DataSet
         conn.Open()
-
-        Dim comm As New MySqlCommand
-        da = New MySqlDataAdapter(tekst1, conn)
-        da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
-        da.Fill(ds, "fin_bilans")
-        conn.Close()
+        Try
+            Dim comm As New MySqlCommand
+            da = New MySqlDataAdapter(tekst1, conn)
+            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+            da.Fill(ds, "fin_bilans")
+        Finally
+            conn.Close()
+        End Try
 
 
         If ds.Tables(0).Rows.Count > 0 Then
