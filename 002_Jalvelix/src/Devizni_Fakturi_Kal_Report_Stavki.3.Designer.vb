@@ -158,7 +158,7 @@ Partial Public Class Devizni_Fakturi_Kal_Report_Stavki
         Me.TextBox22.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox22.TextWrap = True
-        Me.TextBox22.Value = "Царина"
+        Me.TextBox22.Value = "Износ на ДДВ"
         '
         'TextBox21
         '
