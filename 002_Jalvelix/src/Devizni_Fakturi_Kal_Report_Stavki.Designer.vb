@@ -378,7 +378,7 @@ Partial Class Devizni_Fakturi_Kal_Report_Stavki
         Me.textBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.76179945468902588R), Telerik.Reporting.Drawing.Unit.Cm(0.39989992976188659R))
         Me.textBox27.Style.Font.Name = "Tahoma"
         Me.textBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
-        Me.textBox27.Value = "= PageNumber"
+        Me.textBox27.Value = "= PageCount"
         Me.textBox28.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(25.337291717529297R, Double)), Telerik.Reporting.Drawing.Unit.Cm(0.00010012308484874666R))
         Me.textBox28.Name = "textBox28"
         Me.textBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.2536005079746246R), Telerik.Reporting.Drawing.Unit.Cm(0.39989992976188659R))
