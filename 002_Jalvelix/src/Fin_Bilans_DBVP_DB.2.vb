@@ -74,12 +74,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
         Dim cmd As MySqlCommand = New MySqlCommand
 
         cs.Open()
-        With cmd
-            .CommandText = sql
-            .Connection = cs
-            .ExecuteNonQuery()
-        End With
-        cs.Close()
+        Try
+            With cmd
+                .CommandText = sql
+                .Connection = cs
+                .ExecuteNonQuery()
+            End With
+        Finally
+            cs.Close()
+        End Try
     End Sub
     Sub DBVP_Patatim()
         v02.Value = shuma_G("73") + shuma_G("74")
@@ -112,12 +115,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @grupa"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(3)) = True Then
