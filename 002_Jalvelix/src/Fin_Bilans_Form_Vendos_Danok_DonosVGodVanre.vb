@@ -93,7 +93,7 @@ Partial Public Class Fin_Bilans_form
                                 _Fin_stavki.Rows.Add(globDataDeri, "809000", brdok, "", "ЗАКЛУЧНИ КНИЖЕЊА 170", d, 0) 'Odobri ja 3041 so Avansen danok od Dobivka
 
                                 kontrolokonto_ORG("810000")
-                                _Fin_stavki.Rows.Add(globDataDeri, "810000", brdok, "", "ЗАКЛУЧНИ КНИЖЕЊА 170", 0, d) 'Odobri ja 310000 Izminat danok
+                                _Fin_stavki.Rows.Add(globDataDeri, "810000", brdok, "", "ЗАКЛУЧНИ КНИЖЕЊА 170", 0, v) 'Odobri ja 310000 Izminat danok
 
                                 kontrolokonto_ORG("815000")
                                 ' d - v is the profit left after tax. With d 1000 and v 100, 900
