@@ -51,7 +51,7 @@ Partial Public Class Fin_Bilans_Formulari
         ' Each parenthesised pair takes one code's figure less that of a longer code. For example,
         ' 11 minus 119 gives 500 - 40 = 460 for that term.
         pp630.Value = rumb(ShumaPTS("005", "SD")) + rumb(ShumaPTS("017", "SD")) + rumb(ShumaPTS("037", "SD")) + rumb(ShumaPTS("047", "SD")) + rumb(ShumaPTS("05", "SD")) + (rumb(ShumaPTS("11", "SD")) - rumb(ShumaPTS("119", "SD"))) + (rumb(ShumaPTS("12", "SD")) - rumb(ShumaPTS("129", "SD"))) + (rumb(ShumaPTS("13", "SD")) - rumb(ShumaPTS("139", "SD"))) + (rumb(ShumaPTS("14", "SD")) - rumb(ShumaPTS("149", "SD"))) + (rumb(ShumaPTS("15", "SD")) - rumb(ShumaPTS("159", "SD"))) + rumb(ShumaPTS("19", "SD"))
-        pp631.Value = rumb(ShumaPTS("9000", "SD")) - rumb(ShumaPTS("9011", "SD")) + rumb(ShumaPTS("9100", "SD"))
+        pp631.Value = rumb(ShumaPTS("9000", "SD")) - rumb(ShumaPTS("9010", "SD")) + rumb(ShumaPTS("9100", "SD"))
         pp632.Value = rumb(ShumaPTS("9001", "SD")) - rumb(ShumaPTS("9011", "SD")) + rumb(ShumaPTS("9101", "SD"))
         pp633.Value = rumb(ShumaPTS("9002", "SD")) - rumb(ShumaPTS("9012", "SD")) + rumb(ShumaPTS("9102", "SD"))
         pp634.Value = rumb(ShumaPTS("2140", "SD")) + rumb(ShumaPTS("2250", "SD")) + rumb(ShumaPTS("2600", "SD")) + rumb(ShumaPTS("2620", "SD")) + rumb(ShumaPTS("2801", "SD")) + rumb(ShumaPTS("2840", "SD"))
