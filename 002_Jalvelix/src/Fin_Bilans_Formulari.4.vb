@@ -156,8 +156,8 @@ Partial Public Class Fin_Bilans_Formulari
         ' Nothing, because the return value is never assigned.
         Dim query As String
         query = "SELECT Bil_BS_ID FROM bilans_bs;"
+        Dim msc As MySqlConnection = Nothing
         Try
-            Dim msc As MySqlConnection
             Dim msda As MySqlDataAdapter
             Dim sds As New DataTable
             Dim strConnString As String = My.Settings.DBConnStr
@@ -184,6 +184,8 @@ Partial Public Class Fin_Bilans_Formulari
             ' Shows the full exception text, stack trace included, and carries on without
             ' rethrowing; callers must treat Nothing as a failed check.
             MsgBox(ex.ToString)
+        Finally
+            If msc IsNot Nothing Then msc.Dispose()
         End Try
     End Function
 
@@ -193,8 +195,8 @@ Partial Public Class Fin_Bilans_Formulari
         ' exception.
         Dim query As String
         query = "SELECT bilans_bu.Bil_BU_ID FROM bilans_bu;"
+        Dim msc As MySqlConnection = Nothing
         Try
-            Dim msc As MySqlConnection
             Dim msda As MySqlDataAdapter
             Dim sds As New DataTable
             Dim strConnString As String = My.Settings.DBConnStr
@@ -218,6 +220,8 @@ Partial Public Class Fin_Bilans_Formulari
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If msc IsNot Nothing Then msc.Dispose()
         End Try
     End Function
 
