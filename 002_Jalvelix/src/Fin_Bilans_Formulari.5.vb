@@ -22,9 +22,9 @@ Partial Public Class Fin_Bilans_Formulari
         If dbl = 0 Then
             razlika.Appearance.BackColor = Color.White
         Else
-            ' This line assigns rather than appends, because it is the first entry. It has no line
-            ' break, so the next code added runs on the same line.
-            str = "AKTIVA  - PASIVA"
+            ' This line assigns rather than appends, because it is the first entry. It ends with a
+            ' line break, so the next code added starts on its own line.
+            str = "AKTIVA  - PASIVA" & vbNewLine
             razlika.Appearance.BackColor = Color.LightSalmon
         End If
 
@@ -232,7 +232,7 @@ Partial Public Class Fin_Bilans_Formulari
         ' the other.
         If bu255.Value > 0 Then
             If bu256.Value <> 0 Then
-                str = str & "     BU246    " & vbNewLine
+                str = str & "     BU256    " & vbNewLine
                 bu256.Appearance.BackColor = Color.LightSalmon
             Else
                 bu256.Appearance.BackColor = Color.White
@@ -263,8 +263,8 @@ Partial Public Class Fin_Bilans_Formulari
             bu270.Appearance.BackColor = Color.White
         End If
 
-        If bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value > bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu281.Value Then
-            If bu271.Value <> bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu283.Value - (bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value) Then
+        If bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value > bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value Then
+            If bu271.Value <> bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value - (bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value) Then
                 bu271.Appearance.BackColor = Color.LightSalmon
                 str = str & "     BU271    " & vbNewLine
             Else
@@ -339,7 +339,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(bu272.Value) = 0 Then
                 If bu287.Value <> bu285.Value - bu271.Value Then
                     bu287.Appearance.BackColor = Color.LightSalmon
-                    str = str & "     BU285    " & vbNewLine
+                    str = str & "     BU287    " & vbNewLine
                 Else
                     bu287.Appearance.BackColor = Color.White
                 End If
@@ -350,7 +350,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(bu271.Value) = 0 Then
                 If bu287.Value <> bu272.Value + bu285.Value Then
                     bu287.Appearance.BackColor = Color.LightSalmon
-                    str = str & "     BU272    " & vbNewLine
+                    str = str & "     BU287    " & vbNewLine
                 Else
                     bu287.Appearance.BackColor = Color.White
                 End If
@@ -390,7 +390,7 @@ Partial Public Class Fin_Bilans_Formulari
                 If bu270.Value > 0 Then
                     If bu291.Value <> bu270.Value + bu287.Value Then
                         bu291.Appearance.BackColor = Color.LightSalmon
-                        str = str & "     BU287    " & vbNewLine
+                        str = str & "     BU291    " & vbNewLine
                     Else
                         bu291.Appearance.BackColor = Color.White
                     End If
@@ -584,6 +584,10 @@ Partial Public Class Fin_Bilans_Formulari
             SPD_SHUMA.Appearance.BackColor = Color.LightSalmon
             SPD_Vkup.Appearance.BackColor = Color.LightSalmon
             MsgBox(textieror)
+        End If
+
+        If str <> "" Then
+            MsgBox(str)
         End If
 
         ' This is called last, so it runs after every colour set in this method.
