@@ -248,7 +248,7 @@ Partial Public Class Fin_Bilans_Formulari
         If pbu255.Value > 0 Then
 
             If pbu256.Value <> 0 Then
-                pom = pom + "     pbu246    " & vbNewLine
+                pom = pom + "     pbu256    " & vbNewLine
                 pbu256.Appearance.BackColor = Color.LightSalmon
             Else
                 pbu256.Appearance.BackColor = Color.White
@@ -514,10 +514,10 @@ Partial Public Class Fin_Bilans_Formulari
         End If
 
         ' Second path to pbu256. When pbu251 is zero and pbu252 exceeds pbu250, pbu256 = pbu252 -
-        ' pbu250 + pbu253 - pbu254.
+        ' pbu250 - pbu253 + pbu254.
         If pbu252.Value > pbu250.Value Then
             If pbu251.Value = 0 Then
-                If pbu256.Value <> pbu252.Value - pbu250.Value + pbu253.Value - pbu254.Value Then
+                If pbu256.Value <> pbu252.Value - pbu250.Value - pbu253.Value + pbu254.Value Then
                     pbu256.Appearance.BackColor = Color.LightSalmon
                     pom = pom + "     pbu256    " & vbNewLine
                 Else
@@ -571,8 +571,8 @@ Partial Public Class Fin_Bilans_Formulari
             End If
         End If
         If pbu256.Value > 0 Then
-            ' A positive pbu256 with pbu251 at zero passes only when pbu252+pbu254 exceeds 250.
-            If pbu251.Value > 0 Or pbu252.Value + pbu254.Value > 250 Then
+            ' A positive pbu256 with pbu251 at zero passes only when pbu252+pbu254 exceeds pbu250.
+            If pbu251.Value > 0 Or pbu252.Value + pbu254.Value > pbu250.Value Then
                 pbu251.Appearance.BackColor = Color.White
             Else
                 pbu251.Appearance.BackColor = Color.LightSalmon
