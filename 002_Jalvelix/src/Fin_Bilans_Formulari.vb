@@ -22,7 +22,7 @@ Partial Public Class Fin_Bilans_Formulari
 
         bs007.Value = rumb(ShumaACT("006")) - rumb(ShumaACT("00890")) - rumb(ShumaPAS("00990"))
 
-        bs008.Value = rumb(ShumaACT("007")) - rumb(ShumaACT("00891")) - rumb(ShumaACT("00991"))
+        bs008.Value = rumb(ShumaACT("007")) - rumb(ShumaACT("00891")) - rumb(ShumaPAS("00991"))
 
         bs011.Value = rumb(ShumaACT("010")) - rumb(ShumaPAS("01811"))
 
@@ -31,7 +31,7 @@ Partial Public Class Fin_Bilans_Formulari
 
         bs013.Value = rumb(ShumaACT("0120")) + rumb(ShumaACT("0121")) + rumb(ShumaACT("0122")) + rumb(ShumaACT("0123")) + _
             rumb(ShumaACT("0124")) + rumb(ShumaACT("0125")) - rumb(ShumaACT("0189")) - rumb(ShumaACT("0184")) - _
-            rumb(ShumaACT("00185")) - rumb(ShumaPAS("0199")) - rumb(ShumaPAS("0194")) - rumb(ShumaPAS("0195"))
+            rumb(ShumaACT("0185")) - rumb(ShumaPAS("0199")) - rumb(ShumaPAS("0194")) - rumb(ShumaPAS("0195"))
 
         bs014.Value = rumb(ShumaACT("0136")) - rumb(ShumaACT("01800")) - rumb(ShumaPAS("01900")) - rumb(ShumaACT("01803")) - _
             rumb(ShumaPAS("01903"))
@@ -160,11 +160,11 @@ Partial Public Class Fin_Bilans_Formulari
         bs083.Value = rumb(ShumaPAS("273")) - rumb(ShumaACT("273"))
 
         bs084.Value = rumb(ShumaPAS("270")) + rumb(ShumaPAS("271")) + rumb(ShumaPAS("272")) + rumb(ShumaPAS("279")) - _
-            (rumb(ShumaACT("270")) - rumb(ShumaACT("271")) - rumb(ShumaACT("272")) - rumb(ShumaACT("279")))
+            (rumb(ShumaACT("270")) + rumb(ShumaACT("271")) + rumb(ShumaACT("272")) + rumb(ShumaACT("279")))
 
-        bs086.Value = rumb(ShumaPAS("280")) + rumb(ShumaPAS("281")) - (rumb(ShumaACT("280")) - rumb(ShumaACT("281")))
+        bs086.Value = rumb(ShumaPAS("280")) + rumb(ShumaPAS("281")) - (rumb(ShumaACT("280")) + rumb(ShumaACT("281")))
 
-        bs087.Value = rumb(ShumaPAS("282")) + rumb(ShumaPAS("283")) - (rumb(ShumaACT("282")) - rumb(ShumaACT("283")))
+        bs087.Value = rumb(ShumaPAS("282")) + rumb(ShumaPAS("283")) - (rumb(ShumaACT("282")) + rumb(ShumaACT("283")))
 
         bs088.Value = rumb(ShumaPAS("284")) - rumb(ShumaACT("284"))
 
@@ -186,42 +186,42 @@ Partial Public Class Fin_Bilans_Formulari
             rumb(ShumaPAS("229")) - (rumb(ShumaACT("220")) + rumb(ShumaACT("221")) + rumb(ShumaACT("224")) + _
             rumb(ShumaACT("225")) + rumb(ShumaACT("229")))
 
-        bs098.Value = rumb(ShumaPAS("222")) + rumb(ShumaPAS("223")) - (rumb(ShumaACT("222")) - rumb(ShumaACT("223")))
+        bs098.Value = rumb(ShumaPAS("222")) + rumb(ShumaPAS("223")) - (rumb(ShumaACT("222")) + rumb(ShumaACT("223")))
 
         bs099.Value = rumb(ShumaPAS("234")) - rumb(ShumaACT("234"))
 
         bs100.Value = rumb(ShumaPAS("24")) - rumb(ShumaACT("24"))
 
         bs101.Value = rumb(ShumaPAS("230")) + rumb(ShumaPAS("231")) + rumb(ShumaPAS("233")) + rumb(ShumaPAS("235")) + _
-            rumb(ShumaPAS("236")) - (rumb(ShumaACT("230")) - rumb(ShumaACT("231")) - rumb(ShumaACT("233")) - _
-            rumb(ShumaACT("235")) - rumb(ShumaACT("236")))
+            rumb(ShumaPAS("236")) - (rumb(ShumaACT("230")) + rumb(ShumaACT("231")) + rumb(ShumaACT("233")) + _
+            rumb(ShumaACT("235")) + rumb(ShumaACT("236")))
 
         bs102.Value = rumb(ShumaPAS("256")) - rumb(ShumaACT("256"))
 
-        bs103.Value = rumb(ShumaPAS("260")) + rumb(ShumaPAS("261")) - (rumb(ShumaACT("260")) - rumb(ShumaACT("261")))
+        bs103.Value = rumb(ShumaPAS("260")) + rumb(ShumaPAS("261")) - (rumb(ShumaACT("260")) + rumb(ShumaACT("261")))
 
-        bs104.Value = rumb(ShumaPAS("262")) + rumb(ShumaPAS("263")) - (rumb(ShumaACT("262")) - rumb(ShumaACT("263")))
+        bs104.Value = rumb(ShumaPAS("262")) + rumb(ShumaPAS("263")) - (rumb(ShumaACT("262")) + rumb(ShumaACT("263")))
 
         bs105.Value = rumb(ShumaPAS("264")) - rumb(ShumaACT("264"))
 
         bs106.Value = rumb(ShumaPAS("254")) - rumb(ShumaACT("254"))
 
-        bs107.Value = rumb(ShumaPAS("265")) + rumb(ShumaPAS("266")) + rumb(ShumaPAS("269")) - (rumb(ShumaACT("265")) - _
-            rumb(ShumaACT("266")) - rumb(ShumaACT("269")))
+        bs107.Value = rumb(ShumaPAS("265")) + rumb(ShumaPAS("266")) + rumb(ShumaPAS("269")) - (rumb(ShumaACT("265")) + _
+            rumb(ShumaACT("266")) + rumb(ShumaACT("269")))
 
         bs108.Value = rumb(ShumaPAS("232")) + rumb(ShumaPAS("237")) + rumb(ShumaPAS("239")) + rumb(ShumaPAS("250")) + _
             rumb(ShumaPAS("251")) + rumb(ShumaPAS("252")) + rumb(ShumaPAS("253")) + rumb(ShumaPAS("255")) + _
-            rumb(ShumaPAS("259")) - (rumb(ShumaACT("232")) - rumb(ShumaACT("237")) - rumb(ShumaACT("239")) - _
-            rumb(ShumaACT("250")) - rumb(ShumaACT("251")) - rumb(ShumaACT("252")) - rumb(ShumaACT("253")) - _
-            rumb(ShumaACT("255")) - rumb(ShumaACT("259")))
+            rumb(ShumaPAS("259")) - (rumb(ShumaACT("232")) + rumb(ShumaACT("237")) + rumb(ShumaACT("239")) + _
+            rumb(ShumaACT("250")) + rumb(ShumaACT("251")) + rumb(ShumaACT("252")) + rumb(ShumaACT("253")) + _
+            rumb(ShumaACT("255")) + rumb(ShumaACT("259")))
 
         bs109.Value = rumb(ShumaPAS("29")) - rumb(ShumaACT("29"))
 
         bs110.Value = rumb(ShumaPAS("267")) - rumb(ShumaACT("267"))
 
         bs112.Value = rumb(ShumaPAS("995")) + rumb(ShumaPAS("996")) + rumb(ShumaPAS("997")) + rumb(ShumaPAS("998")) + _
-            rumb(ShumaPAS("999")) - (rumb(ShumaACT("995")) - rumb(ShumaACT("996")) - rumb(ShumaACT("997")) - _
-            rumb(ShumaACT("998")) - rumb(ShumaACT("999")))
+            rumb(ShumaPAS("999")) - (rumb(ShumaACT("995")) + rumb(ShumaACT("996")) + rumb(ShumaACT("997")) + _
+            rumb(ShumaACT("998")) + rumb(ShumaACT("999")))
 
         bs064.Value = rumb(ShumaPTS("994", "SD"))
 
