@@ -15,6 +15,7 @@ Partial Public Class Fin_Bilans_ORG_DB
         stavakeenda = " SELECT zaklucen_list.Zakl_List_konto, zaklucen_list.Zakl_List_Konto_emri, sum(zaklucen_list.Zakl_List_Tek_Dolzi), sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @grupa"
         conn = New MySqlConnection(My.Settings.DBConnStr)
         sqlDtSe = New DataSet()
+        Try
         conn.Open()
         cmd = New MySqlCommand
 
@@ -23,7 +24,9 @@ Partial Public Class Fin_Bilans_ORG_DB
         ' This is a prefix match, so "78" takes in every account that starts with 78.
         Fin_bilansDa.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
         Fin_bilansDa.Fill(sqlDtSe, "fin_bilans")
+        Finally
         conn.Close()
+        End Try
 
 
         If sqlDtSe.Tables(0).Rows.Count > 0 Then
@@ -53,6 +56,7 @@ Partial Public Class Fin_Bilans_ORG_DB
         stavakeenda = " SELECT zaklucen_list.Zakl_List_konto, zaklucen_list.Zakl_List_Konto_emri, sum(zaklucen_list.Zakl_List_Tek_Dolzi), sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @Sint"
         conn = New MySqlConnection(My.Settings.DBConnStr)
         sqlDtSe = New DataSet()
+        Try
         conn.Open()
         cmd = New MySqlCommand
 
@@ -60,7 +64,9 @@ Partial Public Class Fin_Bilans_ORG_DB
         Fin_bilansDa = New MySqlDataAdapter(stavakeenda, conn)
         Fin_bilansDa.SelectCommand.Parameters.AddWithValue("@Sint", Sint & "%")
         Fin_bilansDa.Fill(sqlDtSe, "fin_bilans")
+        Finally
         conn.Close()
+        End Try
 
 
         If sqlDtSe.Tables(0).Rows.Count > 0 Then
@@ -89,6 +95,7 @@ Partial Public Class Fin_Bilans_ORG_DB
         con_n_ = New MySqlConnection(My.Settings.DBConnStr)
         cmd_ = New MySqlCommand
 
+        Try
         con_n_.Open()
 
         With cmd_
@@ -98,12 +105,16 @@ Partial Public Class Fin_Bilans_ORG_DB
         End With
 
 
+        Finally
         con_n_.Close()
+        End Try
 
     End Sub
+    Private Incizo_Greska As Boolean
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
         ' The table is emptied first so a save leaves one row per AOP 1 to 51. A failed insert
-        ' only shows a message; the remaining lines are still inserted and the form still closes.
+        ' shows a message; the remaining lines are still inserted and the form stays open.
+        Incizo_Greska = False
         fshi_DB()
 
         Call Incizo_DB(1, d01.Value)
@@ -158,13 +169,14 @@ Partial Public Class Fin_Bilans_ORG_DB
         Call Incizo_DB(50, d50.Value)
         Call Incizo_DB(51, d51.Value)
 
+        If Incizo_Greska Then Exit Sub
         Me.Close()
 
     End Sub
 
     ''' <summary>
-    ''' Opens its own connection for each line. Errors are shown to the user and not rethrown, so
-    ''' the caller cannot tell a line failed.
+    ''' Opens its own connection for each line. Errors are shown to the user and not rethrown; a
+    ''' failure sets Incizo_Greska for the caller.
     ''' </summary>
     Sub Incizo_DB(ByVal aop As Integer, ByVal vlera As Double)
         Dim Upit_SQL As String
@@ -187,6 +199,7 @@ Partial Public Class Fin_Bilans_ORG_DB
             End With
 
         Catch ex As Exception
+            Incizo_Greska = True
             MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", MsgBoxStyle.Critical, "Внимание !!!!")
         Finally
         End Try
@@ -258,8 +271,12 @@ Partial Public Class Fin_Bilans_ORG_DB
     End Function
     Function SumDB28() As Double
 
-        ' Can be negative. SumDB43 takes the negative case separately.
-        Return d01.Value - d27.Value
+        ' Only a positive difference is kept. SumDB43 takes the negative case separately.
+        If (d01.Value - d27.Value) > 0 Then
+            Return d01.Value - d27.Value
+        Else
+            Return 0
+        End If
 
     End Function
     Function SumDB30() As Double
@@ -325,13 +342,16 @@ Partial Public Class Fin_Bilans_ORG_DB
         stavakeenda = " SELECT fin_stav.Fin_Stav_KonPlan_Anal_ID, fin_stav.Fin_Stav_Dolzi, fin_stav.Fin_Stav_Pobaruva FROM fin_stav WHERE fin_stav.Fin_Stav_tip_nal_ID = 998 AND fin_stav.Fin_Stav_Br_nalog = 998 AND fin_stav.Fin_Stav_KonPlan_Anal_ID LIKE '8%'"
         conn = New MySqlConnection(My.Settings.DBConnStr)
         sqlDtSe = New DataSet()
+        Try
         conn.Open()
         cmd = New MySqlCommand
 
         sqlDtSe.Clear()
         Fin_bilansDa = New MySqlDataAdapter(stavakeenda, conn)
         Fin_bilansDa.Fill(sqlDtSe, "fin_bilans")
+        Finally
         conn.Close()
+        End Try
 
 
         If sqlDtSe.Tables(0).Rows.Count > 0 Then
