@@ -77,6 +77,7 @@ Partial Public Class Fin_Bilans_ORG_DB
         sqlconn = New MySqlConnection(My.Settings.DBConnStr)
         ds3 = New DataSet
         sqlconn.Open()
+        Try
         Dim sqlComm3 As New MySqlCommand
         ds3.Clear()
         da3 = New MySqlDataAdapter(sSQL3, sqlconn)
@@ -84,7 +85,9 @@ Partial Public Class Fin_Bilans_ORG_DB
         ' itself is not escaped, so a % or _ inside it also acts as a wildcard.
         da3.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
         da3.Fill(ds3, "fin_bilans")
+        Finally
         sqlconn.Close()
+        End Try
 
         ' The aggregate query yields a single row even when no account matches. This branch only
         ' guards against an empty result table.
@@ -120,12 +123,15 @@ Partial Public Class Fin_Bilans_ORG_DB
         ssql = "TRUNCATE TABLE dan_bilans"
         scmexc = New MySqlCommand
         scmsConn.Open()
+        Try
         With scmexc
             .CommandText = ssql
             .Connection = scmsConn
             .ExecuteNonQuery()
         End With
+        Finally
         scmsConn.Close()
+        End Try
     End Sub
 
 End Class
