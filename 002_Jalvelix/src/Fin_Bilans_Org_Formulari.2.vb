@@ -21,7 +21,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
         Try
             ' The connection string comes from application settings, and each call opens its own
             ' connection for this one query.
-            Dim mysqlconn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using mysqlconn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim myAdapter As MySql.Data.MySqlClient.MySqlDataAdapter
             mysqlconn.Open()
             Dim mysqlcomm As New MySql.Data.MySqlClient.MySqlCommand
@@ -37,10 +37,12 @@ Partial Public Class Fin_Bilans_Org_Formulari
             ' list.
             myAdapter.Fill(myData, "SQLDATASET")
             mysqlconn.Close()
+            End Using
         Catch ex As Exception
-            ' A failure is only reported with the full exception text. The method does not return
-            ' here and still goes on to the binding below.
+            ' A failure is only reported with the full exception text. The method then returns
+            ' without going on to the binding below.
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         ' With Option Compare Text the case labels compare as text rather than binary. For these
         ' digit codes that makes no difference, but cmb must still equal a code exactly, with no
