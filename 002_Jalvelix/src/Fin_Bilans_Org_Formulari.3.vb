@@ -20,7 +20,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
          Dim sqlD As MySqlDataAdapter
          ' The connection is opened and closed here. The DataSet stays filled after Close, so the
          ' pickers bind to data that is already in memory.
-         Dim cnSQL As New MySqlConnection(My.Settings.DBConnStr)
+         Using cnSQL As New MySqlConnection(My.Settings.DBConnStr)
          cnSQL.Open()
          Dim cmSql As New MySqlCommand
          ' Ds is new at this point, so this Clear leaves it unchanged.
@@ -28,9 +28,11 @@ Partial Public Class Fin_Bilans_Org_Formulari
          sqlD = New MySqlDataAdapter(sSQL2, cnSQL)
          sqlD.Fill(ds, "SQLDATASET")
          cnSQL.Close()
+         End Using
       Catch ex As Exception
          MsgBox(ex.ToString)
       End Try
+      If ds.Tables.Count > 0 Then
       With SPD_EMRI1
          .DataSource = ds
          ' Ds holds only the SQLDATASET table filled above, so an empty DataMember leaves that
@@ -93,6 +95,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
 
          .MaxDropDownItems = 20
       End With
+      End If
       ' This total is computed only when the pickers are filled. Later edits to any bu field do
       ' not update it from here. For example, bu241 = 100, bu201 = 50 and the rest at 0 give
       ' SPD_SHUMA1 = 150.
@@ -334,7 +337,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
 
    ''' <summary>
    ''' TRUNCATE in MySQL removes every row of bilans_pospod, commits implicitly and cannot be rolled
-   ''' back. There is no Try here, so an open or truncate failure goes to the caller.
+   ''' back. An open or truncate failure goes to the caller, after Finally closes the connection.
    ''' </summary>
    Sub fshi_PP()
       Dim cnSQL As New MySqlConnection(My.Settings.DBConnStr)
@@ -342,13 +345,16 @@ Partial Public Class Fin_Bilans_Org_Formulari
       ' remain unless this table is cleared first.
       Dim sqlDelete As String = "TRUNCATE TABLE bilans_pospod"
       Dim cmSql As New MySqlCommand
+      Try
       cnSQL.Open()
       With cmSql
          .CommandText = sqlDelete
          .Connection = cnSQL
          .ExecuteNonQuery()
       End With
+      Finally
       cnSQL.Close()
+      End Try
    End Sub
 
    ''' <summary>
@@ -359,13 +365,16 @@ Partial Public Class Fin_Bilans_Org_Formulari
       Dim cnSQL As New MySqlConnection(My.Settings.DBConnStr)
       Dim sqlDelete As String = "TRUNCATE TABLE bilans_BU"
       Dim cmSql As New MySqlCommand
+      Try
       cnSQL.Open()
       With cmSql
          .CommandText = sqlDelete
          .Connection = cnSQL
          .ExecuteNonQuery()
       End With
+      Finally
       cnSQL.Close()
+      End Try
    End Sub
 
    ''' <summary>
@@ -375,13 +384,16 @@ Partial Public Class Fin_Bilans_Org_Formulari
       Dim cnSQL As New MySqlConnection(My.Settings.DBConnStr)
       Dim sqlDelete As String = "TRUNCATE TABLE bilans_BS"
       Dim cmSql As New MySqlCommand
+      Try
       cnSQL.Open()
       With cmSql
          .CommandText = sqlDelete
          .Connection = cnSQL
          .ExecuteNonQuery()
       End With
+      Finally
       cnSQL.Close()
+      End Try
    End Sub
 
    ''' <summary>
@@ -391,13 +403,16 @@ Partial Public Class Fin_Bilans_Org_Formulari
       Dim cnSQL As New MySqlConnection(My.Settings.DBConnStr)
       Dim sqlDelete As String = "TRUNCATE TABLE dan_bilans"
       Dim cmSql As New MySqlCommand
+      Try
       cnSQL.Open()
       With cmSql
          .CommandText = sqlDelete
          .Connection = cnSQL
          .ExecuteNonQuery()
       End With
+      Finally
       cnSQL.Close()
+      End Try
    End Sub
 
    ''' <summary>
