@@ -51,7 +51,7 @@ Partial Public Class Fin_Bilans_PosebniPod
         Call Incizo_PP(637, pp637.Value)
         Call Incizo_PP(638, pp638.Value)
 
-        Call Incizo_PP(639, pp669.Value)
+        Call Incizo_PP(639, pp639.Value)
         Call Incizo_PP(640, pp640.Value)
         Call Incizo_PP(641, pp641.Value)
         Call Incizo_PP(642, pp642.Value)
