@@ -35,8 +35,11 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
             tblDejnost.Clear()
             mydata = New MySqlDataAdapter(Query, MysqlConn)
 
-            mydata.Fill(tblDejnost, "SQLDATASET")
-            MysqlConn.Close()
+            Try
+                mydata.Fill(tblDejnost, "SQLDATASET")
+            Finally
+                MysqlConn.Close()
+            End Try
         Catch ex As Exception
             ' On failure the combo is still bound, but to a DataSet with no table.
             MsgBox(ex.ToString)
@@ -93,8 +96,11 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
             command = New MySqlCommand()
             dt.Clear()
             mydata = New MySqlDataAdapter(Query, MysqlConn)
-            mydata.Fill(dt)
-            MysqlConn.Close()
+            Try
+                mydata.Fill(dt)
+            Finally
+                MysqlConn.Close()
+            End Try
             If dt.Rows.Count = 1 Then
                 MerDejnost = dt.Rows(0).Item(0)
             Else
@@ -154,7 +160,7 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
             ' The period always covers the whole working year, from 01.01 to 31.12 of
             ' Prg_Rabotna_Godina.
             form.SetField("Period", "01.01." & My.Settings.Prg_Rabotna_Godina & "-31.12." & My.Settings.Prg_Rabotna_Godina)
-            form.SetField("Rok", "28.02" & My.Settings.Prg_Rabotna_Godina)
+            form.SetField("Rok", "28.02." & My.Settings.Prg_Rabotna_Godina)
 
             ' The editor values are written as text. SetField returns False for a name the
             ' template does not have, and that result is not checked here.
@@ -234,7 +240,7 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
             form.SetField("emdb", My.Settings.Firma_EDB)
             form.SetField("emriemri", My.Settings.Firma_Emri)
             form.SetField("Period", "01.01." & My.Settings.Prg_Rabotna_Godina & "-31.12." & My.Settings.Prg_Rabotna_Godina)
-            form.SetField("Rok", "28.02" & My.Settings.Prg_Rabotna_Godina)
+            form.SetField("Rok", "28.02." & My.Settings.Prg_Rabotna_Godina)
 
             form.SetField("1", CStr(d01.Value))
             form.SetField("2", CStr(d02.Value))
@@ -322,10 +328,12 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
         Dim extractPath2 As String = SD & "\" & My.Settings.Firma_NrAmz & "_XML_Zavrshna.XML"
 
         Try
-            ' Passing True overwrites an existing file with that name. Any exception is caught and
-            ' dropped, and the message below is shown either way.
+            ' Passing True overwrites an existing file with that name. Any exception is shown to
+            ' the user and the export stops before the message below.
             File.Copy(extractPath, extractPath2, True)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
         MsgBox("XML filot е снимен во folder: " & extractPath2)
     End Sub
