@@ -344,6 +344,7 @@ Partial Public Class Fin_Bilans_form
         Dim NewMysqlDataAdapter91 As MySqlDataAdapter
 
         Dim vlera_77_S As Double = 0
+        Bilans_Shuma701 = 0
 
         For i_S As Integer = 700 To 703
             If My.Settings.Prg_Fin_Subanalitika = 0 Then
@@ -386,14 +387,11 @@ Partial Public Class Fin_Bilans_form
                             strIznos_S = dataSet91_S.Rows(i91_S).Item(2)
                         End If
                         _Fin_stavki.Rows.Add(globDataDeri, strShkontoSub91_S, strSubanal, "", "ЗАКЛУЧНИ КНИЖЕЊА 7", 0, strIznos_S)
-                        ' Overwritten on every non-zero row, so after the loop Bilans_Shuma701
-                        ' holds a 701 amount only when no later 700-703 row follows it. Within 701
-                        ' it keeps only the last row's amount. A null account code becomes an
+                        ' Bilans_Shuma701 sums the amounts of all non-zero 701 rows; it is set to
+                        ' 0 before the loop. A null account code becomes an
                         ' empty string, which makes Substring throw.
                         If strShkontoSub91_S.Substring(0, 3) = "701" Then
-                            Bilans_Shuma701 = strIznos_S
-                        Else
-                            Bilans_Shuma701 = 0
+                            Bilans_Shuma701 += strIznos_S
                         End If
                         vlera_77_S += strIznos_S
 
