@@ -16,7 +16,7 @@ Partial Public Class Fin_Bilans_form
         Dim SQLSLEKTO As String = " SELECT konplan_anal.Anal_konto FROM konplan_anal WHERE konplan_anal.Anal_konto = @konto "
 
         Dim cmd As MySqlCommand
-        Dim con As New MySqlConnection(My.Settings.DBConnStr)
+        Using con As New MySqlConnection(My.Settings.DBConnStr)
         Dim adp As MySqlDataAdapter
         Dim ds As DataSet = New DataSet
 
@@ -76,20 +76,23 @@ Partial Public Class Fin_Bilans_form
             End With
             con.Close()
         End If
+        End Using
 
     End Sub
 
     
 
     Private Sub Button1_Click(sender As Object, e As EventArgs)
-        Dim Fin_Bilans_Marza_Sub_form As New Fin_Bilans_Marza_Sub
+        Using Fin_Bilans_Marza_Sub_form As New Fin_Bilans_Marza_Sub
         ' The dialog is modal, so the balance screen waits until the margin dialog is closed.
         Fin_Bilans_Marza_Sub_form.ShowDialog()
+        End Using
     End Sub
 
     
     Private Sub Button1_Click_1(sender As Object, e As EventArgs)
-        Dim Fin_Bilans_Marza_Sub_form As New Fin_Bilans_Marza_Sub
+        Using Fin_Bilans_Marza_Sub_form As New Fin_Bilans_Marza_Sub
         Fin_Bilans_Marza_Sub_form.ShowDialog()
+        End Using
     End Sub
 End Class
