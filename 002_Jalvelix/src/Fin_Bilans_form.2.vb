@@ -412,6 +412,7 @@ Partial Public Class Fin_Bilans_form
 
         Dim DbCommand As MySqlCommand
         Dim SqlStr As String
+        Dim DbTrans As MySqlTransaction = Nothing
 
         Try
 
@@ -470,12 +471,16 @@ Partial Public Class Fin_Bilans_form
                         End If
 
 
-                        DBSqlConnection.Open()
+                        If lngi = 0 Then
+                            DBSqlConnection.Open()
+                            DbTrans = DBSqlConnection.BeginTransaction()
+                        End If
 
                         With DbCommand
 
                             .CommandText = SqlStr
                             .Connection = DBSqlConnection
+                            .Transaction = DbTrans
 
 
                             .Parameters.AddWithValue("@fin_stav_tip_nal_ID", 998)
@@ -505,16 +510,19 @@ Partial Public Class Fin_Bilans_form
 
                         End With
                     Catch ex As Exception
-                        ' A failed row only shows this message; the loop goes on, so the other
-                        ' rows are still posted and the journal can be left partial.
+                        ' A failed row shows this message and undoes every row of this journal,
+                        ' so no partial journal is left.
                         MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", MsgBoxStyle.Critical, "Внимание !!!!")
+                        If DbTrans IsNot Nothing Then DbTrans.Rollback()
+                        DBSqlConnection.Close()
+                        Exit Sub
                     Finally
                     End Try
-                    ' The connection is opened and closed once per row, even when the insert
-                    ' fails.
-                    DBSqlConnection.Close()
+                    ' The connection stays open for all rows and is closed after the commit.
 
                 Next
+                DbTrans.Commit()
+                DBSqlConnection.Close()
 
             End If
 
