@@ -140,6 +140,10 @@ Partial Public Class Fin_Bilans_form
         FIN_NewLook_Stavki_local.ShowDialog()
 
         If My.Settings.Prg_Fin_Zavrshna = 0 Then
+            If _Global_Nalog_STOP = 1 Then
+                Close()
+                Exit Sub
+            End If
             fin_bilans_formulari_local = New Fin_Bilans_Formulari
             fin_bilans_formulari_local.Par_llojforme = ""
             fin_bilans_formulari_local.ShowDialog()
