@@ -530,6 +530,7 @@ Partial Public Class Fin_Bilans_form
         da1 = New MySqlDataAdapter(gjendje6, cn1)
         da1.Fill(dt1)
         cn1.Close()
+        Vlera6P_700_F = 0
         If dt1.Rows.Count > 0 Then
             For j = 0 To dt1.Rows.Count - 1
 
@@ -541,7 +542,7 @@ Partial Public Class Fin_Bilans_form
 
                 ' Vlera6P_700_F is posted to 700000 by the caller after this returns, so this
                 ' method must run before that row is added.
-                Vlera6P_700_F = Funkcionet_Perbashketa.NotNull(dt1.Rows(j).Item(2), 0) - Funkcionet_Perbashketa.NotNull(dt1.Rows(j).Item(3), 0)
+                Vlera6P_700_F = Vlera6P_700_F + Funkcionet_Perbashketa.NotNull(dt1.Rows(j).Item(2), 0) - Funkcionet_Perbashketa.NotNull(dt1.Rows(j).Item(3), 0)
 
 
             Next
