@@ -26,6 +26,8 @@ Partial Public Class Fin_Bilans_form
 
         'kontoto 70
         Dim rashodi_70_Konto_F As Integer = 700
+        Bilans_Shuma701 = 0
+        Bilans_Shuma702 = 0
 
         ' Each of the four prefixes 700 to 703 runs its own query, so there are four round trips
         ' to the database.
@@ -99,10 +101,10 @@ Partial Public Class Fin_Bilans_form
                     str70 = str70.Substring(0, 3)
 
                     If str70 = "701" Then
-                        ' Each matching row overwrites the value rather than adding to it.
-                        ' Bilans_Shuma701 ends up holding the last 701 row's balance, and 702
+                        ' Each matching row adds to the value.
+                        ' Bilans_Shuma701 ends up holding the total of the 701 rows, and 702
                         ' works the same way.
-                        Bilans_Shuma701 = FakD_70_F
+                        Bilans_Shuma701 = Bilans_Shuma701 + FakD_70_F
                     End If
 
                     '702
@@ -110,7 +112,7 @@ Partial Public Class Fin_Bilans_form
                     str70 = str70.Substring(0, 3)
 
                     If str70 = "702" Then
-                        Bilans_Shuma702 = FakD_70_F
+                        Bilans_Shuma702 = Bilans_Shuma702 + FakD_70_F
                     End If
                     'kraj
                 Next
