@@ -136,6 +136,7 @@ Partial Public Class Fin_Bilans_form
 
             DSkonta = New MySqlDataAdapter(SqlSelect, SqlConnectionstrSql)
             DSkonta.Fill(Dataset_Marza_Dok)
+            SqlConnectionstrSql.Close()
 
             Dim KontoZaDok As String
             Dim KontoSubZa6, KontoSubZa9 As String
@@ -184,6 +185,8 @@ Partial Public Class Fin_Bilans_form
 
         saldo_70 = 0
         saldo_75 = 0
+        Bilans_Shuma701 = 0
+        Bilans_Shuma702 = 0
 
         '''''''''''''''''''''''''
         ' Klasa 700
@@ -250,15 +253,11 @@ Partial Public Class Fin_Bilans_form
                         konto_klasa7 = konto_klasa7.Substring(0, 3)
                         If konto_klasa7 = "701" Then
                             Bilans_Shuma701 = Bilans_Shuma701 + SaldoBrojka
-                        Else
-                            Bilans_Shuma701 = 0
                         End If
                         konto_klasa7 = CStr(DataSet_konta.Rows(i)(0))
                         konto_klasa7 = konto_klasa7.Substring(0, 3)
                         If konto_klasa7 = "702" Then
                             Bilans_Shuma702 = Bilans_Shuma702 + SaldoBrojka
-                        Else
-                            Bilans_Shuma702 = 0
                         End If
                     End If
                 Next
