@@ -64,6 +64,7 @@ Partial Public Class Fin_Bilans_form
        "Where DATE(uniontbl.Fin_Stav_PocSaldo_Datum_evid) BETWEEN @DatumPrej and @DatumDeri "
 
         cnsha.Open()
+        Try
         With cmdp
             .CommandText = sqlmerr
             .Connection = cnsha
@@ -73,7 +74,9 @@ Partial Public Class Fin_Bilans_form
             .Parameters.AddWithValue("@DatumDeri", DateJuncia1.ToString("yyyy-MM-dd"))
             .ExecuteNonQuery()
         End With
+        Finally
         cnsha.Close()
+        End Try
     End Sub
     Sub fshi_db()
         Dim cnsha As MySqlConnection
@@ -88,12 +91,15 @@ Partial Public Class Fin_Bilans_form
         sqlmerr = "TRUNCATE TABLE Fin_Bilans"
 
         cnsha.Open()
+        Try
         With cmdp
             .CommandText = sqlmerr
             .Connection = cnsha
             .ExecuteNonQuery()
         End With
+        Finally
         cnsha.Close()
+        End Try
     End Sub
     Sub formastart()
         ' The default range is the whole working year from settings, written day.month.year, so
@@ -129,12 +135,15 @@ Partial Public Class Fin_Bilans_form
         sqlmerr = "DELETE from fin_stav WHERE fin_stav.Fin_Stav_tip_nal_ID = 998  AND fin_stav.Fin_Stav_Br_nalog = 998;"
 
         cnsha.Open()
+        Try
         With cmdp
             .CommandText = sqlmerr
             .Connection = cnsha
             .ExecuteNonQuery()
         End With
+        Finally
         cnsha.Close()
+        End Try
     End Sub
 
     Private Sub UltraButton7_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton7.Click
@@ -242,6 +251,7 @@ Partial Public Class Fin_Bilans_form
        "Where DATE(uniontbl.Fin_Stav_PocSaldo_Datum_evid) BETWEEN @DatumPrej and @DatumDeri "
 
         cnsha.Open()
+        Try
         With cmdp
             .CommandText = sqlmerr
             .Connection = cnsha
@@ -249,7 +259,9 @@ Partial Public Class Fin_Bilans_form
             .Parameters.AddWithValue("@DatumDeri", DateJuncia1.ToString("yyyy-MM-dd"))
             .ExecuteNonQuery()
         End With
+        Finally
         cnsha.Close()
+        End Try
 
     End Sub
 
@@ -281,7 +293,9 @@ Partial Public Class Fin_Bilans_form
         Dim dsB As DataSet = New DataSet()
         Dim sdaB As MySqlDataAdapter
 
+        Dim dsSint As DataSet = New DataSet()
         con.Open()
+        Try
         Dim cmdB As New MySqlCommand
         With dsB
             .Clear()
@@ -292,7 +306,6 @@ Partial Public Class Fin_Bilans_form
 
         Dim strSqSint As String = "SELECT Sint_ID, Sint_ID_Kod FROM konplan_sint"
 
-        Dim dsSint As DataSet = New DataSet()
         Dim sdaSint As MySqlDataAdapter
 
         con.Open()
@@ -302,7 +315,9 @@ Partial Public Class Fin_Bilans_form
             sdaSint = New MySqlDataAdapter(strSqSint, con)
             sdaSint.Fill(dsSint, "konplan_sint")
         End With
+        Finally
         con.Close()
+        End Try
 
         Dim Bool_proverka_kontraSinteti As Boolean
         Bool_proverka_kontraSinteti = False
