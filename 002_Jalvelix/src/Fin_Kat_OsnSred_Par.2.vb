@@ -29,7 +29,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
 
         Dim ds As DataSet = New DataSet()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As MySqlCommand
             cmd = New MySqlCommand
@@ -37,11 +37,12 @@ Partial Public Class Fin_Kat_OsnSred_Par
             Dim dat = New MySqlDataAdapter(query, conn)
             dat.Fill(ds, "TABELA")
             conn.Close()
+            End Using
 
         Catch ex As Exception
-            ' A failed query is only shown in a message box. The code below still binds the
-            ' DataSet.
+            ' A failed query is shown in a message box and the combo is left unbound.
             MsgBox(ex.ToString)
+            Return
         End Try
 
         cmb_amort_grupa.DataSource = ds
@@ -107,7 +108,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
 
         Dim ds As DataSet = New DataSet()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As MySqlCommand
             cmd = New MySqlCommand
@@ -115,9 +116,11 @@ Partial Public Class Fin_Kat_OsnSred_Par
             Dim dat = New MySqlDataAdapter(query, conn)
             dat.Fill(ds, "TABELA")
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         cmb_konto_sub.DataSource = ds
@@ -218,7 +221,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
         Dim ds As DataTable = New DataTable()
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
 
@@ -226,9 +229,11 @@ Partial Public Class Fin_Kat_OsnSred_Par
             Dim dat = New MySqlDataAdapter(query, conn)
             dat.Fill(ds)
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         cmb_Location.DataSource = ds
@@ -260,7 +265,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
         Dim ds As DataTable = New DataTable()
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
 
@@ -268,9 +273,11 @@ Partial Public Class Fin_Kat_OsnSred_Par
             Dim dat = New MySqlDataAdapter(query, conn)
             dat.Fill(ds)
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         cmb_Dobavuvac.DataSource = ds
@@ -362,7 +369,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
         Dim ds As DataTable = New DataTable()
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
 
@@ -370,6 +377,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
             Dim dat = New MySqlDataAdapter(query, conn)
             dat.Fill(ds)
             conn.Close()
+            End Using
             ' Fields are filled only when exactly one row matches. With no row, the form keeps its
             ' defaults.
             If (ds.Rows.Count = 1) Then
