@@ -18,7 +18,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
                Amort_Revalorizacija_Brdok As String, Amort_Revalorizacija_Konto As String,
                Amort_Revalorizacija_KontoSub As String, amort_active As Byte, amortPoslGod As Integer)
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim MysqlCmd As MySqlCommand = New MySqlCommand
             Dim MysqlQuery = "INSERT INTO amortizim ( Amort_ID_BrCode,Amort_ArcBr,Amort_Konto_Emri,Amort_Location," &
                              "Amort_Dobavuvac,Amort_Data_Furn,Amort_Data_Pun," &
@@ -64,6 +64,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
                 .ExecuteNonQuery()
             End With
             MysqlConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -74,7 +75,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
     ''' </summary>
     Sub _incizo_Amort_God(AmortGod_Amort_ID As Integer, AmortGod_Godina As Double, AmortGod_Vlera As Double)
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim MysqlCmd As MySqlCommand = New MySqlCommand
             ' No check is made for an existing row with the same asset and year. Calling this
             ' twice can store two amounts for one year, and the lookups here then read only the
@@ -95,6 +96,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
                 .ExecuteNonQuery()
             End With
             MysqlConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -104,7 +106,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
     ''' </summary>
     Sub _Update_Amort_God(AmortGod_Amort_ID As Integer, AmortGod_Godina As Double, AmortGod_Vlera As Double)
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim MysqlCmd As MySqlCommand = New MySqlCommand
             ' This changes only a row that already exists for this asset and year. If no row
             ' matches, nothing is written and no error is raised; _incizo_Amort_God is what
@@ -122,6 +124,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
                 .ExecuteNonQuery()
             End With
             MysqlConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -133,7 +136,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
     Sub _Update(Amort_ID_BrCode As String, Amort_ArcBr As String, Amort_Konto_Emri As String, Amort_Location As String, Amort_Dobavuvac As String, Amort_Data_Furn As Date, Amort_Data_Pun As Date, Amort_Perqind_Amort As Double, Amort_CmimiFurn As Double, Amort_Llog_Shuma As Double, Amort_Opis As String, Amort_Konto As String, Amort_Konto_Sub As String, Amort_Konto_Pop As String, Amort_Konto_Pop_Sub As String, Amort_Kto_Grupa As String, Amort_Revalorizacija_Vlera As Double, Amort_Revalorizacija_Brdok As String, Amort_Revalorizacija_Konto As String, Amort_Revalorizacija_KontoSub As String, Amort_ID As Integer, amort_active As Byte, amortPoslGod As Integer)
 
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MysqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim MysqlCmd As MySqlCommand = New MySqlCommand
             Dim MysqlQuery As String = "UPDATE amortizim SET " &
                                        " Amort_ID_BrCode=@Amort_ID_BrCode,Amort_ArcBr=@Amort_ArcBr,Amort_Konto_Emri=@Amort_Konto_Emri,Amort_Location=@Amort_Location,Amort_Dobavuvac=@Amort_Dobavuvac,Amort_Data_Furn=@Amort_Data_Furn,Amort_Data_Pun=@Amort_Data_Pun,Amort_Perqind_Amort=@Amort_Perqind_Amort,Amort_CmimiFurn=@Amort_CmimiFurn, " &
@@ -174,6 +177,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
                 .ExecuteNonQuery()
             End With
             MysqlConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -219,6 +223,9 @@ Partial Public Class Fin_Kat_OsnSred_Par
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return True
+        Finally
+            If MyCon IsNot Nothing Then MyCon.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -255,6 +262,8 @@ Partial Public Class Fin_Kat_OsnSred_Par
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyCon IsNot Nothing Then MyCon.Dispose()
         End Try
     End Function
 
