@@ -133,17 +133,19 @@ Partial Public Class Fin_Kat_OsnSred_Par
         ds = New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim cm As New MySqlCommand
             ds.Clear()
             da = New MySqlDataAdapter(sSql, cn)
-            ' If anything here throws, the error text is shown and the method still goes on to
-            ' bind the combo to whatever ds holds.
+            ' If anything here throws, the error text is shown and the method returns without
+            ' binding the combo.
             da.Fill(ds, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -183,15 +185,17 @@ Partial Public Class Fin_Kat_OsnSred_Par
         ds = New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim cm As New MySqlCommand
             ds.Clear()
             da = New MySqlDataAdapter(sSql, cn)
             da.Fill(ds, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
