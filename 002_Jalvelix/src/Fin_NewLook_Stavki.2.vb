@@ -216,12 +216,17 @@ Partial Public Class Fin_NewLook_Stavki
 
                 Case 2 '  cmb konto balance
                     Dim v_Row As Integer = DG.CurrentRow.Index
+                    ' Reset before the lookup or dialog so one closed without a choice writes
+                    ' empty values instead of a previous row's account.
+                    Fin_Konto = ""
+                    Fin_Konto_Emri = ""
+                    fin_Konto_Mora_Sub = 0
 
                     If (IsNumeric(DG.Item(2, v_Row).Value)) Then
                         Try
                             konto_kerko(DG.Item(2, v_Row).Value)
                             ' The cell takes Fin_Konto as it stands after the lookup or dialog;
-                            ' nothing here resets it first.
+                            ' it is reset above before the lookup.
                             DG.Item(2, v_Row).Value = Fin_Konto
 
                             DG.Item(7, v_Row).Value = Fin_Konto_Emri
@@ -350,6 +355,8 @@ Partial Public Class Fin_NewLook_Stavki
                     If (IsNumeric(DG.Item(8, vl_Row).Value)) Then
 
                         Try
+                            Fin_Sub_Konto = ""
+                            Fin_Sub_Konto_Emri = ""
                             konto_kerko_Sub(DG.Item(8, vl_Row).Value)
                             DG.Item(8, vl_Row).Value = Fin_Sub_Konto
 
