@@ -16,6 +16,7 @@ Partial Public Class Fin_NewLook_Stavki
     Dim row As Integer
 
     Dim incizimiOK As Byte
+    Dim fshiOK As Boolean
 #Region "Shumi"
     ' _________________________________________________________________________ 
     Private Function shum(ByVal colona As Integer)
@@ -146,9 +147,9 @@ Partial Public Class Fin_NewLook_Stavki
             If IsNumeric(DG.Item(2, DG.CurrentRow.Index).Value) = True Then
                 If DG.Item(5, DG.CurrentRow.Index).Value > 0 Then
                     Dim Konto As String = DG.Item(2, DG.CurrentRow.Index).Value
-                    ' The account needs at least three characters. Only its first three are
+                    ' An account shorter than three characters matches none. Only its first three are
                     ' compared, so 1020 matches 102.
-                    Konto = Konto.Substring(0, 3)
+                    If Konto.Length > 3 Then Konto = Konto.Substring(0, 3)
 
                     If Konto = "102" Or Konto = "663" Or Konto = "660" Or Konto = "100" Then 'Za Smetki od pobaruvanja i Srestva Obezbedeni od banki
                         Dim F = New Fin_DnevenPromet_Register
@@ -314,18 +315,20 @@ Partial Public Class Fin_NewLook_Stavki
             ' With this option at 0, a line passes when exactly one of debit or credit is above
             ' zero and the other is zero. Both zero or both above zero fail.
             If My.Settings.Prg_Opt_FinStavki_DolziPobaruva = 0 Then
-                If DG(4, i).Value = 0 And DG(5, i).Value > 0 Then
+                Dim Dolzi As Object = If(IsDBNull(DG(4, i).Value), 0, DG(4, i).Value)
+                Dim Pobaruva As Object = If(IsDBNull(DG(5, i).Value), 0, DG(5, i).Value)
+                If Dolzi = 0 And Pobaruva > 0 Then
                     DG(4, i).Style.BackColor = Color.White
                     DG(5, i).Style.BackColor = Color.White
-                ElseIf DG(5, i).Value = 0 And DG(4, i).Value > 0 Then
+                ElseIf Pobaruva = 0 And Dolzi > 0 Then
                     DG(4, i).Style.BackColor = Color.White
                     DG(5, i).Style.BackColor = Color.White
                 Else
-                    If DG(4, i).Value = 0 And DG(5, i).Value = 0 Then
+                    If Dolzi = 0 And Pobaruva = 0 Then
                         DG(4, i).Style.BackColor = Color.LightSalmon
                         DG(5, i).Style.BackColor = Color.LightSalmon
                         Return False
-                    ElseIf DG(4, i).Value > 0 And DG(5, i).Value > 0 Then
+                    ElseIf Dolzi > 0 And Pobaruva > 0 Then
                         DG(4, i).Style.BackColor = Color.LightSalmon
                         DG(5, i).Style.BackColor = Color.LightSalmon
                         Return False
@@ -364,9 +367,10 @@ Partial Public Class Fin_NewLook_Stavki
 #Region "Fshi Stavki"
     ' _________________________________________________________________________ 
     Public Sub fshi_stavki(ByVal tipnal As Integer, ByVal brnal As Integer, ByVal datumnal As Date)
+        Dim MySqlConn As MySqlConnection = Nothing
+        fshiOK = False
         Try
 
-            Dim MySqlConn As MySqlConnection
             MySqlConn = New MySqlConnection(My.Settings.DBConnStr)
             Dim rec As Integer = DG.Rows.Count
             Dim date1 As Date = txt_Datum.Text
@@ -388,17 +392,21 @@ Partial Public Class Fin_NewLook_Stavki
 
             End With
             MySqlConn.Close()
+            fshiOK = True
 
 
         Catch ex As Exception
-            ' The error is only shown. The caller goes on to INCIZO even if the delete failed.
+            ' The error is only shown. The caller does not go on to INCIZO when the delete failed.
             MsgBox(ex.ToString)
+        Finally
+            If MySqlConn IsNot Nothing Then MySqlConn.Close()
         End Try
     End Sub
     Public Sub fshi_stavki_Mat(ByVal tipnal As Integer, ByVal brnal As Integer, ByVal datumnal As Date, ByVal OldiFidja As String)
+        Dim MySqlConn As MySqlConnection = Nothing
+        fshiOK = False
         Try
 
-            Dim MySqlConn As MySqlConnection
             MySqlConn = New MySqlConnection(My.Settings.DBConnStr)
             Dim rec As Integer = DG.Rows.Count
             Dim date1 As Date = txt_Datum.Text
@@ -421,10 +429,13 @@ Partial Public Class Fin_NewLook_Stavki
 
             End With
             MySqlConn.Close()
+            fshiOK = True
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MySqlConn IsNot Nothing Then MySqlConn.Close()
         End Try
     End Sub
 
@@ -456,6 +467,7 @@ Partial Public Class Fin_NewLook_Stavki
                     ' the voucher's lines instead of adding to them. Old_Datum is used, so lines
                     ' stored under the date the voucher had before editing are the ones removed.
                     fshi_stavki(txt_tipNalog.Text, txt_nalogbr.Text, Old_Datum)
+                    If Not fshiOK Then btn_Snimi.Enabled = True : Exit Sub
                     incizimiOK = 0
                     _Global_Nalog_STOP = 0
                     INCIZO()
@@ -467,12 +479,13 @@ Partial Public Class Fin_NewLook_Stavki
                     MsgBox("Снимањето нее извршено, Ве молиме во колоните Датум , Конто, Упис и во Должи/Побарува да имаат вредности", MsgBoxStyle.Critical, "ВНИМАНИЕ!!!")
                 Else
                     fshi_stavki_Mat(txt_tipNalog.Text, txt_nalogbr.Text, Old_Datum, Par_OldFID)
+                    If Not fshiOK Then btn_Snimi.Enabled = True : Exit Sub
                     incizimiOK = 0
                     _Global_Nalog_STOP = 0
                     INCIZO()
                     ' In Mat mode the form stays open with a message when saving fails, instead of
                     ' closing silently.
-                    If incizimiOK = 0 Then MsgBox("Проблеми со Снимање на Податоците, Нее можно Снимање на податоците", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!") : Exit Sub
+                    If incizimiOK = 0 Then MsgBox("Проблеми со Снимање на Податоците, Нее можно Снимање на податоците", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!") : btn_Snimi.Enabled = True : Exit Sub
                     Me.Close()
                 End If
 
@@ -481,10 +494,11 @@ Partial Public Class Fin_NewLook_Stavki
                     MsgBox("Снимањето нее извршено, Ве молиме во колоните Датум , Конто, Упис и во Должи/Побарува да имаат вредности", MsgBoxStyle.Critical, "ВНИМАНИЕ!!!")
                 Else
                     fshi_stavki_Mat(txt_tipNalog.Text, txt_nalogbr.Text, Old_Datum, _DT_Old_FID)
+                    If Not fshiOK Then btn_Snimi.Enabled = True : Exit Sub
                     incizimiOK = 0
                     _Global_Nalog_STOP = 0
                     INCIZO()
-                    If incizimiOK = 0 Then MsgBox("Проблеми со Снимање на Податоците, Нее можно Снимање на податоците", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!") : Exit Sub
+                    If incizimiOK = 0 Then MsgBox("Проблеми со Снимање на Податоците, Нее можно Снимање на податоците", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!") : btn_Snimi.Enabled = True : Exit Sub
                     Me.Close()
                 End If
         End Select
