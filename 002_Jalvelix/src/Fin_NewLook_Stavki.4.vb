@@ -40,6 +40,10 @@ Partial Public Class Fin_NewLook_Stavki
 
         Try
             If rowCount > 0 Then
+                ' All rows go in one transaction, so a row that fails leaves none of this save
+                ' stored and saving again does not write the earlier rows twice.
+                connM.Open()
+                Dim Tr As MySql.Data.MySqlClient.MySqlTransaction = connM.BeginTransaction()
                 For Rowin = 0 To rowCount - 1 ' me ekz -1 ne date, kane ekzituar dhe thone "Not Contains Data "...
 
 
@@ -94,6 +98,7 @@ Partial Public Class Fin_NewLook_Stavki
                                     Iznosi = Pobaruva
                                     dpD = "P"
                                 Else
+                                    Iznosi = Dolzi
                                     dpD = "I"
                                 End If
                             End If
@@ -130,11 +135,10 @@ Partial Public Class Fin_NewLook_Stavki
                             MuajL = KohaPom.Month
                             VitiL = KohaPom.Year
 
-                            connM.Open()
-
                             With CMD
                                 .CommandText = SqlC
                                 .Connection = connM
+                                .Transaction = Tr
                                 .Parameters.AddWithValue("@fin_stav_tip_nal_ID", txt_tipNalog.Text)
                                 .Parameters.AddWithValue("@fin_stav_tip_nal_emri", txt_tipnalogime.Text)
                                 .Parameters.AddWithValue("@fin_stav_br_nalog", txt_nalogbr.Text)
@@ -169,26 +173,26 @@ Partial Public Class Fin_NewLook_Stavki
                                 .Parameters.AddWithValue("@Fin_Stav_Godina", VitiL)
 
                                 ' A failure here is caught by the inner Catch below, which shows
-                                ' the message and goes on with the next row. It never reaches the
-                                ' outer Catch, so incizimiOK still becomes 1.
+                                ' the message and passes the error on to the outer Catch, so
+                                ' incizimiOK becomes 0 and the rows of this save are rolled back.
                                 .ExecuteNonQuery()
                             End With
                         End If
                     Catch es As Exception
                         MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & es.ToString & ")", MsgBoxStyle.Critical, "Внимание !!!!")
+                        Throw
                     Finally
                     End Try
-                    ' Open is called for each inserted row, so Close runs after every row, skipped
-                    ' ones included. Opening a connection that is still open would throw on the
-                    ' next row.
-                    connM.Close()
                 Next
+                Tr.Commit()
+                connM.Close()
             End If
 
             ' Reached when the loop finishes, also with an empty grid. PRINT sets this to 0 before
             ' each call and treats 0 as a failed save.
             incizimiOK = 1
         Catch ex As Exception
+            connM.Close()
             incizimiOK = 0
         End Try
     End Sub
@@ -222,6 +226,7 @@ Partial Public Class Fin_NewLook_Stavki
                 ' reads back without duplicates. Doing the delete after the insert could remove
                 ' the rows just written.
                 fshi_stavki(txt_tipNalog.Value, txt_nalogbr.Value, Old_Datum)
+                If Not fshiOK Then Exit Sub
                 incizimiOK = 0
                 INCIZO()
                 If incizimiOK = 0 Then
@@ -231,6 +236,7 @@ Partial Public Class Fin_NewLook_Stavki
             Case "Mat" ' ne rastin e editimit te stavkave
 
                 fshi_stavki_Mat(txt_tipNalog.Value, txt_nalogbr.Value, Old_Datum, Par_OldFID)
+                If Not fshiOK Then Exit Sub
 
                 incizimiOK = 0
                 INCIZO()
@@ -241,6 +247,7 @@ Partial Public Class Fin_NewLook_Stavki
             Case "Datatable" ' ne rastin e editimit te stavkave
 
                 fshi_stavki_Mat(txt_tipNalog.Value, txt_nalogbr.Value, Old_Datum, _DT_Old_FID)
+                If Not fshiOK Then Exit Sub
                 incizimiOK = 0
                 _Global_Nalog_STOP = 0
                 INCIZO()
@@ -310,6 +317,7 @@ Partial Public Class Fin_NewLook_Stavki
             Me.Close()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
         End Try
 
     End Sub
@@ -318,7 +326,7 @@ Partial Public Class Fin_NewLook_Stavki
         ' sub-account in column 8.
         If My.Settings.Prg_Fin_Subanalitika = 1 Then
             If IsNumeric(DG.Item(2, DG.CurrentRow.Index).Value) Then
-                KARTICA_SUB(DG.Item(2, DG.CurrentRow.Index).Value, DG.Item(8, DG.CurrentRow.Index).Value)
+                KARTICA_SUB(DG.Item(2, DG.CurrentRow.Index).Value, NotNull(DG.Item(8, DG.CurrentRow.Index).Value, ""))
             End If
         Else
             If IsNumeric(DG.Item(2, DG.CurrentRow.Index).Value) Then
@@ -426,15 +434,16 @@ Partial Public Class Fin_NewLook_Stavki
         For Rowin = 0 To DG.Rows.Count - 1
             If IsNumeric(DG.Item(6, Rowin).Value) Then
                 C_value = DG.Item(6, Rowin).Value
+                FromRowIn = Rowin
 
                 For Rod1 = Rowin To DG.Rows.Count - 1
                     If DG.Item(6, Rod1).Value = C_value Then
                         Dol = Dol + DG.Item(4, Rod1).Value
                         Pob = Pob + DG.Item(5, Rod1).Value
+                        Rod12 = Rod1
                     Else
                         If IsNumeric(DG.Item(6, Rod1).Value) Then
                             C_value = DG.Item(6, Rod1).Value
-                            FromRowIn = Rowin + 1
                             Rod12 = Rod1 - 1
                             If Dol - Pob <> 0 Then
                                 For Rod2 = FromRowIn To Rod12
@@ -444,6 +453,7 @@ Partial Public Class Fin_NewLook_Stavki
                             Dol = 0
                             Pob = 0
                             Rowin = Rod1 - 1
+                            FromRowIn = Rod1
                             ' Assigning a For counter in VB changes the iteration. Stepping Rod1
                             ' back makes the next pass read this row again as the first of the new
                             ' group.
@@ -453,6 +463,12 @@ Partial Public Class Fin_NewLook_Stavki
                         End If
                     End If
                 Next
+                If Dol - Pob <> 0 Then
+                    For Rod2 = FromRowIn To Rod12
+                        DG.Item(6, Rod2).Style.BackColor = Color.LightPink
+                    Next
+                End If
+                Exit For
             End If
         Next
 
