@@ -94,7 +94,7 @@ Partial Public Class Fin_NewLook_Stavki
 
         If DG.CurrentRow.Index > -1 Then
             ' An empty account cell leaves nothing to rename.
-            If IsDBNull(DG(2, DG.CurrentRow.Index).Value) Or DG(2, DG.CurrentRow.Index).Value = "" Then Exit Sub
+            If IsDBNull(DG(2, DG.CurrentRow.Index).Value) OrElse DG(2, DG.CurrentRow.Index).Value = "" Then Exit Sub
 
 
             If IsNumeric(DG(2, DG.CurrentRow.Index).Value) Then
@@ -102,7 +102,7 @@ Partial Public Class Fin_NewLook_Stavki
                 Klas = DG(2, DG.CurrentRow.Index).Value
                 ' Accounts starting 120, 121, 220 or 221 open the partner form; every other
                 ' numeric account opens the account form.
-                If Klas.Substring(0, 3) = "120" Or Klas.Substring(0, 3) = "121" Or Klas.Substring(0, 3) = "221" Or Klas.Substring(0, 3) = "220" Then
+                If Klas.StartsWith("120") Or Klas.StartsWith("121") Or Klas.StartsWith("221") Or Klas.StartsWith("220") Then
                     Dim frm As New Mat_Kat_Kupuvac_Par
 
                     frm.Lloj_Forme = "Nalog"
@@ -137,7 +137,7 @@ Partial Public Class Fin_NewLook_Stavki
         If DG.CurrentRow.Index > -1 Then
             If My.Settings.Prg_Fin_Subanalitika = 1 Then
 
-                If IsDBNull(DG(8, DG.CurrentRow.Index).Value) Or DG(8, DG.CurrentRow.Index).Value = "" Then Exit Sub
+                If IsDBNull(DG(8, DG.CurrentRow.Index).Value) OrElse DG(8, DG.CurrentRow.Index).Value = "" Then Exit Sub
 
 
                 If IsNumeric(DG(8, DG.CurrentRow.Index).Value) Then
