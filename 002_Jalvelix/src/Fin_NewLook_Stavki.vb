@@ -243,11 +243,14 @@ Partial Public Class Fin_NewLook_Stavki
 
             Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
             table.Clear()
-            dad4 = New MySql.Data.MySqlClient.MySqlDataAdapter(SqlQ, cnn)
-            dad4.Fill(table)
-            ' The connection is closed as soon as Fill returns, and the grid is then built from
-            ' the in-memory table.
-            cnn.Close()
+            Try
+                dad4 = New MySql.Data.MySqlClient.MySqlDataAdapter(SqlQ, cnn)
+                dad4.Fill(table)
+            Finally
+                ' The connection is closed as soon as Fill returns, and the grid is then built from
+                ' the in-memory table.
+                cnn.Close()
+            End Try
             ' The grid is cleared first, so Insert(nr) places each row at its own index.
             DG.Rows.Clear()
 
