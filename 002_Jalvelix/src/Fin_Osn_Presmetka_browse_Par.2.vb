@@ -17,7 +17,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Try
 
-            Dim CONN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN As New MySqlConnection(My.Settings.DBConnStr)
 
             CONN.Open()
             Dim CMD As New MySqlCommand
@@ -27,12 +27,14 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
             SDA = New MySqlDataAdapter(SQL, CONN)
             SDA.Fill(DS, "TABELA")
             CONN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
-        ' If the query failed, the message has already been shown and the combo is bound to a
-        ' DataSet with no table.
+        ' If the query failed, the message has already been shown and the combo is left
+        ' unbound.
         cmb_konto_Revalor.DataSource = DS
         cmb_konto_Revalor.DataMember = ""
         cmb_konto_Revalor.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
@@ -63,7 +65,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Try
 
-            Dim CONN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN As New MySqlConnection(My.Settings.DBConnStr)
 
             CONN.Open()
             Dim CMD As New MySqlCommand
@@ -73,8 +75,10 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
             SDA = New MySqlDataAdapter(SQL, CONN)
             SDA.Fill(DS, "TABELA")
             CONN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_amort_grupa.DataSource = DS
@@ -108,7 +112,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Try
 
-            Dim CONN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN As New MySqlConnection(My.Settings.DBConnStr)
 
             CONN.Open()
             Dim CMD As New MySqlCommand
@@ -118,8 +122,10 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
             SDA = New MySqlDataAdapter(SQL, CONN)
             SDA.Fill(DS, "TABELA")
             CONN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -257,7 +263,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
         Dim tekovnavred As Double = t_nabvred.Value + t_revalor_vlera.Value - t_amort_vrednost.Value
         t_Tekovna.Value = tekovnavred
 
-        t_Mesecna_Amort.Value = rumb(tekovnavred * mes / t_Meseci.Value)
+        t_Mesecna_Amort.Value = rumb(tekovnavred * mes / 12)
         ' The period amount is built from the already rounded monthly amount, not from current
         ' value times rate. Any rounding in the monthly figure is multiplied by the month count.
         t_Vkalk_Amortizacija.Value = rumb(t_Mesecna_Amort.Value * t_Meseci.Value)
@@ -298,8 +304,8 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
     ''' <summary>
     ''' A row matches on both asset ID and year, the same pair the update uses in its WHERE clause.
-    ''' If the query fails, the message is shown and the function falls through to its default of
-    ''' False, so the caller takes the insert path.
+    ''' If the query fails, the message is shown and the function returns True, so the caller
+    ''' takes the update path and no second row is inserted.
     ''' </summary>
     Public Function A_Egziston_Amort_God(ByVal Amort_ID As Integer, ByVal Amort_Godina As Integer) As Boolean
 
@@ -313,7 +319,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Try
 
-            Dim CONN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN As New MySqlConnection(My.Settings.DBConnStr)
 
             CONN.Open()
             Dim CMD As New MySqlCommand
@@ -323,6 +329,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
             SDA = New MySqlDataAdapter(SQL, CONN)
             SDA.Fill(DT)
             CONN.Close()
+            End Using
 
             If DT.Rows.Count = 0 Then
                 Return False
@@ -332,13 +339,14 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return True
         End Try
 
     End Function
 
     Public Sub _incizo_Amort_God(ByVal AmortGod_Amort_ID As Integer, ByVal AmortGod_Godina As Double, ByVal AmortGod_Vlera As Double)
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm As New MySqlCommand
 
             Dim sSql As String
@@ -358,6 +366,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
             End With
             conn.Close()
+            End Using
 
         Catch ex As System.Exception
             MsgBox(ex.ToString)
@@ -370,7 +379,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
     ''' </summary>
     Public Sub _Update_Amort_God(ByVal AmortGod_Amort_ID As Integer, ByVal AmortGod_Godina As Double, ByVal AmortGod_Vlera As Double)
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm As New MySqlCommand
 
             Dim sSql As String
@@ -389,6 +398,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
             End With
             conn.Close()
+            End Using
 
         Catch ex As System.Exception
             MsgBox(ex.ToString)
