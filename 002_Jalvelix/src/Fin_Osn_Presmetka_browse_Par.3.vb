@@ -18,7 +18,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
         Dim dt As New DataTable
 
         Try
-            Dim MyConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn As New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             Dim MyCmd As New MySqlCommand
             Dim sda As MySqlDataAdapter
@@ -58,6 +58,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
                 t_reval_brdok.Text = NotNull(dt.Rows(0).Item(15), "")
 
             End If
+            End Using
         Catch ex As Exception
             ' Errors are only shown, not rethrown, so the caller carries on with whatever the
             ' fields already held.
@@ -82,7 +83,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
             ByVal AmortPres_RevalorSub As String, ByVal AmortPres_VkupAmort As Double, ByVal AmortPres_PorcAmort As Double, ByVal AmortPres_Meseci As Integer, ByVal AmortPres_AmortMesecno As Double, ByVal AmortPres_Amortizzacija As Double, _
             ByVal tekovnaa As Double, ByVal revalor As Double, ByVal revalorbrdok As String, ByVal grupa As String)
         Try
-            Dim MyConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim stSQL As String
             Dim MyCmd As New MySqlCommand()
             stSQL = "UPDATE amortizim_pres " & _
@@ -116,6 +117,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
                 .ExecuteNonQuery()
             End With
             MyConn.Close()
+            End Using
 
         Catch ex As Exception
             ' On failure the user only sees the message, and the caller cannot tell the save did
