@@ -93,19 +93,20 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
                  " konplan_anal.Anal_konto LIKE '015%' "
         Dim ds As New DataSet
 
-        ' If the query fails, the error is shown and the combo is still bound below, using the
-        ' dataset as it stands.
+        ' If the query fails, the error is shown and the combo is left unbound.
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.dbconnstr)
+            Using conn As New MySqlConnection(My.Settings.dbconnstr)
             conn.Open()
             Dim cmd As New MySqlCommand
             ds.Clear()
             da = New MySqlDataAdapter(strSql, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_konto.DataSource = ds
@@ -145,15 +146,17 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
 
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.dbconnstr)
+            Using conn As New MySqlConnection(My.Settings.dbconnstr)
             conn.Open()
             Dim cmd As New MySqlCommand
             ds.Clear()
             da = New MySqlDataAdapter(strSql, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_konto_pop.DataSource = ds
