@@ -4,6 +4,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     Inherits System.Windows.Forms.Form
 
     Dim sqlSubanal As String
+    Dim fshiDbOk As Boolean
     Private Sub Fin_Zaklucen_List_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Par_SubAnal = Nothing Or Par_SubAnal = "" Then
             ' With no filter, LIKE '%' plus the null test keeps every sub-account row, including
@@ -59,7 +60,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         hic_grupa()
         hic_sint()
         fshi_db()
-        incizo_db()
+        If fshiDbOk Then incizo_db()
     End Sub
     Public Sub regulloShikimin()
         DG2.Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
@@ -119,15 +120,15 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Next
     End Sub
     Public Sub fshi_db()
-
+        Dim dbcon As MySqlConnection = Nothing
+        fshiDbOk = False
         Try
 
-            Dim dbcon As MySqlConnection
             Dim sqlCommand As String
             Dim sqlCmd As MySqlCommand
             dbcon = New MySqlConnection(My.Settings.DBConnStr)
             ' This removes every row in the table, not only those for this date range. If it
-            ' fails, only a message is shown and incizo_db still appends to the old rows.
+            ' fails, a message is shown and krijo_zaklucen_list skips incizo_db.
             sqlCommand = "TRUNCATE TABLE zaklucen_list"
             sqlCmd = New MySqlCommand()
 
@@ -140,7 +141,9 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             End With
 
             dbcon.Close()
+            fshiDbOk = True
         Catch ex As Exception
+            If dbcon IsNot Nothing Then dbcon.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -251,7 +254,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Dim DtKonti As DataTable
         ' The grid is cleared so that a rerun does not append rows to the previous result.
         DG.Rows.Clear()
-        Dim dbcon As MySqlConnection
+        Dim dbcon As MySqlConnection = Nothing
         Dim sqlCommand As String
         Dim sqlCmd As MySqlCommand
         Dim da As MySqlDataAdapter
@@ -311,11 +314,12 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
 
         Catch ex As Exception
+            If dbcon IsNot Nothing Then dbcon.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
     Public Sub meri_poc_saldo()
-        Dim dbcon As MySqlConnection
+        Dim dbcon As MySqlConnection = Nothing
         Dim sqlCommand As String
         Dim sqlCmd As MySqlCommand
         Dim da As MySqlDataAdapter
@@ -404,6 +408,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
                 Next
             End If
         Catch ex As Exception
+            If dbcon IsNot Nothing Then dbcon.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
