@@ -25,7 +25,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
         Try
             Dim ds As New DataSet
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim adapter As MySqlDataAdapter
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
@@ -34,6 +34,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             adapter.Fill(ds, "tek_Saldo")
             ''mbush 
             conn.Close()
+            End Using
             Dim rowcount As Integer = DG.Rows.Count
             If My.Settings.Prg_Fin_Subanalitika = 0 Then
                 For i As Integer = 0 To rowcount - 1 Step +1
@@ -122,7 +123,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Dim sql As String = "SELECT konplan_klasa.Klasa_Emri FROM konplan_klasa WHERE konplan_klasa.Klasa_Konto = @klasa;"
         Try
             Dim ds As New DataTable
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim adapter As MySqlDataAdapter
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand(sql, conn)
@@ -131,6 +132,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             adapter = New MySqlDataAdapter(cmd)
             adapter.Fill(ds)
             conn.Close()
+            End Using
 
             ' An empty result throws here and is caught, so the function returns "".
             kthe_Emrin_Klasa = NotNull(ds.Rows(0)(0), "")
@@ -144,7 +146,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Dim sql As String = "SELECT konplan_grupa.Grupa_Emri FROM konplan_grupa WHERE konplan_grupa.Grupa_konto = @grupa;"
         Try
             Dim ds As New DataTable
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim adapter As MySqlDataAdapter
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand(sql, conn)
@@ -153,6 +155,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             adapter = New MySqlDataAdapter(cmd)
             adapter.Fill(ds)
             conn.Close()
+            End Using
 
             kthe_Emrin_Grupa = NotNull(ds.Rows(0)(0), "")
 
@@ -166,7 +169,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Dim sql As String = "SELECT konplan_sint.Sint_Emri FROM konplan_sint  WHERE  konplan_sint.Sint_ID_Kod =  @sint;"
         Try
             Dim ds As New DataTable
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim adapter As MySqlDataAdapter
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand(sql, conn)
@@ -175,6 +178,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             adapter = New MySqlDataAdapter(cmd)
             adapter.Fill(ds)
             conn.Close()
+            End Using
 
             kthe_Emrin_sintetik = NotNull(ds.Rows(0)(0), "")
 
@@ -192,7 +196,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     Public Function _kthe_Klasa_Sum_Poc(ByVal tip As String, ByVal klasa As String, ByVal DP As String) As Double
         _kthe_Klasa_Sum_Poc = 0
         For i As Integer = 0 To DG.Rows.Count - 1 Step +1
-            If NotNull(DG.Item(14, i).Value, "") = "" Or DG.Item(14, i).Value = 0 Then
+            If NotNull(DG.Item(14, i).Value, "") = "" OrElse DG.Item(14, i).Value = 0 Then
                 If tip = "POC" Then
                     If DG.Item(0, i).Value = klasa Then
                         If DP = "D" Then
