@@ -139,7 +139,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     ''' </summary>
     Public Sub krijo_DB_ZaklucenPrint()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim insertCommand As New MySqlCommand
 
             Dim querystring As String = "DROP TABLE IF EXISTS `zaklucen_list_print`; CREATE TABLE `zaklucen_list_print` ( " & _
@@ -169,6 +169,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -277,11 +278,14 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Dim conn As New MySqlConnection(My.Settings.DBConnStr)
         Dim dt As New DataTable
         conn.Open()
-        Dim cmd As New MySqlCommand
-        dt.Clear()
-        Dim da As New MySqlDataAdapter(stri, conn)
-        da.Fill(dt)
-        conn.Close()
+        Try
+            Dim cmd As New MySqlCommand
+            dt.Clear()
+            Dim da As New MySqlDataAdapter(stri, conn)
+            da.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
 
         Dim Pozitiv As Double = 0
         Dim Negativ As Double = 0
@@ -389,8 +393,8 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
         For i As Integer = 0 To DG.Rows.Count - 1
             ' Only rows whose column 14 is blank or zero count toward a sum; every other row is
-            ' left out. Or does not short-circuit, so both tests run for every row.
-            If NotNull(DG.Item(14, i).Value, "") = "" Or DG.Item(14, i).Value = 0 Then
+            ' left out. OrElse short-circuits, so the second test runs only when the first fails.
+            If NotNull(DG.Item(14, i).Value, "") = "" OrElse DG.Item(14, i).Value = 0 Then
 
                 If tip = "POC" Then
                     If DG.Item(1, i).Value = klasa Then
@@ -445,7 +449,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
         For i As Integer = 0 To DG.Rows.Count - 1
 
-            If NotNull(DG.Item(14, i).Value, "") = "" Or DG.Item(14, i).Value = 0 Then
+            If NotNull(DG.Item(14, i).Value, "") = "" OrElse DG.Item(14, i).Value = 0 Then
                 If tip = "POC" Then
                     If DG.Item(2, i).Value = klasa Then
                         If DP = "D" Then
