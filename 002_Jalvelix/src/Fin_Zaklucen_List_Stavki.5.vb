@@ -4,6 +4,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fin_Zaklucen_List_Stavki
     Inherits System.Windows.Forms.Form
 
+    Private Shared ReadOnly _fontKokaSint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+
 #Region " MBUSH DG2 GRID SITETIK "
     ''' <summary>
     ''' Lists each account code from konplan_sint that has at least one non-zero sum, then adds one
@@ -274,7 +276,7 @@ VijoNeKontin:
 
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightBlue
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
