@@ -65,9 +65,9 @@ Partial Public Class Firma
     ''' </summary>
     Private Sub lexodb_Print()
 
+        Dim konekcija As New MySqlConnection
         Try
 
-            Dim konekcija As New MySqlConnection
             Dim sdaStudenti As MySqlDataAdapter
             Dim dstStudenti As New DataSet
 
@@ -179,6 +179,8 @@ Partial Public Class Firma
         Catch ex As Exception
             ' The full exception text, including the stack trace, is shown to the user.
             MsgBox(ex.ToString)
+        Finally
+            konekcija.Dispose()
         End Try
 
     End Sub
@@ -196,7 +198,9 @@ Partial Public Class Firma
             ' Image.FromFile keeps the file open for as long as the image exists, so the chosen
             ' file stays locked while it is shown. A file that is not a valid image makes FromFile
             ' throw, and that exception goes to the caller.
+            Dim oldImage As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(path)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
     End Sub
 
