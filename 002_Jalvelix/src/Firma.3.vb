@@ -12,7 +12,7 @@ Partial Public Class Firma
     ''' <summary>
     ''' Saves the company details, bank accounts and document and print options from the form.
     ''' Database errors during the update are shown in a message box. Errors before the command
-    ''' runs, such as a failed connection open, are swallowed without any message.
+    ''' runs, such as a failed connection open, are shown in a message box too.
     ''' </summary>
     Private Sub incizo_KNIG()
         Try
@@ -105,30 +105,30 @@ Partial Public Class Firma
                 conn.Close()
             End Try
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Stores the company logo in the database and as a JPEG file in the startup folder. Every
-    ''' error is swallowed, so a failed save is silent.
+    ''' Stores the company logo in the database and as a JPEG file in the startup folder. A
+    ''' failed database update is shown and the file is not written; other errors are swallowed.
     ''' </summary>
     Public Sub setpicture()
         Try
             Dim image1 As Bitmap
             Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
             Dim stream As New System.IO.MemoryStream()
             ' The database copy is resized to 263x224. The file written below is a clone of the
             ' unresized box image, so the stored bytes and the file can differ in size.
             Dim rimage As Image = ResizeImage(PictureBox1.Image, 263, 224)
             rimage.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-            Dim originalImage As Byte() = stream.GetBuffer()
+            Dim originalImage As Byte() = stream.ToArray()
             Dim fileSize As UInt32
             fileSize = stream.Length
             stream.Close()
+            conn.Open()
 
-            ' A failed database update is ignored here, and the file below is still written.
+            ' A failed database update is shown here, and the file below is then not written.
             Try
                 Dim strQ As String
                 strQ = "UPDATE firma SET Firma_Logo=@Firma_Logo  WHERE Firma_ID=1"
@@ -139,6 +139,9 @@ Partial Public Class Firma
                     .ExecuteNonQuery()
                 End With
             Catch ex As Exception
+                conn.Close()
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
             conn.Close()
 
@@ -177,7 +180,7 @@ Partial Public Class Firma
                 ' resized image.
                 Dim rimage As Image = ResizeImage(picMemo.Image, 1100, 200)
                 rimage.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                Dim originalImage As Byte() = stream.GetBuffer()
+                Dim originalImage As Byte() = stream.ToArray()
                 Dim fileSize As UInt32
                 fileSize = stream.Length
                 stream.Close()
@@ -192,6 +195,7 @@ Partial Public Class Firma
                         .ExecuteNonQuery()
                     End With
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
                 conn.Close()
 
@@ -224,7 +228,7 @@ Partial Public Class Firma
                 ' The stamp is scaled to 150x150 for both the database and the file.
                 Dim rimage As Image = ResizeImage(pic_Pecat.Image, 150, 150)
                 rimage.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                Dim originalImage As Byte() = stream.GetBuffer()
+                Dim originalImage As Byte() = stream.ToArray()
                 Dim fileSize As UInt32
                 fileSize = stream.Length
                 stream.Close()
@@ -239,6 +243,7 @@ Partial Public Class Firma
                         .ExecuteNonQuery()
                     End With
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
                 conn.Close()
 
@@ -302,6 +307,7 @@ Partial Public Class Firma
                     g.FillRectangle(Brushes.White, 0, l, 200, 10)
                     myindex += 20
                 Next
+                g.Dispose()
                 ' The placeholder is also put into the picture box, so the form shows what was
                 ' stored.
                 pic_Box_Odluka.Image = bmp
@@ -313,7 +319,7 @@ Partial Public Class Firma
                 pic_Box_Odluka.Image.Save(stream, System.Drawing.Imaging.ImageFormat.Jpeg)
             End If
 
-            Dim originalImage As Byte() = stream.GetBuffer()
+            Dim originalImage As Byte() = stream.ToArray()
             Dim fileSize As UInt32
             fileSize = stream.Length
             stream.Close()
@@ -327,7 +333,8 @@ Partial Public Class Firma
             End With
 
         Catch ex As Exception
-
+            conn.Close()
+            MsgBox(ex.Message)
             Exit Sub
         End Try
 
