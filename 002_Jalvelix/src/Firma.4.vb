@@ -7,6 +7,13 @@ Partial Public Class Firma
     ''' </summary>
     Sub incizoj_Tedhenat()
 
+        Try
+            Dim arka_ As Integer = CInt(txt_arkaNum.Text)
+        Catch ex As InvalidCastException
+            MessageBox.Show(ex.Message, Me.Text)
+            Exit Sub
+        End Try
+
         incizo_KNIG()
         incizosettings()
         Save_Picture_Odluka()
@@ -18,18 +25,19 @@ Partial Public Class Firma
         Try
             ' This must run after incizosettings, because that is where Firma_Arka is copied from
             ' the text box. Run any earlier, the INI would get the previous register number. Any
-            ' failure in this block is swallowed, and the form closes anyway.
+            ' failure in this block is reported, and the form stays open.
             Dim app_ As IniFile
             app_ = New IniFile
             app_.SetKeyValue("AppSettings", "Firma_Arka", My.Settings.Firma_Arka)
             app_.Save(AppStartup & "\AppSetting.ini")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text)
+            Exit Sub
         End Try
 
-        ' Reached only when every step above finished without throwing; the INI update is the only
-        ' step whose errors are ignored.
+        ' Reached only when every step above finished without throwing and the INI update
+        ' succeeded.
         Me.Close()
     End Sub
 
@@ -52,11 +60,9 @@ Partial Public Class Firma
         My.Settings.Firma_EdbMK = CType(opt_MK.Value, String)
         My.Settings.Firma_NrAmz = txt_nrAmz.Text
 
-        ' CInt throws InvalidCastException when the register number is blank or not numeric, and
-        ' it reads the text with the current culture. A fractional entry is rounded to even, so
-        ' 2.5 becomes 2 and 3.5 becomes 4. If it throws, this method stops here: the settings
-        ' below, the backup and the close are skipped, but the values already assigned above stay
-        ' in My.Settings.
+        ' CInt reads the text with the current culture; a blank or non-numeric register number is
+        ' refused by incizoj_Tedhenat before anything is saved. A fractional entry is rounded to
+        ' even, so 2.5 becomes 2 and 3.5 becomes 4.
         My.Settings.Firma_Arka = CInt(txt_arkaNum.Text)
         My.Settings.Firma_Adresa = txt_adresa.Text
 
