@@ -650,7 +650,7 @@ Public Sub regullo_Dejnost()
         Dim MySQLcmd As New MySql.Data.MySqlClient.MySqlCommand
         ' Declared outside the Try but assigned inside it, so an exception from the constructor is
         ' caught below.
-        Dim MySQLCon As MySql.Data.MySqlClient.MySqlConnection
+        Dim MySQLCon As MySql.Data.MySqlClient.MySqlConnection = Nothing
         ' Everything from creating the connection to closing it sits in one Try. A bad setting, an
         ' unreachable server, a failing statement or a timeout all end in the same message box.
         Try
@@ -678,6 +678,8 @@ Public Sub regullo_Dejnost()
             ' server's error text for a failed statement. Once the box is closed, the sub returns
             ' normally, the same as on success.
             MsgBox(ex.ToString)
+        Finally
+            If MySQLCon IsNot Nothing Then MySQLCon.Dispose()
         End Try
 
     End Sub
