@@ -212,7 +212,7 @@ Partial Public Class Firma
             ' The table names are not qualified with a database, so the tables land in the default
             ' database of this connection string. If the string names no database, the first DROP
             ' fails and nothing changes.
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With objCmd_Mysql
                 .CommandText = sSql
@@ -222,6 +222,7 @@ Partial Public Class Firma
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
 
         Catch ex As Exception
             ' Any failure, whether opening the connection or running any statement, is shown to
