@@ -2542,25 +2542,38 @@ Partial Public Class Firma
     ' The command object is created before the Try block, but the connection is only created
     ' inside it, so a bad connection string is reported by the Catch below.
     Dim sqlCom As New MySqlCommand
-    Dim sqlCon As MySqlConnection
+    Dim sqlCon As MySqlConnection = Nothing
+    Dim sqlTran As MySqlTransaction = Nothing
     Try
       ' The connection string is read from application settings each time the method runs.
       sqlCon = New MySqlConnection(My.Settings.DBConnStr)
       ' If the server cannot be reached, Open throws and none of the statements run, so the
       ' existing rows stay as they were.
       sqlCon.Open()
+      ' The DELETE and all INSERTs run in one transaction, so they are kept or undone together.
+      sqlTran = sqlCon.BeginTransaction()
       With sqlCom
         .CommandText = _ComamndInsert
         .Connection = sqlCon
+        .Transaction = sqlTran
         ' The number of affected rows returned by ExecuteNonQuery is not used.
         .ExecuteNonQuery()
       End With
+      sqlTran.Commit()
       ' This line runs only when Open and the whole batch finished without an exception.
       sqlCon.Close()
     Catch ex As Exception
+      If sqlTran IsNot Nothing Then
+        Try
+          sqlTran.Rollback()
+        Catch
+        End Try
+      End If
       ' The full exception text, including the stack trace, is shown to the user, and the method
       ' then returns normally. The caller gets no sign that the load failed.
       MsgBox(ex.ToString)
+    Finally
+      If sqlCon IsNot Nothing Then sqlCon.Close()
     End Try
   End Sub
 
