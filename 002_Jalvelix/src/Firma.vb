@@ -81,8 +81,9 @@ Partial Public Class Firma
         Dim ds As New DataSet()
         Dim slqStringsPP As String
         slqStringsPP = "SELECT dejnost.Dejnost_ID, dejnost.Dejnost_emri FROM dejnost"
+        Dim sqlconPP As MySqlConnection = Nothing
         Try
-            Dim sqlconPP As New MySqlConnection(My.Settings.DBConnStr)
+            sqlconPP = New MySqlConnection(My.Settings.DBConnStr)
             sqlconPP.Open()
             Dim cmdPP As New MySqlCommand
             ds.Clear()
@@ -90,9 +91,11 @@ Partial Public Class Firma
             dapterPP.Fill(ds, "SQLDATASET")
             sqlconPP.Close()
         Catch ex As Exception
-            ' When the query fails, the error is shown and binding still continues with the empty
-            ' DataSet.
+            ' When the query fails, the error is shown and the combo is left unbound.
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If sqlconPP IsNot Nothing Then sqlconPP.Dispose()
         End Try
         cmb_regjistri.DataSource = ds
         ' An empty DataMember binds the first table in the DataSet, which is "SQLDATASET" from the
