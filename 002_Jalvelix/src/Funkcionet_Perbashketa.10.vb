@@ -32,12 +32,12 @@ Partial Module Funkcionet_Perbashketa
             Dim arrImage() As Byte
             Dim StartPos As Integer = 0
 
-            Dim con As New MySqlConnection(My.Settings.DBConnStr)
+            Using con As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand("SELECT firma.Firma_Logo_Memo FROM firma WHERE firma.Firma_ID = 1", con)
 
             con.Open()
 
-            Dim myData As MySqlDataReader = cmd.ExecuteReader
+            Using myData As MySqlDataReader = cmd.ExecuteReader
             myData.Read()
 
             ' A Nothing buffer makes GetBytes return the full field length. ReDim takes an upper
@@ -46,7 +46,9 @@ Partial Module Funkcionet_Perbashketa
             ReDim arrImage(myData.GetBytes(StartPos, 0, Nothing, 0, Integer.MaxValue) - 1)
             myData.GetBytes(StartPos, 0, arrImage, 0, arrImage.Length)
             myData.Close()
+            End Using
             con.Close()
+            End Using
 
             ' FileMode.Create overwrites an existing file at this path.
             Dim fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
@@ -69,18 +71,20 @@ Partial Module Funkcionet_Perbashketa
             Dim arrImage() As Byte
             Dim StartPos As Integer = 0
 
-            Dim con As New MySqlConnection(My.Settings.DBConnStr)
+            Using con As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand("SELECT firma.Firma_Logo_Pecat FROM firma WHERE firma.Firma_ID = 1", con)
 
             con.Open()
 
-            Dim myData As MySqlDataReader = cmd.ExecuteReader
+            Using myData As MySqlDataReader = cmd.ExecuteReader
             myData.Read()
 
             ReDim arrImage(myData.GetBytes(StartPos, 0, Nothing, 0, Integer.MaxValue) - 1)
             myData.GetBytes(StartPos, 0, arrImage, 0, arrImage.Length)
             myData.Close()
+            End Using
             con.Close()
+            End Using
 
             Dim fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             fs.Write(arrImage, 0, arrImage.Length)
@@ -150,10 +154,10 @@ Partial Module Funkcionet_Perbashketa
             End If
 
             ' Argument order is sender, recipient, attachment, port, SSL flag (1/0), password,
-            ' server. Values are joined with plain spaces and no quotes, so any value containing a
-            ' space, such as an attachment path like C:\My Files\a.pdf, moves every later
+            ' server. Values are joined with plain spaces. The recipient and attachment are wrapped
+            ' in double quotes, so an attachment path like C:\My Files\a.pdf stays one
             ' argument.
-            Dim _Arguments As String = My.Settings.Prg_SMTP_Email & " " & _ToEmail & " " & _Atachmentt & " " & My.Settings.Prg_SMTP_Port & " " & _SMTP_SSL & " " & My.Settings.Prg_SMTP_Pass & " " & My.Settings.Prg_SMTP_Server
+            Dim _Arguments As String = My.Settings.Prg_SMTP_Email & " """ & _ToEmail & """ """ & _Atachmentt & """ " & My.Settings.Prg_SMTP_Port & " " & _SMTP_SSL & " " & My.Settings.Prg_SMTP_Pass & " " & My.Settings.Prg_SMTP_Server
 
             information2 = New ProcessStartInfo()
 
@@ -170,7 +174,7 @@ Partial Module Funkcionet_Perbashketa
             attach2.Start()
 
             ' The status file must be read only after the mailer has exited. If the file is
-            ' missing, the reader throws and the catch below hides it, so no message is shown.
+            ' missing, the reader throws and the catch below shows its message.
             attach2.WaitForExit()
             Dim _POSMsg As String = ""
 
@@ -200,6 +204,7 @@ Partial Module Funkcionet_Perbashketa
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Mail Config")
         End Try
 
 
@@ -222,7 +227,7 @@ Partial Module Funkcionet_Perbashketa
 
 
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim dt As DataTable = New DataTable
             connection.Open()
 
@@ -237,6 +242,7 @@ Partial Module Funkcionet_Perbashketa
 
             connection.Close()
             _value = NotNull(dt.Rows(0).Item(0), "")
+            End Using
         Catch ex As Exception
         End Try
 
@@ -298,7 +304,7 @@ Partial Module Funkcionet_Perbashketa
         Dim sDosyaAdi2 As String = AppStartup & "\sendmail.exe"
 
         Dim information2 As ProcessStartInfo
-        Dim Arguments_ATTACH As String = "reports@mailhost.example " & My.Settings.Prg_Email_Info & " ska 587 0 YOUR_SMTP_PASSWORD mail.mailhost.example"
+        Dim Arguments_ATTACH As String = "reports@mailhost.example """ & My.Settings.Prg_Email_Info & """ ska 587 0 YOUR_SMTP_PASSWORD mail.mailhost.example"
         Dim attach2 As Process
         information2 = New ProcessStartInfo()
         attach2 = New Process()
@@ -352,7 +358,7 @@ Partial Module Funkcionet_Perbashketa
                 _Atachmentt = _AtachmentPath
             End If
 
-            Dim _Arguments As String = My.Settings.Prg_SMTP_Email & " " & _ToEmail & " " & _Atachmentt & " " & My.Settings.Prg_SMTP_Port & " " & _SMTP_SSL & " " & My.Settings.Prg_SMTP_Pass & " " & My.Settings.Prg_SMTP_Server
+            Dim _Arguments As String = My.Settings.Prg_SMTP_Email & " """ & _ToEmail & """ """ & _Atachmentt & """ " & My.Settings.Prg_SMTP_Port & " " & _SMTP_SSL & " " & My.Settings.Prg_SMTP_Pass & " " & My.Settings.Prg_SMTP_Server
 
             information2 = New ProcessStartInfo()
 
@@ -385,7 +391,7 @@ Partial Module Funkcionet_Perbashketa
 
         Dim dt As New DataTable
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             connection.Open()
 
             Dim cmd As New MySqlCommand
@@ -397,6 +403,7 @@ Partial Module Funkcionet_Perbashketa
             da.Fill(dt)
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -450,7 +457,7 @@ Partial Module Funkcionet_Perbashketa
         End If
         Dim dt As New DataTable
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             connection.Open()
 
             Dim cmd As New MySqlCommand
@@ -463,6 +470,7 @@ Partial Module Funkcionet_Perbashketa
             da.Fill(dt)
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -493,7 +501,7 @@ Partial Module Funkcionet_Perbashketa
 
         Dim dt As New DataTable
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             connection.Open()
 
             Dim cmd As New MySqlCommand
@@ -506,6 +514,7 @@ Partial Module Funkcionet_Perbashketa
             da.Fill(dt)
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -530,7 +539,7 @@ Partial Module Funkcionet_Perbashketa
 
         Dim dt As New DataTable
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             connection.Open()
 
             Dim cmd As New MySqlCommand
@@ -542,6 +551,7 @@ Partial Module Funkcionet_Perbashketa
             da.Fill(dt)
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
