@@ -48,8 +48,9 @@ Partial Module Funkcionet_Perbashketa
     Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer,
                      ByVal datumnal As Date, ByVal datumevd As Date, ByVal konto As String,
                      ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal datumvaluta As String, ByVal _Analitika As String)
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand()
             Dim sqlQuery As String
             Dim dateValue As Date
@@ -115,6 +116,7 @@ Partial Module Funkcionet_Perbashketa
             End With
             conn.Close()
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -229,8 +231,8 @@ Partial Module Funkcionet_Perbashketa
 
 
             BRFAK = New DataSet
+            Dim conn As MySqlConnection = Nothing
             Try
-                Dim conn As MySqlConnection
                 conn = New MySqlConnection(My.Settings.DBConnStr)
                 conn.Open()
                 Dim cmd As New MySqlCommand
@@ -245,6 +247,7 @@ Partial Module Funkcionet_Perbashketa
                 BRFAK_ADP.Fill(BRFAK, "Konto")
                 conn.Close()
             Catch myerror As Exception
+                If conn IsNot Nothing Then conn.Close()
                 MsgBox(myerror.ToString)
             End Try
             ' If the query failed, the "Konto" table may not exist, and Select throws. The outer
@@ -295,8 +298,8 @@ Partial Module Funkcionet_Perbashketa
                 tmpSQLstring = "SELECT mat_stavki_in.Mat_ST_IN_BrDok AS BRDOK FROM mat_stavki_in WHERE mat_stavki_in.Mat_ST_IN_Pr1 = @Prmesto AND  mat_stavki_in.Mat_ST_IN_TipDok = @TipDok AND YEAR ( mat_stavki_in.Mat_ST_IN_Datum) = '" & _Viti.Year & "' GROUP BY mat_stavki_in.Mat_ST_IN_BrDok ORDER BY mat_stavki_in.Mat_ST_IN_BrDok ASC;"
             End If
             BRFAK = New DataSet
+            Dim conn As MySqlConnection = Nothing
             Try
-                Dim conn As MySqlConnection
                 conn = New MySqlConnection(My.Settings.DBConnStr)
                 conn.Open()
                 Dim cmd As New MySqlCommand
@@ -309,6 +312,7 @@ Partial Module Funkcionet_Perbashketa
                 BRFAK_ADP.Fill(BRFAK, "Konto")
                 conn.Close()
             Catch myerror As Exception
+                If conn IsNot Nothing Then conn.Close()
                 MsgBox(myerror.ToString)
             End Try
             BRFAK_TB = BRFAK.Tables("Konto")
@@ -356,12 +360,13 @@ Partial Module Funkcionet_Perbashketa
                 conn.Close()
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
+                Return True
             End Try
 
             ' When no document matches, the table is empty and Rows(0) throws. The outer Catch
             ' swallows that, so the function returns the Boolean default False. A failed query
-            ' also ends here and returns False, after its message box. GROUP BY makes a match
-            ' yield exactly one row.
+            ' returns True above, after its message box, so the number counts as taken. GROUP BY
+            ' makes a match yield exactly one row.
             If IsDBNull(BrDok_Dt.Rows(0).Item(0)) = True Then
                 Return False
             Else
@@ -386,8 +391,9 @@ Partial Module Funkcionet_Perbashketa
                                             ByVal _Print_ProdDDV5 As Double, ByVal _Print_ProdDDV18 As Double, ByVal _Print_ProdVkup As Double,
                                             ByVal _Print_DevIznos As Double, ByVal _Print_DevKurs As Double, ByVal _Print_PlanIznos As Double,
                                             ByVal _Print_Razlika As Double, ByVal _Print_NabDDV10 As Double)
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand()
             Dim sqlQuery As String
             sqlQuery = "INSERT INTO mat_findok_print ( FinDok_Print_OE, FinDok_Print_OI, FinDok_Print_Trosh, FinDok_Print_Datum, FinDok_Print_TipDok, " _
@@ -440,6 +446,7 @@ Partial Module Funkcionet_Perbashketa
             End With
             conn.Close()
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             MsgBox(ex.ToString())
         End Try
     End Sub
