@@ -29,7 +29,7 @@ Partial Module Funkcionet_Perbashketa
                                  ByVal _0_DDV As Double, ByVal _0_Vkupno As Double, ByVal _FID As String)
 
         Try
-            Dim CONN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN As New MySqlConnection(My.Settings.DBConnStr)
             Dim CMD As New MySqlCommand
             Dim params As String = "INSERT INTO mat_findok ( Mat_FinDok_TipDok,Mat_FinDok_BrDok,Mat_FinDok_DataDok,Mat_FinDok_KontoPr1,Mat_FinDok_KontoPr2,Mat_FinDok_Dobavuvac,Mat_FinDok_BrFakturaVlez,Mat_FinDok_IznosSoDDV,Mat_FinDok_Iznos5DDV,Mat_FinDok_Iznos18DDV,Mat_FinDok_IznosBezDDV,Mat_FinDok_5_Marza,Mat_FinDok_5_ProdVred,Mat_FinDok_5_DDV,  Mat_FinDok_5_Vkupno, Mat_FinDok_18_Marza, Mat_FinDok_18_ProdVred, Mat_FinDok_18_DDV, Mat_FinDok_18_Vkupno, Mat_FinDok_0_Marza, Mat_FinDok_0_ProdVred, Mat_FinDok_0_DDV, Mat_FinDok_0_Vkupno, Mat_FinDok_FID  )  VALUES (  @Mat_FinDok_TipDok,@Mat_FinDok_BrDok,@Mat_FinDok_DataDok,@Mat_FinDok_KontoPr1,@Mat_FinDok_KontoPr2,@Mat_FinDok_Dobavuvac,@Mat_FinDok_BrFakturaVlez,@Mat_FinDok_IznosSoDDV,@Mat_FinDok_Iznos5DDV,@Mat_FinDok_Iznos18DDV,@Mat_FinDok_IznosBezDDV,@Mat_FinDok_5_Marza,@Mat_FinDok_5_ProdVred,@Mat_FinDok_5_DDV,  @Mat_FinDok_5_Vkupno, @Mat_FinDok_18_Marza, @Mat_FinDok_18_ProdVred, @Mat_FinDok_18_DDV, @Mat_FinDok_18_Vkupno, @Mat_FinDok_0_Marza, @Mat_FinDok_0_ProdVred, @Mat_FinDok_0_DDV, @Mat_FinDok_0_Vkupno, @Mat_FinDok_FID  ) "
 
@@ -72,6 +72,7 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             CONN.Close()
+            End Using
         Catch ex As Exception
             ' Errors are shown to the user and not rethrown, so the caller cannot tell whether the
             ' row was saved.
@@ -205,7 +206,7 @@ Partial Module Funkcionet_Perbashketa
         Kupuvac_Email = ""
         dt = New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
@@ -331,6 +332,7 @@ Partial Module Funkcionet_Perbashketa
 
                 End If
             End If
+            End Using
 
 
         Catch ex As Exception
@@ -355,7 +357,7 @@ Partial Module Funkcionet_Perbashketa
                 _Godina = datum.Year.ToString
             End If
             Try
-                Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using conn As New MySqlConnection(My.Settings.DBConnStr)
 
                 Dim CMD As New MySqlCommand
 
@@ -413,7 +415,7 @@ Partial Module Funkcionet_Perbashketa
                            & " UNION ALL " _
                            & "  SELECT Mat_Stavki_Out_Kasa_ProdMesto AS PRODMESTO, Mat_Stavki_Out_Kasa_Sifra as IDs, 0                   as QTYIN, Sum(Mat_Stavki_Out_Kasa_Kolicina)  as QTYOUT" _
                            & " FROM mat_stavki_out_kasa  WHERE DATE(Mat_Stavki_Out_Kasa_Datum) BETWEEN @Datum_Od AND @Datum_Do  AND Mat_Stavki_Out_Kasa_Usluga = 0 GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto " _
-                           & " ) AS a WHERE a.PRODMESTO like CONCAT('%', @PrMesto) AND " _
+                           & " ) AS a WHERE a.PRODMESTO = @PrMesto AND " _
                            & " a.PRODMESTO IS NOT NULL AND a.IDs IS NOT NULL GROUP BY a.PRODMESTO, a.IDs ORDER BY a.PRODMESTO , a.IDs ASC;"
 
                         conn.Open()
@@ -425,14 +427,15 @@ Partial Module Funkcionet_Perbashketa
                             .Parameters.Clear()
                             .Parameters.AddWithValue("@Datum_Od", _Godina & "-01-01")
                             .Parameters.AddWithValue("@Datum_Do", _Godina & "-12-31")
-                            ' LIKE CONCAT('%', value) matches every sales point ending in the
-                            ' unit's konto. Konto "1" matches 1, 11 and 21.
+                            ' Only the sales point equal to the unit's konto is matched.
+                            ' Konto "1" matches 1 only.
                             .Parameters.AddWithValue("@PrMesto", dt2.Rows(I).Item(0))
                             .ExecuteNonQuery()
                         End With
                         conn.Close()
                     Next
                 End If
+                End Using
 
             Catch ex As Exception
                 ' An error stops the loop. Rows already inserted for earlier units stay in the
@@ -456,7 +459,7 @@ Partial Module Funkcionet_Perbashketa
             _Godina = datum.Year.ToString
         End If
 
-        Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+        Using conn As New MySqlConnection(My.Settings.DBConnStr)
 
         Dim CMD As New MySqlCommand
 
@@ -512,6 +515,7 @@ Partial Module Funkcionet_Perbashketa
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
+        End Using
     End Sub
 
 
