@@ -30,7 +30,7 @@ Partial Module Funkcionet_Perbashketa
                                     , ByVal art_Paket As Double, ByVal Out_Valuta As String, ByVal Out_Kurs As Double, ByVal Out_Dev_Cena As Double, ByVal Out_Dev_Iznos As Double, ByVal Out_Komercialist As String, ByVal Out_OpisIsp As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As Integer, ByVal Multioe As Integer)
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim sqlQuery As String
 
@@ -176,6 +176,7 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             ' Any failure shows the full exception text and no row is saved. The caller is not
             ' told otherwise.
@@ -196,7 +197,7 @@ Partial Module Funkcionet_Perbashketa
             tabela = Trim(tabela)
             vlera = Trim(vlera)
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dt As New DataTable
             conn.Open()
             Dim sqlQuery As String = "SELECT " & tabela & " FROM cmd_setting WHERE " & tabela & "=@vlera GROUP BY " & tabela & ";"
@@ -228,6 +229,7 @@ Partial Module Funkcionet_Perbashketa
                 conn.Close()
 
             End With
+            End Using
 
         Catch ex As Exception
 
@@ -237,7 +239,7 @@ Partial Module Funkcionet_Perbashketa
 
     ''' <summary>
     ''' Sets the edit flag on every dispatch row sharing this FID, so the whole document changes
-    ''' state at once. An FID with no rows changes nothing. Errors are ignored without a message.
+    ''' state at once. An FID with no rows changes nothing. Failures are shown to the user.
     ''' </summary>
     Public Sub _Ispratnica_Edit_mode(ByVal FID As String, ByVal ONOF As Byte)
 
@@ -261,11 +263,12 @@ Partial Module Funkcionet_Perbashketa
 
             conn.Close()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same flag update for outgoing line rows by FID. Errors are ignored without a message.
+    ''' Same flag update for outgoing line rows by FID. Failures are shown to the user.
     ''' </summary>
     Public Sub _MatStavki_OUT_Edit_mode(ByVal FID As String, ByVal ONOF As Byte)
 
@@ -290,11 +293,12 @@ Partial Module Funkcionet_Perbashketa
             conn.Close()
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same flag update for incoming line rows by FID. Errors are ignored without a message.
+    ''' Same flag update for incoming line rows by FID. Failures are shown to the user.
     ''' </summary>
     Public Sub _MatStavki_IN_Edit_mode(ByVal FID As String, ByVal ONOF As Byte)
 
@@ -320,12 +324,12 @@ Partial Module Funkcionet_Perbashketa
 
             conn.Close()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same flag update for incoming finance documents by FID. Errors are ignored without a
-    ''' message.
+    ''' Same flag update for incoming finance documents by FID. Failures are shown to the user.
     ''' </summary>
     Public Sub _MatFinDok_IN_Edit_mode(ByVal FID As String, ByVal ONOF As Byte)
         Try
@@ -350,6 +354,7 @@ Partial Module Funkcionet_Perbashketa
 
             conn.Close()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -425,7 +430,7 @@ Partial Module Funkcionet_Perbashketa
         Try
 
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dt As New DataTable
             conn.Open()
             Dim sqlQuery As String = "SELECT  Fin_Stav_Edit FROM Fin_stav WHERE Fin_Stav_tip_nal_ID = " & TipDok & " AND Fin_Stav_Br_nalog = " & BrDok & " GROUP BY Fin_Stav_Edit;"
@@ -435,15 +440,16 @@ Partial Module Funkcionet_Perbashketa
             adp.Fill(Dt)
             conn.Close()
 
-            ' A NULL flag makes CInt throw. The empty Catch then lets the function end with no
-            ' Return, which gives the Integer default of 0, the same as "not locked".
+            ' A NULL flag makes CInt throw, and the error is passed on to the caller.
             If Dt.Rows.Count = 1 Then
                 Return CInt(Dt.Rows(0).Item(0))
             End If
 
             Return 0
+            End Using
 
         Catch ex As Exception
+            Throw
         End Try
     End Function
 
@@ -582,7 +588,7 @@ Partial Module Funkcionet_Perbashketa
     ''' <summary>
     ''' Overwrites the paid amount on every incoming line row of the FID rather than adding to it.
     ''' The caller must pass the running total, not a single payment. The amount is Integer, so any
-    ''' fraction is lost before it arrives. Errors are ignored without a message.
+    ''' fraction is lost before it arrives. Failures are shown to the user.
     ''' </summary>
     Public Sub _Incizo_Uplata_Vlezna_Faktura(ByVal FID As String, ByVal Iznos As Integer)
 
@@ -611,6 +617,7 @@ Partial Module Funkcionet_Perbashketa
 
             conn.Close()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
