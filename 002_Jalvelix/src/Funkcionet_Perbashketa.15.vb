@@ -18,8 +18,8 @@ Partial Module Funkcionet_Perbashketa
         ' Any exception, whether from opening the connection or from the insert, is caught and
         ' dropped here. The caller is never told, and no row is written.
         Try
-            Dim Sqlconn As New MySqlConnection(My.Settings.DBConnStr)
-            Dim Sqlcmd As New MySqlCommand
+            Using Sqlconn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Sqlcmd As New MySqlCommand
             ' Writes one row to mat_kasadel for each article removed from a receipt. Values are
             ' bound as named parameters, so the texts in the parameters are never spliced into the
             ' SQL.
@@ -63,6 +63,8 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             Sqlconn.Close()
+            End Using
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -321,6 +323,7 @@ Partial Module Funkcionet_Perbashketa
 
             ''---------------------------end_shoqeruese-------------------------------
 
+            _print2Font2.Dispose()
             _print2Font3.Dispose()
             _printFontARTEMRI.Dispose()
             _printFontEmriART.Dispose()
