@@ -70,6 +70,8 @@ Partial Module Funkcionet_Perbashketa
             ' Failures are shown to the user and not rethrown, so callers cannot tell whether the
             ' items were moved.
             MsgBox(ex.ToString)
+        Finally
+            If sqlConnection1 IsNot Nothing Then sqlConnection1.Close()
         End Try
     End Sub
 
@@ -91,8 +93,11 @@ Partial Module Funkcionet_Perbashketa
             sSQL = "select fin_stav.Fin_Stav_KonPlan_Anal_ID from fin_stav " & _
                    "WHERE   Fin_Stav_KonPlan_Anal_ID  NOT IN ( SELECT konplan_anal.Anal_konto from konplan_anal)  GROUP BY Fin_Stav_KonPlan_Anal_ID ;"
             da = New MySqlDataAdapter(sSQL, sqlConnection1)
-            da.Fill(ds)
-            sqlConnection1.Close()
+            Try
+                da.Fill(ds)
+            Finally
+                sqlConnection1.Close()
+            End Try
             '------------------------------------------------------------------------------------------------------------------
             Dim messageBoxVB As String = "За Избраниот субјект имате книжено конто кој не фигурира во каталог на Аналитички конта. Ве молиме Додадете ги во Каталогот." & vbCrLf & vbCrLf
             ' The message and the catalogue appear only when at least one account is missing.
@@ -107,6 +112,7 @@ Partial Module Funkcionet_Perbashketa
 
             End If
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -128,8 +134,11 @@ Partial Module Funkcionet_Perbashketa
             sSQL = "select fin_stav_presaldo.Fin_Stav_PocSaldo_KonPlan_Anal_ID from fin_stav_presaldo " & _
                    "WHERE   Fin_Stav_PocSaldo_KonPlan_Anal_ID  NOT IN ( SELECT konplan_anal.Anal_konto from konplan_anal);"
             da = New MySqlDataAdapter(sSQL, sqlConnection1)
-            da.Fill(ds)
-            sqlConnection1.Close()
+            Try
+                da.Fill(ds)
+            Finally
+                sqlConnection1.Close()
+            End Try
             '------------------------------------------------------------------------------------------------------------------
             Dim messageBoxVB As String = "За Избраниот субјект имате книжено конто кој не фигурира во каталог на Аналитички конта. Ве молиме Додадете ги во Каталогот." & vbCrLf & vbCrLf
             If ds.Rows.Count > 0 Then
@@ -142,6 +151,7 @@ Partial Module Funkcionet_Perbashketa
 
             End If
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 #End Region
