@@ -40,8 +40,11 @@ Partial Module Funkcionet_Perbashketa
             da.SelectCommand.Parameters.AddWithValue("@oe", OE)
             ' This is the four-digit year followed by the LIKE wildcard %.
             da.SelectCommand.Parameters.AddWithValue("@viti", datumi.Year.ToString & "%")
-            da.Fill(dtProcedura)
-            mysqlconn.Close()
+            Try
+                da.Fill(dtProcedura)
+            Finally
+                mysqlconn.Close()
+            End Try
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -396,8 +399,10 @@ Partial Module Funkcionet_Perbashketa
         Using ms = New MemoryStream(byteArr)
             Try
                 If byteArr.GetUpperBound(0) > 0 Then
-                    Dim imageNew As Image = Image.FromStream(ms)
-                    Return imageNew
+                    Using imageSrc As Image = Image.FromStream(ms)
+                        Dim imageNew As Image = New System.Drawing.Bitmap(imageSrc)
+                        Return imageNew
+                    End Using
                 Else
                     Return Nothing
                 End If
@@ -441,12 +446,14 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             da = New MySqlDataAdapter(strSQL, ConnDB)
             da.SelectCommand.Parameters.AddWithValue("@id", IDja)
-            da.Fill(dt)
-            ConnDB.Close()
+            Try
+                da.Fill(dt)
+            Finally
+                ConnDB.Close()
+            End Try
 
             ' A NULL name fails the String conversion and is caught here. When that happens, or
-            ' when the query fails, the function ends without a Return and yields Nothing, not an
-            ' empty string.
+            ' when the query fails, the function returns an empty string.
             Try
                 If dt.Rows.Count() = 1 Then
                     Return dt.Rows(0)(0)
@@ -460,6 +467,7 @@ Partial Module Funkcionet_Perbashketa
         Catch ex As Exception
 
         End Try
+        Return ""
     End Function
 
     ''' <summary>
@@ -483,9 +491,11 @@ Partial Module Funkcionet_Perbashketa
 
             Adp = New MySqlDataAdapter(sqlQuery, ConnDB)
             Adp.SelectCommand.Parameters.AddWithValue("@kolona", kolona)
-            Adp.Fill(dt)
-
-            ConnDB.Close()
+            Try
+                Adp.Fill(dt)
+            Finally
+                ConnDB.Close()
+            End Try
 
             Try
                 If dt.Rows.Count() = 1 Then
@@ -522,11 +532,15 @@ Partial Module Funkcionet_Perbashketa
             Dim ConnDB As New MySqlConnection(My.Settings.DBConnStr)
             ConnDB.Open()
 
-            With dbCmd
-                .CommandText = SQLString
-                .Connection = ConnDB
-                .ExecuteNonQuery()
-            End With
+            Try
+                With dbCmd
+                    .CommandText = SQLString
+                    .Connection = ConnDB
+                    .ExecuteNonQuery()
+                End With
+            Finally
+                ConnDB.Close()
+            End Try
             dbCmd = Nothing
             ConnDB.Close()
 
@@ -552,11 +566,15 @@ Partial Module Funkcionet_Perbashketa
             Dim ConnDB As New MySqlConnection(server)
             ConnDB.Open()
 
-            With dbCmd
-                .CommandText = SQLString
-                .Connection = ConnDB
-                .ExecuteNonQuery()
-            End With
+            Try
+                With dbCmd
+                    .CommandText = SQLString
+                    .Connection = ConnDB
+                    .ExecuteNonQuery()
+                End With
+            Finally
+                ConnDB.Close()
+            End Try
             dbCmd = Nothing
             ConnDB.Close()
 
