@@ -16,7 +16,7 @@ Partial Module Funkcionet_Perbashketa
         Kthe_Emrin_Mbiemrin_Username = ""
 
         Try
-            Dim mysqlconn2 As New MySql.Data.MySqlClient.MySqlConnection
+            Using mysqlconn2 As New MySql.Data.MySqlClient.MySqlConnection
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dt As New DataTable
 
@@ -37,6 +37,7 @@ Partial Module Funkcionet_Perbashketa
             End If
 
             mysqlconn2.Close()
+            End Using
 
         Catch ex As Exception
 
@@ -134,7 +135,7 @@ Partial Module Funkcionet_Perbashketa
 
             dbConn2.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     '-----------------------------------------------------------------------------------
@@ -155,7 +156,7 @@ Partial Module Funkcionet_Perbashketa
 
             dbConn2.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -165,7 +166,7 @@ Partial Module Funkcionet_Perbashketa
     Public Sub Promet_Incizo(ByVal MatProm_TipDok As String, ByVal MatProm_ProdMesto As String, ByVal MatProm_Klient As String, ByVal MatProm_VidPlac As String, ByVal MatProm_DataEvd As Date, ByVal MatProm_IntBr As Integer, ByVal MatProm_Opis As String, ByVal MatProm_DP As String, ByVal MatProm_Dolzi As Double, ByVal MatProm_Pobaruva As Double, ByVal MatProm_FID As String, ByVal MatProm_User As Integer, ByVal MatProm_DateTime As Date, ByVal MatPromDena As Integer, ByVal komercialist As String, ByVal Klient_ID As Integer)
 
         Try
-            Dim dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim cmd2 As New MySql.Data.MySqlClient.MySqlCommand
 
             Dim sql As String
@@ -213,8 +214,9 @@ Partial Module Funkcionet_Perbashketa
             End With
 
             dbConn2.Close()
+            End Using
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -390,7 +392,7 @@ Partial Module Funkcionet_Perbashketa
         ' There is no default value before the Try. After a caught exception this function returns
         ' Nothing rather than "".
         Try
-            Dim Conn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySqlDataAdapter
             Dim dt As New DataTable
             Conn2.Open()
@@ -413,6 +415,7 @@ Partial Module Funkcionet_Perbashketa
 
             Catch ex As Exception
             End Try
+            End Using
 
         Catch ex As Exception
             Debug.Print(ex.ToString)
