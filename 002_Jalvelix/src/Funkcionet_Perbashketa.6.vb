@@ -262,8 +262,8 @@ Partial Module Funkcionet_Perbashketa
             DtKartelaJson = New DataTable
             ' Any connection or query error is caught and discarded. The table then stays empty,
             ' and the row-count check below decides the result.
+            Dim Dc As MySqlConnection = Nothing
             Try
-                Dim Dc As MySqlConnection
                 Dc = New MySqlConnection(My.Settings.DBConnStr)
                 Dc.Open()
                 Dim cmd As MySqlCommand
@@ -273,6 +273,8 @@ Partial Module Funkcionet_Perbashketa
                 da.Fill(DtKartelaJson)
                 Dc.Close()
             Catch ex As Exception
+            Finally
+                If Dc IsNot Nothing Then Dc.Close()
             End Try
             If DtKartelaJson.Rows.Count > 0 Then
 
@@ -318,8 +320,8 @@ Partial Module Funkcionet_Perbashketa
 
                 Dim DtKartelaJson As DataTable
                 DtKartelaJson = New DataTable
+                Dim Dc As MySqlConnection = Nothing
                 Try
-                    Dim Dc As MySqlConnection
                     Dc = New MySqlConnection(My.Settings.DBConnStr)
                     Dc.Open()
                     Dim cmd As MySqlCommand
@@ -332,6 +334,9 @@ Partial Module Funkcionet_Perbashketa
                     da.Fill(DtKartelaJson)
                     Dc.Close()
                 Catch ex As Exception
+                    Throw
+                Finally
+                    If Dc IsNot Nothing Then Dc.Close()
                 End Try
 
                 ' The result is grouped and ordered by subkonto, but only the first row's Saldo
@@ -363,8 +368,8 @@ Partial Module Funkcionet_Perbashketa
 
                 Dim DtKartelaJson As DataTable
                 DtKartelaJson = New DataTable
+                Dim Dc As MySqlConnection = Nothing
                 Try
-                    Dim Dc As MySqlConnection
                     Dc = New MySqlConnection(My.Settings.DBConnStr)
                     Dc.Open()
                     Dim cmd As MySqlCommand
@@ -375,6 +380,9 @@ Partial Module Funkcionet_Perbashketa
                     da.Fill(DtKartelaJson)
                     Dc.Close()
                 Catch ex As Exception
+                    Throw
+                Finally
+                    If Dc IsNot Nothing Then Dc.Close()
                 End Try
 
 
@@ -424,10 +432,10 @@ Partial Module Funkcionet_Perbashketa
                                     ByVal DatumValuta As String)
 
 
-        ' Any failure, whether on open, parameter binding or insert, is caught and discarded. The
-        ' caller gets no signal and no row is written.
+        ' Any failure, whether on open, parameter binding or insert, is passed on to the
+        ' caller, and no row is written.
+        Dim Dc As MySqlConnection = Nothing
         Try
-            Dim Dc As MySqlConnection
             Dc = New MySqlConnection(My.Settings.DBConnStr)
             Dim Debia As Double
             Dim Kredia As Double
@@ -550,6 +558,9 @@ Partial Module Funkcionet_Perbashketa
             End With
             Dc.Close()
         Catch ex As Exception
+            Throw
+        Finally
+            If Dc IsNot Nothing Then Dc.Close()
         End Try
 
 
