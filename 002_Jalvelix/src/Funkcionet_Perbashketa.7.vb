@@ -9,8 +9,8 @@ Partial Module Funkcionet_Perbashketa
     ''' consistent with iznos.
     ''' </summary>
     Public Sub _Incizo_Nalog_stavka_Dev(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As Date, ByVal Nrrend As Integer, ByVal datumevd As Date, ByVal konto As String, ByVal Subkonto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal mesec As Integer, ByVal godina As Integer, ByVal datumValuta As Date, ByVal Valuta As String, ByVal kurs As Double, ByVal Dev_Dolzi As Double, ByVal Dev_Pobaruva As Double)
+        Dim sqlConn As New MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim sqlConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim sqlComm As New MySqlCommand
 
             Dim dolzi As Double
@@ -101,14 +101,17 @@ Partial Module Funkcionet_Perbashketa
             sqlConn.Close()
 
         Catch myerror As Exception
-            ' Every failure, including open, parameter and insert errors, is dropped without
-            ' notice. The caller cannot tell whether the row was written.
+            ' Every failure, including open, parameter and insert errors, is shown to the user
+            ' as the full exception text.
+            MsgBox(myerror.ToString)
             Exit Sub
+        Finally
+            sqlConn.Dispose()
         End Try
     End Sub
 
     ''' <summary>
-    ''' Inserts one outgoing invoice row into mat_findok_out. Unlike the posting routine, any
+    ''' Inserts one outgoing invoice row into mat_findok_out. Like the posting routine, any
     ''' failure is shown to the user as the full exception text.
     ''' </summary>
     Public Sub _incizo_Fin_Dok_OUT_Faktura(ByVal NrDok As Integer,
@@ -151,8 +154,8 @@ Partial Module Funkcionet_Perbashketa
                                                    ByVal Usluga10DDV As Double,
                                                    ByVal Usluga10Konto As String
                                                    )
+        Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim sqlComm As New MySql.Data.MySqlClient.MySqlCommand
             Dim Query As String
 
@@ -329,6 +332,8 @@ Partial Module Funkcionet_Perbashketa
             ' The whole exception text, including the stack trace, is shown in a message box and
             ' the routine then returns normally.
             MsgBox(myerror.ToString)
+        Finally
+            sqlConn.Dispose()
         End Try
     End Sub
 
