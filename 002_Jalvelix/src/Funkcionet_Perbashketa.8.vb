@@ -5,8 +5,8 @@ Partial Module Funkcionet_Perbashketa
     ''' <summary>
     ''' Writes one header row into mat_findok for an invoice's financial posting. The row holds VAT
     ''' bases per rate, margins, account amounts, interest and foreign-currency cost lines. The Sub
-    ''' returns nothing. On any exception the user sees a message box and the caller continues as if
-    ''' the insert ran, so callers get no failure signal.
+    ''' returns nothing. On any exception the user sees a message box and the exception is then
+    ''' passed on to the caller.
     ''' </summary>
     Public Sub _incizo_Fin_Dok_IN_Faktura(ByVal Mat_FinDok_TipDok As String, ByVal Mat_FinDok_BrDok As Double, ByVal Mat_FinDok_DataDok As Date, _
                                              ByVal Mat_FinDok_Stavki As Integer, ByVal Mat_FinDok_KontoPr1 As String, ByVal Mat_FinDok_KontoPr2 As String, ByVal Mat_FinDok_KontoPr3 As String, _
@@ -44,13 +44,14 @@ Partial Module Funkcionet_Perbashketa
                     " @Mat_FinDok_DevTransIznos, @Mat_FinDok_DevOsigFra, @Mat_FinDok_DevOsigKonto, @Mat_FinDok_DevOsigIznos, @Mat_FinDok_DevCartaksFra, @Mat_FinDok_DevCartaksKonto, @Mat_FinDok_DevCartaksIznos, @Mat_FinDok_DevDrugoFra, @Mat_FinDok_DevDrugoKonto, @Mat_FinDok_DevDrugoIznos, @Mat_FinDok_DevCarina, @Mat_FinDok_Trans_DDV5, @Mat_FinDok_Trans_DDV18, @Mat_FinDok_Orig_DDV5, @Mat_FinDok_Orig_DDV18, @Mat_FinDok_Drugo_DDV5, @Mat_FinDok_Drugo_DDV18, @Mat_FinDok_DobDDVMK, @Mat_FinDok_DevShpedTroshKonto, @Mat_FinDok_DevShpedTroshIznos, @Mat_FinDok_Analitika, @Mat_FinDok_Arhiv_Br, @Mat_FinDok_Iznos10DDV, @Mat_FinDok_Osn10, @Mat_FinDok_PlatenoKesh, @Mat_FinDok_10_Marza, @Mat_FinDok_10_ProdVred, @Mat_FinDok_10_DDV, @Mat_FinDok_10_Vkupno, @Mat_FinDok_669_Konto, @Mat_FinDok_664010, @Mat_FinDok_Dob_NEDDV, @Mat_FinDok_ProdMesto_Sub, @Mat_FinDok_Analitika_Dev, @Mat_FinDok_Edit  ) "
 
             MyConnection.Open()
+            Try
 
             With MyCommand
                 .CommandText = doSQL
                 .Connection = MyConnection
                 ' Each @name placeholder in doSQL needs a parameter added here with exactly the
                 ' same name. A placeholder with no matching parameter makes ExecuteNonQuery throw.
-                ' That exception is only shown in the message box, and no row is written.
+                ' That exception is shown in the message box and passed on, and no row is written.
                 .Parameters.AddWithValue("@Mat_FinDok_TipDok", Mat_FinDok_TipDok)
                 ' AddWithValue takes the MySQL type from the .NET type of the argument. BrDok and
                 ' BrFakturaIzlez are Double, so they are sent as floating values even though they
@@ -159,12 +160,15 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
 
-            MyConnection.Close()
+            Finally
+                MyConnection.Close()
+            End Try
 
         Catch myerror As Exception
             ' ToString includes the exception type and stack trace, not just the message. The
-            ' exception is not rethrown.
+            ' exception is then rethrown.
             MsgBox(myerror.ToString)
+            Throw
         End Try
 
 
@@ -227,6 +231,8 @@ Partial Module Funkcionet_Perbashketa
 
     Public Sub Shto_Katalon_Interen_99()
 
+        Dim MyConnection As MySqlConnection = Nothing
+
         ' Every exception is swallowed with no message. After a failed connection, select or
         ' insert, the caller cannot tell whether row 99 exists. Code that later looks up IntMag_ID
         ' 99 must still cope with the row being absent.
@@ -235,7 +241,6 @@ Partial Module Funkcionet_Perbashketa
             Dim sSQL As String
             sSQL = " SELECT kat_intermag.IntMag_ID FROM kat_intermag WHERE kat_intermag.IntMag_ID = 99"
 
-            Dim MyConnection As MySqlConnection
             Dim MyDataAdapter As MySqlDataAdapter
             Dim MyDataSet As DataSet
 
@@ -284,6 +289,8 @@ Partial Module Funkcionet_Perbashketa
             End If
 
         Catch myerror As Exception
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
