@@ -192,8 +192,8 @@ Partial Module Funkcionet_Perbashketa
 
 
     Public Sub _Lexo_Db_Version()
+        Dim MysqlConn As MySqlConnection = New MySqlConnection()
         Try
-            Dim MysqlConn As MySqlConnection = New MySqlConnection()
             Dim konfig As DataTable = New DataTable()
             MysqlConn.ConnectionString = My.Settings.DBConnStr
             MysqlConn.Open()
@@ -212,6 +212,8 @@ Partial Module Funkcionet_Perbashketa
 
         Catch ex As Exception
 
+        Finally
+            MysqlConn.Close()
         End Try
 
     End Sub
@@ -240,28 +242,28 @@ Partial Module Funkcionet_Perbashketa
             Dc1.Fill(Ds, "Firma")
             MysqlConn.Close()
 
-            ' Only Items 49 to 54 go through NotNull. Any other column that is NULL gives DBNull,
-            ' and assigning that to a typed setting throws. The Catch then shows the message and
-            ' skips every later assignment and all three logo files.
+            ' The optional text fields and Items 49 to 54 go through NotNull. Any other column that
+            ' is NULL gives DBNull, and assigning that to a typed setting throws. The Catch then
+            ' shows the message and skips every later assignment and all three logo files.
             My.Settings.Firma_Emri = Ds.Tables(0).Rows.Item(0).Item(1) 'Emri i Kompanise
             My.Settings.Firma_EmriShkurt = Ds.Tables(0).Rows.Item(0).Item(2) 'Emri i Shkurte i Kompanise
             My.Settings.Firma_EdbMK = Ds.Tables(0).Rows.Item(0).Item(4) 'Edb(matieniot) i Kompanise
 
-            My.Settings.Firma_Adresa = Ds.Tables(0).Rows.Item(0).Item(5) 'Adresa e Firmes
-            My.Settings.Firma_AdresaBr = Ds.Tables(0).Rows.Item(0).Item(6) 'Adresa Broj
-            My.Settings.Firma_Zip = Ds.Tables(0).Rows.Item(0).Item(7) 'Post Brojot
-            My.Settings.Firma_Mesto = Ds.Tables(0).Rows.Item(0).Item(8) 'Mesto
+            My.Settings.Firma_Adresa = NotNull(Ds.Tables(0).Rows.Item(0).Item(5), "") 'Adresa e Firmes
+            My.Settings.Firma_AdresaBr = NotNull(Ds.Tables(0).Rows.Item(0).Item(6), "") 'Adresa Broj
+            My.Settings.Firma_Zip = NotNull(Ds.Tables(0).Rows.Item(0).Item(7), "") 'Post Brojot
+            My.Settings.Firma_Mesto = NotNull(Ds.Tables(0).Rows.Item(0).Item(8), "") 'Mesto
 
-            My.Settings.Firma_email = Ds.Tables(0).Rows.Item(0).Item(11) 'E-Mail
-            My.Settings.Firma_web = Ds.Tables(0).Rows.Item(0).Item(12) 'Web Adresa
-            My.Settings.Firma_Tel = Ds.Tables(0).Rows.Item(0).Item(13) 'Tel
-            My.Settings.Firma_TelFax = Ds.Tables(0).Rows.Item(0).Item(14) 'Fax Tel
+            My.Settings.Firma_email = NotNull(Ds.Tables(0).Rows.Item(0).Item(11), "") 'E-Mail
+            My.Settings.Firma_web = NotNull(Ds.Tables(0).Rows.Item(0).Item(12), "") 'Web Adresa
+            My.Settings.Firma_Tel = NotNull(Ds.Tables(0).Rows.Item(0).Item(13), "") 'Tel
+            My.Settings.Firma_TelFax = NotNull(Ds.Tables(0).Rows.Item(0).Item(14), "") 'Fax Tel
             ' Item(15) is Firma_Maticen in the column list.
-            My.Settings.Firma_NrAmz = Ds.Tables(0).Rows.Item(0).Item(15) 'Nr. i Amzs
-            My.Settings.Firma_Ziro1 = Ds.Tables(0).Rows.Item(0).Item(16) 'Ziro 1
-            My.Settings.Firma_Depo1 = Ds.Tables(0).Rows.Item(0).Item(17) 'Depo1 1
-            My.Settings.Firma_Ziro2 = Ds.Tables(0).Rows.Item(0).Item(18) 'Ziro 2
-            My.Settings.Firma_Depo2 = Ds.Tables(0).Rows.Item(0).Item(19) 'Depo1 2
+            My.Settings.Firma_NrAmz = NotNull(Ds.Tables(0).Rows.Item(0).Item(15), "") 'Nr. i Amzs
+            My.Settings.Firma_Ziro1 = NotNull(Ds.Tables(0).Rows.Item(0).Item(16), "") 'Ziro 1
+            My.Settings.Firma_Depo1 = NotNull(Ds.Tables(0).Rows.Item(0).Item(17), "") 'Depo1 1
+            My.Settings.Firma_Ziro2 = NotNull(Ds.Tables(0).Rows.Item(0).Item(18), "") 'Ziro 2
+            My.Settings.Firma_Depo2 = NotNull(Ds.Tables(0).Rows.Item(0).Item(19), "") 'Depo1 2
 
             ' Firma_Arka is not loaded from the database. A value that is kept already must be
             ' numeric; anything else, including an empty string, becomes 1.
@@ -278,8 +280,8 @@ Partial Module Funkcionet_Perbashketa
             My.Settings.Prg_Odluka_Zadolzenie = Ds.Tables(0).Rows.Item(0).Item(28) 'Firma Zadolzuvanje(Pregrupirana ili ima cena na fakturio+ispratnica)
             My.Settings.Prg_Fin_Nalozi = Ds.Tables(0).Rows.Item(0).Item(29) 'Firma ima potreba od finansiski stavki
             ' Item(20) and Item(21) are Firma_Ziro3 and Firma_Depo3 in the column list above.
-            My.Settings.Firma_IBAN1 = Ds.Tables(0).Rows.Item(0).Item(20) 'IBAN Nr.
-            My.Settings.Firma_SWIFT1 = Ds.Tables(0).Rows.Item(0).Item(21) 'SWIFT Nr.
+            My.Settings.Firma_IBAN1 = NotNull(Ds.Tables(0).Rows.Item(0).Item(20), "") 'IBAN Nr.
+            My.Settings.Firma_SWIFT1 = NotNull(Ds.Tables(0).Rows.Item(0).Item(21), "") 'SWIFT Nr.
             My.Settings.Prg_Fakt_Barcode = Ds.Tables(0).Rows.Item(0).Item(30)     'Print Faktura Bar Code
 
             My.Settings.Prg_Opt_Maloprodazba = Ds.Tables(0).Rows.Item(0).Item(31)     'Maloprodazban
@@ -349,6 +351,7 @@ Partial Module Funkcionet_Perbashketa
     ''' </summary>
     Public Sub SqlBlob2File(ByVal DestFilePath As String)
 
+        Dim CN As New MySqlConnection(My.Settings.DBConnStr)
         Try
             'Remove File
             If File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
@@ -358,7 +361,6 @@ Partial Module Funkcionet_Perbashketa
             Dim Logo() As Byte
             ' The value 0 is the index of the first and only selected column, Firma_Logo.
             Dim ParamNo As Integer = 0
-            Dim CN As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand("SELECT firma.Firma_Logo FROM firma WHERE firma.Firma_ID = 1", CN)
             CN.Open()
             Dim reader As MySqlDataReader = cmd.ExecuteReader
@@ -381,6 +383,8 @@ Partial Module Funkcionet_Perbashketa
             fs.Close()
         Catch ex As Exception
 
+        Finally
+            CN.Close()
         End Try
     End Sub
 
