@@ -11,8 +11,8 @@ Partial Module Funkcionet_Perbashketa
             Select Case (lloji)
                 Case "D"
                     If My.Settings.Prg_llojProgrami = "KNIG" Then
-                        dtprej = "01.01." & My.Settings.Prg_Rabotna_Godina
-                        dtderi = "31.12." & My.Settings.Prg_Rabotna_Godina
+                        dtprej = New DateTime(CInt(My.Settings.Prg_Rabotna_Godina), 1, 1)
+                        dtderi = New DateTime(CInt(My.Settings.Prg_Rabotna_Godina), 12, 31)
                     Else
                         dtprej = Now
                         dtderi = Now
