@@ -64,14 +64,17 @@ Partial Module Funkcionet_Perbashketa
 
         SqlConn.ConnectionString = My.Settings.DBConnStr
         SqlConn.Open()
+        Try
 
-        ' The column is grouped descending so the first row holds its largest value, and the next
-        ' number is that plus one. For example, stored values 1, 2 and 7 give 8, and an empty
-        ' table gives 1. Table and column names go into the SQL text as given.
-        Sqlstr = "SELECT " & Colona & " as NumriMax  From " & tabela & " GROUP BY " & Colona & " DESC;"
-        SqlCmdData = New MySql.Data.MySqlClient.MySqlDataAdapter(Sqlstr, SqlConn)
-        SqlCmdData.Fill(dsNarPodatoci, "NumriMax")
-        SqlConn.Close()
+            ' The column is grouped descending so the first row holds its largest value, and the next
+            ' number is that plus one. For example, stored values 1, 2 and 7 give 8, and an empty
+            ' table gives 1. Table and column names go into the SQL text as given.
+            Sqlstr = "SELECT " & Colona & " as NumriMax  From " & tabela & " GROUP BY " & Colona & " DESC;"
+            SqlCmdData = New MySql.Data.MySqlClient.MySqlDataAdapter(Sqlstr, SqlConn)
+            SqlCmdData.Fill(dsNarPodatoci, "NumriMax")
+        Finally
+            SqlConn.Close()
+        End Try
         If dsNarPodatoci.Tables("numriMax").Rows.Count <= 0 Then
             NumFunIFatllog = 1
         Else
@@ -138,9 +141,12 @@ Partial Module Funkcionet_Perbashketa
                     SqlCmdData.Fill(dsNarPodatoci, "NumriMax")
                     SqlConn.Close()
 
-                    ' There is no empty check here. With no matching rows Rows(0) throws, the
-                    ' Catch absorbs it and the function returns 0.
-                    Nr_nalogut_max = dsNarPodatoci.Tables("NumriMax").Rows(0).Item(0) + 1
+                    ' With no matching rows the series starts at 1.
+                    If dsNarPodatoci.Tables("NumriMax").Rows.Count = 0 Then
+                        Nr_nalogut_max = 1
+                    Else
+                        Nr_nalogut_max = dsNarPodatoci.Tables("NumriMax").Rows(0).Item(0) + 1
+                    End If
 
                 Catch ex As Exception
 
@@ -223,7 +229,7 @@ Partial Module Funkcionet_Perbashketa
                       ByVal Knig_ETUnazivusl As String, ByVal Knig_ETUVredBezDDV As Double, ByVal Knig_ETUVredDDV As Double, ByVal Knig_ETUVredsoDDV As Double,
                       ByVal Knig_FID As String, ByVal tipetu As Byte)
 
-        ' Any error is absorbed here, so the caller gets no signal whether the row was written.
+        ' Any error is passed on to the caller.
         Try
             Dim ConnAD2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
 
@@ -246,7 +252,7 @@ Partial Module Funkcionet_Perbashketa
 
 
                 .Parameters.AddWithValue("@Mat_Knig_ProdMesto", Knig_ProdMesto)
-                .Parameters.AddWithValue("@Mat_Knig_Datum", Format(DatumFakt, "yyyy-MM-dd"))
+                .Parameters.AddWithValue("@Mat_Knig_Datum", Format(Knig_Datum, "yyyy-MM-dd"))
                 .Parameters.AddWithValue("@Mat_knig_TipDok", knig_TipDok)
                 .Parameters.AddWithValue("@Mat_Knig_BrDok", Knig_BrDok)
                 .Parameters.AddWithValue("@Mat_Knig_BrFakt", Knig_BrFakt)
@@ -269,7 +275,7 @@ Partial Module Funkcionet_Perbashketa
 
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -312,6 +318,8 @@ Partial Module Funkcionet_Perbashketa
 
         Catch ex As Exception
 
+        Finally
+            If ConDonator IsNot Nothing Then ConDonator.Close()
         End Try
     End Function
     Public Sub PRG_Delete_Mat_Knig_ETU(ByVal OLDFistavFID As String)
@@ -369,7 +377,7 @@ Partial Module Funkcionet_Perbashketa
     End Function
     ''' <summary>
     ''' Writes one price-adjustment row to mat_nivelacija, and Fidja ties it to its document. Errors
-    ''' are absorbed as in the ledger insert, so a failed write is silent.
+    ''' are passed on to the caller as in the ledger insert.
     ''' </summary>
     Public Sub PRG_Incizo_Mat_Nivelacija(ByVal Nivel_OE As String, ByVal Nivel_Data As Date, ByVal Nivel_NivBr As Integer, ByVal Nivel_Sifra As String, _
                     ByVal Nivel_ArtNaziv As String, ByVal Nivel_S_BrKart As Integer, ByVal Nivel_S_EdMera As String, ByVal Nivel_S_Kolicina As Double, _
@@ -438,7 +446,7 @@ Partial Module Funkcionet_Perbashketa
             End With
             ConnAD2.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -484,10 +492,9 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             daDonator = New MySql.Data.MySqlClient.MySqlDataAdapter(Sqlstr, ConDonator)
             daDonator.SelectCommand.Parameters.AddWithValue("@artSifra", artSifra)
-            ' The trailing % makes this a prefix match, and the outer query groups by article
-            ' only, so every sales point whose code starts with prodmesto is summed into one row.
-            ' For example, "1" also takes in "10" and "12".
-            daDonator.SelectCommand.Parameters.AddWithValue("@prodmesto", prodmesto & "%")
+            ' No % is added to a sales point, so LIKE matches only that one, and the outer query
+            ' sums its rows into one. An empty sales point (the orders pass "") takes in all.
+            daDonator.SelectCommand.Parameters.AddWithValue("@prodmesto", If(prodmesto = "", "%", prodmesto))
             daDonator.Fill(dt)
             ConDonator.Close()
 
