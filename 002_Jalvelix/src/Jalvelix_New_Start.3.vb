@@ -344,8 +344,8 @@ Partial Public Class Jalvelix_New_Start
 
     Public Sub _Username_Lexo_Shkruj(ByVal userid As Integer)
 
+        Dim ConnDB As New MySqlConnection
         Try
-            Dim ConnDB As New MySqlConnection
             Dim SqlCmd As MySqlDataAdapter
             Dim DT As New DataTable
             Dim SqlQuery As String
@@ -371,6 +371,8 @@ Partial Public Class Jalvelix_New_Start
             End If
             ConnDB.Close()
         Catch ex As Exception
+        Finally
+            ConnDB.Dispose()
         End Try
 
     End Sub
