@@ -51,7 +51,7 @@ Partial Public Class Jalvelix_New_Start
         Try
             Dim sqlQuery As String = " SELECT konplan_sint.Sint_ID_Kod FROM konplan_sint WHERE konplan_sint.Sint_ID_Kod = @sint "
             ''' To initialize the connection
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
             Dim sqlCommand1 As MySqlCommand
             Dim sqlDataAdapter1 As MySqlDataAdapter
             Dim sqlData1 As DataSet = New DataSet
@@ -80,9 +80,12 @@ Partial Public Class Jalvelix_New_Start
                     End With
                     sqlConnection1.Close()
                 Catch myerror As Exception
+                    MsgBox(myerror.Message, MsgBoxStyle.Critical)
                 End Try
             End If
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub UltraListBar2_ItemSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinListBar.ItemEventArgs) Handles LBFin.ItemSelected
@@ -293,7 +296,7 @@ Partial Public Class Jalvelix_New_Start
         Dim ds As New DataTable
         Try
             ''' To initialize the connection
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
             Dim sqlCommand1 As MySqlCommand
             Dim sqlDataAdapter1 As MySqlDataAdapter
 
@@ -305,7 +308,9 @@ Partial Public Class Jalvelix_New_Start
             sqlDataAdapter1.SelectCommand.Parameters.AddWithValue("@pass", passwordi)
             sqlDataAdapter1.Fill(ds)
             sqlConnection1.Close()
+            End Using
         Catch myerror As Exception
+            MsgBox(myerror.Message, MsgBoxStyle.Critical)
         End Try
         If ds.Rows.Count = 0 Then
             Return 0
