@@ -20,6 +20,7 @@ Partial Public Class Jalvelix_New_Start
             Dim MysqlConn As MySqlConnection
             MysqlConn = New MySqlConnection(My.Settings.DBConnStr)
             MysqlConn.Open()
+            Try
 
             Dim mysqlcommand = New MySqlCommand
 
@@ -28,7 +29,9 @@ Partial Public Class Jalvelix_New_Start
             mySqlDataAdap = New MySqlDataAdapter(SqlCmd, MysqlConn)
             mySqlDataAdap.Fill(myDataSet, "TABELA")
 
+            Finally
             MysqlConn.Close()
+            End Try
 
             cmb_ProdMesto.DataSource = myDataSet
             cmb_ProdMesto.DataMember = ""
@@ -54,7 +57,7 @@ Partial Public Class Jalvelix_New_Start
             cmb_ProdMesto.MaxDropDownItems = 20
 
         Catch myerror As Exception
-
+            MsgBox(myerror.ToString)
         End Try
     End Sub
 
@@ -88,6 +91,7 @@ Partial Public Class Jalvelix_New_Start
                 Dim MysqlConn As MySqlConnection
                 MysqlConn = New MySqlConnection(My.Settings.DBConnStr)
                 MysqlConn.Open()
+                Try
 
                 Dim mysqlcommand = New MySqlCommand(sqlcomm, MysqlConn)
                 ' A missing sales point becomes an empty string, so no stock row matches and every
@@ -102,7 +106,9 @@ Partial Public Class Jalvelix_New_Start
                 mySqlDataAdap = New MySqlDataAdapter(mysqlcommand)
                 mySqlDataAdap.Fill(_dt)
 
+                Finally
                 MysqlConn.Close()
+                End Try
 
                 i = 0
                 j = 0
