@@ -437,8 +437,8 @@ Public Class Jalvelix_New_Start_ObveLix
 
 
     Sub _Username_Lexo_Shkruj(ByVal userid As Integer)
+        Dim cnn As New MySqlConnection
         Try
-            Dim cnn As New MySqlConnection
             Dim SQL As MySqlDataAdapter
             Dim dt As New DataTable
             cnn.ConnectionString = My.Settings.DBConnStr
@@ -456,6 +456,8 @@ Public Class Jalvelix_New_Start_ObveLix
             End If
             cnn.Close()
         Catch ex As Exception
+        Finally
+            cnn.Close()
         End Try
     End Sub
 
@@ -758,8 +760,8 @@ Public Class Jalvelix_New_Start_ObveLix
         Dim Sqlss As String
         Sqlss = " SELECT prg_user.User_Level FROM prg_user WHERE prg_user.User_Pass = @passwordi;"
         Dim dt As New DataTable
+        Dim myConn As New MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim myConn As New MySqlConnection(My.Settings.DBConnStr)
             myConn.Open()
             Dim cmd As New MySqlCommand
             dt.Clear()
@@ -769,6 +771,8 @@ Public Class Jalvelix_New_Start_ObveLix
             myConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            myConn.Close()
         End Try
 
         If dt.Rows.Count = 0 Then
