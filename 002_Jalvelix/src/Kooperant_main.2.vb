@@ -103,7 +103,7 @@ Partial Public Class Kooperant_main
         Dim sqlStr As String = "SELECT koop_ID, Koop_d1, Koop_d2, Koop_d3, Koop_d4, Koop_d5, Koop_d6, Koop_d7, Koop_d8, Koop_d9, Koop_d10, Koop_d11, Koop_d12, Koop_d13, Koop_d14, Koop_d15, Koop_d16, Koop_d17, Koop_d18, Koop_d19, Koop_d20, Koop_d21, Koop_d22, Koop_d23, Koop_d24, Koop_d25, Koop_d26, Koop_d27, Koop_d28, Koop_d29, Koop_d30, Koop_d31, Koop_OdbProc, (SELECT SUM(kat_kompenzim.Kompenzim_Vlera) FROM kat_kompenzim WHERE kat_kompenzim.Kompenzim_KlientID = " & klientid & " AND kat_kompenzim.Kompenzim_Viti = " & viti & " AND kat_kompenzim.Kompenzim_Muaji = " & muaji & " AND Kompenzim_Art = @art), " & " Koop_Cena, Koop_VkupnoVlera, CONCAT(kat_koop.Klient_Emri,' ',kat_koop.Klient_Mbiemri, ' / ', kat_koop.Klient_Vendi) " & " FROM mat_koop, kat_koop " & " WHERE Koop_Koop_ID = " & klientid & " AND Koop_OrgEd = @oe AND Koop_Godina = " & viti & " AND Koop_Mesec = " & muaji & " AND Koop_Artikal = @art AND mat_koop.Koop_Koop_ID = kat_koop.Klient_ID ;"
         Dim sqlDT As New DataTable
         Try
-            Dim mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
             mySQLConn.Open()
             sqlDT.Clear()
             Dim sqlDA As New MySqlDataAdapter(sqlStr, mySQLConn)
@@ -111,6 +111,7 @@ Partial Public Class Kooperant_main
             sqlDA.SelectCommand.Parameters.AddWithValue("@oe", OE)
             sqlDA.Fill(sqlDT)
             mySQLConn.Close()
+            End Using
             ' Anything other than exactly one row, whether none or several, counts as "no data".
             ' All fields are zeroed, but the supplier id is kept.
             If sqlDT.Rows.Count = 1 Then
@@ -211,6 +212,7 @@ Partial Public Class Kooperant_main
             ' 35 is replaced here.
             matematika()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
