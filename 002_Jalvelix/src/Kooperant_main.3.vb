@@ -77,7 +77,7 @@ Partial Public Class Kooperant_main
 
         ' Inserts one row into mat_koop. The daily quantities and totals are stored exactly as
         ' passed, and the sum of d1 to d31 is not checked against the litres total.
-        Dim conn As MySql.Data.MySqlClient.MySqlConnection
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim Query As String
         Dim Command As MySql.Data.MySqlClient.MySqlCommand
 
@@ -151,6 +151,8 @@ Partial Public Class Kooperant_main
             ' The error is only shown to the user. The caller carries on as if the insert had run.
             MsgBox(ex.ToString)
 
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
@@ -162,7 +164,7 @@ Partial Public Class Kooperant_main
 
         ' Updates price, daily quantities and totals of one existing row. Point, year, month,
         ' cooperant and item are never changed by this sub.
-        Dim conn As MySql.Data.MySqlClient.MySqlConnection
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim Query As String
         Dim Command As MySql.Data.MySqlClient.MySqlCommand
 
@@ -242,6 +244,8 @@ Partial Public Class Kooperant_main
             ' steps.
             MsgBox(ex.ToString)
 
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
@@ -252,7 +256,7 @@ Partial Public Class Kooperant_main
 
 
         ' Removes one mat_koop row by its id alone. Point, month and cooperant are not checked.
-        Dim conn As MySql.Data.MySqlClient.MySqlConnection
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim Query As String
         Dim Command As MySql.Data.MySqlClient.MySqlCommand
 
@@ -279,6 +283,8 @@ Partial Public Class Kooperant_main
             ' The error is only shown to the user. The caller continues as if the delete had run.
             MsgBox(ex.ToString)
 
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
