@@ -4,6 +4,21 @@ Imports System.Threading
 Imports Xunit
 
 Public Class DownUpdateTests
+    ' Mono's WinForms ends each BackgroundWorker through the first thread that made a window; a thread that
+    ' outlives the tests takes that part, so that each test can run its window on a thread of its own.
+    Shared Sub New()
+        Dim ready As New ManualResetEvent(False)
+        Dim pump As New Thread(
+            Sub()
+                Dim context As New System.Windows.Forms.WindowsFormsSynchronizationContext()
+                ready.Set()
+                System.Windows.Forms.Application.Run()
+            End Sub)
+        pump.IsBackground = True
+        pump.Start()
+        ready.WaitOne()
+    End Sub
+
     ' Update: Form1 downloads the eight files of GetTable from the update server (the stand-in,
     ' reached through http_proxy as in 001_DownUpdate/run.sh), puts each in its place and starts jalvelix.exe.
     <Fact>
@@ -77,6 +92,70 @@ Public Class DownUpdateTests
                 waited += 200
             End While
             Assert.True(IO.File.Exists(marker), "jalvelix.exe was not started")
+        Finally
+            server.Stop()
+            Environment.SetEnvironmentVariable("http_proxy", oldProxyVariable)
+            WebRequest.DefaultWebProxy = oldProxy
+        End Try
+        Try
+            Directory.Delete(root, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    ' A file the server does not have stops the update after the error is told: nothing is put in its place
+    ' and jalvelix.exe is not started (the boxes are closed as they come).
+    <Fact>
+    Public Sub UpdateStopsWhenAFileIsMissingOnTheServer()
+        Dim root As String = Path.Combine(Path.GetTempPath(), "downupdate-" & Guid.NewGuid().ToString("N"))
+        Dim served As String = Path.Combine(root, "server")
+        Dim app As String = Path.Combine(root, "app")
+        Directory.CreateDirectory(Path.Combine(served, "prg"))
+        Directory.CreateDirectory(app)
+        IO.File.WriteAllBytes(Path.Combine(served, "prg", "DownUpdate.exe"), New Byte(999) {})
+        IO.File.WriteAllBytes(Path.Combine(served, "prg", "Jalvelix.exe"), New Byte(999) {}) ' mysql.exe and the rest are missing
+
+        Dim server As New UpdateServer.ProxyServer(0, served)
+        server.Start()
+        Dim oldProxyVariable As String = Environment.GetEnvironmentVariable("http_proxy")
+        Dim oldProxy As IWebProxy = WebRequest.DefaultWebProxy
+        Dim boxes As Integer = 0
+        Try
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & server.Port)
+            WebRequest.DefaultWebProxy = WebRequest.GetSystemWebProxy()
+            Dim failure As Exception = Nothing
+            Dim ui As New Thread(
+                Sub()
+                    Dim watch As New System.Windows.Forms.Timer With {.Interval = 100}
+                    AddHandler watch.Tick,
+                        Sub()
+                            For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form).ToList()
+                                If f.GetType().FullName.Contains("MessageBox") Then
+                                    boxes += 1
+                                    f.Close()
+                                End If
+                            Next
+                        End Sub
+                    Try
+                        Dim form As New DownUpdate.Form1()
+                        form.AppStartup = app
+                        form.Show()
+                        watch.Start()
+                        form.btnDownload.PerformClick()
+                        Assert.True(form.IsDisposed, "Form1 closes when the update stops")
+                    Catch ex As Exception
+                        failure = ex
+                    Finally
+                        watch.Stop()
+                        watch.Dispose()
+                    End Try
+                End Sub)
+            ui.IsBackground = True
+            ui.Start()
+            Assert.True(ui.Join(TimeSpan.FromSeconds(60)), "the update did not end")
+            If failure IsNot Nothing Then Throw New Exception("Update failed", failure)
+            Assert.True(boxes > 0, "the failed download was not told")
+            Assert.False(IO.File.Exists(Path.Combine(app, "jalvelix.exe")), "jalvelix.exe put in place after a failed download")
         Finally
             server.Stop()
             Environment.SetEnvironmentVariable("http_proxy", oldProxyVariable)
