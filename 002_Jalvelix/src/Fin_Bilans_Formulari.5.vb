@@ -503,10 +503,10 @@ Partial Public Class Fin_Bilans_Formulari
         End If
 
 
-        '   Literal BU 256, I F   B u 252  >   B U 250  A N D  B U 251  =  0 ;   I S   E Q   Z E R O = (B u 252  -  B U 250 )  +  B U 253  -  B U 254 ) ,  P R E V  R C
+        '   Literal BU 256, I F   B u 252  >   B U 250  A N D  B U 251  =  0 ;   I S   E Q   Z E R O = (B u 252  -  B U 250 )  -  B U 253  +  B U 254 ) ,  P R E V  R C
         If bu252.Value > bu250.Value Then
             If bu251.Value = 0 Then
-                If bu256.Value <> bu252.Value - bu250.Value + bu253.Value - bu254.Value Then
+                If bu256.Value <> bu252.Value - bu250.Value - bu253.Value + bu254.Value Then
                     bu256.Appearance.BackColor = Color.LightSalmon
                     str = str & "     BU256    " & vbNewLine
                 Else
@@ -566,8 +566,8 @@ Partial Public Class Fin_Bilans_Formulari
         End If
 
         If bu256.Value > 0 Then
-            ' While bu256 is positive, bu251 may be 0 only when bu252 + bu254 exceeds 250.
-            If bu251.Value > 0 Or bu252.Value + bu254.Value > 250 Then
+            ' While bu256 is positive, bu251 may be 0 only when bu252 + bu254 exceeds bu250.
+            If bu251.Value > 0 Or bu252.Value + bu254.Value > bu250.Value Then
                 bu251.Appearance.BackColor = Color.White
             Else
                 bu251.Appearance.BackColor = Color.LightSalmon
