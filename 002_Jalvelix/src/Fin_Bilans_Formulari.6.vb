@@ -40,7 +40,7 @@ Partial Public Class Fin_Bilans_Formulari
             Case 0
                 razlika.Appearance.BackColor = Color.White
             Case Else
-                pom = "AKTIVA  - PASIVA"
+                pom = "AKTIVA  - PASIVA" & vbNewLine
                 razlika.Appearance.BackColor = Color.LightCoral
 
         End Select
@@ -350,7 +350,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(pbu272.Value) = 0 Then
                 If pbu287.Value <> pbu285.Value - pbu271.Value Then
                     pbu287.Appearance.BackColor = Color.LightSalmon
-                    pom = pom + "     pbu285    " & vbNewLine
+                    pom = pom + "     pbu287    " & vbNewLine
                 Else
                     pbu287.Appearance.BackColor = Color.White
                 End If
@@ -361,7 +361,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(pbu271.Value) = 0 Then
                 If pbu287.Value <> pbu272.Value + pbu285.Value Then
                     pbu287.Appearance.BackColor = Color.LightSalmon
-                    pom = pom + "     pbu272    " & vbNewLine
+                    pom = pom + "     pbu287    " & vbNewLine
                 Else
                     pbu287.Appearance.BackColor = Color.White
                 End If
@@ -401,7 +401,7 @@ Partial Public Class Fin_Bilans_Formulari
                 If pbu270.Value > 0 Then
                     If pbu291.Value <> pbu270.Value + pbu287.Value Then
                         pbu291.Appearance.BackColor = Color.LightSalmon
-                        pom = pom + "     pbu287    " & vbNewLine
+                        pom = pom + "     pbu291    " & vbNewLine
                     Else
                         pbu291.Appearance.BackColor = Color.White
                     End If
@@ -578,6 +578,10 @@ Partial Public Class Fin_Bilans_Formulari
                 pbu251.Appearance.BackColor = Color.LightSalmon
                 pom = pom + "     pbu251    " & vbNewLine
             End If
+        End If
+
+        If pom <> "" Then
+            MsgBox(pom)
         End If
 
         ' Called after every colour above is set.
