@@ -406,7 +406,7 @@ Public Class FinanceTests
                      CType(GetM(f, "btn_prodolzi"), Button).PerformClick()
                  End Sub, boxes, statements)
             Assert.Equal(2, checks.Count)
-            Assert.True(checks(0).Length = 1 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800"), String.Join(" / ", checks(0)))
+            Assert.True(checks(0).Length = 2 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800") AndAlso checks(0)(1).Contains("AKTIVA  - PASIVA"), String.Join(" / ", checks(0)))
             Assert.Empty(checks(1))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
             Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
