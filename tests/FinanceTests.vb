@@ -382,6 +382,8 @@ Public Class FinanceTests
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            ' liabilities less the debit balances on their accounts: 270 500 less 271 50, and 266 20 on its own
+            Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob) VALUES ('270000', 0, 500), ('271000', 50, 0), ('266000', 20, 0)")
             Dim checks As New List(Of String())
             Dim statements As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_Formulari", Sub(d)
@@ -414,6 +416,7 @@ Public Class FinanceTests
             Assert.Equal(900.0, CDbl(rows.Rows(0)(1)))
             Assert.Equal(700.0, CDbl(rows.Rows(1)(1)))
             Assert.Equal(200.0, CDbl(rows.Rows(2)(1)))
+            Assert.Equal({450.0, -20.0}, Query(conn, "SELECT Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (84, 107) ORDER BY Bil_BS_AOP").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray())
             Assert.Equal(112, CInt(Query(conn, "SELECT COUNT(*) FROM bilans_bs").Rows(0)(0)))
             ' the income statement's lines go to bilans_bu, which the AOP report reads
             Assert.Equal(1500.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
@@ -520,6 +523,31 @@ Public Class FinanceTests
             Assert.Equal(400.0, saldo("100000"))
             Assert.Equal(1000.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
             Assert.True(CInt(Query(conn, "SELECT COUNT(*) FROM dan_bilans").Rows(0)(0)) >= 51)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, organisations with a profit tax: an advance paid on 810 larger than the year's tax (10% of the
+    ' 1000 entered on the tax form) is closed, the tax against it and the rest to 170010, and the entries balance.
+    <Fact>
+    Public Sub Organisations_closing_entries_close_an_advance_larger_than_the_tax()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('810000', 'Аконтации'), ('170010', 'Побарувања за повеќе платен данок')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 5, '810000', '" & Today.Year & "-04-01', 'аконтација', 150, 0), (10, 5, '100000', '" & Today.Year & "-04-01', 'аконтација', 0, 150)")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_ORG_DB", Sub(d)
+                                          CType(GetM(d, "d02"), Object).Value = 1000.0
+                                          CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                      End Sub},
+                {"Fin_Bilans_Org_Formulari", Sub(d) d.Close()}}
+            Dim saldo = YearEnd(conn, "O", boxes, dialogs)
+            Assert.Equal(0.0, saldo("810000"))
+            Assert.Equal(50.0, saldo("170010"))
+            Assert.Equal(0.0, saldo.Values.Sum())
         Finally
             Drop(conn)
         End Try
