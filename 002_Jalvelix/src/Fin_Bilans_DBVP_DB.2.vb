@@ -51,12 +51,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @grupa"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(3)) = True Then
@@ -148,12 +151,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @Sint"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@Sint", Sint & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@Sint", Sint & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(2)) = True Then
