@@ -460,23 +460,24 @@ Public Class FinanceTests
     ''' <summary>
     ''' The year-end of a company of the type given, as the annual-accounts window (RB52) runs it on a year's revenue of
     ''' 1000 and expenses of 600: the period's postings and closing sheet (UltraButton7), then the closing entries
-    ''' (btn_prodolzi, reached through the checks btn1 ... btn7), their entry 998 saved as it stands at each review.
-    ''' Returns the balance (debit less credit) of each account afterwards.
+    ''' (btn_prodolzi, reached through the checks btn1 ... btn7), their entry 998 saved as it stands at each review
+    ''' (unless dialogs handles the review), with production (chk_600) where asked. Returns the balance (debit less credit) of each account afterwards.
     ''' </summary>
-    Private Shared Function YearEnd(conn As String, tip As String, boxes As List(Of String), dialogs As Dictionary(Of String, Action(Of Form))) As Dictionary(Of String, Double)
+    Private Shared Function YearEnd(conn As String, tip As String, boxes As List(Of String), dialogs As Dictionary(Of String, Action(Of Form)), Optional production As Boolean = False) As Dictionary(Of String, Double)
         Dim was = GetSetting("Firma_Tip")
         Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('400000', 'Материјали'), ('740000', 'Приходи')")
         Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
              "(10, 1, '100000', '" & y & "-02-01', 'уплата', 1000, 0), (10, 1, '740000', '" & y & "-02-01', 'уплата', 0, 1000), " &
              "(10, 2, '400000', '" & y & "-03-01', 'материјал', 600, 0), (10, 2, '100000', '" & y & "-03-01', 'материјал', 0, 600)")
         dialogs("Fin_Zaklucen_List_Stavki") = Sub(d) d.Close()
-        dialogs("Fin_NewLook_Stavki") = Sub(d) CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+        If Not dialogs.ContainsKey("Fin_NewLook_Stavki") Then dialogs("Fin_NewLook_Stavki") = Sub(d) CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
         Try
             SetSetting("Firma_Tip", tip)
             OnUi(Sub()
                      Dim f = Make("Fin_Bilans_form")
                      f.Show() : Application.DoEvents()
                      CType(GetM(f, "UltraButton7"), Button).PerformClick()
+                     If production Then CType(GetM(f, "chk_600"), Object).Checked = True
                      CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty)
                  End Sub, boxes, dialogs)
         Finally
@@ -585,6 +586,61 @@ Public Class FinanceTests
             Assert.Equal(40.0, CDbl(Query(conn, "SELECT DB_Vlera FROM dan_bilans WHERE DB_AOP = 50").Rows(0)(0)))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
         Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, companies with production (chk_600): class 4 goes through 600 to the 630 accounts, and the balances of
+    ' all of them close against 700000, so the closing entries balance.
+    <Fact>
+    Public Sub Production_companies_close_every_630_account_into_700()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Fin_Zavrshna")
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('630000', 'Производи'), ('630100', 'Производи 2')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 5, '630000', '" & Today.Year & "-04-01', 'производи', 300, 0), (10, 5, '630100', '" & Today.Year & "-04-01', 'производи', 200, 0), (10, 5, '100000', '" & Today.Year & "-04-01', 'производи', 0, 500)")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_Marza_639", Sub(d) CType(GetM(d, "btn_Da"), Button).PerformClick()},
+                {"Fin_Bilans_Formulari", Sub(d) d.Close()}}
+            ' the closing ends with the statements, after the first review
+            SetSetting("Prg_Fin_Zavrshna", "0")
+            Dim saldo = YearEnd(conn, "F", boxes, dialogs, True)
+            Assert.Equal(0.0, saldo("630000"))
+            Assert.Equal(0.0, saldo("630100"))
+            Assert.Equal(0.0, saldo.Values.Sum())
+        Finally
+            SetSetting("Prg_Fin_Zavrshna", was)
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, companies: the user who leaves the review of the closing entries without saving stops the closing, and
+    ' no statements follow, also where the closing ends with them (Prg_Fin_Zavrshna 0).
+    <Fact>
+    Public Sub Leaving_the_review_of_the_closing_entries_opens_no_statements()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Fin_Zavrshna")
+        Try
+            Dim statements = False
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_NewLook_Stavki", Sub(d)
+                                           ' as DILEXIT does when the user answers Yes
+                                           Program.GetType("Jalvelix.Variables").GetField("_Global_Nalog_STOP", Any).SetValue(Nothing, 1)
+                                           d.Close()
+                                       End Sub},
+                {"Fin_Bilans_Formulari", Sub(d)
+                                             statements = True
+                                             d.Close()
+                                         End Sub}}
+            SetSetting("Prg_Fin_Zavrshna", "0")
+            YearEnd(conn, "F", boxes, dialogs)
+            Assert.False(statements, "the statements opened after the closing was stopped")
+        Finally
+            Program.GetType("Jalvelix.Variables").GetField("_Global_Nalog_STOP", Any).SetValue(Nothing, 0)
+            SetSetting("Prg_Fin_Zavrshna", was)
             Drop(conn)
         End Try
     End Sub
