@@ -44,7 +44,7 @@ Partial Public Class Fin_Bilans_form
     Public Function Danok_DB_F() As Double 'Sa 21.25%
         Try
             Dim query As String = "SELECT dan_bilans.DB_Vlera FROM dan_bilans WHERE dan_bilans.DB_AOP = 50"
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim ds7 As New DataSet
             conn.Open()
             Dim myQuery As New MySqlCommand
@@ -57,6 +57,7 @@ Partial Public Class Fin_Bilans_form
             Else
                 Return ds7.Tables(0).Rows(0)(0)
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Function
