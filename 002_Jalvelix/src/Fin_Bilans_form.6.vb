@@ -389,7 +389,7 @@ Partial Public Class Fin_Bilans_form
     Public Sub kontrolokonto_F(konto As String)
         'kontrola na postoeckite konta
         Dim prashanjeDoch_F As String
-        Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+        Using conn As New MySqlConnection(My.Settings.DBConnStr)
         Dim dataset As New DataSet
         Dim adapter As MySqlDataAdapter
         Dim rowCount = 0
@@ -509,6 +509,7 @@ Partial Public Class Fin_Bilans_form
             End Try
 
         End If
+        End Using
 
 
     End Sub
