@@ -24,6 +24,7 @@ Partial Public Class Fin_Bilans_form
         Dim DS_proveri_konto As DataSet
         sSQL_Proveri_Kartica = " SELECT konplan_anal.Anal_konto FROM konplan_anal WHERE konplan_anal.Anal_konto = @konto "
         Conn = New MySqlConnection(My.Settings.DBConnStr)
+        Using Conn
         DS_proveri_konto = New DataSet
         Conn.Open()
         Dim command As MySqlCommand = New MySqlCommand
@@ -91,6 +92,7 @@ Partial Public Class Fin_Bilans_form
             End With
             Conn.Close()
         End If
+        End Using
 
 
     End Sub
