@@ -958,14 +958,25 @@ Public Class FinanceTests
             Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun, Amort_Llog_Shuma, Amort_PoslGodAmort) VALUES " &
                  "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01', 3000, 2023), (2, '022000', 'Компјутер', 5500, 500, 20, NULL, 0, 0), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01', 0, 0)")
             Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
-            Dim listed As DataTable = Nothing
+            Dim listed As DataTable = Nothing, corrected As DataTable = Nothing
+            ' the first asset corrected to 6 months: half a year at the same monthly amount
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Osn_Presmetka_browse_Par", Sub(d)
+                                                     CType(GetM(d, "t_Meseci"), Object).Value = 6
+                                                     CallM(d, "t_nabvred_Leave", GetM(d, "t_Meseci"), EventArgs.Empty)
+                                                     CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
+                                                 End Sub}}
             OnUi(Sub()
                      Dim f = Make("Fin_Osn_Presmetka_amort_Par")
                      f.Show() : Application.DoEvents()
                      CallM(f, "btn_Presmetaj_Click", Nothing, EventArgs.Empty)
-                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     listed = CType(dg.DataSource, DataTable)
+                     dg.CurrentCell = dg.Rows(0).Cells(0)
+                     CallM(f, "btn_Otvori_Click", Nothing, EventArgs.Empty)
+                     corrected = CType(dg.DataSource, DataTable)
                      f.Close()
-                 End Sub, New List(Of String))
+                 End Sub, New List(Of String), dialogs)
             Assert.Equal(2, listed.Rows.Count)
             Assert.Equal("Возило", listed.Rows(0)("Назив"))
             Assert.Equal(3000.0, CDbl(listed.Rows(0)("Отпишано")))
@@ -975,6 +986,8 @@ Public Class FinanceTests
             Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
             Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
             Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))
+            Assert.Equal(75.0, CDbl(corrected.Rows(0)("Месечно")))
+            Assert.Equal(450.0, CDbl(corrected.Rows(0)("Амортизација")))
         Finally
             Drop(conn)
         End Try
