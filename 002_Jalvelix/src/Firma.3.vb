@@ -278,6 +278,7 @@ Partial Public Class Firma
                     .ExecuteNonQuery()
                 End With
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
             conn.Close()
         End If
