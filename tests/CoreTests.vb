@@ -196,6 +196,33 @@ Public Class CoreTests
         End Try
     End Sub
 
+    ' Company data: a register number left empty stops the save with a message before anything is
+    ' written, and the window stays open.
+    <Fact>
+    Public Sub CompanyDataRefusesAnEmptyRegisterNumber()
+        Dim oldName = CStr(Scalar("SELECT Firma_Emri FROM firma WHERE Firma_ID = 1"))
+        Try
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Reset()
+                     Dim answers As New Answers()
+                     Dim f As New Jalvelix.Firma()
+                     f.Show()
+                     Application.DoEvents()
+                     answers.Messages.Clear()
+                     f.txt_emri.Text = "Proba Firma"
+                     f.txt_arkaNum.Text = ""
+                     f.Button1.PerformClick()
+                     answers.Stop()
+                     Assert.Equal(1, answers.Messages.Count)
+                     Assert.True(f.Visible)
+                     f.Close()
+                 End Sub)
+            Assert.Equal(oldName, CStr(Scalar("SELECT Firma_Emri FROM firma WHERE Firma_ID = 1")))
+        Finally
+            Sql("UPDATE firma SET Firma_Emri = @p0 WHERE Firma_ID = 1", oldName)
+        End Try
+    End Sub
+
     ' Minimum-stock watch (UltraButton1): articles whose stock is under 110% of their minimum are
     ' listed, the others are not.
     <Fact>
