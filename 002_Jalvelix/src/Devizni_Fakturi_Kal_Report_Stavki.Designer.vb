@@ -287,7 +287,7 @@ Partial Class Devizni_Fakturi_Kal_Report_Stavki
         Me.TextBox70.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox70.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox70.TextWrap = True
-        Me.TextBox70.Value = "Царина"
+        Me.TextBox70.Value = "Износ на ДДВ"
         Me.TextBox71.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Inch(6.4567718505859375R), Telerik.Reporting.Drawing.Unit.Inch(0.000039418537198798731R))
         Me.TextBox71.Name = "TextBox71"
         Me.TextBox71.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Inch(0.59047234058380127R), Telerik.Reporting.Drawing.Unit.Inch(0.22436983883380889R))
