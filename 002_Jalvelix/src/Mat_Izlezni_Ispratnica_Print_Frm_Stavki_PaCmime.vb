@@ -210,7 +210,7 @@ Public Class Mat_Izlezni_Ispratnica_Print_Frm_Stavki_PaCmime
         Me.textBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7617994546890259), Telerik.Reporting.Drawing.Unit.Cm(0.3998999297618866))
         Me.textBox27.Style.Font.Name = "Tahoma"
         Me.textBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8)
-        Me.textBox27.Value = "= PageNumber"
+        Me.textBox27.Value = "= PageCount"
         '
         'textBox26
         '
