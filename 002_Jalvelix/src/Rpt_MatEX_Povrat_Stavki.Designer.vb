@@ -261,7 +261,7 @@ Partial Class Rpt_MatEX_Povrat_Stavki
         Me.textBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.76179945468902588R), Telerik.Reporting.Drawing.Unit.Cm(0.39989992976188660R))
         Me.textBox27.Style.Font.Name = "Tahoma"
         Me.textBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8R)
-        Me.textBox27.Value = "= PageNumber"
+        Me.textBox27.Value = "= PageCount"
         '
         'textBox26
         '
