@@ -339,7 +339,7 @@ Partial Public Class Rpt_Mat_Kalkulacii_Stavki
         Me.textBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7617994546890259R), Telerik.Reporting.Drawing.Unit.Cm(0.5080004930496216R))
         Me.textBox27.Style.Font.Name = "Tahoma"
         Me.textBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
-        Me.textBox27.Value = "= PageNumber"
+        Me.textBox27.Value = "= PageCount"
         '
         'textBox26
         '
