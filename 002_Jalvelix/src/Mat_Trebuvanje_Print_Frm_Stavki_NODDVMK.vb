@@ -361,7 +361,7 @@ Public Class Mat_Trebuvanje_Print_Frm_Stavki_NODDVMK
         Me.textBox27.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.7617994546890259R), Telerik.Reporting.Drawing.Unit.Cm(0.3998999297618866R))
         Me.textBox27.Style.Font.Name = "Tahoma"
         Me.textBox27.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
-        Me.textBox27.Value = "= PageNumber"
+        Me.textBox27.Value = "= PageCount"
         '
         'textBox26
         '
