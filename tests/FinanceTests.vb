@@ -783,6 +783,39 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 3 with debit and credit kept side by side (Prg_Opt_FinStavki_DolziPobaruva 1): a line with equal debit and
+    ' credit is stored with its own amount, not the amount of the line above.
+    <Fact>
+    Public Sub A_two_sided_line_with_equal_debit_and_credit_stores_its_own_amount()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Opt_FinStavki_DolziPobaruva")
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri, Anal_Sub) VALUES ('100000', 'Жиро сметка', 0), ('740000', 'Приходи', 0)")
+            Exec(conn, "INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_Emri) VALUES (10, 'Извод')")
+            SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+            SetSetting("Prg_Opt_FinStavki_DolziPobaruva", "1")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(s)
+                                                                                                        Line(s, "100000", "уплата", 300, 0)
+                                                                                                        Line(s, "740000", "пренос", 50, 0)
+                                                                                                        Typed(s, 1, 5, 50.0)
+                                                                                                        CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                                                                                                    End Sub}}
+            OnUi(Sub()
+                     Dim p = Make("Fin_NewLook_Nov_Par")
+                     p.Show() : Application.DoEvents()
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes, dialogs)
+            Dim rows = Query(conn, "SELECT Fin_Stav_Iznos, Fin_Stav_dp FROM fin_stav ORDER BY Fin_Stav_nr_rend")
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal("I", rows.Rows(1)(1))
+            Assert.Equal(50.0, CDbl(rows.Rows(1)(0)))
+        Finally
+            SetSetting("Prg_Opt_FinStavki_DolziPobaruva", was)
+            Drop(conn)
+        End Try
+    End Sub
+
     ''' <summary>The company logo the reports read as AppStartup & "\" & Firma_Emri & ".jpg" (under that literal name on Mono).</summary>
     Private Shared Sub Logo()
         Dim folder = Path.Combine(Path.GetTempPath(), "fin_logo")
