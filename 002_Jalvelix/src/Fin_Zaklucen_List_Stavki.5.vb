@@ -389,7 +389,7 @@ VijoNeKontin:
 
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightSalmon
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
@@ -576,7 +576,7 @@ VijoNeKontin:
                         DG2.Item(13, k).Value = Vlera_Kredi
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightSalmon
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
