@@ -74,8 +74,12 @@ Partial Public Class Fin_Bilans_Org_Formulari
     End Function
     Function SumDB28() As Double
 
-        ' Can be negative. SumDB43 takes the negative case separately.
-        Return d01.Value - d27.Value
+        ' Only a positive difference is kept. SumDB43 takes the negative case separately.
+        If (d01.Value - d27.Value) > 0 Then
+            Return d01.Value - d27.Value
+        Else
+            Return 0
+        End If
 
     End Function
     Function SumDB30() As Double
@@ -117,13 +121,16 @@ Partial Public Class Fin_Bilans_Org_Formulari
         stavakeenda = " SELECT fin_stav.Fin_Stav_KonPlan_Anal_ID, fin_stav.Fin_Stav_Dolzi, fin_stav.Fin_Stav_Pobaruva FROM fin_stav WHERE fin_stav.Fin_Stav_tip_nal_ID = 998 AND fin_stav.Fin_Stav_Br_nalog = 998 AND fin_stav.Fin_Stav_KonPlan_Anal_ID LIKE '8%'"
         conn = New MySqlConnection(My.Settings.DBConnStr)
         sqlDtSe = New DataSet()
+        Try
         conn.Open()
         cmd = New MySqlCommand
 
         sqlDtSe.Clear()
         Fin_bilansDa = New MySqlDataAdapter(stavakeenda, conn)
         Fin_bilansDa.Fill(sqlDtSe, "fin_bilans")
+        Finally
         conn.Close()
+        End Try
 
 
         If sqlDtSe.Tables(0).Rows.Count > 0 Then
