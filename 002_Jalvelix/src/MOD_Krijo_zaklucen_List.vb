@@ -28,9 +28,8 @@ Module MOD_Krijo_zaklucen_List
 
         ' The table is emptied before inserting, so zaklucen_list holds only the rows of the
         ' latest run.
-        fshi_db()  'FSHI DB
-
-        incizo_db() 'INCIZO NE DB 
+        ' When emptying fails, nothing is inserted, so the old rows are not doubled.
+        If fshi_db() Then incizo_db() 'FSHI DB, INCIZO NE DB
 
         ' The built rows are exposed through Variables._Fin_Zak_List_final for the report.
         Variables._Fin_Zak_List_final = _fin_zak_List
@@ -443,10 +442,10 @@ Module MOD_Krijo_zaklucen_List
         Return table
     End Function
 
-    Sub fshi_db()
-
+    Function fshi_db() As Boolean
+        Dim cn As MySqlConnection = Nothing
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            cn = New MySqlConnection(My.Settings.DBConnStr)
 
             Dim q As String
             Dim cmd As New MySqlCommand()
@@ -464,12 +463,13 @@ Module MOD_Krijo_zaklucen_List
             End With
 
             cn.Close()
-
+            Return True
         Catch ex As Exception
+            If cn IsNot Nothing Then cn.Close()
             MsgBox(ex.ToString)
         End Try
-
-    End Sub
+        Return False
+    End Function
 
     ''' <summary>
     ''' One connection is reused for every row and is opened and closed per insert. Each row is a
