@@ -554,6 +554,31 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 12, organisations, on a loss: the profit-tax form's tax base (AOP 28, AOP 01 - AOP 27 >= 0) stays at 0 and
+    ' no tax is computed; the loss goes to the tax credit line (AOP 43) alone.
+    <Fact>
+    Public Sub Organisations_profit_tax_form_takes_no_tax_on_a_loss()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim rate = Program.GetType("Jalvelix.Variables", True).GetField("Bilans_Danok_na_Dobivka", Any)
+        Dim was = rate.GetValue(Nothing)
+        Try
+            rate.SetValue(Nothing, 10.0)
+            Dim shown As Double() = Nothing
+            OnUi(Sub()
+                     Dim f = Make("Fin_Bilans_ORG_DB")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "d02"), Object).Value = 100.0
+                     CType(GetM(f, "d27"), Object).Value = 150.0
+                     shown = {"d28", "d31", "d43"}.Select(Function(n) CDbl(CType(GetM(f, n), Object).Value)).ToArray()
+                 End Sub, boxes)
+            Assert.Equal({0.0, 0.0, -50.0}, shown)
+        Finally
+            rate.SetValue(Nothing, was)
+            Drop(conn)
+        End Try
+    End Sub
+
     ' Job 12, companies (Firma_Tip "F"): the closing entries close class 4 through 491 into 700 and class 7 into 800;
     ' the profit-tax form (Fin_Bilans_DBVP_DB, chosen in Fin_Bilans_DBVPDB_par) takes its 10% of the profit, which the
     ' entries book on 233 with the rest of the profit on 951, and the statements that follow are saved.
