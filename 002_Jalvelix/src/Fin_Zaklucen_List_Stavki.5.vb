@@ -48,8 +48,11 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         DtSallings.Clear()
 
         Dr_Selling = New MySqlDataAdapter(Sql, Cn_Selling)
-        Dr_Selling.Fill(DtSallings)
-        Cn_Selling.Close()
+        Try
+            Dr_Selling.Fill(DtSallings)
+        Finally
+            Cn_Selling.Close()
+        End Try
         Vlera_Debi = 0
         Vlera_Kredi = 0
 
@@ -208,8 +211,11 @@ VijoNeKontin:
         DtSallings.Clear()
 
         Dr_Selling = New MySqlDataAdapter(Sql, Cn_Selling)
-        Dr_Selling.Fill(DtSallings)
-        Cn_Selling.Close()
+        Try
+            Dr_Selling.Fill(DtSallings)
+        Finally
+            Cn_Selling.Close()
+        End Try
         '----------------------------------------
 
 
@@ -329,8 +335,11 @@ VijoNeKontin:
         DtGrupa.Clear()
 
         Dr_Grupa = New MySqlDataAdapter(sql, Cn_Grupa)
-        Dr_Grupa.Fill(DtGrupa)
-        Cn_Grupa.Close()
+        Try
+            Dr_Grupa.Fill(DtGrupa)
+        Finally
+            Cn_Grupa.Close()
+        End Try
         '----------------------------------------
 
 
@@ -464,8 +473,11 @@ VijoNeKontin:
         DtSitetik.Clear()
 
         Dr_Sitetik = New MySqlDataAdapter(sql, Cn_Sitetik)
-        Dr_Sitetik.Fill(DtSitetik)
-        Cn_Sitetik.Close()
+        Try
+            Dr_Sitetik.Fill(DtSitetik)
+        Finally
+            Cn_Sitetik.Close()
+        End Try
 
         Dim Vlera_Debi As Double
         Dim Vlera_Kredi As Double
@@ -533,8 +545,11 @@ VijoNeKontin:
             DtGruaa.Clear()
 
             DrGruaa = New MySqlDataAdapter(sql, CnGrupa)
-            DrGruaa.Fill(DtGruaa)
-            CnGrupa.Close()
+            Try
+                DrGruaa.Fill(DtGruaa)
+            Finally
+                CnGrupa.Close()
+            End Try
             Grupa_konto = ""
 
             For J = 0 To DtGruaa.Rows.Count - 1
