@@ -78,8 +78,11 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         konekcioni.Open()
         Dim Command2 As New MySqlCommand
         dt4.Clear()
-        tabela.Fill(dt4)
-        konekcioni.Close()
+        Try
+            tabela.Fill(dt4)
+        Finally
+            konekcioni.Close()
+        End Try
 
         kredit = 0
         dijt = 0
@@ -138,8 +141,11 @@ Partial Public Class Fin_Zaklucen_List_Stavki
             Dim dt_Klasa As New DataTable
             konekcioni_Klasa.Open()
             dt_Klasa.Clear()
-            tabela_Klasa.Fill(dt_Klasa)
-            konekcioni_Klasa.Close()
+            Try
+                tabela_Klasa.Fill(dt_Klasa)
+            Finally
+                konekcioni_Klasa.Close()
+            End Try
 
             Dim Kls_Koduse As String = ""
             For i As Integer = 0 To dt_Klasa.Rows.Count - 1
