@@ -440,6 +440,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
                .ExecuteNonQuery()
             End With
          Catch ex As Exception
+            Incizo_Greska = True
             MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", vbCritical + vbOKOnly, "Внимание !!!!")
          End Try
       Finally
@@ -472,6 +473,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
                .ExecuteNonQuery()
             End With
          Catch ex As Exception
+            Incizo_Greska = True
             MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", vbCritical + vbOKOnly, "Внимание !!!!")
          End Try
       Finally
@@ -501,6 +503,7 @@ Partial Public Class Fin_Bilans_Org_Formulari
                .ExecuteNonQuery()
             End With
          Catch ex As Exception
+            Incizo_Greska = True
             MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", vbCritical + vbOKOnly, "Внимание !!!!")
          End Try
       Finally
@@ -508,12 +511,15 @@ Partial Public Class Fin_Bilans_Org_Formulari
       cnSQL.Close()
    End Sub
 
+   Private Incizo_Greska As Boolean
    ''' <summary>
-   ''' The form closes only after incizo_DBJAT returns. If that call throws, Me.Close is not reached
-   ''' and the form stays open.
+   ''' The form closes only after incizo_DBJAT returns with every line written. If that call throws,
+   ''' or a line's insert fails (Incizo_Greska), Me.Close is not reached and the form stays open.
    ''' </summary>
    Private Sub UltraButton1_Click(sender As System.Object, e As System.EventArgs) Handles UltraButton1.Click
+      Incizo_Greska = False
       incizo_DBJAT()
+      If Incizo_Greska Then Exit Sub
       Me.Close()
    End Sub
 
