@@ -267,11 +267,12 @@ Partial Class Fin_Bilans_Org_Formulari
                 .Parameters.AddWithValue("@DB_Vlera", vlera)
 
                 ' Any exception from Open or the insert shows a critical message box with the
-                ' exception text and then returns normally. Callers get no failure signal, so a
-                ' batch carries on after a bad row and can show one box per failing row.
+                ' exception text, sets Incizo_Greska and then returns normally, so a batch carries
+                ' on after a bad row and can show one box per failing row.
                 .ExecuteNonQuery()
             End With
         Catch ex As Exception
+            Incizo_Greska = True
             MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", MsgBoxStyle.Critical, "Внимание !!!!")
         End Try
         ' This runs after the Catch as well, so the connection is closed whether or not the insert
