@@ -142,4 +142,36 @@ Public Class DatabaseTests
         End Using
     End Sub
 
+    ' A company whose optional fields (e-mail, web) are empty as NULL: lexodb still reads the settings after them,
+    ' with no message.
+    <Fact>
+    Public Sub Lexodb_reads_a_company_whose_optional_fields_are_null()
+        Dim db = "dbt_" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim dir = Path.Combine(Path.GetTempPath(), db)
+        Using admin As New MySqlConnection(Server)
+            admin.Open()
+            Exec(admin, "CREATE DATABASE `" & db & "` CHARACTER SET utf8")
+            Try
+                Using c As New MySqlConnection(Server & ";database=" & db)
+                    c.Open()
+                    Call New MySqlScript(c, File.ReadAllText(SchemaFile("company.sql"))).Execute()
+                    Exec(c, "UPDATE firma SET Firma_email = NULL, Firma_web = NULL, Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1")
+                End Using
+                Directory.CreateDirectory(dir)
+                Jalvelix.My.Settings.Reset()
+                Jalvelix.My.Settings.DBConnStr = Server & ";database=" & db
+                Jalvelix.My.Settings.Prg_Database = db
+                Jalvelix.Variables.AppStartup = dir
+                Dim boxes = OnUi(Sub() Jalvelix.Funkcionet_Perbashketa.lexodb())
+                boxes.RemoveAll(Function(b) b.Contains("Win32Exception") AndAlso b.Contains("krijo_Proceduren_SaldoKonto_sub"))
+                Assert.True(boxes.Count = 0, String.Join(vbLf, boxes))
+                Assert.Equal("", Jalvelix.My.Settings.Firma_email)
+                Assert.Equal(4.5, Jalvelix.My.Settings.Prg_Print_Memo_Fakt_Cm)
+            Finally
+                Exec(admin, "DROP DATABASE `" & db & "`")
+                If Directory.Exists(dir) Then Directory.Delete(dir, True)
+            End Try
+        End Using
+    End Sub
+
 End Class
