@@ -88,28 +88,29 @@ Partial Public Class Firma
             konekcija.Close()
 
             ' Item returns Object, and assigning it to a String property converts it. A NULL in
-            ' any column read this way throws on conversion from DBNull, which ends the load here.
+            ' any column read this way, but for the optional text fields that go through NotNull,
+            ' throws on conversion from DBNull, which ends the load here.
             txt_emri.Text = dstStudenti.Tables(0).Rows(0).Item(1)
             txt_emrishkurt.Text = dstStudenti.Tables(0).Rows(0).Item(2)
             ' The cash register number is kept per machine in the local settings. If that setting
             ' is not numeric, it shows as 1.
             If IsNumeric(My.Settings.Firma_Arka) Then txt_arkaNum.Text = My.Settings.Firma_Arka Else txt_arkaNum.Text = 1
             opt_MK.Value = dstStudenti.Tables(0).Rows(0).Item(4)
-            txt_adresa.Text = dstStudenti.Tables(0).Rows(0).Item(5)
-            txt_adresanum.Text = dstStudenti.Tables(0).Rows(0).Item(6)
-            txt_posta.Text = dstStudenti.Tables(0).Rows(0).Item(7)
-            txt_qyteti.Text = dstStudenti.Tables(0).Rows(0).Item(8)
+            txt_adresa.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(5), "")
+            txt_adresanum.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(6), "")
+            txt_posta.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(7), "")
+            txt_qyteti.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(8), "")
             cmb_pronsia.Value = dstStudenti.Tables(0).Rows(0).Item(9)
             cmb_regjistri.Value = dstStudenti.Tables(0).Rows(0).Item(10)
-            txt_email.Text = dstStudenti.Tables(0).Rows(0).Item(11)
-            txt_web.Text = dstStudenti.Tables(0).Rows(0).Item(12)
-            txt_tel.Text = dstStudenti.Tables(0).Rows(0).Item(13)
-            txt_telfax.Text = dstStudenti.Tables(0).Rows(0).Item(14)
-            txt_nrAmz.Text = dstStudenti.Tables(0).Rows(0).Item(15)
-            txt_llog1.Text = dstStudenti.Tables(0).Rows(0).Item(16)
-            txt_dep1.Text = dstStudenti.Tables(0).Rows(0).Item(17)
-            txt_llog2.Text = dstStudenti.Tables(0).Rows(0).Item(18)
-            txt_dep2.Text = dstStudenti.Tables(0).Rows(0).Item(19)
+            txt_email.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(11), "")
+            txt_web.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(12), "")
+            txt_tel.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(13), "")
+            txt_telfax.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(14), "")
+            txt_nrAmz.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(15), "")
+            txt_llog1.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(16), "")
+            txt_dep1.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(17), "")
+            txt_llog2.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(18), "")
+            txt_dep2.Text = NotNull(dstStudenti.Tables(0).Rows(0).Item(19), "")
             txt_log3.Text = dstStudenti.Tables(0).Rows(0).Item(20)
             txt_dep3.Text = dstStudenti.Tables(0).Rows(0).Item(21)
             txt_llog4.Text = dstStudenti.Tables(0).Rows(0).Item(22)
