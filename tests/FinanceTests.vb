@@ -382,6 +382,8 @@ Public Class FinanceTests
         Dim boxes As New List(Of String)
         Try
             Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi) VALUES ('000100', 1000), ('008000', 300), ('001000', 200)")
+            ' liabilities less the debit balances on their accounts: 270 500 less 271 50, and 266 20 on its own
+            Exec(conn, "INSERT INTO zaklucen_list (Zakl_List_konto, Zakl_List_Saldo_Dolzi, Zakl_List_Saldo_Pob) VALUES ('270000', 0, 500), ('271000', 50, 0), ('266000', 20, 0)")
             Dim checks As New List(Of String())
             Dim statements As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_Formulari", Sub(d)
@@ -406,7 +408,7 @@ Public Class FinanceTests
                      CType(GetM(f, "btn_prodolzi"), Button).PerformClick()
                  End Sub, boxes, statements)
             Assert.Equal(2, checks.Count)
-            Assert.True(checks(0).Length = 1 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800"), String.Join(" / ", checks(0)))
+            Assert.True(checks(0).Length = 2 AndAlso checks(0)(0).Contains("6800 <- BS63          BS111 ->  7800") AndAlso checks(0)(1).Contains("AKTIVA  - PASIVA"), String.Join(" / ", checks(0)))
             Assert.Empty(checks(1))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
             Dim rows = Query(conn, "SELECT Bil_BS_AOP, Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (2, 3, 5) ORDER BY Bil_BS_AOP")
@@ -414,6 +416,7 @@ Public Class FinanceTests
             Assert.Equal(900.0, CDbl(rows.Rows(0)(1)))
             Assert.Equal(700.0, CDbl(rows.Rows(1)(1)))
             Assert.Equal(200.0, CDbl(rows.Rows(2)(1)))
+            Assert.Equal({450.0, -20.0}, Query(conn, "SELECT Bil_BS_Vlera_Tek FROM bilans_bs WHERE Bil_BS_AOP IN (84, 107) ORDER BY Bil_BS_AOP").Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray())
             Assert.Equal(112, CInt(Query(conn, "SELECT COUNT(*) FROM bilans_bs").Rows(0)(0)))
             ' the income statement's lines go to bilans_bu, which the AOP report reads
             Assert.Equal(1500.0, CDbl(Query(conn, "SELECT Bil_BU_Vlera_Tek FROM bilans_bu WHERE Bil_BU_AOP = 201").Rows(0)(0)))
@@ -457,23 +460,24 @@ Public Class FinanceTests
     ''' <summary>
     ''' The year-end of a company of the type given, as the annual-accounts window (RB52) runs it on a year's revenue of
     ''' 1000 and expenses of 600: the period's postings and closing sheet (UltraButton7), then the closing entries
-    ''' (btn_prodolzi, reached through the checks btn1 ... btn7), their entry 998 saved as it stands at each review.
-    ''' Returns the balance (debit less credit) of each account afterwards.
+    ''' (btn_prodolzi, reached through the checks btn1 ... btn7), their entry 998 saved as it stands at each review
+    ''' (unless dialogs handles the review), with production (chk_600) where asked. Returns the balance (debit less credit) of each account afterwards.
     ''' </summary>
-    Private Shared Function YearEnd(conn As String, tip As String, boxes As List(Of String), dialogs As Dictionary(Of String, Action(Of Form))) As Dictionary(Of String, Double)
+    Private Shared Function YearEnd(conn As String, tip As String, boxes As List(Of String), dialogs As Dictionary(Of String, Action(Of Form)), Optional production As Boolean = False) As Dictionary(Of String, Double)
         Dim was = GetSetting("Firma_Tip")
         Dim y = OfThisYear(conn, "('100000', 'Жиро сметка'), ('400000', 'Материјали'), ('740000', 'Приходи')")
         Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
              "(10, 1, '100000', '" & y & "-02-01', 'уплата', 1000, 0), (10, 1, '740000', '" & y & "-02-01', 'уплата', 0, 1000), " &
              "(10, 2, '400000', '" & y & "-03-01', 'материјал', 600, 0), (10, 2, '100000', '" & y & "-03-01', 'материјал', 0, 600)")
         dialogs("Fin_Zaklucen_List_Stavki") = Sub(d) d.Close()
-        dialogs("Fin_NewLook_Stavki") = Sub(d) CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+        If Not dialogs.ContainsKey("Fin_NewLook_Stavki") Then dialogs("Fin_NewLook_Stavki") = Sub(d) CallM(d, "btn_Snimi_Click", Nothing, EventArgs.Empty)
         Try
             SetSetting("Firma_Tip", tip)
             OnUi(Sub()
                      Dim f = Make("Fin_Bilans_form")
                      f.Show() : Application.DoEvents()
                      CType(GetM(f, "UltraButton7"), Button).PerformClick()
+                     If production Then CType(GetM(f, "chk_600"), Object).Checked = True
                      CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty)
                  End Sub, boxes, dialogs)
         Finally
@@ -525,6 +529,56 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ' Job 12, organisations with a profit tax: an advance paid on 810 larger than the year's tax (10% of the
+    ' 1000 entered on the tax form) is closed, the tax against it and the rest to 170010, and the entries balance.
+    <Fact>
+    Public Sub Organisations_closing_entries_close_an_advance_larger_than_the_tax()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('810000', 'Аконтации'), ('170010', 'Побарувања за повеќе платен данок')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 5, '810000', '" & Today.Year & "-04-01', 'аконтација', 150, 0), (10, 5, '100000', '" & Today.Year & "-04-01', 'аконтација', 0, 150)")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_ORG_DB", Sub(d)
+                                          CType(GetM(d, "d02"), Object).Value = 1000.0
+                                          CType(GetM(d, "UltraButton1"), Button).PerformClick()
+                                      End Sub},
+                {"Fin_Bilans_Org_Formulari", Sub(d) d.Close()}}
+            Dim saldo = YearEnd(conn, "O", boxes, dialogs)
+            Assert.Equal(0.0, saldo("810000"))
+            Assert.Equal(50.0, saldo("170010"))
+            Assert.Equal(0.0, saldo.Values.Sum())
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, organisations, on a loss: the profit-tax form's tax base (AOP 28, AOP 01 - AOP 27 >= 0) stays at 0 and
+    ' no tax is computed; the loss goes to the tax credit line (AOP 43) alone.
+    <Fact>
+    Public Sub Organisations_profit_tax_form_takes_no_tax_on_a_loss()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim rate = Program.GetType("Jalvelix.Variables", True).GetField("Bilans_Danok_na_Dobivka", Any)
+        Dim was = rate.GetValue(Nothing)
+        Try
+            rate.SetValue(Nothing, 10.0)
+            Dim shown As Double() = Nothing
+            OnUi(Sub()
+                     Dim f = Make("Fin_Bilans_ORG_DB")
+                     f.Show() : Application.DoEvents()
+                     CType(GetM(f, "d02"), Object).Value = 100.0
+                     CType(GetM(f, "d27"), Object).Value = 150.0
+                     shown = {"d28", "d31", "d43"}.Select(Function(n) CDbl(CType(GetM(f, n), Object).Value)).ToArray()
+                 End Sub, boxes)
+            Assert.Equal({0.0, 0.0, -50.0}, shown)
+        Finally
+            rate.SetValue(Nothing, was)
+            Drop(conn)
+        End Try
+    End Sub
+
     ' Job 12, companies (Firma_Tip "F"): the closing entries close class 4 through 491 into 700 and class 7 into 800;
     ' the profit-tax form (Fin_Bilans_DBVP_DB, chosen in Fin_Bilans_DBVPDB_par) takes its 10% of the profit, which the
     ' entries book on 233 with the rest of the profit on 951, and the statements that follow are saved.
@@ -557,6 +611,61 @@ Public Class FinanceTests
             Assert.Equal(40.0, CDbl(Query(conn, "SELECT DB_Vlera FROM dan_bilans WHERE DB_AOP = 50").Rows(0)(0)))
             Assert.Contains(boxes, Function(b) b.Contains("Податоците се снимени."))
         Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, companies with production (chk_600): class 4 goes through 600 to the 630 accounts, and the balances of
+    ' all of them close against 700000, so the closing entries balance.
+    <Fact>
+    Public Sub Production_companies_close_every_630_account_into_700()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Fin_Zavrshna")
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('630000', 'Производи'), ('630100', 'Производи 2')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_evid, Fin_Stav_Opis, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 5, '630000', '" & Today.Year & "-04-01', 'производи', 300, 0), (10, 5, '630100', '" & Today.Year & "-04-01', 'производи', 200, 0), (10, 5, '100000', '" & Today.Year & "-04-01', 'производи', 0, 500)")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Bilans_Marza_639", Sub(d) CType(GetM(d, "btn_Da"), Button).PerformClick()},
+                {"Fin_Bilans_Formulari", Sub(d) d.Close()}}
+            ' the closing ends with the statements, after the first review
+            SetSetting("Prg_Fin_Zavrshna", "0")
+            Dim saldo = YearEnd(conn, "F", boxes, dialogs, True)
+            Assert.Equal(0.0, saldo("630000"))
+            Assert.Equal(0.0, saldo("630100"))
+            Assert.Equal(0.0, saldo.Values.Sum())
+        Finally
+            SetSetting("Prg_Fin_Zavrshna", was)
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 12, companies: the user who leaves the review of the closing entries without saving stops the closing, and
+    ' no statements follow, also where the closing ends with them (Prg_Fin_Zavrshna 0).
+    <Fact>
+    Public Sub Leaving_the_review_of_the_closing_entries_opens_no_statements()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Fin_Zavrshna")
+        Try
+            Dim statements = False
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_NewLook_Stavki", Sub(d)
+                                           ' as DILEXIT does when the user answers Yes
+                                           Program.GetType("Jalvelix.Variables").GetField("_Global_Nalog_STOP", Any).SetValue(Nothing, 1)
+                                           d.Close()
+                                       End Sub},
+                {"Fin_Bilans_Formulari", Sub(d)
+                                             statements = True
+                                             d.Close()
+                                         End Sub}}
+            SetSetting("Prg_Fin_Zavrshna", "0")
+            YearEnd(conn, "F", boxes, dialogs)
+            Assert.False(statements, "the statements opened after the closing was stopped")
+        Finally
+            Program.GetType("Jalvelix.Variables").GetField("_Global_Nalog_STOP", Any).SetValue(Nothing, 0)
+            SetSetting("Prg_Fin_Zavrshna", was)
             Drop(conn)
         End Try
     End Sub
@@ -695,6 +804,39 @@ Public Class FinanceTests
             Assert.Equal(10.0, CDbl(unbalanced.Rows(0)("Разлика")))
             Assert.Equal(0, after.Rows.Count)
         Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' Job 3 with debit and credit kept side by side (Prg_Opt_FinStavki_DolziPobaruva 1): a line with equal debit and
+    ' credit is stored with its own amount, not the amount of the line above.
+    <Fact>
+    Public Sub A_two_sided_line_with_equal_debit_and_credit_stores_its_own_amount()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Dim was = GetSetting("Prg_Opt_FinStavki_DolziPobaruva")
+        Try
+            Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri, Anal_Sub) VALUES ('100000', 'Жиро сметка', 0), ('740000', 'Приходи', 0)")
+            Exec(conn, "INSERT INTO fin_tip_nal (Fin_tip_nal_ID, Fin_tip_nal_Emri) VALUES (10, 'Извод')")
+            SetSetting("Prg_Rabotna_Godina", CStr(Today.Year))
+            SetSetting("Prg_Opt_FinStavki_DolziPobaruva", "1")
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(s)
+                                                                                                        Line(s, "100000", "уплата", 300, 0)
+                                                                                                        Line(s, "740000", "пренос", 50, 0)
+                                                                                                        Typed(s, 1, 5, 50.0)
+                                                                                                        CallM(s, "btn_Snimi_Click", Nothing, EventArgs.Empty)
+                                                                                                    End Sub}}
+            OnUi(Sub()
+                     Dim p = Make("Fin_NewLook_Nov_Par")
+                     p.Show() : Application.DoEvents()
+                     CallM(p, "btn_Prodolzi_Click", Nothing, EventArgs.Empty)
+                 End Sub, boxes, dialogs)
+            Dim rows = Query(conn, "SELECT Fin_Stav_Iznos, Fin_Stav_dp FROM fin_stav ORDER BY Fin_Stav_nr_rend")
+            Assert.Equal(2, rows.Rows.Count)
+            Assert.Equal("I", rows.Rows(1)(1))
+            Assert.Equal(50.0, CDbl(rows.Rows(1)(0)))
+        Finally
+            SetSetting("Prg_Opt_FinStavki_DolziPobaruva", was)
             Drop(conn)
         End Try
     End Sub
@@ -874,14 +1016,25 @@ Public Class FinanceTests
             Exec(conn, "INSERT INTO amortizim (Amort_ID, Amort_Konto, Amort_Konto_Emri, Amort_CmimiFurn, Amort_Revalorizacija_Vlera, Amort_Perqind_Amort, Amort_Data_Pun, Amort_Llog_Shuma, Amort_PoslGodAmort) VALUES " &
                  "(1, '020000', 'Возило', 12000, 0, 10, '2023-05-01', 3000, 2023), (2, '022000', 'Компјутер', 5500, 500, 20, NULL, 0, 0), (3, '022000', 'Печатач', 900, 0, 20, '2025-02-01', 0, 0)")
             Exec(conn, "INSERT INTO amortgod (AmortGod, AmortGod_AmortID, AmortGod_Vlera) VALUES (2023, 2, 1000)")
-            Dim listed As DataTable = Nothing
+            Dim listed As DataTable = Nothing, corrected As DataTable = Nothing
+            ' the first asset corrected to 6 months: half a year at the same monthly amount
+            Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+                {"Fin_Osn_Presmetka_browse_Par", Sub(d)
+                                                     CType(GetM(d, "t_Meseci"), Object).Value = 6
+                                                     CallM(d, "t_nabvred_Leave", GetM(d, "t_Meseci"), EventArgs.Empty)
+                                                     CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
+                                                 End Sub}}
             OnUi(Sub()
                      Dim f = Make("Fin_Osn_Presmetka_amort_Par")
                      f.Show() : Application.DoEvents()
                      CallM(f, "btn_Presmetaj_Click", Nothing, EventArgs.Empty)
-                     listed = CType(CType(GetM(f, "DG"), DataGridView).DataSource, DataTable)
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     listed = CType(dg.DataSource, DataTable)
+                     dg.CurrentCell = dg.Rows(0).Cells(0)
+                     CallM(f, "btn_Otvori_Click", Nothing, EventArgs.Empty)
+                     corrected = CType(dg.DataSource, DataTable)
                      f.Close()
-                 End Sub, New List(Of String))
+                 End Sub, New List(Of String), dialogs)
             Assert.Equal(2, listed.Rows.Count)
             Assert.Equal("Возило", listed.Rows(0)("Назив"))
             Assert.Equal(3000.0, CDbl(listed.Rows(0)("Отпишано")))
@@ -891,6 +1044,8 @@ Public Class FinanceTests
             Assert.Equal(5000.0, CDbl(listed.Rows(1)("Тековна")))
             Assert.Equal(83.0, CDbl(listed.Rows(1)("Месечно")))
             Assert.Equal(996.0, CDbl(listed.Rows(1)("Амортизација")))
+            Assert.Equal(75.0, CDbl(corrected.Rows(0)("Месечно")))
+            Assert.Equal(450.0, CDbl(corrected.Rows(0)("Амортизација")))
         Finally
             Drop(conn)
         End Try

@@ -51,12 +51,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @grupa"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(3)) = True Then
@@ -74,12 +77,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
         Dim cmd As MySqlCommand = New MySqlCommand
 
         cs.Open()
-        With cmd
-            .CommandText = sql
-            .Connection = cs
-            .ExecuteNonQuery()
-        End With
-        cs.Close()
+        Try
+            With cmd
+                .CommandText = sql
+                .Connection = cs
+                .ExecuteNonQuery()
+            End With
+        Finally
+            cs.Close()
+        End Try
     End Sub
     Sub DBVP_Patatim()
         v02.Value = shuma_G("73") + shuma_G("74")
@@ -112,12 +118,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @grupa"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@grupa", grupa & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(3)) = True Then
@@ -142,12 +151,15 @@ Partial Public Class Fin_Bilans_DBVP_DB
          & "sum(zaklucen_list.Zakl_List_Tek_Pob) FROM zaklucen_list WHERE zaklucen_list.Zakl_List_konto LIKE @Sint"
 
         cs.Open()
-        cmd = New MySqlCommand
-        ds.Clear()
-        da = New MySqlDataAdapter(sel_bilans, cs)
-        da.SelectCommand.Parameters.AddWithValue("@Sint", Sint & "%")
-        da.Fill(ds, "fin_bilans")
-        cs.Close()
+        Try
+            cmd = New MySqlCommand
+            ds.Clear()
+            da = New MySqlDataAdapter(sel_bilans, cs)
+            da.SelectCommand.Parameters.AddWithValue("@Sint", Sint & "%")
+            da.Fill(ds, "fin_bilans")
+        Finally
+            cs.Close()
+        End Try
 
         If (ds.Tables(0).Rows.Count > 0) Then
             If IsDBNull(ds.Tables(0).Rows(0)(2)) = True Then

@@ -22,9 +22,9 @@ Partial Public Class Fin_Bilans_Formulari
         If dbl = 0 Then
             razlika.Appearance.BackColor = Color.White
         Else
-            ' This line assigns rather than appends, because it is the first entry. It has no line
-            ' break, so the next code added runs on the same line.
-            str = "AKTIVA  - PASIVA"
+            ' This line assigns rather than appends, because it is the first entry. It ends with a
+            ' line break, so the next code added starts on its own line.
+            str = "AKTIVA  - PASIVA" & vbNewLine
             razlika.Appearance.BackColor = Color.LightSalmon
         End If
 
@@ -232,7 +232,7 @@ Partial Public Class Fin_Bilans_Formulari
         ' the other.
         If bu255.Value > 0 Then
             If bu256.Value <> 0 Then
-                str = str & "     BU246    " & vbNewLine
+                str = str & "     BU256    " & vbNewLine
                 bu256.Appearance.BackColor = Color.LightSalmon
             Else
                 bu256.Appearance.BackColor = Color.White
@@ -263,8 +263,8 @@ Partial Public Class Fin_Bilans_Formulari
             bu270.Appearance.BackColor = Color.White
         End If
 
-        If bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value > bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu281.Value Then
-            If bu271.Value <> bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu283.Value - (bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value) Then
+        If bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value > bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value Then
+            If bu271.Value <> bu273.Value + bu275.Value + bu277.Value + bu279.Value + bu281.Value + bu283.Value - (bu274.Value + bu276.Value + bu278.Value + bu280.Value + bu282.Value + bu284.Value) Then
                 bu271.Appearance.BackColor = Color.LightSalmon
                 str = str & "     BU271    " & vbNewLine
             Else
@@ -339,7 +339,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(bu272.Value) = 0 Then
                 If bu287.Value <> bu285.Value - bu271.Value Then
                     bu287.Appearance.BackColor = Color.LightSalmon
-                    str = str & "     BU285    " & vbNewLine
+                    str = str & "     BU287    " & vbNewLine
                 Else
                     bu287.Appearance.BackColor = Color.White
                 End If
@@ -350,7 +350,7 @@ Partial Public Class Fin_Bilans_Formulari
             If CDbl(bu271.Value) = 0 Then
                 If bu287.Value <> bu272.Value + bu285.Value Then
                     bu287.Appearance.BackColor = Color.LightSalmon
-                    str = str & "     BU272    " & vbNewLine
+                    str = str & "     BU287    " & vbNewLine
                 Else
                     bu287.Appearance.BackColor = Color.White
                 End If
@@ -390,7 +390,7 @@ Partial Public Class Fin_Bilans_Formulari
                 If bu270.Value > 0 Then
                     If bu291.Value <> bu270.Value + bu287.Value Then
                         bu291.Appearance.BackColor = Color.LightSalmon
-                        str = str & "     BU287    " & vbNewLine
+                        str = str & "     BU291    " & vbNewLine
                     Else
                         bu291.Appearance.BackColor = Color.White
                     End If
@@ -503,10 +503,10 @@ Partial Public Class Fin_Bilans_Formulari
         End If
 
 
-        '   Literal BU 256, I F   B u 252  >   B U 250  A N D  B U 251  =  0 ;   I S   E Q   Z E R O = (B u 252  -  B U 250 )  +  B U 253  -  B U 254 ) ,  P R E V  R C
+        '   Literal BU 256, I F   B u 252  >   B U 250  A N D  B U 251  =  0 ;   I S   E Q   Z E R O = (B u 252  -  B U 250 )  -  B U 253  +  B U 254 ) ,  P R E V  R C
         If bu252.Value > bu250.Value Then
             If bu251.Value = 0 Then
-                If bu256.Value <> bu252.Value - bu250.Value + bu253.Value - bu254.Value Then
+                If bu256.Value <> bu252.Value - bu250.Value - bu253.Value + bu254.Value Then
                     bu256.Appearance.BackColor = Color.LightSalmon
                     str = str & "     BU256    " & vbNewLine
                 Else
@@ -566,8 +566,8 @@ Partial Public Class Fin_Bilans_Formulari
         End If
 
         If bu256.Value > 0 Then
-            ' While bu256 is positive, bu251 may be 0 only when bu252 + bu254 exceeds 250.
-            If bu251.Value > 0 Or bu252.Value + bu254.Value > 250 Then
+            ' While bu256 is positive, bu251 may be 0 only when bu252 + bu254 exceeds bu250.
+            If bu251.Value > 0 Or bu252.Value + bu254.Value > bu250.Value Then
                 bu251.Appearance.BackColor = Color.White
             Else
                 bu251.Appearance.BackColor = Color.LightSalmon
@@ -584,6 +584,10 @@ Partial Public Class Fin_Bilans_Formulari
             SPD_SHUMA.Appearance.BackColor = Color.LightSalmon
             SPD_Vkup.Appearance.BackColor = Color.LightSalmon
             MsgBox(textieror)
+        End If
+
+        If str <> "" Then
+            MsgBox(str)
         End If
 
         ' This is called last, so it runs after every colour set in this method.

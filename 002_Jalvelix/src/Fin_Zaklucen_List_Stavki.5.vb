@@ -4,6 +4,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Fin_Zaklucen_List_Stavki
     Inherits System.Windows.Forms.Form
 
+    Private Shared ReadOnly _fontKokaSint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+
 #Region " MBUSH DG2 GRID SITETIK "
     ''' <summary>
     ''' Lists each account code from konplan_sint that has at least one non-zero sum, then adds one
@@ -46,8 +48,11 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         DtSallings.Clear()
 
         Dr_Selling = New MySqlDataAdapter(Sql, Cn_Selling)
-        Dr_Selling.Fill(DtSallings)
-        Cn_Selling.Close()
+        Try
+            Dr_Selling.Fill(DtSallings)
+        Finally
+            Cn_Selling.Close()
+        End Try
         Vlera_Debi = 0
         Vlera_Kredi = 0
 
@@ -206,8 +211,11 @@ VijoNeKontin:
         DtSallings.Clear()
 
         Dr_Selling = New MySqlDataAdapter(Sql, Cn_Selling)
-        Dr_Selling.Fill(DtSallings)
-        Cn_Selling.Close()
+        Try
+            Dr_Selling.Fill(DtSallings)
+        Finally
+            Cn_Selling.Close()
+        End Try
         '----------------------------------------
 
 
@@ -274,7 +282,7 @@ VijoNeKontin:
 
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightBlue
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
@@ -327,8 +335,11 @@ VijoNeKontin:
         DtGrupa.Clear()
 
         Dr_Grupa = New MySqlDataAdapter(sql, Cn_Grupa)
-        Dr_Grupa.Fill(DtGrupa)
-        Cn_Grupa.Close()
+        Try
+            Dr_Grupa.Fill(DtGrupa)
+        Finally
+            Cn_Grupa.Close()
+        End Try
         '----------------------------------------
 
 
@@ -387,7 +398,7 @@ VijoNeKontin:
 
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightSalmon
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
@@ -462,8 +473,11 @@ VijoNeKontin:
         DtSitetik.Clear()
 
         Dr_Sitetik = New MySqlDataAdapter(sql, Cn_Sitetik)
-        Dr_Sitetik.Fill(DtSitetik)
-        Cn_Sitetik.Close()
+        Try
+            Dr_Sitetik.Fill(DtSitetik)
+        Finally
+            Cn_Sitetik.Close()
+        End Try
 
         Dim Vlera_Debi As Double
         Dim Vlera_Kredi As Double
@@ -531,8 +545,11 @@ VijoNeKontin:
             DtGruaa.Clear()
 
             DrGruaa = New MySqlDataAdapter(sql, CnGrupa)
-            DrGruaa.Fill(DtGruaa)
-            CnGrupa.Close()
+            Try
+                DrGruaa.Fill(DtGruaa)
+            Finally
+                CnGrupa.Close()
+            End Try
             Grupa_konto = ""
 
             For J = 0 To DtGruaa.Rows.Count - 1
@@ -574,7 +591,7 @@ VijoNeKontin:
                         DG2.Item(13, k).Value = Vlera_Kredi
                         DG2.Rows(k).DefaultCellStyle.BackColor = Color.LightSalmon
 
-                        Dim __bold_sint As New System.Drawing.Font("Microsoft Sans Serif", 10, System.Drawing.FontStyle.Bold)
+                        Dim __bold_sint As System.Drawing.Font = _fontKokaSint
 
                         DG2.Rows(k).DefaultCellStyle.Font = __bold_sint
 
