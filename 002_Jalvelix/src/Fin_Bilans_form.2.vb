@@ -512,9 +512,9 @@ Partial Public Class Fin_Bilans_form
                     Catch ex As Exception
                         ' A failed row shows this message and undoes every row of this journal,
                         ' so no partial journal is left.
-                        MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", MsgBoxStyle.Critical, "Внимание !!!!")
                         If DbTrans IsNot Nothing Then DbTrans.Rollback()
                         DBSqlConnection.Close()
+                        MsgBox("Новиот Упис нее направен, ве молиме проверете податоците или имате проблеми со поврзувањето  (" & ex.Message & ")", MsgBoxStyle.Critical, "Внимание !!!!")
                         Exit Sub
                     Finally
                     End Try

@@ -542,7 +542,6 @@ Partial Module Funkcionet_Perbashketa
                 ConnDB.Close()
             End Try
             dbCmd = Nothing
-            ConnDB.Close()
 
         Catch ex As Exception
 
@@ -576,7 +575,6 @@ Partial Module Funkcionet_Perbashketa
                 ConnDB.Close()
             End Try
             dbCmd = Nothing
-            ConnDB.Close()
 
         Catch ex As Exception
 
