@@ -31,9 +31,11 @@ Partial Public Class Kooperant_main
             t_id_kooperant.Text = ""
             t_id.Text = ""
         End If
-        ' Runs in both branches, so the monthly total is refreshed even when the inputs were
-        ' rejected.
-        mbush_Gjithsejt_Pages(c_viti.Value, c_muaji.Value, cmb_ProdMesto.Value)
+        ' Runs in both branches whenever year and month hold numbers, so the monthly total is
+        ' refreshed even when the other inputs were rejected.
+        If IsNumeric(c_viti.Value) AndAlso IsNumeric(c_muaji.Value) Then
+            mbush_Gjithsejt_Pages(c_viti.Value, c_muaji.Value, cmb_ProdMesto.Value)
+        End If
     End Sub
 
     Private Sub cmb_ProdMesto_Leave(sender As Object, e As System.EventArgs) Handles cmb_ProdMesto.Leave
@@ -53,12 +55,13 @@ Partial Public Class Kooperant_main
         Dim ds As DataTable
         ds = New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            adp = New MySqlDataAdapter(qry, conn)
-            adp.SelectCommand.Parameters.AddWithValue("@artsifra", artsifra)
-            adp.Fill(ds)
-            conn.Close()
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                adp = New MySqlDataAdapter(qry, conn)
+                adp.SelectCommand.Parameters.AddWithValue("@artsifra", artsifra)
+                adp.Fill(ds)
+                conn.Close()
+            End Using
             If ds.Rows.Count = 1 Then
                 _cmimi_furnitues_ = ds.Rows(0).Item(0)
             Else
@@ -81,7 +84,7 @@ Partial Public Class Kooperant_main
             t_v_Cmimi.Value = t_cena.Value
         End If
 
-        mbushDG4(c_viti.Value, c_muaji.Value, cmb_ProdMesto.Value, c_art.Value)
+        If IsNumeric(c_viti.Value) AndAlso IsNumeric(c_muaji.Value) Then mbushDG4(c_viti.Value, c_muaji.Value, cmb_ProdMesto.Value, c_art.Value)
     End Sub
 
 
@@ -140,14 +143,15 @@ Partial Public Class Kooperant_main
         " AND mat_koop.Koop_Godina = " & godina & " AND mat_koop.Koop_Mesec = " & muaji & " AND Koop_Artikal = @art" & _
         " GROUP BY mat_koop.Koop_Koop_ID  "
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            dt.Clear()
-            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-            adp.SelectCommand.Parameters.AddWithValue("@art", Art)
-            adp.Fill(dt)
-            conn.Close()
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                dt.Clear()
+                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+                adp.SelectCommand.Parameters.AddWithValue("@art", Art)
+                adp.Fill(dt)
+                conn.Close()
+            End Using
             If dt.Rows.Count > 0 Then
                 Dim i As Integer
                 For i = 0 To dt.Rows.Count - 1
@@ -208,7 +212,7 @@ Partial Public Class Kooperant_main
     ''' </summary>
     Public Sub _Incizo_Odbitok(ByVal data As DateTime, ByVal emri As String, ByVal vlera As Double, ByVal viti As Integer, ByVal muaji As Integer, ByVal Klient_ID As Integer, ByVal artikli As String)
         Try
-            Dim conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim CMD As New MySql.Data.MySqlClient.MySqlCommand
             Dim sSQL As String
             sSQL = "INSERT INTO kat_kompenzim ( Kompenzim_KlientID, Kompenzim_Viti, Kompenzim_Muaji, Kompenzim_Data, Kompenzim_Shkaku, Kompenzim_Vlera, Kompenzim_Art " & _
@@ -229,6 +233,7 @@ Partial Public Class Kooperant_main
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -249,14 +254,15 @@ Partial Public Class Kooperant_main
         Dim dt As DataTable
         dt = New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            dt.Clear()
-            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-            adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
-            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-            adp.Fill(dt)
-            conn.Close()
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                dt.Clear()
+                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+                adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
+                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+                adp.Fill(dt)
+                conn.Close()
+            End Using
             If dt.Rows.Count = 1 Then
                 t_gjith_pagesa.Value = dt.Rows(0).Item(0)
             Else
@@ -296,15 +302,16 @@ Partial Public Class Kooperant_main
 
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            dt.Clear()
-            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-            adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
-            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-            adp.SelectCommand.Parameters.AddWithValue("@shifra", shifra)
-            adp.Fill(dt)
-            conn.Close()
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                dt.Clear()
+                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+                adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
+                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+                adp.SelectCommand.Parameters.AddWithValue("@shifra", shifra)
+                adp.Fill(dt)
+                conn.Close()
+            End Using
             If dt.Rows.Count > 0 Then
                 Dim i As Integer
                 For i = 0 To dt.Rows.Count - 1
