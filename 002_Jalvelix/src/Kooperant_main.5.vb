@@ -95,9 +95,9 @@ Partial Public Class Kooperant_main
                         XMLfile = XMLfile & "<calculation_detail>" & vbCrLf
                         XMLfile = XMLfile & "         <row_id>" & i + 1 & "</row_id>" & vbCrLf
                         XMLfile = XMLfile & "         <embg>" & dt_.Rows(i).Item(0) & "</embg>" & vbCrLf
-                        XMLfile = XMLfile & "         <name>" & dt_.Rows(i).Item(1) & "</name>" & vbCrLf
-                        XMLfile = XMLfile & "         <surname>" & dt_.Rows(i).Item(2) & "</surname>" & vbCrLf
-                        XMLfile = XMLfile & "         <parMunicipality><municipality_code>" & dt_.Rows(i).Item(3) & "</municipality_code></parMunicipality>" & vbCrLf
+                        XMLfile = XMLfile & "         <name>" & System.Security.SecurityElement.Escape(dt_.Rows(i).Item(1) & "") & "</name>" & vbCrLf
+                        XMLfile = XMLfile & "         <surname>" & System.Security.SecurityElement.Escape(dt_.Rows(i).Item(2) & "") & "</surname>" & vbCrLf
+                        XMLfile = XMLfile & "         <parMunicipality><municipality_code>" & System.Security.SecurityElement.Escape(dt_.Rows(i).Item(3) & "") & "</municipality_code></parMunicipality>" & vbCrLf
                         XMLfile = XMLfile & "         <type_income><code>T4</code></type_income>" & vbCrLf
                         XMLfile = XMLfile & "         <subtype_income><code>4002</code></subtype_income>" & vbCrLf
                         XMLfile = XMLfile & "         <grossIncome>" & dt_.Rows(i).Item(4) & "</grossIncome>" & vbCrLf
@@ -118,7 +118,8 @@ Partial Public Class Kooperant_main
                     TextWriter.Close()
                 End If
             End If
-            If _gjuha() = "mk" Then
+            If PathFolder = Nothing Then
+            ElseIf _gjuha() = "mk" Then
                 MsgBox("XML - File е креиран во избраниот Фолдер , преку системот на Е-ПДД ќе можете да го прикачете на системот за автоматско пополнување на Е-ПДД", MsgBoxStyle.OkOnly, "XML EXPORT")
             ElseIf _gjuha() = "sq" Then
                 MsgBox("XML - Fajli është i krijuar dhe mund nëpërmes sistemit të E-PDD të bëni Import ", MsgBoxStyle.OkOnly, "XML EXPORT")
@@ -301,13 +302,13 @@ Partial Public Class Kooperant_main
                     ' Rows whose summed value is not numeric are not shown and are left out of
                     ' Suma.
                     If IsNumeric(dt.Rows(x).Item(3)) Then
-                        DG3.Rows.Insert(x)
-                        DG3.Item(0, x).Value = dt.Rows(x).Item(0)
-                        DG3.Item(1, x).Value = dt.Rows(x).Item(1)
-                        DG3.Item(2, x).Value = dt.Rows(x).Item(2)
-                        DG3.Item(3, x).Value = dt.Rows(x).Item(3)
+                        Dim r As Integer = DG3.Rows.Add()
+                        DG3.Item(0, r).Value = dt.Rows(x).Item(0)
+                        DG3.Item(1, r).Value = dt.Rows(x).Item(1)
+                        DG3.Item(2, r).Value = dt.Rows(x).Item(2)
+                        DG3.Item(3, r).Value = dt.Rows(x).Item(3)
                         Suma = Suma + dt.Rows(x).Item(3)
-                        DG3.Item(4, x).Value = dt.Rows(x).Item(4)
+                        DG3.Item(4, r).Value = dt.Rows(x).Item(4)
                     End If
                 Next
             End If
