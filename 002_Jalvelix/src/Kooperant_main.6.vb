@@ -139,23 +139,24 @@ Partial Public Class Kooperant_main
             KomandaSQL.Open()
             Dim sSQL As String = "SELECT Klient_Emri, Klient_Mbiemri,  Klient_Vendi, Klient_Opshtina,  Klient_NrTatimor, Klient_ZiroLlog1" & _
                 " FROM kat_koop" & _
-                " WHERE  kat_koop.Klient_ID = " & Kooperant_ID & " AND Koop_Artikal = @art;"
+                " WHERE  kat_koop.Klient_ID = " & Kooperant_ID & ";"
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(sSQL, KomandaSQL)
-            ' Appending "" turns a missing article into an empty string before it is bound.
-            da.SelectCommand.Parameters.AddWithValue("@art", c_art.Value & "")
             dta.Clear()
-            da.Fill(dta)
-            KomandaSQL.Close()
+            Try
+                da.Fill(dta)
+            Finally
+                KomandaSQL.Close()
+            End Try
 
             ' The date text is day.month.year, so a month of 3 gives "01.3." followed by the year.
             ' It parses only under a culture that reads the day first.
             Dim mesecDate As Date = CDate("01." & Mesec & "." & Godina)
-            ' The period end is always the 27th of the month, whatever the month's length.
-            Dim LDOM As Date = CDate("27." & Mesec & "." & Godina)
+            ' The period end is the last day of the month.
+            Dim LDOM As Date = mesecDate.AddMonths(1).AddDays(-1)
 
 
             ' A file is written only when exactly one supplier row matches. With zero or several
-            ' rows nothing is written, yet the confirmation message below still appears.
+            ' rows nothing is written and the confirmation message below does not appear.
             If dta.Rows.Count = 1 Then
                 sql &= "<ujp_ppf_acc_calc>" & vbNewLine
                 sql &= "         <ppfTaxpayer>" & vbNewLine
@@ -207,6 +208,7 @@ Partial Public Class Kooperant_main
                     outFileTxT.Close()
                 End If
             End If
+            If dta.Rows.Count <> 1 Then Exit Sub
 
             ' The "sq" and "tr" languages share one Albanian message. Any other language falls
             ' back to the Macedonian text.
