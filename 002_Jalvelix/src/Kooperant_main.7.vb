@@ -12,6 +12,7 @@ Partial Public Class Kooperant_main
     Private Sub DG_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DG.KeyDown
         Dim i1 As Integer = Nothing
         'marrim vleren e rreshtit
+        If DG.CurrentRow Is Nothing Then Exit Sub
         i1 = DG.CurrentRow.Index
 
         If e.KeyCode = Keys.Down Then
@@ -89,13 +90,13 @@ Partial Public Class Kooperant_main
         ' Rows are grouped per farmer, and Koop_Koop_ID is the sixth column. The print menu reads
         ' the farmer from that column, so it must stay there. Year and month are Integer, so only
         ' digits are concatenated in. Place and article go through parameters.
-        qry = "SELECT CONCAT(Klient_Emri,' ', Klient_Mbiemri,'-', Klient_Vendi), SUM(mat_koop.Koop_VkupnoLitri), SUM(Koop_VkupnoLitri * Koop_Cena), sum(Koop_OdbVlera), SUM(Koop_VkupnoLitri * Koop_Cena) - sum(Koop_OdbVlera),Koop_Koop_ID  " &
+        qry = "SELECT CONCAT(Klient_Emri,' ', Klient_Mbiemri,'-', Klient_Vendi), SUM(mat_koop.Koop_VkupnoLitri), SUM(Koop_VkupnoLitri * Koop_Cena), IFNULL(sum(Koop_OdbVlera),0), SUM(Koop_VkupnoLitri * Koop_Cena) - sum(Koop_OdbVlera),Koop_Koop_ID  " &
             " FROM mat_koop , kat_koop" & _
             " WHERE mat_koop.Koop_OrgEd = @oe AND mat_koop.Koop_Godina = " & godina & " AND mat_koop.Koop_Mesec = " & muaji & " AND mat_koop.Koop_Koop_ID = kat_koop.Klient_ID AND mat_koop.Koop_Artikal = @artsifra GROUP BY mat_koop.Koop_Koop_ID "
 
         Dim dt As New DataTable
         Dim dr As MySqlDataAdapter
-        Dim sqlconn As MySqlConnection
+        Dim sqlconn As MySqlConnection = Nothing
 
         Dim vk_kol As Double = 0
         Dim vk_cmim As Double = 0
@@ -126,8 +127,8 @@ Partial Public Class Kooperant_main
                     DG4.Item(3, i4).Value = dt.Rows(i4).Item(3)
                     ' Payable is value minus deductions, for example 1200 - 150 = 1050. It is
                     ' computed here, so the query's own fifth column is never read. If a farmer's
-                    ' deductions are all NULL, SUM returns DBNull, and this subtraction throws
-                    ' into the Catch below.
+                    ' deductions are all NULL, the query returns 0 for their sum, so this
+                    ' subtraction always has a number on both sides.
                     DG4.Item(4, i4).Value = dt.Rows(i4).Item(2) - dt.Rows(i4).Item(3)
 
                     DG4.Item(5, i4).Value = dt.Rows(i4).Item(5)
@@ -147,6 +148,8 @@ Partial Public Class Kooperant_main
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If sqlconn IsNot Nothing Then sqlconn.Close()
         End Try
 
 
