@@ -43,7 +43,7 @@ Partial Public Class Kooperant_main
         sqlSelect1 = "SELECT kat_koop.Klient_Vendi FROM kat_koop GROUP BY kat_koop.Klient_Vendi"
 
         Try
-            Dim CONN1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN1 As New MySqlConnection(My.Settings.DBConnStr)
             CONN1.Open()
             CMD1 = New MySqlCommand
             DT1.Clear()
@@ -51,6 +51,7 @@ Partial Public Class Kooperant_main
             DA = New MySqlDataAdapter(SQL1, CONN1)
             DA.Fill(DT1)
             CONN1.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -111,7 +112,7 @@ Partial Public Class Kooperant_main
             Dim connstring As String
 
             connstring = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(connstring)
+            Using conn As New MySqlConnection(connstring)
             conn.Open()
 
             CMD = New MySqlCommand
@@ -120,8 +121,10 @@ Partial Public Class Kooperant_main
             DA = New MySqlDataAdapter(SQL, conn)
             DA.Fill(DS, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         c_opstina_search.DataSource = DS
         c_opstina_search.DataMember = ""
@@ -161,6 +164,7 @@ Partial Public Class Kooperant_main
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         c_art.DataSource = DS
         c_art.DataMember = ""
@@ -206,6 +210,7 @@ Partial Public Class Kooperant_main
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_ProdMesto.DataSource = DS
         cmb_ProdMesto.DataMember = ""
@@ -299,7 +304,7 @@ Partial Public Class Kooperant_main
                         " AND Klient_Opshtina like CONCAT(@opshtina, '%') AND Klient_Vendi like CONCAT(@vendi, '%') AND Klient_Linija LIKE CONCAT(@linija, '%') AND Klient_delete = 0"
 
         Try
-            Dim CONN1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN1 As New MySqlConnection(My.Settings.DBConnStr)
             CONN1.Open()
             DT1.Clear()
             SQL1 = sqlSelect1
@@ -312,6 +317,7 @@ Partial Public Class Kooperant_main
             DA.SelectCommand.Parameters.AddWithValue("@linija", If(linija, ""))
             DA.Fill(DT1)
             CONN1.Close()
+            End Using
 
             If DT1.Rows.Count > 0 Then
                 For i = 0 To DT1.Rows.Count - 1
@@ -349,13 +355,14 @@ Partial Public Class Kooperant_main
             "FROM kat_koop WHERE Klient_ID = " & IDJA
 
         Try
-            Dim CONN1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using CONN1 As New MySqlConnection(My.Settings.DBConnStr)
             CONN1.Open()
             DT1.Clear()
             SQL1 = sqlSelect1
             DA = New MySqlDataAdapter(SQL1, CONN1)
             DA.Fill(DT1)
             CONN1.Close()
+            End Using
 
             If DT1.Rows.Count > 0 Then
                 For i = 0 To DT1.Rows.Count - 1
