@@ -5,6 +5,7 @@ Imports MySql.Data.MySqlClient
 Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
 
     Dim _fin_zak_Lists As DataTable
+    Dim _poc_fail As Boolean
 
     Public Sub FIN_krijo_zaklucen_list_SUB_toNoSUB()
         _fin_zak_Lists = Krijo_Zaklucen_DTs()
@@ -12,7 +13,9 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
         ' This must run first. The two balance steps only fill rows already added here, and an
         ' account missing from their queries keeps its zeros.
         meri_kontots()
+        _poc_fail = False
         meri_poc_saldos()
+        If _poc_fail Then Exit Sub
         meri_tek_saldos()
         Vkup_DPs()
         Vup_saldos()
@@ -143,6 +146,7 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             Next
 
         Catch ex As Exception
+            _poc_fail = True
             MsgBox(ex.ToString)
         Finally
 
