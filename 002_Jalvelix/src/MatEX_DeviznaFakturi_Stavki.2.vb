@@ -87,7 +87,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                 Matematika_DDVMK_4(Pozicija)
                                 Pozicija = Pozicija + 1
                                 ' The inserted row is the one the next lot fills.
-                                DG.Rows.Insert(Pozicija)
+                                If b < _art_Fifo_Ceni.Rows.Count - 1 Then DG.Rows.Insert(Pozicija)
                             Else
                                 ' Column 0 takes the row position as the line number.
                                 DG.Item(0, Pozicija).Value = Pozicija
@@ -118,7 +118,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                 DG.Item(19, Pozicija).Value = DG.Item(19, Pozicija - 1).Value
                                 Matematika_DDVMK_4(Pozicija)
                                 Pozicija = Pozicija + 1
-                                DG.Rows.Insert(Pozicija)
+                                If b < _art_Fifo_Ceni.Rows.Count - 1 Then DG.Rows.Insert(Pozicija)
                             End If
                         Next
                     End If
@@ -180,7 +180,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                     Dim Pop_ As Double = DG.Item(9, i).Value
                     Dim li_sif As Double = DG.Item(1, i).Value
                     For b As Integer = 0 To DG.Rows.Count - 1
-                        If IsNumeric(DG.Item(9, b).Value) = True Then
+                        If IsNumeric(DG.Item(1, b).Value) = True Then
                             If DG.Item(1, b).Value = li_sif Then
                                 DG.Item(9, b).Value = Pop_
                                 Matematika_DDVMK_9(b)
