@@ -30,19 +30,22 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Dim Row As Integer
 
         sqlConnection1.Open()
-        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-        custDA.Fill(AA_DT)
-        sqlConnection1.Close()
+        Try
+            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+            custDA.Fill(AA_DT)
+        Finally
+            sqlConnection1.Close()
+        End Try
 
         ' When no article has this code the row is left exactly as it was.
         If AA_DT.Rows.Count <> 0 Then
 
             Dim Konto As String
 
-            ' Substring throws if the account text is shorter than three characters; only the
+            ' A shorter account text is taken whole; only the
             ' first three characters select the pricing branch.
-            Konto = txt_PR1_konto.Text.Substring(0, 3)
+            Konto = Microsoft.VisualBasic.Left(txt_PR1_konto.Text, 3)
 
             ' Option Compare Text makes this and the costing-method tests case-insensitive, so
             ' "pros" still matches "PROS".
@@ -237,10 +240,13 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                   " WHERE art.Art_NrIntern = @artikulli_id ;"
 
         sqlConnection1.Open()
-        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-        custDA.Fill(AA_DT)
-        sqlConnection1.Close()
+        Try
+            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+            custDA.Fill(AA_DT)
+        Finally
+            sqlConnection1.Close()
+        End Try
 
         If AA_DT.Rows.Count = 0 Then
 
@@ -273,11 +279,14 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                   " WHERE art.Art_Emri LIKE CONCAT(@artikulli_emri, '%') ;"
 
         sqlConnection1.Open()
-        AA_DT.Clear()
-        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
-        custDA.Fill(AA_DT)
-        sqlConnection1.Close()
+        Try
+            AA_DT.Clear()
+            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
+            custDA.Fill(AA_DT)
+        Finally
+            sqlConnection1.Close()
+        End Try
 
         If AA_DT.Rows.Count = 0 Then
 
@@ -347,7 +356,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -397,7 +406,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -444,7 +453,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
 
         End Try
 
