@@ -7,19 +7,19 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
     Dim PrintFID As String
     ''' <summary>
     ''' Totals the grid into the summary fields. Column 10 is summed as the value, column 11 as the
-    ''' currency amount and column 4 as the quantity. The discount is column 7 times column 4. If
-    ''' any cell fails to convert, the error is swallowed and none of the summary fields are
-    ''' updated.
+    ''' currency amount and column 4 as the quantity. The discount is column 7 times column 4. Empty
+    ''' cells count as zero. If any cell fails to convert, the error is shown and none of the
+    ''' summary fields are updated.
     ''' </summary>
     Sub mat_Shumat_Gjithsej()
         Try
             Dim Vkupno As Double = 0, Rabati As Double = 0, Devizna As Double = 0, VkupKolicina As Double = 0
             If DG.Rows.Count > 0 Then
                 For I As Integer = 0 To DG.Rows.Count - 1
-                    Vkupno += DG(10, I).Value
-                    Rabati += (DG(7, I).Value * DG(4, I).Value)
-                    Devizna += DG(11, I).Value
-                    VkupKolicina += DG(4, I).Value
+                    Vkupno += Funkcionet_Perbashketa.NotNull(DG(10, I).Value, 0)
+                    Rabati += (Funkcionet_Perbashketa.NotNull(DG(7, I).Value, 0) * Funkcionet_Perbashketa.NotNull(DG(4, I).Value, 0))
+                    Devizna += Funkcionet_Perbashketa.NotNull(DG(11, I).Value, 0)
+                    VkupKolicina += Funkcionet_Perbashketa.NotNull(DG(4, I).Value, 0)
                 Next
             End If
             ' Only the value total is rounded and the quantity is cut to 3 decimals. The discount
@@ -29,6 +29,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             VV_Devizna.Value = Devizna
             txt_VkupKolicina.Value = Funkcionet_Perbashketa.NUmDec2(VkupKolicina, 3)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
