@@ -65,11 +65,11 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                      ByVal Mat_Stavki_Out_Nab_Cena_BezDDV As Double, _
                                      ByVal Nab_CEna_So_DDV As Double)
 
+        ' Each call opens its own connection and runs one INSERT outside any transaction. Rows
+        ' inserted by earlier calls stay in the table when a later call fails.
+        Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
 
-            ' Each call opens its own connection and runs one INSERT outside any transaction. Rows
-            ' inserted by earlier calls stay in the table when a later call fails.
-            Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim MySqlCommand As New MySqlCommand
             Dim Sqlquery As String = "INSERT INTO mat_stavki_Out ( Mat_Stavki_Out_ProdMesto, " & _
                                                                             "Mat_Stavki_Out_Kupuvac, " & _
@@ -239,6 +239,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             ' The exception is shown and not rethrown, so the caller gets no signal and carries on
             ' after a failed insert.
             MsgBox(myerror.ToString)
+        Finally
+            MySqlConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -354,9 +356,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                           "AND mat_stavki_out.Mat_Stavki_Out_BrDok = " & brdok & _
                           " ORDER BY mat_stavki_out.Mat_Stavki_Out_Rbr ASC "
 
+        Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
-
-            Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim dtbl As New DataTable
             MySqlConnection.Open()
@@ -401,13 +402,12 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                     txt_Neto.Value = dtbl.Rows(i).Item(19) 'Mat_Stavki_Out_Dev_NetoKgr
                     txt_bruto.Value = dtbl.Rows(i).Item(20)
                     txt_brPaleti.Value = dtbl.Rows(i).Item(21)
-                    ' Assigning a DBNull column to Text throws. The Catch then shows the error,
-                    ' and the rows after this one are not loaded into the grid.
-                    txt_Tablica.Text = dtbl.Rows(i).Item(22)
+                    ' A DBNull column becomes an empty string through ToString.
+                    txt_Tablica.Text = dtbl.Rows(i).Item(22).ToString()
                     DG.Item(17, i).Value = dtbl.Rows(i).Item(23)
-                    txt_Opis_Faktura.Text = dtbl.Rows(i).Item(24)
-                    txt_parity.Text = dtbl.Rows(i).Item(25)
-                    txt_transporter.Text = dtbl.Rows(i).Item(26)
+                    txt_Opis_Faktura.Text = dtbl.Rows(i).Item(24).ToString()
+                    txt_parity.Text = dtbl.Rows(i).Item(25).ToString()
+                    txt_transporter.Text = dtbl.Rows(i).Item(26).ToString()
 
                     ' Only the last row's Dev_Vkup_Kol survives in _VkupnoKolicina.
                     _VkupnoKolicina = dtbl.Rows(i).Item(27) ' Dev_Vkup_kol 
@@ -422,6 +422,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             End If
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            MySqlConnection.Dispose()
         End Try
 
     End Sub
@@ -465,13 +467,14 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Me.Close()
 
         PrintForm2 = New MatEX_Prodazba_Print
-        PrintForm.Par_Clen32 = 0
-        PrintForm.Par_LlojDokumenti = "DFK"
-        PrintForm.Par_FID = PrintFID
-        PrintForm.Par_llojPrint = "Presmetka-Faktura"
-        PrintForm.par_Email = ""
-        PrintForm.Par_Mesec = CStr(_Art_Kan_Norm)
-        PrintForm.ShowDialog()
+        PrintForm2.Par_BrDOk = PrintForm.Par_BrDOk
+        PrintForm2.Par_Clen32 = 0
+        PrintForm2.Par_LlojDokumenti = "DFK"
+        PrintForm2.Par_FID = PrintFID
+        PrintForm2.Par_llojPrint = "Presmetka-Faktura"
+        PrintForm2.par_Email = ""
+        PrintForm2.Par_Mesec = CStr(_Art_Kan_Norm)
+        PrintForm2.ShowDialog()
 
     End Sub
 End Class
