@@ -6,7 +6,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
     Inherits System.Windows.Forms.Form
 
     Public Sub _Kthe_Art_Me_Normativ(ByVal _Fid As String, ByVal Datumi As Date)
-        Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.MySettings.Default.DBConnStr)
+        Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.MySettings.Default.DBConnStr)
         sqlConn.Open()
         Dim sqlQuery As String
         Dim cmd_Getkto As New MySqlCommand
@@ -166,6 +166,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Else
             _Art_Kan_Norm = 0
         End If
+        End Using
 
     End Sub
 
