@@ -63,7 +63,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                               " art " & _
                               " WHERE Mat_Isprat_Out_Sifra = art.Art_NrIntern AND Mat_Isprat_Out_FID = @fidja ORDER BY mat_stavki_isprat_out.Mat_Isprat_Out_Rbr ASC;"
         Try
-            Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim DtSet As System.Data.DataTable = New System.Data.DataTable
             Dim MySqlCommand As MySql.Data.MySqlClient.MySqlCommand
             Dim MyDA As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -105,7 +105,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                     DG.Item(14, dr).Value = DtSet.Rows.Item(dr).Item(14)
                     ' Reads the warehouse in txt_PR1_konto and the date in cmb_DataOD, so both
                     ' have to be set before rows are loaded.
-                    DG.Item(15, dr).Value = Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DtSet.Rows.Item(dr).Item(10), cmb_DataOD.Value)
+                    DG.Item(15, dr).Value = Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DtSet.Rows.Item(dr).Item(1), cmb_DataOD.Value)
                     ' Reads grid column 2, so the name must already be written above.
                     DG.Item(16, dr).Value = Funkcionet_Perbashketa.NotNull(Of String)(Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(DG.Item(2, dr).Value), "")
                     ' Query column 17 is the article description. It is shown only when
@@ -114,6 +114,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                 Next
             Else
             End If
+            End Using
         Catch ex As Exception
             ' Errors are shown and swallowed. Rows inserted before the failure stay in the grid.
             MsgBox(ex.ToString)
@@ -145,7 +146,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                               "WHERE mat_stavki_in.Mat_ST_IN_Sifra = art.Art_NrIntern AND mat_stavki_in.Mat_ST_IN_FID = @fidja ORDER BY mat_stavki_in.Mat_ST_IN_Rbr ASC;"
 
         Try
-            Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim DtSet As System.Data.DataTable = New System.Data.DataTable
             Dim MySqlCommand As MySql.Data.MySqlClient.MySqlCommand
             Dim MyDA As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -175,13 +176,14 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                     DG.Item(12, dr).Value = DtSet.Rows.Item(dr).Item(12)
                     DG.Item(13, dr).Value = DtSet.Rows.Item(dr).Item(13)
                     DG.Item(14, dr).Value = DtSet.Rows.Item(dr).Item(14)
-                    DG.Item(15, dr).Value = Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DtSet.Rows.Item(dr).Item(10), cmb_DataOD.Value)
+                    DG.Item(15, dr).Value = Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DtSet.Rows.Item(dr).Item(1), cmb_DataOD.Value)
                     DG.Item(16, dr).Value = Funkcionet_Perbashketa.NotNull(Of String)(Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(DG.Item(2, dr).Value), "")
                     ' The receipt query returns an empty description, so the cell is set directly.
                     DG.Item(17, dr).Value = ""
                 Next
             Else
             End If
+            End Using
         Catch ex As Exception
             ' Errors are shown and swallowed. Rows inserted before the failure stay in the grid.
             MsgBox(ex.ToString)
@@ -283,7 +285,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Dim DtSet As System.Data.DataTable
         DtSet = New System.Data.DataTable
         Try
-            Dim MyConnection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             MyConnection.Open()
             Dim MySqlCommand As New MySql.Data.MySqlClient.MySqlCommand
             Dim MyDA As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -298,6 +300,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             Else
                 Return ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Return ""
@@ -321,7 +324,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Dim DtSet As System.Data.DataTable
         DtSet = New System.Data.DataTable
         Try
-            Dim MyConnection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             MyConnection.Open()
             Dim MySqlCommand As New MySql.Data.MySqlClient.MySqlCommand
             Dim MyDA As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -341,6 +344,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                 txt_Adresa.Text = ""
                 txt_Vendi.Text = ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
 
