@@ -49,6 +49,7 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
 
                     Catch ex As Exception
                         MsgBox(ex.ToString)
+                        If cmd.Connection IsNot Nothing Then cmd.Connection.Close()
 
                     End Try
 
@@ -131,9 +132,9 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
                 " Klient_KD = 'K' order by Klient_Emri;"
 
         Dim DS As New DataSet
+        Dim MyConn2 As MySqlConnection = Nothing
 
         Try
-            Dim MyConn2 As MySqlConnection
             MyConn2 = New MySqlConnection(My.Settings.DBConnStr)
             MyConn2.Open()
             Dim command As New MySqlCommand
@@ -144,6 +145,12 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            If MyConn2 IsNot Nothing Then MyConn2.Close()
+            If Not DS.Tables.Contains("TABELA") Then
+                DS.Tables.Add("TABELA")
+                DS.Tables("TABELA").Columns.Add("Klient_ID")
+                DS.Tables("TABELA").Columns.Add("EMRI")
+            End If
 
         End Try
 
