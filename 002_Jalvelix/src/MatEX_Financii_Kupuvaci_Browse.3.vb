@@ -173,7 +173,7 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
                                    " AND (mat_promet.MatProm_TipDok LIKE '663550' OR mat_promet.MatProm_TipDok LIKE '663660' OR " & _
                                           "mat_promet.MatProm_TipDok LIKE '663552' OR mat_promet.MatProm_TipDok LIKE '663556') " & _
                                    " AND mat_promet.MatProm_ProdMesto " & _
-                                   " LIKE @ProdMesto  GROUP BY DATE(MatProm_DataEvd) ORDER BY mat_promet.MatProm_DataEvd ASC) as T1 "
+                                   " LIKE @ProdMesto AND (@Klient = '' OR mat_promet.MatProm_Klient_ID = @Klient)  GROUP BY DATE(MatProm_DataEvd) ORDER BY mat_promet.MatProm_DataEvd ASC) as T1 "
             'vo tabela data i chasovi, a zemame samo data
 
             Dim Conn As New MySql.Data.MySqlClient.MySqlConnection("allowuservariables=True;" & My.Settings.DBConnStr)
@@ -186,6 +186,7 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             SQLDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(StrQ, Conn)
             SQLDataAdapter.SelectCommand.Parameters.AddWithValue("@ProdMesto", oe & "%")
+            SQLDataAdapter.SelectCommand.Parameters.AddWithValue("@Klient", Kupuvac & "")
             SQLDataAdapter.Fill(xDataTable)
 
             Conn.Close()
