@@ -215,8 +215,11 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
             Dim dataAdapter As MySqlDataAdapter
             dataAdapter = New MySqlDataAdapter(SQLCmd, conndb)
             dataAdapter.SelectCommand.Parameters.AddWithValue("@oe", If(oe, ""))
-            dataAdapter.Fill(DT)
-            conndb.Close()
+            Try
+                dataAdapter.Fill(DT)
+            Finally
+                conndb.Close()
+            End Try
             Dim v_i_rr As Integer = 0
 
             ' This word fills column 3 of each row. The default is used for any language other
