@@ -179,6 +179,7 @@ Partial Public Class MatEX_PLT_Browse
         Catch ex As Exception
             ' Any failure in the query or the grid fill is shown as a message box. Rows added
             ' before the error stay in the grid.
+            If Cn IsNot Nothing Then Cn.Close()
             MsgBox(ex.ToString)
         End Try
 
@@ -201,6 +202,7 @@ Partial Public Class MatEX_PLT_Browse
     Private Sub btn_update_Click(sender As Object, e As EventArgs) Handles btn_update.Click
         ' Column 16 holds the document's edit flag. A value of 1 means another user has it open,
         ' so the edit form is not shown.
+        If DG.CurrentRow Is Nothing Then Exit Sub
         If DG.Item(16, DG.CurrentRow.Index).Value = 1 Then
             ' The message language follows _gjuha(). Any language other than mk, sq or tr gets the
             ' mk text.
