@@ -76,7 +76,7 @@ Partial Public Class MatEX_PLT_Browse
         Dim sSQL As String = " DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID=@fid"
 
         Dim cmd1 As New MySqlCommand
-        Dim conn As MySqlConnection
+        Dim conn As MySqlConnection = Nothing
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
@@ -89,6 +89,8 @@ Partial Public Class MatEX_PLT_Browse
             conn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -97,7 +99,7 @@ Partial Public Class MatEX_PLT_Browse
     Public Sub Delete_ETU_Old(ByVal MatFinDok_ID As String)
         Dim sSQL As String = " DELETE FROM mat_knig_etu WHERE mat_knig_etu.Mat_Knig_FID=@fid"
         Dim cmd1 As New MySqlCommand
-        Dim conn As MySqlConnection
+        Dim conn As MySqlConnection = Nothing
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
@@ -110,6 +112,8 @@ Partial Public Class MatEX_PLT_Browse
             conn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
@@ -130,7 +134,7 @@ Partial Public Class MatEX_PLT_Browse
 
         Dim DT_DDV5 As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As MySqlCommand
             cmd = New MySqlCommand
@@ -142,8 +146,10 @@ Partial Public Class MatEX_PLT_Browse
             DA_DDV5.SelectCommand.Parameters.AddWithValue("@prodmes", If(prodmes, ""))
             DA_DDV5.Fill(DT_DDV5)
             conn.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            Throw
         End Try
         ' SUM returns NULL when no row matches, and NotNull turns that into 0.
         If NotNull(DT_DDV5.Rows(0).Item(0), 0) = 0 Then
@@ -163,7 +169,7 @@ Partial Public Class MatEX_PLT_Browse
                      " AND mat_stavki_in.Mat_ST_IN_Pr1 = @prodmes;"
         Dim DT_DDV5 As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As MySqlCommand
             cmd = New MySqlCommand
@@ -175,8 +181,10 @@ Partial Public Class MatEX_PLT_Browse
             DA_DDV5.SelectCommand.Parameters.AddWithValue("@prodmes", If(prodmes, ""))
             DA_DDV5.Fill(DT_DDV5)
             conn.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            Throw
         End Try
         ' SUM returns NULL when no row matches, and NotNull turns that into 0.
         If NotNull(DT_DDV5.Rows(0).Item(0), 0) = 0 Then
@@ -365,6 +373,7 @@ Partial Public Class MatEX_PLT_Browse
     End Sub
 
     Private Sub НаправиФактураToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles НаправиФактураToolStripMenuItem.Click
+        If DG.CurrentRow Is Nothing Then Exit Sub
         Dim Ispr_Fakt As New MatEX_Prodazba_Izlezna_Faktura_Par
         ' The form receives the FID in a two-element array; only the first element is set.
         Dim pom_ispfakt(1) As String
@@ -384,6 +393,7 @@ Partial Public Class MatEX_PLT_Browse
 
     Private Sub LejoNdryshiminToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LejoNdryshiminToolStripMenuItem.Click
         ' The header is set before the items, both keyed by the selected document's FID.
+        If DG.CurrentRow Is Nothing Then Exit Sub
         _MatFinDok_IN_Edit_mode(DG.Item(15, DG.CurrentRow.Index).Value, 0)
         _MatStavki_IN_Edit_mode(DG.Item(15, DG.CurrentRow.Index).Value, 0)
         refreshGrid()
