@@ -11,9 +11,6 @@ Partial Public Class MatEX_PLT_Browse
     ''' document number, 4 customer, 6 invoice number, 9 amount.
     ''' </summary>
     Public Sub Uplata()
-        ' This delete runs before the dialog opens, so it has already happened if the early exit
-        ' below is taken.
-        Delete_Promet_Out_PLT_Browse(DG.Item(15, DG.CurrentRow.Index).Value, DG.Item(0, DG.CurrentRow.Index).Value)
         MeriteDhenat_Kupuvac(DG.Item(4, DG.CurrentRow.Index).Value)
         Dim frm As New MatEX_Financii_Blagajna_Par
         frm.Par_VI = "I"
@@ -34,6 +31,8 @@ Partial Public Class MatEX_PLT_Browse
         If _Iznos_Drugi = 0 Then
             Exit Sub
         End If
+        ' The existing debit rows are removed only once an amount has been entered.
+        Delete_Promet_Out_PLT_Browse(DG.Item(15, DG.CurrentRow.Index).Value, DG.Item(0, DG.CurrentRow.Index).Value)
 
 
         ' The amount is posted to the turnover table first, and then applied to the invoice
@@ -50,7 +49,7 @@ Partial Public Class MatEX_PLT_Browse
 
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim command As New MySqlCommand
 
             Dim queryStr As String = "DELETE FROM mat_promet  WHERE MatProm_ProdMesto=@MatProm_ProdMesto AND MatProm_FID=@MatProm_FID AND MatProm_Dolzi > 0;"
@@ -65,9 +64,10 @@ Partial Public Class MatEX_PLT_Browse
             End With
 
             conn.Close()
+            End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -125,6 +125,7 @@ Partial Public Class MatEX_PLT_Browse
             cmb_Do.Value = d2
             refreshGrid()
         Else
+            If cmb_odberi_meseci.Value <> "D" Then Exit Sub
             cmb_odberi_meseci.Value = "G"
             Dim d1, d2 As Date
             If My.Settings.Prg_llojProgrami = "KNIG" Then
