@@ -131,8 +131,8 @@ Partial Public Class MatEX_PLT_Browse
         str = "SELECT NjesiaPune_Konto as konto, NjesiaPune_Emri, CONCAT(NjesiaPune_Konto,' - ', NjesiaPune_Emri) as EMRI FROM njesia_pune WHERE NjesiaPune_Konto LIKE '663%' OR NjesiaPune_Konto LIKE '660%'"
 
         Dim DS As New DataSet
+        Dim SQLcn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim SQLcn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SQLcm As New MySql.Data.MySqlClient.MySqlCommand
             Dim SQLdp As MySql.Data.MySqlClient.MySqlDataAdapter
 
@@ -144,6 +144,9 @@ Partial Public Class MatEX_PLT_Browse
             SQLcn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            Exit Sub
+        Finally
+            SQLcn.Close()
         End Try
         With Cmb_OE
             .DataSource = DS
@@ -174,8 +177,8 @@ Partial Public Class MatEX_PLT_Browse
         End If
 
         Dim DS As New DataSet
+        Dim SQLcn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim SQLcn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SQLcm As New MySql.Data.MySqlClient.MySqlCommand
             Dim SQLdp As MySql.Data.MySqlClient.MySqlDataAdapter
 
@@ -187,6 +190,9 @@ Partial Public Class MatEX_PLT_Browse
             SQLcn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            Exit Sub
+        Finally
+            SQLcn.Close()
         End Try
         With cmb_klient
             .DataSource = DS
