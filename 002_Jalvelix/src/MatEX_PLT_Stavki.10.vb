@@ -40,9 +40,9 @@ Partial Public Class MatEX_PLT_Stavki
                 ' Discounts are always reset to zero and written back over the grid.
                 M_Rabatposto = 0
                 M_Rabatden = 0
-                ' Quantity cancels out, so a quantity of zero gives NaN; e.g. 3% of a unit price
-                ' of 100 gives 3 per unit.
-                M_Troshok = ((M_Koef_Troshak * (M_Cena_SO_DDV * M_kolicina) / 100) / M_kolicina)
+                ' Quantity cancels out, so it is left out of the per-unit cost; e.g. 3% of a unit
+                ' price of 100 gives 3 per unit.
+                M_Troshok = (M_Koef_Troshak * M_Cena_SO_DDV / 100)
                 M_edin_cena_So_DDV = M_Cena_SO_DDV + M_Troshok
                 ' The cost share is added to the price with VAT, so VAT is stripped from it here
                 ' too.
