@@ -33,11 +33,10 @@ Partial Public Class MatEX_PLT_Stavki
             ' This is the discount on one unit's net price: 100 at 10 percent gives 10.
             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
             M_Cena_SO_DDV = M_cena_bez_DDV * (1 + M_Stapka_DDV / 100)
-            ' The discount from the line above is taken once off the whole line, then divided back
-            ' by quantity. With price 100, quantity 4 and 10 percent, Rabatden is 10 and the unit
-            ' cost is (400 - 10) / 4 = 97.5. Column 4 has to be non-zero here.
-            M_Edin_Cena_Bez_DDV = NUmDec2((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina, 3)
-            M_edin_cena_So_DDV = NUmDec2((M_Cena_SO_DDV * M_kolicina - M_Rabatden) / M_kolicina, 3)
+            ' The discount from the line above is taken off the unit price, at any quantity. With
+            ' price 100 and 10 percent, Rabatden is 10 and the unit cost is 100 - 10 = 90.
+            M_Edin_Cena_Bez_DDV = NUmDec2(M_cena_bez_DDV - M_Rabatden, 3)
+            M_edin_cena_So_DDV = NUmDec2(M_Cena_SO_DDV - M_Rabatden, 3)
             M_Iznos_BezDDV = NUmDec2(M_Edin_Cena_Bez_DDV * M_kolicina, 3)
             M_Iznos_So_DDV = NUmDec2(M_edin_cena_So_DDV * M_kolicina, 3)
             M_DDV_Ed_Cena_Vlezen = NUmDec2(M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100), 3)
@@ -49,8 +48,8 @@ Partial Public Class MatEX_PLT_Stavki
             M_DDVEdinCena_Izlez = NUmDec2(M_Prod_CenaSODDV - M_ProdCenaBezDDV, 3)
             M_DDV_Iznos_Izlez = NUmDec2(M_DDVEdinCena_Izlez * M_kolicina, 3)
 
-            ' Margin per unit is the net sale price less the unit cost, for example 120 - 97.5 =
-            ' 22.5.
+            ' Margin per unit is the net sale price less the unit cost, for example 120 - 90 =
+            ' 30.
             M_Marza_Den = NUmDec2((M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV), 3)
 
             ' A zero unit cost makes this quotient infinite or NaN, and the percentage then falls
@@ -117,8 +116,8 @@ Partial Public Class MatEX_PLT_Stavki
 
                     M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                     M_Cena_SO_DDV = M_cena_bez_DDV * (1 + M_Stapka_DDV / 100)
-                    M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
-                    M_edin_cena_So_DDV = (M_Cena_SO_DDV * M_kolicina - M_Rabatden) / M_kolicina
+                    M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                    M_edin_cena_So_DDV = M_Cena_SO_DDV - M_Rabatden
                     M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                     M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                     M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
@@ -195,10 +194,13 @@ Partial Public Class MatEX_PLT_Stavki
                     M_Rabatposto = NotNUmber(DG.Item(7, row).Value, 0)
                     M_Cena_SO_DDV = NotNUmber(DG.Item(6, row).Value, 0)
                     ' Column 6 is taken as a price including the rate and brought back to a net
-                    ' price: 118 at rate 18 gives 118 / 1.18 = 100. This happens for either
-                    ' Opt_DobDDV value, so when it is 0 column 6 is later rewritten with the net
-                    ' 100.
-                    M_cena_bez_DDV = M_Cena_SO_DDV / (1 + M_Stapka_DDV / 100)
+                    ' price: 118 at rate 18 gives 118 / 1.18 = 100. When Opt_DobDDV is 0, column 6
+                    ' already holds the net price and is rewritten with that same figure.
+                    If Opt_DobDDV.Value = 0 Then
+                        M_cena_bez_DDV = M_Cena_SO_DDV
+                    Else
+                        M_cena_bez_DDV = M_Cena_SO_DDV / (1 + M_Stapka_DDV / 100)
+                    End If
                     M_ProdCenaBezDDV = NotNUmber(DG.Item(30, row).Value, 0)
                     M_Prod_CenaSODDV = NotNUmber(DG.Item(31, row).Value, 0)
 
