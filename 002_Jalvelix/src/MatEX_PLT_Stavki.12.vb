@@ -54,11 +54,10 @@ Partial Public Class MatEX_PLT_Stavki
 
             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
             M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
-            ' The discount is a per-unit amount but is subtracted once from price times quantity
-            ' before dividing back by quantity. Example: price 100, discount 10%, quantity 4 gives
-            ' (400 - 10) / 4 = 97.5 per unit; at quantity 1 the result is 90.
-            M_Edin_Cena_Bez_DDV = NUmDec2(((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina, 3)
-            M_edin_cena_So_DDV = NUmDec2(((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina, 3)
+            ' The discount is a per-unit amount subtracted from the unit price. Example: price 100,
+            ' discount 10% gives 90 per unit at any quantity.
+            M_Edin_Cena_Bez_DDV = NUmDec2(M_cena_bez_DDV - M_Rabatden, 3)
+            M_edin_cena_So_DDV = NUmDec2(M_Cena_SO_DDV - M_Rabatden, 3)
 
             M_Iznos_BezDDV = NUmDec2((M_Edin_Cena_Bez_DDV * M_kolicina), 3)
             M_Iznos_So_DDV = NUmDec2(M_edin_cena_So_DDV * M_kolicina, 3)
@@ -153,10 +152,10 @@ Partial Public Class MatEX_PLT_Stavki
                         M_kolicina = DG.Rows(r).Cells(4).Value
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
-                        ' Same per-unit discount rule as above: the discount is subtracted once
-                        ' from the line total, then divided by this row's quantity.
-                        M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                        M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                        ' Same per-unit discount rule as above: the discount is subtracted from
+                        ' the unit price.
+                        M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_edin_cena_So_DDV = M_Cena_SO_DDV - M_Rabatden
 
                         M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                         M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
@@ -236,7 +235,7 @@ Partial Public Class MatEX_PLT_Stavki
                     Case "663"
                         '--------------------------Uvoz stranska------------------------
                         Try
-                            ' Any exception in this branch is swallowed by the empty Catch. Cells
+                            ' Any exception in this branch is shown in a message box. Cells
                             ' written before the failure keep their new values and the colouring
                             ' step does not run.
                             M_Stapka_DDV = DG.Rows(row).Cells(15).Value
@@ -352,12 +351,12 @@ Partial Public Class MatEX_PLT_Stavki
                                 DG.Rows(row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                     Case "660"
                         '-------------------Nabavki vo zemjata nema DDV------------------------
                         Try
-                            ' Failures here are swallowed the same way as in the 663 branch,
+                            ' Failures here are shown the same way as in the 663 branch,
                             ' leaving the row partly updated.
                             M_Stapka_DDV = DG.Rows(row).Cells(15).Value
 
@@ -476,13 +475,13 @@ Partial Public Class MatEX_PLT_Stavki
                                 DG.Rows(row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
 
                     Case "633"
                         '-----------------------------Nabavki DDV - vo zemjata------------------------
                         Try
-                            ' Failures here are swallowed the same way as in the 663 branch,
+                            ' Failures here are shown the same way as in the 663 branch,
                             ' leaving the row partly updated.
                             M_Stapka_DDV = DG.Rows(row).Cells(15).Value
 
@@ -593,7 +592,7 @@ Partial Public Class MatEX_PLT_Stavki
                                 DG.Rows(row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                 End Select
 
