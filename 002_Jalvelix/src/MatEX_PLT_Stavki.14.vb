@@ -15,7 +15,7 @@ Partial Public Class MatEX_PLT_Stavki
             ' Outside firms with Firma_EdbMK = 1 the VAT rate is treated as 0, so gross equals net
             ' and input VAT is 0.
             If My.Settings.Firma_EdbMK = 1 Then M_Stapka_DDV = NotNUmber(DG.Item(15, Row).Value, 0) Else M_Stapka_DDV = 0
-            M_cena_bez_DDV = NotNUmber(DG.Item(5, Row).Value, 0) : M_kolicina = NotNUmber(DG.Item(4, Row).Value, 0)
+            M_cena_bez_DDV = NotNUmber(DG.Item(5, Row).Value, 0) : M_kolicina = NotNUmber(DG.Item(4, Row).Value, 0) : M_Troshok = NotNUmber(DG.Item(37, Row).Value, 0)
             ' Selling prices are read at 4 decimals but written back at 3 further down, so each
             ' recalculation can round them again.
             M_Rabatposto = NotNUmber(DG.Item(7, Row).Value, 0) : M_ProdCenaBezDDV = NUmDec2(NotNUmber(DG.Item(30, Row).Value, 0), 4)
@@ -24,14 +24,11 @@ Partial Public Class MatEX_PLT_Stavki
             M_Rabatden = (M_cena_bez_DDV * M_Rabatposto) / 100
             ' Example: 100 at 18% gives 118.
             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
-            ' The discount amount is taken off the line total once, not off each unit. Example:
-            ' price 100, discount 10%, quantity 4 gives Rabatden 10 and a unit price of (400 - 10)
-            ' / 4 = 97.5. A zero quantity makes this a division by zero, and this branch has no
-            ' Try around it.
-            M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-            ' The discount amount is net, but it is subtracted from the gross total. Example: 118
-            ' * 4 - 10 = 462, giving 115.5 per unit.
-            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+            ' The discount amount is taken off each unit. Example: price 100, discount 10% gives
+            ' Rabatden 10 and a unit price of 90.
+            M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+            ' VAT is charged on the discounted net unit price. Example: 90 at 18% gives 106.2.
+            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
             M_Iznos_BezDDV = (M_Edin_Cena_Bez_DDV * M_kolicina)
             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
@@ -44,8 +41,8 @@ Partial Public Class MatEX_PLT_Stavki
             M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
             ' Margin as a percentage of the net unit cost. Example: selling 120 and cost 97.5 give
-            ' 22.5 * 100 / 97.5 = 23.077. A zero unit cost makes this a division by zero.
-            M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+            ' 22.5 * 100 / 97.5 = 23.077. A zero unit cost stores the selling price instead.
+            If M_Edin_Cena_Bez_DDV <> 0 Then M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV Else M_Marza_Pos = M_ProdCenaBezDDV
 
             DG.Item(4, Row).Value = NUmDec2(M_kolicina, 3)
             DG.Item(5, Row).Value = NUmDec2(M_cena_bez_DDV, 3)
@@ -102,11 +99,10 @@ Partial Public Class MatEX_PLT_Stavki
                         M_Troshok = NotNUmber(DG.Item(37, k).Value, 0)
                         M_Rabatden = (M_cena_bez_DDV * M_Rabatposto) / 100
                         M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
-                        ' The same discount amount is divided by each row's own quantity, so unit
-                        ' prices differ between rows of the same item. With price 100 and discount
-                        ' 10%, quantity 2 gives (200 - 10) / 2 = 95, while quantity 4 gives 97.5.
-                        M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                        M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                        ' The discount amount is taken off each unit, so unit prices are the same
+                        ' for every row of the same item.
+                        M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                         M_Iznos_BezDDV = (M_Edin_Cena_Bez_DDV * M_kolicina)
                         M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                         M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
@@ -115,7 +111,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                         M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                         M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                        M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                        If M_Edin_Cena_Bez_DDV <> 0 Then M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV Else M_Marza_Pos = M_ProdCenaBezDDV
 
                         DG.Item(4, k).Value = NUmDec2(M_kolicina, 3)
                         DG.Item(5, k).Value = NUmDec2(M_cena_bez_DDV, 3)
@@ -168,7 +164,7 @@ Partial Public Class MatEX_PLT_Stavki
         If Par_Pr1 = Nothing Then Exit Sub
         Select Case Par_Pr1.Substring(0, 3)
             Case "663"
-                ' Any exception in this case is swallowed without notice. Columns written before
+                ' Any exception in this case is reported with its message. Columns written before
                 ' the failure keep their new values.
                 Try
                     M_Stapka_DDV = NotNUmber(DG.Item(15, Row).Value, 0) : M_Troshok = NotNUmber(DG.Item(37, Row).Value, 0)
@@ -224,7 +220,7 @@ Partial Public Class MatEX_PLT_Stavki
                     M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                     M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                     M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                    M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                    If M_Edin_Cena_Bez_DDV <> 0 Then M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV Else M_Marza_Pos = M_ProdCenaBezDDV
 
 
                     DG.Item(4, Row).Value = NUmDec2(M_kolicina, 3)
@@ -270,6 +266,7 @@ Partial Public Class MatEX_PLT_Stavki
 
 
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
 
             Case "660"
@@ -294,12 +291,11 @@ Partial Public Class MatEX_PLT_Stavki
                     M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden + M_Troshok
 
                     If Opt_DobDDV.Value = 0 Then
-                        ' Unlike case 663, the gross unit price is built from the undiscounted
-                        ' price and leaves out column 37. It therefore does not follow column 9
-                        ' when there is a discount or extra cost.
-                        M_edin_cena_So_DDV = M_cena_bez_DDV
+                        ' As in case 663, the gross unit price is built from column 9, so it
+                        ' follows the discount and extra cost.
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                     Else
-                        M_edin_cena_So_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100) + M_cena_bez_DDV
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100) + M_Edin_Cena_Bez_DDV
                     End If
 
                     M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
@@ -320,10 +316,10 @@ Partial Public Class MatEX_PLT_Stavki
                     M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
 
                     ' With Prg_Odluka_Zadolzenie not 0, the selling prices are set equal to the
-                    ' cost. The margin is then 0 and the row is never highlighted. Unlike the
-                    ' other reads, columns 30 and 31 are not passed through NotNUmber here.
+                    ' cost. The margin is then 0 and the row is never highlighted. Like the
+                    ' other reads, columns 30 and 31 are passed through NotNUmber here.
                     If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
-                        M_ProdCenaBezDDV = DG.Item(30, Row).Value : M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0) : M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                     Else
                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV : M_Prod_CenaSODDV = M_edin_cena_So_DDV
                     End If
@@ -334,7 +330,7 @@ Partial Public Class MatEX_PLT_Stavki
                     M_DDV_Iznos_Izlez = 0
 
                     M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                    M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                    If M_Edin_Cena_Bez_DDV <> 0 Then M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV Else M_Marza_Pos = M_ProdCenaBezDDV
 
                     DG.Item(4, Row).Value = NUmDec2(M_kolicina, 3)
                     DG.Item(5, Row).Value = NUmDec2(M_cena_bez_DDV, 3)
@@ -399,9 +395,9 @@ Partial Public Class MatEX_PLT_Stavki
                     M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden + M_Troshok
 
                     If Opt_DobDDV.Value = 0 Then
-                        M_edin_cena_So_DDV = M_cena_bez_DDV
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                     Else
-                        M_edin_cena_So_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100) + M_cena_bez_DDV
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100) + M_Edin_Cena_Bez_DDV
                     End If
 
                     M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
@@ -421,7 +417,7 @@ Partial Public Class MatEX_PLT_Stavki
                     M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
 
                     If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
-                        M_ProdCenaBezDDV = DG.Item(30, Row).Value : M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0) : M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                     Else
                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV : M_Prod_CenaSODDV = M_edin_cena_So_DDV
                     End If
@@ -432,7 +428,7 @@ Partial Public Class MatEX_PLT_Stavki
                     M_DDV_Iznos_Izlez = 0
 
                     M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                    M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                    If M_Edin_Cena_Bez_DDV <> 0 Then M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV Else M_Marza_Pos = M_ProdCenaBezDDV
 
                     DG.Item(4, Row).Value = NUmDec2(M_kolicina, 3)
                     DG.Item(5, Row).Value = NUmDec2(M_cena_bez_DDV, 3)
