@@ -126,14 +126,12 @@ Partial Public Class MatEX_PLT_Stavki
                             ' The price with VAT is rebuilt from the edited line's price without
                             ' VAT, so every matched line gets the same columns 5 and 6.
                             M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
-                            ' The per-unit discount is subtracted once from the whole line total
-                            ' before dividing by quantity. Example: price 100, 10 percent,
-                            ' quantity 4 gives (400 − 10) / 4 = 97.5. A quantity of 0 divides by
-                            ' zero here.
-                            M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
-                            ' The discount taken without VAT is subtracted from the gross line
-                            ' total. Example with rate 18: (118 × 4 − 10) / 4 = 115.5.
-                            M_edin_cena_So_DDV = (M_Cena_SO_DDV * M_kolicina - M_Rabatden) / M_kolicina
+                            ' The per-unit discount is subtracted from the unit price. Example:
+                            ' price 100, 10 percent gives 100 − 10 = 90.
+                            M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                            ' The price with VAT follows from the discounted unit price. Example
+                            ' with rate 18: 90 × 1.18 = 106.2.
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
