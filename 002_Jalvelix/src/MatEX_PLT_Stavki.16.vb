@@ -85,7 +85,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_kolicina = NotNUmber(DG.Rows(row).Cells(4).Value, 0)
                 M_Rabatposto = NotNUmber(DG.Rows(row).Cells(7).Value, 0)
 
-                M_cena_bez_DDV = M_Cena_SO_DDV * (M_Stapka_DDV / 100 + 1)
+                M_cena_bez_DDV = M_Cena_SO_DDV / (M_Stapka_DDV / 100 + 1)
 
                 M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
 
@@ -188,13 +188,13 @@ Partial Public Class MatEX_PLT_Stavki
 
                 M_ProdCenaBezDDV = NotNUmber(DG.Rows(row).Cells(30).Value, 0)
                 M_Prod_CenaSODDV = NotNUmber(DG.Rows(row).Cells(31).Value, 0)
-                ' With a setting of 0, the cells are read again with CDbl, which throws on an
-                ' empty or non-numeric cell; the Catch then skips the rest of this block. Any
+                ' With a setting of 0, the sale prices come from cells 30 and 31, an empty or
+                ' non-numeric cell counting as 0. Any
                 ' other setting makes the sale price equal the cost price, so both margins come
                 ' out 0.
                 If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
-                    M_ProdCenaBezDDV = CDbl(DG.Rows(row).Cells(30).Value)
-                    M_Prod_CenaSODDV = CDbl(DG.Rows(row).Cells(31).Value)
+                    M_ProdCenaBezDDV = NotNUmber(DG.Rows(row).Cells(30).Value, 0)
+                    M_Prod_CenaSODDV = NotNUmber(DG.Rows(row).Cells(31).Value, 0)
                 Else
                     M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                     M_Prod_CenaSODDV = M_edin_cena_So_DDV
