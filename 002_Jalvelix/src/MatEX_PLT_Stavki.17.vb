@@ -55,9 +55,13 @@ Partial Public Class MatEX_PLT_Stavki
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                             ' Margin percent is markup on the net purchase price, not on the
                             ' selling price. With net 90 and selling net 120 it gives (12000 -
-                            ' 9000) / 90 = 33.33. A zero net price yields Infinity or NaN, because
-                            ' Double division does not throw, so the Try does not catch that case.
-                            M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            ' 9000) / 90 = 33.33. A zero net price stores the net sale price instead,
+                            ' as the other calculations do.
+                            If M_Edin_Cena_Bez_DDV = 0 Then
+                                M_Marza_Pos = M_ProdCenaBezDDV
+                            Else
+                                M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            End If
 
                             ' The input columns 4, 5 and 8 are written back through NUmDec2 as
                             ' well as the results. Column 15 and columns 30 and 31 are not written
@@ -139,7 +143,11 @@ Partial Public Class MatEX_PLT_Stavki
                             M_DDV_Iznos_Izlez = 0
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                            M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            If M_Edin_Cena_Bez_DDV = 0 Then
+                                M_Marza_Pos = M_ProdCenaBezDDV
+                            Else
+                                M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            End If
 
                             DG(4, Row).Value = NUmDec2(M_kolicina, 4)
                             DG(5, Row).Value = NUmDec2(M_cena_bez_DDV, 4)
@@ -230,7 +238,11 @@ Partial Public Class MatEX_PLT_Stavki
                             ' Money margin compares net selling price with net purchase price
                             ' after discount. It drives the shading below.
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                            M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            If M_Edin_Cena_Bez_DDV = 0 Then
+                                M_Marza_Pos = M_ProdCenaBezDDV
+                            Else
+                                M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            End If
 
                             DG(4, Row).Value = NUmDec2(M_kolicina, 4)
                             DG(5, Row).Value = NUmDec2(M_cena_bez_DDV, 4)
@@ -319,7 +331,11 @@ Partial Public Class MatEX_PLT_Stavki
                             M_DDV_Iznos_Izlez = 0
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                            M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            If M_Edin_Cena_Bez_DDV = 0 Then
+                                M_Marza_Pos = M_ProdCenaBezDDV
+                            Else
+                                M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            End If
 
                             DG(4, Row).Value = NUmDec2(M_kolicina, 4)
                             DG(5, Row).Value = NUmDec2(M_cena_bez_DDV, 4)
