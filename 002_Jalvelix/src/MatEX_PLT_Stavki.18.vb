@@ -38,10 +38,9 @@ Partial Public Class MatEX_PLT_Stavki
                         M_ProdCenaBezDDV = NotNUmber(DG.Rows(Row).Cells(30).Value, 0)
                         M_Prod_CenaSODDV = NotNUmber(DG.Rows(Row).Cells(31).Value, 0)
                         M_Iznos_BezDDV = NotNUmber(DG.Rows(Row).Cells(11).Value, 0)
-                        ' Double division does not throw. A quantity of 0 gives Infinity, or NaN
-                        ' when the amount is also 0, and those values flow into every derived cell
-                        ' instead of reaching the Catch.
-                        M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
+                        ' Double division does not throw, so a quantity of 0 is tested here and
+                        ' gives a unit price of 0 instead of Infinity or NaN.
+                        M_cena_bez_DDV = If(M_kolicina = 0, 0, M_Iznos_BezDDV / M_kolicina)
                         M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                         ' Discount is taken from the undiscounted unit price, and VAT is added
                         ' after it. Example: amount 100, quantity 4, rate 18 and discount 10 give
@@ -62,9 +61,9 @@ Partial Public Class MatEX_PLT_Stavki
                         M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                         M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                         ' Margin percent is relative to the discounted purchase price. Sale 30 and
-                        ' cost 22.5 give 100 * 7.5 / 22.5 = 33.3333. A cost of 0 gives Infinity or
-                        ' NaN, not an exception.
-                        M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                        ' cost 22.5 give 100 * 7.5 / 22.5 = 33.3333. A cost of 0 stores the net
+                        ' sale price as the percent instead, as the other calculations do.
+                        M_Marza_Pos = If(M_Edin_Cena_Bez_DDV = 0, M_ProdCenaBezDDV, ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV)
                         ' Input cells 4, 7 and 11 are written back along with the derived values;
                         ' cell 15 is only read.
                         DG.Rows(Row).Cells(4).Value = NUmDec2(M_kolicina, 4)
@@ -85,8 +84,6 @@ Partial Public Class MatEX_PLT_Stavki
                         DG.Rows(Row).Cells(20).Value = NUmDec2(M_Prod_IznosSoDDV, 4)
                         DG.Rows(Row).Cells(21).Value = NUmDec2(M_DDVEdinCena_Izlez, 4)
                         DG.Rows(Row).Cells(22).Value = NUmDec2(M_DDV_Iznos_Izlez, 4)
-                        ' NaN compares false with 0, so a row with an undefined margin is painted
-                        ' gray, not salmon.
                         If M_Marza_Den < 0 Then
                             ' Only the margin and sales columns 16 to 22 are coloured. Every
                             ' recalculation sets them to one colour or the other, so a corrected
@@ -115,7 +112,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_kolicina = NotNUmber(DG.Rows(Row).Cells(4).Value, 0)
                         M_Rabatposto = NotNUmber(DG.Rows(Row).Cells(7).Value, 0)
                         M_Iznos_BezDDV = NotNUmber(DG.Rows(Row).Cells(11).Value, 0)
-                        M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
+                        M_cena_bez_DDV = If(M_kolicina = 0, 0, M_Iznos_BezDDV / M_kolicina)
                         M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
@@ -127,11 +124,10 @@ Partial Public Class MatEX_PLT_Stavki
                         ' discounted purchase prices, so both margins come out 0 and the cells
                         ' turn gray.
                         If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
-                            ' Cells 30 and 31 are assigned here without NotNUmber, so an empty or
-                            ' DBNull sales price throws. The Catch then ends the row before any
-                            ' cell is written, and the whole row stays as it was.
-                            M_ProdCenaBezDDV = DG.Rows(Row).Cells(30).Value
-                            M_Prod_CenaSODDV = DG.Rows(Row).Cells(31).Value
+                            ' Cells 30 and 31 go through NotNUmber, so an empty or DBNull sales
+                            ' price counts as 0.
+                            M_ProdCenaBezDDV = NotNUmber(DG.Rows(Row).Cells(30).Value, 0)
+                            M_Prod_CenaSODDV = NotNUmber(DG.Rows(Row).Cells(31).Value, 0)
                         Else
                             M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                             M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -142,7 +138,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_DDVEdinCena_Izlez = 0
                         M_DDV_Iznos_Izlez = 0
                         M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                        M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                        M_Marza_Pos = If(M_Edin_Cena_Bez_DDV = 0, M_ProdCenaBezDDV, ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV)
                         DG.Rows(Row).Cells(4).Value = NUmDec2(M_kolicina, 4)
                         DG.Rows(Row).Cells(5).Value = NUmDec2(M_cena_bez_DDV, 4)
                         DG.Rows(Row).Cells(6).Value = NUmDec2(M_Cena_SO_DDV, 4)
@@ -179,6 +175,7 @@ Partial Public Class MatEX_PLT_Stavki
                             DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                         End If
                     Catch ex As Exception
+                        MsgBox(ex.Message)
                     End Try
                 End If
             ' This case consults Opt_DobDDV at each VAT step; otherwise it matches case 0.
@@ -196,7 +193,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_ProdCenaBezDDV = NotNUmber(DG.Rows(Row).Cells(30).Value, 0)
                         M_Prod_CenaSODDV = NotNUmber(DG.Rows(Row).Cells(31).Value, 0)
                         M_Iznos_BezDDV = NotNUmber(DG.Rows(Row).Cells(11).Value, 0)
-                        M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
+                        M_cena_bez_DDV = If(M_kolicina = 0, 0, M_Iznos_BezDDV / M_kolicina)
                         ' With Opt_DobDDV at 0 no VAT is added. The with-VAT prices and totals
                         ' equal the net ones, and input VAT in cells 13 and 14 is 0, though cell
                         ' 15 still holds the rate.
@@ -230,7 +227,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                         M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                         M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                        M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                        M_Marza_Pos = If(M_Edin_Cena_Bez_DDV = 0, M_ProdCenaBezDDV, ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV)
                         DG.Rows(Row).Cells(4).Value = NUmDec2(M_kolicina, 4)
                         DG.Rows(Row).Cells(5).Value = NUmDec2(M_cena_bez_DDV, 4)
                         DG.Rows(Row).Cells(6).Value = NUmDec2(M_Cena_SO_DDV, 4)
@@ -276,7 +273,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_Rabatposto = NotNUmber(DG.Rows(Row).Cells(7).Value, 0)
                         M_Iznos_BezDDV = NotNUmber(DG.Rows(Row).Cells(11).Value, 0)
                         M_Iznos_BezDDV = NotNUmber(DG.Rows(Row).Cells(11).Value, 0)
-                        M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
+                        M_cena_bez_DDV = If(M_kolicina = 0, 0, M_Iznos_BezDDV / M_kolicina)
                         ' Same Opt_DobDDV rule as the "663" branch: at 0 the with-VAT values equal
                         ' the net ones.
                         If Opt_DobDDV.Value = 0 Then
@@ -304,10 +301,9 @@ Partial Public Class MatEX_PLT_Stavki
                         End If
                         M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
                         If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
-                            ' Same as above: a blank sales price throws here, and the row is left
-                            ' unchanged.
-                            M_ProdCenaBezDDV = DG.Rows(Row).Cells(30).Value
-                            M_Prod_CenaSODDV = DG.Rows(Row).Cells(31).Value
+                            ' Same as above: a blank sales price counts as 0.
+                            M_ProdCenaBezDDV = NotNUmber(DG.Rows(Row).Cells(30).Value, 0)
+                            M_Prod_CenaSODDV = NotNUmber(DG.Rows(Row).Cells(31).Value, 0)
                         Else
                             M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                             M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -316,7 +312,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_DDVEdinCena_Izlez = 0
                         M_DDV_Iznos_Izlez = 0
                         M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                        M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                        M_Marza_Pos = If(M_Edin_Cena_Bez_DDV = 0, M_ProdCenaBezDDV, ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV)
                         DG.Rows(Row).Cells(4).Value = NUmDec2(M_kolicina, 4)
                         DG.Rows(Row).Cells(5).Value = NUmDec2(M_cena_bez_DDV, 4)
                         DG.Rows(Row).Cells(6).Value = NUmDec2(M_Cena_SO_DDV, 4)
@@ -353,6 +349,7 @@ Partial Public Class MatEX_PLT_Stavki
                             DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                         End If
                     Catch ex As Exception
+                        MsgBox(ex.Message)
                     End Try
                 End If
 
