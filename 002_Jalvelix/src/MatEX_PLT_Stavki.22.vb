@@ -22,13 +22,13 @@ Partial Public Class MatEX_PLT_Stavki
             ' The rate from column 15 is used only when Firma_EdbMK is 1. Otherwise it is 0, the
             ' divisor becomes 1, and the net price equals the gross price.
             If My.Settings.Firma_EdbMK = 1 Then
-                M_Stapka_DDV = CDbl(DG.Item(15, row).Value)
+                M_Stapka_DDV = NotNUmber(DG.Item(15, row).Value, 0)
             Else
                 M_Stapka_DDV = 0
             End If
 
-            ' CDbl throws on an empty or non-numeric cell. The empty Catch then skips the
-            ' remaining writes for this row, and the second pass still runs.
+            ' CDbl throws on an empty or non-numeric cell. The Catch then skips the remaining
+            ' writes for this row and the second pass.
             Try
                 M_kolicina = CDbl(DG.Item(4, row).Value)
                 M_Edin_Cena_Bez_DDV = CDbl(DG.Item(9, row).Value)
@@ -80,6 +80,7 @@ Partial Public Class MatEX_PLT_Stavki
                     DG.Item(22, row).Style.BackColor = Color.LightGray
                 End If
             Catch ex As Exception
+                Exit Sub
             End Try
 
             Try
@@ -231,7 +232,7 @@ Partial Public Class MatEX_PLT_Stavki
                             M_kolicina = NotNUmber(DG.Item(4, row).Value, 0)
                             M_Edin_Cena_Bez_DDV = NotNUmber(DG.Item(9, row).Value, 0)
                             ' With Prg_Odluka_Zadolzenie nonzero, column 19 is not read, so
-                            ' M_Prod_CenaSODDV keeps the value from the previous call. The message
+                            ' M_Prod_CenaSODDV is derived from the unit cost. The message
                             ' is also shown on every recalculation of the row.
                             If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
                                 M_Prod_CenaSODDV = NotNUmber(DG.Item(19, row).Value, 0)
@@ -249,7 +250,7 @@ Partial Public Class MatEX_PLT_Stavki
                                         MsgBox("Te të dhënat e Subjektit keni Vendosur që Çmimet shitëse të mbahen si çmimet Furnizuese, Prandaj nuk është e mundur Vendosja e Marzhës.!!!",
                                             vbCritical, "KUJDES  !!!!")
                                 End Select
-                                M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
+                                M_Prod_CenaSODDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             End If
                             M_ProdCenaBezDDV = M_Prod_CenaSODDV / ((M_Stapka_DDV / 100) + 1)
                             M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
