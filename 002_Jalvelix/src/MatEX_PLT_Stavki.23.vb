@@ -8,9 +8,9 @@ Partial Public Class MatEX_PLT_Stavki
     Dim M_ProcKalo As Double
 
     Public Sub Matematika_DDVMK_19_Prenos(ByVal row As Object)
-        ' The account text must have at least three characters. This call sits outside any Try, so
-        ' a shorter account throws out of the method.
-        Dim Konto3 As String = txt_Dob_Konto.Text.Substring(0, 3)
+        ' The first three characters of the account text are taken. A shorter account is used as
+        ' it is and matches no branch.
+        Dim Konto3 As String = If(txt_Dob_Konto.Text.Length >= 3, txt_Dob_Konto.Text.Substring(0, 3), txt_Dob_Konto.Text)
         M_Edin_Cena_Bez_DDV = NotNUmber(DG.Item(5, row).Value, 0)
         M_kolicina = NotNUmber(DG.Item(4, row).Value, 0)
 
@@ -19,7 +19,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_Prod_CenaSODDV = NotNUmber(DG.Item(19, row).Value, 0)
                 ' This converts the price with VAT to a net price using the rate in column 15. For
                 ' example, 118 at 18% gives 118 / 1.18 = 100.
-                M_ProdCenaBezDDV = M_Prod_CenaSODDV / ((DG.Item(15, row).Value / 100) + 1)
+                M_ProdCenaBezDDV = M_Prod_CenaSODDV / ((NotNUmber(DG.Item(15, row).Value, 0) / 100) + 1)
                 M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
                 M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                 M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
@@ -90,11 +90,12 @@ Partial Public Class MatEX_PLT_Stavki
             Catch ex As Exception
 
             End Try
+        Else
+            Exit Sub
         End If
 
-        ' These writes run whether or not a branch ran or finished. An unmatched account prefix or
-        ' a caught exception leaves the member fields holding the values from the previous call,
-        ' and those values land in this row.
+        ' These writes run whether or not a branch finished. A caught exception leaves the member
+        ' fields holding the values from the previous call, and those values land in this row.
         DG.Item(16, row).Value = NUmDec2(M_Marza_Pos, 3)
         DG.Item(17, row).Value = NUmDec2(M_Marza_Den, 3)
         DG.Item(18, row).Value = NUmDec2(M_ProdCenaBezDDV, 3)
@@ -225,7 +226,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Par_StatusTvsh = DT_TatIN.Rows(I).Item(0)
                 For KK = 0 To DG.Rows.Count - 1
                     ' Rows with an empty column 1 are left out of every total.
-                    If DG.Item(1, KK).Value = "" Or DG.Item(1, KK).Value = Nothing Or IsDBNull(DG.Item(1, KK).Value) = True Then Continue For
+                    If IsDBNull(DG.Item(1, KK).Value) = True OrElse DG.Item(1, KK).Value = Nothing OrElse DG.Item(1, KK).Value = "" Then Continue For
                     If DG.Item(15, KK).Value = Par_StatusTvsh Then
                         ' When there are total costs, the per-rate purchase sums use columns 5 and
                         ' 6 instead of 9 and 10.
@@ -282,7 +283,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Next
             End If
             For I = 0 To DG.Rows.Count - 1
-                If DG.Item(1, I).Value = "" Or DG.Item(1, I).Value = Nothing Or IsDBNull(DG.Item(1, I).Value) = True Then Continue For
+                If IsDBNull(DG.Item(1, I).Value) = True OrElse DG.Item(1, I).Value = Nothing OrElse DG.Item(1, I).Value = "" Then Continue For
 
                 M_VredBefStTVSH = NotNull(DG.Item(7, I).Value, 0)
                 M_VredDDMK = (DG.Item(6, I).Value * M_VredBefStTVSH) / 100
@@ -307,7 +308,7 @@ Partial Public Class MatEX_PLT_Stavki
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
