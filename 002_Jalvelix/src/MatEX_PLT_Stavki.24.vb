@@ -43,8 +43,8 @@ Partial Public Class MatEX_PLT_Stavki
 
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
-            Dim command As New MySqlCommand
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using command As New MySqlCommand
             Dim strSQL As String
 
             ' Columns and VALUES placeholders must stay in the same order and count; the
@@ -231,6 +231,8 @@ Partial Public Class MatEX_PLT_Stavki
 
 
             Conn.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
             ' A failure is only shown in a message box and the sub returns normally, so callers
