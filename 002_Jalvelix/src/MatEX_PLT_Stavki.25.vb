@@ -23,8 +23,8 @@ Partial Public Class MatEX_PLT_Stavki
         subanal = ""
 
         konto = txt_Dob_Konto.Value
-        ' Needs at least three characters in the supplier account, or Substring throws.
-        konto = konto.Substring(0, 3)
+        ' Keeps at most the first three characters of the supplier account.
+        konto = Mid(konto, 1, 3)
 
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
             subanal = ""
@@ -36,8 +36,8 @@ Partial Public Class MatEX_PLT_Stavki
         ' When this setting is not 1, no journal lines are added.
         If My.Settings.Firma_EdbMK = 1 Then
 
-            ' Needs at least three characters in txt_PR1_konto, or Substring throws.
-            If txt_PR1_konto.Text.Substring(0, 3) = "663" Then
+            ' Compares the first three characters of txt_PR1_konto.
+            If Mid(txt_PR1_konto.Text, 1, 3) = "663" Then
                 If My.Settings.Prg_Fin_Subanalitika = 1 Then
                     If rumb(V_Vkupno.Value) <> 0 Then
                         ' The gross total goes in the fifth column. Net, VAT and margin go in the
@@ -80,14 +80,14 @@ Partial Public Class MatEX_PLT_Stavki
                     dt_nalog_Fin_Mat.Rows.Add(Data, "669000", subanal, Opis, 0, rumb(V_Marza.Value), 100, mesec, PrintFid, Dita, Par_OldFid)
                 End If
 
-            ElseIf txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+            ElseIf Mid(txt_PR1_konto.Text, 1, 3) = "660" Then
                 ' Groups 660, 633 and 310 get only a zero-amount row on 999999.
                 dt_nalog_Fin_Mat.Rows.Add(Data, "999999", subanal, "NEE VENSENO", 0, 0, 100, mesec, PrintFid, Dita, Par_OldFid)
 
-            ElseIf txt_PR1_konto.Text.Substring(0, 3) = "633" Then
+            ElseIf Mid(txt_PR1_konto.Text, 1, 3) = "633" Then
                 dt_nalog_Fin_Mat.Rows.Add(Data, "999999", subanal, "NEE VENSENO", 0, 0, 100, mesec, PrintFid, Dita, Par_OldFid)
 
-            ElseIf txt_PR1_konto.Text.Substring(0, 3) = "310" Then
+            ElseIf Mid(txt_PR1_konto.Text, 1, 3) = "310" Then
                 dt_nalog_Fin_Mat.Rows.Add(Data, "999999", subanal, "NEE VENSENO", 0, 0, 100, mesec, PrintFid, Dita, Par_OldFid)
 
             End If
