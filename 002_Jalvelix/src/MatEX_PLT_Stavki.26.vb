@@ -21,10 +21,11 @@ Partial Public Class MatEX_PLT_Stavki
         Dim V_Datumi As String = ""
         Dim V_Komentar_Stavka As String = ""
         Dim mylinija As Byte = 0
-        ' The form is closed only at the very end. Any exception outside the per-row Try blocks
-        ' leaves it open.
+        ' The form is closed at the very end, also when something outside the per-row Try blocks
+        ' throws.
         Dim f As New frm_progress
         f.Show()
+        Try
         f.progress(0, DG.Rows.Count)
 
         ' This is read once so every line of this save carries the same time string, in 24-hour
@@ -89,8 +90,8 @@ Partial Public Class MatEX_PLT_Stavki
                             PRG_Delete_Mat_Knig_ETU(Stavki_FID)
                             ' Only accounts whose first three characters are 663 or 633 get a
                             ' ledger entry. txt_PR1_konto must hold at least three characters.
-                            ' Otherwise Substring throws outside any Try, the method stops, and
-                            ' the progress form is never closed.
+                            ' Otherwise Substring throws outside the per-row Try blocks and the
+                            ' method stops.
                             Select Case txt_PR1_konto.Text.Substring(0, 3)
                                 Case "663", "633"
                                     ' On insert for 663001 there is no zero-total check, so the
@@ -582,8 +583,10 @@ Partial Public Class MatEX_PLT_Stavki
         End Select
 
 
-        ' This is reached only if nothing outside the per-row Try blocks has thrown.
-        f.Close()
+        Finally
+            ' This runs whether or not anything outside the per-row Try blocks has thrown.
+            f.Close()
+        End Try
 
     End Sub
 
