@@ -45,7 +45,11 @@ Partial Public Class MatEX_PLT_Stavki
             ' matches only lines whose FID is empty.
             adapter.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdoki, ""))
             adapter.SelectCommand.Parameters.AddWithValue("@fid", If(Oldfidja, ""))
-            adapter.Fill(Dt)
+            Try
+                adapter.Fill(Dt)
+            Finally
+                conn.Close()
+            End Try
 
             conn.Close()
 
@@ -53,6 +57,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Dim forma_lista_cmimeve As New frm_progress
                 forma_lista_cmimeve.Show()
                 forma_lista_cmimeve.progress(0, Dt.Rows.Count)
+                Try
                 For i = 0 To Dt.Rows.Count - 1
                     ' Rows go in at index i, so grid order follows the ORDER BY on Mat_ST_IN_Rbr.
                     DG.Rows.Insert(i)
@@ -103,7 +108,7 @@ Partial Public Class MatEX_PLT_Stavki
                     ' Retail price without VAT is derived from the price with VAT and the line's
                     ' rate: 118 at rate 18 gives 118 / 1.18 = 100; rate 0 leaves the price
                     ' unchanged.
-                    DG.Item(30, i).Value = Dt.Rows(i).Item(29) / ((Dt.Rows(i).Item(17) / 100) + 1) 'CMIMI PAKIC PA TVSH
+                    DG.Item(30, i).Value = If(IsDBNull(Dt.Rows(i).Item(29)), DBNull.Value, Dt.Rows(i).Item(29) / ((Dt.Rows(i).Item(17) / 100) + 1)) 'CMIMI PAKIC PA TVSH
 
                     ' Option Compare Text makes these setting checks case-insensitive; any other
                     ' program type leaves columns 32 to 36 empty.
@@ -144,7 +149,9 @@ Partial Public Class MatEX_PLT_Stavki
 
                     forma_lista_cmimeve.progress(i, Dt.Rows.Count)
                 Next
+                Finally
                 forma_lista_cmimeve.Close()
+                End Try
             End If
 
         Catch myerror As Exception
@@ -192,7 +199,11 @@ Partial Public Class MatEX_PLT_Stavki
             adapter.SelectCommand.Parameters.AddWithValue("@prmesto", If(txt_PR1_konto.Text, ""))
             adapter.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdoki, ""))
             adapter.SelectCommand.Parameters.AddWithValue("@fid", If(Oldfidja, ""))
-            adapter.Fill(Dt)
+            Try
+                adapter.Fill(Dt)
+            Finally
+                conn.Close()
+            End Try
 
             conn.Close()
 
@@ -200,6 +211,7 @@ Partial Public Class MatEX_PLT_Stavki
                 Dim forma_lista_cmimeve As New frm_progress
                 forma_lista_cmimeve.Show()
                 forma_lista_cmimeve.progress(0, Dt.Rows.Count)
+                Try
                 For i = 0 To Dt.Rows.Count - 1
                     DG.Rows.Insert(i)
                     DG.Item(0, i).Value = Dt.Rows(i).Item(2) 'Mat_ST_IN_Rbr 
@@ -244,7 +256,7 @@ Partial Public Class MatEX_PLT_Stavki
                     DG.Item(31, i).Value = Dt.Rows(i).Item(29) 'CMIMI PAKIC ME TVSH
                     ' The VAT rate in column 15 is copied unsigned, so this division uses the same
                     ' positive rate as the transfer load.
-                    DG.Item(30, i).Value = Dt.Rows(i).Item(29) / ((Dt.Rows(i).Item(17) / 100) + 1) 'CMIMI PAKIC PA TVSH
+                    DG.Item(30, i).Value = If(IsDBNull(Dt.Rows(i).Item(29)), DBNull.Value, Dt.Rows(i).Item(29) / ((Dt.Rows(i).Item(17) / 100) + 1)) 'CMIMI PAKIC PA TVSH
 
                     If My.Settings.Prg_llojProgrami = "KON" Or My.Settings.Prg_llojProgrami = "KONX" Then
                         Dim charM As String
@@ -282,7 +294,9 @@ Partial Public Class MatEX_PLT_Stavki
                     txt_gjithsejt_harxhime.Value = NotNull(Dt.Rows(i).Item(35), 0) 'Vlera Gjithsej e Mat_Fin_Dok se Re
                     forma_lista_cmimeve.progress(i, Dt.Rows.Count)
                 Next
+                Finally
                 forma_lista_cmimeve.Close()
+                End Try
             End If
 
         Catch myerror As Exception
@@ -311,7 +325,11 @@ Partial Public Class MatEX_PLT_Stavki
                 .Connection = conn
                 .Parameters.AddWithValue("@fid", If(MatFinDok_ID, ""))
 
-                .ExecuteNonQuery()
+                Try
+                    .ExecuteNonQuery()
+                Finally
+                    conn.Close()
+                End Try
 
             End With
             conn.Close()
