@@ -17,7 +17,7 @@ Partial Public Class MatEX_PLT_Stavki
             "DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID=@Mat_ST_IN_FID"
         Dim DeleteCmd As New MySqlCommand
         Try
-            Dim MyConn2 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn2 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn2.Open()
             With DeleteCmd
                 .CommandText = DeleteQuery
@@ -25,7 +25,7 @@ Partial Public Class MatEX_PLT_Stavki
                 .Parameters.AddWithValue("@Mat_ST_IN_FID", MatFinDok_ID)
                 .ExecuteNonQuery()
             End With
-            MyConn2.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
@@ -222,15 +222,16 @@ Partial Public Class MatEX_PLT_Stavki
 
     End Sub
     ''' <summary>
-    ''' Updates only the guaranteed sale price of one article, matched on Art_NrIntern.
+    ''' Updates only the guaranteed sale price, matched on Art_NrIntern, or in BUTIK mode on the first five characters of art_ID.
     ''' </summary>
     Public Sub ART_NdroCmimin_Garant(ByVal Cmimi As Double, ByVal SHIFRA As String)
         Dim UpdStateART As String = " " &
-                                "UPDATE ART SET Art_Cmim_Shites_Gar=@Art_Cmim_Shites_Gar WHERE Art_NrIntern=@Art_NrIntern; "
+                                "UPDATE ART SET Art_Cmim_Shites_Gar=@Art_Cmim_Shites_Gar WHERE " &
+                                If(My.Settings.Prg_llojProgrami = "BUTIK", "SUBSTR(art_ID FROM 1 FOR 5)=@Art_NrIntern; ", "Art_NrIntern=@Art_NrIntern; ")
 
         Dim UpdCmdART As New MySqlCommand
         Try
-            Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn3.Open()
             With UpdCmdART
                 .CommandText = UpdStateART
@@ -239,7 +240,7 @@ Partial Public Class MatEX_PLT_Stavki
                 .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                 .ExecuteNonQuery()
             End With
-            MyConn3.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
@@ -258,11 +259,12 @@ Partial Public Class MatEX_PLT_Stavki
         If My.Settings.Prg_Odluka_Zadolzenie = 2 Then
 
             Dim UpdStateART As String = " " &
-            "UPDATE ART SET Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV, Art_Cmimi_Pakic=@Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV=@Art_Cmimi_Pakic_DDV WHERE Art_NrIntern=@Art_NrIntern; "
+            "UPDATE ART SET Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV, Art_Cmimi_Pakic=@Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV=@Art_Cmimi_Pakic_DDV WHERE " &
+            If(My.Settings.Prg_llojProgrami = "BUTIK", "SUBSTR(art_ID FROM 1 FOR 5)=@Art_NrIntern; ", "Art_NrIntern=@Art_NrIntern; ")
 
             Dim UpdCmdART As New MySqlCommand
             Try
-                Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                 MyConn3.Open()
                 With UpdCmdART
                     .CommandText = UpdStateART
@@ -274,7 +276,7 @@ Partial Public Class MatEX_PLT_Stavki
                     .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                     .ExecuteNonQuery()
                 End With
-                MyConn3.Close()
+                End Using
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
             End Try
@@ -282,11 +284,12 @@ Partial Public Class MatEX_PLT_Stavki
         Else
 
             Dim UpdStateART As String = " " &
-            "UPDATE ART SET Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV WHERE Art_NrIntern=@Art_NrIntern; "
+            "UPDATE ART SET Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV WHERE " &
+            If(My.Settings.Prg_llojProgrami = "BUTIK", "SUBSTR(art_ID FROM 1 FOR 5)=@Art_NrIntern; ", "Art_NrIntern=@Art_NrIntern; ")
 
             Dim UpdCmdART As New MySqlCommand
             Try
-                Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                 MyConn3.Open()
                 With UpdCmdART
                     .CommandText = UpdStateART
@@ -296,7 +299,7 @@ Partial Public Class MatEX_PLT_Stavki
                     .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                     .ExecuteNonQuery()
                 End With
-                MyConn3.Close()
+                End Using
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
             End Try
@@ -319,7 +322,7 @@ Partial Public Class MatEX_PLT_Stavki
 
             Dim UpdCmdART As New MySqlCommand
             Try
-                Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                 MyConn3.Open()
                 With UpdCmdART
                     .CommandText = UpdStateART
@@ -329,7 +332,7 @@ Partial Public Class MatEX_PLT_Stavki
                     .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                     .ExecuteNonQuery()
                 End With
-                MyConn3.Close()
+                End Using
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
             End Try
@@ -340,7 +343,7 @@ Partial Public Class MatEX_PLT_Stavki
 
             Dim UpdCmdART As New MySqlCommand
             Try
-                Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                 MyConn3.Open()
                 With UpdCmdART
                     .CommandText = UpdStateART
@@ -350,7 +353,7 @@ Partial Public Class MatEX_PLT_Stavki
                     .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                     .ExecuteNonQuery()
                 End With
-                MyConn3.Close()
+                End Using
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
             End Try
@@ -389,7 +392,7 @@ Partial Public Class MatEX_PLT_Stavki
 
                 Dim UpdCmdART As New MySqlCommand
                 Try
-                    Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                    Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                     MyConn3.Open()
                     With UpdCmdART
                         .CommandText = UpdStateART
@@ -401,7 +404,7 @@ Partial Public Class MatEX_PLT_Stavki
                         .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                         .ExecuteNonQuery()
                     End With
-                    MyConn3.Close()
+                    End Using
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
                 End Try
@@ -423,7 +426,7 @@ Partial Public Class MatEX_PLT_Stavki
 
                 Dim UpdCmdART As New MySqlCommand
                 Try
-                    Dim MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
+                    Using MyConn3 As New MySqlConnection(My.Settings.DBConnStr)
                     MyConn3.Open()
                     With UpdCmdART
                         .CommandText = UpdStateART
@@ -433,7 +436,7 @@ Partial Public Class MatEX_PLT_Stavki
                         .Parameters.AddWithValue("@Art_NrIntern", SHIFRA)
                         .ExecuteNonQuery()
                     End With
-                    MyConn3.Close()
+                    End Using
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
                 End Try
