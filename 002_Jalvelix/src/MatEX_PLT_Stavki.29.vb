@@ -139,9 +139,8 @@ Partial Public Class MatEX_PLT_Stavki
                     If IsNumeric(DG.Rows(x).Cells(4).Value) AndAlso DG.Rows(x).Cells(4).Value > 0 Then
                         Dim Row As DataRow = Art_Kon_Select.NewRow()
 
-                        ' _Art_Emri and _Art_Model are never reset, so if this lookup finds no
-                        ' article or fails, the row gets the name and model of the previous
-                        ' article.
+                        ' _Art_Emri and _Art_Model are cleared by each lookup, so if it finds no
+                        ' article or fails, the row gets an empty name and model.
                         _Kthe_Art_Emri(DG.Rows(x).Cells(1).Value)
                         Row(0) = DG.Rows(x).Cells(27).Value
                         Row(1) = DG.Rows(x).Cells(1).Value
@@ -187,9 +186,11 @@ Partial Public Class MatEX_PLT_Stavki
 
 
     Sub _Kthe_Art_Emri(ByVal Shifra As String)
+        _Art_Emri = ""
+        _Art_Model = ""
         Try
             Dim DA_Del As MySqlDataAdapter
-            Dim Dbc_Del As New MySqlConnection(My.Settings.DBConnStr)
+            Using Dbc_Del As New MySqlConnection(My.Settings.DBConnStr)
             Dim DT_Del As New DataTable
             Dbc_Del.Open()
             DT_Del.Clear()
@@ -198,7 +199,7 @@ Partial Public Class MatEX_PLT_Stavki
             Dim Del_Fill As New MySqlCommand
             DA_Del = New MySqlDataAdapter(Del_SQL, Dbc_Del)
             ' A Nothing code is sent as an empty string. Any error is swallowed and the fields
-            ' keep their earlier values.
+            ' stay empty.
             DA_Del.SelectCommand.Parameters.AddWithValue("@Shifra", If(Shifra, ""))
             DA_Del.Fill(DT_Del)
             Dbc_Del.Close()
@@ -206,6 +207,7 @@ Partial Public Class MatEX_PLT_Stavki
                 _Art_Emri = NotNull(DT_Del.Rows(0).Item(0), "")
                 _Art_Model = NotNull(DT_Del.Rows(0).Item(1), "")
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -255,6 +257,11 @@ Partial Public Class MatEX_PLT_Stavki
     End Sub
 
     Sub _Print_PLT()
+        ' Nothing is booked or cleared unless Kontrollo passes.
+        If Kontrollo() = False Then
+            MsgBox("Проверетеги податоците / Kontrollonı të dhënat / Bilgileri kontrol edin .. ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!! KUJDES  !!! Dikkat !!!")
+            Exit Sub
+        End If
         Select Case Par_llojFormulari
             Case "PLT"
 
