@@ -394,26 +394,27 @@ Partial Public Class MatEX_PLT_Stavki
         Dim Sql_Nama_konto As String = " SELECT konplan_anal.Anal_Emri" & " FROM konplan_anal" & " WHERE konplan_anal.Anal_konto = @konto;"
         Dim Nama_dt As New DataTable
         Try
-            Dim MySqlCon As New MySqlConnection(My.Settings.DBConnStr)
-            MySqlCon.Open()
-            Dim cmd As MySqlCommand = New MySqlCommand
-            Dim da As MySqlDataAdapter
+            Using MySqlCon As New MySqlConnection(My.Settings.DBConnStr)
+                MySqlCon.Open()
+                Dim cmd As MySqlCommand = New MySqlCommand
+                Dim da As MySqlDataAdapter
 
-            Nama_dt.Clear()
-            da = New MySqlDataAdapter(Sql_Nama_konto, MySqlCon)
-            ' A Nothing account is sent as an empty string rather than as a null parameter.
-            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+                Nama_dt.Clear()
+                da = New MySqlDataAdapter(Sql_Nama_konto, MySqlCon)
+                ' A Nothing account is sent as an empty string rather than as a null parameter.
+                da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
 
-            da.Fill(Nama_dt)
-            MySqlCon.Close()
+                da.Fill(Nama_dt)
+                MySqlCon.Close()
 
-            ' Only an exact single match yields a name. No match or duplicate account rows give
-            ' "".
-            If Nama_dt.Rows.Count = 1 Then
-                Return Nama_dt.Rows(0).Item(0)
-            Else
-                Return ""
-            End If
+                ' Only an exact single match yields a name. No match or duplicate account rows give
+                ' "".
+                If Nama_dt.Rows.Count = 1 Then
+                    Return Nama_dt.Rows(0).Item(0)
+                Else
+                    Return ""
+                End If
+            End Using
         Catch ex As Exception
             ' After the message the function reaches its end and returns Nothing, so callers can
             ' receive Nothing rather than "".
@@ -571,11 +572,12 @@ Partial Public Class MatEX_PLT_Stavki
                 End If
             Case 32 'Artikli vo paket Kol G-L
 
-                ' KON and KONX open the package selection dialog for the entered code.
+                ' KON and KONX open the package selection dialog for a code of up to five
+                ' characters; any other entry is looked up as an article ID, barcode or name.
                 If My.Settings.Prg_llojProgrami = "KON" Or My.Settings.Prg_llojProgrami = "KONX" Then
                     Dim MatEX_PLT_Kon_Select_Form As New MatEX_PLT_Kon_Select
                     Dim Paket_Artikl As String = NotNull(DG.Item(32, rowIndex).Value, "")
-                    If Not Paket_Artikl = "" Or Paket_Artikl.Length < 6 Then
+                    If Not Paket_Artikl = "" AndAlso Paket_Artikl.Length < 6 Then
                         MatEX_PLT_Kon_Select_Form.Lloj_Forme = ""
                         MatEX_PLT_Kon_Select_Form.T_Art = DG.Item(32, rowIndex).Value
                         MatEX_PLT_Kon_Select_Form.ShowDialog()
