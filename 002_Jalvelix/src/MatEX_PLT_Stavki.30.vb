@@ -230,7 +230,7 @@ Partial Public Class MatEX_PLT_Stavki
                            "mat_stavki_in.Mat_ST_IN_VI, " &
                            "mat_stavki_in.Mat_ST_IN_User, " &
                            "mat_stavki_in.Mat_ST_IN_DataTimeRec, " &
-                           "art.Art_NrIntern, CONCAT(art.Art_Emri, ' ' , IFNULL(art.Art_Model,'')) as Art_Emri, (SELECT klient.Klient_Emri FROM klient WHERE klient.Klient_Konto_Sub = mat_stavki_in.Mat_ST_IN_Dobavuvac) as Anal_Emri, klient.Klient_ZiroLlog1  FROM 	mat_stavki_in, klient INNER JOIN art ON mat_stavki_in.Mat_ST_IN_Sifra = art.Art_NrIntern  " &
+                           "art.Art_NrIntern, CONCAT(art.Art_Emri, ' ' , IFNULL(art.Art_Model,'')) as Art_Emri, (SELECT klient.Klient_Emri FROM klient WHERE klient.Klient_Konto_Sub = mat_stavki_in.Mat_ST_IN_Dobavuvac) as Anal_Emri, klient.Klient_ZiroLlog1  FROM 	(mat_stavki_in, klient) INNER JOIN art ON mat_stavki_in.Mat_ST_IN_Sifra = art.Art_NrIntern  " &
                             " WHERE Mat_ST_IN_Klient_ID = Klient_ID AND (mat_stavki_in.Mat_ST_IN_BrDok = " & txt_Br_Kalk.Value.ToString & ") AND mat_stavki_in.Mat_ST_IN_TipDok = '" & TipDok_Esc & "'  AND mat_stavki_in.Mat_ST_IN_Oprema = 0 AND mat_stavki_in.Mat_St_In_Usluga = 0  AND mat_stavki_in.Mat_ST_IN_Pr1 = '" & PODGrupa_Faktura & "'   AND YEAR(Mat_ST_IN_Datum) = '" & Pom_date.Year & "' AND Mat_ST_IN_FID = '" & FID_Esc & "' ORDER BY mat_stavki_in.Mat_ST_IN_Rbr ASC "
             End If
         End If
@@ -337,8 +337,8 @@ Partial Public Class MatEX_PLT_Stavki
         ' Nothing here checks for a duplicate Rbr or BrDok. Whatever the table accepts is inserted
         ' as given.
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            Dim cmd As New MySqlCommand
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cmd As New MySqlCommand
             Dim strSQL As String
 
 
@@ -393,6 +393,8 @@ Partial Public Class MatEX_PLT_Stavki
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
+            End Using
         Catch ex As Exception
             ' Any failure while opening or inserting is only shown as a message and is not
             ' rethrown. The caller goes on as if the line had been stored.
