@@ -28,8 +28,7 @@ Partial Public Class MatEX_PLT_Stavki
                     If DG.Rows.Count > 0 Then
                         For i As Integer = 0 To DG.Rows.Count - 1
                             ' A row is saved only when cell 0 is numeric and cell 1 is set. The
-                            ' totals below filter on cell 4 instead, so the two loops can count
-                            ' different rows.
+                            ' totals below apply the same test together with cell 4.
                             If IsNumeric(DG.Rows(i).Cells(0).Value) = True Then
                                 If DG.Rows(i).Cells(1).Value = Nothing Then
                                 Else
@@ -54,7 +53,7 @@ Partial Public Class MatEX_PLT_Stavki
                     Dim Shuma_Debi As Double = 0
                     Dim Shuma_Kred As Double = 0
                     For i As Integer = 0 To DG.Rows.Count - 1
-                        If IsNumeric(DG.Rows(i).Cells(4).Value) = True Then
+                        If IsNumeric(DG.Rows(i).Cells(4).Value) = True AndAlso IsNumeric(DG.Rows(i).Cells(0).Value) = True AndAlso Not DG.Rows(i).Cells(1).Value = Nothing Then
                             ' Substring(0, 3) throws when the account text is shorter than three
                             ' characters. For classes 310, 660 and 630 the totals include VAT.
                             If txt_PR1_konto.Text.Substring(0, 3) = "310" Or txt_PR1_konto.Text.Substring(0, 3) = "660" Or txt_PR1_konto.Text.Substring(0, 3) = "630" Then
@@ -90,14 +89,13 @@ Partial Public Class MatEX_PLT_Stavki
             Select Case Par_TipDok
                 Case "663444"
                     '----------- For Auto Relation ----------------
+                    ' Old line items, outgoing items and book entries under Stavki_FID are
+                    ' removed before re-inserting. The new rows are saved under NewFID, not
+                    ' Stavki_FID. This also happens when the grid has no rows.
+                    Delete_MatStavki_Old(Stavki_FID)
+                    Delete_MatStavki_Old_Out(Stavki_FID)
+                    PRG_Delete_Mat_Knig_ETU(Stavki_FID)
                     If DG.Rows.Count > 0 Then
-                        ' Old line items, outgoing items and book entries under Stavki_FID are
-                        ' removed before re-inserting. The new rows are saved under NewFID, not
-                        ' Stavki_FID. When the grid has no rows nothing is deleted, so the old
-                        ' entries stay.
-                        Delete_MatStavki_Old(Stavki_FID)
-                        Delete_MatStavki_Old_Out(Stavki_FID)
-                        PRG_Delete_Mat_Knig_ETU(Stavki_FID)
                         For i As Integer = 0 To DG.Rows.Count - 1
                             If IsNumeric(DG.Rows(i).Cells(0).Value) = True Then
                                 If DG.Rows(i).Cells(1).Value = Nothing Then
@@ -117,11 +115,15 @@ Partial Public Class MatEX_PLT_Stavki
                     Dim Shuma_Debi As Double = 0
                     Dim Shuma_Kred As Double = 0
                     For i As Integer = 0 To DG.Rows.Count - 1
-                        If IsNumeric(DG.Rows(i).Cells(4).Value) = True Then
-                            ' Here cells 12 and 20 are summed as they stand, with no VAT factor
-                            ' for any account class.
-                            Shuma_Debi = Shuma_Debi + DG.Rows(i).Cells(12).Value
-                            Shuma_Kred = Shuma_Kred + DG.Rows(i).Cells(20).Value
+                        If IsNumeric(DG.Rows(i).Cells(4).Value) = True AndAlso IsNumeric(DG.Rows(i).Cells(0).Value) = True AndAlso Not DG.Rows(i).Cells(1).Value = Nothing Then
+                            ' As on insert, for classes 310, 660 and 630 the totals include VAT.
+                            If txt_PR1_konto.Text.Substring(0, 3) = "310" Or txt_PR1_konto.Text.Substring(0, 3) = "660" Or txt_PR1_konto.Text.Substring(0, 3) = "630" Then
+                                Shuma_Debi = Shuma_Debi + (DG.Rows(i).Cells(12).Value * (DG.Rows(i).Cells(15).Value / 100 + 1))
+                                Shuma_Kred = Shuma_Kred + (DG.Rows(i).Cells(20).Value * (DG.Rows(i).Cells(15).Value / 100 + 1))
+                            Else
+                                Shuma_Debi = Shuma_Debi + DG.Rows(i).Cells(12).Value
+                                Shuma_Kred = Shuma_Kred + DG.Rows(i).Cells(20).Value
+                            End If
                         End If
                     Next
                     Select Case txt_PR1_konto.Text.Substring(0, 3)
