@@ -22,14 +22,17 @@ Partial Public Class MatEX_PLT_Stavki
         " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
 
 
-        objConn.Open()
+        Try
+            objConn.Open()
 
-        objDA = New MySqlDataAdapter(strsql, objConn)
-        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+            objDA = New MySqlDataAdapter(strsql, objConn)
+            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
 
-        objDA.Fill(objDt)
+            objDA.Fill(objDt)
 
-        objConn.Close()
+        Finally
+            objConn.Close()
+        End Try
 
         If objDt.Rows.Count = 0 Then
 
@@ -44,6 +47,7 @@ Partial Public Class MatEX_PLT_Stavki
             f.Par_OE = txt_PR1_konto.Text
 
             f.ShowDialog()
+            f.Dispose()
 
             ' After the modal dialog closes, the cell takes whatever AABrowse holds at that point.
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
@@ -70,14 +74,17 @@ Partial Public Class MatEX_PLT_Stavki
         ' Matches on Art_ID, not on the internal code.
         strsql = " SELECT art.Art_ID, art.Art_NrIntern FROM art WHERE art.Art_ID = @artikulli_id ;"
 
-        objConn.Open()
+        Try
+            objConn.Open()
 
-        objDA = New MySqlDataAdapter(strsql, objConn)
-        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+            objDA = New MySqlDataAdapter(strsql, objConn)
+            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
 
-        objDA.Fill(objDt)
+            objDA.Fill(objDt)
 
-        objConn.Close()
+        Finally
+            objConn.Close()
+        End Try
 
         If objDt.Rows.Count = 0 Then
 
@@ -90,6 +97,7 @@ Partial Public Class MatEX_PLT_Stavki
             f.Par_OE = txt_PR1_konto.Text
 
             f.ShowDialog()
+            f.Dispose()
 
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
 
@@ -113,16 +121,19 @@ Partial Public Class MatEX_PLT_Stavki
         ' This is a substring match, so % or _ typed by the user also act as wildcards.
         strsql = " SELECT 	art.Art_ID, art.Art_NrIntern, art.Art_Emri FROM art WHERE art.Art_Emri LIKE CONCAT('%', @artikulli_emri, '%');"
 
-        objConn.Open()
+        Try
+            objConn.Open()
 
-        objDt.Clear()
+            objDt.Clear()
 
-        objDA = New MySqlDataAdapter(strsql, objConn)
-        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
+            objDA = New MySqlDataAdapter(strsql, objConn)
+            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
 
-        objDA.Fill(objDt)
+            objDA.Fill(objDt)
 
-        objConn.Close()
+        Finally
+            objConn.Close()
+        End Try
 
         If objDt.Rows.Count = 0 Then
 
@@ -134,6 +145,7 @@ Partial Public Class MatEX_PLT_Stavki
             f.Par_Prodhim = 2
 
             f.ShowDialog()
+            f.Dispose()
 
 
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
@@ -152,6 +164,7 @@ Partial Public Class MatEX_PLT_Stavki
             f.T_Art = artikulli_emri
 
             f.ShowDialog()
+            f.Dispose()
 
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
 
