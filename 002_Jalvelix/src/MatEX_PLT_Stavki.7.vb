@@ -11,9 +11,9 @@ Partial Public Class MatEX_PLT_Stavki
     ''' Fills the current DG row from the item whose Art_NrIntern equals artikulli_ID. Source prices
     ''' go to columns 5-14, 28 and 29 and follow the first three characters of txt_PR1_konto. Target
     ''' prices go to columns 18-22, 30 and 31 and follow the first three characters of
-    ''' txt_Dob_Konto. Any exception ends the method silently through the outer handler, and cells
-    ''' already written keep their new values. This includes no matching item, no current row and a
-    ''' NULL price.
+    ''' txt_Dob_Konto. When no item matches, the row is left as it was. Any exception ends the method
+    ''' through the outer handler, which shows its message, and cells already written keep their new
+    ''' values. This includes no current row and a NULL price.
     ''' </summary>
     Public Sub _Art_ID_Prenos_1OE(artikulli_ID As String)
 
@@ -36,12 +36,17 @@ Partial Public Class MatEX_PLT_Stavki
                                      " AND Zaliha_PrMesto = @PrMesto), 0)  " & _
                                      "FROM 	art, 	llojtatimesh WHERE 	art.Art_NrIntern = @ArtNrIntern " & _
                                      " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
-            conn.Open()
-            Dim Da As New MySqlDataAdapter(sqlQuery, conn)
-            Da.SelectCommand.Parameters.AddWithValue("@PrMesto", txt_PR1_konto.Text)
-            Da.SelectCommand.Parameters.AddWithValue("@ArtNrIntern", artikulli_ID)
-            Da.Fill(dt_)
-            conn.Close()
+            Try
+                conn.Open()
+                Dim Da As New MySqlDataAdapter(sqlQuery, conn)
+                Da.SelectCommand.Parameters.AddWithValue("@PrMesto", txt_PR1_konto.Text)
+                Da.SelectCommand.Parameters.AddWithValue("@ArtNrIntern", artikulli_ID)
+                Da.Fill(dt_)
+            Finally
+                conn.Close()
+                conn.Dispose()
+            End Try
+            If dt_.Rows.Count = 0 Then Exit Sub
             Dim Par As String
             Dim Kon As String
             Dim y As Int32
@@ -265,7 +270,7 @@ Partial Public Class MatEX_PLT_Stavki
                     Else
                         DG.Item(18, y).Value = dt_.Rows(0)(7)
                         DG.Item(19, y).Value = dt_.Rows(0)(8)
-                        DG.Item(20, y).Value = dt_.Rows(0)(7)
+                        DG.Item(20, y).Value = dt_.Rows(0)(8)
                         DG.Item(21, y).Value = dt_.Rows(0)(8) - dt_.Rows(0)(7)
                         DG.Item(22, y).Value = dt_.Rows(0)(8) - dt_.Rows(0)(7)
                         DG.Item(30, y).Value = dt_.Rows(0)(7)
@@ -330,6 +335,7 @@ Partial Public Class MatEX_PLT_Stavki
                     MsgBox(ex.ToString)
                 End Try
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub ArtID_Kerko(ByVal artikulli_id As String)
