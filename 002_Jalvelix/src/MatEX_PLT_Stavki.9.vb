@@ -33,10 +33,13 @@ Partial Public Class MatEX_PLT_Stavki
 
                 End If
                 A_Cena.Value = DG(5, Row).Value
-                ' Column 8 is divided by the quantity in column 4. A zero or empty quantity can
-                ' make this fail, and the empty Catch then leaves this and every later summary
-                ' field with its previous value.
-                A_Rabat.Value = DG(8, Row).Value / DG(4, Row).Value
+                ' Column 8 is divided by the quantity in column 4. A zero, empty or non-numeric
+                ' quantity shows a discount of zero.
+                If IsNumeric(DG(4, Row).Value) AndAlso DG(4, Row).Value <> 0 Then
+                    A_Rabat.Value = DG(8, Row).Value / DG(4, Row).Value
+                Else
+                    A_Rabat.Value = 0
+                End If
                 a_CenaBezDDV.Value = DG(9, Row).Value
                 A_IznosDDV.Value = DG(13, Row).Value
                 ' Unit cost plus input VAT per unit. Both "with VAT" boxes always get the same
@@ -133,7 +136,7 @@ Partial Public Class MatEX_PLT_Stavki
                 '================================================================================
 
             Catch ex As Exception
-
+                Exit Sub
             End Try
         ElseIf konto_Pri = "633" Then
             '11: way Mal za interen Prenos od Dobaven na Prodaven - Prenesen se MAL so POSLEDNATA PRODAJNA CENA SO DDV
@@ -184,7 +187,7 @@ Partial Public Class MatEX_PLT_Stavki
                 '================================================================================
 
             Catch ex As Exception
-
+                Exit Sub
             End Try
         ElseIf konto_Pri = "660" Then 'way Maloo- Nabavna cena na Magacin (sredina), Dobavuvanje Desna Hema- Potvrda
             Try
@@ -202,7 +205,7 @@ Partial Public Class MatEX_PLT_Stavki
                 '-----------------------------------------------------------------
                 If Opt_DobDDV.Value = 0 Then
                     ' Both branches assign the same value here, so Opt_DobDDV changes nothing for
-                    ' account 660. The unit price "with VAT" is the price before discount and
+                    ' account 660. The price "with VAT" is the price before discount and
                     ' cost, and input VAT is always zero.
                     M_Cena_SO_DDV = M_cena_bez_DDV
                 Else
@@ -211,9 +214,9 @@ Partial Public Class MatEX_PLT_Stavki
 
                 M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden + M_Troshok
                 If Opt_DobDDV.Value = 0 Then
-                    M_edin_cena_So_DDV = M_cena_bez_DDV
+                    M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                 Else
-                    M_edin_cena_So_DDV = M_cena_bez_DDV
+                    M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                 End If
 
                 M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
@@ -235,7 +238,7 @@ Partial Public Class MatEX_PLT_Stavki
                 '================================================================================
 
             Catch ex As Exception
-
+                Exit Sub
             End Try
         ElseIf konto_Pri = "310" Then
             '21: Mal za Interen Prenos od Prodavnica na Prodavnica - Pri Poptavka i Interen Prenos i od Primarna Dostavnica (Sredina) i od Prodavnica od Dobavuvanje (Sredina)
@@ -267,9 +270,10 @@ Partial Public Class MatEX_PLT_Stavki
                 End If
                 M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                 M_Iznos_So_DDV = M_Iznos_BezDDV 'если уваживаш ДДВ kpimo uvazuvame od prmarna sredina  iznos so DDV
+                M_DDV_Ed_Cena_Vlezen = 0
                 M_DDV_Iznos_Vlezen = 0
             Catch ex As Exception
-
+                Exit Sub
             End Try
 
         ElseIf konto_Pri = "630" Then
@@ -304,9 +308,10 @@ Partial Public Class MatEX_PLT_Stavki
                 End If
                 M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                 M_Iznos_So_DDV = M_Iznos_BezDDV 'prva IZNOS SO DDV 
+                M_DDV_Ed_Cena_Vlezen = 0
                 M_DDV_Iznos_Vlezen = 0
             Catch ex As Exception
-
+                Exit Sub
             End Try
         End If
         '------------------END-------------------------
@@ -448,15 +453,14 @@ Partial Public Class MatEX_PLT_Stavki
 
     ''' <summary>
     ''' Document value is the sum of quantity (column 4) times column 6 over all rows, skipping rows
-    ''' whose quantity is not numeric. Example: 2 × 118 + 3 × 10 = 266. No rows gives 0.
+    ''' whose quantity or column 6 is not numeric. Example: 2 × 118 + 3 × 10 = 266. No rows gives 0.
     ''' </summary>
     Public Function KtheVleren() As Double
         KtheVleren = 0
         Try
             For i = 0 To DG.Rows.Count - 1
-                ' Only the quantity is checked. A non-numeric column 6 can raise an exception, and
-                ' the Catch then returns the sum of the rows before it.
-                If IsNumeric(DG(4, i).Value) Then
+                ' Rows whose quantity or column 6 is not numeric are skipped.
+                If IsNumeric(DG(4, i).Value) AndAlso IsNumeric(DG(6, i).Value) Then
                     KtheVleren = KtheVleren + DG(4, i).Value * DG(6, i).Value
                 End If
 
