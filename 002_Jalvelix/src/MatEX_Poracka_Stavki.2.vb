@@ -128,13 +128,14 @@ Partial Public Class MatEX_Poracka_Stavki
 
         Dim ds = New DataSet()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd = New MySqlCommand()
             ds.Clear()
             Dim da = New MySqlDataAdapter(query, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
         End Try
         ' The DataSet holds only the TABELA table, so an empty DataMember keeps the combo bound to
@@ -165,13 +166,14 @@ Partial Public Class MatEX_Poracka_Stavki
         query = "SELECT komerc.Komerc_ID, CONCAT(komerc.Komerc_Emri, ' ' , komerc.Komerc_Mbiemri) as EMRI FROM komerc WHERE komerc.Komerc_delete = 0 ORDER BY komerc.Komerc_Emri ASC"
         Dim ds = New DataSet()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd = New MySqlCommand()
             ds.Clear()
             Dim da = New MySqlDataAdapter(query, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -335,7 +337,7 @@ Partial Public Class MatEX_Poracka_Stavki
         DG.Rows.Clear()
         Dim KerkoArt As String = "SELECT art.Art_NrIntern FROM art WHERE art.Art_Grup_ID = @GroupIdja"
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dt As New DataTable
             Dim Da As MySqlDataAdapter
 
@@ -355,6 +357,7 @@ Partial Public Class MatEX_Poracka_Stavki
                     ArtID_Kerko_Prej_Furnitori(Dt.Rows(i)(0), "S", txt_PR1_konto.Text, Par_TipDok, i)
                 Next
             End If
+            End Using
         Catch ex As Exception
             ' On an error the grid keeps whatever rows were added before the failure.
             MsgBox(ex.ToString)
@@ -369,7 +372,7 @@ Partial Public Class MatEX_Poracka_Stavki
         Dim KerkoArt As String = "SELECT Mat_ST_IN_Sifra, CONCAT (art.Art_Emri, ' - ' , art.Art_Model), Art_Njesia FROM mat_stavki_in , art " &
             " WHERE Mat_ST_IN_Sifra = Art_NrIntern  AND Mat_ST_IN_TipDok = '663001' and Mat_ST_IN_Klient_ID = @Klienti_Ija GROUP BY  mat_stavki_in.Mat_ST_IN_Sifra"
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dt As New DataTable
             Dim Da As MySqlDataAdapter
 
@@ -390,6 +393,7 @@ Partial Public Class MatEX_Poracka_Stavki
                     ArtID_Kerko_Prej_Furnitori(Dt.Rows(i)(0), "S", txt_PR1_konto.Text, Par_TipDok, i)
                 Next
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -421,7 +425,7 @@ Partial Public Class MatEX_Poracka_Stavki
             " AND mat_stavki_isprat_out.Mat_Isprat_Out_FID = @OldFID AND mat_stavki_isprat_out.Mat_Isprat_Out_BrDok = @BRDok"
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dt As New DataTable
             Dim Da As MySqlDataAdapter
             conn.Open()
@@ -482,6 +486,7 @@ Partial Public Class MatEX_Poracka_Stavki
                     DG.Item(19, i).Value = Dt.Rows(i)(17)
                 Next
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
