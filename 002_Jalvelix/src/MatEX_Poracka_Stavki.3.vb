@@ -27,13 +27,14 @@ Partial Public Class MatEX_Poracka_Stavki
         Kupuvac_Konto_sub = ""
         Dim dtMe As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dtMe.Clear()
             Dim adp As New MySqlDataAdapter(SQLMer, conn)
             adp.Fill(dtMe)
             conn.Close()
+            End Using
             If dtMe.Rows.Count = 1 Then
                 If IsDBNull(dtMe.Rows(0).Item(0)) Then
                     Kupuvac_Emri = ""
@@ -88,7 +89,7 @@ Partial Public Class MatEX_Poracka_Stavki
         Dim MerrSQL As String = " SELECT konplan_anal.Anal_Emri FROM konplan_anal WHERE konplan_anal.Anal_konto = @konto;"
         Dim dtMer As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dtMer.Clear()
@@ -96,6 +97,7 @@ Partial Public Class MatEX_Poracka_Stavki
             adp.SelectCommand.Parameters.AddWithValue("@konto", konto)
             adp.Fill(dtMer)
             conn.Close()
+            End Using
             ' A missing or duplicate account gives "". After an exception the message is shown and
             ' the function returns Nothing.
             If dtMer.Rows.Count = 1 Then
@@ -312,11 +314,14 @@ Partial Public Class MatEX_Poracka_Stavki
         End If
 
         ' Connection and fill errors are not caught here, so they reach the caller.
+        Try
         Art_Ky.Open()
         Art_Adp = New MySqlDataAdapter(sMer_sql, Art_Ky)
         Art_Adp.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         Art_Adp.Fill(Art_Dt)
+        Finally
         Art_Ky.Close()
+        End Try
 
         Art_SKL = ""
 
