@@ -316,8 +316,8 @@ Partial Public Class MatEX_Poracka_Stavki
 #Region "Mat Shumat Gjithsej "
     ''' <summary>
     ''' Recomputes the order totals from every grid row. Each sum is rounded to 2 decimals after
-    ''' each addition. Any exception, for example a non-numeric cell, leaves all three fields at
-    ''' their previous values.
+    ''' each addition. Empty or non-numeric cells count as 0. Any other exception leaves all three
+    ''' fields at their previous values.
     ''' </summary>
     Public Sub mat_Shumat_Gjithsej()
         Try
@@ -331,9 +331,9 @@ Partial Public Class MatEX_Poracka_Stavki
                 For i = 0 To DG.Rows.Count - 1
                     ' The first total is quantity times the net price before discount, not the
                     ' discounted amount.
-                    Kolk = NUmDec2(Kolk + DG(6, i).Value * DG(7, i).Value, 2)
-                    VkRabat = NUmDec2(VkRabat + DG(10, i).Value, 2)   'Vkupno Rabat
-                    IznosSoRabat = NUmDec2(IznosSoRabat + DG(14, i).Value, 2)      'IznosSoRabat 
+                    Kolk = NUmDec2(Kolk + NotNUmber(DG(6, i).Value, 0) * NotNUmber(DG(7, i).Value, 0), 2)
+                    VkRabat = NUmDec2(VkRabat + NotNUmber(DG(10, i).Value, 0), 2)   'Vkupno Rabat
+                    IznosSoRabat = NUmDec2(IznosSoRabat + NotNUmber(DG(14, i).Value, 0), 2)      'IznosSoRabat 
 
                 Next i
             End If
@@ -361,8 +361,8 @@ Partial Public Class MatEX_Poracka_Stavki
             If IsNumeric(DG(6, Row).Value) = True Then
                 M_kolicina = DG(6, Row).Value
                 M_cena_soDDV = DG(8, Row).Value
-                M_RabatPosto = DG(9, Row).Value
-                M_DDVStapka = DG(15, Row).Value '   .Tatim_Perqin
+                M_RabatPosto = NotNUmber(DG(9, Row).Value, 0)
+                M_DDVStapka = NotNUmber(DG(15, Row).Value, 0) '   .Tatim_Perqin
 
                 ' Net price is taken back out of the gross price in column 8. Example: gross 118
                 ' at VAT 18 gives 118 / 1.18 = 100. With quantity 2 and a 10% discount, the
@@ -370,9 +370,9 @@ Partial Public Class MatEX_Poracka_Stavki
                 ' amounts 180 net and 212.4 gross.
                 M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                ' The discount is spread back over the quantity. With quantity 0 this is 0 / 0 on
-                ' Doubles, which gives NaN rather than an exception, so the Catch does not see it.
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                ' The discount percent is taken off the unit price directly, so a quantity of 0
+                ' still gives a valid sale price.
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -430,8 +430,8 @@ Partial Public Class MatEX_Poracka_Stavki
         Try
             If IsNumeric(DG(7, Row).Value) = True Then
                 M_kolicina = DG(6, Row).Value
-                M_RabatPosto = DG(9, Row).Value
-                M_DDVStapka = DG(15, Row).Value '   .Tatim_Perqin
+                M_RabatPosto = NotNUmber(DG(9, Row).Value, 0)
+                M_DDVStapka = NotNUmber(DG(15, Row).Value, 0) '   .Tatim_Perqin
 
                 ' This variant starts from the net price in column 7 and derives the gross price
                 ' from it. The other three start from column 8, so an edited column 7 keeps its
@@ -439,7 +439,7 @@ Partial Public Class MatEX_Poracka_Stavki
                 M_cena_bezDDV = DG(7, Row).Value
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -477,11 +477,11 @@ Partial Public Class MatEX_Poracka_Stavki
                 M_kolicina = DG(6, Row).Value
                 M_cena_soDDV = DG(8, Row).Value
                 M_RabatPosto = DG(9, Row).Value
-                M_DDVStapka = DG(15, Row).Value '   .Tatim_Perqin
+                M_DDVStapka = NotNUmber(DG(15, Row).Value, 0) '   .Tatim_Perqin
 
                 M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -519,12 +519,12 @@ Partial Public Class MatEX_Poracka_Stavki
             If IsNumeric(DG(8, Row).Value) = True Then
                 M_kolicina = DG(6, Row).Value
                 M_cena_soDDV = DG(8, Row).Value
-                M_RabatPosto = DG(9, Row).Value
-                M_DDVStapka = DG(15, Row).Value '   .Tatim_Perqin
+                M_RabatPosto = NotNUmber(DG(9, Row).Value, 0)
+                M_DDVStapka = NotNUmber(DG(15, Row).Value, 0) '   .Tatim_Perqin
 
                 M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
