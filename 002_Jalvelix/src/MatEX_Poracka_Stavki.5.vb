@@ -106,10 +106,9 @@ Partial Public Class MatEX_Poracka_Stavki
         If Par_llojForme = "insert" Then
             txt_Br_Dok.Text = Krijo_BrojDok_Isprat_OUT(Par_TipDok, txt_PR1_konto.Text, cmb_Data.Value, 0)
             ' The order number is the document number, then the two-digit month of cmb_Data, then
-            ' "/", the current year and "POR". Document 45 in month 3 gives "4503/" followed by
-            ' the year and "POR". The month comes from the chosen date, but the year comes from
-            ' the clock.
-            txt_Poracka_BR.Text = txt_Br_Dok.Text & GenerateID(_Data_Mesec) & "/" & Now.Year & "POR"
+            ' "/", the year of cmb_Data and "POR". Document 45 in month 3 gives "4503/" followed by
+            ' the year and "POR". Both the month and the year come from the chosen date.
+            txt_Poracka_BR.Text = txt_Br_Dok.Text & GenerateID(_Data_Mesec) & "/" & F_Data_Dok.Year & "POR"
         End If
 
         Dim Opisi As String = ""
