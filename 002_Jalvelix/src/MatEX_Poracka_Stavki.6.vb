@@ -36,6 +36,7 @@ Partial Public Class MatEX_Poracka_Stavki
             _frmPrint.Par_Datum = CDate(cmb_Data.Value)
             ' ShowDialog blocks, so this form closes only after the preview is dismissed.
             _frmPrint.ShowDialog()
+            _frmPrint.Dispose()
 
             Me.Close()
 
