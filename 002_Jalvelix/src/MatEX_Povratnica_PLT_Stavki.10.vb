@@ -66,9 +66,9 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
-                                ' With a unit cost of zero or less, M_Marza_Pos is not recomputed.
-                                ' It is not local, so column 16 gets whatever value it held from
-                                ' an earlier row or call.
+                                ' With a unit cost of zero or less, M_Marza_Pos is set to zero, so
+                                ' column 16 gets zero for this row.
+                                M_Marza_Pos = 0
                                 If M_Edin_Cena_Bez_DDV > 0 Then
                                     M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
                                 End If
@@ -125,6 +125,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                                M_Marza_Pos = 0
                                 If M_Edin_Cena_Bez_DDV > 0 Then
                                     M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
                                 End If
@@ -182,6 +183,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                                M_Marza_Pos = 0
                                 If M_Edin_Cena_Bez_DDV > 0 Then
                                     M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
                                 End If
@@ -231,6 +233,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                                M_Marza_Pos = 0
                                 If M_Edin_Cena_Bez_DDV > 0 Then
                                     M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
                                 End If
@@ -368,7 +371,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
     ''' <summary>
@@ -382,8 +385,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                              ByVal Out_IznosBezDDV As Double, ByVal Out_IznosSoDDV As Double, ByVal Out_PresDDV As Double, ByVal Out_Usluga As Double, ByVal Out_DDVStapka As Double, _
                              ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal dataora As String)
         Try
-            Dim Vcon As New MySqlConnection(My.Settings.DBConnStr)
-            Dim Kmd As New MySqlCommand
+            Using Vcon As New MySqlConnection(My.Settings.DBConnStr)
+            Using Kmd As New MySqlCommand
             Dim Upit As String
             Upit = "INSERT INTO mat_stavki_Out " _
                 & "( Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Kupuvac, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Rok, Mat_Stavki_Out_DatumDO, " _
@@ -440,6 +443,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                 .ExecuteNonQuery()
             End With
             Vcon.Close()
+            End Using
+            End Using
         Catch ex As Exception
             ' On failure the exception text is shown and the method returns normally, so the
             ' caller gets no sign that the row was not stored.
