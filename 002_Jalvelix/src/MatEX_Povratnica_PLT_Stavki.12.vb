@@ -396,6 +396,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
 
     End Sub
@@ -427,6 +429,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             Konekcioni.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
 
     End Sub
