@@ -13,7 +13,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 " WHERE Fin_Stav_pershkrim=@Fin_Stav_pershkrim"
         Dim SqlCMD As New MySqlCommand
         Try
-            Dim OBJConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using OBJConnection = New MySqlConnection(My.Settings.DBConnStr)
             OBJConnection.Open()
             With SqlCMD
                 .CommandText = SQL
@@ -22,6 +22,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                 .ExecuteNonQuery()
             End With
             OBJConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -38,7 +39,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
         Dim SqlCMD As New MySqlCommand
         Try
-            Dim OBJConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using OBJConnection = New MySqlConnection(My.Settings.DBConnStr)
             OBJConnection.Open()
             With SqlCMD
                 .CommandText = SQL
@@ -47,6 +48,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                 .ExecuteNonQuery()
             End With
             OBJConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -201,6 +203,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             End With
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If SqlCnn IsNot Nothing Then SqlCnn.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -338,6 +342,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             End With
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If SqlCnn IsNot Nothing Then SqlCnn.Dispose()
         End Try
     End Sub
 
