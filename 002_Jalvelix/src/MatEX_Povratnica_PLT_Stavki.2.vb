@@ -10,22 +10,23 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         sqlQuery = " SELECT konplan_anal.Anal_Emri FROM konplan_anal WHERE konplan_anal.Anal_konto = @konto;"
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            Dim comm As New MySqlCommand
-            dt.Clear()
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                Dim comm As New MySqlCommand
+                dt.Clear()
 
-            da = New MySqlDataAdapter(sqlQuery, conn)
-            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
-            da.Fill(dt)
-            conn.Close()
-            ' No match or several matches return an empty string. After an exception the message
-            ' is shown and the function returns Nothing.
-            If dt.Rows.Count = 1 Then
-                Return dt.Rows(0)(0)
-            Else
-                Return ""
-            End If
+                da = New MySqlDataAdapter(sqlQuery, conn)
+                da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+                da.Fill(dt)
+                conn.Close()
+                ' No match or several matches return an empty string. After an exception the message
+                ' is shown and the function returns Nothing.
+                If dt.Rows.Count = 1 Then
+                    Return dt.Rows(0)(0)
+                Else
+                    Return ""
+                End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -170,11 +171,14 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         SqlQ = " SELECT art.Art_ID, art.Art_NrIntern,  art.Art_Emri, art.Art_Tatim_ID, art.Art_Njesia, art.Art_Cmimi_Pakic, art.Art_Cmimi_Furnizues, art.Art_Cmimi_Shumic, art.Art_MK,  art.Art_Sherbim, llojtatimesh.Tatim_Perqin " &
          " FROM art , llojtatimesh " &
         " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
-        con.Open()
-        da = New MySqlDataAdapter(SqlQ, con)
-        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
-        da.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            da = New MySqlDataAdapter(SqlQ, con)
+            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
+            da.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         ' If the code is found, the padded code is handed to ArtID_Kerko through AABrowse.
         ' Otherwise the browse dialog starts from the raw cell text.
         If dt.Rows.Count = 0 Then
@@ -183,6 +187,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             emrartikull.ShowDialog()
             ' Whatever AABrowse holds after the dialog closes is written into the code column.
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
+            emrartikull.Dispose()
         Else
             AABrowse = artikulli_id
         End If
@@ -196,11 +201,14 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         SqlQ = " SELECT art.Art_ID, art.Art_NrIntern,  art.Art_Emri, art.Art_Tatim_ID, art.Art_Njesia, art.Art_Cmimi_Pakic, art.Art_Cmimi_Furnizues, art.Art_Cmimi_Shumic, art.Art_MK,  art.Art_Sherbim, llojtatimesh.Tatim_Perqin " &
          " FROM art , llojtatimesh " &
         " WHERE art.Art_ID = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
-        con.Open()
-        da = New MySqlDataAdapter(SqlQ, con)
-        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
-        da.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            da = New MySqlDataAdapter(SqlQ, con)
+            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
+            da.Fill(dt)
+        Finally
+            con.Close()
+        End Try
         If dt.Rows.Count = 0 Then
             Dim emrartikull As New Mat_VlezniFakturi_Art_Browse
 
@@ -210,6 +218,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             emrartikull.T_Art = artikulli_id
             emrartikull.ShowDialog()
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
+            emrartikull.Dispose()
         Else
             ' Only an exact single barcode match replaces the cell with the article's internal
             ' code.
@@ -228,12 +237,15 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         con.ConnectionString = My.Settings.DBConnStr
         ' This is a prefix match, so any '%' or '_' in the entered name also acts as a wildcard.
         SqlQ = " SELECT " & vbTab & "art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Tatim_ID, art.Art_Njesia, art.Art_Cmimi_Pakic, art.Art_Cmimi_Furnizues, art.Art_Cmimi_Shumic,  art.Art_MK, art.Art_Sherbim, llojtatimesh.Tatim_Perqin FROM art, llojtatimesh WHERE art.Art_Emri LIKE CONCAT(@artikulli_emri, '%') AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
-        con.Open()
-        dt.Clear()
-        da = New MySqlDataAdapter(SqlQ, con)
-        da.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
-        da.Fill(dt)
-        con.Close()
+        Try
+            con.Open()
+            dt.Clear()
+            da = New MySqlDataAdapter(SqlQ, con)
+            da.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
+            da.Fill(dt)
+        Finally
+            con.Close()
+        End Try
 
         ' A single match fills the cell directly. No match or several matches open the browse
         ' dialog.
@@ -242,6 +254,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             emrartikull.T_Art = artikulli_emri
             emrartikull.ShowDialog()
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
+            emrartikull.Dispose()
         ElseIf dt.Rows.Count = 1 Then
             DG.Item(1, DG.CurrentRow.Index).Value = dt.Rows(0)(1)
             AABrowse = dt.Rows(0)(1)
@@ -250,6 +263,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             emrartikull.T_Art = artikulli_emri
             emrartikull.ShowDialog()
             DG.Item(1, DG.CurrentRow.Index).Value = AABrowse
+            emrartikull.Dispose()
         End If
     End Sub
 
