@@ -46,14 +46,17 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
  " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
 
         cn.Open()
-        da = New MySqlDataAdapter(sql_txt, cn)
-        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-        da.Fill(dt)
-        cn.Close()
+        Try
+            da = New MySqlDataAdapter(sql_txt, cn)
+            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+            da.Fill(dt)
+        Finally
+            cn.Close()
+        End Try
 
-        ' The account text needs at least three characters; Substring throws for a shorter text,
-        ' and nothing in this method catches it.
-        subkon = txt_PR1_konto.Text.Substring(0, 3)
+        ' An account text shorter than three characters gives a shorter subkon, which matches
+        ' neither 663 nor 660.
+        subkon = Microsoft.VisualBasic.Left(txt_PR1_konto.Text, 3)
         ' With DDVMK True, columns 6 and 10 take the supplier price with VAT (Item 8); otherwise
         ' they repeat the price without VAT (Item 7).
         If DDVMK = True Then
@@ -100,18 +103,18 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(30, r).Value = dt.Rows(0).Item(5)        'smfurnizues zgj e re
                     DG(31, r).Value = dt.Rows(0).Item(6)        'smfurnizuesDDV  ZGJ re
                     Dim marzha As Double
-                    ' The Double conversions sit outside the Try, so a NULL price fails with
-                    ' InvalidCastException before the margin is worked out.
-                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    ' The Double conversions sit inside the Try, so a NULL price is reported by
+                    ' the Catch and column 16 keeps 0.
                     Try
+                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         ' Margin is the sale price over the supplier price, in percent: CP1 120
                         ' and CP2 100 give (12000 - 10000) / 100 = 20.
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
-                        ' A CP2 of 0 gives Infinity or NaN in Double division rather than an
-                        ' exception, so that value reaches column 16 without passing through the
-                        ' Catch.
-                        DG(16, r).Value = marzha
+                        ' A CP2 of 0 has no margin, so column 16 keeps 0.
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -150,11 +153,13 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(30, r).Value = dt.Rows(0).Item(12)        'smfurnizues zgj e re
                     DG(31, r).Value = dt.Rows(0).Item(13)        'smfurnizuesDDV  ZGJ re
                     Dim marzha As Double
-                    Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                     Try
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
-                        DG(16, r).Value = marzha
+                        Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -191,11 +196,13 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(30, r).Value = dt.Rows(0).Item(5)        'smfurnizues zgj e re
                     DG(31, r).Value = dt.Rows(0).Item(6)        'smfurnizuesDDV  ZGJ re
                     Dim marzha As Double
-                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                     Try
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
-                        DG(16, r).Value = marzha
+                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -251,12 +258,14 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(30, r).Value = dt.Rows(0).Item(5)
                     DG(31, r).Value = dt.Rows(0).Item(5)
                     Dim marzha As Double
-                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                     Try
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
 
-                        DG(16, r).Value = marzha
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -297,12 +306,14 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(31, r).Value = dt.Rows(0).Item(12)
 
                     Dim marzha As Double
-                    Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                     Try
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                        Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
 
-                        DG(16, r).Value = marzha
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -343,11 +354,13 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(31, r).Value = dt.Rows(0).Item(5)
 
                     Dim marzha As Double
-                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                     Try
-                        marzha = (((100 * CP1)) - (100 * CP2)) / CP2
-                        DG(16, r).Value = marzha
+                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                        If CP2 <> 0 Then
+                            marzha = (((100 * CP1)) - (100 * CP2)) / CP2
+                            DG(16, r).Value = marzha
+                        End If
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
