@@ -295,7 +295,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                             M_Cena_SO_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100) + (1)))
                             M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
-                            M_edin_cena_So_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100))) + M_cena_bez_DDV
+                            M_edin_cena_So_DDV = (M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100))) + M_Edin_Cena_Bez_DDV
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = (M_Iznos_BezDDV * ((M_Stapka_DDV / 100))) + M_Iznos_BezDDV
 
