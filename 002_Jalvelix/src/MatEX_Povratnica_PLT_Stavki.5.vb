@@ -40,8 +40,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     Select Case Par_Pr1.Substring(0, 3)
                         Case "663"
                             ' All five reads come before any write. A cell that does not convert
-                            ' to Double ends the branch before the row changes, and the empty
-                            ' Catch hides it.
+                            ' to Double ends the branch before the row changes, and the Catch
+                            ' shows its message.
                             Try
                                 M_Stapka_DDV = DG(15, Row).Value
                                 M_Cena_SO_DDV = DG(6, Row).Value
@@ -136,7 +136,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
 
                         ' The "660" account type matches "663" except that output VAT is forced to
@@ -212,7 +212,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                     End Select
                 End If
@@ -299,7 +299,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
 
                         Case "660"
@@ -373,7 +373,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                     End Select
                 End If
