@@ -37,9 +37,9 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 M_Marza_Pos = DG.Item(16, Row).Value
                                 M_Iznos_BezDDV = DG.Item(11, Row).Value
                                 ' The unit price is derived from the amount rather than read from
-                                ' a cell, so column 11 drives the row. A quantity of 0 does not
-                                ' throw: Double division yields Infinity or NaN, and that flows
-                                ' into every derived column.
+                                ' a cell, so column 11 drives the row. A quantity of 0 leaves the
+                                ' row as it is.
+                                If M_kolicina = 0 Then Exit Try
                                 M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
                                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
                                 ' The discount is taken off the unit price only. Columns 11 and 12
@@ -117,6 +117,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 M_Rabatposto = DG.Item(7, Row).Value
                                 M_Marza_Pos = DG.Item(16, Row).Value
                                 M_Iznos_BezDDV = DG.Item(11, Row).Value
+                                If M_kolicina = 0 Then Exit Try
                                 M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
                                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
                                 M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
@@ -187,6 +188,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 M_Rabatposto = DG.Item(7, Row).Value
                                 M_Marza_Pos = DG.Item(16, Row).Value
                                 M_Iznos_BezDDV = DG.Item(11, Row).Value
+                                If M_kolicina = 0 Then Exit Try
                                 M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
                                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
                                 M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
@@ -252,6 +254,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 M_Marza_Pos = DG.Item(16, Row).Value
                                 M_Iznos_BezDDV = DG.Item(11, Row).Value
                                 M_Iznos_BezDDV = DG.Item(11, Row).Value
+                                If M_kolicina = 0 Then Exit Try
                                 M_cena_bez_DDV = M_Iznos_BezDDV / M_kolicina
                                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
                                 M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
