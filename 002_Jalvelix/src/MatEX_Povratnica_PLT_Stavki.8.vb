@@ -23,7 +23,6 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                         ' A blank (DBNull) cell makes the Double conversion throw. The empty Catch
                         ' then leaves the row as it was, with no message.
                         Try
-                            MsgBox("kryu je")
                             'stavki OSNOVNI PODATOCI
                             M_Stapka_DDV = DG.Item(15, Row).Value
                             ' An empty (Nothing) cell converts to 0 and does not throw. A zero
@@ -152,8 +151,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             DG.Item(14, Row).Value = M_DDV_Iznos_Vlezen
                             DG.Item(17, Row).Value = M_Marza_Den
                             DG.Item(18, Row).Value = M_ProdCenaBezDDV
-                            DG.Item(19, Row).Value = M_Prod_IznosSoDDV
-                            DG.Item(20, Row).Value = M_Prod_CenaSODDV
+                            DG.Item(19, Row).Value = M_Prod_CenaSODDV
+                            DG.Item(20, Row).Value = M_Prod_IznosSoDDV
                             DG.Item(21, Row).Value = M_DDVEdinCena_Izlez
                             DG.Item(22, Row).Value = M_DDV_Iznos_Izlez
                             If M_Marza_Den < 0 Then
@@ -292,8 +291,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             DG.Item(14, Row).Value = M_DDV_Iznos_Vlezen
                             DG.Item(17, Row).Value = M_Marza_Den
                             DG.Item(18, Row).Value = M_ProdCenaBezDDV
-                            DG.Item(19, Row).Value = M_Prod_IznosSoDDV
-                            DG.Item(20, Row).Value = M_Prod_CenaSODDV
+                            DG.Item(19, Row).Value = M_Prod_CenaSODDV
+                            DG.Item(20, Row).Value = M_Prod_IznosSoDDV
                             DG.Item(21, Row).Value = M_DDVEdinCena_Izlez
                             DG.Item(22, Row).Value = M_DDV_Iznos_Izlez
                             If M_Marza_Den < 0 Then
