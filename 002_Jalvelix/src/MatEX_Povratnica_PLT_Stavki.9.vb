@@ -252,15 +252,16 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                            ' When the unit cost is zero or negative the percentage is not
-                            ' recalculated, so column 16 receives whatever M_Marza_Pos held from
-                            ' the previous call, which may be another row's value. The money
-                            ' margin in column 17 is still correct.
+                            ' When the unit cost is zero or negative the percentage cannot be
+                            ' worked out, so column 16 gets 0, as the article lookup gives it. The
+                            ' money margin in column 17 is still correct.
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 ' This is (sale - cost) / cost * 100. For example, cost 100 and
                                 ' sale price 90 give (9000 - 10000) / 100 = -10 %, and money
                                 ' margin -10 turns the row salmon.
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            Else
+                                M_Marza_Pos = 0
                             End If
 
                             DG.Item(16, Row).Value = M_Marza_Pos
@@ -309,6 +310,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            Else
+                                M_Marza_Pos = 0
                             End If
 
                             DG.Item(16, Row).Value = M_Marza_Pos
@@ -361,6 +364,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            Else
+                                M_Marza_Pos = 0
                             End If
 
                             DG.Item(16, Row).Value = M_Marza_Pos
@@ -408,6 +413,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
+                            Else
+                                M_Marza_Pos = 0
                             End If
 
                             DG.Item(16, Row).Value = M_Marza_Pos
