@@ -126,9 +126,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
         End If
 
 
+        Dim MyConnection2 As MySqlConnection = Nothing
         Try
             Dim MySqlElement As MySqlDataAdapter
-            Dim MyConnection2 As MySqlConnection
             Dim DtSet As DataSet
             Dim MySqlCommand As MySqlCommand
             MyConnection2 = New MySqlConnection(My.Settings.DBConnStr)
@@ -191,8 +191,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
                         DG.Item(15, i).Value = DtSet.Tables(0).Rows(r).Item(14)
                         DG.Item(16, i).Value = DtSet.Tables(0).Rows(r).Item(15)
                         ' Column 17 is the summed amount with VAT divided by Mat_Isprat_Out_Kurs,
-                        ' e.g. 6150 / 61.5 = 100. It is set to 0 when the quotient is not numeric.
-                        If IsNumeric(DtSet.Tables(0).Rows(r).Item(7) / DtSet.Tables(0).Rows(r).Item(13)) = True Then
+                        ' e.g. 6150 / 61.5 = 100. It is set to 0 when the rate is not numeric or is zero.
+                        If IsNumeric(DtSet.Tables(0).Rows(r).Item(13)) AndAlso DtSet.Tables(0).Rows(r).Item(13) <> 0 Then
                             DG.Item(17, i).Value = DtSet.Tables(0).Rows(r).Item(7) / DtSet.Tables(0).Rows(r).Item(13)
                         Else
                             DG.Item(17, i).Value = 0
@@ -230,7 +230,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
                         DG.Item(14, i).Value = DtSet.Tables(0).Rows(r).Item(13)
                         DG.Item(15, i).Value = DtSet.Tables(0).Rows(r).Item(14)
                         DG.Item(16, i).Value = DtSet.Tables(0).Rows(r).Item(15)
-                        If IsNumeric(DtSet.Tables(0).Rows(r).Item(7) / DtSet.Tables(0).Rows(r).Item(13)) = True Then
+                        If IsNumeric(DtSet.Tables(0).Rows(r).Item(13)) AndAlso DtSet.Tables(0).Rows(r).Item(13) <> 0 Then
                             DG.Item(17, i).Value = DtSet.Tables(0).Rows(r).Item(7) / DtSet.Tables(0).Rows(r).Item(13)
                         Else
                             DG.Item(17, i).Value = 0
@@ -251,6 +251,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection2 IsNot Nothing Then MyConnection2.Dispose()
         End Try
 
     End Sub
