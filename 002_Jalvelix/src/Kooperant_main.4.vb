@@ -286,7 +286,7 @@ Partial Public Class Kooperant_main
 
         ' The subquery ties compensation to each supplier. IFNULL gives 0 when a supplier has
         ' none, so the subtraction in column 5 still gets a number.
-        qry = "SELECT CONCAT(Klient_Emri,' ', Klient_Mbiemri,'-', Klient_Vendi), SUM(mat_koop.Koop_VkupnoLitri), SUM(Koop_VkupnoLitri * Koop_Cena), sum(Koop_OdbVlera) , IFNULL((select SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE  mat_koop.Koop_Koop_ID = kat_kompenzim.Kompenzim_KlientID AND Kompenzim_Viti = " & godina & _
+        qry = "SELECT CONCAT(Klient_Emri,' ', Klient_Mbiemri,'-', Klient_Vendi), SUM(mat_koop.Koop_VkupnoLitri), SUM(Koop_VkupnoLitri * Koop_Cena), IFNULL(sum(Koop_OdbVlera),0) , IFNULL((select SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE  mat_koop.Koop_Koop_ID = kat_kompenzim.Kompenzim_KlientID AND Kompenzim_Viti = " & godina & _
         " AND Kompenzim_Muaji = " & muaji & " AND Kompenzim_Art = @art),0) " & _
         " FROM mat_koop , kat_koop WHERE mat_koop.Koop_OrgEd = @oe AND mat_koop.Koop_Godina = " & godina & " AND mat_koop.Koop_Mesec = " & muaji & " AND Koop_Artikal = @shifra AND mat_koop.Koop_Koop_ID = kat_koop.Klient_ID " & _
         "GROUP BY mat_koop.Koop_Koop_ID "
