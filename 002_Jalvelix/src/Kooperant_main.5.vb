@@ -65,11 +65,11 @@ Partial Public Class Kooperant_main
                 dbDa.Fill(dt_)
                 dbCon.Close()
 
-                ' The export period runs from day 1 to day 27 of the month. The string is parsed
-                ' as day.month.year, so this depends on the current culture reading dates day
+                ' The export period runs from the first to the last day of the month. The string is
+                ' parsed as day.month.year, so this depends on the current culture reading dates day
                 ' first.
                 DataNga_ = CDate("01." & Mesec & "." & Godina)
-                DataDeri_ = CDate("27." & Mesec & "." & Godina)
+                DataDeri_ = DataNga_.AddMonths(1).AddDays(-1)
 
                 If dt_.Rows.Count > 0 Then
                     XMLfile = XMLfile & "<ujp_ppf_acc_calc>" & vbCrLf
@@ -180,8 +180,7 @@ Partial Public Class Kooperant_main
     Sub _INCIZO_NE_STAVKI(ByVal OEja As String, ByVal mesec As Integer, ByVal god As Integer)
 
         Dim Dataaa_DOK As Date = Now
-        ' Lines are dated the 27th of the month, matching the end of the export period and keeping
-        ' YEAR() in the delete equal to god.
+        ' Lines are dated the 27th of the month, keeping YEAR() in the delete equal to god.
         Dim DataKalk As Date = CDate("27." & mesec & "." & god)
         Dim FID_ As String = Krijo_NewFID()
 
