@@ -182,9 +182,9 @@ Partial Public Class Kooperant_main
                 ' municipality, 4 tax number, 5 bank account. Reordering the SELECT shifts every
                 ' tag below.
                 sql &= "         <embg>" & dta.Rows(0).Item(4) & "</embg>" & vbNewLine
-                sql &= "         <name>" & dta.Rows(0).Item(0) & "</name>" & vbNewLine
-                sql &= "         <surname>" & dta.Rows(0).Item(1) & "</surname>" & vbNewLine
-                sql &= "         <parMunicipality><municipality_code>" & dta.Rows(0).Item(3) & "</municipality_code></parMunicipality>" & vbNewLine
+                sql &= "         <name>" & System.Security.SecurityElement.Escape(dta.Rows(0).Item(0) & "") & "</name>" & vbNewLine
+                sql &= "         <surname>" & System.Security.SecurityElement.Escape(dta.Rows(0).Item(1) & "") & "</surname>" & vbNewLine
+                sql &= "         <parMunicipality><municipality_code>" & System.Security.SecurityElement.Escape(dta.Rows(0).Item(3) & "") & "</municipality_code></parMunicipality>" & vbNewLine
                 ' These codes are fixed, so every export carries the same income type, subtype and
                 ' payment type.
                 sql &= "         <type_income><code>T4</code></type_income>" & vbNewLine
