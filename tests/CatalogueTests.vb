@@ -925,6 +925,40 @@ Public Class CatalogueTests
         Assert.Equal({"Сточна храна|100", "Превоз|50"}, prints(3).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_Shkaku")) & "|" & CDbl(r("Kompenzim_Vlera"))).ToArray())
     End Sub
 
+    ' Cooperant tax exports (Kooperant_main, UltraButton3 for the month's cooperants, UltraButton8 for the chosen one):
+    ' each writes its E-PDD XML into the folder picked, with the cooperants and their payouts, for the whole month.
+    <Fact>
+    Public Sub Cooperant_tax_exports_write_the_whole_month()
+        Dim conn = Cooperants()
+        Exec(conn, "UPDATE kat_koop SET Klient_NrTatimor = CONCAT('010', Klient_ID);" &
+                   "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30), (8, '310010', 2024, 3, '000031', 10, 10, 30)")
+        Dim folder = Path.Combine(Path.GetTempPath(), "epdd-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(folder)
+        Dim boxes As New List(Of String)
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        CallM(f, "UltraButton3_Click", f, EventArgs.Empty)
+                        CallM(f, "UltraButton8_Click", f, EventArgs.Empty)
+                    End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"DialogForm", Sub(d)
+                                                                                                     SetM(GetM(d, "owner"), "SelectedPath", folder)
+                                                                                                     CType(GetM(GetM(d, "owner"), "okButton"), Button).PerformClick()
+                                                                                                 End Sub}})
+        ' the program joins the folder and the name with a backslash
+        Dim read = Function(name As String) File.ReadAllText(If(File.Exists(Path.Combine(folder, name)), Path.Combine(folder, name), folder & "\" & name))
+        Dim month = read("E-PDD_0107.xml")
+        Assert.Contains("<periodfrom>01.03.2024</periodfrom>", month)
+        Assert.Contains("<periodto>31.03.2024</periodto>", month)
+        Assert.Contains("<embg>0107</embg>", month)
+        Assert.Contains("<grossIncome>660</grossIncome>", month)
+        Assert.Contains("<name>Јана</name>", month)
+        Assert.Contains("<grossIncome>300</grossIncome>", month)
+        Dim one = read("E-PDD_Петре.xml")
+        Assert.Contains("<periodto>31.03.2024</periodto>", one)
+        Assert.Contains("<embg>0107</embg>", one)
+        Assert.Contains("<surname>Петров</surname>", one)
+        Assert.Equal(2, boxes.Where(Function(b) b.Contains("XML EXPORT")).Count())
+    End Sub
+
     ' Row 32, the production print (MatEX__Proizvod_Presm_Stavki_Kolicina, Печати -> MatEX_Prodazba_Print
     ' "Proizvok_Kalk_RabNal"): the document is saved and its print lists the products that came in (costing
     ' sub-report, Rpt_Mat_Proizvod_Presmetka) and the materials that went out (work-order sub-report).
