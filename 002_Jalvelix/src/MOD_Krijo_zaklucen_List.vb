@@ -4,6 +4,7 @@ Imports MySql.Data.MySqlClient
 
 Module MOD_Krijo_zaklucen_List
     Dim _fin_zak_List As DataTable
+    Dim _fin_zak_Gabim As Boolean
 
     ''' <summary>
     ''' Order matters: meri_kontot builds the rows, and the later steps only fill rows that already
@@ -15,6 +16,7 @@ Module MOD_Krijo_zaklucen_List
         _fin_zak_List = Krijo_Zaklucen_DT()
 
         _fin_zak_List.Rows.Clear()
+        _fin_zak_Gabim = False
 
         meri_kontot() 'GRUPO KONTET NGA TABELAT FIN_STAV DHE KONPLAN_ANAL
 
@@ -28,8 +30,9 @@ Module MOD_Krijo_zaklucen_List
 
         ' The table is emptied before inserting, so zaklucen_list holds only the rows of the
         ' latest run.
-        ' When emptying fails, nothing is inserted, so the old rows are not doubled.
-        If fshi_db() Then incizo_db() 'FSHI DB, INCIZO NE DB
+        ' When a query above or the emptying fails, nothing is written, so the stored rows stay
+        ' as they were and are not doubled.
+        If Not _fin_zak_Gabim AndAlso fshi_db() Then incizo_db() 'FSHI DB, INCIZO NE DB
 
         ' The built rows are exposed through Variables._Fin_Zak_List_final for the report.
         Variables._Fin_Zak_List_final = _fin_zak_List
@@ -112,8 +115,11 @@ Module MOD_Krijo_zaklucen_List
             ' included.
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            da.Fill(dt)
-            cn.Close()
+            Try
+                da.Fill(dt)
+            Finally
+                cn.Close()
+            End Try
 
             If dt.Rows.Count > 0 Then
 
@@ -157,9 +163,10 @@ Module MOD_Krijo_zaklucen_List
             End If
 
         Catch ex As Exception
-            ' Errors are shown and swallowed, and FIN_krijo_zaklucen_list carries on with whatever
-            ' rows exist.
+            ' Errors are shown, and FIN_krijo_zaklucen_list then leaves the stored zaklucen_list
+            ' as it is.
             MsgBox(ex.ToString)
+            _fin_zak_Gabim = True
 
         End Try
 
@@ -212,8 +219,11 @@ Module MOD_Krijo_zaklucen_List
             da = New MySqlDataAdapter(q, cn)
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            da.Fill(dt)
-            cn.Close()
+            Try
+                da.Fill(dt)
+            Finally
+                cn.Close()
+            End Try
 
             Dim lastrow As Integer
             lastrow = _fin_zak_List.Rows.Count
@@ -269,6 +279,7 @@ Module MOD_Krijo_zaklucen_List
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            _fin_zak_Gabim = True
 
         End Try
 
@@ -314,8 +325,11 @@ Module MOD_Krijo_zaklucen_List
             da = New MySqlDataAdapter(q, cn)
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            da.Fill(dt)
-            cn.Close()
+            Try
+                da.Fill(dt)
+            Finally
+                cn.Close()
+            End Try
 
             Dim lastrow As Integer
             lastrow = _fin_zak_List.Rows.Count
@@ -374,6 +388,7 @@ Module MOD_Krijo_zaklucen_List
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            _fin_zak_Gabim = True
         End Try
 
     End Sub
