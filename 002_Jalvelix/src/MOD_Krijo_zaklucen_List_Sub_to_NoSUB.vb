@@ -5,18 +5,19 @@ Imports MySql.Data.MySqlClient
 Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
 
     Dim _fin_zak_Lists As DataTable
-    Dim _poc_fail As Boolean
+    Dim _fin_zak_Gabim As Boolean
 
     Public Sub FIN_krijo_zaklucen_list_SUB_toNoSUB()
         _fin_zak_Lists = Krijo_Zaklucen_DTs()
         _fin_zak_Lists.Rows.Clear()
         ' This must run first. The two balance steps only fill rows already added here, and an
-        ' account missing from their queries keeps its zeros.
+        ' account missing from their queries keeps its zeros. When one of the three queries fails,
+        ' the stored table is left as it is.
+        _fin_zak_Gabim = False
         meri_kontots()
-        _poc_fail = False
         meri_poc_saldos()
-        If _poc_fail Then Exit Sub
         meri_tek_saldos()
+        If _fin_zak_Gabim Then Exit Sub
         Vkup_DPs()
         Vup_saldos()
         ' The stored table is emptied before the insert, so it holds only this run's rows.
@@ -61,8 +62,11 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             ' the range.
             sql_adapter8.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter8.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            sql_adapter8.Fill(dt8)
-            mysqlconn8.Close()
+            Try
+                sql_adapter8.Fill(dt8)
+            Finally
+                mysqlconn8.Close()
+            End Try
 
             If dt8.Rows.Count > 0 Then
                 For i = 0 To dt8.Rows.Count - 1
@@ -99,6 +103,7 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             End If
 
         Catch ex As Exception
+            _fin_zak_Gabim = True
             MsgBox(ex.ToString)
         Finally
 
@@ -129,8 +134,11 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             sql_adapter9 = New MySqlDataAdapter(sqlquery9, mysqlconn9)
             sql_adapter9.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter9.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            sql_adapter9.Fill(dt9)
-            mysqlconn9.Close()
+            Try
+                sql_adapter9.Fill(dt9)
+            Finally
+                mysqlconn9.Close()
+            End Try
             j = _fin_zak_Lists.Rows.Count
             For k = 0 To j - 1
                 dk = _fin_zak_Lists.Rows(k)(3)
@@ -146,7 +154,7 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             Next
 
         Catch ex As Exception
-            _poc_fail = True
+            _fin_zak_Gabim = True
             MsgBox(ex.ToString)
         Finally
 
@@ -174,8 +182,11 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             sql_adapter10 = New MySqlDataAdapter(sqlquery10, mysqlconn10)
             sql_adapter10.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter10.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
-            sql_adapter10.Fill(dt10)
-            mysqlconn10.Close()
+            Try
+                sql_adapter10.Fill(dt10)
+            Finally
+                mysqlconn10.Close()
+            End Try
             j = _fin_zak_Lists.Rows.Count
             For k = 0 To j - 1
                 dk = _fin_zak_Lists.Rows(k)(3)
@@ -189,6 +200,7 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
                 Next
             Next
         Catch ex As Exception
+            _fin_zak_Gabim = True
             MsgBox(ex.ToString)
         Finally
 
