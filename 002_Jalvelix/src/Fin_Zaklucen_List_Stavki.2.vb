@@ -5,6 +5,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
     Dim sqlSubanal As String
     Dim fshiDbOk As Boolean
+    Dim meriGabim As Boolean
     Private Sub Fin_Zaklucen_List_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Par_SubAnal = Nothing Or Par_SubAnal = "" Then
             ' With no filter, LIKE '%' plus the null test keeps every sub-account row, including
@@ -51,6 +52,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
     ''' reads column 3. The balances must be in the grid before the table is emptied and refilled.
     ''' </summary>
     Public Sub krijo_zaklucen_list()
+        meriGabim = False
         meri_kontot()
         meri_poc_saldo()
         meri_tek_saldo()
@@ -59,6 +61,8 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         hic_klasa()
         hic_grupa()
         hic_sint()
+        ' When an account or balance query failed, the stored zaklucen_list is left as it is.
+        If meriGabim Then Exit Sub
         fshi_db()
         If fshiDbOk Then incizo_db()
     End Sub
@@ -316,6 +320,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Catch ex As Exception
             If dbcon IsNot Nothing Then dbcon.Close()
             MsgBox(ex.ToString)
+            meriGabim = True
         End Try
     End Sub
     Public Sub meri_poc_saldo()
@@ -410,6 +415,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
         Catch ex As Exception
             If dbcon IsNot Nothing Then dbcon.Close()
             MsgBox(ex.ToString)
+            meriGabim = True
         End Try
     End Sub
 

@@ -80,6 +80,7 @@ Partial Public Class Fin_Zaklucen_List_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            meriGabim = True
         End Try
     End Sub
 
