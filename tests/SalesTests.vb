@@ -294,11 +294,14 @@ Public Class SalesTests
     End Sub
 
     ' Job 41, customer payments (RB138): each of two payments saved through MatEX_Financii_Kupuvaci_Par
-    ' is a credit of the customer under the invoice type, and its amount is handed back.
+    ' is a credit of the customer under the invoice type, and its amount is handed back. The list's
+    ' chart of the chosen customer sums its own payments only, not another customer's at the outlet.
     <Fact>
     Public Sub CustomerPaymentIsCreditedToTheCustomer()
         Dim klient = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim drugi = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663550', '663000', 'G', @p1, 0, 900, @p0)", drugi, Today)
             OnUi(Sub()
                      Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                      For Each iznos In {250.0, 150.0}
@@ -312,14 +315,20 @@ Public Class SalesTests
                          frm.btn_save.PerformClick()
                          Assert.Equal(iznos, Jalvelix.Variables._Iznos_Drugi)
                      Next
+                     Dim b As New Jalvelix.MatEX_Financii_Kupuvaci_Browse
+                     b.Show()
+                     b.chart_ON("663000", CStr(klient), Today, Today)
+                     Dim chart = DirectCast(b.Controls.Find("UltraChart1", True)(0), Infragistics.Win.UltraWinChart.UltraChart)
+                     Assert.Equal(400.0, CDbl(DirectCast(chart.DataSource, DataTable).Rows(0)("pobaruva")))
+                     b.Close()
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550' AND MatProm_Dolzi = 0", klient)))
             Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
             ' under the customer's sub-account, where the invoices post the debt it pays
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet m JOIN klient k ON k.Klient_Konto_Sub = m.MatProm_Klient WHERE k.Klient_ID = @p0", klient)))
         Finally
-            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
-            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1)", klient, drugi)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", klient, drugi)
         End Try
     End Sub
 
