@@ -280,9 +280,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                         "AND Mat_Stavki_Out_BrDok= " & Par_BrDok & " ;"
 
         Dim MySqlcom As New MySqlCommand
+        Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
-
-            Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
 
             MySqlConnection.Open()
 
@@ -296,6 +295,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            MySqlConnection.Dispose()
         End Try
 
     End Sub
@@ -308,10 +309,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                         "WHERE MatProm_FID=@Promet_FID " & _
                         "and  MatProm_DP = @Prom_DP"
         Dim MySqlcom As New MySqlCommand
+        Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
-
-            Dim MySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
-
 
             MySqlConnection.Open()
 
@@ -326,6 +325,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            MySqlConnection.Dispose()
         End Try
 
 
