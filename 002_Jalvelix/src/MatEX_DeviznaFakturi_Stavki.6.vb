@@ -171,7 +171,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
     End Sub
 
     Public Function _KtheCmimin(ByVal Sifra As String, OE As String, Godina As Integer)
-        Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.MySettings.Default.DBConnStr)
+        Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.MySettings.Default.DBConnStr)
         sqlConn.Open()
         Dim sqlQuery As String
         Dim cmd_Getkto As New MySqlCommand
@@ -200,6 +200,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                 _KtheCmimin = dt1.Rows(0).Item(1)
             End If
         End If
+        End Using
 
     End Function
 
