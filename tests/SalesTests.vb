@@ -1441,6 +1441,37 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 22: a foreign-currency invoice made from a goods receipt (the purchase calculation's menu)
+    ' takes over the receipt's lines, each showing the article's stock at the sales point.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceFromAReceiptShowsTheStockOfEachLine()
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9931', 'T9931', 'SalesDevStock', 'KOM')")
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_FID, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaBezDDV, Mat_ST_IN_DDVStapka, Mat_ST_IN_Datum) VALUES ('999031', 'T9931FID', 1, 'T9931', 5, 123, 18, '2001-10-15')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "faktura-plt"
+                     f.Par_ispfakt = {"T9931FID", Nothing}
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "999031"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_Kurs = 61.5
+                     f.Show()
+                     Application.DoEvents()
+                     Assert.Equal("T9931", CStr(f.DG.Item(1, 0).Value))
+                     ' 123 a piece is 2 EUR at 61.5; the 5 received are in stock
+                     Assert.Equal(2.0, CDbl(f.DG.Item(9, 0).Value), 4)
+                     Assert.Equal(5.0, CDbl(f.DG.Item(15, 0).Value))
+                     f.Close()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID = 'T9931FID'")
+            Sql("DELETE FROM art WHERE Art_ID = 'T9931'")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
     ' article starts with opens the article list on the catalogue's matches; the one picked there
     ' goes into the line.
