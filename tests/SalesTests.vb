@@ -1472,6 +1472,51 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 22: the quantity of a FIFO-priced article entered in a line is split over the receipts it
+    ' comes from, one line a receipt at that receipt's price, and no empty line is left behind.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceSplitsAFifoQuantityOverItsReceipts()
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999032', 'T9932', 5, 118, '2001-01-01'), ('999032', 'T9932', 5, 236, '2001-02-01')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "999032"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_Kurs = 61.5
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9932"
+                     f.DG.Item(4, 0).Value = 7
+                     f.DG.Item(19, 0).Value = "FIFO"
+                     f.DG.Item(20, 0).Value = 18
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                    If w.Visible Then w.btn_ok.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     GetType(Jalvelix.MatEX_DeviznaFakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     ' 5 from the first receipt at 118 less 18% VAT, 2 from the second at 236 less VAT
+                     Assert.Equal({"5 100", "2 200"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     f.Close()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999032'")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
     ' article starts with opens the article list on the catalogue's matches; the one picked there
     ' goes into the line.
