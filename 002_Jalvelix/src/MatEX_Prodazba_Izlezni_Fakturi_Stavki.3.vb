@@ -157,10 +157,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 DG.Item(18, PomLinn).Value = _art_Fifo_Ceni.Rows(PomIII).Item(1)
                                 DG.Item(4, PomLinn).Value = _art_Fifo_Ceni.Rows(PomIII).Item(0)
                                 PomLinn = PomLinn + 1
-                                ' A new row is inserted after every layer, the last one included.
-                                ' Three layers give the edited row, two filled rows and one empty
-                                ' row below them.
-                                DG.Rows.Insert(PomLinn)
+                                ' A new row is inserted for each later layer, so three layers give
+                                ' the edited row and two filled rows below it.
+                                If PomIII < _art_Fifo_Ceni.Rows.Count - 1 Then DG.Rows.Insert(PomLinn)
                             Else
                                 DG.Item(0, PomLinn).Value = PomLinn
                                 ' Each later layer copies the article data from the row above.
@@ -202,7 +201,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 ' loop only covers row i.
                                 Matematika_DDVMK_4(PomLinn)
                                 PomLinn = PomLinn + 1
-                                DG.Rows.Insert(PomLinn)
+                                If PomIII < _art_Fifo_Ceni.Rows.Count - 1 Then DG.Rows.Insert(PomLinn)
                             End If
 
                         Next
