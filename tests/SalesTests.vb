@@ -1595,6 +1595,42 @@ Public Class SalesTests
              End Sub)
     End Sub
 
+    ' Job 25, outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
+    ' from, one line a receipt at that receipt's price, and no empty line is left behind.
+    <Fact>
+    Public Sub InvoiceSplitsAFifoQuantityOverItsReceipts()
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999033', 'T9933', 5, 118, '2001-01-01'), ('999033', 'T9933', 5, 236, '2001-02-01')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.txt_PR1_konto.Text = "999033"
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9933"
+                     f.DG.Item(4, 0).Value = 7
+                     f.DG.Item(15, 0).Value = 18
+                     f.DG.Item(37, 0).Value = "FIFO"
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                    If w.Visible Then w.btn_ok.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     GetType(Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     Assert.Equal({"5 118", "2 236"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     f.Dispose()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999033'")
+        End Try
+    End Sub
+
     ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges (two clients),
     ' each with the client's debt so far and posted to the client; the same month is not invoiced twice.
     <Fact>
