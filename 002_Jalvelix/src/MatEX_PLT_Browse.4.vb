@@ -11,6 +11,7 @@ Partial Public Class MatEX_PLT_Browse
     ''' document number, 4 customer, 6 invoice number, 9 amount.
     ''' </summary>
     Public Sub Uplata()
+        If DG.CurrentRow Is Nothing Then Exit Sub
         MeriteDhenat_Kupuvac(DG.Item(4, DG.CurrentRow.Index).Value)
         Dim frm As New MatEX_Financii_Blagajna_Par
         frm.Par_VI = "I"
@@ -80,6 +81,7 @@ Partial Public Class MatEX_PLT_Browse
     End Sub
 
     Private Sub ПромениКарактерНаДокументToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПромениКарактерНаДокументToolStripMenuItem.Click
+        If DG.CurrentRow Is Nothing Then Exit Sub
         Dim frm = New MatEX_PLT_PromKarakter
         frm.Par_TipDok = DG.Item(2, DG.CurrentRow.Index).Value
         frm.Par_BrDOk = DG.Item(3, DG.CurrentRow.Index).Value
