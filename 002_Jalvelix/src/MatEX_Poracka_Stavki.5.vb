@@ -310,6 +310,7 @@ Partial Public Class MatEX_Poracka_Stavki
             _Forma.Par_Pr1 = ""
             _Forma.Par_Datum = Nothing
             _Forma.ShowDialog()
+            _Forma.Dispose()
             Close()
         End If
 
