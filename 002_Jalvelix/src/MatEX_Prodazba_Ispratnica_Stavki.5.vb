@@ -257,11 +257,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             M_kolicina = DG.Item(4, Row).Value
             M_RabatPosto = DG.Item(7, Row).Value
 
-            ' The money discount is for the whole line, so it is divided by the quantity to get
-            ' the unit price. The quantity must be nonzero.
+            ' The money discount is for the whole line; the unit price takes the percent off
+            ' directly, so a quantity of 0 still gives a price.
             M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100      'cena_bezDDV = cena bez ddv
 
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
             If chk_clen32.Checked = True Then
 
@@ -358,7 +358,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     If chk_clen32.Checked = True Then
 
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -384,7 +384,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     If chk_clen32.Checked = True Then
 
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -409,7 +409,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Else
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 End If
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 If chk_clen32.Checked = True Then
 
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -493,7 +493,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     If chk_clen32.Checked = True Then
 
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -523,7 +523,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     If chk_clen32.Checked = True Then
 
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -554,7 +554,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 End If
 
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 If chk_clen32.Checked = True Then
 
                     M_ProdCena_soDDV = M_ProdCena_bezDDV

@@ -22,7 +22,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 M_DDVStapka = DG.Item(15, Row).Value
             End If
             ' The discount amount covers the whole line. Price 100, quantity 2 and 10 percent give
-            ' 20, and dividing by the quantity below gives a sale price of 90 per unit.
+            ' 20, and the percent taken off below gives a sale price of 90 per unit.
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
             ' When chk_clen32 is checked, no VAT is added even if the rate is not zero.
             If chk_clen32.Checked Then
@@ -31,9 +31,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 ' At rate 18, a price of 100 becomes 118.
                 M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
             End If
-            ' A zero quantity makes this 0/0. For Double that gives NaN instead of an exception,
-            ' so NaN reaches the grid.
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             If chk_clen32.Checked Then
                 M_ProdCena_soDDV = M_ProdCena_bezDDV
             Else

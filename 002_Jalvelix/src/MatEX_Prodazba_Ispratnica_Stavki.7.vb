@@ -45,14 +45,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                         End If
 
-                        ' The discount is the total for the whole quantity. Dividing it back by
-                        ' the quantity gives a per-unit cut of price × percent / 100. With a
-                        ' quantity of 0 this is 0/0, which gives NaN as a Double rather than an
-                        ' error. Example: currency price 10 at rate 61.5 gives 615 with VAT. At
-                        ' 18% VAT that is 521.19 net. A 10% discount on quantity 2 is 104.24, so
-                        ' the net selling price is 469.07 and 553.50 with VAT.
+                        ' The discount is the total for the whole quantity; the per-unit cut is
+                        ' price × percent / 100. Example: currency price 10 at rate 61.5 gives 615
+                        ' with VAT. At 18% VAT that is 521.19 net. A 10% discount on quantity 2 is
+                        ' 104.24, so the net selling price is 469.07 and 553.50 with VAT.
                         M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
                         If chk_clen32.Checked = True Then
                             M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -82,7 +80,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         End If
 
                         M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                         If chk_clen32.Checked = True Then
                             M_ProdCena_soDDV = M_ProdCena_bezDDV
                         Else
@@ -109,7 +107,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     If chk_clen32.Checked = True Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
                     Else

@@ -387,8 +387,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             'Vkupen Rabat Iznos
             M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
 
-            'Formula Prodazna_Cena_bezDDV   : Cena_bezDDV - ( Rabat_iznos / Kolicina ) 
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            'Formula Prodazna_Cena_bezDDV   : Cena_bezDDV - ( Cena_bezDDV * Rabat_Posto / 100 ) 
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
             'Formula Prodazna_Cena_soDDV    : Prodazna_Cena_bezDDV *  ((DDV_Stapka /100) + 1)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -483,7 +483,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     'Formula: Cena_bezVAT = ( M_Gar_cen ) / ( 1 + 0.18 ) 
                     M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -491,7 +491,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 Else
                     M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -502,7 +502,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
 
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
 

@@ -48,9 +48,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     ' 2 pcs * 10% = 20.
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                    ' Quantity must be non-zero, because the line discount is divided back by it.
-                    ' Example: 100 - 20 / 2 = 90.
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    ' The percent is taken off the unit price, so a quantity of 0 still gives a
+                    ' price. Example: 100 - 100 * 10% = 90.
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -59,7 +59,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -69,7 +69,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -80,7 +80,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
             M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
             M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
             M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -145,7 +145,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 ' The minimum applies to the gross sale price after discount. Below it, the
                 ' discount percent is reduced rather than the list price.
@@ -165,7 +165,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 Else
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -174,7 +174,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Else
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-                M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                 M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -186,7 +186,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ' rounding.
             M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
             M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
             M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina

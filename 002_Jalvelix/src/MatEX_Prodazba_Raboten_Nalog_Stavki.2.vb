@@ -350,9 +350,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             M_RabatPosto = Me.DG.Item(7, Row).Value
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
 
-            ' A quantity of 0 makes this 0/0, which for Double is NaN rather than an error, so the
-            ' row is filled with NaN.
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = (M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1))
 
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -400,7 +398,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             M_DDVStapka = Me.DG.Item(15, Row).Value
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
             M_cena_soDDV = M_cena_bezDDV * (1 + M_DDVStapka / 100)
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * (1 + M_DDVStapka / 100)
 
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -448,7 +446,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             M_cena_bezDDV = M_cena_soDDV / (1 + M_DDVStapka / 100)
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
             M_cena_soDDV = M_cena_bezDDV * (1 + M_DDVStapka / 100)
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * (1 + M_DDVStapka / 100)
 
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -493,7 +491,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             M_DDVStapka = Me.DG.Item(15, Row).Value
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
             M_cena_soDDV = M_cena_bezDDV * (1 + M_DDVStapka / 100)
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             M_ProdCena_soDDV = M_ProdCena_bezDDV * (1 + M_DDVStapka / 100)
 
             M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina

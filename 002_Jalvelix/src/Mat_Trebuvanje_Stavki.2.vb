@@ -481,9 +481,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
                     M_cena_bezDDV = M_cena_soDDV
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
-                    ' With quantity 0 and discount 0 this is 0/0, which gives NaN for Double
-                    ' instead of throwing. NaN then fills the price and total cells.
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * (M_DDVStapka / 100 + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -535,7 +533,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * (M_DDVStapka / 100 + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -590,7 +588,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                     M_RabatPosto = DG.Item(7, Row).Value
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -636,7 +634,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * (M_DDVStapka / 100 + 1)
 
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina

@@ -30,10 +30,9 @@ Partial Public Class Mat_Trebuvanje_Stavki
                     ' percent, it is 100 * 5 * 10 / 100 = 50.
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV
-                    ' Dividing the row discount back by quantity gives a unit price of price * (1
-                    ' - percent / 100): 100 - 50 / 5 = 90. Double division by a zero quantity does
-                    ' not throw, so the Catch does not intercept it and NaN reaches the grid.
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    ' The unit price is price * (1 - percent / 100): 100 - 100 * 10 / 100 = 90,
+                    ' with any quantity, 0 included.
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -96,7 +95,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                     ' Rebuilt from the net price, so column 6 gets back the entered value up to
                     ' Double rounding.
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * (M_DDVStapka / 100 + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -160,7 +159,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
@@ -211,7 +210,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * (M_DDVStapka / 100 + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
