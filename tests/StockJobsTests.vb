@@ -408,6 +408,41 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
+    ' Job 19, paying a calculation from the list (UltraButton1 -> MatEX_Financii_Blagajna_Par): the payment saved in the
+    ' cash dialog replaces the document's earlier payment and marks it paid; a dialog closed without an amount leaves
+    ' the earlier payment as it was.
+    <Fact>
+    Public Sub A_payment_from_the_calculations_list_is_posted_and_a_cancelled_one_keeps_the_earlier_payment()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (7, 'Добавувач 1', 'D', '220001', '220001')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KIznosBezDDV, Mat_ST_IN_KIznosSoDDV, Mat_ST_IN_PlatenoIznos) VALUES " &
+                   "('663001', 1, NOW(), '663100', '220001', 'F-1', 'P1', '000011', 2, 100, 118, 50)")
+        Exec(conn, "INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_FID, MatProm_Klient_ID, MatProm_DP, MatProm_Dolzi) VALUES ('663001', '663100', 'P1', 7, 'D', 50)")
+        Dim boxes As New List(Of String)
+        Dim paid As New List(Of String)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEX_Financii_Blagajna_Par", Sub(d) Click(d, If(paid.Count = 0, "btn_exit", "btn_save"))}}
+        OnUi(Sub()
+                 Dim b = Make("MatEX_PLT_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 SetValue(b, "Cmb_OE", Nothing)
+                 b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
+                 For Each k In {1, 2}
+                     Grid(b).CurrentCell = Grid(b).Item(0, 0)
+                     Click(b, "UltraButton1")
+                     paid.Add(CStr(Scalar(conn, "SELECT IFNULL(GROUP_CONCAT(ROUND(MatProm_Dolzi)), '') FROM mat_promet WHERE MatProm_FID = 'P1' AND MatProm_Dolzi > 0")))
+                 Next
+                 b.Close()
+             End Sub, boxes, dialogs)
+        Assert.True(String.Join(",", paid) = "50,118", String.Join(",", paid) & " // " & String.Join(" // ", boxes))
+        Assert.Equal(118.0, CDbl(Scalar(conn, "SELECT MAX(Mat_ST_IN_PlatenoIznos) FROM mat_stavki_in WHERE Mat_ST_IN_FID = 'P1'")))
+        Assert.Equal(118.0, CDbl(Scalar(conn, "SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_FID = 'P1'")))
+    End Sub
+
     ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
     ' print lists the same rows.
     <Fact>
