@@ -629,6 +629,43 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
+    ' Job 31: an order dated in an earlier year (28 December of last year) is numbered with that year, as its number
+    ' counts within the year of its date; a line whose quantity is still 0 gets its unit prices, the customer's discount
+    ' taken off.
+    <Fact>
+    Public Sub An_order_of_last_year_is_numbered_with_its_year_and_a_line_of_quantity_0_is_priced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub, Klient_perqindja) VALUES (5, 'Купувач АД', 'K', '120', '0005', 10);" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 50, 59, 1)")
+        Dim day As New Date(Date.Today.Year - 1, 12, 28)
+        Dim prices As Object() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("MatEX_Poracka_Stavki")
+                 For Each kv In {({"Par_llojForme", "insert"}), ({"Par_TipDok", "000222"}), ({"Par_ProdaznoMesto", "310010"}), ({"Par_Kupuvac", "5"}), ({"Par_komercialist", ""}), ({"Par_Opis", ""}), ({"Par_PorackaBR", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_DatumOD", day)
+                 SetM(f, "Par_DatumOD_Porosia", day)
+                 SetM(f, "Par_BrDok", 1)
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 dg.Rows.Insert(0)
+                 dg.Item(0, 0).Value = 1
+                 dg.Item(1, 0).Value = "000011"
+                 dg.CurrentCell = dg.Item(1, 0)
+                 CallM(f, "ArtID_Kerko", "000011", "S", "310010", "000222")
+                 dg.Item(6, 0).Value = 0.0
+                 CallM(f, "Matematika_DDVMK_6", 0)
+                 prices = {dg.Item(11, 0).Value, dg.Item(12, 0).Value, dg.Item(14, 0).Value}
+                 dg.Item(6, 0).Value = 10.0
+                 CallM(f, "Matematika_DDVMK_6", 0)
+                 CallM(f, "_Snimi")
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal({53.1, 53.1, 0.0}, prices.Select(Function(p) CDbl(p)).ToArray())
+        Assert.Equal("112/" & day.Year & "POR", CStr(Scalar(conn, "SELECT Mat_Isprat_Out_IspBr FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000222'")))
+    End Sub
+
     ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
     ' supplier's prices, saved line by line by its short print (Rpt_Poracka_Od_Klienti), which lists its lines, and the
     ' orders' list shows it; Нов without unit and supplier is refused.
