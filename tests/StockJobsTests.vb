@@ -572,6 +572,47 @@ Public Class StockJobsTests
         Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
     End Sub
 
+    ' Job 19 for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
+    ' as it stands and stays so however often the line is recalculated (its quantity typed again), and it is saved so.
+    <Fact>
+    Public Sub A_calculation_from_a_supplier_outside_VAT_keeps_its_price_through_recalculation()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim boxes As New List(Of String)
+        Dim prices As New List(Of Double)
+        Dim firma = settings("Firma_EdbMK")
+        Try
+            settings("Firma_EdbMK") = "1"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 0)
+                     f.Show()
+                     TypeLines(f, {({"11", 10})})
+                     Dim g = Grid(f)
+                     prices.Add(CDbl(g.Item(5, 0).Value))
+                     g.CurrentCell = g.Item(4, 0)
+                     g.Item(4, 0).Value = 10
+                     f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                     prices.Add(CDbl(g.Item(5, 0).Value))
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.Equal(prices(0), prices(1))
+        Assert.Equal(prices(0), CDbl(Scalar(conn, "SELECT Mat_ST_IN_KCenaBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
+        Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
