@@ -207,7 +207,7 @@ Partial Public Class MatEX_PLT_Stavki
                                 Else
                                     DG.Item(18, Rresht).Value = Dt_Stoqe.Rows(0).Item(7)
                                     DG.Item(19, Rresht).Value = Dt_Stoqe.Rows(0).Item(8)
-                                    DG.Item(20, Rresht).Value = Dt_Stoqe.Rows(0).Item(7)
+                                    DG.Item(20, Rresht).Value = Dt_Stoqe.Rows(0).Item(8)
                                     DG.Item(21, Rresht).Value = Dt_Stoqe.Rows(0).Item(8) - (Dt_Stoqe.Rows(0).Item(8) / ((Dt_Stoqe.Rows(0).Item(11) / 100) + 1))
                                     DG.Item(22, Rresht).Value = Dt_Stoqe.Rows(0).Item(8) - (Dt_Stoqe.Rows(0).Item(8) / ((Dt_Stoqe.Rows(0).Item(11) / 100) + 1))
                                 End If
@@ -465,7 +465,7 @@ Partial Public Class MatEX_PLT_Stavki
                                 Else
                                     DG.Item(18, Rresht).Value = Dt_Stoqe.Rows(0).Item(7)
                                     DG.Item(19, Rresht).Value = Dt_Stoqe.Rows(0).Item(8)
-                                    DG.Item(20, Rresht).Value = Dt_Stoqe.Rows(0).Item(7)
+                                    DG.Item(20, Rresht).Value = Dt_Stoqe.Rows(0).Item(8)
                                     DG.Item(21, Rresht).Value = Dt_Stoqe.Rows(0).Item(8) - Dt_Stoqe.Rows(0).Item(7)
                                     DG.Item(22, Rresht).Value = Dt_Stoqe.Rows(0).Item(8) - Dt_Stoqe.Rows(0).Item(7)
                                 End If
