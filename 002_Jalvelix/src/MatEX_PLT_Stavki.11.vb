@@ -319,9 +319,9 @@ Partial Public Class MatEX_PLT_Stavki
 
                     M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden + M_Troshok
                     If Opt_DobDDV.Value = 0 Then
-                        M_edin_cena_So_DDV = M_cena_bez_DDV
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                     Else
-                        M_edin_cena_So_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100) + M_cena_bez_DDV
+                        M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100) + M_Edin_Cena_Bez_DDV
                     End If
 
                     M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina

@@ -380,14 +380,13 @@ Partial Public Class MatEX_PLT_Stavki
                             End If
                             M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden + M_Troshok
 
-                            ' The unit price with VAT is built from the list price, not from the
-                            ' unit cost, so discount and extra cost change column 9 but not column
-                            ' 10. Example: price 100, discount 10%, VAT 18 gives 90 in column 9
-                            ' and 118 in column 10.
+                            ' The unit price with VAT is built from the unit cost, so discount and
+                            ' extra cost change column 10 as they change column 9. Example: price
+                            ' 100, discount 10%, VAT 18 gives 90 in column 9 and 106.2 in column 10.
                             If Opt_DobDDV.Value = 0 Then
-                                M_edin_cena_So_DDV = M_cena_bez_DDV
+                                M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                             Else
-                                M_edin_cena_So_DDV = (M_cena_bez_DDV * (M_Stapka_DDV / 100)) + M_cena_bez_DDV
+                                M_edin_cena_So_DDV = (M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)) + M_Edin_Cena_Bez_DDV
                             End If
 
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
