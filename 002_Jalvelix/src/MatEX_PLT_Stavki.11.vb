@@ -185,9 +185,9 @@ Partial Public Class MatEX_PLT_Stavki
 
             If Par_Pr82 = "663" Then 'PLT MP
                 Try
-                    ' Any exception in this block is absorbed by the empty Catch, so the cells
-                    ' written so far stay written and the rest keep their old values. The rate is
-                    ' read here without NotNUmber, unlike the other inputs.
+                    ' Any exception in this block is shown in a message box; the cells written so
+                    ' far stay written and the rest keep their old values. The rate is read here
+                    ' without NotNUmber, unlike the other inputs.
                     M_Stapka_DDV = DG.Item(15, row).Value
                     M_Troshok = NotNUmber(DG.Item(37, row).Value, 0)
                     M_kolicina = NotNUmber(DG.Item(4, row).Value, 0)
@@ -291,7 +291,7 @@ Partial Public Class MatEX_PLT_Stavki
                         DG.Item(22, row).Style.BackColor = Color.LightGray
                     End If
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
                 End Try
             ElseIf Par_Pr82 = "660" Then
                 Try
@@ -401,7 +401,7 @@ Partial Public Class MatEX_PLT_Stavki
                         DG.Item(22, row).Style.BackColor = Color.LightGray
                     End If
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
                 End Try
             ElseIf Par_Pr82 = "633" Then
                 ' This mirrors the 660 branch step for step. Its written output differs only in
@@ -503,7 +503,7 @@ Partial Public Class MatEX_PLT_Stavki
                         DG.Item(22, row).Style.BackColor = Color.LightGray
                     End If
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
 
