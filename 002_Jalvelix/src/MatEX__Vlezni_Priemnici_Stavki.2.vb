@@ -259,9 +259,13 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                 GRP_BOX.Text = "BarCode: " & DG.Item(15, Row).Value & " Един. Мера:" & DG.Item(3, Row).Value
                 A_Cena.Value = DG.Item(5, Row).Value
                 ' Column 8 holds the discount for the whole line, so this divides by the quantity
-                ' to show it per unit. Any failure in this block is swallowed, and editors already
-                ' assigned keep their new values.
-                A_Rabat.Value = DG.Item(8, Row).Value / DG.Item(4, Row).Value
+                ' to show it per unit; a zero, empty or non-numeric quantity shows 0. Any failure
+                ' in this block is swallowed, and editors already assigned keep their new values.
+                If IsNumeric(DG.Item(4, Row).Value) AndAlso DG.Item(4, Row).Value <> 0 Then
+                    A_Rabat.Value = DG.Item(8, Row).Value / DG.Item(4, Row).Value
+                Else
+                    A_Rabat.Value = 0
+                End If
                 a_CenaBezDDV.Value = DG.Item(9, Row).Value
                 A_IznosDDV.Value = DG.Item(13, Row).Value
                 A_CenaSoDDV.Value = DG.Item(9, Row).Value + DG.Item(13, Row).Value

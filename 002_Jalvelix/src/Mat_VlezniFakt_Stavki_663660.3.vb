@@ -397,8 +397,12 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 GRP_BOX.Text = "BarCode: " & DG.Item(27, Row).Value & " Един. Мера:" & DG.Item(3, Row).Value
                 A_Cena.Value = DG.Item(5, Row).Value
                 ' Per-unit rabat is column 8 divided by the quantity in column 4; for example, 30
-                ' over 3 gives 10.
-                A_Rabat.Value = DG.Item(8, Row).Value / DG.Item(4, Row).Value
+                ' over 3 gives 10. A zero, empty or non-numeric quantity shows 0.
+                If IsNumeric(DG.Item(4, Row).Value) AndAlso DG.Item(4, Row).Value <> 0 Then
+                    A_Rabat.Value = DG.Item(8, Row).Value / DG.Item(4, Row).Value
+                Else
+                    A_Rabat.Value = 0
+                End If
                 a_CenaBezDDV.Value = DG.Item(9, Row).Value
                 A_IznosDDV.Value = DG.Item(13, Row).Value
                 ' The with-DDV value is column 9 plus the DDV amount in column 13, for example 100

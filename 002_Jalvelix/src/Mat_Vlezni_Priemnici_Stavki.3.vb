@@ -342,8 +342,13 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Me.A_Cena.Value = DG.Item(5, _Row).Value
                 ' Column 8 holds the discount amount for the whole line, so it is divided by the
-                ' quantity to get a per-unit discount. For example, 30 over 3 pieces gives 10.
-                Me.A_Rabat.Value = DG.Item(8, _Row).Value / DG.Item(4, _Row).Value
+                ' quantity to get a per-unit discount. For example, 30 over 3 pieces gives 10. A
+                ' zero, empty or non-numeric quantity shows 0.
+                If IsNumeric(DG.Item(4, _Row).Value) AndAlso DG.Item(4, _Row).Value <> 0 Then
+                    Me.A_Rabat.Value = DG.Item(8, _Row).Value / DG.Item(4, _Row).Value
+                Else
+                    Me.A_Rabat.Value = 0
+                End If
                 Me.a_CenaBezDDV.Value = DG.Item(9, _Row).Value
                 Me.A_IznosDDV.Value = DG.Item(13, _Row).Value
                 Me.A_CenaSoDDV.Value = DG.Item(9, _Row).Value + DG.Item(13, _Row).Value
