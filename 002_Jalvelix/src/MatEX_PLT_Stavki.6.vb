@@ -39,15 +39,18 @@ Partial Public Class MatEX_PLT_Stavki
             Dim kerko As String = " SELECT 	art.Art_ID, art.Art_NrIntern, CONCAT(art.Art_Emri,' ',IFNULL(art.Art_Model, '')), art.Art_Tatim_ID, art.Art_Njesia, IFNULL((SELECT art_oe.artoe_CENA FROM art_oe WHERE art_oe.artoe_SHIFRA = art.Art_NrIntern AND art_oe.artoe_OE = @odOE),0), art.Art_Cmimi_Pakic_DDV, IFNULL((SELECT art_oe.artoe_CENA FROM art_oe WHERE art_oe.artoe_SHIFRA = art.Art_NrIntern AND art_oe.artoe_OE = @doOE),0), art.Art_Cmimi_Furnizues_DDV, art.Art_MK, art.Art_Sherbim, llojtatimesh.Tatim_Perqin, 0, 0, art.Art_Cmimi_Plan_Furn, IFNULL((SELECT Zaliha_Kol FROM art_zaliha WHERE art.Art_NrIntern = art_zaliha.Zaliha_Sifra AND Zaliha_PrMesto = @odOE ), 0 ) " & _
                             " FROM art, llojtatimesh WHERE art.Art_NrIntern = @artID AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID;"
 
-            con_Art.Open()
-            DG_Art = New MySql.Data.MySqlClient.MySqlDataAdapter(kerko, con_Art)
-            DG_Art.SelectCommand.Parameters.AddWithValue("@odOE", odOE)
-            DG_Art.SelectCommand.Parameters.AddWithValue("@doOE", doOE)
-            DG_Art.SelectCommand.Parameters.AddWithValue("@artID", artikulli_ID)
-            ' If no item or tax row matches, the table is empty, Rows(0) throws, and the outer
-            ' Catch leaves the row unchanged without any message.
-            DG_Art.Fill(dt_art)
-            con_Art.Close()
+            Try
+                con_Art.Open()
+                DG_Art = New MySql.Data.MySqlClient.MySqlDataAdapter(kerko, con_Art)
+                DG_Art.SelectCommand.Parameters.AddWithValue("@odOE", odOE)
+                DG_Art.SelectCommand.Parameters.AddWithValue("@doOE", doOE)
+                DG_Art.SelectCommand.Parameters.AddWithValue("@artID", artikulli_ID)
+                ' If no item or tax row matches, the table is empty, Rows(0) throws, and the outer
+                ' Catch leaves the row unchanged without any message.
+                DG_Art.Fill(dt_art)
+            Finally
+                con_Art.Close()
+            End Try
             ' A text shorter than three characters throws here and ends the fill the same way.
             oe_od = txt_PR1_konto.Text.Substring(0, 3)
             oe_do = txt_Dob_Konto.Text.Substring(0, 3)

@@ -39,14 +39,17 @@ Partial Public Class MatEX_PLT_Stavki
         " art.Art_Cmimi_Shumic_DDV, IFNULL((SELECT Zaliha_Kol from art_zaliha Where art.Art_NrIntern = art_zaliha.Zaliha_Sifra AND Zaliha_PrMesto = @konto), 0) " &
         "FROM 	art, 	llojtatimesh WHERE 	art.Art_ID = @artid " &
         " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
-        cnn.Open()
-        sqlAdapter = New MySqlDataAdapter(str, cnn)
-        ' The full location text is matched against Zaliha_PrMesto, while only its first three
-        ' characters select the case below.
-        sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
-        sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
-        sqlAdapter.Fill(sqlTable)
-        cnn.Close()
+        Try
+            cnn.Open()
+            sqlAdapter = New MySqlDataAdapter(str, cnn)
+            ' The full location text is matched against Zaliha_PrMesto, while only its first three
+            ' characters select the case below.
+            sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
+            sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
+            sqlAdapter.Fill(sqlTable)
+        Finally
+            cnn.Close()
+        End Try
         'txt_PR1_konto.Text Ndalohet te kryhet ndonje veprim mbi momentin kur txt_PR1_konto nuk eshte gjendje te kote...
         Dim Konto_Cope As String = txt_PR1_konto.Text.Substring(0, 3)
         ' DDVMK chooses between VAT-inclusive values in columns 6, 10, 12, 19 and 20 and plain
@@ -220,12 +223,15 @@ Partial Public Class MatEX_PLT_Stavki
         " IFNULL((SELECT Zaliha_Kol from art_zaliha Where art.Art_NrIntern = art_zaliha.Zaliha_Sifra AND Zaliha_PrMesto = @konto), 0) " &
         "FROM 	art, 	llojtatimesh WHERE 	art.Art_ID = @artid " &
         " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
-        cnn.Open()
-        sqlAdapter = New MySqlDataAdapter(str, cnn)
-        sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
-        sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
-        sqlAdapter.Fill(sqlTable)
-        cnn.Close()
+        Try
+            cnn.Open()
+            sqlAdapter = New MySqlDataAdapter(str, cnn)
+            sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
+            sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
+            sqlAdapter.Fill(sqlTable)
+        Finally
+            cnn.Close()
+        End Try
         'txt_PR1_konto.Text Ndalohet te kryhet ndonje veprim mbi momentin kur txt_PR1_konto nuk eshte gjendje te kote...
         Dim Konto_Cope As String = txt_PR1_konto.Text.Substring(0, 3)
         If sqlTable.Rows.Count <> 0 Then
