@@ -613,6 +613,46 @@ Public Class StockJobsTests
         Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
     End Sub
 
+    ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
+    ' looked up as the article, not taken for a package, and the line is saved with it.
+    <Fact>
+    Public Sub A_KON_calculation_takes_an_article_ID_typed_into_the_package_column()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim boxes As New List(Of String)
+        Dim edition = settings("Prg_llojProgrami")
+        Try
+            settings("Prg_llojProgrami") = "KON"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-80"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     Dim g = Grid(f)
+                     Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                     Dim r = g.Rows.Add()
+                     For Each c In {({32, "000011"}), ({4, 3})}
+                         g.CurrentCell = g.Item(CInt(c(0)), r)
+                         g.Item(CInt(c(0)), r).Value = c(1)
+                         edit.Invoke(f, {g, New DataGridViewCellEventArgs(CInt(c(0)), r)})
+                     Next
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_PLT_Kon_Select", Sub(d) d.Close()}})
+        Finally
+            settings("Prg_llojProgrami") = edition
+        End Try
+        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.Equal(3.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
