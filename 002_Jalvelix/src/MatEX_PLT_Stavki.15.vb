@@ -61,7 +61,7 @@ Partial Public Class MatEX_PLT_Stavki
                 ' Margin compares prices without VAT against the unit cost after discount.
                 ' Example: sale 120 and cost 90 give 30, and 100 × 30 / 90 ≈ 33.333 percent.
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
 
                 ' Column 6 is written back from the value just read, and column 15, the rate, is
                 ' never written.
@@ -318,8 +318,8 @@ Partial Public Class MatEX_PLT_Stavki
                                     ' unit prices, so the margin amount is zero and the line is
                                     ' never highlighted.
                                     If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                        M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                        M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                        M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                     Else
                                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                         M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -403,8 +403,8 @@ Partial Public Class MatEX_PLT_Stavki
                                     M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
 
                                     If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                        M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                        M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                        M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                     Else
                                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                         M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -616,8 +616,8 @@ Partial Public Class MatEX_PLT_Stavki
                                 ' Any non-zero Prg_Odluka_Zadolzenie copies the purchase unit
                                 ' prices into the sale prices, giving a zero margin amount.
                                 If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                    M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                    M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                    M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                    M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                 Else
                                     M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                     M_Prod_CenaSODDV = M_edin_cena_So_DDV

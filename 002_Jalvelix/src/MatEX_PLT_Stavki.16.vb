@@ -162,9 +162,8 @@ Partial Public Class MatEX_PLT_Stavki
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
                 ' The margin % is taken over cost, not over sale price. Example: sale 120, cost 95
-                ' gives 25 and 26.316%. A cost of 0 gives Infinity or NaN here rather than an
-                ' exception, so the Catch is not reached.
-                M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
+                ' gives 25 and 26.316%. A cost of 0 stores the sale price instead.
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
             Catch ex As Exception
 
             End Try
@@ -178,7 +177,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                 M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
             Catch ex As Exception
 
             End Try
@@ -205,7 +204,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
             Catch ex As Exception
 
             End Try
@@ -219,7 +218,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
             Catch ex As Exception
 
             End Try
@@ -233,7 +232,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
             Catch ex As Exception
 
             End Try

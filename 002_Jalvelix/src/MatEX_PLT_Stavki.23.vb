@@ -26,9 +26,8 @@ Partial Public Class MatEX_PLT_Stavki
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
                 ' The margin percentage is measured against the purchase price without VAT. For
                 ' example, a cost of 100 and a net selling price of 125 give a margin of 25 and
-                ' 25%. A cost of 0 makes this a Double division by zero, which gives Infinity or
-                ' NaN rather than an exception.
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                ' 25%. A cost of 0 stores the net selling price instead.
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
             Catch ex As Exception
 
             End Try
@@ -40,7 +39,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = M_Prod_CenaSODDV - M_ProdCenaBezDDV
                 M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
             Catch ex As Exception
 
             End Try
@@ -60,7 +59,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
             Catch ex As Exception
 
             End Try
@@ -74,7 +73,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
             Catch ex As Exception
 
             End Try
@@ -86,7 +85,7 @@ Partial Public Class MatEX_PLT_Stavki
                 M_DDVEdinCena_Izlez = 0
                 M_DDV_Iznos_Izlez = 0
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
             Catch ex As Exception
 
             End Try
