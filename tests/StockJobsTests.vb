@@ -572,6 +572,36 @@ Public Class StockJobsTests
         Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
     End Sub
 
+    ' Job 19, a line given away (its money discount, column 8, equal to its price): the line costs 0, its margin percent
+    ' is its net sale price as in the calculation's other steps, and the calculation is saved.
+    <Fact>
+    Public Sub A_calculation_with_a_line_discounted_to_nothing_is_saved()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_PLT_Stavki")
+                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 SetM(f, "Par_DatumPLateno", Now.Date)
+                 SetM(f, "Par_DobDDV", 1)
+                 f.Show()
+                 TypeLines(f, {({"11", 10})})
+                 Dim g = Grid(f)
+                 g.CurrentCell = g.Item(8, 0)
+                 g.Item(8, 0).Value = g.Item(5, 0).Value
+                 f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(8, 0)})
+                 Click(f, "Btn_Snimi")
+             End Sub, boxes)
+        Assert.True(10.0 = CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), String.Join(" // ", boxes))
+        Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
     ' Job 19 for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
     ' as it stands and stays so however often the line is recalculated (its quantity typed again), and it is saved so.
     <Fact>
