@@ -602,6 +602,46 @@ Public Class StockJobsTests
         Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
     End Sub
 
+    ' Job 19's print with subanalytics kept (Prg_Fin_Subanalitika 1): the calculation's print still lists its lines with
+    ' the supplier's account.
+    <Fact>
+    Public Sub A_calculation_prints_its_lines_with_subanalytics_kept()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_ZiroLlog1) VALUES ('Добавувач 1', '220001', '220001', '300-1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim kalk As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEx_PLT_Print_mode", Sub(m) Click(m, "b_Pecati")},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   kalk = Printed(p)
+                                                   p.Close()
+                                               End Sub}}
+        Dim boxes As New List(Of String)
+        settings("Prg_Fin_Subanalitika") = CByte(1)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-80"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     TypeLines(f, {({"11", 10})})
+                     Click(f, "Btn_Print")
+                 End Sub, boxes, dialogs)
+        Finally
+            settings("Prg_Fin_Subanalitika") = CByte(0)
+        End Try
+        Assert.True(kalk IsNot Nothing AndAlso kalk.Rows.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal("000011 / 300-1", CStr(kalk.Rows(0)("Mat_ST_IN_Sifra")) & " / " & CStr(kalk.Rows(0)("Klient_ZiroLlog1")))
+    End Sub
+
     ' Job 19 for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
     ' as it stands and stays so however often the line is recalculated (its quantity typed again), and it is saved so.
     <Fact>
