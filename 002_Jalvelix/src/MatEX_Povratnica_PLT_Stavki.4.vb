@@ -30,7 +30,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
     ''' Recalculates one row of DG from quantity (cell 4), net price (5), discount percent (7), VAT
     ''' rate (15) and markup percent (16), writes the results to cells 4 to 14 and 17 to 22, and
     ''' colors cells 16 to 22. Row must be a valid row index. Any exception inside a Try, including
-    ''' an out-of-range Row, is caught and ends the recalculation silently.
+    ''' an out-of-range Row, is caught, shown and ends the recalculation.
     ''' </summary>
     Public Sub Matematika_DDVMK_4_5_7(ByVal Row As Integer)
         ' The setting is compared as a string. Any value other than "0" or "1" leaves the row
@@ -132,7 +132,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                     ' In this type the discount is taken from each unit, so price 100 with 10%
                     ' gives 90 per unit for every quantity. Nothing is divided by quantity here.
@@ -204,7 +204,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
 
                 End Select
@@ -284,7 +284,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                     ' The net unit price and totals follow the per-unit discount, as at 663 under
                     ' this setting.
@@ -354,7 +354,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                 End Select
 

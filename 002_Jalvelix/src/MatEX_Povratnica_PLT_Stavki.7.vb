@@ -28,7 +28,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                     Select Case Par_Pr1.Substring(0, 3)
                         Case "663"
                             ' Any exception, such as a cell value that cannot be converted to
-                            ' Double, is swallowed here. If it happens while the inputs are read,
+                            ' Double, is shown here. If it happens while the inputs are read,
                             ' the row keeps its previous values.
                             Try
                                 M_Stapka_DDV = DG.Item(15, Row).Value
@@ -108,7 +108,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                         Case "660"
                             Try
@@ -172,7 +172,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                     DG.Item(22, Row).Style.BackColor = Color.LightGray
                                 End If
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                     End Select
                 End If
@@ -244,7 +244,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                 End If
 
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                         Case "660"
                             Try
@@ -309,7 +309,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
                                     DG.Item(22, Row).Style.BackColor = Color.LightGray
                                 End If
                             Catch ex As Exception
-
+                                MessageBox.Show(ex.Message)
                             End Try
                     End Select
                 End If
