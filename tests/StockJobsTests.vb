@@ -803,6 +803,57 @@ Public Class StockJobsTests
         Assert.Equal({"Добавувач 1", "Добавувач 1"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Klient_Emri"))).ToArray())
     End Sub
 
+    ' A return's lines keep their numbers: a quantity of 0, typed or with the amount typed after it, leaves the line as
+    ' it was (it gave NaN and Infinity); an article whose supplier price is 0 keeps a margin of 0 (it gave Infinity); and
+    ' with VAT (Firma_EdbMK 1) at a 660 place the unit price with VAT is taken after the discount (it was 59, not 53.1).
+    <Fact>
+    Public Sub A_return_line_keeps_its_numbers_for_quantity_0_a_zero_supplier_price_and_a_discount()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Увоз 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59, 80, 94.4), ('4000000000013', '000013', 'Мостра', 'ком', 1, 100, 118, 0, 0, 80, 94.4)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbMK = settings("Firma_EdbMK")
+        Dim lines As New List(Of Object())
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     For Each place In {"663100", "660100"}
+                         settings("Firma_EdbMK") = If(place = "663100", "0", "1")
+                         Dim f = Make("MatEX_Povratnica_PLT_Stavki")
+                         For Each kv In {({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663201"}), ({"Par_Pr1", place}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "R-1"})}
+                             SetM(f, kv(0), kv(1))
+                         Next
+                         SetM(f, "Par_Datanal", Now.Date)
+                         f.Show()
+                         Dim g = Grid(f)
+                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                         If place = "663100" Then
+                             TypeLines(f, {({"11", 0}), ({"13", 1})})
+                         Else
+                             TypeLines(f, {({"11", 2}), ({"11", 0})})
+                             For Each c In {({7, 0, 10}), ({11, 1, 100})}
+                                 g.CurrentCell = g.Item(c(0), c(1))
+                                 g.Item(c(0), c(1)).Value = c(2)
+                                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(c(0), c(1))})
+                             Next
+                         End If
+                         lines.AddRange(Rows(f))
+                         f.Close()
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = edbMK
+        End Try
+        Assert.DoesNotContain(boxes, Function(b) b.Contains("MatEX_Povratnica_PLT_Stavki"))
+        ' quantity 0: the unit price stays the supplier's 50, and a typed quantity of 0 gives an amount of 0
+        Assert.Equal({50.0, 50.0, 0.0}, {CDbl(lines(0)(9)), CDbl(lines(3)(5)), CDbl(lines(0)(11))})
+        Assert.Equal(0.0, CDbl(lines(1)(16)))
+        Assert.Equal(53.1, Math.Round(CDbl(lines(2)(10)), 2))
+    End Sub
+
     ' Job 20: return to supplier (LBMat 15: MatEX_PLT_Browse of 663201, New → MatEX_PLT_Par → MatEX_PLT_Stavki). The
     ' return's lines go to mat_stavki_in with their signs turned, so the stock falls; the list shows it, Change reopens
     ' it with the quantities as typed, and its print saves it again (signs kept) and lists its lines. The material card
