@@ -930,6 +930,64 @@ Public Class StockJobsTests
         Assert.Equal({500.0, 350.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
     End Sub
 
+    ' Job 20, the return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
+    ' total shows no box and, at account 660, its sale price in column 19 and its sale total in column 20; the margin
+    ' percent of a line without a purchase price is 0, not the line's before; the return with a discount is posted
+    ' as a balanced journal entry.
+    <Fact>
+    Public Sub A_returns_lines_are_recalculated_in_their_own_columns_and_posted_balanced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59, 80, 94.4), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 0, 0, 40, 47.2)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edition = settings("Prg_llojProgrami")
+        Dim boxes As New List(Of String)
+        Dim margin As Double = -1
+        Dim sale As Double() = Nothing
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 settings("Prg_llojProgrami") = "KNIG"
+                 settings("Firma_EdbMK") = "0"
+                 For Each konto In {"663100", "660100"}
+                     Dim f = Make("MatEX_Povratnica_PLT_Stavki")
+                     For Each kv In {({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663201"}), ({"Par_Pr1", konto}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "R-1"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     f.Show()
+                     TypeLines(f, {({"11", 3}), ({"12", 2})})
+                     Dim g = Grid(f)
+                     Dim edit = Sub(r As Integer, c As Integer, v As Double)
+                                    g.CurrentCell = g.Item(c, r)
+                                    g.Item(c, r).Value = v
+                                    f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                                End Sub
+                     edit(0, 12, 150)
+                     If konto = "660100" Then
+                         sale = {CDbl(g.Item(19, 0).Value), CDbl(g.Item(20, 0).Value)}
+                         f.Close()
+                         Continue For
+                     End If
+                     ' the second line has no purchase price: its margin percent cannot be worked out from its sale price
+                     edit(0, 19, 120)
+                     edit(1, 19, 60)
+                     margin = CDbl(g.Item(16, 1).Value)
+                     edit(0, 7, 10)
+                     Click(f, "Btn_Snimi")
+                 Next
+                 settings("Prg_llojProgrami") = edition
+             End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(k) k.Close()}})
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal(sale(0) * 3, sale(1), 6)
+        Assert.Equal(0.0, margin)
+        Assert.Equal(0.0, CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
+        Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
+    End Sub
+
     ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
     ' one row per document with the counted less the booked quantity; a stocktaking list asked without a sales point is refused.
     <Fact>
