@@ -46,8 +46,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
                             ' The percentage is taken on the purchase price. A zero or negative
-                            ' purchase price skips this, so col 16 receives the M_Marza_Pos left
-                            ' by an earlier call.
+                            ' purchase price skips this, so col 16 receives 0.
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((M_ProdCenaBezDDV * 100) - (M_Edin_Cena_Bez_DDV * 100)) / M_Edin_Cena_Bez_DDV
                             End If
@@ -106,6 +106,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((M_ProdCenaBezDDV * 100) - (M_Edin_Cena_Bez_DDV * 100)) / M_Edin_Cena_Bez_DDV
                             End If
@@ -164,6 +165,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((M_ProdCenaBezDDV * 100) - (M_Edin_Cena_Bez_DDV * 100)) / M_Edin_Cena_Bez_DDV
                             End If
@@ -215,6 +217,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((M_ProdCenaBezDDV * 100) - (M_Edin_Cena_Bez_DDV * 100)) / M_Edin_Cena_Bez_DDV
                             End If

@@ -49,6 +49,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' example, 100 - 80 = 20 per unit.
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 ' Margin percentage on purchase price: (10000 - 8000) / 80 = 25.
                                 ' It is recomputed only when the purchase price is above zero,
@@ -120,6 +121,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
                             End If
@@ -186,6 +188,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_DDV_Iznos_Izlez = M_DDVEdinCena_Izlez * M_kolicina
 
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
                             End If
@@ -243,6 +246,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
 
 
+                            M_Marza_Pos = 0
                             If M_Edin_Cena_Bez_DDV > 0 Then
                                 M_Marza_Pos = ((100 * M_ProdCenaBezDDV) - (100 * M_Edin_Cena_Bez_DDV)) / M_Edin_Cena_Bez_DDV
                             End If
