@@ -629,6 +629,43 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
+    ' Job 31: an order dated in an earlier year (28 December of last year) is numbered with that year, as its number
+    ' counts within the year of its date; a line whose quantity is still 0 gets its unit prices, the customer's discount
+    ' taken off.
+    <Fact>
+    Public Sub An_order_of_last_year_is_numbered_with_its_year_and_a_line_of_quantity_0_is_priced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub, Klient_perqindja) VALUES (5, 'Купувач АД', 'K', '120', '0005', 10);" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 50, 59, 1)")
+        Dim day As New Date(Date.Today.Year - 1, 12, 28)
+        Dim prices As Object() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("MatEX_Poracka_Stavki")
+                 For Each kv In {({"Par_llojForme", "insert"}), ({"Par_TipDok", "000222"}), ({"Par_ProdaznoMesto", "310010"}), ({"Par_Kupuvac", "5"}), ({"Par_komercialist", ""}), ({"Par_Opis", ""}), ({"Par_PorackaBR", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_DatumOD", day)
+                 SetM(f, "Par_DatumOD_Porosia", day)
+                 SetM(f, "Par_BrDok", 1)
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 dg.Rows.Insert(0)
+                 dg.Item(0, 0).Value = 1
+                 dg.Item(1, 0).Value = "000011"
+                 dg.CurrentCell = dg.Item(1, 0)
+                 CallM(f, "ArtID_Kerko", "000011", "S", "310010", "000222")
+                 dg.Item(6, 0).Value = 0.0
+                 CallM(f, "Matematika_DDVMK_6", 0)
+                 prices = {dg.Item(11, 0).Value, dg.Item(12, 0).Value, dg.Item(14, 0).Value}
+                 dg.Item(6, 0).Value = 10.0
+                 CallM(f, "Matematika_DDVMK_6", 0)
+                 CallM(f, "_Snimi")
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal({53.1, 53.1, 0.0}, prices.Select(Function(p) CDbl(p)).ToArray())
+        Assert.Equal("112/" & day.Year & "POR", CStr(Scalar(conn, "SELECT Mat_Isprat_Out_IspBr FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000222'")))
+    End Sub
+
     ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
     ' supplier's prices, saved line by line by its short print (Rpt_Poracka_Od_Klienti), which lists its lines, and the
     ' orders' list shows it; Нов without unit and supplier is refused.
@@ -923,6 +960,40 @@ Public Class CatalogueTests
         Assert.Equal({"7|150", "8|40"}, prints(1).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_KlientID")) & "|" & CDbl(r("VLERA"))).ToArray())
         Assert.Equal({"(7) Петре Петров|22|150"}, prints(2).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("EMRI")) & "|" & CDbl(r("Koop_VkupnoLitri")) & "|" & CDbl(r("ODB"))).ToArray())
         Assert.Equal({"Сточна храна|100", "Превоз|50"}, prints(3).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Kompenzim_Shkaku")) & "|" & CDbl(r("Kompenzim_Vlera"))).ToArray())
+    End Sub
+
+    ' Cooperant tax exports (Kooperant_main, UltraButton3 for the month's cooperants, UltraButton8 for the chosen one):
+    ' each writes its E-PDD XML into the folder picked, with the cooperants and their payouts, for the whole month.
+    <Fact>
+    Public Sub Cooperant_tax_exports_write_the_whole_month()
+        Dim conn = Cooperants()
+        Exec(conn, "UPDATE kat_koop SET Klient_NrTatimor = CONCAT('010', Klient_ID);" &
+                   "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_d1, Koop_VkupnoLitri, Koop_Cena) VALUES (7, '310010', 2024, 3, '000031', 22, 22, 30), (8, '310010', 2024, 3, '000031', 10, 10, 30)")
+        Dim folder = Path.Combine(Path.GetTempPath(), "epdd-" & Guid.NewGuid().ToString("N").Substring(0, 8))
+        Directory.CreateDirectory(folder)
+        Dim boxes As New List(Of String)
+        OnPurchases(Sub(f)
+                        ChooseMonth(f)
+                        CallM(f, "UltraButton3_Click", f, EventArgs.Empty)
+                        CallM(f, "UltraButton8_Click", f, EventArgs.Empty)
+                    End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"DialogForm", Sub(d)
+                                                                                                     SetM(GetM(d, "owner"), "SelectedPath", folder)
+                                                                                                     CType(GetM(GetM(d, "owner"), "okButton"), Button).PerformClick()
+                                                                                                 End Sub}})
+        ' the program joins the folder and the name with a backslash
+        Dim read = Function(name As String) File.ReadAllText(If(File.Exists(Path.Combine(folder, name)), Path.Combine(folder, name), folder & "\" & name))
+        Dim month = read("E-PDD_0107.xml")
+        Assert.Contains("<periodfrom>01.03.2024</periodfrom>", month)
+        Assert.Contains("<periodto>31.03.2024</periodto>", month)
+        Assert.Contains("<embg>0107</embg>", month)
+        Assert.Contains("<grossIncome>660</grossIncome>", month)
+        Assert.Contains("<name>Јана</name>", month)
+        Assert.Contains("<grossIncome>300</grossIncome>", month)
+        Dim one = read("E-PDD_Петре.xml")
+        Assert.Contains("<periodto>31.03.2024</periodto>", one)
+        Assert.Contains("<embg>0107</embg>", one)
+        Assert.Contains("<surname>Петров</surname>", one)
+        Assert.Equal(2, boxes.Where(Function(b) b.Contains("XML EXPORT")).Count())
     End Sub
 
     ' Row 32, the production print (MatEX__Proizvod_Presm_Stavki_Kolicina, Печати -> MatEX_Prodazba_Print

@@ -294,11 +294,14 @@ Public Class SalesTests
     End Sub
 
     ' Job 41, customer payments (RB138): each of two payments saved through MatEX_Financii_Kupuvaci_Par
-    ' is a credit of the customer under the invoice type, and its amount is handed back.
+    ' is a credit of the customer under the invoice type, and its amount is handed back. The list's
+    ' chart of the chosen customer sums its own payments only, not another customer's at the outlet.
     <Fact>
     Public Sub CustomerPaymentIsCreditedToTheCustomer()
         Dim klient = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim drugi = NewClient("SalesKup" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Try
+            Sql("INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_VidPlac, MatProm_DataEvd, MatProm_Dolzi, MatProm_Pobaruva, MatProm_Klient_ID) VALUES ('663550', '663000', 'G', @p1, 0, 900, @p0)", drugi, Today)
             OnUi(Sub()
                      Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
                      For Each iznos In {250.0, 150.0}
@@ -312,14 +315,20 @@ Public Class SalesTests
                          frm.btn_save.PerformClick()
                          Assert.Equal(iznos, Jalvelix.Variables._Iznos_Drugi)
                      Next
+                     Dim b As New Jalvelix.MatEX_Financii_Kupuvaci_Browse
+                     b.Show()
+                     b.chart_ON("663000", CStr(klient), Today, Today)
+                     Dim chart = DirectCast(b.Controls.Find("UltraChart1", True)(0), Infragistics.Win.UltraWinChart.UltraChart)
+                     Assert.Equal(400.0, CDbl(DirectCast(chart.DataSource, DataTable).Rows(0)("pobaruva")))
+                     b.Close()
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550' AND MatProm_Dolzi = 0", klient)))
             Assert.Equal(400.0, CDbl(Scalar("SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_Klient_ID = @p0 AND MatProm_TipDok = '663550'", klient)))
             ' under the customer's sub-account, where the invoices post the debt it pays
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet m JOIN klient k ON k.Klient_Konto_Sub = m.MatProm_Klient WHERE k.Klient_ID = @p0", klient)))
         Finally
-            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
-            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID IN (@p0, @p1)", klient, drugi)
+            Sql("DELETE FROM klient WHERE Klient_ID IN (@p0, @p1)", klient, drugi)
         End Try
     End Sub
 
@@ -1432,6 +1441,82 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 22: a foreign-currency invoice made from a goods receipt (the purchase calculation's menu)
+    ' takes over the receipt's lines, each showing the article's stock at the sales point.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceFromAReceiptShowsTheStockOfEachLine()
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9931', 'T9931', 'SalesDevStock', 'KOM')")
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_FID, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaBezDDV, Mat_ST_IN_DDVStapka, Mat_ST_IN_Datum) VALUES ('999031', 'T9931FID', 1, 'T9931', 5, 123, 18, '2001-10-15')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "faktura-plt"
+                     f.Par_ispfakt = {"T9931FID", Nothing}
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "999031"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_Kurs = 61.5
+                     f.Show()
+                     Application.DoEvents()
+                     Assert.Equal("T9931", CStr(f.DG.Item(1, 0).Value))
+                     ' 123 a piece is 2 EUR at 61.5; the 5 received are in stock
+                     Assert.Equal(2.0, CDbl(f.DG.Item(9, 0).Value), 4)
+                     Assert.Equal(5.0, CDbl(f.DG.Item(15, 0).Value))
+                     f.Close()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID = 'T9931FID'")
+            Sql("DELETE FROM art WHERE Art_ID = 'T9931'")
+        End Try
+    End Sub
+
+    ' Job 22: the quantity of a FIFO-priced article entered in a line is split over the receipts it
+    ' comes from, one line a receipt at that receipt's price, and no empty line is left behind.
+    <Fact>
+    Public Sub ForeignCurrencyInvoiceSplitsAFifoQuantityOverItsReceipts()
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999032', 'T9932', 5, 118, '2001-01-01'), ('999032', 'T9932', 5, 236, '2001-02-01')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663700"
+                     f.Par_ProdaznoMesto = "999032"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 15)
+                     f.Par_Kurs = 61.5
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9932"
+                     f.DG.Item(4, 0).Value = 7
+                     f.DG.Item(19, 0).Value = "FIFO"
+                     f.DG.Item(20, 0).Value = 18
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                    If w.Visible Then w.btn_ok.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     GetType(Jalvelix.MatEX_DeviznaFakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     ' 5 from the first receipt at 118 less 18% VAT, 2 from the second at 236 less VAT
+                     Assert.Equal({"5 100", "2 200"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     f.Close()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999032'")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
     ' article starts with opens the article list on the catalogue's matches; the one picked there
     ' goes into the line.
@@ -1508,6 +1593,42 @@ Public Class SalesTests
                  Assert.Equal(0.0, CDbl(f.DG.Item(13, 0).Value), 6)
                  f.Dispose()
              End Sub)
+    End Sub
+
+    ' Job 25, outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
+    ' from, one line a receipt at that receipt's price, and no empty line is left behind.
+    <Fact>
+    Public Sub InvoiceSplitsAFifoQuantityOverItsReceipts()
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999033', 'T9933', 5, 118, '2001-01-01'), ('999033', 'T9933', 5, 236, '2001-02-01')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.txt_PR1_konto.Text = "999033"
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 0).Value = 0
+                     Next
+                     f.DG.Item(1, 0).Value = "T9933"
+                     f.DG.Item(4, 0).Value = 7
+                     f.DG.Item(15, 0).Value = 18
+                     f.DG.Item(37, 0).Value = "FIFO"
+                     f.DG.CurrentCell = f.DG.Item(4, 0)
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                     AddHandler timer.Tick, Sub()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                    If w.Visible Then w.btn_ok.PerformClick()
+                                                Next
+                                            End Sub
+                     timer.Start()
+                     GetType(Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     Assert.Equal({"5 118", "2 236"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     f.Dispose()
+                 End Sub)
+            Assert.Empty(msgs)
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999033'")
+        End Try
     End Sub
 
     ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges (two clients),

@@ -408,6 +408,41 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
+    ' Job 19, paying a calculation from the list (UltraButton1 -> MatEX_Financii_Blagajna_Par): the payment saved in the
+    ' cash dialog replaces the document's earlier payment and marks it paid; a dialog closed without an amount leaves
+    ' the earlier payment as it was.
+    <Fact>
+    Public Sub A_payment_from_the_calculations_list_is_posted_and_a_cancelled_one_keeps_the_earlier_payment()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (7, 'Добавувач 1', 'D', '220001', '220001')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KIznosBezDDV, Mat_ST_IN_KIznosSoDDV, Mat_ST_IN_PlatenoIznos) VALUES " &
+                   "('663001', 1, NOW(), '663100', '220001', 'F-1', 'P1', '000011', 2, 100, 118, 50)")
+        Exec(conn, "INSERT INTO mat_promet (MatProm_TipDok, MatProm_ProdMesto, MatProm_FID, MatProm_Klient_ID, MatProm_DP, MatProm_Dolzi) VALUES ('663001', '663100', 'P1', 7, 'D', 50)")
+        Dim boxes As New List(Of String)
+        Dim paid As New List(Of String)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEX_Financii_Blagajna_Par", Sub(d) Click(d, If(paid.Count = 0, "btn_exit", "btn_save"))}}
+        OnUi(Sub()
+                 Dim b = Make("MatEX_PLT_Browse")
+                 b.Show()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 SetValue(b, "Cmb_OE", Nothing)
+                 b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
+                 For Each k In {1, 2}
+                     Grid(b).CurrentCell = Grid(b).Item(0, 0)
+                     Click(b, "UltraButton1")
+                     paid.Add(CStr(Scalar(conn, "SELECT IFNULL(GROUP_CONCAT(ROUND(MatProm_Dolzi)), '') FROM mat_promet WHERE MatProm_FID = 'P1' AND MatProm_Dolzi > 0")))
+                 Next
+                 b.Close()
+             End Sub, boxes, dialogs)
+        Assert.True(String.Join(",", paid) = "50,118", String.Join(",", paid) & " // " & String.Join(" // ", boxes))
+        Assert.Equal(118.0, CDbl(Scalar(conn, "SELECT MAX(Mat_ST_IN_PlatenoIznos) FROM mat_stavki_in WHERE Mat_ST_IN_FID = 'P1'")))
+        Assert.Equal(118.0, CDbl(Scalar(conn, "SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_FID = 'P1'")))
+    End Sub
+
     ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
     ' print lists the same rows.
     <Fact>
@@ -537,6 +572,157 @@ Public Class StockJobsTests
         Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
     End Sub
 
+    ' Job 19, a line given away (its money discount, column 8, equal to its price): the line costs 0, its margin percent
+    ' is its net sale price as in the calculation's other steps, and the calculation is saved.
+    <Fact>
+    Public Sub A_calculation_with_a_line_discounted_to_nothing_is_saved()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX_PLT_Stavki")
+                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_Datanal", Now.Date)
+                 SetM(f, "Par_DatumPLateno", Now.Date)
+                 SetM(f, "Par_DobDDV", 1)
+                 f.Show()
+                 TypeLines(f, {({"11", 10})})
+                 Dim g = Grid(f)
+                 g.CurrentCell = g.Item(8, 0)
+                 g.Item(8, 0).Value = g.Item(5, 0).Value
+                 f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(8, 0)})
+                 Click(f, "Btn_Snimi")
+             End Sub, boxes)
+        Assert.True(10.0 = CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), String.Join(" // ", boxes))
+        Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
+    ' Job 19's print with subanalytics kept (Prg_Fin_Subanalitika 1): the calculation's print still lists its lines with
+    ' the supplier's account.
+    <Fact>
+    Public Sub A_calculation_prints_its_lines_with_subanalytics_kept()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_ZiroLlog1) VALUES ('Добавувач 1', '220001', '220001', '300-1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim kalk As DataTable = Nothing
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
+            {"MatEx_PLT_Print_mode", Sub(m) Click(m, "b_Pecati")},
+            {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
+                                                   kalk = Printed(p)
+                                                   p.Close()
+                                               End Sub}}
+        Dim boxes As New List(Of String)
+        settings("Prg_Fin_Subanalitika") = CByte(1)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-80"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     TypeLines(f, {({"11", 10})})
+                     Click(f, "Btn_Print")
+                 End Sub, boxes, dialogs)
+        Finally
+            settings("Prg_Fin_Subanalitika") = CByte(0)
+        End Try
+        Assert.True(kalk IsNot Nothing AndAlso kalk.Rows.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal("000011 / 300-1", CStr(kalk.Rows(0)("Mat_ST_IN_Sifra")) & " / " & CStr(kalk.Rows(0)("Klient_ZiroLlog1")))
+    End Sub
+
+    ' Job 19 for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
+    ' as it stands and stays so however often the line is recalculated (its quantity typed again), and it is saved so.
+    <Fact>
+    Public Sub A_calculation_from_a_supplier_outside_VAT_keeps_its_price_through_recalculation()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim boxes As New List(Of String)
+        Dim prices As New List(Of Double)
+        Dim firma = settings("Firma_EdbMK")
+        Try
+            settings("Firma_EdbMK") = "1"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 0)
+                     f.Show()
+                     TypeLines(f, {({"11", 10})})
+                     Dim g = Grid(f)
+                     prices.Add(CDbl(g.Item(5, 0).Value))
+                     g.CurrentCell = g.Item(4, 0)
+                     g.Item(4, 0).Value = 10
+                     f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(4, 0)})
+                     prices.Add(CDbl(g.Item(5, 0).Value))
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.Equal(prices(0), prices(1))
+        Assert.Equal(prices(0), CDbl(Scalar(conn, "SELECT Mat_ST_IN_KCenaBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
+        Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
+    End Sub
+
+    ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
+    ' looked up as the article, not taken for a package, and the line is saved with it.
+    <Fact>
+    Public Sub A_KON_calculation_takes_an_article_ID_typed_into_the_package_column()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim boxes As New List(Of String)
+        Dim edition = settings("Prg_llojProgrami")
+        Try
+            settings("Prg_llojProgrami") = "KON"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-80"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     Dim g = Grid(f)
+                     Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                     Dim r = g.Rows.Add()
+                     For Each c In {({32, "000011"}), ({4, 3})}
+                         g.CurrentCell = g.Item(CInt(c(0)), r)
+                         g.Item(CInt(c(0)), r).Value = c(1)
+                         edit.Invoke(f, {g, New DataGridViewCellEventArgs(CInt(c(0)), r)})
+                     Next
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"MatEX_PLT_Kon_Select", Sub(d) d.Close()}})
+        Finally
+            settings("Prg_llojProgrami") = edition
+        End Try
+        Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.Equal(3.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
@@ -617,6 +803,57 @@ Public Class StockJobsTests
         Assert.Equal({"Добавувач 1", "Добавувач 1"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Klient_Emri"))).ToArray())
     End Sub
 
+    ' A return's lines keep their numbers: a quantity of 0, typed or with the amount typed after it, leaves the line as
+    ' it was (it gave NaN and Infinity); an article whose supplier price is 0 keeps a margin of 0 (it gave Infinity); and
+    ' with VAT (Firma_EdbMK 1) at a 660 place the unit price with VAT is taken after the discount (it was 59, not 53.1).
+    <Fact>
+    Public Sub A_return_line_keeps_its_numbers_for_quantity_0_a_zero_supplier_price_and_a_discount()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Увоз 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59, 80, 94.4), ('4000000000013', '000013', 'Мостра', 'ком', 1, 100, 118, 0, 0, 80, 94.4)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbMK = settings("Firma_EdbMK")
+        Dim lines As New List(Of Object())
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     For Each place In {"663100", "660100"}
+                         settings("Firma_EdbMK") = If(place = "663100", "0", "1")
+                         Dim f = Make("MatEX_Povratnica_PLT_Stavki")
+                         For Each kv In {({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663201"}), ({"Par_Pr1", place}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "R-1"})}
+                             SetM(f, kv(0), kv(1))
+                         Next
+                         SetM(f, "Par_Datanal", Now.Date)
+                         f.Show()
+                         Dim g = Grid(f)
+                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                         If place = "663100" Then
+                             TypeLines(f, {({"11", 0}), ({"13", 1})})
+                         Else
+                             TypeLines(f, {({"11", 2}), ({"11", 0})})
+                             For Each c In {({7, 0, 10}), ({11, 1, 100})}
+                                 g.CurrentCell = g.Item(c(0), c(1))
+                                 g.Item(c(0), c(1)).Value = c(2)
+                                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(c(0), c(1))})
+                             Next
+                         End If
+                         lines.AddRange(Rows(f))
+                         f.Close()
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = edbMK
+        End Try
+        Assert.DoesNotContain(boxes, Function(b) b.Contains("MatEX_Povratnica_PLT_Stavki"))
+        ' quantity 0: the unit price stays the supplier's 50, and a typed quantity of 0 gives an amount of 0
+        Assert.Equal({50.0, 50.0, 0.0}, {CDbl(lines(0)(9)), CDbl(lines(3)(5)), CDbl(lines(0)(11))})
+        Assert.Equal(0.0, CDbl(lines(1)(16)))
+        Assert.Equal(53.1, Math.Round(CDbl(lines(2)(10)), 2))
+    End Sub
+
     ' Job 20: return to supplier (LBMat 15: MatEX_PLT_Browse of 663201, New → MatEX_PLT_Par → MatEX_PLT_Stavki). The
     ' return's lines go to mat_stavki_in with their signs turned, so the stock falls; the list shows it, Change reopens
     ' it with the quantities as typed, and its print saves it again (signs kept) and lists its lines. The material card
@@ -691,6 +928,64 @@ Public Class StockJobsTests
         Assert.Equal({"000011", "000012"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
         Assert.Equal({10.0, 7.0}, card.Select(Function(r) CDbl(r(7))).ToArray())
         Assert.Equal({500.0, 350.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
+    End Sub
+
+    ' Job 20, the return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
+    ' total shows no box and, at account 660, its sale price in column 19 and its sale total in column 20; the margin
+    ' percent of a line without a purchase price is 0, not the line's before; the return with a discount is posted
+    ' as a balanced journal entry.
+    <Fact>
+    Public Sub A_returns_lines_are_recalculated_in_their_own_columns_and_posted_balanced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub) VALUES ('Добавувач 1', '220001', '220001')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59, 80, 94.4), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 0, 0, 40, 47.2)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edition = settings("Prg_llojProgrami")
+        Dim boxes As New List(Of String)
+        Dim margin As Double = -1
+        Dim sale As Double() = Nothing
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 settings("Prg_llojProgrami") = "KNIG"
+                 settings("Firma_EdbMK") = "0"
+                 For Each konto In {"663100", "660100"}
+                     Dim f = Make("MatEX_Povratnica_PLT_Stavki")
+                     For Each kv In {({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663201"}), ({"Par_Pr1", konto}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "R-1"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     f.Show()
+                     TypeLines(f, {({"11", 3}), ({"12", 2})})
+                     Dim g = Grid(f)
+                     Dim edit = Sub(r As Integer, c As Integer, v As Double)
+                                    g.CurrentCell = g.Item(c, r)
+                                    g.Item(c, r).Value = v
+                                    f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                                End Sub
+                     edit(0, 12, 150)
+                     If konto = "660100" Then
+                         sale = {CDbl(g.Item(19, 0).Value), CDbl(g.Item(20, 0).Value)}
+                         f.Close()
+                         Continue For
+                     End If
+                     ' the second line has no purchase price: its margin percent cannot be worked out from its sale price
+                     edit(0, 19, 120)
+                     edit(1, 19, 60)
+                     margin = CDbl(g.Item(16, 1).Value)
+                     edit(0, 7, 10)
+                     Click(f, "Btn_Snimi")
+                 Next
+                 settings("Prg_llojProgrami") = edition
+             End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"Fin_NewLook_Stavki", Sub(k) k.Close()}})
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal(sale(0) * 3, sale(1), 6)
+        Assert.Equal(0.0, margin)
+        Assert.Equal(0.0, CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
+        Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
     End Sub
 
     ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts

@@ -61,7 +61,7 @@ Partial Public Class MatEX_PLT_Stavki
                 ' Margin compares prices without VAT against the unit cost after discount.
                 ' Example: sale 120 and cost 90 give 30, and 100 × 30 / 90 ≈ 33.333 percent.
                 M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_Bez_DDV
-                M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
+                If M_Edin_Cena_Bez_DDV = 0 Then M_Marza_Pos = M_ProdCenaBezDDV Else M_Marza_Pos = (100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV
 
                 ' Column 6 is written back from the value just read, and column 15, the rate, is
                 ' never written.
@@ -126,14 +126,12 @@ Partial Public Class MatEX_PLT_Stavki
                             ' The price with VAT is rebuilt from the edited line's price without
                             ' VAT, so every matched line gets the same columns 5 and 6.
                             M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
-                            ' The per-unit discount is subtracted once from the whole line total
-                            ' before dividing by quantity. Example: price 100, 10 percent,
-                            ' quantity 4 gives (400 − 10) / 4 = 97.5. A quantity of 0 divides by
-                            ' zero here.
-                            M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
-                            ' The discount taken without VAT is subtracted from the gross line
-                            ' total. Example with rate 18: (118 × 4 − 10) / 4 = 115.5.
-                            M_edin_cena_So_DDV = (M_Cena_SO_DDV * M_kolicina - M_Rabatden) / M_kolicina
+                            ' The per-unit discount is subtracted from the unit price. Example:
+                            ' price 100, 10 percent gives 100 − 10 = 90.
+                            M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                            ' The price with VAT follows from the discounted unit price. Example
+                            ' with rate 18: 90 × 1.18 = 106.2.
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
@@ -320,8 +318,8 @@ Partial Public Class MatEX_PLT_Stavki
                                     ' unit prices, so the margin amount is zero and the line is
                                     ' never highlighted.
                                     If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                        M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                        M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                        M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                     Else
                                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                         M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -405,8 +403,8 @@ Partial Public Class MatEX_PLT_Stavki
                                     M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
 
                                     If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                        M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                        M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                        M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                        M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                     Else
                                         M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                         M_Prod_CenaSODDV = M_edin_cena_So_DDV
@@ -618,8 +616,8 @@ Partial Public Class MatEX_PLT_Stavki
                                 ' Any non-zero Prg_Odluka_Zadolzenie copies the purchase unit
                                 ' prices into the sale prices, giving a zero margin amount.
                                 If My.MySettings.Default.Prg_Odluka_Zadolzenie = 0 Then
-                                    M_ProdCenaBezDDV = DG.Item(30, Row).Value
-                                    M_Prod_CenaSODDV = DG.Item(31, Row).Value
+                                    M_ProdCenaBezDDV = NotNUmber(DG.Item(30, Row).Value, 0)
+                                    M_Prod_CenaSODDV = NotNUmber(DG.Item(31, Row).Value, 0)
                                 Else
                                     M_ProdCenaBezDDV = M_Edin_Cena_Bez_DDV
                                     M_Prod_CenaSODDV = M_edin_cena_So_DDV

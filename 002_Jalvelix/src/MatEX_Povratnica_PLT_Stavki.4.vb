@@ -30,7 +30,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
     ''' Recalculates one row of DG from quantity (cell 4), net price (5), discount percent (7), VAT
     ''' rate (15) and markup percent (16), writes the results to cells 4 to 14 and 17 to 22, and
     ''' colors cells 16 to 22. Row must be a valid row index. Any exception inside a Try, including
-    ''' an out-of-range Row, is caught and ends the recalculation silently.
+    ''' an out-of-range Row, is caught, shown and ends the recalculation.
     ''' </summary>
     Public Sub Matematika_DDVMK_4_5_7(ByVal Row As Integer)
         ' The setting is compared as a string. Any value other than "0" or "1" leaves the row
@@ -61,13 +61,17 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Cena_SO_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1))
                             ' The per-unit discount is taken once from the line total, not once
                             ' per unit. Price 100, quantity 4, discount 10: (400 - 10) / 4 = 97.5.
-                            ' Quantity 0 does not throw on Double division. It gives -Infinity, or
-                            ' NaN when there is no discount, and those values are written to the
-                            ' cells.
-                            M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                            ' Same spreading applied to the VAT-inclusive price. With 18% VAT: 118
-                            ' per unit, (472 - 10) / 4 = 115.5.
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            ' A quantity of 0 has nothing to spread over: the line takes the
+                            ' discount once, as a quantity of 1 does, and its amounts are 0.
+                            If M_kolicina = 0 Then
+                                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                                M_edin_cena_So_DDV = M_Cena_SO_DDV - M_Rabatden
+                            Else
+                                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                                ' Same spreading applied to the VAT-inclusive price. With 18% VAT: 118
+                                ' per unit, (472 - 10) / 4 = 115.5.
+                                M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            End If
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * (M_kolicina)
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
@@ -128,7 +132,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                     ' In this type the discount is taken from each unit, so price 100 with 10%
                     ' gives 90 per unit for every quantity. Nothing is divided by quantity here.
@@ -200,7 +204,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
 
                 End Select
@@ -280,7 +284,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                     ' The net unit price and totals follow the per-unit discount, as at 663 under
                     ' this setting.
@@ -295,7 +299,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                             M_Cena_SO_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100) + (1)))
                             M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
-                            M_edin_cena_So_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100))) + M_cena_bez_DDV
+                            M_edin_cena_So_DDV = (M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100))) + M_Edin_Cena_Bez_DDV
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = (M_Iznos_BezDDV * ((M_Stapka_DDV / 100))) + M_Iznos_BezDDV
 
@@ -350,7 +354,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
                         End Try
                 End Select
 
