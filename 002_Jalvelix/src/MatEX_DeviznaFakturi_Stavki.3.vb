@@ -43,8 +43,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
             Dim Konto As String
 
-            ' A shorter account text is taken whole; only the
-            ' first three characters select the pricing branch.
+            ' A shorter account text is taken whole; only the first three characters select the
+            ' pricing branch.
             Konto = Microsoft.VisualBasic.Left(txt_PR1_konto.Text, 3)
 
             ' Option Compare Text makes this and the costing-method tests case-insensitive, so
