@@ -313,7 +313,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
         ' A right-click selects the clicked row and stores its index in DG_CurrentRow before the
         ' menu opens.
         If e.Button = MouseButtons.Right Then
-            If Me.DG.Rows.Count > 0 Then
+            If Me.DG.Rows.Count > 0 AndAlso e.RowIndex >= 0 Then
                 Me.DG.Rows(e.RowIndex).Selected = True
                 Me.DG_CurrentRow = e.RowIndex
 
@@ -356,7 +356,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
         If fNotes.ShowDialog(naslov, D, "", NoviOpis, False) <> DialogResult.Cancel Then
 
             Try
-                Dim connDB1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                Using connDB1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 Dim comm As New MySql.Data.MySqlClient.MySqlCommand
 
                 Dim Str As String
@@ -375,18 +375,19 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
                     .Parameters.AddWithValue("@Opis", NoviOpis)
                     ' Each key falls back to 0 through NotNull. The string keys pass through CStr,
                     ' so their fallback is sent as "0".
-                    .Parameters.AddWithValue("@BrDok", NotNull(DG.Item(4, Me.DG.CurrentRow.Index).Value, 0))
-                    .Parameters.AddWithValue("@Kupuvac", CStr(NotNull(DG.Item(6, Me.DG.CurrentRow.Index).Value, 0)))
-                    .Parameters.AddWithValue("@ProdMesto", CStr(NotNull(DG.Item(1, Me.DG.CurrentRow.Index).Value, 0)))
-                    .Parameters.AddWithValue("@FID", CStr(NotNull(DG.Item(11, Me.DG.CurrentRow.Index).Value, 0)))
+                    .Parameters.AddWithValue("@BrDok", NotNull(DG.Item(4, Me.DG_CurrentRow).Value, 0))
+                    .Parameters.AddWithValue("@Kupuvac", CStr(NotNull(DG.Item(6, Me.DG_CurrentRow).Value, 0)))
+                    .Parameters.AddWithValue("@ProdMesto", CStr(NotNull(DG.Item(1, Me.DG_CurrentRow).Value, 0)))
+                    .Parameters.AddWithValue("@FID", CStr(NotNull(DG.Item(11, Me.DG_CurrentRow).Value, 0)))
                     .ExecuteNonQuery()
                 End With
                 ' The two updates run on separate connections with no transaction. If the second
                 ' one fails, the first stays written; the error text is shown and the grid still
                 ' reloads.
                 connDB1.Close()
+                End Using
 
-                Dim connDB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                Using connDB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 Dim comm2 As New MySql.Data.MySqlClient.MySqlCommand
 
                 Dim Str2 As String
@@ -401,13 +402,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
                     .CommandText = Str2
                     .Connection = connDB
                     .Parameters.AddWithValue("@Opis", NoviOpis)
-                    .Parameters.AddWithValue("@BrDok", NotNull(DG.Item(4, Me.DG.CurrentRow.Index).Value, 0))
-                    .Parameters.AddWithValue("@Kupuvac", CStr(NotNull(DG.Item(6, Me.DG.CurrentRow.Index).Value, 0)))
-                    .Parameters.AddWithValue("@ProdMesto", CStr(NotNull(DG.Item(1, Me.DG.CurrentRow.Index).Value, 0)))
-                    .Parameters.AddWithValue("@FID", CStr(NotNull(DG.Item(11, Me.DG.CurrentRow.Index).Value, 0)))
+                    .Parameters.AddWithValue("@BrDok", NotNull(DG.Item(4, Me.DG_CurrentRow).Value, 0))
+                    .Parameters.AddWithValue("@Kupuvac", CStr(NotNull(DG.Item(6, Me.DG_CurrentRow).Value, 0)))
+                    .Parameters.AddWithValue("@ProdMesto", CStr(NotNull(DG.Item(1, Me.DG_CurrentRow).Value, 0)))
+                    .Parameters.AddWithValue("@FID", CStr(NotNull(DG.Item(11, Me.DG_CurrentRow).Value, 0)))
                     .ExecuteNonQuery()
                 End With
                 connDB.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
