@@ -239,7 +239,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
     Private Sub ОслободиПромениToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ОслободиПромениToolStripMenuItem.Click
         ' Only users whose Prg_Nivo is above 5 can unlock the current note.
         If My.Settings.Prg_Nivo > 5 Then
-            Call _Ispratnica_Edit_mode(DG(11, DG.CurrentRow.Index).Value, 0)
+            Call _Ispratnica_Edit_mode(DG(11, DG_CurrentRow).Value, 0)
         End If
     End Sub
 
@@ -262,8 +262,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         cmb_OD.Value = Forma_Prej_date
         cmb_Do.Value = Forma_Deri_date
-        ' Changing Checked raises chk_denes_CheckedChanged, which applies its own day or year
-        ' range and refreshes. The grid can therefore be refreshed more than once.
+        ' Changing Checked raises chk_denes_CheckedChanged: ticking applies its day range and
+        ' refreshes, unticking keeps the period chosen here. The grid can be refreshed more than once.
         If cmb_odberi_meseci.Value = "D" Then
             chk_denes.Checked = True
         Else
@@ -290,6 +290,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
                 _DoDatum = Now()
             End If
         Else
+            If cmb_odberi_meseci.Value <> "D" Then Exit Sub
             cmb_odberi_meseci.Value = "G"
             If My.Settings.Prg_llojProgrami = "KNIG" Then
                 _prejDatum = "01.01." + My.Settings.Prg_Rabotna_Godina
