@@ -49,13 +49,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         Dim dsCombo As New DataSet
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim Scmd As New MySqlCommand()
             dsCombo.Clear()
             Dim sdp As New MySqlDataAdapter(_Sql_Str, cn)
             sdp.Fill(dsCombo, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
             ' On failure the message is shown and the combo is still bound, to a DataSet with no
             ' table.
@@ -88,14 +89,17 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         Dim dsCombo As New DataSet
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim Scmd As New MySqlCommand()
             dsCombo.Clear()
             Dim sdp As New MySqlDataAdapter(_Sql_Str, cn)
             sdp.Fill(dsCombo, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_subKupuvac.DataSource = dsCombo
         cmb_subKupuvac.DataMember = ""
@@ -206,13 +210,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         Dim dsCombo As New DataSet
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim Scmd As New MySqlCommand()
             dsCombo.Clear()
             Dim sdp As New MySqlDataAdapter(_Sql_Str, cn)
             sdp.Fill(dsCombo, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -254,13 +259,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
 
         Dim dsCombo As New DataSet
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             Dim Scmd As New MySqlCommand()
             dsCombo.Clear()
             Dim sdp As New MySqlDataAdapter(_Sql_Str, cn)
             sdp.Fill(dsCombo, "TABELA")
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
