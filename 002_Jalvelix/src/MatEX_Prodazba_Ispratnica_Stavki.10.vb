@@ -75,6 +75,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End If
         Catch ex As Exception
             _snimi_Proceduar = 0
+            Me.UseWaitCursor = False
+            MsgBox(ex.ToString)
         End Try
     End Sub
     ''' <summary>
@@ -120,6 +122,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End With
             MyCnE.Close()
         Catch myerror As Exception
+            If MyCnE IsNot Nothing Then MyCnE.Close()
             ' Errors are shown, not rethrown, so the caller carries on as if the delete succeeded.
             MsgBox(myerror.ToString)
             Exit Sub
@@ -143,6 +146,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End With
             MyCnE.Close()
         Catch myerror As Exception
+            If MyCnE IsNot Nothing Then MyCnE.Close()
             MsgBox(myerror.ToString)
             Exit Sub
         End Try
@@ -163,6 +167,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End With
             MyCnE.Close()
         Catch myerror As Exception
+            If MyCnE IsNot Nothing Then MyCnE.Close()
             MsgBox(myerror.ToString)
             Exit Sub
         End Try
@@ -310,6 +315,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Next
             End If
         Catch myerror As Exception
+            If myConnInfaktura IsNot Nothing Then myConnInfaktura.Close()
             ' Errors are only shown, so the grid may be left partly filled.
             MsgBox(myerror.ToString)
         End Try
