@@ -649,7 +649,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                  txt_Br_Dok.Value, "Ispr.: " & txt_Faktura_BR.Text & " pl.K", "D", VV_Vkupno.Value, 0, PrintFID, My.Settings.App_user_id, _datatime, 0, cmb_komercialist.Value, Kupuvac_ID)
 
                             Funkcionet_Perbashketa.Promet_Incizo("102660", "", txt_Kup_Konto.Text, "I", _datatime,
-                                                      txt_Br_Dok.Value, "Ispr.: " & txt_Faktura_BR.Text, "P", 0, VV_Vkupno.Value, PrintFID, My.Settings.App_user_id, _datatime, 0, "", Kupuvac_ID)
+                                                      txt_Br_Dok.Value, "Ispr.: " & txt_Faktura_BR.Text, "P", 0, VV_Vkupno.Value, PrintFID, My.Settings.App_user_id, _datatime, 0, cmb_komercialist.Value, Kupuvac_ID)
                         Else
                             '======
                             Funkcionet_Perbashketa.Delete_Promet_Out(Par_OldFID, txt_PR1_konto.Text)
