@@ -25,8 +25,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Sub Stavki_Plateno(ByVal FIDJA As String, ByVal Prodmest As String)
 
         Try
-            Dim TKonekcija As New MySqlConnection(My.Settings.DBConnStr)
-            Dim KomandaSql As New MySqlCommand
+            Using TKonekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Using KomandaSql As New MySqlCommand
             Dim KomandaSqlStr As String
 
 
@@ -43,6 +43,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 .ExecuteNonQuery()
             End With
             TKonekcija.Close()
+            End Using
+            End Using
         Catch myerror As Exception
             ' Errors are shown to the user and not rethrown, so callers continue as if the update
             ' succeeded.
@@ -95,10 +97,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         If DG.Rows.Count > 0 Then
             Try
                 ' Grid columns used: 0 number, 1 code, 16 barcode, 2 name, 17 cost, 9 price.
-                A_rbr.Text = DG.Item(0, Row).Value
-                A_sifra.Text = DG.Item(1, Row).Value
-                A_barkod.Text = DG.Item(16, Row).Value
-                A_Naziv.Text = DG.Item(2, Row).Value
+                A_rbr.Text = Convert.ToString(DG.Item(0, Row).Value)
+                A_sifra.Text = Convert.ToString(DG.Item(1, Row).Value)
+                A_barkod.Text = Convert.ToString(DG.Item(16, Row).Value)
+                A_Naziv.Text = Convert.ToString(DG.Item(2, Row).Value)
                 A_NabCena.Value = DG.Item(17, Row).Value
                 A_ProdCena.Value = DG.Item(9, Row).Value
                 ' The margin is an amount, not a percentage: a price of 150 and a cost of 120 give
