@@ -24,7 +24,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         If DG.Rows.Count > 0 Then
             For i As Integer = 0 To DG.Rows.Count - 1
                 ' Rows with no item code in column 1 are skipped.
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) = True Then Continue For
+                If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then Continue For
                 ' Column 12 is the line total with VAT, column 4 the quantity, column 15 the VAT
                 ' rate. For example, 236, 2 and 18 give 118 per unit with VAT, 100 per unit
                 ' without VAT and 200 for the line without VAT, all rounded to 4 decimals. Column
@@ -44,9 +44,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         '================================================================
         Dim Ds As DataSet = New DataSet
         Dim Da As MySqlDataAdapter
+        Dim Conn As MySqlConnection = Nothing
         Try
 
-            Dim Conn As MySqlConnection
             Dim Comm As MySqlCommand
             Conn = New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
@@ -59,6 +59,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Conn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
         '======================Poziv Na Broj============================================
         If Ds.Tables(0).Rows.Count > 0 Then
@@ -108,6 +110,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     _print()
             End Select
         Catch myerror As Exception
+            MsgBox(myerror.ToString)
             Exit Sub
         End Try
     End Sub
@@ -177,11 +180,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     ' Column 27 holds the shop's stored price. The internal price is the line
                     ' total divided by the quantity, each rounded to 2 decimals.
                     Mesto_Cena = NUmDec2(DG.Item(27, i).Value, 2) '----Vrednosta na Stario cena -------------
-                    Interna_Cena = NUmDec2(DG.Item(12, i).Value, 2) / NUmDec2(DG.Item(4, i).Value, 2)
+                    Interna_Cena = NUmDec2(NUmDec2(DG.Item(12, i).Value, 2) / NUmDec2(DG.Item(4, i).Value, 2), 2)
 
                     Kol = DG.Item(4, i).Value
-                    ' Exact comparison of doubles, so a divided price such as 100 / 3 = 33.333...
-                    ' differs from a stored 33.33.
+                    ' The quotient is rounded to 2 decimals as well, so 100 / 3 gives 33.33 and
+                    ' matches a stored 33.33.
                     If Mesto_Cena <> Interna_Cena Then
                         '---------Napravi NArach Nivelacija ---------
 
@@ -249,6 +252,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Dim Comand_Insert_Alfa As MySqlCommand
                 '--------------Pronajdi go Art_ID----------------------------------------
                 Conn_Sql.Open()
+                Try
                 Sql_Tabela.Clear()
                 Komanda_Najdi_Kupuvac_id = "SELECT Art_ID FROM art WHERE Art_NrIntern = @sifra;"
                 Comand_Insert_Alfa = New MySqlCommand
@@ -258,7 +262,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 ' as the parameter.
                 Nova_Da.SelectCommand.Parameters.AddWithValue("@sifra", "" & DG.Item(1, DG.CurrentRow.Index).Value)
                 Nova_Da.Fill(Sql_Tabela)
+                Finally
                 Conn_Sql.Close()
+                End Try
                 '------------------------------Proveri za cena-----------------------
                 Dim Kolicina As Double = 1
                 Dim StSifra As String
