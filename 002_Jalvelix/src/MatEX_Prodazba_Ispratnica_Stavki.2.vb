@@ -251,8 +251,8 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
                        " FROM mat_stavki_isprat_out, art " & _
                        " WHERE Mat_Isprat_Out_Sifra = Art_NrIntern AND mat_stavki_isprat_out.Mat_Isprat_Out_FID = @fidja" & _
                        " ORDER BY mat_stavki_isprat_out.Mat_Isprat_Out_Rbr ASC"
+        Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection
             Dim MyCommand As MySql.Data.MySqlClient.MySqlCommand
             Dim MyDataAdapter As MySql.Data.MySqlClient.MySqlDataAdapter
 
@@ -301,11 +301,11 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
                     ' Takes column 20 divided by column 24 of the same row, rounded to 2 places; 0
                     ' when column 24 is zero or not numeric. With 25 in column 20 and 4 in column
                     ' 24, the value is 6.25.
-                    If IsNumeric(DG(24, i2).Value) Then
-                        If DG(24, i2).Value = 0 Then
+                    If IsNumeric(Tabela.Rows(i2).Item(21)) Then
+                        If Tabela.Rows(i2).Item(21) = 0 Then
                             DG(31, i2).Value = 0
                         Else
-                            DG(31, i2).Value = NUmDec2(NotNull(DG(20, i2).Value, 0) / NotNull(DG(24, i2).Value, 0), 2)
+                            DG(31, i2).Value = NUmDec2(NotNull(DG(20, i2).Value, 0) / NotNull(Tabela.Rows(i2).Item(21), 0), 2)
                         End If
                     Else
                         DG(31, i2).Value = 0
@@ -343,6 +343,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
             End If
 
         Catch ex As Exception
+            If MyConnection IsNot Nothing Then MyConnection.Close()
             MsgBox(ex.ToString)
         End Try
 
@@ -356,8 +357,8 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
         ' value.
         SQL_Text = "SELECT komerc.Komerc_ID, CONCAT(komerc.Komerc_Emri, ' ' , komerc.Komerc_Mbiemri) as EMRI FROM komerc WHERE komerc.Komerc_delete = 0 ORDER BY komerc.Komerc_Emri ASC"
         Tabela = New DataSet
+        Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection
             Dim MyCommand As MySql.Data.MySqlClient.MySqlCommand
             Dim MyDataAdapter As MySql.Data.MySqlClient.MySqlDataAdapter
 
@@ -371,6 +372,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
             MyConnection.Close()
 
         Catch ex As Exception
+            If MyConnection IsNot Nothing Then MyConnection.Close()
             MsgBox(ex.ToString)
         End Try
 
