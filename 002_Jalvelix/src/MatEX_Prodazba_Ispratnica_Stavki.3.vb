@@ -50,7 +50,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         SQLDtSet = New DataTable
         Try
             Dim SQLDataAd As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim SQLconn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using SQLconn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             SQLconn.Open()
             Dim SQLcmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand(SQLString1, SQLconn)
             ' A null account is sent as an empty string.
@@ -59,6 +59,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             SQLDataAd = New MySql.Data.MySqlClient.MySqlDataAdapter(SQLcmd)
             SQLDataAd.Fill(SQLDtSet)
             SQLconn.Close()
+            End Using
             ' Only an exact single match returns a name. No match or several matches return an
             ' empty string.
             If SQLDtSet.Rows.Count = 1 Then
@@ -204,7 +205,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         SQLDtSet = New DataTable
         Try
             Dim SQLDataAd As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim SQLconn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using SQLconn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             SQLconn.Open()
             Dim SQLcmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand(SQLString1, SQLconn)
             SQLcmd.Parameters.AddWithValue("@oe", If(oe, ""))
@@ -212,6 +213,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             SQLDataAd = New MySql.Data.MySqlClient.MySqlDataAdapter(SQLcmd)
             SQLDataAd.Fill(SQLDtSet)
             SQLconn.Close()
+            End Using
             ' The code is matched as a prefix. No match clears the code and name, one match fills
             ' both, and several matches open the picker.
             If SQLDtSet.Rows.Count = 0 Then
