@@ -44,13 +44,16 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         End If
 
         ConnectionArt.Open()
+        Try
         adapterArt = New MySql.Data.MySqlClient.MySqlDataAdapter(qArtikull, ConnectionArt)
         ' The key is always sent as a string parameter, whichever column it is compared with.
         adapterArt.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         ' Only Rows(0) is used afterwards. If several articles share a key, the first one returned
         ' wins, because the query has no ORDER BY.
         adapterArt.Fill(table_Art)
+        Finally
         ConnectionArt.Close()
+        End Try
         '-------------------------------------------------------------------------------------
         Dim _Data As Date = cmb_DataOD.Value
 
@@ -150,7 +153,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
 
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
@@ -290,7 +293,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(11, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(12, _RowIndex).Value = table_Art.Rows(0).Item(7)
-                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(8)
+                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(7)
                         Else
                             DG(9, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(8)
