@@ -99,8 +99,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             DG.Item(23, i).Value = 0 '0 kolicinaDOC
 
 
-            ' Column 24 keeps Art_Paket_Sasia only when Par_Kurs is zero. Otherwise it is
-            ' overwritten with the line amount in the foreign currency.
+            ' Column 24 keeps Art_Paket_Sasia. When Par_Kurs is nonzero, column 26 takes the
+            ' line amount in the foreign currency.
             DG.Item(24, i).Value = ds.Rows(0).Item(14)
             ' A rate of zero writes zeros instead of dividing by it.
             If Par_Kurs = 0 Then
@@ -109,7 +109,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Else
                 ' The per-unit amount is the grid's with-VAT price divided by the rate.
                 DG.Item(25, i).Value = cenaSoDdvGl / Par_Kurs 'NABAVNA CENA VO EVRA PO EDINICA OD ARTIKAL
-                DG.Item(24, i).Value = kolicinaGl * (cenaSoDdvGl / Par_Kurs) 'Iznos NabCena vo EVRA
+                DG.Item(26, i).Value = kolicinaGl * (cenaSoDdvGl / Par_Kurs) 'Iznos NabCena vo EVRA
             End If
             ' Columns 27 and 28 keep the with-VAT and without-VAT prices as looked up. The
             ' Matematika methods here do not overwrite them.
@@ -279,7 +279,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 If M_ProdCena_soDDV < M_Gar_Cena Then
                     M_ProdCena_soDDV = M_Gar_Cena
                     M_ProdCena_bezDDV = (M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1))
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                 End If
             End If
