@@ -7,8 +7,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
     ''' <summary>
     ''' Rebuilds a line's prices from its foreign-currency price (column 25) times the exchange
-    ''' rate, then writes them back to the grid. Any exception is discarded, so a failing cell
-    ''' conversion leaves the row only partly written.
+    ''' rate, then writes them back to the grid. Any exception is shown to the user, and a failing
+    ''' cell conversion can leave the row only partly written.
     ''' </summary>
     Sub Matematika_25(Row As Integer)
         Dim M_Nab_Cena As Double
@@ -135,9 +135,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 DG.Item(11, Row).Value = M_Iznos_bezDDV
                 DG.Item(12, Row).Value = M_Iznos_soDDV
                 DG.Item(13, Row).Value = M_DDV
-                ' Column 25 is overwritten with the discounted price with VAT in currency, rounded
-                ' to 4 decimals. The next call starts from this value.
-                DG.Item(25, Row).Value = NUmDec2((M_ProdCena_soDDV / txt_kurs.Value), 4)
+                ' Column 25 keeps the undiscounted price in currency. The next call starts from
+                ' this value.
+                DG.Item(25, Row).Value = M_Dev_Cena
                 DG.Item(26, Row).Value = NUmDec2(M_ProdCena_soDDV / txt_kurs.Value * M_kolicina, 4)
 
                 ' The net selling price is compared with column 17. The colour goes on the grid's
@@ -168,6 +168,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -304,6 +305,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             VV_Dev_Iznos.Value = Vk_VkupnoRabat
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
