@@ -464,14 +464,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Delete_Isprat_Out(Par_OldFID)
                                             Delete_MatStavki_Old(Par_OldFID)
 
-                                            If Par_llojForme = "insert" Or Par_llojForme = "insertPOS" Or Par_llojForme = "insertPOSFis" Then
-                                                If Par_MultiOE = 0 Then
-                                                    txt_Br_Dok.Value = Krijo_BrojDok_Isprat_OUT(Par_TipDok, txt_PR1_konto.Text, cmb_DataOD.Value, Par_MultiOE)
-                                                Else
-                                                    txt_Br_Dok.Value = Krijo_BrojDok_Isprat_OUT_MultiOE(Par_TipDok, cmb_DataOD.Value)
-                                                End If
-                                            End If
-
                                             If DG.Item(14, i).Value = True Then
                                                 PODATOTEK_NEVKLOPENO = 1
                                             Else
