@@ -30,7 +30,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         Dim dt1 As New DataSet
         Try
-            Dim Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand
             Conn.Open()
@@ -39,8 +39,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(SQLq, Conn)
             da.Fill(dt1, "TABELA")
             Conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_kupuvac.DataSource = dt1
@@ -68,7 +70,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         Dim SQLq = " SELECT njesia_pune.NjesiaPune_Konto, njesia_pune.NjesiaPune_Emri , CONCAT(NjesiaPune_Konto,'  -  ',NjesiaPune_Emri) AS EMRI FROM njesia_pune"
         Dim dt1 As New DataSet
         Try
-            Dim Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand
             Conn.Open()
@@ -97,8 +99,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             End If
             dt1.Tables(0).Rows.Add(dr)
             Conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_ProdMesto.DataSource = dt1
@@ -225,7 +229,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                      " ORDER BY mat_findok_out.Mat_FinDok_Out_BrDok DESC "
         Try
 
-            Dim Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand
             Dim dt As DataTable
@@ -363,6 +367,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             End If
 
             Me.DG.Focus()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
