@@ -69,7 +69,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             "  GROUP BY mat_stavki_out.Mat_Stavki_Out_TipDok,	mat_stavki_out.Mat_Stavki_Out_BrDok,	mat_stavki_out.Mat_Stavki_Out_MultiOE, Mat_Stavki_Out_FID ORDER BY mat_stavki_out.Mat_Stavki_Out_BrDok DESC "
 
         Try
-            Dim MyConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim MyDataTabela As New DataTable
             Dim MyDataAdapter As MySqlDataAdapter
             Dim MyCommand As New MySqlCommand
@@ -162,6 +162,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 Next
             End If
             DG.Focus()
+            End Using
 
         Catch ex As Exception
 
@@ -214,7 +215,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             "  GROUP BY mat_stavki_out.Mat_Stavki_Out_TipDok,	mat_stavki_out.Mat_Stavki_Out_BrDok,	mat_stavki_out.Mat_Stavki_Out_MultiOE ORDER BY mat_stavki_out.Mat_Stavki_Out_BrDok DESC "
 
         Try
-            Dim MyConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim MyDataTabela As New DataTable
             Dim MyDataAdapter As MySqlDataAdapter
             Dim MyCommand As New MySqlCommand
@@ -319,6 +320,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 Next
             End If
             DG.Focus()
+            End Using
 
         Catch ex As Exception
 
