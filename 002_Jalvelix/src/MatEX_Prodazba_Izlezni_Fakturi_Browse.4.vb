@@ -86,8 +86,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             "	mat_stavki_out.Mat_Stavki_Out_BrDok," & _
             "	mat_stavki_out.Mat_Stavki_Out_MultiOE ORDER BY mat_stavki_out.Mat_Stavki_Out_BrDok DESC "
 
+        Dim MyConnection As MySqlConnection = Nothing
         Try
-            Dim MyConnection As New MySqlConnection((My.Settings.DBConnStr))
+            MyConnection = New MySqlConnection((My.Settings.DBConnStr))
             Dim MyDataSet As New DataTable
             MyConnection.Open()
             MyDataSet.Clear()
@@ -157,6 +158,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             DG.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -228,9 +231,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             "	mat_stavki_out.Mat_Stavki_Out_BrDok," & _
             "	mat_stavki_out.Mat_Stavki_Out_MultiOE ORDER BY mat_stavki_out.Mat_Stavki_Out_BrDok DESC "
 
+        Dim MyConnection As MySqlConnection = Nothing
         Try
 
-            Dim MyConnection As New MySqlConnection((My.Settings.DBConnStr))
+            MyConnection = New MySqlConnection((My.Settings.DBConnStr))
             Dim MyDataSet As New DataTable
             MyConnection.Open()
             MyDataSet.Clear()
@@ -287,6 +291,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             DG.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
