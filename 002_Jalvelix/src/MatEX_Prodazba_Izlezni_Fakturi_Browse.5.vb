@@ -41,9 +41,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             TipDoks & _
             " ORDER BY mat_findok_out.Mat_FinDok_Out_BrDok DESC "
 
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection((My.Settings.DBConnStr))
+            conn = New MySql.Data.MySqlClient.MySqlConnection((My.Settings.DBConnStr))
             Dim ds As New DataSet
             conn.Open()
             ds.Clear()
@@ -97,6 +98,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             ' The grid was cleared at the start, so after an error it is left empty or partly
             ' filled.
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then
+                conn.Dispose()
+            End If
         End Try
 
     End Sub
