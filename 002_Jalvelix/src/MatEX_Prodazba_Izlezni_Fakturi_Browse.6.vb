@@ -264,7 +264,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         Dim x = New MySqlCommand
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnection1.Open()
 
@@ -276,6 +276,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -298,6 +299,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             Key_Delete_KNIG()
         End If
     End Sub
+    Private _deleteFailed As Boolean
+
     Public Sub Key_Delete_KNIG()
         ' The question is asked before checking that a row exists. Answering No only refreshes the
         ' grid.
@@ -310,13 +313,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
                     ' The order is: ledger entries found by a description equal to the FID, then
                     ' item lines by FID and document number, then the header by the ID in column
-                    ' 17. Each step commits on its own connection, so an error in a later step is
-                    ' shown but leaves the earlier deletes in place.
+                    ' 17. Each step commits on its own connection, so an error in a step is shown
+                    ' and stops the steps after it, but leaves the earlier deletes in place.
+                    _deleteFailed = False
                     Delete_Nagol_Old(_FID)
                     ' Columns 4 and 17 are converted to Integer at these calls. A non-numeric cell
                     ' therefore throws here, outside the methods' Try blocks.
-                    Delete_MatFinDok_Old_Stavki(_FID, DG.Item(4, DG.CurrentRow.Index).Value)
-                    Delete_MatFinDok_Old(DG.Item(17, DG.CurrentRow.Index).Value)
+                    If Not _deleteFailed Then Delete_MatFinDok_Old_Stavki(_FID, DG.Item(4, DG.CurrentRow.Index).Value)
+                    If Not _deleteFailed Then Delete_MatFinDok_Old(DG.Item(17, DG.CurrentRow.Index).Value)
 
                     refreshGrid()
 
@@ -331,7 +335,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         Dim _query As String = " DELETE FROM Fin_Stav  WHERE Fin_Stav_pershkrim=@Fin_Stav_pershkrim"
         Dim sqlcmd As New MySqlCommand
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnection1.Open()
             With sqlcmd
@@ -341,7 +345,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
         Catch ex As Exception
+            _deleteFailed = True
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -349,7 +355,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         Dim _query As String = " DELETE FROM mat_findok_out  WHERE mat_FinDok_Out_ID=@mat_FinDok_Out_ID"
         Dim sqlcmd As New MySqlCommand
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnection1.Open()
             With sqlcmd
@@ -359,6 +365,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -369,7 +376,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         Dim _query As String = " DELETE FROM mat_stavki_out  WHERE Mat_Stavki_Out_FID=@Mat_Stavki_Out_FID and Mat_Stavki_Out_BrDok=@Mat_Stavki_Out_BrDok"
         Dim sqlcmd As New MySqlCommand
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnection1.Open()
             With sqlcmd
@@ -381,7 +388,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
         Catch ex As Exception
+            _deleteFailed = True
             MsgBox(ex.ToString)
         End Try
     End Sub
