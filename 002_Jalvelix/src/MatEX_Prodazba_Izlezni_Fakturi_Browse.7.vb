@@ -16,8 +16,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     Public Function _kthe_Clen32(ByVal FID As String, ByVal kupuvac As String)
         Dim Str_BazaProizvod As String = "SELECT mat_stavki_out.Mat_Stavki_Out_Clen32 FROM mat_stavki_out WHERE mat_stavki_out.Mat_Stavki_Out_FID = @FID AND mat_stavki_out.Mat_Stavki_Out_Kupuvac = @Kupuvac GROUP BY mat_stavki_out.Mat_Stavki_Out_Clen32; "
 
+        Dim DBConn As MySqlConnection = Nothing
         Try
-            Dim DBConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            DBConn = New MySqlConnection(My.Settings.DBConnStr)
             Dim Da As MySqlDataAdapter
             Dim DT As New DataTable
             DBConn.Open()
@@ -38,6 +39,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally
+            If DBConn IsNot Nothing Then DBConn.Dispose()
         End Try
 
     End Function
@@ -71,8 +73,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         If input_Opis.ShowDialog(_Pocetok, _Brojka, "", _Opis, False) = Windows.Forms.DialogResult.Cancel Then
         Else
 
+            Dim dbConn As MySqlConnection = Nothing, dbConn_FullCopy As MySqlConnection = Nothing
             Try
-                Dim dbConn As New MySqlConnection(My.Settings.DBConnStr), comm As New MySqlCommand, MyDataAdapter As MySqlDataAdapter
+                dbConn = New MySqlConnection(My.Settings.DBConnStr)
+                Dim comm As New MySqlCommand, MyDataAdapter As MySqlDataAdapter
                 Dim Str_context As String
                 Str_context = "update mat_stavki_out SET Mat_Stavki_Out_Opis = @Opis WHERE Mat_Stavki_Out_BrDok = @BrDok AND Mat_Stavki_Out_Kupuvac = @Kupuvac AND Mat_Stavki_Out_FID = @FID;"
                 comm.Parameters.AddWithValue("@Opis", _Opis)
@@ -88,7 +92,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 dbConn.Close()
                 ' The two updates run on separate connections and not in one transaction. If this
                 ' one throws, the item lines keep the new description and the header does not.
-                Dim dbConn_FullCopy As New MySqlConnection(My.Settings.DBConnStr), comm_FullCopy As New MySqlCommand, _
+                dbConn_FullCopy = New MySqlConnection(My.Settings.DBConnStr)
+                Dim comm_FullCopy As New MySqlCommand, _
                    MyDataAdapter_FullCopy As MySqlDataAdapter
                 Dim Str_context_FullCopy As String
                 Str_context_FullCopy = "update mat_findok_out SET Mat_FinDok_Out_Opis = @Opis WHERE Mat_FinDok_Out_BrDok =  @BrDok  AND Mat_FinDok_Out_Kupuvac = @Kupuvac AND Mat_FinDok_Out_FID = @FID;"
@@ -105,6 +110,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
                 dbConn_FullCopy.Close()
             Catch ex As Exception
                 MsgBox(ex.ToString)
+            Finally
+                If dbConn IsNot Nothing Then dbConn.Dispose()
+                If dbConn_FullCopy IsNot Nothing Then dbConn_FullCopy.Dispose()
             End Try
             ' Runs even after an error was shown, so the grid always reloads.
             refreshGrid()
@@ -115,8 +123,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     ''' fin_stav_presaldo or fin_stav, then paints their grid rows pink.
     ''' </summary>
     Private Sub btn_Proverka_Click(sender As System.Object, e As System.EventArgs) Handles btn_Proverka.Click
+        Dim dbConn As MySqlConnection = Nothing
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr), DA As MySqlDataAdapter
+            dbConn = New MySqlConnection(My.Settings.DBConnStr)
+            Dim DA As MySqlDataAdapter
             Dim DT As New DataTable
             Dim command As MySqlCommand
 
@@ -219,6 +229,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If dbConn IsNot Nothing Then dbConn.Dispose()
         End Try
 
     End Sub
@@ -374,6 +386,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
                 Next
             Catch ex As Exception
+                dbConn.Close()
                 MsgBox(ex.ToString)
             End Try
 
@@ -431,9 +444,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     End Sub
     Private Sub ОслободиПромениНаДокToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ОслободиПромениНаДокToolStripMenuItem.Click
         ' Header and item lines both get edit mode 0 for the FID in column 14.
-        _MatFinDok_OUT_Edit_mode(DG.Item(14, DG.CurrentRow.Index).Value, 0)
-        _MatStavki_OUT_Edit_mode(DG.Item(14, DG.CurrentRow.Index).Value, 0)
-        refreshGrid()
+        If DG.Rows.Count > 0 Then
+            _MatFinDok_OUT_Edit_mode(DG.Item(14, DG.CurrentRow.Index).Value, 0)
+            _MatStavki_OUT_Edit_mode(DG.Item(14, DG.CurrentRow.Index).Value, 0)
+            refreshGrid()
+        End If
     End Sub
     Private Sub opt_plateno_Leave(sender As System.Object, e As System.EventArgs) Handles opt_plateno.Leave
         refreshGrid()
