@@ -124,7 +124,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         Try
 
-            Dim SqlConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using SqlConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim dt As New DataTable
             Dim da As MySqlDataAdapter
 
@@ -196,6 +196,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
             DG.Focus()
 
+            End Using
 
         Catch ex As Exception
             ' The grid was cleared before the query, so on error it stays empty after the message.
