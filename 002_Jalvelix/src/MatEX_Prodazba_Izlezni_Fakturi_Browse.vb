@@ -58,7 +58,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
     ''' <summary>
     ''' Loads sales agents that are not marked deleted, sorted by first name. If the query fails,
-    ''' the error is shown and the combo is still bound to the empty DataSet.
+    ''' the error is shown and the combo is left unbound.
     ''' </summary>
     Public Sub mbush_cmb_komercialist()
         Dim sSql As String
@@ -72,7 +72,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         ds = New DataSet
         Try
-            Dim cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
 
             cn.Open()
@@ -83,9 +83,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             da.Fill(ds, "TABELA")
 
             cn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_komercialist.DataSource = ds
@@ -125,7 +127,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         ds = New DataSet
         Try
-            Dim cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
 
             cn.Open()
@@ -136,9 +138,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
             da.Fill(ds, "TABELA")
 
             cn.Close()
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_subKupuvac.DataSource = ds
