@@ -170,6 +170,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             pom_dolguva = dt_nalog_Fin_Mat.Rows(i)(4)
                             iznos_Single = dt_nalog_Fin_Mat.Rows(i)(5)
                             datum_p = dt_nalog_Fin_Mat.Rows(i)(0)
+                            Iznos_p = 0
+                            DC_p = ""
                             '
                             If Par_TipDok = "663552" Then
                                 If pom_dolguva * (-1) > iznos_Single * (-1) Then
