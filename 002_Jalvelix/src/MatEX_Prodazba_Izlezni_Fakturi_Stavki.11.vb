@@ -115,9 +115,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             dt_nalog_Fin_Mat.Rows.Add((DataOD), ("230010"), (""), (_Opis), (0), (Rumb(VV_DDV10.Value)), (101), (MESEC), (PrintFID), (DATUMVALUTA), (Par_OldFID))
             Fin_DDV5 = VV_DDV5.Value
         End If
-        If Rumb(VV_DDV18.Value) <> 0 Then
-            ' The 18% VAT line also carries the services VAT. It is posted only when the goods VAT
-            ' at 18% rounds to non-zero, so services VAT alone makes no row.
+        If Rumb(VV_DDV18.Value + VV_UslDDV.Value) <> 0 Then
+            ' The 18% VAT line also carries the services VAT. It is posted when the goods VAT
+            ' at 18% and the services VAT together round to non-zero.
             dt_nalog_Fin_Mat.Rows.Add((DataOD), ("230018"), (""), (_Opis), (0), (Rumb(VV_DDV18.Value + VV_UslDDV.Value)), (101), (MESEC), (PrintFID), (DATUMVALUTA), (Par_OldFID))
             Fin_DDV18 = VV_DDV18.Value
         End If
@@ -180,7 +180,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 SMF_Rez += _Plan_Iznos
             End If
             _Kthej_Shumat_Multi_Sipas_PRMESTO("660", 18, 0)
-            If Rumb(_Nab_Iznos_Bez_DDV) <> 0 Then
+            If Rumb(_Plan_Iznos) <> 0 Then
                 iDebitni_Rezident_Finansiska_Vrednost_Kamata += _Nab_Iznos_Bez_DDV
                 SMF_Rez += _Plan_Iznos
             End If
@@ -359,6 +359,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
 
