@@ -152,7 +152,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 Iznos_660 = Iznos_660 + _Plan_Iznos
             End If
             _Kthej_Shumat_Multi_Sipas_PRMESTO("660", 18, 0)
-            If rumb(_Nab_Iznos_Bez_DDV) <> 0 Then
+            If rumb(_Plan_Iznos) <> 0 Then
                 Vkupno_32 = Vkupno_32 + _Nab_Iznos_Bez_DDV
                 Iznos_660 = Iznos_660 + _Plan_Iznos
             End If
@@ -300,8 +300,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' service flag and 5 plan sum. The loop below reads them by these positions.
         strS = "SELECT mat_stavki_out.Mat_Stavki_Out_ProdMesto, SUM(mat_stavki_out.Mat_Stavki_Out_IznosBezDDV), SUM(mat_stavki_out.Mat_Stavki_Out_IznosSoDDV), mat_stavki_out.Mat_Stavki_Out_DDVStapka, mat_stavki_out.Mat_Stavki_Out_Usluga, SUM(mat_stavki_out.Mat_Stavki_Out_Plan_Iznos) FROM mat_stavki_out  WHERE mat_stavki_out.Mat_Stavki_Out_FID = @fid GROUP BY mat_stavki_out.Mat_Stavki_Out_ProdMesto  ORDER BY mat_stavki_out.Mat_Stavki_Out_Usluga ASC, mat_stavki_out.Mat_Stavki_Out_ProdMesto ASC;"
         Dim dtS As New DataTable
+        Dim myConnection1 As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim myConnection1 As MySql.Data.MySqlClient.MySqlConnection
             Dim mycommand1 As MySql.Data.MySqlClient.MySqlCommand
             myConnection1 = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             myConnection1.Open()
@@ -314,6 +314,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             myConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If myConnection1 IsNot Nothing Then
+                myConnection1.Dispose()
+            End If
         End Try
         If dtS.Rows.Count > 0 Then
             For i = 0 To dtS.Rows.Count - 1
