@@ -14,8 +14,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' down.
         posleStavki.mbush_cmb_ProdMesto()
         posleStavki.Par_OldFID = Par_OldFID
-        ' The service account lists are filled only when Par_VetUsluga is 0, the only case in
-        ' which the service account combos get values.
+        ' The service account lists are filled here when Par_VetUsluga is 0; the no-VAT layout
+        ' fills its own service list further down when it is not.
         If Par_VetUsluga = 0 Then
             posleStavki.mbush_cmb_7_0()
             posleStavki.mbush_cmb_7_5()
@@ -150,7 +150,6 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             posleStavki.UltraLabel28.Visible = False
             posleStavki.txt_uslugaIznos18.Visible = False
 
-            posleStavki.cmb_ProdMesto.Value = txt_PR1_konto.Text
             posleStavki.cmb_vrsta_Dok.Value = Par_TipDok
             posleStavki.txt_brdok.Value = txt_Br_Dok.Value
             posleStavki.txt_BrFakt.Text = txt_Faktura_BR.Text
@@ -174,9 +173,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             posleStavki.Par_VetUsluga = CStr(Par_VetUsluga)
             posleStavki.Par_FIDNgaStavki = PrintFID
             posleStavki.cmb_7_5.Value = Par_Kont7_5
+            If Par_VetUsluga <> 0 Then posleStavki.mbush_cmb_Usluga5()
             posleStavki.cmb_Usluga5.Value = Par_Par_KontU_5
             posleStavki.ShowDialog()
         End If
+        posleStavki.Dispose()
         ' These steps run however the dialog was closed, so this form always closes after posting.
         Me.UseWaitCursor = False
         Me.Close()
