@@ -458,7 +458,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "741018", "", opisW, 0, rumb(VV_Pro18.Value),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         Fin_ProdVred18 = VV_Pro18.Value
-                        fin_konto18 = "741118"
+                        fin_konto18 = "741018"
                     End If
                 End If
 
@@ -515,7 +515,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "740018", "", opisW, 0, rumb(V_Usl18BEzDDV),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         fin_uslvr18 = V_Usl18BEzDDV
-                        fin_usl18konto = "740118"
+                        fin_usl18konto = "740018"
                     End If
 
                     If rumb(V_Usl10BezDDV) <> 0 Then
@@ -524,7 +524,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "740010", "", opisW, 0, rumb(V_Usl10BezDDV),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         fin_uslvr10 = V_Usl10BezDDV
-                        fin_usl10konto = "740110"
+                        fin_usl10konto = "740010"
                     End If
 
                     If rumb(V_Usl5BezDDV) <> 0 Then
@@ -533,7 +533,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "740005", "", opisW, 0, rumb(V_Usl5BezDDV),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         fin_uslvr5 = V_Usl5BezDDV
-                        fin_usl5konto = "740105"
+                        fin_usl5konto = "740005"
                     End If
 
                     If rumb(V_Usl0BezDDV) <> 0 Then
@@ -542,7 +542,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "740000", "", opisW, 0, rumb(V_Usl0BezDDV),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         fin_uslvr0 = V_Usl0BezDDV
-                        fin_usl0konto = "740100"
+                        fin_usl0konto = "740000"
                     End If
                 End If
 
@@ -853,11 +853,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                     End If
                 Else
-                    ' Without subanalytics 1, the sum here is built from goods VAT and the 5%, 10%
-                    ' and 18% goods amounts.
-                    If rumb(VV_DDV18.Value + VV_DDV10.Value + VV_DDV5.Value + VV_Pro5.Value + VV_Pro10.Value + VV_Pro18.Value) <> 0 Then
+                    ' Without subanalytics 1, the sum here is built from goods VAT and all four
+                    ' goods amounts.
+                    If rumb(VV_DDV18.Value + VV_DDV10.Value + VV_DDV5.Value + VV_Pro0.Value + VV_Pro5.Value + VV_Pro10.Value + VV_Pro18.Value) <> 0 Then
 
-                        dt_nalog_Fin_Mat.Rows.Add(dat, txt_PR1_konto.Value, ffid, opisW, 0, rumb(VV_DDV18.Value + VV_DDV10.Value + VV_DDV5.Value + VV_Pro5.Value + VV_Pro10.Value + VV_Pro18.Value),
+                        dt_nalog_Fin_Mat.Rows.Add(dat, txt_PR1_konto.Value, ffid, opisW, 0, rumb(VV_DDV18.Value + VV_DDV10.Value + VV_DDV5.Value + VV_Pro0.Value + VV_Pro5.Value + VV_Pro10.Value + VV_Pro18.Value),
                                               101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                     End If
 
@@ -918,7 +918,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         dt_nalog_Fin_Mat.Rows.Add(dat, "740100", "", opisW, 0, rumb(V_Usl0BezDDV),
                                                   101, BrojnaS, PrintFID, DataDitaFund, Par_OldFID)
                         fin_uslvr0 = V_Usl0BezDDV
-                        fin_usl0konto = "740105"
+                        fin_usl0konto = "740100"
                     End If
                 Else
 
