@@ -351,7 +351,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     If Funkcionet_Perbashketa.rumb(VV_Pro0.Value) <> 0 Then
                         dt_nalog_Fin_Mat.Rows.Add(_Datum_Dokument, "741000", "", _Opis,
                                                   0, Funkcionet_Perbashketa.rumb(VV_Pro0.Value) * -1, 102, MesecVnes, PrintFID, DF, Par_OldFID)
-                        fin_Prodvr0 = VV_Pro5.Value
+                        fin_Prodvr0 = VV_Pro0.Value
                         fin_konto0 = "741000"
                     End If
 
@@ -373,7 +373,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                                   0, Funkcionet_Perbashketa.rumb(VV_Pro18.Value) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         Fin_ProdVred18 = VV_Pro18.Value
-                        fin_konto18 = "741118"
+                        fin_konto18 = "741018"
                     End If
 
                 End If
@@ -422,21 +422,21 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                                   0, (Funkcionet_Perbashketa.rumb(V_Usl18BEzDDV)) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         fin_uslvr18 = V_Usl18BEzDDV
-                        fin_usl18konto = "740118"
+                        fin_usl18konto = "740018"
                     End If
                     If (Funkcionet_Perbashketa.rumb(V_Usl10BezDDV)) <> 0 Then
                         dt_nalog_Fin_Mat.Rows.Add(_Datum_Dokument, "740010", "", _Opis,
                                                   0, (Funkcionet_Perbashketa.rumb(V_Usl10BezDDV)) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         fin_uslvr10 = V_Usl10BezDDV
-                        fin_usl10konto = "740110"
+                        fin_usl10konto = "740010"
                     End If
                     If (Funkcionet_Perbashketa.rumb(V_Usl5BezDDV)) <> 0 Then
                         dt_nalog_Fin_Mat.Rows.Add(_Datum_Dokument, "740005", "", _Opis,
                                                   0, (Funkcionet_Perbashketa.rumb(V_Usl5BezDDV)) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         fin_uslvr5 = V_Usl5BezDDV
-                        fin_usl5konto = "740105"
+                        fin_usl5konto = "740005"
 
                     End If
                     If (Funkcionet_Perbashketa.rumb(V_Usl0BezDDV)) <> 0 Then
@@ -444,7 +444,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                                   0, (Funkcionet_Perbashketa.rumb(V_Usl0BezDDV)) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         fin_uslvr0 = V_Usl0BezDDV
-                        fin_usl0konto = "740100"
+                        fin_usl0konto = "740000"
                     End If
 
                 End If
@@ -779,7 +779,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                                   0, (Funkcionet_Perbashketa.rumb(V_Usl0BezDDV)) * -1, 102,
                                                   MesecVnes, PrintFID, DF, Par_OldFID)
                         fin_uslvr0 = V_Usl0BezDDV
-                        fin_usl0konto = "740105"
+                        fin_usl0konto = "740100"
                     End If
                 Else
                     If (Funkcionet_Perbashketa.rumb(V_Usl18BEzDDV)) <> 0 Then
