@@ -61,7 +61,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' calls fails partway, the earlier changes stay in place. Errors only show a message box
         ' and are not passed to the caller.
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -70,7 +70,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Mat_Isprat_Out_Faktura", 1)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -82,7 +82,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -90,7 +90,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Mat_Stavki_Out_FID", MatFinDok_ID)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -105,7 +105,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                     "WHERE Mat_Isprat_Out_FID = @Mat_Isprat_Out_FID AND Mat_Isprat_Out_Kupuvac = @Mat_Isprat_Out_Kupuvac ;"
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -114,7 +114,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Mat_Isprat_Out_Kupuvac", Par_Kupuvac)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -125,7 +125,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim UpdateCMD As String = " DELETE FROM mat_nivelacija WHERE Nivel_FID=@Nivel_FID "
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -133,7 +133,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Nivel_FID", NIVELACIJA_FID)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -146,7 +146,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                     " AND mat_stavki_isprat_out.Mat_Isprat_Out_BrDok = " & brdok
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -154,7 +154,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Mat_Isprat_Out_FID", IspratnicaFID)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -165,7 +165,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim UpdateCMD As String = " DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_GUI=@Mat_Stavki_Out_GUI"
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -173,7 +173,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@Mat_Stavki_Out_GUI", MatFinDok_ID)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -188,7 +188,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim UpdateCMD As String = " DELETE FROM mat_promet WHERE MatProm_FID=@MatProm_FID and  MatProm_DP = @MatProm_DP"
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -197,7 +197,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@MatProm_DP", Prom_DP)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -208,7 +208,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim UpdateCMD As String = " DELETE FROM mat_promet WHERE MatProm_FID=@MatProm_FID and  MatProm_VidPlac = @MatProm_VidPlac"
         Dim InsertSqlCommand As New MySqlCommand
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With InsertSqlCommand
                 .CommandText = UpdateCMD
@@ -217,7 +217,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Parameters.AddWithValue("@MatProm_VidPlac", VidPlac)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -239,15 +239,15 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             " Mat_Stavki_Out_FID = @OldFID ORDER BY Mat_Stavki_Out_Rbr ASC; "
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim dt_Header As New DataTable
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             dt_Header.Clear()
             Dim cmd As New MySqlCommand
             Dim da As New MySqlDataAdapter(SqlCommand, conn)
             da.SelectCommand.Parameters.AddWithValue("@OldFID", OldFID)
             da.Fill(dt_Header)
-            conn.Close()
+            End Using
 
             If dt_Header.Rows.Count > 0 Then
                 For kk As Integer = 0 To dt_Header.Rows.Count - 1
