@@ -35,8 +35,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             Dim adp As New MySql.Data.MySqlClient.MySqlDataAdapter(Str, cnn)
             adp.SelectCommand.Parameters.AddWithValue("@OldFIDGUI", OldFIDGUI)
-            adp.Fill(DT)
-            cnn.Close()
+            Try
+                adp.Fill(DT)
+            Finally
+                cnn.Close()
+            End Try
 
             ' If no rows match, the grid stays empty and the header fields keep their previous
             ' values.
