@@ -327,6 +327,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If myConnection IsNot Nothing Then myConnection.Dispose()
         End Try
 
     End Sub
@@ -415,7 +417,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim tblData As DataTable
         tblData = New DataTable
         Try
-            Dim myConnection As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             myConnection.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
@@ -429,6 +431,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Else
                 Nama_Emrin_Konto = ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -446,7 +449,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim tblData As DataTable
         tblData = New DataTable
         Try
-            Dim myConnection As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             myConnection.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
@@ -460,6 +463,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Else
                 Nama_Emrin_SubKupuvac = ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
