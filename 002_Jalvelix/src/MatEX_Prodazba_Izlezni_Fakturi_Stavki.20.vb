@@ -171,6 +171,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 ' A failure for one FID only shows a message, and the loop continues with the next
                 ' FID.
                 MsgBox(ex.ToString)
+            Finally
+                conn.Close()
             End Try
 
         Next
@@ -277,6 +279,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            conn.Dispose()
         End Try
     End Sub
 
