@@ -42,8 +42,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             MyDA = New MySqlDataAdapter(SqlUpit, DBConn)
             ' fidja is sent as a parameter, not concatenated into the SQL text.
             MyDA.SelectCommand.Parameters.AddWithValue("@fidja", fidja)
+            Try
             MyDA.Fill(DT)
+            Finally
             DBConn.Close()
+            End Try
             ' An empty result leaves both the grid and txt_fakturaOpis untouched.
             If DT.Rows.Count > 0 Then
                 For i As Integer = 0 To DT.Rows.Count - 1
@@ -78,7 +81,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     DG.Item(24, i).Value = DT.Rows(i).Item(28)      '  Art_Paket_Sasia
                     ' This is set once per row, so the invoice description ends up as the last
                     ' row's Mat_Isprat_Out_Opis_Faktura.
-                    Me.txt_fakturaOpis.Text = DT.Rows(i).Item(29)      '  Mat_Isprat_Out_Opis_Faktura
+                    Me.txt_fakturaOpis.Text = DT.Rows(i).Item(29).ToString()      '  Mat_Isprat_Out_Opis_Faktura
                     DG.Item(25, i).Value = DT.Rows(i).Item(32)      '  Art_Cmimi_Pakic_DDV
                     DG.Item(26, i).Value = DT.Rows(i).Item(33)      '  Art_Cmimi_Pakic
                     DG.Item(29, i).Value = DT.Rows(i).Item(30)      '  Mat_Isprat_Out_Col_Serija
@@ -141,8 +144,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             CMD = New MySqlCommand
             MyDA = New MySqlDataAdapter(SqlUpit, DBConn)
             MyDA.SelectCommand.Parameters.AddWithValue("@fidja", fidja)
+            Try
             MyDA.Fill(DT)
+            Finally
             DBConn.Close()
+            End Try
             If DT.Rows.Count > 0 Then
                 For i As Integer = 0 To DT.Rows.Count - 1
                     DG.Rows.Insert(i)
@@ -215,8 +221,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             CMD = New MySqlCommand
             MyDA = New MySqlDataAdapter(SqlUpit, DBConn)
             MyDA.SelectCommand.Parameters.AddWithValue("@fidja", fidja)
+            Try
             MyDA.Fill(DT)
+            Finally
             DBConn.Close()
+            End Try
             If DT.Rows.Count > 0 Then
                 For i As Integer = 0 To DT.Rows.Count - 1
                     DG.Rows.Insert(i)
