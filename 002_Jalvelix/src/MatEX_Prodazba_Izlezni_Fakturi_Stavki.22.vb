@@ -709,7 +709,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     Call Delete_Promet_Out(Par_OldFID, txt_PR1_konto.Text)
                     If VV_Vkupno.Value = 0 Then
                     Else
-                        Call Promet_Incizo("663550", txt_PR1_konto.Text, txt_Kup_Konto.Text, "Z", CDate(cmb_DataOD.Value), txt_Br_Dok.Value, "F-ra: " & txt_Faktura_BR.Text, "D", VV_Vkupno.Value, 0, PrintFID, My.Settings.App_user_id, Now, txt_Rok_dena.Value, cmb_komercialist.Value, Kupuvac_ID)
+                        Call Promet_Incizo("663550", txt_PR1_konto.Text, txt_Kup_Konto.Text, "Z", CDate(cmb_DataOD.Value), txt_Br_Dok.Value, "F-ra: " & txt_Faktura_BR.Text, "D", VV_Vkupno.Value, 0, PrintFID, My.Settings.App_user_id, Now, txt_Rok_dena.Value, cmb_komercialist.Value, Fak_Kupuvac_ID)
                         Call Promet_Incizo("102550", txt_PR1_konto.Text, txt_Kup_Konto.Text, "F", _datatime, txt_Br_Dok.Value, "F-ra.: " & txt_Faktura_BR.Text, "P", 0, VV_Vkupno.Value, PrintFID, My.Settings.App_user_id, _datatime, txt_Rok_dena.Value, cmb_komercialist.Value, Fak_Kupuvac_ID)
                     End If
 
