@@ -230,6 +230,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     f2.par_Email = _Kthe_Email_Klient(txt_Kup_Konto.Text)
                     f2.par_Emri = txt_Kup_Emri.Text
                     f2.Par_MultiOE = Par_MultiOE
+                    Me.UseWaitCursor = False
                     f2.ShowDialog()
                     'Delete Promet 
                     Delete_Promet_Out(Par_OldFID, txt_PR1_konto.Text)
