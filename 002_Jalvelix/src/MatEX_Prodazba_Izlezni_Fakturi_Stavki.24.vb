@@ -74,13 +74,15 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 VrednostP = dt_nalog_Fin_Mat.Rows(i).Item(4)
                                 VrednostD = dt_nalog_Fin_Mat.Rows(i).Item(5)
                                 Dim datumce As Date = dt_nalog_Fin_Mat.Rows(i).Item(0)
+                                VrednostZaEviden = 0
+                                DP = ""
 
                                 ' A larger debit column (4) posts the row as "D" and a larger
                                 ' credit column (5) as "P". Storno 663552 amounts are negative, so
                                 ' both are negated first: P=-100, D=-20 gives 100 > 20, so -100 is
                                 ' posted as "D". If both columns are equal, or for any other
-                                ' document type, neither branch runs. The row then reuses the
-                                ' previous row's amount and side, or 0 and "" on the first row.
+                                ' document type, neither branch runs. The row is then posted
+                                ' with 0 and "".
                                 If Par_TipDok = "663552" Then
                                     If VrednostP * -1 > VrednostD * -1 Then
                                         VrednostZaEviden = VrednostP
@@ -288,7 +290,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim MatDs As New DataTable
 
         Try
-            Dim MysqlConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MysqlConn As New MySqlConnection(My.Settings.DBConnStr)
             MysqlConn.Open()
 
             Dim dbComm As New MySqlCommand
@@ -301,6 +303,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Sqlqer.Fill(MatDs)
 
             MysqlConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -312,7 +315,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 Return CInt(MatDs.Rows(0).Item(0))
             End If
         Else
-            Return CInt(MatDs.Rows(0).Item(0))
+            Return 0
         End If
     End Function
     ''' <summary>
@@ -321,7 +324,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     ''' </summary>
     Public Sub Stavki_Plateno(ByVal FIDJA As String, ByVal Prodmest As String)
         Try
-            Dim MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim dbComm As New MySqlCommand
             Dim Sqlqer As String = "UPDATE mat_stavki_out SET mat_stavki_out.Mat_Stavki_Out_Plateno = 1 WHERE Mat_Stavki_Out_FID = @Mat_Stavki_Out_FID and Mat_Stavki_Out_ProdMesto = @Mat_Stavki_Out_ProdMesto ;"
             MySqlConn.Open()
@@ -333,6 +336,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .ExecuteNonQuery()
             End With
             MySqlConn.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
