@@ -131,8 +131,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             Case 4
 
+                Dim Port As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim Port As Accent.Ecr.Ecr
                     ' The port name is "COM" plus the configured number, so setting 3 opens COM3,
                     ' at 9600 baud.
                     Port = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
@@ -185,6 +185,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     A_U_sHTYP_Fiskalna = True
                 Catch ex As Exception
                     A_U_sHTYP_Fiskalna = False
+                    Try
+                        If Port IsNot Nothing Then Port.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                     ElseIf _gjuha() = "sq" Then
@@ -198,8 +202,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             Case 6
 
+                Dim Port As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim Port As Accent.Ecr.Ecr
                     Port = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     Port.OpenPort()
                     Port.WriteCommand(48, "01," & My.Settings.Fiskalna_Lozinka & ",1")
@@ -268,6 +272,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     A_U_sHTYP_Fiskalna = True
                 Catch ex As Exception
                     A_U_sHTYP_Fiskalna = False
+                    Try
+                        If Port IsNot Nothing Then Port.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                     ElseIf _gjuha() = "sq" Then
@@ -377,8 +385,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
             Case 3
+                Dim Port As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim Port As Accent.Ecr.Ecr
                     Port = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     Port.OpenPort()
                     Dim TMPCommand As String = ""
@@ -446,6 +454,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     A_U_sHTYP_Fiskalna = True
                 Catch ex As Exception
                     A_U_sHTYP_Fiskalna = False
+                    Try
+                        If Port IsNot Nothing Then Port.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                     ElseIf _gjuha() = "sq" Then
