@@ -102,6 +102,8 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
     End Sub
@@ -123,7 +125,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
             For i = 0 To DG.Rows.Count - 1
                 ' Rows with no article code in column 1 are skipped, which covers the empty
                 ' new-row line of the grid.
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) Then
+                If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then
                 Else
                     ' Column 12 holds the line total including VAT, column 4 the quantity and
                     ' column 15 the VAT rate in percent. The net unit price is total / quantity /
@@ -157,7 +159,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
 
         Dim dt As New DataSet()
         Try
-            Dim connection As New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As New MySqlConnection(My.Settings.DBConnStr)
             connection.Open()
             Dim myCommand As New MySqlCommand()
             dt.Clear()
@@ -166,6 +168,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
             da.SelectCommand.Parameters.AddWithValue("@tipsave", tipsave)
             da.Fill(dt, "TABELA")
             connection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -198,6 +201,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
             par.Par_ProdMesto = txt_PR1_konto.Text
             ' The dialog is modal, so the grid cannot change until the price editor is closed.
             par.ShowDialog()
+            par.Dispose()
         End If
     End Sub
 
@@ -246,7 +250,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
                                 ' (total / quantity) are both rounded to two decimals before the
                                 ' comparison, so differences smaller than a cent produce no entry.
                                 StCena = NUmDec2(DG.Item(25, i).Value, 2)
-                                Nivel_Vkupno = NUmDec2(DG.Item(12, i).Value, 2) / NUmDec2(DG.Item(4, i).Value, 2)
+                                Nivel_Vkupno = NUmDec2(NUmDec2(DG.Item(12, i).Value, 2) / NUmDec2(DG.Item(4, i).Value, 2), 2)
                                 ST_Kol = DG.Item(4, i).Value
                                 If StCena = Nivel_Vkupno Then
 
