@@ -43,8 +43,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ProdMesto = txt_PR1_konto.Text
         End If
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
-            Dim myCommand As New MySqlCommand
+            Using myConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using myCommand As New MySqlCommand
 
 
             Dim strSQL3 As String
@@ -289,6 +289,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End With
                 myConnection.Close()
             End If
+            End Using
+            End Using
         Catch msg As System.Exception
             ' The full exception text, including the stack trace, is shown to the user, and
             ' nothing is rethrown.
