@@ -21,8 +21,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Else
             ProdMest = txt_PR1_konto.Text
         End If
+        Dim CN As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim CN As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim CMD As MySqlCommand = New MySqlCommand
             Dim Query As String
             ' Each column in this list pairs with the value at the same position in VALUES; the
@@ -108,12 +108,12 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     .Parameters.AddWithValue("@Mat_FinDok_Out_BrFakt", txt_Faktura_BR.Text)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_UslugaDDV", (V_Usl18DDV + V_Usl5DDV) * -1)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_VetUsluga", VetUsluga)
-                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga5", V_Usl18BEzDDV * -1)
-                    .Parameters.AddWithValue("@Mat_Findok_Out_Usluga18", V_Usl5BezDDV * -1)
+                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga5", V_Usl5BezDDV * -1)
+                    .Parameters.AddWithValue("@Mat_Findok_Out_Usluga18", V_Usl18BEzDDV * -1)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga5konto", Par_Par_KontU_5)
                     .Parameters.AddWithValue("@Mat_Findok_Out_Usluga18konto", Par_Par_KontU_18)
-                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga5ddv", V_Usl5BezDDV * -1)
-                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga18ddv", V_Usl18BEzDDV * -1)
+                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga5ddv", V_Usl5DDV * -1)
+                    .Parameters.AddWithValue("@Mat_FinDok_Out_Usluga18ddv", V_Usl18DDV * -1)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_ProdVred5konto", Par_Kont7_5)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_ProdVred18konto", Par_Kont7_18)
                     .Parameters.AddWithValue("@Mat_FinDok_Out_AnalitikaKonto", Par_Analitic)
@@ -130,6 +130,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Catch ex As Exception
 
+            CN.Close()
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -162,8 +163,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                                                             " AND YEAR(mat_stavki_out.Mat_Stavki_Out_Datum) = @Godina GROUP BY mat_stavki_out.Mat_Stavki_Out_BrDok"
             End If
             Dim _Tbl As New DataTable
+            Dim _Conn As New MySqlConnection(My.Settings.DBConnStr)
             Try
-                Dim _Conn As New MySqlConnection(My.Settings.DBConnStr)
                 _Conn.Open()
                 Dim _Cmd As MySqlCommand = New MySqlCommand
                 _Tbl.Clear()
@@ -176,6 +177,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Catch ex As Exception
                 ' After a database error a message is shown and the code goes on with an empty
                 ' table.
+                _Conn.Close()
                 MsgBox(ex.ToString)
             End Try
 
@@ -219,7 +221,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 AdapterLoc = New MySqlDataAdapter(QueryLoc, ConnLoc)
                 ' The article is looked up by the internal number in column 1.
                 AdapterLoc.SelectCommand.Parameters.AddWithValue("@Art_NrIntern", Convert.ToString(DG.Item(1, DG.CurrentRow.Index).Value))
+                Try
                 AdapterLoc.Fill(TableLoc)
+                Catch ex As Exception
+                ConnLoc.Close()
+                MsgBox(ex.ToString)
+                Exit Sub
+                End Try
                 ConnLoc.Close()
                 ВКОЛ = 1
                 ProdCena = 0
