@@ -64,10 +64,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 Case "sq"
                                     Pom_Msg1 = "Nuk ka rezerva të mjaftueshme.     Rezerva : "
                                     Pom_Msg2 = "ВНИМАНИЕ !!!!!"
+                                Case Else
+                                    Pom_Msg1 = "НЕМА Доволна Залиха.     Залиха: "
+                                    Pom_Msg2 = "ВНИМАНИЕ !!!!!"
                             End Select
                             ' The stock figure shown in the message is read again, not taken from
                             ' Pom_Zaliha_Ar.
-                            MessageBox.Show(Pom_Msg1 & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, Pom_SelectMal_1), Pom_Msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show(Pom_Msg1 & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, DG.Item(1, DG.CurrentRow.Index).Value), Pom_Msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
                     End If
 
@@ -215,7 +218,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         ' Outside FIFO the warning fires when stock is below the entered quantity.
                         ' Column 20 is coloured salmon as a marker and reset to white once stock
                         ' covers the quantity.
-                        If Pom_Zaliha_Ar < DG.Item(4, i).Value Then
+                        If IsNumeric(DG.Item(4, i).Value) AndAlso Pom_Zaliha_Ar < DG.Item(4, i).Value Then
                             Select Case _gjuha()
                                 Case "mk"
                                     Pom_Msg1 = "НЕМА Доволна Залиха.     Залиха: "
@@ -448,8 +451,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
     ''' <summary>
     ''' Uses the same substring match as _kthe_Org_Ed but never asks the user. It returns "" when
-    ''' nothing matches and the name of the first returned row when several match. The query has no
-    ''' ORDER BY, so that row is not fixed.
+    ''' nothing matches. When several match it returns the name of the row whose code equals the
+    ''' value, or else of the first returned row. The query has no ORDER BY, so that row is not fixed.
     ''' </summary>
     Public Function _kthe_Org_Ed_Emrin(ByVal _OE As String) As String
         Dim connQqq As New MySqlConnection
@@ -470,6 +473,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         If dtQqq.Rows.Count = 0 Then
             Return ""
         Else
+            For Each PomRed As DataRow In dtQqq.Rows
+                If PomRed.Item(0).ToString = _OE Then
+                    Return PomRed.Item(1)
+                End If
+            Next
             Return dtQqq.Rows(0).Item(1)
         End If
     End Function
