@@ -38,14 +38,17 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                        " WHERE 	art.Art_ID = @artikulli_id  AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
         End If
         conn.Open()
+        Try
         da = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlQuery, conn)
         ' The key is bound as a parameter in both queries, and it is passed as a string even when
         ' it is compared with Art_ID.
         da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         da.Fill(dt)
+        Finally
         ' Everything below reads only the DataTable, and only its first row. If several articles
         ' share an internal code, the query has no ORDER BY, so which one is used is not fixed.
         conn.Close()
+        End Try
 
         ' When DDVMK is True, prices without and with VAT go into separate columns. Otherwise the
         ' VAT-inclusive price fills both.
@@ -228,7 +231,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                     DG.Item(11, ID).Value = dt.Rows(0)(12)
                     DG.Item(12, ID).Value = dt.Rows(0)(13)
-                    DG.Item(13, ID).Value = (dt.Rows(0)(12) - dt.Rows(0)(13))
+                    DG.Item(13, ID).Value = (dt.Rows(0)(13) - dt.Rows(0)(12))
                     If Par_VetUsluga = 1 Then
                         DG.Item(14, ID).Value = 1
                     Else
@@ -548,8 +551,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         End If
                         DG.Item(23, ID).Value = 0
                         DG.Item(24, ID).Value = dt.Rows(0)(14)
-                        DG.Item(25, ID).Value = dt.Rows(0)(7)
-                        DG.Item(26, ID).Value = dt.Rows(0)(8)
+                        DG.Item(25, ID).Value = dt.Rows(0)(8)
+                        DG.Item(26, ID).Value = dt.Rows(0)(7)
                         If My.Settings.Prg_Odluka_NabCeni = 3 Then
                             DG.Item(31, ID).Value = dt.Rows(0)(15)
                             DG.Item(32, ID).Value = dt.Rows(0)(15)
@@ -765,15 +768,15 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     DG.Item(2, ID).Value = dt.Rows(0)(2)
                     DG.Item(3, ID).Value = dt.Rows(0)(4)
                     DG.Item(4, ID).Value = 1
-                    DG.Item(5, ID).Value = dt.Rows(0)(12)
-                    DG.Item(6, ID).Value = dt.Rows(0)(12)
+                    DG.Item(5, ID).Value = dt.Rows(0)(13)
+                    DG.Item(6, ID).Value = dt.Rows(0)(13)
                     DG.Item(7, ID).Value = Fak_Kupuvac_Rabat
                     DG.Item(8, ID).Value = 0
-                    DG.Item(9, ID).Value = dt.Rows(0)(12)
-                    DG.Item(10, ID).Value = dt.Rows(0)(12)
+                    DG.Item(9, ID).Value = dt.Rows(0)(13)
+                    DG.Item(10, ID).Value = dt.Rows(0)(13)
 
-                    DG.Item(11, ID).Value = dt.Rows(0)(12)
-                    DG.Item(12, ID).Value = dt.Rows(0)(12)
+                    DG.Item(11, ID).Value = dt.Rows(0)(13)
+                    DG.Item(12, ID).Value = dt.Rows(0)(13)
                     DG.Item(13, ID).Value = 0
                     If Par_VetUsluga = 1 Then
                         DG.Item(14, ID).Value = 1
@@ -828,8 +831,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     End If
                     DG.Item(23, ID).Value = 0
                     DG.Item(24, ID).Value = dt.Rows(0)(14)
-                    DG.Item(25, ID).Value = dt.Rows(0)(12)
-                    DG.Item(26, ID).Value = dt.Rows(0)(12)
+                    DG.Item(25, ID).Value = dt.Rows(0)(13)
+                    DG.Item(26, ID).Value = dt.Rows(0)(13)
                 Else
                     ' Every other prefix, including 633 and 310, takes the VAT-inclusive retail
                     ' price.
