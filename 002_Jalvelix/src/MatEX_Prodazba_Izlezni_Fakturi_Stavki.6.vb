@@ -401,7 +401,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 If M_ProdCena_soDDV < M_Gar_cen Then
                     M_ProdCena_soDDV = M_Gar_cen
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
-                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV)
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                 End If
             End If
@@ -455,6 +455,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             _Kalkulo_Deviza(Row)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region
