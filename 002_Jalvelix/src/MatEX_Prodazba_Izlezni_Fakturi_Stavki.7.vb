@@ -65,6 +65,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
                     M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
                 End If
+                If M_ProdCena_soDDV < M_Gar_cen Then
+                    M_RabatPosto = ((M_cena_bezDDV - NUmDec2(M_Gar_cen / ((M_DDVStapka / 100) + 1), 4)) / M_cena_bezDDV) * 100
+                End If
             Else
                 M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
@@ -119,7 +122,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
@@ -139,8 +142,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Else
                 M_DDVStapka = CDbl(DG.Item(15, Row).Value)
             End If
-            ' Here column 36 is read without NotNull.
-            M_Gar_cen = CDbl(DG.Item(36, Row).Value)
+            ' Here column 36 is read with NotNull, as above.
+            M_Gar_cen = CDbl(NotNull(DG.Item(36, Row).Value, 0))
             If M_Gar_cen <> 0 Then
 
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100
@@ -220,7 +223,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
@@ -243,7 +246,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_DDVStapka = CDbl(DG.Item(15, Row).Value)
             End If
             M_cena_bezDDV = CDbl(DG.Item(5, Row).Value)
-            M_Gar_cen = CDbl(DG.Item(36, Row).Value)
+            M_Gar_cen = CDbl(NotNull(DG.Item(36, Row).Value, 0))
             If M_Gar_cen <> 0 Then
                 ' The guaranteed price is gross, so it is converted to net before comparing.
                 ' Example: 118 at 18% gives a floor of 100.
@@ -310,7 +313,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -324,7 +327,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Try
             'Kliknato na Prodazna cena so DDV so Rabat
             M_ProdCena_soDDV = CDbl(DG.Item(10, Row).Value)
-            M_Gar_cen = CDbl(DG.Item(36, Row).Value)
+            M_Gar_cen = CDbl(NotNull(DG.Item(36, Row).Value, 0))
             If chkbox_clen32.Checked = True Then
                 M_DDVStapka = 0
             Else
@@ -401,7 +404,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
