@@ -191,12 +191,12 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         If DG.Item(15, i).Value = 0 Then
                             If DG.Item(14, i).Value = False Then
                                 V_Prod5 = V_Prod5 + DG.Item(11, i).Value
-                                V_DDV5 = 0
+                                V_DDV5 = V_DDV5 + DG.Item(13, i).Value
                             Else
                                 V_Usl5BezDDV = V_Usl5BezDDV + DG.Item(11, i).Value
-                                V_Usl5DDV = 0
+                                V_Usl5DDV = V_Usl5DDV + DG.Item(13, i).Value
                             End If
-                            V_ddvclen32_5 = 0
+                            V_ddvclen32_5 = V_ddvclen32_5 + DG.Item(13, i).Value
 
                         End If
                     End If
@@ -227,6 +227,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             VV_Plan_Iznos.Value = V_Plan_Iznos
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         Finally
         End Try
     End Sub
@@ -264,10 +265,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End If
 
         Dim DT5 As New DataTable
+        Dim MyConn5 As MySql.Data.MySqlClient.MySqlConnection = Nothing
 
         Try
             Dim sSQL As String
-            Dim MyConn5 As MySql.Data.MySqlClient.MySqlConnection
             Dim MyDA5 As MySql.Data.MySqlClient.MySqlDataAdapter
             MyConn5 = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             MyConn5.Open()
@@ -331,7 +332,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally
-
+            If MyConn5 IsNot Nothing Then
+                MyConn5.Close()
+            End If
         End Try
 
     End Sub
