@@ -51,7 +51,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim ds As DataSet
         ds = New DataSet
         Try
-            Dim thisConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using thisConnection As New MySqlConnection(My.Settings.DBConnStr)
             thisConnection.Open()
             Dim da As MySqlDataAdapter
             Dim thisCommand As New MySqlCommand
@@ -62,6 +62,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             da.Fill(ds, "TABELA")
             thisConnection.Close()
+            End Using
         Catch ex As Exception '
             MsgBox(ex.ToString)
         End Try
@@ -84,7 +85,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Dim thisCommand As New MySqlCommand
         Try
-            Dim thisConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using thisConnection As New MySqlConnection(My.Settings.DBConnStr)
             thisConnection.Open()
 
             With thisCommand
@@ -98,6 +99,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             End With
             thisConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
 
@@ -141,7 +143,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End If
 
         Try
-            Dim thisConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using thisConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim thisCommand As New MySqlCommand
 
             ' The column list and the VALUES list must have the same count and order, so each
@@ -260,6 +262,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .ExecuteNonQuery()
             End With
             thisConnection.Close()
+            End Using
         Catch ex As Exception '
             MsgBox(ex.ToString)
         End Try
