@@ -115,7 +115,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 Case Keys.F11
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -134,13 +134,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             & "FROM komerc " _
             & "WHERE komerc.Komerc_delete = 0 ORDER BY komerc.Komerc_Emri ASC"
         Try
-            Dim MyConn1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn1 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn1.Open()
             Dim MyCommand As New MySqlCommand
             DS_Read.Clear()
             Dim da As New MySqlDataAdapter(SQL_Read, MyConn1)
             da.Fill(DS_Read, "TABELA")
             MyConn1.Close()
+            End Using
         Catch e As Exception
             ' After this message, the binding below still runs against an empty DataSet.
             MsgBox(e.ToString)
