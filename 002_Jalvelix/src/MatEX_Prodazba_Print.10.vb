@@ -72,7 +72,7 @@ Partial Public Class MatEX_Prodazba_Print
         Rpt.RPT_SQL.Parameters.Add(New Telerik.Reporting.SqlDataSourceParameter("@Par_FID", System.Data.DbType.String, Par_FID))
         Rpt.RPT_SQL.Parameters.Add(New Telerik.Reporting.SqlDataSourceParameter("@Par_Pr1", System.Data.DbType.String, Par_Pr1))
 
-        Rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Klient_NrTatimor"
+        Rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Fields.Klient_NrTatimor"
 
 
         ' Option Compare Text makes these matches case-insensitive. Any other language value
