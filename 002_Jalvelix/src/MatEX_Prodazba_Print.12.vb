@@ -248,9 +248,9 @@ Partial Public Class MatEX_Prodazba_Print
         End If
 
         ' These checks read the text set in the rate blocks above, so they must run after them. A
-        ' rate's row is hidden only when its formatted VAT text is exactly "0.00", and that text
-        ' depends on the current culture's N2 output.
-        If Mat_EX_Print_Faktura.txt_DDV5.Value = "0.00" Then
+        ' rate's row is hidden only when its formatted VAT text equals zero formatted with N2 in
+        ' the current culture.
+        If Mat_EX_Print_Faktura.txt_DDV5.Value = 0.ToString("N2") Then
             Mat_EX_Print_Faktura.txt_DDV5.Visible = False
             Mat_EX_Print_Faktura.t_J_Down_DDV5.Visible = False
             Mat_EX_Print_Faktura.TextBox85.Visible = False
@@ -258,7 +258,7 @@ Partial Public Class MatEX_Prodazba_Print
             Mat_EX_Print_Faktura.txt_ddvOsn5.Visible = False
             Mat_EX_Print_Faktura.txt_VkupnoDDV5levo.Visible = False
         End If
-        If Mat_EX_Print_Faktura.txt_DDV8.Value = "0.00" Then
+        If Mat_EX_Print_Faktura.txt_DDV8.Value = 0.ToString("N2") Then
             Mat_EX_Print_Faktura.txt_DDV8.Visible = False
             Mat_EX_Print_Faktura.t_J_Down_DDV8.Visible = False
             Mat_EX_Print_Faktura.TextBox9.Visible = False
@@ -267,7 +267,7 @@ Partial Public Class MatEX_Prodazba_Print
             Mat_EX_Print_Faktura.txt_ddvOsn8.Visible = False
             Mat_EX_Print_Faktura.txt_VkupnoDDV8levo.Visible = False
         End If
-        If Mat_EX_Print_Faktura.txt_DDV10.Value = "0.00" Then
+        If Mat_EX_Print_Faktura.txt_DDV10.Value = 0.ToString("N2") Then
             Mat_EX_Print_Faktura.txt_DDV10.Visible = False
             Mat_EX_Print_Faktura.t_J_Down_DDV10.Visible = False
             Mat_EX_Print_Faktura.TextBox10.Visible = False
@@ -276,7 +276,7 @@ Partial Public Class MatEX_Prodazba_Print
             Mat_EX_Print_Faktura.txt_ddvOsn10.Visible = False
             Mat_EX_Print_Faktura.txt_VkupnoDDV10levo.Visible = False
         End If
-        If Mat_EX_Print_Faktura.txt_DDV18.Value = "0.00" Then
+        If My.Settings.Firma_EdbMK = 1 AndAlso Mat_EX_Print_Faktura.txt_DDV18.Value = 0.ToString("N2") Then
             Mat_EX_Print_Faktura.txt_DDV18.Visible = False
             Mat_EX_Print_Faktura.t_J_Down_DDV18.Visible = False
             Mat_EX_Print_Faktura.TextBox86.Visible = False
@@ -309,7 +309,7 @@ Partial Public Class MatEX_Prodazba_Print
                                 & "WHERE klient.Klient_Konto_Sub = mat_stavki_in.Mat_ST_IN_Dobavuvac)) AS DobavuvacEmri, " _
                                 & " IF( (SELECT klient.Klient_Rruga " _
                                       & "FROM klient " _
-                                      & "Where klient.Klient_Konto = Mat_ST_IN_Dobavuvac) = NULL , " _
+                                      & "Where klient.Klient_Konto = Mat_ST_IN_Dobavuvac) IS NULL , " _
                                       & " (SELECT klient.Klient_Rruga " _
                                       & "FROM klient " _
                                       & "Where klient.Klient_Konto_Sub = Mat_ST_IN_Dobavuvac) , " _
@@ -318,7 +318,7 @@ Partial Public Class MatEX_Prodazba_Print
                                       & "Where klient.Klient_Konto = Mat_ST_IN_Dobavuvac)) AS DobavuvacAdresa, " _
                                 & " IF( (SELECT klient.Klient_Vendi " _
                                       & "FROM klient " _
-                                      & "Where klient.Klient_Konto = Mat_ST_IN_Dobavuvac) = NULL , " _
+                                      & "Where klient.Klient_Konto = Mat_ST_IN_Dobavuvac) IS NULL , " _
                                       & " (SELECT klient.Klient_Vendi " _
                                       & "FROM klient " _
                                       & "Where klient.Klient_Konto_Sub = Mat_ST_IN_Dobavuvac) , " _
