@@ -320,6 +320,7 @@ Partial Public Class MatEX_Prodazba_Print
         Catch ex As Exception
             ' The full exception text is shown, then 0 is returned, so the report prints 0.00 for
             ' that total.
+            If MyConn2 IsNot Nothing Then MyConn2.Close()
             MsgBox(ex.ToString)
             Return 0
         End Try
@@ -367,6 +368,7 @@ Partial Public Class MatEX_Prodazba_Print
             End If
 
         Catch ex As Exception
+            If MyConn2 IsNot Nothing Then MyConn2.Close()
             MsgBox(ex.ToString)
             Return 0
         End Try
