@@ -43,15 +43,12 @@ Partial Public Class MatEX_Prodazba_Print
             Kaloi_Organizacija.Rpt_Mat_Proizvod_Presmetka1.t_marza18.Value = (Shumat_Marza_Vec(18, Par_FID).ToString("N2"))
             Kaloi_Organizacija.Rpt_Mat_Proizvod_Presmetka1.t_marza5.Value = (Shumat_Marza_Vec(5, Par_FID).ToString("N2"))
 
-            ' These captions are set inside the Par_RPT_SQL2 branch. The Rpt_Mat_Proizvod_RabNal1
-            ' headers therefore change only when the costing subreport is filled too. With
-            ' Par_RPT_SQL2 empty they keep their default captions even if Par_RPT_SQL3 is set.
+            ' These captions belong to the costing subreport; the Rpt_Mat_Proizvod_RabNal1
+            ' headers are set in the Par_RPT_SQL3 branch below.
             If My.Settings.Prg_Odluka_NabCeni = 3 Then
                 Kaloi_Organizacija.Rpt_Mat_Proizvod_Presmetka1.t_nabcena.Value = "Планска Цена"
                 Kaloi_Organizacija.Rpt_Mat_Proizvod_Presmetka1.t_nabiznos.Value = "Плански Износ"
                 Kaloi_Organizacija.Rpt_Mat_Proizvod_Presmetka1.TextBox59.Value = "Плански Износ"
-                Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.t_J_cenabezddv.Value = "Планска Цена"
-                Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.t_J_IznosBezDDV.Value = "Плански Износ"
             End If
         End If
 
@@ -64,6 +61,10 @@ Partial Public Class MatEX_Prodazba_Print
             Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.RptSQL_Presmetka.ConnectionString = My.Settings.DBConnStr
             Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.RptSQL_Presmetka.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
             Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.RptSQL_Presmetka.SelectCommand = Par_RPT_SQL3
+            If My.Settings.Prg_Odluka_NabCeni = 3 Then
+                Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.t_J_cenabezddv.Value = "Планска Цена"
+                Kaloi_Organizacija.Rpt_Mat_Proizvod_RabNal1.t_J_IznosBezDDV.Value = "Плански Износ"
+            End If
         End If
 
 
@@ -355,11 +356,11 @@ Partial Public Class MatEX_Prodazba_Print
     Public Function Shumat_Marza_Vec(tatimi As Byte, _FID As String) As Double
 
         Dim SQl As String
-        ' The IF tests Mat_ST_IN_Kol outside the SUM, so it reads the quantity of one row from the
-        ' matched set, not of each line. When that quantity is negative the whole sum is negated.
+        ' The IF tests the summed Mat_ST_IN_Kol of the matched set. When that total quantity is
+        ' negative the whole sum is negated.
         ' For a document of returns only, quantities -2 and -3 at a margin of 10 each give SUM
         ' -50, which is returned as 50.
-        SQl = "  SELECT IF( mat_stavki_in.Mat_ST_IN_Kol < 0, SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen) *-1 , SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen)) FROM mat_stavki_in" &
+        SQl = "  SELECT IF( SUM(mat_stavki_in.Mat_ST_IN_Kol) < 0, SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen) *-1 , SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen)) FROM mat_stavki_in" &
               " WHERE mat_stavki_in.Mat_ST_IN_DDVStapka = " & tatimi & "  AND mat_stavki_in.Mat_ST_IN_Oprema = 0 AND mat_stavki_in.Mat_St_In_Usluga = 0 AND Mat_ST_IN_FID = @FID ;"
         Dim DataTable_DM_Nadv_KontoKart As New DataTable
         Try
