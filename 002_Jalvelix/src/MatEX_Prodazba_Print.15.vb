@@ -149,7 +149,7 @@ Partial Public Class MatEX_Prodazba_Print
             report.n_iznos18ddv.Value = "0"
             report.n_iznos5ddv.Value = "0"
             report.TextBox9.Value = "=SUM(Fields.Mat_Stavki_Out_Plan_Iznos)"
-            report.TextBox27.Value = "=SUM(Mat_Stavki_Out_IznosBezDDV) - SUM(Fields.Mat_Stavki_Out_Plan_Iznos)"
+            report.TextBox27.Value = "=SUM(Fields.Mat_Stavki_Out_IznosBezDDV) - SUM(Fields.Mat_Stavki_Out_Plan_Iznos)"
         End If
 
         If Par_Mesec = 1 Then
