@@ -67,7 +67,7 @@ Partial Public Class MatEX_Prodazba_Print
             End Select
 
 
-            rpt_Print.t_IznosSoDDV.Value = "=Fields.Mat_Isprat_Out_ProdIznosSoDDV"
+            rpt_Print.t_IznosSoDDV.Value = "=Fields.Mat_Isprat_Out_ProdIznosBezDDV"
             ' The gross total adds the money discounts back onto the paid amounts, while
             ' txt_VkupnoPlat shows the amount actually charged. For example, amounts 900 and 100
             ' with discounts 100 and 0 give 1100 gross and 1000 payable.
