@@ -197,7 +197,7 @@ Partial Public Class MatEX_Prodazba_Print
         _Rpt1.txt_Fusha1Vlera.Value = "=Fields.Zakl_Print_List_Grupa"
 
         If My.Settings.Prg_Fin_Subanalitika = 1 Then
-            _Rpt1.txt_Fusha2Vlera.Value = "=Fields.Zakl_Print_List_konto + "" "" + Zakl_Print_List_SubAnal"
+            _Rpt1.txt_Fusha2Vlera.Value = "=Fields.Zakl_Print_List_konto + "" "" + Fields.Zakl_Print_List_SubAnal"
         Else
             _Rpt1.txt_Fusha2Vlera.Value = "=Fields.Zakl_Print_List_konto"
         End If
@@ -358,15 +358,16 @@ Partial Public Class MatEX_Prodazba_Print
         Dim rsmeritedhenat As New DataTable
         Try
             ' Each call opens its own connection from DBConnStr and closes it straight after Fill.
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            Dim comm As New MySqlCommand
-            rsmeritedhenat.Clear()
-            Dim da As New MySqlDataAdapter(sqlStr, conn)
-            ' Nothing is replaced by an empty string, so the parameter is never null.
-            da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
-            da.Fill(rsmeritedhenat)
-            conn.Close()
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                Dim comm As New MySqlCommand
+                rsmeritedhenat.Clear()
+                Dim da As New MySqlDataAdapter(sqlStr, conn)
+                ' Nothing is replaced by an empty string, so the parameter is never null.
+                da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
+                da.Fill(rsmeritedhenat)
+                conn.Close()
+            End Using
             ' Fields are assigned only when exactly one row matches. With zero or several matches,
             ' the buyer fields keep whatever they held before, so a failed lookup does not clear
             ' them.
@@ -416,15 +417,16 @@ Partial Public Class MatEX_Prodazba_Print
                                     "WHERE njesia_pune.NjesiaPune_Konto = @Kontoja "
         Dim rsmeritedhenat As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            Dim comm As New MySqlCommand
-            rsmeritedhenat.Clear()
-            Dim da As New MySqlDataAdapter(sqlStr, conn)
-            ' Nothing is replaced by an empty string, so the parameter is never null.
-            da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
-            da.Fill(rsmeritedhenat)
-            conn.Close()
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                Dim comm As New MySqlCommand
+                rsmeritedhenat.Clear()
+                Dim da As New MySqlDataAdapter(sqlStr, conn)
+                ' Nothing is replaced by an empty string, so the parameter is never null.
+                da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
+                da.Fill(rsmeritedhenat)
+                conn.Close()
+            End Using
             ' As in MeriteDhenat_Kupuvac, zero or several matches leave the sales-point fields
             ' unchanged.
             If rsmeritedhenat.Rows.Count = 1 Then
@@ -495,16 +497,17 @@ Partial Public Class MatEX_Prodazba_Print
 
         Dim rsmeritedhenat As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-            conn.Open()
-            Dim comm As New MySqlCommand
-            rsmeritedhenat.Clear()
-            Dim da As New MySqlDataAdapter(sqlStr, conn)
-            da.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-            ' Nothing is replaced by an empty string, so the parameter is never null.
-            da.SelectCommand.Parameters.AddWithValue("@BYFID", If(BYFID, ""))
-            da.Fill(rsmeritedhenat)
-            conn.Close()
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                conn.Open()
+                Dim comm As New MySqlCommand
+                rsmeritedhenat.Clear()
+                Dim da As New MySqlDataAdapter(sqlStr, conn)
+                da.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+                ' Nothing is replaced by an empty string, so the parameter is never null.
+                da.SelectCommand.Parameters.AddWithValue("@BYFID", If(BYFID, ""))
+                da.Fill(rsmeritedhenat)
+                conn.Close()
+            End Using
             'DDV 5 ***********************************************************************
             If tatimi = 5 Then
                 ' Item(0) is the VAT sum and Item(1) is the net sum, following the SELECT order.
