@@ -14,15 +14,16 @@ Partial Public Class MatEX_Prodazba_Print
         Dim sSQL As String = " SELECT Sum(Mat_Isprat_Out_PresmDDV), Sum(Mat_Isprat_Out_ProdIznosBezDDV) " & " FROM mat_stavki_isprat_out WHERE  Mat_Isprat_Out_DDVStapka = @tatimi AND  Mat_Isprat_Out_FID = @fid "
         Dim DT1 As New DataTable
         Try
-            Dim mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
-            mySQLConn.Open()
-            Dim _MySqlCommand As New MySqlCommand
-            DT1.Clear()
-            Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
-            DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-            DAMMM.SelectCommand.Parameters.AddWithValue("@fid", If(BYFID, ""))
-            DAMMM.Fill(DT1)
-            mySQLConn.Close()
+            Using mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
+                mySQLConn.Open()
+                Dim _MySqlCommand As New MySqlCommand
+                DT1.Clear()
+                Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
+                DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+                DAMMM.SelectCommand.Parameters.AddWithValue("@fid", If(BYFID, ""))
+                DAMMM.Fill(DT1)
+                mySQLConn.Close()
+            End Using
             ' SUM over no matching rows still gives one row, with NULLs, so the IsDBNull branches
             ' turn an empty document into zero totals.
             If tatimi = 5 Then
@@ -105,15 +106,16 @@ Partial Public Class MatEX_Prodazba_Print
         Dim sSQL As String = " SELECT Sum(mat_stavki_out.Mat_Stavki_Out_PresDDV), Sum(mat_stavki_out.Mat_Stavki_Out_IznosBezDDV) " & " FROM mat_stavki_out WHERE  mat_stavki_out.Mat_Stavki_Out_DDVStapka = @tatimi AND  mat_stavki_out.Mat_Stavki_Out_GUI = @gui "
         Dim DT1 As New DataTable
         Try
-            Dim mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
-            mySQLConn.Open()
-            Dim _MySqlCommand As New MySqlCommand
-            DT1.Clear()
-            Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
-            DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-            DAMMM.SelectCommand.Parameters.AddWithValue("@gui", If(BYGUI, ""))
-            DAMMM.Fill(DT1)
-            mySQLConn.Close()
+            Using mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
+                mySQLConn.Open()
+                Dim _MySqlCommand As New MySqlCommand
+                DT1.Clear()
+                Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
+                DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+                DAMMM.SelectCommand.Parameters.AddWithValue("@gui", If(BYGUI, ""))
+                DAMMM.Fill(DT1)
+                mySQLConn.Close()
+            End Using
             If tatimi = 5 Then
                 If DT1.Rows.Count = 1 Then
                     If IsDBNull(DT1.Rows(0).Item(1)) = True Then
