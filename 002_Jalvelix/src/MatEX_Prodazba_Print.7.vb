@@ -222,8 +222,8 @@ Partial Public Class MatEX_Prodazba_Print
                         ReportA.t_CenaSo_DDV.Value = "=Fields.Mat_Stavki_Out_CenaBezDDV"
                         ReportA.txt_VkupnoPlat.Value = "= Sum(Fields.Mat_Stavki_Out_IznosBezDDV)"
 
-                        ReportA.txt_DDV18.Value = 0
-                        ReportA.txt_DDV5.Value = 0
+                        ReportA.txt_DDV18.Value = (0).ToString("N2")
+                        ReportA.txt_DDV5.Value = (0).ToString("N2")
 
                     Else
 
@@ -235,8 +235,8 @@ Partial Public Class MatEX_Prodazba_Print
                         ReportA.t_vredNaDDV.Value = 0
                         ReportA.t_CenaSo_DDV.Value = "=Fields.Mat_Stavki_Out_CenaBezDDV"
                         ReportA.txt_VkupnoPlat.Value = "= Sum(Fields.Mat_Stavki_Out_IznosBezDDV)"
-                        ReportA.txt_DDV18.Value = 0
-                        ReportA.txt_DDV5.Value = 0
+                        ReportA.txt_DDV18.Value = (0).ToString("N2")
+                        ReportA.txt_DDV5.Value = (0).ToString("N2")
                     End If
 
 
