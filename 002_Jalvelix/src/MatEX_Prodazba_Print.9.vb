@@ -122,6 +122,7 @@ Partial Public Class MatEX_Prodazba_Print
                 MKSQ_TextDDV = vbCrLf + "Сите Цени на Артиклите се прикажани без ДДВ.  /  Të gjitha çmimet e artikujve jan PA TVSH"
             End If
         End If
+        rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + vbCrLf + My.Settings.Prg_Print_Text_Ispratnica2
         Select Case My.Settings.Prg_Print_Jazik
             Case "MK"
                 rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + MKSQ_TextDDV
@@ -136,8 +137,6 @@ Partial Public Class MatEX_Prodazba_Print
         ' The outstanding debt is always shown, even when it is zero. N2 uses the current
         ' culture's separators.
         rpt.t_ZaostanatDolgData.Value = Par_ZaostanatDolg.ToString("N2")
-
-        rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + vbCrLf + My.Settings.Prg_Print_Text_Ispratnica2
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = rpt
@@ -214,7 +213,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.RPT_SQL.SelectCommand = SQL_sqlCommand
         rpt.RPT_SQL.Parameters.Add(New Telerik.Reporting.SqlDataSourceParameter("@FID", System.Data.DbType.String, Par_FID))
 
-        rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Klient_NrTatimor"
+        rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Fields.Klient_NrTatimor"
 
         ' Option Compare Text makes this match case-insensitive. Any value other than MK, SQ or
         ' MKSQ leaves the title as designed in the report.
