@@ -14,6 +14,29 @@ Partial Public Class MatEX_Prodazba_Print
     ''' </summary>
     Friend WithEvents ReportViewer1 As Telerik.ReportViewer.WinForms.ReportViewer
 
+    Private _logo As Image
+    Private _logoPath As String
+
+    Private Function LoadLogo() As Image
+        Dim path As String = Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg"
+        If _logo Is Nothing OrElse _logoPath <> path Then
+            Using ms As New IO.MemoryStream(IO.File.ReadAllBytes(path))
+                Using img As Image = Image.FromStream(ms)
+                    _logo = New Bitmap(img)
+                End Using
+            End Using
+            _logoPath = path
+        End If
+        Return _logo
+    End Function
+
+    Private Sub LogoRelease(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
+        If _logo IsNot Nothing Then
+            _logo.Dispose()
+            _logo = Nothing
+        End If
+    End Sub
+
     ''' <summary>
     ''' Print_Popratnica loads the items of one document, chosen by FID, document number and OE,
     ''' ordered by Rbr. The joins are inner joins, so an item whose ProdMesto has no konplan_anal
@@ -76,9 +99,9 @@ Partial Public Class MatEX_Prodazba_Print
             .txt_Nab_Vrednost.Value = Me.Par_PrVrednost.ToString("N2")
 
             ' The logo path is AppStartup\<Firma_Emri>.jpg, so renaming the company in settings
-            ' also requires renaming the file. Image.FromFile throws if the file is missing,
+            ' also requires renaming the file. LoadLogo throws if the file is missing,
             ' before the viewer is shown. This applies to every report here.
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         ' The query runs when the viewer renders the report, not when it is assigned. That is why
@@ -105,7 +128,7 @@ Partial Public Class MatEX_Prodazba_Print
             .PRT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .PRT_SQL.SelectCommand = Me.Par_RPT_SQL
             .txt_EmriFirme.Value = My.Settings.Firma_Emri
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
             .txt_FZiro1.Value = My.Settings.Firma_Ziro1
             .t_Edb.Value = My.Settings.Firma_EDB
             .t_Deponent.Value = My.Settings.Firma_Depo1
@@ -138,7 +161,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RptSQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RptSQL.SelectCommand = Me.Par_RPT_SQL
             .t_Firma.Value = My.Settings.Firma_Emri
-            .pictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .pictureBox1.Value = LoadLogo()
             ' The dates are shown exactly as set, with no formatting or check that OD is before
             ' DO.
             .txt_Od_Datum.Value = Me.par_DatumOD
@@ -227,7 +250,7 @@ Partial Public Class MatEX_Prodazba_Print
                 .txt_FEDB.Value = "MK " & My.Settings.Firma_EDB
             End If
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -257,7 +280,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommand = SQLNa
 
             ' Ticket reports receive only the logo and no company text fields.
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -280,7 +303,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -303,7 +326,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -326,7 +349,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -351,7 +374,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -375,7 +398,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -399,7 +422,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -423,7 +446,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -447,7 +470,7 @@ Partial Public Class MatEX_Prodazba_Print
             .RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
             .RPT_SQL.SelectCommand = SQLNa
 
-            .PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            .PictureBox1.Value = LoadLogo()
         End With
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
