@@ -91,7 +91,7 @@ Partial Public Class MatEX_Prodazba_Print
         ReportIspratnica.RPT_SQL.Parameters.Add("@Par_FID", DbType.String, Par_FID)
         ReportIspratnica.RPT_SQL.Parameters.Add("@Par_Pr1", DbType.String, Par_Pr1)
 
-        ReportIspratnica.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Klient_NrTatimor"
+        ReportIspratnica.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Fields.Klient_NrTatimor"
 
 
         ' Option Compare Text makes these cases ignore letter case. Any value other than MK or
@@ -311,9 +311,9 @@ Partial Public Class MatEX_Prodazba_Print
         End If
 
 
-        ' Image.FromFile throws if the logo file is missing, and this stops the preview. The file
-        ' stays locked while the Image is alive.
-        ReportFaktura.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ' Loading the logo throws if the logo file is missing, and this stops the preview. The file
+        ' is read into memory, so it is not kept locked.
+        ReportFaktura.PictureBox1.Value = LoadLogo()
 
 
         Dim reportSourceFaktura As New Telerik.Reporting.InstanceReportSource()
@@ -455,7 +455,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         ' Throws if no logo file exists under AppStartup for Firma_Emri, and the preview never
         ' opens.
-        ReportFaktura.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportFaktura.PictureBox1.Value = LoadLogo()
 
 
         Dim reportSource As New Telerik.Reporting.InstanceReportSource()
