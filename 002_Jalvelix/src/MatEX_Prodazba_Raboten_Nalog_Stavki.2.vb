@@ -43,7 +43,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             If My.Settings.Prg_Opt_Ispratnica_Cena = 0 Then
                 Dim t As String = Funkcionet_Perbashketa.NotNull(txt_PR1_konto.Text, "")
 
-                If txt_PR1_konto.Text.Length > 3 Then
+                If txt_PR1_konto.Text.Length >= 3 Then
                     t = txt_PR1_konto.Text.Substring(0, 3)
                 Else
                     t = ""
@@ -51,8 +51,8 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
                 Dim i_row As Integer = DG.CurrentRow.Index
 
-                ' Only the first three characters of the account are compared. An account of three
-                ' characters or fewer gives an empty prefix and so takes the same branch as "663".
+                ' Only the first three characters of the account are compared. An account of fewer
+                ' than three characters gives an empty prefix and so takes the same branch as "663".
                 If t = "663" Or t = "" Then
 
                     DG.Item(1, i_row).Value = data.Rows(0).Item(1)
@@ -104,7 +104,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                     DG.Item(10, i_row).Value = data.Rows(0).Item(13)
                     DG.Item(11, i_row).Value = data.Rows(0).Item(12)
                     DG.Item(12, i_row).Value = data.Rows(0).Item(13)
-                    DG.Item(13, i_row).Value = data.Rows(0).Item(12) - data.Rows(0).Item(13)
+                    DG.Item(13, i_row).Value = data.Rows(0).Item(13) - data.Rows(0).Item(12)
 
                     DG.Item(14, i_row).Value = data.Rows(0).Item(10)
 
@@ -296,7 +296,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
         conn.ConnectionString = My.Settings.DBConnStr
 
         Query = " SELECT 	art.Art_ID, art.Art_NrIntern, art.Art_Emri FROM art, llojtatimesh " & _
-                "WHERE art.Art_Emri LIKE CONCAT(@artikulli_emri, '%');"
+                "WHERE art.Art_Emri LIKE CONCAT(@artikulli_emri, '%') AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID;"
 
 
         conn.Open()
