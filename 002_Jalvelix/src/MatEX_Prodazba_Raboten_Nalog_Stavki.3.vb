@@ -42,11 +42,11 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
             Dim M_ProdCena_sedifN As Double = DG.Item(17, Row).Value
             If (M_ProdCena_bezDDV < M_ProdCena_sedifN) Then
-                ' The colour goes on DG.CurrentRow whatever Row is passed. Column 17 is only
+                ' The colour goes on the row passed as Row. Column 17 is only
                 ' compared with the net selling price.
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -80,9 +80,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
             Dim M_ProdCena_sedifN As Double = DG.Item(17, Row).Value
             If (M_ProdCena_bezDDV < M_ProdCena_sedifN) Then
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -116,9 +116,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             DG.Item(13, Row).Value = M_DDV
             Dim M_ProdCena_sedifN As Double = DG.Item(17, Row).Value
             If (M_ProdCena_bezDDV < M_ProdCena_sedifN) Then
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
         Catch ex As Exception
         End Try
