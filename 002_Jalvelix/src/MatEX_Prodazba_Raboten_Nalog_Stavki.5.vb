@@ -24,7 +24,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                                            ByVal KupMesto As String, ByVal Out_Komercialist As String, ByVal OutIspOpis As String, ByVal KupuvaciID As Integer)
 
         Try
-            Dim CN3_insert As New MySqlConnection(My.Settings.DBConnStr)
+            Using CN3_insert As New MySqlConnection(My.Settings.DBConnStr)
             Dim CMD3_insert As New MySqlCommand
             Dim SQll_insert As String
             SQll_insert = "INSERT INTO mat_stavki_isprat_out ( " _
@@ -102,6 +102,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                 .ExecuteNonQuery()
             End With
             CN3_insert.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
@@ -121,7 +122,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
 
         Try
-            Dim CN3_insert As New MySqlConnection(My.Settings.DBConnStr)
+            Using CN3_insert As New MySqlConnection(My.Settings.DBConnStr)
             Dim CMD3_insert As New MySqlCommand
             Dim SQll_insert As String
             SQll_insert = "INSERT INTO mat_stavki_isprat_out ( " _
@@ -170,6 +171,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                 .ExecuteNonQuery()
             End With
             CN3_insert.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
@@ -220,7 +222,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
         Dim SQL As String
         Dim CMD As New MySqlCommand
-        Dim CN As MySqlConnection
+        Dim CN As MySqlConnection = Nothing
         SQL = " DELETE FROM mat_stavki_isprat_out  WHERE Mat_Isprat_Out_FID=@Mat_Isprat_Out_FID"
         Try
             CN = New MySqlConnection(My.Settings.DBConnStr)
@@ -234,6 +236,8 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             CN.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If CN IsNot Nothing Then CN.Dispose()
         End Try
     End Sub
 
@@ -303,7 +307,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                 & " WHERE mat_stavki_isprat_out.Mat_Isprat_Out_FID = @OldFID AND Mat_Isprat_Out_Rabnal = 0  AND Mat_Isprat_Out_TipDok = '000212'  " _
                 & " AND Mat_Isprat_Out_Sifra = art.Art_NrIntern  ORDER BY mat_stavki_isprat_out.Mat_Isprat_Out_Rbr ASC"
         Try
-            Dim CN As New MySqlConnection(My.Settings.DBConnStr)
+            Using CN As New MySqlConnection(My.Settings.DBConnStr)
             Dim dt As New DataTable
             CN.Open()
             dt.Clear()
@@ -367,6 +371,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
                 Next
             End If
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
