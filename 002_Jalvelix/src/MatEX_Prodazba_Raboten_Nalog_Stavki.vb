@@ -204,7 +204,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
         TEM = New DataTable
         Try
-            Dim conn = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd = New MySqlCommand()
             TEM.Clear()
@@ -217,6 +217,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             Else
                 Nama_Emrin_Konto = ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -289,9 +290,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             Case 3
 
             Case 4
-                ' Compares stock for the code in AABrowse against the quantity in column 4. It
-                ' only warns and does not change the quantity.
-                If Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, AABrowse, cmb_DataOD.Value) < DG.Item(4, rr).Value Then
+                ' Compares stock for the code in column 1 of this row against the quantity in
+                ' column 4. It only warns and does not change the quantity.
+                If Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DG.Item(1, rr).Value, cmb_DataOD.Value) < DG.Item(4, rr).Value Then
                     Dim lang As String = _gjuha()
                     If lang = "mk" Then
                         MsgBox("Нема залиха за артиклот: " & DG.Item(1, rr).Value & "    Ве молиме направете внес за артиклот. Моменталната залиха е : " & Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DG.Item(1, rr).Value, cmb_DataOD.Value), MsgBoxStyle.Critical, "Внимание !!!!")
