@@ -130,9 +130,10 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                 Next
                             End If
                         Catch ex As Exception
-                            ' After an error, the rows inserted so far stay and are still summed
-                            ' below.
+                            ' After an error, the rows inserted so far are removed, so the total
+                            ' below is 0.
                             MsgBox(ex.ToString)
+                            DG2.Rows.Clear()
                         End Try
 
                         Dim SumNorCena As Double = 0
@@ -272,8 +273,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                         DG.Item(14, RedIndex).Value = tbl.Rows(0)(7) * ((DG.Item(10, RedIndex).Value / 100) + 1)
                         DG.Item(15, RedIndex).Value = tbl.Rows(0)(7)
                         DG.Item(16, RedIndex).Value = tbl.Rows(0)(7) * ((DG.Item(10, RedIndex).Value / 100) + 1)
-                        DG.Item(17, RedIndex).Value = DG.Item(16, RedIndex).Value - DG.Item(14, RedIndex).Value
-                        DG.Item(18, RedIndex).Value = DG.Item(16, RedIndex).Value - DG.Item(14, RedIndex).Value
+                        DG.Item(17, RedIndex).Value = DG.Item(14, RedIndex).Value - DG.Item(13, RedIndex).Value
+                        DG.Item(18, RedIndex).Value = DG.Item(17, RedIndex).Value * DG.Item(4, RedIndex).Value
                         DG.Item(19, RedIndex).Value = ""
                         DG.Item(20, RedIndex).Value = tbl.Rows(0)(0)
 
