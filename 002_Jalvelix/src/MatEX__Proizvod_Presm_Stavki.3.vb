@@ -277,6 +277,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                 txt_Nor_Cena.Value = rumb(Prosecna_NabavnaCena)
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
         Else
             GRP_BOX.Text = ""
@@ -340,7 +341,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             Dim sel_row As Integer = DG.CurrentRow.Index
 
             If IsNumeric(DG.Item(4, sel_row).Value) Then
-                ' Any non-numeric cell ends the calculation silently. The grid keeps only what was
+                ' Any non-numeric cell ends the calculation with a message. The grid keeps only what was
                 ' written before the failure.
                 Try
                     M_kolicina = DG.Item(4, sel_row).Value
@@ -430,6 +431,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
@@ -500,6 +502,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
@@ -565,6 +568,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
