@@ -91,7 +91,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal pr2 As String, ByVal brdok As Integer, ByVal tipdokID As String, ByVal dob As String, ByVal brfakt As String, ByVal osn5 As Double, ByVal osn18 As Double, ByVal osn0 As Double, ByVal S_data As Date, ByVal Mat_ST_IN_Rbr As Integer, ByVal Mat_ST_IN_Sifra As String, ByVal Mat_ST_IN_EdMera As String, ByVal Mat_ST_IN_Kol As Double, ByVal Mat_ST_IN_KCenaBezDDV As Double, ByVal Mat_ST_IN_KCenaSoDDV As Double, ByVal Mat_ST_IN_KRabatPos As Double, ByVal Mat_ST_IN_KRabatDen As Double, ByVal Mat_ST_IN_KcenaBezDDVBezTrosh As Double, ByVal Mat_ST_IN_KVkupToshak As Double, ByVal Mat_ST_IN_KEdinCenBezDDV As Double, ByVal Mat_ST_IN_KEdinCenaSoDDV As Double, ByVal Mat_ST_IN_KIznosBezDDV As Double, ByVal Mat_ST_IN_KIznosSoDDV As Double, ByVal Mat_ST_IN_KEdinDDVVlez As Double, ByVal Mat_ST_IN_KIznosDDVVlez As Double, ByVal Mat_ST_IN_DDVStapka As Double, ByVal Mat_ST_IN_MarzaPer As Double, ByVal Mat_ST_IN_MarzaDen As Double, ByVal Mat_ST_IN_PCenaBezDDV As Double, ByVal Mat_ST_IN_PCenaSoDDV As Double, ByVal Mat_ST_IN_PIznosBezDDV As Double, ByVal Mat_ST_IN_PIznosSoDDV As Double, ByVal Mat_ST_IN_PDDVEdinIzlez As Double, ByVal Mat_ST_IN_PDDVIznosIzlez As Double, ByVal Mat_ST_IN_RokPlac As Integer, ByVal Mat_ST_IN_FID As String, ByVal Mat_ST_IN_VI As Char, ByVal Mat_ST_IN_User As String, ByVal Mat_ST_IN_DataTimeRec As DateTime, ByVal Ora As String)
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim command As New MySqlCommand
             Dim str As String = "INSERT INTO mat_stavki_in ( Mat_ST_IN_TipDok, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrDok, Mat_ST_IN_BrFaktura, Mat_ST_IN_Osnovica5, Mat_ST_IN_Osnovica18, Mat_ST_IN_Osnovica0, Mat_ST_IN_Datum, " & _
@@ -152,6 +152,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
