@@ -71,7 +71,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         Dim command As New MySql.Data.MySqlClient.MySqlCommand
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With command
                 .CommandText = passder
@@ -80,7 +80,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 .Parameters.AddWithValue("@Mat_ST_IN_BrDok", brdoki)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -98,7 +98,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         Dim command As New MySql.Data.MySqlClient.MySqlCommand
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With command
                 .CommandText = passder
@@ -107,7 +107,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 .Parameters.AddWithValue("@Mat_Stavki_Out_BrDok", brdoki)
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -172,7 +172,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                        " Art_Cmimi_Pakic_DDV=@Art_Cmimi_Pakic_DDV " &
                                        " WHERE Art_NrIntern=@Art_NrIntern; "
             Try
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 conn.Open()
                 With command
                     .CommandText = passder
@@ -189,7 +189,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                     .ExecuteNonQuery()
                 End With
-                conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -206,7 +206,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                        " WHERE Art_NrIntern=@Art_NrIntern; "
 
             Try
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 conn.Open()
                 With command
                     .CommandText = passder
@@ -223,7 +223,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                     .ExecuteNonQuery()
                 End With
-                conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -423,7 +423,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                         ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double,
                                         ByVal Out_RabatDen As Double, ByVal Out_ProCenaBezDDV As Double, ByVal Out_ProCenaSoDDV As Double, ByVal Out_IznosBezDDV As Double, ByVal Out_IznosSoDDV As Double,
                                         ByVal Out_PresDDV As Double, ByVal Out_Usluga As Double, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal dataora As String)
-        Dim conn As MySql.Data.MySqlClient.MySqlConnection
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim passder As String
         Dim command As MySql.Data.MySqlClient.MySqlCommand
 
@@ -489,6 +489,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
