@@ -152,18 +152,18 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
         ' k stays 0 unless the user answered Yes in one of the language prompts.
         Select Case k
             Case 1
-                If DG.Rows.Count > 0 AndAlso DG.CurrentRow.Index >= 0 Then
+                If DG.Rows.Count > 0 AndAlso DG_CurrentRow >= 0 Then
                     ' In VB an empty string equals Nothing, so a row without a note id deletes
                     ' nothing.
-                    If DG(11, DG.CurrentRow.Index).Value = "" Or DG(11, DG.CurrentRow.Index).Value = Nothing Then
+                    If DG(11, DG_CurrentRow).Value = "" Or DG(11, DG_CurrentRow).Value = Nothing Then
                     Else
                         ' Each delete opens its own connection and catches its own errors. A
                         ' failure in one shows a message, and the following deletes and the
                         ' refresh still run.
-                        Call Delete_Promet_Out(DG(11, DG.CurrentRow.Index).Value, DG(1, DG.CurrentRow.Index).Value)
-                        Call Delete_Kasa_Out(DG(11, DG.CurrentRow.Index).Value)
-                        Call Delete_Isprat_Out(DG(11, DG.CurrentRow.Index).Value)
-                        Call Delete_MatStavki_Old(DG(11, DG.CurrentRow.Index).Value)
+                        Call Delete_Promet_Out(DG(11, DG_CurrentRow).Value, DG(1, DG_CurrentRow).Value)
+                        Call Delete_Kasa_Out(DG(11, DG_CurrentRow).Value)
+                        Call Delete_Isprat_Out(DG(11, DG_CurrentRow).Value)
+                        Call Delete_MatStavki_Old(DG(11, DG_CurrentRow).Value)
                         Call refreshGrid()
                     End If
                 End If
