@@ -755,6 +755,59 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, the delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
+    ' description item of the menu that a right-click opens is written to the note right-clicked, not to the
+    ' note the grid's cursor is on.
+    <Fact>
+    Public Sub DeliveryNoteListKeepsThePickedMonthAndDescribesTheRightClickedNote()
+        Dim klient = NewClient("SalesIsprL" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fids As New List(Of String)
+        Try
+            OnUi(Sub()
+                     For Each brDok In {9903, 9904}
+                         Dim n = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), brDok, "Sales lista ")
+                         n.Incizo_BTN_F9()
+                         fids.Add(Jalvelix.Variables.Nacin_Print_Fid)
+                         n.Close()
+                         ' a note's id is the second it is saved in
+                         Thread.Sleep(1100)
+                     Next
+                     ' the periods are written as the code's Macedonian dates (d.M.yyyy)
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Browse
+                     f.Show()
+                     Application.DoEvents()
+                     f.chk_denes.Checked = True
+                     f.cmb_odberi_meseci.Value = "M"
+                     Assert.Equal(New Date(Today.Year, Today.Month, 1), CDate(f.cmb_OD.Value).Date)
+                     f.cmb_OD.Value = New Date(2001, 10, 1)
+                     f.cmb_Do.Value = New Date(2001, 10, 31)
+                     f.refreshGrid()
+                     Dim rows = f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(6).Value) = konto).Select(Function(r) r.Index).ToArray()
+                     Assert.Equal(2, rows.Length)
+                     f.DG.CurrentCell = f.DG.Item(4, rows(0))
+                     f.GetType().GetMethod("DG_CellMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellMouseEventArgs(4, rows(1), 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))})
+                     Dim rightClicked = CInt(f.DG.Item(4, rows(1)).Value)
+                     f.ContextMenuStrip1.Close()
+                     Answer(Of Jalvelix.Par_Input_Custom)(Sub() f.ToolStripMenuItem1.PerformClick(), Sub(d)
+                                                                                                     d.txt_Pass.Text = "Right-clicked"
+                                                                                                     d.btn_OK.PerformClick()
+                                                                                                 End Sub)
+                     Assert.Equal("Right-clicked", CStr(Scalar("SELECT MAX(Mat_Isprat_Out_Opis) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0 AND Mat_Isprat_Out_BrDok = @p1", konto, rightClicked)))
+                     Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0 AND Mat_Isprat_Out_Opis = 'Right-clicked' AND Mat_Isprat_Out_BrDok <> @p1", konto, rightClicked)))
+                     f.Close()
+                 End Sub)
+        Finally
+            For Each fid In fids
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            Next
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
     ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
     ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
