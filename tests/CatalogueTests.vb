@@ -932,6 +932,48 @@ Public Class CatalogueTests
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
     End Sub
 
+    ' Row 32, production by normative at plan prices (Prg_Odluka_NabCeni 3): its save gives the product the plan
+    ' prices, with VAT at the product's rate.
+    <Fact>
+    Public Sub Production_by_normative_prices_the_product_at_its_vat_rate()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID, Art_Prodhim, Art_Cmimi_Plan_Furn, Art_Cmimi_Plan_Shit) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1, 0, 0, 0), ('41', '000041', 'Леб', 'парче', 0, 30, 1, 1, 10, 30);" &
+                   "INSERT INTO mat_normativ (normativ_nrintern, normativ_rbr, normativ_sifra, normativ_naziv, normativ_edmera, normativ_kolicina, normativ_cena, normativ_OrgEd) VALUES ('000041', 1, '000011', 'Брашно', 'кг', 0.5, 20, '310010')")
+        Dim was = {Settings()("Prg_Odluka_NabCeni"), Settings()("Firma_EdbMK")}
+        Settings()("Prg_Odluka_NabCeni") = CByte(3)
+        Settings()("Firma_EdbMK") = "1"
+        Try
+            OnUi(Sub()
+                     Dim f = Make("MatEX__Proizvod_Presm_Stavki")
+                     SetM(f, "llojforme", "Insert")
+                     SetM(f, "TipDok", "633001")
+                     SetM(f, "Pr1", "633010")
+                     SetM(f, "dobavuvac", "633010")
+                     SetM(f, "Datanal", Date.Today)
+                     SetM(f, "BrDok", 1)
+                     SetM(f, "FakturaBr", "")
+                     SetM(f, "Usluga", "")
+                     f.Show()
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     If dg.Rows.Count = 0 OrElse dg.AllowUserToAddRows Then dg.Rows.Insert(0)
+                     dg.Item(0, 0).Value = 1
+                     dg.Item(1, 0).Value = "000041"
+                     dg.CurrentCell = dg.Item(1, 0)
+                     CallM(f, "ArtID_Kerko", "000041")
+                     dg.Item(4, 0).Value = 40
+                     CallM(f, "Matematika_DDVMK_4")
+                     CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                 End Sub, New List(Of String), "mk-MK")
+        Finally
+            Settings()("Prg_Odluka_NabCeni") = was(0)
+            Settings()("Firma_EdbMK") = was(1)
+        End Try
+        ' in cents
+        Assert.Equal("1000|1180|3000|3540|3000|3540", CStr(Scalar(conn, "SELECT CONCAT_WS('|', ROUND(Art_Cmimi_Furnizues * 100), ROUND(Art_Cmimi_Furnizues_DDV * 100), ROUND(Art_Cmimi_Shumic * 100), ROUND(Art_Cmimi_Shumic_DDV * 100), ROUND(Art_Cmimi_Pakic * 100), ROUND(Art_Cmimi_Pakic_DDV * 100)) FROM art WHERE Art_NrIntern = '000041'")))
+    End Sub
+
     ' Cooperant prints (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main -> MatEX_Prodazba_Print): the month's
     ' report lists each cooperant's litres, the deductions report each cooperant's deductions, the single cooperant's
     ' print his month with its deductions.
