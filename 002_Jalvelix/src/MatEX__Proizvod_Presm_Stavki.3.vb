@@ -121,8 +121,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         Dim Mydate As Date = cmb_Data.Value
 
         If DG.Rows.Count > 0 Then
-            ' Any error after this point, such as a Row outside DG, is dropped silently and leaves
-            ' the editors as far as they got.
+            ' Any error after this point, such as a Row outside DG, is shown and leaves the editors
+            ' as far as they got.
             Try
                 GRP_BOX.Text = "BarCode: " & DG.Rows(Row).Cells(20).Value & " Един. Мера:" & DG.Rows(Row).Cells(3).Value
 
@@ -194,6 +194,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 ' Unlike the planned-cost path, the sum is shown without rumb.
                 txt_Nor_Cena.Value = Prosecna_NabavnaCena
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
         Else
             ' With an empty DG only the header editors reset. DG2 and txt_Nor_Cena keep their

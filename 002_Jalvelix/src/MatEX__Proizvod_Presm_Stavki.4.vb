@@ -17,8 +17,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             Dim i As Integer = DG.CurrentRow.Index
 
             ' Only the quantity is checked as numeric. A non-numeric cost, rate or price makes
-            ' CDbl throw, the empty Catch swallows it, and the row keeps its old values, since no
-            ' cell is written until every value has been read.
+            ' CDbl throw, the Catch shows it, and the row keeps its old values, since no cell is
+            ' written until every value has been read.
             If IsNumeric(DG.Item(4, i).Value) Then  'Кол, Трошоци , Прод.Цена со ДДВ, Промени если има
 
                 Try
@@ -76,6 +76,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                         DG.Item(16, i).Style.BackColor = Color.LightGray
                     End If
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
                 End Try
             End If

@@ -376,8 +376,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
     Private Sub DG_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellEnter
         Try
-            ' The group is refreshed only for rows that already have a row number in column 0. Any
-            ' error while doing so is ignored.
+            ' The group is refreshed only for rows that already have a row number in column 0. It
+            ' shows its own errors; any other error here is ignored.
             If IsNumeric(DG(0, DG.CurrentRow.Index).Value) = True Then
                 Dim KeQkaNeTextArt As String = DG(1, DG.CurrentRow.Index).Value
                 Grup_Art_Change(DG.CurrentRow.Index)
