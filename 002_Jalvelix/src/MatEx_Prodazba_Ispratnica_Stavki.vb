@@ -295,6 +295,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Conn.Close()
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 

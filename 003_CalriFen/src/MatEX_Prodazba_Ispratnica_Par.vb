@@ -226,6 +226,8 @@ Public Class MatEX_Prodazba_Ispratnica_Par
 
             Conn.Close()
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
         Me.cmb_subKupuvac.DataSource = ds
         Me.cmb_subKupuvac.DataMember = ""

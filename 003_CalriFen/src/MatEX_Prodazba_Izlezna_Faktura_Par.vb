@@ -250,7 +250,8 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             adapterPageses.Fill(TabelaSub_Kupuvac, "TABELA")
             conn.Close()
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_SubKupuvac.DataSource = TabelaSub_Kupuvac
