@@ -224,7 +224,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
 
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
@@ -311,7 +311,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
 
@@ -416,7 +416,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
 
@@ -511,7 +511,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
                     If My.Settings.Prg_Odluka_NabCeni = 3 Then
@@ -566,7 +566,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
                     DG(17, _RowIndex).Value = table_Art.Rows(0).Item(7)
