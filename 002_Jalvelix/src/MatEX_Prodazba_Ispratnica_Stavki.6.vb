@@ -96,10 +96,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 ' rate 18 gives a floor of 100, so an entered 95 is raised to 100.
                 If M_ProdCena_bezDDV < Funkcionet_Perbashketa.NUmDec2((M_Gar_Cena / (M_DDVStapka / 100 + 1)), 4) Then
                     M_ProdCena_bezDDV = Funkcionet_Perbashketa.NUmDec2((M_Gar_Cena / (M_DDVStapka / 100 + 1)), 4)
-                    ' Here the discount amount is per unit (list price minus sale price), while
-                    ' Matematika_DDVMK_7 stores it for the whole line. A list price of 120 with a
-                    ' floor of 100 gives 20, which is 16.6667 percent.
-                    M_Rabat_den = M_cena_bezDDV - Funkcionet_Perbashketa.NUmDec2((M_Gar_Cena / (M_DDVStapka / 100 + 1)), 4)
+                    ' The discount amount is for the whole line, as in Matematika_DDVMK_7. A list
+                    ' price of 120 with a floor of 100 gives 20 a unit, which is 16.6667 percent.
+                    M_Rabat_den = (M_cena_bezDDV - Funkcionet_Perbashketa.NUmDec2((M_Gar_Cena / (M_DDVStapka / 100 + 1)), 4)) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - Funkcionet_Perbashketa.NUmDec2((M_Gar_Cena / (M_DDVStapka / 100 + 1)), 4)) / M_cena_bezDDV) * 100
                     If chk_clen32.Checked Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -115,7 +114,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Item(14, Row).Value = False
                     End If
                 Else
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     ' A list price of 0 makes this percentage Infinity or NaN rather than
                     ' throwing.
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
@@ -134,7 +133,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End If
             Else
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
 
                 If chk_clen32.Checked Then
@@ -153,6 +152,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Else
                     DG.Item(14, Row).Value = False
                 End If
+            End If
+            If chk_clen32.Checked Then
+                M_cena_soDDV = M_cena_bezDDV
+            Else
+                M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
             End If
             ' Unlike in Matematika_DDVMK_7, cells here pass through NUmDec2, except the VAT amount
             ' in column 13.
@@ -189,7 +193,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             M_ProdCena_soDDV = DG.Item(10, Row).Value
             M_kolicina = DG.Item(4, Row).Value
             M_Gar_Cena = DG.Item(34, Row).Value
-            If My.Settings.Prg_Odluka_NabCeni = 3 Then
+            ' With chk_clen32 checked the entered price holds no VAT to take out.
+            If My.Settings.Prg_Odluka_NabCeni = 3 Or chk_clen32.Checked Then
                 M_DDVStapka = 0
             Else
                 M_DDVStapka = DG.Item(15, Row).Value
@@ -205,7 +210,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     ' For example, 118 at rate 18 gives 100.
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
 
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                     If chk_clen32.Checked Then
                         M_cena_soDDV = M_cena_bezDDV
@@ -223,7 +228,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Else
                     M_cena_bezDDV = DG.Item(5, Row).Value
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                     If chk_clen32.Checked Then
                         M_cena_soDDV = M_cena_bezDDV
@@ -245,7 +250,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Else
                 M_cena_bezDDV = DG.Item(5, Row).Value
                 M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                 If chk_clen32.Checked Then
                     M_cena_soDDV = M_cena_bezDDV
