@@ -808,6 +808,30 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17), saved as the fiscal point of sale saves it: all its lines keep the
+    ' one number that the note is printed under.
+    <Fact>
+    Public Sub FiscalDeliveryNoteKeepsOneNumberForAllItsLines()
+        Dim klient = NewClient("SalesIsprF" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Dim broj As Integer
+        Try
+            OnUi(Sub()
+                     Dim f = NoteOfTwoLines("663660", konto, New Date(2003, 10, 12), 9903, "Sales fiskalna ")
+                     f.Par_llojForme = "insertPOSFis"
+                     f.Incizo_BTN_F9()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     broj = Jalvelix.Variables.Nacin_Print_IspratnicaBr
+                     f.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_BrDok = @p1", fid, broj)))
+        Finally
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
     ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
     ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
