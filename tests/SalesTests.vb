@@ -832,6 +832,22 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
+    ' discount for the whole line, as a discount percent typed in does.
+    <Fact>
+    Public Sub DeliveryNoteLineWithATypedSalePriceKeepsItsListPriceAndLineDiscount()
+        OnUi(Sub()
+                 Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9905, "Sales cena ")
+                 f.DG.Item(5, 1).Value = 100.0
+                 f.DG.Item(9, 1).Value = 90.0
+                 f.Matematika_DDVMK_9(1)
+                 Assert.Equal(118.0, CDbl(f.DG.Item(6, 1).Value), 2)
+                 Assert.Equal(20.0, CDbl(f.DG.Item(8, 1).Value), 2)
+                 Assert.Equal(180.0, CDbl(f.DG.Item(11, 1).Value), 2)
+                 f.Close()
+             End Sub)
+    End Sub
+
     ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
     ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
     ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
