@@ -424,11 +424,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Sqlstring = " SELECT njesia_pune.NjesiaPune_Konto, njesia_pune.NjesiaPune_Emri FROM njesia_pune WHERE njesia_pune.NjesiaPune_Konto like @OE;"
 
         connQqq.Open()
+        Try
         dtQqq.Clear()
         daQqq = New MySqlDataAdapter(Sqlstring, connQqq)
         daQqq.SelectCommand.Parameters.AddWithValue("@OE", "%" & _OE & "%")
         daQqq.Fill(dtQqq)
+        Finally
         connQqq.Close()
+        End Try
         If dtQqq.Rows.Count = 0 Then
             MsgBox("Во Параметри -> Организациони Единици на претпријатието немате внесено Организациона Единица", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
             DG.Item(33, DG.CurrentRow.Index).Value = ""
@@ -465,11 +468,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Sqlstring = " SELECT njesia_pune.NjesiaPune_Konto, njesia_pune.NjesiaPune_Emri FROM njesia_pune WHERE njesia_pune.NjesiaPune_Konto like @OE;"
 
         connQqq.Open()
+        Try
         dtQqq.Clear()
         daQqq = New MySqlDataAdapter(Sqlstring, connQqq)
         daQqq.SelectCommand.Parameters.AddWithValue("@OE", "%" & _OE & "%")
         daQqq.Fill(dtQqq)
+        Finally
         connQqq.Close()
+        End Try
         If dtQqq.Rows.Count = 0 Then
             Return ""
         Else

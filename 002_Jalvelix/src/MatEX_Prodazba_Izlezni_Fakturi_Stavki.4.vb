@@ -24,10 +24,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 "WHERE 	art.Art_NrIntern = @artikulli_id" & _
                 "  AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID ")
         conn.Open()
+        Try
         da = New MySqlDataAdapter(sSQL, conn)
         da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         da.Fill(ds)
+        Finally
         conn.Close()
+        End Try
         If ds.Rows.Count <> 0 Then
             Cmimi_Kontabel = DG.Item(6, i).Value
 

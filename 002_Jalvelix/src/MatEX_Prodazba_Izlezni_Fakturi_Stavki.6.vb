@@ -65,13 +65,16 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End If
 
         MyConnection.Open()
+        Try
 
         MyDataAdapter = New MySqlDataAdapter(query, MyConnection)
         MyDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
 
         MyDataAdapter.Fill(dt)
 
+        Finally
         MyConnection.Close()
+        End Try
 
         ' With no match the row is removed and focus goes to the code cell of the new row, so no
         ' half-filled line stays in the grid.
@@ -279,12 +282,15 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         query = " SELECT art.Art_ID, art.Art_NrIntern FROM art WHERE art.Art_NrIntern = @artikulli_id ; "
 
         MyConnection.Open()
+        Try
 
         MyDataAdapter = New MySqlDataAdapter(query, MyConnection)
         MyDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         MyDataAdapter.Fill(dt)
 
+        Finally
         MyConnection.Close()
+        End Try
 
         ' An unknown code opens the browse dialog seeded with the cell text, and the cell receives
         ' AABrowse afterwards. A known code only sets AABrowse.
@@ -310,13 +316,16 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         query = " SELECT 	art.Art_ID, art.Art_NrIntern, art.Art_Emri FROM art WHERE art.Art_Emri LIKE @artikulli_emri ;"
 
         MyConnection.Open()
+        Try
         dt.Clear()
         MyDataAdapter = New MySqlDataAdapter(query, MyConnection)
         ' This is a prefix match, so % or _ typed by the user also act as wildcards.
         MyDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri & "%")
         MyDataAdapter.Fill(dt)
 
+        Finally
         MyConnection.Close()
+        End Try
 
         If dt.Rows.Count = 0 Then
             Dim obj As New Mat_VlezniFakturi_Art_Browse
