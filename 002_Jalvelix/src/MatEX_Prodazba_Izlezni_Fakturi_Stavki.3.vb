@@ -94,6 +94,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 Case "sq"
                                     Pom_Msg1 = "Nuk ka rezerva të mjaftueshme.     Rezerva : "
                                     Pom_Msg2 = "ВНИМАНИЕ !!!!!"
+                                Case Else
+                                    Pom_Msg1 = "НЕМА Доволна Залиха.     Залиха: "
+                                    Pom_Msg2 = "ВНИМАНИЕ !!!!!"
                             End Select
                             MessageBox.Show(Pom_Msg1 & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, Variables.AABrowse), Pom_Msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If
@@ -225,6 +228,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                     Pom_Msg2 = "ВНИМАНИЕ !!!!!"
                                 Case "sq"
                                     Pom_Msg1 = "Nuk ka rezerva të mjaftueshme.     Rezerva : "
+                                    Pom_Msg2 = "ВНИМАНИЕ !!!!!"
+                                Case Else
+                                    Pom_Msg1 = "НЕМА Доволна Залиха.     Залиха: "
                                     Pom_Msg2 = "ВНИМАНИЕ !!!!!"
                             End Select
                             MessageBox.Show(Pom_Msg1 & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, DG.Item(1, i).Value), Pom_Msg2, MessageBoxButtons.OK, MessageBoxIcon.Information)
