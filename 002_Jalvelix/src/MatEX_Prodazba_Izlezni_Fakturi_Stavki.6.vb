@@ -552,6 +552,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
