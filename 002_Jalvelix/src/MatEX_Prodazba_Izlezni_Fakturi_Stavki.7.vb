@@ -252,9 +252,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 ' Example: 118 at 18% gives a floor of 100.
                 If M_ProdCena_bezDDV < (M_Gar_cen / ((M_DDVStapka / 100) + 1)) Then
                     M_ProdCena_bezDDV = (M_Gar_cen / ((M_DDVStapka / 100) + 1))
-                    ' In this routine the discount amount is per unit (list minus sale), not per
-                    ' line as in routines 6 and 7.
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     ' The list price in column 5 must be non-zero, because the percent is divided
                     ' by it.
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
@@ -264,7 +262,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
                     M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
                 Else
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -273,7 +271,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
                 End If
             Else
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -343,7 +341,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
                     M_cena_bezDDV = CDbl(DG.Item(5, Row).Value)
                     M_kolicina = CDbl(DG.Item(4, Row).Value)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -353,7 +351,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
                     M_cena_bezDDV = CDbl(DG.Item(5, Row).Value)
                     M_kolicina = CDbl(DG.Item(4, Row).Value)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -364,7 +362,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
                 M_cena_bezDDV = CDbl(DG.Item(5, Row).Value)
                 M_kolicina = CDbl(DG.Item(4, Row).Value)
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 ' The list price in column 5 must be non-zero, because the percent is divided by
                 ' it.
                 M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
