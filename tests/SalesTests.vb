@@ -1688,6 +1688,33 @@ Public Class SalesTests
              End Sub)
     End Sub
 
+    ' Job 25, outgoing invoice: a line of two held at the article's guaranteed price carries the whole
+    ' line's discount, whether its price with VAT or its sale price was entered.
+    <Fact>
+    Public Sub InvoiceLineHeldAtTheGuaranteedPriceCarriesTheLinesDiscount()
+        OnUi(Sub()
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 f.DG.Rows.Add()
+                 For Each c In {5, 8, 9, 10, 11, 12, 13, 17, 19, 31}
+                     f.DG.Item(c, 0).Value = 0
+                 Next
+                 f.DG.CurrentCell = f.DG.Item(4, 0)
+                 f.DG.Item(4, 0).Value = 2
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 10.0
+                 f.DG.Item(15, 0).Value = 18.0
+                 f.DG.Item(36, 0).Value = 110.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(110.0, CDbl(f.DG.Item(10, 0).Value), 6)
+                 Assert.Equal(200.0 - CDbl(f.DG.Item(11, 0).Value), CDbl(f.DG.Item(8, 0).Value), 6)
+                 f.DG.Item(9, 0).Value = 80.0
+                 f.Matematika_DDVMK_9(0)
+                 Assert.Equal(110.0, CDbl(f.DG.Item(10, 0).Value), 3)
+                 Assert.Equal(200.0 - CDbl(f.DG.Item(11, 0).Value), CDbl(f.DG.Item(8, 0).Value), 3)
+                 f.Dispose()
+             End Sub)
+    End Sub
+
     ' Job 25, outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
     ' from, one line a receipt at that receipt's price, and no empty line is left behind.
     <Fact>
