@@ -1715,6 +1715,30 @@ Public Class SalesTests
              End Sub)
     End Sub
 
+    ' Job 25, outgoing invoice: for a firm outside the VAT system a 0 % line counts with the 5 % lines,
+    ' and the VAT of the 5 % lines before it stays in the invoice's 5 % VAT.
+    <Fact>
+    Public Sub InvoiceFivePercentVatKeepsItsLinesBeforeAZeroRateLine()
+        OnUi(Sub()
+                 Jalvelix.My.Settings.Firma_EdbMK = 0
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 For Each red In {({5.0, 100.0, 105.0}), ({0.0, 50.0, 50.0})}
+                     Dim r = f.DG.Rows.Add()
+                     f.DG.Item(1, r).Value = "T996" & r
+                     f.DG.Item(8, r).Value = 0
+                     f.DG.Item(14, r).Value = False
+                     f.DG.Item(15, r).Value = red(0)
+                     f.DG.Item(11, r).Value = red(1)
+                     f.DG.Item(12, r).Value = red(2)
+                     f.DG.Item(13, r).Value = red(2) - red(1)
+                 Next
+                 f.mat_Shumat_Gjithsej()
+                 Assert.Equal(5.0, CDbl(f.VV_DDV5.Value), 6)
+                 Assert.Equal(150.0, CDbl(f.VV_Pro5.Value), 6)
+                 f.Dispose()
+             End Sub)
+    End Sub
+
     ' Job 25, outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
     ' from, one line a receipt at that receipt's price, and no empty line is left behind.
     <Fact>
