@@ -91,9 +91,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             dt_nalog_Fin_Mat.Rows.Add(DATUM_Final, "230010", "", Final_Naod, 0, rumb(VV_DDV10.Value) * -1, 101, Mesec, PrintFID, NOVdatum_AGR, Par_OldFID)
             Fin_DDV5 = CDbl(VV_DDV5.Value)
         End If
-        If rumb(VV_DDV18.Value) <> 0 Then
-            ' Service VAT is added into the 18% line and gets no row of its own. It is posted only
-            ' when the 18% goods VAT is nonzero.
+        If rumb(VV_DDV18.Value + VV_UslDDV.Value) <> 0 Then
+            ' Service VAT is added into the 18% line and gets no row of its own. It is posted when
+            ' the 18% goods VAT and the service VAT together are nonzero.
             dt_nalog_Fin_Mat.Rows.Add(DATUM_Final, "230018", "", Final_Naod, 0, rumb(VV_DDV18.Value + VV_UslDDV.Value) * -1, 101, Mesec, PrintFID, NOVdatum_AGR, Par_OldFID)
             Fin_DDV18 = CDbl(VV_DDV18.Value)
         End If
