@@ -127,9 +127,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     Razaduzenje = dt_nalog_Fin_Mat.Rows(idx).Item(5)
 
                     Dim DatumKniz As Date = dt_nalog_Fin_Mat.Rows(idx).Item(0)
+                    Iznos = 0
+                    Zad_Raz = ""
 
-                    ' When debit equals credit neither branch runs, so Iznos and Zad_Raz keep the
-                    ' previous row's values, or 0 and "" on the first row.
+                    ' When debit equals credit neither branch runs, so the row goes out with 0 and
+                    ' no side.
                     If Zaduzenje > Razaduzenje Then
                         Iznos = Zaduzenje
                         Zad_Raz = "D" ' dolzi
@@ -203,6 +205,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             Razaduzenje = dt_nalog_Fin_Mat.Rows(idx).Item(5)
 
                             Dim DatumKniz As Date = dt_nalog_Fin_Mat.Rows(idx).Item(0)
+                            Iznos = 0
+                            Zad_Raz = ""
 
                             If Zaduzenje > Razaduzenje Then
                                 Iznos = Zaduzenje
@@ -259,6 +263,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             Razaduzenje = dt_nalog_Fin_Mat.Rows(idx).Item(5)
 
                             Dim DatumKniz As Date = dt_nalog_Fin_Mat.Rows(idx).Item(0)
+                            Iznos = 0
+                            Zad_Raz = ""
 
                             ' Storno amounts are negative, so the sides are compared by absolute
                             ' value and Iznos keeps its sign. For debit -500 and credit 0 this
