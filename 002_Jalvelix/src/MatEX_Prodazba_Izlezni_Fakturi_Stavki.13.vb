@@ -30,9 +30,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             "SELECT SUM(mat_stavki_out.Mat_Stavki_Out_IznosBezDDV), SUM(mat_stavki_out.Mat_Stavki_Out_IznosSoDDV),mat_stavki_out.Mat_Stavki_Out_DDVStapka,mat_stavki_out.Mat_Stavki_Out_Usluga,SUM(mat_stavki_out.Mat_Stavki_Out_Plan_Iznos )  FROM 	mat_stavki_out WHERE mat_stavki_out.Mat_Stavki_Out_FID = @FID and Mat_Stavki_Out_ProdMesto like @PrMesto  AND Mat_Stavki_Out_DDVStapka = @DDVStapka AND Mat_Stavki_Out_Usluga = @Usluga GROUP BY mat_stavki_out.Mat_Stavki_Out_DDVStapka, mat_stavki_out.Mat_Stavki_Out_Usluga; "
 
         Dim dt_FAKTURA As New DataTable
+        Dim MyConnection41 As MySql.Data.MySqlClient.MySqlConnection = Nothing
 
         Try
-            Dim MyConnection41 As MySql.Data.MySqlClient.MySqlConnection
             Dim MyDataAdapter41 As MySql.Data.MySqlClient.MySqlDataAdapter
             MyConnection41 = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             MyConnection41.Open()
@@ -79,6 +79,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ' A failure is only shown to the user, and the caller continues with whatever totals
             ' were set.
             MsgBox(Ex.ToString)
+        Finally
+            If MyConnection41 IsNot Nothing Then MyConnection41.Dispose()
         End Try
     End Sub
 

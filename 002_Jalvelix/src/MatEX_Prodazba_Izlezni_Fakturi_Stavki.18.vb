@@ -153,6 +153,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ' Any failure is shown as a message, and the grid keeps whatever rows were inserted
             ' before the error.
             MsgBox(ex.ToString)
+        Finally
+            If cnn IsNot Nothing Then cnn.Dispose()
         End Try
 
     End Sub
@@ -272,6 +274,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If cnn IsNot Nothing Then cnn.Dispose()
         End Try
     End Sub
 
