@@ -716,6 +716,48 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), posted by a VAT firm that keeps ledger orders: an invoice of a 660
+    ' sales point credits its 18 % goods to 741018, and its financial document names that account.
+    <Fact>
+    Public Sub InvoiceOf660SalesPointNamesTheAccountItIsPostedTo()
+        Dim klient = NewClient("Sales660" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "660000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 11)
+                     f.Par_DatumDO = New Date(2001, 10, 26)
+                     f.Par_BrDok = 9902
+                     f.Par_FakturaBr = "990210/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9202", "Sales 660", 2)
+                     f.mat_Shumat_Gjithsej()
+                     f.Btn_Snimi.PerformClick()
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(200.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
+            Assert.Equal("741018", CStr(Scalar("SELECT Mat_FinDok_Out_ProdVred18konto FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
     ' both as stock lines and as the note's own lines, and the note's print lists them.
     <Fact>
