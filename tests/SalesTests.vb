@@ -758,6 +758,51 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
+    <Fact>
+    Public Sub ServiceInvoiceOfSeveralWorkUnitsPostsItsVat()
+        Dim klient = NewClient("SalesUsl" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_MultiOE = 1
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_DatumDO = New Date(2001, 10, 27)
+                     f.Par_BrDok = 9903
+                     f.Par_FakturaBr = "990310/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9203", "Sales usluga", 2)
+                     f.DG.Item(14, 0).Value = True
+                     f.DG.Item(33, 0).Value = "740200"
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(36.0, CDbl(Scalar("SELECT COALESCE(SUM(Fin_Stav_Pobaruva), 0) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '230018'", fid)), 2)
+            Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
     ' both as stock lines and as the note's own lines, and the note's print lists them.
     <Fact>
