@@ -244,7 +244,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     DG.Item(24, ii).Value = dt.Rows(ii).Item(28)
                     ' This is overwritten on every row, so the description box ends up holding the
                     ' last grouped row's invoice description.
-                    txt_fakturaOpis.Text = dt.Rows(ii).Item(29)
+                    txt_fakturaOpis.Text = dt.Rows(ii).Item(29).ToString()
                     ' Result columns 32 and 33 are Art_Cmimi_Pakic_DDV and Art_Cmimi_Pakic.
                     DG.Item(25, ii).Value = dt.Rows(ii).Item(32)
                     DG.Item(26, ii).Value = dt.Rows(ii).Item(33)
