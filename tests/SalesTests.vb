@@ -1129,6 +1129,51 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 29: a return of services at both VAT rates, whose financial document holds the services
+    ' alone (the firm's service setting), reverses each rate's service amount and VAT in its own column.
+    <Fact>
+    Public Sub ServiceReturnReversesEachRateInItsOwnColumns()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Dim fid = "T9912FID" & konto
+        Try
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 15)
+                     f.Par_DatumDO = New Date(2001, 11, 15)
+                     f.Par_BrDok = 9912
+                     f.Par_FakturaBr = "9912/2001"
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9361", "Sales usluga 18", 1)
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 1).Value = 0
+                     Next
+                     f.DG.Item(1, 1).Value = "T9362"
+                     f.DG.CurrentCell = f.DG.Item(4, 1)
+                     f.DG.Item(4, 1).Value = 2
+                     f.DG.Item(6, 1).Value = 105.0
+                     f.DG.Item(15, 1).Value = 5.0
+                     For r = 0 To 1
+                         f.DG.Item(19, r).Value = 1
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     f.Par_VetUsluga = 1
+                     f.incizo_Fin_Dok_Faktura_Out_Storno(9912, fid, 1, 0)
+                     f.Close()
+                 End Sub)
+            Assert.Equal({-200.0, -100.0, -10.0, -18.0}, {"Usluga5", "Usluga18", "Usluga5ddv", "Usluga18ddv"}.Select(Function(c) Math.Round(CDbl(Scalar("SELECT Mat_FinDok_Out_" & c & " FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)), 2)).ToArray())
+        Finally
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
     ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
     ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
     ' Save button under the work-order type and listed with its total.
