@@ -27,10 +27,11 @@ Partial Public Class Pos_Shitje
             Case Is = 0
 
             Case Is = 1
+                Dim myEcr As Accent.Ecr.Ecr = Nothing
                 Try
 
                     ' krijimi i ekancavet me pordhim 
-                    Dim myEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
 
                     myEcr.OpenPort()
@@ -97,6 +98,10 @@ Partial Public Class Pos_Shitje
 
 
                 Catch ex As Exception
+                    Try
+                        If myEcr IsNot Nothing Then myEcr.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     ' Any language code other than "sq" or "tr" falls back to the Macedonian text,
                     ' the same as "mk".
@@ -208,10 +213,11 @@ Partial Public Class Pos_Shitje
             ' Same command sequence as case 1; only the tax-group helper differs.
             Case Is = 4 ' DUNA Computers
 
+                Dim myEcr As Accent.Ecr.Ecr = Nothing
                 Try
 
                     ' krijimi i ekancavet me pordhim 
-                    Dim myEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                     myEcr.OpenPort()
 
@@ -261,6 +267,10 @@ Partial Public Class Pos_Shitje
 
 
                 Catch ex As Exception
+                    Try
+                        If myEcr IsNot Nothing Then myEcr.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 
@@ -282,10 +292,11 @@ Partial Public Class Pos_Shitje
                 End If
 
             Case Is = 3 ' ACCENT_PF-55       ====  DUNA computers duplicate
+                Dim myEcr As Accent.Ecr.Ecr = Nothing
                 Try
 
                     ' krijimi i ekancavet me pordhim 
-                    Dim myEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                     Dim s As String
                     Dim s1 As String
@@ -355,6 +366,10 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
 
                 Catch ex As Exception
+                    Try
+                        If myEcr IsNot Nothing Then myEcr.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 
@@ -378,6 +393,7 @@ Partial Public Class Pos_Shitje
                 End If
 
             Case Is = 6 ' ACCENT_PF-55       ==== procedura e re e printerit    ACCENT 
+                Dim myEcr As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim sta As String
                     Dim kolicTxt, cenaBezDDV, rabat As Double
@@ -391,7 +407,7 @@ Partial Public Class Pos_Shitje
                     Dim s4 As String
 
 
-                    Dim myEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
 
                     myEcr.OpenPort()
@@ -440,6 +456,10 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
 
                 Catch ex As Exception
+                    Try
+                        If myEcr IsNot Nothing Then myEcr.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 
@@ -554,9 +574,10 @@ Partial Public Class Pos_Shitje
                     F5_Storno()
                 End If
             Case Is = 7 ' datex fp 700 kaso
+                Dim myEcr As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim kolic_fisk As Double
-                    Dim myEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myEcr.OpenPort()
 
                     ' Raw command 66 "1" is sent before the bill is opened. Open_Bill here
@@ -604,6 +625,10 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
 
                 Catch ex As Exception
+                    Try
+                        If myEcr IsNot Nothing Then myEcr.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 

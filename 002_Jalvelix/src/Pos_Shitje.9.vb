@@ -81,6 +81,10 @@ Partial Public Class Pos_Shitje
                     ' set.
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Try
+                        If Cmd_Message_Tatimor IsNot Nothing Then Cmd_Message_Tatimor.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     ' Any language other than "mk", "sq" or "tr" gets the Macedonian text.
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
@@ -214,6 +218,10 @@ Partial Public Class Pos_Shitje
                     Cmd_Message_Tatimor.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Try
+                        If Cmd_Message_Tatimor IsNot Nothing Then Cmd_Message_Tatimor.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -296,6 +304,10 @@ Partial Public Class Pos_Shitje
                     Cmd_Message_Tatimor.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Try
+                        If Cmd_Message_Tatimor IsNot Nothing Then Cmd_Message_Tatimor.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -375,6 +387,10 @@ Partial Public Class Pos_Shitje
                     Cmd_Message_Tatimor.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Try
+                        If Cmd_Message_Tatimor IsNot Nothing Then Cmd_Message_Tatimor.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -394,8 +410,8 @@ Partial Public Class Pos_Shitje
                 End If
             Case 7
                 'FISCAL DATEKS FP700_KS
+                Dim Cmd_Message_Tatimor As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim Cmd_Message_Tatimor As Accent.Ecr.Ecr
                     Cmd_Message_Tatimor = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     Cmd_Message_Tatimor.OpenPort()
                     ' Command 66 is sent before the receipt is opened. This device's header uses
@@ -437,6 +453,10 @@ Partial Public Class Pos_Shitje
                     Cmd_Message_Tatimor.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Try
+                        If Cmd_Message_Tatimor IsNot Nothing Then Cmd_Message_Tatimor.ClosePort()
+                    Catch
+                    End Try
                     a_U_Shtyp_Fiskalna = False
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
