@@ -130,6 +130,7 @@ Partial Public Class Mat_Kat_art
     ''' rows, so DG must not be refilled while this runs.
     ''' </summary>
     Public Sub Dateks_ks_Art_To_Fiscal()
+        Dim artVeprime As Accent.Ecr.Ecr = Nothing
         Try
             Dim Novi_Manualno As String = ""
             Dim Nr_Prasim As String = ""
@@ -137,7 +138,7 @@ Partial Public Class Mat_Kat_art
             Dim Vlerat_NDI As Double = 10000.0
             Dim Emri_Prasim As String = ""
 
-            Dim artVeprime As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+            artVeprime = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
             artVeprime.OpenPort()
             artVeprime.WriteCommand(&H6BS, "DA")
             artVeprime.WriteCommand(&H21S, "Проверка Комуникација (CU)")
@@ -231,6 +232,10 @@ Partial Public Class Mat_Kat_art
 
             artVeprime.ClosePort()
         Catch ex As Exception
+            Try
+                If artVeprime IsNot Nothing Then artVeprime.ClosePort()
+            Catch
+            End Try
             MsgBox(ex.ToString)
         End Try
 
