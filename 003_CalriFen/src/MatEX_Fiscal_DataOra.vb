@@ -14,13 +14,14 @@ Public Class MatEX_Fiscal_DataOra
 
         If My.Settings.Fiskalna_tip = 4 Then
 
+            Dim Ecr As Accent.Ecr.Ecr = Nothing
             Try
 
                 ' Date comes from c_data and time from c_Cas, with seconds always 00. For example,
                 ' 5 March 2024 at 14:07 gives "05-03-24 14:07:00".
                 Dim t_parametar As String = Format(c_data.Value, "dd") & "-" & Format(c_data.Value, "MM") & "-" & Format(c_data.Value, "yy") & " " & Format(c_Cas.Value, "HH") & ":" & Format(c_Cas.Value, "mm") & ":00"
                 ' The port name is built from the setting, so a setting of 3 opens "COM3".
-                Dim Ecr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                Ecr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                 Ecr.OpenPort()
                 Ecr.WriteCommand(&H3D, t_parametar) 'Command: == (61)     
                 Ecr.ClosePort()
@@ -30,6 +31,10 @@ Public Class MatEX_Fiscal_DataOra
                 Me.Close()
 
             Catch ex As Exception
+                Try
+                    If Ecr IsNot Nothing Then Ecr.ClosePort()
+                Catch
+                End Try
                 ' Only "mk" and "sq" show a message. For any other language the failure passes
                 ' silently.
                 Select Case _gjuha()
@@ -42,10 +47,11 @@ Public Class MatEX_Fiscal_DataOra
 
         ElseIf My.Settings.Fiskalna_tip = 1 Then
 
+            Dim Ecr As Accent.Ecr.Ecr = Nothing
             Try
 
                 Dim t_parametar As String = Format(c_data.Value, "dd") & "-" & Format(c_data.Value, "MM") & "-" & Format(c_data.Value, "yy") & " " & Format(c_Cas.Value, "HH") & ":" & Format(c_Cas.Value, "mm") & ":00"
-                Dim Ecr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                Ecr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                 Ecr.OpenPort()
                 Ecr.WriteCommand(&H3D, t_parametar) 'Command: == (61)     
                 Ecr.ClosePort()
@@ -53,6 +59,10 @@ Public Class MatEX_Fiscal_DataOra
                 Me.Close()
 
             Catch ex As Exception
+                Try
+                    If Ecr IsNot Nothing Then Ecr.ClosePort()
+                Catch
+                End Try
                 Select Case _gjuha()
                     Case "mk"
                         MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", vbCritical, "ВНИМАНИЕ !!!")
@@ -63,10 +73,11 @@ Public Class MatEX_Fiscal_DataOra
 
         ElseIf My.Settings.Fiskalna_tip = 6 Then
 
+            Dim Ecr As Accent.Ecr.Ecr = Nothing
             Try
 
                 Dim t_parametar As String = Format(c_data.Value, "dd") & "-" & Format(c_data.Value, "MM") & "-" & Format(c_data.Value, "yy") & " " & Format(c_Cas.Value, "HH") & ":" & Format(c_Cas.Value, "mm") & ":00"
-                Dim Ecr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                Ecr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                 Ecr.OpenPort()
                 ' Type 6 sends 0x21 both before and after the 0x3D date command, then 0x3F. Keep
                 ' this order, since it is the only sequence sent for this type.
@@ -79,6 +90,10 @@ Public Class MatEX_Fiscal_DataOra
                 Me.Close()
 
             Catch ex As Exception
+                Try
+                    If Ecr IsNot Nothing Then Ecr.ClosePort()
+                Catch
+                End Try
                 Select Case _gjuha()
                     Case "mk"
                         MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", vbCritical, "ВНИМАНИЕ !!!")

@@ -65,6 +65,10 @@ Public Class MatEX_Fiscal_Izveshtaj
                     ecr.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If ecr IsNot Nothing Then ecr.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -89,6 +93,10 @@ Public Class MatEX_Fiscal_Izveshtaj
                     ecr.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If ecr IsNot Nothing Then ecr.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -115,6 +123,10 @@ Public Class MatEX_Fiscal_Izveshtaj
                     ecr.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If ecr IsNot Nothing Then ecr.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -157,6 +169,10 @@ Public Class MatEX_Fiscal_Izveshtaj
                     ecr.WriteCommand(&H45, "2")
                     ecr.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If ecr IsNot Nothing Then ecr.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")

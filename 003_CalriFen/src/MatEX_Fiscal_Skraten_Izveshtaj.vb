@@ -100,14 +100,19 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                 Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                 Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
 
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     ' The port name is "COM" followed by the configured number, so 3 gives "COM3".
                     ' A new connection is opened and closed for every report.
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(79, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -119,12 +124,17 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                 Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                 Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
 
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(79, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -133,10 +143,11 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             Case 6 '6 Binea
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     ' On Binea and Geletron, two header lines are sent before the report command.
                     ' Each header is centred to 20 characters by TextCenter. The report command
@@ -147,6 +158,10 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     myComm.WriteCommand(79, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -167,10 +182,11 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                 vDo = CDate(c_do.Value)
                 [myClass].Izvestaj_Periodicen(vOd, vDo)
             Case 3 '3 Daisy
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     ' Daisy takes tab-separated fields with a trailing tab instead of a comma. The
                     ' first field is "0" here for the short report and "1" in print_Detalen for
@@ -178,6 +194,10 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     myComm.WriteCommand(94, "0" & vbTab & teksti_OD & vbTab & teksti_DO & vbTab)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -186,10 +206,11 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             Case 7 ' 7 Geletron
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(33, "")
                     myComm.WriteCommand(47, TextCenter("RAPORT I", 20))
@@ -197,6 +218,10 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     myComm.WriteCommand(79, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -235,12 +260,17 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                 Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                 Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
 
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(94, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -252,12 +282,17 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                 Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                 Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
 
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(94, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -266,10 +301,11 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             Case 6 '6 Binea
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(33, "")
                     myComm.WriteCommand(47, TextCenter("DETALEN", 20))
@@ -277,6 +313,10 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     myComm.WriteCommand(94, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -285,16 +325,21 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             Case 3 '3 Daisy
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     ' "1" selects the detailed report. print_Skraten sends the same command 94
                     ' with "0".
                     myComm.WriteCommand(94, "1" & vbTab & teksti_OD & vbTab & teksti_DO & vbTab)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -303,10 +348,11 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             Case 7 ' 7 Geletron
+                Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
                     Dim teksti_OD As String = Format(OdData, "dd") + Format(OdData, "MM") + Format(OdData, "yy")
                     Dim teksti_DO As String = Format(dodata, "dd") + Format(dodata, "MM") + Format(dodata, "yy")
-                    Dim myComm As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    myComm = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     myComm.OpenPort()
                     myComm.WriteCommand(33, "")
                     myComm.WriteCommand(47, TextCenter("RAPORT", 20))
@@ -314,6 +360,10 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     myComm.WriteCommand(94, teksti_OD & "," & teksti_DO)
                     myComm.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If myComm IsNot Nothing Then myComm.ClosePort()
+                    Catch
+                    End Try
                     Select Case _gjuha()
                         Case "mk"
                             MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")

@@ -61,8 +61,9 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                 End Try
 
             Case 4 'Za Custom Aparat
+                Dim fp As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                     fp.OpenPort()
                     ' The signed amount goes as its text, e.g. -150 is sent as "-150".
@@ -70,6 +71,10 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                     fp.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If fp IsNot Nothing Then fp.ClosePort()
+                    Catch
+                    End Try
                     Dim _jaz_saat = _gjuha()
 
                     If _jaz_saat = "mk" Then
@@ -82,14 +87,19 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
 
             Case 1
 
+                Dim fp As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                    fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                     fp.OpenPort()
                     fp.WriteCommand(&H46, t_iznos.Value.ToString)
                     fp.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If fp IsNot Nothing Then fp.ClosePort()
+                    Catch
+                    End Try
                     Dim _jaz_saat = _gjuha()
 
                     If _jaz_saat = "mk" Then
@@ -102,8 +112,8 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
 
             Case 6 'Za Datecs 1109F
 
+                Dim _Datecs As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim _Datecs As Accent.Ecr.Ecr
 
                     _Datecs = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
@@ -117,6 +127,10 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                     _Datecs.ClosePort()
 
                 Catch ex As Exception
+                    Try
+                        If _Datecs IsNot Nothing Then _Datecs.ClosePort()
+                    Catch
+                    End Try
                     Dim _jaz_saat = _gjuha()
 
                     If _jaz_saat = "mk" Then
@@ -152,14 +166,19 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                 ' the "0" branch.
                 If ammount < 0 Then
                     ammount = ammount * (-1)
+                    Dim fp As Accent.Ecr.Ecr = Nothing
                     Try
-                        Dim fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                        fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                         fp.OpenPort()
                         fp.WriteCommand(&H46, "1" & vbTab & ammount & vbTab)
                         fp.ClosePort()
 
                     Catch ex As Exception
+                        Try
+                            If fp IsNot Nothing Then fp.ClosePort()
+                        Catch
+                        End Try
                         Dim _jaz_saat = _gjuha()
 
                         If _jaz_saat = "mk" Then
@@ -169,14 +188,19 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                         End If
                     End Try
                 Else
+                    Dim fp As Accent.Ecr.Ecr = Nothing
                     Try
-                        Dim fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
+                        fp = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                         fp.OpenPort()
                         fp.WriteCommand(&H46, "0" & vbTab & ammount & vbTab)
                         fp.ClosePort()
 
                     Catch ex As Exception
+                        Try
+                            If fp IsNot Nothing Then fp.ClosePort()
+                        Catch
+                        End Try
                         Dim _jaz_saat = _gjuha()
 
                         If _jaz_saat = "mk" Then
@@ -188,8 +212,8 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                 End If
 
             Case 7 'Za Datecs 350F
+                Dim _Datecs As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim _Datecs As Accent.Ecr.Ecr
 
                     _Datecs = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
@@ -201,6 +225,10 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                     _Datecs.WriteCommand(&H46, t_iznos.Value.ToString)
                     _Datecs.ClosePort()
                 Catch ex As Exception
+                    Try
+                        If _Datecs IsNot Nothing Then _Datecs.ClosePort()
+                    Catch
+                    End Try
                     Dim _jaz_saat = _gjuha()
 
                     If _jaz_saat = "mk" Then
