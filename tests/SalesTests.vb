@@ -842,6 +842,37 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26 with job 25: a delivery note invoiced from its list brings all its lines into the invoice,
+    ' also when the note holds no invoice description.
+    <Fact>
+    Public Sub InvoicedDeliveryNoteBringsAllItsLines()
+        Dim fid = "T9951FID" & New Random().Next(10000, 99999)
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9951', 'T9951', 'Sales fakturirana 1', 'KOM'), ('T9952', 'T9952', 'Sales fakturirana 2', 'KOM')")
+        Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_Opis_Faktura) VALUES (@p0, '663000', 1, 'T9951', 'Sales fakturirana 1', 1, NULL), (@p0, '663000', 2, 'T9952', 'Sales fakturirana 2', 2, NULL)", fid)
+        Try
+            Dim lines As String() = Nothing
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "faktura"
+                     f.Par_IspFakt = {fid}
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_DatumDO = New Date(2001, 10, 12)
+                     f.Show()
+                     Application.DoEvents()
+                     lines = Cells(f.DG, 1)
+                     f.Close()
+                 End Sub)
+            Assert.Equal({"T9951", "T9952"}, lines)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
+
+        End Try
+    End Sub
+
     ' Job 26, the delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
     ' description item of the menu that a right-click opens is written to the note right-clicked, not to the
     ' note the grid's cursor is on.
