@@ -416,10 +416,10 @@ Partial Public Class MatEX_Prodazba_Print
 
         Rpt_Exc_Prenos_Grup.txt_EmriFirme.Value = My.Settings.Firma_Emri
 
-        ' Image.FromFile throws if the file named after the company in the startup folder is
+        ' LoadLogo throws if the file named after the company in the startup folder is
         ' missing. Nothing here catches that, so the preview is never shown. The company name must
         ' also form a valid file name.
-        Rpt_Exc_Prenos_Grup.PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Rpt_Exc_Prenos_Grup.PictureBox1.Value = LoadLogo()
         Rpt_Exc_Prenos_Grup.txt_FZiro1.Value = My.Settings.Firma_Ziro1
         Rpt_Exc_Prenos_Grup.t_Edb.Value = My.Settings.Firma_EDB
         Rpt_Exc_Prenos_Grup.t_Deponent.Value = My.Settings.Firma_Depo1

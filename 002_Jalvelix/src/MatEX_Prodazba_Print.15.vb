@@ -46,8 +46,8 @@ Partial Public Class MatEX_Prodazba_Print
         End If
 
         ' The logo file is named after the company name setting and must exist in AppStartup.
-        ' Image.FromFile throws if the file is missing, and then no preview is shown.
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ' LoadLogo throws if the file is missing, and then no preview is shown.
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -195,7 +195,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RPT_SQL.ConnectionString = My.Settings.DBConnStr
         report.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         report.RPT_SQL.SelectCommand = SqlStr
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -222,7 +222,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RPT_SQL.ConnectionString = My.Settings.DBConnStr
         report.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         report.RPT_SQL.SelectCommand = SqlStr
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -247,7 +247,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RPT_SQL.ConnectionString = My.Settings.DBConnStr
         report.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         report.RPT_SQL.SelectCommand = SqlStr
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -272,7 +272,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RPT_SQL.ConnectionString = My.Settings.DBConnStr
         report.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         report.RPT_SQL.SelectCommand = SqlStr
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -297,7 +297,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RPT_SQL.ConnectionString = My.Settings.DBConnStr
         report.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         report.RPT_SQL.SelectCommand = SqlStr
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -335,7 +335,7 @@ Partial Public Class MatEX_Prodazba_Print
         ' returns.
         report.t_Data_OD.Value = par_DatumOD
         report.t_Data_Do.Value = par_DatumDO
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
@@ -366,7 +366,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.t_Femail.Value = My.Settings.Firma_Tel & " * " & My.Settings.Firma_email & " * " & My.Settings.Firma_web
         report.t_FDeponent.Value = My.Settings.Firma_Depo1
         report.txt_FEDB.Value = My.Settings.Firma_EDB
-        report.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         ' The receipt is laid out twice on the page, and the second copy needs its own header
         ' values and logo set the same way as the first.
@@ -375,7 +375,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.t_Femail2.Value = My.Settings.Firma_Tel & " * " & My.Settings.Firma_email & " * " & My.Settings.Firma_web
         report.t_FDeponent2.Value = My.Settings.Firma_Depo1
         report.txt_FEDB2.Value = My.Settings.Firma_EDB
-        report.PictureBox2.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report.PictureBox2.Value = LoadLogo()
         ' Only a positive document number rebinds both receipt-number boxes to the Kasabr field.
         ' Otherwise they keep whatever value the report design gives them.
         If Par_BrDOk > 0 Then

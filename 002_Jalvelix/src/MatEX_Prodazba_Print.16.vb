@@ -136,9 +136,9 @@ Partial Public Class MatEX_Prodazba_Print
         Rpt_KDFI.T_od.Value = par_DatumOD
         Rpt_KDFI.T_DO.Value = par_DatumDO
         ' The logo must be a .jpg named after the company name in the startup folder.
-        ' Bitmap.FromFile throws if the file is missing, and there is no Try here, so the
-        ' exception goes to the caller. GDI+ keeps the file locked while the image is alive.
-        Rpt_KDFI.pictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ' LoadLogo throws if the file is missing, and there is no Try here, so the
+        ' exception goes to the caller.
+        Rpt_KDFI.pictureBox1.Value = LoadLogo()
         Rpt_KDFI.t_kasa.Value = par_Konto
         Rpt_KDFI.t_Org_ED.Value = Par_OE
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
@@ -161,7 +161,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt_Print.RPT_SQL.SelectCommandType = Telerik.Reporting.SqlDataSourceCommandType.Text
         rpt_Print.RPT_SQL.SelectCommand = SQLDolzniciPoZgradi
 
-        rpt_Print.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rpt_Print.PictureBox1.Value = LoadLogo()
         rpt_Print.txt_EmriFirme.Value = My.Settings.Firma_Emri
         rpt_Print.t_emri2.Value = My.Settings.Firma_Emri
         rpt_Print.t_EDB.Value = My.Settings.Firma_EDB
@@ -203,7 +203,7 @@ Partial Public Class MatEX_Prodazba_Print
         Else
             Rpt_Poracka_Od_Klienti.txt_FEDB.Value = "MK " & My.Settings.Firma_EDB
         End If
-        Rpt_Poracka_Od_Klienti.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Rpt_Poracka_Od_Klienti.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = Rpt_Poracka_Od_Klienti
@@ -242,7 +242,7 @@ Partial Public Class MatEX_Prodazba_Print
         Else
             Rpt_Poracka_Od_Klienti.txt_FEDB.Value = "MK " & My.Settings.Firma_EDB
         End If
-        Rpt_Poracka_Od_Klienti.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Rpt_Poracka_Od_Klienti.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = Rpt_Poracka_Od_Klienti
@@ -336,7 +336,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         rpt_Print.t_FEmriFirmes.Value = My.Settings.Firma_Emri
         rpt_Print.t_FAdresa.Value = My.Settings.Firma_Adresa & "  " & My.Settings.Firma_AdresaBr & " * " & My.Settings.Firma_Mesto & " * " & My.Settings.Firma_Zip
-        rpt_Print.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rpt_Print.PictureBox1.Value = LoadLogo()
         rpt_Print.t_Femail.Value = My.Settings.Firma_Tel & " * " & My.Settings.Firma_email & " * " & My.Settings.Firma_web
         rpt_Print.t_fZiro.Value = My.Settings.Firma_Ziro1
         rpt_Print.t_FDeponent.Value = My.Settings.Firma_Depo1

@@ -30,9 +30,9 @@ Partial Public Class MatEX_Prodazba_Print
 
         report1.t_FEmriFirmes.Value = My.Settings.Firma_Emri
         report1.t_FAdresa.Value = My.Settings.Firma_Adresa + "  " + My.Settings.Firma_AdresaBr + " * " + My.Settings.Firma_Mesto + " * " + My.Settings.Firma_Zip
-        ' Image.FromFile throws if no logo file named after the company exists in the startup
+        ' LoadLogo throws if no logo file named after the company exists in the startup
         ' folder, so the preview fails before it is shown.
-        report1.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report1.PictureBox1.Value = LoadLogo()
         report1.t_Femail.Value = My.Settings.Firma_Tel + " * " + My.Settings.Firma_email + " * " + My.Settings.Firma_web
         report1.t_fZiro.Value = My.Settings.Firma_Ziro1
         report1.t_FDeponent.Value = My.Settings.Firma_Depo1
@@ -92,7 +92,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         report1.t_FEmriFirmes.Value = My.Settings.Firma_Emri
         report1.t_FAdresa.Value = My.Settings.Firma_Adresa + "  " + My.Settings.Firma_AdresaBr + " * " + My.Settings.Firma_Mesto + " * " + My.Settings.Firma_Zip
-        report1.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report1.PictureBox1.Value = LoadLogo()
         report1.t_fZiro.Value = My.Settings.Firma_Ziro1
         report1.t_FDeponent.Value = My.Settings.Firma_Depo1
         report1.txt_FEDB.Value = "MK " + My.Settings.Firma_EDB
@@ -101,7 +101,7 @@ Partial Public Class MatEX_Prodazba_Print
         ' same settings values.
         report1.t_FEmriFirmes2.Value = My.Settings.Firma_Emri
         report1.t_FAdresa2.Value = My.Settings.Firma_Adresa + "  " + My.Settings.Firma_AdresaBr + " * " + My.Settings.Firma_Mesto + " * " + My.Settings.Firma_Zip
-        report1.PictureBox2.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report1.PictureBox2.Value = LoadLogo()
         report1.t_fZiro2.Value = My.Settings.Firma_Ziro1
         report1.t_FDeponent2.Value = My.Settings.Firma_Depo1
         report1.txt_FEDB2.Value = "MK " + My.Settings.Firma_EDB
@@ -127,7 +127,7 @@ Partial Public Class MatEX_Prodazba_Print
         report1.RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
         report1.RPT_SQL.SelectCommand = Par_RPT_SQL
 
-        report1.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        report1.PictureBox1.Value = LoadLogo()
         report1.txt_EmriFirme.Value = My.Settings.Firma_Emri
         report1.txt_EDB.Value = My.Settings.Firma_EDB
         report1.t_Datum_OD.Value = par_DatumOD

@@ -22,7 +22,7 @@ Partial Public Class MatEX_Prodazba_Print
         ReportDoc.RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
         ReportDoc.RPT_SQL.SelectCommand = strSQL
         '------------------------------------------------------------------sql source-------------------------------------------------------------------
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         ' InstanceReportSource wraps the already configured report object, so every property set
         ' above takes effect when the viewer renders it.
         Dim report = New Telerik.Reporting.InstanceReportSource()
@@ -105,7 +105,7 @@ Partial Public Class MatEX_Prodazba_Print
         ReportDoc.RPT_SQL.SelectCommandType = SqlDataSourceCommandType.Text
         ReportDoc.RPT_SQL.SelectCommand = strSQL
         '------------------------------------------------------------------sql source-------------------------------------------------------------------
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         Dim report = New Telerik.Reporting.InstanceReportSource()
         report.ReportDocument = ReportDoc
         '-------------------------------------------------------------------------------
@@ -128,7 +128,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         ' Same logo lookup as the tickets, so a missing file stops this report before the viewer
         ' is touched.
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         ReportDoc.txt_EmriFirme.Value = My.Settings.Firma_Emri
         ' Address pieces are joined with two spaces and a dash; "Main St", "5" and "Town" give
         ' "Main St  5 - Town".
@@ -178,7 +178,7 @@ Partial Public Class MatEX_Prodazba_Print
         ' query then matches only rows whose Mat_ST_IN_Pr1 is empty.
         ReportDoc.RPT_SQL.Parameters.Add("@OE", DbType.String, If(Par_OE, ""))
         '------------------------------------------------------------------sql source-------------------------------------------------------------------
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         ReportDoc.txt_EmriFirme.Value = My.Settings.Firma_Emri
         ReportDoc.txt_EDB.Value = My.Settings.Firma_EDB
         Dim report = New Telerik.Reporting.InstanceReportSource()
@@ -222,7 +222,7 @@ Partial Public Class MatEX_Prodazba_Print
         ReportDoc.RPT_SQL.SelectCommand = strSQL
         ReportDoc.RPT_SQL.Parameters.Add("@OE", DbType.String, If(Par_OE, ""))
         '------------------------------------------------------------------sql source-------------------------------------------------------------------
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         ReportDoc.txt_EmriFirme.Value = My.Settings.Firma_Emri
         ReportDoc.txt_EDB.Value = My.Settings.Firma_EDB
         Dim report = New Telerik.Reporting.InstanceReportSource()
@@ -264,7 +264,7 @@ Partial Public Class MatEX_Prodazba_Print
         ReportDoc.RPT_SQL.SelectCommand = strSQL
         ReportDoc.RPT_SQL.Parameters.Add("@OE", DbType.String, If(Par_OE, ""))
         '------------------------------------------------------------------sql source-------------------------------------------------------------------
-        ReportDoc.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        ReportDoc.PictureBox1.Value = LoadLogo()
         ReportDoc.txt_EmriFirme.Value = My.Settings.Firma_Emri
         ReportDoc.txt_EDB.Value = My.Settings.Firma_EDB
         Dim report = New Telerik.Reporting.InstanceReportSource()

@@ -208,10 +208,9 @@ Partial Public Class MatEX_Prodazba_Print
             it.f_Vlez_vrednost.Visible = False
         End If
 
-        ' Image.FromFile throws if no file named after the full company name sits in AppStartup. A
-        ' company name with characters not allowed in file names fails the same way. The file
-        ' stays locked while the image is in use.
-        it.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        ' LoadLogo throws if no file named after the full company name sits in AppStartup. A
+        ' company name with characters not allowed in file names fails the same way.
+        it.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As Telerik.Reporting.InstanceReportSource
         instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -250,7 +249,7 @@ Partial Public Class MatEX_Prodazba_Print
         End If
         it.t_Data_OD.Value = CStr(par_DatumOD)
         it.t_Data_Do.Value = CStr(par_DatumDO)
-        it.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        it.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As Telerik.Reporting.InstanceReportSource
         instanceReportSource = New Telerik.Reporting.InstanceReportSource()
@@ -302,7 +301,7 @@ Partial Public Class MatEX_Prodazba_Print
         it.txt_Direktor.Value = " Legal representative , " + Char_Convert_Kir_To_Lat(Kthe_Emrin_Mbiemrin_Username(CInt(My.Settings.App_user_id)))
         it.txt_iban1.Value = My.Settings.Firma_IBAN1
         it.txt_SwiftCode1.Value = My.Settings.Firma_SWIFT1
-        it.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        it.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As Telerik.Reporting.InstanceReportSource
         instanceReportSource = New Telerik.Reporting.InstanceReportSource()

@@ -127,8 +127,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         ' The logo is read from a file named after the company, with a .jpg extension, in the
         ' AppStartup folder. If the file is missing this throws, and no preview is shown.
-        ' Image.FromFile keeps the file locked while the image is alive.
-        report.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         ' The report is fully set up before it becomes the viewer's source. RefreshReport
         ' processes it and runs the query, so every parameter and field must be set above this
@@ -161,7 +160,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.txt_EmriFirme.Value = My.MySettings.Default.Firma_Emri
         report.txt_FAdresa.Value = My.MySettings.Default.Firma_Adresa & "  " & My.MySettings.Default.Firma_AdresaBr & " * " & _
         My.MySettings.Default.Firma_Mesto & " * " & My.MySettings.Default.Firma_Zip
-        report.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -192,7 +191,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.txt_EmriFirme.Value = My.MySettings.Default.Firma_Emri
         report.txt_FAdresa.Value = My.MySettings.Default.Firma_Adresa & "  " & My.MySettings.Default.Firma_AdresaBr & " * " & _
         My.MySettings.Default.Firma_Mesto & " * " & My.MySettings.Default.Firma_Zip
-        report.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")
+        report.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource = New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
@@ -248,7 +247,7 @@ Partial Public Class MatEX_Prodazba_Print
         report.RptSQL.Parameters.Add("@TipNalog", DbType.String, If(par_TipNalog, ""))
 
         'REPORT - FIRMA
-        report.pictureBox1.Value = Image.FromFile(AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")
+        report.pictureBox1.Value = LoadLogo()
         report.t_Firma.Value = My.MySettings.Default.Firma_Emri
         ' The header shows the full DateTime values, while the query compares dates only.
         report.txt_Data_Od.Value = par_DatumOD

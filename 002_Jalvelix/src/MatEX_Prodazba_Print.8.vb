@@ -165,9 +165,9 @@ Partial Public Class MatEX_Prodazba_Print
 
         End If
 
-        ' Image.FromFile throws if the logo named after Firma_Emri is missing. This happens before
+        ' LoadLogo throws if the logo named after Firma_Emri is missing. This happens before
         ' the viewer is touched, so no preview appears.
-        rep.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rep.PictureBox1.Value = LoadLogo()
 
         ' The source wraps this configured instance. Changes made to rep after RefreshReport are
         ' not in the preview.
@@ -305,7 +305,7 @@ Partial Public Class MatEX_Prodazba_Print
         End If
 
 
-        rep.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rep.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = rep
@@ -438,7 +438,7 @@ Partial Public Class MatEX_Prodazba_Print
         End If
 
 
-        rep.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rep.PictureBox1.Value = LoadLogo()
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = rep
@@ -474,7 +474,7 @@ Partial Public Class MatEX_Prodazba_Print
         ' Street and number are joined by two spaces, and the remaining parts by " * ".
         rpt.t_FAdresa.Value = My.Settings.Firma_Adresa & "  " & My.Settings.Firma_AdresaBr & " * " & My.Settings.Firma_Mesto & " * " & My.Settings.Firma_Zip
         ' This throws if the logo file is missing, as in the invoice methods.
-        rpt.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        rpt.PictureBox1.Value = LoadLogo()
         rpt.t_Femail.Value = My.Settings.Firma_Tel & " * " & My.Settings.Firma_email & " * " & My.Settings.Firma_web
         rpt.t_fZiro.Value = My.Settings.Firma_Ziro1
         rpt.t_FDeponent.Value = My.Settings.Firma_Depo1

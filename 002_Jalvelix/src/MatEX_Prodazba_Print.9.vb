@@ -344,9 +344,9 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB.Value = My.Settings.Firma_EDB
 
-        ' Image.FromFile throws if the logo file named after Firma_Emri is missing from
-        ' AppStartup. The file stays locked while the image is held.
-        rpt.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        ' LoadLogo throws if the logo file named after Firma_Emri is missing from
+        ' AppStartup.
+        rpt.PictureBox1.Value = LoadLogo()
 
         ' The fields ending in 2 are filled exactly like the first set, so any change to the
         ' header must be made to both.
@@ -357,7 +357,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent2.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB2.Value = My.Settings.Firma_EDB
 
-        rpt.PictureBox2.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        rpt.PictureBox2.Value = LoadLogo()
 
         ' The voucher number is bound to the Kasabr column only when Par_BrDOk is positive.
         ' Otherwise both copies keep the value set in the report design.
@@ -396,9 +396,9 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB.Value = My.Settings.Firma_EDB
 
-        ' Image.FromFile throws if the logo file named after Firma_Emri is missing from
-        ' AppStartup. The file stays locked while the image is held.
-        rpt.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        ' LoadLogo throws if the logo file named after Firma_Emri is missing from
+        ' AppStartup.
+        rpt.PictureBox1.Value = LoadLogo()
 
         ' The fields ending in 2 are filled exactly like the first set, so any change to the
         ' header must be made to both. This voucher also prints the Ziro1 account, which the
@@ -410,7 +410,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent2.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB2.Value = My.Settings.Firma_EDB
 
-        rpt.PictureBox2.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        rpt.PictureBox2.Value = LoadLogo()
 
         Dim instanceReportSource2 As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource2.ReportDocument = rpt
