@@ -134,8 +134,8 @@ Partial Public Class MatEX_Prodazba_Print
             ' two decimals.
             report1.txt_VkupnoPlat.Value = NUmDec2(Prod_VredBezDDV18 + Prod_VredBezDDV8 + Prod_VredBezDDV5 + Prod_DDV5 + Prod_DDV8 + Prod_DDV18 + Prod_DDV10 + Prod_VredBezDDV10 + Prod_VredBezDDV0, My.Settings.Firma_RumbDec).ToString("N2")
         Else
-            ' Here the zero-rate base is written into the 18% row with zero VAT. Because txt_DDV18
-            ' also becomes "0.00", the check further down hides that whole row.
+            ' Here the zero-rate base is written into the 18% row with zero VAT, and the check
+            ' further down leaves that row shown.
             MeriteDhenatSumat(Par_FID, 0)
 
             report1.txt_Osn18.Value = Prod_VredBezDDV0.ToString("N2")
@@ -143,7 +143,7 @@ Partial Public Class MatEX_Prodazba_Print
             report1.txt_VkupnoDDV18levo.Value = Prod_VredBezDDV0.ToString("N2")
             report1.txt_DDV18.Value = (0).ToString("N2")
 
-            ' Setting these to "0.00" makes the checks below hide the 5%, 8% and 10% rows.
+            ' Setting these to zero makes the checks below hide the 5%, 8% and 10% rows.
             report1.txt_DDV5.Value = (0).ToString("N2")
             report1.txt_DDV8.Value = (0).ToString("N2")
             report1.txt_DDV10.Value = (0).ToString("N2")
@@ -230,11 +230,10 @@ Partial Public Class MatEX_Prodazba_Print
             report1.txt_rbrShifra.Value = "=SUBSTR(Fields.Mat_Stavki_Out_ProdMesto,0,3) + ' ' + Fields.Mat_Stavki_Out_Sifra"
         End If
 
-        ' Hiding depends on the exact text "0.00" that ToString("N2") produced above. Under a
-        ' culture with a comma decimal separator this does not match, and the row stays visible.
-        ' The check uses the VAT amount, so a rate whose VAT prints as zero is hidden even if its
-        ' base does not.
-        If report1.txt_DDV5.Value = "0.00" Then
+        ' A row is hidden when its VAT text equals zero formatted with N2 in the current culture,
+        ' as above. The check uses the VAT amount, so a rate whose VAT prints as zero is hidden
+        ' even if its base does not.
+        If report1.txt_DDV5.Value = 0.ToString("N2") Then
             report1.txt_DDV5.Visible = False
             report1.t_J_Down_DDV5.Visible = False
             report1.TextBox85.Visible = False
@@ -243,7 +242,7 @@ Partial Public Class MatEX_Prodazba_Print
             report1.txt_VkupnoDDV5levo.Visible = False
         End If
 
-        If report1.txt_DDV8.Value = "0.00" Then
+        If report1.txt_DDV8.Value = 0.ToString("N2") Then
             report1.txt_DDV8.Visible = False
             report1.t_J_Down_DDV8.Visible = False
             report1.TextBox9.Visible = False
@@ -252,7 +251,7 @@ Partial Public Class MatEX_Prodazba_Print
             report1.txt_VkupnoDDV8levo.Visible = False
         End If
 
-        If report1.txt_DDV10.Value = "0.00" Then
+        If report1.txt_DDV10.Value = 0.ToString("N2") Then
             report1.txt_DDV10.Visible = False
             report1.t_J_Down_DDV10.Visible = False
             report1.TextBox10.Visible = False
@@ -261,7 +260,7 @@ Partial Public Class MatEX_Prodazba_Print
             report1.txt_VkupnoDDV10levo.Visible = False
         End If
 
-        If report1.txt_DDV18.Value = "0.00" Then
+        If My.Settings.Firma_EdbMK = 1 AndAlso report1.txt_DDV18.Value = 0.ToString("N2") Then
             report1.txt_DDV18.Visible = False
             report1.t_J_Down_DDV18.Visible = False
             report1.TextBox86.Visible = False

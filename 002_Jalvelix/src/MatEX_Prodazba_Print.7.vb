@@ -116,8 +116,8 @@ Partial Public Class MatEX_Prodazba_Print
 
         Else
 
-            ' The whole invoice goes into the 18% slots as a 0% base. VAT 18 is set to 0.00 so the
-            ' row check below hides that row.
+            ' The whole invoice goes into the 18% slots as a 0% base, and the row check below
+            ' leaves that row shown.
             MeriteDhenatSumat(Par_FID, 0)
             ReportA.txt_Osn18.Value = Prod_VredBezDDV0.ToString("N2")
             ReportA.txt_ddvOsn18.Value = (0).ToString("N2")
@@ -247,9 +247,9 @@ Partial Public Class MatEX_Prodazba_Print
             MsgBox(ex.ToString)
 
         End Try
-        ' A rate row is hidden only when its VAT text is exactly "0.00", as produced by N2. A rate
-        ' whose VAT rounds to zero is therefore hidden even with a nonzero base.
-        If ReportA.txt_DDV5.Value = "0.00" Then
+        ' A rate row is hidden only when its VAT text equals zero as N2 formats it in the current
+        ' culture. A rate whose VAT rounds to zero is therefore hidden even with a nonzero base.
+        If ReportA.txt_DDV5.Value = 0.ToString("N2") Then
             ReportA.txt_DDV5.Visible = False
             ReportA.t_J_Down_DDV5.Visible = False
             ReportA.TextBox85.Visible = False
@@ -258,7 +258,7 @@ Partial Public Class MatEX_Prodazba_Print
             ReportA.txt_VkupnoDDV5levo.Visible = False
         End If
 
-        If ReportA.txt_DDV8.Value = "0.00" Then
+        If ReportA.txt_DDV8.Value = 0.ToString("N2") Then
             ReportA.txt_DDV8.Visible = False
             ReportA.t_J_Down_DDV8.Visible = False
             ReportA.TextBox9.Visible = False
@@ -267,7 +267,7 @@ Partial Public Class MatEX_Prodazba_Print
             ReportA.txt_VkupnoDDV8levo.Visible = False
         End If
 
-        If ReportA.txt_DDV10.Value = "0.00" Then
+        If ReportA.txt_DDV10.Value = 0.ToString("N2") Then
             ReportA.txt_DDV10.Visible = False
             ReportA.t_J_Down_DDV10.Visible = False
             ReportA.TextBox10.Visible = False
@@ -276,7 +276,7 @@ Partial Public Class MatEX_Prodazba_Print
             ReportA.txt_VkupnoDDV10levo.Visible = False
         End If
 
-        If ReportA.txt_DDV18.Value = "0.00" Then
+        If My.Settings.Firma_EdbMK = 1 AndAlso ReportA.txt_DDV18.Value = 0.ToString("N2") Then
             ReportA.txt_DDV18.Visible = False
             ReportA.t_J_Down_DDV18.Visible = False
             ReportA.TextBox86.Visible = False
