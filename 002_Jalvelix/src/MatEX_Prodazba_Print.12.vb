@@ -104,7 +104,7 @@ Partial Public Class MatEX_Prodazba_Print
 
         ' This is a Telerik expression evaluated per row, joining the customer's place and tax
         ' number with a space.
-        Mat_EX_Print_Faktura.txt_KupVendiTel.Value = "=Fields.Mat_Stavki_Out_Klient_Mesto + ' ' + Klient_NrTatimor"
+        Mat_EX_Print_Faktura.txt_KupVendiTel.Value = "=Fields.Mat_Stavki_Out_Klient_Mesto + ' ' + Fields.Klient_NrTatimor"
 
         If My.Settings.Firma_EdbMK = 1 Then
             ' Each rate block reads the Prod_ fields right after its own MeriteDhenatSumat call.

@@ -79,7 +79,7 @@ Partial Class Mat_EX_Print_Faktura
         Me.txt_KupVendiTel.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10.0R)
         Me.txt_KupVendiTel.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txt_KupVendiTel.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txt_KupVendiTel.Value = "= Fields.KlientSubEmri + ' / ' + Klient_NrTatimor"
+        Me.txt_KupVendiTel.Value = "= Fields.KlientSubEmri + ' / ' + Fields.Klient_NrTatimor"
         '
         'txt_KupAdresa
         '
