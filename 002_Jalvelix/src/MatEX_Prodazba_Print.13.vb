@@ -328,13 +328,13 @@ Partial Public Class MatEX_Prodazba_Print
     End Function
 
     ''' <summary>
-    ''' Sums quantity times margin for the same filters as Shumat_Vec. When the Kol tested by the IF
-    ''' is negative the sum is negated. For example, Kol -2 with MarzaDen 10 gives SUM -20, returned
+    ''' Sums quantity times margin for the same filters as Shumat_Vec. When the summed Kol is
+    ''' negative the sum is negated. For example, Kol -2 with MarzaDen 10 gives SUM -20, returned
     ''' as 20.
     ''' </summary>
     Function Shumat_Marza_Vec(tatimi As Byte, TIP_DOK As String, Br_DOK As Integer, Par_Prod_mesto As String) As Double
         Dim SQL_Shumat As String
-        SQL_Shumat = "  SELECT IF( mat_stavki_in.Mat_ST_IN_Kol < 0, SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen) *-1 , SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen)) FROM mat_stavki_in WHERE mat_stavki_in.Mat_ST_IN_DDVStapka = " & tatimi & " AND mat_stavki_in.Mat_ST_IN_TipDok = @TipDok" + _
+        SQL_Shumat = "  SELECT IF( SUM(mat_stavki_in.Mat_ST_IN_Kol) < 0, SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen) *-1 , SUM(mat_stavki_in.Mat_ST_IN_Kol * mat_stavki_in.Mat_ST_IN_MarzaDen)) FROM mat_stavki_in WHERE mat_stavki_in.Mat_ST_IN_DDVStapka = " & tatimi & " AND mat_stavki_in.Mat_ST_IN_TipDok = @TipDok" + _
                     " AND mat_stavki_in.Mat_ST_IN_BrDok = " & Br_DOK & "  AND mat_stavki_in.Mat_ST_IN_Oprema = 0 AND mat_stavki_in.Mat_St_In_Usluga = 0 AND mat_stavki_in.Mat_ST_IN_Pr1 = @ProdMesto"
 
         Dim MyConn2 As MySql.Data.MySqlClient.MySqlConnection
