@@ -324,14 +324,15 @@ Partial Public Class MatEX_Prodazba_Print
 
         Dim DataTable_DM_Nadv_KontoKart As New DataTable
         Try
-            Dim ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            ConnStr.Open()
-            Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
-            DataTable_DM_Nadv_KontoKart.Clear()
-            Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
-            Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
-            Adapter.Fill(DataTable_DM_Nadv_KontoKart)
-            ConnStr.Close()
+            Using ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                ConnStr.Open()
+                Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
+                DataTable_DM_Nadv_KontoKart.Clear()
+                Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
+                Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
+                Adapter.Fill(DataTable_DM_Nadv_KontoKart)
+                ConnStr.Close()
+            End Using
 
             If DataTable_DM_Nadv_KontoKart.Rows.Count > 0 Then
                 ' SUM over no matching rows still returns one row holding NULL. This branch is
@@ -365,14 +366,15 @@ Partial Public Class MatEX_Prodazba_Print
         Dim DataTable_DM_Nadv_KontoKart As New DataTable
         Try
 
-            Dim ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-            ConnStr.Open()
-            Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
-            DataTable_DM_Nadv_KontoKart.Clear()
-            Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
-            Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
-            Adapter.Fill(DataTable_DM_Nadv_KontoKart)
-            ConnStr.Close()
+            Using ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                ConnStr.Open()
+                Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
+                DataTable_DM_Nadv_KontoKart.Clear()
+                Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
+                Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
+                Adapter.Fill(DataTable_DM_Nadv_KontoKart)
+                ConnStr.Close()
+            End Using
 
             If DataTable_DM_Nadv_KontoKart.Rows.Count > 0 Then
 
