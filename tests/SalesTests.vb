@@ -716,6 +716,40 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), and the customer's return (RB127): a company outside the VAT system
+    ' (Firma_EdbMK 0) prints the document's base in the 18 % row with no VAT, and that row is shown.
+    <Theory>
+    <InlineData("Faktura")>
+    <InlineData("StornoFaktura")>
+    Public Sub InvoicePrintOfACompanyWithoutVatShowsItsBase(llojPrint As String)
+        Dim klient = NewClient("SalesBaza" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim fid = "SalesBaza" & klient
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_FID, Mat_Stavki_Out_Kupuvac_ID, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_DDVStapka) VALUES (@p0, @p1, '663000', '663550', 'Sales baza', 2, 200, 200, 0)", fid, klient)
+            Dim osnova As String = Nothing
+            Dim shown As Boolean
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Firma_EdbMK = 0
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_LlojDokumenti = "FK"
+                     frm.Par_FID = fid
+                     frm.Par_llojPrint = llojPrint
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Faktura)
+                     osnova = rpt.txt_Osn18.Value
+                     shown = rpt.txt_Osn18.Visible
+                     frm.Close()
+                 End Sub)
+            Assert.Equal((200.0).ToString("N2"), osnova)
+            Assert.True(shown, "the 18 % row with the base is shown")
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16), posted by a VAT firm that keeps ledger orders: an invoice of a 660
     ' sales point credits its 18 % goods to 741018, and its financial document names that account.
     <Fact>
