@@ -876,6 +876,34 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17): a note printed without discounts (as the PP30 blank prints it) under article 32
+    ' ends with the company's note text and the line that the prices are without VAT.
+    <Fact>
+    Public Sub DeliveryNoteWithoutDiscountsPrintsTheVatLine()
+        Dim fid = "SalesBP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim tekst As String = Nothing
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_FID) VALUES ('663000', '663660', NOW(), 9915, 'Sales bez popust', @p0)", fid)
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Print_Text_Ispratnica = "Blagodarime"
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_llojPrint = "IspratnicaBezPopust"
+                     frm.Par_Deviza = 1
+                     frm.Par_FID = fid
+                     frm.Par_Pr1 = "663000"
+                     frm.Par_Clen32 = 1
+                     frm.Show()
+                     Application.DoEvents()
+                     tekst = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_IspratnicaBezPopust).t_J_TekstiPosht.Value
+                     frm.Close()
+                 End Sub)
+            Assert.Equal("Blagodarime" & vbCrLf & "Сите Цени на Артиклите се прикажани без ДДВ.", tekst)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+
+        End Try
+    End Sub
+
     ' Job 26 with job 25: a delivery note invoiced from its list brings all its lines into the invoice,
     ' also when the note holds no invoice description.
     <Fact>
