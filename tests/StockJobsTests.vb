@@ -930,6 +930,30 @@ Public Class StockJobsTests
         Assert.Equal({500.0, 350.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
     End Sub
 
+    ' Job 20, the print of a return to a supplier kept by its sub-account (MatEX_Prodazba_Print "PovratnicaDob", as the
+    ' SPLT return prints it): the supplier's address and place come from the customer row of that sub-account.
+    <Fact>
+    Public Sub A_returns_print_gives_the_address_of_a_supplier_kept_by_its_sub_account()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO klient (Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_Rruga, Klient_Vendi) VALUES ('Добавувач 2', '220', '220002', 'Партизанска', 'Скопје')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_FID) VALUES " &
+                   "('663201', 7, NOW(), '663100', '220002', '000011', -3, 'povrat7')")
+        Dim boxes As New List(Of String)
+        Dim pecaten As DataTable = Nothing
+        OnUi(Sub()
+                 Dim p = Make("MatEX_Prodazba_Print")
+                 For Each kv In {({"Par_LlojDokumenti", "PovratnicaDob"}), ({"Par_llojPrint", "PovratnicaDob"}), ({"Par_FID", "povrat7"})}
+                     SetM(p, kv(0), kv(1))
+                 Next
+                 SetM(p, "Par_BrDOk", 7)
+                 p.Show()
+                 pecaten = Printed(p)
+                 p.Close()
+             End Sub, boxes)
+        Assert.True(pecaten.Rows.Count = 1, String.Join(" // ", boxes))
+        Assert.Equal({"Партизанска", "Скопје"}, {pecaten.Rows(0)("DobavuvacAdresa").ToString(), pecaten.Rows(0)("DobavuvacMesto").ToString()})
+    End Sub
+
     ' Job 20, the return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
     ' total shows no box and, at account 660, its sale price in column 19 and its sale total in column 20; the margin
     ' percent of a line without a purchase price is 0, not the line's before; the return with a discount is posted
