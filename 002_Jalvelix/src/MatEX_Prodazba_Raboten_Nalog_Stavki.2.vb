@@ -373,9 +373,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             Dim cena_nabavna As Double = Me.DG.Item(17, Row).Value
 
             If M_ProdCena_bezDDV < cena_nabavna Then
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -421,9 +421,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
 
             If M_ProdCena_bezDDV < cena_nabavna Then
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -468,9 +468,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             Dim cena_nabavna As Double = Me.DG.Item(17, Row).Value
 
             If M_ProdCena_bezDDV < cena_nabavna Then
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -513,9 +513,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
 
             If M_ProdCena_bezDDV < cena_nabavna Then
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
@@ -562,9 +562,9 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
 
             If M_ProdCena_bezDDV < cena_nabavna Then
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.LightSalmon
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.LightSalmon
             Else
-                Me.DG.CurrentRow.DefaultCellStyle.BackColor = Color.White
+                Me.DG.Rows(Row).DefaultCellStyle.BackColor = Color.White
             End If
 
         Catch ex As Exception
