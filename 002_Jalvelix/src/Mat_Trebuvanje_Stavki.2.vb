@@ -429,7 +429,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         Dim sqlStr As String = " SELECT 	art.Art_ID, art.Art_NrIntern, art.Art_Emri " & _
                                "FROM art, llojtatimesh " & _
-                               "WHERE art.Art_Emri LIKE @artikulli_emri ;"
+                               "WHERE art.Art_Emri LIKE @artikulli_emri AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID ;"
 
         conn.Open()
         DT.Clear()
