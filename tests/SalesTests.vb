@@ -1333,6 +1333,42 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 31, work orders: a quantity typed on a line is checked against the stock of that line's
+    ' article, not of the article entered last on another line.
+    <Fact>
+    Public Sub WorkOrderLineWarnsOfTheStockOfItsOwnArticle()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('993401', '993401', 'SalesRN zaliha A', 'KOM', 9901), ('993402', '993402', 'SalesRN zaliha B', 'KOM', 9901)")
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_Datum) VALUES ('999034', '993402', 10, '2001-11-16')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk")
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "000212"
+                     f.Par_ProdMesto = "999034"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add(2)
+                     Dim edit = GetType(Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     For Each cell In {(1, 0, "993401"), (1, 1, "993402"), (4, 0, "5"), (4, 1, "5")}
+                         f.DG.CurrentCell = f.DG.Item(cell.Item1, cell.Item2)
+                         f.DG.Item(cell.Item1, cell.Item2).Value = cell.Item3
+                         edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(cell.Item1, cell.Item2)})
+                     Next
+                     f.Close()
+                 End Sub)
+            Assert.Equal(1, msgs.Where(Function(m) m.Contains("Нема залиха")).Count())
+            Assert.Contains(msgs, Function(m) m.Contains("Нема залиха за артиклот: 993401"))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999034'")
+            Sql("DELETE FROM art WHERE Art_ID IN ('993401', '993402')")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
+        End Try
+    End Sub
+
     ' Job 28, monthly invoicing (RB145): the list's New button makes a monthly invoice (663556) for
     ' each of two customers through the invoice header and lines; one opened from the list is changed
     ' (quantity 1 to 2) and saved; Книжи posts the month of the list's last day: each invoice to its
