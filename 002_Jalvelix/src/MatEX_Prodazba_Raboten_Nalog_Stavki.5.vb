@@ -249,7 +249,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
         Dim SQL As String
         Dim CMD As New MySqlCommand
-        Dim CN As MySqlConnection
+        Dim CN As MySqlConnection = Nothing
         SQL = " DELETE FROM mat_stavki_out  WHERE Mat_Stavki_Out_FID=@Mat_Stavki_Out_FID"
         Try
             CN = New MySqlConnection(My.Settings.DBConnStr)
@@ -263,6 +263,8 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             CN.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If CN IsNot Nothing Then CN.Dispose()
         End Try
     End Sub
 
