@@ -210,7 +210,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG(10, _RowIndex).Value = table_Art.Rows(0).Item(13)   'Produazna
                         DG(11, _RowIndex).Value = table_Art.Rows(0).Item(12)
                         DG(12, _RowIndex).Value = table_Art.Rows(0).Item(13)
-                        DG(13, _RowIndex).Value = table_Art.Rows(0).Item(12) - table_Art.Rows(0).Item(13)
+                        DG(13, _RowIndex).Value = table_Art.Rows(0).Item(13) - table_Art.Rows(0).Item(12)
                         DG(27, _RowIndex).Value = table_Art.Rows(0).Item(13)
                         DG(28, _RowIndex).Value = table_Art.Rows(0).Item(12)
                     End If
