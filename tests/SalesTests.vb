@@ -716,6 +716,23 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, the invoice list (RB16): its grid menu's "release changes" item, chosen on a list without
+    ' documents, does nothing.
+    <Fact>
+    Public Sub InvoiceListReleasesNothingWhenEmpty()
+        OnUi(Sub()
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Browse
+                 f.Show()
+                 f.cmb_OD.Value = New Date(1990, 1, 1)
+                 f.cmb_Do.Value = New Date(1990, 1, 1)
+                 f.refreshGrid()
+                 Assert.Equal(0, f.DG.Rows.Count)
+                 f.ОслободиПромениНаДокToolStripMenuItem.PerformClick()
+                 f.Close()
+             End Sub)
+    End Sub
+
     ' Job 25, outgoing invoice (RB16), and the customer's return (RB127): a company outside the VAT system
     ' (Firma_EdbMK 0) prints the document's base in the 18 % row with no VAT, and that row is shown.
     <Theory>
