@@ -280,8 +280,10 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
     Private Sub ОслободиПромениНаДокументToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ОслободиПромениНаДокументToolStripMenuItem.Click
         ' The document is identified by the FID in column 17, as in the other row actions. The
         ' grid is reloaded so its new state shows.
-        Funkcionet_Perbashketa._MatFinDok_IN_Edit_mode(DG.Item(17, DG.CurrentRow.Index).Value, 0)
-        refreshGrid()
+        If DG.Rows.Count > 0 Then
+            Funkcionet_Perbashketa._MatFinDok_IN_Edit_mode(DG.Item(17, DG.CurrentRow.Index).Value, 0)
+            refreshGrid()
+        End If
     End Sub
 
 
