@@ -31,6 +31,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse_ObveLix
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb.DataSource = DS
         cmb.DataMember = ""
