@@ -275,6 +275,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
         Key_Delete()
     End Sub
 
+    Private _deleteFailed As Boolean
+
     Sub Key_Delete()
         Select Case MessageBox.Show("Сте избрале Бришење на Документ, Со оваа постапка се бришат и книжењата кои одговараат на овој документ во Финансиско. Дали сте Сигурни ? ", "ВНИМАНИЕ !!!!", MessageBoxButtons.YesNo)
             Case Windows.Forms.DialogResult.Yes
@@ -286,13 +288,14 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
                         Dim frid As String = DG.Item(17, DG.CurrentRow.Index).Value
                         ' Delete_MatNaimenuvanie_Old takes the document number from column 3, not
                         ' the ID.
+                        _deleteFailed = False
                         Delete_MatNaimenuvanie_Old(DG.Item(3, DG.CurrentRow.Index).Value) 'BrKalk
                         ' Ledger postings are matched by Fin_Stav_pershkrim equal to the FID.
-                        Delete_Nagol_Old(frid)      ' FID    
+                        If Not _deleteFailed Then Delete_Nagol_Old(frid)      ' FID    
                         ' Each delete opens its own connection and shows its own error. A failure
-                        ' in one step does not stop the steps after it.
-                        Delete_MatFinDok_Old(DG.Item(16, DG.CurrentRow.Index).Value) ' ID
-                        Delete_MatStavki_Old(frid)  ' FID
+                        ' in one step stops the steps after it.
+                        If Not _deleteFailed Then Delete_MatFinDok_Old(DG.Item(16, DG.CurrentRow.Index).Value) ' ID
+                        If Not _deleteFailed Then Delete_MatStavki_Old(frid)  ' FID
                         refreshGrid()
                     End If
                 End If
@@ -326,6 +329,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
             End With
             ssConn.Close()
         Catch myerror As Exception
+            _deleteFailed = True
             MsgBox(myerror.ToString)
         End Try
     End Sub
@@ -377,6 +381,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
             End With
             ssConn.Close()
         Catch myerror As Exception
+            _deleteFailed = True
             MsgBox(myerror.ToString)
         End Try
     End Sub
@@ -401,6 +406,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
             End With
             ssConn.Close()
         Catch myerror As Exception
+            _deleteFailed = True
             MsgBox(myerror.ToString)
         End Try
     End Sub
