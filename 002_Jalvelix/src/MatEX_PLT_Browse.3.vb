@@ -56,10 +56,11 @@ Partial Public Class MatEX_PLT_Browse
                         ' change.
                         Dim FID As String = DG.Item(15, DG.CurrentRow.Index).Value
                         ' Items are deleted before the ledger postings, each on its own
-                        ' connection. Each helper catches and shows its own error, so the second
-                        ' delete and the refresh still run if the first fails.
+                        ' connection. Each helper catches and shows its own error; the second
+                        ' delete runs only if the first did not fail, and the refresh runs always.
+                        _deleteFailed = False
                         Delete_MatStavki_Old(FID)
-                        Delete_ETU_Old(FID)
+                        If Not _deleteFailed Then Delete_ETU_Old(FID)
                         refreshGrid()
                     End If
                 End If
@@ -67,6 +68,8 @@ Partial Public Class MatEX_PLT_Browse
                 refreshGrid()
         End Select
     End Sub
+
+    Private _deleteFailed As Boolean
 
     ''' <summary>
     ''' Removes every item row of the document, not just the selected one. A Nothing id is sent as
@@ -88,6 +91,7 @@ Partial Public Class MatEX_PLT_Browse
             End With
             conn.Close()
         Catch myerror As Exception
+            _deleteFailed = True
             MsgBox(myerror.ToString)
         Finally
             If conn IsNot Nothing Then conn.Close()
