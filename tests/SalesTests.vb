@@ -716,6 +716,144 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, the invoice list (RB16): its grid menu's "release changes" item, chosen on a list without
+    ' documents, does nothing.
+    <Fact>
+    Public Sub InvoiceListReleasesNothingWhenEmpty()
+        OnUi(Sub()
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Browse
+                 f.Show()
+                 f.cmb_OD.Value = New Date(1990, 1, 1)
+                 f.cmb_Do.Value = New Date(1990, 1, 1)
+                 f.refreshGrid()
+                 Assert.Equal(0, f.DG.Rows.Count)
+                 f.ОслободиПромениНаДокToolStripMenuItem.PerformClick()
+                 f.Close()
+             End Sub)
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16), and the customer's return (RB127): a company outside the VAT system
+    ' (Firma_EdbMK 0) prints the document's base in the 18 % row with no VAT, and that row is shown.
+    <Theory>
+    <InlineData("Faktura")>
+    <InlineData("StornoFaktura")>
+    Public Sub InvoicePrintOfACompanyWithoutVatShowsItsBase(llojPrint As String)
+        Dim klient = NewClient("SalesBaza" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim fid = "SalesBaza" & klient
+        Try
+            Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_FID, Mat_Stavki_Out_Kupuvac_ID, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Naziv, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_IznosSoDDV, Mat_Stavki_Out_DDVStapka) VALUES (@p0, @p1, '663000', '663550', 'Sales baza', 2, 200, 200, 0)", fid, klient)
+            Dim osnova As String = Nothing
+            Dim shown As Boolean
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Firma_EdbMK = 0
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_LlojDokumenti = "FK"
+                     frm.Par_FID = fid
+                     frm.Par_llojPrint = llojPrint
+                     frm.Show()
+                     Application.DoEvents()
+                     Dim rpt = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_Faktura)
+                     osnova = rpt.txt_Osn18.Value
+                     shown = rpt.txt_Osn18.Visible
+                     frm.Close()
+                 End Sub)
+            Assert.Equal((200.0).ToString("N2"), osnova)
+            Assert.True(shown, "the 18 % row with the base is shown")
+        Finally
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16), posted by a VAT firm that keeps ledger orders: an invoice of a 660
+    ' sales point credits its 18 % goods to 741018, and its financial document names that account.
+    <Fact>
+    Public Sub InvoiceOf660SalesPointNamesTheAccountItIsPostedTo()
+        Dim klient = NewClient("Sales660" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "660000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 11)
+                     f.Par_DatumDO = New Date(2001, 10, 26)
+                     f.Par_BrDok = 9902
+                     f.Par_FakturaBr = "990210/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9202", "Sales 660", 2)
+                     f.mat_Shumat_Gjithsej()
+                     f.Btn_Snimi.PerformClick()
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(200.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
+            Assert.Equal("741018", CStr(Scalar("SELECT Mat_FinDok_Out_ProdVred18konto FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
+    <Fact>
+    Public Sub ServiceInvoiceOfSeveralWorkUnitsPostsItsVat()
+        Dim klient = NewClient("SalesUsl" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_MultiOE = 1
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_DatumDO = New Date(2001, 10, 27)
+                     f.Par_BrDok = 9903
+                     f.Par_FakturaBr = "990310/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9203", "Sales usluga", 2)
+                     f.DG.Item(14, 0).Value = True
+                     f.DG.Item(33, 0).Value = "740200"
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(36.0, CDbl(Scalar("SELECT COALESCE(SUM(Fin_Stav_Pobaruva), 0) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '230018'", fid)), 2)
+            Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
     ' both as stock lines and as the note's own lines, and the note's print lists them.
     <Fact>
@@ -753,6 +891,158 @@ Public Class SalesTests
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17): a note printed without discounts (as the PP30 blank prints it) under article 32
+    ' ends with the company's note text and the line that the prices are without VAT.
+    <Fact>
+    Public Sub DeliveryNoteWithoutDiscountsPrintsTheVatLine()
+        Dim fid = "SalesBP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim tekst As String = Nothing
+        Try
+            Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_BrDok, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_FID) VALUES ('663000', '663660', NOW(), 9915, 'Sales bez popust', @p0)", fid)
+            OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Print_Text_Ispratnica = "Blagodarime"
+                     Dim frm As New Jalvelix.MatEX_Prodazba_Print
+                     frm.Par_llojPrint = "IspratnicaBezPopust"
+                     frm.Par_Deviza = 1
+                     frm.Par_FID = fid
+                     frm.Par_Pr1 = "663000"
+                     frm.Par_Clen32 = 1
+                     frm.Show()
+                     Application.DoEvents()
+                     tekst = DirectCast(DirectCast(frm.ReportViewer1.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Jalvelix.Mat_EX_Print_IspratnicaBezPopust).t_J_TekstiPosht.Value
+                     frm.Close()
+                 End Sub)
+            Assert.Equal("Blagodarime" & vbCrLf & "Сите Цени на Артиклите се прикажани без ДДВ.", tekst)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+
+        End Try
+    End Sub
+
+    ' Job 26 with job 25: a delivery note invoiced from its list brings all its lines into the invoice,
+    ' also when the note holds no invoice description.
+    <Fact>
+    Public Sub InvoicedDeliveryNoteBringsAllItsLines()
+        Dim fid = "T9951FID" & New Random().Next(10000, 99999)
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9951', 'T9951', 'Sales fakturirana 1', 'KOM'), ('T9952', 'T9952', 'Sales fakturirana 2', 'KOM')")
+        Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_Opis_Faktura) VALUES (@p0, '663000', 1, 'T9951', 'Sales fakturirana 1', 1, NULL), (@p0, '663000', 2, 'T9952', 'Sales fakturirana 2', 2, NULL)", fid)
+        Try
+            Dim lines As String() = Nothing
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "faktura"
+                     f.Par_IspFakt = {fid}
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = ""
+                     f.Par_DatumOD = New Date(2001, 10, 12)
+                     f.Par_DatumDO = New Date(2001, 10, 12)
+                     f.Show()
+                     Application.DoEvents()
+                     lines = Cells(f.DG, 1)
+                     f.Close()
+                 End Sub)
+            Assert.Equal({"T9951", "T9952"}, lines)
+        Finally
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
+
+        End Try
+    End Sub
+
+    ' Job 26, the delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
+    ' description item of the menu that a right-click opens is written to the note right-clicked, not to the
+    ' note the grid's cursor is on.
+    <Fact>
+    Public Sub DeliveryNoteListKeepsThePickedMonthAndDescribesTheRightClickedNote()
+        Dim klient = NewClient("SalesIsprL" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fids As New List(Of String)
+        Try
+            OnUi(Sub()
+                     For Each brDok In {9903, 9904}
+                         Dim n = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), brDok, "Sales lista ")
+                         n.Incizo_BTN_F9()
+                         fids.Add(Jalvelix.Variables.Nacin_Print_Fid)
+                         n.Close()
+                         ' a note's id is the second it is saved in
+                         Thread.Sleep(1100)
+                     Next
+                     ' the periods are written as the code's Macedonian dates (d.M.yyyy)
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.MatEX_Prodazba_Ispratnica_Browse
+                     f.Show()
+                     Application.DoEvents()
+                     f.chk_denes.Checked = True
+                     f.cmb_odberi_meseci.Value = "M"
+                     Assert.Equal(New Date(Today.Year, Today.Month, 1), CDate(f.cmb_OD.Value).Date)
+                     f.cmb_OD.Value = New Date(2001, 10, 1)
+                     f.cmb_Do.Value = New Date(2001, 10, 31)
+                     f.refreshGrid()
+                     Dim rows = f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(6).Value) = konto).Select(Function(r) r.Index).ToArray()
+                     Assert.Equal(2, rows.Length)
+                     f.DG.CurrentCell = f.DG.Item(4, rows(0))
+                     f.GetType().GetMethod("DG_CellMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellMouseEventArgs(4, rows(1), 5, 5, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))})
+                     Dim rightClicked = CInt(f.DG.Item(4, rows(1)).Value)
+                     f.ContextMenuStrip1.Close()
+                     Answer(Of Jalvelix.Par_Input_Custom)(Sub() f.ToolStripMenuItem1.PerformClick(), Sub(d)
+                                                                                                     d.txt_Pass.Text = "Right-clicked"
+                                                                                                     d.btn_OK.PerformClick()
+                                                                                                 End Sub)
+                     Assert.Equal("Right-clicked", CStr(Scalar("SELECT MAX(Mat_Isprat_Out_Opis) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0 AND Mat_Isprat_Out_BrDok = @p1", konto, rightClicked)))
+                     Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_Kupuvac = @p0 AND Mat_Isprat_Out_Opis = 'Right-clicked' AND Mat_Isprat_Out_BrDok <> @p1", konto, rightClicked)))
+                     f.Close()
+                 End Sub)
+        Finally
+            For Each fid In fids
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+            Next
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0", klient)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17), saved as the fiscal point of sale saves it: all its lines keep the
+    ' one number that the note is printed under.
+    <Fact>
+    Public Sub FiscalDeliveryNoteKeepsOneNumberForAllItsLines()
+        Dim klient = NewClient("SalesIsprF" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = Nothing
+        Dim broj As Integer
+        Try
+            OnUi(Sub()
+                     Dim f = NoteOfTwoLines("663660", konto, New Date(2003, 10, 12), 9903, "Sales fiskalna ")
+                     f.Par_llojForme = "insertPOSFis"
+                     f.Incizo_BTN_F9()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                     broj = Jalvelix.Variables.Nacin_Print_IspratnicaBr
+                     f.Close()
+                 End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0 AND Mat_Isprat_Out_BrDok = @p1", fid, broj)))
+        Finally
+            If fid IsNot Nothing Then Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
+    ' discount for the whole line, as a discount percent typed in does.
+    <Fact>
+    Public Sub DeliveryNoteLineWithATypedSalePriceKeepsItsListPriceAndLineDiscount()
+        OnUi(Sub()
+                 Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9905, "Sales cena ")
+                 f.DG.Item(5, 1).Value = 100.0
+                 f.DG.Item(9, 1).Value = 90.0
+                 f.Matematika_DDVMK_9(1)
+                 Assert.Equal(118.0, CDbl(f.DG.Item(6, 1).Value), 2)
+                 Assert.Equal(20.0, CDbl(f.DG.Item(8, 1).Value), 2)
+                 Assert.Equal(180.0, CDbl(f.DG.Item(11, 1).Value), 2)
+                 f.Close()
+             End Sub)
     End Sub
 
     ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
@@ -949,6 +1239,51 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 29: a return of services at both VAT rates, whose financial document holds the services
+    ' alone (the firm's service setting), reverses each rate's service amount and VAT in its own column.
+    <Fact>
+    Public Sub ServiceReturnReversesEachRateInItsOwnColumns()
+        Dim konto = "S" & New Random().Next(10000, 99999)
+        Dim fid = "T9912FID" & konto
+        Try
+            OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 15)
+                     f.Par_DatumDO = New Date(2001, 11, 15)
+                     f.Par_BrDok = 9912
+                     f.Par_FakturaBr = "9912/2001"
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9361", "Sales usluga 18", 1)
+                     f.DG.Rows.Add()
+                     For c = 0 To f.DG.Columns.Count - 1
+                         f.DG.Item(c, 1).Value = 0
+                     Next
+                     f.DG.Item(1, 1).Value = "T9362"
+                     f.DG.CurrentCell = f.DG.Item(4, 1)
+                     f.DG.Item(4, 1).Value = 2
+                     f.DG.Item(6, 1).Value = 105.0
+                     f.DG.Item(15, 1).Value = 5.0
+                     For r = 0 To 1
+                         f.DG.Item(19, r).Value = 1
+                         f.Matematika_DDVMK_4(r)
+                     Next
+                     f.mat_Shumat_Gjithsej()
+                     f.Par_VetUsluga = 1
+                     f.incizo_Fin_Dok_Faktura_Out_Storno(9912, fid, 1, 0)
+                     f.Close()
+                 End Sub)
+            Assert.Equal({-200.0, -100.0, -10.0, -18.0}, {"Usluga5", "Usluga18", "Usluga5ddv", "Usluga18ddv"}.Select(Function(c) Math.Round(CDbl(Scalar("SELECT Mat_FinDok_Out_" & c & " FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)), 2)).ToArray())
+        Finally
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
     ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
     ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
     ' Save button under the work-order type and listed with its total.
@@ -1012,6 +1347,42 @@ Public Class SalesTests
             End If
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 31, work orders: a quantity typed on a line is checked against the stock of that line's
+    ' article, not of the article entered last on another line.
+    <Fact>
+    Public Sub WorkOrderLineWarnsOfTheStockOfItsOwnArticle()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) VALUES ('993401', '993401', 'SalesRN zaliha A', 'KOM', 9901), ('993402', '993402', 'SalesRN zaliha B', 'KOM', 9901)")
+        Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_Datum) VALUES ('999034', '993402', 10, '2001-11-16')")
+        Try
+            Dim msgs = OnUi(Sub()
+                     Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk")
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "000212"
+                     f.Par_ProdMesto = "999034"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add(2)
+                     Dim edit = GetType(Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     For Each cell In {(1, 0, "993401"), (1, 1, "993402"), (4, 0, "5"), (4, 1, "5")}
+                         f.DG.CurrentCell = f.DG.Item(cell.Item1, cell.Item2)
+                         f.DG.Item(cell.Item1, cell.Item2).Value = cell.Item3
+                         edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(cell.Item1, cell.Item2)})
+                     Next
+                     f.Close()
+                 End Sub)
+            Assert.Equal(1, msgs.Where(Function(m) m.Contains("Нема залиха")).Count())
+            Assert.Contains(msgs, Function(m) m.Contains("Нема залиха за артиклот: 993401"))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Pr1 = '999034'")
+            Sql("DELETE FROM art WHERE Art_ID IN ('993401', '993402')")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
         End Try
     End Sub
 
@@ -1591,6 +1962,57 @@ Public Class SalesTests
                  f.Matematika_DDVMK_4(0)
                  Assert.Equal(236.0, CDbl(f.DG.Item(11, 0).Value), 6)
                  Assert.Equal(0.0, CDbl(f.DG.Item(13, 0).Value), 6)
+                 f.Dispose()
+             End Sub)
+    End Sub
+
+    ' Job 25, outgoing invoice: a line of two held at the article's guaranteed price carries the whole
+    ' line's discount, whether its price with VAT or its sale price was entered.
+    <Fact>
+    Public Sub InvoiceLineHeldAtTheGuaranteedPriceCarriesTheLinesDiscount()
+        OnUi(Sub()
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 f.DG.Rows.Add()
+                 For Each c In {5, 8, 9, 10, 11, 12, 13, 17, 19, 31}
+                     f.DG.Item(c, 0).Value = 0
+                 Next
+                 f.DG.CurrentCell = f.DG.Item(4, 0)
+                 f.DG.Item(4, 0).Value = 2
+                 f.DG.Item(6, 0).Value = 118.0
+                 f.DG.Item(7, 0).Value = 10.0
+                 f.DG.Item(15, 0).Value = 18.0
+                 f.DG.Item(36, 0).Value = 110.0
+                 f.Matematika_DDVMK_4(0)
+                 Assert.Equal(110.0, CDbl(f.DG.Item(10, 0).Value), 6)
+                 Assert.Equal(200.0 - CDbl(f.DG.Item(11, 0).Value), CDbl(f.DG.Item(8, 0).Value), 6)
+                 f.DG.Item(9, 0).Value = 80.0
+                 f.Matematika_DDVMK_9(0)
+                 Assert.Equal(110.0, CDbl(f.DG.Item(10, 0).Value), 3)
+                 Assert.Equal(200.0 - CDbl(f.DG.Item(11, 0).Value), CDbl(f.DG.Item(8, 0).Value), 3)
+                 f.Dispose()
+             End Sub)
+    End Sub
+
+    ' Job 25, outgoing invoice: for a firm outside the VAT system a 0 % line counts with the 5 % lines,
+    ' and the VAT of the 5 % lines before it stays in the invoice's 5 % VAT.
+    <Fact>
+    Public Sub InvoiceFivePercentVatKeepsItsLinesBeforeAZeroRateLine()
+        OnUi(Sub()
+                 Jalvelix.My.Settings.Firma_EdbMK = 0
+                 Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                 For Each red In {({5.0, 100.0, 105.0}), ({0.0, 50.0, 50.0})}
+                     Dim r = f.DG.Rows.Add()
+                     f.DG.Item(1, r).Value = "T996" & r
+                     f.DG.Item(8, r).Value = 0
+                     f.DG.Item(14, r).Value = False
+                     f.DG.Item(15, r).Value = red(0)
+                     f.DG.Item(11, r).Value = red(1)
+                     f.DG.Item(12, r).Value = red(2)
+                     f.DG.Item(13, r).Value = red(2) - red(1)
+                 Next
+                 f.mat_Shumat_Gjithsej()
+                 Assert.Equal(5.0, CDbl(f.VV_DDV5.Value), 6)
+                 Assert.Equal(150.0, CDbl(f.VV_Pro5.Value), 6)
                  f.Dispose()
              End Sub)
     End Sub

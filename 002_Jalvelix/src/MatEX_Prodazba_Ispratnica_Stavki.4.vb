@@ -44,13 +44,16 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         End If
 
         ConnectionArt.Open()
+        Try
         adapterArt = New MySql.Data.MySqlClient.MySqlDataAdapter(qArtikull, ConnectionArt)
         ' The key is always sent as a string parameter, whichever column it is compared with.
         adapterArt.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         ' Only Rows(0) is used afterwards. If several articles share a key, the first one returned
         ' wins, because the query has no ORDER BY.
         adapterArt.Fill(table_Art)
+        Finally
         ConnectionArt.Close()
+        End Try
         '-------------------------------------------------------------------------------------
         Dim _Data As Date = cmb_DataOD.Value
 
@@ -150,7 +153,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
 
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
@@ -207,7 +210,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG(10, _RowIndex).Value = table_Art.Rows(0).Item(13)   'Produazna
                         DG(11, _RowIndex).Value = table_Art.Rows(0).Item(12)
                         DG(12, _RowIndex).Value = table_Art.Rows(0).Item(13)
-                        DG(13, _RowIndex).Value = table_Art.Rows(0).Item(12) - table_Art.Rows(0).Item(13)
+                        DG(13, _RowIndex).Value = table_Art.Rows(0).Item(13) - table_Art.Rows(0).Item(12)
                         DG(27, _RowIndex).Value = table_Art.Rows(0).Item(13)
                         DG(28, _RowIndex).Value = table_Art.Rows(0).Item(12)
                     End If
@@ -221,7 +224,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
 
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
@@ -290,7 +293,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(11, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(12, _RowIndex).Value = table_Art.Rows(0).Item(7)
-                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(8)
+                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(7)
                         Else
                             DG(9, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(8)
@@ -308,7 +311,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
 
@@ -413,7 +416,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
 
@@ -508,7 +511,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
                     If My.Settings.Prg_Odluka_NabCeni = 3 Then
@@ -563,7 +566,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     If table_Art.Rows(0).Item(10) = 1 Then
-                        DG(16, _RowIndex).Value = True
+                        DG(14, _RowIndex).Value = True
                     End If
                     DG(16, _RowIndex).Value = table_Art.Rows(0).Item(0)
                     DG(17, _RowIndex).Value = table_Art.Rows(0).Item(7)

@@ -122,6 +122,7 @@ Partial Public Class MatEX_Prodazba_Print
                 MKSQ_TextDDV = vbCrLf + "Сите Цени на Артиклите се прикажани без ДДВ.  /  Të gjitha çmimet e artikujve jan PA TVSH"
             End If
         End If
+        rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + vbCrLf + My.Settings.Prg_Print_Text_Ispratnica2
         Select Case My.Settings.Prg_Print_Jazik
             Case "MK"
                 rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + MKSQ_TextDDV
@@ -136,8 +137,6 @@ Partial Public Class MatEX_Prodazba_Print
         ' The outstanding debt is always shown, even when it is zero. N2 uses the current
         ' culture's separators.
         rpt.t_ZaostanatDolgData.Value = Par_ZaostanatDolg.ToString("N2")
-
-        rpt.t_J_TekstiPosht.Value = My.Settings.Prg_Print_Text_Ispratnica + vbCrLf + My.Settings.Prg_Print_Text_Ispratnica2
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = rpt
@@ -214,7 +213,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.RPT_SQL.SelectCommand = SQL_sqlCommand
         rpt.RPT_SQL.Parameters.Add(New Telerik.Reporting.SqlDataSourceParameter("@FID", System.Data.DbType.String, Par_FID))
 
-        rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Klient_NrTatimor"
+        rpt.txt_KupVendiTel.Value = "= Fields.Mat_Isprat_Out_Kupuvac_Mesto + ' ' + Fields.Klient_NrTatimor"
 
         ' Option Compare Text makes this match case-insensitive. Any value other than MK, SQ or
         ' MKSQ leaves the title as designed in the report.
@@ -345,9 +344,9 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB.Value = My.Settings.Firma_EDB
 
-        ' Image.FromFile throws if the logo file named after Firma_Emri is missing from
-        ' AppStartup. The file stays locked while the image is held.
-        rpt.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        ' LoadLogo throws if the logo file named after Firma_Emri is missing from
+        ' AppStartup.
+        rpt.PictureBox1.Value = LoadLogo()
 
         ' The fields ending in 2 are filled exactly like the first set, so any change to the
         ' header must be made to both.
@@ -358,7 +357,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent2.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB2.Value = My.Settings.Firma_EDB
 
-        rpt.PictureBox2.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        rpt.PictureBox2.Value = LoadLogo()
 
         ' The voucher number is bound to the Kasabr column only when Par_BrDOk is positive.
         ' Otherwise both copies keep the value set in the report design.
@@ -397,9 +396,9 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB.Value = My.Settings.Firma_EDB
 
-        ' Image.FromFile throws if the logo file named after Firma_Emri is missing from
-        ' AppStartup. The file stays locked while the image is held.
-        rpt.PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        ' LoadLogo throws if the logo file named after Firma_Emri is missing from
+        ' AppStartup.
+        rpt.PictureBox1.Value = LoadLogo()
 
         ' The fields ending in 2 are filled exactly like the first set, so any change to the
         ' header must be made to both. This voucher also prints the Ziro1 account, which the
@@ -411,7 +410,7 @@ Partial Public Class MatEX_Prodazba_Print
         rpt.t_FDeponent2.Value = My.Settings.Firma_Depo1
         rpt.txt_FEDB2.Value = My.Settings.Firma_EDB
 
-        rpt.PictureBox2.Value = System.Drawing.Image.FromFile(AppStartup + "\" + My.Settings.Firma_Emri + ".jpg")
+        rpt.PictureBox2.Value = LoadLogo()
 
         Dim instanceReportSource2 As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource2.ReportDocument = rpt

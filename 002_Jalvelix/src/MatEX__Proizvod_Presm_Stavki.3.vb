@@ -121,8 +121,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         Dim Mydate As Date = cmb_Data.Value
 
         If DG.Rows.Count > 0 Then
-            ' Any error after this point, such as a Row outside DG, is dropped silently and leaves
-            ' the editors as far as they got.
+            ' Any error after this point, such as a Row outside DG, is shown and leaves the editors
+            ' as far as they got.
             Try
                 GRP_BOX.Text = "BarCode: " & DG.Rows(Row).Cells(20).Value & " Един. Мера:" & DG.Rows(Row).Cells(3).Value
 
@@ -194,6 +194,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 ' Unlike the planned-cost path, the sum is shown without rumb.
                 txt_Nor_Cena.Value = Prosecna_NabavnaCena
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
         Else
             ' With an empty DG only the header editors reset. DG2 and txt_Nor_Cena keep their
@@ -277,6 +278,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                 txt_Nor_Cena.Value = rumb(Prosecna_NabavnaCena)
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
         Else
             GRP_BOX.Text = ""
@@ -340,7 +342,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             Dim sel_row As Integer = DG.CurrentRow.Index
 
             If IsNumeric(DG.Item(4, sel_row).Value) Then
-                ' Any non-numeric cell ends the calculation silently. The grid keeps only what was
+                ' Any non-numeric cell ends the calculation with a message. The grid keeps only what was
                 ' written before the failure.
                 Try
                     M_kolicina = DG.Item(4, sel_row).Value
@@ -430,6 +432,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
@@ -500,6 +503,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
@@ -565,6 +569,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                     End If
 
                 Catch ex As Exception
+                    MsgBox(ex.ToString)
 
 
                 End Try
