@@ -325,13 +325,13 @@ Partial Public Class MatEX_Prodazba_Print
         Dim DataTable_DM_Nadv_KontoKart As New DataTable
         Try
             Using ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                ConnStr.Open()
-                Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
-                DataTable_DM_Nadv_KontoKart.Clear()
-                Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
-                Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
-                Adapter.Fill(DataTable_DM_Nadv_KontoKart)
-                ConnStr.Close()
+            ConnStr.Open()
+            Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
+            DataTable_DM_Nadv_KontoKart.Clear()
+            Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
+            Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
+            Adapter.Fill(DataTable_DM_Nadv_KontoKart)
+            ConnStr.Close()
             End Using
 
             If DataTable_DM_Nadv_KontoKart.Rows.Count > 0 Then
@@ -367,13 +367,13 @@ Partial Public Class MatEX_Prodazba_Print
         Try
 
             Using ConnStr As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                ConnStr.Open()
-                Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
-                DataTable_DM_Nadv_KontoKart.Clear()
-                Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
-                Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
-                Adapter.Fill(DataTable_DM_Nadv_KontoKart)
-                ConnStr.Close()
+            ConnStr.Open()
+            Dim Cmd = New MySql.Data.MySqlClient.MySqlCommand
+            DataTable_DM_Nadv_KontoKart.Clear()
+            Dim Adapter As New MySql.Data.MySqlClient.MySqlDataAdapter(SQl, ConnStr)
+            Adapter.SelectCommand.Parameters.AddWithValue("@FID", _FID)
+            Adapter.Fill(DataTable_DM_Nadv_KontoKart)
+            ConnStr.Close()
             End Using
 
             If DataTable_DM_Nadv_KontoKart.Rows.Count > 0 Then

@@ -359,14 +359,14 @@ Partial Public Class MatEX_Prodazba_Print
         Try
             ' Each call opens its own connection from DBConnStr and closes it straight after Fill.
             Using conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                Dim comm As New MySqlCommand
-                rsmeritedhenat.Clear()
-                Dim da As New MySqlDataAdapter(sqlStr, conn)
-                ' Nothing is replaced by an empty string, so the parameter is never null.
-                da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
-                da.Fill(rsmeritedhenat)
-                conn.Close()
+            conn.Open()
+            Dim comm As New MySqlCommand
+            rsmeritedhenat.Clear()
+            Dim da As New MySqlDataAdapter(sqlStr, conn)
+            ' Nothing is replaced by an empty string, so the parameter is never null.
+            da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
+            da.Fill(rsmeritedhenat)
+            conn.Close()
             End Using
             ' Fields are assigned only when exactly one row matches. With zero or several matches,
             ' the buyer fields keep whatever they held before, so a failed lookup does not clear
@@ -418,14 +418,14 @@ Partial Public Class MatEX_Prodazba_Print
         Dim rsmeritedhenat As New DataTable
         Try
             Using conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                Dim comm As New MySqlCommand
-                rsmeritedhenat.Clear()
-                Dim da As New MySqlDataAdapter(sqlStr, conn)
-                ' Nothing is replaced by an empty string, so the parameter is never null.
-                da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
-                da.Fill(rsmeritedhenat)
-                conn.Close()
+            conn.Open()
+            Dim comm As New MySqlCommand
+            rsmeritedhenat.Clear()
+            Dim da As New MySqlDataAdapter(sqlStr, conn)
+            ' Nothing is replaced by an empty string, so the parameter is never null.
+            da.SelectCommand.Parameters.AddWithValue("@Kontoja", If(Kontoja, ""))
+            da.Fill(rsmeritedhenat)
+            conn.Close()
             End Using
             ' As in MeriteDhenat_Kupuvac, zero or several matches leave the sales-point fields
             ' unchanged.
@@ -498,15 +498,15 @@ Partial Public Class MatEX_Prodazba_Print
         Dim rsmeritedhenat As New DataTable
         Try
             Using conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                Dim comm As New MySqlCommand
-                rsmeritedhenat.Clear()
-                Dim da As New MySqlDataAdapter(sqlStr, conn)
-                da.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-                ' Nothing is replaced by an empty string, so the parameter is never null.
-                da.SelectCommand.Parameters.AddWithValue("@BYFID", If(BYFID, ""))
-                da.Fill(rsmeritedhenat)
-                conn.Close()
+            conn.Open()
+            Dim comm As New MySqlCommand
+            rsmeritedhenat.Clear()
+            Dim da As New MySqlDataAdapter(sqlStr, conn)
+            da.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+            ' Nothing is replaced by an empty string, so the parameter is never null.
+            da.SelectCommand.Parameters.AddWithValue("@BYFID", If(BYFID, ""))
+            da.Fill(rsmeritedhenat)
+            conn.Close()
             End Using
             'DDV 5 ***********************************************************************
             If tatimi = 5 Then

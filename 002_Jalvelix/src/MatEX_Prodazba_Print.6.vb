@@ -15,14 +15,14 @@ Partial Public Class MatEX_Prodazba_Print
         Dim DT1 As New DataTable
         Try
             Using mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
-                mySQLConn.Open()
-                Dim _MySqlCommand As New MySqlCommand
-                DT1.Clear()
-                Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
-                DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-                DAMMM.SelectCommand.Parameters.AddWithValue("@fid", If(BYFID, ""))
-                DAMMM.Fill(DT1)
-                mySQLConn.Close()
+            mySQLConn.Open()
+            Dim _MySqlCommand As New MySqlCommand
+            DT1.Clear()
+            Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
+            DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+            DAMMM.SelectCommand.Parameters.AddWithValue("@fid", If(BYFID, ""))
+            DAMMM.Fill(DT1)
+            mySQLConn.Close()
             End Using
             ' SUM over no matching rows still gives one row, with NULLs, so the IsDBNull branches
             ' turn an empty document into zero totals.
@@ -107,14 +107,14 @@ Partial Public Class MatEX_Prodazba_Print
         Dim DT1 As New DataTable
         Try
             Using mySQLConn As New MySqlConnection(My.Settings.DBConnStr)
-                mySQLConn.Open()
-                Dim _MySqlCommand As New MySqlCommand
-                DT1.Clear()
-                Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
-                DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
-                DAMMM.SelectCommand.Parameters.AddWithValue("@gui", If(BYGUI, ""))
-                DAMMM.Fill(DT1)
-                mySQLConn.Close()
+            mySQLConn.Open()
+            Dim _MySqlCommand As New MySqlCommand
+            DT1.Clear()
+            Dim DAMMM As New MySqlDataAdapter(sSQL, mySQLConn)
+            DAMMM.SelectCommand.Parameters.AddWithValue("@tatimi", tatimi)
+            DAMMM.SelectCommand.Parameters.AddWithValue("@gui", If(BYGUI, ""))
+            DAMMM.Fill(DT1)
+            mySQLConn.Close()
             End Using
             If tatimi = 5 Then
                 If DT1.Rows.Count = 1 Then

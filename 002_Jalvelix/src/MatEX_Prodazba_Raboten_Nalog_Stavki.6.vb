@@ -34,13 +34,13 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             ' The connection is closed as soon as Fill returns, so the grid is filled from the
             ' in-memory table and not while the connection is open.
             Using DbConn
-                DbConn.Open()
-                ds.Clear()
-                myCommand = New MySqlCommand
-                da = New MySqlDataAdapter(Sqlcomanda, DbConn)
-                da.SelectCommand.Parameters.AddWithValue("@OldFID", OldFID)
-                da.Fill(ds)
-                DbConn.Close()
+            DbConn.Open()
+            ds.Clear()
+            myCommand = New MySqlCommand
+            da = New MySqlDataAdapter(Sqlcomanda, DbConn)
+            da.SelectCommand.Parameters.AddWithValue("@OldFID", OldFID)
+            da.Fill(ds)
+            DbConn.Close()
             End Using
 
             If ds.Rows.Count > 0 Then
