@@ -25,7 +25,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         "FROM mat_normativ  WHERE mat_normativ.normativ_nrintern = @Shifra"
         Try
             Dim dad As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim tb As New DataTable
             Dim i As Int32
             conn.Open()
@@ -54,6 +54,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                 Next
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -75,7 +76,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         Dim vitiFunk As DateTime = cmb_Data.Value
         Try
             Dim dad As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim tb As New DataTable
             Dim i As Int32
             conn.Open()
@@ -104,6 +105,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                 Next
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -135,8 +137,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
         With DT2
             .Columns.Add("Name1", GetType(String))
             .Columns.Add("Name2", GetType(String))
-            .Columns.Add("Time", GetType(Double))
             .Columns.Add("ОЕ", GetType(String))
+            .Columns.Add("Time", GetType(Double))
         End With
 
         ' Only rows with a numeric coefficient in column 4 are counted. Other rows add no need.
@@ -147,7 +149,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                 Dim str As String = "SELECT mat_normativ.normativ_sifra, mat_normativ.normativ_naziv, mat_normativ.normativ_kolicina, mat_normativ.normativ_OrgEd FROM mat_normativ   WHERE mat_normativ.normativ_nrintern = @NormShifra"
                 Try
                     Dim dad As MySqlDataAdapter
-                    Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+                    Using conn As New MySqlConnection(My.Settings.DBConnStr)
                     Dim tb As New DataTable
                     Dim ii As Int32
                     conn.Open()
@@ -167,6 +169,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                         Next
                     End If
+                    End Using
 
                 Catch ex As Exception
                     MsgBox(ex.ToString)
