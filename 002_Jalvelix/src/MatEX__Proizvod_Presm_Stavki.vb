@@ -486,9 +486,9 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             If DG.Rows.Count > 0 Then
                 For irow = 0 To DG.Rows.Count - 1
                     ' A row counts only when column 4, the quantity, is numeric. The other columns
-                    ' are added without a check, so a non-numeric value there jumps to the empty
-                    ' Catch. The totals then keep their old values and _Mbush_Vkupno_Zaliha is
-                    ' skipped.
+                    ' are added without a check, so a non-numeric value there jumps to the Catch,
+                    ' which shows the error. The totals then keep their old values and
+                    ' _Mbush_Vkupno_Zaliha is skipped.
                     If IsNumeric(DG.Item(4, irow).Value) Then
                         iznos_prodModPresm = iznos_prodModPresm + DG.Item(9, irow).Value
                         iznos_prodModPresm_bez_daz = iznos_prodModPresm_bez_daz + DG.Item(15, irow).Value
@@ -514,7 +514,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             Call _Mbush_Vkupno_Zaliha()
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
