@@ -137,8 +137,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     Sub Matematika_DG_3()
 
 
-        If IsNumeric(DG.Item(3, DG.CurrentRow.Index).Value) Then
-            If IsNumeric(DG.Item(3, DG.CurrentRow.Index).Value) Then
+        If DG.Rows.Count > 0 Then
+            If DG.Rows.Count > 0 Then
 
                 Dim Vkup_Kol = 0.00
                 Dim Nab_Cena_Edin As Double = 0.00
@@ -353,7 +353,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                                  ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal dataora As String)
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim sqlCom As New MySqlCommand
             Dim Sql As String
             Sql = "INSERT INTO mat_stavki_Out (" &
@@ -412,6 +412,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
