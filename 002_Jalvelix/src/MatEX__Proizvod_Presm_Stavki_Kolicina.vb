@@ -129,7 +129,7 @@ Vazhdo:
     End Function
 
     ''' <summary>
-    ''' Counts only rows whose column 14 equals tatimi. Each counted value is weighted by column 4
+    ''' Counts only rows whose column 11 equals tatimi. Each counted value is weighted by column 3
     ''' before summing, and rounding happens once at the end.
     ''' </summary>
     Public Function Kolona_Shuma(ByVal kolona As Byte, ByVal tatimi As Double) As Double
@@ -137,8 +137,8 @@ Vazhdo:
         Dim i As Integer
         If DG.Rows.Count > 0 Then
             For i = 0 To DG.Rows.Count - 1
-                If DG.Rows(i).Cells(14).Value = tatimi Then
-                    Kolona_Shuma = Kolona_Shuma + (CDbl(DG.Rows(i).Cells(kolona).Value) * CDbl(DG.Rows(i).Cells(4).Value))
+                If DG.Rows(i).Cells(11).Value = tatimi Then
+                    Kolona_Shuma = Kolona_Shuma + (CDbl(DG.Rows(i).Cells(kolona).Value) * CDbl(DG.Rows(i).Cells(3).Value))
                 End If
 
             Next
@@ -156,7 +156,7 @@ Vazhdo:
         Dim sqlstr As String = " DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID=@FID AND Mat_ST_IN_BrDok = " & brdoki
         Dim MySQLComm As New MySqlCommand
         Try
-            Dim dbCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbCon As New MySqlConnection(My.Settings.DBConnStr)
             dbCon.Open()
             With MySQLComm
                 .CommandText = sqlstr
@@ -165,6 +165,7 @@ Vazhdo:
                 .ExecuteNonQuery()
             End With
             dbCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -175,7 +176,7 @@ Vazhdo:
         Dim sqlstr As String = " DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID=@FID AND Mat_Stavki_Out_BrDok = " & brdoki
         Dim MySQLComm As New MySqlCommand
         Try
-            Dim dbCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbCon As New MySqlConnection(My.Settings.DBConnStr)
             dbCon.Open()
             With MySQLComm
                 .CommandText = sqlstr
@@ -184,6 +185,7 @@ Vazhdo:
                 .ExecuteNonQuery()
             End With
             dbCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -222,7 +224,7 @@ Vazhdo:
         If llojcmimi = "633" Then
             sqlstr = " UPDATE ART SET Art_Cmimi_Furnizues=@Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV=@Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV WHERE Art_NrIntern=@Art_NrIntern; "
             Try
-                Dim dbCon As New MySqlConnection(My.Settings.DBConnStr)
+                Using dbCon As New MySqlConnection(My.Settings.DBConnStr)
                 dbCon.Open()
                 With MySQLComm
                     .CommandText = sqlstr
@@ -235,6 +237,7 @@ Vazhdo:
                     .ExecuteNonQuery()
                 End With
                 dbCon.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
                 Exit Sub
@@ -242,7 +245,7 @@ Vazhdo:
         Else
             sqlstr = " UPDATE ART SET Art_Cmimi_Furnizues=@Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV=@Art_Cmimi_Furnizues_DDV, Art_Cmimi_Pakic=@Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV=@Art_Cmimi_Pakic_DDV WHERE Art_NrIntern=@Art_NrIntern; "
             Try
-                Dim dbCon As New MySqlConnection(My.Settings.DBConnStr)
+                Using dbCon As New MySqlConnection(My.Settings.DBConnStr)
                 dbCon.Open()
                 With MySQLComm
                     .CommandText = sqlstr
@@ -255,6 +258,7 @@ Vazhdo:
                     .ExecuteNonQuery()
                 End With
                 dbCon.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
                 Exit Sub
