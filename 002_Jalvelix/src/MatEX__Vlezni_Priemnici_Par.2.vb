@@ -182,6 +182,9 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If SqlConn IsNot Nothing Then SqlConn.Close()
         End Try
 
         cmb_transport.DataSource = TablaKomintenti
@@ -233,6 +236,9 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If SqlConn IsNot Nothing Then SqlConn.Close()
         End Try
 
         cmb_osiguruvanje.DataSource = TablaKomintenti
@@ -282,6 +288,9 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If SqlConn IsNot Nothing Then SqlConn.Close()
         End Try
 
         cmb_Drugo.DataSource = TablaKomintenti
