@@ -76,7 +76,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Datatable = New DataSet
         Try
-            Dim Konekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcija As New MySqlConnection(My.Settings.DBConnStr)
             Dim DataAdapter As MySqlDataAdapter
 
             Konekcija.Open()
@@ -86,9 +86,11 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
             DataAdapter = New MySqlDataAdapter(vrsta_F, Konekcija)
             DataAdapter.Fill(Datatable, "TABELA")
             Konekcija.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         With cmb_usluga
@@ -125,7 +127,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
         vrsta_F = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto LIKE '500000%' "
 
         Try
-            Dim Konekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcija As New MySqlConnection(My.Settings.DBConnStr)
             Dim DataAdapter As MySqlDataAdapter
 
             Konekcija.Open()
@@ -143,9 +145,11 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
             Datatable.Tables(0).Rows.Add(dkomitent1)
 
             Konekcija.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
 
@@ -191,7 +195,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Datatable = New DataSet
         Try
-            Dim Konekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcija As New MySqlConnection(My.Settings.DBConnStr)
             Dim DataAdapter As MySqlDataAdapter
 
             Konekcija.Open()
@@ -201,9 +205,11 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
             DataAdapter = New MySqlDataAdapter(vrsta_F, Konekcija)
             DataAdapter.Fill(Datatable, "TABELA")
             Konekcija.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         With cmb_Dobavuvac
@@ -386,7 +392,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Dim Dt_Load As DataSet
         Dim Data_Adapter As MySqlDataAdapter
-        Dim ConStr_naseliMesta As MySqlConnection
+        Dim ConStr_naseliMesta As MySqlConnection = Nothing
         Dim Comand_Sql As MySqlCommand
         ' load_Update reads fields by position, so adding, removing or reordering columns in this
         ' SELECT shifts every index used below.
@@ -409,6 +415,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
             ' current values.
             If (Dt_Load.Tables(0).Rows.Count > 0) Then
                 cmb_usluga.Value = Dt_Load.Tables(0).Rows(0)(0)
+                cmb_vrsta_Dok.Value = Dt_Load.Tables(0).Rows(0)(1)
                 cmb_Dobavuvac.Value = Dt_Load.Tables(0).Rows(0)(2)
                 ' Index 21 is Mat_ST_IN_Datum, the document date; indices 22 and 23 are the paid
                 ' flag and the paid date.
@@ -442,6 +449,8 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If ConStr_naseliMesta IsNot Nothing Then ConStr_naseliMesta.Dispose()
         End Try
     End Sub
 
