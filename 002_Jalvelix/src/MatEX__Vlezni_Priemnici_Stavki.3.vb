@@ -40,9 +40,8 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                 ' of discount.
                 M_Rabatden = (M_cena_bez_DDV * M_kolicina) * M_Rabatposto / 100
                 ' The quantity cancels, so the net unit price is the net price times (1 -
-                ' discount% / 100). With quantity 0 this is 0/0, which for Double gives NaN rather
-                ' than an exception, and NaN then flows into every later value.
-                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                ' discount% / 100), which also holds for quantity 0.
+                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV * (1 - (M_Rabatposto / 100))
                 ' Example, continued: the net unit price is (200 - 20) / 2 = 90, so the unit price
                 ' with VAT is 90 * 1.18 = 106.2. The line totals are 180 and 212.4, and VAT is
                 ' 16.2 per unit and 32.4 per line.
@@ -140,7 +139,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
 
                 M_cena_bez_DDV = M_Cena_SO_DDV / ((1 + (M_Stapka_DDV / 100)))
                 M_Rabatden = (M_cena_bez_DDV * M_kolicina) * M_Rabatposto / 100
-                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV * (1 - (M_Rabatposto / 100))
                 M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV * (1 + (M_Stapka_DDV / 100))
                 M_EdinTrosak = 0
                 M_Iznos_BezDDV = (M_Edin_Cena_Bez_DDV * M_kolicina)
@@ -267,9 +266,9 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                                ByVal DatumPLateno As Date)
 
 
+        Dim MysqlConn As MySqlConnection = Nothing
         Try
 
-            Dim MysqlConn As MySqlConnection
             MysqlConn = New MySqlConnection(My.Settings.DBConnStr)
 
             Dim comm As New MySqlCommand
@@ -487,6 +486,10 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
             ' box. The Sub then returns normally, so the caller cannot tell whether the row was
             ' written.
             MsgBox(ex.ToString)
+        Finally
+            If MysqlConn IsNot Nothing Then
+                MysqlConn.Dispose()
+            End If
         End Try
 
     End Sub
