@@ -145,6 +145,10 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                                             NewFID, "V", My.Settings.App_user_id, Now, Vreme, plateno_Opt_Box.Value, Kupuvac_ID, Par_DatumPlateno)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Progress.Close()
+                                            ' The old items are gone, so their postings go too; saving the receipt again posts it.
+                                            Promet_Delete_Old(Par_Old_FID, txt_PR1_konto.Text)
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -175,6 +179,9 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                                             NewFID, "V", My.Settings.App_user_id, Now, Vreme, plateno_Opt_Box.Value, Kupuvac_ID, Par_DatumPlateno)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Progress.Close()
+                                            Promet_Delete_Old(Par_Old_FID, txt_PR1_konto.Text)
+                                            Exit Sub
                                         End Try
 
                                     End If
