@@ -68,7 +68,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
         sqlString = " DELETE FROM mat_stavki_in WHERE Mat_ST_IN_FID=@Mat_ST_IN_FID"
 
         Dim cmd As New MySqlCommand
-        Dim conn As MySqlConnection
+        Dim conn As MySqlConnection = Nothing
 
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
@@ -85,6 +85,8 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
         Catch ex As Exception
             ' Errors are only shown, so the caller cannot tell whether the delete succeeded.
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
 
@@ -120,7 +122,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
         sSqlLog = " UPDATE ART SET Art_Cmimi_Furnizues=@Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV=@Art_Cmimi_Furnizues_DDV, Art_Cmimi_Pakic=@Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV=@Art_Cmimi_Pakic_DDV, Art_Cmimi_Shumic=@Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV=@Art_Cmimi_Shumic_DDV WHERE Art_NrIntern=@Art_NrIntern; "
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With myCmdLog
                 .CommandText = sSqlLog
@@ -135,6 +137,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             ' A failure is only shown to the user. The caller's loop carries on with the next row.
             MsgBox(ex.ToString)
@@ -219,8 +222,6 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                                              " AND mat_stavki_in.Mat_ST_IN_Pr1 = '" & MySqlHelper.EscapeString(txt_PR1_konto.Text) & "' " & _
                                              " AND YEAR(Mat_ST_IN_Datum) = '" & Dt.Year & "' AND Mat_ST_IN_FID = '" & MySqlHelper.EscapeString(If(NewFID, "")) & "' ORDER BY mat_stavki_in.Mat_ST_IN_Rbr ASC "
                 End If
-
-                InputBox("", "", Sql_Stavki_Kalk_Insert)
 
                 Dim frm_Rep As New Mat_VlezniFakt_Print_PLT_DDVMK()
                 frm_Rep.Par_FID = NewFID
