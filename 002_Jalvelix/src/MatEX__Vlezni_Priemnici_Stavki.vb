@@ -227,7 +227,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
         Dim DAplikacioni As MySqlDataAdapter
         Dim DTaplikacioni As New DataTable
         Try
-            Dim MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
             MySqlConn.Open()
             Dim MySqlCMD As New MySqlCommand
             DTaplikacioni.Clear()
@@ -241,6 +241,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
             Else
                 Return ""
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -342,7 +343,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
         " AND mat_stavki_in.Mat_ST_IN_FID = @OldFid " &
         " ORDER BY mat_stavki_in.Mat_ST_IN_Rbr ASC "
         Try
-            Dim MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim DA As MySqlDataAdapter
             Dim DT As New DataTable
 
@@ -389,6 +390,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                     Stavki_FID = DT.Rows(i).Item(27)
                 Next
             End If
+            End Using
 
 
         Catch ex As Exception
