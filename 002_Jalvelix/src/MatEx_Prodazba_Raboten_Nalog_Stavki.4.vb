@@ -133,7 +133,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                                 ' This runs after the delivery-note insert, so a row whose insert
                                 ' threw adds nothing to the cost. Example: column 18 = 12.50 and
                                 ' column 4 = 4 adds 50.00.
-                                If DG.Rows(i).Cells(14).Value = 0 Then
+                                If tmpART_StoraAKTIVNOST = 0 Then
                                     tmpNabavnaVred += NotNull(DG.Rows(i).Cells(18).Value, 0) * NotNull(DG.Rows(i).Cells(4).Value, 0)
                                 End If
 
@@ -365,7 +365,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
 
                                 ' Cost is counted only after this row's delivery-note insert has
                                 ' succeeded.
-                                If DG.Rows(i).Cells(14).Value = 0 Then
+                                If tmpART_StoraAKTIVNOST = 0 Then
                                     tmpNabavnaVred += NotNull(DG.Rows(i).Cells(18).Value, 0) * NotNull(DG.Rows(i).Cells(4).Value, 0)
                                 End If
 
