@@ -17,7 +17,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -28,8 +28,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -66,7 +68,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         sqlstring = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto like '7%'"
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -77,8 +79,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -106,7 +110,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         sqlstring = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto like '7%'"
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -117,8 +121,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -151,7 +157,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -162,8 +168,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -211,7 +219,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -222,8 +230,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -265,7 +275,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New System.Data.DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim command As New MySqlCommand
 
@@ -276,8 +286,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
             da = New MySqlDataAdapter(sqlstring, conn)
             da.Fill(ds, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
