@@ -41,7 +41,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         Dim strSQL As String
         strSQL = " SELECT mat_stavki_out.Mat_Stavki_Out_GUI FROM mat_stavki_out WHERE mat_stavki_out.Mat_Stavki_Out_Mesec = @Mesec AND mat_stavki_out.Mat_Stavki_Out_Godina = @Godina AND  mat_stavki_out.Mat_Stavki_Out_TipDok = '663556' GROUP BY mat_stavki_out.Mat_Stavki_Out_GUI "
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dtM As New DataTable
             Dim daM As MySql.Data.MySqlClient.MySqlDataAdapter
             conn.Open()
@@ -382,6 +382,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                     End If
                 Next
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
