@@ -2,15 +2,17 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     Inherits System.Windows.Forms.Form
 
     Dim newfid As String
+    Private _delete_Fin_Stavki_failed As Boolean
 #Region "delete from -> Fin_Stav"
     ''' <summary>
-    ''' Any error is only shown in a message box, so the caller carries on and still rebuilds.
+    ''' Any error is shown in a message box and recorded, so the click handler stops before rebuilding.
     ''' </summary>
     Sub _delete_Fin_Stavki(ByVal meseci As Integer, ByVal godina As Integer, ByVal tipdok As Integer)
         Dim strSQL As String = " DELETE FROM Fin_Stav  WHERE Fin_Stav_Mesec=@Fin_Stav_Mesec AND Fin_Stav_Godina=@Fin_Stav_Godina AND Fin_Stav_tip_nal_ID=@Fin_Stav_tip_nal_ID"
         Dim _MySqlCommand As New MySql.Data.MySqlClient.MySqlCommand
+        _delete_Fin_Stavki_failed = False
         Try
-            Dim conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With _MySqlCommand
                 .CommandText = strSQL
@@ -21,7 +23,9 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
+            _delete_Fin_Stavki_failed = True
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -50,6 +54,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         ' Deleting first keeps the rebuilt postings from piling onto the period's existing
         ' entries.
         _delete_Fin_Stavki(Par_Mesec, Par_Godina, 146)
+        If _delete_Fin_Stavki_failed Then Exit Sub
         _MeriTeDhenat()
         Funkcionet_Perbashketa.PrgTemp_KnigStavki(newfid)
         Me.Close()
