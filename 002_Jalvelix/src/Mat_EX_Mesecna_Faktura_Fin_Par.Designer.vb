@@ -1073,7 +1073,7 @@ Partial Class Mat_EX_Mesecna_Faktura_Fin_Par
     Me.UltraLabel6.Name = "UltraLabel6"
     Me.UltraLabel6.Size = New System.Drawing.Size(189, 23)
     Me.UltraLabel6.TabIndex = 59
-    Me.UltraLabel6.Text = "О.Е.  Основица 5%:"
+    Me.UltraLabel6.Text = "О.Е.   Основица 18 %:"
     '
     'UltraLabel8
     '
@@ -1084,7 +1084,7 @@ Partial Class Mat_EX_Mesecna_Faktura_Fin_Par
     Me.UltraLabel8.Name = "UltraLabel8"
     Me.UltraLabel8.Size = New System.Drawing.Size(189, 23)
     Me.UltraLabel8.TabIndex = 59
-    Me.UltraLabel8.Text = "О.Е.   Основица 18 %:"
+    Me.UltraLabel8.Text = "О.Е.  Основица 5%:"
     '
     'UltraGroupBox2
     '
