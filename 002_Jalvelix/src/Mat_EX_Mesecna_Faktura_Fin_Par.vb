@@ -123,15 +123,17 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New DataSet
         Try
-            Dim Con As New MySqlConnection(My.Settings.DBConnStr)
+            Using Con As New MySqlConnection(My.Settings.DBConnStr)
             Con.Open()
             Dim Cmd As New MySqlCommand
             ds.Clear()
             Dim da As New MySqlDataAdapter(StrSql, Con)
             da.Fill(ds, "TABELA")
             Con.Close()
+            End Using
         Catch ex As System.Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Me.cmb_7_5.DataSource = ds
@@ -183,15 +185,17 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
 
         Dim ds As New DataSet
         Try
-            Dim Con As New MySqlConnection(My.Settings.DBConnStr)
+            Using Con As New MySqlConnection(My.Settings.DBConnStr)
             Con.Open()
             Dim Cmd As New MySqlCommand
             ds.Clear()
             Dim da As New MySqlDataAdapter(StrSql, Con)
             da.Fill(ds, "TABELA")
             Con.Close()
+            End Using
         Catch ex As System.Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Me.cmb_7_0.DataSource = ds
