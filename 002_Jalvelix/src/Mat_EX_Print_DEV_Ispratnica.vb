@@ -75,7 +75,7 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
                 Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Isp_Cm + 0.1, Telerik.Reporting.Drawing.UnitType.Cm))
             Else
                 Me.Panel_Klient.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(9.5, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
-                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
+                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
             End If
         Else
             If My.Settings.Prg_Opt_MemoFakt = 1 Then
