@@ -59,7 +59,7 @@ Partial Public Class Mat_EX_Print_Faktura
         Me.txt_KupVendiTel.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(10R)
         Me.txt_KupVendiTel.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.txt_KupVendiTel.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txt_KupVendiTel.Value = "= Fields.KlientSubEmri + ' / ' + Klient_NrTatimor"
+        Me.txt_KupVendiTel.Value = "= Fields.KlientSubEmri + ' / ' + Fields.Klient_NrTatimor"
         Me.txt_KupAdresa.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(1.9999990463256836R), Telerik.Reporting.Drawing.Unit.Mm(13.411503791809082R))
         Me.txt_KupAdresa.Name = "txt_KupAdresa"
         Me.txt_KupAdresa.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(81R), Telerik.Reporting.Drawing.Unit.Mm(6.0000009536743164R))
