@@ -85,10 +85,12 @@ Partial Public Class Mat_EX_Print_Faktura_Presmetka
 
             PicMemo.Visible = True
             ' If the letterhead file for this company name is missing, PicMemo keeps the value it
-            ' has from InitializeComponent. Image.FromFile keeps the file locked while the image
-            ' is in use.
+            ' has from InitializeComponent. The image is copied into memory so the file is not
+            ' kept locked.
             If IO.File.Exists(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg") Then
-                PicMemo.Value = System.Drawing.Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                Using memoImg As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                    PicMemo.Value = New System.Drawing.Bitmap(memoImg)
+                End Using
             End If
             PicMemo.Height = New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Fakt_Cm, Telerik.Reporting.Drawing.UnitType.Cm)
             ' Panel3 starts 4 cm below the letterhead. For example, with 3.5 cm it starts at 7.5
@@ -100,7 +102,9 @@ Partial Public Class Mat_EX_Print_Faktura_Presmetka
         Else
             PicMemo.Visible = False
             If IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-                PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                Using logoImg As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                    PictureBox1.Value = New System.Drawing.Bitmap(logoImg)
+                End Using
             End If
 
         End If
