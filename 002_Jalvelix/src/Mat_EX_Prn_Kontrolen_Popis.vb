@@ -53,7 +53,7 @@ Public Class Mat_EX_Prn_Kontrolen_Popis
     ''' </summary>
     Friend WithEvents txt_rabat As Telerik.Reporting.TextBox
     ''' <summary>
-    ''' Sits under the "Корекција на Количина" header at x 141 mm; N0 drops decimals from the
+    ''' Sits under the "Корекција на Количина" header at x 141 mm; N2 keeps two decimals in the
     ''' correction.
     ''' </summary>
     Friend WithEvents txt_ddv As Telerik.Reporting.TextBox
@@ -298,7 +298,7 @@ Public Class Mat_EX_Prn_Kontrolen_Popis
         'txt_ddv
         '
         Me.txt_ddv.CanShrink = True
-        Me.txt_ddv.Format = "{0:N0}"
+        Me.txt_ddv.Format = "{0:N2}"
         Me.txt_ddv.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(141.00901794433594R), Telerik.Reporting.Drawing.Unit.Mm(0.0019943872466683388R))
         Me.txt_ddv.Name = "txt_ddv"
         Me.txt_ddv.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(18.003002166748047R), Telerik.Reporting.Drawing.Unit.Mm(4.741036415100098R))
@@ -897,16 +897,20 @@ Public Class Mat_EX_Prn_Kontrolen_Popis
             TextBox16.Visible = False
             PicMemo.Visible = True
 
-            ' Without the file the picture box stays empty. Image.FromFile keeps the file locked
-            ' while the image is alive.
+            ' Without the file the picture box stays empty. The image is copied so the file is not
+            ' kept locked.
             If System.IO.File.Exists(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg") Then
-                PicMemo.Value = System.Drawing.Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                    PicMemo.Value = New System.Drawing.Bitmap(img)
+                End Using
             End If
 
         Else
             PicMemo.Visible = False
             If System.IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-                PictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                Using img As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                    PictureBox1.Value = New System.Drawing.Bitmap(img)
+                End Using
             End If
         End If
 
