@@ -219,10 +219,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                ' In this case the four goods fields are added before rumb is applied, whereas the
-                ' other cases round each field first.
-                If rumb(txt_ProdVredBezDDV5.Value + txt_ProdVredBezDDV18.Value + txt_ProdVredBezDDV0.Value + txt_ProdVredBezDDV10.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "703000", PLT, rumb(txt_ProdVredBezDDV5.Value + txt_ProdVredBezDDV18.Value + txt_ProdVredBezDDV10.Value + txt_ProdVredBezDDV0.Value) * -1, "D", FID, cmb_ProdMesto.Value, "")
+                ' As in the other cases, each of the four goods fields is rounded before they are
+                ' added.
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) + rumb(txt_ProdVredBezDDV10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "703000", PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV10.Value) + rumb(txt_ProdVredBezDDV0.Value)) * -1, "D", FID, cmb_ProdMesto.Value, "")
                 End If
 
                 If rumb(txt_uslugaIznos0.Value) <> 0 Then
@@ -315,7 +315,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 ' The amount below adds four separately rounded goods fields. It should stay equal
                 ' to the 701000 entry above so the two lines offset.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value + rumb(txt_ProdVredBezDDV10.Value)) <> 0 Then
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) + rumb(txt_ProdVredBezDDV10.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) + rumb(txt_ProdVredBezDDV10.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
@@ -402,11 +402,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             Case "740"
                 If rumb(txt_IznosFaktura.Value) <> 0 Then
                     If My.Settings.Prg_Fin_Subanalitika = 0 Then
-                        ' The customer amount is passed without multiplying by -1, unlike every
-                        ' other customer line in this method.
-                        Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Kupuvac.Value, PLT, rumb(txt_IznosFaktura.Value), "D", FID, SubAnalKonto, cmb_DataDo.Value)
+                        ' The customer amount is multiplied by -1, as in every other customer
+                        ' line in this method.
+                        Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Kupuvac.Value, PLT, rumb(txt_IznosFaktura.Value) * -1, "D", FID, SubAnalKonto, cmb_DataDo.Value)
                     Else
-                        Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_analitika.Value, PLT, rumb(txt_IznosFaktura.Value), "D", FID, SubAnalKonto, cmb_DataDo.Value)
+                        Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_analitika.Value, PLT, rumb(txt_IznosFaktura.Value) * -1, "D", FID, SubAnalKonto, cmb_DataDo.Value)
                     End If
                 End If
 
@@ -441,8 +441,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         ' ArgumentOutOfRangeException, and Nothing throws NullReferenceException. None of the six
         ' codes above starts with "0", so a code in this group is posted only by this branch.
         Select Case pr1_Tip.Substring(0, 1)
-            ' This branch reads only the 0, 5 and 18 goods fields and the 5 and 18 service fields.
-            ' The 10 fields and txt_uslugaIznos0 are not posted here.
+            ' This branch reads the 0, 5, 10 and 18 goods fields and the 0, 5, 10 and 18 service
+            ' fields.
             Case "0"
                 If rumb(txt_IznosFaktura.Value) <> 0 Then
                     If My.Settings.Prg_Fin_Subanalitika = 0 Then
@@ -454,6 +454,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_DDV_5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, rumb(txt_DDV_5.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
+                If rumb(txt_DDV_10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(txt_DDV_10.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                End If
                 If rumb(txt_DDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, rumb(txt_DDV18.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
@@ -463,14 +466,26 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
+                If rumb(txt_ProdVredBezDDV10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_10.Value, PLT, rumb(txt_ProdVredBezDDV10.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                End If
                 If rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                End If
+                If rumb(txt_uslugaIznos0.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga0.Value, PLT, rumb(txt_uslugaIznos0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_uslugaIznos5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(txt_uslugaIznos5.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_UslugaDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, rumb(txt_UslugaDDV5.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                End If
+                If rumb(txt_uslugaIznos10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga10.Value, PLT, rumb(txt_uslugaIznos10.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                End If
+                If rumb(txt_UslugaDDV10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(txt_UslugaDDV10.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_uslugaIznos18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
@@ -484,10 +499,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                ' The check below leaves out txt_ProdVredBezDDV0, while the posted amount includes
-                ' it. With only a 0-rate amount, the sales-point line above is posted and this
-                ' 701000 line is not.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
+                ' The check below uses the same three goods fields as the posted amount, so it
+                ' matches the sales-point line above.
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value)) * -1, "D", FID, cmb_ProdMesto.Value, "")
                 End If
         End Select
