@@ -245,11 +245,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 ' For type 663 the condition and the amount of this "P" line match. Both are the
-                ' sum of the two bases, the VAT fields as typed and the zero-rate base. The
+                ' sum of the two bases and the zero-rate base. The
                 ' zero-rate base is counted here with its sign as entered, not flipped as on its
                 ' own line.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
 
@@ -265,7 +265,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
                 If rumb(DDV665005 + DDV664018) > 0 Then
                     ' This VAT total is posted to the cmb_ProdMesto account in addition to the
-                    ' amount above, which already includes the typed VAT fields.
+                    ' amount above, which holds only the bases.
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, DDV665005 + DDV664018, "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If DDV665005 > 0 Then Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "664005", PLT, DDV665005, "D", FID, cmb_ProdMesto.Value, "")
