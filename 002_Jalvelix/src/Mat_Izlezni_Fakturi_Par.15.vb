@@ -86,7 +86,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If Funkcionet_Perbashketa.rumb(txt_uslugaIznos18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, Funkcionet_Perbashketa.rumb(txt_uslugaIznos18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
 
                 'ddv
-                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) + Funkcionet_Perbashketa.rumb(txt_DDV_5.Value) + Funkcionet_Perbashketa.rumb(txt_DDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
+                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
 
             ' This works the same as the block above, except the "D" line for the summed net goes
             ' to 703000 instead of 700000. The 703000 "D" line and the closing cmb_ProdMesto "P"
@@ -205,7 +205,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If Funkcionet_Perbashketa.rumb(txt_uslugaIznos5.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, Funkcionet_Perbashketa.rumb(txt_uslugaIznos5.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
 
                 'ddv
-                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) + Funkcionet_Perbashketa.rumb(txt_DDV_5.Value) + Funkcionet_Perbashketa.rumb(txt_DDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
+                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
         End Select
 
         ' pr1_Tip must hold at least one character here, because Substring(0, 1) throws on an
