@@ -108,7 +108,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             ' The zero test runs on the amount before negation, so a line is skipped for the
             ' reversal exactly when it was skipped for the original posting.
             If rumb(txt_ProdVredBezDDV5.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, txt_ProdVredBezDDV5.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, txt_ProdVredBezDDV5.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
 
@@ -125,31 +125,31 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         ElseIf DDVMK = MK Then
 
             If rumb(txt_ProdVredBezDDV0.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, txt_ProdVredBezDDV0.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, txt_ProdVredBezDDV0.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_ProdVredBezDDV5.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, txt_ProdVredBezDDV5.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, txt_ProdVredBezDDV5.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_ProdVredBezDDV10.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_10.Value, PLT, txt_ProdVredBezDDV10.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_10.Value, PLT, txt_ProdVredBezDDV10.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, txt_ProdVredBezDDV18.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, txt_ProdVredBezDDV18.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_DDV_5.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, txt_DDV_5.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, txt_DDV_5.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_DDV_10.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, txt_DDV_10.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, txt_DDV_10.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
             If rumb(txt_DDV18.Value) <> 0 Then
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, txt_DDV18.Value * -1, "P", FID)
+                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, txt_DDV18.Value * -1, "P", FID, cmb_ProdMesto.Value)
             End If
 
 
@@ -278,9 +278,14 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             End If
 
             If rumb(txt_IznosFaktura.Value) <> 0 Then
-                ' In this branch the receivable line uses cmb_Kupuvac and the unrounded
-                ' txt_IznosFaktura value, whatever Prg_Fin_Subanalitika holds.
-                Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Kupuvac.Value, PLT, txt_IznosFaktura.Value * -1, "D", FID, SubAnalKonto, cmb_DataDo.Value)
+                ' In this branch the receivable line follows Prg_Fin_Subanalitika and the
+                ' rounded total, as in Nalog_Usluga32.
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then
+
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Kupuvac.Value, PLT, rumb(txt_IznosFaktura.Value) * -1, "D", FID, SubAnalKonto, cmb_DataDo.Value)
+                Else
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_analitika.Value, PLT, rumb(txt_IznosFaktura.Value) * -1, "D", FID, SubAnalKonto, cmb_DataDo.Value)
+                End If
             End If
 
 
