@@ -21,7 +21,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
         Try
 
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim sqlQuery As String
 
@@ -91,6 +91,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
@@ -171,6 +172,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             UltraLabel32.Visible = True
 
             chk_multiOE.Visible = True
+
+            If My.Settings.Firma_EdbMK = 0 Then UltraLabel5.Visible = True
         End If
 
         ' Every mode except update rebuilds the document and invoice numbers, because they depend
@@ -223,6 +226,14 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         Case "120"
                             txt_DDV_5.Visible = True
                             txt_DDV18.Visible = True
+                            txt_ProdVredBezDDV18.Visible = True
+                            cmb_7_10.Visible = True
+                            UltraLabel18.Visible = True
+                            UltraLabel9.Visible = True
+                            UltraLabel10.Visible = True
+                            UltraLabel15.Visible = True
+                            UltraLabel16.Visible = True
+                            UltraLabel11.Text = "[ 230018 ]"
 
                         ' Prefix "121" hides the VAT fields and relabels the base as the sales
                         ' value abroad.
@@ -280,7 +291,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
         If DDVMK = False Then
 
-            txt_ProdVredBezDDV5.Value = txt_ProdVredBezDDV5.Value - txt_uslugaIznos5.Value
+            txt_ProdVredBezDDV5.Value = txt_IznosFaktura.Value - txt_uslugaIznos5.Value
         End If
 
     End Sub
@@ -328,6 +339,12 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     ''' Clearing the account also zeroes its amount and VAT, so no amount stays without an account.
     ''' </summary>
     Private Sub cmb_Usluga18_EditorButtonClick(sender As Object, e As EditorButtonEventArgs) Handles cmb_Usluga18.EditorButtonClick, cmb_Usluga10.EditorButtonClick
+        If sender Is cmb_Usluga10 Then
+            cmb_Usluga10.Value = Nothing
+            txt_uslugaIznos10.Value = 0
+            txt_UslugaDDV10.Value = 0
+            Exit Sub
+        End If
         cmb_Usluga18.Value = Nothing
 
 
@@ -336,6 +353,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     End Sub
 
     Private Sub cmb_Usluga5_EditorButtonClick(sender As Object, e As EditorButtonEventArgs) Handles cmb_Usluga5.EditorButtonClick, cmb_Usluga0.EditorButtonClick
+        If sender Is cmb_Usluga0 Then
+            cmb_Usluga0.Value = Nothing
+            txt_uslugaIznos0.Value = 0
+            Exit Sub
+        End If
         cmb_Usluga5.Value = Nothing
         txt_uslugaIznos5.Value = 0
         txt_UslugaDDV5.Value = 0
@@ -357,6 +379,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     End Sub
 
     Private Sub cmb_7_5_EditorButtonClick(sender As Object, e As EditorButtonEventArgs) Handles cmb_7_5.EditorButtonClick, cmb_7_0.EditorButtonClick
+        If sender Is cmb_7_0 Then
+            cmb_7_0.Value = Nothing
+            txt_ProdVredBezDDV0.Value = 0
+            Exit Sub
+        End If
         cmb_7_5.Value = Nothing
         txt_ProdVredBezDDV5.Value = 0
     End Sub
@@ -428,7 +455,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         ' FID's lines.
         Try
 
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim AccountsDataSet As DataSet = New DataSet
             conn.Open()
             AccountsDataSet.Clear()
@@ -463,6 +490,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
             End If
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
