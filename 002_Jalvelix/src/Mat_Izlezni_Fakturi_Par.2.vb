@@ -17,17 +17,18 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             Dim da As MySqlDataAdapter
             ' Each call opens its own connection from My.Settings.DBConnStr, so filling every list
             ' costs one query per list.
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
-            ' Query errors are shown to the user and not rethrown, and the binding below still
-            ' runs.
+            ' Query errors are shown to the user and not rethrown, and the binding below is
+            ' skipped.
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         ' The DataSet holds only the table filled above under the name "TABELA".
         cmb_7_0.DataSource = tbl
@@ -68,15 +69,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_7_5.DataSource = tbl
         cmb_7_5.DataMember = ""
@@ -107,15 +109,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_7_18.DataSource = tbl
         cmb_7_18.DataMember = ""
@@ -146,15 +149,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_7_10.DataSource = tbl
         cmb_7_10.DataMember = ""
@@ -186,15 +190,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Usluga5.DataSource = tbl
         cmb_Usluga5.DataMember = ""
@@ -224,15 +229,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Usluga0.DataSource = tbl
         cmb_Usluga0.DataMember = ""
@@ -261,15 +267,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Usluga10.DataSource = tbl
         cmb_Usluga10.DataMember = ""
@@ -299,15 +306,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Usluga18.DataSource = tbl
         cmb_Usluga18.DataMember = ""
@@ -341,15 +349,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim tbl As New DataSet
         Try
             Dim da As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             tbl.Clear()
             da = New MySqlDataAdapter(sSQL, conn)
             da.Fill(tbl, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_ProdMesto.DataSource = tbl
         cmb_ProdMesto.DataMember = ""
