@@ -17,7 +17,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                                      "WHERE konplan_anal.Anal_konto LIKE '120%' ORDER BY konplan_anal.Anal_konto DESC "
         Dim ds As New DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             'Open connection 
             conn.Open()
             Dim cmd As MySqlCommand
@@ -27,8 +27,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             Dim da As New MySqlDataAdapter(sSQL, conn)
             da.Fill(ds, ("TABELA"))
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_analitika.DataSource = ds
         cmb_analitika.DataMember = ""
@@ -100,7 +102,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         End If
         Dim ds As New DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             'Open connection 
             conn.Open()
             Dim cmd As MySqlCommand
@@ -114,8 +116,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             da.SelectCommand.Parameters.AddWithValue("@prodmesto", If(prodmesto, ""))
             da.Fill(ds, ("TABELA"))
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
         If ds.Tables(0).Rows.Count > 0 Then
             ' The next number is the highest existing one plus one. For example, if the highest is
@@ -153,7 +157,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         End If
         Dim ds As New DataSet
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             'Open connection 
             conn.Open()
             Dim cmd As MySqlCommand
@@ -165,8 +169,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             da.SelectCommand.Parameters.AddWithValue("@prodmesto", If(prodmesto, ""))
             da.Fill(ds, ("TABELA"))
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
         If ds.Tables(0).Rows.Count > 0 Then
             Krijo_BrojDok_Prodmesto = NotNull(ds.Tables(0).Rows(0).Item(0), 0) + 1
