@@ -28,8 +28,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             objDs.Clear()
             commandDataBase = New MySqlCommand
             adapter = New MySqlDataAdapter(strQuery, mConnection)
+            Try
             adapter.Fill(objDs, "Nalogu")
+            Finally
             mConnection.Close()
+            End Try
 
             ' Only exactly one row is loaded. If no row matches BRID, the form keeps its current
             ' values and no message is shown.
@@ -116,11 +119,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         ' The 0 and 10 service columns (40, 42, 43) are not passed through rumb,
                         ' unlike the 5 and 18 columns.
                         txt_UslugaDDV5.Value = rumb(objDs.Tables(0).Rows(0)(26) * -1)
-                        txt_UslugaDDV10.Value = (objDs.Tables(0).Rows(0)(42) * -1)
+                        txt_UslugaDDV10.Value = (NotNull(objDs.Tables(0).Rows(0)(42), 0) * -1)
                         txt_UslugaDDV18.Value = rumb(objDs.Tables(0).Rows(0)(27) * -1)
-                        txt_uslugaIznos0.Value = (objDs.Tables(0).Rows(0)(40) * -1)
+                        txt_uslugaIznos0.Value = (NotNull(objDs.Tables(0).Rows(0)(40), 0) * -1)
                         txt_uslugaIznos5.Value = rumb(objDs.Tables(0).Rows(0)(23)) * -1
-                        txt_uslugaIznos10.Value = (objDs.Tables(0).Rows(0)(43) * -1)
+                        txt_uslugaIznos10.Value = (NotNull(objDs.Tables(0).Rows(0)(43), 0) * -1)
                         txt_uslugaIznos18.Value = rumb(objDs.Tables(0).Rows(0)(25)) * -1
                         cmb_Usluga0.Value = objDs.Tables(0).Rows(0)(41)
                         cmb_Usluga5.Value = objDs.Tables(0).Rows(0)(22)
@@ -275,6 +278,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         ' ShowDialog blocks, so mbush_cmb_Usluga5 runs only after the dialog closes, whatever
         ' result it returns.
         ele.ShowDialog()
+        ele.Dispose()
         mbush_cmb_Usluga5()
     End Sub
 
