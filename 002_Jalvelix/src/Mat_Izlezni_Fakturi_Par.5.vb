@@ -386,8 +386,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                     MsgBox("Правилно е Износ на фактура: " & txt_IznosFaktura.Value _
                            & " -  ДДВ: " & (txt_DDV_10.Value + txt_DDV_5.Value + _
-                           txt_DDV18.Value + txt_UslugaDDV5.Value + txt_UslugaDDV18.Value) & " = " & (txt_ProdVredBezDDV10.Value _
-                           + txt_ProdVredBezDDV18.Value + txt_ProdVredBezDDV5.Value + txt_uslugaIznos5.Value + txt_uslugaIznos18.Value + txt_ProdVredBezDDV0.Value))
+                           txt_DDV18.Value + txt_UslugaDDV5.Value + txt_UslugaDDV18.Value + txt_UslugaDDV10.Value) & " = " & (txt_ProdVredBezDDV10.Value _
+                           + txt_ProdVredBezDDV18.Value + txt_ProdVredBezDDV5.Value + txt_uslugaIznos5.Value + txt_uslugaIznos18.Value + txt_ProdVredBezDDV0.Value _
+                           + txt_uslugaIznos0.Value + txt_uslugaIznos10.Value))
                     Return False
                 End If
 
@@ -443,6 +444,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             SendKeys.Send("{Tab}")
             Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
     '-----------------------------------------------------------------------------
     '------- FUNKCIJA KOJA GO KRIJUVA NOVIOT ID NA STRANA NA APLIKACIJATA --------
