@@ -4,6 +4,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     Inherits System.Windows.Forms.Form
 
     Dim pr1_Tip As String
+    Dim brisenje_Greska As Boolean
 
     Private Sub btn_prodolzi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_prodolzi.Click
 
@@ -109,9 +110,12 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Case "663550"
                         ' The old records are removed before the new ones are written. The sales
                         ' ledger entry is deleted whatever the point of sale type. Each delete
-                        ' shows its own error and does not stop the steps after it.
+                        ' shows its own error, and a failed delete stops the steps after it.
+                        brisenje_Greska = False
                         Delete_Nagol_Old(Me.Par_OldFID)
+                        If brisenje_Greska Then Exit Sub
                         Delete_Findok_Old(Me.Par_OldFID)
+                        If brisenje_Greska Then Exit Sub
                         PRG_Delete_Mat_Knig_ETU(Me.Par_OldFID)
 
                         chk_Clen32 = 0
@@ -132,8 +136,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         Me.Close()
 
                     Case "663552"
+                        brisenje_Greska = False
                         Delete_Nagol_Old(Me.Par_OldFID)
+                        If brisenje_Greska Then Exit Sub
                         Delete_Findok_Old(Me.Par_OldFID)
+                        If brisenje_Greska Then Exit Sub
                         PRG_Delete_Mat_Knig_ETU(Me.Par_OldFID)
 
                         chk_Clen32 = 0
@@ -165,7 +172,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim sqlCmd As New MySql.Data.MySqlClient.MySqlCommand
 
         Try
-            Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             sqlConn.Open()
 
             With sqlCmd
@@ -176,10 +183,12 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             End With
 
             sqlConn.Close()
+            End Using
 
         Catch ex As Exception
-            ' The error is only shown, not rethrown, so the caller goes on to its next step.
+            ' The error is shown, not rethrown, and recorded in brisenje_Greska for the caller.
             MsgBox(ex.ToString)
+            brisenje_Greska = True
         End Try
 
     End Sub
@@ -190,7 +199,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         Dim sqlCmd As New MySql.Data.MySqlClient.MySqlCommand
 
         Try
-            Dim sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             sqlConn.Open()
 
             With sqlCmd
@@ -201,9 +210,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             End With
 
             sqlConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            brisenje_Greska = True
         End Try
 
     End Sub
