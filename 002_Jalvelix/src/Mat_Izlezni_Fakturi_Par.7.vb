@@ -31,8 +31,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             Podredena_FID = cmb_ProdMesto.Value
         End If
 
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim sql As String
             Dim comm As New MySqlCommand
 
@@ -170,6 +171,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
