@@ -40,8 +40,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             ProdMestoSubID = cmb_ProdMesto.Value
         End If
 
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim insert_fin_out As String
             ' Parameters are bound by name, so the AddWithValue calls below need not follow this
@@ -266,6 +267,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             ' Any failure, including a failed connection, is shown in a message box and not
             ' rethrown, so the caller gets no sign that no row was written.
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Sub
 
@@ -418,10 +421,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
             skratenaKonto = skratenaKonto.Substring(0, 3)
 
         End If
-        ' Here the service routines are chosen when the point-of-sale text is empty, not by the
-        ' service check box. With = a Nothing string equals "", so a blank combo also takes this
-        ' path.
-        If cmb_ProdMesto.Text = Nothing Then
+        ' The service routines are chosen by the service check box, as in krijo_Nalog_DDVMK.
+        If chk_Usluga.Checked = True Then
             If clen32 = 1 Then
                 Nalog_Usluga32_Storno(MESEC, Datum_Fakura_Full, opis_fakt, FID, MySubAn)
             Else
