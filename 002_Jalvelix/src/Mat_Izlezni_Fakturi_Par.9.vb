@@ -100,7 +100,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 ' This credit to the point-of-sale account offsets the 703000 debit above, so
                 ' those two lines cancel each other in the entry.
                 If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value + rumb(txt_ProdVredBezDDV0.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
             ' Import type: unlike 310, this type also posts goods and VAT at 10%.
             Case "633" 'ОБ-фактура за увоз
@@ -150,7 +150,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 ' The offsetting debit for this type goes to 700000, not 703000.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV10.Value + rumb(txt_ProdVredBezDDV0.Value)) <> 0 Then
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV10.Value) + rumb(txt_ProdVredBezDDV0.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "700000", PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV10.Value) + rumb(txt_ProdVredBezDDV0.Value), "D", FID, cmb_ProdMesto.Value, "")
                 End If
 
