@@ -355,6 +355,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
         cmb_Kupuvac.DataSource = ds
