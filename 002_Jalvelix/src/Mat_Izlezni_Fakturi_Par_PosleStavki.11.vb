@@ -121,6 +121,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(Me.txt_DDV_10.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(Me.txt_DDV_10.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_DDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, rumb(Me.txt_DDV18.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
 
+                If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_ProdVredBezDDV10.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_10.Value, PLT, rumb(Me.txt_ProdVredBezDDV10.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_ProdVredBezDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_18.Value, PLT, rumb(Me.txt_ProdVredBezDDV18.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
