@@ -18,7 +18,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -26,8 +26,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         cmb_7_18.DataSource = DS
@@ -64,7 +66,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -72,8 +74,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' The same layout as cmb_7_18 is used here, and the column positions depend on the same
@@ -102,7 +106,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -110,8 +114,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' Column positions depend on the order of the SELECT above: account, name, then the
@@ -140,7 +146,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -148,8 +154,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' This is the list for zero-rate services. It takes the same '7%' accounts as the other
@@ -178,7 +186,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -186,8 +194,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' Column positions depend on the order of the SELECT above: account, name, then the
@@ -224,7 +234,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -232,8 +242,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' The first two columns hidden below are the renamed work unit account and name.
@@ -276,7 +288,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -284,8 +296,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' Column positions depend on the order of the SELECT above. The DESC order from the query
@@ -392,7 +406,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
         Dim DS As New DataSet
         Try
-            Dim CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CnnB As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CnnB.Open()
             Dim Comm As New MySql.Data.MySqlClient.MySqlCommand
             DS.Clear()
@@ -400,8 +414,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, CnnB)
             DA.Fill(DS, "TABELA")
             CnnB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
 
         ' Column positions depend on the order of the SELECT above: account, name, then the
