@@ -14,6 +14,8 @@ Imports System.Drawing.Printing
 Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     Inherits System.Windows.Forms.Form
 
+    Private fakturaZapishana As Boolean
+
     ''' <summary>
     ''' Fills cmb_7_18 with the revenue accounts, using its own connection.
     ''' </summary>
@@ -81,16 +83,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         Else
             clen_32 = 0
         End If
-        ' When Par_VetUsluga is not 1, cmb_ProdMesto must hold a value of at least three
-        ' characters, because its first three become pr1_Tip.
+        ' When Par_VetUsluga is not 1, up to the first three characters of cmb_ProdMesto
+        ' become pr1_Tip, and without a point of sale the check below fails.
         If Par_VetUsluga = 1 Then
             pr1_Tip = ""
         Else
-            pr1_Tip = cmb_ProdMesto.Value.ToString.Substring(0, 3)
+            pr1_Tip = Strings.Left(Convert.ToString(cmb_ProdMesto.Value), 3)
         End If
         ' Validation runs before anything is deleted, so a failed check leaves the stored invoice
         ' untouched.
-        If kontrollo_Stavki() = False Then
+        If (Par_VetUsluga <> 1 AndAlso pr1_Tip = "") OrElse kontrollo_Stavki() = False Then
             ' The message follows the language code. Any code other than mk, sq or tr falls back
             ' to the Macedonian text.
             If _gjuha() = "mk" Then
@@ -111,12 +113,13 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 ' Old postings and the old header are removed before the new ones are written, so
                 ' saving an edited invoice replaces its earlier records instead of adding to them.
                 ' Each call opens its own connection and catches its own errors, so a failing step
-                ' shows its message and the later steps still run.
+                ' shows its message; the later steps still run unless the header insert fails.
                 Delete_Nagol_Old(Par_OldFID)
                 Delete_Findok_Old(Par_OldFID)
                 ' Both document types pass 1 as the item count and save under the new FID
                 ' Par_FIDNgaStavki, while the deletes above use Par_OldFID.
                 incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, Par_FIDNgaStavki, 1, clen_32)
+                If Not fakturaZapishana Then Exit Sub
                 krijo_Nalog_DDVMK(txt_brdok.Text, Par_FIDNgaStavki)
                 PrgTemp_KnigStavki(Par_FIDNgaStavki)
                 Me.Close()
@@ -124,6 +127,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 Delete_Nagol_Old(Par_OldFID)
                 Delete_Findok_Old(Par_OldFID)
                 incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, Par_FIDNgaStavki, 1, clen_32)
+                If Not fakturaZapishana Then Exit Sub
                 krijo_Nalog_DDVMK_Storno(txt_brdok.Text, Par_FIDNgaStavki)
                 PrgTemp_KnigStavki(Par_FIDNgaStavki)
                 Me.Close()
@@ -202,6 +206,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         Dim Conn As MySqlConnection
         Dim sSQL As String
         Dim cmd As MySqlCommand
+        fakturaZapishana = False
         Try
             Conn = New MySqlConnection(My.Settings.DBConnStr)
             cmd = New MySqlCommand
@@ -406,6 +411,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 End With
             End If
             Conn.Close()
+            fakturaZapishana = True
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

@@ -9,8 +9,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     ''' <summary>
     ''' Writes the reversing copy of an invoice as one new mat_findok_out row. Every amount is the
     ''' negated form value, so a total of 1200 is stored as -1200 and offsets the original. Errors
-    ''' only appear in a message box and are not rethrown, so the caller cannot tell whether the row
-    ''' was written.
+    ''' only appear in a message box and are not rethrown; fakturaZapishana tells the caller whether
+    ''' the row was written.
     ''' </summary>
     Public Sub incizo_Fin_Dok_Faktura_Out_Storno(ByVal NrDok As Integer, ByVal FIDB As String, ByVal Stavkii As Integer, ByVal clen32 As Byte)
 
@@ -44,6 +44,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         Dim mSQLcmd As MySqlCommand
 
         Dim UpdateQuery As String
+        fakturaZapishana = False
 
         Try
             Conn_insert = New MySqlConnection(My.Settings.DBConnStr)
@@ -175,6 +176,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 Conn_insert.Close()
 
             End If
+            fakturaZapishana = True
 
         Catch ex As Exception
 
