@@ -182,6 +182,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
             MsgBox(ex.ToString)
 
+        Finally
+            If Conn_insert IsNot Nothing Then
+                Conn_insert.Dispose()
+            End If
 
         End Try
 
@@ -301,8 +305,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     End Sub
     ''' <summary>
     ''' Reversal counterpart of krijo_Nalog_DDVMK, using the _Storno routines and a "Сторно"
-    ''' description. Unlike the normal version, the service branch is chosen by an empty sale point,
-    ''' not by Par_VetUsluga, so the two can route the same invoice differently.
+    ''' description. As in the normal version, the service branch is chosen by Par_VetUsluga.
     ''' </summary>
     Public Sub krijo_Nalog_DDVMK_Storno(ByVal BRDOK As Integer, ByVal FID As String)
 
@@ -338,9 +341,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Subanalitika = cmb_Kupuvac.Value
         End If
 
-        ' In VB an empty Text compares equal to Nothing, so a cleared sale point combo sends the
-        ' reversal down the service routines.
-        If cmb_ProdMesto.Text = Nothing Then
+        ' Service-only invoices reverse through the service routines.
+        If Par_VetUsluga = 1 Then
             If chkClen = 1 Then
                 Nalog_Usluga32_Storno(mesec, dataDok, Opis1, FID, Subanalitika)
             Else
