@@ -11,7 +11,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     ''' </summary>
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As Date, ByVal datumevd As Date, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal subanalitika As String, ByVal DatumValuta As String)
         Try
-            Dim consMain As New MySqlConnection(My.Settings.DBConnStr)
+            Using consMain As New MySqlConnection(My.Settings.DBConnStr)
             Dim Inskomanda As New MySqlCommand
             Dim dolz, pob As Double
             Dim str As String
@@ -81,6 +81,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
 
 
             consMain.Close()
+            End Using
 
         Catch ex As Exception
             ' Any failure, including a failed insert, is shown in a message box and not rethrown.
@@ -106,10 +107,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     Private Sub cmb_Kupuvac_Leave(sender As Object, e As EventArgs) Handles cmb_Kupuvac.Leave
         Dim ima_vrednost As Boolean = True
         Dim tipKomintent As String
-        tipKomintent = cmb_Kupuvac.Value
+        tipKomintent = Convert.ToString(cmb_Kupuvac.Value)
         ' The first three characters of the customer value give the account group. A value shorter
-        ' than three characters, or no selection, throws here.
-        tipKomintent = tipKomintent.Substring(0, 3)
+        ' than three characters, or no selection, matches no group.
+        If tipKomintent.Length >= 3 Then tipKomintent = tipKomintent.Substring(0, 3)
         ' ima_vrednost is always True, so the first case matches when DDVMK is False and the
         ' second when it is True.
         Select Case DDVMK
@@ -152,8 +153,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Case Not True
                 txt_ProdVredBezDDV5.Value = txt_IznosFaktura.Value
         End Select
-        tipKomintent = cmb_Kupuvac.Value
-        tipKomintent = tipKomintent.Substring(0, 3)
+        tipKomintent = Convert.ToString(cmb_Kupuvac.Value)
+        If tipKomintent.Length >= 3 Then tipKomintent = tipKomintent.Substring(0, 3)
         ' Group 121 customers carry no VAT, so the whole invoice amount is the net value.
         Select Case tipKomintent
             Case "121"
@@ -161,7 +162,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         End Select
     End Sub
     Private Sub cmb_7_5_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_7_0.EditorButtonClick, cmb_7_10.EditorButtonClick, cmb_7_5.EditorButtonClick
-        cmb_7_5.Value = Nothing
+        If sender Is cmb_7_0 Then cmb_7_0.Value = Nothing
+        If sender Is cmb_7_5 Then cmb_7_5.Value = Nothing
     End Sub
     Private Sub cmb_7_10_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_7_10.EditorButtonClick
         cmb_7_10.Value = Nothing
@@ -170,9 +172,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         cmb_7_18.Value = Nothing
     End Sub
     Private Sub cmb_Usluga18_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga18.EditorButtonClick, cmb_Usluga10.EditorButtonClick
-        cmb_Usluga18.Value = Nothing
+        If sender Is cmb_Usluga10 Then cmb_Usluga10.Value = Nothing Else cmb_Usluga18.Value = Nothing
     End Sub
     Private Sub cmb_Usluga5_EditorButtonClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga5.EditorButtonClick, cmb_Usluga0.EditorButtonClick
-        cmb_Usluga5.Value = Nothing
+        If sender Is cmb_Usluga0 Then cmb_Usluga0.Value = Nothing Else cmb_Usluga5.Value = Nothing
     End Sub
 End Class
