@@ -71,9 +71,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(CDbl(txt_uslugaIznos5.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(CDbl(txt_uslugaIznos5.Value)), "P", FID, cmb_ProdMesto.Value, "")
                 If rumb(CDbl(txt_uslugaIznos18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
-                ' The test also counts the two VAT fields, but only the two bases are posted. When
-                ' only VAT is filled this line goes out with a zero amount.
-                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) + rumb(CDbl(txt_DDV_5.Value)) + rumb(CDbl(txt_DDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                ' The test counts only the two bases that are posted, so a line with a zero
+                ' amount is skipped.
+                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
                 ' ova e za razlkata provereno ve
                 Dim razlika5, razlika18 As Double
@@ -178,7 +178,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(CDbl(txt_uslugaIznos5.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(CDbl(txt_uslugaIznos5.Value)), "P", FID, cmb_ProdMesto.Value, "")
                 If rumb(CDbl(txt_uslugaIznos18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
-                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) + rumb(CDbl(txt_DDV_5.Value)) + rumb(CDbl(txt_DDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
                 ' ova e za razlkata provereno ve
                 Dim razlika5, razlika18 As Double
