@@ -32,12 +32,14 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                     If rumb(CDbl(txt_IznosFaktura.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Analitika.Value, PLT, CDbl(txt_IznosFaktura.Value), "D", FID, SubAnali, cmb_DataDo.Value)
                 End If
                 If rumb(CDbl(txt_ProdVredBezDDV5.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)), "P", FID, cmb_ProdMesto.Value, "")
-                ' Both bases go to 703000, while this type has a credit line only for the 5% base.
+                If rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                ' Both bases go to 703000, and each base has its own credit line above.
                 ' For example, 100 at 5% and 200 at 18% debit 300 here, and the cmb_ProdMesto
                 ' credit below takes the same 300.
                 If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "703000", PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "D", FID, cmb_ProdMesto.Value, "")
 
                 If rumb(CDbl(txt_uslugaIznos5.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(CDbl(txt_uslugaIznos5.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                If rumb(CDbl(txt_uslugaIznos18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
                 If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
             Case "633"
@@ -56,10 +58,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(CDbl(txt_uslugaIznos5.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(CDbl(txt_uslugaIznos5.Value)), "P", FID, cmb_ProdMesto.Value, "")
                 If rumb(CDbl(txt_uslugaIznos18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
-                ' Unlike the other types, this test also counts both VAT fields, so the credit is
-                ' written when only VAT is non-zero. The amount stays the sum of the two bases,
-                ' which is then 0.
-                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) + rumb(CDbl(txt_DDV_5.Value)) + rumb(CDbl(txt_DDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                ' As in the other types, this test counts only the two bases, so no credit is
+                ' written when only VAT is non-zero. The amount is the sum of the two bases.
+                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
             Case "351"
 
@@ -102,12 +103,14 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 ' Type 663 tests > 0, so negative amounts post no revenue or service lines. The
                 ' customer debit above still posts for any non-zero total.
                 If rumb(CDbl(txt_ProdVredBezDDV5.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)), "P", FID, cmb_ProdMesto.Value, "")
-                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)), "D", FID, cmb_ProdMesto.Value, "")
+                If rumb(CDbl(txt_ProdVredBezDDV18.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "D", FID, cmb_ProdMesto.Value, "")
 
                 If rumb(CDbl(txt_uslugaIznos5.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(CDbl(txt_uslugaIznos5.Value)), "P", FID, cmb_ProdMesto.Value, "")
-                ' The test looks at the 5% base alone, but the amount adds the 18% base. With 100
-                ' and 50 it credits 150; with 0 and 50 it writes nothing.
-                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                If rumb(CDbl(txt_uslugaIznos18.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
+                ' The test and the amount both use the sum of the two bases. With 100 and 50 it
+                ' credits 150; with 0 and 50 it credits 50.
+                If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) > 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
         End Select
         ' This second Select runs after the first, but none of the codes above starts with "0", so
         ' an invoice posts through one block at most. Substring needs pr1_Tip to hold at least one
