@@ -264,10 +264,9 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
         End If
 
         tabela = New DataSet
-        ' On any failure the full exception text is shown and the code still goes on to bind
-        ' whatever tabela holds.
+        ' On any failure the full exception text is shown and nothing is bound to the picker.
         Try
-            Dim conSQL As New MySqlConnection(My.Settings.DBConnStr)
+            Using conSQL As New MySqlConnection(My.Settings.DBConnStr)
 
             conSQL.Open()
             Dim cmd2 As New MySqlCommand
@@ -278,9 +277,11 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
             ' table of the DataSet.
             da.Fill(tabela, "TABELA")
             conSQL.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = tabela
@@ -317,7 +318,7 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
               "WHERE  konplan_anal.Anal_konto like '74%';"
         tabela = New DataSet
         Try
-            Dim conSQL As New MySqlConnection(My.Settings.DBConnStr)
+            Using conSQL As New MySqlConnection(My.Settings.DBConnStr)
 
             conSQL.Open()
             Dim cmd2 As New MySqlCommand
@@ -326,9 +327,11 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim da As New MySqlDataAdapter(SQL, conSQL)
             da.Fill(tabela, "TABELA")
             conSQL.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_7_0.DataSource = tabela
@@ -358,7 +361,7 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 "WHERE  konplan_anal.Anal_konto like '74%';"
         tabela = New DataSet
         Try
-            Dim conSQL As New MySqlConnection(My.Settings.DBConnStr)
+            Using conSQL As New MySqlConnection(My.Settings.DBConnStr)
 
             conSQL.Open()
             Dim cmd2 As New MySqlCommand
@@ -367,9 +370,11 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim da As New MySqlDataAdapter(SQL, conSQL)
             da.Fill(tabela, "TABELA")
             conSQL.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_7_5.DataSource = tabela
@@ -397,7 +402,7 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
               "WHERE  konplan_anal.Anal_konto like '74%';"
         tabela = New DataSet
         Try
-            Dim conSQL As New MySqlConnection(My.Settings.DBConnStr)
+            Using conSQL As New MySqlConnection(My.Settings.DBConnStr)
 
             conSQL.Open()
             Dim cmd2 As New MySqlCommand
@@ -406,9 +411,11 @@ Partial Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Dim da As New MySqlDataAdapter(SQL, conSQL)
             da.Fill(tabela, "TABELA")
             conSQL.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_7_10.DataSource = tabela
