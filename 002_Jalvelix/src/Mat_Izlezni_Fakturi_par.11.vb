@@ -41,7 +41,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 ' The three sales bases go to the accounts chosen in cmb_7_0, cmb_7_5 and
                 ' cmb_7_18, each on the "P" side, all under cost centre cmb_ProdMesto.
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -85,7 +85,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -121,7 +121,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -156,7 +156,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -190,7 +190,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -227,7 +227,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
@@ -273,7 +273,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 If rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
-                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_0.Value, PLT, rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
                 If rumb(Me.txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_5.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
