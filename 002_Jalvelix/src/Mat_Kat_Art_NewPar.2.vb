@@ -34,18 +34,19 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim ds As DataSet = New DataSet
         Try
             Dim disms As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             ws_conn.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
             disms = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, ws_conn)
             disms.Fill(ds, "TABELA")
             ws_conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
-        ' The binding runs even when the query failed. In that case the error text has already
-        ' been shown in a message box.
+        ' The binding runs only after a successful load.
         txt_Grupa.DataSource = ds
         txt_Grupa.DataMember = ""
         txt_Grupa.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.MultiBand
@@ -71,15 +72,17 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim ds As DataSet = New DataSet
         Try
             Dim disms As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             ws_conn.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
             disms = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, ws_conn)
             disms.Fill(ds, "TABELA")
             ws_conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
         t_Kon_Boja.DataSource = ds
         t_Kon_Boja.DataMember = ""
@@ -103,15 +106,17 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim ds As DataSet = New DataSet
         Try
             Dim disms As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             ws_conn.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
             disms = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, ws_conn)
             disms.Fill(ds, "TABELA")
             ws_conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
         cmb_Prodhimtar.DataSource = ds
         cmb_Prodhimtar.DataMember = ""
@@ -137,15 +142,17 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim ds As DataSet = New DataSet
         Try
             Dim disms As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using ws_conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             ws_conn.Open()
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
             disms = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, ws_conn)
             disms.Fill(ds, "TABELA")
             ws_conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
         txt_Tarifa.DataSource = ds
         txt_Tarifa.DataMember = ""
@@ -175,7 +182,9 @@ Partial Public Class Mat_Kat_Art_NewPar
             Foto_file = OpenFileDialog1.FileName
             ' Image.FromFile keeps the file open for as long as the image is in use. A failure to
             ' read it is not caught here.
-            Pic_Box.Image = Image.FromFile(Foto_file)
+            Dim newImage As Image = Image.FromFile(Foto_file)
+            If Pic_Box.Image IsNot Nothing Then Pic_Box.Image.Dispose()
+            Pic_Box.Image = newImage
             ' The label holds the full path of the chosen picture.
             lbl_PicSelect.Text = Foto_file
 
@@ -295,6 +304,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                         txt_Dev_Nab.Visible = False
                         txt_dev_prod_660.Visible = False
                         txt_Dev_Prod_663.Visible = False
+                        txt_dev_Gar.Visible = False
 
                     End If
 
