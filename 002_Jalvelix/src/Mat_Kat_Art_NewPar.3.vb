@@ -131,10 +131,14 @@ Partial Public Class Mat_Kat_Art_NewPar
         Return True
 
     End Function
+    Private m_TarifaOK As Boolean
+
     Public Sub DDV_Tarifa()
+        m_TarifaOK = False
         ' When Firma_EdbMK is 0 the rate is 0, so Ndro_BezDDV copies the gross prices unchanged.
         If My.Settings.Firma_EdbMK = 0 Then
             lbl_tatim_vlera.Text = 0
+            m_TarifaOK = True
             Exit Sub
         End If
 
@@ -147,8 +151,8 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim sSQL As String = " SELECT llojtatimesh.Tatim_Perqin FROM llojtatimesh WHERE llojtatimesh.Tatim_ID = @Tatim_ID"
         Dim dt_dashb As New DataTable
 
+        Dim conDB As MySqlConnection = Nothing
         Try
-            Dim conDB As MySqlConnection
             conDB = New MySqlConnection(My.Settings.DBConnStr)
             conDB.Open()
 
@@ -166,6 +170,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             ' previous rate and focus goes back to the tariff combo.
             If dt_dashb.Rows.Count = 1 Then
                 lbl_tatim_vlera.Text = dt_dashb.Rows(0)(0)
+                m_TarifaOK = True
             Else
                 txt_Tarifa.Focus()
                 txt_Tarifa.Select()
@@ -175,6 +180,8 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conDB IsNot Nothing Then conDB.Dispose()
         End Try
 
     End Sub
@@ -183,7 +190,7 @@ Partial Public Class Mat_Kat_Art_NewPar
         ' DDV_Tarifa must run first so that the label holds the rate of the newly chosen tariff
         ' before the prices are recalculated.
         DDV_Tarifa()
-        Ndro_BezDDV(lbl_tatim_vlera.Text)
+        If m_TarifaOK Then Ndro_BezDDV(lbl_tatim_vlera.Text)
     End Sub
 
     ''' <summary>
@@ -211,7 +218,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                 txt_Dev_Nab.Value = NUmDec2(txt_nabCenaSoDDV.Value / My.Settings.Prg_Dev_Kurs, 6)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -233,7 +240,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
