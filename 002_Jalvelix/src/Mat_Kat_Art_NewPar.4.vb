@@ -86,9 +86,10 @@ Partial Public Class Mat_Kat_Art_NewPar
                 ' The file is named by Krijo_FID under the images folder of AppStartup, as a PNG
                 ' resized to 180x140.
                 Modeli = AppStartup & "\images\" & Modeli & ".png"
-                Dim image As System.Drawing.Image = ResizeImage(Pic_Box.Image, 180, 140)
+                Using image As System.Drawing.Image = ResizeImage(Pic_Box.Image, 180, 140)
 
                 image.Save(Modeli, System.Drawing.Imaging.ImageFormat.Png)
+                End Using
                 Smetka = Modeli
             Catch ex As Exception
 
