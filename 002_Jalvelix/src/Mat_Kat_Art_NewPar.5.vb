@@ -21,8 +21,9 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' always 0.
     ''' </summary>
     Public Sub incizo_ART(ByVal artMK As Integer, ByVal usluga As Integer, ByVal sopstvenp As Byte, ByVal fotoID As String, ByVal ArtID As String)
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As MySqlCommand = New MySqlCommand
 
             Dim query As String
@@ -206,9 +207,11 @@ Partial Public Class Mat_Kat_Art_NewPar
 
             conn.Close()
         Catch ex As Exception
-            ' After a failed insert the error text is shown with "2" appended and the method goes
-            ' on. Picture handling below still runs for ArtID whether or not the row was written.
+            ' After a failed insert the error text is shown with "2" appended and the method
+            ' returns. Picture handling below runs only when the row was written.
+            If conn IsNot Nothing Then conn.Close()
             MsgBox(ex.ToString() & "2")
+            Exit Sub
         End Try
 
         ' The main photo and the four extra pictures are attached only after the art row has been
@@ -235,8 +238,9 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim Da_Find As MySqlDataAdapter
         Dim Dt_Find As New DataTable
 
+        Dim Dbc As MySqlConnection = Nothing
         Try
-            Dim Dbc As New MySqlConnection(My.Settings.DBConnStr)
+            Dbc = New MySqlConnection(My.Settings.DBConnStr)
 
             Dbc.Open()
             Dim cmd As MySqlCommand = New MySqlCommand()
@@ -260,6 +264,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             ' Any failure while reading, such as a connection error, also gives position 1. A
             ' scale article can therefore share position 1 with an existing one.
             Max_Pozita = 1
+            If Dbc IsNot Nothing Then Dbc.Close()
         End Try
     End Function
 
@@ -271,8 +276,9 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' are left out.
     ''' </summary>
     Public Sub incizo_ART_Kon(ByVal artMK As Integer, ByVal usluga As Integer, ByVal sopstvenp As Byte, ByVal fotoID As String, ByVal ArtID As String, ByVal ArtNrInt As String)
+        Dim conn As MySqlConnection = Nothing
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As MySqlCommand = New MySqlCommand
 
             Dim query As String
@@ -335,11 +341,12 @@ Partial Public Class Mat_Kat_Art_NewPar
             End With
             conn.Close()
         Catch ex As Exception
+            If conn IsNot Nothing Then conn.Close()
             MsgBox(ex.ToString() & "2")
+            Exit Sub
         End Try
 
-        ' Only the four extra pictures are attached here. They run even if the insert above
-        ' failed.
+        ' Only the four extra pictures are attached here, after the insert above has succeeded.
         setpicture1(ArtID)
         setpicture2(ArtID)
         setpicture3(ArtID)
