@@ -46,6 +46,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                         " Art_Proiz_ID=@Art_Proiz_ID  " & _
                         " WHERE   SUBSTR(art_ID FROM 4 FOR 6) = @Art_ID"
 
+            Using MyConn
             MyConn.Open()
             'DESKRIPCIONI
             Art_Pershkrimi = txt_Pershkrimi.Text.Replace(vbCrLf, "!@#$")
@@ -89,6 +90,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                 .ExecuteNonQuery()
             End With
             MyConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString & "2")
@@ -108,7 +110,7 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim Ds_Art_kategoria As New DataTable()
         Try
 
-            Dim MyConn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             Dim MyCommand As New MySql.Data.MySqlClient.MySqlCommand(MysqlQuery, MyConn)
             MyCommand.Parameters.AddWithValue("@Art_ID", Art_ID)
@@ -117,6 +119,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             Dim MyAdapter_Arti_kategoria As New MySql.Data.MySqlClient.MySqlDataAdapter(MyCommand)
             MyAdapter_Arti_kategoria.Fill(Ds_Art_kategoria)
             MyConn.Close()
+            End Using
 
             ' Fields are filled only when exactly one row matches. With zero rows the form keeps
             ' its previous values and no message is shown.
@@ -367,6 +370,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             MysqlQuery = "DELETE FROM art" & _
                 " WHERE Art_ID=@Art_ID"
 
+            Using MyConn
             MyConn.Open()
             With MyCommand
                 .CommandText = MysqlQuery
@@ -375,6 +379,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                 .ExecuteNonQuery()
             End With
             MyConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
