@@ -41,8 +41,9 @@ Partial Public Class Mat_Kat_Art_NewPar
             ' Pictures are stored as 42x42 PNG thumbnails, whatever size was loaded into the box.
             Dim imagess As System.Drawing.Image = ResizeImage(PictureBox3.Image, 42, 42)
             imagess.Save(iconMemStream1, System.Drawing.Imaging.ImageFormat.Png)
+            imagess.Dispose()
 
-            data1 = iconMemStream1.GetBuffer
+            data1 = iconMemStream1.ToArray
             lenght = iconMemStream1.Length
             iconMemStream1.Close()
 
@@ -58,6 +59,8 @@ Partial Public Class Mat_Kat_Art_NewPar
                 Connection.Close()
             Catch myerror As MySqlException
                 MsgBox(myerror.Message & "1")
+            Finally
+                Connection.Close()
             End Try
 
 
@@ -99,8 +102,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
             Dim imagess As System.Drawing.Image = ResizeImage(PictureBox4.Image, 42, 42)
             imagess.Save(iconMemStream1, System.Drawing.Imaging.ImageFormat.Png)
+            imagess.Dispose()
 
-            data1 = iconMemStream1.GetBuffer
+            data1 = iconMemStream1.ToArray
             lenght = iconMemStream1.Length
             iconMemStream1.Close()
 
@@ -115,6 +119,8 @@ Partial Public Class Mat_Kat_Art_NewPar
                 Connection.Close()
             Catch myerror As MySqlException
                 MsgBox(myerror.Message & "1")
+            Finally
+                Connection.Close()
             End Try
 
 
@@ -140,7 +146,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
     ''' <summary>
     ''' Wholesale foreign price entered. It is converted to local currency and the VAT-exclusive
-    ''' price is derived from it. Any exception is swallowed, so fields assigned before it keep
+    ''' price is derived from it. Any exception is shown, and fields assigned before it keep
     ''' their new values and the rest stay as they were.
     ''' </summary>
     Private Sub txt_dev_prod_660_Leave(sender As Object, e As EventArgs) Handles txt_dev_prod_660.Leave
@@ -190,6 +196,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
             End If
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -236,6 +243,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
             End If
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -277,6 +285,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -315,6 +324,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -327,8 +337,8 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim SQL_sel As String
         SQL_sel = " SELECT njesia_pune.NjesiaPune_Konto, njesia_pune.NjesiaPune_Emri , CONCAT(NjesiaPune_Konto,'  -  ',NjesiaPune_Emri) AS EMRI FROM njesia_pune"
         Dim MyMS As DataSet = New DataSet
+        Dim Connect As MySqlConnection = Nothing
         Try
-            Dim Connect As MySqlConnection
             Connect = New MySqlConnection(My.Settings.DBConnStr)
             Connect.Open()
             Dim command As MySqlCommand = New MySqlCommand
@@ -340,8 +350,11 @@ Partial Public Class Mat_Kat_Art_NewPar
             Connect.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
+        Finally
+            If Connect IsNot Nothing Then Connect.Close()
         End Try
-        ' The binding runs even after a failed load, so the combo is then given an empty DataSet.
+        ' The binding runs only after a successful load.
         cmb_ProdMesto.DataSource = MyMS
         cmb_ProdMesto.DataMember = ""
         cmb_ProdMesto.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
