@@ -223,11 +223,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         End If
 
         rsKupuvac = New DataSet
-        ' Any error while connecting or filling is swallowed. The combo is still bound below
-        ' whether or not rows were loaded.
+        ' Any error while connecting or filling is shown to the user, and the combo is then
+        ' left unbound.
         Try
 
-            Dim Conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
             rsKupuvac.Clear()
@@ -235,8 +235,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(SelectKomanda, Conn)
             da.Fill(rsKupuvac, "TABELA")
             Conn.Close()
+            End Using
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -285,7 +288,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         rsKupuvac = New DataSet
         Try
 
-            Dim Conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim Cmd As New MySql.Data.MySqlClient.MySqlCommand
             rsKupuvac.Clear()
@@ -293,6 +296,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(SelectKomanda, Conn)
             da.Fill(rsKupuvac, "TABELA")
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -313,7 +317,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         cmb_SubKupuvac.DisplayLayout.Bands(0).Columns(2).Width = 450
         cmb_SubKupuvac.DisplayLayout.Bands(0).Columns(2).Header.Caption = "  "
         cmb_SubKupuvac.MaxDropDownItems = 20
-        Dim fsd As New IComboFilter((Me.cmb_Kupuvac), "EMRI")
+        Dim fsd As New IComboFilter((Me.cmb_SubKupuvac), "EMRI")
     End Sub
 
 End Class
