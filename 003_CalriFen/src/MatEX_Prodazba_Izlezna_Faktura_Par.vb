@@ -266,7 +266,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         cmb_SubKupuvac.DisplayLayout.Bands(0).Columns(2).Width = 450
         cmb_SubKupuvac.DisplayLayout.Bands(0).Columns(2).Header.Caption = "  "
         cmb_SubKupuvac.MaxDropDownItems = 20
-        filter = New IComboFilter(cmb_Kupuvac, "EMRI")
+        filter = New IComboFilter(cmb_SubKupuvac, "EMRI")
     End Sub
 
     Public Sub lexo_Fillimin()
