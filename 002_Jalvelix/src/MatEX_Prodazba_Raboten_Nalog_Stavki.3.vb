@@ -144,7 +144,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
                     M_VkupnoRab = M_VkupnoRab + DG.Item(8, H).Value
                     ' Only lines whose column 14 holds 1 add their net amount and VAT to the
                     ' service totals. The grand total and discount take every line.
-                    If DG.Item(14, H).Value = 1 Then
+                    If NotNull(DG.Item(14, H).Value, 0) = 1 Then
                         VkupnoUslDR = VkupnoUslDR + DG.Item(11, H).Value
                         VkupnoDanoci = VkupnoDanoci + DG.Item(13, H).Value
                     End If
