@@ -1350,6 +1350,48 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 31, work orders: a line whose article has no service flag (Art_Sherbim NULL) is taken as
+    ' goods: it goes out of stock and its purchase value is booked with the order's total.
+    <Fact>
+    Public Sub WorkOrderLineWithoutServiceFlagIsIssuedAndCosted()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Sherbim) VALUES ('993403', '993403', 'SalesRN bez usluga', 'KOM', 9901, 50, 59, 10, 11.8, NULL)")
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_RabNal_Zaliha = "1"
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "000212"
+                     f.Par_ProdMesto = "663000"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9907
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     Dim edit = GetType(Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     For Each cell In {(1, "993403"), (4, "2")}
+                         f.DG.CurrentCell = f.DG.Item(cell.Item1, 0)
+                         f.DG.Item(cell.Item1, 0).Value = cell.Item2
+                         edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(cell.Item1, 0)})
+                     Next
+                     f.Btn_Snimi.PerformClick()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                 End Sub)
+            Assert.Equal(2.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal("-24|-118", CStr(Scalar("SELECT CONCAT_WS('|', Mat_Knig_ETnabvredSoDDV, Mat_Knig_ETprodvredsoDDV) FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM art WHERE Art_ID = '993403'")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
+        End Try
+    End Sub
+
     ' Job 31, work orders: a quantity typed on a line is checked against the stock of that line's
     ' article, not of the article entered last on another line.
     <Fact>
