@@ -837,6 +837,46 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
     End Sub
 
+    ' Row 32, production by quantity: a product line deleted with the Delete key gives its share of the materials'
+    ' value back to the lines that stay, though the grid's empty new line is then the current one.
+    <Fact>
+    Public Sub Production_by_quantity_reprices_the_products_left_after_a_delete()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1), ('41', '000041', 'Леб', 'парче', 0, 30, 1), ('42', '000042', 'Кифла', 'парче', 0, 15, 1)")
+        OnUi(Sub()
+                 Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
+                 SetM(f, "llojforme", "Insert")
+                 SetM(f, "TipDok", "633010")
+                 SetM(f, "Pr1", "633010")
+                 SetM(f, "Datanal", Date.Today)
+                 SetM(f, "BrDok", 1)
+                 f.Show()
+                 Dim dg2 = CType(GetM(f, "DG2"), DataGridView)
+                 dg2.Rows.Insert(0)
+                 dg2.CurrentCell = dg2.Item(2, 0)
+                 dg2.Item(0, 0).Value = "310010"
+                 CallM(f, "ArtID_Kerko", "000011")
+                 dg2.Item(6, 0).Value = 10
+                 dg2.Item(8, 0).Value = 10 * CDbl(dg2.Item(7, 0).Value)
+                 SetM(f, "Nab_Cena_Iznos", CallM(f, "Kthe_nab_Cena_Iznos"))
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 For Each p In {(0, "000041", 40), (1, "000042", 60)}
+                     dg.Rows.Insert(p.Item1)
+                     dg.CurrentCell = dg.Item(0, p.Item1)
+                     CallM(f, "ArtID_Kerko_Proizvod", p.Item2)
+                     dg.Item(3, p.Item1).Value = p.Item3
+                     CallM(f, "Matematika_DG_3")
+                 Next
+                 dg.CurrentCell = dg.Item(0, 1)
+                 CallM(f, "DG_KeyDown", dg, New KeyEventArgs(Keys.Delete))
+                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                 f.Close()
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal("000041|40|5|200", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_KIznosBezDDV)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'")))
+    End Sub
+
     ' Row 32, production by quantity: an organisational unit that does not exist, typed into the materials grid and
     ' ended with Enter (which the grid, Driveddrv, turns into a move to the next cell), is refused with the message
     ' and its row removed; the form goes on.
