@@ -344,7 +344,7 @@ Partial Public Class MatEX_Poracka_Stavki
             VV_Vkupno_SoRabat.Value = IznosSoRabat
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
 

@@ -155,6 +155,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
             VV_UslVkupno.Value = VkupnoUslDR
             VV_UslDDV.Value = VkupnoDanoci
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub

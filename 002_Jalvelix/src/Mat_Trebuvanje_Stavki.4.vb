@@ -84,7 +84,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
             VV_UslDDV.Value = sh_Usl_DDV
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub

@@ -441,7 +441,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
     ''' <summary>

@@ -337,8 +337,8 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
 
     ''' <summary>
     ''' Recomputes every total from the grid and skips rows whose cell 1 is not numeric. If either
-    ''' loop throws, the empty Catch swallows the error and no total field changes, since all of
-    ''' them are written after the loops.
+    ''' loop throws, the Catch shows the error and no total field changes, since all of them are
+    ''' written after the loops.
     ''' </summary>
     Sub mat_Shumat_Gjithsej()
         Try
@@ -479,7 +479,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
                 Me.Vkup_Osn5.Appearance.BackColor = Color.LightSalmon
             End If
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
