@@ -360,9 +360,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                 M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
 
-                ' IsNumeric lets a quantity of 0 through. With Double arithmetic 0 / 0 gives NaN,
-                ' not an exception, and NaN is written to the net, VAT and selling columns.
-                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV * (1 - (M_Rabatposto / 100))
                 M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                 M_EdinTrosak = 0
                 M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
@@ -454,7 +452,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
                 M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                 M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
 
-                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV * (1 - (M_Rabatposto / 100))
                 M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                 M_EdinTrosak = 0
                 M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
