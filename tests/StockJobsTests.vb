@@ -375,6 +375,61 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
+    ' Job 23, a receipt opened again from the list: its header shows the stored document type (one of the 500000
+    ' accounts), not the 000005 that a new receipt starts with.
+    <Fact>
+    Public Sub A_receipt_opened_again_keeps_its_document_type()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1'), ('5000001', 'Приемници 2')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_DatumPLateno, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Sifra) " &
+                   "VALUES ('5000001', 3, NOW(), NOW(), '310100', '220001', 'P-3', 'F3', '000011')")
+        Dim boxes As New List(Of String)
+        Dim tip As Object = Nothing
+        OnUi(Sub()
+                 Dim p = Make("MatEX__Vlezni_Priemnici_Par")
+                 SetM(p, "Par_llojforme", "Update")
+                 SetM(p, "Par_OldFID", "F3")
+                 SetM(p, "Par_BrDok", 3)
+                 p.Show()
+                 tip = GetM(GetM(p, "cmb_vrsta_Dok"), "Value")
+                 p.Close()
+             End Sub, boxes)
+        Assert.True("5000001" = CStr(tip), CStr(tip) & " // " & String.Join(" // ", boxes))
+    End Sub
+
+    ' Job 23, a receipt line whose quantity is typed as 0, then its price with VAT: the net unit price follows the
+    ' prices (no discount here), not 0 / 0.
+    <Fact>
+    Public Sub A_receipt_line_of_quantity_zero_keeps_its_net_unit_price()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim boxes As New List(Of String)
+        Dim neto As New List(Of Object)
+        OnUi(Sub()
+                 Upgrade()
+                 Dim f = Make("MatEX__Vlezni_Priemnici_Stavki")
+                 For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-9"}), ({"Par_Old_FID", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Datanal", Now)
+                 SetM(f, "Par_DatumPlateno", Now.Date)
+                 f.Show()
+                 Dim g = Grid(f)
+                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
+                 g.Rows.Add()
+                 For Each c In {({1, "11"}), ({4, 0}), ({6, 118})}
+                     g.CurrentCell = g.Item(CInt(c(0)), 0)
+                     g.Item(CInt(c(0)), 0).Value = c(1)
+                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(CInt(c(0)), 0)})
+                     neto.Add(g.Item(9, 0).Value)
+                 Next
+                 f.Close()
+             End Sub, boxes)
+        Assert.True({50.0, 50.0, 118.0}.SequenceEqual(neto.Select(Function(x) CDbl(x))), String.Join(" ", neto) & " // " & String.Join(" // ", boxes))
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
     ' their totals; a calculation header without a supplier is refused with the message.
     <Fact>
@@ -1065,9 +1120,12 @@ Public Class StockJobsTests
         Dim boxes As New List(Of String)
         Dim lista As List(Of Object()) = Nothing
         Dim pecaten As DataTable = Nothing
-        ' the print shows the query in an input box first (as the code does), then the receipt
+        ' the print shows the receipt, with no box of its query first
         Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
-            {"Form", Sub(x) x.Close()},
+            {"Form", Sub(x)
+                         boxes.Add("query box")
+                         x.Close()
+                     End Sub},
             {"Mat_VlezniFakt_Print_PLT_DDVMK", Sub(p)
                                                    pecaten = Printed(p)
                                                    p.Close()
@@ -1102,6 +1160,7 @@ Public Class StockJobsTests
         Assert.Equal("P-9", CStr(lista(0)(7)))
         Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
         Assert.Equal({"000011"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
+        Assert.DoesNotContain("query box", boxes)
     End Sub
 
 End Class
