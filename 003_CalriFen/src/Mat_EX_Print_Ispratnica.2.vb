@@ -62,7 +62,7 @@ Partial Public Class Mat_EX_Print_Ispratnica
             Else
 
                 Me.Panel_Klient.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(9.5, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
-                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
+                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
 
 
             End If
