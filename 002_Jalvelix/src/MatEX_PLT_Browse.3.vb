@@ -302,7 +302,9 @@ Partial Public Class MatEX_PLT_Browse
 
         ' The logo is loaded from "<company name>.jpg" in the start-up folder. Image.FromFile
         ' throws if that file is missing.
-        _Report.pictureBox1.Value = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Using img As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            _Report.pictureBox1.Value = New System.Drawing.Bitmap(img)
+        End Using
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = _Report
 

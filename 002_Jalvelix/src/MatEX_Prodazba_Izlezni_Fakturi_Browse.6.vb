@@ -76,7 +76,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         ' The logo is read from a file named after the company in the AppStartup folder.
         ' Image.FromFile throws if that file is absent, before the viewer is shown.
-        report1.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Using img As Image = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            report1.PictureBox1.Value = New Bitmap(img)
+        End Using
 
         Dim instanceReportSource1 As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource1.ReportDocument = report1
@@ -193,7 +195,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
         report1.txt_DatumOD.Value = Format(cmb_OD.Value, "dd.MM.yyyy")
         report1.txt_DatumDO.Value = Format(cmb_Do.Value, "dd.MM.yyyy")
 
-        report1.PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        Using img As Image = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+            report1.PictureBox1.Value = New Bitmap(img)
+        End Using
 
         Dim instanceReportSource1 As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource1.ReportDocument = report1

@@ -105,7 +105,9 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
             ' If the memo logo file is missing, the picture stays empty and the company text
             ' fields stay hidden.
             If IO.File.Exists(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg") Then
-                Me.PicMemo.Value = Bitmap.FromFile(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Bitmap.FromFile(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                    Me.PicMemo.Value = New Bitmap(img)
+                End Using
 
             End If
             Me.PicMemo.Height = New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Isp_Cm, Telerik.Reporting.Drawing.UnitType.Cm)
@@ -118,7 +120,9 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
         Else
             Me.PicMemo.Visible = False
             If IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-                Me.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                    Me.PictureBox1.Value = New Bitmap(img)
+                End Using
             End If
         End If
 

@@ -136,7 +136,9 @@ Partial Public Class Mat_EX_Print_Faktura_PP30
         ' The stamp file name includes the company name. A missing file, or a name that makes an
         ' invalid path, makes File.Exists return False, and no stamp is printed.
         If IO.File.Exists(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg") Then
-            Me.pic_pecat.Value = System.Drawing.Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+            Using img As System.Drawing.Image = System.Drawing.Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+                Me.pic_pecat.Value = New System.Drawing.Bitmap(img)
+            End Using
         Else
             Me.pic_pecat.Value = Nothing
 

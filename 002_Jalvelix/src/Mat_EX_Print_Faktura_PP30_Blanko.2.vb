@@ -132,8 +132,10 @@ Partial Public Class Mat_EX_Print_Faktura_PP30_Blanko
         ' for "Pecat_Alfa.jpg" in the AppStartup folder. If there is no such file, the stamp is
         ' left empty instead of failing.
         If System.IO.File.Exists(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg") = True Then
-            ' Image.FromFile keeps the file open for as long as the image lives.
-            pic_pecat.Value = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+            ' The image is copied, so the file is not kept open.
+            Using img As Image = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+                pic_pecat.Value = New Bitmap(img)
+            End Using
         Else
             pic_pecat.Value = Nothing
 

@@ -11,7 +11,9 @@ Partial Public Class RPT_ObveLix_Opomena
 
         ' The stamp file is Pecat_<Firma_Emri>.jpg in the AppStartup folder.
         If File.Exists(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg") = True Then
-            pecat.Value = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+            Using img As Image = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+                pecat.Value = New Bitmap(img)
+            End Using
         Else
             ' This also replaces the Fields.Firma_Logo_Pecat binding, so no stamp prints without
             ' the file.

@@ -11,7 +11,9 @@ Public Class RPT_ObveLix_Opomena_MKSQ
         ' The file is looked up as AppStartup\Pecat_<Firma_Emri>.jpg; for example, Firma_Emri
         ' "ABC" gives Pecat_ABC.jpg.
         If System.IO.File.Exists(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg") Then
-            pecat.Value = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+            Using img As Image = Image.FromFile(AppStartup & "\Pecat_" & My.Settings.Firma_Emri & ".jpg")
+                pecat.Value = New Bitmap(img)
+            End Using
         Else
             ' With no stamp file, the footer prints without a stamp instead of failing.
             pecat.Value = Nothing

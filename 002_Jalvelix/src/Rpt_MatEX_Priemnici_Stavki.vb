@@ -33,7 +33,9 @@ Partial Public Class Rpt_MatEX_Priemnici_Stavki
     ' The logo is read from "<company name>.jpg" in the startup folder. If that file is absent,
     ' the picture box stays empty.
     If System.IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-      pictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+      Using img As Image = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+        pictureBox1.Value = New Bitmap(img)
+      End Using
     End If
     t_mesto.Value = My.Settings.Firma_Mesto
     t_edb.Value = My.Settings.Firma_EDB

@@ -102,7 +102,9 @@ Partial Public Class Mat_EX_Print_Ispratnica
             ' The logo path is built from the company name. If the file is missing, no image is
             ' set and no error is raised.
             If System.IO.File.Exists(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg") Then
-                PicMemo.Value = Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Image.FromFile(AppStartup & "\MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                    PicMemo.Value = New Bitmap(img)
+                End Using
             End If
             PicMemo.Height = New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Isp_Cm, Telerik.Reporting.Drawing.UnitType.Cm)
 
@@ -116,7 +118,9 @@ Partial Public Class Mat_EX_Print_Ispratnica
             ' Without memo mode, the plain logo is the company-named .jpg. It is loaded only if
             ' the file exists.
             If System.IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-                PictureBox1.Value = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Image.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                    PictureBox1.Value = New Bitmap(img)
+                End Using
             End If
         End If
 
