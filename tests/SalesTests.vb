@@ -854,6 +854,47 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
+    ' the storno of a service kept under its sales point (sub-analytics) is posted as the service was,
+    ' to the customer, the VAT and the service's account, with none of a goods sale's lines.
+    <Fact>
+    Public Sub ServiceStornoOfASalesPointIsPostedAsAService()
+        Dim kupuvac = "9" & New Random().Next(10000, 99999)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Rabotna_Godina = "2001"
+                     ' the date box's text is read as a date in the program's (Macedonian) culture
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.Mat_Izlezni_Fakturi_Par
+                     f.Par_llojforme = "Insert"
+                     f.Show()
+                     Application.DoEvents()
+                     f.cmb_vrsta_Dok.Value = "663552"
+                     f.cmb_data.Value = New Date(2001, 10, 13)
+                     f.cmb_ProdMesto.Value = "663000"
+                     f.chk_Usluga.Checked = True
+                     f.cmb_Kupuvac.Value = kupuvac
+                     f.cmb_analitika.Value = "120900"
+                     f.txt_IznosFaktura.Value = 118
+                     f.txt_ProdVredBezDDV18.Value = 100
+                     f.txt_DDV18.Value = 18
+                     f.cmb_7_18.Value = "740018"
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.btn_prodolzi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_FinDok_Out_FID) FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", kupuvac))
+            Assert.Equal("120900 230018 740018", CStr(Scalar("SELECT GROUP_CONCAT(Fin_Stav_KonPlan_Anal_ID ORDER BY Fin_Stav_KonPlan_Anal_ID SEPARATOR ' ') FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", kupuvac)
+        End Try
+    End Sub
+
     ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
     ' both as stock lines and as the note's own lines, and the note's print lists them.
     <Fact>
