@@ -6,6 +6,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
     Private DDVMK As Boolean
     Private BR_NALOG As Integer
     Private FID As String
+    Private brisenje_Greska As Boolean
 
 
     Public Sub krijo_Nalog_NoDDVMK()
@@ -374,7 +375,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
                             ' The old postings are removed by OldFID before a new FID is made. The
                             ' document and its new postings then carry the new FID, not the old
                             ' one.
+                            brisenje_Greska = False
                             Delete_Nagol_Old(OldFID)
+                            If brisenje_Greska Then Exit Sub
                             FID = Krijo_FID()
                             If chk_dob.Checked = True Then
                                 update_Fin_Dok_DDVMK(cmb_usluga.Value, FID, BrDok, Dok_ID, 1)
@@ -390,7 +393,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
                         Else
 
 
+                            brisenje_Greska = False
                             Delete_Nagol_Old(OldFID)
+                            If brisenje_Greska Then Exit Sub
 
                             FID = Krijo_FID()
 
@@ -442,6 +447,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             MyConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            brisenje_Greska = True
         End Try
 
     End Sub

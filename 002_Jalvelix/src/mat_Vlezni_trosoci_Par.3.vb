@@ -8,6 +8,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
     ''' Set fresh on every save. It is the key shared by the document and its journal lines.
     ''' </summary>
     Dim FID As String
+    Dim brisenje_Greska As Boolean
 
     Public Sub krijo_Nalog_DDVMK()
 
@@ -362,13 +363,17 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                             ' made. The document is then re-pointed to the new FID, so the new
                             ' lines are the only ones reachable from it. The number and ID of the
                             ' document stay unchanged.
+                            brisenje_Greska = False
                             Delete_Nagol_Old(OldFID)
+                            If brisenje_Greska Then Exit Sub
                             FID = Krijo_FID()
                             update_Fin_Dok_DDVMK(Usluga, FID, BrDok, Dok_ID)
                             Me.krijo_Nalog_DDVMK()
                             PrgTemp_KnigStavki(FID)
                         Else
+                            brisenje_Greska = False
                             Delete_Nagol_Old(OldFID)
+                            If brisenje_Greska Then Exit Sub
                             FID = Krijo_FID()
                             update_Fin_Dok_DDVMK(Usluga, FID, BrDok, Dok_ID)
                             Me.krijo_Nalog_NoDDVMK()
@@ -400,6 +405,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            brisenje_Greska = True
         End Try
 
     End Sub
