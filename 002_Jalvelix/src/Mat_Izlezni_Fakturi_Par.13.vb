@@ -37,9 +37,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    ' The zero-rate amount is posted with its sign flipped, so 200 is written as
-                    ' -200 on the "P" side.
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -73,7 +71,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -132,7 +130,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -163,7 +161,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -194,7 +192,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -227,7 +225,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -235,8 +233,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV18.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value), "D", FID, cmb_ProdMesto.Value, "")
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "D", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_uslugaIznos5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(txt_uslugaIznos5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -245,9 +243,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 ' For type 663 the condition and the amount of this "P" line match. Both are the
-                ' sum of the two bases and the zero-rate base. The
-                ' zero-rate base is counted here with its sign as entered, not flipped as on its
-                ' own line.
+                ' sum of the two bases and the zero-rate base, as is the 701000 line above.
                 If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
@@ -288,7 +284,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
