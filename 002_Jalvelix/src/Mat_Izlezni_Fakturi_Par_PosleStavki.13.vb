@@ -100,11 +100,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 End If
 
 
-                ' This guard also adds txt_DDV_5 and txt_DDV18, while the posted amount counts
-                ' goods only. With goods of zero and VAT of, say, 18.00, a zero-amount line goes
-                ' to cmb_ProdMesto, although the 700000 line above is skipped. The VAT amounts
-                ' themselves are never posted by this method.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) <> 0 Then
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value)) * (-1), "P", FID, cmb_ProdMesto.Value, "")
                 End If
             Case "351"
@@ -233,9 +229,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(txt_uslugaIznos18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value) * (-1), "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                ' Same wider guard as for type 633: nonzero VAT alone is enough to post this line
-                ' with a zero amount.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) <> 0 Then
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value)) * (-1), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 

@@ -106,7 +106,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 'превозна услуга
-                If rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value) + rumb(Me.txt_DDV_5.Value) + rumb(Me.txt_DDV18.Value) <> 0 Then
+                If rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_ProdMesto.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
 
@@ -247,7 +247,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
 
                 'превозна услуга
-                If rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_DDV_5.Value) + rumb(Me.txt_DDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
+                If rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_ProdMesto.Value, PLT, rumb(Me.txt_ProdVredBezDDV5.Value) + rumb(Me.txt_ProdVredBezDDV18.Value) + rumb(Me.txt_ProdVredBezDDV0.Value), "P", FID, Me.cmb_ProdMesto.Value, "")
                 End If
         End Select
