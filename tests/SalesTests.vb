@@ -854,6 +854,70 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>A new document of the bookkeeping edition's invoice header form (KNIG, a VAT firm) for a customer account of
+    ''' its own, opened as the invoice list opens it, filled in by fill and saved; check gets the FID of the order it posted.</summary>
+    Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String))
+        Dim konto = kontoPrefix & New Random().Next(100000, 999999)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Rabotna_Godina = CStr(Today.Year)
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.Mat_Izlezni_Fakturi_Par
+                     f.Par_llojforme = "Insert"
+                     f.Show()
+                     Application.DoEvents()
+                     f.cmb_vrsta_Dok.Value = vrstaDok
+                     f.cmb_ProdMesto.Value = prodMesto
+                     f.cmb_Kupuvac.Value = konto
+                     fill(f)
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.btn_prodolzi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Fin_Stav_pershkrim) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = @p0", konto))
+            check(fid)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice of the bookkeeping edition: an export invoice (customer 121...) with a
+    ' zero-rate base credits that base and posts a balanced order.
+    <Fact>
+    Public Sub ExportInvoiceWithAZeroRateBaseBalancesItsOrder()
+        KnigInvoice("663550", "663000", "121", Sub(f)
+                                                   f.cmb_7_0.Value = "740000"
+                                                   f.cmb_7_5.Value = "740005"
+                                                   f.txt_ProdVredBezDDV0.Value = 100
+                                                   f.txt_ProdVredBezDDV5.Value = 200
+                                                   f.txt_IznosFaktura.Value = 300
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(100.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740000'", fid)), 2)
+                        Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
+    ' Job 25, the same form's storno invoice (663552) of a 740 sales point, services only: the customer is
+    ' credited back, so the storno's order balances.
+    <Fact>
+    Public Sub StornoInvoiceOf740SalesPointBalancesItsOrder()
+        KnigInvoice("663552", "740000", "120", Sub(f)
+                                                   f.cmb_Usluga18.Value = "740018"
+                                                   f.txt_uslugaIznos18.Value = 100
+                                                   f.txt_UslugaDDV18.Value = 18
+                                                   f.txt_IznosFaktura.Value = 118
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(-118.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                        Assert.Equal(-118.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
     ' Job 25, outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
     ' the storno of a service kept under its sales point (sub-analytics) is posted as the service was,
     ' to the customer, the VAT and the service's account, with none of a goods sale's lines.
