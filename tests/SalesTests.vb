@@ -809,6 +809,84 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>Hands the posting dialog that follows an invoice's lines an invoice of customer 120100, as _Fin_Posle_Stavki
+    ''' hands it, lets fill set its amounts and sends it on; returns the messages it showed.</summary>
+    Private Shared Function PostThroughTheDialog(fid As String, oldFid As String, tipDok As String, vetUsluga As String, prodMesto As String, iznos As Double, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki)) As List(Of String)
+        Return OnUi(Sub()
+                        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                        Jalvelix.My.Settings.Firma_EdbMK = "1"
+                        Using d As New Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki
+                            d.cmb_ProdMesto.Value = prodMesto
+                            d.cmb_Kupuvac.Value = "120100"
+                            d.cmb_vrsta_Dok.Value = tipDok
+                            d.txt_brdok.Value = 9961
+                            d.txt_BrFakt.Text = "9961/2001"
+                            d.cmb_data.Value = New Date(2001, 10, 15)
+                            d.cmb_DataDo.Value = New Date(2001, 10, 30)
+                            d.txt_IznosFaktura.Value = iznos
+                            d.Par_VetUsluga = vetUsluga
+                            d.Par_FIDNgaStavki = fid
+                            d.Par_OldFID = oldFid
+                            d.Show()
+                            Application.DoEvents()
+                            fill(d)
+                            d.btn_prodolzi.PerformClick()
+                        End Using
+                    End Sub)
+    End Function
+
+    ' Job 25, outgoing invoice, posted through the posting dialog: goods of a 660 sales point at 0 % are
+    ' credited to the sales point as they are debited to 701000, so the order balances.
+    <Fact>
+    Public Sub PostingDialogBalancesZeroRateGoodsOfA660SalesPoint()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Assert.Empty(PostThroughTheDialog(fid, Nothing, "663550", "0", "660000", 100.0, Sub(d)
+                                                                                            d.txt_ProdVredBezDDV0.Value = 100.0
+                                                                                            d.cmb_7_0.Value = "740000"
+                                                                                        End Sub))
+            Assert.Equal("200/200", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25: the storno of an invoice of services alone, whose sales point is set as the invoice form
+    ' sets it, reverses the service's revenue, VAT and debt.
+    <Fact>
+    Public Sub PostingDialogReversesAServiceInvoiceThroughItsServiceAccounts()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Dim msgs = PostThroughTheDialog(fid, Nothing, "663552", "1", "663000", 118.0, Sub(d)
+                                                                                              d.txt_ProdVredBezDDV18.Value = 100.0
+                                                                                              d.txt_DDV18.Value = 18.0
+                                                                                              d.cmb_7_18.Value = "740018"
+                                                                                          End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal(-18.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '230018'", fid)), 2)
+            Assert.Equal("-118/-118", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25: a goods invoice sent on without a sales point is refused before the invoice's earlier
+    ' posting is removed.
+    <Fact>
+    Public Sub PostingDialogWithoutASalesPointKeepsTheEarlierPosting()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Sql("INSERT INTO fin_stav (Fin_Stav_pershkrim, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi, Fin_Stav_Iznos, Fin_Stav_DP) VALUES (@p0, '120100', 100, 100, 'D')", fid)
+            Assert.Single(PostThroughTheDialog(fid & "n", fid, "663550", "0", Nothing, 100.0, Sub(d) Return))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim IN (@p0, @p1)", fid, fid & "n")
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID IN (@p0, @p1)", fid, fid & "n")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
     ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
     <Fact>
