@@ -69,7 +69,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
-            ' Type 633 books revenue to 700000. Its sales point test also includes VAT.
+            ' Type 633 books revenue to 700000.
             Case "633"
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
@@ -106,10 +106,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 End If
 
 
-                ' The test also counts the VAT at both rates, but the posted amount covers goods
-                ' only. With goods 0 and VAT 18, a sales point entry is still posted, with an
-                ' amount of 0.
-                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) + Funkcionet_Perbashketa.rumb(txt_DDV_5.Value) + Funkcionet_Perbashketa.rumb(txt_DDV18.Value) <> 0 Then
+                If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
@@ -197,9 +194,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                     End If
 
 
-                    ' As with type 633, the test includes VAT while the amount does not, so VAT
-                    ' alone yields a sales point entry of 0.
-                    If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) + Funkcionet_Perbashketa.rumb(txt_DDV_5.Value) + Funkcionet_Perbashketa.rumb(txt_DDV18.Value) <> 0 Then
+                    If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                         Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                     End If
 
