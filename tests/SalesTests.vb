@@ -1467,6 +1467,54 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 29: a VAT firm's return at a 351 sales point, posted by the bookkeeping edition through its
+    ' posting dialog, reverses its goods at the 0 % rate on their own account, so the entry balances.
+    <Fact>
+    Public Sub ReturnAtA351SalesPointReversesItsZeroRateGoods()
+        Dim klient = NewClient("SalesPov0" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = "120" & New Random().Next(100, 999)
+        Sql("UPDATE klient SET Klient_Konto = @p0 WHERE Klient_ID = @p1", konto, klient)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = 1
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "351000"
+                     f.Par_Kont7_0 = "741000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 16)
+                     f.Par_DatumDO = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9913
+                     f.Par_FakturaBr = "9913/2001"
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9213", "Sales povrat 0", 2)
+                     f.DG.Item(6, 0).Value = 100.0
+                     f.DG.Item(15, 0).Value = 0.0
+                     f.Matematika_DDVMK_4(0)
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki)(Sub() f.Btn_Snimi.PerformClick(),
+                         Sub(d) Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() d.btn_prodolzi.PerformClick(), Sub(k) Return))
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(-200.0, CDbl(Scalar("SELECT COALESCE(SUM(Fin_Stav_Pobaruva), 0) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741000'", fid)), 2)
+            Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
     ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
     ' Save button under the work-order type and listed with its total.
