@@ -371,7 +371,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
             Dim filepath As String = Me.OpenFileDialog1.FileName
-            Me.PictureBox1.Image = Bitmap.FromFile(filepath)
+            Dim newImage As Image = Bitmap.FromFile(filepath)
+            If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
+            Me.PictureBox1.Image = newImage
         End If
 
     End Sub
@@ -382,7 +384,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
             Dim filepath As String = Me.OpenFileDialog1.FileName
-            Me.PictureBox2.Image = Bitmap.FromFile(filepath)
+            Dim newImage As Image = Bitmap.FromFile(filepath)
+            If Me.PictureBox2.Image IsNot Nothing Then Me.PictureBox2.Image.Dispose()
+            Me.PictureBox2.Image = newImage
 
         End If
 
@@ -393,7 +397,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
             Dim filepath As String = Me.OpenFileDialog1.FileName
-            Me.PictureBox3.Image = Bitmap.FromFile(filepath)
+            Dim newImage As Image = Bitmap.FromFile(filepath)
+            If Me.PictureBox3.Image IsNot Nothing Then Me.PictureBox3.Image.Dispose()
+            Me.PictureBox3.Image = newImage
 
         End If
 
@@ -404,7 +410,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         If Me.OpenFileDialog1.ShowDialog(Me) = DialogResult.OK Then
             Dim filepath As String = Me.OpenFileDialog1.FileName
-            Me.PictureBox4.Image = Bitmap.FromFile(filepath)
+            Dim newImage As Image = Bitmap.FromFile(filepath)
+            If Me.PictureBox4.Image IsNot Nothing Then Me.PictureBox4.Image.Dispose()
+            Me.PictureBox4.Image = newImage
 
         End If
     End Sub
@@ -456,7 +464,8 @@ Partial Public Class Mat_Kat_Art_NewPar
             Dim imgStream As New System.IO.MemoryStream
             Dim imgfoto As Image = Funkcionet_Perbashketa.ResizeImage(Pic_Box.Image, 180, 140)
             imgfoto.Save(imgStream, System.Drawing.Imaging.ImageFormat.Png)  'save as PNG
-            Dim data() As Byte = imgStream.GetBuffer()
+            imgfoto.Dispose()
+            Dim data() As Byte = imgStream.ToArray()
             Dim imgLen As UInt32 = CUInt(imgStream.Length)
             imgStream.Close()
 
@@ -504,7 +513,8 @@ Partial Public Class Mat_Kat_Art_NewPar
             ' Decorative photos are stored at 42×42, smaller than the main photo.
             Dim imgfoto As Image = Funkcionet_Perbashketa.ResizeImage(PictureBox1.Image, 42, 42)
             imgfoto.Save(imgStream, System.Drawing.Imaging.ImageFormat.Png)  'save as PNG
-            Dim data() As Byte = imgStream.GetBuffer()
+            imgfoto.Dispose()
+            Dim data() As Byte = imgStream.ToArray()
             Dim imgLen As UInt32 = CUInt(imgStream.Length)
             imgStream.Close()
 
@@ -551,7 +561,8 @@ Partial Public Class Mat_Kat_Art_NewPar
             Dim imgStream As New System.IO.MemoryStream
             Dim imgfoto As Image = Funkcionet_Perbashketa.ResizeImage(PictureBox2.Image, 42, 42)
             imgfoto.Save(imgStream, System.Drawing.Imaging.ImageFormat.Png)  'save as PNG
-            Dim data() As Byte = imgStream.GetBuffer()
+            imgfoto.Dispose()
+            Dim data() As Byte = imgStream.ToArray()
             Dim imgLen As UInt32 = CUInt(imgStream.Length)
             imgStream.Close()
 

@@ -45,7 +45,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 ' of the shown image.
                 Dim ThumbNail1 As Image = ResizeImage(PictureBox1.Image, 42, 42)
                 ThumbNail1.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                Dim bytes() As Byte = ms.GetBuffer()
+                ThumbNail1.Dispose()
+                Dim bytes() As Byte = ms.ToArray()
                 Dim fileSize As UInteger
                 fileSize = ms.Length()
                 ms.Close()
@@ -96,7 +97,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 Dim ms As New System.IO.MemoryStream
                 Dim ThumbNail1 As Image = ResizeImage(PictureBox2.Image, 42, 42)
                 ThumbNail1.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                Dim bytes() As Byte = ms.GetBuffer()
+                ThumbNail1.Dispose()
+                Dim bytes() As Byte = ms.ToArray()
                 Dim fileSize As UInteger
                 fileSize = ms.Length()
                 ms.Close()
@@ -147,7 +149,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 Dim ms As New System.IO.MemoryStream
                 Dim ThumbNail1 As Image = ResizeImage(PictureBox3.Image, 42, 42)
                 ThumbNail1.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                Dim bytes() As Byte = ms.GetBuffer()
+                ThumbNail1.Dispose()
+                Dim bytes() As Byte = ms.ToArray()
                 Dim fileSize As UInteger
                 fileSize = ms.Length()
                 ms.Close()
@@ -198,7 +201,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 Dim ms As New System.IO.MemoryStream
                 Dim ThumbNail1 As Image = ResizeImage(PictureBox4.Image, 42, 42)
                 ThumbNail1.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                Dim bytes() As Byte = ms.GetBuffer()
+                ThumbNail1.Dispose()
+                Dim bytes() As Byte = ms.ToArray()
                 Dim fileSize As UInteger
                 fileSize = ms.Length()
                 ms.Close()

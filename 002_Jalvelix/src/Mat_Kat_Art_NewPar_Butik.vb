@@ -534,7 +534,9 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             Dim file As String = OpenFileDialog1.FileName
             ' Image.FromFile keeps the file open for as long as the image is in use. The full path
             ' goes to the label.
-            Pic_Box.Image = Image.FromFile(file)
+            Dim newImage As Image = Image.FromFile(file)
+            If Pic_Box.Image IsNot Nothing Then Pic_Box.Image.Dispose()
+            Pic_Box.Image = newImage
             lbl_PicSelect.Text = file
 
         End If
