@@ -525,6 +525,39 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
     End Sub
 
+    ' Job 44: the pictures of a new article (its picture and a small one) are stored as the PNG they are, ending
+    ' with its end chunk, without the unused bytes of the stream they were written to.
+    <Fact>
+    Public Sub A_new_article_stores_its_pictures_as_whole_PNGs()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18)")
+        ' the card also writes its picture as a file under the program's folder: a folder of the test's own
+        Dim startup = Program.GetType("Jalvelix.Variables").GetField("AppStartup", Any)
+        Dim oldStartup = startup.GetValue(Nothing)
+        startup.SetValue(Nothing, Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "art-" & Guid.NewGuid().ToString("N"))).FullName)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_Art_NewPar")
+                     SetM(f, "Lloj_Forme", "Insert")
+                     SetM(f, "Art_ID", "")
+                     f.Show()
+                     CType(GetM(f, "txt_Bkode"), Control).Text = "5310001"
+                     CType(GetM(f, "txt_Sifra"), Control).Text = "000001"
+                     CType(GetM(f, "txt_naziv"), Control).Text = "Леб"
+                     CType(GetM(f, "txt_EdMera"), Control).Text = "парче"
+                     CType(GetM(f, "Pic_Box"), PictureBox).Image = New Drawing.Bitmap(300, 200)
+                     CType(GetM(f, "PictureBox3"), PictureBox).Image = New Drawing.Bitmap(100, 100)
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                 End Sub, New List(Of String))
+        Finally
+            startup.SetValue(Nothing, oldStartup)
+        End Try
+        For Each column In {"Art_Foto", "Art_DekFoto3"}
+            Dim png = CType(Scalar(conn, "SELECT " & column & " FROM art WHERE Art_ID = '5310001'"), Byte())
+            Assert.Equal("IEND", Text.Encoding.ASCII.GetString(png, png.Length - 8, 4))
+        Next
+    End Sub
+
     ''' <summary>
     ''' An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved by
     ''' <paramref name="finish"/> (_Snimi, or a print, which saves first).
