@@ -423,8 +423,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         ' This runs after the exact-code block for every type. pr1_Tip must hold at least one
         ' character, because Substring(0, 1) throws on an empty string and on Nothing.
         Select Case pr1_Tip.Substring(0, 1)
-            ' This posts for every type code that starts with "0". Here services are posted only
-            ' at 5% and 18%; the 0% and 10% service fields are not read.
+            ' This posts for every type code that starts with "0", goods and services at each rate.
             Case "0" 'ОБ-фактура за промет - ДОМАШЕН
                 If rumb(txt_IznosFaktura.Value) <> 0 Then
                     If My.Settings.Prg_Fin_Subanalitika = 0 Then
@@ -436,6 +435,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_DDV_5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, rumb(txt_DDV_5.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
+                If rumb(txt_DDV_10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(txt_DDV_10.Value), "P", FID, cmb_ProdMesto.Value, "")
+                End If
                 If rumb(txt_DDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, rumb(txt_DDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
@@ -445,16 +447,28 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
+                If rumb(txt_ProdVredBezDDV10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_10.Value, PLT, rumb(txt_ProdVredBezDDV10.Value), "P", FID, cmb_ProdMesto.Value, "")
+                End If
                 If rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
                 'USLUGI
+                If rumb(txt_uslugaIznos0.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga0.Value, PLT, rumb(txt_uslugaIznos0.Value), "P", FID, cmb_ProdMesto.Value, "")
+                End If
                 If rumb(txt_uslugaIznos5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(txt_uslugaIznos5.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_UslugaDDV5.Value) <> 0 Then
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, rumb(txt_UslugaDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
+                End If
+                If rumb(txt_uslugaIznos10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga10.Value, PLT, rumb(txt_uslugaIznos10.Value), "P", FID, cmb_ProdMesto.Value, "")
+                End If
+                If rumb(txt_UslugaDDV10.Value) <> 0 Then
+                    Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(txt_UslugaDDV10.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
                 If rumb(txt_uslugaIznos18.Value) <> 0 Then

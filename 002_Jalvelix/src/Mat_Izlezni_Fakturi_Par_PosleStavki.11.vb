@@ -250,8 +250,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         ProverkaArtikli_SostaviTort = pr1_Tip
         ProverkaArtikli_SostaviTort = ProverkaArtikli_SostaviTort.Substring(0, 1)
         Select Case ProverkaArtikli_SostaviTort
-            ' Type codes starting with "0" post the customer, goods VAT and goods lines, the 5 %
-            ' and 18 % service lines, and a 701000 debit.
+            ' Type codes starting with "0" post the customer, goods VAT and goods lines, the service
+            ' lines at each rate, and a 701000 debit.
             Case "0"
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
                     If Not rumb(Me.txt_IznosFaktura.Value) = 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_Kupuvac.Value, PLT, Me.txt_IznosFaktura.Value * -1, "D", FID, SubAnali, Me.cmb_DataDo.Value)
@@ -267,8 +267,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(Me.txt_ProdVredBezDDV10.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_10.Value, PLT, rumb(Me.txt_ProdVredBezDDV10.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_ProdVredBezDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_7_18.Value, PLT, rumb(Me.txt_ProdVredBezDDV18.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
 
+                If rumb(Me.txt_uslugaIznos0.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_Usluga0.Value, PLT, rumb(Me.txt_uslugaIznos0.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_uslugaIznos5.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_Usluga5.Value, PLT, rumb(Me.txt_uslugaIznos5.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_UslugaDDV5.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230005", PLT, rumb(Me.txt_UslugaDDV5.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                If rumb(Me.txt_uslugaIznos10.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_Usluga10.Value, PLT, rumb(Me.txt_uslugaIznos10.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
+                If rumb(Me.txt_UslugaDDV10.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230010", PLT, rumb(Me.txt_UslugaDDV10.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
 
                 If rumb(Me.txt_uslugaIznos18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, Me.cmb_Usluga18.Value, PLT, rumb(Me.txt_uslugaIznos18.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
                 If rumb(Me.txt_UslugaDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "230018", PLT, rumb(Me.txt_UslugaDDV18.Value) * -1, "P", FID, Me.cmb_ProdMesto.Value, "")
