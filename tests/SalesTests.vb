@@ -996,6 +996,22 @@ Public Class SalesTests
                     End Sub)
     End Sub
 
+    ' Job 25, the same form's domestic invoice at a sales point whose type starts with 0: its 10 % goods
+    ' and their VAT are credited, so the order balances.
+    <Fact>
+    Public Sub InvoiceOfAType0SalesPointPostsItsTenPercentGoods()
+        KnigInvoice("663550", "010000", "120", Sub(f)
+                                                   f.cmb_7_10.Value = "740010"
+                                                   f.txt_ProdVredBezDDV10.Value = 100
+                                                   f.txt_DDV_10.Value = 10
+                                                   f.txt_IznosFaktura.Value = 110
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(100.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740010'", fid)), 2)
+                        Assert.Equal(110.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
     ' Job 25, outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
     ' the storno of a service kept under its sales point (sub-analytics) is posted as the service was,
     ' to the customer, the VAT and the service's account, with none of a goods sale's lines.
