@@ -809,6 +809,84 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ''' <summary>Hands the posting dialog that follows an invoice's lines an invoice of customer 120100, as _Fin_Posle_Stavki
+    ''' hands it, lets fill set its amounts and sends it on; returns the messages it showed.</summary>
+    Private Shared Function PostThroughTheDialog(fid As String, oldFid As String, tipDok As String, vetUsluga As String, prodMesto As String, iznos As Double, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki)) As List(Of String)
+        Return OnUi(Sub()
+                        Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                        Jalvelix.My.Settings.Firma_EdbMK = "1"
+                        Using d As New Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki
+                            d.cmb_ProdMesto.Value = prodMesto
+                            d.cmb_Kupuvac.Value = "120100"
+                            d.cmb_vrsta_Dok.Value = tipDok
+                            d.txt_brdok.Value = 9961
+                            d.txt_BrFakt.Text = "9961/2001"
+                            d.cmb_data.Value = New Date(2001, 10, 15)
+                            d.cmb_DataDo.Value = New Date(2001, 10, 30)
+                            d.txt_IznosFaktura.Value = iznos
+                            d.Par_VetUsluga = vetUsluga
+                            d.Par_FIDNgaStavki = fid
+                            d.Par_OldFID = oldFid
+                            d.Show()
+                            Application.DoEvents()
+                            fill(d)
+                            d.btn_prodolzi.PerformClick()
+                        End Using
+                    End Sub)
+    End Function
+
+    ' Job 25, outgoing invoice, posted through the posting dialog: goods of a 660 sales point at 0 % are
+    ' credited to the sales point as they are debited to 701000, so the order balances.
+    <Fact>
+    Public Sub PostingDialogBalancesZeroRateGoodsOfA660SalesPoint()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Assert.Empty(PostThroughTheDialog(fid, Nothing, "663550", "0", "660000", 100.0, Sub(d)
+                                                                                            d.txt_ProdVredBezDDV0.Value = 100.0
+                                                                                            d.cmb_7_0.Value = "740000"
+                                                                                        End Sub))
+            Assert.Equal("200/200", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25: the storno of an invoice of services alone, whose sales point is set as the invoice form
+    ' sets it, reverses the service's revenue, VAT and debt.
+    <Fact>
+    Public Sub PostingDialogReversesAServiceInvoiceThroughItsServiceAccounts()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Dim msgs = PostThroughTheDialog(fid, Nothing, "663552", "1", "663000", 118.0, Sub(d)
+                                                                                              d.txt_ProdVredBezDDV18.Value = 100.0
+                                                                                              d.txt_DDV18.Value = 18.0
+                                                                                              d.cmb_7_18.Value = "740018"
+                                                                                          End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal(-18.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '230018'", fid)), 2)
+            Assert.Equal("-118/-118", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
+    ' Job 25: a goods invoice sent on without a sales point is refused before the invoice's earlier
+    ' posting is removed.
+    <Fact>
+    Public Sub PostingDialogWithoutASalesPointKeepsTheEarlierPosting()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Try
+            Sql("INSERT INTO fin_stav (Fin_Stav_pershkrim, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi, Fin_Stav_Iznos, Fin_Stav_DP) VALUES (@p0, '120100', 100, 100, 'D')", fid)
+            Assert.Single(PostThroughTheDialog(fid & "n", fid, "663550", "0", Nothing, 100.0, Sub(d) Return))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim IN (@p0, @p1)", fid, fid & "n")
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID IN (@p0, @p1)", fid, fid & "n")
+        End Try
+    End Sub
+
     ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
     ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
     <Fact>
@@ -851,6 +929,127 @@ Public Class SalesTests
             Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ''' <summary>A new document of the bookkeeping edition's invoice header form (KNIG, a VAT firm) for a customer account of
+    ''' its own, opened as the invoice list opens it, filled in by fill and saved; check gets the FID of the order it posted.</summary>
+    Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String))
+        Dim konto = kontoPrefix & New Random().Next(100000, 999999)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Rabotna_Godina = CStr(Today.Year)
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.Mat_Izlezni_Fakturi_Par
+                     f.Par_llojforme = "Insert"
+                     f.Show()
+                     Application.DoEvents()
+                     f.cmb_vrsta_Dok.Value = vrstaDok
+                     f.cmb_ProdMesto.Value = prodMesto
+                     f.cmb_Kupuvac.Value = konto
+                     fill(f)
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.btn_prodolzi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Fin_Stav_pershkrim) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = @p0", konto))
+            check(fid)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+        End Try
+    End Sub
+
+    ' Job 25, outgoing invoice of the bookkeeping edition: an export invoice (customer 121...) with a
+    ' zero-rate base credits that base and posts a balanced order.
+    <Fact>
+    Public Sub ExportInvoiceWithAZeroRateBaseBalancesItsOrder()
+        KnigInvoice("663550", "663000", "121", Sub(f)
+                                                   f.cmb_7_0.Value = "740000"
+                                                   f.cmb_7_5.Value = "740005"
+                                                   f.txt_ProdVredBezDDV0.Value = 100
+                                                   f.txt_ProdVredBezDDV5.Value = 200
+                                                   f.txt_IznosFaktura.Value = 300
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(100.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740000'", fid)), 2)
+                        Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
+    ' Job 25, the same form's storno invoice (663552) of a 740 sales point, services only: the customer is
+    ' credited back, so the storno's order balances.
+    <Fact>
+    Public Sub StornoInvoiceOf740SalesPointBalancesItsOrder()
+        KnigInvoice("663552", "740000", "120", Sub(f)
+                                                   f.cmb_Usluga18.Value = "740018"
+                                                   f.txt_uslugaIznos18.Value = 100
+                                                   f.txt_UslugaDDV18.Value = 18
+                                                   f.txt_IznosFaktura.Value = 118
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(-118.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                        Assert.Equal(-118.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
+    ' Job 25, the same form's domestic invoice at a sales point whose type starts with 0: its 10 % goods
+    ' and their VAT are credited, so the order balances.
+    <Fact>
+    Public Sub InvoiceOfAType0SalesPointPostsItsTenPercentGoods()
+        KnigInvoice("663550", "010000", "120", Sub(f)
+                                                   f.cmb_7_10.Value = "740010"
+                                                   f.txt_ProdVredBezDDV10.Value = 100
+                                                   f.txt_DDV_10.Value = 10
+                                                   f.txt_IznosFaktura.Value = 110
+                                               End Sub,
+                    Sub(fid)
+                        Assert.Equal(100.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740010'", fid)), 2)
+                        Assert.Equal(110.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+                    End Sub)
+    End Sub
+
+    ' Job 25, outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
+    ' the storno of a service kept under its sales point (sub-analytics) is posted as the service was,
+    ' to the customer, the VAT and the service's account, with none of a goods sale's lines.
+    <Fact>
+    Public Sub ServiceStornoOfASalesPointIsPostedAsAService()
+        Dim kupuvac = "9" & New Random().Next(10000, 99999)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Rabotna_Godina = "2001"
+                     ' the date box's text is read as a date in the program's (Macedonian) culture
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Dim f As New Jalvelix.Mat_Izlezni_Fakturi_Par
+                     f.Par_llojforme = "Insert"
+                     f.Show()
+                     Application.DoEvents()
+                     f.cmb_vrsta_Dok.Value = "663552"
+                     f.cmb_data.Value = New Date(2001, 10, 13)
+                     f.cmb_ProdMesto.Value = "663000"
+                     f.chk_Usluga.Checked = True
+                     f.cmb_Kupuvac.Value = kupuvac
+                     f.cmb_analitika.Value = "120900"
+                     f.txt_IznosFaktura.Value = 118
+                     f.txt_ProdVredBezDDV18.Value = 100
+                     f.txt_DDV18.Value = 18
+                     f.cmb_7_18.Value = "740018"
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.btn_prodolzi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_FinDok_Out_FID) FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", kupuvac))
+            Assert.Equal("120900 230018 740018", CStr(Scalar("SELECT GROUP_CONCAT(Fin_Stav_KonPlan_Anal_ID ORDER BY Fin_Stav_KonPlan_Anal_ID SEPARATOR ' ') FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", kupuvac)
         End Try
     End Sub
 
@@ -1284,6 +1483,54 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 29: a VAT firm's return at a 351 sales point, posted by the bookkeeping edition through its
+    ' posting dialog, reverses its goods at the 0 % rate on their own account, so the entry balances.
+    <Fact>
+    Public Sub ReturnAtA351SalesPointReversesItsZeroRateGoods()
+        Dim klient = NewClient("SalesPov0" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = "120" & New Random().Next(100, 999)
+        Sql("UPDATE klient SET Klient_Konto = @p0 WHERE Klient_ID = @p1", konto, klient)
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Firma_EdbMK = 1
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "InsertStorno"
+                     f.Par_TipDok = "663552"
+                     f.Par_ProdaznoMesto = "351000"
+                     f.Par_Kont7_0 = "741000"
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 11, 16)
+                     f.Par_DatumDO = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9913
+                     f.Par_FakturaBr = "9913/2001"
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9213", "Sales povrat 0", 2)
+                     f.DG.Item(6, 0).Value = 100.0
+                     f.DG.Item(15, 0).Value = 0.0
+                     f.Matematika_DDVMK_4(0)
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Mat_Izlezni_Fakturi_Par_PosleStavki)(Sub() f.Btn_Snimi.PerformClick(),
+                         Sub(d) Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() d.btn_prodolzi.PerformClick(), Sub(k) Return))
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(-200.0, CDbl(Scalar("SELECT COALESCE(SUM(Fin_Stav_Pobaruva), 0) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741000'", fid)), 2)
+            Assert.Equal(CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
     ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
     ' Save button under the work-order type and listed with its total.
@@ -1347,6 +1594,48 @@ Public Class SalesTests
             End If
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
+    ' Job 31, work orders: a line whose article has no service flag (Art_Sherbim NULL) is taken as
+    ' goods: it goes out of stock and its purchase value is booked with the order's total.
+    <Fact>
+    Public Sub WorkOrderLineWithoutServiceFlagIsIssuedAndCosted()
+        Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Sherbim) VALUES ('993403', '993403', 'SalesRN bez usluga', 'KOM', 9901, 50, 59, 10, 11.8, NULL)")
+        Dim fid As String = Nothing
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_RabNal_Zaliha = "1"
+                     Dim f As New Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki
+                     f.Par_llojForme = "insert"
+                     f.Par_llojDok = "000212"
+                     f.Par_ProdMesto = "663000"
+                     f.Par_Data = New Date(2001, 11, 16)
+                     f.Par_BrDok = 9907
+                     f.Show()
+                     Application.DoEvents()
+                     f.DG.Rows.Clear()
+                     f.DG.Rows.Add()
+                     Dim edit = GetType(Jalvelix.MatEX_Prodazba_Raboten_Nalog_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     For Each cell In {(1, "993403"), (4, "2")}
+                         f.DG.CurrentCell = f.DG.Item(cell.Item1, 0)
+                         f.DG.Item(cell.Item1, 0).Value = cell.Item2
+                         edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(cell.Item1, 0)})
+                     Next
+                     f.Btn_Snimi.PerformClick()
+                     fid = Jalvelix.Variables.Nacin_Print_Fid
+                 End Sub)
+            Assert.Equal(2.0, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))
+            Assert.Equal("-24|-118", CStr(Scalar("SELECT CONCAT_WS('|', Mat_Knig_ETnabvredSoDDV, Mat_Knig_ETprodvredsoDDV) FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)))
+        Finally
+            If fid IsNot Nothing Then
+                Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
+                Sql("DELETE FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)
+            End If
+            Sql("DELETE FROM art WHERE Art_ID = '993403'")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
         End Try
     End Sub
 
@@ -1451,6 +1740,23 @@ Public Class SalesTests
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac IN (@p0, @p1)", konta(0), konta(1))
             Sql("DELETE FROM klient WHERE Klient_Konto_Sub IN (@p0, @p1)", konta(0), konta(1))
         End Try
+    End Sub
+
+    ' Job 28, monthly invoicing (RB145): in its posting window (Книжи) the label beside each work unit's
+    ' account combo names the rate whose base is credited to it: cmb_7_18 takes the 18 % base, cmb_7_5 the 5 %.
+    <Fact>
+    Public Sub MonthlyPostingLabelsNameTheRateOfTheComboBesideThem()
+        Dim labels As New Dictionary(Of String, String)
+        OnUi(Sub()
+                 Dim f As New Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par
+                 f.Show()
+                 For Each c As Control In {f.cmb_7_18, f.cmb_7_5}
+                     labels(c.Name) = f.UltraGroupBox1.Controls.OfType(Of Label)().Single(Function(l) l.Top = c.Top).Text
+                 Next
+                 f.Close()
+             End Sub)
+        Assert.Contains("18 %", labels("cmb_7_18"))
+        Assert.Contains("5%", labels("cmb_7_5"))
     End Sub
 
     ' Job 42, online transfer (RB143): a transfer of two lines from the list's unit to the receiving

@@ -75,7 +75,7 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
                 Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Isp_Cm + 0.1, Telerik.Reporting.Drawing.UnitType.Cm))
             Else
                 Me.Panel_Klient.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(9.5, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
-                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
+                Me.Panel_Info.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.3, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.7, Telerik.Reporting.Drawing.UnitType.Cm))
             End If
         Else
             If My.Settings.Prg_Opt_MemoFakt = 1 Then
@@ -105,7 +105,9 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
             ' If the memo logo file is missing, the picture stays empty and the company text
             ' fields stay hidden.
             If IO.File.Exists(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg") Then
-                Me.PicMemo.Value = Bitmap.FromFile(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Bitmap.FromFile(AppStartup & "\" & "MemoLogo_" & My.Settings.Firma_Emri & ".jpg")
+                    Me.PicMemo.Value = New Bitmap(img)
+                End Using
 
             End If
             Me.PicMemo.Height = New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Isp_Cm, Telerik.Reporting.Drawing.UnitType.Cm)
@@ -118,7 +120,9 @@ Partial Public Class Mat_EX_Print_DEV_Ispratnica
         Else
             Me.PicMemo.Visible = False
             If IO.File.Exists(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg") Then
-                Me.PictureBox1.Value = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                Using img As Image = Bitmap.FromFile(AppStartup & "\" & My.Settings.Firma_Emri & ".jpg")
+                    Me.PictureBox1.Value = New Bitmap(img)
+                End Using
             End If
         End If
 

@@ -37,9 +37,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    ' The zero-rate amount is posted with its sign flipped, so 200 is written as
-                    ' -200 on the "P" side.
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -73,7 +71,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -91,9 +89,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_uslugaIznos18.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                ' The condition also counts the VAT fields, but the posted amount is only the two
-                ' bases.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) Then
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
@@ -132,7 +128,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -163,7 +159,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -194,7 +190,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -227,7 +223,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -235,8 +231,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 If rumb(txt_ProdVredBezDDV18.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_18.Value, PLT, rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value), "D", FID, cmb_ProdMesto.Value, "")
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "701000", PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "D", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_uslugaIznos5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga5.Value, PLT, rumb(txt_uslugaIznos5.Value), "P", FID, cmb_ProdMesto.Value, "")
@@ -245,11 +241,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(txt_uslugaIznos18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 ' For type 663 the condition and the amount of this "P" line match. Both are the
-                ' sum of the two bases, the VAT fields as typed and the zero-rate base. The
-                ' zero-rate base is counted here with its sign as entered, not flipped as on its
-                ' own line.
-                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_DDV_5.Value) + rumb(txt_DDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
+                ' sum of the two bases and the zero-rate base, as is the 701000 line above.
+                If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value) Then
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) + rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
 
@@ -265,7 +259,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End If
                 If rumb(DDV665005 + DDV664018) > 0 Then
                     ' This VAT total is posted to the cmb_ProdMesto account in addition to the
-                    ' amount above, which already includes the typed VAT fields.
+                    ' amount above, which holds only the bases.
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, DDV665005 + DDV664018, "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If DDV665005 > 0 Then Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, "664005", PLT, DDV665005, "D", FID, cmb_ProdMesto.Value, "")
@@ -288,7 +282,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 End If
                 If rumb(txt_ProdVredBezDDV0.Value) Then
-                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value) * -1, "P", FID, cmb_ProdMesto.Value, "")
+                    Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_0.Value, PLT, rumb(txt_ProdVredBezDDV0.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
                 If rumb(txt_ProdVredBezDDV5.Value) Then
                     Call Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_7_5.Value, PLT, rumb(txt_ProdVredBezDDV5.Value), "P", FID, cmb_ProdMesto.Value, "")

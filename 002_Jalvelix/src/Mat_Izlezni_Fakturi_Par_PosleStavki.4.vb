@@ -9,8 +9,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     ''' <summary>
     ''' Writes the reversing copy of an invoice as one new mat_findok_out row. Every amount is the
     ''' negated form value, so a total of 1200 is stored as -1200 and offsets the original. Errors
-    ''' only appear in a message box and are not rethrown, so the caller cannot tell whether the row
-    ''' was written.
+    ''' only appear in a message box and are not rethrown; fakturaZapishana tells the caller whether
+    ''' the row was written.
     ''' </summary>
     Public Sub incizo_Fin_Dok_Faktura_Out_Storno(ByVal NrDok As Integer, ByVal FIDB As String, ByVal Stavkii As Integer, ByVal clen32 As Byte)
 
@@ -44,6 +44,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         Dim mSQLcmd As MySqlCommand
 
         Dim UpdateQuery As String
+        fakturaZapishana = False
 
         Try
             Conn_insert = New MySqlConnection(My.Settings.DBConnStr)
@@ -175,11 +176,16 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 Conn_insert.Close()
 
             End If
+            fakturaZapishana = True
 
         Catch ex As Exception
 
             MsgBox(ex.ToString)
 
+        Finally
+            If Conn_insert IsNot Nothing Then
+                Conn_insert.Dispose()
+            End If
 
         End Try
 
@@ -299,8 +305,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     End Sub
     ''' <summary>
     ''' Reversal counterpart of krijo_Nalog_DDVMK, using the _Storno routines and a "Сторно"
-    ''' description. Unlike the normal version, the service branch is chosen by an empty sale point,
-    ''' not by Par_VetUsluga, so the two can route the same invoice differently.
+    ''' description. As in the normal version, the service branch is chosen by Par_VetUsluga.
     ''' </summary>
     Public Sub krijo_Nalog_DDVMK_Storno(ByVal BRDOK As Integer, ByVal FID As String)
 
@@ -336,9 +341,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             Subanalitika = cmb_Kupuvac.Value
         End If
 
-        ' In VB an empty Text compares equal to Nothing, so a cleared sale point combo sends the
-        ' reversal down the service routines.
-        If cmb_ProdMesto.Text = Nothing Then
+        ' Service-only invoices reverse through the service routines.
+        If Par_VetUsluga = 1 Then
             If chkClen = 1 Then
                 Nalog_Usluga32_Storno(mesec, dataDok, Opis1, FID, Subanalitika)
             Else
