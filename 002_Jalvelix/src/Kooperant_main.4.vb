@@ -56,11 +56,11 @@ Partial Public Class Kooperant_main
         ds = New DataTable
         Try
             Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                adp = New MySqlDataAdapter(qry, conn)
-                adp.SelectCommand.Parameters.AddWithValue("@artsifra", artsifra)
-                adp.Fill(ds)
-                conn.Close()
+            conn.Open()
+            adp = New MySqlDataAdapter(qry, conn)
+            adp.SelectCommand.Parameters.AddWithValue("@artsifra", artsifra)
+            adp.Fill(ds)
+            conn.Close()
             End Using
             If ds.Rows.Count = 1 Then
                 _cmimi_furnitues_ = ds.Rows(0).Item(0)
@@ -144,13 +144,13 @@ Partial Public Class Kooperant_main
         " GROUP BY mat_koop.Koop_Koop_ID  "
         Try
             Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                dt.Clear()
-                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-                adp.SelectCommand.Parameters.AddWithValue("@art", Art)
-                adp.Fill(dt)
-                conn.Close()
+            conn.Open()
+            dt.Clear()
+            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+            adp.SelectCommand.Parameters.AddWithValue("@art", Art)
+            adp.Fill(dt)
+            conn.Close()
             End Using
             If dt.Rows.Count > 0 Then
                 Dim i As Integer
@@ -255,13 +255,13 @@ Partial Public Class Kooperant_main
         dt = New DataTable
         Try
             Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                dt.Clear()
-                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-                adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
-                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-                adp.Fill(dt)
-                conn.Close()
+            conn.Open()
+            dt.Clear()
+            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+            adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
+            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+            adp.Fill(dt)
+            conn.Close()
             End Using
             If dt.Rows.Count = 1 Then
                 t_gjith_pagesa.Value = dt.Rows(0).Item(0)
@@ -303,14 +303,14 @@ Partial Public Class Kooperant_main
 
         Try
             Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                dt.Clear()
-                Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
-                adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
-                adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
-                adp.SelectCommand.Parameters.AddWithValue("@shifra", shifra)
-                adp.Fill(dt)
-                conn.Close()
+            conn.Open()
+            dt.Clear()
+            Dim adp As MySqlDataAdapter = New MySqlDataAdapter(qry, conn)
+            adp.SelectCommand.Parameters.AddWithValue("@art", c_art.Value)
+            adp.SelectCommand.Parameters.AddWithValue("@oe", oe)
+            adp.SelectCommand.Parameters.AddWithValue("@shifra", shifra)
+            adp.Fill(dt)
+            conn.Close()
             End Using
             If dt.Rows.Count > 0 Then
                 Dim i As Integer

@@ -143,9 +143,9 @@ Partial Public Class Kooperant_main
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(sSQL, KomandaSQL)
             dta.Clear()
             Try
-                da.Fill(dta)
+            da.Fill(dta)
             Finally
-                KomandaSQL.Close()
+            KomandaSQL.Close()
             End Try
 
             ' The date text is day.month.year, so a month of 3 gives "01.3." followed by the year.

@@ -116,9 +116,9 @@ Module MOD_Krijo_zaklucen_List
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                da.Fill(dt)
+            da.Fill(dt)
             Finally
-                cn.Close()
+            cn.Close()
             End Try
 
             If dt.Rows.Count > 0 Then
@@ -220,9 +220,9 @@ Module MOD_Krijo_zaklucen_List
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                da.Fill(dt)
+            da.Fill(dt)
             Finally
-                cn.Close()
+            cn.Close()
             End Try
 
             Dim lastrow As Integer
@@ -326,9 +326,9 @@ Module MOD_Krijo_zaklucen_List
             da.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             da.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                da.Fill(dt)
+            da.Fill(dt)
             Finally
-                cn.Close()
+            cn.Close()
             End Try
 
             Dim lastrow As Integer

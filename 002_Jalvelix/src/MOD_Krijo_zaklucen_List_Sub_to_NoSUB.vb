@@ -63,9 +63,9 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             sql_adapter8.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter8.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                sql_adapter8.Fill(dt8)
+            sql_adapter8.Fill(dt8)
             Finally
-                mysqlconn8.Close()
+            mysqlconn8.Close()
             End Try
 
             If dt8.Rows.Count > 0 Then
@@ -135,9 +135,9 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             sql_adapter9.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter9.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                sql_adapter9.Fill(dt9)
+            sql_adapter9.Fill(dt9)
             Finally
-                mysqlconn9.Close()
+            mysqlconn9.Close()
             End Try
             j = _fin_zak_Lists.Rows.Count
             For k = 0 To j - 1
@@ -183,9 +183,9 @@ Module MOD_Krijo_zaklucen_List_Sub_to_NoSUB
             sql_adapter10.SelectCommand.Parameters.AddWithValue("@DataPrej", Format(globDataPrej, "yyyy-MM-dd"))
             sql_adapter10.SelectCommand.Parameters.AddWithValue("@DataDeri", Format(globDataDeri, "yyyy-MM-dd"))
             Try
-                sql_adapter10.Fill(dt10)
+            sql_adapter10.Fill(dt10)
             Finally
-                mysqlconn10.Close()
+            mysqlconn10.Close()
             End Try
             j = _fin_zak_Lists.Rows.Count
             For k = 0 To j - 1

@@ -31,11 +31,11 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
         sqlConnection1.Open()
         Try
-            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-            custDA.Fill(AA_DT)
+        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+        custDA.Fill(AA_DT)
         Finally
-            sqlConnection1.Close()
+        sqlConnection1.Close()
         End Try
 
         ' When no article has this code the row is left exactly as it was.
@@ -241,11 +241,11 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
         sqlConnection1.Open()
         Try
-            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-            custDA.Fill(AA_DT)
+        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+        custDA.Fill(AA_DT)
         Finally
-            sqlConnection1.Close()
+        sqlConnection1.Close()
         End Try
 
         If AA_DT.Rows.Count = 0 Then
@@ -280,12 +280,12 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
         sqlConnection1.Open()
         Try
-            AA_DT.Clear()
-            custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
-            custDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
-            custDA.Fill(AA_DT)
+        AA_DT.Clear()
+        custDA = New MySql.Data.MySqlClient.MySqlDataAdapter(sqlSelect, sqlConnection1)
+        custDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
+        custDA.Fill(AA_DT)
         Finally
-            sqlConnection1.Close()
+        sqlConnection1.Close()
         End Try
 
         If AA_DT.Rows.Count = 0 Then

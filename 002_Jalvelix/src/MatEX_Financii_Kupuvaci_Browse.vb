@@ -216,9 +216,9 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
             dataAdapter = New MySqlDataAdapter(SQLCmd, conndb)
             dataAdapter.SelectCommand.Parameters.AddWithValue("@oe", If(oe, ""))
             Try
-                dataAdapter.Fill(DT)
+            dataAdapter.Fill(DT)
             Finally
-                conndb.Close()
+            conndb.Close()
             End Try
             Dim v_i_rr As Integer = 0
 

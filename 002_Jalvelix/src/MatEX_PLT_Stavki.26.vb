@@ -585,7 +585,7 @@ Partial Public Class MatEX_PLT_Stavki
 
         Finally
             ' This runs whether or not anything outside the per-row Try blocks has thrown.
-            f.Close()
+        f.Close()
         End Try
 
     End Sub

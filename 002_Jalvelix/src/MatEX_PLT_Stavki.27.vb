@@ -46,7 +46,7 @@ Partial Public Class MatEX_PLT_Stavki
             adapter.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdoki, ""))
             adapter.SelectCommand.Parameters.AddWithValue("@fid", If(Oldfidja, ""))
             Try
-                adapter.Fill(Dt)
+            adapter.Fill(Dt)
             Finally
                 conn.Close()
             End Try
@@ -200,7 +200,7 @@ Partial Public Class MatEX_PLT_Stavki
             adapter.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdoki, ""))
             adapter.SelectCommand.Parameters.AddWithValue("@fid", If(Oldfidja, ""))
             Try
-                adapter.Fill(Dt)
+            adapter.Fill(Dt)
             Finally
                 conn.Close()
             End Try
@@ -326,7 +326,7 @@ Partial Public Class MatEX_PLT_Stavki
                 .Parameters.AddWithValue("@fid", If(MatFinDok_ID, ""))
 
                 Try
-                    .ExecuteNonQuery()
+                .ExecuteNonQuery()
                 Finally
                     conn.Close()
                 End Try

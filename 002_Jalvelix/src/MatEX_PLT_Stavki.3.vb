@@ -395,25 +395,25 @@ Partial Public Class MatEX_PLT_Stavki
         Dim Nama_dt As New DataTable
         Try
             Using MySqlCon As New MySqlConnection(My.Settings.DBConnStr)
-                MySqlCon.Open()
-                Dim cmd As MySqlCommand = New MySqlCommand
-                Dim da As MySqlDataAdapter
+            MySqlCon.Open()
+            Dim cmd As MySqlCommand = New MySqlCommand
+            Dim da As MySqlDataAdapter
 
-                Nama_dt.Clear()
-                da = New MySqlDataAdapter(Sql_Nama_konto, MySqlCon)
-                ' A Nothing account is sent as an empty string rather than as a null parameter.
-                da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+            Nama_dt.Clear()
+            da = New MySqlDataAdapter(Sql_Nama_konto, MySqlCon)
+            ' A Nothing account is sent as an empty string rather than as a null parameter.
+            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
 
-                da.Fill(Nama_dt)
-                MySqlCon.Close()
+            da.Fill(Nama_dt)
+            MySqlCon.Close()
 
-                ' Only an exact single match yields a name. No match or duplicate account rows give
-                ' "".
-                If Nama_dt.Rows.Count = 1 Then
+            ' Only an exact single match yields a name. No match or duplicate account rows give
+            ' "".
+            If Nama_dt.Rows.Count = 1 Then
                     Return Nama_dt.Rows(0).Item(0)
-                Else
+            Else
                     Return ""
-                End If
+            End If
             End Using
         Catch ex As Exception
             ' After the message the function reaches its end and returns Nothing, so callers can

@@ -23,15 +23,15 @@ Partial Public Class MatEX_PLT_Stavki
 
 
         Try
-            objConn.Open()
+        objConn.Open()
 
-            objDA = New MySqlDataAdapter(strsql, objConn)
-            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+        objDA = New MySqlDataAdapter(strsql, objConn)
+        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
 
-            objDA.Fill(objDt)
+        objDA.Fill(objDt)
 
         Finally
-            objConn.Close()
+        objConn.Close()
         End Try
 
         If objDt.Rows.Count = 0 Then
@@ -75,15 +75,15 @@ Partial Public Class MatEX_PLT_Stavki
         strsql = " SELECT art.Art_ID, art.Art_NrIntern FROM art WHERE art.Art_ID = @artikulli_id ;"
 
         Try
-            objConn.Open()
+        objConn.Open()
 
-            objDA = New MySqlDataAdapter(strsql, objConn)
-            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+        objDA = New MySqlDataAdapter(strsql, objConn)
+        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
 
-            objDA.Fill(objDt)
+        objDA.Fill(objDt)
 
         Finally
-            objConn.Close()
+        objConn.Close()
         End Try
 
         If objDt.Rows.Count = 0 Then
@@ -122,17 +122,17 @@ Partial Public Class MatEX_PLT_Stavki
         strsql = " SELECT 	art.Art_ID, art.Art_NrIntern, art.Art_Emri FROM art WHERE art.Art_Emri LIKE CONCAT('%', @artikulli_emri, '%');"
 
         Try
-            objConn.Open()
+        objConn.Open()
 
-            objDt.Clear()
+        objDt.Clear()
 
-            objDA = New MySqlDataAdapter(strsql, objConn)
-            objDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
+        objDA = New MySqlDataAdapter(strsql, objConn)
+        objDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
 
-            objDA.Fill(objDt)
+        objDA.Fill(objDt)
 
         Finally
-            objConn.Close()
+        objConn.Close()
         End Try
 
         If objDt.Rows.Count = 0 Then

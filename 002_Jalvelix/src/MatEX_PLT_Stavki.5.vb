@@ -72,14 +72,14 @@ Partial Public Class MatEX_PLT_Stavki
 
         ' The connection is held only for Fill. The grid writes below do not touch the database.
         Try
-            Tabela_Stoqe.Open()
-            Adap_Stoqe = New MySqlDataAdapter(Komanda, Tabela_Stoqe)
-            ' Nothing is sent as an empty string rather than as a null parameter value.
-            Adap_Stoqe.SelectCommand.Parameters.AddWithValue("@OEja", If(OEja, ""))
-            Adap_Stoqe.SelectCommand.Parameters.AddWithValue("@Artikulli", If(artikulli_ID, ""))
-            Adap_Stoqe.Fill(Dt_Stoqe)
+        Tabela_Stoqe.Open()
+        Adap_Stoqe = New MySqlDataAdapter(Komanda, Tabela_Stoqe)
+        ' Nothing is sent as an empty string rather than as a null parameter value.
+        Adap_Stoqe.SelectCommand.Parameters.AddWithValue("@OEja", If(OEja, ""))
+        Adap_Stoqe.SelectCommand.Parameters.AddWithValue("@Artikulli", If(artikulli_ID, ""))
+        Adap_Stoqe.Fill(Dt_Stoqe)
         Finally
-            Tabela_Stoqe.Close()
+        Tabela_Stoqe.Close()
         End Try
 
         ' Both account boxes must hold at least three characters, or Substring throws after the

@@ -40,16 +40,16 @@ Partial Public Class MatEX_PLT_Stavki
                             " FROM art, llojtatimesh WHERE art.Art_NrIntern = @artID AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID;"
 
             Try
-                con_Art.Open()
-                DG_Art = New MySql.Data.MySqlClient.MySqlDataAdapter(kerko, con_Art)
-                DG_Art.SelectCommand.Parameters.AddWithValue("@odOE", odOE)
-                DG_Art.SelectCommand.Parameters.AddWithValue("@doOE", doOE)
-                DG_Art.SelectCommand.Parameters.AddWithValue("@artID", artikulli_ID)
-                ' If no item or tax row matches, the table is empty, Rows(0) throws, and the outer
-                ' Catch leaves the row unchanged without any message.
-                DG_Art.Fill(dt_art)
+            con_Art.Open()
+            DG_Art = New MySql.Data.MySqlClient.MySqlDataAdapter(kerko, con_Art)
+            DG_Art.SelectCommand.Parameters.AddWithValue("@odOE", odOE)
+            DG_Art.SelectCommand.Parameters.AddWithValue("@doOE", doOE)
+            DG_Art.SelectCommand.Parameters.AddWithValue("@artID", artikulli_ID)
+            ' If no item or tax row matches, the table is empty, Rows(0) throws, and the outer
+            ' Catch leaves the row unchanged without any message.
+            DG_Art.Fill(dt_art)
             Finally
-                con_Art.Close()
+            con_Art.Close()
             End Try
             ' A text shorter than three characters throws here and ends the fill the same way.
             oe_od = txt_PR1_konto.Text.Substring(0, 3)

@@ -37,13 +37,13 @@ Partial Public Class MatEX_PLT_Stavki
                                      "FROM 	art, 	llojtatimesh WHERE 	art.Art_NrIntern = @ArtNrIntern " & _
                                      " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
             Try
-                conn.Open()
-                Dim Da As New MySqlDataAdapter(sqlQuery, conn)
-                Da.SelectCommand.Parameters.AddWithValue("@PrMesto", txt_PR1_konto.Text)
-                Da.SelectCommand.Parameters.AddWithValue("@ArtNrIntern", artikulli_ID)
-                Da.Fill(dt_)
+            conn.Open()
+            Dim Da As New MySqlDataAdapter(sqlQuery, conn)
+            Da.SelectCommand.Parameters.AddWithValue("@PrMesto", txt_PR1_konto.Text)
+            Da.SelectCommand.Parameters.AddWithValue("@ArtNrIntern", artikulli_ID)
+            Da.Fill(dt_)
             Finally
-                conn.Close()
+            conn.Close()
                 conn.Dispose()
             End Try
             If dt_.Rows.Count = 0 Then Exit Sub

@@ -40,15 +40,15 @@ Partial Public Class MatEX_PLT_Stavki
         "FROM 	art, 	llojtatimesh WHERE 	art.Art_ID = @artid " &
         " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
         Try
-            cnn.Open()
-            sqlAdapter = New MySqlDataAdapter(str, cnn)
-            ' The full location text is matched against Zaliha_PrMesto, while only its first three
-            ' characters select the case below.
-            sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
-            sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
-            sqlAdapter.Fill(sqlTable)
+        cnn.Open()
+        sqlAdapter = New MySqlDataAdapter(str, cnn)
+        ' The full location text is matched against Zaliha_PrMesto, while only its first three
+        ' characters select the case below.
+        sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
+        sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
+        sqlAdapter.Fill(sqlTable)
         Finally
-            cnn.Close()
+        cnn.Close()
         End Try
         'txt_PR1_konto.Text Ndalohet te kryhet ndonje veprim mbi momentin kur txt_PR1_konto nuk eshte gjendje te kote...
         Dim Konto_Cope As String = txt_PR1_konto.Text.Substring(0, 3)
@@ -224,13 +224,13 @@ Partial Public Class MatEX_PLT_Stavki
         "FROM 	art, 	llojtatimesh WHERE 	art.Art_ID = @artid " &
         " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
         Try
-            cnn.Open()
-            sqlAdapter = New MySqlDataAdapter(str, cnn)
-            sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
-            sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
-            sqlAdapter.Fill(sqlTable)
+        cnn.Open()
+        sqlAdapter = New MySqlDataAdapter(str, cnn)
+        sqlAdapter.SelectCommand.Parameters.AddWithValue("@konto", txt_PR1_konto.Text)
+        sqlAdapter.SelectCommand.Parameters.AddWithValue("@artid", artikulli_id)
+        sqlAdapter.Fill(sqlTable)
         Finally
-            cnn.Close()
+        cnn.Close()
         End Try
         'txt_PR1_konto.Text Ndalohet te kryhet ndonje veprim mbi momentin kur txt_PR1_konto nuk eshte gjendje te kote...
         Dim Konto_Cope As String = txt_PR1_konto.Text.Substring(0, 3)

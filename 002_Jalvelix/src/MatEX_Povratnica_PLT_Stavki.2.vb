@@ -11,21 +11,21 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
         Try
             Using conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                Dim comm As New MySqlCommand
-                dt.Clear()
+            conn.Open()
+            Dim comm As New MySqlCommand
+            dt.Clear()
 
-                da = New MySqlDataAdapter(sqlQuery, conn)
-                da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
-                da.Fill(dt)
-                conn.Close()
-                ' No match or several matches return an empty string. After an exception the message
-                ' is shown and the function returns Nothing.
-                If dt.Rows.Count = 1 Then
+            da = New MySqlDataAdapter(sqlQuery, conn)
+            da.SelectCommand.Parameters.AddWithValue("@konto", If(konto, ""))
+            da.Fill(dt)
+            conn.Close()
+            ' No match or several matches return an empty string. After an exception the message
+            ' is shown and the function returns Nothing.
+            If dt.Rows.Count = 1 Then
                     Return dt.Rows(0)(0)
-                Else
+            Else
                     Return ""
-                End If
+            End If
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -172,12 +172,12 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
          " FROM art , llojtatimesh " &
         " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
         Try
-            con.Open()
-            da = New MySqlDataAdapter(SqlQ, con)
-            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
-            da.Fill(dt)
+        con.Open()
+        da = New MySqlDataAdapter(SqlQ, con)
+        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
+        da.Fill(dt)
         Finally
-            con.Close()
+        con.Close()
         End Try
         ' If the code is found, the padded code is handed to ArtID_Kerko through AABrowse.
         ' Otherwise the browse dialog starts from the raw cell text.
@@ -202,12 +202,12 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
          " FROM art , llojtatimesh " &
         " WHERE art.Art_ID = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
         Try
-            con.Open()
-            da = New MySqlDataAdapter(SqlQ, con)
-            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
-            da.Fill(dt)
+        con.Open()
+        da = New MySqlDataAdapter(SqlQ, con)
+        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
+        da.Fill(dt)
         Finally
-            con.Close()
+        con.Close()
         End Try
         If dt.Rows.Count = 0 Then
             Dim emrartikull As New Mat_VlezniFakturi_Art_Browse
@@ -238,13 +238,13 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         ' This is a prefix match, so any '%' or '_' in the entered name also acts as a wildcard.
         SqlQ = " SELECT " & vbTab & "art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Tatim_ID, art.Art_Njesia, art.Art_Cmimi_Pakic, art.Art_Cmimi_Furnizues, art.Art_Cmimi_Shumic,  art.Art_MK, art.Art_Sherbim, llojtatimesh.Tatim_Perqin FROM art, llojtatimesh WHERE art.Art_Emri LIKE CONCAT(@artikulli_emri, '%') AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
         Try
-            con.Open()
-            dt.Clear()
-            da = New MySqlDataAdapter(SqlQ, con)
-            da.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
-            da.Fill(dt)
+        con.Open()
+        dt.Clear()
+        da = New MySqlDataAdapter(SqlQ, con)
+        da.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
+        da.Fill(dt)
         Finally
-            con.Close()
+        con.Close()
         End Try
 
         ' A single match fills the cell directly. No match or several matches open the browse

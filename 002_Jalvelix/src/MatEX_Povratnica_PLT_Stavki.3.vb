@@ -47,11 +47,11 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
         cn.Open()
         Try
-            da = New MySqlDataAdapter(sql_txt, cn)
-            da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
-            da.Fill(dt)
+        da = New MySqlDataAdapter(sql_txt, cn)
+        da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
+        da.Fill(dt)
         Finally
-            cn.Close()
+        cn.Close()
         End Try
 
         ' An account text shorter than three characters gives a shorter subkon, which matches
@@ -106,8 +106,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     ' The Double conversions sit inside the Try, so a NULL price is reported by
                     ' the Catch and column 16 keeps 0.
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         ' Margin is the sale price over the supplier price, in percent: CP1 120
                         ' and CP2 100 give (12000 - 10000) / 100 = 20.
                         ' A CP2 of 0 has no margin, so column 16 keeps 0.
@@ -154,8 +154,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(31, r).Value = dt.Rows(0).Item(13)        'smfurnizuesDDV  ZGJ re
                     Dim marzha As Double
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         If CP2 <> 0 Then
                             marzha = (((100 * CP1)) - (100 * CP2)) / CP2
                             DG(16, r).Value = marzha
@@ -197,8 +197,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(31, r).Value = dt.Rows(0).Item(6)        'smfurnizuesDDV  ZGJ re
                     Dim marzha As Double
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         If CP2 <> 0 Then
                             marzha = (((100 * CP1)) - (100 * CP2)) / CP2
                             DG(16, r).Value = marzha
@@ -259,8 +259,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                     DG(31, r).Value = dt.Rows(0).Item(5)
                     Dim marzha As Double
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         If CP2 <> 0 Then
                             marzha = (((100 * CP1)) - (100 * CP2)) / CP2
 
@@ -307,8 +307,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                     Dim marzha As Double
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(12)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         If CP2 <> 0 Then
                             marzha = (((100 * CP1)) - (100 * CP2)) / CP2
 
@@ -355,8 +355,8 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                     Dim marzha As Double
                     Try
-                        Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
-                        Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
+                    Dim CP1 As Double = dt.Rows(0).Item(5)                              'sm_Furnizues
+                    Dim CP2 As Double = dt.Rows(0).Item(7)                          ' Cmimi_Furnizues
                         If CP2 <> 0 Then
                             marzha = (((100 * CP1)) - (100 * CP2)) / CP2
                             DG(16, r).Value = marzha

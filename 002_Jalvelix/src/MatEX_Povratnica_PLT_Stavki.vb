@@ -374,15 +374,15 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
         Try
 
             Using Sqlkonekcioni As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(My.MySettings.Default.DBConnStr)
-                Sqlkonekcioni.Open()
-                Dim Sqlkomanda As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
-                dt.Clear()
+            Sqlkonekcioni.Open()
+            Dim Sqlkomanda As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
+            dt.Clear()
 
-                Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(strsql, Sqlkonekcioni)
-                da.SelectCommand.Parameters.AddWithValue("@prodmesto", prodmesto)
-                da.SelectCommand.Parameters.AddWithValue("@tipdok", tipdok)
-                da.Fill(dt)
-                Sqlkonekcioni.Close()
+            Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(strsql, Sqlkonekcioni)
+            da.SelectCommand.Parameters.AddWithValue("@prodmesto", prodmesto)
+            da.SelectCommand.Parameters.AddWithValue("@tipdok", tipdok)
+            da.Fill(dt)
+            Sqlkonekcioni.Close()
             End Using
 
             ' MAX with no GROUP BY gives one row even when nothing matches, so the NULL check is

@@ -36,9 +36,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Dim adp As New MySql.Data.MySqlClient.MySqlDataAdapter(Str, cnn)
             adp.SelectCommand.Parameters.AddWithValue("@OldFIDGUI", OldFIDGUI)
             Try
-                adp.Fill(DT)
+            adp.Fill(DT)
             Finally
-                cnn.Close()
+            cnn.Close()
             End Try
 
             ' If no rows match, the grid stays empty and the header fields keep their previous
