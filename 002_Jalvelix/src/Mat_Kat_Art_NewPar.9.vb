@@ -89,11 +89,11 @@ Partial Public Class Mat_Kat_Art_NewPar
 #Region "OE"
     Public Sub OE_refreshgrid(ByVal _shifra As String)
         ' Because the grid is cleared first, a failed query leaves it empty; the error is
-        ' swallowed.
+        ' shown.
         oe_DG.Rows.Clear()
         Dim sqlQuery As String = "SELECT artoe_ID, artoe_OE, artoe_SHIFRA, artoe_CENA FROM art_oe WHERE artoe_SHIFRA = @shifra;"
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim da As MySqlDataAdapter
             Dim dt As New DataTable
             conn.Open()
@@ -118,7 +118,9 @@ Partial Public Class Mat_Kat_Art_NewPar
                     pom = pom + 1
                 Next
             End If
+            End Using
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region
@@ -142,6 +144,9 @@ Partial Public Class Mat_Kat_Art_NewPar
             End With
             sqlConnection1.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            If sqlConnection1 IsNot Nothing Then sqlConnection1.Dispose()
         End Try
     End Sub
 #End Region
