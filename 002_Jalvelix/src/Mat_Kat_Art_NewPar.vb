@@ -112,8 +112,11 @@ Partial Public Class Mat_Kat_Art_NewPar
         Dim Test_cmd As New MySqlDataAdapter(sqlstr, MaticoCon)
         ' A Nothing code is sent as "" so the parameter always has a value.
         Test_cmd.SelectCommand.Parameters.AddWithValue("@Art_NrIntern", If(artikulli_id, ""))
+        Try
         Test_cmd.Fill(Dt_test)
+        Finally
         MaticoCon.Close()
+        End Try
 
         ' Any matching row counts as taken, whichever article it belongs to.
         If Dt_test.Rows.Count > 0 Then
@@ -136,8 +139,11 @@ Partial Public Class Mat_Kat_Art_NewPar
         MaticoCon.Open()
         Dim Test_cmd As New MySqlDataAdapter(sqlstr, MaticoCon)
         Test_cmd.SelectCommand.Parameters.AddWithValue("@Art_ID", If(artikulli_id, ""))
+        Try
         Test_cmd.Fill(Dt_test)
+        Finally
         MaticoCon.Close()
+        End Try
 
         If Dt_test.Rows.Count = 0 Then
             Return False
@@ -155,8 +161,9 @@ Partial Public Class Mat_Kat_Art_NewPar
 
             Case "Insert"
 
-                ' Every error is swallowed here, including database errors and a non-numeric code
-                ' that GenerateID cannot convert. The field is then left as typed.
+                ' A database error clears the field and returns focus, since the code could not be
+                ' checked. Other errors, such as a non-numeric code that GenerateID cannot convert,
+                ' are swallowed and the field is then left as typed.
                 Try
 
                     ' Padding applies only when this setting is 0. Otherwise the code is checked
@@ -191,6 +198,10 @@ Partial Public Class Mat_Kat_Art_NewPar
                         txt_Bkode.Text = "9" + txt_Sifra.Text.PadLeft(6, "0") + txt_Sifra.Text.PadLeft(6, "0")
                     End If
 
+                Catch ex As MySqlException
+                    MsgBox(ex.Message, vbCritical)
+                    txt_Sifra.Text = ""
+                    txt_Sifra.Select()
                 Catch ex As Exception
 
                 End Try
@@ -315,8 +326,7 @@ Partial Public Class Mat_Kat_Art_NewPar
 
         Dim dt_id_pika As New DataTable
 
-        ' If loading fails, the table stays empty and the first candidate is returned without
-        ' being checked.
+        ' If loading fails, Nothing is returned, since no candidate can be checked.
         Try
             Dim MaticoCon_ As New MySqlConnection(My.Settings.DBConnStr)
             MaticoCon_.Open()
@@ -324,11 +334,13 @@ Partial Public Class Mat_Kat_Art_NewPar
             Dim Fa_Cmd_ As New MySqlCommand
             dt_id_pika.Clear()
             Dim Da_1 As New MySqlDataAdapter(id_pika, MaticoCon_)
+            Try
             Da_1.Fill(dt_id_pika)
-
+            Finally
             MaticoCon_.Close()
+            End Try
         Catch ex As Exception
-
+            Return Nothing
         End Try
 
         Dim id_text As String = ""
