@@ -152,7 +152,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             Dim Sql As String = " SELECT llojtatimesh.Tatim_Perqin FROM llojtatimesh WHERE llojtatimesh.Tatim_ID = @Tatim_ID"
             Dim Dttbl As New DataTable
             Try
-                Dim MSSQLCon As New MySqlConnection(My.Settings.DBConnStr)
+                Using MSSQLCon As New MySqlConnection(My.Settings.DBConnStr)
                 MSSQLCon.Open()
                 Dim MSSQLcmd As New MySqlCommand
                 Dttbl.Clear()
@@ -171,6 +171,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                     txt_Tarifa.Select()
                     Exit Sub
                 End If
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -261,8 +262,9 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 Dim id As String = Krijo_FID()
                 Dim zipPath As String = lbl_PicSelect.Text
                 id = AppStartup & "\images\" & id & ".png"
-                Dim img1 As Image = ResizeImage(Pic_Box.Image, 116, 100)
+                Using img1 As Image = ResizeImage(Pic_Box.Image, 116, 100)
                 img1.Save(id, System.Drawing.Imaging.ImageFormat.Png)
+                End Using
                 FIancat = id
             Catch ex As Exception
 
@@ -344,7 +346,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     Public Sub incizo_ART(artMK As Integer, usluga As Integer, sopstvenp As Byte, fotoID As String, ArtID As String)
         Try
-            Dim MSSQLCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using MSSQLCon As New MySqlConnection(My.Settings.DBConnStr)
             Dim MSSQLcmd As New MySqlCommand
             Dim Sql As String = "INSERT INTO art ( Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID, Art_Njesia, Art_Cmimi_Pakic, Art_Prodhim,  Art_Cmimi_Furnizues, Art_MK, Art_Sherbim, Art_Delete, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues_DDV, Art_Foto_ID, Art_Cmimi_Weekend, Art_Cmimi_Weekend_DDV, Art_Cmimi_Extra, Art_Cmimi_Extra_DDV, Art_ZaRest, Art_Pershkrim, Art_BrutoTezina  )  VALUES (  @Art_ID, @Art_NrIntern, @Art_Emri, @Art_Tatim_ID, @Art_Grup_ID, @Art_Njesia, @Art_Cmimi_Pakic, @Art_Prodhim, @Art_Cmimi_Furnizues, @Art_MK, @Art_Sherbim, @Art_Delete, @Art_Cmimi_Pakic_DDV, @Art_Cmimi_Furnizues_DDV, @Art_Foto_ID , @Art_Cmimi_Weekend, @Art_Cmimi_Weekend_DDV, @Art_Cmimi_Extra, @Art_Cmimi_Extra_DDV, @Art_ZaRest, @Art_Pershkrim, @Art_BrutoTezina  ) "
             MSSQLCon.Open()
@@ -410,6 +412,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 End With
             End If
             MSSQLCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString & "2")
         End Try
