@@ -16,7 +16,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmdINSERT As New MySqlCommand
 
 
@@ -72,6 +72,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             End With
 
             sqlConnect.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString + "2")
@@ -98,7 +99,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmdINSERT As New MySqlCommand
 
 
@@ -145,6 +146,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             End With
 
             sqlConnect.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString + "2")
@@ -196,7 +198,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim dt As New DataTable
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnect.Open()
 
@@ -209,6 +211,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             DataAdapter.Fill(dt)
 
             sqlConnect.Close()
+            End Using
 
             ' The form is filled only when exactly one row comes back. With no match or with
             ' duplicates it is left unchanged.
@@ -238,7 +241,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 ' Item 17 is Art_Foto_ID, read as a file path. Image.FromFile keeps the file
                 ' locked while the image is in use.
-                If IsDBNull(dt.Rows(0).Item(17)) = True Or dt.Rows(0).Item(17) = Nothing Then
+                If IsDBNull(dt.Rows(0).Item(17)) = True OrElse dt.Rows(0).Item(17) = Nothing Then
                 Else
                     Pic_Box.Image = System.Drawing.Image.FromFile(dt.Rows(0).Item(17))
                 End If
@@ -315,7 +318,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             Dim dt As New DataTable
             Try
 
-                Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+                Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
                 sqlConnect.Open()
 
                 ' Here we make the command and we add connection to it 
@@ -327,6 +330,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 DataAdapter.Fill(dt)
 
                 sqlConnect.Close()
+                End Using
 
                 ' If the rate is not found, the label keeps its previous value and focus goes back
                 ' to the rate field.
@@ -363,7 +367,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim dtIntern As New DataTable
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
             sqlConnect.Open()
 
             ' Here we make the command and we add connection to it 
@@ -375,6 +379,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             DataAdapter.Fill(dtIntern)
 
             sqlConnect.Close()
+            End Using
 
             If dtIntern.Rows.Count = 1 Then
                 SifraIntern = dtIntern.Rows(0).Item(1)
@@ -399,7 +404,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
 
             deleteKodPak = "DELETE FROM art WHERE Art_ID=@Art_ID"
             Dim CmdDelete As New MySqlCommand
@@ -416,6 +421,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             End With
             ' Close the connection.
             sqlConnect.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -467,7 +473,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim dt As New DataTable
         Try
 
-            Dim sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnect As New MySqlConnection(My.Settings.DBConnStr)
 
             sqlConnect.Open()
 
@@ -480,6 +486,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             DataAdapter.Fill(dt)
 
             sqlConnect.Close()
+            End Using
 
             If dt.Rows.Count > 0 Then
                 txt_Bkode.Text = ""
@@ -497,7 +504,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 ' Item 16 is Art_Foto_ID in this SELECT list. Its indexes differ from update_Mbush
                 ' because Art_NrIntern is not selected here.
-                If IsDBNull(dt.Rows(0).Item(16)) = True Or dt.Rows(0).Item(16) = Nothing Then
+                If IsDBNull(dt.Rows(0).Item(16)) = True OrElse dt.Rows(0).Item(16) = Nothing Then
                 Else
                     Pic_Box.Image = System.Drawing.Image.FromFile(dt.Rows(0).Item(16))
                 End If
