@@ -17,8 +17,8 @@ Partial Public Class Mat_Kat_art
     ''' product and service checkboxes, and llojcmimi picks which price pair is shown.
     ''' </summary>
     Sub mbush_Fillim(ByVal Grupa As String, ByVal llojcmimi As Integer, ByVal Proizvod As String)
-        ' Any failure, from opening the connection to filling the grid, is caught and ignored, so
-        ' no message appears and the grid may keep its previous content.
+        ' Any failure, from opening the connection to filling the grid, is caught and its message
+        ' shown, and the grid may keep its previous content.
         Try
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand
             Dim mysqlconn As MySql.Data.MySqlClient.MySqlConnection
@@ -100,13 +100,16 @@ Partial Public Class Mat_Kat_art
             mysqlconn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             ds = New DataSet
             mysqlconn.Open()
+            Try
             cmd = New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
             adapter = New MySql.Data.MySqlClient.MySqlDataAdapter(selsql, mysqlconn)
             adapter.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             adapter.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             adapter.Fill(ds, "Art")
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
             objDV = ds.Tables(0).DefaultView
             DG.DataSource = objDV
 
@@ -118,7 +121,7 @@ Partial Public Class Mat_Kat_art
             objDV.RowFilter = "CONVERT(Art_NrIntern,System.String) Like '*'"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -153,11 +156,14 @@ Partial Public Class Mat_Kat_art
 
             selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art WHERE SUBSTR(art_ID FROM 4 FOR 5) = @shifr ;"
 
+            Try
             table.Clear()
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             adapter.SelectCommand.Parameters.AddWithValue("@shifr", shifr)
             adapter.Fill(table)
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
 
 
             Try
@@ -532,12 +538,15 @@ Partial Public Class Mat_Kat_art
             & t1 _
             & " ORDER BY art.Art_Rest_Poz ASC, art.Art_NrIntern ASC"
 
+            Try
             ds.Clear()
             adapter = New MySql.Data.MySqlClient.MySqlDataAdapter(selsql, mysqlconn)
             adapter.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             adapter.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             adapter.Fill(ds, "Art")
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
 
             objDV = ds.Tables(0).DefaultView
             DG.DataSource = objDV
@@ -546,7 +555,7 @@ Partial Public Class Mat_Kat_art
 
             ' The filter runs on the rows already loaded, not in SQL, and the barcode may occur
             ' anywhere in Art_ID: 123 matches A12345.
-            objDV.RowFilter = "CONVERT(Art_ID,System.String) Like '*" & barcod & "*'"
+            objDV.RowFilter = "CONVERT(Art_ID,System.String) Like '*" & (barcod & "").Replace("'", "''") & "*'"
 
         Catch ex As Exception
 
