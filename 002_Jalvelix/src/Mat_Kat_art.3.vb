@@ -122,8 +122,11 @@ Partial Public Class Mat_Kat_art
             ' carries a parameter that the SQL does not name.
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
-            MyData.Fill(MyDs, "Art")
-            konÖtring.Close()
+            Try
+                MyData.Fill(MyDs, "Art")
+            Finally
+                konÖtring.Close()
+            End Try
 
             ' The grid is rebound and rregulloshikim runs before the filter is set, so the filter
             ' applies to the newly bound view.
@@ -141,6 +144,7 @@ Partial Public Class Mat_Kat_art
 
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
     Sub mbush_Fillim_Emri(ByVal barcod As String, ByVal llojcmimi As Integer, ByVal Grupa As String, ByVal Proizvod As String)
@@ -235,6 +239,7 @@ Partial Public Class Mat_Kat_art
 
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
     Sub mbush_Fillim_Model(ByVal model As String, ByVal llojcmimi As Integer, ByVal Grupa As String, ByVal Proizvod As String)
@@ -309,7 +314,7 @@ Partial Public Class Mat_Kat_art
             Dim MyData As MySqlDataAdapter
 
             Dim sql As String
-            sql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, IFNULL(Art_Model,''),  llojtatimesh.Tatim_Perqin, artgrup.ArtGrup_Emri, art.Art_Njesia, " & kushtpakic & " art.Art_MK, art.Art_Sherbim, Art_Rest_Poz FROM art , llojtatimesh ,  artgrup WHERE   art.Art_Tatim_ID = llojtatimesh.Tatim_ID AND art.Art_Grup_ID = artgrup.ArtGrup_ID " & kushtGrupa & "  " & kushtProizvod & "  " & kushtProdhim & "  " & kushtSherbim & " ORDER BY art.Art_Rest_Poz ASC, art.Art_NrIntern ASC"
+            sql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, IFNULL(Art_Model,'') AS Art_Model,  llojtatimesh.Tatim_Perqin, artgrup.ArtGrup_Emri, art.Art_Njesia, " & kushtpakic & " art.Art_MK, art.Art_Sherbim, Art_Rest_Poz FROM art , llojtatimesh ,  artgrup WHERE   art.Art_Tatim_ID = llojtatimesh.Tatim_ID AND art.Art_Grup_ID = artgrup.ArtGrup_ID " & kushtGrupa & "  " & kushtProizvod & "  " & kushtProdhim & "  " & kushtSherbim & " ORDER BY art.Art_Rest_Poz ASC, art.Art_NrIntern ASC"
             MyDs.Clear()
             MyData = New MySqlDataAdapter(sql, konÖtring)
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
@@ -472,9 +477,12 @@ Partial Public Class Mat_Kat_art
                 .Parameters.AddWithValue("@art_kat_print_art_MK", _art_MK)
                 .Parameters.AddWithValue("@art_kat_print_art_Usluga", _art_usluga)
 
-                .ExecuteNonQuery()
+                Try
+                    .ExecuteNonQuery()
+                Finally
+                    kon.Close()
+                End Try
             End With
-            kon.Close()
 
         Catch ex As Exception
             MsgBox(ex.ToString)
