@@ -189,9 +189,9 @@ Partial Public Class Mat_Kat_art
         countRow = countRow - 1
 
         If IsNumeric(Me.cmb_Grupa.Value) Then
-            ' With 10 grid rows, countRow is 9, so row 8 cannot move down. The last grid row never
-            ' takes part in a swap.
-            If lastRow + 1 <> countRow Then
+            ' With 10 grid rows, countRow is 9, so rows 8 and 9 cannot move down: row 9 is the
+            ' grid's new row and row 8 the last article, with no article below it.
+            If lastRow + 1 < countRow Then
 
                 ' Same swap as moving up: the current article gets lastRow + 1 and the one below
                 ' gets lastRow.
