@@ -80,7 +80,7 @@ Partial Public Class Mat_Materijalna_Kartica_Print_FRM
             t_j_Sostojba.Value = _MKSQ_Sostojba2l
 
             t_J_Vkupno_Vlez.Value = _MKSQ_VkupnoVlez
-            t_J_Vkupno_Izlez.Value = _MKSQ_VkupnoVlez
+            t_J_Vkupno_Izlez.Value = _MKSQ_CkupnoIzlez
             t_J_VkupZal.Value = _MKSQ_Sostojba
 
             t_J_Obraz.Value = "Образец: МЕТГ / Formulari EMTSH"
