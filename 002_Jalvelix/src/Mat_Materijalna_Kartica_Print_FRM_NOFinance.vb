@@ -83,7 +83,7 @@ Public Class Mat_Materijalna_Kartica_Print_FRM_NOFinance
             t_j_izlez.Value = Gjuhet_MKSQ._MKSQ_Izlez2L
             t_j_Sostojba.Value = Gjuhet_MKSQ._MKSQ_Sostojba2l
             t_J_Vkupno_Vlez.Value = Gjuhet_MKSQ._MKSQ_VkupnoVlez
-            t_J_Vkupno_Izlez.Value = Gjuhet_MKSQ._MKSQ_VkupnoVlez
+            t_J_Vkupno_Izlez.Value = Gjuhet_MKSQ._MKSQ_CkupnoIzlez
             t_J_VkupZal.Value = Gjuhet_MKSQ._MKSQ_Sostojba
             ' Both scripts share one line, so the text must fit the 4.07 cm width of t_J_Obraz.
             t_J_Obraz.Value = "Образец: МЕТГ" & " / " & "Formulari EMTSH"
