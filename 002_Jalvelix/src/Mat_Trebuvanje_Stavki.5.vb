@@ -9,7 +9,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
     ''' </summary>
     Sub incizo_Promet_Out(ByVal MatProm_TipDok As String, ByVal MatProm_ProdMesto As String, ByVal MatProm_Klient As String, ByVal MatProm_VidPlac As String, ByVal MatProm_DataEvd As Date, ByVal MatProm_IntBr As Integer, ByVal MatProm_Opis As String, ByVal MatProm_DP As String, ByVal MatProm_Dolzi As Double, ByVal MatProm_Pobaruva As Double, ByVal MatProm_FID As String, ByVal MatProm_User As Integer, ByVal MatProm_DateTime As DateTime)
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim insert_promet_in As String
             Dim cmd_promet_in As New MySqlCommand
             insert_promet_in = "INSERT INTO mat_promet ( MatProm_TipDok,MatProm_ProdMesto,MatProm_VidPlac,MatProm_DataEvd,MatProm_IntBr, " & _
@@ -42,6 +42,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
             End With
 
             conn.Close()
+            End Using
         Catch ex As Exception
             ' Every failure is shown and then swallowed. The caller gets no signal and carries on
             ' as if the row had been written.
@@ -61,7 +62,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim InsertMatOut As String
             Dim cmdMatOut As New MySqlCommand
             InsertMatOut = "INSERT INTO mat_stavki_Out ( Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Kupuvac, Mat_Stavki_Out_TipDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_Rok, " & _
@@ -115,6 +116,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             ' Failures are only shown. The caller cannot tell that this line was not stored.
             MsgBox(ex.ToString)
@@ -133,7 +135,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim InsertMatOut As String
             Dim cmdMatOut As New MySqlCommand
             InsertMatOut = "INSERT INTO mat_stavki_isprat_out ( Mat_Isprat_Out_Select, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Kupuvac, Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, " & _
@@ -185,6 +187,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             ' Failures are only shown. The caller continues with the next step.
             MsgBox(ex.ToString)
@@ -226,7 +229,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
         Matkerenda = " DELETE FROM mat_promet WHERE MatProm_FID=@Promet_FID and " & _
                         " MatProm_DP = @Prom_DP"
         Try
-            Dim mat_conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using mat_conn As New MySqlConnection(My.Settings.DBConnStr)
             mat_conn.Open()
             With MatCmnd
                 .CommandText = Matkerenda
@@ -236,6 +239,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 .ExecuteNonQuery()
             End With
             mat_conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -277,7 +281,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         Try
 
-            Dim ConnKerenda As New MySqlConnection(My.Settings.DBConnStr)
+            Using ConnKerenda As New MySqlConnection(My.Settings.DBConnStr)
             Dim DatatabelaKerenda As DataTable = New DataTable
 
             ConnKerenda.Open()
@@ -319,6 +323,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 Next
 
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
