@@ -48,7 +48,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
     Sub Delete_Isprat_Out(ByVal MatIsp_FID As String, ByVal brdok As Integer)
         Dim sqlText As String = " DELETE FROM mat_stavki_isprat_out  WHERE Mat_Isprat_Out_FID=@Mat_Isprat_Out_FID AND Mat_Isprat_Out_BrDok=@Mat_Isprat_Out_BrDok"
         Dim sqlCommand As New MySqlCommand
-        Dim sqlConnection As MySqlConnection
+        Dim sqlConnection As MySqlConnection = Nothing
 
         Try
             sqlConnection = New MySqlConnection(My.Settings.DBConnStr)
@@ -63,6 +63,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
             sqlConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If sqlConnection IsNot Nothing Then sqlConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -71,7 +73,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
     Sub Delete_Stavki_Out(ByVal MatIsp_FID As String, ByVal brdok As Integer)
         Dim sqlText As String = " DELETE FROM mat_stavki_out  WHERE Mat_Stavki_Out_FID=@Mat_Stavki_Out_FID AND Mat_Stavki_Out_BrDok=@Mat_Stavki_Out_BrDok"
         Dim sqlCommand As New MySqlCommand
-        Dim sqlConnection As MySqlConnection
+        Dim sqlConnection As MySqlConnection = Nothing
 
         Try
             sqlConnection = New MySqlConnection(My.Settings.DBConnStr)
@@ -86,6 +88,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
             sqlConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If sqlConnection IsNot Nothing Then sqlConnection.Dispose()
         End Try
     End Sub
 End Class
