@@ -218,7 +218,10 @@ Partial Public Class Mat_VlezniFakt_Par
                         Else
                             Funkcionet_Perbashketa.Nalog_stavka(100, "Влезни Фактури", BR_NALOG, Funkcionet_Perbashketa.krijo_Dita_Fund(datum), datum, CStr(cmb_Analitika.Value), opis, CDbl(txt_IznosFaktura.Value), "P", FID, CStr(cmb_datado.Value), CStr(cmb_Dobavuvac.Value))
                         End If
-                        Funkcionet_Perbashketa.Nalog_stavka(100, "Влезни Фактури", BR_NALOG, Funkcionet_Perbashketa.krijo_Dita_Fund(datum), datum, CStr(cmb_marza.Value), opisPlt, CDbl(M_V_1.Value), "P", FID, "", CStr(cmb_ProdMesto1.Value))
+                        If M_V_1.Value = 0 Then
+                        Else
+                            Funkcionet_Perbashketa.Nalog_stavka(100, "Влезни Фактури", BR_NALOG, Funkcionet_Perbashketa.krijo_Dita_Fund(datum), datum, CStr(cmb_marza.Value), opisPlt, CDbl(M_V_1.Value), "P", FID, "", CStr(cmb_ProdMesto1.Value))
+                        End If
                 End Select
         End Select
         ' Cash payment runs for every company and outlet setting. It debits the supplier with the
