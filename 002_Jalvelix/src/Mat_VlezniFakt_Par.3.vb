@@ -29,7 +29,7 @@ Partial Public Class Mat_VlezniFakt_Par
         ' If opening or filling fails, the error is shown and the table stays empty, so the row
         ' check below skips loading and the form keeps its current values.
         Try
-            Dim MyConn_FakturaVleznaUpdate As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn_FakturaVleznaUpdate As New MySqlConnection(My.Settings.DBConnStr)
             MyConn_FakturaVleznaUpdate.Open()
             Dim MyCommand_FakturaVlezna As New MySqlCommand
 
@@ -40,6 +40,7 @@ Partial Public Class Mat_VlezniFakt_Par
             MySqlDataAdapter_FakturaVlezna_Update.Fill(da_Update)
 
             MyConn_FakturaVleznaUpdate.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
