@@ -287,10 +287,12 @@ Partial Public Class Mat_VlezniFakt_Par
 
 
                 'PROCENTOT
-                pk_0 = (M_0_2.Value / M_V_2.Value) * 100
-                pk_05 = (M_5_2.Value / M_V_2.Value) * 100
-                pk_10 = (M_10_2.Value / M_V_2.Value) * 100
-                pk_18 = (M_18_2.Value / M_V_2.Value) * 100
+                If M_V_2.Value <> 0 Then
+                    pk_0 = (M_0_2.Value / M_V_2.Value) * 100
+                    pk_05 = (M_5_2.Value / M_V_2.Value) * 100
+                    pk_10 = (M_10_2.Value / M_V_2.Value) * 100
+                    pk_18 = (M_18_2.Value / M_V_2.Value) * 100
+                End If
 
                 'RABATOT
                 rab = M_V_2.Value - txt_IznosFaktura.Value
