@@ -161,6 +161,8 @@ Partial Public Class Mat_VlezniFakt_Par
             ' On a load error the message is shown and the picker is bound to whatever the DataSet
             ' holds.
             MsgBox(ex.ToString)
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -203,6 +205,7 @@ Partial Public Class Mat_VlezniFakt_Par
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
 
@@ -258,6 +261,8 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -307,6 +312,9 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -376,6 +384,9 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -414,6 +425,7 @@ Partial Public Class Mat_VlezniFakt_Par
         frm1.Par_KupDob = "DZ"
 
         frm1.ShowDialog()
+        frm1.Dispose()
 
 
         ' Reloads the list so that a supplier added in the dialog can be picked right away.
