@@ -40,7 +40,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         ' Any failure, including open, insert or parameter errors, is shown as a message and
         ' swallowed. Callers carry on as if the row was saved.
         Try
-            Dim sqlConnection1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim Update As String
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -117,6 +117,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
         Catch myerror As Exception
             MsgBox(myerror.ToString)
         End Try
@@ -170,8 +171,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Oprema = DG.Rows(Z).Cells(23).Value
             Uslugi = DG.Rows(Z).Cells(24).Value
 
-            ' The highlight is cleared only on rows that have the equipment flag set. A row whose
-            ' flag was later unticked keeps any earlier colour.
+            ' The highlight is cleared on every checked row that is not marked as both.
             If Oprema = True Then
                 If Uslugi = True Then
                     DG.Item(23, Z).Style.BackColor = Color.LightSalmon
@@ -183,6 +183,9 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     DG.Item(23, Z).Style.BackColor = Color.White
                     DG.Item(24, Z).Style.BackColor = Color.White
                 End If
+            Else
+                DG.Item(23, Z).Style.BackColor = Color.White
+                DG.Item(24, Z).Style.BackColor = Color.White
             End If
         Next
 
