@@ -84,10 +84,10 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                         End If
 
 
-                                        ' A failure on one row is only shown, and the loop
-                                        ' moves on to the next row. The financial document,
-                                        ' order and ledger entry below are still created, even
-                                        ' if some or all rows were not written.
+                                        ' A failure on one row is shown, the rows already
+                                        ' written under NewFID are removed and the save stops,
+                                        ' so no financial document, order or ledger entry
+                                        ' below is created.
                                         Try
 
                                             Kredit_Konto = txt_PR1_konto.Text
@@ -121,6 +121,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                                         Catch expErr As Exception
                                             MsgBox(expErr.ToString)
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
 
@@ -129,7 +131,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 Next
                             End If
 
-                            ' This runs after the loop regardless of how many rows were saved.
+                            ' This runs after the loop once every row has been saved.
                             ' Without VAT (Firma_EdbMK = 0) the NO_DDVMK variant is used.
                             incizo_Fin_Dok_NO_DDVMK(txt_PR1_konto.Text, "", "", txt_Br_Kalk.Value, "V", NewFID, "1")
 
@@ -270,20 +272,12 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '*******************************************************************************************************************************'
 
                             If DG.Rows.Count > 0 Then
-                                ' Old records are removed only when the grid has rows. With an
+                                ' Old records are removed only when the grid has rows, after
+                                ' every new row is written. With an
                                 ' empty grid the previous document, order, lines and ledger
                                 ' entry stay, and the steps below still add a financial
                                 ' document and order under NewFID. The financial document is
                                 ' found by BrDokUpdateID, the rest by Stavki_FID.
-                                Delete_MatFinDok_Old(BrDokUpdateID)
-                                Delete_Nagol_Old(Stavki_FID)
-
-
-                                Delete_MatStavki_Old(Stavki_FID)
-
-                                ' The old ledger entry is removed by Stavki_FID. The new one
-                                ' is written later under NewFID without a further delete.
-                                PRG_Delete_Mat_Knig_ETU(Stavki_FID)
 
                                 For DBrow = 0 To DG.Rows.Count - 1
 
@@ -319,11 +313,23 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                                         Catch expErr As Exception
                                             MsgBox(expErr.ToString)
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
 
                                     End If
                                 Next
+
+                                Delete_MatFinDok_Old(BrDokUpdateID)
+                                Delete_Nagol_Old(Stavki_FID)
+
+
+                                Delete_MatStavki_Old(Stavki_FID)
+
+                                ' The old ledger entry is removed by Stavki_FID. The new one
+                                ' is written later under NewFID without a further delete.
+                                PRG_Delete_Mat_Knig_ETU(Stavki_FID)
                             End If
 
                             incizo_Fin_Dok_NO_DDVMK(txt_PR1_konto.Text, "", "", txt_Br_Kalk.Value, "V", NewFID, "1")
