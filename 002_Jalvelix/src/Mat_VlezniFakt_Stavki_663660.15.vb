@@ -30,7 +30,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
             ' ''''BARANJE E DOKUMENTIT VO FINANSISKO
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm As New MySqlCommand
 
             Dim nPlatenoKesh As Byte
@@ -147,7 +147,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
 
             End With
-            conn.Close()
+            End Using
 
         Catch ex As Exception
             ' Any failure, including a bad connection string, a failed open or a rejected row, is
@@ -168,7 +168,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
             ' ''''BARANJE E DOKUMENTIT VO FINANSISKO
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm As New MySqlCommand
 
             Dim nPlatenoKesh As Byte
@@ -260,7 +260,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
 
             End With
-            conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
