@@ -338,6 +338,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Catch ex As Exception
             ' Rows filled before an error stay in the grid.
             MsgBox(ex.ToString)
+        Finally
+            If MyConnectionMDG IsNot Nothing Then MyConnectionMDG.Close()
         End Try
 
 
