@@ -19,7 +19,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQL
@@ -28,6 +28,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -192,7 +193,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQCommand
@@ -204,6 +205,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -463,7 +465,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             ' recalculated. Clearing it recomputes them through Matematika_DDVMK_4_7.
             Case 23
                 'isOpremaClick '
-                If Me.DG.Item(19, RowIndex).Value = True Then
+                If Me.DG.Item(23, RowIndex).Value = True Then
                     Me.DG.Item(13, RowIndex).Value = 0
                     Me.DG.Item(14, RowIndex).Value = 0
                     Me.DG.Item(15, RowIndex).Value = 0
