@@ -32,7 +32,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 Dim StrKom As String
                 Dim db As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
-                Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
+                Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = Nothing
+                Try
                 db.Open()
                 DT_Kontrolle.Clear()
                 StrKom = "SELECT Art_ID FROM art WHERE Art_NrIntern = @Art_NrIntern;"
@@ -41,7 +42,12 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 cmd.Parameters.AddWithValue("@Art_NrIntern", CStr(DG.Item(1, DG.CurrentRow.Index).Value))
                 da = New MySql.Data.MySqlClient.MySqlDataAdapter(cmd)
                 da.Fill(DT_Kontrolle)
-                db.Close()
+                Finally
+                    db.Close()
+                    If da IsNot Nothing Then da.Dispose()
+                    cmd.Dispose()
+                    db.Dispose()
+                End Try
 
                 Dim Art_Nr As String
                 Dim Sasia As Double = 1
