@@ -292,7 +292,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim Cmd As MySqlCommand
             Dim SQLDA As MySqlDataAdapter
 
-            Dim MyConnection_konto As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection_konto As New MySqlConnection(My.Settings.DBConnStr)
             MyConnection_konto.Open()
 
             Cmd = New MySqlCommand
@@ -312,6 +312,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             Return ""
@@ -358,10 +359,13 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
 
         MySqlConnection.Open()
+        Try
         SQLDA = New MySqlDataAdapter(sSql, MySqlConnection)
         SQLDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
         SQLDA.Fill(DtSet)
+        Finally
         MySqlConnection.Close()
+        End Try
 
         ' The browse form is seeded with the current cell value, not the parameter. Column 1 then
         ' gets whatever AABrowse holds after the dialog closes. This needs DG.CurrentRow to be
@@ -370,6 +374,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim frm2 As New Mat_VlezniFakturi_Art_Browse
             frm2.T_Art = DG(1, DG.CurrentRow.Index).Value
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
         Else
 
