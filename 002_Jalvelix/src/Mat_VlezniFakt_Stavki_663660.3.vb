@@ -51,16 +51,19 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
 
         Cnn.Open()
+        Try
         da = New MySqlDataAdapter(SEL_1, Cnn)
         da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         ' If several articles share the internal number, only the first returned row is used. The
         ' query has no ORDER BY, so which row comes first is not fixed.
         da.Fill(dt)
+        Finally
         Cnn.Close()
+        End Try
 
-        ' The account text must have at least three characters, or Substring throws. This runs
-        ' after the query, so the grid is still untouched at that point.
-        stConnStr = txt_PR1_konto.Text.Substring(0, 3)
+        ' Up to the first three characters of the account text are taken; shorter text is used
+        ' whole. This runs after the query, so the grid is still untouched at that point.
+        stConnStr = Microsoft.VisualBasic.Left(txt_PR1_konto.Text, 3)
 
         ' With DDVMK set, the with-DDV columns take the stored with-DDV prices (result columns 8,
         ' and 6 or 13). Without it, the without-DDV price is copied into both columns of each
@@ -368,8 +371,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                     Dim iMarzha As Double
                     Dim Cena1, Cena2 As Double
-                    Cena1 = dt.Rows(0).Item(5)
-                    Cena2 = dt.Rows(0).Item(7)
+                    Cena1 = NotNull(dt.Rows(0).Item(5), 0)
+                    Cena2 = NotNull(dt.Rows(0).Item(7), 0)
 
                     Try
                         iMarzha = (100 * Cena1 - 100 * Cena2) / Cena2
