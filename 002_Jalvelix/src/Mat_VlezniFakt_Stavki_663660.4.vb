@@ -60,10 +60,10 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Rabatposto = CDbl(DG(7, Row).Value)  'Rabat vo posto
                             M_ProdCenaBezDDV = CDbl(DG(30, Row).Value)  'Cena nabavna za principal ili product cena izlezna bez ddv
                             M_Prod_CenaSODDV = CDbl(DG(31, Row).Value)    'Cena izlezna So DDV
-                            ' The discount is taken from the net price, and the same amount is
-                            ' then taken off both the net and the gross total. Example: price 100,
+                            ' The discount is taken from the net price, and VAT is then applied
+                            ' to the discounted net unit price. Example: price 100,
                             ' quantity 10, VAT 18, discount 10 gives discount 100, gross price
-                            ' 118, net unit 90, gross unit (1180 - 100) / 10 = 108, input VAT 16.2
+                            ' 118, net unit 90, gross unit 90 × 1.18 = 106.2, input VAT 16.2
                             ' per unit and 162 in total. A quantity of 0 makes the unit prices
                             ' 0/0, which gives NaN in Double rather than an exception, so the
                             ' Catch does not stop the later steps.
@@ -73,7 +73,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '***********BezDDV bez popust*****VLEZ***********
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             '*************IZNOS Vlez BEZ DDV*****************
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             '*************IZNOS Vlez SO DDV*****************
@@ -160,7 +160,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '***********BezDDV bez popust*****VLEZ***********
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             '*************IZNOS Vlez BEZ DDV*****************
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             '*************IZNOS Vlez SO DDV*****************
@@ -251,11 +251,9 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
                             If Opt_Dob_ddv.Value = 1 Then
-                                ' Here VAT is applied to the discounted net unit price. The
-                                ' single-rate branch instead subtracts the net discount from the
-                                ' gross total. For price 100, quantity 10, VAT 18 and discount 10,
-                                ' this gives 90 × 1.18 = 106.2, while the single-rate branch gives
-                                ' 108.
+                                ' Here VAT is applied to the discounted net unit price, as in the
+                                ' single-rate branch. For price 100, quantity 10, VAT 18 and
+                                ' discount 10, this gives 90 × 1.18 = 106.2.
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             Else
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
