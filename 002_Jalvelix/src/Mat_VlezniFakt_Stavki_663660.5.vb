@@ -22,7 +22,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 Select Case Pr1.Substring(0, 3)
                     Case "663"
                         ' Any exception, such as a cell that CDbl cannot convert, ends the branch
-                        ' silently. All cells are read before any is written, so a failed read
+                        ' with a message. All cells are read before any is written, so a failed read
                         ' leaves the row as it was.
                         Try
                             Dim strSQL As String = ""
@@ -122,6 +122,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     Case "660"
                         Try
@@ -189,6 +190,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
             Case 1
@@ -273,6 +275,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             End If
 
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     ' Identical to the "660" branch under setting 0, including zero output VAT.
                     Case "660"
@@ -332,6 +335,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG.Rows(Row).Cells(22).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
         End Select
