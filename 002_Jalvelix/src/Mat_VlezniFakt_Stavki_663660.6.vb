@@ -32,10 +32,10 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' calculation, so a failed read leaves the row's cells unchanged.
                             M_Stapka_DDV = DG.Item(15, Row).Value
                             M_Cena_SO_DDV = DG.Item(6, Row).Value
-                            ' Quantity is also the divisor for the unit prices. With 0, the unit
-                            ' prices become 0/0, which for Double is NaN rather than an exception,
-                            ' so the Catch does not stop it and NaN flows into every derived
-                            ' value.
+                            ' Quantity is also the divisor for the unit price without VAT. With 0,
+                            ' it becomes 0/0, which for Double is NaN rather than an exception,
+                            ' so the Catch does not stop it and NaN flows into the values derived
+                            ' from it.
                             M_kolicina = DG.Item(4, Row).Value
                             M_Rabatposto = DG.Item(7, Row).Value
 
@@ -62,7 +62,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '##########################
                             '####Единечна Цена со ДДВ
                             '##########################
-                            M_edin_cena_So_DDV = (((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina)
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
 
                             '##########################
                             '####Iznos Cena bez DDV
@@ -113,8 +113,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' Worked example: price with VAT 118, rate 18, quantity 10, discount
                             ' 10. The base is 118 / 1.18 = 100. Discount amount = 100 × 10 × 10 /
                             ' 100 = 100. Unit price without VAT = (1000 − 100) / 10 = 90. Unit
-                            ' price with VAT = (1180 − 100) / 10 = 108. The totals are 900 and
-                            ' 1080. Input VAT is 90 × 0.18 = 16.2 per unit and 162 in total.
+                            ' price with VAT = 118 × 0.9 = 106.2. The totals are 900 and
+                            ' 1062. Input VAT is 90 × 0.18 = 16.2 per unit and 162 in total.
                             DG.Item(5, Row).Value = NUmDec2(M_cena_bez_DDV, 4)
                             DG.Item(6, Row).Value = NUmDec2(M_Cena_SO_DDV, 4)
                             ' Columns 4, 6 and 7 are inputs too. They are overwritten with their
@@ -208,7 +208,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '##########################
                             '####Единечна Цена со ДДВ
                             '##########################
-                            M_edin_cena_So_DDV = (((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina)
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
 
                             '##########################
                             '####Iznos Cena bez DDV
@@ -353,7 +353,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '##########################
                             '####Единечна Цена со ДДВ
                             '##########################
-                            M_edin_cena_So_DDV = (((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina)
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
 
 
                             '##########################
@@ -485,7 +485,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '##########################
                             '####Единечна Цена со ДДВ
                             '##########################
-                            M_edin_cena_So_DDV = (((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina)
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
 
                             '##########################
                             '####Iznos Cena bez DDV
