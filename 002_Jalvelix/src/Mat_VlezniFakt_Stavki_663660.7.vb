@@ -40,14 +40,15 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' A percentage discount is never computed here, so column 7 is always
                             ' overwritten with 0.
                             M_Rabatposto = 0
+                            If M_kolicina = 0 Then Exit Try
 
                             ' This has to run before the unit price with VAT and the total with
                             ' VAT, because both are built from it. A rate of 18 on 100 gives 118.
                             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             ' Rabatden is a discount on the whole line, and this spreads it over
                             ' the units. Net price 100, quantity 4 and discount 20 give (400 - 20)
-                            ' / 4 = 95. With quantity 0 the Double division gives Infinity, or NaN
-                            ' when the discount is also 0, and it throws nothing.
+                            ' / 4 = 95. A quantity of 0 never reaches here, because the division
+                            ' would give Infinity, or NaN when the discount is also 0.
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
                             ' The same discount comes off the price with VAT unchanged, with no
                             ' VAT added to it. At a rate of 18, (118 * 4 - 20) / 4 = 113.
@@ -137,6 +138,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Prod_CenaSODDV = Me.DG.Item(31, Row).Value  'Prodazna cena so ddv
 
                             M_Rabatposto = 0
+                            If M_kolicina = 0 Then Exit Try
 
                             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
@@ -217,6 +219,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Prod_CenaSODDV = Me.DG.Item(31, Row).Value  'Prodazna cena so ddv
 
                             M_Rabatposto = 0
+                            If M_kolicina = 0 Then Exit Try
                             ' This is the only place where Opt_Dob_ddv counts. Value 1 adds VAT to
                             ' the purchase price. Any other value makes the price with VAT equal
                             ' to the net price.
@@ -302,6 +305,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Prod_CenaSODDV = Me.DG.Item(31, Row).Value  'Prodazna cena so ddv
 
                             M_Rabatposto = 0
+                            If M_kolicina = 0 Then Exit Try
 
                             ' Under setting 1 the 660 code still always adds VAT and ignores
                             ' Opt_Dob_ddv.
