@@ -36,7 +36,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         ds = New DataSet
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -47,10 +47,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             ad.Fill(ds, "TABELA")
 
             dbConn.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
