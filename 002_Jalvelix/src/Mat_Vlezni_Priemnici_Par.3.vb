@@ -74,7 +74,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
                 Nalog_stavka(220, "Влезни Фактури", BR_NALOG, krijo_Dita_Fund(DTP_Nalog_VlezniFakturi), DTP_Nalog_VlezniFakturi, cmb_usluga.Value, Opis, txt_Nab_VredBezDDV.Value + txt_6695.Value + txt_66910.Value + txt_6690.Value + txt_66918.Value, "D", FID, "", cmb_usluga.Value)
             Else
                 Nalog_stavka(220, "Влезни Фактури", BR_NALOG, krijo_Dita_Fund(DTP_Nalog_VlezniFakturi), DTP_Nalog_VlezniFakturi, cmb_usluga.Value, Opis,
-                             txt_Osn_18.Value + txt_Osn_0.Value + txt_Osn_10.Value + txt_Osn_5.Value + txt_drugo_iznos.Value + txt_transport_Iznos.Value + txt_Osig_Iznos.Value + txt_6695.Value + txt_66918.Value, "D", FID, "", cmb_usluga.Value)
+                             txt_Osn_18.Value + txt_Osn_0.Value + txt_Osn_10.Value + txt_Osn_5.Value + txt_drugo_iznos.Value + txt_transport_Iznos.Value + txt_Osig_Iznos.Value + txt_6695.Value + txt_66910.Value + txt_6690.Value + txt_66918.Value, "D", FID, "", cmb_usluga.Value)
             End If
             If txt_669vk.Value = 0 Then
             Else
