@@ -15,8 +15,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
     ''' the invoice twice.
     ''' </summary>
     Public Sub incizo_Fin_Dok_Usluga(pro3 As String, NrDok As Integer, VlezIzlez As String, FIDB As String, Stavkii As Integer, dobDDVMK As Integer)
+        Dim Konekcija As MySqlConnection = Nothing
         Try
-            Dim Konekcija As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Konekcija = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim Sql As String
             Dim Kes As Byte = 0
@@ -118,6 +119,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If Konekcija IsNot Nothing Then Konekcija.Dispose()
         End Try
     End Sub
 
@@ -169,8 +172,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
                       " Mat_FinDok_Iznos10DDV, Mat_FinDok_Osn10 , Mat_FinDok_Osn0  " & _
                       "FROM 	mat_findok WHERE mat_findok.Mat_FinDok_ID = " & BRID
 
+        Dim Konekcija As MySqlConnection = Nothing
         Try
-            Dim Konekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Konekcija = New MySqlConnection(My.Settings.DBConnStr)
             Dim da_Nalogu As MySqlDataAdapter
             Dim ds_Nalogu As New DataSet
             Konekcija.Open()
@@ -258,6 +262,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If Konekcija IsNot Nothing Then Konekcija.Dispose()
         End Try
 
     End Sub
