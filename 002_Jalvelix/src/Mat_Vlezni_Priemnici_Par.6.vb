@@ -14,9 +14,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
     ''' tell whether the row changed.
     ''' </summary>
     Public Sub update_Fin_Dok_DDVMK(ByVal pro3 As String, ByVal FIDB As String, ByVal BR_DOK As Integer, ByVal dokID As Integer, ByVal dobDDVMK As Byte)
+        Dim Sqlcon As MySqlConnection = Nothing
         Try
 
-            Dim Sqlcon As New MySqlConnection(My.Settings.DBConnStr)
+            Sqlcon = New MySqlConnection(My.Settings.DBConnStr)
             Dim sqlcmd As New MySqlCommand
             Dim Strsql As String
             ' Stored as 1 or 0, the same encoding the item form gets in Par_PlatenoKesh.
@@ -119,6 +120,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If Sqlcon IsNot Nothing Then Sqlcon.Close()
         End Try
 
     End Sub
@@ -349,9 +352,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         Dim Maticen_iznos As New DataSet
 
+        Dim Sqlcon_Maticen_iznos As MySqlConnection = Nothing
         Try
 
-            Dim Sqlcon_Maticen_iznos As New MySqlConnection(My.Settings.DBConnStr)
+            Sqlcon_Maticen_iznos = New MySqlConnection(My.Settings.DBConnStr)
             Sqlcon_Maticen_iznos.Open()
 
             Dim da_Maticen_izn As MySqlDataAdapter
@@ -364,10 +368,13 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            Exit Sub
+        Finally
+            If Sqlcon_Maticen_iznos IsNot Nothing Then Sqlcon_Maticen_iznos.Close()
         End Try
 
-        ' The binding runs even after the query has failed. In that case the DataSet holds no
-        ' table.
+        ' The binding runs only after the query has succeeded. After a failure the sub returns
+        ' from the Catch.
         cmb_transport.DataSource = Maticen_iznos
 
         ' An empty DataMember binds to the first table in the DataSet, which is "TABELA".
