@@ -24,7 +24,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Dim dsmagacin As New DataSet
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
@@ -32,11 +32,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             da = New MySqlDataAdapter(sSQL, conn)
 
             da.Fill(dsmagacin, "TABELA")
-            conn.Close()
+            End Using
 
         Catch ex As Exception
-            ' On failure the error is shown and the combo is still bound to the empty DataSet.
+            ' On failure the error is shown and the combo is left as it was.
             MsgBox(ex.ToString)
+            Exit Sub
 
         End Try
 
