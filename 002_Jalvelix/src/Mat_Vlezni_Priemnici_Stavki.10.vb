@@ -8,7 +8,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 #Region "Funkcion Potvrdi Operacija Update/Insert"
     ''' <summary>
     ''' Saves the goods-receipt document shown on the form. Insert writes it under a new FID. Update
-    ''' first removes the records of the edited document and then writes it again under a new FID.
+    ''' writes the lines under a new FID, then removes the records of the edited document and writes the rest.
     ''' Nothing happens for any other llojforme value.
     ''' </summary>
     Public Sub Incizo_BTN_F9()
@@ -53,10 +53,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                                                            Par_OsigBrdok, Par_OsigKonto, Par_OsigIznos, Par_OsigIznos_DDV5, Par_OsigIznos_DDV18, Par_DrugoBrDok, Par_DrugoKonto, Par_DrugoIznos, Par_DrugoIznos_DDV5, Par_DrugoIznos_DDV18, 0, NewFID, "V"c, My.Settings.App_user_id, Now, cas,
                                                            CDbl(DG.Rows(RowNum).Cells(33).Value), CDbl(DG.Rows(RowNum).Cells(34).Value), CDbl(DG.Rows(RowNum).Cells(35).Value), CDbl(DG.Rows(RowNum).Cells(36).Value), NotNull(DG.Rows(RowNum).Cells(37).Value, 0), NotNull(DG.Rows(RowNum).Cells(38).Value, 0), Par_Analitika)
                                         Catch ex As Exception
-                                            ' A failing row is only reported. The loop goes on
-                                            ' with the next row, and the financial document and
-                                            ' journal are still created afterwards.
+                                            ' A failing row is reported, the lines already
+                                            ' written under NewFID are removed, and no financial
+                                            ' document or journal is created.
                                             MsgBox(ex.ToString())
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -86,6 +88,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                                                           )
                                         Catch ex As Exception
                                             MsgBox(ex.ToString())
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -117,12 +121,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                             If My.Settings.Firma_EdbMK = 0 Then
                                 If DG.Rows.Count > 0 Then
                                     ' The old records are removed only when the grid has rows, and
-                                    ' always before the inserts. If the inserts ran first, a later
-                                    ' delete by Stavki_FID could not touch them, because they
-                                    ' carry NewFID.
-                                    Delete_MatFinDok_Old(BrDokUpdateID)
-                                    Delete_Nagol_Old(Stavki_FID)
-                                    Delete_MatStavki_Old(Stavki_FID)
+                                    ' only after all lines were inserted. The delete by Stavki_FID
+                                    ' cannot touch the new lines, because they carry NewFID.
                                     For RowNum As Integer = 0 To DG.Rows.Count - 1
                                         If IsNumeric(DG.Rows(RowNum).Cells(0).Value) Then
                                             If DG.Rows(RowNum).Cells(1).Value = Nothing Then Continue For
@@ -135,10 +135,15 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                                                               )
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString())
+                                                Delete_MatStavki_Old(NewFID)
+                                                Exit Sub
                                             End Try
 
                                         End If
                                     Next
+                                    Delete_MatFinDok_Old(BrDokUpdateID)
+                                    Delete_Nagol_Old(Stavki_FID)
+                                    Delete_MatStavki_Old(Stavki_FID)
 
                                 End If
 
@@ -150,12 +155,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                                 PrgTemp_KnigStavki(NewFID)
                             Else
                                 If DG.Rows.Count > 0 Then
-                                    ' Same order as the branch without VAT: delete the old
-                                    ' financial document, journal entries and lines, then insert
-                                    ' the lines again.
-                                    Delete_MatFinDok_Old(BrDokUpdateID)
-                                    Delete_Nagol_Old(Stavki_FID)
-                                    Delete_MatStavki_Old(Stavki_FID)
+                                    ' Same order as the branch without VAT: insert the lines
+                                    ' again, then delete the old financial document, journal
+                                    ' entries and lines.
                                     For RowNum As Integer = 0 To DG.Rows.Count - 1
                                         If IsNumeric(DG.Rows(RowNum).Cells(0).Value) Then
                                             If DG.Rows(RowNum).Cells(1).Value = Nothing Then Continue For
@@ -168,10 +170,15 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                                                               )
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString())
+                                                Delete_MatStavki_Old(NewFID)
+                                                Exit Sub
                                             End Try
 
                                         End If
                                     Next
+                                    Delete_MatFinDok_Old(BrDokUpdateID)
+                                    Delete_Nagol_Old(Stavki_FID)
+                                    Delete_MatStavki_Old(Stavki_FID)
 
                                 End If
 
