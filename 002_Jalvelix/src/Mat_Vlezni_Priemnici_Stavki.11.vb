@@ -10,8 +10,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' properties must be set before this is called.
     ''' </summary>
     Public Sub incizo_Fin_Dok_(ByVal pro3 As String, ByVal NrDok As Integer, ByVal VlezIzlez As String, ByVal FIDB As String, ByVal Stavkii As Integer, ByVal dobddvmk As Integer)
+        Dim Baza1 As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim Baza1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Baza1 = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim comboCmd As New MySql.Data.MySqlClient.MySqlCommand
             ' The column list and the VALUES list must stay in the same order. The parameters are
             ' matched by name, so the order of the AddWithValue calls below does not matter.
@@ -110,6 +111,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
             ' Errors are shown to the user and not rethrown, so the caller cannot tell that the
             ' insert failed.
             MsgBox(ex.ToString)
+        Finally
+            If Baza1 IsNot Nothing Then Baza1.Dispose()
         End Try
     End Sub
 
