@@ -25,12 +25,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim datumvalutaBool As Boolean
         Dim datumvalutaDate As Date
 
+        Dim MyConn50 As MySqlConnection = Nothing
         Try
             Dim DolziSoIznos As Double
             Dim PobaruvaSoIznos As Double
 
 
-            Dim MyConn50 As MySqlConnection
             MyConn50 = New MySqlConnection(My.Settings.DBConnStr)
             Dim Command50 As New MySqlCommand
             Dim StrSql50 As String
@@ -123,6 +123,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn50 IsNot Nothing Then MyConn50.Close()
         End Try
 
     End Sub
@@ -141,8 +143,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -155,6 +157,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -275,8 +279,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                 Dim Command51 As New MySqlCommand
 
 
+                Dim MyConn51 As MySqlConnection = Nothing
                 Try
-                    Dim MyConn51 As MySqlConnection
                     MyConn51 = New MySqlConnection(My.Settings.DBConnStr)
                     MyConn51.Open()
 
@@ -297,6 +301,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
+                Finally
+                    If MyConn51 IsNot Nothing Then MyConn51.Close()
                 End Try
 
             Else
