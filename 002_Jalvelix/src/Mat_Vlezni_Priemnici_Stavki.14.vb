@@ -187,6 +187,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                 Dim cn_dt As New MySqlConnection(con_dt)
                 Dim dt_dt As New DataTable
                 Dim da_dt As MySql.Data.MySqlClient.MySqlDataAdapter
+                Try
                 cn_dt.Open()
                 dt_dt.Clear()
                 Dim sQuery_dt As String = "SELECT Art_ID FROM art WHERE Art_NrIntern = @Art_NrIntern;"
@@ -196,7 +197,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                 da_dt.SelectCommand.Parameters.AddWithValue("@Art_NrIntern", CStr(DG.Item(1, DG.CurrentRow.Index).Value))
                 da_dt.Fill(dt_dt)
 
+                Finally
                 cn_dt.Close()
+                End Try
                 ' The values in columns 4 and 6 are saved here because ArtID_Kerko reloads the row
                 ' from the master data. They are written back afterwards.
                 Dim kol As Double = 1
