@@ -32,7 +32,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     & " ORDER BY mat_stavki_in.Mat_ST_IN_Rbr ASC "
         Try
 
-            Dim conn_db As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn_db As New MySqlConnection(My.Settings.DBConnStr)
             Dim data_table As New DataTable
             conn_db.Open()
             data_table.Clear()
@@ -85,6 +85,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Next
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -108,10 +109,13 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         & "WHERE 	art.Art_NrIntern = @artikulli_id " _
         & " AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
         conn_db.Open()
+        Try
         data_adapter = New MySqlDataAdapter(sql_query, conn_db)
         data_adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
         data_adapter.Fill(data_table)
+        Finally
         conn_db.Close()
+        End Try
 
         ' An unknown article code leaves the current row untouched.
         If data_table.Rows.Count <> 0 Then
@@ -122,9 +126,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
             ' Account numbers starting with "660" take the wholesale price (fields 9 and 10) as
             ' sale price and get a computed margin. Other accounts reuse the supplier price
-            ' (fields 7 and 8), so the margin stays 0. The account text must have at least three
-            ' characters, or Substring throws, and nothing here catches it.
-            If Me.txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+            ' (fields 7 and 8), so the margin stays 0. Account text shorter than three characters
+            ' takes the other branch.
+            If Me.txt_PR1_konto.Text.StartsWith("660", StringComparison.Ordinal) Then
                 DG.Item(1, _Row).Value = data_table.Rows(0).Item(1)
                 DG.Item(2, _Row).Value = data_table.Rows(0).Item(2)
                 DG.Item(3, _Row).Value = data_table.Rows(0).Item(4)
@@ -350,8 +354,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     Me.A_Rabat.Value = 0
                 End If
                 Me.a_CenaBezDDV.Value = DG.Item(9, _Row).Value
-                Me.A_IznosDDV.Value = DG.Item(13, _Row).Value
-                Me.A_CenaSoDDV.Value = DG.Item(9, _Row).Value + DG.Item(13, _Row).Value
+                Me.A_IznosDDV.Value = DG.Item(14, _Row).Value
+                Me.A_CenaSoDDV.Value = DG.Item(9, _Row).Value + DG.Item(14, _Row).Value
 
             Catch ex As Exception
             End Try
