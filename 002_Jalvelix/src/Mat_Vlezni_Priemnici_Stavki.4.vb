@@ -87,7 +87,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                             M_DDV_Ed_Cena_Vlezen = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100)
                         End If
                         M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
-                        M_plan_razlika = M_Planski_Iznos - M_Iznos_BezDDV
+                        M_plan_razlika = M_Iznos_BezDDV - M_Planski_Iznos
                         If My.Settings.Prg_Odluka_Zadolzenie = 0 Then
                             M_Marza_Den = M_ProdCenaBezDDV - M_Edin_Cena_So_DDV
                             ' The margin percent is taken against cost, not against selling price.
@@ -103,9 +103,11 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                             M_Marza_Pos = 0
                             M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                             M_Prod_CenaSODDV = M_Edin_Cena_So_DDV * (M_Stapka_DDV / 100 + 1)
+                            M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
                         End If
 
                         M_Planska_Prod_Iznos = M_Planska_Prod_Cena * M_kolicina
+                        M_Prod_IznosBezDDV = M_ProdCenaBezDDV * M_kolicina
                         M_Plan_Pro_Razlika = M_Prod_IznosBezDDV - M_Planska_Prod_Iznos
 
                         DG.Item(4, i).Value = NUmDec2(M_kolicina, 4)
@@ -219,6 +221,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         M_Planski_Iznos = M_Planska_Cena * M_kolicina
                         M_Planska_Prod_Iznos = M_Planska_Prod_Cena * M_kolicina
                         M_plan_razlika = M_Iznos_BezDDV - M_Planski_Iznos
+                        M_Prod_IznosBezDDV = M_ProdCenaBezDDV * M_kolicina
                         M_Plan_Pro_Razlika = M_Prod_IznosBezDDV - M_Planska_Prod_Iznos
 
                         Me.DG.Item(4, i).Value = NUmDec2(M_kolicina, 4)
@@ -289,7 +292,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         If IsNumeric(Me.DG.Item(1, i).Value) Then
             Try
-                M_Iznos_BezDDV = Me.DG.Item(13, i).Value
+                M_Iznos_BezDDV = Me.DG.Item(12, i).Value
                 M_kolicina = Me.DG.Item(4, i).Value
                 M_Prod_IznosBezDDV = Me.DG.Item(21, i).Value
                 M_Planska_Cena = Me.DG.Item(33, i).Value
