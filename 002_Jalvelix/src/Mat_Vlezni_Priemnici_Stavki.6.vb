@@ -17,8 +17,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     Public Sub Matematika_DDVMK_7()
 
         ' Only the first three characters of the account are compared. A text shorter than three
-        ' characters makes Substring throw before any row is processed.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' characters does not match and uses the second method.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             '---------------MATEMATIKA VNESUVANJE------------------------//
             For i = 0 To DG.Rows.Count - 1
                 ' Only rows whose column 1 is numeric are recalculated. Other rows keep their
@@ -43,7 +43,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' charges-to-Kthe_Iznosin() ratio. The *100 and /100 cancel, as do the +1 and
                     ' the final subtraction. With a unit price of 50, charges of 20 and
                     ' Kthe_Iznosin() at 200, this gives 50 × 1.1 − 50 = 5.
-                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_Cena_SO_DDV = M_cena_bez_DDV * ((If(Par_DobDDVMK = 1, 0, M_Stapka_DDV) / 100) + 1)
                     ' This is the discounted unit price plus the extra-charge share. No VAT is
                     ' added here. VAT is kept separately in M_DDV_Ed_Cena_Vlezen.
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -162,7 +163,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                     M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV) * M_kolicina - M_Rabatden) / M_kolicina
-                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_Cena_SO_DDV = M_cena_bez_DDV * ((If(Par_DobDDVMK = 1, 0, M_Stapka_DDV) / 100) + 1)
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                     M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                     M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
@@ -243,7 +245,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' </summary>
     Public Sub Matematika_DDVMK_12()
 
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        If txt_PR1_konto.Text.StartsWith("660") Then
             '---------------MATEMATIKA VNESUVANJE------------------------//
             For i = 0 To DG.Rows.Count - 1
                 If IsNumeric(DG.Item(1, i).Value) = True Then
@@ -264,7 +266,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV) * M_kolicina - M_Rabatden) / M_kolicina
                     ' The extra-charge share is computed the same way as in Matematika_DDVMK_7, so
                     ' it is based on the unit price derived from the amount.
-                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_Cena_SO_DDV = M_cena_bez_DDV * ((If(Par_DobDDVMK = 1, 0, M_Stapka_DDV) / 100) + 1)
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
 
                     M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
@@ -366,7 +369,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                     M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV) * M_kolicina - M_Rabatden) / M_kolicina
-                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
+                    M_Cena_SO_DDV = M_cena_bez_DDV * ((If(Par_DobDDVMK = 1, 0, M_Stapka_DDV) / 100) + 1)
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                     M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
 
