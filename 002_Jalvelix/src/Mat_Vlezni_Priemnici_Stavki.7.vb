@@ -13,9 +13,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' </summary>
     Public Sub Matematika_DDVMK_17() 'For displaying calculations
         ' Only an account starting with 660 applies the markup; any other prefix takes the branch
-        ' below, where margin is always zero. The account text must hold at least three
-        ' characters, or Substring throws.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then '660 - Ne e za malOhad 2012-07-09
+        ' below, where margin is always zero, as does an account text shorter than three
+        ' characters.
+        If txt_PR1_konto.Text.StartsWith("660") Then '660 - Ne e za malOhad 2012-07-09
 
             For i = 0 To DG.Rows.Count - 1
                 ' Rows whose cell 1 is not numeric are skipped and keep their previous values and
@@ -43,6 +43,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         M_Marza_Pos = 0
                         M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                         M_Prod_CenaSODDV = M_Edin_Cena_So_DDV * (M_Stapka_DDV / 100 + 1)
+                        M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
                     End If
 
                     ' Cell 17 is written back, so a markup zeroed above also replaces the entered
@@ -146,7 +147,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' 120 gives (12000 - 10000) / 100 = 20 percent markup and a margin of 20.
     ''' </summary>
     Public Sub Matematika_DDVMK_19() 'For displaying calculations
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then '660 - Ne e za malOhad 2012-07-09
+        If txt_PR1_konto.Text.StartsWith("660") Then '660 - Ne e za malOhad 2012-07-09
 
             For i = 0 To DG.Rows.Count - 1
                 If IsNumeric(DG.Item(1, i).Value) Then
