@@ -23,9 +23,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' </summary>
     Public Sub Matematika_DDVMK_33()
         Dim a As Integer
-        ' The account text must have at least three characters. Substring runs outside the Try, so
-        ' a shorter account throws before any row is processed.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' An account text shorter than three characters does not start with "660" and takes the
+        ' other branch.
+        If txt_PR1_konto.Text.StartsWith("660", StringComparison.Ordinal) Then
             For a = 0 To DG.Rows.Count - 1
                 ' Only rows with a numeric column 1 are recalculated. Other rows, such as a blank
                 ' new row, are left as they are.
@@ -34,9 +34,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' swallowed. That row keeps its old values and the loop moves to the next row,
                     ' because all reads come before the first write.
                     Try
-                        ' This branch does not read the VAT rate from column 16. M_Stapka_DDV
-                        ' keeps whatever the field last held, and that value is written back to
+                        ' This branch reads the VAT rate from column 16 and writes it back to
                         ' column 16.
+                        M_Stapka_DDV = DG.Item(16, a).Value
                         M_cena_bez_DDV = DG.Item(5, a).Value
                         M_kolicina = DG.Item(4, a).Value
                         M_Rabatposto = DG.Item(7, a).Value
@@ -93,8 +93,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                             M_Marza_Pos = 0
                             M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                             M_Prod_CenaSODDV = M_Edin_Cena_So_DDV * ((M_Stapka_DDV / 100) + 1)
+                            M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
                         End If
                         M_Planska_Prod_Iznos = M_Planska_Prod_Cena * M_kolicina
+                        M_Prod_IznosBezDDV = M_ProdCenaBezDDV * M_kolicina
                         M_Plan_Pro_Razlika = M_Prod_IznosBezDDV - M_Planska_Prod_Iznos
                         ' Computed values go through NUmDec2 with 4 as the second argument, while
                         ' columns 33 to 38 are written as they are.
@@ -193,6 +195,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         M_Planski_Iznos = M_Planska_Cena * M_kolicina
                         M_Planska_Prod_Iznos = M_Planska_Prod_Cena * M_kolicina
                         M_plan_razlika = M_Iznos_BezDDV - M_Planski_Iznos
+                        M_Prod_IznosBezDDV = M_ProdCenaBezDDV * M_kolicina
                         M_Plan_Pro_Razlika = M_Prod_IznosBezDDV - M_Planska_Prod_Iznos
                         DG.Item(4, a).Value = NUmDec2(M_kolicina, 4)
                         DG.Item(5, a).Value = NUmDec2(M_cena_bez_DDV, 4)
