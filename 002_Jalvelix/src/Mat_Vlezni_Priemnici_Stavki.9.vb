@@ -9,11 +9,11 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal pr2 As String, ByVal brdok As Integer, ByVal tipdokID As String, ByVal dob As String, ByVal brfakt As String, ByVal osn5 As Double, ByVal osn18 As Double, ByVal osn0 As Double, ByVal S_data As Date, ByVal Mat_ST_IN_Rbr As Integer, ByVal Mat_ST_IN_Sifra As String, ByVal Mat_ST_IN_EdMera As String, ByVal Mat_ST_IN_Kol As Double, ByVal Mat_ST_IN_KCenaBezDDV As Double, ByVal Mat_ST_IN_KCenaSoDDV As Double, ByVal Mat_ST_IN_KRabatPos As Double, ByVal Mat_ST_IN_KRabatDen As Double, ByVal Mat_ST_IN_KcenaBezDDVBezTrosh As Double, ByVal Mat_ST_IN_KVkupToshak As Double, ByVal Mat_ST_IN_KEdinCenBezDDV As Double, ByVal Mat_ST_IN_KEdinCenaSoDDV As Double, ByVal Mat_ST_IN_KIznosBezDDV As Double, ByVal Mat_ST_IN_KIznosSoDDV As Double, ByVal Mat_ST_IN_KEdinDDVVlez As Double, ByVal Mat_ST_IN_KIznosDDVVlez As Double, ByVal Mat_ST_IN_DDVStapka As Double, ByVal Mat_ST_IN_MarzaPer As Double, ByVal Mat_ST_IN_MarzaDen As Double, ByVal Mat_ST_IN_PCenaBezDDV As Double, ByVal Mat_ST_IN_PCenaSoDDV As Double, ByVal Mat_ST_IN_PIznosBezDDV As Double, ByVal Mat_ST_IN_PIznosSoDDV As Double, ByVal Mat_ST_IN_PDDVEdinIzlez As Double, ByVal Mat_ST_IN_PDDVIznosIzlez As Double, ByVal Mat_ST_IN_DevParTransportBrfakt As String, ByVal Mat_ST_IN_DevParTransportKonto As String, ByVal Mat_ST_IN_DevParTransportInzos As Double, ByVal Mat_FinDok_Trans_DDV5 As Double, ByVal Mat_FinDok_Trans_DDV18 As Double, ByVal Mat_ST_IN_DevParOsigbrfakt As String, ByVal Mat_ST_IN_DevParOsigKonto As String, ByVal Mat_ST_IN_DevParOsigIznos As Double, ByVal Mat_FinDok_Orig_DDV5 As Double, ByVal Mat_FinDok_Orig_DDV18 As Double, ByVal Mat_ST_IN_DevParDrugoBrfakt As String, ByVal Mat_ST_IN_DevParDrugoKonto As String, ByVal Mat_ST_IN_DevParDrugiIznos As Double, ByVal Mat_FinDok_Drugo_DDV5 As Double, ByVal Mat_FinDok_Drugo_DDV18 As Double, ByVal Mat_ST_IN_RokPlac As Integer, ByVal Mat_ST_IN_FID As String, ByVal Mat_ST_IN_VI As Char, ByVal Mat_ST_IN_User As String, ByVal Mat_ST_IN_DataTimeRec As Date, ByVal Ora As String, ByVal Plan_Cena As Double, ByVal Plan_Cena_Iznos As Double, ByVal Plan_Pro_Cena As Double, ByVal Plan_Pro_Iznos As Double, ByVal Plan_Razlika As Double, ByVal Plan_Prod_Razlika As Double, Analitika As String)
 
+        ' Each call opens its own connection, so saving several items opens and closes one
+        ' connection per item.
+        Dim mycon As New MySqlConnection(My.Settings.DBConnStr)
         Try
 
-            ' Each call opens its own connection, so saving several items opens and closes one
-            ' connection per item.
-            Dim mycon As New MySqlConnection(My.Settings.DBConnStr)
             Dim mycomm As New MySqlCommand
 
             ' Columns and VALUES placeholders pair up by position. Adding, removing or reordering
@@ -128,11 +128,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
             End With
             mycon.Close()
 
-        Catch ex As Exception
-            ' Any failure from opening, binding or inserting is shown as the full exception text
-            ' and not rethrown. The caller carries on as if the row had been saved.
-            MsgBox(ex.ToString)
-
+            ' Any failure from opening, binding or inserting goes on to the caller, which shows
+            ' it and does not save the document.
+        Finally
+            mycon.Dispose()
         End Try
 
     End Sub
