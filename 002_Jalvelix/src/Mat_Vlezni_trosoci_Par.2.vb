@@ -65,7 +65,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -75,11 +75,13 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
-        ' The binding runs after the Try, so a failed load still binds the combo to an empty
-        ' DataSet once the error has been shown.
+        ' The binding runs after the Try and is skipped when the load fails, once the error has
+        ' been shown.
         cmb_ProdMesto1.DataSource = ibase
         cmb_ProdMesto1.DataMember = ""
         cmb_ProdMesto1.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
@@ -110,7 +112,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -120,6 +122,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -176,7 +179,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -186,6 +189,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -221,7 +225,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Try
 
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
 
@@ -281,6 +285,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                 ibase.Tables(0).Rows.Add(nov_row)
             End If
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -320,7 +325,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -330,8 +335,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Dobavuvac.DataSource = ibase
         cmb_Dobavuvac.DataMember = ""
@@ -358,7 +365,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -368,6 +375,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -464,7 +472,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -476,6 +484,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdok, ""))
             adapt.Fill(ibase, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
