@@ -12,7 +12,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
     Sub incizo_Fin_Dok_Usluga(ByVal pro3 As String, ByVal NrDok As Integer, ByVal VlezIzlez As String, ByVal FIDB As String, ByVal Stavkii As Integer)
 
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myCommand As New MySqlCommand
             Dim SqlComm As String
 
@@ -70,6 +70,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
             End With
             myConnection.Close()
+            End Using
 
 
         Catch myerror As Exception
@@ -105,7 +106,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
         Try
             Dim TestDS As New DataSet
-            Dim mSQLConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using mSQLConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim mCMD As MySqlCommand
             Dim mDataAdapter As MySqlDataAdapter
 
@@ -117,6 +118,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             mDataAdapter.Fill(TestDS, "Nalogu")
 
             mSQLConn.Close()
+            End Using
             ' If no row has this ID, the form keeps its current values.
             If TestDS.Tables(0).Rows.Count > 0 Then
 
@@ -172,7 +174,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
     Sub update_Fin_Dok_DDVMK(ByVal pro3 As String, ByVal FIDB As String, ByVal BR_DOK As Integer, ByVal dokID As Integer)
 
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myCommand As New MySqlCommand
             Dim SqlComm As String
             ' Mat_FinDok_VlezIzlez is not in the SET list, so the value written at insert is kept.
@@ -229,6 +231,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
             End With
             myConnection.Close()
+            End Using
 
 
         Catch myerror As Exception
