@@ -128,9 +128,11 @@ Partial Public Class Mat_Zal_Browse
         SQLString.SelectCommand.Parameters.AddWithValue("@tipdokOut", If(tipdok, ""))
         SQLString.SelectCommand.Parameters.AddWithValue("@tipdokIn", If(tipdokIn, ""))
         SQLString.SelectCommand.Parameters.AddWithValue("@komerc", If(sSQL, ""))
-        SQLString.Fill(dt)
-
-        sqlc.Close()
+        Try
+            SQLString.Fill(dt)
+        Finally
+            sqlc.Close()
+        End Try
 
         Dim I As Integer
         Dim J As Integer = 0
