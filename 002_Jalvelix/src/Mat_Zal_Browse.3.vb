@@ -11,7 +11,7 @@ Partial Public Class Mat_Zal_Browse
 
     Function Mbush_Poracka_DT(ByVal DataPrej As Date, ByVal DataDeri As Date) As DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dt As New DataTable
             Dim da As MySqlDataAdapter
             conn.Open()
@@ -31,9 +31,10 @@ Partial Public Class Mat_Zal_Browse
             conn.Close()
 
             Return dt
+            End Using
 
         Catch ex As Exception
-
+            Return New DataTable
         End Try
     End Function
 
@@ -55,6 +56,7 @@ Partial Public Class Mat_Zal_Browse
 
                 ' Column 20 holds the ordered quantity; when the query returns rows it is shown as
                 ' the fourth column.
+                DG.Columns(20).Visible = True
                 DG.Columns(20).DisplayIndex = 3 '...ne poziciojn e pare...
 
                 Dim Porosite_Filter As New DataTable
@@ -89,7 +91,7 @@ Vazhdo:
                 Dim restRows() As DataRow
                 For i = 0 To Porosite_Filter.Rows.Count - 1
                     restRows = _viewShtes.Select("SIFRA='" & Porosite_Filter.Rows(i).Item(0) & "'")
-                    _viewShtes.Rows.Remove(restRows(0))
+                    If restRows.Length > 0 Then _viewShtes.Rows.Remove(restRows(0))
                 Next
 
                 ' New rows go in before the last grid row. poz is raised after each insert so they
@@ -391,7 +393,7 @@ Vazhdo:
     Public Function cmimi_art_sipas_Promesto(ByVal shifraArt As String, ByVal prodmest As String) As Double
         Try
 
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dt As New DataTable
             Dim da As MySqlDataAdapter
             conn.Open()
@@ -447,6 +449,7 @@ Vazhdo:
                 ' also returns 0.
                 cmimi_art_sipas_Promesto = 0
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
