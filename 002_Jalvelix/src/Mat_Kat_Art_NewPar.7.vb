@@ -208,7 +208,7 @@ Partial Public Class Mat_Kat_Art_NewPar
                 Txt_minZaliha.Value = dt.Rows(0).Item(12)
 
 
-                If IsDBNull(dt.Rows(0).Item(16)) Or dt.Rows(0).Item(16) = Nothing Then
+                If IsDBNull(dt.Rows(0).Item(16)) OrElse dt.Rows(0).Item(16) = Nothing Then
                 Else
                     ' Art_Foto_ID is loaded as an image file path from disk, not as bytes from the
                     ' database.
