@@ -109,11 +109,14 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim sqll As String = " SELECT art.Art_ID, art.Art_NrIntern,  art.Art_Emri, art.Art_Tatim_ID " & _
                         "FROM art WHERE art.Art_NrIntern = @nrintern "
 
+        Try
         cnn_lex.Open()
         adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, cnn_lex)
         adapRr.SelectCommand.Parameters.AddWithValue("@nrintern", If(artikulli_id, ""))
         adapRr.Fill(tabela_lap)
+        Finally
         cnn_lex.Close()
+        End Try
 
         If tabela_lap.Rows.Count > 0 Then
             Return True
@@ -136,10 +139,13 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim sqll As String = " SELECT artgrup.ArtGrup_Od, artgrup.ArtGrup_Do, artgrup.ArtGrup_Shkronja " & _
                         "FROM artgrup WHERE ArtGrup_ID = " & Grupi
 
+        Try
         cnn_lex.Open()
         adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, cnn_lex)
         adapRr.Fill(tabela_lap)
+        Finally
         cnn_lex.Close()
+        End Try
 
 
         If tabela_lap.Rows.Count > 0 Then
@@ -171,11 +177,14 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                         " art.Art_MK,  art.Art_Sherbim, llojtatimesh.Tatim_Perqin  " & _
                         "FROM art , llojtatimesh  WHERE art.Art_ID = @artid AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
 
+        Try
         cnn_lex.Open()
         adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(sqll, cnn_lex)
         adapRr.SelectCommand.Parameters.AddWithValue("@artid", If(artikulli_id, ""))
         adapRr.Fill(tabela_lap)
+        Finally
         cnn_lex.Close()
+        End Try
 
         If tabela_lap.Rows.Count = 0 Then
             Return False
@@ -326,7 +335,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     ''' <summary>
     ''' Returns the lowest six-digit internal code not yet in art. If every code in the range is
-    ''' taken, it returns Nothing.
+    ''' taken, or the codes cannot be read, it returns Nothing.
     ''' </summary>
     Public Function Next_Konto() As String
         Dim TB1 As DataTable
@@ -338,7 +347,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
         Try
             '''' New cmd
-            Dim cnn_lex As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cnn_lex As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cnn_lex.Open() '' open
             Dim ReadCMD As New MySql.Data.MySqlClient.MySqlCommand
             TB1.Clear()
@@ -347,8 +356,10 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(lexo_klientin, cnn_lex)
             adapRr.Fill(TB1)
             cnn_lex.Close() ''close
+            End Using
 
         Catch ex As Exception
+            Return Nothing
         End Try
 
 
@@ -407,7 +418,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
     ''' <summary>
     ''' The column indexes below follow the SELECT order: 0 is the ID used as the value and 1 is the
-    ''' name shown. On a read error the combo is bound to an empty DataSet after the message.
+    ''' name shown. On a read error the message is shown and the combo is left unbound.
     ''' </summary>
     Public Sub mbush_txt_grupa()
         Dim query_ As String
@@ -416,7 +427,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim TB1 = New DataSet
         Try
             '''' New cmd
-            Dim cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cnn_ins.Open() '' open
             Dim InsertCMD As New MySql.Data.MySqlClient.MySqlCommand
             TB1.Clear()
@@ -425,9 +436,11 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(query_, cnn_ins)
             adapRr.Fill(TB1, "TABELA")
             cnn_ins.Close() ''close
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         t_kon_grupa.DataSource = TB1
@@ -455,7 +468,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim TB1 = New DataSet
         Try
             '''' New cmd
-            Dim cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cnn_ins.Open() '' open
             Dim InsertCMD As New MySql.Data.MySqlClient.MySqlCommand
             TB1.Clear()
@@ -464,9 +477,11 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(query_, cnn_ins)
             adapRr.Fill(TB1, "TABELA")
             cnn_ins.Close() ''close
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         t_Kon_Boja.DataSource = TB1
@@ -493,7 +508,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
         Dim TB1 = New DataSet
         Try
             '''' New cmd
-            Dim cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cnn_ins As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cnn_ins.Open() '' open
             Dim InsertCMD As New MySql.Data.MySqlClient.MySqlCommand
             TB1.Clear()
@@ -502,9 +517,11 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             adapRr = New MySql.Data.MySqlClient.MySqlDataAdapter(query_, cnn_ins)
             adapRr.Fill(TB1, "TABELA")
             cnn_ins.Close() ''close
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         txt_Tarifa.DataSource = TB1
