@@ -38,6 +38,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                 Catch ex As MySqlException
                     ' All four photo methods add the same suffix "1" to the message.
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             Else
                 Dim ms As New System.IO.MemoryStream
@@ -63,6 +65,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             End If
         Catch ex As Exception
@@ -92,6 +96,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             Else
                 Dim ms As New System.IO.MemoryStream
@@ -115,6 +121,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             End If
         Catch ex As Exception
@@ -144,6 +152,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             Else
                 Dim ms As New System.IO.MemoryStream
@@ -167,6 +177,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             End If
         Catch ex As Exception
@@ -196,6 +208,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             Else
                 Dim ms As New System.IO.MemoryStream
@@ -219,6 +233,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
 
                 Catch ex As MySqlException
                     MsgBox(ex.Message & "1")
+                Finally
+                    con.Close()
                 End Try
             End If
         Catch ex As Exception
