@@ -558,6 +558,31 @@ Public Class CatalogueTests
         Next
     End Sub
 
+    ' Job 44, boutique edition (Mat_Kat_art, Измени -> Mat_Kat_Art_NewPar_Butik "Update"): an article without a picture
+    ' path (NULL) is loaded whole and saved back with its description and weight.
+    <Fact>
+    Public Sub A_boutique_article_without_a_picture_is_saved_back_with_its_description_and_weight()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri, ArtGrup_Od, ArtGrup_Do) VALUES (1, 'Кошули', 36, 40); INSERT INTO kat_boja VALUES ('05', 'Бела');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID, Art_Njesia, Art_Foto_ID, Art_Pershkrim, Art_BrutoTezina) VALUES ('1234510503801', '100000', 'Кошула', 1, 1, 'парче', NULL, 'Памук!@#$долги ракави', 0.3)")
+        Dim edition = Settings()("Prg_llojProgrami")
+        Settings()("Prg_llojProgrami") = "BUTIK"
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_Art_NewPar_Butik")
+                     SetM(f, "Lloj_Forme", "Update")
+                     SetM(f, "Art_ID", "1234510503801")
+                     f.Show()
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                 End Sub, boxes)
+        Finally
+            Settings()("Prg_llojProgrami") = edition
+        End Try
+        Assert.Equal("Памук!@#$долги ракави|0.3", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Art_Pershkrim, Art_BrutoTezina) FROM art")))
+        Assert.Empty(boxes)
+    End Sub
+
     ''' <summary>
     ''' An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved by
     ''' <paramref name="finish"/> (_Snimi, or a print, which saves first).
