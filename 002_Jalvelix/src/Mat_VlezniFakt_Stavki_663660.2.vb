@@ -403,11 +403,14 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         MySqlConnection.Open()
         DtSet.Clear()
 
+        Try
         SQLDA = New MySqlDataAdapter(sSql, MySqlConnection)
         SQLDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
         SQLDA.Fill(DtSet)
 
+        Finally
         MySqlConnection.Close()
+        End Try
 
         ' Zero matches and several matches both open the browse form. Only exactly one match is
         ' written straight into column 1.
@@ -416,6 +419,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             frm2.T_Art = artikulli_emri
 
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
 
 
@@ -428,6 +432,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim frm2 As New Mat_VlezniFakturi_Art_Browse
             frm2.T_Art = artikulli_emri
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
         End If
 
