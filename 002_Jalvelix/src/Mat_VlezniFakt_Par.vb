@@ -158,9 +158,9 @@ Partial Public Class Mat_VlezniFakt_Par
 
             CONN.Close()
         Catch ex As Exception
-            ' On a load error the message is shown and the picker is bound to whatever the DataSet
-            ' holds.
+            ' On a load error the message is shown and the picker is left unbound.
             MsgBox(ex.ToString)
+            Exit Sub
         Finally
             If CONN IsNot Nothing Then CONN.Close()
         End Try
@@ -261,6 +261,7 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         Finally
             If CONN IsNot Nothing Then CONN.Close()
         End Try
