@@ -139,10 +139,10 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' The money discount is spread over the quantity: (100 × 10 − 50) / 10
                             ' = 95.
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                            ' The price with VAT gets the same money discount, so with rate 10 it
-                            ' is (110 × 10 − 50) / 10 = 105, and the line amounts below are 950
-                            ' and 1050.
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            ' The price with VAT gets the same discount percent, so with rate 10 it
+                            ' is 110 × 0.95 = 104.5, and the line amounts below are 950
+                            ' and 1045.
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             ' Input VAT is charged on the discounted unit price: 95 × 10% = 9.5,
@@ -221,7 +221,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 M_Cena_SO_DDV = M_cena_bez_DDV
                             End If
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             If Opt_Dob_ddv.Value = 1 Then
@@ -289,7 +289,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV * (1 - M_Rabatposto / 100)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
