@@ -52,8 +52,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' All inputs are read before any cell is written, because columns 4, 5
                             ' and 7 are both read and rewritten. A cell that CDbl cannot convert,
                             ' such as an empty string or DBNull, throws here. So does an invalid
-                            ' Row index. The empty Catch then ends the branch before anything is
-                            ' written, and the row keeps its previous values.
+                            ' Row index. The Catch then shows the error, and as the branch ends before
+                            ' anything is written, the row keeps its previous values.
                             M_Stapka_DDV = CDbl(DG(15, Row).Value)   'DDV vo procenti ODNOSNO  Stapka na DDV od Vlezniot ajtem
                             M_cena_bez_DDV = CDbl(DG(5, Row).Value)   'Cena pred popust
                             M_kolicina = CDbl(DG(4, Row).Value)    'Kolicina
@@ -141,6 +141,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     ' The input side here matches "663", but output VAT per unit and in total is
                     ' forced to 0. The gross sale total still uses column 31, and the margin still
@@ -221,6 +222,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
             ' Multi-rate rules: Opt_Dob_ddv decides whether VAT is added to the purchase price.
@@ -324,6 +326,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     ' The input side follows the multi-rate "663" rules, including Opt_Dob_ddv,
                     ' while output VAT is forced to 0 as in the single-rate "660" branch.
@@ -414,6 +417,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
         End Select
