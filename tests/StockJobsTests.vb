@@ -778,6 +778,54 @@ Public Class StockJobsTests
         Assert.Equal(3.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
     End Sub
 
+    ' Job 19 in the KNIG edition, the calculation's lines (Mat_VlezniFakt_Stavki_663660, as Mat_VlezniFakt_Par opens it) at
+    ' a company outside VAT (Firma_EdbMK 0) with a VAT rate typed on the line: a line discounted 10 % gives its unit
+    ' price and amount with VAT as the net ones plus the VAT beside them, whether the discount (a 663 place) or the
+    ' price (a 660 place) is typed last (the net discount was taken off the gross: 54, not 45 + 8.1).
+    <Fact>
+    Public Sub A_KNIG_calculation_line_with_a_discount_keeps_its_gross_equal_to_net_plus_VAT()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 80, 94.4)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbMK = settings("Firma_EdbMK")
+        Dim lines As New List(Of Object())
+        Dim boxes As New List(Of String)
+        Try
+            settings("Firma_EdbMK") = "0"
+            OnUi(Sub()
+                     Upgrade()
+                     For Each place In {"663100", "660100"}
+                         Dim f = Make("Mat_VlezniFakt_Stavki_663660")
+                         For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000001"}), ({"Pr1", place}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", "F-81"}), ({"Par_OldFID", ""})}
+                             SetM(f, kv(0), kv(1))
+                         Next
+                         SetM(f, "Datanal", Now.Date)
+                         SetM(f, "Par_Dobavuvac_DDV", 1)
+                         f.Show()
+                         TypeLines(f, {({"11", 10})})
+                         Dim g = Grid(f)
+                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                         For Each c In If(place = "663100", {({15, 18}), ({7, 10})}, {({15, 18}), ({7, 10}), ({5, 50})})
+                             g.CurrentCell = g.Item(c(0), 0)
+                             g.Item(c(0), 0).Value = c(1)
+                             edit.Invoke(f, {g, New DataGridViewCellEventArgs(c(0), 0)})
+                         Next
+                         lines.AddRange(Rows(f))
+                         f.Close()
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = edbMK
+        End Try
+        Assert.True(lines.Count = 2, String.Join(" // ", boxes))
+        For Each l In lines
+            ' net unit 45 and its VAT 8.1, gross unit 53.1; gross amount 531, the net 450 and its VAT 81
+            Assert.Equal({45.0, 8.1, 53.1, 531.0}, {CDbl(l(9)), CDbl(l(13)), CDbl(l(10)), CDbl(l(12))})
+        Next
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
