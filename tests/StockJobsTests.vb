@@ -826,6 +826,30 @@ Public Class StockJobsTests
         Next
     End Sub
 
+    ' Job 19's KNIG header (Mat_VlezniFakt_Par, as Mat_Kalkulacija's New opens it) when its database cannot be reached: each
+    ' picker's load error is shown and the window still opens, its pickers empty (the pickers were set up on a DataSet
+    ' without a table, and the index error ended the window's load).
+    <Fact>
+    Public Sub A_KNIG_calculation_header_whose_database_cannot_be_reached_shows_the_errors_and_opens()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("DBConnStr") = Server & ";database=stock_missing"
+        Dim boxes As New List(Of String)
+        Dim shown As Boolean
+        Dim errors As Integer
+        OnUi(Sub()
+                 Dim h = Make("Mat_VlezniFakt_Par")
+                 SetM(h, "llojforme", "insert")
+                 h.Show()
+                 shown = h.Visible AndAlso CStr(GetM(GetM(h, "cmb_vrsta_Dok"), "Value")) = "000001"
+                 ' the sales point, supplier and margin pickers
+                 errors = boxes.Where(Function(b) b.Contains("stock_missing")).Count()
+                 h.Close()
+             End Sub, boxes)
+        Assert.True(shown, String.Join(" // ", boxes))
+        Assert.Equal(3, errors)
+    End Sub
+
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
