@@ -50,9 +50,9 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' / 4 = 95. A quantity of 0 never reaches here, because the division
                             ' would give Infinity, or NaN when the discount is also 0.
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
-                            ' The same discount comes off the price with VAT unchanged, with no
-                            ' VAT added to it. At a rate of 18, (118 * 4 - 20) / 4 = 113.
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
+                            ' VAT is added to the discounted net unit price. At a rate of 18,
+                            ' 95 * 1.18 = 112.1.
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             ' The two line totals use the price before discount: 100 * 4 = 400 and
                             ' 118 * 4 = 472.
                             M_Iznos_BezDDV = M_cena_bez_DDV * M_kolicina
@@ -142,7 +142,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Iznos_BezDDV = M_cena_bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_Cena_SO_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV) / 100)
@@ -230,7 +230,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             End If
 
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
+                            M_edin_cena_So_DDV = If(Opt_Dob_ddv.Value = 1, M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1), M_Edin_Cena_Bez_DDV)
                             M_Iznos_BezDDV = M_cena_bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_Cena_SO_DDV * M_kolicina
                             ' This must agree with the choice above. Without supplier VAT there is
@@ -311,7 +311,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' Opt_Dob_ddv.
                             M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - (M_Rabatden)) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             M_Iznos_BezDDV = M_cena_bez_DDV * M_kolicina
                             M_Iznos_So_DDV = M_Cena_SO_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV) / 100)
