@@ -208,6 +208,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                                         Catch expErr As Exception
                                             MsgBox(expErr.ToString)
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
 
@@ -217,8 +219,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             End If
 
                             ' With Firma_EdbMK other than 0, the VAT variant of the financial
-                            ' document is used. It runs after the loop regardless of how many
-                            ' rows were saved.
+                            ' document is used. It runs after the loop once every row has been
+                            ' saved.
                             incizo_Fin_Dok_DDVMK(txt_PR1_konto.Text, "", "", txt_Br_Kalk.Value, "V", NewFID, "1")
 
                             'kreiraj nalog
@@ -363,18 +365,8 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                             If DG.Rows.Count > 0 Then
                                 ' This follows the same rule as the branch without VAT: old
-                                ' records are deleted only for a non-empty grid, before any
+                                ' records are deleted only for a non-empty grid, after every
                                 ' new row is written.
-                                Delete_MatFinDok_Old(BrDokUpdateID)
-                                Delete_Nagol_Old(Stavki_FID)
-
-
-                                Delete_MatStavki_Old(Stavki_FID)
-
-                                ' The old ledger entry is removed by Stavki_FID. The new one
-                                ' is written later under NewFID without a further delete.
-                                PRG_Delete_Mat_Knig_ETU(Stavki_FID)
-
                                 For DBrow = 0 To DG.Rows.Count - 1
 
                                     If IsNumeric(DG(0, DBrow).Value) = True Then
@@ -409,11 +401,23 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
 
                                         Catch expErr As Exception
                                             MsgBox(expErr.ToString)
+                                            Delete_MatStavki_Old(NewFID)
+                                            Exit Sub
                                         End Try
 
 
                                     End If
                                 Next
+
+                                Delete_MatFinDok_Old(BrDokUpdateID)
+                                Delete_Nagol_Old(Stavki_FID)
+
+
+                                Delete_MatStavki_Old(Stavki_FID)
+
+                                ' The old ledger entry is removed by Stavki_FID. The new one
+                                ' is written later under NewFID without a further delete.
+                                PRG_Delete_Mat_Knig_ETU(Stavki_FID)
                             End If
 
                             incizo_Fin_Dok_DDVMK(txt_PR1_konto.Text, "", "", txt_Br_Kalk.Value, "V", NewFID, "1")
