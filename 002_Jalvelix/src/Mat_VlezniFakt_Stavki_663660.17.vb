@@ -46,7 +46,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQL
@@ -55,6 +55,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -132,7 +133,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -148,6 +149,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -158,7 +160,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -170,6 +172,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -233,7 +236,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -249,6 +252,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -260,7 +264,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -272,6 +276,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -480,7 +485,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 End If
             Case 24
                 'isUsluga '
-                If Me.DG.Item(26, RowIndex).Value = True Then
+                If Me.DG.Item(24, RowIndex).Value = True Then
                     Me.DG.Item(13, RowIndex).Value = 0
                     Me.DG.Item(14, RowIndex).Value = 0
                     Me.DG.Item(15, RowIndex).Value = 0
