@@ -738,6 +738,100 @@ Public Class StockJobsTests
         Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
     End Sub
 
+    ''' <summary>The items window of a new incoming invoice (000001) at the 663100 shop from supplier 220001, set up as
+    ''' Mat_VlezniFakt_Par's "insert" sets it up (the KNIG edition's calculation, Mat_Kalkulacija), and shown.</summary>
+    Private Shared Function NewInvoice(number As String) As Form
+        Dim f = Make("Mat_VlezniFakt_Stavki_663660")
+        For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000001"}), ({"Pr1", "663100"}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", number}), ({"Par_OldFID", ""}),
+                        ({"FakturasoDDV", "0"}), ({"FakturabezDDV", "0"}), ({"Prenesen5DDV", "0"}), ({"Prenesen10DDV", "0"}), ({"Prenesen18DDV", "0"}), ({"Par_669Konto", ""}), ({"Par_Analitika", ""})}
+            SetM(f, kv(0), kv(1))
+        Next
+        SetM(f, "Datanal", Now.Date)
+        SetM(f, "Par_Dobavuvac_DDV", 1)
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Types a value into a cell of an items form's grid and ends the edit as the form's CellEndEdit ends it.</summary>
+    Private Shared Sub EditCell(f As Form, column As Integer, row As Integer, value As Object)
+        Dim g = Grid(f)
+        g.CurrentCell = g.Item(column, row)
+        g.Item(column, row).Value = value
+        f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ' Job 19 in the KNIG edition (Mat_Kalkulacija → Mat_VlezniFakt_Par → Mat_VlezniFakt_Stavki_663660), a VAT-registered
+    ' company: a line discounted by 10 % whose price with VAT is typed (118), and a line discounted by 20 in money, keep
+    ' their unit price with VAT equal to the discounted net unit price and its VAT (106.2 and 112.1; they were 108 and 113),
+    ' and are saved so.
+    <Fact>
+    Public Sub An_invoice_calculations_discounted_lines_keep_their_unit_price_with_VAT_to_the_net_price_and_its_VAT()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 120, 141.6, 100, 118)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim firma = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim unit As New List(Of Double)
+        Try
+            settings("Firma_EdbMK") = "1"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = NewInvoice("F-81")
+                     TypeLines(f, {({"11", 10}), ({"11", 4})})
+                     EditCell(f, 7, 0, 10)
+                     EditCell(f, 6, 0, 118)
+                     EditCell(f, 8, 1, 20)
+                     unit.AddRange({CDbl(Grid(f).Item(10, 0).Value), CDbl(Grid(f).Item(10, 1).Value)})
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.Equal({106.2, 112.1}, unit.ToArray())
+        Dim saved As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_ST_IN_KEdinCenaSoDDV, Mat_ST_IN_KEdinCenBezDDV + Mat_ST_IN_KEdinDDVVlez FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000001' ORDER BY Mat_ST_IN_Rbr", c).Fill(saved)
+        End Using
+        Assert.True(saved.Rows.Count = 2, String.Join(" // ", boxes))
+        For Each r As DataRow In saved.Rows
+            Assert.Equal(CDbl(r(1)), CDbl(r(0)), 3)
+        Next
+        Assert.Equal(106.2, CDbl(saved.Rows(0)(0)), 3)
+    End Sub
+
+    ' Job 19 in the KNIG edition, with and without VAT (Firma_EdbMK 1 and 0): an invoice whose second line cannot be
+    ' written (its quantity erased) is not saved in part: its first line is removed again, and no financial document
+    ' is made (it was saved with one line and its document).
+    <Fact>
+    Public Sub An_invoice_calculation_with_a_line_that_cannot_be_written_is_not_saved_in_part()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 120, 141.6, 100, 118)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim firma = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     For Each edbMK In {"0", "1"}
+                         settings("Firma_EdbMK") = edbMK
+                         Dim f = NewInvoice("F-8" & edbMK)
+                         TypeLines(f, {({"11", 10}), ({"11", 4})})
+                         EditCell(f, 4, 1, "")
+                         Click(f, "Btn_Snimi")
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.True(2 = boxes.Where(Function(b) b.Contains("Incizo_BTN_F9")).Count(), String.Join(" // ", boxes))
+        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_in")))
+        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_findok")))
+    End Sub
+
     ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
     ' looked up as the article, not taken for a package, and the line is saved with it.
     <Fact>
