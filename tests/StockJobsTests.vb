@@ -738,11 +738,16 @@ Public Class StockJobsTests
         Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
     End Sub
 
-    ''' <summary>The items window of a new incoming invoice (000001) at the 663100 shop from supplier 220001, set up as
-    ''' Mat_VlezniFakt_Par's "insert" sets it up (the KNIG edition's calculation, Mat_Kalkulacija), and shown.</summary>
-    Private Shared Function NewInvoice(number As String) As Form
+    ''' <summary>The items window of an incoming invoice (000001) at the 663100 shop from supplier 220001, set up as
+    ''' Mat_VlezniFakt_Par's "insert" sets it up (the KNIG edition's calculation, Mat_Kalkulacija), or its "update" for the saved
+    ''' invoice of that FID, and shown.</summary>
+    Private Shared Function NewInvoice(number As String, Optional conn As String = Nothing, Optional fid As String = "") As Form
         Dim f = Make("Mat_VlezniFakt_Stavki_663660")
-        For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000001"}), ({"Pr1", "663100"}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", number}), ({"Par_OldFID", ""}),
+        If fid <> "" Then
+            SetM(f, "BrDokUpdate", CInt(Scalar(conn, "SELECT Mat_FinDok_BrDok FROM mat_findok WHERE Mat_FinDok_FID = '" & fid & "'")))
+            SetM(f, "BrDokUpdateID", CInt(Scalar(conn, "SELECT Mat_FinDok_ID FROM mat_findok WHERE Mat_FinDok_FID = '" & fid & "'")))
+        End If
+        For Each kv In {({"llojforme", If(fid = "", "Insert", "Update")}), ({"TipDok", "000001"}), ({"Pr1", "663100"}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", number}), ({"Par_OldFID", fid}),
                         ({"FakturasoDDV", "0"}), ({"FakturabezDDV", "0"}), ({"Prenesen5DDV", "0"}), ({"Prenesen10DDV", "0"}), ({"Prenesen18DDV", "0"}), ({"Par_669Konto", ""}), ({"Par_Analitika", ""})}
             SetM(f, kv(0), kv(1))
         Next
@@ -802,8 +807,9 @@ Public Class StockJobsTests
     End Sub
 
     ' Job 19 in the KNIG edition, with and without VAT (Firma_EdbMK 1 and 0): an invoice whose second line cannot be
-    ' written (its quantity erased) is not saved in part: its first line is removed again, and no financial document
-    ' is made (it was saved with one line and its document).
+    ' written (its quantity erased) is not saved in part, new or edited: a new one's first line is removed again and it
+    ' gets no financial document (it was saved with one line and its document), and an edited one keeps its old lines
+    ' and document (they were deleted first, and it was saved with one line).
     <Fact>
     Public Sub An_invoice_calculation_with_a_line_that_cannot_be_written_is_not_saved_in_part()
         Dim conn = NewDatabase()
@@ -813,6 +819,7 @@ Public Class StockJobsTests
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         Dim firma = settings("Firma_EdbMK")
         Dim boxes As New List(Of String)
+        Dim fids As New List(Of String)
         Try
             OnUi(Sub()
                      Upgrade()
@@ -822,14 +829,22 @@ Public Class StockJobsTests
                          TypeLines(f, {({"11", 10}), ({"11", 4})})
                          EditCell(f, 4, 1, "")
                          Click(f, "Btn_Snimi")
+                         f = NewInvoice("F-9" & edbMK)
+                         TypeLines(f, {({"11", 10}), ({"11", 4})})
+                         Click(f, "Btn_Snimi")
+                         fids.Add(CStr(Scalar(conn, "SELECT MAX(Mat_ST_IN_FID) FROM mat_stavki_in WHERE Mat_ST_IN_BrFaktura = 'F-9" & edbMK & "'")))
+                         Thread.Sleep(1000)
+                         f = NewInvoice("F-9" & edbMK, conn, fids.Last())
+                         EditCell(f, 4, 1, "")
+                         Click(f, "Btn_Snimi")
                      Next
                  End Sub, boxes)
         Finally
             settings("Firma_EdbMK") = firma
         End Try
-        Assert.True(2 = boxes.Where(Function(b) b.Contains("Incizo_BTN_F9")).Count(), String.Join(" // ", boxes))
-        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_in")))
-        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_findok")))
+        Assert.True(4 = boxes.Where(Function(b) b.Contains("Incizo_BTN_F9")).Count(), String.Join(" // ", boxes))
+        Assert.Equal(String.Join(",", fids.SelectMany(Function(x) {x, x})), CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_ST_IN_FID ORDER BY Mat_Stavki_In_ID) FROM mat_stavki_in")))
+        Assert.Equal(String.Join(",", fids), CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_FID ORDER BY Mat_FinDok_ID) FROM mat_findok")))
     End Sub
 
     ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
