@@ -231,9 +231,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
 
     Private Sub txt_6695_ValueChanged(sender As Object, e As EventArgs) Handles txt_6695.ValueChanged, txt_66918.ValueChanged, txt_6690.ValueChanged, txt_66910.ValueChanged
-        ' The total is always the 18 field plus the 5 field, whichever of the handled fields
-        ' changed.
-        txt_669vk.Value = txt_66918.Value + txt_6695.Value
+        ' The total is the four 669 parts, the sum that krijo_Nalog_DDVMK debits to the 660 cost
+        ' and credits to 669000.
+        txt_669vk.Value = txt_66918.Value + txt_6695.Value + txt_66910.Value + txt_6690.Value
     End Sub
 
     Private Sub txt_rokplacanje_Leave(sender As Object, e As EventArgs) Handles txt_rokplacanje.Leave
