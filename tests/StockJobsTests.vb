@@ -430,6 +430,47 @@ Public Class StockJobsTests
         Assert.True({50.0, 50.0, 118.0}.SequenceEqual(neto.Select(Function(x) CDbl(x))), String.Join(" ", neto) & " // " & String.Join(" // ", boxes))
     End Sub
 
+    ' Job 23 in the KNIG edition (Mat_Vlezni_Priemnici_Par, a VAT-registered company): a receipt header at a 660 account
+    ' with all four 669 parts, once from a supplier outside VAT (no bases) and once with an 18% base, is posted as a
+    ' balanced journal entry, the 660 cost and 669000 taking the same 669 parts.
+    <Fact>
+    Public Sub A_receipt_header_at_a_660_account_posts_its_669_parts_balanced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('660100', 'Продавница 1')")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbmk = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim razlika As New List(Of Double)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 settings("Firma_EdbMK") = "1"
+                 For Each osnova In {0.0, 1000.0}
+                     Dim p = Make("Mat_Vlezni_Priemnici_Par")
+                     SetM(p, "llojforme", "insert")
+                     p.Show()
+                     SetValue(p, "cmb_usluga", "660100")
+                     p.GetType().GetMethod("cmb_usluga_Leave", Any).Invoke(p, {p, EventArgs.Empty})
+                     SetValue(p, "cmb_Dobavuvac", "220001")
+                     CType(GetM(p, "txt_fakturabr"), Control).Text = "P-" & osnova
+                     CType(GetM(p, "chk_dob"), CheckBox).Checked = (osnova = 0)
+                     SetValue(p, "txt_Pren_DDV18", osnova * 0.18)
+                     SetValue(p, "txt_Osn_18", osnova)
+                     SetValue(p, "txt_IznosFaktura", If(osnova = 0, 100.0, osnova * 1.18))
+                     For Each kv In {({"txt_6690", 10.0}), ({"txt_66910", 20.0}), ({"txt_6695", 5.0}), ({"txt_66918", 18.0})}
+                         SetValue(p, CStr(kv(0)), kv(1))
+                     Next
+                     p.GetType().GetMethod("txt_IznosFaktura_Leave", Any).Invoke(p, {p, EventArgs.Empty})
+                     Click(p, "btn_prodolzi")
+                     razlika.Add(CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
+                 Next
+                 settings("Firma_EdbMK") = edbmk
+             End Sub, boxes)
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal({0.0, 0.0}, razlika.ToArray())
+        Assert.Equal(106.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '669000'")))
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
     ' their totals; a calculation header without a supplier is refused with the message.
     <Fact>
