@@ -84,7 +84,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Dim sqlText As String = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto LIKE '500000%' "
 
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -126,10 +126,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             End If
 
             dbConn.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         With cmb_vrsta_Dok
@@ -165,7 +167,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Dim ds As New DataSet
 
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -177,6 +179,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             ad.SelectCommand.Parameters.AddWithValue("@prmes", prmes)
             ad.Fill(ds, "TABELA")
             dbConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -218,7 +221,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         ds = New DataSet
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -228,10 +231,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             Dim ad As New MySqlDataAdapter(sqlText, dbConn)
             ad.Fill(ds, "TABELA")
             dbConn.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -268,7 +273,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         ds = New DataSet
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -278,10 +283,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             Dim ad As New MySqlDataAdapter(sqlText, dbConn)
             ad.Fill(ds, "TABELA")
             dbConn.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
 
@@ -317,7 +324,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
         ds = New DataSet
         Try
-            Dim dbConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn As New MySqlConnection(My.Settings.DBConnStr)
 
             dbConn.Open()
             Dim SQLcomm As New MySqlCommand
@@ -327,9 +334,11 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             Dim ad As New MySqlDataAdapter(sqlText, dbConn)
             ad.Fill(ds, "TABELA")
             dbConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         With cmb_Kamata

@@ -76,7 +76,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Dim dsmagacin As New DataSet
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
@@ -85,9 +85,11 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
             da.Fill(dsmagacin, "TABELA")
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
 
         End Try
 

@@ -125,6 +125,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Analitika.DataSource = ibase
         cmb_Analitika.DataMember = ""
@@ -192,6 +193,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_usluga.DataSource = ibase
         cmb_usluga.DataMember = ""
@@ -288,6 +290,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_vrsta_Dok.DataSource = ibase
         cmb_vrsta_Dok.DataMember = ""
@@ -378,6 +381,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Kamata.DataSource = ibase
         cmb_Kamata.DataMember = ""
