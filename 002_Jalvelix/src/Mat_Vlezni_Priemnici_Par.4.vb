@@ -71,7 +71,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         ' Each line is written on its own connection. An error here is only shown in a message
         ' box, so the caller goes on with the next line either way.
         Try
-        Dim MyConnection As New MySqlConnection(My.Settings.DBConnStr)
+        Using MyConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim MyCommand As New MySqlCommand
 
         Dim q As String = "INSERT INTO fin_stav ( " _
@@ -170,6 +170,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             .ExecuteNonQuery()
         End With
         MyConnection.Close()
+        End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -431,7 +432,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Dim Upit As String = " DELETE FROM Fin_Stav " _
                 & " WHERE Fin_Stav_pershkrim=@Fin_Stav_pershkrim"
         Dim MyCommand As New MySqlCommand
-        Dim MyConnection As MySqlConnection
+        Dim MyConnection As MySqlConnection = Nothing
         Try
             MyConnection = New MySqlConnection(My.Settings.DBConnStr)
             MyConnection.Open()
@@ -448,6 +449,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         Catch ex As Exception
             MsgBox(ex.ToString)
             brisenje_Greska = True
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Dispose()
         End Try
 
     End Sub

@@ -144,7 +144,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         ' shown in a message box and the caller carries on with the next line. A failure part-way
         ' leaves only some of the invoice's lines posted.
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             Dim SqlQuery As String = "INSERT INTO fin_stav ( Fin_Stav_tip_nal_ID, Fin_Stav_tip_nal_emri, " & _
                 " Fin_Stav_Br_nalog, Fin_Stav_Nr_rend, Fin_Stav_Datum_nal, " & _
@@ -209,6 +209,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -393,7 +394,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
 
             conn.Open()
             With cmd
@@ -403,6 +404,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             brisenje_Greska = True
