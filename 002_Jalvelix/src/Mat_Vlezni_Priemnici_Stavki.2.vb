@@ -254,7 +254,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
 
         Try
 
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySqlConnection(My.Settings.DBConnStr)
             myConnection.Open()
 
             Dim command As New MySqlCommand(sSQLcmd, myConnection)
@@ -267,10 +267,12 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
             da.Fill(ds, "TABELA")
 
             myConnection.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return 0
         End Try
 
         ' MAX returns NULL when no document of this type exists yet for the konto, so numbering
@@ -307,7 +309,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
 
         Try
 
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using myConnection As New MySqlConnection(My.Settings.DBConnStr)
             myConnection.Open()
 
             Dim command As New MySqlCommand(sSQLcmd, myConnection)
@@ -319,6 +321,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
             da.Fill(ds)
 
             myConnection.Close()
+            End Using
             ' Exactly one match is required. No match, several matches or any error all give an
             ' empty name, so an empty field cannot tell these cases apart.
             If ds.Rows.Count = 1 Then
