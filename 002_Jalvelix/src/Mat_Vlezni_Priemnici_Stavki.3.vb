@@ -256,13 +256,16 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         & "WHERE art.Art_Emri LIKE @artikulli_emri " _
         & "AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID"
         conn_db.Open()
+        Try
         data_table.Clear()
         data_adapter = New MySqlDataAdapter(sql_query, conn_db)
         ' Prefix match: "%" is appended, so a Nothing or empty name matches every article. Any %
         ' or _ typed by the user also acts as a wildcard.
         data_adapter.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri & "%")
         data_adapter.Fill(data_table)
+        Finally
         conn_db.Close()
+        End Try
 
         ' Zero or several matches open the browse dialog. The code written back is whatever the
         ' dialog left in Variables.AABrowse. Exactly one match is written directly and also stored
@@ -294,10 +297,13 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         & " FROM art , llojtatimesh " _
         & " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
         conn_db.Open()
+        Try
         data_adapter = New MySqlDataAdapter(sql_query, conn_db)
         data_adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
         data_adapter.Fill(data_table)
+        Finally
         conn_db.Close()
+        End Try
 
         ' An unknown code opens the browse dialog, seeded with the current code cell. A known code
         ' leaves the cell as it is and only records it in AABrowse.
