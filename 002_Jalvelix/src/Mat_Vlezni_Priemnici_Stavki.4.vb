@@ -77,7 +77,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         ' quantity 10 and discount 5% give a discount of 50 and a unit net price
                         ' of 95. Expenses 200 against Kthe_Iznosin() = 2000 give a ratio of 0.1,
                         ' so the expense share is 9.5 and the unit cost is 104.5.
-                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina * ((((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100) + 1)) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
+                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina * ((((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100) + 1)) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
                         M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                         M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                         M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
@@ -200,7 +200,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         End If
 
                         M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
-                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina * ((((txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100) / 100) + 1)) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
+                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina * ((((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100) + 1)) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
                         M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                         M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                         M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina

@@ -63,7 +63,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' unit net 90, costs 50 and 1000 give 4.5 per unit. A quantity of zero makes
                     ' the unit price 0/0, which is NaN for Double, and that NaN spreads into every
                     ' derived value of the row.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -186,7 +186,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' Same proportional cost split as above, for example unit net 90 with costs 50
                     ' over 1000 gives 4.5.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -313,7 +313,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' Equals unit net price times the ratio of txt_VkupTroshoci.Value to
                     ' Kthe_Iznosin(). A quantity of zero yields NaN here.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -435,7 +435,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     'Cena bez Rabat bez DDV (edinecna trosok)
                     M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
 
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak

@@ -60,7 +60,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         ' Kthe_Iznosin()); the *100 and /100 cancel. Example: price 10, quantity
                         ' 5, discount 10% gives 9 per unit; costs 300 against 3000 give 0.9 per
                         ' unit, so column 11 is 9.9.
-                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((txt_VkupTroshoci.Value / Kthe_Iznosin() * 100) / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
+                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
                         M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                         M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                         M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
@@ -171,7 +171,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                         End If
                         M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
 
-                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((txt_VkupTroshoci.Value / Kthe_Iznosin() * 100) / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
+                        M_EdinTrosak = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)
                         M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
                         M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                         M_Iznos_So_DDV = M_Edin_Cena_So_DDV * M_kolicina
