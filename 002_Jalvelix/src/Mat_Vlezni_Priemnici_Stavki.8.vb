@@ -73,9 +73,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                             M_DDV_Ed_Cena_Vlezen = ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100)
                         End If
                         M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
-                        ' This is planned minus actual, the opposite sign of the same difference
-                        ' in the other branch.
-                        M_plan_razlika = M_Planski_Iznos - M_Iznos_BezDDV
+                        M_plan_razlika = M_Iznos_BezDDV - M_Planski_Iznos
 
                         ' When the setting is 0, the entered sale price in column 19 is kept and
                         ' the margin follows from it. Otherwise the sale price is set to cost.
