@@ -40,9 +40,9 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
     ''' </summary>
     Public Sub Matematika_DDVMK_4()
         Dim I As Integer
-        ' The account text must have at least three characters. Substring throws on shorter text,
-        ' and this check sits outside the per-row Try.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' An account text shorter than three characters does not start with "660" and takes the
+        ' other branch.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             For i = 0 To DG.Rows.Count - 1
 
 

@@ -20,10 +20,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim K_Red As Integer
 
 
-        ' The account text must have at least three characters, otherwise Substring throws. Only
-        ' accounts starting with 660 compute a margin against an entered sale price. Every other
-        ' account takes the sale price from cost.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' Only accounts starting with 660 compute a margin against an entered sale price. Every
+        ' other account, and an account text shorter than three characters, takes the sale price
+        ' from cost.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             For K_Red = 0 To DG.Rows.Count - 1
                 ' Cells 4, 5, 16 and 19 must hold numbers and cell 7 must convert to Double. An
                 ' empty or non-numeric value there makes the conversion throw.
@@ -276,9 +276,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim K_Red As Integer
 
 
-        ' The account text must be at least three characters long for Substring. The 660 prefix
-        ' selects the margin calculation against the entered sale price.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' The 660 prefix selects the margin calculation against the entered sale price.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             For K_Red = 0 To DG.Rows.Count - 1
                 If IsNumeric(DG.Rows(K_Red).Cells(1).Value) Then
 
