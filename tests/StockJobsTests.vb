@@ -471,6 +471,60 @@ Public Class StockJobsTests
         Assert.Equal(106.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '669000'")))
     End Sub
 
+    ' Job 23 in the KNIG edition (LBFin 13, Mat_Vlezni_Priemnici_Browse -> _Par -> Mat_Vlezni_Priemnici_Stavki), a receipt
+    ' of a 660 shop with transport costs and plan prices (Prg_Odluka_NabCeni 3): a first line whose article has no price
+    ' yet costs 0, not 0 / 0; the plan differences are amount less plan; the line's VAT under the grid is the unit VAT;
+    ' and a plan price typed on one line leaves the other line's VAT rate as it was.
+    <Fact>
+    Public Sub A_shop_receipt_keeps_each_lines_rate_and_figures_when_its_plan_price_changes()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('660100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18), (2, '5', 5)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV, Art_Cmimi_Plan_Furn, Art_Cmimi_Plan_Shit) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 50, 59, 70, 82.6, 40, 60), ('4000000000012', '000012', 'Вода', 'ком', 2, 0, 0, 20, 21, 4, 0)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim was = {settings("Firma_EdbMK"), settings("Prg_Odluka_NabCeni")}
+        settings("Firma_EdbMK") = "1"
+        settings("Prg_Odluka_NabCeni") = CByte(3)
+        Dim boxes As New List(Of String)
+        Dim seen As New List(Of Object)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "660100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-9"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "Par_TransportIznos", 10.0)
+                     f.Show()
+                     Dim g = Grid(f)
+                     Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
+                     Dim typeCell = Sub(r As Integer, c As Integer, v As Object)
+                                    If r = g.Rows.Count - 1 Then g.Rows.Add()
+                                    g.CurrentCell = g.Item(c, r)
+                                    g.Item(c, r).Value = v
+                                    edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                                End Sub
+                     Dim cell = Function(c As Integer, r As Integer) CDbl(g.Item(c, r).Value)
+                     typeCell(0, 1, "12")
+                     seen.Add(cell(11, 0))
+                     typeCell(1, 1, "11")
+                     seen.AddRange({cell(37, 0), cell(37, 1), cell(38, 1)})
+                     typeCell(1, 33, 45)
+                     seen.AddRange({cell(16, 0), cell(37, 0), cell(37, 1), cell(38, 1)})
+                     seen.AddRange({GetM(GetM(f, "A_IznosDDV"), "Value"), GetM(GetM(f, "A_CenaSoDDV"), "Value")})
+                     f.Close()
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = was(0)
+            settings("Prg_Odluka_NabCeni") = was(1)
+        End Try
+        ' the first line's cost price; the plan differences (amount 0 against plan 4; 50 against 40, then 45; sale 70
+        ' against plan 60); the first line's rate after the plan price; the second line's unit VAT and price with VAT
+        Assert.True({0.0, -4.0, 10.0, 10.0, 5.0, -4.0, 5.0, 10.0, 9.0, 59.0}.SequenceEqual(seen.Select(Function(x) CDbl(x))),
+                    String.Join(" ", seen) & " // " & String.Join(" // ", boxes))
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
     ' their totals; a calculation header without a supplier is refused with the message.
     <Fact>
