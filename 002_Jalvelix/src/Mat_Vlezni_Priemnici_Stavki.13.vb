@@ -170,8 +170,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -184,6 +184,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -198,8 +200,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -212,6 +214,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -317,8 +321,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Dim Command52 As New MySqlCommand
 
+                Dim MyConn52 As MySqlConnection = Nothing
                 Try
-                    Dim MyConn52 As MySqlConnection
                     MyConn52 = New MySqlConnection(My.Settings.DBConnStr)
                     MyConn52.Open()
 
@@ -336,6 +340,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
+                Finally
+                    If MyConn52 IsNot Nothing Then MyConn52.Close()
                 End Try
 
             End If
@@ -351,8 +357,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
             Dim Command53 As New MySqlCommand
 
+            Dim MyConn53 As MySqlConnection = Nothing
             Try
-                Dim MyConn53 As MySqlConnection
                 MyConn53 = New MySqlConnection(My.Settings.DBConnStr)
                 MyConn53.Open()
 
@@ -371,6 +377,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
+            Finally
+                If MyConn53 IsNot Nothing Then MyConn53.Close()
             End Try
 
         End If
