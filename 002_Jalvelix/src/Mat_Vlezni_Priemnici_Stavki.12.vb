@@ -335,7 +335,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         ' variant.
         If Par_PlatenoKesh = 1 Then
             If My.Settings.Prg_Fin_Subanalitika = 0 Then
-                Nalog_stavka(220, "Влезни Фактури", BR_NALOG, krijo_Dita_Fund(Datum_Iznos), Datum_Iznos, txt_Dob_Konto.Text, Opis, txt_Iznos_Faktura_SoDDB.Value, "D", FID, "", Datum_Iznos)
+                Nalog_stavka(220, "Влезни Фактури", BR_NALOG, krijo_Dita_Fund(Datum_Iznos), Datum_Iznos, txt_Dob_Konto.Text, Opis, txt_Iznos_Faktura_SoDDB.Value, "D", FID, Par_Analitika, Datum_Iznos)
             Else
                 Nalog_stavka(220, "Влезни Фактури", BR_NALOG, krijo_Dita_Fund(Datum_Iznos), Datum_Iznos, Par_Analitika, Opis, txt_Iznos_Faktura_SoDDB.Value, "D", FID, txt_Dob_Konto.Text, Datum_Iznos)
             End If
