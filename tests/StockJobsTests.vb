@@ -1439,4 +1439,55 @@ Public Class StockJobsTests
         Assert.DoesNotContain("query box", boxes)
     End Sub
 
+    ' Job 23, the KNIG edition's receipt lines (Mat_Vlezni_Priemnici_Par → Mat_Vlezni_Priemnici_Stavki): a line whose cost
+    ' cell the user emptied cannot be saved; a new receipt then leaves no lines, document or journal entries behind, and
+    ' a stored receipt saved again keeps its lines, document and journal entries instead of losing them to a rebuilt one.
+    <Fact>
+    Public Sub A_KNIG_receipt_with_an_emptied_line_cell_is_not_saved_in_part()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20, 23.6)")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_DDVStapka) VALUES " &
+                   "('000005', 7, NOW(), '310100', '220001', 'P-7', 'F7', 1, '000011', 2, 50, 18), ('000005', 7, NOW(), '310100', '220001', 'P-7', 'F7', 2, '000012', 3, 20, 18)")
+        Exec(conn, "INSERT INTO mat_findok (Mat_FinDok_TipDok, Mat_FinDok_BrDok, Mat_FinDok_DataDok, Mat_FinDok_Dobavuvac, Mat_FinDok_BrFakturaVlez, Mat_FinDok_FID) VALUES ('000005', 7, CURDATE(), '220001', 'P-7', 'F7')")
+        Exec(conn, "INSERT INTO fin_stav (Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi, Fin_Stav_Pobaruva, Fin_Stav_pershkrim) VALUES ('310100', 160, 0, 'F7'), ('220001', 0, 160, 'F7')")
+        Dim id = CInt(Scalar(conn, "SELECT Mat_FinDok_ID FROM mat_findok"))
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 For Each lloj In {"Insert", "Update"}
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", lloj}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-7"}), ({"Par_Old_FID", "F7"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "BrDokUpdate", 7)
+                     SetM(f, "BrDokUpdateID", id)
+                     f.Show()
+                     Dim g = Grid(f)
+                     If lloj = "Insert" Then
+                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
+                         For Each line In {({"11", 2}), ({"12", 3})}
+                             Dim r = g.Rows.Add()
+                             For Each c In {1, 4}
+                                 g.CurrentCell = g.Item(c, r)
+                                 g.Item(c, r).Value = line(If(c = 1, 0, 1))
+                                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                             Next
+                         Next
+                     End If
+                     ' the second line's cost cell, emptied: the grid keeps DBNull there
+                     g.Item(10, 1).Value = DBNull.Value
+                     Click(f, "Btn_Snimi")
+                 Next
+             End Sub, boxes)
+        Assert.True(boxes.Count = 2 AndAlso boxes.All(Function(b) b.Contains("InvalidCastException")), String.Join(" // ", boxes))
+        Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_ST_IN_FID ORDER BY Mat_ST_IN_Rbr SEPARATOR ' ') FROM mat_stavki_in")))
+        Assert.Equal(CLng(id), CLng(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_ID) FROM mat_findok")))
+        Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Fin_Stav_pershkrim SEPARATOR ' ') FROM fin_stav")))
+    End Sub
+
 End Class
