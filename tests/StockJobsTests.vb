@@ -180,7 +180,7 @@ Public Class StockJobsTests
     ''' form's CellEndEdit ends it.</summary>
     Private Shared Sub TypeLines(f As Form, lines As Object()())
         Dim g = Grid(f)
-        Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+        Dim edit = If(f.GetType().GetMethod("DG_CellEndEdit", Any), f.GetType().GetMethod("DG_CellEndEdit1", Any))
         For Each line In lines
             Dim r = g.Rows.Add()
             For Each c In {1, 4}
@@ -1467,20 +1467,9 @@ Public Class StockJobsTests
                      SetM(f, "BrDokUpdate", 7)
                      SetM(f, "BrDokUpdateID", id)
                      f.Show()
-                     Dim g = Grid(f)
-                     If lloj = "Insert" Then
-                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
-                         For Each line In {({"11", 2}), ({"12", 3})}
-                             Dim r = g.Rows.Add()
-                             For Each c In {1, 4}
-                                 g.CurrentCell = g.Item(c, r)
-                                 g.Item(c, r).Value = line(If(c = 1, 0, 1))
-                                 edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
-                             Next
-                         Next
-                     End If
+                     If lloj = "Insert" Then TypeLines(f, {({"11", 2}), ({"12", 3})})
                      ' the second line's cost cell, emptied: the grid keeps DBNull there
-                     g.Item(10, 1).Value = DBNull.Value
+                     Grid(f).Item(10, 1).Value = DBNull.Value
                      Click(f, "Btn_Snimi")
                  Next
              End Sub, boxes)
@@ -1488,6 +1477,39 @@ Public Class StockJobsTests
         Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_ST_IN_FID ORDER BY Mat_ST_IN_Rbr SEPARATOR ' ') FROM mat_stavki_in")))
         Assert.Equal(CLng(id), CLng(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_ID) FROM mat_findok")))
         Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Fin_Stav_pershkrim SEPARATOR ' ') FROM fin_stav")))
+    End Sub
+
+    ' Job 23, a KNIG receipt paid in cash, with and without separate VAT lines (Firma_EdbMK 1 and 0): the supplier's
+    ' debit that settles it carries the partner analytic of its credit, so the supplier's balance under it is closed.
+    <Fact>
+    Public Sub A_KNIG_cash_receipt_settles_the_supplier_under_its_analytic()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('220100', 'Добавувачи'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbmk = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 For Each ddv In {"1", "0"}
+                     settings("Firma_EdbMK") = ddv
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "K-" & ddv}), ({"Par_Analitika", "220100"}), ({"FakturasoDDV", "118"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "Par_PlatenoKesh", 1)
+                     f.Show()
+                     TypeLines(f, {({"11", 2})})
+                     Click(f, "Btn_Snimi")
+                 Next
+                 settings("Firma_EdbMK") = edbmk
+             End Sub, boxes)
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '220001' AND Fin_Stav_Dolzi > 0")))
+        Assert.Equal("220100", CStr(Scalar(conn, "SELECT GROUP_CONCAT(DISTINCT Fin_Stav_SubAnal) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '220001'")))
     End Sub
 
 End Class
