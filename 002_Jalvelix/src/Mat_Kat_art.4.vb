@@ -45,6 +45,8 @@ Partial Public Class Mat_Kat_art
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If NUM_Conn IsNot Nothing Then NUM_Conn.Dispose()
         End Try
     End Sub
 
@@ -131,6 +133,7 @@ Partial Public Class Mat_Kat_art
     ''' </summary>
     Public Sub Dateks_ks_Art_To_Fiscal()
         Dim artVeprime As Accent.Ecr.Ecr = Nothing
+        Dim frmvp As frm_progress = Nothing
         Try
             Dim Novi_Manualno As String = ""
             Dim Nr_Prasim As String = ""
@@ -144,7 +147,7 @@ Partial Public Class Mat_Kat_art
             artVeprime.WriteCommand(&H21S, "Проверка Комуникација (CU)")
             artVeprime.WriteCommand(&H23S, "SENDING ART")
 
-            Dim frmvp As New frm_progress
+            frmvp = New frm_progress
             frmvp.Show()
             frmvp.progress(0, DG.Rows.Count)
 
@@ -164,9 +167,8 @@ Partial Public Class Mat_Kat_art
                     ' a code already longer than nine is sent unchanged.
                     Nr_Prasim = Nr_Prasim.PadLeft(9, "0")
                     Emri_Prasim = DG.Item(2, i).Value
-                    ' Price is taken from column 8 and sent with ToString("N2"), which uses the
-                    ' current culture and group separators, so 1234.5 becomes "1,234.50" under an
-                    ' English culture.
+                    ' Price is taken from column 8 and sent with two decimals, a dot separator and
+                    ' no group separators, so 1234.5 becomes "1234.50" under any culture.
                     IMagazin = DG.Item(8, i).Value
 
                     ' Names longer than 31 characters are cut to the first 31; the same cut name
@@ -177,7 +179,7 @@ Partial Public Class Mat_Kat_art
 
                     'Add Articulli
                     'pad Na Mbushet me 0 deri ne 9 karaktere
-                    artVeprime.WriteCommand(&H6BS, "p" & Novi_Manualno & Nr_Prasim & ",1," & IMagazin.ToString("N2") & ",10000," & Emri_Prasim & vbTab & Emri_Prasim & vbTab & Emri_Prasim)
+                    artVeprime.WriteCommand(&H6BS, "p" & Novi_Manualno & Nr_Prasim & ",1," & IMagazin.ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & ",10000," & Emri_Prasim & vbTab & Emri_Prasim & vbTab & Emri_Prasim)
                     frmvp.progress(i, DG.Rows.Count)
                 End If
 
@@ -198,7 +200,7 @@ Partial Public Class Mat_Kat_art
 
                     'Edito Qmimin sipas Articulit
                     'pad Na Mbushet me 0 deri ne 9 karaktere
-                    artVeprime.WriteCommand(&H6BS, "C" & Nr_Prasim & "," & IMagazin.ToString("N2"))
+                    artVeprime.WriteCommand(&H6BS, "C" & Nr_Prasim & "," & IMagazin.ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                     frmvp.progress(i, DG.Rows.Count)
                 End If
 
@@ -232,6 +234,7 @@ Partial Public Class Mat_Kat_art
 
             artVeprime.ClosePort()
         Catch ex As Exception
+            If frmvp IsNot Nothing AndAlso Not frmvp.IsDisposed Then frmvp.Close()
             Try
                 If artVeprime IsNot Nothing Then artVeprime.ClosePort()
             Catch
@@ -256,7 +259,7 @@ Partial Public Class Mat_Kat_art
         Dim dt_art_perdoret As New DataTable
 
         Try
-            Dim Connection_art_perdoret As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Connection_art_perdoret As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Connection_art_perdoret.Open()
 
             dt_art_perdoret.Clear()
@@ -265,6 +268,7 @@ Partial Public Class Mat_Kat_art
             da2.Fill(dt_art_perdoret)
 
             Connection_art_perdoret.Close()
+            End Using
 
             If dt_art_perdoret.Rows.Count = 0 Then
                 kontrollo_art_perdoret = False
@@ -291,7 +295,7 @@ Partial Public Class Mat_Kat_art
         Dim dt_art_OUT_perdoret As New DataTable
 
         Try
-            Dim Connection_art_OUT_perdoret As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Connection_art_OUT_perdoret As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Connection_art_OUT_perdoret.Open()
 
             dt_art_OUT_perdoret.Clear()
@@ -300,6 +304,7 @@ Partial Public Class Mat_Kat_art
             da2.Fill(dt_art_OUT_perdoret)
 
             Connection_art_OUT_perdoret.Close()
+            End Using
 
             If dt_art_OUT_perdoret.Rows.Count = 0 Then
                 kontrollo_art_perdoret_Out = False
@@ -319,8 +324,7 @@ Partial Public Class Mat_Kat_art
     ''' </summary>
     Public Sub delete_art_ID(ByVal art_Idja As String)
         Try
-            Dim Mat_Kat_Art_DeleteConn As MySql.Data.MySqlClient.MySqlConnection
-            Mat_Kat_Art_DeleteConn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Mat_Kat_Art_DeleteConn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
 
             Dim str_Mat_Kat_Art_Delete As String
 
@@ -342,6 +346,7 @@ Partial Public Class Mat_Kat_art
             End With
 
             Mat_Kat_Art_DeleteConn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -349,8 +354,8 @@ Partial Public Class Mat_Kat_art
 
     End Sub
     ''' <summary>
-    ''' Only edits in column 0 act; other columns fall through. All exceptions here are swallowed
-    ''' without a message.
+    ''' Only edits in column 0 act; other columns fall through. An exception here is shown in a
+    ''' message box.
     ''' </summary>
     Private Sub DG2_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG2.CellEndEdit
 
@@ -374,6 +379,7 @@ Partial Public Class Mat_Kat_art
             End Select
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -402,6 +408,7 @@ Partial Public Class Mat_Kat_art
             End Select
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -417,7 +424,7 @@ Partial Public Class Mat_Kat_art
         Dim sql_komand_grupa As String = "SELECT artgrup.ArtGrup_ID,  artgrup.ArtGrup_Emri FROM artgrup"
         Dim shDataSet_FURNITOR As New DataSet
         Try
-            Dim Connection_RUN_NUM As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Connection_RUN_NUM As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Connection_RUN_NUM.Open()
             Dim cmd2 As New MySql.Data.MySqlClient.MySqlCommand
             shDataSet_FURNITOR.Clear()
@@ -425,10 +432,12 @@ Partial Public Class Mat_Kat_art
             da2.Fill(shDataSet_FURNITOR, "TABELA")
 
             Connection_RUN_NUM.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
-        ' Binding runs even when the query failed, so the combo then gets an empty DataSet.
+        ' Binding is skipped when the query failed, so the combo is then left unbound.
         cmb_Grupa.DataSource = shDataSet_FURNITOR
         cmb_Grupa.DataMember = ""
 
@@ -453,7 +462,7 @@ Partial Public Class Mat_Kat_art
         Dim sql_komand_grupa As String = "SELECT kat_proiz.Proiz_ID, kat_proiz.Proiz_Emri FROM kat_proiz"
         Dim shDataSet_FURNITOR As New DataSet
         Try
-            Dim Connection_RUN_NUM As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using Connection_RUN_NUM As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Connection_RUN_NUM.Open()
             Dim cmd2 As New MySql.Data.MySqlClient.MySqlCommand
             shDataSet_FURNITOR.Clear()
@@ -461,8 +470,10 @@ Partial Public Class Mat_Kat_art
             da2.Fill(shDataSet_FURNITOR, "TABELA")
 
             Connection_RUN_NUM.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
         End Try
         cmb_Proiz.DataSource = shDataSet_FURNITOR
         cmb_Proiz.DataMember = ""
