@@ -244,11 +244,14 @@ Partial Public Class Mat_Kat_art
 
             selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art WHERE SUBSTR(art_ID FROM 1 FOR 5) = @shifr ;"
 
+            Try
             table.Clear()
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             adapter.SelectCommand.Parameters.AddWithValue("@shifr", shifr)
             adapter.Fill(table)
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
 
 
             Try
@@ -300,6 +303,7 @@ Partial Public Class Mat_Kat_art
 
             selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art WHERE Art_Grup_ID like CONCAT('%', @Grupa, '%') ;"
 
+            Try
             table.Clear()
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             ' The filter value comes from cmb_Grupa, not from the Grupa argument. Appending ""
@@ -307,7 +311,9 @@ Partial Public Class Mat_Kat_art
             ' article. A non-empty value is a partial match, so group 1 also matches 10 and 21.
             adapter.SelectCommand.Parameters.AddWithValue("@Grupa", cmb_Grupa.Value & "")
             adapter.Fill(table)
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
 
 
             Try
@@ -378,10 +384,13 @@ Partial Public Class Mat_Kat_art
 
             selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art ;"
 
+            Try
             table.Clear()
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             adapter.Fill(table)
-            mysqlconn.Close()
+            Finally
+                mysqlconn.Close()
+            End Try
 
 
             Try
@@ -558,7 +567,7 @@ Partial Public Class Mat_Kat_art
             objDV.RowFilter = "CONVERT(Art_ID,System.String) Like '*" & (barcod & "").Replace("'", "''") & "*'"
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -224,8 +224,11 @@ Partial Public Class Mat_Kat_art
             MyData = New MySqlDataAdapter(sql, konÖtring)
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
-            MyData.Fill(MyDs, "Art")
-            konÖtring.Close()
+            Try
+                MyData.Fill(MyDs, "Art")
+            Finally
+                konÖtring.Close()
+            End Try
 
             objDV = MyDs.Tables(0).DefaultView
 
@@ -319,8 +322,11 @@ Partial Public Class Mat_Kat_art
             MyData = New MySqlDataAdapter(sql, konÖtring)
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
-            MyData.Fill(MyDs, "Art")
-            konÖtring.Close()
+            Try
+                MyData.Fill(MyDs, "Art")
+            Finally
+                konÖtring.Close()
+            End Try
 
             objDV = MyDs.Tables(0).DefaultView
 
@@ -332,6 +338,7 @@ Partial Public Class Mat_Kat_art
 
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
     Sub _novUpus()
