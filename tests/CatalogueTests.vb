@@ -654,6 +654,84 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("999999 не постои")))
     End Sub
 
+    ' Job 44, the articles' list (Mat_Kat_art): a model typed in the list's model column keeps the articles of that
+    ' model; the down arrow moves an article down one place, and leaves the last article and the grid's new row below
+    ' it where they are.
+    <Fact>
+    Public Sub The_article_list_is_searched_by_model_and_the_last_row_stays_last()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Обувки');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Model, Art_Rest_Poz, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Чевли', 'Зима', 0, 1, 1), ('5310002', '000002', 'Патики', 'Лето', 1, 1, 1)")
+        Dim boxes As New List(Of String)
+        Dim listed As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 dg.CurrentCell = dg.Item(3, 0)
+                 dg.Item(3, 0).Value = "Лето"
+                 CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(3, 0))
+                 listed = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
+                 SetM(GetM(f, "cmb_Grupa"), "Value", 1)
+                 CallM(f, "mbush_Fillim", "1", 0, Nothing)
+                 For Each row In {0, 1, 2}
+                     dg.CurrentCell = dg.Item(1, row)
+                     CallM(f, "img_down_Click", f, EventArgs.Empty)
+                 Next
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.Equal({"000002"}, listed)
+        Assert.Equal("000002|0,000001|1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Art_NrIntern, Art_Rest_Poz) ORDER BY Art_Rest_Poz) FROM art")))
+        Assert.Empty(boxes)
+    End Sub
+
+    ' Job 44, deleting from the articles' list (Mat_Kat_art, Бриши): an article that no document uses goes; one that a
+    ' receipt uses stays.
+    <Fact>
+    Public Sub An_unused_article_is_deleted_and_one_in_a_receipt_is_kept()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пекара');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Леб', 1, 1), ('5310002', '000002', 'Кифла', 1, 1);" &
+                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Sifra, Mat_ST_IN_Kol) VALUES ('663001', 1, '000002', 5)")
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 For Each code In {"000001", "000002"}
+                     dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = code).Cells(1)
+                     CallM(f, "_Brisi")
+                 Next
+                 f.Close()
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal("000002", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Art_NrIntern) FROM art")))
+    End Sub
+
+    ' Job 44, the articles sent to the fiscal register (Mat_Kat_art, -> Fiscal, register type 7): each price goes with a
+    ' decimal point and no thousands separator, whatever the regional settings, as the commas part the command's fields.
+    <Fact>
+    Public Sub Articles_go_to_the_fiscal_register_with_their_prices_in_its_format()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Техника');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Пегла', 1046.19, 1234.5, 1, 1)")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim tip = Settings()("Fiskalna_tip")
+        Settings()("Fiskalna_tip") = CByte(7)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_art")
+                     f.Show()
+                     CallM(f, "sendtoFiscal")
+                     f.Close()
+                 End Sub, New List(Of String), "mk-MK")
+        Finally
+            Settings()("Fiskalna_tip") = tip
+        End Try
+        Dim lg = File.ReadAllText(log)
+        Assert.Contains("000000001,1,1234.50,10000,Пегла", lg)
+        Assert.Contains("data=C000000001,1234.50" & Environment.NewLine, lg)
+    End Sub
+
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
     ' with quantity times price with VAT, and the orders' list shows it with its total.
     <Fact>
