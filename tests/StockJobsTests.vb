@@ -631,6 +631,43 @@ Public Class StockJobsTests
         Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
     End Sub
 
+    ' Job 35: the stock report beside the customers' orders (kind 000333). An article stocked at two sales points gets
+    ' its ordered quantity on both rows, an ordered article without stock is added with its order, and the column,
+    ' hidden for a period without orders, shows again for a period with orders.
+    <Fact>
+    Public Sub Stock_report_shows_the_ordered_quantities()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1), ('4000000000012', '000012', 'Вода', 1)")
+        Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1'), ('663200', 'Продавница 2')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663200', '000011', 5, 0)")
+        Exec(conn, "INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina) VALUES ('000333', NOW(), '000011', 'Сок', 3), ('000333', NOW(), '000012', 'Вода', 7)")
+        Dim boxes As New List(Of String)
+        Dim hidden, shown As Boolean
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim z = Make("Mat_Zal_Browse")
+                 SetM(z, "Par_ProdMesto", "999")
+                 SetM(z, "Par_ArtGrup", "999")
+                 SetM(z, "Par_DataPrej", Now.Date.AddDays(-10))
+                 SetM(z, "Par_DataDeri", Now.Date.AddDays(-5))
+                 SetM(z, "Par_PoTezina", "0")
+                 z.Show()
+                 hidden = Not Grid(z).Columns(20).Visible
+                 SetValue(z, "cmb_dataOD", Now.Date.AddDays(-1))
+                 SetValue(z, "cmb_DataDo", Now.Date.AddDays(1))
+                 SetValue(z, "cmb_ProdMesto", "999")
+                 z.GetType().GetMethod("cmb_ProdMesto_Leave", Any).Invoke(z, {z, EventArgs.Empty})
+                 shown = Grid(z).Columns(20).Visible
+                 lista = Rows(z)
+                 z.Close()
+             End Sub, boxes)
+        Assert.True(hidden)
+        Assert.True(shown)
+        Assert.Equal({"000011|3", "000011|3", "000012|7"}, lista.Select(Function(r) CStr(r(1)) & "|" & CStr(r(20))).OrderBy(Function(x) x).ToArray())
+        Assert.Empty(boxes)
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
     ' by its code comes in with its prices; with a quantity and a purchase price the calculation is saved with its number
     ' and read back by the list.
