@@ -162,7 +162,7 @@ Vazhdo:
     End Sub
     Function kthe_Tezina(ByVal sifraart As String) As Double
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dt As New DataTable
             Dim da As MySqlDataAdapter
             conn.Open()
@@ -184,6 +184,7 @@ Vazhdo:
             Else
                 kthe_Tezina = 0
             End If
+            End Using
 
         Catch ex As Exception
             kthe_Tezina = 0
