@@ -307,9 +307,9 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         dDatumNow = CDate(cmb_DataOD.Value)
 
-        ' The row is filled only under this setting. With any other value the lookup leaves the
-        ' row untouched.
-        If My.Settings.Prg_Odluka_NabCeni = 0 Then ' => ie imame Promenlivite Nabavni Ceni
+        ' The row is filled only under this setting and when the article is found. Otherwise the
+        ' lookup leaves the row untouched.
+        If My.Settings.Prg_Odluka_NabCeni = 0 AndAlso DT.Rows.Count > 0 Then ' => ie imame Promenlivite Nabavni Ceni
             DG.Item(1, Row).Value = DT.Rows(0).Item(1)
             DG.Item(2, Row).Value = DT.Rows(0).Item(2)
             DG.Item(3, Row).Value = DT.Rows(0).Item(4)
@@ -335,11 +335,11 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 DG.Item(19, Row).Value = True
             End If
 
-            ' These three read column 13 as it stands before the next line overwrites it, so the
-            ' order matters.
-            DG.Item(6, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) ' pati na obrnato
-            DG.Item(10, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) 'DDV
-            DG.Item(12, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) 'DDV
+            ' These three apply the rate in column 15. The next line then derives the VAT amount
+            ' from column 6, so the order matters.
+            DG.Item(6, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) ' pati na obrnato
+            DG.Item(10, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) 'DDV
+            DG.Item(12, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) 'DDV
             DG.Item(13, Row).Value = (DG.Item(6, Row).Value - DG.Item(5, Row).Value) 'DDV
 
             DG.Item(16, Row).Value = DT.Rows(0).Item(0)
