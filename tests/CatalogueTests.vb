@@ -879,6 +879,49 @@ Public Class CatalogueTests
         Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
     End Sub
 
+    ' Row 31, requisitions with VAT (Firma_EdbMK 1): an article typed by its name gets its purchase price and the price
+    ' with VAT at its rate; a code not in the catalogue whose browse is cancelled leaves its line without an article.
+    <Fact>
+    Public Sub A_requisition_line_takes_the_vat_rate_and_a_cancelled_browse_picks_no_article()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (5, 'Купувач АД', 'K', '120', '0005');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 60, 70.8, 1);" &
+                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_St_In_Usluga) VALUES ('310001', 1, '2026-03-01', '310010', '000011', 10, 50, 0)")
+        Dim lines As String() = Nothing
+        Dim boxes As New List(Of String)
+        Dim browse As New Dictionary(Of String, Action(Of Form)) From {{"Mat_VlezniFakturi_Art_Browse", Sub(b) CType(GetM(b, "btn_otkazi"), Button).PerformClick()}}
+        Dim was = Settings()("Firma_EdbMK")
+        Settings()("Firma_EdbMK") = "1"
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Trebuvanje_Stavki")
+                     SetM(f, "Par_llojForme", "insert")
+                     SetM(f, "Par_TipDok", "000150")
+                     SetM(f, "Par_ProdaznoMesto", "310010")
+                     SetM(f, "Par_Kupuvac", "5")
+                     SetM(f, "Par_DatumOD", New Date(2026, 3, 15))
+                     SetM(f, "Par_BrDok", 1)
+                     SetM(f, "Par_FakturaBr", "")
+                     SetM(f, "Par_vIDCeni", "P")
+                     f.Show()
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     For Each c In {({"2", "Браш"}), ({"1", "999"})}
+                         Dim r = dg.Rows.Count - 1
+                         dg.Rows.Insert(r)
+                         dg.Item(CInt(c(0)), r).Value = c(1)
+                         dg.CurrentCell = dg.Item(CInt(c(0)), r)
+                         CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(CInt(c(0)), r))
+                     Next
+                     lines = dg.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) String.Join("|", {1, 2, 5, 6, 12, 13, 15}.Select(Function(i) If(IsNumeric(x.Cells(i).Value) AndAlso i > 2, Math.Round(CDbl(x.Cells(i).Value), 2).ToString(), CStr(x.Cells(i).Value))))).ToArray()
+                 End Sub, boxes, "mk-MK", browse)
+        Finally
+            Settings()("Firma_EdbMK") = was
+        End Try
+        Assert.Equal({"000011|Брашно |50|59|59|9|18", "||0|0|0|0|"}, lines)
+        Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
+    End Sub
+
     ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
     ' window it opens (Откуп -> Kooperant_main) lists them; one without a name is refused with the message.
     <Fact>
