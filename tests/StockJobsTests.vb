@@ -274,6 +274,43 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Провберете ги полињата")))
     End Sub
 
+    ' Job 36, the material card's print in both languages (Prg_Print_Jazik MKSQ), with the value columns and without
+    ' them (Prg_Fin_Nalozi 1 and 0): the output total is captioned as the output total.
+    <Fact>
+    Public Sub Material_cards_bilingual_print_captions_the_output_total()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim was = {settings("Prg_Print_Jazik"), settings("Prg_Fin_Nalozi")}
+        Dim boxes As New List(Of String)
+        Dim captions As New List(Of String)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                      Dim report = GetM(GetM(GetM(p, "ReportViewer1"), "ReportSource"), "ReportDocument")
+                                                                                                      captions.Add(CStr(GetM(GetM(report, "t_J_Vkupno_Vlez"), "Value")) & " | " & CStr(GetM(GetM(report, "t_J_Vkupno_Izlez"), "Value")))
+                                                                                                      p.Close()
+                                                                                                  End Sub}}
+        settings("Prg_Print_Jazik") = "MKSQ"
+        Try
+            OnUi(Sub()
+                     For Each fin In {CByte(1), CByte(0)}
+                         settings("Prg_Fin_Nalozi") = fin
+                         Dim k = Make("Mat_Materijalna_Kartica_Browse")
+                         For Each kv In {({"Par_Art", "000011"}), ({"Par_ProdMesto", "663100"}), ({"Par_TipDokIN", ""}), ({"Par_TipDokOUT", ""})}
+                             SetM(k, kv(0), kv(1))
+                         Next
+                         SetM(k, "Par_DataPrej", New Date(2026, 1, 1))
+                         SetM(k, "Par_DataDeri", New Date(2026, 12, 31))
+                         k.Show()
+                         Click(k, "btn_print")
+                         k.Close()
+                     Next
+                 End Sub, boxes, dialogs)
+        Finally
+            settings("Prg_Print_Jazik") = was(0)
+            settings("Prg_Fin_Nalozi") = was(1)
+        End Try
+        Assert.Equal(Enumerable.Repeat("Вкупно Влез / Gjith. Hyrje | Вкупно Излез / Gjith. Dalje", 2), captions)
+    End Sub
+
     ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
     ' customs and the costs are spread by value and the lines and the document are saved, listed and printed; a line
     ' without a quantity is refused with the message.
