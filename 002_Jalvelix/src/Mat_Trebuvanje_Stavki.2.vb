@@ -132,7 +132,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             cmd = New MySqlCommand
             tblKonta.Clear()
@@ -141,6 +141,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
             adptKonta.Fill(tblKonta)
 
             conn.Close()
+            End Using
             If tblKonta.Rows.Count = 1 Then
                 Return tblKonta.Rows(0).Item(0)
             Else
@@ -289,10 +290,13 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
 
         conn.Open()
+        Try
         adapter = New MySqlDataAdapter(sqlStr, conn)
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
         ' Warns when stock at the document date is zero or negative. The article is still filled
         ' in.
@@ -398,10 +402,13 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                " WHERE art.Art_NrIntern = @artikulli_id ; "
 
         conn.Open()
+        Try
         adapter = New MySqlDataAdapter(sqlStr, conn)
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
         ' Only whether any row exists matters here. When none does, the browse dialog opens with
         ' the typed code, and the chosen code returns through AABrowse.
@@ -432,12 +439,15 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                "WHERE art.Art_Emri LIKE @artikulli_emri AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID ;"
 
         conn.Open()
+        Try
         DT.Clear()
         adapter = New MySqlDataAdapter(sqlStr, conn)
         ' The trailing % makes this a prefix match on the article name.
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri & "%")
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
 
         ' Exactly one result row is taken directly. None or several open the browse dialog seeded
