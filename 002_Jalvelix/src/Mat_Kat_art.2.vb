@@ -108,7 +108,7 @@ Partial Public Class Mat_Kat_art
             adapter.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             adapter.Fill(ds, "Art")
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
             objDV = ds.Tables(0).DefaultView
             DG.DataSource = objDV
@@ -162,7 +162,7 @@ Partial Public Class Mat_Kat_art
             adapter.SelectCommand.Parameters.AddWithValue("@shifr", shifr)
             adapter.Fill(table)
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
 
 
@@ -250,7 +250,7 @@ Partial Public Class Mat_Kat_art
             adapter.SelectCommand.Parameters.AddWithValue("@shifr", shifr)
             adapter.Fill(table)
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
 
 
@@ -312,7 +312,7 @@ Partial Public Class Mat_Kat_art
             adapter.SelectCommand.Parameters.AddWithValue("@Grupa", cmb_Grupa.Value & "")
             adapter.Fill(table)
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
 
 
@@ -389,7 +389,7 @@ Partial Public Class Mat_Kat_art
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             adapter.Fill(table)
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
 
 
@@ -554,7 +554,7 @@ Partial Public Class Mat_Kat_art
             adapter.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             adapter.Fill(ds, "Art")
             Finally
-                mysqlconn.Close()
+            mysqlconn.Close()
             End Try
 
             objDV = ds.Tables(0).DefaultView

@@ -123,9 +123,9 @@ Partial Public Class Mat_Kat_art
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             Try
-                MyData.Fill(MyDs, "Art")
+            MyData.Fill(MyDs, "Art")
             Finally
-                konÖtring.Close()
+            konÖtring.Close()
             End Try
 
             ' The grid is rebound and rregulloshikim runs before the filter is set, so the filter
@@ -225,9 +225,9 @@ Partial Public Class Mat_Kat_art
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             Try
-                MyData.Fill(MyDs, "Art")
+            MyData.Fill(MyDs, "Art")
             Finally
-                konÖtring.Close()
+            konÖtring.Close()
             End Try
 
             objDV = MyDs.Tables(0).DefaultView
@@ -323,9 +323,9 @@ Partial Public Class Mat_Kat_art
             If kushtGrupa <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa)
             If kushtProizvod <> "" Then MyData.SelectCommand.Parameters.AddWithValue("@Proizvod", Proizvod)
             Try
-                MyData.Fill(MyDs, "Art")
+            MyData.Fill(MyDs, "Art")
             Finally
-                konÖtring.Close()
+            konÖtring.Close()
             End Try
 
             objDV = MyDs.Tables(0).DefaultView
@@ -485,7 +485,7 @@ Partial Public Class Mat_Kat_art
                 .Parameters.AddWithValue("@art_kat_print_art_Usluga", _art_usluga)
 
                 Try
-                    .ExecuteNonQuery()
+                .ExecuteNonQuery()
                 Finally
                     kon.Close()
                 End Try

@@ -43,7 +43,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 da = New MySql.Data.MySqlClient.MySqlDataAdapter(cmd)
                 da.Fill(DT_Kontrolle)
                 Finally
-                    db.Close()
+                db.Close()
                     If da IsNot Nothing Then da.Dispose()
                     cmd.Dispose()
                     db.Dispose()

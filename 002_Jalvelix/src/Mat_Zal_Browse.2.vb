@@ -129,9 +129,9 @@ Partial Public Class Mat_Zal_Browse
         SQLString.SelectCommand.Parameters.AddWithValue("@tipdokIn", If(tipdokIn, ""))
         SQLString.SelectCommand.Parameters.AddWithValue("@komerc", If(sSQL, ""))
         Try
-            SQLString.Fill(dt)
+        SQLString.Fill(dt)
         Finally
-            sqlc.Close()
+        sqlc.Close()
         End Try
 
         Dim I As Integer
