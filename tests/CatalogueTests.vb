@@ -558,6 +558,31 @@ Public Class CatalogueTests
         Next
     End Sub
 
+    ' Job 44, boutique edition (Mat_Kat_art, Измени -> Mat_Kat_Art_NewPar_Butik "Update"): an article without a picture
+    ' path (NULL) is loaded whole and saved back with its description and weight.
+    <Fact>
+    Public Sub A_boutique_article_without_a_picture_is_saved_back_with_its_description_and_weight()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri, ArtGrup_Od, ArtGrup_Do) VALUES (1, 'Кошули', 36, 40); INSERT INTO kat_boja VALUES ('05', 'Бела');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID, Art_Njesia, Art_Foto_ID, Art_Pershkrim, Art_BrutoTezina) VALUES ('1234510503801', '100000', 'Кошула', 1, 1, 'парче', NULL, 'Памук!@#$долги ракави', 0.3)")
+        Dim edition = Settings()("Prg_llojProgrami")
+        Settings()("Prg_llojProgrami") = "BUTIK"
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_Art_NewPar_Butik")
+                     SetM(f, "Lloj_Forme", "Update")
+                     SetM(f, "Art_ID", "1234510503801")
+                     f.Show()
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                 End Sub, boxes)
+        Finally
+            Settings()("Prg_llojProgrami") = edition
+        End Try
+        Assert.Equal("Памук!@#$долги ракави|0.3", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Art_Pershkrim, Art_BrutoTezina) FROM art")))
+        Assert.Empty(boxes)
+    End Sub
+
     ''' <summary>
     ''' An order's lines on MatEX_Poracka_Stavki, as they are typed: 10 of 000011 and 4 of 000012; then it is saved by
     ''' <paramref name="finish"/> (_Snimi, or a print, which saves first).
@@ -627,6 +652,84 @@ Public Class CatalogueTests
              End Sub, boxes)
         Assert.Equal(3, labels)
         Assert.Single(boxes.Where(Function(b) b.Contains("999999 не постои")))
+    End Sub
+
+    ' Job 44, the articles' list (Mat_Kat_art): a model typed in the list's model column keeps the articles of that
+    ' model; the down arrow moves an article down one place, and leaves the last article and the grid's new row below
+    ' it where they are.
+    <Fact>
+    Public Sub The_article_list_is_searched_by_model_and_the_last_row_stays_last()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Обувки');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Model, Art_Rest_Poz, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Чевли', 'Зима', 0, 1, 1), ('5310002', '000002', 'Патики', 'Лето', 1, 1, 1)")
+        Dim boxes As New List(Of String)
+        Dim listed As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 dg.CurrentCell = dg.Item(3, 0)
+                 dg.Item(3, 0).Value = "Лето"
+                 CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(3, 0))
+                 listed = dg.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
+                 SetM(GetM(f, "cmb_Grupa"), "Value", 1)
+                 CallM(f, "mbush_Fillim", "1", 0, Nothing)
+                 For Each row In {0, 1, 2}
+                     dg.CurrentCell = dg.Item(1, row)
+                     CallM(f, "img_down_Click", f, EventArgs.Empty)
+                 Next
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.Equal({"000002"}, listed)
+        Assert.Equal("000002|0,000001|1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Art_NrIntern, Art_Rest_Poz) ORDER BY Art_Rest_Poz) FROM art")))
+        Assert.Empty(boxes)
+    End Sub
+
+    ' Job 44, deleting from the articles' list (Mat_Kat_art, Бриши): an article that no document uses goes; one that a
+    ' receipt uses stays.
+    <Fact>
+    Public Sub An_unused_article_is_deleted_and_one_in_a_receipt_is_kept()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пекара');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Леб', 1, 1), ('5310002', '000002', 'Кифла', 1, 1);" &
+                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Sifra, Mat_ST_IN_Kol) VALUES ('663001', 1, '000002', 5)")
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 Dim dg = CType(GetM(f, "DG"), DataGridView)
+                 For Each code In {"000001", "000002"}
+                     dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = code).Cells(1)
+                     CallM(f, "_Brisi")
+                 Next
+                 f.Close()
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal("000002", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Art_NrIntern) FROM art")))
+    End Sub
+
+    ' Job 44, the articles sent to the fiscal register (Mat_Kat_art, -> Fiscal, register type 7): each price goes with a
+    ' decimal point and no thousands separator, whatever the regional settings, as the commas part the command's fields.
+    <Fact>
+    Public Sub Articles_go_to_the_fiscal_register_with_their_prices_in_its_format()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Техника');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001', '000001', 'Пегла', 1046.19, 1234.5, 1, 1)")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim tip = Settings()("Fiskalna_tip")
+        Settings()("Fiskalna_tip") = CByte(7)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_art")
+                     f.Show()
+                     CallM(f, "sendtoFiscal")
+                     f.Close()
+                 End Sub, New List(Of String), "mk-MK")
+        Finally
+            Settings()("Fiskalna_tip") = tip
+        End Try
+        Dim lg = File.ReadAllText(log)
+        Assert.Contains("000000001,1,1234.50,10000,Пегла", lg)
+        Assert.Contains("data=C000000001,1234.50" & Environment.NewLine, lg)
     End Sub
 
     ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
@@ -774,6 +877,49 @@ Public Class CatalogueTests
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
         ' nothing is in stock: each article is warned of as it is chosen, and the requisition is still taken
         Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
+    End Sub
+
+    ' Row 31, requisitions with VAT (Firma_EdbMK 1): an article typed by its name gets its purchase price and the price
+    ' with VAT at its rate; a code not in the catalogue whose browse is cancelled leaves its line without an article.
+    <Fact>
+    Public Sub A_requisition_line_takes_the_vat_rate_and_a_cancelled_browse_picks_no_article()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5); INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('310010', 'Магацин');" &
+                   "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_KD, Klient_Konto, Klient_Konto_Sub) VALUES (5, 'Купувач АД', 'K', '120', '0005');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Tatim_ID) VALUES ('1', '000011', 'Брашно', 'кг', 60, 70.8, 1);" &
+                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_St_In_Usluga) VALUES ('310001', 1, '2026-03-01', '310010', '000011', 10, 50, 0)")
+        Dim lines As String() = Nothing
+        Dim boxes As New List(Of String)
+        Dim browse As New Dictionary(Of String, Action(Of Form)) From {{"Mat_VlezniFakturi_Art_Browse", Sub(b) CType(GetM(b, "btn_otkazi"), Button).PerformClick()}}
+        Dim was = Settings()("Firma_EdbMK")
+        Settings()("Firma_EdbMK") = "1"
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Trebuvanje_Stavki")
+                     SetM(f, "Par_llojForme", "insert")
+                     SetM(f, "Par_TipDok", "000150")
+                     SetM(f, "Par_ProdaznoMesto", "310010")
+                     SetM(f, "Par_Kupuvac", "5")
+                     SetM(f, "Par_DatumOD", New Date(2026, 3, 15))
+                     SetM(f, "Par_BrDok", 1)
+                     SetM(f, "Par_FakturaBr", "")
+                     SetM(f, "Par_vIDCeni", "P")
+                     f.Show()
+                     Dim dg = CType(GetM(f, "DG"), DataGridView)
+                     For Each c In {({"2", "Браш"}), ({"1", "999"})}
+                         Dim r = dg.Rows.Count - 1
+                         dg.Rows.Insert(r)
+                         dg.Item(CInt(c(0)), r).Value = c(1)
+                         dg.CurrentCell = dg.Item(CInt(c(0)), r)
+                         CallM(f, "DG_CellEndEdit", dg, New DataGridViewCellEventArgs(CInt(c(0)), r))
+                     Next
+                     lines = dg.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) String.Join("|", {1, 2, 5, 6, 12, 13, 15}.Select(Function(i) If(IsNumeric(x.Cells(i).Value) AndAlso i > 2, Math.Round(CDbl(x.Cells(i).Value), 2).ToString(), CStr(x.Cells(i).Value))))).ToArray()
+                 End Sub, boxes, "mk-MK", browse)
+        Finally
+            Settings()("Firma_EdbMK") = was
+        End Try
+        Assert.Equal({"000011|Брашно |50|59|59|9|18", "||0|0|0|0|"}, lines)
+        Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
     End Sub
 
     ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases

@@ -180,7 +180,7 @@ Public Class StockJobsTests
     ''' form's CellEndEdit ends it.</summary>
     Private Shared Sub TypeLines(f As Form, lines As Object()())
         Dim g = Grid(f)
-        Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+        Dim edit = If(f.GetType().GetMethod("DG_CellEndEdit", Any), f.GetType().GetMethod("DG_CellEndEdit1", Any))
         For Each line In lines
             Dim r = g.Rows.Add()
             For Each c In {1, 4}
@@ -272,6 +272,43 @@ Public Class StockJobsTests
         Assert.Equal({40.0, 28.0, 58.0, 48.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
         Assert.Equal(10.0, CDbl(zal))
         Assert.Single(boxes.Where(Function(b) b.Contains("Провберете ги полињата")))
+    End Sub
+
+    ' Job 36, the material card's print in both languages (Prg_Print_Jazik MKSQ), with the value columns and without
+    ' them (Prg_Fin_Nalozi 1 and 0): the output total is captioned as the output total.
+    <Fact>
+    Public Sub Material_cards_bilingual_print_captions_the_output_total()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim was = {settings("Prg_Print_Jazik"), settings("Prg_Fin_Nalozi")}
+        Dim boxes As New List(Of String)
+        Dim captions As New List(Of String)
+        Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
+                                                                                                      Dim report = GetM(GetM(GetM(p, "ReportViewer1"), "ReportSource"), "ReportDocument")
+                                                                                                      captions.Add(CStr(GetM(GetM(report, "t_J_Vkupno_Vlez"), "Value")) & " | " & CStr(GetM(GetM(report, "t_J_Vkupno_Izlez"), "Value")))
+                                                                                                      p.Close()
+                                                                                                  End Sub}}
+        settings("Prg_Print_Jazik") = "MKSQ"
+        Try
+            OnUi(Sub()
+                     For Each fin In {CByte(1), CByte(0)}
+                         settings("Prg_Fin_Nalozi") = fin
+                         Dim k = Make("Mat_Materijalna_Kartica_Browse")
+                         For Each kv In {({"Par_Art", "000011"}), ({"Par_ProdMesto", "663100"}), ({"Par_TipDokIN", ""}), ({"Par_TipDokOUT", ""})}
+                             SetM(k, kv(0), kv(1))
+                         Next
+                         SetM(k, "Par_DataPrej", New Date(2026, 1, 1))
+                         SetM(k, "Par_DataDeri", New Date(2026, 12, 31))
+                         k.Show()
+                         Click(k, "btn_print")
+                         k.Close()
+                     Next
+                 End Sub, boxes, dialogs)
+        Finally
+            settings("Prg_Print_Jazik") = was(0)
+            settings("Prg_Fin_Nalozi") = was(1)
+        End Try
+        Assert.Equal(Enumerable.Repeat("Вкупно Влез / Gjith. Hyrje | Вкупно Излез / Gjith. Dalje", 2), captions)
     End Sub
 
     ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
@@ -430,6 +467,101 @@ Public Class StockJobsTests
         Assert.True({50.0, 50.0, 118.0}.SequenceEqual(neto.Select(Function(x) CDbl(x))), String.Join(" ", neto) & " // " & String.Join(" // ", boxes))
     End Sub
 
+    ' Job 23 in the KNIG edition (Mat_Vlezni_Priemnici_Par, a VAT-registered company): a receipt header at a 660 account
+    ' with all four 669 parts, once from a supplier outside VAT (no bases) and once with an 18% base, is posted as a
+    ' balanced journal entry, the 660 cost and 669000 taking the same 669 parts.
+    <Fact>
+    Public Sub A_receipt_header_at_a_660_account_posts_its_669_parts_balanced()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('660100', 'Продавница 1')")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbmk = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim razlika As New List(Of Double)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 settings("Firma_EdbMK") = "1"
+                 For Each osnova In {0.0, 1000.0}
+                     Dim p = Make("Mat_Vlezni_Priemnici_Par")
+                     SetM(p, "llojforme", "insert")
+                     p.Show()
+                     SetValue(p, "cmb_usluga", "660100")
+                     p.GetType().GetMethod("cmb_usluga_Leave", Any).Invoke(p, {p, EventArgs.Empty})
+                     SetValue(p, "cmb_Dobavuvac", "220001")
+                     CType(GetM(p, "txt_fakturabr"), Control).Text = "P-" & osnova
+                     CType(GetM(p, "chk_dob"), CheckBox).Checked = (osnova = 0)
+                     SetValue(p, "txt_Pren_DDV18", osnova * 0.18)
+                     SetValue(p, "txt_Osn_18", osnova)
+                     SetValue(p, "txt_IznosFaktura", If(osnova = 0, 100.0, osnova * 1.18))
+                     For Each kv In {({"txt_6690", 10.0}), ({"txt_66910", 20.0}), ({"txt_6695", 5.0}), ({"txt_66918", 18.0})}
+                         SetValue(p, CStr(kv(0)), kv(1))
+                     Next
+                     p.GetType().GetMethod("txt_IznosFaktura_Leave", Any).Invoke(p, {p, EventArgs.Empty})
+                     Click(p, "btn_prodolzi")
+                     razlika.Add(CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
+                 Next
+                 settings("Firma_EdbMK") = edbmk
+             End Sub, boxes)
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal({0.0, 0.0}, razlika.ToArray())
+        Assert.Equal(106.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '669000'")))
+    End Sub
+
+    ' Job 23 in the KNIG edition (LBFin 13, Mat_Vlezni_Priemnici_Browse -> _Par -> Mat_Vlezni_Priemnici_Stavki), a receipt
+    ' of a 660 shop with transport costs and plan prices (Prg_Odluka_NabCeni 3): a first line whose article has no price
+    ' yet costs 0, not 0 / 0; the plan differences are amount less plan; the line's VAT under the grid is the unit VAT;
+    ' and a plan price typed on one line leaves the other line's VAT rate as it was.
+    <Fact>
+    Public Sub A_shop_receipt_keeps_each_lines_rate_and_figures_when_its_plan_price_changes()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('660100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18), (2, '5', 5)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV, Art_Cmimi_Plan_Furn, Art_Cmimi_Plan_Shit) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 50, 59, 70, 82.6, 40, 60), ('4000000000012', '000012', 'Вода', 'ком', 2, 0, 0, 20, 21, 4, 0)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim was = {settings("Firma_EdbMK"), settings("Prg_Odluka_NabCeni")}
+        settings("Firma_EdbMK") = "1"
+        settings("Prg_Odluka_NabCeni") = CByte(3)
+        Dim boxes As New List(Of String)
+        Dim seen As New List(Of Object)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "660100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-9"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "Par_TransportIznos", 10.0)
+                     f.Show()
+                     Dim g = Grid(f)
+                     Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
+                     Dim typeCell = Sub(r As Integer, c As Integer, v As Object)
+                                    If r = g.Rows.Count - 1 Then g.Rows.Add()
+                                    g.CurrentCell = g.Item(c, r)
+                                    g.Item(c, r).Value = v
+                                    edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                                End Sub
+                     Dim cell = Function(c As Integer, r As Integer) CDbl(g.Item(c, r).Value)
+                     typeCell(0, 1, "12")
+                     seen.Add(cell(11, 0))
+                     typeCell(1, 1, "11")
+                     seen.AddRange({cell(37, 0), cell(37, 1), cell(38, 1)})
+                     typeCell(1, 33, 45)
+                     seen.AddRange({cell(16, 0), cell(37, 0), cell(37, 1), cell(38, 1)})
+                     seen.AddRange({GetM(GetM(f, "A_IznosDDV"), "Value"), GetM(GetM(f, "A_CenaSoDDV"), "Value")})
+                     f.Close()
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = was(0)
+            settings("Prg_Odluka_NabCeni") = was(1)
+        End Try
+        ' the first line's cost price; the plan differences (amount 0 against plan 4; 50 against 40, then 45; sale 70
+        ' against plan 60); the first line's rate after the plan price; the second line's unit VAT and price with VAT
+        Assert.True({0.0, -4.0, 10.0, 10.0, 5.0, -4.0, 5.0, 10.0, 9.0, 59.0}.SequenceEqual(seen.Select(Function(x) CDbl(x))),
+                    String.Join(" ", seen) & " // " & String.Join(" // ", boxes))
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
     ' their totals; a calculation header without a supplier is refused with the message.
     <Fact>
@@ -534,6 +666,43 @@ Public Class StockJobsTests
         Assert.Equal(1, izvestaj.Rows.Count)
         Assert.Equal("000011", CStr(izvestaj.Rows(0)("Zal_Art_Sifra")))
         Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
+    End Sub
+
+    ' Job 35: the stock report beside the customers' orders (kind 000333). An article stocked at two sales points gets
+    ' its ordered quantity on both rows, an ordered article without stock is added with its order, and the column,
+    ' hidden for a period without orders, shows again for a period with orders.
+    <Fact>
+    Public Sub Stock_report_shows_the_ordered_quantities()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1), ('4000000000012', '000012', 'Вода', 1)")
+        Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1'), ('663200', 'Продавница 2')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663200', '000011', 5, 0)")
+        Exec(conn, "INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_TipDok, Mat_Isprat_Out_Datum, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina) VALUES ('000333', NOW(), '000011', 'Сок', 3), ('000333', NOW(), '000012', 'Вода', 7)")
+        Dim boxes As New List(Of String)
+        Dim hidden, shown As Boolean
+        Dim lista As List(Of Object()) = Nothing
+        OnUi(Sub()
+                 Dim z = Make("Mat_Zal_Browse")
+                 SetM(z, "Par_ProdMesto", "999")
+                 SetM(z, "Par_ArtGrup", "999")
+                 SetM(z, "Par_DataPrej", Now.Date.AddDays(-10))
+                 SetM(z, "Par_DataDeri", Now.Date.AddDays(-5))
+                 SetM(z, "Par_PoTezina", "0")
+                 z.Show()
+                 hidden = Not Grid(z).Columns(20).Visible
+                 SetValue(z, "cmb_dataOD", Now.Date.AddDays(-1))
+                 SetValue(z, "cmb_DataDo", Now.Date.AddDays(1))
+                 SetValue(z, "cmb_ProdMesto", "999")
+                 z.GetType().GetMethod("cmb_ProdMesto_Leave", Any).Invoke(z, {z, EventArgs.Empty})
+                 shown = Grid(z).Columns(20).Visible
+                 lista = Rows(z)
+                 z.Close()
+             End Sub, boxes)
+        Assert.True(hidden)
+        Assert.True(shown)
+        Assert.Equal({"000011|3", "000011|3", "000012|7"}, lista.Select(Function(r) CStr(r(1)) & "|" & CStr(r(20))).OrderBy(Function(x) x).ToArray())
+        Assert.Empty(boxes)
     End Sub
 
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
@@ -738,6 +907,115 @@ Public Class StockJobsTests
         Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
     End Sub
 
+    ''' <summary>The items window of an incoming invoice (000001) at the 663100 shop from supplier 220001, set up as
+    ''' Mat_VlezniFakt_Par's "insert" sets it up (the KNIG edition's calculation, Mat_Kalkulacija), or its "update" for the saved
+    ''' invoice of that FID, and shown.</summary>
+    Private Shared Function NewInvoice(number As String, Optional conn As String = Nothing, Optional fid As String = "") As Form
+        Dim f = Make("Mat_VlezniFakt_Stavki_663660")
+        If fid <> "" Then
+            SetM(f, "BrDokUpdate", CInt(Scalar(conn, "SELECT Mat_FinDok_BrDok FROM mat_findok WHERE Mat_FinDok_FID = '" & fid & "'")))
+            SetM(f, "BrDokUpdateID", CInt(Scalar(conn, "SELECT Mat_FinDok_ID FROM mat_findok WHERE Mat_FinDok_FID = '" & fid & "'")))
+        End If
+        For Each kv In {({"llojforme", If(fid = "", "Insert", "Update")}), ({"TipDok", "000001"}), ({"Pr1", "663100"}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", number}), ({"Par_OldFID", fid}),
+                        ({"FakturasoDDV", "0"}), ({"FakturabezDDV", "0"}), ({"Prenesen5DDV", "0"}), ({"Prenesen10DDV", "0"}), ({"Prenesen18DDV", "0"}), ({"Par_669Konto", ""}), ({"Par_Analitika", ""})}
+            SetM(f, kv(0), kv(1))
+        Next
+        SetM(f, "Datanal", Now.Date)
+        SetM(f, "Par_Dobavuvac_DDV", 1)
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Types a value into a cell of an items form's grid and ends the edit as the form's CellEndEdit ends it.</summary>
+    Private Shared Sub EditCell(f As Form, column As Integer, row As Integer, value As Object)
+        Dim g = Grid(f)
+        g.CurrentCell = g.Item(column, row)
+        g.Item(column, row).Value = value
+        f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ' Job 19 in the KNIG edition (Mat_Kalkulacija → Mat_VlezniFakt_Par → Mat_VlezniFakt_Stavki_663660), a VAT-registered
+    ' company: a line discounted by 10 % whose price with VAT is typed (118), and a line discounted by 20 in money, keep
+    ' their unit price with VAT equal to the discounted net unit price and its VAT (106.2 and 112.1; they were 108 and 113),
+    ' and are saved so.
+    <Fact>
+    Public Sub An_invoice_calculations_discounted_lines_keep_their_unit_price_with_VAT_to_the_net_price_and_its_VAT()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 120, 141.6, 100, 118)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim firma = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim unit As New List(Of Double)
+        Try
+            settings("Firma_EdbMK") = "1"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = NewInvoice("F-81")
+                     TypeLines(f, {({"11", 10}), ({"11", 4})})
+                     EditCell(f, 7, 0, 10)
+                     EditCell(f, 6, 0, 118)
+                     EditCell(f, 8, 1, 20)
+                     unit.AddRange({CDbl(Grid(f).Item(10, 0).Value), CDbl(Grid(f).Item(10, 1).Value)})
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.Equal({106.2, 112.1}, unit.ToArray())
+        Dim saved As New DataTable
+        Using c As New MySqlConnection(conn)
+            Call New MySqlDataAdapter("SELECT Mat_ST_IN_KEdinCenaSoDDV, Mat_ST_IN_KEdinCenBezDDV + Mat_ST_IN_KEdinDDVVlez FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000001' ORDER BY Mat_ST_IN_Rbr", c).Fill(saved)
+        End Using
+        Assert.True(saved.Rows.Count = 2, String.Join(" // ", boxes))
+        For Each r As DataRow In saved.Rows
+            Assert.Equal(CDbl(r(1)), CDbl(r(0)), 3)
+        Next
+        Assert.Equal(106.2, CDbl(saved.Rows(0)(0)), 3)
+    End Sub
+
+    ' Job 19 in the KNIG edition, with and without VAT (Firma_EdbMK 1 and 0): an invoice whose second line cannot be
+    ' written (its quantity erased) is not saved in part, new or edited: a new one's first line is removed again and it
+    ' gets no financial document (it was saved with one line and its document), and an edited one keeps its old lines
+    ' and document (they were deleted first, and it was saved with one line).
+    <Fact>
+    Public Sub An_invoice_calculation_with_a_line_that_cannot_be_written_is_not_saved_in_part()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 120, 141.6, 100, 118)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim firma = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim fids As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     For Each edbMK In {"0", "1"}
+                         settings("Firma_EdbMK") = edbMK
+                         Dim f = NewInvoice("F-8" & edbMK)
+                         TypeLines(f, {({"11", 10}), ({"11", 4})})
+                         EditCell(f, 4, 1, "")
+                         Click(f, "Btn_Snimi")
+                         f = NewInvoice("F-9" & edbMK)
+                         TypeLines(f, {({"11", 10}), ({"11", 4})})
+                         Click(f, "Btn_Snimi")
+                         fids.Add(CStr(Scalar(conn, "SELECT MAX(Mat_ST_IN_FID) FROM mat_stavki_in WHERE Mat_ST_IN_BrFaktura = 'F-9" & edbMK & "'")))
+                         Thread.Sleep(1000)
+                         f = NewInvoice("F-9" & edbMK, conn, fids.Last())
+                         EditCell(f, 4, 1, "")
+                         Click(f, "Btn_Snimi")
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.True(4 = boxes.Where(Function(b) b.Contains("Incizo_BTN_F9")).Count(), String.Join(" // ", boxes))
+        Assert.Equal(String.Join(",", fids.SelectMany(Function(x) {x, x})), CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_ST_IN_FID ORDER BY Mat_Stavki_In_ID) FROM mat_stavki_in")))
+        Assert.Equal(String.Join(",", fids), CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_FID ORDER BY Mat_FinDok_ID) FROM mat_findok")))
+    End Sub
+
     ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
     ' looked up as the article, not taken for a package, and the line is saved with it.
     <Fact>
@@ -776,6 +1054,78 @@ Public Class StockJobsTests
         End Try
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(3.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
+    ' Job 19 in the KNIG edition, the calculation's lines (Mat_VlezniFakt_Stavki_663660, as Mat_VlezniFakt_Par opens it) at
+    ' a company outside VAT (Firma_EdbMK 0) with a VAT rate typed on the line: a line discounted 10 % gives its unit
+    ' price and amount with VAT as the net ones plus the VAT beside them, whether the discount (a 663 place) or the
+    ' price (a 660 place) is typed last (the net discount was taken off the gross: 54, not 45 + 8.1).
+    <Fact>
+    Public Sub A_KNIG_calculation_line_with_a_discount_keeps_its_gross_equal_to_net_plus_VAT()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('660100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Shumic, Art_Cmimi_Shumic_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 80, 94.4)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbMK = settings("Firma_EdbMK")
+        Dim lines As New List(Of Object())
+        Dim boxes As New List(Of String)
+        Try
+            settings("Firma_EdbMK") = "0"
+            OnUi(Sub()
+                     Upgrade()
+                     For Each place In {"663100", "660100"}
+                         Dim f = Make("Mat_VlezniFakt_Stavki_663660")
+                         For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000001"}), ({"Pr1", place}), ({"Pr2", ""}), ({"Usluga", ""}), ({"dobavuvac", "220001"}), ({"FakturaBr", "F-81"}), ({"Par_OldFID", ""})}
+                             SetM(f, kv(0), kv(1))
+                         Next
+                         SetM(f, "Datanal", Now.Date)
+                         SetM(f, "Par_Dobavuvac_DDV", 1)
+                         f.Show()
+                         TypeLines(f, {({"11", 10})})
+                         Dim g = Grid(f)
+                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
+                         For Each c In If(place = "663100", {({15, 18}), ({7, 10})}, {({15, 18}), ({7, 10}), ({5, 50})})
+                             g.CurrentCell = g.Item(c(0), 0)
+                             g.Item(c(0), 0).Value = c(1)
+                             edit.Invoke(f, {g, New DataGridViewCellEventArgs(c(0), 0)})
+                         Next
+                         lines.AddRange(Rows(f))
+                         f.Close()
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = edbMK
+        End Try
+        Assert.True(lines.Count = 2, String.Join(" // ", boxes))
+        For Each l In lines
+            ' net unit 45 and its VAT 8.1, gross unit 53.1; gross amount 531, the net 450 and its VAT 81
+            Assert.Equal({45.0, 8.1, 53.1, 531.0}, {CDbl(l(9)), CDbl(l(13)), CDbl(l(10)), CDbl(l(12))})
+        Next
+    End Sub
+
+    ' Job 19's KNIG header (Mat_VlezniFakt_Par, as Mat_Kalkulacija's New opens it) when its database cannot be reached: each
+    ' picker's load error is shown and the window still opens, its pickers empty (the pickers were set up on a DataSet
+    ' without a table, and the index error ended the window's load).
+    <Fact>
+    Public Sub A_KNIG_calculation_header_whose_database_cannot_be_reached_shows_the_errors_and_opens()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("DBConnStr") = Server & ";database=stock_missing"
+        Dim boxes As New List(Of String)
+        Dim shown As Boolean
+        Dim errors As Integer
+        OnUi(Sub()
+                 Dim h = Make("Mat_VlezniFakt_Par")
+                 SetM(h, "llojforme", "insert")
+                 h.Show()
+                 shown = h.Visible AndAlso CStr(GetM(GetM(h, "cmb_vrsta_Dok"), "Value")) = "000001"
+                 ' the sales point, supplier and margin pickers
+                 errors = boxes.Where(Function(b) b.Contains("stock_missing")).Count()
+                 h.Close()
+             End Sub, boxes)
+        Assert.True(shown, String.Join(" // ", boxes))
+        Assert.Equal(3, errors)
     End Sub
 
     ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
@@ -1161,6 +1511,79 @@ Public Class StockJobsTests
         Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
         Assert.Equal({"000011"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
         Assert.DoesNotContain("query box", boxes)
+    End Sub
+
+    ' Job 23, the KNIG edition's receipt lines (Mat_Vlezni_Priemnici_Par → Mat_Vlezni_Priemnici_Stavki): a line whose cost
+    ' cell the user emptied cannot be saved; a new receipt then leaves no lines, document or journal entries behind, and
+    ' a stored receipt saved again keeps its lines, document and journal entries instead of losing them to a rebuilt one.
+    <Fact>
+    Public Sub A_KNIG_receipt_with_an_emptied_line_cell_is_not_saved_in_part()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20, 23.6)")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_DDVStapka) VALUES " &
+                   "('000005', 7, NOW(), '310100', '220001', 'P-7', 'F7', 1, '000011', 2, 50, 18), ('000005', 7, NOW(), '310100', '220001', 'P-7', 'F7', 2, '000012', 3, 20, 18)")
+        Exec(conn, "INSERT INTO mat_findok (Mat_FinDok_TipDok, Mat_FinDok_BrDok, Mat_FinDok_DataDok, Mat_FinDok_Dobavuvac, Mat_FinDok_BrFakturaVlez, Mat_FinDok_FID) VALUES ('000005', 7, CURDATE(), '220001', 'P-7', 'F7')")
+        Exec(conn, "INSERT INTO fin_stav (Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Dolzi, Fin_Stav_Pobaruva, Fin_Stav_pershkrim) VALUES ('310100', 160, 0, 'F7'), ('220001', 0, 160, 'F7')")
+        Dim id = CInt(Scalar(conn, "SELECT Mat_FinDok_ID FROM mat_findok"))
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 For Each lloj In {"Insert", "Update"}
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", lloj}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-7"}), ({"Par_Old_FID", "F7"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "BrDokUpdate", 7)
+                     SetM(f, "BrDokUpdateID", id)
+                     f.Show()
+                     If lloj = "Insert" Then TypeLines(f, {({"11", 2}), ({"12", 3})})
+                     ' the second line's cost cell, emptied: the grid keeps DBNull there
+                     Grid(f).Item(10, 1).Value = DBNull.Value
+                     Click(f, "Btn_Snimi")
+                 Next
+             End Sub, boxes)
+        Assert.True(boxes.Count = 2 AndAlso boxes.All(Function(b) b.Contains("InvalidCastException")), String.Join(" // ", boxes))
+        Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_ST_IN_FID ORDER BY Mat_ST_IN_Rbr SEPARATOR ' ') FROM mat_stavki_in")))
+        Assert.Equal(CLng(id), CLng(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_ID) FROM mat_findok")))
+        Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Fin_Stav_pershkrim SEPARATOR ' ') FROM fin_stav")))
+    End Sub
+
+    ' Job 23, a KNIG receipt paid in cash, with and without separate VAT lines (Firma_EdbMK 1 and 0): the supplier's
+    ' debit that settles it carries the partner analytic of its credit, so the supplier's balance under it is closed.
+    <Fact>
+    Public Sub A_KNIG_cash_receipt_settles_the_supplier_under_its_analytic()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('220100', 'Добавувачи'), ('310100', 'Магацин 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50, 59)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbmk = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 For Each ddv In {"1", "0"}
+                     settings("Firma_EdbMK") = ddv
+                     Dim f = Make("Mat_Vlezni_Priemnici_Stavki")
+                     For Each kv In {({"llojforme", "Insert"}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "K-" & ddv}), ({"Par_Analitika", "220100"}), ({"FakturasoDDV", "118"})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Now)
+                     SetM(f, "Par_PlatenoKesh", 1)
+                     f.Show()
+                     TypeLines(f, {({"11", 2})})
+                     Click(f, "Btn_Snimi")
+                 Next
+                 settings("Firma_EdbMK") = edbmk
+             End Sub, boxes)
+        Assert.True(boxes.Count = 0, String.Join(" // ", boxes))
+        Assert.Equal(2L, CLng(Scalar(conn, "SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '220001' AND Fin_Stav_Dolzi > 0")))
+        Assert.Equal("220100", CStr(Scalar(conn, "SELECT GROUP_CONCAT(DISTINCT Fin_Stav_SubAnal) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '220001'")))
     End Sub
 
 End Class

@@ -132,7 +132,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
 
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             cmd = New MySqlCommand
             tblKonta.Clear()
@@ -141,6 +141,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
             adptKonta.Fill(tblKonta)
 
             conn.Close()
+            End Using
             If tblKonta.Rows.Count = 1 Then
                 Return tblKonta.Rows(0).Item(0)
             Else
@@ -289,10 +290,13 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
 
         conn.Open()
+        Try
         adapter = New MySqlDataAdapter(sqlStr, conn)
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
         ' Warns when stock at the document date is zero or negative. The article is still filled
         ' in.
@@ -307,9 +311,9 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         dDatumNow = CDate(cmb_DataOD.Value)
 
-        ' The row is filled only under this setting. With any other value the lookup leaves the
-        ' row untouched.
-        If My.Settings.Prg_Odluka_NabCeni = 0 Then ' => ie imame Promenlivite Nabavni Ceni
+        ' The row is filled only under this setting and when the article is found. Otherwise the
+        ' lookup leaves the row untouched.
+        If My.Settings.Prg_Odluka_NabCeni = 0 AndAlso DT.Rows.Count > 0 Then ' => ie imame Promenlivite Nabavni Ceni
             DG.Item(1, Row).Value = DT.Rows(0).Item(1)
             DG.Item(2, Row).Value = DT.Rows(0).Item(2)
             DG.Item(3, Row).Value = DT.Rows(0).Item(4)
@@ -335,11 +339,11 @@ Partial Public Class Mat_Trebuvanje_Stavki
                 DG.Item(19, Row).Value = True
             End If
 
-            ' These three read column 13 as it stands before the next line overwrites it, so the
-            ' order matters.
-            DG.Item(6, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) ' pati na obrnato
-            DG.Item(10, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) 'DDV
-            DG.Item(12, Row).Value = DG.Item(5, Row).Value * ((DG.Item(13, Row).Value / 100) + 1) 'DDV
+            ' These three apply the rate in column 15. The next line then derives the VAT amount
+            ' from column 6, so the order matters.
+            DG.Item(6, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) ' pati na obrnato
+            DG.Item(10, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) 'DDV
+            DG.Item(12, Row).Value = DG.Item(5, Row).Value * ((DG.Item(15, Row).Value / 100) + 1) 'DDV
             DG.Item(13, Row).Value = (DG.Item(6, Row).Value - DG.Item(5, Row).Value) 'DDV
 
             DG.Item(16, Row).Value = DT.Rows(0).Item(0)
@@ -398,10 +402,13 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                " WHERE art.Art_NrIntern = @artikulli_id ; "
 
         conn.Open()
+        Try
         adapter = New MySqlDataAdapter(sqlStr, conn)
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
         ' Only whether any row exists matters here. When none does, the browse dialog opens with
         ' the typed code, and the chosen code returns through AABrowse.
@@ -432,12 +439,15 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                "WHERE art.Art_Emri LIKE @artikulli_emri AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID ;"
 
         conn.Open()
+        Try
         DT.Clear()
         adapter = New MySqlDataAdapter(sqlStr, conn)
         ' The trailing % makes this a prefix match on the article name.
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri & "%")
         adapter.Fill(DT)
+        Finally
         conn.Close()
+        End Try
 
 
         ' Exactly one result row is taken directly. None or several open the browse dialog seeded

@@ -158,9 +158,11 @@ Partial Public Class Mat_VlezniFakt_Par
 
             CONN.Close()
         Catch ex As Exception
-            ' On a load error the message is shown and the picker is bound to whatever the DataSet
-            ' holds.
+            ' On a load error the message is shown and the picker is left unbound.
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -203,6 +205,7 @@ Partial Public Class Mat_VlezniFakt_Par
             End If
         End If
 
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
 
@@ -258,6 +261,9 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -307,6 +313,9 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -376,6 +385,9 @@ Partial Public Class Mat_VlezniFakt_Par
             CONN.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If CONN IsNot Nothing Then CONN.Close()
         End Try
 
 
@@ -414,6 +426,7 @@ Partial Public Class Mat_VlezniFakt_Par
         frm1.Par_KupDob = "DZ"
 
         frm1.ShowDialog()
+        frm1.Dispose()
 
 
         ' Reloads the list so that a supplier added in the dialog can be picked right away.

@@ -19,7 +19,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQL
@@ -28,6 +28,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -45,7 +46,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQL
@@ -54,6 +55,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -131,7 +133,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -147,6 +149,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -157,7 +160,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -169,6 +172,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -192,7 +196,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         Dim SQLcmd As New MySqlCommand
 
         Try
-            Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using Conn As New MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             With SQLcmd
                 .CommandText = sSQCommand
@@ -204,6 +208,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             Conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -231,7 +236,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -247,6 +252,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -258,7 +264,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim SQLcmd As New MySqlCommand
 
             Try
-                Dim Conn As New MySqlConnection(My.Settings.DBConnStr)
+                Using Conn As New MySqlConnection(My.Settings.DBConnStr)
                 Conn.Open()
                 With SQLcmd
                     .CommandText = sSQCommand
@@ -270,6 +276,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                     .ExecuteNonQuery()
                 End With
                 Conn.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox(ex.ToString)
@@ -463,7 +470,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             ' recalculated. Clearing it recomputes them through Matematika_DDVMK_4_7.
             Case 23
                 'isOpremaClick '
-                If Me.DG.Item(19, RowIndex).Value = True Then
+                If Me.DG.Item(23, RowIndex).Value = True Then
                     Me.DG.Item(13, RowIndex).Value = 0
                     Me.DG.Item(14, RowIndex).Value = 0
                     Me.DG.Item(15, RowIndex).Value = 0
@@ -478,7 +485,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 End If
             Case 24
                 'isUsluga '
-                If Me.DG.Item(26, RowIndex).Value = True Then
+                If Me.DG.Item(24, RowIndex).Value = True Then
                     Me.DG.Item(13, RowIndex).Value = 0
                     Me.DG.Item(14, RowIndex).Value = 0
                     Me.DG.Item(15, RowIndex).Value = 0

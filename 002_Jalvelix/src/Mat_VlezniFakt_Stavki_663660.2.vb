@@ -292,7 +292,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim Cmd As MySqlCommand
             Dim SQLDA As MySqlDataAdapter
 
-            Dim MyConnection_konto As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection_konto As New MySqlConnection(My.Settings.DBConnStr)
             MyConnection_konto.Open()
 
             Cmd = New MySqlCommand
@@ -312,6 +312,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Else
                 Return ""
             End If
+            End Using
 
         Catch ex As Exception
             Return ""
@@ -358,10 +359,13 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                " WHERE art.Art_NrIntern = @artikulli_id AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
 
         MySqlConnection.Open()
+        Try
         SQLDA = New MySqlDataAdapter(sSql, MySqlConnection)
         SQLDA.SelectCommand.Parameters.AddWithValue("@artikulli_id", If(artikulli_id, ""))
         SQLDA.Fill(DtSet)
+        Finally
         MySqlConnection.Close()
+        End Try
 
         ' The browse form is seeded with the current cell value, not the parameter. Column 1 then
         ' gets whatever AABrowse holds after the dialog closes. This needs DG.CurrentRow to be
@@ -370,6 +374,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim frm2 As New Mat_VlezniFakturi_Art_Browse
             frm2.T_Art = DG(1, DG.CurrentRow.Index).Value
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
         Else
 
@@ -398,11 +403,14 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
         MySqlConnection.Open()
         DtSet.Clear()
 
+        Try
         SQLDA = New MySqlDataAdapter(sSql, MySqlConnection)
         SQLDA.SelectCommand.Parameters.AddWithValue("@artikulli_emri", If(artikulli_emri, ""))
         SQLDA.Fill(DtSet)
 
+        Finally
         MySqlConnection.Close()
+        End Try
 
         ' Zero matches and several matches both open the browse form. Only exactly one match is
         ' written straight into column 1.
@@ -411,6 +419,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             frm2.T_Art = artikulli_emri
 
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
 
 
@@ -423,6 +432,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
             Dim frm2 As New Mat_VlezniFakturi_Art_Browse
             frm2.T_Art = artikulli_emri
             frm2.ShowDialog()
+            frm2.Dispose()
             DG(1, DG.CurrentRow.Index).Value = AABrowse
         End If
 

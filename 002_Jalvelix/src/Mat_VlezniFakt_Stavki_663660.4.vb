@@ -52,18 +52,18 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             ' All inputs are read before any cell is written, because columns 4, 5
                             ' and 7 are both read and rewritten. A cell that CDbl cannot convert,
                             ' such as an empty string or DBNull, throws here. So does an invalid
-                            ' Row index. The empty Catch then ends the branch before anything is
-                            ' written, and the row keeps its previous values.
+                            ' Row index. The Catch then shows the error, and as the branch ends before
+                            ' anything is written, the row keeps its previous values.
                             M_Stapka_DDV = CDbl(DG(15, Row).Value)   'DDV vo procenti ODNOSNO  Stapka na DDV od Vlezniot ajtem
                             M_cena_bez_DDV = CDbl(DG(5, Row).Value)   'Cena pred popust
                             M_kolicina = CDbl(DG(4, Row).Value)    'Kolicina
                             M_Rabatposto = CDbl(DG(7, Row).Value)  'Rabat vo posto
                             M_ProdCenaBezDDV = CDbl(DG(30, Row).Value)  'Cena nabavna za principal ili product cena izlezna bez ddv
                             M_Prod_CenaSODDV = CDbl(DG(31, Row).Value)    'Cena izlezna So DDV
-                            ' The discount is taken from the net price, and the same amount is
-                            ' then taken off both the net and the gross total. Example: price 100,
+                            ' The discount is taken from the net price, and VAT is then applied
+                            ' to the discounted net unit price. Example: price 100,
                             ' quantity 10, VAT 18, discount 10 gives discount 100, gross price
-                            ' 118, net unit 90, gross unit (1180 - 100) / 10 = 108, input VAT 16.2
+                            ' 118, net unit 90, gross unit 90 × 1.18 = 106.2, input VAT 16.2
                             ' per unit and 162 in total. A quantity of 0 makes the unit prices
                             ' 0/0, which gives NaN in Double rather than an exception, so the
                             ' Catch does not stop the later steps.
@@ -73,7 +73,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '***********BezDDV bez popust*****VLEZ***********
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             '*************IZNOS Vlez BEZ DDV*****************
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             '*************IZNOS Vlez SO DDV*****************
@@ -141,6 +141,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     ' The input side here matches "663", but output VAT per unit and in total is
                     ' forced to 0. The gross sale total still uses column 31, and the margin still
@@ -160,7 +161,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             '***********BezDDV bez popust*****VLEZ***********
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
-                            M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
+                            M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             '*************IZNOS Vlez BEZ DDV*****************
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                             '*************IZNOS Vlez SO DDV*****************
@@ -221,6 +222,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
             ' Multi-rate rules: Opt_Dob_ddv decides whether VAT is added to the purchase price.
@@ -251,11 +253,9 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                             M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
                             '***********BezDDV popust*****IZLEZ************
                             If Opt_Dob_ddv.Value = 1 Then
-                                ' Here VAT is applied to the discounted net unit price. The
-                                ' single-rate branch instead subtracts the net discount from the
-                                ' gross total. For price 100, quantity 10, VAT 18 and discount 10,
-                                ' this gives 90 × 1.18 = 106.2, while the single-rate branch gives
-                                ' 108.
+                                ' Here VAT is applied to the discounted net unit price, as in the
+                                ' single-rate branch. For price 100, quantity 10, VAT 18 and
+                                ' discount 10, this gives 90 × 1.18 = 106.2.
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * ((M_Stapka_DDV / 100) + 1)
                             Else
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
@@ -326,6 +326,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                     ' The input side follows the multi-rate "663" rules, including Opt_Dob_ddv,
                     ' while output VAT is forced to 0 as in the single-rate "660" branch.
@@ -416,6 +417,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                                 DG(22, Row).Style.BackColor = Color.LightGray
                             End If
                         Catch ex As Exception
+                            MsgBox(ex.Message)
                         End Try
                 End Select
         End Select

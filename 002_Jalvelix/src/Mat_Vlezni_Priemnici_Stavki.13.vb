@@ -25,12 +25,12 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim datumvalutaBool As Boolean
         Dim datumvalutaDate As Date
 
+        Dim MyConn50 As MySqlConnection = Nothing
         Try
             Dim DolziSoIznos As Double
             Dim PobaruvaSoIznos As Double
 
 
-            Dim MyConn50 As MySqlConnection
             MyConn50 = New MySqlConnection(My.Settings.DBConnStr)
             Dim Command50 As New MySqlCommand
             Dim StrSql50 As String
@@ -123,6 +123,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn50 IsNot Nothing Then MyConn50.Close()
         End Try
 
     End Sub
@@ -141,8 +143,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -155,6 +157,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -166,8 +170,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -180,6 +184,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -194,8 +200,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Dim Command As New MySqlCommand
 
+        Dim MyConn As MySqlConnection = Nothing
         Try
-            Dim MyConn As MySqlConnection
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyConn.Open()
             With Command
@@ -208,6 +214,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Close()
         End Try
 
     End Sub
@@ -275,8 +283,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                 Dim Command51 As New MySqlCommand
 
 
+                Dim MyConn51 As MySqlConnection = Nothing
                 Try
-                    Dim MyConn51 As MySqlConnection
                     MyConn51 = New MySqlConnection(My.Settings.DBConnStr)
                     MyConn51.Open()
 
@@ -297,6 +305,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
+                Finally
+                    If MyConn51 IsNot Nothing Then MyConn51.Close()
                 End Try
 
             Else
@@ -311,8 +321,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Dim Command52 As New MySqlCommand
 
+                Dim MyConn52 As MySqlConnection = Nothing
                 Try
-                    Dim MyConn52 As MySqlConnection
                     MyConn52 = New MySqlConnection(My.Settings.DBConnStr)
                     MyConn52.Open()
 
@@ -330,6 +340,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                 Catch myerror As Exception
                     MsgBox(myerror.ToString)
+                Finally
+                    If MyConn52 IsNot Nothing Then MyConn52.Close()
                 End Try
 
             End If
@@ -345,8 +357,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
             Dim Command53 As New MySqlCommand
 
+            Dim MyConn53 As MySqlConnection = Nothing
             Try
-                Dim MyConn53 As MySqlConnection
                 MyConn53 = New MySqlConnection(My.Settings.DBConnStr)
                 MyConn53.Open()
 
@@ -365,6 +377,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
             Catch myerror As Exception
                 MsgBox(myerror.ToString)
+            Finally
+                If MyConn53 IsNot Nothing Then MyConn53.Close()
             End Try
 
         End If

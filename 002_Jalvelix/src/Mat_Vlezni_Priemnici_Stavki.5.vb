@@ -20,10 +20,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim K_Red As Integer
 
 
-        ' The account text must have at least three characters, otherwise Substring throws. Only
-        ' accounts starting with 660 compute a margin against an entered sale price. Every other
-        ' account takes the sale price from cost.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' Only accounts starting with 660 compute a margin against an entered sale price. Every
+        ' other account, and an account text shorter than three characters, takes the sale price
+        ' from cost.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             For K_Red = 0 To DG.Rows.Count - 1
                 ' Cells 4, 5, 16 and 19 must hold numbers and cell 7 must convert to Double. An
                 ' empty or non-numeric value there makes the conversion throw.
@@ -63,7 +63,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' unit net 90, costs 50 and 1000 give 4.5 per unit. A quantity of zero makes
                     ' the unit price 0/0, which is NaN for Double, and that NaN spreads into every
                     ' derived value of the row.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -186,7 +186,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' Same proportional cost split as above, for example unit net 90 with costs 50
                     ' over 1000 gives 4.5.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -276,9 +276,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
         Dim K_Red As Integer
 
 
-        ' The account text must be at least three characters long for Substring. The 660 prefix
-        ' selects the margin calculation against the entered sale price.
-        If txt_PR1_konto.Text.Substring(0, 3) = "660" Then
+        ' The 660 prefix selects the margin calculation against the entered sale price.
+        If txt_PR1_konto.Text.StartsWith("660") Then
             For K_Red = 0 To DG.Rows.Count - 1
                 If IsNumeric(DG.Rows(K_Red).Cells(1).Value) Then
 
@@ -313,7 +312,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' Equals unit net price times the ratio of txt_VkupTroshoci.Value to
                     ' Kthe_Iznosin(). A quantity of zero yields NaN here.
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
@@ -435,7 +434,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     'Cena bez Rabat bez DDV (edinecna trosok)
                     M_Edin_Cena_Bez_DDV = (M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina
 
-                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * ((Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
+                    M_EdinTrosak = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (If(Kthe_Iznosin() = 0, 0, Me.txt_VkupTroshoci.Value / Kthe_Iznosin()) * 100 / 100 + 1) - ((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina))
                     ' edinecna cena so ddv
 
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak

@@ -65,7 +65,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -75,11 +75,13 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
-        ' The binding runs after the Try, so a failed load still binds the combo to an empty
-        ' DataSet once the error has been shown.
+        ' The binding runs after the Try and is skipped when the load fails, once the error has
+        ' been shown.
         cmb_ProdMesto1.DataSource = ibase
         cmb_ProdMesto1.DataMember = ""
         cmb_ProdMesto1.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
@@ -110,7 +112,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -120,8 +122,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Analitika.DataSource = ibase
         cmb_Analitika.DataMember = ""
@@ -176,7 +180,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -186,8 +190,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_usluga.DataSource = ibase
         cmb_usluga.DataMember = ""
@@ -221,7 +227,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Try
 
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
 
@@ -281,8 +287,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                 ibase.Tables(0).Rows.Add(nov_row)
             End If
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_vrsta_Dok.DataSource = ibase
         cmb_vrsta_Dok.DataMember = ""
@@ -320,7 +328,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -330,8 +338,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Dobavuvac.DataSource = ibase
         cmb_Dobavuvac.DataMember = ""
@@ -358,7 +368,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         Dim ibase = New System.Data.DataSet
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -368,8 +378,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.Fill(ibase, "TABELA")
 
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Kamata.DataSource = ibase
         cmb_Kamata.DataMember = ""
@@ -464,7 +476,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
 
         Try
             Dim conStr As String = My.Settings.DBConnStr
-            Dim conn As New MySqlConnection(conStr)
+            Using conn As New MySqlConnection(conStr)
             conn.Open()
             Dim cmd As MySqlCommand = New MySqlCommand
             ibase.Clear()
@@ -476,6 +488,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             adapt.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdok, ""))
             adapt.Fill(ibase, "TABELA")
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
