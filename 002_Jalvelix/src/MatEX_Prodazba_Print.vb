@@ -20,11 +20,7 @@ Partial Public Class MatEX_Prodazba_Print
     Private Function LoadLogo() As Image
         Dim path As String = Variables.AppStartup & "\" & My.Settings.Firma_Emri & ".jpg"
         If _logo Is Nothing OrElse _logoPath <> path Then
-            Using ms As New IO.MemoryStream(IO.File.ReadAllBytes(path))
-                Using img As Image = Image.FromStream(ms)
-                    _logo = New Bitmap(img)
-                End Using
-            End Using
+            _logo = Byte2Image(IO.File.ReadAllBytes(path))
             _logoPath = path
         End If
         Return _logo
