@@ -406,7 +406,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             If M_Gar_cen <> 0 Then
                 ' The guaranteed minimum overrides the discount: the gross price is raised to the
                 ' floor and the discount is worked back from it. Example: net 100, rate 18, floor
-                ' 110 gives net 93.22, discount 6.78 and discount percent 6.78.
+                ' 110 gives net 93.22, discount 6.78 per unit and discount percent 6.78.
                 If M_ProdCena_soDDV < M_Gar_cen Then
                     M_ProdCena_soDDV = M_Gar_cen
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
