@@ -109,8 +109,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                     Case "663550"
                         ' The old records are removed before the new ones are written. The sales
-                        ' ledger entry is deleted whatever the point of sale type. Each delete
-                        ' shows its own error, and a failed delete stops the steps after it.
+                        ' ledger entry is deleted whatever the point of sale type. The journal and
+                        ' header deletes each show their own error, and a failure of either stops
+                        ' the steps after it.
                         brisenje_Greska = False
                         Delete_Nagol_Old(Me.Par_OldFID)
                         If brisenje_Greska Then Exit Sub
