@@ -122,8 +122,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 End If
 
                 If rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value) <> 0 Then
-                    ' The guard and the amount posted both use only
-                    ' the goods sum.
+                    ' The guard and the amount posted both use only the goods sum.
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
