@@ -37,10 +37,9 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                        , ByVal Mat_Uslugi As Byte _
                        , ByVal DataOra As String)
 
-        ' Any failure, including open, insert or parameter errors, is shown as a message and
-        ' swallowed. Callers carry on as if the row was saved.
-        Try
-            Using sqlConnection1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+        ' Any failure, including open, insert or parameter errors, goes on to the caller, which
+        ' shows it, removes the rows already written and stops the save.
+        Using sqlConnection1 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim Update As String
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -117,10 +116,7 @@ Partial Public Class Mat_VlezniFakt_Stavki_663660
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
-            End Using
-        Catch myerror As Exception
-            MsgBox(myerror.ToString)
-        End Try
+        End Using
 
     End Sub
 
