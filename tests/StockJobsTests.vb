@@ -454,12 +454,9 @@ Public Class StockJobsTests
                  SetM(f, "Par_DatumPlateno", Now.Date)
                  f.Show()
                  Dim g = Grid(f)
-                 Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
                  g.Rows.Add()
                  For Each c In {({1, "11"}), ({4, 0}), ({6, 118})}
-                     g.CurrentCell = g.Item(CInt(c(0)), 0)
-                     g.Item(CInt(c(0)), 0).Value = c(1)
-                     edit.Invoke(f, {g, New DataGridViewCellEventArgs(CInt(c(0)), 0)})
+                     EditCell(f, CInt(c(0)), 0, c(1))
                      neto.Add(g.Item(9, 0).Value)
                  Next
                  f.Close()
@@ -535,12 +532,9 @@ Public Class StockJobsTests
                      SetM(f, "Par_TransportIznos", 10.0)
                      f.Show()
                      Dim g = Grid(f)
-                     Dim edit = f.GetType().GetMethod("DG_CellEndEdit1", Any)
                      Dim typeCell = Sub(r As Integer, c As Integer, v As Object)
                                     If r = g.Rows.Count - 1 Then g.Rows.Add()
-                                    g.CurrentCell = g.Item(c, r)
-                                    g.Item(c, r).Value = v
-                                    edit.Invoke(f, {g, New DataGridViewCellEventArgs(c, r)})
+                                    EditCell(f, c, r, v)
                                 End Sub
                      Dim cell = Function(c As Integer, r As Integer) CDbl(g.Item(c, r).Value)
                      typeCell(0, 1, "12")
@@ -929,9 +923,10 @@ Public Class StockJobsTests
     ''' <summary>Types a value into a cell of an items form's grid and ends the edit as the form's CellEndEdit ends it.</summary>
     Private Shared Sub EditCell(f As Form, column As Integer, row As Integer, value As Object)
         Dim g = Grid(f)
+        Dim edit = If(f.GetType().GetMethod("DG_CellEndEdit", Any), f.GetType().GetMethod("DG_CellEndEdit1", Any))
         g.CurrentCell = g.Item(column, row)
         g.Item(column, row).Value = value
-        f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(column, row)})
+        edit.Invoke(f, {g, New DataGridViewCellEventArgs(column, row)})
     End Sub
 
     ' Job 19 in the KNIG edition (Mat_Kalkulacija → Mat_VlezniFakt_Par → Mat_VlezniFakt_Stavki_663660), a VAT-registered
@@ -1083,12 +1078,8 @@ Public Class StockJobsTests
                          SetM(f, "Par_Dobavuvac_DDV", 1)
                          f.Show()
                          TypeLines(f, {({"11", 10})})
-                         Dim g = Grid(f)
-                         Dim edit = f.GetType().GetMethod("DG_CellEndEdit", Any)
                          For Each c In If(place = "663100", {({15, 18}), ({7, 10})}, {({15, 18}), ({7, 10}), ({5, 50})})
-                             g.CurrentCell = g.Item(c(0), 0)
-                             g.Item(c(0), 0).Value = c(1)
-                             edit.Invoke(f, {g, New DataGridViewCellEventArgs(c(0), 0)})
+                             EditCell(f, c(0), 0, c(1))
                          Next
                          lines.AddRange(Rows(f))
                          f.Close()
