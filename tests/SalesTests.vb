@@ -762,7 +762,6 @@ Public Class SalesTests
             Assert.True(shown, "the 18 % row with the base is shown")
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)
-
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
     End Sub
@@ -1116,7 +1115,6 @@ Public Class SalesTests
             Assert.Equal("Blagodarime" & vbCrLf & "Сите Цени на Артиклите се прикажани без ДДВ.", tekst)
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
-
         End Try
     End Sub
 
@@ -1147,7 +1145,6 @@ Public Class SalesTests
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
             Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
-
         End Try
     End Sub
 
