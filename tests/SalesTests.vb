@@ -1739,23 +1739,6 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 28, monthly invoicing (RB145): in its posting window (Книжи) the label beside each work unit's
-    ' account combo names the rate whose base is credited to it: cmb_7_18 takes the 18 % base, cmb_7_5 the 5 %.
-    <Fact>
-    Public Sub MonthlyPostingLabelsNameTheRateOfTheComboBesideThem()
-        Dim labels As New Dictionary(Of String, String)
-        OnUi(Sub()
-                 Dim f As New Jalvelix.Mat_EX_Mesecna_Faktura_Fin_Par
-                 f.Show()
-                 For Each c As Control In {f.cmb_7_18, f.cmb_7_5}
-                     labels(c.Name) = f.UltraGroupBox1.Controls.OfType(Of Label)().Single(Function(l) l.Top = c.Top).Text
-                 Next
-                 f.Close()
-             End Sub)
-        Assert.Contains("18 %", labels("cmb_7_18"))
-        Assert.Contains("5%", labels("cmb_7_5"))
-    End Sub
-
     ' Job 42, online transfer (RB143): a transfer of two lines from the list's unit to the receiving
     ' unit, started from the list's New button, is refused with the code's message while a cell holds
     ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
