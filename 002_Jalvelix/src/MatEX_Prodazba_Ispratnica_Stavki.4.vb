@@ -299,7 +299,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(8)
                             DG(11, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(12, _RowIndex).Value = table_Art.Rows(0).Item(8)
-                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(8)
+                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(8) - table_Art.Rows(0).Item(7)
                         End If
                     End If
 
@@ -403,7 +403,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG(10, _RowIndex).Value = table_Art.Rows(0).Item(8)
                             DG(11, _RowIndex).Value = table_Art.Rows(0).Item(7)
                             DG(12, _RowIndex).Value = table_Art.Rows(0).Item(8)
-                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(7) - table_Art.Rows(0).Item(8)
+                            DG(13, _RowIndex).Value = table_Art.Rows(0).Item(8) - table_Art.Rows(0).Item(7)
                         End If
 
                     End If
