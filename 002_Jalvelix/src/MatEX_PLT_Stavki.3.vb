@@ -410,9 +410,9 @@ Partial Public Class MatEX_PLT_Stavki
             ' Only an exact single match yields a name. No match or duplicate account rows give
             ' "".
             If Nama_dt.Rows.Count = 1 Then
-                    Return Nama_dt.Rows(0).Item(0)
+                Return Nama_dt.Rows(0).Item(0)
             Else
-                    Return ""
+                Return ""
             End If
             End Using
         Catch ex As Exception

@@ -22,9 +22,9 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
             ' No match or several matches return an empty string. After an exception the message
             ' is shown and the function returns Nothing.
             If dt.Rows.Count = 1 Then
-                    Return dt.Rows(0)(0)
+                Return dt.Rows(0)(0)
             Else
-                    Return ""
+                Return ""
             End If
             End Using
         Catch ex As Exception
