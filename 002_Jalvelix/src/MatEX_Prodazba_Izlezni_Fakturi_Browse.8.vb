@@ -301,7 +301,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
 
         ' The logo must be a .jpg named exactly as Firma_Emri in the AppStartup folder.
         ' Image.FromFile throws if the file is missing, and nothing here catches it.
-        report.PictureBox1.Value = Drawing.Image.FromFile((AppStartup) & "\" & My.Settings.Firma_Emri & ".jpg")
+        Using img As Drawing.Image = Drawing.Image.FromFile((AppStartup) & "\" & My.Settings.Firma_Emri & ".jpg")
+            report.PictureBox1.Value = New Drawing.Bitmap(img)
+        End Using
 
         Dim instanceReportSource As New Telerik.Reporting.InstanceReportSource()
         instanceReportSource.ReportDocument = report
