@@ -58,9 +58,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
             cn.Close()
             End Using
         Catch ex As Exception
-            ' On failure the message is shown and the combo is still bound, to a DataSet with no
-            ' table.
+            ' On failure the message is shown and the combo is left unbound.
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_komercialist.DataSource = dsCombo
         cmb_komercialist.DataMember = ""
@@ -220,6 +220,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_ProdMesto.DataSource = dsCombo
         cmb_ProdMesto.DataMember = ""
@@ -269,6 +270,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_Prodmesto2.DataSource = dsCombo
         cmb_Prodmesto2.DataMember = ""
