@@ -6,6 +6,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Mat_Zal_Browse
     Inherits System.Windows.Forms.Form
 
+    Private _gabimPrint As Boolean
+
     ''' <summary>
     ''' Prints only when the grid has rows; the stock table is rebuilt from the grid on every print,
     ''' so the report shows exactly the rows listed at that moment.
@@ -13,8 +15,10 @@ Partial Public Class Mat_Zal_Browse
     Private Sub UltraButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltraButton1.Click
         If DG.Rows.Count > 0 Then
             ' This drops and recreates mat_zaliha, so each print starts from an empty table. If
-            ' this fails, a message is shown and the inserts below still run.
+            ' this fails, a message is shown and the print stops.
+            _gabimPrint = False
             krijo_DB_Zaliha()
+            If _gabimPrint Then Exit Sub
             Dim Rindi As MatEX_Prodazba_Print
             Dim LokacionID As String = cmb_ProdMesto.Value
             ' Only the first three characters choose the column set below, so the location value
@@ -65,6 +69,7 @@ Partial Public Class Mat_Zal_Browse
                         incizoStavki(DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, _
                                       DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, CInt(DG.Item(8, i).Value), DG.Item(15, i).Value, DG.Item(16, i).Value)
                 End Select
+                If _gabimPrint Then Exit Sub
             Next
             Rindi = New MatEX_Prodazba_Print()
             ' The inner join on artgrup keeps only rows whose Zal_GrupaArt matches an ArtGrup_ID;
@@ -98,7 +103,7 @@ Partial Public Class Mat_Zal_Browse
         Try
             ' Each row opens and closes its own connection, so a print of N rows makes N round
             ' trips.
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim command As New MySqlCommand
 
             Dim strsql As String = "INSERT INTO mat_zaliha ( Zal_ProdMesto, Zal_Art_Sifra, Zal_Art_Emri, Zal_Vlez, Zal_Izlez, Zal_Zaliha, Zal_Cena, Zal_Vrednost, Zal_GrupaArt, Zal_Vlez_Vrednost, Zal_Izlez_Vrednost  ) " & _
@@ -122,11 +127,12 @@ Partial Public Class Mat_Zal_Browse
 
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
-            ' A failed insert only shows the exception text. The caller moves on to the next row,
-            ' so the report can be missing rows without stopping.
+            ' A failed insert shows the exception text and marks the print as failed, so the
+            ' caller stops before printing.
             MsgBox(ex.ToString)
+            _gabimPrint = True
         Finally
         End Try
     End Sub
@@ -136,7 +142,7 @@ Partial Public Class Mat_Zal_Browse
     ''' </summary>
     Public Sub krijo_DB_Zaliha()
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim command As New MySqlCommand
 
             ' DROP and CREATE go to MySQL as one batch of two statements. Zal_Art_Sifra allows 6
@@ -164,9 +170,10 @@ Partial Public Class Mat_Zal_Browse
                 .Connection = conn
                 .ExecuteNonQuery()
             End With
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            _gabimPrint = True
         Finally
         End Try
     End Sub
