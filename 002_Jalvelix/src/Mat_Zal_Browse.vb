@@ -39,7 +39,7 @@ Partial Public Class Mat_Zal_Browse
         objDataSet = New DataSet
 
         Try
-            Dim objConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using objConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim objDataAdapter As MySqlDataAdapter
             Dim objCommand As New MySqlCommand
             Dim dRow As DataRow
@@ -80,6 +80,7 @@ Partial Public Class Mat_Zal_Browse
 
 
             End If
+            End Using
         Catch ex As Exception
             ' Errors are only shown in a message box. Execution then goes on to bind whatever the
             ' DataSet holds.
@@ -121,7 +122,7 @@ Partial Public Class Mat_Zal_Browse
 
 
         Try
-            Dim objConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using objConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim objDataAdapter As MySqlDataAdapter
 
             Dim objCommand As New MySqlCommand
@@ -134,6 +135,7 @@ Partial Public Class Mat_Zal_Browse
             objDataAdapter.Fill(objDataSet, "TABELA")
 
             objConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -420,7 +422,7 @@ Partial Public Class Mat_Zal_Browse
                 DG.Columns(17).Visible = True
                 DG.Columns(17).DisplayIndex = 6
             Else
-                DG.Columns(17).Visible = True
+                DG.Columns(17).Visible = False
             End If
 
 
@@ -469,7 +471,7 @@ Partial Public Class Mat_Zal_Browse
 
 
         Try
-            Dim objConn As New MySqlConnection(My.Settings.DBConnStr)
+            Using objConn As New MySqlConnection(My.Settings.DBConnStr)
             Dim objDataAdapter As MySqlDataAdapter
 
             Dim objCommand As New MySqlCommand
@@ -490,6 +492,7 @@ Partial Public Class Mat_Zal_Browse
             objDataSet.Tables(0).Rows.Add(dRow)
 
             objConn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
