@@ -5,12 +5,15 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Plt_PDDGI_StavkiKomplet
     Inherits System.Windows.Forms.Form
 
+    Private fshirjaDeshtoi As Boolean
+
     Private Sub btn_SnimiDrugi_Click(sender As Object, e As EventArgs) Handles btn_SnimiDrugi.Click
         If DG2.Rows.Count > 0 Then
             For i = 0 To DG2.Rows.Count - 1
                 ' Every row that already holds a numeric ID in column 10 is deleted before the
                 ' inserts run. This way saving replaces stored rows instead of duplicating them.
                 fshej_Drugi()
+                If fshirjaDeshtoi Then Exit Sub
                 If Not DG2.Item(0, i).Value = Nothing Then
                     Dim placeholder As String
                     placeholder = DG2.Item(0, i).Value
@@ -79,13 +82,14 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     End Sub
 
     ''' <summary>
-    ''' Uses one connection for all rows. Errors are only shown in a message box, so the caller
-    ''' carries on with its inserts.
+    ''' Uses one connection for all rows. Errors are shown in a message box and set fshirjaDeshtoi,
+    ''' so the caller stops before its inserts.
     ''' </summary>
     Sub fshej_Drugi()
 
+        fshirjaDeshtoi = False
         Try
-            Dim mycn4 As New MySqlConnection(sqlserver)
+            Using mycn4 As New MySqlConnection(sqlserver)
             Dim cmd4 As New MySqlCommand
             Dim sql_str4 As String
 
@@ -104,7 +108,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                 End If
             Next
             mycn4.Close()
+            End Using
         Catch ex As Exception
+            fshirjaDeshtoi = True
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -114,8 +120,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
     ''' </summary>
     Sub fshej_Drugi_njo(pddgiid As Integer)
 
+        fshirjaDeshtoi = False
         Try
-            Dim mycn4 As New MySqlConnection(sqlserver)
+            Using mycn4 As New MySqlConnection(sqlserver)
             Dim cmd4 As New MySqlCommand
             Dim sql_str4 As String
 
@@ -130,7 +137,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
 
 
             mycn4.Close()
+            End Using
         Catch ex As Exception
+            fshirjaDeshtoi = True
             MsgBox(ex.ToString)
         End Try
     End Sub
@@ -147,7 +156,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                     Case Is = Keys.Delete
                         If IsNumeric(DG2.Item(10, DG2.CurrentRow.Index).Value) Then
                             fshej_Drugi_njo(DG2.Item(10, DG2.CurrentRow.Index).Value)
-                            DG2.Rows.Remove(DG2.CurrentRow)
+                            If Not fshirjaDeshtoi Then DG2.Rows.Remove(DG2.CurrentRow)
                         End If
                 End Select
             End If
@@ -198,8 +207,13 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         Da4 = New MySqlDataAdapter(qkemi, mycn4)
         Da4.SelectCommand.Parameters.AddWithValue("@edb", EDBJA)
         Dt4.Clear()
-        Da4.Fill(Dt4)
-        mycn4.Close()
+        Try
+            Da4.Fill(Dt4)
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        Finally
+            mycn4.Close()
+        End Try
 
         If Dt4.Rows.Count > 0 Then
             For i = 0 To Dt4.Rows.Count - 1
