@@ -35,6 +35,9 @@ Partial Public Class Plt_Buxhet_Firma
             objConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
+        Finally
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
 
         Me.c_OznakaZO.DataSource = objDataSet
@@ -86,6 +89,7 @@ Partial Public Class Plt_Buxhet_Firma
             objConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.c_vidObvrz.DataSource = objDataSet
@@ -229,13 +233,13 @@ Partial Public Class Plt_Buxhet_Firma
                 sqlConnection.Close()
             End Try
         Catch objException As Exception
-
+            MsgBox(objException.Message)
         End Try
     End Sub
 
     ''' <summary>
     ''' Inserts a new plt_firma row from the form. Firma_ID is not in the column list, so its value
-    ''' comes from the database, and t_sifra is not filled in here.
+    ''' comes from the database, and t_sifra is filled from it after the insert.
     ''' </summary>
     Sub incizo_DB()
         Dim sqlInsert As String
@@ -310,6 +314,7 @@ Partial Public Class Plt_Buxhet_Firma
                                   " ) "
 
             sqlConnection.Open()
+            Try
             With sqlCommand
 
                 .CommandText = sqlInsert
@@ -347,10 +352,13 @@ Partial Public Class Plt_Buxhet_Firma
 
 
                 .ExecuteNonQuery()
+                t_sifra.Text = .LastInsertedId.ToString()
 
             End With
 
+            Finally
             sqlConnection.Close()
+            End Try
 
         Catch objException As Exception
 
@@ -479,5 +487,6 @@ Partial Public Class Plt_Buxhet_Firma
                 Return True
             End If
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 End Class
