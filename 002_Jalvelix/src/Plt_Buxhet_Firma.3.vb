@@ -10,7 +10,7 @@ Partial Public Class Plt_Buxhet_Firma
 
         Dim cmd As MySqlCommand = New MySqlCommand()
         Dim connetionString As String
-        Dim connection As MySqlConnection
+        Dim connection As MySqlConnection = Nothing
 
         connetionString = "server=" & My.Settings.Prg_Server & ";User Id=" _
         & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
@@ -34,6 +34,8 @@ Partial Public Class Plt_Buxhet_Firma
             ' Errors are only shown, not rethrown, so the caller reloads the list even after a
             ' failed delete.
             MsgBox(ex.ToString)
+        Finally
+            If connection IsNot Nothing Then connection.Dispose()
         End Try
     End Sub
 
@@ -43,10 +45,12 @@ Partial Public Class Plt_Buxhet_Firma
         response = MessageBox.Show("Дали сте сигурни дека сакате да избришете фирма", "Внимание", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If response = DialogResult.No Then
         ElseIf response = DialogResult.Yes Then
-            ' The Text is implicitly converted to Integer here; non-numeric text throws before
-            ' Delete_Firma's Try block runs.
-            Delete_Firma(t_sifra.Text)
-            mbush_DG()
+            ' The Text is parsed to Integer here; empty or non-numeric text skips the delete.
+            Dim firmaId As Integer
+            If Integer.TryParse(t_sifra.Text, firmaId) Then
+                Delete_Firma(firmaId)
+                mbush_DG()
+            End If
         End If
     End Sub
 
