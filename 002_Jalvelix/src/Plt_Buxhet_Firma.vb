@@ -41,10 +41,10 @@ Partial Public Class Plt_Buxhet_Firma
                                     ";password=" & My.Settings.Prg_Password & _
                                     "; Persist Security Info=True;database=jalvelix_system;"
 
+        Dim cn As New MySqlConnection(LidhjaMysql)
         Try
             '' ekzekutimi i komandes SQL
 
-            Dim cn As New MySqlConnection(LidhjaMysql)
             Dim dt As New DataTable
             cn.Open()
             dt.Clear()
@@ -78,6 +78,8 @@ Partial Public Class Plt_Buxhet_Firma
             ' Load failures are shown in full, including the stack trace.
             MsgBox(ex.ToString)
 
+        Finally
+            cn.Close()
         End Try
 
 
@@ -135,6 +137,7 @@ Partial Public Class Plt_Buxhet_Firma
                     t_identifikator.Text = ""
                     t_Programa.Text = ""
                     t_razdel.Text = ""
+                    t_trzorsmetka.Text = ""
                     t_Ziro1.Text = ""
                     t_Deponent1.Text = ""
                     t_ziro2.Text = ""
@@ -185,13 +188,11 @@ Partial Public Class Plt_Buxhet_Firma
                                     ";password=" & My.Settings.Prg_Password & _
                                     "; Persist Security Info=True;database=jalvelix_system;"
 
-        ' Every column read below must be non-NULL. A DBNull assigned to Text throws, the fill
-        ' stops at that field, and the empty Catch hides it, so the later fields keep their old
-        ' values.
+        ' A NULL column read below leaves its text field empty.
+        Dim cn As New MySqlConnection(LidhjaMysql)
         Try
             '' ekzekutimi i komandes SQL
 
-            Dim cn As New MySqlConnection(LidhjaMysql)
             Dim dt As New DataTable
             cn.Open()
             dt.Clear()
@@ -210,19 +211,19 @@ Partial Public Class Plt_Buxhet_Firma
                 ' Items are read by their position in the SELECT list above, counted from 0. For
                 ' example, Item(9) is Firma_Tel, Item(20) is Firma_SifOpstina and Item(32) is
                 ' Firma_Depo3. Adding or reordering a column shifts every index after it.
-                t_sifra.Text = dt.Rows(0).Item(0)
-                t_naziv.Text = dt.Rows(0).Item(1)
-                t_adresa.Text = dt.Rows(0).Item(2)
-                t_adresabr.Text = dt.Rows(0).Item(3)
-                t_posta.Text = dt.Rows(0).Item(4)
-                t_tel.Text = dt.Rows(0).Item(9)
-                t_edb.Text = dt.Rows(0).Item(11)
-                t_email.Text = dt.Rows(0).Item(7)
-                t_faks.Text = dt.Rows(0).Item(10)
-                t_grad.Text = dt.Rows(0).Item(5)
-                T_kontakt.Text = dt.Rows(0).Item(18)
-                t_matbr.Text = dt.Rows(0).Item(12)
-                t_TelKontakt.Text = dt.Rows(0).Item(21)
+                t_sifra.Text = dt.Rows(0).Item(0) & ""
+                t_naziv.Text = dt.Rows(0).Item(1) & ""
+                t_adresa.Text = dt.Rows(0).Item(2) & ""
+                t_adresabr.Text = dt.Rows(0).Item(3) & ""
+                t_posta.Text = dt.Rows(0).Item(4) & ""
+                t_tel.Text = dt.Rows(0).Item(9) & ""
+                t_edb.Text = dt.Rows(0).Item(11) & ""
+                t_email.Text = dt.Rows(0).Item(7) & ""
+                t_faks.Text = dt.Rows(0).Item(10) & ""
+                t_grad.Text = dt.Rows(0).Item(5) & ""
+                T_kontakt.Text = dt.Rows(0).Item(18) & ""
+                t_matbr.Text = dt.Rows(0).Item(12) & ""
+                t_TelKontakt.Text = dt.Rows(0).Item(21) & ""
 
                 ' The combos take the stored IDs, so Firma_SifOpstina must match an Opstina_ID and
                 ' Firma_Pov_Br must match a plt_Povik_ID from the lists loaded by the lookup
@@ -232,17 +233,17 @@ Partial Public Class Plt_Buxhet_Firma
                 c_povbr.Value = dt.Rows(0).Item(17)
                 c_vidObvrz.Value = dt.Rows(0).Item(19)
 
-                t_rkb.Text = dt.Rows(0).Item(22)
-                t_identifikator.Text = dt.Rows(0).Item(23)
-                t_Programa.Text = dt.Rows(0).Item(24)
-                t_razdel.Text = dt.Rows(0).Item(25)
-                t_trzorsmetka.Text = dt.Rows(0).Item(26)
-                t_Ziro1.Text = dt.Rows(0).Item(27)
-                t_Deponent1.Text = dt.Rows(0).Item(28)
-                t_ziro2.Text = dt.Rows(0).Item(29)
-                t_deponent2.Text = dt.Rows(0).Item(30)
-                t_ziro3.Text = dt.Rows(0).Item(31)
-                t_deponent3.Text = dt.Rows(0).Item(32)
+                t_rkb.Text = dt.Rows(0).Item(22) & ""
+                t_identifikator.Text = dt.Rows(0).Item(23) & ""
+                t_Programa.Text = dt.Rows(0).Item(24) & ""
+                t_razdel.Text = dt.Rows(0).Item(25) & ""
+                t_trzorsmetka.Text = dt.Rows(0).Item(26) & ""
+                t_Ziro1.Text = dt.Rows(0).Item(27) & ""
+                t_Deponent1.Text = dt.Rows(0).Item(28) & ""
+                t_ziro2.Text = dt.Rows(0).Item(29) & ""
+                t_deponent2.Text = dt.Rows(0).Item(30) & ""
+                t_ziro3.Text = dt.Rows(0).Item(31) & ""
+                t_deponent3.Text = dt.Rows(0).Item(32) & ""
 
             End If
 
@@ -250,6 +251,8 @@ Partial Public Class Plt_Buxhet_Firma
             DG.Focus()
         Catch ex As Exception
 
+        Finally
+            cn.Close()
         End Try
 
 
@@ -273,8 +276,8 @@ Partial Public Class Plt_Buxhet_Firma
 
         Dim sqlDa As MySqlDataAdapter
 
+        Dim cn As New MySqlConnection(LidhjaMysql)
         Try
-            Dim cn As New MySqlConnection(LidhjaMysql)
 
             cn.Open()
 
@@ -288,6 +291,8 @@ Partial Public Class Plt_Buxhet_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            cn.Close()
         End Try
 
 
@@ -332,8 +337,8 @@ Partial Public Class Plt_Buxhet_Firma
 
         Dim sqlDa As MySqlDataAdapter
 
+        Dim cn As New MySqlConnection(LidhjaMysql)
         Try
-            Dim cn As New MySqlConnection(LidhjaMysql)
 
             cn.Open()
 
@@ -347,6 +352,8 @@ Partial Public Class Plt_Buxhet_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            cn.Close()
         End Try
 
 
