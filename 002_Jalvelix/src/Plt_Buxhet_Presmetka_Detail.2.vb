@@ -17,7 +17,9 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
             ctest.ShowDialog()
             ' The total is read back after the dialog closes, so changes made there are counted
             ' before the overall deductions and net payout are recomputed.
-            tm_OdbDrugi.Value = Kthe_Odbitovi_Vkupno(Par_SubjektId, t_embg.Text)
+            Dim odbVkupno As Object = Kthe_Odbitovi_Vkupno(Par_SubjektId, t_embg.Text)
+            If odbVkupno Is Nothing Then Exit Sub
+            tm_OdbDrugi.Value = odbVkupno
             tm_OdbVkupno.Value = tm_OdbDrugi.Value + tm_OdbOsig.Value + tm_OdbSindVred.Value + tm_OdbSponz.Value + tm_OdbSudZab.Value
             tm_NetoIsplata.Value = tm_NetoPlata.Value - tm_OdbVkupno.Value
         End If
@@ -57,7 +59,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
                 " AND ((OdbDoDatum BETWEEN '" & Format(DtD, "yyyy-MM-dd") & "' AND '" & Format(DtOd, "yyyy-MM-dd") & "' OR OdbDoDatum >= '" & Format(DtOd, "yyyy-MM-dd") & "') " & _
                 "AND (OdbOdDatum <= '" & Format(DtOd, "yyyy-MM-dd") & "') OR OdbDoDatum IS NULL) "
 
-            Dim Connection As New MySqlConnection(sqlserver)
+            Using Connection As New MySqlConnection(sqlserver)
             Dim da As MySqlDataAdapter
             Dim dt As New DataTable
             Connection.Open()
@@ -73,6 +75,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
             Else
                 Return 0
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -85,7 +88,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
         sqlkthe_subjekt = "SELECT plt_firma.Firma_Emri FROM plt_firma WHERE plt_firma.Firma_ID =  @subjektiid"
 
         Try
-            Dim Connection As New MySqlConnection(sqlserver)
+            Using Connection As New MySqlConnection(sqlserver)
             Dim da As MySqlDataAdapter
             Dim dt As New DataTable
             Connection.Open()
@@ -97,6 +100,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
             Connection.Close()
 
             Return NotNull(dt.Rows(0).Item(0), 0)
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
