@@ -18,6 +18,8 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     Dim Pod_Oslobod As Double
     Dim Pod_Casovi As Double
     Dim neto_Plata_Global As Double
+    Dim neto_Plata_Osnova As Double
+    Dim neto_Plata_Rezultat As Double
     ''' <summary>
     ''' Set by Kal_Rogen_Puntor_Prej_Neto on each call and read afterwards (min_OslbCas is shown as
     ''' tm_Oslob), so they only hold values after that call has run.
@@ -124,6 +126,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
                 End If
             End If
 
+            If t_casoviRabota.Value > 0 Then
             C_VkupniCasovi = t_casoviRabota.Value - T_PddCasovi.Value
             C_PdD_Presmetaj_Casovi = t_casoviRabota.Value - C_VkupniCasovi
             C_VkupniCasoviZaPres = (neto_Plata_Global / t_casoviRabota.Value) * C_VkupniCasovi
@@ -134,6 +137,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
             t_VidStazVkupno.Value = C_VkupniCasoviZaPres
 
             Call Mamatika()
+            End If
         End If
     End Sub
 
@@ -142,7 +146,8 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
     End Sub
 
     Private Sub t_Bol_Subjekt_Casa_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_Bol_Subjekt_Casa.Leave
-        Dim _NetoPLata_Global As Double = neto_Plata_Global
+        If neto_Plata_Global <> neto_Plata_Rezultat Then neto_Plata_Osnova = neto_Plata_Global
+        Dim _NetoPLata_Global As Double = neto_Plata_Osnova
         ' Whole sick-leave hours; a fractional entry is rounded when assigned to Integer.
         Dim C_Bol_Cas_Leave As Integer = t_Bol_Subjekt_Casa.Value
         '========================================================================================================================
@@ -193,9 +198,10 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
             tm_Oslob.Value = rumb(min_OslbCas)
             tm_NetoPlata.Value = rumb(K_Neto)
 
-            ' The stored net is replaced by this result, so leaving this field or T_PddCasovi
-            ' again starts from the new net.
+            ' The stored net is replaced by this result, so leaving T_PddCasovi again starts from
+            ' the new net; this field keeps starting from its own base net.
             neto_Plata_Global = rumb(tm_NetoPlata.Value)
+            neto_Plata_Rezultat = neto_Plata_Global
             tm_NetoIsplata.Value = rumb(tm_NetoPlata.Value - (tm_OdbSindVred.Value + tm_OdbOsig.Value + tm_OdbSponz.Value + tm_OdbSudZab.Value + tm_OdbDrugi.Value))
         End If
     End Sub
@@ -224,7 +230,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
 
         ' Tax applies only above the prorated exemption. Example: net 18500, exemption 8000 and
         ' 10% give 1050.
-        K_NetoBezOslob = rumb(K_Neto - (min_OslbCas))
+        K_NetoBezOslob = rumb(Math.Max(0, K_Neto - (min_OslbCas)))
         K_Pdd = rumb(((K_NetoBezOslob * Pod_PDDpos) / 100))
         Bruto_BezPrid = K_Neto + K_Pdd
         ' Net plus tax divided by the share left after contributions. Example: 19550 / 0.728 =
