@@ -28,7 +28,7 @@ Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.
                       _F1_PrekuVrCasovi As Integer, _F1_PrekuVrIznos As Double)
 
         Try
-            Dim myConnection As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using myConnection As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand
             Dim strsql As String
 
@@ -167,6 +167,7 @@ Dim sqlserver As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.
 
 
             myConnection.Close()
+            End Using
         Catch ex As Exception
             ' The error is only shown, not rethrown, so the caller cannot tell a failed save from
             ' a successful one.
