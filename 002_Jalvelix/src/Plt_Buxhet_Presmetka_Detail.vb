@@ -222,6 +222,8 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
     End Sub
@@ -268,15 +270,18 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
 
             DS.Clear()
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(q_str, conn)
+            Try
             da.Fill(DS, "TABELA")
-
+            Finally
             conn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
-        ' The binding runs even after a failed query; the column indexes below follow the SELECT
+        ' The binding runs only after a successful query; the column indexes below follow the SELECT
         ' order.
         c_VidStaz.DataSource = DS
         c_VidStaz.DataMember = ""
@@ -324,12 +329,15 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
 
             DS.Clear()
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(q_str, conn)
+            Try
             da.Fill(DS, "TABELA")
-
+            Finally
             conn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         C_PddOznaka.DataSource = DS
@@ -377,12 +385,15 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
 
             DS.Clear()
             da = New MySql.Data.MySqlClient.MySqlDataAdapter(q_str, conn)
+            Try
             da.Fill(DS, "TABELA")
-
+            Finally
             conn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         C_Bol_Subjekt.DataSource = DS
@@ -469,6 +480,8 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
         Catch ex As Exception
 
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
     End Sub
