@@ -267,7 +267,7 @@ Partial Public Class Plt_Firma
             End Try
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
     ''' <summary>
@@ -334,7 +334,7 @@ Partial Public Class Plt_Firma
             " ) "
 
             myConn.Open()
-
+            Try
             With myCommand
                 .CommandText = Sql
                 .Connection = myConn
@@ -362,7 +362,9 @@ Partial Public Class Plt_Firma
                 .Parameters.AddWithValue("@Firma_dod_plata_Neto", cmb_Dod_Neto.Value)
                 .ExecuteNonQuery()
             End With
+            Finally
             myConn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
