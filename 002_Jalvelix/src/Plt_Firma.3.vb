@@ -61,7 +61,7 @@ Partial Public Class Plt_Firma
         & "WHERE Firma_ID=@Firma_ID"
 
         Dim command As New MySql.Data.MySqlClient.MySqlCommand()
-        Dim connection As MySql.Data.MySqlClient.MySqlConnection
+        Dim connection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim connstring As String = "server=" + My.Settings.Prg_Server + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + "; Persist Security Info=True;database=jalvelix_system;"
         Try
             connection = New MySql.Data.MySqlClient.MySqlConnection(connstring)
@@ -74,10 +74,11 @@ Partial Public Class Plt_Firma
                 .ExecuteNonQuery()
             End With
 
-            connection.Close()
-
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If connection IsNot Nothing Then connection.Close()
+            command.Dispose()
         End Try
     End Sub
 
@@ -86,9 +87,9 @@ Partial Public Class Plt_Firma
         Dijalog = MessageBox.Show("Дали сте сигурни дека сакате да избришете фирма", "Внимание", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If Dijalog = DialogResult.Yes Then
 
-            ' The text is converted to Integer implicitly, so t_sifra must hold a whole number at
-            ' this point.
-            Delete_Firma(t_sifra.Text)
+            ' The text is converted to Integer implicitly, so the delete runs only when t_sifra
+            ' holds a number.
+            If IsNumeric(t_sifra.Text) Then Delete_Firma(t_sifra.Text)
             ' The grid is refilled even if the delete failed, because Delete_Firma only shows the
             ' error and does not rethrow it.
             mbush_DG()
