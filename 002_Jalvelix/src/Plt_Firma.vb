@@ -87,13 +87,13 @@ Partial Public Class Plt_Firma
         Dim Sql_Server As String
         Sql_Server = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username _
             & ";password=" & My.Settings.Prg_Password & ";"
+        Dim MyConnection As MySqlConnection = Nothing
         Try
             sSql = "Show Databases LIKE @viti;"
             Dim connStr As String = Sql_Server
             ' pooling=false keeps this connection to the mysql schema out of the pool.
             connStr = connStr & "Database = " & "mysql" & "; pooling=false;"
 
-            Dim MyConnection As MySqlConnection
             Dim MyDataset As DataTable
             Dim MySqlDataAdapter As MySqlDataAdapter
             Dim MyCommand As MySqlCommand
@@ -154,6 +154,8 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
 
     End Sub
@@ -292,35 +294,37 @@ Partial Public Class Plt_Firma
             i = MySqlDataAdapter.Fill(MyDataTable)
             MyConnection.Close()
             ' The fields are filled only when exactly one row comes back, so zero rows leave the
-            ' previous company on screen. A DBNull column throws on the cast to Text. The Catch
-            ' then leaves the later fields holding the previous row's values.
+            ' previous company on screen. A DBNull column gives empty text through ToString. Any
+            ' other error is ignored by the Catch.
             If MyDataTable.Rows.Count = 1 Then
-                t_sifra.Text = MyDataTable.Rows(0)(0)
-                t_naziv.Text = MyDataTable.Rows(0)(1)
-                t_adresa.Text = MyDataTable.Rows(0)(2)
-                t_adresabr.Text = MyDataTable.Rows(0)(3)
-                t_posta.Text = MyDataTable.Rows(0)(4)
-                t_tel.Text = MyDataTable.Rows(0)(9)
-                t_edb.Text = MyDataTable.Rows(0)(11)
-                t_baza.Text = MyDataTable.Rows(0)(15)
-                t_email.Text = MyDataTable.Rows(0)(7)
-                t_faks.Text = MyDataTable.Rows(0)(10)
-                t_grad.Text = MyDataTable.Rows(0)(5)
-                T_kontakt.Text = MyDataTable.Rows(0)(18)
-                t_matbr.Text = MyDataTable.Rows(0)(12)
-                t_TelKontakt.Text = MyDataTable.Rows(0)(21)
+                t_sifra.Text = MyDataTable.Rows(0)(0).ToString()
+                t_naziv.Text = MyDataTable.Rows(0)(1).ToString()
+                t_adresa.Text = MyDataTable.Rows(0)(2).ToString()
+                t_adresabr.Text = MyDataTable.Rows(0)(3).ToString()
+                t_posta.Text = MyDataTable.Rows(0)(4).ToString()
+                t_tel.Text = MyDataTable.Rows(0)(9).ToString()
+                t_edb.Text = MyDataTable.Rows(0)(11).ToString()
+                t_baza.Text = MyDataTable.Rows(0)(15).ToString()
+                t_email.Text = MyDataTable.Rows(0)(7).ToString()
+                t_faks.Text = MyDataTable.Rows(0)(10).ToString()
+                t_grad.Text = MyDataTable.Rows(0)(5).ToString()
+                T_kontakt.Text = MyDataTable.Rows(0)(18).ToString()
+                t_matbr.Text = MyDataTable.Rows(0)(12).ToString()
+                t_TelKontakt.Text = MyDataTable.Rows(0)(21).ToString()
                 c_opstina.Value = MyDataTable.Rows(0)(20)
                 c_OznakaZO.Value = MyDataTable.Rows(0)(16)
                 c_povbr.Value = MyDataTable.Rows(0)(17)
                 c_vidObvrz.Value = MyDataTable.Rows(0)(19)
-                t_z1.Text = MyDataTable.Rows(0)(22)
-                t_z2.Text = MyDataTable.Rows(0)(23)
-                t_z3.Text = MyDataTable.Rows(0)(24)
-                t_z4.Text = MyDataTable.Rows(0)(25)
+                t_z1.Text = MyDataTable.Rows(0)(22).ToString()
+                t_z2.Text = MyDataTable.Rows(0)(23).ToString()
+                t_z3.Text = MyDataTable.Rows(0)(24).ToString()
+                t_z4.Text = MyDataTable.Rows(0)(25).ToString()
                 cmb_Dod_Neto.Value = MyDataTable.Rows(0)(26)
             End If
             DG.Focus()
         Catch ex As Exception
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -351,7 +355,7 @@ Partial Public Class Plt_Firma
             i = MySqlDataAdapter.Fill(MyDataTable)
             MyConnection.Close()
             ' Firma_ID 1 is the company's own row in its database. Zero rows or a DBNull column
-            ' leave fields as they were, as in mbush_Fushat.
+            ' leave fields as they were.
             If MyDataTable.Rows.Count = 1 Then
                 ' The company has no register ID yet, so the code field is emptied. The database
                 ' name comes from the grid, not from the query.
@@ -403,8 +407,9 @@ Partial Public Class Plt_Firma
             MyConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
-        ' This binding runs even after a failed Fill, so the combo then gets an empty DataSet.
+        ' This binding runs only after a successful Fill.
         c_povbr.DataSource = resultDataSet
         c_povbr.DataMember = ""
 
