@@ -103,8 +103,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             DA1.SelectCommand.Parameters.AddWithValue("@datatstop", Format(datatstop, "yyyy-MM-dd"))
             DT.Clear()
 
+            Try
             DA1.Fill(DT)
+            Finally
             sqlConnection1.Close()
+            End Try
             Dim h As Integer
             If DT.Rows.Count > 0 Then
 
@@ -658,10 +661,13 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             Dim stream As New IO.StreamWriter(sFile, False, System.Text.Encoding.UTF8)
             ' The constructor above has already created the file, so this check runs after
             ' creation. The text is written only inside this block.
+            Try
             If System.IO.File.Exists(sFile) Then
                 stream.Write(xmlstring)
-                stream.Close()
             End If
+            Finally
+                stream.Close()
+            End Try
         End If
 
     End Sub
