@@ -30,6 +30,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
 
 
         conn.ConnectionString = sqlserver
+        Try
         conn.Open()
         ' Both bounds are the first day of a month and BETWEEN is inclusive, so from the stop
         ' month only rows dated on its first day are included. The select order sets the column
@@ -45,7 +46,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da.SelectCommand.Parameters.AddWithValue("@edb", t_EDB.Text)
         dt.Clear()
         da.Fill(dt)
+        Finally
         conn.Close()
+        End Try
 
 
         For i = 0 To dt.Rows.Count - 1
@@ -60,12 +63,16 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         ' Append is False, so each run replaces GI_POED.TXT. Encoding.Default is the system ANSI
         ' code page.
         myWriter = New StreamWriter(par, False, System.Text.Encoding.Default)
+        Try
         If System.IO.File.Exists(par) Then ''ako postoi fajlot
             myWriter.Write(sodrzina)
             myWriter.Close()
 
 
         End If
+        Finally
+            myWriter.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -86,6 +93,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         datatstop = "01." & Par_M_Stop & "." & Par_G_Stop
 
         conn.ConnectionString = sqlserver
+        Try
         conn.Open()
         sqltekst = " SELECT plt_pddgi.pddgi_punEMBG, plt_pddgi.pddgi_punSifra FROM plt_pddgi WHERE " & _
                   "plt_pddgi.pddgi_FirmaEDB = @edb AND plt_pddgi.pddgi_punSifra = @sifra AND   " & _
@@ -96,7 +104,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da.SelectCommand.Parameters.AddWithValue("@sifra", shifraa)
         dt.Clear()
         da.Fill(dt)
+        Finally
         conn.Close()
+        End Try
         If dt.Rows.Count = 0 Then
             Return 999
         Else
@@ -201,6 +211,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
 
 
         Formprogress.Hide()
+        Formprogress.Dispose()
 
     End Sub
     ''' <summary>
@@ -280,6 +291,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                 Application.DoEvents()
             Next
             Formprogress.Hide()
+            Formprogress.Dispose()
 
         End If
 
