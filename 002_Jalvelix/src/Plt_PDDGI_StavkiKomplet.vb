@@ -127,7 +127,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
 
 
         Try
-            Dim conn As New MySqlConnection(sqlserver)
+            Using conn As New MySqlConnection(sqlserver)
             Dim dt As New DataTable
             Dim sqlComm As MySqlCommand
             Dim da As MySqlDataAdapter
@@ -174,6 +174,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                 Next
             End If
             DG.Focus()
+            End Using
 
         Catch ex As Exception
             ' Any failure shows the full exception text. DG keeps whatever rows were inserted
@@ -249,8 +250,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da = New MySqlDataAdapter(query, conn)
         da.SelectCommand.Parameters.AddWithValue("@edb", If(edbja, ""))
         dt.Clear()
-        da.Fill(dt)
-        conn.Close()
+        Try
+            da.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
         ' DG2 is not cleared first. The rows go in only once because btn_Drugi hides itself after
         ' the click.
         If dt.Rows.Count > 0 Then
@@ -292,8 +296,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         ' "09" used elsewhere in this form.
         da.SelectCommand.Parameters.AddWithValue("@vid", vidi.PadLeft(2, "0"))
         dt.Clear()
-        da.Fill(dt)
-        conn.Close()
+        Try
+            da.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
         If dt.Rows.Count = 0 Then
             ' An unknown code produces a message only when the language is "mk". For "sq" or any
             ' other language the miss is silent, and the typed code stays in the cell.
@@ -335,8 +342,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         ' string.
         da.SelectCommand.Parameters.AddWithValue("@embg", If(EDBJA, ""))
         dt.Clear()
-        da.Fill(dt)
-        conn.Close()
+        Try
+            da.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
         ' An unknown EMBG changes nothing: the typed value stays and the name columns are not
         ' cleared. A found person also zeroes columns 5 to 9.
         If Not dt.Rows.Count = 0 Then
@@ -404,11 +414,10 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                             DG2.Item(9, indexaerror).Value = nunNeto
                         End If
                     End If
-                ' Editing column 6 branches differently from column 7. Here the ElseIf belongs to
-                ' the numeric-code test. A numeric code other than 09 recalculates nothing, and
-                ' only a non-numeric code reaches the three-term sum.
+                ' Editing column 6 branches like column 7. A non-numeric code exits with no
+                ' change, and any numeric code other than 09 reaches the three-term sum.
                 Case 6
-                    If IsNumeric(DG2.Item(0, DG2.CurrentRow.Index).Value) = True Then
+                    If Not IsNumeric(DG2.Item(0, DG2.CurrentRow.Index).Value) Then Exit Sub
                         If DG2.Item(0, DG2.CurrentRow.Index).Value = "09" = True Then
                             If IsNumeric(DG2.Item(5, DG2.CurrentRow.Index).Value) = True Then
                                 Dim nunBruto As Double
@@ -428,7 +437,6 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                                 DG2.Item(9, indexaerror).Value = nunNeto
                             End If
                             Exit Sub
-                        End If
                     ElseIf IsNumeric(DG2.Item(5, DG2.CurrentRow.Index).Value) = True Then
                         Dim nunBruto As Double
                         Dim nunOdbitoci As Double
@@ -487,10 +495,10 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                         DG2.Item(8, indexaerror).Value = nunPersDan
                         DG2.Item(9, indexaerror).Value = nunNeto
                     End If
-                ' Same branch shape as column 6. Code 09 gives col5 + col8, a non-numeric code
-                ' gives col5 + col8 + col7, and any other numeric code leaves column 9 as it was.
+                ' Same branch shape as column 7. Code 09 gives col5 + col8, any other numeric code
+                ' gives col5 + col8 + col7, and a non-numeric code exits with no change.
                 Case 8
-                    If IsNumeric(DG2.Item(0, DG2.CurrentRow.Index).Value) = True Then
+                    If Not IsNumeric(DG2.Item(0, DG2.CurrentRow.Index).Value) Then Exit Sub
 
                         If DG2.Item(0, DG2.CurrentRow.Index).Value = "09" = True Then
                             If IsNumeric(DG2.Item(5, DG2.CurrentRow.Index).Value) = True Then
@@ -510,7 +518,6 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                                 DG2.Item(8, indexaerror).Value = nunPersDan
                                 DG2.Item(9, indexaerror).Value = nunNeto
                             End If
-                        End If
                     ElseIf IsNumeric(DG2.Item(5, DG2.CurrentRow.Index).Value) = True Then
                         Dim nunBruto As Double
                         Dim nunOdbitoci As Double
