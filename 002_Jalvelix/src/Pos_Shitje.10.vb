@@ -25,6 +25,7 @@ Partial Class Pos_Shitje
         Variables.Nacin_Print = ""
         Dim frm As New POS_Storno_Zgjidh
         frm.ShowDialog()
+        frm.Dispose()
 
         If Variables.Nacin_Print = "K" Then
 
@@ -70,6 +71,7 @@ Partial Class Pos_Shitje
                     ' Printing errors are swallowed, so the void below is still saved even if the
                     ' printer fails.
                     Print_Storno()
+                    listbox1.Items.Clear()
                 End If
             Catch ex As Exception
 
@@ -117,7 +119,9 @@ Partial Class Pos_Shitje
                         ' Cancel is checked only after the paid and change fields were filled, so
                         ' they keep the dialog's values. A total of 740 with 1000 paid gives
                         ' change 260.
-                        If frm.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
+                        Dim anuluar As Boolean = (frm.DialogResult = Windows.Forms.DialogResult.Cancel)
+                        frm.Dispose()
+                        If anuluar Then Exit Sub
 
                     Else
                         t_uplata.Value = 0
@@ -255,6 +259,7 @@ Partial Class Pos_Shitje
             Print_CreditnaC(DOR_Delivered, DOR_Creditcard)     'ANGLISHTE
 
         End If
+        frm.Dispose()
 
         If My.Settings.Prg_Client_Tablet_Display = 1 Then
             _Delete_art_Tablet()
