@@ -81,8 +81,8 @@ Partial Public Class Pos_Shitje
 
         ' The register label is cut to 9 characters to fit the first column of the format.
         If json.Length >= 9 Then
-            json.Trim()
-            json = json.Substring(0, 9)
+            json = json.Trim()
+            json = json.Substring(0, Math.Min(json.Length, 9))
         End If
         listbox1.Items.Add(String.Format(Line, json, json_rp_nr, json_count, " ", json_total.ToString("N2")))
         listbox1.Items.Add("__________________________________")
@@ -142,6 +142,7 @@ Partial Public Class Pos_Shitje
             Else
                 MyImage = System.Drawing.Bitmap.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(MyImage, 0, 0)
+                MyImage.Dispose()
                 Y = 105
             End If
 
@@ -181,6 +182,7 @@ Partial Public Class Pos_Shitje
                 End If
 
             Next
+            MainFont.Dispose()
 
         End If
 
@@ -379,16 +381,18 @@ Partial Public Class Pos_Shitje
         popTblKonsumatori = New DataSet
         Try
 
-            Dim CN As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CN As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CN.Open()
             Dim CM As New MySql.Data.MySqlClient.MySqlCommand
             popTblKonsumatori.Clear()
             Dim popTblKonsumatoriDA As New MySql.Data.MySqlClient.MySqlDataAdapter(strSql, CN)
             popTblKonsumatoriDA.Fill(popTblKonsumatori, "TABELA")
             CN.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = popTblKonsumatori
@@ -591,7 +595,7 @@ Partial Public Class Pos_Shitje
         popTblHapesira = New DataSet
         Try
 
-            Dim CN As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using CN As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             CN.Open()
             Dim CM As New MySql.Data.MySqlClient.MySqlCommand(strSql, CN)
             ' The card ID is sent as a parameter. A Nothing ID is sent as an empty string.
@@ -600,9 +604,11 @@ Partial Public Class Pos_Shitje
             Dim popTblHapesiraDA As New MySql.Data.MySqlClient.MySqlDataAdapter(CM)
             popTblHapesiraDA.Fill(popTblHapesira, "TABELA")
             CN.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return False
         End Try
 
 
