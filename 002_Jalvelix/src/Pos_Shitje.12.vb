@@ -36,9 +36,9 @@ Partial Public Class Pos_Shitje
 
         '*******************************************************************
         Dim dt_kthe_KlientID As New DataSet
+        Dim MyConnection1 As MySqlConnection = Nothing
         Try
 
-            Dim MyConnection1 As MySqlConnection
             Dim MyDataAdapter4 As MySqlDataAdapter
 
             MyConnection1 = New MySqlConnection(My.Settings.DBConnStr)
@@ -54,11 +54,13 @@ Partial Public Class Pos_Shitje
             MyConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection1 IsNot Nothing Then MyConnection1.Close()
         End Try
 
         ' Exactly one match is required. No match and duplicate card IDs both fall back to the
         ' default customer 120999 with ID 1 and zero discount.
-        If dt_kthe_KlientID.Tables(0).Rows.Count = 1 Then
+        If dt_kthe_KlientID.Tables.Count > 0 AndAlso dt_kthe_KlientID.Tables(0).Rows.Count = 1 Then
             txt_KlientID.Text = dt_kthe_KlientID.Tables(0).Rows(0).Item(0)
             txt_KlientEmri.Text = dt_kthe_KlientID.Tables(0).Rows(0).Item(1)
             ' A null percentage becomes 0.
@@ -112,7 +114,7 @@ Partial Public Class Pos_Shitje
             MsgBox(ex.ToString)
         End Try
 
-        If dt_kthe_KlientID.Tables(0).Rows.Count = 1 Then
+        If dt_kthe_KlientID.Tables.Count > 0 AndAlso dt_kthe_KlientID.Tables(0).Rows.Count = 1 Then
             txt_KlientID.Text = dt_kthe_KlientID.Tables(0).Rows(0).Item(0)
             txt_KlientEmri.Text = dt_kthe_KlientID.Tables(0).Rows(0).Item(1)
             txt_rabat_Vkupno.Value = NotNull(dt_kthe_KlientID.Tables(0).Rows(0).Item(2), 0)
@@ -139,11 +141,11 @@ Partial Public Class Pos_Shitje
             tekst_Label1 = "Внесете ИД на Картичка"
             tekst_Label2 = "ИД на Клуб Картичка"
         ElseIf _gjuha() = "sq" Then
-            tekst_Label1 = "Bir Kart Kimliği Girin"
-            tekst_Label2 = "Club Card Kimliği"
-        ElseIf _gjuha() = "tr" Then
             tekst_Label1 = "Vendosni Vendosni Nr e Karteles"
             tekst_Label2 = "Vendosni Nr e Klub Karteles"
+        ElseIf _gjuha() = "tr" Then
+            tekst_Label1 = "Bir Kart Kimliği Girin"
+            tekst_Label2 = "Club Card Kimliği"
         Else
             tekst_Label1 = "Внесете ИД на Картичка"
             tekst_Label2 = "ИД на Клуб Картичка"
@@ -179,6 +181,7 @@ Partial Public Class Pos_Shitje
                 ' An unknown card resets to the default customer 120999 with zero discount, the
                 ' same as a failed lookup.
                 txt_rabat_Vkupno.Value = 0
+                t_rabat_komplet.Value = 0
                 txt_KlientID.Text = "120999"
                 txt_KlientEmri.Text = ""
                 Klient_IDja = 1
@@ -332,9 +335,9 @@ Partial Public Class Pos_Shitje
         '*************************************************************************************************************************************************************************************
         dtTablini = New DataTable
         '******************************************************************************************
+        Dim MyConnection1 As MySqlConnection = Nothing
         Try
 
-            Dim MyConnection1 As MySqlConnection
             Dim MyDataAdapter4 As MySqlDataAdapter
 
             MyConnection1 = New MySqlConnection(My.Settings.DBConnStr)
@@ -351,6 +354,8 @@ Partial Public Class Pos_Shitje
             MyConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection1 IsNot Nothing Then MyConnection1.Close()
         End Try
 
         '*************************************************************************************************************************************************************************************
@@ -516,7 +521,7 @@ Partial Public Class Pos_Shitje
                 " WHERE" & _
                 " Mat_Stavki_Out_Kasa_ProdMesto = @prmesto AND Mat_Stavki_Out_Kasa_User = @Useri ;"
 
-        Dim MyConnection997 As MySqlConnection
+        Dim MyConnection997 As MySqlConnection = Nothing
         Dim MyCommand997 As MySqlCommand = New MySqlCommand
 
 
@@ -535,6 +540,8 @@ Partial Public Class Pos_Shitje
             MyConnection997.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection997 IsNot Nothing Then MyConnection997.Close()
         End Try
 
 
@@ -585,6 +592,7 @@ Partial Public Class Pos_Shitje
 
         Dim numberOfScannerTypes As Short = 1
         blc.Open(0, scannerTypes, numberOfScannerTypes, status)
+        Try
         Dim outXML As String = String.Empty
         Dim inXML As String = String.Empty
 
@@ -607,6 +615,9 @@ Partial Public Class Pos_Shitje
         Else
             Return ReadXmlString_Scale(outXML)
         End If
+        Finally
+            blc.Close(0, status)
+        End Try
     End Function
 
     ''' <summary>
@@ -643,7 +654,8 @@ Partial Public Class Pos_Shitje
                     _nrsc = 1
                 End If
             Catch ex As Exception
-
+                _nrsc = 2
+                MsgBox(ex.ToString)
             End Try
         End If
 

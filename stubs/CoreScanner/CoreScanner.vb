@@ -1,5 +1,5 @@
-' Stand-in for the CoreScanner scanner-scale driver (a device, not to be had here): Pos_Shitje opens it
-' and reads the weight with opcode 7000. The weight on the scale is the text of scale-weight.txt beside
+' Stand-in for the CoreScanner scanner-scale driver (a device, not to be had here): Pos_Shitje opens it,
+' reads the weight with opcode 7000 and closes it. The weight on the scale is the text of scale-weight.txt beside
 ' the program (put one there, e.g. "1.250", to weigh something; no file is an empty scale, 0). Every
 ' call (opcode and in-XML) is appended to scanner.log beside the program.
 Imports System.IO
@@ -12,6 +12,11 @@ Namespace CoreScanner
 
         Public Sub Open(ByVal appHandle As Integer, ByVal sfScannerTypes As Short(), ByVal lengthOfScannerTypes As Short, ByRef status As Integer)
             Log("Open types=" & String.Join(",", sfScannerTypes.Take(lengthOfScannerTypes)))
+            status = 0
+        End Sub
+
+        Public Sub Close(ByVal appHandle As Integer, ByRef status As Integer)
+            Log("Close")
             status = 0
         End Sub
 
