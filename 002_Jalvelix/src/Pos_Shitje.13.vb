@@ -73,6 +73,9 @@ Partial Public Class Pos_Shitje
         End If
 
         For I = 0 To DG.Rows.Count - 1
+            For Each k As Integer In New Integer() {0, 3, 4, 5, 6, 7, 8, 9, 14, 15, 16}
+                If CStr(DG.Item(k, I).Value) = "" Then DG.Item(k, I).Value = Nothing
+            Next
             DG.Item(0, I).Value = CInt(DG.Item(0, I).Value)
             DG.Item(1, I).Value = DG.Item(1, I).Value
             DG.Item(2, I).Value = DG.Item(2, I).Value
