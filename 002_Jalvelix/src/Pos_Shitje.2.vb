@@ -26,6 +26,7 @@ Partial Public Class Pos_Shitje
         If ID_Pref = "02" Or ID_Pref = "27" Then  ' keto shifra i shfrytezuam per barkodet me peshe
 
             conn.Open()
+            Try
             ' This query has no item filter, so the whole catalog is loaded and then matched
             ' locally by internal number. The rows are read by column position, so the select
             ' order must not change: 5 is the retail price with VAT, 10 the tax percent, 14 the
@@ -43,10 +44,12 @@ Partial Public Class Pos_Shitje
             daMkk.SelectCommand.Parameters.AddWithValue("@ProdMesto", t_ProdMesto.Text)
             dtMkk.Clear()
             daMkk.Fill(dtMkk)
+            Finally
             conn.Close()
+            End Try
 
             ' Example barcode "021234501250". The item is "12345", padded to "012345". The
-            ' quantity text is "01" & "." & "250", which gives "01.250" before CDbl converts it.
+            ' quantity text is "01" & "." & "250", which gives 1.25 in any culture.
             ID_Item = artikulli_id.Substring(2, 5) 'AIDC SHIFRA E ARTIKULLIT
             ID_Item = ID_Item.PadLeft(6, "0") ' MBUSHUM ME ZERO NE MES ARTIKULLIN QE MUNGON NQS SHITEN sikur vargu 2 505 1  4.55
             ID_Quantity = artikulli_id.Substring(7, 2) ' Sasia manave 7 - 8   
@@ -58,17 +61,17 @@ Partial Public Class Pos_Shitje
             If Not dr Is Nothing Then
                 DG.Item(1, DG.CurrentRow.Index).Value = dr(0)
                 DG.Item(2, DG.CurrentRow.Index).Value = dr(2)
-                DG.Item(3, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2)
+                DG.Item(3, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture)
                 ' IFNULL turns a missing sales-place price into 0, so 0 falls back to the normal
                 ' retail price in column 5. The line total is quantity times unit price, for
                 ' example 1.25 × 4.00 = 5.00.
                 If dr(15) = 0 Then ' Ne rast se Cmimin Single  0 ja mveni Cmimin Normal
                     DG.Item(4, DG.CurrentRow.Index).Value = dr(5)
-                    DG.Item(5, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2) * dr(5)
+                    DG.Item(5, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture) * dr(5)
                     DG.Item(13, DG.CurrentRow.Index).Value = dr(5) ' Cmimi ne me DDV 
                 Else
                     DG.Item(4, DG.CurrentRow.Index).Value = dr(15)
-                    DG.Item(5, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2) * dr(15)
+                    DG.Item(5, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture) * dr(15)
                     DG.Item(13, DG.CurrentRow.Index).Value = dr(15) ' Cmimi ne me DDV 
                 End If
 
@@ -126,9 +129,8 @@ Partial Public Class Pos_Shitje
                 ' scan starts on a blank line.
                 DG.Rows.Remove(DG.CurrentRow)
                 DG.CurrentCell = Me.DG.Item(1, DG.NewRowIndex)
+                _Artikli_U_Gjet = 0
             End If
-
-            _Artikli_U_Gjet = 0
 
         Else
             ' keto shifra i shfrytezuam shumica
