@@ -50,8 +50,11 @@ Partial Public Class Pos_Shitje
         dbDataAdapter.SelectCommand.Parameters.AddWithValue("@prodMesto", t_ProdMesto.Text)
         dbDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         dbDataSet.Clear()
+        Try
         dbDataAdapter.Fill(dbDataSet)
+        Finally
         dbConn.Close()
+        End Try
 
         ' No match: Prg_Nivo 1 keeps the typed code in column 1, and levels above 2 drop the row
         ' and move to the new row. Level 2 leaves the row as it is.
@@ -197,8 +200,11 @@ Partial Public Class Pos_Shitje
         dbDataAdapter.SelectCommand.Parameters.AddWithValue("@prodMesto", t_ProdMesto.Text)
         dbDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         dbDataSet.Clear()
+        Try
         dbDataAdapter.Fill(dbDataSet)
+        Finally
         dbConn.Close()
+        End Try
 
         If dbDataSet.Rows.Count = 0 Then
 
@@ -307,8 +313,11 @@ Partial Public Class Pos_Shitje
         dbDataSet.Clear()
         dbDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(strSql, dbConn)
         dbDataAdapter.SelectCommand.Parameters.AddWithValue("@artikulli_emri", artikulli_emri)
+        Try
         dbDataAdapter.Fill(dbDataSet)
+        Finally
         dbConn.Close()
+        End Try
 
         If dbDataSet.Rows.Count = 0 Then
             Dim _Browse_art As New Mat_VlezniFakturi_Art_Browse
