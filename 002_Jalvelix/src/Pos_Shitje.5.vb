@@ -108,7 +108,7 @@ Partial Public Class Pos_Shitje
         Dim SQLL As String = "SELECT Sum(mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save = 1 AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Storno = 0  AND Mat_Stavki_Out_Kasa_ProdMesto = @oeja; "
         Dim tbl As New DataTable
         Try
-            Dim MyCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyCon As New MySqlConnection(My.Settings.DBConnStr)
             MyCon.Open()
 
             Dim MyCmd As New MySqlCommand
@@ -117,9 +117,11 @@ Partial Public Class Pos_Shitje
             DA.SelectCommand.Parameters.AddWithValue("@oeja", oeja)
             DA.Fill(tbl)
             MyCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return 0
         End Try
 
         ' SUM over no matching rows returns NULL, which is reported as 0.
@@ -139,7 +141,7 @@ Partial Public Class Pos_Shitje
         Dim SQLL As String = "SELECT Sum(mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save = 0 AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Storno = 0  AND Mat_Stavki_Out_Kasa_ProdMesto = @oeja; "
         Dim tbl As New DataTable
         Try
-            Dim MyCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyCon As New MySqlConnection(My.Settings.DBConnStr)
             MyCon.Open()
 
             Dim MyCmd As New MySqlCommand
@@ -148,9 +150,11 @@ Partial Public Class Pos_Shitje
             DA.SelectCommand.Parameters.AddWithValue("@oeja", oeja)
             DA.Fill(tbl)
             MyCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return 0
         End Try
 
         ' SUM over no matching rows returns NULL, which is reported as 0.
@@ -198,7 +202,7 @@ Partial Public Class Pos_Shitje
 
 
         Try
-            Dim MyCon As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyCon As New MySqlConnection(My.Settings.DBConnStr)
             Dim MyCmd As New MySqlCommand
             Dim SQL1 As String
 
@@ -264,6 +268,7 @@ Partial Public Class Pos_Shitje
             End If
 
             MyCon.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
