@@ -70,6 +70,7 @@ Partial Public Class Pos_Shitje
                                     DG.Rows.Remove(DG.CurrentRow)
                                     mbush_Gjithsejt()
                                     DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
+                                    WriteDataGridViewTSV()
                                 End If
                             End If
                         Else
@@ -256,6 +257,7 @@ Partial Public Class Pos_Shitje
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub _Ndro_Cmime_shumic(row As Integer, artikulli_id As String)
@@ -267,8 +269,11 @@ Partial Public Class Pos_Shitje
             da = New MySqlDataAdapter(SSql, CN)
             da.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
             dt.Clear()
+            Try
             da.Fill(dt)
+            Finally
             CN.Close()
+            End Try
             If dt.Rows.Count <> 0 Then
                 If dt.Rows(0)(0) = 0 Then
                 Else
@@ -297,7 +302,7 @@ Partial Public Class Pos_Shitje
         dt = New DataTable
         Try
             ' CONNECT TO SERVER
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             dt.Clear()
@@ -305,6 +310,7 @@ Partial Public Class Pos_Shitje
             da.SelectCommand.Parameters.AddWithValue("@passi", passi)
             da.Fill(dt)
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -347,6 +353,9 @@ Partial Public Class Pos_Shitje
                 Case "tr"
                     Msjesheniet = "Finans Kanunu’na göre " & My.Settings.Prg_Fiscal_limit & "’in üzerinde mali için yazdıramazsınız."
                     Tituulli = "ÖNLEM !!!!"
+                Case Else
+                    Msjesheniet = "Според закон за Финансии на РСМ фискални повеќе од " & My.Settings.Prg_Fiscal_limit & " ден не сте во мозност да испечатите."
+                    Tituulli = "ВНИМАНИЕ !!!!"
 
             End Select
             MsgBox(Msjesheniet, MsgBoxStyle.Critical, Tituulli)
