@@ -49,9 +49,9 @@ Partial Public Class Pos_Shitje
             Case 0
             '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 1 'DUNA COMPUTERS ACCENT
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ' Cases 1 and 4 use a fixed 9600 baud, and Fiskalna_Speed is not read here.
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     ecrPrinter.OpenPort()
@@ -60,9 +60,9 @@ Partial Public Class Pos_Shitje
                     ' Commands go to the device one at a time, so rows written before an exception
                     ' have already been sent when the catch runs.
                     For i As Integer = 0 To DG.RowCount - 1
-                        ' Rows with no value in column 1 are skipped and send nothing. Or
-                        ' evaluates both tests on every row.
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        ' Rows with no value in column 1 are skipped and send nothing. OrElse
+                        ' tests DBNull first and stops there when it matches.
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -109,8 +109,9 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    ' The catch only shows a message in the UI language. The Macedonian text is
-                    ' used for "mk" and for any language not listed.
+                    Fiskalna_MbyllPortin(ecrPrinter)
+                    ' Besides closing the port, the catch only shows a message in the UI language.
+                    ' The Macedonian text is used for "mk" and for any language not listed.
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -205,6 +206,7 @@ Partial Public Class Pos_Shitje
 
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -228,10 +230,10 @@ Partial Public Class Pos_Shitje
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 4 'DAVID
                 '#################################################################################################################
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     ecrPrinter.OpenPort()
                     '#################################################################################################################
@@ -279,6 +281,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -301,9 +304,9 @@ Partial Public Class Pos_Shitje
 
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 6 'accent
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ' Unlike cases 1 and 4, the baud rate comes from Fiskalna_Speed. The opening
                     ' command also sends "01" rather than "1".
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, CType(My.Settings.Fiskalna_Speed, Integer))
@@ -370,6 +373,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -497,9 +501,9 @@ Partial Public Class Pos_Shitje
                 End If
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 3 'ICP
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     ecrPrinter.OpenPort()
                     Dim _Kodi_Fiskalna As String
@@ -572,6 +576,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -596,9 +601,9 @@ Partial Public Class Pos_Shitje
                 End If
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 7 'datck FP
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     ecrPrinter.OpenPort()
                     Dim _Kodi_Fiskalna As String
@@ -634,10 +639,10 @@ Partial Public Class Pos_Shitje
                             End If
 
                             ' For example, code "123" with column 3 = 2 and column 4 = 50 gives
-                            ' "D00000123*2.000#50.00" under an en-US culture. "N3" and "N2" follow
-                            ' the current culture, so separators depend on the regional settings
-                            ' and large values get group separators.
-                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("N3") & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("N2"))
+                            ' "D00000123*2.000#50.00" under any culture. "F3" and "F2" use the
+                            ' invariant culture, so the decimal separator is always a point and
+                            ' no group separators are sent.
+                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
                     '#################################################################################################################
@@ -649,6 +654,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -671,6 +677,14 @@ Partial Public Class Pos_Shitje
 
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
         End Select
+    End Sub
+
+    Private Sub Fiskalna_MbyllPortin(ByVal ecrPrinter As Ecr)
+        If ecrPrinter Is Nothing Then Return
+        Try
+            ecrPrinter.ClosePort()
+        Catch
+        End Try
     End Sub
 
 #End Region
