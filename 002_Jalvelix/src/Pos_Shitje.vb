@@ -211,10 +211,10 @@ Partial Public Class Pos_Shitje
                                 End If
                             Else
                                 ' A fractional number in the code column is a quantity. On a row
-                                ' whose quantity is still 0, it goes to the row above. Otherwise
-                                ' it replaces this row's quantity, and the code is restored from
-                                ' __BarCodi.
-                                If CDbl(DG.Item(3, DG.CurrentRow.Index).Value) = 0 Then
+                                ' below the first whose quantity is still 0, it goes to the row
+                                ' above. Otherwise it replaces this row's quantity, and the code is
+                                ' restored from __BarCodi.
+                                If CDbl(DG.Item(3, DG.CurrentRow.Index).Value) = 0 AndAlso DG.CurrentRow.Index > 0 Then
                                     Dim Var___ As Double
                                     Var___ = DG.Item(1, DG.CurrentRow.Index).Value
                                     DG.Item(3, DG.CurrentRow.Index - 1).Value = Var___
@@ -400,7 +400,7 @@ Partial Public Class Pos_Shitje
                                             DG.Item(5, RR).Value = _Vlera
                                             DG.Item(14, RR).Value = 0
                                             DG.Item(15, RR).Value = 0
-                                            DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                            DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                             Exit Try
                                         End If
 
@@ -415,7 +415,7 @@ Partial Public Class Pos_Shitje
                                             MsgBox("Продажната цена неможе да биде помала од набавната цена ", 0 + MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                                         End If
                                         DG.Rows.Remove(DG.CurrentRow)
-                                        DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                        DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                         Exit Try
                                     Else
                                         DG.Item(3, RR).Value = _Sasia
@@ -424,7 +424,7 @@ Partial Public Class Pos_Shitje
                                         DG.Item(5, RR).Value = _Vlera
                                         DG.Item(14, RR).Value = 0
                                         DG.Item(15, RR).Value = 0
-                                        DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                        DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                         Exit Try
                                     End If
                                 Else
@@ -435,11 +435,12 @@ Partial Public Class Pos_Shitje
                                     DG.Item(5, RR).Value = _Vlera
                                     DG.Item(14, RR).Value = 0
                                     DG.Item(15, RR).Value = 0
-                                    DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                    DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                     Exit Try
                                 End If
 
                             Catch ex As Exception
+                                MsgBox(ex.ToString)
                             End Try
                         Else
                             If _gjuha() = "mk" Then
@@ -459,7 +460,7 @@ Partial Public Class Pos_Shitje
                     'Rabati, aty tek vendosja e rabatit te kaloj ne kolonen tjeter
                     Dim Vleraa As Double
                     Dim _Qmimi_Min As Double = DG.Item(21, DG.CurrentRow.Index).Value
-                    Dim rr As Byte = DG.CurrentRow.Index
+                    Dim rr As Integer = DG.CurrentRow.Index
                     ' A discount entered on a row without a code removes that row.
                     If DG.Item(1, rr).Value = Nothing Then
                         DG.Rows.Remove(DG.CurrentRow)
@@ -517,7 +518,7 @@ Partial Public Class Pos_Shitje
 
 
                 Case 15
-                    Dim rr As Byte = DG.CurrentRow.Index
+                    Dim rr As Integer = DG.CurrentRow.Index
                     If DG.Item(1, rr).Value = Nothing Then
                         DG.Rows.Remove(DG.CurrentRow)
                         DG.CurrentCell = DG.Item(1, DG.Rows.Count - 1)
