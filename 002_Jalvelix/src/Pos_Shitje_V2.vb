@@ -86,7 +86,7 @@ Partial Public Class Pos_Shitje
 
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.ToString)
             End Try
 
         Else
@@ -106,8 +106,8 @@ Partial Public Class Pos_Shitje
     End Sub
 
     ''' <summary>
-    ''' Rebuilds the customer display from the whole grid: the table is emptied first and then every
-    ''' article line is written again in grid order.
+    ''' Rebuilds the customer display from the whole grid: this register's lines in the table are
+    ''' removed first and then every article line is written again in grid order.
     ''' </summary>
     Public Sub _Mbush_art_Tablet_Display()
 
@@ -135,7 +135,7 @@ Partial Public Class Pos_Shitje
                           ByVal _arka As Integer, ByVal rbr As Integer, ByVal _emriArt As String, ByVal _modelart As String, ByVal _Kolicina As Double, ByVal _cmimi As Double, ByVal _shuma As Double, ByVal _user_ID As String)
 
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim _sql As String
             _sql = "INSERT INTO mat_tablet_display ( Tablet_Prmesto, Tablet_Arka, Tablet_Rbr, Tablet_EmriArt, Tablet_Model, Tablet_Kolicina, Tablet_Shuma, Tablet_UserID, Tablet_Cmimi  ) " & _
@@ -160,6 +160,7 @@ Partial Public Class Pos_Shitje
                 .ExecuteNonQuery()
             End With
             sqlConnection1.Close()
+            End Using
 
         Catch ex As Exception
             ' A failed insert shows the error and the loop continues with the next row.
@@ -171,15 +172,15 @@ Partial Public Class Pos_Shitje
     Public Sub _Delete_art_Tablet()
 
         Try
-            Dim sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
+            Using sqlConnection1 As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
 
 
             Dim _sql As String
 
-            ' TRUNCATE empties mat_tablet_display for every sale point and register, not only the
-            ' one on this form.
-            _sql = "TRUNCATE mat_tablet_display; "
+            ' Only the lines of this form's sale point and register are removed from
+            ' mat_tablet_display.
+            _sql = "DELETE FROM mat_tablet_display WHERE Tablet_Prmesto = @Tablet_Prmesto AND Tablet_Arka = @Tablet_Arka; "
 
             sqlConnection1.Open()
 
@@ -187,12 +188,15 @@ Partial Public Class Pos_Shitje
                 .CommandText = _sql
                 .Connection = sqlConnection1
 
+                .Parameters.AddWithValue("@Tablet_Prmesto", t_ProdMesto.Text)
+                .Parameters.AddWithValue("@Tablet_Arka", CInt(t_nrarkes.Value))
 
                 .ExecuteNonQuery()
             End With
 
 
             sqlConnection1.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -223,17 +227,17 @@ Partial Public Class Pos_Shitje
 
         ConnQuery1.ConnectionString = My.Settings.DBConnStr
 
-        ' The first two characters select the barcode kind, so artikulli_id must hold at least 2
-        ' characters; the weighted branch below reads up to index 11 and needs at least 12.
-        artikulli_Lloji = artikulli_id.Substring(0, 2)
+        ' The first two characters select the barcode kind; the weighted branch below reads up to
+        ' index 11 and is taken only when artikulli_id holds at least 12 characters.
+        artikulli_Lloji = If(artikulli_id.Length >= 2, artikulli_id.Substring(0, 2), artikulli_id)
 
         artikulli_shifra = ""
         artikulli_nj1 = ""
         artikulli_nj2 = ""
 
-        ' These prefixes mark a barcode that carries the internal code and the weight; any other
-        ' input is taken as an Art_ID and looked up directly.
-        If artikulli_Lloji = "02" Or artikulli_Lloji = "27" Or artikulli_Lloji = "01" Or artikulli_Lloji = "20" Or artikulli_Lloji = "25" Or artikulli_Lloji = "22" Or artikulli_Lloji = "25" Or artikulli_Lloji = "26" Then
+        ' These prefixes on an id of at least 12 characters mark a barcode that carries the internal
+        ' code and the weight; any other input is taken as an Art_ID and looked up directly.
+        If artikulli_id.Length >= 12 AndAlso (artikulli_Lloji = "02" Or artikulli_Lloji = "27" Or artikulli_Lloji = "01" Or artikulli_Lloji = "20" Or artikulli_Lloji = "25" Or artikulli_Lloji = "22" Or artikulli_Lloji = "25" Or artikulli_Lloji = "26") Then
             ConnQuery1.Open()
             ' Every active article (Art_Vaga = 1) is loaded and then filtered in memory, so an
             ' inactive article is reported as not found.
@@ -269,9 +273,9 @@ Partial Public Class Pos_Shitje
                 DG.Item(2, DG.CurrentRow.Index).Value = rw(2)
                 ' The quantity comes from the barcode, not a default of 1. The line total is
                 ' weight times price with DDV, e.g. 1.25 × 200 = 250.
-                DG.Item(3, DG.CurrentRow.Index).Value = CDbl(artikulli_nj1 & "." & artikulli_nj2)
+                DG.Item(3, DG.CurrentRow.Index).Value = Val(artikulli_nj1 & "." & artikulli_nj2)
                 DG.Item(4, DG.CurrentRow.Index).Value = rw(5)
-                DG.Item(5, DG.CurrentRow.Index).Value = CDbl(artikulli_nj1 & "." & artikulli_nj2) * rw(5)
+                DG.Item(5, DG.CurrentRow.Index).Value = Val(artikulli_nj1 & "." & artikulli_nj2) * rw(5)
 
                 'Nese Firma e kontrollit Edb 55% tab 10 eshte 1, pra gjithmone Default do t'i vendose 1$
                 If My.Settings.Firma_EdbMK = 0 Then
