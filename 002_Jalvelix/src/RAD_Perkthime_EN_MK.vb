@@ -20,7 +20,7 @@ Public Class RAD_Perkthime_EN_MK
         Select Case id
             ' Filter function captions. Changing one changes what users see for that filter in the
             ' grid's menus.
-            Case "FilterFunctionsBetween"
+            Case "FilterFunctionBetween"
                 Return "Помеѓу"
             Case "FilterFunctionContains"
                 Return "Дали има"
@@ -273,8 +273,8 @@ Public Class RAD_Perkthime_EN_MK
                 Return "is less than or equal to [Value1]"
             Case "is between [Value1] and [Value2]"
                 Return "is between [Value1] and [Value2]"
-            Case "is not between [Value1] and [Value1]"
-                Return "is not between [Value1] and [Value1]"
+            Case "is not between [Value1] and [Value2]"
+                Return "is not between [Value1] and [Value2]"
             Case "ConditionalFormattingLblFormat"
                 Return "Format"
             Case "ConditionalFormattingBtnExpression"
