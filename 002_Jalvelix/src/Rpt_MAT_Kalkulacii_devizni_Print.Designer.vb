@@ -775,7 +775,7 @@ Partial Class Rpt_MAT_Kalkulacii_devizni_Print
         Me.TextBox9.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(7.0R)
         Me.TextBox9.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox9.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox9.Value = "=SUM(FinDok_Print_NabOsn)"
+        Me.TextBox9.Value = "=SUM(Fields.FinDok_Print_NabOsn)"
         '
         'TextBox10
         '
