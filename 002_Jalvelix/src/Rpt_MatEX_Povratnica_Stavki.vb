@@ -870,7 +870,7 @@ Public Class Rpt_MatEX_Povratnica_Stavki
         Me.TextBox24.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox24.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox24.TextWrap = False
-        Me.TextBox24.Value = "= Fields.Mat_Stavki_Out_IznosSoDDV"
+        Me.TextBox24.Value = "= Fields.Mat_Stavki_Out_IznosSoDDV * Fields.Mat_Stavki_Out_DDVStapka / (100 + Fields.Mat_Stavki_Out_DDVStapka)"
         '
         'Rpt_MatEX_Povratnica_Stavki
         '
