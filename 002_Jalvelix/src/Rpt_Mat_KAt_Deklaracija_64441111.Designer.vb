@@ -52,7 +52,7 @@ Partial Class Rpt_Mat_KAt_Deklaracija_64441111
         Me.PageSettings.ColumnCount = 5
         Me.PageSettings.ColumnSpacing = Telerik.Reporting.Drawing.Unit.Mm(3.0R)
         Me.PageSettings.Landscape = False
-        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(4.0R), Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(11.0R), Telerik.Reporting.Drawing.Unit.Mm(11.0R))
+        Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(4.0R), Telerik.Reporting.Drawing.Unit.Mm(4.0R), Telerik.Reporting.Drawing.Unit.Mm(11.0R), Telerik.Reporting.Drawing.Unit.Mm(11.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         Me.Style.BackgroundColor = System.Drawing.Color.White
         Me.UnitOfMeasure = Telerik.Reporting.Drawing.UnitType.Mm
