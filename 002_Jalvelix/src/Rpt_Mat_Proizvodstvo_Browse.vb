@@ -472,7 +472,7 @@ Public Class Rpt_Mat_Proizvodstvo_Browse
         Me.TextBox1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox1.TextWrap = True
-        Me.TextBox1.Value = "Бр Док."
+        Me.TextBox1.Value = "Бр Фактура"
         '
         'TextBox4
         '
