@@ -43,6 +43,7 @@ Public Class Rpt_Poracka_Od_Klienti
     Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
     Friend WithEvents t_J_momentalnazaliha As Telerik.Reporting.TextBox
+    Friend WithEvents t_J_momentalnazaliha2 As Telerik.Reporting.TextBox
 
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Rpt_Poracka_Od_Klienti))
@@ -56,6 +57,7 @@ Public Class Rpt_Poracka_Od_Klienti
         Me.t_j_kolicina2 = New Telerik.Reporting.TextBox()
         Me.t_j_model2 = New Telerik.Reporting.TextBox()
         Me.t_J_Artikal2 = New Telerik.Reporting.TextBox()
+        Me.t_J_momentalnazaliha2 = New Telerik.Reporting.TextBox()
         Me.detail = New Telerik.Reporting.DetailSection()
         Me.TextBox18 = New Telerik.Reporting.TextBox()
         Me.TextBox20 = New Telerik.Reporting.TextBox()
@@ -86,7 +88,7 @@ Public Class Rpt_Poracka_Od_Klienti
         'pageHeaderSection1
         '
         Me.pageHeaderSection1.Height = Telerik.Reporting.Drawing.Unit.Inch(0.43307095766067505R)
-        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.j_strana, Me.textBox26, Me.textBox27, Me.textBox28, Me.j_Sifra, Me.t_j_kolicina2, Me.t_j_model2, Me.t_J_Artikal2})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.j_strana, Me.textBox26, Me.textBox27, Me.textBox28, Me.j_Sifra, Me.t_j_kolicina2, Me.t_j_model2, Me.t_J_Artikal2, Me.t_J_momentalnazaliha2})
         Me.pageHeaderSection1.Name = "pageHeaderSection1"
         Me.pageHeaderSection1.PrintOnFirstPage = False
         Me.pageHeaderSection1.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.[Double]
@@ -148,7 +150,7 @@ Public Class Rpt_Poracka_Od_Klienti
         't_j_kolicina2
         '
         Me.t_j_kolicina2.CanGrow = False
-        Me.t_j_kolicina2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(143.17698669433594R), Telerik.Reporting.Drawing.Unit.Mm(3.9990074634552R))
+        Me.t_j_kolicina2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(125.00199890136719R), Telerik.Reporting.Drawing.Unit.Mm(3.9990074634552R))
         Me.t_j_kolicina2.Name = "t_j_kolicina2"
         Me.t_j_kolicina2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(27.04483985900879R), Telerik.Reporting.Drawing.Unit.Mm(6.999996185302734R))
         Me.t_j_kolicina2.Style.BorderColor.Right = System.Drawing.Color.Silver
@@ -166,7 +168,7 @@ Public Class Rpt_Poracka_Od_Klienti
         Me.t_j_model2.CanGrow = False
         Me.t_j_model2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(72.26866149902344R), Telerik.Reporting.Drawing.Unit.Mm(3.9990074634552R))
         Me.t_j_model2.Name = "t_j_model2"
-        Me.t_j_model2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(70.99800109863281R), Telerik.Reporting.Drawing.Unit.Mm(6.999996185302734R))
+        Me.t_j_model2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(52.73333740234375R), Telerik.Reporting.Drawing.Unit.Mm(6.999996185302734R))
         Me.t_j_model2.Style.BorderColor.Right = System.Drawing.Color.Silver
         Me.t_j_model2.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
         Me.t_j_model2.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.[Double]
@@ -192,6 +194,21 @@ Public Class Rpt_Poracka_Od_Klienti
         Me.t_J_Artikal2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.t_J_Artikal2.TextWrap = True
         resources.ApplyResources(Me.t_J_Artikal2, "t_J_Artikal2")
+        '
+        't_J_momentalnazaliha2
+        '
+        Me.t_J_momentalnazaliha2.CanGrow = False
+        Me.t_J_momentalnazaliha2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(152.04885864257812R), Telerik.Reporting.Drawing.Unit.Mm(3.9990074634552R))
+        Me.t_J_momentalnazaliha2.Name = "t_J_momentalnazaliha2"
+        Me.t_J_momentalnazaliha2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(27.044837951660156R), Telerik.Reporting.Drawing.Unit.Mm(6.999996185302734R))
+        Me.t_J_momentalnazaliha2.Style.BorderColor.Right = System.Drawing.Color.Silver
+        Me.t_J_momentalnazaliha2.Style.BorderStyle.Right = Telerik.Reporting.Drawing.BorderType.Dashed
+        Me.t_J_momentalnazaliha2.Style.BorderStyle.Top = Telerik.Reporting.Drawing.BorderType.[Double]
+        Me.t_J_momentalnazaliha2.Style.Font.Bold = True
+        Me.t_J_momentalnazaliha2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
+        Me.t_J_momentalnazaliha2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
+        Me.t_J_momentalnazaliha2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.t_J_momentalnazaliha2.TextWrap = True
         '
         'detail
         '
@@ -548,6 +565,7 @@ Public Class Rpt_Poracka_Od_Klienti
                 t_J_momentalnazaliha.Value = Jalvelix.Gjuhet_MKSQ._MKSQ_Momentalna_Zaliha2L
 
         End Select
+        t_J_momentalnazaliha2.Value = t_J_momentalnazaliha.Value
 
 
     End Sub
