@@ -42,7 +42,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
     Public Sub _Print_Devizna_Kalkulacija()
         If DG.Rows.Count > 0 Then
-            If DG.CurrentRow.Index > 0 Then
+            If DG.CurrentRow.Index >= 0 Then
                 ' Only the first three characters are kept, e.g. "663001" becomes "663". A null or
                 ' empty cell stays "". A non-empty value must have at least three characters for
                 ' Substring.
@@ -237,7 +237,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
         sSQL = "UPDATE mat_findok SET Mat_FinDok_Plateno = @Plateno WHERE Mat_FinDok_FID = @fid;"
         Dim cmd As New MySqlCommand
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             With cmd
                 .CommandText = sSQL
@@ -246,7 +246,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
                 .Connection = cn
                 .ExecuteNonQuery()
             End With
-            cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
