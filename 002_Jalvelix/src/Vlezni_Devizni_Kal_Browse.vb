@@ -98,8 +98,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Dim dt_cmb As New DataSet
 
+        Dim MySqlConn As MySqlConnection = Nothing
         Try
-            Dim MySqlConn As MySqlConnection
             MySqlConn = New MySqlConnection(My.Settings.DBConnStr)
             MySqlConn.Open()
 
@@ -114,6 +114,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
 
         ' ValueMember is the account code and DisplayMember is the joined text, so the selected
@@ -152,8 +154,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
 
         Dim dt_cmb As New DataSet
+        Dim MySqlConn As MySqlConnection = Nothing
         Try
-            Dim MySqlConn As MySqlConnection
             MySqlConn = New MySqlConnection(My.Settings.DBConnStr)
             MySqlConn.Open()
 
@@ -168,6 +170,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
 
         ' If the query failed, the message has already been shown and the picker is bound to
@@ -194,12 +198,12 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
     Sub mbush_cmb_oprema()
         Dim strCMB As String = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE " & _
-            " konplan_anal.Anal_konto BETWEEN  '010%' AND '013%' OR " & _
+            " LEFT(konplan_anal.Anal_konto, 3) BETWEEN '010' AND '013' OR " & _
             "  konplan_anal.Anal_konto like '351%' OR konplan_anal.Anal_konto like '350%' "
 
         Dim dt_cmb As New DataSet
+        Dim MySqlConn As MySqlConnection = Nothing
         Try
-            Dim MySqlConn As MySqlConnection
             MySqlConn = New MySqlConnection(My.Settings.DBConnStr)
             MySqlConn.Open()
 
@@ -214,6 +218,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
 
         cmb_Oprema.DataSource = dt_cmb
