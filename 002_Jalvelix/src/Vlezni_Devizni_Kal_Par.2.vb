@@ -29,7 +29,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -40,11 +40,13 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
-        ' If the query failed, the error has only been shown, and DS is bound with no table in it.
+        ' If the query failed, the error has been shown and the combo is left unbound.
         Me.cmb_dobavuvac.DataSource = DS
         Me.cmb_dobavuvac.DataMember = ""
 
