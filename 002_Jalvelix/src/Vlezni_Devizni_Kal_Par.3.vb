@@ -29,11 +29,11 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                 & " WHERE " _
                 & vbTab & "konplan_anal.Anal_konto LIKE '130%' "
 
-        ' The DataSet is bound after the Try even if loading failed. A database error shows the
+        ' The DataSet is bound after the Try only if loading succeeded. A database error shows the
         ' exception text instead of being raised to the caller.
         Dim DSIzvestajZbirno_All As New DataSet
         Try
-            Dim vConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using vConnection As New MySqlConnection(My.Settings.DBConnStr)
             vConnection.Open()
             Dim vCommand = New MySqlCommand
             DSIzvestajZbirno_All.Clear()
@@ -41,8 +41,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             adapter.Fill(DSIzvestajZbirno_All, "TABELA")
 
             vConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Me.cmb_DDV.DataSource = DSIzvestajZbirno_All
@@ -85,7 +87,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
 
         Dim DSIzvestajZbirno_All As New DataSet
         Try
-            Dim vConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using vConnection As New MySqlConnection(My.Settings.DBConnStr)
             vConnection.Open()
             Dim vCommand = New MySqlCommand
             DSIzvestajZbirno_All.Clear()
@@ -160,8 +162,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             DSIzvestajZbirno_All.Tables(0).Rows.Add(nRow)
 
             vConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Me.cmb_Valuta.DataSource = DSIzvestajZbirno_All
@@ -231,6 +235,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                     ' then closed whatever happened there, so it is never returned to for a second
                     ' edit.
                     forma.ShowDialog()
+                    forma.Dispose()
                     Me.Close()
 
                 Case "Update"
@@ -274,6 +279,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                     forma.Par_Analitika_DEV = cmb_analitika_221.Value
                     forma.Par_Analitika = cmb_analitika_domas.Value
                     forma.ShowDialog()
+                    forma.Dispose()
                     Me.Close()
             End Select
 
