@@ -49,9 +49,9 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                     "Mat_FinDok_Analitika_Dev " & _
                     " FROM mat_findok WHERE mat_findok.Mat_FinDok_ID = @BRID"
 
+        Dim constr As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
         Try
             Dim da As MySqlDataAdapter
-            Dim constr As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim Nalogu As DataSet = New DataSet
             constr.Open()
             Nalogu.Clear()
@@ -68,29 +68,27 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                 cmb_PrimenoVo.Value = Nalogu.Tables(0).Rows(0).Item(2)
                 cmb_primeno2.Value = Nalogu.Tables(0).Rows(0).Item(3)
                 cmb_dobavuvac.Value = Nalogu.Tables(0).Rows(0).Item(4)
-                ' A NULL in a column assigned to Text cannot convert to String, so it throws. The
-                ' Catch then shows the exception, and every assignment after the failing one is
-                ' skipped.
-                txt_brojFakt.Text = Nalogu.Tables(0).Rows(0).Item(5)
+                ' A NULL in a column assigned to Text is shown as an empty string.
+                txt_brojFakt.Text = Nalogu.Tables(0).Rows(0).Item(5).ToString()
                 cmb_data.Value = Nalogu.Tables(0).Rows(0).Item(1)
-                txt_UCDbroj.Text = Nalogu.Tables(0).Rows(0).Item(8)
+                txt_UCDbroj.Text = Nalogu.Tables(0).Rows(0).Item(8).ToString()
                 cmb_Valuta.Value = Nalogu.Tables(0).Rows(0).Item(9)
                 txt_kurs.Value = Nalogu.Tables(0).Rows(0).Item(10)
                 ' Item(30) is Mat_FinDok_DevCarina. It is read out of order, between the rate and
                 ' the forwarder fields.
                 txt_Iznoscarina232.Value = Nalogu.Tables(0).Rows(0).Item(30)
-                txt_SpediterFraBroj.Text = Nalogu.Tables(0).Rows(0).Item(11)
+                txt_SpediterFraBroj.Text = Nalogu.Tables(0).Rows(0).Item(11).ToString()
                 cmb_Spediter.Value = Nalogu.Tables(0).Rows(0).Item(12)
                 txt_SpedFaturaIznos.Value = Nalogu.Tables(0).Rows(0).Item(13)
                 cmb_SpediterskiUslugi.Value = Nalogu.Tables(0).Rows(0).Item(14)
                 txt_SpedUslugiVkupno.Value = Nalogu.Tables(0).Rows(0).Item(15)
                 cmb_DDV.Value = Nalogu.Tables(0).Rows(0).Item(16)
                 txt_DDV_vkupno.Value = Nalogu.Tables(0).Rows(0).Item(17)
-                txt_transport_brdok.Text = Nalogu.Tables(0).Rows(0).Item(18)
+                txt_transport_brdok.Text = Nalogu.Tables(0).Rows(0).Item(18).ToString()
                 txt_transport_Iznos.Value = Nalogu.Tables(0).Rows(0).Item(20)
-                txt_osig_brfakture.Text = Nalogu.Tables(0).Rows(0).Item(21)
+                txt_osig_brfakture.Text = Nalogu.Tables(0).Rows(0).Item(21).ToString()
                 txt_Osig_Iznos.Value = Nalogu.Tables(0).Rows(0).Item(23)
-                txt_taksa_brdok.Text = Nalogu.Tables(0).Rows(0).Item(24)
+                txt_taksa_brdok.Text = Nalogu.Tables(0).Rows(0).Item(24).ToString()
                 txt_taksa_iznos.Value = Nalogu.Tables(0).Rows(0).Item(26)
                 ' The account pickers for transport, insurance, customs fee and other costs are
                 ' read after their document-number and amount fields. Indices 19, 22, 25 and 28
@@ -99,7 +97,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
                 cmb_osiguruvanje.Value = Nalogu.Tables(0).Rows(0).Item(22)
                 cmb_carinskaTaksa.Value = Nalogu.Tables(0).Rows(0).Item(25)
                 cmb_Drugo.Value = Nalogu.Tables(0).Rows(0).Item(28)
-                txt_drugo_brdok.Text = Nalogu.Tables(0).Rows(0).Item(27)
+                txt_drugo_brdok.Text = Nalogu.Tables(0).Rows(0).Item(27).ToString()
                 txt_drugo_iznos.Value = Nalogu.Tables(0).Rows(0).Item(29)
                 cmb_SpediterskiTroshoci.Value = Nalogu.Tables(0).Rows(0).Item(31)
                 txt_SpedTroshociVkupno.Value = Nalogu.Tables(0).Rows(0).Item(32)
@@ -115,6 +113,8 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            constr.Dispose()
         End Try
     End Sub
 
