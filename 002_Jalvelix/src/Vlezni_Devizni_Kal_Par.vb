@@ -165,18 +165,20 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         Dim myDataAdapter As MySqlDataAdapter
 
         Try
-            Dim ConMysql = New MySqlConnection(ConnStr)
+            Using ConMysql = New MySqlConnection(ConnStr)
             ConMysql.Open()
             Dim cmdMysql = New MySqlCommand
             myDataset.Clear()
             myDataAdapter = New MySqlDataAdapter(cmdStr, ConMysql)
             myDataAdapter.Fill(myDataset, "TABELA")
             ConMysql.Close()
+            End Using
 
 
         Catch ex As Exception
-            ' On a database error the message is shown and the empty DataSet is still bound below.
+            ' On a database error the message is shown and the combo is left unbound.
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_analitika_221.DataSource = myDataset
@@ -214,17 +216,19 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         Dim myDataAdapter As MySqlDataAdapter
 
         Try
-            Dim ConMysql = New MySqlConnection(ConnStr)
+            Using ConMysql = New MySqlConnection(ConnStr)
             ConMysql.Open()
             Dim cmdMysql = New MySqlCommand
             myDataset.Clear()
             myDataAdapter = New MySqlDataAdapter(cmdStr, ConMysql)
             myDataAdapter.Fill(myDataset, "TABELA")
             ConMysql.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_analitika_domas.DataSource = myDataset
@@ -261,17 +265,19 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         Dim myDataAdapter As MySqlDataAdapter
 
         Try
-            Dim ConMysql = New MySqlConnection(ConnStr)
+            Using ConMysql = New MySqlConnection(ConnStr)
             ConMysql.Open()
             Dim cmdMysql = New MySqlCommand
             myDataset.Clear()
             myDataAdapter = New MySqlDataAdapter(cmdStr, ConMysql)
             myDataAdapter.Fill(myDataset, "TABELA")
             ConMysql.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_PrimenoVo.DataSource = myDataset
@@ -307,17 +313,19 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         Dim myDataAdapter As MySqlDataAdapter
 
         Try
-            Dim ConMysql = New MySqlConnection(ConnStr)
+            Using ConMysql = New MySqlConnection(ConnStr)
             ConMysql.Open()
             Dim cmdMysql = New MySqlCommand
             myDataset.Clear()
             myDataAdapter = New MySqlDataAdapter(cmdStr, ConMysql)
             myDataAdapter.Fill(myDataset, "TABELA")
             ConMysql.Close()
+            End Using
 
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_primeno2.DataSource = myDataset
