@@ -23,6 +23,8 @@ Public Class checkHeaderCell
              advancedBorderStyle, paintParts)
 
         CheckBoxRenderer.DrawCheckBox(graphics, New Point(cellBounds.X + 6, 5), If(isChecked, CheckedNormal, UncheckedNormal))
+        l = New Point(6, 5 - cellBounds.Y)
+        s = CheckBoxRenderer.GetGlyphSize(graphics, If(isChecked, CheckedNormal, UncheckedNormal))
     End Sub
 
 
