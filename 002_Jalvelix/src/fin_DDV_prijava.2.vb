@@ -16,13 +16,14 @@ Partial Public Class fin_DDV_prijava
         Sql_query = "SELECT fin_formula.For_ID, fin_formula.For_AOP, fin_formula.For_Formula FROM fin_formula WHERE fin_formula.For_TIP = 'DDV'"
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             Tdh.Clear()
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(Sql_query, conn)
             da.Fill(Tdh)
             conn.Close()
+            End Using
 
 
             Dim No As Integer = 1
@@ -35,8 +36,6 @@ Partial Public Class fin_DDV_prijava
                 If tb.Length > 0 Then
                     ' Item(2) is For_Formula, the third column of the SELECT.
                     tb(0).Text = Tdh.Rows(i).Item(2)
-                Else
-                    tb(0).Text = 0
                 End If
 
                 No = No + 1
@@ -96,13 +95,14 @@ Partial Public Class fin_DDV_prijava
             "WHERE ddv_id = " & Idja
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             Tdh.Clear()
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(Sql_query, conn)
             da.Fill(Tdh)
             conn.Close()
+            End Using
 
 
             Dim No As Integer = 1
