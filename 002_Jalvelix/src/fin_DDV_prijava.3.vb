@@ -282,52 +282,54 @@ Partial Public Class fin_DDV_prijava
                     ' prefix. For example, "1200PD" becomes account "1200" with column PD. The
                     ' suffix tests run before the "P" prefix test, so a token like "P1PD" is
                     ' treated as an account term.
-                    If SplitString(i).Substring(SplitString(i).Length - 2) = "PD" Then
+                    If SplitString(i).Length < 2 Then
+
+                    ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "PD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "PP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "TD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "TP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "VD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "VP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "SD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "SP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(0, 1) = "P" Then
                         Array.Resize(_np_, _np_.Length + 1)
@@ -338,7 +340,7 @@ Partial Public Class fin_DDV_prijava
                         ' number exists. A missing or duplicated name makes the term 0.
                         If Me.Controls.Find("a" & Pozicija, True).Count = 1 Then
                             Dim Ed As Infragistics.Win.UltraWinEditors.UltraNumericEditor = Me.Controls.Find("a" & Pozicija, True)(0)
-                            _np_(_np_.Length - 1) = Ed.Value
+                            _np_(_np_.Length - 1) = Convert.ToString(Ed.Value, System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             _np_(_np_.Length - 1) = 0
                         End If
