@@ -18,6 +18,8 @@ Imports Telerik.WinControls.UI
 Partial Public Class fin_DDV_prijava
     Inherits System.Windows.Forms.Form
 
+    Private snimiInsertUspeh As Boolean
+
     ''' <summary>
     ''' Numeric cells are rewritten as Double and date cells as Date, so the typed text is replaced
     ''' by a typed value. Input that does not parse becomes 0 or an empty date, never an error.
@@ -222,8 +224,8 @@ Partial Public Class fin_DDV_prijava
     ''' exists for that type and number, nothing is written and no error is raised.
     ''' </summary>
     Public Sub _Update_Formula(ByVal AOP As Integer, ByVal Formula As String)
+        Dim MyConn5 As MySqlConnection = Nothing
         Try
-            Dim MyConn5 As MySqlConnection
             Dim MyCmd5 As MySqlCommand
             ' Every call opens its own connection, so saving all 32 formulas opens 32 connections
             ' in turn.
@@ -242,6 +244,8 @@ Partial Public Class fin_DDV_prijava
         Catch ex As Exception
             ' The full exception text is shown and the caller is not told the update failed.
             MsgBox(ex.ToString)
+        Finally
+            If MyConn5 IsNot Nothing Then MyConn5.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -253,9 +257,10 @@ Partial Public Class fin_DDV_prijava
         ' Option Compare Text makes this test case-insensitive, so "Insert" also takes this
         ' branch.
         If Par_Llojforme = "insert" Then
-            ' Snimi_Insert shows its own errors and returns normally, so the schedule steps and
-            ' Close still run after a failed insert.
+            ' Snimi_Insert shows its own errors and returns normally; after a failed insert the
+            ' schedule steps and Close are skipped.
             Snimi_Insert()
+            If Not snimiInsertUspeh Then Exit Sub
             ' In insert mode the schedules are keyed by newfid, which must already hold the FID
             ' that Snimi_Insert writes into ddv_fid.
             Brishi_shtojc_sipas_FID(newfid)
@@ -287,8 +292,9 @@ Partial Public Class fin_DDV_prijava
         Else
             c32int = 0
         End If
+        Dim MyConn As MySqlConnection = Nothing
+        snimiInsertUspeh = False
         Try
-            Dim MyConn As MySqlConnection
             Dim MyCmd As MySqlCommand
             MyConn = New MySqlConnection(My.Settings.DBConnStr)
             MyCmd = New MySqlCommand
@@ -363,8 +369,11 @@ Partial Public Class fin_DDV_prijava
                 .ExecuteNonQuery()
             End With
             MyConn.Close()
+            snimiInsertUspeh = True
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConn IsNot Nothing Then MyConn.Dispose()
         End Try
     End Sub
 
