@@ -38,7 +38,7 @@ Partial Public Class fin_DDV_prijava
 
             ' File.CreateText writes UTF-8 without a byte order mark, which matches the encoding
             ' declared on the next line.
-            Dim objWriter As System.IO.StreamWriter = System.IO.File.CreateText(FILE_NAME)
+            Using objWriter As System.IO.StreamWriter = System.IO.File.CreateText(FILE_NAME)
             objWriter.WriteLine("<?xml version=""1.0"" encoding=""UTF-8""?>")
             objWriter.WriteLine("  <ddv_04_2021>")
 
@@ -46,7 +46,7 @@ Partial Public Class fin_DDV_prijava
             objWriter.WriteLine("  <edb>" + My.Settings.Firma_EDB + "</edb>")
             objWriter.WriteLine("  <datumpriem></datumpriem>")
             objWriter.WriteLine("  <ujp_prijava_broj></ujp_prijava_broj>")
-            objWriter.WriteLine("  <naziv>" + My.Settings.Firma_Emri + "</naziv>")
+            objWriter.WriteLine("  <naziv>" + System.Security.SecurityElement.Escape(My.Settings.Firma_Emri) + "</naziv>")
             objWriter.WriteLine("  <telefon>" + My.Settings.Firma_Tel + "</telefon>")
             objWriter.WriteLine("  <email>" + My.Settings.Firma_email + "</email>")
             ' Dates are written day/month/year without leading zeros, so 5 March 2021 becomes
@@ -128,7 +128,7 @@ Partial Public Class fin_DDV_prijava
                         objWriter.WriteLine("          <ddv_04_fakturi_2021 id=""" & DG_Zal(0, Rb_Zal_1).Value & """>")
                         objWriter.WriteLine("              <red_broj colname=""L1"" rowname=""" & Rb_Zal_1 & """>" & DG_Zal(0, Rb_Zal_1).Value & "</red_broj>")
                         objWriter.WriteLine("              <edb_isporacatel colname=""L2"" rowname=""" & Rb_Zal_1 & """>" & DG_Zal(1, Rb_Zal_1).Value & "</edb_isporacatel>")
-                        objWriter.WriteLine("              <naziv_isporacatel colname=""L3"" rowname=""" & Rb_Zal_1 & """>" & DG_Zal(2, Rb_Zal_1).Value & "</naziv_isporacatel>")
+                        objWriter.WriteLine("              <naziv_isporacatel colname=""L3"" rowname=""" & Rb_Zal_1 & """>" & System.Security.SecurityElement.Escape(Convert.ToString(DG_Zal(2, Rb_Zal_1).Value)) & "</naziv_isporacatel>")
                         objWriter.WriteLine("              <iznos_faktura colname=""L4"" rowname=""" & Rb_Zal_1 & """>" & DG_Zal(3, Rb_Zal_1).Value & "</iznos_faktura>")
                         objWriter.WriteLine("              <iznos_ddv colname=""L5"" rowname=""" & Rb_Zal_1 & """>" & DG_Zal(4, Rb_Zal_1).Value & "</iznos_ddv>")
                         ' Par_Rok now holds the invoice date from column 5, so that column must
@@ -154,7 +154,7 @@ Partial Public Class fin_DDV_prijava
                         objWriter.WriteLine("      <ddv_04_ipdo_2021 id=""" & DG_IPDO(0, Rb_IPDO_1).Value & """>")
                         objWriter.WriteLine("          <red_broj colname=""L1"" rowname=""" & Rb_IPDO_1 & """>" & DG_IPDO(0, Rb_IPDO_1).Value & "</red_broj>")
                         objWriter.WriteLine("          <edb_isporacatel colname=""L2"" rowname=""" & Rb_IPDO_1 & """>" & DG_IPDO(1, Rb_IPDO_1).Value & "</edb_isporacatel>")
-                        objWriter.WriteLine("          <naziv_isporacatel colname=""L3"" rowname=""" & Rb_IPDO_1 & """>" & DG_IPDO(2, Rb_IPDO_1).Value & "</naziv_isporacatel>")
+                        objWriter.WriteLine("          <naziv_isporacatel colname=""L3"" rowname=""" & Rb_IPDO_1 & """>" & System.Security.SecurityElement.Escape(Convert.ToString(DG_IPDO(2, Rb_IPDO_1).Value)) & "</naziv_isporacatel>")
                         objWriter.WriteLine("          <broj_faktura colname=""L4"" rowname=""" & Rb_IPDO_1 & """>" & DG_IPDO(3, Rb_IPDO_1).Value & "</broj_faktura>")
                         ' Column 4 must convert to Date for every row that is not skipped.
                         Par_Rok = DG_IPDO(4, Rb_IPDO_1).Value
@@ -180,7 +180,7 @@ Partial Public Class fin_DDV_prijava
                     objWriter.WriteLine("      <ddv_04_ipdo_p_2021 id=""" & DG_IPDO_P(0, Rb_IPDO_P_1).Value & """> ")
                     objWriter.WriteLine("          <red_broj colname=""L1"" rowname=""" & Rb_IPDO_P_1 & """>" & DG_IPDO_P(0, Rb_IPDO_P_1).Value & "</red_broj>")
                     objWriter.WriteLine("          <edb_isporacatel colname=""L2"" rowname=""" & Rb_IPDO_P_1 & """>" & DG_IPDO_P(1, Rb_IPDO_P_1).Value & "</edb_isporacatel>")
-                    objWriter.WriteLine("          <naziv_isporacatel colname=""L3"" rowname=""" & Rb_IPDO_P_1 & """>" & DG_IPDO_P(2, Rb_IPDO_P_1).Value & "</naziv_isporacatel>")
+                    objWriter.WriteLine("          <naziv_isporacatel colname=""L3"" rowname=""" & Rb_IPDO_P_1 & """>" & System.Security.SecurityElement.Escape(Convert.ToString(DG_IPDO_P(2, Rb_IPDO_P_1).Value)) & "</naziv_isporacatel>")
                     objWriter.WriteLine("          <broj_faktura colname=""L4"" rowname=""" & Rb_IPDO_P_1 & """>" & DG_IPDO_P(3, Rb_IPDO_P_1).Value & "</broj_faktura>")
                     ' Column 4 must convert to Date for every row that is not skipped. Column 6
                     ' supplies the calculated DDV.
@@ -213,6 +213,7 @@ Partial Public Class fin_DDV_prijava
             ' the temp file is no longer held open.
             objWriter.Flush()
             objWriter.Close()
+            End Using
         End If
 
         Dim IPDO_P_Otvoreno As String
@@ -231,8 +232,9 @@ Partial Public Class fin_DDV_prijava
             ' The overwrite flag replaces an earlier export for the same company and quarter in
             ' the chosen folder.
             System.IO.File.Copy(FILE_NAME_1, FILE_NAME_2, True)
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MsgBox("XML filot е снимен во folder: " & FILE_NAME_2)
