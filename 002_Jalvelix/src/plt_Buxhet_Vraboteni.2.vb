@@ -44,10 +44,13 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
-        ' The combo is bound even when the query failed. The error is only shown in a message box.
+        ' The combo is bound only when the query succeeded. An error is shown in a message box.
         With C_opstina
             .DataSource = DSA
             .DataMember = ""
