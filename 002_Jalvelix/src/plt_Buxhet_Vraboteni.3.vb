@@ -22,7 +22,7 @@ Partial Public Class plt_Buxhet_Vraboteni
         ' "= Nothing" on a Value treats an empty string or zero the same as no value, so a combo
         ' holding "" or 0 counts as missing.
         If C_firma.Value = Nothing Then C_firma.Appearance.BackColor = Color.LightSalmon : Return False Else C_firma.Appearance.BackColor = Color.White
-        If c_Vred_Koef.Value = Nothing Then c_Vred_Koef.BackColor = Color.LightSalmon : Return False Else c_Vred_Koef.Appearance.BackColor = Color.White
+        If c_Vred_Koef.Value = Nothing Then c_Vred_Koef.Appearance.BackColor = Color.LightSalmon : Return False Else c_Vred_Koef.Appearance.BackColor = Color.White
         ' A String compared to Nothing is also True for "", so empty text fails the check.
         If t_Ime.Text = Nothing Then t_Ime.Appearance.BackColor = Color.LightSalmon : Return False Else t_Ime.Appearance.BackColor = Color.White
         If t_prezime.Text = Nothing Then t_prezime.Appearance.BackColor = Color.LightSalmon : Return False Else t_prezime.Appearance.BackColor = Color.White
@@ -108,6 +108,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 
 
             conn.Open()
+            Try
             With cmd
                 .CommandText = sqlupdate
                 .Connection = conn
@@ -168,7 +169,10 @@ Partial Public Class plt_Buxhet_Vraboteni
                 ' as it was.
                 .ExecuteNonQuery()
             End With
+            Finally
             conn.Close()
+            conn.Dispose()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -214,6 +218,7 @@ Partial Public Class plt_Buxhet_Vraboteni
               & " ) "
 
             conn.Open()
+            Try
             With cmd
                 .CommandText = sqlInsert
                 .Connection = conn
@@ -265,7 +270,10 @@ Partial Public Class plt_Buxhet_Vraboteni
                 .Parameters.AddWithValue("@Vrb_VredKoef", c_Vred_Koef.Value)
                 .ExecuteNonQuery()
             End With
+            Finally
             conn.Close()
+            conn.Dispose()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)
