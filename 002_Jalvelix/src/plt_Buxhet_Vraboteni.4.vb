@@ -37,7 +37,7 @@ Partial Public Class plt_Buxhet_Vraboteni
  					" = plt_vraboteni.Vrb_Firma and  plt_g_odbitoci.OdbEMGB = plt_vraboteni.Vrb_EMBG) " & _
  					" FROM plt_vraboteni , plt_g_koeficient " & _
  					" WHERE plt_vraboteni.Vrb_G_Koeficient = plt_g_koeficient.Koef_ID AND " & _
- 					"  plt_vraboteni.Vrb_Emri like @Emri AND plt_vraboteni.Vrb_Mbiemri like @Mbiemri AND plt_vraboteni.Vrb_G_Koeficient like @Koef  " & _
+ 					"  plt_vraboteni.Vrb_Emri like @Emri AND plt_vraboteni.Vrb_Mbiemri like @Mbiemri AND (@Koef = '' OR plt_vraboteni.Vrb_G_Koeficient = @Koef)  " & _
  					" AND plt_vraboteni.Vrb_Firma = " & firma & filtri_Aktivnost & " ORDER BY plt_vraboteni.Vrb_Emri ASC "
 
 		Try
@@ -50,11 +50,11 @@ Partial Public Class plt_Buxhet_Vraboteni
 			Dim sqlComm As New MySql.Data.MySqlClient.MySqlCommand()
 
 			da = New MySql.Data.MySqlClient.MySqlDataAdapter(str, conn)
-			' Each filter is wrapped as %text%, so an empty box matches every non-NULL value. For
-			' a coefficient of 1, IDs 1, 10 and 21 all match.
+			' Each name filter is wrapped as %text%, so an empty box matches every non-NULL value.
+			' An empty coefficient matches every coefficient; otherwise the ID must be equal.
 			da.SelectCommand.Parameters.AddWithValue("@Emri", "%" & Emri & "%")
 			da.SelectCommand.Parameters.AddWithValue("@Mbiemri", "%" & mbiemri & "%")
-			da.SelectCommand.Parameters.AddWithValue("@Koef", "%" & koef & "%")
+			da.SelectCommand.Parameters.AddWithValue("@Koef", If(koef, ""))
 			da.Fill(dt)
 			conn.Close()
 
@@ -313,7 +313,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 		If brisi = DialogResult.Yes Then
 			' T_sifra must hold a Vrb_ID loaded by mbush_Fushat, because its text is converted to
 			' Integer for this call.
-			Delete_Firma(T_sifra.Text)
+			If T_sifra.Text <> "" Then Delete_Firma(T_sifra.Text)
 			' The grid is refilled with the current filters before the fields are cleared, so the
 			' deleted row disappears from the list.
 			mbush_DG(C_firma.Value, f_Ime.Text, f_prezime.Text, f_Cmb_Koeficient.Value)
