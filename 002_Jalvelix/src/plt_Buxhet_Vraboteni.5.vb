@@ -16,7 +16,7 @@ Partial Public Class plt_Buxhet_Vraboteni
             If DG.Rows.Count > 0 Then
                 ' A row whose first cell is DBNull or Nothing goes to pasterfushat instead of
                 ' being loaded by key.
-                If IsDBNull(DG(0, DG.CurrentRow.Index).Value) = True Or DG(0, DG.CurrentRow.Index).Value = Nothing Then
+                If IsDBNull(DG(0, DG.CurrentRow.Index).Value) = True OrElse DG(0, DG.CurrentRow.Index).Value = Nothing Then
                     pasterfushat()
                 Else
                     mbush_Fushat(C_firma.Value, DG(0, DG.CurrentRow.Index).Value)
