@@ -91,9 +91,10 @@ Partial Public Class plt_Buxhet_Vraboteni
                     " FROM plt_firma" & _
                     " ORDER BY plt_firma.Firma_Emri ASC "
         ds = New DataSet()
+        Dim sqlcon As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim sqlcon As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            sqlcon = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             sqlcon.Open()
             Dim sqlcom As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -105,6 +106,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             sqlcon.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If sqlcon IsNot Nothing Then sqlcon.Dispose()
         End Try
 
         C_firma.DataSource = ds
