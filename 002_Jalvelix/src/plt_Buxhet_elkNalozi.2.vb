@@ -98,8 +98,8 @@ Partial Public Class plt_Buxhet_elkNalozi
             " FROM plt_firma  " & _
             "WHERE plt_firma.Firma_ID = " & My.Settings.Prg_SystemAktivFirma
 
+        Dim ConnectioDB As New MySqlConnection(sqlserver)
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
             ConnectioDB.Open()
             Dim CommanDB As New MySqlCommand
             Dim DAVendi As MySqlDataAdapter = New MySqlDataAdapter(sqll, ConnectioDB)
@@ -119,13 +119,13 @@ Partial Public Class plt_Buxhet_elkNalozi
                 t_Smetki.Rows.Add(1, DTVendi.Rows(0).Item(2))
             End If
 
-            If (DTVendi.Rows(0).Item(4) = Nothing) Then
+            If (IsDBNull(DTVendi.Rows(0).Item(4)) OrElse DTVendi.Rows(0).Item(4) = Nothing) Then
 
             Else
                 t_Smetki.Rows.Add(2, DTVendi.Rows(0).Item(4))
             End If
 
-            If (DTVendi.Rows(0).Item(6) = Nothing) Then
+            If (IsDBNull(DTVendi.Rows(0).Item(6)) OrElse DTVendi.Rows(0).Item(6) = Nothing) Then
 
             Else
                 t_Smetki.Rows.Add(3, DTVendi.Rows(0).Item(6))
@@ -135,11 +135,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             VF_ID = DTVendi.Rows(0).Item(0)
             VF_EDB = DTVendi.Rows(0).Item(1)
             VF_Ziro1 = DTVendi.Rows(0).Item(2)
-            VF_Ziro2 = DTVendi.Rows(0).Item(4)
-            VF_Ziro3 = DTVendi.Rows(0).Item(6)
+            VF_Ziro2 = DTVendi.Rows(0).Item(4).ToString
+            VF_Ziro3 = DTVendi.Rows(0).Item(6).ToString
             VF_Depo1 = DTVendi.Rows(0).Item(3)
-            VF_Depo2 = DTVendi.Rows(0).Item(5)
-            VF_Depo3 = DTVendi.Rows(0).Item(7)
+            VF_Depo2 = DTVendi.Rows(0).Item(5).ToString
+            VF_Depo3 = DTVendi.Rows(0).Item(7).ToString
 
             VF_Emri = DTVendi.Rows(0).Item(8)
             VF_Programa = DTVendi.Rows(0).Item(9)
@@ -161,6 +161,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            ConnectioDB.Dispose()
         End Try
     End Sub
 
@@ -429,6 +431,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 End If
 
         End Select
+        panelFormo.Dispose()
 
     End Sub
 
