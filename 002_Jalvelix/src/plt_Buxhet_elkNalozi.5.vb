@@ -61,8 +61,9 @@ Partial Public Class plt_Buxhet_elkNalozi
                            ByVal Trz_15PovikBr_Kir As String)
 
 
+        Dim Konekcioni As MySqlConnection = Nothing
         Try
-            Dim Konekcioni As New MySqlConnection(sqlserver)
+            Konekcioni = New MySqlConnection(sqlserver)
             Dim Komanda As New MySqlCommand
             Dim SqlCon As String
 
@@ -187,6 +188,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
 
     End Sub
@@ -246,8 +249,9 @@ Partial Public Class plt_Buxhet_elkNalozi
                            ByVal Trz_7CelNaDoznaka_Kir As String, _
                            ByVal Trz_11NazivPrimac_Kir As String, _
                            ByVal Trz_15PovikBr_Kir As String)
+        Dim Konekcioni As MySqlConnection = Nothing
         Try
-            Dim Konekcioni As New MySqlConnection(sqlserver)
+            Konekcioni = New MySqlConnection(sqlserver)
             Dim Komanda As New MySqlCommand
             Dim SqlCon As String
 
@@ -299,16 +303,16 @@ Partial Public Class plt_Buxhet_elkNalozi
                 .Parameters.AddWithValue("@Trz_2SlogRedenBr", T_2SlogRedenBr)
                 .Parameters.AddWithValue("@Trz_3EdinSmetkatrz", T_3EdinSmetkatrz)
                 .Parameters.AddWithValue("@Trz_4KorSmetka", T_4KorSmetka)
-                .Parameters.AddWithValue("@Trz_5Konto", Char_Convert_Kir_To_Lat(T_5Konto))
-                .Parameters.AddWithValue("@Trz_6Programa", T_6Programa)
+                .Parameters.AddWithValue("@Trz_5Konto", T_5Konto)
+                .Parameters.AddWithValue("@Trz_6Programa", Char_Convert_Kir_To_Lat(T_6Programa))
                 .Parameters.AddWithValue("@Trz_7CelNaDoznaka", Char_Convert_Kir_To_Lat(T_7CelNaDoznaka))
                 .Parameters.AddWithValue("@Trz_8Sifra", T_8Sifra)
                 .Parameters.AddWithValue("@Trz_9Iznos", T_9Iznos)
                 .Parameters.AddWithValue("@Trz_10SmetkaPrimac", T_10SmetkaPrimac)
                 .Parameters.AddWithValue("@Trz_11NazivPrimac", Char_Convert_Kir_To_Lat(T_11NazivPrimac))
                 .Parameters.AddWithValue("@Trz_12PodsmetkaPrimac", T_12PodsmetkaPrimac)
-                .Parameters.AddWithValue("@Trz_13KontoPrimac", T_13KontoPrimac)
-                .Parameters.AddWithValue("@Trz_14ProgramPrimac", Char_Convert_Kir_To_Lat(T_14ProgramPrimac))
+                .Parameters.AddWithValue("@Trz_13KontoPrimac", Char_Convert_Kir_To_Lat(T_13KontoPrimac))
+                .Parameters.AddWithValue("@Trz_14ProgramPrimac", T_14ProgramPrimac)
                 .Parameters.AddWithValue("@Trz_15PovikBr", Char_Convert_Kir_To_Lat(T_15PovikBr))
                 .Parameters.AddWithValue("@Trz_16VidObrazec", T_16VidObrazec)
                 .Parameters.AddWithValue("@Trz_17Nacin", T_17Nacin)
@@ -336,6 +340,8 @@ Partial Public Class plt_Buxhet_elkNalozi
         Catch ex As Exception
             MsgBox(ex.ToString())
 
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
     End Sub
 
@@ -346,7 +352,7 @@ Partial Public Class plt_Buxhet_elkNalozi
     Public Sub Delete_Nalog(ByVal ID As Integer)
         Dim SqlKomanda As String
         Dim Komanda As New MySqlCommand
-        Dim Konekcioni As MySqlConnection
+        Dim Konekcioni As MySqlConnection = Nothing
         SqlKomanda = " DELETE FROM plt_g_trezor  WHERE Trz_ID=@Trz_ID"
 
         Try
@@ -363,6 +369,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
             MsgBox(ex.ToString)
 
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
 
 
@@ -418,8 +426,9 @@ Partial Public Class plt_Buxhet_elkNalozi
     ''' instead, so this update reaches the exported rows only where the two columns agree.
     ''' </summary>
     Public Sub Ndro_DataDospeanost(ByVal Datum As Date, ByVal VidObr As String, ByVal Br_na_Baranje As Integer, ByVal DatumDosp As Date, ByVal Firma As Integer)
+        Dim Konekcioni As MySqlConnection = Nothing
         Try
-            Dim Konekcioni As New MySqlConnection(sqlserver)
+            Konekcioni = New MySqlConnection(sqlserver)
             Dim Komanda As New MySqlCommand
             Dim SqlKomanda As String
 
@@ -453,6 +462,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
             MsgBox(ex.ToString())
 
+        Finally
+            If Konekcioni IsNot Nothing Then Konekcioni.Close()
         End Try
     End Sub
 
@@ -477,7 +488,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             Dim KontrolnaSuma As String
             Dim BR_Naloh As String
             Dim DGTrezorAdapter As MySqlDataAdapter
-            Dim Konekcioni As MySqlConnection
+            Dim Konekcioni As MySqlConnection = Nothing
             Dim TrezorDT As DataTable
             Dim Komanda As MySqlCommand
             Dim i As Integer
@@ -551,7 +562,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                         For i = 0 To TrezorDT.Rows.Count - 1
 
                             ' A NULL due date cannot convert to Date, so it ends the loop through
-                            ' the silent Catch.
+                            ' the Catch, which shows the error.
                             DatumDospevanost = TrezorDT.Rows(i)(22)
 
                             ' Each detail record is fixed width when no value exceeds its field:
@@ -572,16 +583,17 @@ Partial Public Class plt_Buxhet_elkNalozi
                     End If
 
                 Catch ex As Exception
-
+                    If Konekcioni IsNot Nothing Then Konekcioni.Close()
+                    MsgBox(ex.ToString())
+                    Exit Sub
                 End Try
 
 
 
-                ' Any exception in the query or the record building is caught above without a
-                ' message, and this line still runs. It writes whatever text was built, which may
-                ' be nothing, or a header with only some of the records. With no matching rows the
-                ' file is empty. An existing file is overwritten. ASCII encoding writes every
-                ' non-ASCII character, such as Cyrillic, as "?".
+                ' Any exception in the query or the record building is shown above and no file
+                ' is written. With no matching rows the file is empty. An existing file is
+                ' overwritten. ASCII encoding writes every non-ASCII character, such as Cyrillic,
+                ' as "?".
                 My.Computer.FileSystem.WriteAllText(SaveFileDialog1.FileName, PopolniBroj, False, System.Text.Encoding.ASCII)
 
             End If
