@@ -141,8 +141,8 @@ Partial Public Class plt_Buxhet_elkNalozi
     Public Sub Ndro_Datum(OdlDatum As Date, NewDatum As Date, dataValuta As Date, VidObr As String, Br_na_Baranje As Integer, Firma As Integer)
         Try
 
-            Dim cn As New MySqlConnection(sqlserver)
-            Dim cmd As New MySqlCommand
+            Using cn As New MySqlConnection(sqlserver)
+            Using cmd As New MySqlCommand
 
             Dim SQL As String
 
@@ -171,6 +171,8 @@ Partial Public Class plt_Buxhet_elkNalozi
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
 
@@ -183,8 +185,8 @@ Partial Public Class plt_Buxhet_elkNalozi
     Public Sub Ndro_Datumvaluta(OdlDatum As Date, dataValuta As Date, VidObr As String, Br_na_Baranje As Integer, Firma As Integer)
         Try
 
-            Dim cn As New MySqlConnection(sqlserver)
-            Dim cmd As New MySqlCommand
+            Using cn As New MySqlConnection(sqlserver)
+            Using cmd As New MySqlCommand
 
             Dim SQL As String
 
@@ -211,6 +213,8 @@ Partial Public Class plt_Buxhet_elkNalozi
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
 
