@@ -59,6 +59,8 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim FilterVrab As New IComboFilter(c_pdd_tip, "EMRI")
 
         Catch ex As Exception
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -109,6 +111,8 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim FilterVrab As New IComboFilter(c_subtip, "EMRI")
 
         Catch ex As Exception
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
     ''' <summary>
@@ -158,6 +162,8 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim FilterVrab As New IComboFilter(c_subtip, "EMRI")
 
         Catch ex As Exception
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
     Public Sub mbush_c_opstina()
@@ -186,6 +192,9 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
         ' \\Final
 
@@ -344,11 +353,14 @@ Partial Public Class plt_EPDD_Par_Firma
             cmd = New MySqlCommand(sql_code, conn)
             conn.Open()
 
+            Try
             cmd.ExecuteNonQuery()
-
+            Finally
             conn.Close()
+            End Try
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -384,6 +396,8 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
         ' \\Final------------------------------------------------------------
         If myDatSet01.Rows.Count = 1 Then
@@ -393,7 +407,7 @@ Partial Public Class plt_EPDD_Par_Firma
             C_zirosmetka.Items.Clear()
             C_zirosmetka.Text = ""
             t_edb.Text = myDatSet01.Rows(0)(0)
-            t_email.Text = myDatSet01.Rows(0)(1)
+            t_email.Text = NotNull(myDatSet01.Rows(0)(1), "")
             t_konttel.Text = myDatSet01.Rows(0)(2)
 
             '--------------ZiroSmetki--------------3
@@ -466,6 +480,8 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
         ' If no open record exists for the chosen EMBG, the name, municipality, account and gross
         ' keep their previous values.
