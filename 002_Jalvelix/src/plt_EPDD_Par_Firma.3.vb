@@ -119,9 +119,9 @@ Partial Public Class plt_EPDD_Par_Firma
 
             _oslob_iznosPDD = Funkcionet_Perbashketa.rumb(Bruto * (PDD_Oslob_Posto / 100))
         Else
-            ' Any other exemption rate is treated as no exemption. 0.1111 is close to 0.1 / 0.9,
+            ' Any other exemption rate is treated as no exemption. The factor is 0.1 / 0.9,
             ' and the exempt amount is set to 0.
-            _iznosPDD_all = Funkcionet_Perbashketa.rumb(Neto * 0.1111)
+            _iznosPDD_all = Funkcionet_Perbashketa.rumb(Neto * (0.1 / 0.9))
             Bruto = Neto + _iznosPDD_all
             _oslob_iznosPDD = 0
 
@@ -245,7 +245,7 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim _str = " SELECT e_pdd_posto, e_pdd_oslob_posto FROM plt_epdd_sub_2019 WHERE e_pdd_sub_id  = @e_pdd_sub_id;"
             Dim dt As DataTable = New DataTable
             Try
-                Dim conn As New MySqlConnection(sqlserver)
+                Using conn As New MySqlConnection(sqlserver)
                 Dim adapter As MySqlDataAdapter
                 conn.Open()
                 Dim cmd As New MySqlCommand
@@ -256,6 +256,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 adapter = New MySqlDataAdapter(cmd)
                 adapter.Fill(dt)
                 conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -271,7 +272,7 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim _str As String = " SELECT plt_epdd_sub.e_pdd_posto, plt_epdd_sub.e_pdd_oslob_posto FROM plt_epdd_sub WHERE plt_epdd_sub.e_pdd_sub_id  = @e_pdd_sub_id"
             Dim dt As DataTable = New DataTable
             Try
-                Dim conn As New MySqlConnection(sqlserver)
+                Using conn As New MySqlConnection(sqlserver)
                 Dim adapter As MySqlDataAdapter
                 conn.Open()
                 Dim cmd As New MySqlCommand
@@ -282,6 +283,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 adapter = New MySqlDataAdapter(cmd)
                 adapter.Fill(dt)
                 conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -362,7 +364,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 pDD_PrihodDatum_ = Format(dateS1, "yyyy-MM-dd")
             End If
 
-            Dim Connect As New MySqlConnection(sqlserver)
+            Using Connect As New MySqlConnection(sqlserver)
             Dim SqlInsert As New MySqlCommand
             Dim stringInsert As String = "INSERT INTO plt_epdd_pres (  PDD_Firma_ID, PDD_Firma_Ime, PDD_FDatumOD, PDD_FDatum_DO, PDD_FZirosmetka, PDD_FEDB, PDD_Femail, PDD_FKontakt, PDD_FZabeleshka, PDD_EMBG, PDD_Ime, PDD_Prezime, PDD_Opstina,  PDD_NacinIsp, PDD_Transakciska, PDD_VidPDD, PDD_SubVIdPDD, PDD_PrihodDatum, PDD_Bruto, PDD_IznosPOdDan, PDD_Odbitoci, PDD_PddIznos, PDD_Neto, PDD_FID, PDD_Posto_PDD, PDD_Posto_Oslob  )  VALUES (  @PDD_Firma_ID, @PDD_Firma_Ime, @PDD_FDatumOD, @PDD_FDatum_DO, @PDD_FZirosmetka, @PDD_FEDB, @PDD_Femail, @PDD_FKontakt, @PDD_FZabeleshka, @PDD_EMBG, @PDD_Ime, @PDD_Prezime, @PDD_Opstina,  @PDD_NacinIsp, @PDD_Transakciska, @PDD_VidPDD, @PDD_SubVIdPDD, @PDD_PrihodDatum, @PDD_Bruto, @PDD_IznosPOdDan, @PDD_Odbitoci, @PDD_PddIznos, @PDD_Neto, @PDD_FID, @PDD_Posto_PDD, @PDD_Posto_Oslob  ) "
 
@@ -405,6 +407,7 @@ Partial Public Class plt_EPDD_Par_Firma
             End With
 
             Connect.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -442,7 +445,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 pDD_PrihodDatum_ = Format(dateS1, "yyyy-MM-dd")
             End If
 
-            Dim Connect As New MySqlConnection(sqlserver)
+            Using Connect As New MySqlConnection(sqlserver)
             Dim SqlInsert As New MySqlCommand
             Dim stringInsert As String = "UPDATE plt_epdd_pres SET  PDD_Firma_ID=@PDD_Firma_ID,  PDD_Firma_Ime=@PDD_Firma_Ime,  PDD_FDatumOD=@PDD_FDatumOD,  PDD_FDatum_DO=@PDD_FDatum_DO,  PDD_FZirosmetka=@PDD_FZirosmetka,  PDD_FEDB=@PDD_FEDB,  PDD_Femail=@PDD_Femail,  PDD_FKontakt=@PDD_FKontakt,  PDD_FZabeleshka=@PDD_FZabeleshka,  PDD_EMBG=@PDD_EMBG,  PDD_Ime=@PDD_Ime,  PDD_Prezime=@PDD_Prezime,  PDD_Opstina=@PDD_Opstina,  PDD_NacinIsp=@PDD_NacinIsp,  PDD_Transakciska=@PDD_Transakciska,  PDD_VidPDD=@PDD_VidPDD,  PDD_SubVIdPDD=@PDD_SubVIdPDD,  PDD_PrihodDatum=@PDD_PrihodDatum,  PDD_Bruto=@PDD_Bruto,  PDD_IznosPOdDan=@PDD_IznosPOdDan,  PDD_Odbitoci=@PDD_Odbitoci,  PDD_PddIznos=@PDD_PddIznos,  PDD_Neto=@PDD_Neto,  PDD_FID=@PDD_FID,  PDD_Posto_PDD=@PDD_Posto_PDD,  PDD_Posto_Oslob=@PDD_Posto_Oslob  WHERE  PDD_ID=@PDD_ID;"
 
@@ -485,6 +488,7 @@ Partial Public Class plt_EPDD_Par_Firma
             End With
 
             Connect.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
