@@ -41,7 +41,7 @@ Partial Public Class Rpt_Popis_660
                 tj_nabcena.Value = Gjuhet_MKSQ._MKSQ_Nab_Cena
                 tj_nabizn.Value = Gjuhet_MKSQ._MKSQ_Nab_Iznos
                 tj_numri.Value = "Nr"
-                tj_popisTitulli.Value = "ПОИС/REGJISTRIMI"
+                tj_popisTitulli.Value = "ПОПИС/REGJISTRIMI"
                 tj_prodcena.Value = Gjuhet_MKSQ._MKSQ_CenaSoDDV
                 tj_prodIzn.Value = Gjuhet_MKSQ._MKSQ_Iznos2L
                 tj_prodmesto.Value = Gjuhet_MKSQ._MKSQ_Org_EdLine
