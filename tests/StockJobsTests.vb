@@ -699,6 +699,28 @@ Public Class StockJobsTests
         Assert.Empty(boxes)
     End Sub
 
+    ' Job 35: without the package option (Prg_Opt_Art_Paket, 0 by default) the stock report leaves its package column
+    ' (17, filled only with the option) hidden.
+    <Fact>
+    Public Sub Stock_report_hides_the_package_column_without_the_package_option()
+        NewDatabase()
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("Prg_Opt_Art_Paket") = "0"
+        Dim shown As Boolean = True
+        OnUi(Sub()
+                 Dim z = Make("Mat_Zal_Browse")
+                 SetM(z, "Par_ProdMesto", "999")
+                 SetM(z, "Par_ArtGrup", "999")
+                 SetM(z, "Par_DataPrej", Now.Date)
+                 SetM(z, "Par_DataDeri", Now.Date)
+                 SetM(z, "Par_PoTezina", "0")
+                 z.Show()
+                 shown = Grid(z).Columns(17).Visible
+                 z.Close()
+             End Sub, New List(Of String))
+        Assert.False(shown)
+    End Sub
+
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
     ' by its code comes in with its prices; with a quantity and a purchase price the calculation is saved with its number
     ' and read back by the list.
