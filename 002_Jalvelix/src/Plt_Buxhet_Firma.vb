@@ -291,6 +291,7 @@ Partial Public Class Plt_Buxhet_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         Finally
             cn.Close()
         End Try
@@ -352,6 +353,7 @@ Partial Public Class Plt_Buxhet_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         Finally
             cn.Close()
         End Try

@@ -44,6 +44,7 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         c_opstina.DataSource = ds
         c_opstina.DataMember = ""
@@ -93,6 +94,7 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         c_OznakaZO.DataSource = ds
         c_OznakaZO.DataMember = ""
@@ -140,6 +142,7 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         c_vidObvrz.DataSource = ds
         c_vidObvrz.DataMember = ""
