@@ -90,6 +90,8 @@ Partial Public Class Plt_Buxhet_Firma
         Catch ex As Exception
             MsgBox(ex.ToString())
             Exit Sub
+        Finally
+            If objConnection IsNot Nothing Then objConnection.Close()
         End Try
 
         Me.c_vidObvrz.DataSource = objDataSet

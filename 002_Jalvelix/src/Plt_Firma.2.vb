@@ -45,6 +45,8 @@ Partial Public Class Plt_Firma
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_opstina.DataSource = ds
         c_opstina.DataMember = ""
@@ -95,6 +97,8 @@ Partial Public Class Plt_Firma
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_OznakaZO.DataSource = ds
         c_OznakaZO.DataMember = ""
@@ -143,6 +147,8 @@ Partial Public Class Plt_Firma
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_vidObvrz.DataSource = ds
         c_vidObvrz.DataMember = ""

@@ -79,6 +79,8 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
 
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Function
 
@@ -199,6 +201,8 @@ Partial Public Class Plt_Firma
             DG.Focus()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
 
@@ -378,6 +382,8 @@ Partial Public Class Plt_Firma
             End If
             DG.Focus()
         Catch ex As Exception
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
     End Sub
     Public Sub mbush_c_povikuvanje()
@@ -408,6 +414,8 @@ Partial Public Class Plt_Firma
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
         End Try
         ' This binding runs only after a successful Fill.
         c_povbr.DataSource = resultDataSet
