@@ -358,27 +358,27 @@ Partial Public Class Plt_Firma
             Dim i As Integer
             i = MySqlDataAdapter.Fill(MyDataTable)
             MyConnection.Close()
-            ' Firma_ID 1 is the company's own row in its database. Zero rows or a DBNull column
-            ' leave fields as they were.
+            ' Firma_ID 1 is the company's own row in its database. Zero rows leave fields as they
+            ' were, and a DBNull column gives empty text, as in mbush_Fushat.
             If MyDataTable.Rows.Count = 1 Then
                 ' The company has no register ID yet, so the code field is emptied. The database
                 ' name comes from the grid, not from the query.
                 t_sifra.Text = Nothing
-                t_naziv.Text = MyDataTable.Rows(0)(1)
-                t_adresa.Text = MyDataTable.Rows(0)(2)
-                t_adresabr.Text = MyDataTable.Rows(0)(3)
-                t_posta.Text = MyDataTable.Rows(0)(4)
-                t_tel.Text = MyDataTable.Rows(0)(9)
-                t_edb.Text = MyDataTable.Rows(0)(11)
+                t_naziv.Text = MyDataTable.Rows(0)(1).ToString()
+                t_adresa.Text = MyDataTable.Rows(0)(2).ToString()
+                t_adresabr.Text = MyDataTable.Rows(0)(3).ToString()
+                t_posta.Text = MyDataTable.Rows(0)(4).ToString()
+                t_tel.Text = MyDataTable.Rows(0)(9).ToString()
+                t_edb.Text = MyDataTable.Rows(0)(11).ToString()
                 t_baza.Text = DB
-                t_email.Text = MyDataTable.Rows(0)(7)
-                t_faks.Text = MyDataTable.Rows(0)(10)
-                t_grad.Text = MyDataTable.Rows(0)(5)
-                t_matbr.Text = MyDataTable.Rows(0)(12)
-                t_z1.Text = MyDataTable.Rows(0)(14)
-                t_z2.Text = MyDataTable.Rows(0)(15)
-                t_z3.Text = MyDataTable.Rows(0)(16)
-                t_z4.Text = MyDataTable.Rows(0)(17)
+                t_email.Text = MyDataTable.Rows(0)(7).ToString()
+                t_faks.Text = MyDataTable.Rows(0)(10).ToString()
+                t_grad.Text = MyDataTable.Rows(0)(5).ToString()
+                t_matbr.Text = MyDataTable.Rows(0)(12).ToString()
+                t_z1.Text = MyDataTable.Rows(0)(14).ToString()
+                t_z2.Text = MyDataTable.Rows(0)(15).ToString()
+                t_z3.Text = MyDataTable.Rows(0)(16).ToString()
+                t_z4.Text = MyDataTable.Rows(0)(17).ToString()
             End If
             DG.Focus()
         Catch ex As Exception
