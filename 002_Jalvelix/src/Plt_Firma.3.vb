@@ -51,7 +51,7 @@ Partial Public Class Plt_Firma
             End If
         End If
 
-        Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 
     Public Sub Delete_Firma(ByVal ID As Integer)
