@@ -27,8 +27,7 @@ Partial Public Class Plt_Firma
         Me.c_OznakaZO.Value = Nothing
         Me.c_povbr.Value = Nothing
         Me.c_vidObvrz.Value = Nothing
-        ' This combo is reset to 0 rather than Nothing, and the blank-row path in
-        ' DG_SelectionChanged leaves it unchanged.
+        ' This combo is reset to 0 rather than Nothing, as on a blank row in DG_SelectionChanged.
         cmb_Dod_Neto.Value = 0
         ' Focus starts on t_edb so the Enter-to-Tab handling walks the fields from the first one.
         Me.t_edb.Focus()
@@ -132,6 +131,7 @@ Partial Public Class Plt_Firma
                     c_OznakaZO.Value = Nothing
                     c_povbr.Value = Nothing
                     c_vidObvrz.Value = Nothing
+                    cmb_Dod_Neto.Value = 0
                 Else
                     ' Only the first column's value is passed on, so column 0 must hold the row's
                     ' identifier.

@@ -244,6 +244,7 @@ Partial Public Class Plt_Firma
                     c_OznakaZO.Value = Nothing
                     c_povbr.Value = Nothing
                     c_vidObvrz.Value = Nothing
+                    cmb_Dod_Neto.Value = 0
 
                 Else
                     ' The ID goes into an Integer parameter. A non-numeric value throws and the
