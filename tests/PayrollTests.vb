@@ -219,6 +219,37 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub Budget_user_saved_twice_stays_one_company()
+        Dim f = Open(New Jalvelix.Plt_Buxhet_Firma)
+        Click(f, "btn_NovUpis")
+        For Each kv In {({"t_naziv", "ООУ Гоце Делчев"}), ({"t_edb", "4030888000222"}), ({"t_matbr", "7654322"}), ({"t_grad", "Охрид"}), ({"t_TelKontakt", "046123457"}), ({"t_posta", "6000"})}
+            DirectCast(Ctl(f, kv(0)), Control).Text = kv(1)
+        Next
+        Ctl(f, "c_opstina").Value = 1 : Ctl(f, "c_OznakaZO").Value = "1" : Ctl(f, "c_vidObvrz").Value = 1
+        Click(f, "btn_Snimi")
+        ' a corrected field saved again changes the company instead of adding another
+        DirectCast(Ctl(f, "t_grad"), Control).Text = "Струга"
+        Click(f, "btn_Snimi")
+        Dim firma = Q("SELECT Firma_Mesto FROM plt_firma WHERE Firma_EDB = '4030888000222'")
+        Assert.Equal(1, firma.Rows.Count)
+        Assert.Equal("Струга", firma.Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Company_with_an_empty_column_is_shown_whole_on_both_company_forms()
+        X("UPDATE plt_firma SET Firma_email = NULL, Firma_TelFax = NULL WHERE Firma_ID = 1")
+        Dim b = Open(New Jalvelix.Plt_Buxhet_Firma)
+        b.mbush_Fushat(1)
+        Assert.Equal("Општина Тест", DirectCast(Ctl(b, "t_naziv"), Control).Text)
+        Assert.Equal("", DirectCast(Ctl(b, "t_email"), Control).Text)
+        Assert.Equal("300000000000099", DirectCast(Ctl(b, "t_Ziro1"), Control).Text)
+        Dim f = Open(New Jalvelix.Plt_Firma)
+        f.mbush_Fushat(1)
+        Assert.Equal("", DirectCast(Ctl(f, "t_faks"), Control).Text)
+        Assert.Equal("300000000000099", DirectCast(Ctl(f, "t_z1"), Control).Text)
+    End Sub
+
+    <Fact>
     Public Sub Monthly_data_are_saved_and_a_month_without_hours_is_refused()
         Dim m = Open(New Jalvelix.Plt_Pod_Mesec_Par With {.Par_subjekt = "G"})
         Ctl(m, "t_mesec").Value = 3 : Ctl(m, "t_godina").Value = 2024
