@@ -107,6 +107,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -159,6 +162,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -213,6 +219,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -269,6 +278,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -322,6 +334,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -375,6 +390,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
