@@ -41,7 +41,7 @@ Partial Public Class plt_Buxhet_Vraboteni
  					" AND plt_vraboteni.Vrb_Firma = " & firma & filtri_Aktivnost & " ORDER BY plt_vraboteni.Vrb_Emri ASC "
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+			Using conn As MySqlConnection = New MySqlConnection(sqlserver)
 			Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
 			Dim dt As DataTable = New DataTable()
 			conn.Open()
@@ -80,6 +80,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			End If
 
 			DG.Focus()
+			End Using
 
 		Catch ex As Exception
 			MsgBox(ex.ToString)
@@ -192,7 +193,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			" WHERE plt_vraboteni.Vrb_ID = " & puntorID
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+			Using conn As MySqlConnection = New MySqlConnection(sqlserver)
 			Dim DA As MySql.Data.MySqlClient.MySqlDataAdapter
 			Dim Ds As DataTable = New DataTable()
 			conn.Open()
@@ -256,6 +257,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			End If
 
 			DG.Focus()
+			End Using
 
 		Catch ex As Exception
 			MsgBox(ex.ToString)
@@ -290,7 +292,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			"; Persist Security Info=True;database=jalvelix_system;"
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(connstring)
+			Using conn As MySqlConnection = New MySqlConnection(connstring)
 			conn.Open()
 			With sqlComm
 				.CommandText = str
@@ -301,6 +303,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 				.ExecuteNonQuery()
 			End With
 			conn.Close()
+			End Using
 		Catch ex As Exception
 			MsgBox(ex.ToString)
 		End Try

@@ -171,7 +171,7 @@ Partial Public Class plt_Buxhet_Vraboteni
         ' @Vraboten parameter.
         SqlLista = " SELECT SUM(plt_g_odbitoci.OdbSuma) from plt_g_odbitoci Where plt_g_odbitoci.OdbFirmaID = " & firma & " and  plt_g_odbitoci.OdbEMGB = @Vraboten;"
         Try
-            Dim SqlConn As New MySqlConnection(sqlserver)
+            Using SqlConn As New MySqlConnection(sqlserver)
             Dim data As New DataTable
             SqlConn.Open()
             data.Clear()
@@ -186,6 +186,7 @@ Partial Public Class plt_Buxhet_Vraboteni
                 Return NotNull(data.Rows(0).ItemArray(0), 0)
             End If
             Return 0
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
