@@ -156,7 +156,8 @@ Partial Public Class plt_Buxhet_Vraboteni
             Frm.ShowDialog()
             ' This runs only after the modal dialog closes, so the total is re-read from the
             ' database and includes whatever the dialog changed.
-            t_odbDrugi.Value = Kthe_Odbitovi_Vkupno(C_firma.Value, t_embg.Text)
+            Dim odbVkupno As Object = Kthe_Odbitovi_Vkupno(C_firma.Value, t_embg.Text)
+            If odbVkupno IsNot Nothing Then t_odbDrugi.Value = odbVkupno
 
         End If
 
