@@ -196,7 +196,7 @@ Partial Public Class Plt_Buxhet_Presmetka_Detail
         K_brutoBezPrid = K_BrutoPlata - K_VkupPrid
         ' Tax base is the gross less all contributions, top-ups included, less the prorated
         ' allowance.
-        K_OsnzaPersonalec = K_brutoBezPrid - min_OslbCas
+        K_OsnzaPersonalec = Math.Max(0, K_brutoBezPrid - min_OslbCas)
         K_PD = rumb(K_OsnzaPersonalec * Pod_PDpos / 100)
         K_VkPridiPD = K_VkupPrid + K_PD
         ' neto plata
