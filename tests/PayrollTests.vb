@@ -250,6 +250,16 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub Employee_list_filters_by_the_exact_coefficient()
+        X("INSERT INTO plt_g_koeficient (Koef_ID, Koef_Ime, Koef_Koeficient) VALUES (1, 'Советник', 2.5), (10, 'Помлад соработник', 3.2)")
+        X("UPDATE plt_vraboteni SET Vrb_G_Koeficient = 10 WHERE Vrb_EMBG = '0202985455002'")
+        Dim v = Open(New Jalvelix.plt_Buxhet_Vraboteni)
+        Ctl(v, "f_Cmb_Koeficient").Value = 1
+        Leave(v, "f_Cmb_Koeficient")
+        Assert.Equal({"Петар"}, Rows(v, "DG").Select(Function(r) CStr(r(1))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Monthly_data_are_saved_and_a_month_without_hours_is_refused()
         Dim m = Open(New Jalvelix.Plt_Pod_Mesec_Par With {.Par_subjekt = "G"})
         Ctl(m, "t_mesec").Value = 3 : Ctl(m, "t_godina").Value = 2024
@@ -353,6 +363,27 @@ Public Class PayrollTests
         Click(p, "btn_Print")
         Dim viewer = Ctl(p, "ReportViewer1")
         Assert.Equal(2, viewer.Rows.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Leaving_the_sick_leave_hours_again_keeps_the_net()
+        SaveCatalogues()
+        SaveMonth(3, 2024, 168)
+        Open(New Jalvelix.plt_Vraboteni_Pres_det With {.Par_Vrb_ID = CInt(Q("SELECT Vrb_ID FROM plt_vraboteni WHERE Vrb_EMBG = '0101980450001'").Rows(0)(0))}).Close()
+        Dim p = Open(New Jalvelix.plt_Buxhet_Presmetka_Par)
+        Ctl(p, "t_mesec").Value = 3 : Ctl(p, "t_godina").Value = 2024
+        Click(p, "btn_Presmetaj")
+        Dim d = Open(New Jalvelix.Plt_Buxhet_Presmetka_Detail With {.Par_PresID = CInt(Rows(p, "DG")(0)(0)), .Par_SubjektId = 1})
+        d.Mamatika()
+        Dim full = CDbl(Ctl(d, "tm_NetoPlata").Value)
+        Ctl(d, "C_Bol_Subjekt").Value = 125 : Ctl(d, "t_Bol_Subjekt_Posto").Value = 70.0 : Ctl(d, "t_Bol_Subjekt_Casa").Value = 40
+        Leave(d, "t_Bol_Subjekt_Casa")
+        ' 168 hours, 40 of them sick at 70%: the net is paid for 128 + 28 hours
+        Dim neto = CDbl(Ctl(d, "tm_NetoPlata").Value)
+        Assert.InRange(neto, full * 156 / 168 - 1, full * 156 / 168 + 1)
+        ' leaving the field again, unchanged, gives the same net
+        Leave(d, "t_Bol_Subjekt_Casa")
+        Assert.Equal(neto, CDbl(Ctl(d, "tm_NetoPlata").Value))
     End Sub
 
     <Fact>
