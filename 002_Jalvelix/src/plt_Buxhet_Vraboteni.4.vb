@@ -105,7 +105,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 
 				' A row with no Vrb_ID, such as the empty new row, clears the fields instead of
 				' loading them.
-				If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) Or DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
+				If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) OrElse DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
 					pasterfushat()
 				Else
 
