@@ -230,13 +230,14 @@ Partial Public Class plt_Buxhet_elkNalozi
         Dim DS As New DataSet
         Try
 
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             ConnectioDB.Open()
             Dim CommanDB As New MySqlCommand
             DS.Clear()
             Dim DAView As MySqlDataAdapter = New MySqlDataAdapter(sqlg, ConnectioDB)
             DAView.Fill(DS, "TABELA")
             ConnectioDB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -444,7 +445,7 @@ Partial Public Class plt_Buxhet_elkNalozi
         Dim sqll As String = " SELECT plt_vraboteni.Vrb_ID, 'VRB', CONCAT(plt_vraboteni.Vrb_Emri, ' ' ,plt_vraboteni.Vrb_Mbiemri), plt_vraboteni.Vrb_Smetka, plt_vraboteni.Vrb_Deponent, '', '', '', '', '', 2, plt_vraboteni.Vrb_Mesto, plt_vraboteni.Vrb_EMBG ,''  FROM plt_vraboteni WHERE plt_vraboteni.Vrb_ID = " & PrimacID
 
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             Dim DTVendi As DataTable = New DataTable
             ConnectioDB.Open()
             DTVendi.Clear()
@@ -468,6 +469,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 p_DanBroj.Text = DTVendi.Rows(0).Item(12)
                 p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -479,7 +481,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             " WHERE Smetki_ID = " & PrimacID
 
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             Dim DTVendi As DataTable = New DataTable
             ConnectioDB.Open()
             DTVendi.Clear()
@@ -498,6 +500,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 p_DanBroj.Text = DTVendi.Rows(0).Item(12)
                 p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub
