@@ -360,8 +360,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             DA1.SelectCommand.Parameters.AddWithValue("@datatstop", Format(datatstop, "yyyy-MM-dd"))
             DTgi.Clear()
 
+            Try
             DA1.Fill(DTgi)
+            Finally
             sqlConnection1.Close()
+            End Try
             ' Each payment code has its own counter, so numbering restarts at 1 in every employee
             ' list. A counter changes only in its own branch.
             Dim CountOdbitok01 As Integer
