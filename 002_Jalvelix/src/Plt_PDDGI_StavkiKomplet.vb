@@ -593,6 +593,8 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             ' On failure the row is not written and only a message box reports it. The caller gets
             ' no signal.
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
