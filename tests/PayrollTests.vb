@@ -496,6 +496,18 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub E_PDD_net_entry_before_2019_grosses_up_by_a_ninth()
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        Ctl(f, "c_datado").Value = New Date(2018, 12, 31)
+        Ctl(f, "t_Oslob_Posto").Value = 0.0
+        Ctl(f, "t_netoPrihod").Value = 90000.0
+        Leave(f, "t_netoPrihod")
+        ' no exemption: the tax is 10% of the gross, so a net of 90000 comes from 100000
+        Assert.Equal(10000.0, CDbl(Ctl(f, "t_pdd").Value))
+        Assert.Equal(100000.0, CDbl(Ctl(f, "t_bruto").Value))
+    End Sub
+
+    <Fact>
     Public Sub Annual_tax_return_lists_each_person_and_refuses_a_reversed_period()
         Dim par = Open(New Jalvelix.Plt_PDDGI_Par)
         Ctl(par, "c_firma").Value = 1
@@ -532,6 +544,20 @@ Public Class PayrollTests
 
         Dim det = Open(New Jalvelix.Plt_PDDGI_TeDhenatDetalisht With {.Par_EDB = "4030000000001", .Par_EMBG = "0101980450001", .par_NgaData = New Date(2024, 1, 1), .Par_DeriData = New Date(2024, 12, 1)})
         Assert.Equal(2, Rows(det, "DG").Count)
+    End Sub
+
+    <Fact>
+    Public Sub Annual_tax_return_other_income_recomputes_its_gross_when_the_personal_tax_changes()
+        Dim komplet As New Jalvelix.Plt_PDDGI_StavkiKomplet
+        komplet.Incizo_Stavki_Drugi(1, "4030000000001", "Општина Тест", "2024", "Илинденска", "1", "Скопје", "Центар", "", "", "", "02", "0101980450001", "Петар", "Петровски", "3", "2024", 1200, 100, 0, 100, 1000, New Date(2024, 3, 1))
+        Dim k = Open(New Jalvelix.Plt_PDDGI_StavkiKomplet With {.Par_FirmaID = 1, .Par_EDB = "4030000000001", .Par_M_Start = 1, .Par_G_Start = 2024, .Par_M_Stop = 12, .Par_G_Stop = 2024})
+        Click(k, "btn_Drugi")
+        Dim dg2 = DirectCast(Ctl(k, "DG2"), DataGridView)
+        dg2.CurrentCell = dg2(8, 0)
+        dg2(8, 0).Value = 150.0
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg2, {New DataGridViewCellEventArgs(8, 0)})
+        ' code 02, as for an edit of column 7: net 1000 + personal tax 150 + deductions 100
+        Assert.Equal(1250.0, CDbl(dg2(9, 0).Value))
     End Sub
 
 End Class
