@@ -135,6 +135,7 @@ Partial Public Class Pos_Shitje
         Else
             ' keto shifra i shfrytezuam shumica
             conn.Open()
+            Try
             ' The same column order as the weighed query, narrowed to the one Art_ID equal to the
             ' scanned text.
             cmdMkk = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Njesia, " +
@@ -151,7 +152,9 @@ Partial Public Class Pos_Shitje
             daMkk.SelectCommand.Parameters.AddWithValue("@Art_ID", artikulli_id)
             dtMkk.Clear()
             daMkk.Fill(dtMkk)
+            Finally
             conn.Close()
+            End Try
             ' Any count other than exactly 1 leaves the row in the grid, marked crimson, and shows
             ' no message.
             If dtMkk.Rows.Count = 1 Then
