@@ -90,9 +90,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 30)
                                 Emertimi_Split2 = Emertimi_formati.Substring(30, Emertimi_formati.Length - 30)
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
 
                         End If
@@ -174,16 +174,16 @@ Partial Public Class Pos_Shitje
                                 ' 30th are not sent. A 45-character name prints only its first 30.
                                 Emertimi_Split2 = ""
 
-                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2) _
-                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2) & vbCrLf
+                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             Else
                                 ' Short names use the same layout, including the line feed and the
                                 ' empty second line, so every item line has the same shape.
                                 Emertimi_Split1 = Emertimi_formati
                                 Emertimi_Split2 = ""
 
-                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2) _
-                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2) & vbCrLf
+                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
 
                             End If
                             '#####################################################################################
@@ -262,9 +262,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 30)
                                 Emertimi_Split2 = Emertimi_formati.Substring(30, (Emertimi_formati.Length - 30))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
 
 
                             End If
@@ -342,7 +342,7 @@ Partial Public Class Pos_Shitje
                             ' When column 14 is zero, the discount part is left out entirely,
                             ' comma included. Cases 1 and 4 always send it.
                             If VleraFiskalna <> 0 Then
-                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2)
+                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 Rabati = Nothing
                             End If
@@ -355,9 +355,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 23)
                                 Emertimi_Split2 = Emertimi_formati.Substring(23, (Emertimi_formati.Length - 23))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & Rabati)
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Rabati)
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbLf & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & Rabati)
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbLf & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Rabati)
                             End If
 
                         End If
@@ -545,7 +545,7 @@ Partial Public Class Pos_Shitje
                             ' negated. Without one, both fields are "0", so the number of fields
                             ' per line never changes.
                             If VleraFiskalna <> 0 Then
-                                Rabati = NUmDec2(VleraFiskalna * -1, 2)
+                                Rabati = NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 RB_ll = "2"
                             Else
                                 Rabati = "0"
@@ -559,9 +559,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 23)
                                 Emertimi_Split2 = Emertimi_formati.Substring(23, (Emertimi_formati.Length - 23))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2) & vbTab & NUmDec2(Cmimi_me_TVSH, 3) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2) & vbTab & NUmDec2(Cmimi_me_TVSH, 3) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
                             End If
 
                         End If
