@@ -528,6 +528,30 @@ Public Class PosTests
         Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa")))
     End Sub
 
+    ' Under a culture whose decimal mark is a comma (the program's Macedonian one), a weighed-goods
+    ' barcode (02, article 00011, 01.200 kg) sells 1.2 kg, and the fiscal printer gets 1.2 with a
+    ' point, since its fields are separated by commas.
+    <Fact>
+    Public Sub A_weighed_barcode_under_a_comma_culture_sells_its_weight_and_prints_it_with_a_point()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fiscal_limit", "50000") : Postavi("Prg_Cena_Org_ED", "1")
+        X("CREATE TABLE IF NOT EXISTS `art_oe` (`artoe_ID` int(11) NOT NULL AUTO_INCREMENT,`artoe_OE` varchar(6) DEFAULT '',`artoe_SHIFRA` varchar(6) DEFAULT '',`artoe_CENA` double DEFAULT '0',PRIMARY KEY (`artoe_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            Vnesi(f, 1, "0200011012000")
+            Assert.Equal(60.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+            Klik(f, "btn_F5")
+            Assert.Contains("Sell data=КАФЕ\tC50*1.2,", File.ReadAllText(log))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
