@@ -553,6 +553,18 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub A_price_typed_on_a_line_is_taken_and_the_cursor_goes_to_the_empty_line()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 4, "45")
+        Dim dg = Ctl(Of DataGridView)(f, "DG")
+        Assert.Equal(45.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Assert.Equal(dg.NewRowIndex, dg.CurrentCell.RowIndex)
+    End Sub
+
+    <Fact>
     Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
