@@ -134,8 +134,11 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
             MsDa.SelectCommand.Parameters.AddWithValue("@pr1", pr1 & "%")
             MsDa.SelectCommand.Parameters.AddWithValue("@pr2", pr2 & "%")
             MsDa.SelectCommand.Parameters.AddWithValue("@dob", dob & "%")
+            Try
             MsDa.Fill(MsDs, "Nalogu")
+            Finally
             MsConn.Close()
+            End Try
             If (MsDs.Tables(0).Rows.Count > 0) Then
                 For i = 0 To MsDs.Tables(0).Rows.Count - 1 Step 1
                     ' Adds one grid row per result row, keeping the query order (newest first).
@@ -355,6 +358,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
             ssConn.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            If ssConn IsNot Nothing Then ssConn.Close()
         End Try
     End Sub
 
@@ -408,6 +413,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
         Catch myerror As Exception
             _deleteFailed = True
             MsgBox(myerror.ToString)
+        Finally
+            If ssConn IsNot Nothing Then ssConn.Close()
         End Try
     End Sub
 
