@@ -334,6 +334,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
         Catch myerror As Exception
             _deleteFailed = True
             MsgBox(myerror.ToString)
+        Finally
+            If ssConn IsNot Nothing Then ssConn.Close()
         End Try
     End Sub
 
@@ -388,6 +390,8 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
         Catch myerror As Exception
             _deleteFailed = True
             MsgBox(myerror.ToString)
+        Finally
+            If ssConn IsNot Nothing Then ssConn.Close()
         End Try
     End Sub
 
