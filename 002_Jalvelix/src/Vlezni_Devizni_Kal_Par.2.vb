@@ -90,7 +90,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -100,8 +100,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_Spediter.DataSource = DS
@@ -144,7 +146,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -154,8 +156,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -195,7 +199,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -205,8 +209,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_osiguruvanje.DataSource = DS
@@ -245,7 +251,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -256,8 +262,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_carinskaTaksa.DataSource = DS
@@ -295,7 +303,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -307,8 +315,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_Drugo.DataSource = DS
@@ -341,7 +351,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
 
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -351,8 +361,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -386,7 +398,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
 
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -396,8 +408,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_SpediterskiTroshoci.DataSource = DS
