@@ -114,6 +114,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         Finally
             If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
@@ -170,12 +171,12 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         Finally
             If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
 
-        ' If the query failed, the message has already been shown and the picker is bound to
-        ' whatever the DataSet holds.
+        ' If the query failed, the message has already been shown and the picker is left unbound.
         cmb_klient.DataSource = dt_cmb
         cmb_klient.DataMember = ""
         cmb_klient.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
@@ -218,6 +219,7 @@ Partial Public Class Vlezni_Devizni_Kal_Browse
 
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         Finally
             If MySqlConn IsNot Nothing Then MySqlConn.Dispose()
         End Try
