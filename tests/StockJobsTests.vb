@@ -376,6 +376,35 @@ Public Class StockJobsTests
         Assert.Equal("EUR", CStr(Scalar(conn, "SELECT Mat_FinDok_DevValuta FROM mat_findok WHERE Mat_FinDok_TipDok = '000007'")))
     End Sub
 
+    ' Job 21, the calculations list (RB22): the costing of the list's first row is printed from its menu item, and the
+    ' equipment picker offers the 013 accounts with the 010-012 ones.
+    <Fact>
+    Public Sub Foreign_currency_calculations_list_prints_its_first_row_and_offers_the_013_equipment_accounts()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('012100', 'Опрема 1'), ('013100', 'Опрема 2')")
+        Exec(conn, "INSERT INTO mat_findok (Mat_FinDok_TipDok, Mat_FinDok_BrDok, Mat_FinDok_DataDok, Mat_FinDok_KontoPr1, Mat_FinDok_Dobavuvac, Mat_FinDok_FID) VALUES ('000007', 1, CURDATE(), '663100', '220001', 'D1')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_FID, Mat_ST_IN_DevParKurs) VALUES ('000007', 1, 'D1', 61.5)")
+        Dim boxes As New List(Of String)
+        Dim oprema As String() = Nothing
+        Dim pecaten As String = Nothing
+        OnUi(Sub()
+                 Dim b = Make("Vlezni_Devizni_Kal_Browse")
+                 b.Show()
+                 oprema = CType(GetM(GetM(b, "cmb_Oprema"), "DataSource"), DataSet).Tables(0).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).OrderBy(Function(k) k).ToArray()
+                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                 Click(b, "btn_Osvezi")
+                 Grid(b).CurrentCell = Grid(b).Item(0, 0)
+                 CType(GetM(b, "ШтампајToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                 b.Close()
+             End Sub, boxes, New Dictionary(Of String, Action(Of Form)) From {{"Vlezni_Devizni_Kal_Print", Sub(p)
+                                                                                                                pecaten = CStr(GetM(p, "Par_FID"))
+                                                                                                                p.Close()
+                                                                                                            End Sub}})
+        Assert.Equal({"012100", "013100"}, oprema)
+        Assert.True(pecaten = "D1", String.Join(" // ", boxes))
+    End Sub
+
     ' Jobs 23 and 24: goods receipts (RB128) and cost invoices (LBFin 14). The receipts list shows one row per
     ' document with its total; the cost invoices list shows the cost documents of the period and not the others; a
     ' receipt header without its fields is refused with the message.
