@@ -17,7 +17,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -26,6 +26,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 ' Insert(i) places row i ahead of any rows already in the grid. Existing rows are
@@ -60,7 +61,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -69,6 +70,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 DG_IPDO.Rows.Insert(i)
@@ -98,7 +100,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -107,6 +109,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 DG_IPDO_P.Rows.Insert(i)
