@@ -1146,6 +1146,68 @@ Public Class FinanceTests
         End Try
     End Sub
 
+    ''' <summary>A new quarter's VAT return opened as fin_DDV_prijava_Browse opens it, on the first quarter of year y.</summary>
+    Private Shared Function NewVatReturn(y As Integer) As Form
+        Dim f = Make("fin_DDV_prijava")
+        CType(f, Object).Par_Llojforme = "insert"
+        CType(f, Object).Par_Kvartal = "1"
+        CType(GetM(f, "cmb_OD"), Object).Value = New Date(y, 1, 1)
+        CType(GetM(f, "cmb_Do"), Object).Value = New Date(y, 3, 31)
+        CType(GetM(f, "cmb_rok"), Object).Value = New Date(y, 4, 25)
+        f.Show() : Application.DoEvents()
+        Return f
+    End Function
+
+    ' The return's fields under the program's Macedonian culture: an account's sum with decimals (180.50 on 230)
+    ' comes into its field (of whole denars) and an empty formula gives 0.
+    <Fact>
+    Public Sub Vat_return_fields_keep_decimals_and_take_an_empty_formula_as_zero()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim y = OfThisYear(conn, "('230000', 'ДДВ обврска'), ('100000', 'Жиро сметка')")
+            Exec(conn, "INSERT INTO fin_stav (Fin_Stav_tip_nal_ID, Fin_Stav_Br_nalog, Fin_Stav_KonPlan_Anal_ID, Fin_Stav_Datum_nal, Fin_Stav_Datum_evid, Fin_Stav_Dolzi, Fin_Stav_Pobaruva) VALUES " &
+                 "(10, 1, '230000', '" & y & "-02-10', '" & y & "-02-10', 0, 180.5), (10, 1, '100000', '" & y & "-02-10', '" & y & "-02-10', 180.5, 0)")
+            Dim a1 As Double = -1, a2 As Double = -1
+            OnUi(Sub()
+                     Dim f = NewVatReturn(y)
+                     CType(GetM(f, "f1"), Control).Text = "230TP"
+                     CType(GetM(f, "f2"), Control).Text = ""
+                     CallM(f, "Refresh_TeDhenat")
+                     a1 = CDbl(CType(GetM(f, "a1"), Object).Value)
+                     a2 = CDbl(CType(GetM(f, "a2"), Object).Value)
+                     f.Close()
+                 End Sub, boxes)
+            Assert.Equal(181.0, a1)
+            Assert.Equal(0.0, a2)
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
+    ' A new return whose save fails (its table is gone) says so and stays open with what was entered, as the
+    ' save's schedules and closing wait for a saved return.
+    <Fact>
+    Public Sub A_vat_return_whose_save_fails_stays_open()
+        Dim conn = NewDatabase()
+        Dim boxes As New List(Of String)
+        Try
+            Dim y = OfThisYear(conn, "('230000', 'ДДВ обврска')")
+            Dim open As Boolean = False
+            OnUi(Sub()
+                     Dim f = NewVatReturn(y)
+                     Exec(conn, "DROP TABLE fin_ddv_prijavi")
+                     CallM(f, "Button2_Click", Nothing, EventArgs.Empty)
+                     open = f.Visible AndAlso Not f.IsDisposed
+                     f.Close()
+                 End Sub, boxes)
+            Assert.True(open)
+            Assert.Contains(boxes, Function(b) b.Contains("fin_ddv_prijavi"))
+        Finally
+            Drop(conn)
+        End Try
+    End Sub
+
     ' Job 16b: account conversion (RB115). Each row of the grid moves an old account's postings to its new account;
     ' a row whose new account isn't in the chart is refused before anything moves.
     <Fact>
