@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Mat_Zal_Browse
     Inherits System.Windows.Forms.Form
 
-    Private _gabimPrint As Boolean
+    Friend _gabimPrint As Boolean
 
     ''' <summary>
     ''' Prints only when the grid has rows; the stock table is rebuilt from the grid on every print,

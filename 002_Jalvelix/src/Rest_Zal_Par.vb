@@ -15,13 +15,14 @@ Public Class Rest_Zal_Par
         Dim dtOE As New DataTable
         Dim dtMag As New DataTable
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim da As New MySqlDataAdapter(" SELECT NjesiaPune_Konto, CONCAT(NjesiaPune_Konto,'  -  ',NjesiaPune_Emri) AS EMRI FROM njesia_pune ORDER BY NjesiaPune_Konto ;", conn)
             da.Fill(dtOE)
             da = New MySqlDataAdapter(" SELECT IntMag_ID, CONCAT(IntMag_ID,'  -  ',IntMag_Emri) AS EMRI FROM kat_intermag ORDER BY IntMag_ID ;", conn)
             da.Fill(dtMag)
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -47,7 +48,8 @@ Public Class Rest_Zal_Par
 
     ''' <summary>
     ''' Rebuilds mat_zaliha for the store, sale point and period. Returns the number of articles,
-    ''' or -1 after a message when the period runs backwards or no store or sale point is chosen.
+    ''' or -1 after a message when the period runs backwards, no store or sale point is chosen, or
+    ''' the table cannot be rebuilt or filled.
     ''' </summary>
     Public Function Presmetaj_Zaliha(ByVal DataOD As Date, ByVal DataDO As Date, ByVal ProdMesto As String, ByVal Magacin As Integer) As Integer
         If DataOD.Date > DataDO.Date Then
@@ -60,6 +62,7 @@ Public Class Rest_Zal_Par
         End If
         Dim Zal As New Mat_Zal_Browse
         Zal.krijo_DB_Zaliha()
+        If Zal._gabimPrint Then Return -1
         Dim sql As String = " INSERT INTO mat_zaliha ( Zal_ProdMesto, Zal_Art_Sifra, Zal_Art_Emri, Zal_Vlez, Zal_Izlez, Zal_Zaliha, Zal_Cena, Zal_Vrednost, Zal_GrupaArt ) " & _
             " SELECT @oe, art.Art_NrIntern, art.Art_Emri, IFNULL(v.kol,0), IFNULL(i.kol,0), IFNULL(v.kol,0) - IFNULL(i.kol,0), art.Art_Cmimi_Pakic_DDV, " & _
             " (IFNULL(v.kol,0) - IFNULL(i.kol,0)) * art.Art_Cmimi_Pakic_DDV, art.Art_Grup_ID FROM art " & _
@@ -70,7 +73,7 @@ Public Class Rest_Zal_Par
             " WHERE v.kol IS NOT NULL OR i.kol IS NOT NULL ;"
         Dim n As Integer = 0
         Try
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand(sql, conn)
             cmd.Parameters.AddWithValue("@oe", ProdMesto)
@@ -79,6 +82,7 @@ Public Class Rest_Zal_Par
             cmd.Parameters.AddWithValue("@do", DataDO.Date)
             n = cmd.ExecuteNonQuery()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Return -1
