@@ -270,6 +270,7 @@ Partial Public Class fin_DDV_prijava
             Close()
         Else
             Update_Insert(Par_DokID)
+            If Not snimiInsertUspeh Then Exit Sub
             ' In edit mode the schedules stay under the FID the return already had.
             Brishi_shtojc_sipas_FID(Par_OLDFID)
             snimi_zaliha_shtojc(Par_OLDFID)

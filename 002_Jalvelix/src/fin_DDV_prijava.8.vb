@@ -83,6 +83,7 @@ Partial Public Class fin_DDV_prijava
 
     ''' <summary>Saves a changed return (ddv_id = Idja) with the values Snimi_Insert writes for a new one.</summary>
     Sub Update_Insert(ByVal Idja As Integer)
+        snimiInsertUspeh = False
         Try
             Using MyConn As New MySqlConnection(My.Settings.DBConnStr)
                 Dim MyCmd As New MySqlCommand("UPDATE fin_ddv_prijavi SET ddv_OD = @ddv_OD, ddv_DO = @ddv_DO, ddv_Rok = @ddv_Rok, ddv_Datum = @ddv_Datum, ddv_kvartal = @ddv_kvartal, ddv_1 = @ddv_1, ddv_2 = @ddv_2, ddv_3 = @ddv_3, ddv_4 = @ddv_4, ddv_5 = @ddv_5, ddv_6 = @ddv_6, ddv_7 = @ddv_7, ddv_8 = @ddv_8, ddv_9 = @ddv_9, ddv_10 = @ddv_10, ddv_11 = @ddv_11, ddv_12 = @ddv_12, ddv_13 = @ddv_13, ddv_14 = @ddv_14, ddv_15 = @ddv_15, ddv_16 = @ddv_16, ddv_17 = @ddv_17, ddv_18 = @ddv_18, ddv_19 = @ddv_19, ddv_20 = @ddv_20, ddv_21 = @ddv_21, ddv_22 = @ddv_22, ddv_23 = @ddv_23, ddv_24 = @ddv_24, ddv_25 = @ddv_25, ddv_26 = @ddv_26, ddv_27 = @ddv_27, ddv_28 = @ddv_28, ddv_29 = @ddv_29, ddv_30 = @ddv_30, ddv_31 = @ddv_31, ddv_32 = @ddv_32, ddv_31c = @ddv_31c, ddv_32c = @ddv_32c, ddv_p1 = @ddv_p1, ddv_p2 = @ddv_p2, ddv_p3 = @ddv_p3, ddv_p4 = @ddv_p4, ddv_p5 = @ddv_p5, ddv_p6 = @ddv_p6, ddv_p7 = @ddv_p7, ddv_p8 = @ddv_p8 WHERE ddv_id = @ddv_id", MyConn)
@@ -139,6 +140,7 @@ Partial Public Class fin_DDV_prijava
                 .ExecuteNonQuery()
                 End With
             End Using
+            snimiInsertUspeh = True
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
