@@ -192,6 +192,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
 
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -605,10 +606,9 @@ Partial Public Class Pos_Shitje
                             Else
                                 cmd1 = Nothing
                             End If
-                            ' "N3" and "N2" follow the current culture. Under en-US, 1234.5
-                            ' becomes "1,234.500", so the group and decimal separators depend on
-                            ' the Windows regional settings.
-                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("N3") & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("N2"))
+                            ' "F3" and "F2" use the invariant culture, so 1234.5 becomes
+                            ' "1234.500" whatever the Windows regional settings.
+                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
                     ' Here "C" sends "D" for cheque, and other values send an empty Total.
