@@ -41,7 +41,7 @@ Partial Public Class Pos_Shitje
                     For I = 0 To DG.RowCount - 1
                         ' Rows with no value in column 1, such as the empty row at the end of the
                         ' grid, are not sent and do not stop the loop.
-                        If DG(1, I).Value = Nothing Or IsDBNull(DG(1, I).Value) Then Continue For
+                        If IsDBNull(DG(1, I).Value) OrElse DG(1, I).Value = Nothing Then Continue For
                         Artikulli = DG(2, I).Value
                         Sasia = DG(3, I).Value
                         Cmimi = DG(4, I).Value
@@ -162,6 +162,7 @@ Partial Public Class Pos_Shitje
                     Funkcionet_Perbashketa._Print_Fiskalna_File()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
