@@ -47,7 +47,7 @@ Partial Public Class Pos_Shitje
                         ' Rows with an empty column 1, such as the grid's blank new row, are
                         ' skipped. Only column 1 is checked; a DBNull in any other column read
                         ' below fails on conversion and ends in the printer-error message.
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             ' Whatever the variable names, column 4 fills the 2-decimal field
@@ -141,7 +141,7 @@ Partial Public Class Pos_Shitje
                     r = 33
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -230,7 +230,7 @@ Partial Public Class Pos_Shitje
                     myEcr.WriteCommand(Accent.Ecr.EcrCommands.Open_Bill, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -314,7 +314,7 @@ Partial Public Class Pos_Shitje
                     ' and 4.
                     myEcr.WriteCommand(Accent.Ecr.EcrCommands.Open_Bill, "1" & vbTab & "1" & vbTab & vbTab & "1" & vbTab)
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             ' The columns are read into swapped variables here, so column 4 still
@@ -419,7 +419,7 @@ Partial Public Class Pos_Shitje
 
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             kolicTxt = DG.Item(3, c).Value
@@ -492,7 +492,7 @@ Partial Public Class Pos_Shitje
 
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -590,7 +590,7 @@ Partial Public Class Pos_Shitje
                     Dim kod_mallit As String
                     kod_mallit = ""
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             ' Column 12 is the item code, left-padded with zeros to 8 characters,
                             ' so "12" becomes "00000012". PadLeft never truncates, so longer codes

@@ -124,7 +124,7 @@ Partial Public Class Pos_Shitje
                     Dim Bajti_Fillestar As Integer = 33
 
                     For I = 0 To DG.RowCount - 1
-                        If DG(1, I).Value = Nothing Or IsDBNull(DG(1, I).Value) Then Continue For
+                        If IsDBNull(DG(1, I).Value) OrElse DG(1, I).Value = Nothing Then Continue For
                         Artikulli = DG(2, I).Value
                         Sasia = DG(3, I).Value
                         Cmimi = DG(4, I).Value
@@ -192,7 +192,7 @@ Partial Public Class Pos_Shitje
                     Cmd_Message_Tatimor.OpenPort()
                     Cmd_Message_Tatimor.WriteCommand(48, "1," & My.Settings.Fiskalna_Lozinka & ",1")
                     For I = 0 To DG.RowCount - 1
-                        If DG(1, I).Value = Nothing Or IsDBNull(DG(1, I).Value) Then Continue For
+                        If IsDBNull(DG(1, I).Value) OrElse DG(1, I).Value = Nothing Then Continue For
                         Artikulli = DG(2, I).Value
                         Sasia = DG(3, I).Value
                         Cmimi = DG(4, I).Value
@@ -251,7 +251,7 @@ Partial Public Class Pos_Shitje
                     ' and 4 send "1,".
                     Cmd_Message_Tatimor.WriteCommand(48, "01," & My.Settings.Fiskalna_Lozinka & ",1")
                     For I = 0 To DG.RowCount - 1
-                        If DG(1, I).Value = Nothing Or IsDBNull(DG(1, I).Value) Then Continue For
+                        If IsDBNull(DG(1, I).Value) OrElse DG(1, I).Value = Nothing Then Continue For
                         Artikulli = DG(2, I).Value
                         Sasia = DG(3, I).Value
                         Cmimi = DG(4, I).Value
@@ -339,7 +339,7 @@ Partial Public Class Pos_Shitje
                     ' This header sends tab-separated fields with no password setting.
                     Cmd_Message_Tatimor.WriteCommand(48, "1" & vbTab & "1" & vbTab & vbTab & "0" & vbTab)
                     For I = 0 To DG.RowCount - 1
-                        If DG(1, I).Value = Nothing Or IsDBNull(DG(1, I).Value) Then Continue For
+                        If IsDBNull(DG(1, I).Value) OrElse DG(1, I).Value = Nothing Then Continue For
                         Artikulli = DG(2, I).Value
                         Sasia = DG(3, I).Value
                         Cmimi = DG(4, I).Value
@@ -427,7 +427,7 @@ Partial Public Class Pos_Shitje
                     Dim Cmimi_Tvsh As String
 
                     For i = 0 To DG.RowCount - 1
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) Then Continue For
+                        If IsDBNull(DG(1, i).Value) OrElse DG(1, i).Value = Nothing Then Continue For
                         ' Items are identified by the barcode in column 12, not by name. It is
                         ' left-padded with zeros to 8 characters, so "123" is sent as "00000123".
                         Barkodi_Artikullit = DG(12, i).Value
