@@ -441,10 +441,9 @@ Partial Public Class Pos_Shitje
                         Else
                             Cmimi_Tvsh = Nothing
                         End If
-                        ' N3 and N2 formatting uses the current culture's separators, so 1234.5
-                        ' may go out as "1,234.500". Only barcode, quantity and the column 4 price
-                        ' are sent on this line.
-                        Cmd_Message_Tatimor.WriteCommand(58, "D" & Barkodi_Artikullit.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia_Artikullit, 3).ToString("N3") & "#" & Funkcionet_Perbashketa.NUmDec2(Cmimi_pa_TVSH, 2).ToString("N2"))
+                        ' F3 and F2 use the invariant culture, so 1234.5 goes out as "1234.500".
+                        ' Only barcode, quantity and the column 4 price are sent on this line.
+                        Cmd_Message_Tatimor.WriteCommand(58, "D" & Barkodi_Artikullit.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia_Artikullit, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & Funkcionet_Perbashketa.NUmDec2(Cmimi_pa_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
 
                     Next
 
