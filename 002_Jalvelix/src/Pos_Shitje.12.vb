@@ -94,9 +94,9 @@ Partial Public Class Pos_Shitje
 
         '*******************************************************************
         Dim dt_kthe_KlientID As New DataSet
+        Dim MyConnection1 As MySqlConnection = Nothing
         Try
 
-            Dim MyConnection1 As MySqlConnection
             Dim MyDataAdapter4 As MySqlDataAdapter
 
             MyConnection1 = New MySqlConnection(My.Settings.DBConnStr)
@@ -112,6 +112,8 @@ Partial Public Class Pos_Shitje
             MyConnection1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection1 IsNot Nothing Then MyConnection1.Close()
         End Try
 
         If dt_kthe_KlientID.Tables.Count > 0 AndAlso dt_kthe_KlientID.Tables(0).Rows.Count = 1 Then
