@@ -565,6 +565,24 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Weighted_barcode_gives_the_weight_as_quantity_under_the_macedonian_settings()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        X("UPDATE art SET Art_Vaga = 1")
+        Postavi("Firma_RumbDec", "2")
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            ' prefix 27, internal code 00011 (Kafe), weight 01.250 kg
+            Vnesi(f, 1, "2700011012500")
+            Assert.Equal(1.25, CDbl(Ctl(Of DataGridView)(f, "DG").Item(3, 0).Value))
+            Assert.Equal(62.5, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
