@@ -605,6 +605,25 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub An_unknown_club_card_after_a_known_one_takes_the_card_discount_off_the_receipt()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        X("INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_KD, Klient_KlubCardID, Klient_perqindja) VALUES (7, 'Kupuvac', '120007', '120007', 'K', '777', 10)")
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Dim vkupno = Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt")
+        For Each karta In {"777", "999"}
+            Dim k = karta
+            Odgovori("Par_Input_Custom") = Sub(d)
+                                               Ctl(Of TextBox)(d, "txt_Pass").Text = k
+                                               Klik(d, "btn_OK")
+                                           End Sub
+            Klik(f, "btn_ClubCard")
+            ' 10% off Caj (40) with the card, the full price again after the unknown one
+            Assert.Equal(If(k = "777", 36.0, 40.0), CDbl(vkupno.Value))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Pos_card_payment_and_storno_go_to_the_fiscal_printer_and_the_till()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
