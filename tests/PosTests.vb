@@ -654,6 +654,26 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub A_storno_on_the_fp700_printer_sends_quantity_and_price_with_a_decimal_point_under_the_macedonian_settings()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        Postavi("Fiskalna_tip", 7)
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            Vnesi(f, 1, "000011")
+            Vnesi(f, 3, "2")
+            Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+            Klik(f, "btn_F10")
+            Assert.Contains("data=D^00000011*2.000#50.00", File.ReadAllText(log))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Pos_sale_by_name_takes_the_only_match_or_the_article_picked_in_the_browser()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
