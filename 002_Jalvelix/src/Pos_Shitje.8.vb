@@ -72,9 +72,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 30 Then
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2)))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -159,11 +159,11 @@ Partial Public Class Pos_Shitje
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
 
-                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(kategoria * -1, 2) & vbCrLf
+                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             Else
                                 s1 = s
                                 s2 = ""
-                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(kategoria * -1, 2) & vbCrLf
+                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             End If
 
                             ' r advances only for rows actually written, so skipped rows leave no
@@ -246,9 +246,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 30 Then
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2)))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -340,7 +340,7 @@ Partial Public Class Pos_Shitje
                             ' A zero column 14 sends "0" in both trailing fields instead of a
                             ' negated value.
                             If sasiaFisk <> 0 Then
-                                s2 = NUmDec2(sasiaFisk * -1, 2)
+                                s2 = NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 s3 = "2"
                             Else
                                 s2 = "0"
@@ -352,9 +352,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 23 Then
                                 s4 = s.Substring(0, 23)
                                 s5 = s.Substring(23, s.Length - 23)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s4 & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2) & vbTab & NUmDec2(cena_me_tvsh, 3) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s4 & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(cena_me_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2) & vbTab & NUmDec2(cena_me_tvsh, 3) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(cena_me_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
                             End If
                         End If
                     Next
@@ -442,9 +442,9 @@ Partial Public Class Pos_Shitje
                                 s3 = sta.Substring(23, sta.Length - 23)
                                 ' Unlike the other models, no column-14 value is appended and
                                 ' nothing is negated here.
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2) & "*" & NUmDec2(kolicTxt, 3))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2) & "*" & NUmDec2(kolicTxt, 3))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -602,7 +602,7 @@ Partial Public Class Pos_Shitje
                             kategoria = DG.Item(14, c).Value
                             back = Fiskall_DATEKS_FP700_KS_KtheTVSH(sas_ddv)
                             If kategoria <> 0 Then
-                                cmd1 = "," & NUmDec2(kategoria * -1, 2)
+                                cmd1 = "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 cmd1 = Nothing
                             End If

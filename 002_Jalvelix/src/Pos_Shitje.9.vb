@@ -64,15 +64,15 @@ Partial Public Class Pos_Shitje
                             Dim pjesa_e_dyte As String = Artikull_David_Convert.Substring(30, Artikull_David_Convert.Length - 30)
                             ' Only this long-name branch sends the line as a Cp1251-to-Cyrillic
                             ' byte array. The short-name branch sends the plain string.
-                            Cmd_Message_Tatimor.WriteCommand(49, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2)))
+                            Cmd_Message_Tatimor.WriteCommand(49, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                         Else
-                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2))
+                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         End If
 
                     Next
                     ' Card payment goes in with the "C" marker and two decimals. The second 53
                     ' with only a tab follows before the receipt is closed with 56.
-                    Cmd_Message_Tatimor.WriteCommand(53, vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2))
+                    Cmd_Message_Tatimor.WriteCommand(53, vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                     Cmd_Message_Tatimor.WriteCommand(53, vbTab)
                     Cmd_Message_Tatimor.WriteCommand(56, "")
                     Cmd_Message_Tatimor.ClosePort()
@@ -141,11 +141,11 @@ Partial Public Class Pos_Shitje
                             Dim pjesa_e_dyte As String = Artikull_David_Convert.Substring(30, Artikull_David_Convert.Length - 30)
                             ' In this file format every item line contains the line feed, even
                             ' when the second part of the name is empty.
-                            Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "1" & pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2) & vbCrLf
+                            Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "1" & pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                         Else
                             Dim pjesa_e_pare As String = Artikull_David_Convert
                             Dim pjesa_e_dyte As String = ""
-                            Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "1" & pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2) & vbCrLf
+                            Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "1" & pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                         End If
                         ' The counter only advances for rows that were actually written, because
                         ' skipped rows continue before reaching this line.
@@ -153,7 +153,7 @@ Partial Public Class Pos_Shitje
 
                     Next
 
-                    Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "5" & vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2) & vbCrLf
+                    Pamja = Pamja & Chr(Bajti_Fillestar + 1) & "5" & vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                     Pamja = Pamja & Chr(Bajti_Fillestar + 2) & "8"
 
                     ' The file must be fully written before the print step reads it, so these two
@@ -206,13 +206,13 @@ Partial Public Class Pos_Shitje
                         If Artikull_David_Convert.Length >= 30 Then
                             Dim pjesa_e_pare As String = Artikull_David_Convert.Substring(0, 30)
                             Dim pjesa_e_dyte As String = Artikull_David_Convert.Substring(30, Artikull_David_Convert.Length - 30)
-                            Cmd_Message_Tatimor.WriteCommand(49, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2)))
+                            Cmd_Message_Tatimor.WriteCommand(49, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                         Else
-                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2))
+                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         End If
 
                     Next
-                    Cmd_Message_Tatimor.WriteCommand(53, vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2))
+                    Cmd_Message_Tatimor.WriteCommand(53, vbTab & "C" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
 
                     Cmd_Message_Tatimor.WriteCommand(53, vbTab)
                     Cmd_Message_Tatimor.WriteCommand(56, "")
@@ -277,7 +277,7 @@ Partial Public Class Pos_Shitje
                         ' A discount field is appended only when column 14 is non-zero. With zero
                         ' the line ends after the quantity.
                         If Gjendja <> 0 Then
-                            Ulje_Gjendja = "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2)
+                            Ulje_Gjendja = "," & Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             Ulje_Gjendja = Nothing
                         End If
@@ -286,9 +286,9 @@ Partial Public Class Pos_Shitje
                         If Artikull_David_Convert.Length >= 23 Then
                             Dim pjesa_e_pare As String = Artikull_David_Convert.Substring(0, 23)
                             Dim pjesa_e_dyte As String = Artikull_David_Convert.Substring(23, Artikull_David_Convert.Length - 23)
-                            Cmd_Message_Tatimor.WriteCommand(49, pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & Artikulli_NVSH & klasat_tvsh & "+" & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & Ulje_Gjendja)
+                            Cmd_Message_Tatimor.WriteCommand(49, pjesa_e_pare & vbLf & pjesa_e_dyte & vbTab & Artikulli_NVSH & klasat_tvsh & "+" & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Ulje_Gjendja)
                         Else
-                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbLf & vbTab & Artikulli_NVSH & klasat_tvsh & "+" & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & Ulje_Gjendja)
+                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbLf & vbTab & Artikulli_NVSH & klasat_tvsh & "+" & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Ulje_Gjendja)
                         End If
                     Next
                     ' Command 51 is sent after all items and before the payments.
@@ -296,8 +296,8 @@ Partial Public Class Pos_Shitje
 
                     ' Two payment lines go in: "D" with the card amount and "P" with pare_vlera,
                     ' both with two decimals.
-                    Cmd_Message_Tatimor.WriteCommand(53, vbLf & vbTab & "D" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2))
-                    Cmd_Message_Tatimor.WriteCommand(53, vbLf & vbTab & "P" & Funkcionet_Perbashketa.NUmDec2(pare_vlera, 2))
+                    Cmd_Message_Tatimor.WriteCommand(53, vbLf & vbTab & "D" & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
+                    Cmd_Message_Tatimor.WriteCommand(53, vbLf & vbTab & "P" & Funkcionet_Perbashketa.NUmDec2(pare_vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                     Cmd_Message_Tatimor.WriteCommand(56, "")
                     ' Command 106 is sent after the receipt is closed and before the port is
                     ' closed.
@@ -362,7 +362,7 @@ Partial Public Class Pos_Shitje
                         ' A non-zero column 14 sends discount type "2" with the negated amount.
                         ' Zero sends "0" for both the type and the amount.
                         If Gjendja <> 0 Then
-                            sasia_Ulje = Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2)
+                            sasia_Ulje = Funkcionet_Perbashketa.NUmDec2(Gjendja * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             sasia_Artikulli = "2"
                         Else
                             sasia_Ulje = "0"
@@ -373,16 +373,13 @@ Partial Public Class Pos_Shitje
                         If Artikull_David_Convert.Length >= 23 Then
                             Dim pjesa_e_pare As String = Artikull_David_Convert.Substring(0, 23)
                             Dim pjesa_e_dyte As String = Artikull_David_Convert.Substring(23, Artikull_David_Convert.Length - 23)
-                            Cmd_Message_Tatimor.WriteCommand(49, pjesa_e_pare & vbTab & klasat_tvsh & vbTab & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & vbTab & Klasa_Tvsh_Artikulli & vbTab & sasia_Artikulli & vbTab & sasia_Ulje & vbTab)
+                            Cmd_Message_Tatimor.WriteCommand(49, pjesa_e_pare & vbTab & klasat_tvsh & vbTab & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Klasa_Tvsh_Artikulli & vbTab & sasia_Artikulli & vbTab & sasia_Ulje & vbTab)
                         Else
-                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & vbTab & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(Sasia, 3) & vbTab & Klasa_Tvsh_Artikulli & vbTab & sasia_Artikulli & vbTab & sasia_Ulje & vbTab)
+                            Cmd_Message_Tatimor.WriteCommand(49, Artikull_David_Convert & vbTab & klasat_tvsh & vbTab & Funkcionet_Perbashketa.NUmDec2(Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(Sasia, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Klasa_Tvsh_Artikulli & vbTab & sasia_Artikulli & vbTab & sasia_Ulje & vbTab)
                         End If
 
                     Next
-                    ' CC_Vlera is concatenated as a Double rather than through NUmDec2, so it
-                    ' follows the current culture. For example, 12.5 becomes "12.5", or "12,5"
-                    ' under a comma-decimal culture.
-                    Cmd_Message_Tatimor.WriteCommand(53, "1" & vbTab & CC_Vlera & vbTab)
+                    Cmd_Message_Tatimor.WriteCommand(53, "1" & vbTab & CC_Vlera.ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab)
                     Cmd_Message_Tatimor.WriteCommand(53, "0" & vbTab & vbTab)
                     Cmd_Message_Tatimor.WriteCommand(56, "")
                     Cmd_Message_Tatimor.ClosePort()
@@ -437,7 +434,7 @@ Partial Public Class Pos_Shitje
                         Dim Zbritje As Double = DG(14, i).Value
                         Dim klasafiskale As String = Funkcionet_Perbashketa.Fiskall_DATEKS_FP700_KS_KtheTVSH(Cmimi_Me_TVSH)
                         If Zbritje <> 0 Then
-                            Cmimi_Tvsh = "," & Funkcionet_Perbashketa.NUmDec2(Zbritje * -1, 2)
+                            Cmimi_Tvsh = "," & Funkcionet_Perbashketa.NUmDec2(Zbritje * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             Cmimi_Tvsh = Nothing
                         End If
