@@ -149,7 +149,7 @@ Partial Public Class Pos_Shitje
                     ' actually written.
                     Dim emer As Integer = 33
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -239,7 +239,7 @@ Partial Public Class Pos_Shitje
                     '#################################################################################################################
                     ecrPrinter.WriteCommand(48, "1," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -314,7 +314,7 @@ Partial Public Class Pos_Shitje
                     '#################################################################################################################
                     ecrPrinter.WriteCommand(48, "01," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -406,7 +406,7 @@ Partial Public Class Pos_Shitje
                     Dim Artikujt As New List(Of DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka)
                     Dim RowFiskal As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = CStr(DG.Item(2, i).Value)
@@ -513,7 +513,7 @@ Partial Public Class Pos_Shitje
                     ecrPrinter.WriteCommand(48, "1" & vbTab & "1" & vbTab & vbTab & "0" & vbTab)
 
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -618,7 +618,7 @@ Partial Public Class Pos_Shitje
 
 
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             ' Items are identified by the code in column 12, not by name. A DBNull
