@@ -74,7 +74,7 @@ Partial Public Class plt_EPDD_Par_Firma
         c = " SELECT plt_firma.Firma_ID, plt_firma.Firma_Emri as EMRI FROM plt_firma ORDER BY plt_firma.Firma_Emri ASC "
         Dim dt As New DataSet
         Try
-          Dim conn1 As New MySqlConnection(sqlserver)
+          Using conn1 As New MySqlConnection(sqlserver)
           conn1.Open()
           Dim cmd As MySqlCommand = New MySqlCommand
           dt.Clear()
@@ -82,8 +82,10 @@ Partial Public Class plt_EPDD_Par_Firma
 
           da3.Fill(dt, "TABELA")
           conn1.Close()
+          End Using
         Catch ex As Exception
           MsgBox(ex.ToString)
+          Exit Sub
         End Try
 
         C_firma.DataSource = dt
@@ -121,7 +123,7 @@ Partial Public Class plt_EPDD_Par_Firma
         Dim dt As New DataSet
 
         Try
-          Dim conn1 As New MySqlConnection(sqlserver)
+          Using conn1 As New MySqlConnection(sqlserver)
           conn1.Open()
           Dim cmd As MySqlCommand = New MySqlCommand
           dt.Clear()
@@ -129,8 +131,10 @@ Partial Public Class plt_EPDD_Par_Firma
 
           da3.Fill(dt, "TABELA")
           conn1.Close()
+          End Using
         Catch ex As Exception
           MsgBox(ex.ToString)
+          Exit Sub
         End Try
 
         c_pdd_tip.DataSource = dt
