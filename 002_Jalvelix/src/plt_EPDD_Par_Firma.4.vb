@@ -135,7 +135,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Try
 
-            Dim sqlConnection1 As New MySqlConnection(sqlserver)
+            Using sqlConnection1 As New MySqlConnection(sqlserver)
             Dim dt As New DataTable
             Dim da As MySqlDataAdapter
 
@@ -182,6 +182,7 @@ Partial Public Class plt_EPDD_Par_Firma
             End If
 
             _mush_Shumat()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -245,7 +246,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Try
 
-            Dim sqlConnection1 As New MySqlConnection(sqlserver)
+            Using sqlConnection1 As New MySqlConnection(sqlserver)
             Dim cmd As New MySqlCommand
             Dim sqlqery As String
 
@@ -264,6 +265,7 @@ Partial Public Class plt_EPDD_Par_Firma
             End With
 
             sqlConnection1.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -329,7 +331,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
         Try
 
-            Dim sqlConnection1 As New MySqlConnection(sqlserver)
+            Using sqlConnection1 As New MySqlConnection(sqlserver)
             Dim cmd As New MySqlCommand
             Dim sqlqery As String
 
@@ -348,6 +350,7 @@ Partial Public Class plt_EPDD_Par_Firma
             End With
 
             sqlConnection1.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
