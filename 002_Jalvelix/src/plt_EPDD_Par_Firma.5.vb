@@ -43,7 +43,7 @@ Partial Public Class plt_EPDD_Par_Firma
             Dim XML_String As String
             XML_String = "<?xml version=""1.0"" encoding=""UTF-8"" standalone=""yes""?>" & vbNewLine
 
-            Dim conn As New MySqlConnection
+            Using conn As New MySqlConnection
             Dim da As MySqlDataAdapter
             Dim Tabela As New DataTable
 
@@ -129,6 +129,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 sw.Write(XML_String)
                 sw.Close()
             End If
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString())
@@ -186,7 +187,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
         DT1 = New DataSet
         Try
-            Dim conn As New MySqlConnection(sqlserver)
+            Using conn As New MySqlConnection(sqlserver)
             Dim da As MySqlDataAdapter
             conn.Open()
             Dim cmd As New MySqlCommand
@@ -197,9 +198,11 @@ Partial Public Class plt_EPDD_Par_Firma
             da.SelectCommand.Parameters.AddWithValue("@vetfir", vetfir)
             da.Fill(DT1, "TABELA")
             conn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString())
+            Exit Sub
         End Try
 
 
@@ -259,7 +262,7 @@ Partial Public Class plt_EPDD_Par_Firma
         datatabela2 = New DataTable
         Try
 
-            Dim conn As New MySqlConnection(sqlserver)
+            Using conn As New MySqlConnection(sqlserver)
             Dim da As MySqlDataAdapter
 
             conn.Open()
@@ -270,6 +273,7 @@ Partial Public Class plt_EPDD_Par_Firma
             da = New MySqlDataAdapter(sqlCommand, conn)
             da.Fill(datatabela2)
             conn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString())
@@ -380,7 +384,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
         DT = New DataTable
         Try
-            Dim conn As New MySqlConnection(sqlserver)
+            Using conn As New MySqlConnection(sqlserver)
             Dim da As MySqlDataAdapter
 
             conn.Open()
@@ -391,6 +395,7 @@ Partial Public Class plt_EPDD_Par_Firma
             da = New MySqlDataAdapter(sqlCommand, conn)
             da.Fill(DT)
             conn.Close()
+            End Using
 
         Catch myerror As Exception
             MsgBox(myerror.ToString())
