@@ -19,7 +19,7 @@ Partial Public Class plt_EPDD_Par_Firma
                             T_15PovikBr As String, T_16VidObrazec As String, T_17Nacin As String, T_18Edb As String, T_19DataDospeanost As Date, T_SmetkaID As Integer, Trz_Firma_Lat As String, Trz_Firma_Kir As String, Trz_Mesto_Lat As String, _
                             Trz_Mesto_Kir As String, Trz_7CelNaDoznaka_Kir As String, Trz_11NazivPrimac_Kir As String, Trz_15PovikBr_Kir As String)
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+            Using conn As MySqlConnection = New MySqlConnection(sqlserver)
             Dim cmd As New MySqlCommand
 
             ' Values go in as parameters, so apostrophes or Cyrillic letters in names and places
@@ -79,6 +79,7 @@ Partial Public Class plt_EPDD_Par_Firma
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -175,6 +176,8 @@ Partial Public Class plt_EPDD_Par_Firma
                 ' The method still goes on after this message. Price1, TrzSmetka, Programa,
                 ' Emri_Firms and Mesto then keep their empty starting values.
                 MsgBox(ex.ToString)
+            Finally
+                conn.Close()
             End Try
 
             ' The value date is the next working day. Saturday is checked before Sunday so that a
@@ -211,6 +214,8 @@ Partial Public Class plt_EPDD_Par_Firma
                 conn.Close()
             Catch ex As Exception
                 MsgBox(ex.ToString)
+            Finally
+                conn.Close()
             End Try
             If dtPresFPR.Rows.Count > 0 Then
                 For i As Integer = 0 To dtPresFPR.Rows.Count - 1
@@ -310,7 +315,7 @@ Partial Public Class plt_EPDD_Par_Firma
         Dim ds_query As String = " SELECT Firma_ID, Firma_EDB, Firma_Ziro1, Firma_Depo1, Firma_Ziro2, Firma_Depo2, Firma_Ziro3, Firma_Depo3, Firma_Emri, Firma_G_Programa, Firma_G_RKB, Firma_G_Identif, Firma_G_Razdel, Firma_G_TrzorSmetka, Firma_Mesto FROM plt_firma  WHERE plt_firma.Firma_ID = @FirmaID"
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+            Using conn As MySqlConnection = New MySqlConnection(sqlserver)
             conn.Open()
             Dim cmd As New MySqlCommand
             Dim da As New MySqlDataAdapter(ds_query, conn)
@@ -357,6 +362,7 @@ Partial Public Class plt_EPDD_Par_Firma
             Price2 = dtInfo.Rows(0)(3)
             Mesto = dtInfo.Rows(0)(14)
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -367,7 +373,7 @@ Partial Public Class plt_EPDD_Par_Firma
         ds_query = " SELECT Smetki_VidSmetka, Smetki_Primatel, Smetki_ZiroSmetka, Smetki_Banka, Smetki_UplatSmetka1, Smetki_UplatSmetka2, Smetki_UplatSmetka3, Smetki_PrihodnaSifra, Smetki_RashodnaSifra, Smetki_Nacin, Smetki_FirmaID, Smetki_Mesto,  Smetki_EDB,  Smetki_LicKarta, Smetki_PodPrograma, Smetki_ID FROM  plt_g_smetkipridones WHERE Smetki_FirmaID = @FirmaID AND Smetki_VidSmetka LIKE 'PR%' "
 
         Try
-            Dim conn1 As MySqlConnection = New MySqlConnection(sqlserver)
+            Using conn1 As MySqlConnection = New MySqlConnection(sqlserver)
             conn1.Open()
             Dim cmd As New MySqlCommand
             Dim da As New MySqlDataAdapter(ds_query, conn1)
@@ -418,6 +424,8 @@ Partial Public Class plt_EPDD_Par_Firma
                             conn1.Close()
                         Catch ex As Exception
                             MsgBox(ex.ToString)
+                        Finally
+                            conn1.Close()
                         End Try
                         If dtPresFPR.Rows.Count > 0 Then
                             For i As Integer = 0 To dtPresFPR.Rows.Count - 1
@@ -480,6 +488,7 @@ Partial Public Class plt_EPDD_Par_Firma
             ef_ProslediF.Par_Data = DataNalog
             ef_ProslediF.Par_DataValuta = Data83
             ef_ProslediF.ShowDialog()
+            End Using
 
 
         Catch ex As Exception
