@@ -192,9 +192,13 @@ Public Class PayrollTests
         Next
         Ctl(f, "c_opstina").Value = 1 : Ctl(f, "c_OznakaZO").Value = "1" : Ctl(f, "c_vidObvrz").Value = 1
         Click(f, "btn_Snimi")
-        Dim firma = Q("SELECT Firma_ID, Firma_DB FROM plt_firma WHERE Firma_EDB = '4030888000111'")
+        ' a corrected field saved again changes the company instead of adding another
+        DirectCast(Ctl(f, "t_grad"), Control).Text = "Охрид"
+        Click(f, "btn_Snimi")
+        Dim firma = Q("SELECT Firma_ID, Firma_DB, Firma_Mesto FROM plt_firma WHERE Firma_EDB = '4030888000111'")
         Assert.Equal(1, firma.Rows.Count)
         Assert.Equal("", firma.Rows(0)(1))
+        Assert.Equal("Охрид", firma.Rows(0)(2))
         f.Close()
 
         SaveCatalogues()
@@ -216,23 +220,6 @@ Public Class PayrollTests
         Assert.Equal(1, saved.Rows.Count)
         Assert.Equal(CInt(firma.Rows(0)(0)), CInt(saved.Rows(0)(0)))
         Assert.Equal(1, CInt(saved.Rows(0)(2)))
-    End Sub
-
-    <Fact>
-    Public Sub Budget_user_saved_twice_stays_one_company()
-        Dim f = Open(New Jalvelix.Plt_Buxhet_Firma)
-        Click(f, "btn_NovUpis")
-        For Each kv In {({"t_naziv", "ООУ Гоце Делчев"}), ({"t_edb", "4030888000222"}), ({"t_matbr", "7654322"}), ({"t_grad", "Охрид"}), ({"t_TelKontakt", "046123457"}), ({"t_posta", "6000"})}
-            DirectCast(Ctl(f, kv(0)), Control).Text = kv(1)
-        Next
-        Ctl(f, "c_opstina").Value = 1 : Ctl(f, "c_OznakaZO").Value = "1" : Ctl(f, "c_vidObvrz").Value = 1
-        Click(f, "btn_Snimi")
-        ' a corrected field saved again changes the company instead of adding another
-        DirectCast(Ctl(f, "t_grad"), Control).Text = "Струга"
-        Click(f, "btn_Snimi")
-        Dim firma = Q("SELECT Firma_Mesto FROM plt_firma WHERE Firma_EDB = '4030888000222'")
-        Assert.Equal(1, firma.Rows.Count)
-        Assert.Equal("Струга", firma.Rows(0)(0))
     End Sub
 
     <Fact>
