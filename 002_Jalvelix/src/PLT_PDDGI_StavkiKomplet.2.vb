@@ -208,11 +208,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         Da4.SelectCommand.Parameters.AddWithValue("@edb", EDBJA)
         Dt4.Clear()
         Try
-            Da4.Fill(Dt4)
+        Da4.Fill(Dt4)
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally
-            mycn4.Close()
+        mycn4.Close()
         End Try
 
         If Dt4.Rows.Count > 0 Then

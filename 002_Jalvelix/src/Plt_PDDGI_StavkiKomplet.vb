@@ -251,9 +251,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da.SelectCommand.Parameters.AddWithValue("@edb", If(edbja, ""))
         dt.Clear()
         Try
-            da.Fill(dt)
+        da.Fill(dt)
         Finally
-            conn.Close()
+        conn.Close()
         End Try
         ' DG2 is not cleared first. The rows go in only once because btn_Drugi hides itself after
         ' the click.
@@ -297,9 +297,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da.SelectCommand.Parameters.AddWithValue("@vid", vidi.PadLeft(2, "0"))
         dt.Clear()
         Try
-            da.Fill(dt)
+        da.Fill(dt)
         Finally
-            conn.Close()
+        conn.Close()
         End Try
         If dt.Rows.Count = 0 Then
             ' An unknown code produces a message only when the language is "mk". For "sq" or any
@@ -343,9 +343,9 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         da.SelectCommand.Parameters.AddWithValue("@embg", If(EDBJA, ""))
         dt.Clear()
         Try
-            da.Fill(dt)
+        da.Fill(dt)
         Finally
-            conn.Close()
+        conn.Close()
         End Try
         ' An unknown EMBG changes nothing: the typed value stays and the name columns are not
         ' cleared. A found person also zeroes columns 5 to 9.
