@@ -291,11 +291,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             Else
                 Smetki.Rows.Add(1, Sqltabela3.Rows(0).Item(2))
             End If
-            If Sqltabela3.Rows(0).Item(4) = Nothing Then
+            If IsDBNull(Sqltabela3.Rows(0).Item(4)) OrElse Sqltabela3.Rows(0).Item(4) = Nothing Then
             Else
                 Smetki.Rows.Add(2, Sqltabela3.Rows(0).Item(4))
             End If
-            If Sqltabela3.Rows(0).Item(6) = Nothing Then
+            If IsDBNull(Sqltabela3.Rows(0).Item(6)) OrElse Sqltabela3.Rows(0).Item(6) = Nothing Then
             Else
                 Smetki.Rows.Add(3, Sqltabela3.Rows(0).Item(6))
             End If
@@ -307,11 +307,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             ' Giro and deposit columns alternate in the SELECT: giro at 2, 4 and 6, deposit at 3,
             ' 5 and 7.
             NAL_Ziro1 = (Sqltabela3.Rows(0).Item(2))
-            NAL_Ziro2 = (Sqltabela3.Rows(0).Item(4))
-            NAL_Ziro3 = (Sqltabela3.Rows(0).Item(6))
+            NAL_Ziro2 = (Sqltabela3.Rows(0).Item(4).ToString)
+            NAL_Ziro3 = (Sqltabela3.Rows(0).Item(6).ToString)
             NAL_Depo1 = (Sqltabela3.Rows(0).Item(3))
-            NAL_Depo2 = (Sqltabela3.Rows(0).Item(5))
-            NAL_Depo3 = (Sqltabela3.Rows(0).Item(7))
+            NAL_Depo2 = (Sqltabela3.Rows(0).Item(5).ToString)
+            NAL_Depo3 = (Sqltabela3.Rows(0).Item(7).ToString)
             NAL_Emri = (Sqltabela3.Rows(0).Item(8))
             NAL_Programa = (Sqltabela3.Rows(0).Item(9))
             NAL_RKB = (Sqltabela3.Rows(0).Item(10))
