@@ -50,7 +50,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                                       " plt_g_trezor.Trz_Baranje = @baranje AND plt_g_trezor.Trz_Datum = @datum AND plt_g_trezor.Trz_FirmaID = @firma"
 
         Try
-            Dim Sqlkonekcija11 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Sqlkonekcija11 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim Sqltabela11 As DataTable = New DataTable()
             Sqlkonekcija11.Open()
             Sqltabela11.Clear()
@@ -84,6 +84,7 @@ Partial Public Class plt_Buxhet_elkNalozi
 
                 Next
             End If
+            End Using
         Catch ex As Exception
         End Try
         mbush_KontrolnaSuma()
@@ -127,7 +128,7 @@ Partial Public Class plt_Buxhet_elkNalozi
 
 
         Try
-            Dim Sqlkonekcija10 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Sqlkonekcija10 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim Sqltabela10 As DataTable = New DataTable()
             Sqlkonekcija10.Open()
             Sqltabela10.Clear()
@@ -158,6 +159,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             End If
             ' Focus goes back to the grid whether or not a row was found.
             DG.Focus()
+            End Using
         Catch ex As Exception
         End Try
 
@@ -325,6 +327,8 @@ Partial Public Class plt_Buxhet_elkNalozi
             sqlkonekcija3.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            sqlkonekcija3.Dispose()
         End Try
     End Sub
 
