@@ -8,22 +8,21 @@ Partial Public Class Pos_Shitje
     Friend WithEvents t_arketari As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
     ''' <summary>
-    ''' Fills the current grid row from the catalog for a scanned code. Codes starting "02" or "27"
-    ''' are read as weighed-item barcodes, and all other codes are matched directly against Art_ID.
-    ''' Input shorter than 2 characters makes Substring throw. The weighed branch needs at least 12
-    ''' characters because of Substring(9, 3).
+    ''' Fills the current grid row from the catalog for a scanned code. Codes of at least 12
+    ''' characters starting "02" or "27" are read as weighed-item barcodes (the weighed branch reads
+    ''' up to Substring(9, 3)), and all other codes are matched directly against Art_ID.
     ''' </summary>
     Public Sub kerko_barcode_MultiOE(ByVal artikulli_id As String)
 
         Dim conn As New MySqlConnection, daMkk As MySqlDataAdapter, dtMkk As New DataTable, cmdMkk As String
         conn.ConnectionString = My.Settings.DBConnStr
 
-        Dim ID_Pref As String = artikulli_id.Substring(0, 2) ' SHIFRA E LLOJI NE BARCODE MESI 0 - 1
+        Dim ID_Pref As String = If(artikulli_id.Length >= 2, artikulli_id.Substring(0, 2), artikulli_id) ' SHIFRA E LLOJI NE BARCODE MESI 0 - 1
         Dim ID_Item As String = ""
         Dim ID_Quantity As String = ""
         Dim ID_Quantity2 As String = ""
 
-        If ID_Pref = "02" Or ID_Pref = "27" Then  ' keto shifra i shfrytezuam per barkodet me peshe
+        If artikulli_id.Length >= 12 AndAlso (ID_Pref = "02" Or ID_Pref = "27") Then  ' keto shifra i shfrytezuam per barkodet me peshe
 
             conn.Open()
             Try
