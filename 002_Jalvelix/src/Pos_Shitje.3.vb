@@ -394,6 +394,7 @@ Partial Public Class Pos_Shitje
                         ' paid, the change comes out negative.
                         vKusur = vUplata - t_gjithsejt.Value
                         t_Kusur.Value = vKusur
+                        _Kusur.Dispose()
                         ' Cancel is checked only after the paid and change fields are written, so
                         ' a cancelled dialog leaves them filled but saves nothing.
                         If _Kusur.DialogResult = System.Windows.Forms.DialogResult.Cancel Then Exit Sub

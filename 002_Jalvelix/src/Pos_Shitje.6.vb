@@ -374,6 +374,7 @@ Partial Public Class Pos_Shitje
                 vler = AUT_Kup_Par.t_uplata.Value
                 t_uplata.Value = vler
                 t_Kusur.Value = vler - t_gjithsejt.Value
+                AUT_Kup_Par.Dispose()
 
                 If AUT_Kup_Par.DialogResult = Windows.Forms.DialogResult.Cancel Then
                     Exit Sub
