@@ -666,6 +666,7 @@ Public Class StockJobsTests
         Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0)")
         Dim lista As List(Of Object()) = Nothing
         Dim izvestaj As DataTable = Nothing
+        Dim paket As Boolean = True
         OnUi(Sub()
                  Dim z = Make("Mat_Zal_Browse")
                  SetM(z, "Par_ProdMesto", "999")
@@ -675,6 +676,7 @@ Public Class StockJobsTests
                  SetM(z, "Par_PoTezina", "0")
                  z.Show()
                  lista = Rows(z)
+                 paket = Grid(z).Columns(17).Visible
                  SetValue(z, "cmb_ProdMesto", "663100")
                  Click(z, "UltraButton1")
                  z.Close()
@@ -685,6 +687,8 @@ Public Class StockJobsTests
         Assert.Single(lista)
         Assert.Equal("000011", CStr(lista(0)(1)))
         Assert.Equal(11.0, CDbl(lista(0)(5)))
+        ' Without the package option (Prg_Opt_Art_Paket, 0 by default) the package column (17) stays hidden.
+        Assert.False(paket)
         ' The print (UltraButton1, MatEX_Prodazba_Print "Zaliha_Na_Artikli") lists the rows the browser lists.
         Assert.Equal(1, izvestaj.Rows.Count)
         Assert.Equal("000011", CStr(izvestaj.Rows(0)("Zal_Art_Sifra")))
@@ -726,28 +730,6 @@ Public Class StockJobsTests
         Assert.True(shown)
         Assert.Equal({"000011|3", "000011|3", "000012|7"}, lista.Select(Function(r) CStr(r(1)) & "|" & CStr(r(20))).OrderBy(Function(x) x).ToArray())
         Assert.Empty(boxes)
-    End Sub
-
-    ' Job 35: without the package option (Prg_Opt_Art_Paket, 0 by default) the stock report leaves its package column
-    ' (17, filled only with the option) hidden.
-    <Fact>
-    Public Sub Stock_report_hides_the_package_column_without_the_package_option()
-        NewDatabase()
-        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
-        settings("Prg_Opt_Art_Paket") = "0"
-        Dim shown As Boolean = True
-        OnUi(Sub()
-                 Dim z = Make("Mat_Zal_Browse")
-                 SetM(z, "Par_ProdMesto", "999")
-                 SetM(z, "Par_ArtGrup", "999")
-                 SetM(z, "Par_DataPrej", Now.Date)
-                 SetM(z, "Par_DataDeri", Now.Date)
-                 SetM(z, "Par_PoTezina", "0")
-                 z.Show()
-                 shown = Grid(z).Columns(17).Visible
-                 z.Close()
-             End Sub, New List(Of String))
-        Assert.False(shown)
     End Sub
 
     ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
