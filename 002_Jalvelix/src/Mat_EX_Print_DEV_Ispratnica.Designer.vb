@@ -184,7 +184,7 @@ Partial Class Mat_EX_Print_DEV_Ispratnica
         Me.t_Valuta_Iznos.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.t_Valuta_Iznos.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.t_Valuta_Iznos.TextWrap = False
-        Me.t_Valuta_Iznos.Value = "= Sum(Mat_Isprat_Out_Dev_Iznos)"
+        Me.t_Valuta_Iznos.Value = "= Sum(Fields.Mat_Isprat_Out_Dev_Iznos)"
         '
         'j_Dev_Iznos
         '

@@ -786,7 +786,7 @@ Partial Class Rpt_MatEX_Povrat_Stavki
         Me.TextBox73.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox73.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox73.TextWrap = False
-        Me.TextBox73.Value = "= Sum(Mat_Stavki_Out_IznosSoDDV) "
+        Me.TextBox73.Value = "= Sum(Fields.Mat_Stavki_Out_IznosSoDDV) "
         '
         'TextBox96
         '

@@ -415,7 +415,7 @@ Partial Class rpt_Fin_Pren_Stavki_SUB
         Me.textBox23.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
         Me.textBox23.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.textBox23.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.textBox23.Value = "= Sum(Fin_Stav_PocSaldo_Dolzi)"
+        Me.textBox23.Value = "= Sum(Fields.Fin_Stav_PocSaldo_Dolzi)"
         '
         'textBox22
         '
@@ -429,7 +429,7 @@ Partial Class rpt_Fin_Pren_Stavki_SUB
         Me.textBox22.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(9.0R)
         Me.textBox22.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.textBox22.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.textBox22.Value = "= Sum(Fin_Stav_PocSaldo_Pobaruva)"
+        Me.textBox22.Value = "= Sum(Fields.Fin_Stav_PocSaldo_Pobaruva)"
         '
         'PageFooterSection1
         '
