@@ -192,9 +192,13 @@ Public Class PayrollTests
         Next
         Ctl(f, "c_opstina").Value = 1 : Ctl(f, "c_OznakaZO").Value = "1" : Ctl(f, "c_vidObvrz").Value = 1
         Click(f, "btn_Snimi")
-        Dim firma = Q("SELECT Firma_ID, Firma_DB FROM plt_firma WHERE Firma_EDB = '4030888000111'")
+        ' a corrected field saved again changes the company instead of adding another
+        DirectCast(Ctl(f, "t_grad"), Control).Text = "Охрид"
+        Click(f, "btn_Snimi")
+        Dim firma = Q("SELECT Firma_ID, Firma_DB, Firma_Mesto FROM plt_firma WHERE Firma_EDB = '4030888000111'")
         Assert.Equal(1, firma.Rows.Count)
         Assert.Equal("", firma.Rows(0)(1))
+        Assert.Equal("Охрид", firma.Rows(0)(2))
         f.Close()
 
         SaveCatalogues()
@@ -216,6 +220,30 @@ Public Class PayrollTests
         Assert.Equal(1, saved.Rows.Count)
         Assert.Equal(CInt(firma.Rows(0)(0)), CInt(saved.Rows(0)(0)))
         Assert.Equal(1, CInt(saved.Rows(0)(2)))
+    End Sub
+
+    <Fact>
+    Public Sub Company_with_an_empty_column_is_shown_whole_on_both_company_forms()
+        X("UPDATE plt_firma SET Firma_email = NULL, Firma_TelFax = NULL WHERE Firma_ID = 1")
+        Dim b = Open(New Jalvelix.Plt_Buxhet_Firma)
+        b.mbush_Fushat(1)
+        Assert.Equal("Општина Тест", DirectCast(Ctl(b, "t_naziv"), Control).Text)
+        Assert.Equal("", DirectCast(Ctl(b, "t_email"), Control).Text)
+        Assert.Equal("300000000000099", DirectCast(Ctl(b, "t_Ziro1"), Control).Text)
+        Dim f = Open(New Jalvelix.Plt_Firma)
+        f.mbush_Fushat(1)
+        Assert.Equal("", DirectCast(Ctl(f, "t_faks"), Control).Text)
+        Assert.Equal("300000000000099", DirectCast(Ctl(f, "t_z1"), Control).Text)
+    End Sub
+
+    <Fact>
+    Public Sub Employee_list_filters_by_the_exact_coefficient()
+        X("INSERT INTO plt_g_koeficient (Koef_ID, Koef_Ime, Koef_Koeficient) VALUES (1, 'Советник', 2.5), (10, 'Помлад соработник', 3.2)")
+        X("UPDATE plt_vraboteni SET Vrb_G_Koeficient = 10 WHERE Vrb_EMBG = '0202985455002'")
+        Dim v = Open(New Jalvelix.plt_Buxhet_Vraboteni)
+        Ctl(v, "f_Cmb_Koeficient").Value = 1
+        Leave(v, "f_Cmb_Koeficient")
+        Assert.Equal({"Петар"}, Rows(v, "DG").Select(Function(r) CStr(r(1))).ToArray())
     End Sub
 
     <Fact>
@@ -322,6 +350,27 @@ Public Class PayrollTests
         Click(p, "btn_Print")
         Dim viewer = Ctl(p, "ReportViewer1")
         Assert.Equal(2, viewer.Rows.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Leaving_the_sick_leave_hours_again_keeps_the_net()
+        SaveCatalogues()
+        SaveMonth(3, 2024, 168)
+        Open(New Jalvelix.plt_Vraboteni_Pres_det With {.Par_Vrb_ID = CInt(Q("SELECT Vrb_ID FROM plt_vraboteni WHERE Vrb_EMBG = '0101980450001'").Rows(0)(0))}).Close()
+        Dim p = Open(New Jalvelix.plt_Buxhet_Presmetka_Par)
+        Ctl(p, "t_mesec").Value = 3 : Ctl(p, "t_godina").Value = 2024
+        Click(p, "btn_Presmetaj")
+        Dim d = Open(New Jalvelix.Plt_Buxhet_Presmetka_Detail With {.Par_PresID = CInt(Rows(p, "DG")(0)(0)), .Par_SubjektId = 1})
+        d.Mamatika()
+        Dim full = CDbl(Ctl(d, "tm_NetoPlata").Value)
+        Ctl(d, "C_Bol_Subjekt").Value = 125 : Ctl(d, "t_Bol_Subjekt_Posto").Value = 70.0 : Ctl(d, "t_Bol_Subjekt_Casa").Value = 40
+        Leave(d, "t_Bol_Subjekt_Casa")
+        ' 168 hours, 40 of them sick at 70%: the net is paid for 128 + 28 hours
+        Dim neto = CDbl(Ctl(d, "tm_NetoPlata").Value)
+        Assert.InRange(neto, full * 156 / 168 - 1, full * 156 / 168 + 1)
+        ' leaving the field again, unchanged, gives the same net
+        Leave(d, "t_Bol_Subjekt_Casa")
+        Assert.Equal(neto, CDbl(Ctl(d, "tm_NetoPlata").Value))
     End Sub
 
     <Fact>
@@ -434,6 +483,18 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub E_PDD_net_entry_before_2019_grosses_up_by_a_ninth()
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        Ctl(f, "c_datado").Value = New Date(2018, 12, 31)
+        Ctl(f, "t_Oslob_Posto").Value = 0.0
+        Ctl(f, "t_netoPrihod").Value = 90000.0
+        Leave(f, "t_netoPrihod")
+        ' no exemption: the tax is 10% of the gross, so a net of 90000 comes from 100000
+        Assert.Equal(10000.0, CDbl(Ctl(f, "t_pdd").Value))
+        Assert.Equal(100000.0, CDbl(Ctl(f, "t_bruto").Value))
+    End Sub
+
+    <Fact>
     Public Sub Annual_tax_return_lists_each_person_and_refuses_a_reversed_period()
         Dim par = Open(New Jalvelix.Plt_PDDGI_Par)
         Ctl(par, "c_firma").Value = 1
@@ -470,6 +531,20 @@ Public Class PayrollTests
 
         Dim det = Open(New Jalvelix.Plt_PDDGI_TeDhenatDetalisht With {.Par_EDB = "4030000000001", .Par_EMBG = "0101980450001", .par_NgaData = New Date(2024, 1, 1), .Par_DeriData = New Date(2024, 12, 1)})
         Assert.Equal(2, Rows(det, "DG").Count)
+    End Sub
+
+    <Fact>
+    Public Sub Annual_tax_return_other_income_recomputes_its_gross_when_the_personal_tax_changes()
+        Dim komplet As New Jalvelix.Plt_PDDGI_StavkiKomplet
+        komplet.Incizo_Stavki_Drugi(1, "4030000000001", "Општина Тест", "2024", "Илинденска", "1", "Скопје", "Центар", "", "", "", "02", "0101980450001", "Петар", "Петровски", "3", "2024", 1200, 100, 0, 100, 1000, New Date(2024, 3, 1))
+        Dim k = Open(New Jalvelix.Plt_PDDGI_StavkiKomplet With {.Par_FirmaID = 1, .Par_EDB = "4030000000001", .Par_M_Start = 1, .Par_G_Start = 2024, .Par_M_Stop = 12, .Par_G_Stop = 2024})
+        Click(k, "btn_Drugi")
+        Dim dg2 = DirectCast(Ctl(k, "DG2"), DataGridView)
+        dg2.CurrentCell = dg2(8, 0)
+        dg2(8, 0).Value = 150.0
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg2, {New DataGridViewCellEventArgs(8, 0)})
+        ' code 02, as for an edit of column 7: net 1000 + personal tax 150 + deductions 100
+        Assert.Equal(1250.0, CDbl(dg2(9, 0).Value))
     End Sub
 
 End Class

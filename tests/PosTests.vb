@@ -528,6 +528,60 @@ Public Class PosTests
         Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa")))
     End Sub
 
+    ' Under a culture whose decimal mark is a comma (the program's Macedonian one), a weighed-goods
+    ' barcode (02, article 00011, 01.200 kg) sells 1.2 kg, and the fiscal printer gets 1.2 with a
+    ' point, since its fields are separated by commas.
+    <Fact>
+    Public Sub A_weighed_barcode_under_a_comma_culture_sells_its_weight_and_prints_it_with_a_point()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Postavi("Prg_Fiscal_limit", "50000") : Postavi("Prg_Cena_Org_ED", "1")
+        X("CREATE TABLE IF NOT EXISTS `art_oe` (`artoe_ID` int(11) NOT NULL AUTO_INCREMENT,`artoe_OE` varchar(6) DEFAULT '',`artoe_SHIFRA` varchar(6) DEFAULT '',`artoe_CENA` double DEFAULT '0',PRIMARY KEY (`artoe_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            Vnesi(f, 1, "0200011012000")
+            Assert.Equal(60.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+            Klik(f, "btn_F5")
+            Assert.Contains("Sell data=КАФЕ\tC50*1.2,", File.ReadAllText(log))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_price_typed_on_a_line_is_taken_and_the_cursor_goes_to_the_empty_line()
+        Dim folder = Path.Combine(Path.GetTempPath(), Db)
+        Logo_I_Art(folder)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 4, "45")
+        Dim dg = Ctl(Of DataGridView)(f, "DG")
+        Assert.Equal(45.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Assert.Equal(dg.NewRowIndex, dg.CurrentCell.RowIndex)
+    End Sub
+
+    <Fact>
+    Public Sub Weighted_barcode_gives_the_weight_as_quantity_under_the_macedonian_settings()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        X("UPDATE art SET Art_Vaga = 1")
+        Postavi("Firma_RumbDec", "2")
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            ' prefix 27, internal code 00011 (Kafe), weight 01.250 kg
+            Vnesi(f, 1, "2700011012500")
+            Assert.Equal(1.25, CDbl(Ctl(Of DataGridView)(f, "DG").Item(3, 0).Value))
+            Assert.Equal(62.5, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
@@ -548,6 +602,25 @@ Public Class PosTests
         Assert.Single(Poraki)
         Assert.False(File.Exists(log))
         Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out_kasa")))
+    End Sub
+
+    <Fact>
+    Public Sub An_unknown_club_card_after_a_known_one_takes_the_card_discount_off_the_receipt()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        X("INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_KD, Klient_KlubCardID, Klient_perqindja) VALUES (7, 'Kupuvac', '120007', '120007', 'K', '777', 10)")
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Dim vkupno = Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt")
+        For Each karta In {"777", "999"}
+            Dim k = karta
+            Odgovori("Par_Input_Custom") = Sub(d)
+                                               Ctl(Of TextBox)(d, "txt_Pass").Text = k
+                                               Klik(d, "btn_OK")
+                                           End Sub
+            Klik(f, "btn_ClubCard")
+            ' 10% off Caj (40) with the card, the full price again after the unknown one
+            Assert.Equal(If(k = "777", 36.0, 40.0), CDbl(vkupno.Value))
+        Next
     End Sub
 
     <Fact>
@@ -578,6 +651,26 @@ Public Class PosTests
         Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub A_storno_on_the_fp700_printer_sends_quantity_and_price_with_a_decimal_point_under_the_macedonian_settings()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        Postavi("Fiskalna_tip", 7)
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+        Try
+            Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+            Vnesi(f, 1, "000011")
+            Vnesi(f, 3, "2")
+            Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+            Klik(f, "btn_F10")
+            Assert.Contains("data=D^00000011*2.000#50.00", File.ReadAllText(log))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
     End Sub
 
     <Fact>

@@ -44,6 +44,9 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_opstina.DataSource = ds
         c_opstina.DataMember = ""
@@ -93,6 +96,9 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_OznakaZO.DataSource = ds
         c_OznakaZO.DataMember = ""
@@ -140,6 +146,9 @@ Partial Public Class Plt_Firma
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn IsNot Nothing Then myConn.Close()
         End Try
         c_vidObvrz.DataSource = ds
         c_vidObvrz.DataMember = ""
@@ -267,7 +276,7 @@ Partial Public Class Plt_Firma
             End Try
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
     End Sub
     ''' <summary>
@@ -334,7 +343,7 @@ Partial Public Class Plt_Firma
             " ) "
 
             myConn.Open()
-
+            Try
             With myCommand
                 .CommandText = Sql
                 .Connection = myConn
@@ -362,7 +371,9 @@ Partial Public Class Plt_Firma
                 .Parameters.AddWithValue("@Firma_dod_plata_Neto", cmb_Dod_Neto.Value)
                 .ExecuteNonQuery()
             End With
+            Finally
             myConn.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.ToString)

@@ -103,8 +103,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             DA1.SelectCommand.Parameters.AddWithValue("@datatstop", Format(datatstop, "yyyy-MM-dd"))
             DT.Clear()
 
+            Try
             DA1.Fill(DT)
+            Finally
             sqlConnection1.Close()
+            End Try
             Dim h As Integer
             If DT.Rows.Count > 0 Then
 
@@ -357,8 +360,11 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             DA1.SelectCommand.Parameters.AddWithValue("@datatstop", Format(datatstop, "yyyy-MM-dd"))
             DTgi.Clear()
 
+            Try
             DA1.Fill(DTgi)
+            Finally
             sqlConnection1.Close()
+            End Try
             ' Each payment code has its own counter, so numbering restarts at 1 in every employee
             ' list. A counter changes only in its own branch.
             Dim CountOdbitok01 As Integer
@@ -658,10 +664,13 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
             Dim stream As New IO.StreamWriter(sFile, False, System.Text.Encoding.UTF8)
             ' The constructor above has already created the file, so this check runs after
             ' creation. The text is written only inside this block.
+            Try
             If System.IO.File.Exists(sFile) Then
                 stream.Write(xmlstring)
-                stream.Close()
             End If
+            Finally
+                stream.Close()
+            End Try
         End If
 
     End Sub

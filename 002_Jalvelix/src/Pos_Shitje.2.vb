@@ -8,24 +8,24 @@ Partial Public Class Pos_Shitje
     Friend WithEvents t_arketari As Infragistics.Win.UltraWinEditors.UltraTextEditor
 
     ''' <summary>
-    ''' Fills the current grid row from the catalog for a scanned code. Codes starting "02" or "27"
-    ''' are read as weighed-item barcodes, and all other codes are matched directly against Art_ID.
-    ''' Input shorter than 2 characters makes Substring throw. The weighed branch needs at least 12
-    ''' characters because of Substring(9, 3).
+    ''' Fills the current grid row from the catalog for a scanned code. Codes of at least 12
+    ''' characters starting "02" or "27" are read as weighed-item barcodes (the weighed branch reads
+    ''' up to Substring(9, 3)), and all other codes are matched directly against Art_ID.
     ''' </summary>
     Public Sub kerko_barcode_MultiOE(ByVal artikulli_id As String)
 
         Dim conn As New MySqlConnection, daMkk As MySqlDataAdapter, dtMkk As New DataTable, cmdMkk As String
         conn.ConnectionString = My.Settings.DBConnStr
 
-        Dim ID_Pref As String = artikulli_id.Substring(0, 2) ' SHIFRA E LLOJI NE BARCODE MESI 0 - 1
+        Dim ID_Pref As String = If(artikulli_id.Length >= 2, artikulli_id.Substring(0, 2), artikulli_id) ' SHIFRA E LLOJI NE BARCODE MESI 0 - 1
         Dim ID_Item As String = ""
         Dim ID_Quantity As String = ""
         Dim ID_Quantity2 As String = ""
 
-        If ID_Pref = "02" Or ID_Pref = "27" Then  ' keto shifra i shfrytezuam per barkodet me peshe
+        If artikulli_id.Length >= 12 AndAlso (ID_Pref = "02" Or ID_Pref = "27") Then  ' keto shifra i shfrytezuam per barkodet me peshe
 
             conn.Open()
+            Try
             ' This query has no item filter, so the whole catalog is loaded and then matched
             ' locally by internal number. The rows are read by column position, so the select
             ' order must not change: 5 is the retail price with VAT, 10 the tax percent, 14 the
@@ -43,10 +43,12 @@ Partial Public Class Pos_Shitje
             daMkk.SelectCommand.Parameters.AddWithValue("@ProdMesto", t_ProdMesto.Text)
             dtMkk.Clear()
             daMkk.Fill(dtMkk)
+            Finally
             conn.Close()
+            End Try
 
             ' Example barcode "021234501250". The item is "12345", padded to "012345". The
-            ' quantity text is "01" & "." & "250", which gives "01.250" before CDbl converts it.
+            ' quantity text is "01" & "." & "250", which gives 1.25 in any culture.
             ID_Item = artikulli_id.Substring(2, 5) 'AIDC SHIFRA E ARTIKULLIT
             ID_Item = ID_Item.PadLeft(6, "0") ' MBUSHUM ME ZERO NE MES ARTIKULLIN QE MUNGON NQS SHITEN sikur vargu 2 505 1  4.55
             ID_Quantity = artikulli_id.Substring(7, 2) ' Sasia manave 7 - 8   
@@ -58,17 +60,17 @@ Partial Public Class Pos_Shitje
             If Not dr Is Nothing Then
                 DG.Item(1, DG.CurrentRow.Index).Value = dr(0)
                 DG.Item(2, DG.CurrentRow.Index).Value = dr(2)
-                DG.Item(3, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2)
+                DG.Item(3, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture)
                 ' IFNULL turns a missing sales-place price into 0, so 0 falls back to the normal
                 ' retail price in column 5. The line total is quantity times unit price, for
                 ' example 1.25 × 4.00 = 5.00.
                 If dr(15) = 0 Then ' Ne rast se Cmimin Single  0 ja mveni Cmimin Normal
                     DG.Item(4, DG.CurrentRow.Index).Value = dr(5)
-                    DG.Item(5, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2) * dr(5)
+                    DG.Item(5, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture) * dr(5)
                     DG.Item(13, DG.CurrentRow.Index).Value = dr(5) ' Cmimi ne me DDV 
                 Else
                     DG.Item(4, DG.CurrentRow.Index).Value = dr(15)
-                    DG.Item(5, DG.CurrentRow.Index).Value = CDbl(ID_Quantity & "." & ID_Quantity2) * dr(15)
+                    DG.Item(5, DG.CurrentRow.Index).Value = Double.Parse(ID_Quantity & "." & ID_Quantity2, System.Globalization.CultureInfo.InvariantCulture) * dr(15)
                     DG.Item(13, DG.CurrentRow.Index).Value = dr(15) ' Cmimi ne me DDV 
                 End If
 
@@ -126,13 +128,13 @@ Partial Public Class Pos_Shitje
                 ' scan starts on a blank line.
                 DG.Rows.Remove(DG.CurrentRow)
                 DG.CurrentCell = Me.DG.Item(1, DG.NewRowIndex)
+                _Artikli_U_Gjet = 0
             End If
-
-            _Artikli_U_Gjet = 0
 
         Else
             ' keto shifra i shfrytezuam shumica
             conn.Open()
+            Try
             ' The same column order as the weighed query, narrowed to the one Art_ID equal to the
             ' scanned text.
             cmdMkk = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Njesia, " +
@@ -149,7 +151,9 @@ Partial Public Class Pos_Shitje
             daMkk.SelectCommand.Parameters.AddWithValue("@Art_ID", artikulli_id)
             dtMkk.Clear()
             daMkk.Fill(dtMkk)
+            Finally
             conn.Close()
+            End Try
             ' Any count other than exactly 1 leaves the row in the grid, marked crimson, and shows
             ' no message.
             If dtMkk.Rows.Count = 1 Then

@@ -49,9 +49,9 @@ Partial Public Class Pos_Shitje
             Case 0
             '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 1 'DUNA COMPUTERS ACCENT
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ' Cases 1 and 4 use a fixed 9600 baud, and Fiskalna_Speed is not read here.
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     ecrPrinter.OpenPort()
@@ -60,9 +60,9 @@ Partial Public Class Pos_Shitje
                     ' Commands go to the device one at a time, so rows written before an exception
                     ' have already been sent when the catch runs.
                     For i As Integer = 0 To DG.RowCount - 1
-                        ' Rows with no value in column 1 are skipped and send nothing. Or
-                        ' evaluates both tests on every row.
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        ' Rows with no value in column 1 are skipped and send nothing. OrElse
+                        ' tests DBNull first and stops there when it matches.
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -90,9 +90,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 30)
                                 Emertimi_Split2 = Emertimi_formati.Substring(30, Emertimi_formati.Length - 30)
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
 
                         End If
@@ -109,8 +109,9 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    ' The catch only shows a message in the UI language. The Macedonian text is
-                    ' used for "mk" and for any language not listed.
+                    Fiskalna_MbyllPortin(ecrPrinter)
+                    ' Besides closing the port, the catch only shows a message in the UI language.
+                    ' The Macedonian text is used for "mk" and for any language not listed.
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -148,7 +149,7 @@ Partial Public Class Pos_Shitje
                     ' actually written.
                     Dim emer As Integer = 33
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -173,16 +174,16 @@ Partial Public Class Pos_Shitje
                                 ' 30th are not sent. A 45-character name prints only its first 30.
                                 Emertimi_Split2 = ""
 
-                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2) _
-                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2) & vbCrLf
+                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             Else
                                 ' Short names use the same layout, including the line feed and the
                                 ' empty second line, so every item line has the same shape.
                                 Emertimi_Split1 = Emertimi_formati
                                 Emertimi_Split2 = ""
 
-                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2) _
-                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2) & vbCrLf
+                                _Kodi_PrinterFiskal_ = _Kodi_PrinterFiskal_ & Chr(emer + 1) & "1" & Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(_Cmimi, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                  & "*" & NUmDec2(Cmimi_para_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
 
                             End If
                             '#####################################################################################
@@ -205,6 +206,7 @@ Partial Public Class Pos_Shitje
 
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -228,16 +230,16 @@ Partial Public Class Pos_Shitje
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 4 'DAVID
                 '#################################################################################################################
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     ecrPrinter.OpenPort()
                     '#################################################################################################################
                     ecrPrinter.WriteCommand(48, "1," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -260,9 +262,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 30)
                                 Emertimi_Split2 = Emertimi_formati.Substring(30, (Emertimi_formati.Length - 30))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & "," & NUmDec2(VleraFiskalna * -1, 2))
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
 
 
                             End If
@@ -279,6 +281,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -301,9 +304,9 @@ Partial Public Class Pos_Shitje
 
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 6 'accent
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ' Unlike cases 1 and 4, the baud rate comes from Fiskalna_Speed. The opening
                     ' command also sends "01" rather than "1".
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, CType(My.Settings.Fiskalna_Speed, Integer))
@@ -311,7 +314,7 @@ Partial Public Class Pos_Shitje
                     '#################################################################################################################
                     ecrPrinter.WriteCommand(48, "01," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -339,7 +342,7 @@ Partial Public Class Pos_Shitje
                             ' When column 14 is zero, the discount part is left out entirely,
                             ' comma included. Cases 1 and 4 always send it.
                             If VleraFiskalna <> 0 Then
-                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2)
+                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 Rabati = Nothing
                             End If
@@ -352,9 +355,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 23)
                                 Emertimi_Split2 = Emertimi_formati.Substring(23, (Emertimi_formati.Length - 23))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & Rabati)
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbLf & Emertimi_Split2 & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Rabati)
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbLf & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2) & "*" & NUmDec2(Cmimi_me_TVSH, 3) & Rabati)
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbLf & vbTab & Tvsh_Emaker & _TvshFiskall & "+" & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Rabati)
                             End If
 
                         End If
@@ -370,6 +373,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -402,7 +406,7 @@ Partial Public Class Pos_Shitje
                     Dim Artikujt As New List(Of DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka)
                     Dim RowFiskal As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = CStr(DG.Item(2, i).Value)
@@ -497,9 +501,9 @@ Partial Public Class Pos_Shitje
                 End If
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 3 'ICP
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     ecrPrinter.OpenPort()
                     Dim _Kodi_Fiskalna As String
@@ -509,7 +513,7 @@ Partial Public Class Pos_Shitje
                     ecrPrinter.WriteCommand(48, "1" & vbTab & "1" & vbTab & vbTab & "0" & vbTab)
 
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             Emertimi = DG.Item(2, i).Value
@@ -541,7 +545,7 @@ Partial Public Class Pos_Shitje
                             ' negated. Without one, both fields are "0", so the number of fields
                             ' per line never changes.
                             If VleraFiskalna <> 0 Then
-                                Rabati = NUmDec2(VleraFiskalna * -1, 2)
+                                Rabati = NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 RB_ll = "2"
                             Else
                                 Rabati = "0"
@@ -555,9 +559,9 @@ Partial Public Class Pos_Shitje
                                 Emertimi_Split1 = Emertimi_formati.Substring(0, 23)
                                 Emertimi_Split2 = Emertimi_formati.Substring(23, (Emertimi_formati.Length - 23))
 
-                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2) & vbTab & NUmDec2(Cmimi_me_TVSH, 3) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
+                                ecrPrinter.WriteCommand(49, Emertimi_Split1 & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
                             Else
-                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2) & vbTab & NUmDec2(Cmimi_me_TVSH, 3) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
+                                ecrPrinter.WriteCommand(49, Emertimi_formati & vbTab & _TvshFiskall & vbTab & NUmDec2(Cmimi_para_TVSH, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Cmimi_me_TVSH, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & ECR_Emaker & vbTab & RB_ll & vbTab & Rabati & vbTab)
                             End If
 
                         End If
@@ -572,6 +576,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -596,9 +601,9 @@ Partial Public Class Pos_Shitje
                 End If
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
             Case 7 'datck FP
+                Dim ecrPrinter As Ecr = Nothing
                 Try
 
-                    Dim ecrPrinter As Ecr
                     ecrPrinter = New Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
                     ecrPrinter.OpenPort()
                     Dim _Kodi_Fiskalna As String
@@ -613,7 +618,7 @@ Partial Public Class Pos_Shitje
 
 
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then
+                        If IsDBNull(DG.Item(1, i).Value) = True OrElse DG.Item(1, i).Value = Nothing Then
                             Continue For
                         Else
                             ' Items are identified by the code in column 12, not by name. A DBNull
@@ -634,10 +639,10 @@ Partial Public Class Pos_Shitje
                             End If
 
                             ' For example, code "123" with column 3 = 2 and column 4 = 50 gives
-                            ' "D00000123*2.000#50.00" under an en-US culture. "N3" and "N2" follow
-                            ' the current culture, so separators depend on the regional settings
-                            ' and large values get group separators.
-                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("N3") & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("N2"))
+                            ' "D00000123*2.000#50.00" under any culture. "F3" and "F2" use the
+                            ' invariant culture, so the decimal separator is always a point and
+                            ' no group separators are sent.
+                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
                     '#################################################################################################################
@@ -649,6 +654,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecrPrinter)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -671,6 +677,14 @@ Partial Public Class Pos_Shitje
 
                 '📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌📌
         End Select
+    End Sub
+
+    Private Sub Fiskalna_MbyllPortin(ByVal ecrPrinter As Ecr)
+        If ecrPrinter Is Nothing Then Return
+        Try
+            ecrPrinter.ClosePort()
+        Catch
+        End Try
     End Sub
 
 #End Region

@@ -47,7 +47,7 @@ Partial Public Class Pos_Shitje
                         ' Rows with an empty column 1, such as the grid's blank new row, are
                         ' skipped. Only column 1 is checked; a DBNull in any other column read
                         ' below fails on conversion and ends in the printer-error message.
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             ' Whatever the variable names, column 4 fills the 2-decimal field
@@ -72,9 +72,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 30 Then
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2)))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -141,7 +141,7 @@ Partial Public Class Pos_Shitje
                     r = 33
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -159,11 +159,11 @@ Partial Public Class Pos_Shitje
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
 
-                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(kategoria * -1, 2) & vbCrLf
+                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             Else
                                 s1 = s
                                 s2 = ""
-                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(kategoria * -1, 2) & vbCrLf
+                                b1 = b1 & Chr(r + 1) & "1" & s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                             End If
 
                             ' r advances only for rows actually written, so skipped rows leave no
@@ -192,6 +192,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
 
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
 
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -229,7 +230,7 @@ Partial Public Class Pos_Shitje
                     myEcr.WriteCommand(Accent.Ecr.EcrCommands.Open_Bill, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -245,9 +246,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 30 Then
                                 s1 = s.Substring(0, 30)
                                 s2 = s.Substring(30, s.Length - 30)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2)))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, Accent.Ecr.EcrTranslator.ConvertCp1251ToCyrillicByteArray(s1 & vbLf & s2 & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2) & "*" & NUmDec2(cena_pa_tvsh, 3) & "," & NUmDec2(sasiaFisk * -1, 2))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & NUmDec2(cena_me_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(cena_pa_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -313,7 +314,7 @@ Partial Public Class Pos_Shitje
                     ' and 4.
                     myEcr.WriteCommand(Accent.Ecr.EcrCommands.Open_Bill, "1" & vbTab & "1" & vbTab & vbTab & "1" & vbTab)
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             ' The columns are read into swapped variables here, so column 4 still
@@ -339,7 +340,7 @@ Partial Public Class Pos_Shitje
                             ' A zero column 14 sends "0" in both trailing fields instead of a
                             ' negated value.
                             If sasiaFisk <> 0 Then
-                                s2 = NUmDec2(sasiaFisk * -1, 2)
+                                s2 = NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                                 s3 = "2"
                             Else
                                 s2 = "0"
@@ -351,9 +352,9 @@ Partial Public Class Pos_Shitje
                             If s.Length >= 23 Then
                                 s4 = s.Substring(0, 23)
                                 s5 = s.Substring(23, s.Length - 23)
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s4 & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2) & vbTab & NUmDec2(cena_me_tvsh, 3) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s4 & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(cena_me_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2) & vbTab & NUmDec2(cena_me_tvsh, 3) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s & vbTab & back & vbTab & NUmDec2(cena_pa_tvsh, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(cena_me_tvsh, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & s1 & vbTab & s3 & vbTab & s2 & vbTab)
                             End If
                         End If
                     Next
@@ -418,7 +419,7 @@ Partial Public Class Pos_Shitje
 
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             kolicTxt = DG.Item(3, c).Value
@@ -441,9 +442,9 @@ Partial Public Class Pos_Shitje
                                 s3 = sta.Substring(23, sta.Length - 23)
                                 ' Unlike the other models, no column-14 value is appended and
                                 ' nothing is negated here.
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2) & "*" & NUmDec2(kolicTxt, 3))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2) & "*" & NUmDec2(kolicTxt, 3))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             End If
                         End If
                     Next
@@ -491,7 +492,7 @@ Partial Public Class Pos_Shitje
 
 
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             emertimi = DG.Item(2, c).Value
                             cena_pa_tvsh = DG.Item(3, c).Value
@@ -589,7 +590,7 @@ Partial Public Class Pos_Shitje
                     Dim kod_mallit As String
                     kod_mallit = ""
                     For c As Integer = 0 To DG.RowCount - 1
-                        If DG.Item(1, c).Value = Nothing Or IsDBNull(DG.Item(1, c).Value) Then
+                        If IsDBNull(DG.Item(1, c).Value) OrElse DG.Item(1, c).Value = Nothing Then
                         Else
                             ' Column 12 is the item code, left-padded with zeros to 8 characters,
                             ' so "12" becomes "00000012". PadLeft never truncates, so longer codes
@@ -601,14 +602,13 @@ Partial Public Class Pos_Shitje
                             kategoria = DG.Item(14, c).Value
                             back = Fiskall_DATEKS_FP700_KS_KtheTVSH(sas_ddv)
                             If kategoria <> 0 Then
-                                cmd1 = "," & NUmDec2(kategoria * -1, 2)
+                                cmd1 = "," & NUmDec2(kategoria * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 cmd1 = Nothing
                             End If
-                            ' "N3" and "N2" follow the current culture. Under en-US, 1234.5
-                            ' becomes "1,234.500", so the group and decimal separators depend on
-                            ' the Windows regional settings.
-                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("N3") & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("N2"))
+                            ' "F3" and "F2" use the invariant culture, so 1234.5 becomes
+                            ' "1234.500" whatever the Windows regional settings.
+                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
                     ' Here "C" sends "D" for cheque, and other values send an empty Total.

@@ -29,7 +29,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -40,11 +40,13 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
-        ' If the query failed, the error has only been shown, and DS is bound with no table in it.
+        ' If the query failed, the error has been shown and the combo is left unbound.
         Me.cmb_dobavuvac.DataSource = DS
         Me.cmb_dobavuvac.DataMember = ""
 
@@ -88,7 +90,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -98,8 +100,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_Spediter.DataSource = DS
@@ -142,7 +146,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -152,8 +156,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -193,7 +199,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -203,8 +209,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_osiguruvanje.DataSource = DS
@@ -243,7 +251,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -254,8 +262,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_carinskaTaksa.DataSource = DS
@@ -293,7 +303,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
         End If
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -305,8 +315,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_Drugo.DataSource = DS
@@ -339,7 +351,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
 
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -349,8 +361,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
 
@@ -384,7 +398,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
 
 
         Try
-            Dim cn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
             Dim da As MySqlDataAdapter
             cn.Open()
@@ -394,8 +408,10 @@ Partial Public Class Vlezni_Devizni_Kal_Par
             da.Fill(DS, "TABELA")
 
             cn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString())
+            Exit Sub
         End Try
 
         Me.cmb_SpediterskiTroshoci.DataSource = DS

@@ -17,7 +17,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -26,6 +26,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 ' Insert(i) places row i ahead of any rows already in the grid. Existing rows are
@@ -60,7 +61,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -69,6 +70,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 DG_IPDO.Rows.Insert(i)
@@ -98,7 +100,7 @@ Partial Public Class fin_DDV_prijava
 
         Try
             Dim adapter As MySqlDataAdapter
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim cmd As New MySqlCommand
             dt_stoka.Clear()
@@ -107,6 +109,7 @@ Partial Public Class fin_DDV_prijava
             adapter.SelectCommand.Parameters.AddWithValue("@fid", fidja)
             adapter.Fill(dt_stoka)
             conn.Close()
+            End Using
             Dim i As Integer
             For i = 0 To dt_stoka.Rows.Count - 1
                 DG_IPDO_P.Rows.Insert(i)
@@ -282,52 +285,54 @@ Partial Public Class fin_DDV_prijava
                     ' prefix. For example, "1200PD" becomes account "1200" with column PD. The
                     ' suffix tests run before the "P" prefix test, so a token like "P1PD" is
                     ' treated as an account term.
-                    If SplitString(i).Substring(SplitString(i).Length - 2) = "PD" Then
+                    If SplitString(i).Length < 2 Then
+
+                    ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "PD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "PP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "PP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "TD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "TP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "TP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "VD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "VP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "VP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "SD" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SD")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SD").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(SplitString(i).Length - 2) = "SP" Then
                         Array.Resize(_np_, _np_.Length + 1)
                         Podatok = SplitString(i).Substring(0, SplitString(i).Length - 2)
 
-                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SP")
+                        _np_(_np_.Length - 1) = Zak_Vlera(Podatok, "SP").ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                     ElseIf SplitString(i).Substring(0, 1) = "P" Then
                         Array.Resize(_np_, _np_.Length + 1)
@@ -338,7 +343,7 @@ Partial Public Class fin_DDV_prijava
                         ' number exists. A missing or duplicated name makes the term 0.
                         If Me.Controls.Find("a" & Pozicija, True).Count = 1 Then
                             Dim Ed As Infragistics.Win.UltraWinEditors.UltraNumericEditor = Me.Controls.Find("a" & Pozicija, True)(0)
-                            _np_(_np_.Length - 1) = Ed.Value
+                            _np_(_np_.Length - 1) = Convert.ToString(Ed.Value, System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             _np_(_np_.Length - 1) = 0
                         End If

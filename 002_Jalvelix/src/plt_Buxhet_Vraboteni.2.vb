@@ -44,10 +44,13 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
-        ' The combo is bound even when the query failed. The error is only shown in a message box.
+        ' The combo is bound only when the query succeeded. An error is shown in a message box.
         With C_opstina
             .DataSource = DSA
             .DataMember = ""
@@ -104,6 +107,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -156,6 +162,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -210,6 +219,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -266,6 +278,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -319,6 +334,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 
@@ -372,6 +390,9 @@ Partial Public Class plt_Buxhet_Vraboteni
             Conn.Close()
         Catch ex
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
 

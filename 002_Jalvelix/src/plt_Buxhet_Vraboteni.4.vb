@@ -37,11 +37,11 @@ Partial Public Class plt_Buxhet_Vraboteni
  					" = plt_vraboteni.Vrb_Firma and  plt_g_odbitoci.OdbEMGB = plt_vraboteni.Vrb_EMBG) " & _
  					" FROM plt_vraboteni , plt_g_koeficient " & _
  					" WHERE plt_vraboteni.Vrb_G_Koeficient = plt_g_koeficient.Koef_ID AND " & _
- 					"  plt_vraboteni.Vrb_Emri like @Emri AND plt_vraboteni.Vrb_Mbiemri like @Mbiemri AND plt_vraboteni.Vrb_G_Koeficient like @Koef  " & _
+ 					"  plt_vraboteni.Vrb_Emri like @Emri AND plt_vraboteni.Vrb_Mbiemri like @Mbiemri AND (@Koef = '' OR plt_vraboteni.Vrb_G_Koeficient = @Koef)  " & _
  					" AND plt_vraboteni.Vrb_Firma = " & firma & filtri_Aktivnost & " ORDER BY plt_vraboteni.Vrb_Emri ASC "
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+			Using conn As MySqlConnection = New MySqlConnection(sqlserver)
 			Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
 			Dim dt As DataTable = New DataTable()
 			conn.Open()
@@ -50,11 +50,11 @@ Partial Public Class plt_Buxhet_Vraboteni
 			Dim sqlComm As New MySql.Data.MySqlClient.MySqlCommand()
 
 			da = New MySql.Data.MySqlClient.MySqlDataAdapter(str, conn)
-			' Each filter is wrapped as %text%, so an empty box matches every non-NULL value. For
-			' a coefficient of 1, IDs 1, 10 and 21 all match.
+			' Each name filter is wrapped as %text%, so an empty box matches every non-NULL value.
+			' An empty coefficient matches every coefficient; otherwise the ID must be equal.
 			da.SelectCommand.Parameters.AddWithValue("@Emri", "%" & Emri & "%")
 			da.SelectCommand.Parameters.AddWithValue("@Mbiemri", "%" & mbiemri & "%")
-			da.SelectCommand.Parameters.AddWithValue("@Koef", "%" & koef & "%")
+			da.SelectCommand.Parameters.AddWithValue("@Koef", If(koef, ""))
 			da.Fill(dt)
 			conn.Close()
 
@@ -80,6 +80,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			End If
 
 			DG.Focus()
+			End Using
 
 		Catch ex As Exception
 			MsgBox(ex.ToString)
@@ -104,7 +105,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 
 				' A row with no Vrb_ID, such as the empty new row, clears the fields instead of
 				' loading them.
-				If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) Or DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
+				If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) OrElse DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
 					pasterfushat()
 				Else
 
@@ -192,7 +193,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			" WHERE plt_vraboteni.Vrb_ID = " & puntorID
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(sqlserver)
+			Using conn As MySqlConnection = New MySqlConnection(sqlserver)
 			Dim DA As MySql.Data.MySqlClient.MySqlDataAdapter
 			Dim Ds As DataTable = New DataTable()
 			conn.Open()
@@ -256,6 +257,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			End If
 
 			DG.Focus()
+			End Using
 
 		Catch ex As Exception
 			MsgBox(ex.ToString)
@@ -290,7 +292,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 			"; Persist Security Info=True;database=jalvelix_system;"
 
 		Try
-			Dim conn As MySqlConnection = New MySqlConnection(connstring)
+			Using conn As MySqlConnection = New MySqlConnection(connstring)
 			conn.Open()
 			With sqlComm
 				.CommandText = str
@@ -301,6 +303,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 				.ExecuteNonQuery()
 			End With
 			conn.Close()
+			End Using
 		Catch ex As Exception
 			MsgBox(ex.ToString)
 		End Try
@@ -313,7 +316,7 @@ Partial Public Class plt_Buxhet_Vraboteni
 		If brisi = DialogResult.Yes Then
 			' T_sifra must hold a Vrb_ID loaded by mbush_Fushat, because its text is converted to
 			' Integer for this call.
-			Delete_Firma(T_sifra.Text)
+			If T_sifra.Text <> "" Then Delete_Firma(T_sifra.Text)
 			' The grid is refilled with the current filters before the fields are cleared, so the
 			' deleted row disappears from the list.
 			mbush_DG(C_firma.Value, f_Ime.Text, f_prezime.Text, f_Cmb_Koeficient.Value)

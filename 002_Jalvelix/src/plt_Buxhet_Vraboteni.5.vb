@@ -16,7 +16,7 @@ Partial Public Class plt_Buxhet_Vraboteni
             If DG.Rows.Count > 0 Then
                 ' A row whose first cell is DBNull or Nothing goes to pasterfushat instead of
                 ' being loaded by key.
-                If IsDBNull(DG(0, DG.CurrentRow.Index).Value) = True Or DG(0, DG.CurrentRow.Index).Value = Nothing Then
+                If IsDBNull(DG(0, DG.CurrentRow.Index).Value) = True OrElse DG(0, DG.CurrentRow.Index).Value = Nothing Then
                     pasterfushat()
                 Else
                     mbush_Fushat(C_firma.Value, DG(0, DG.CurrentRow.Index).Value)
@@ -156,7 +156,8 @@ Partial Public Class plt_Buxhet_Vraboteni
             Frm.ShowDialog()
             ' This runs only after the modal dialog closes, so the total is re-read from the
             ' database and includes whatever the dialog changed.
-            t_odbDrugi.Value = Kthe_Odbitovi_Vkupno(C_firma.Value, t_embg.Text)
+            Dim odbVkupno As Object = Kthe_Odbitovi_Vkupno(C_firma.Value, t_embg.Text)
+            If odbVkupno IsNot Nothing Then t_odbDrugi.Value = odbVkupno
 
         End If
 
@@ -171,7 +172,7 @@ Partial Public Class plt_Buxhet_Vraboteni
         ' @Vraboten parameter.
         SqlLista = " SELECT SUM(plt_g_odbitoci.OdbSuma) from plt_g_odbitoci Where plt_g_odbitoci.OdbFirmaID = " & firma & " and  plt_g_odbitoci.OdbEMGB = @Vraboten;"
         Try
-            Dim SqlConn As New MySqlConnection(sqlserver)
+            Using SqlConn As New MySqlConnection(sqlserver)
             Dim data As New DataTable
             SqlConn.Open()
             data.Clear()
@@ -186,6 +187,7 @@ Partial Public Class plt_Buxhet_Vraboteni
                 Return NotNull(data.Rows(0).ItemArray(0), 0)
             End If
             Return 0
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

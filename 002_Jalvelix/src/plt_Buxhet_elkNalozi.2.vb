@@ -98,8 +98,8 @@ Partial Public Class plt_Buxhet_elkNalozi
             " FROM plt_firma  " & _
             "WHERE plt_firma.Firma_ID = " & My.Settings.Prg_SystemAktivFirma
 
+        Dim ConnectioDB As New MySqlConnection(sqlserver)
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
             ConnectioDB.Open()
             Dim CommanDB As New MySqlCommand
             Dim DAVendi As MySqlDataAdapter = New MySqlDataAdapter(sqll, ConnectioDB)
@@ -119,13 +119,13 @@ Partial Public Class plt_Buxhet_elkNalozi
                 t_Smetki.Rows.Add(1, DTVendi.Rows(0).Item(2))
             End If
 
-            If (DTVendi.Rows(0).Item(4) = Nothing) Then
+            If (IsDBNull(DTVendi.Rows(0).Item(4)) OrElse DTVendi.Rows(0).Item(4) = Nothing) Then
 
             Else
                 t_Smetki.Rows.Add(2, DTVendi.Rows(0).Item(4))
             End If
 
-            If (DTVendi.Rows(0).Item(6) = Nothing) Then
+            If (IsDBNull(DTVendi.Rows(0).Item(6)) OrElse DTVendi.Rows(0).Item(6) = Nothing) Then
 
             Else
                 t_Smetki.Rows.Add(3, DTVendi.Rows(0).Item(6))
@@ -135,11 +135,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             VF_ID = DTVendi.Rows(0).Item(0)
             VF_EDB = DTVendi.Rows(0).Item(1)
             VF_Ziro1 = DTVendi.Rows(0).Item(2)
-            VF_Ziro2 = DTVendi.Rows(0).Item(4)
-            VF_Ziro3 = DTVendi.Rows(0).Item(6)
+            VF_Ziro2 = DTVendi.Rows(0).Item(4).ToString
+            VF_Ziro3 = DTVendi.Rows(0).Item(6).ToString
             VF_Depo1 = DTVendi.Rows(0).Item(3)
-            VF_Depo2 = DTVendi.Rows(0).Item(5)
-            VF_Depo3 = DTVendi.Rows(0).Item(7)
+            VF_Depo2 = DTVendi.Rows(0).Item(5).ToString
+            VF_Depo3 = DTVendi.Rows(0).Item(7).ToString
 
             VF_Emri = DTVendi.Rows(0).Item(8)
             VF_Programa = DTVendi.Rows(0).Item(9)
@@ -161,6 +161,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            ConnectioDB.Dispose()
         End Try
     End Sub
 
@@ -228,13 +230,14 @@ Partial Public Class plt_Buxhet_elkNalozi
         Dim DS As New DataSet
         Try
 
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             ConnectioDB.Open()
             Dim CommanDB As New MySqlCommand
             DS.Clear()
             Dim DAView As MySqlDataAdapter = New MySqlDataAdapter(sqlg, ConnectioDB)
             DAView.Fill(DS, "TABELA")
             ConnectioDB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -429,6 +432,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 End If
 
         End Select
+        panelFormo.Dispose()
 
     End Sub
 
@@ -441,7 +445,7 @@ Partial Public Class plt_Buxhet_elkNalozi
         Dim sqll As String = " SELECT plt_vraboteni.Vrb_ID, 'VRB', CONCAT(plt_vraboteni.Vrb_Emri, ' ' ,plt_vraboteni.Vrb_Mbiemri), plt_vraboteni.Vrb_Smetka, plt_vraboteni.Vrb_Deponent, '', '', '', '', '', 2, plt_vraboteni.Vrb_Mesto, plt_vraboteni.Vrb_EMBG ,''  FROM plt_vraboteni WHERE plt_vraboteni.Vrb_ID = " & PrimacID
 
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             Dim DTVendi As DataTable = New DataTable
             ConnectioDB.Open()
             DTVendi.Clear()
@@ -465,6 +469,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 p_DanBroj.Text = DTVendi.Rows(0).Item(12)
                 p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -476,7 +481,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             " WHERE Smetki_ID = " & PrimacID
 
         Try
-            Dim ConnectioDB As New MySqlConnection(sqlserver)
+            Using ConnectioDB As New MySqlConnection(sqlserver)
             Dim DTVendi As DataTable = New DataTable
             ConnectioDB.Open()
             DTVendi.Clear()
@@ -495,6 +500,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                 p_DanBroj.Text = DTVendi.Rows(0).Item(12)
                 p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
             End If
+            End Using
         Catch ex As Exception
         End Try
     End Sub

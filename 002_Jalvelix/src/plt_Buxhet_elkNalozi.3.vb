@@ -50,7 +50,7 @@ Partial Public Class plt_Buxhet_elkNalozi
                                       " plt_g_trezor.Trz_Baranje = @baranje AND plt_g_trezor.Trz_Datum = @datum AND plt_g_trezor.Trz_FirmaID = @firma"
 
         Try
-            Dim Sqlkonekcija11 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Sqlkonekcija11 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim Sqltabela11 As DataTable = New DataTable()
             Sqlkonekcija11.Open()
             Sqltabela11.Clear()
@@ -84,6 +84,7 @@ Partial Public Class plt_Buxhet_elkNalozi
 
                 Next
             End If
+            End Using
         Catch ex As Exception
         End Try
         mbush_KontrolnaSuma()
@@ -127,7 +128,7 @@ Partial Public Class plt_Buxhet_elkNalozi
 
 
         Try
-            Dim Sqlkonekcija10 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Sqlkonekcija10 As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim Sqltabela10 As DataTable = New DataTable()
             Sqlkonekcija10.Open()
             Sqltabela10.Clear()
@@ -158,6 +159,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             End If
             ' Focus goes back to the grid whether or not a row was found.
             DG.Focus()
+            End Using
         Catch ex As Exception
         End Try
 
@@ -291,11 +293,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             Else
                 Smetki.Rows.Add(1, Sqltabela3.Rows(0).Item(2))
             End If
-            If Sqltabela3.Rows(0).Item(4) = Nothing Then
+            If IsDBNull(Sqltabela3.Rows(0).Item(4)) OrElse Sqltabela3.Rows(0).Item(4) = Nothing Then
             Else
                 Smetki.Rows.Add(2, Sqltabela3.Rows(0).Item(4))
             End If
-            If Sqltabela3.Rows(0).Item(6) = Nothing Then
+            If IsDBNull(Sqltabela3.Rows(0).Item(6)) OrElse Sqltabela3.Rows(0).Item(6) = Nothing Then
             Else
                 Smetki.Rows.Add(3, Sqltabela3.Rows(0).Item(6))
             End If
@@ -307,11 +309,11 @@ Partial Public Class plt_Buxhet_elkNalozi
             ' Giro and deposit columns alternate in the SELECT: giro at 2, 4 and 6, deposit at 3,
             ' 5 and 7.
             NAL_Ziro1 = (Sqltabela3.Rows(0).Item(2))
-            NAL_Ziro2 = (Sqltabela3.Rows(0).Item(4))
-            NAL_Ziro3 = (Sqltabela3.Rows(0).Item(6))
+            NAL_Ziro2 = (Sqltabela3.Rows(0).Item(4).ToString)
+            NAL_Ziro3 = (Sqltabela3.Rows(0).Item(6).ToString)
             NAL_Depo1 = (Sqltabela3.Rows(0).Item(3))
-            NAL_Depo2 = (Sqltabela3.Rows(0).Item(5))
-            NAL_Depo3 = (Sqltabela3.Rows(0).Item(7))
+            NAL_Depo2 = (Sqltabela3.Rows(0).Item(5).ToString)
+            NAL_Depo3 = (Sqltabela3.Rows(0).Item(7).ToString)
             NAL_Emri = (Sqltabela3.Rows(0).Item(8))
             NAL_Programa = (Sqltabela3.Rows(0).Item(9))
             NAL_RKB = (Sqltabela3.Rows(0).Item(10))
@@ -325,6 +327,8 @@ Partial Public Class plt_Buxhet_elkNalozi
             sqlkonekcija3.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            sqlkonekcija3.Dispose()
         End Try
     End Sub
 
