@@ -6,8 +6,11 @@ Partial Public Class plt_EPDD_Par_Firma
     Inherits System.Windows.Forms.Form
 
 
+    Private _xmlKreiran As Boolean = False
+
     Public Sub _Krijo_XML(FIDJA As String)
         Dim CompanyName As String = ""
+        _xmlKreiran = False
 
         Try
 
@@ -67,10 +70,10 @@ Partial Public Class plt_EPDD_Par_Firma
 
                 XML_String = XML_String & "<ujp_ppf_acc_calc>" & vbNewLine
                 XML_String = XML_String & "         <ppfTaxpayer>" & vbNewLine
-                XML_String = XML_String & "         <edb>" & Tabela.Rows(0).Item(4) & "</edb>" & vbNewLine
+                XML_String = XML_String & "         <edb>" & XmlText(Tabela.Rows(0).Item(4)) & "</edb>" & vbNewLine
                 XML_String = XML_String & "         </ppfTaxpayer>" & vbNewLine
 
-                XML_String = XML_String & "         <name>" & Tabela.Rows(0).Item(0) & "</name>" & vbNewLine
+                XML_String = XML_String & "         <name>" & XmlText(Tabela.Rows(0).Item(0)) & "</name>" & vbNewLine
                 CompanyName = Tabela.Rows(0).Item(0)
                 ' The stored account number gets the MK prefix in the output.
                 XML_String = XML_String & "         <pca_bank_account>MK" & Tabela.Rows(0).Item(3) & "</pca_bank_account>" & vbNewLine
@@ -78,9 +81,9 @@ Partial Public Class plt_EPDD_Par_Firma
 
                 XML_String = XML_String & "         <periodfrom>" & Format(Tabela.Rows(0).Item(1), "dd.MM.yyyy") & "</periodfrom>" & vbNewLine
                 XML_String = XML_String & "         <periodto>" & Format(Tabela.Rows(0).Item(2), "dd.MM.yyyy") & "</periodto>" & vbNewLine
-                XML_String = XML_String & "         <mail>" & Tabela.Rows(0).Item(5) & "</mail>" & vbNewLine
-                XML_String = XML_String & "         <telefon>" & Tabela.Rows(0).Item(6) & "</telefon>" & vbNewLine
-                XML_String = XML_String & "         <comment>" & Tabela.Rows(0).Item(7) & "</comment>" & vbNewLine
+                XML_String = XML_String & "         <mail>" & XmlText(Tabela.Rows(0).Item(5)) & "</mail>" & vbNewLine
+                XML_String = XML_String & "         <telefon>" & XmlText(Tabela.Rows(0).Item(6)) & "</telefon>" & vbNewLine
+                XML_String = XML_String & "         <comment>" & XmlText(Tabela.Rows(0).Item(7)) & "</comment>" & vbNewLine
                 XML_String = XML_String & vbNewLine
 
 
@@ -90,9 +93,9 @@ Partial Public Class plt_EPDD_Par_Firma
                     ' row_id is 1-based and follows the query's row order.
                     XML_String = XML_String & "         <row_id>" & I + 1 & "</row_id>" & vbNewLine
 
-                    XML_String = XML_String & "         <embg>" & Tabela.Rows(I).Item(8) & "</embg>" & vbNewLine
-                    XML_String = XML_String & "         <name>" & Tabela.Rows(I).Item(9) & "</name>" & vbNewLine
-                    XML_String = XML_String & "         <surname>" & Tabela.Rows(I).Item(10) & "</surname>" & vbNewLine
+                    XML_String = XML_String & "         <embg>" & XmlText(Tabela.Rows(I).Item(8)) & "</embg>" & vbNewLine
+                    XML_String = XML_String & "         <name>" & XmlText(Tabela.Rows(I).Item(9)) & "</name>" & vbNewLine
+                    XML_String = XML_String & "         <surname>" & XmlText(Tabela.Rows(I).Item(10)) & "</surname>" & vbNewLine
 
                     XML_String = XML_String & "         <parMunicipality><municipality_code>" & Tabela.Rows(I).Item(11) & "</municipality_code></parMunicipality>" & vbNewLine
                     XML_String = XML_String & "         <type_income><code>" & Tabela.Rows(I).Item(12) & "</code></type_income>" & vbNewLine
@@ -100,7 +103,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
                     XML_String = XML_String & "         <grossIncome>" & Tabela.Rows(I).Item(14) & "</grossIncome>" & vbNewLine
                     XML_String = XML_String & "         <type_payment><ptpCode>" & Tabela.Rows(I).Item(15) & "</ptpCode></type_payment>" & vbNewLine
-                    XML_String = XML_String & "         <bankAccount>" & Tabela.Rows(I).Item(16) & "</bankAccount>" & vbNewLine
+                    XML_String = XML_String & "         <bankAccount>" & XmlText(Tabela.Rows(I).Item(16)) & "</bankAccount>" & vbNewLine
 
                     ' The payment date element is written only when a date is stored. Other null
                     ' fields are written as empty elements.
@@ -120,7 +123,7 @@ Partial Public Class plt_EPDD_Par_Firma
 
 
             ' The company name from the first row becomes part of the file name.
-            path = FolderPath + "\" + "E-PDD_" + CompanyName + ".xml"
+            path = FolderPath + "\" + "E-PDD_" + FileNameText(CompanyName) + ".xml"
 
             ' The file is overwritten, not appended. Encoding.UTF8 matches the declared encoding
             ' and writes a byte order mark.
@@ -128,6 +131,7 @@ Partial Public Class plt_EPDD_Par_Firma
             If File.Exists(path) Then
                 sw.Write(XML_String)
                 sw.Close()
+                _xmlKreiran = True
             End If
             End Using
 
@@ -137,10 +141,23 @@ Partial Public Class plt_EPDD_Par_Firma
 
     End Sub
 
+    Private Function XmlText(ByVal vlera As Object) As String
+        Return System.Security.SecurityElement.Escape(Convert.ToString(vlera))
+    End Function
+
+    Private Function FileNameText(ByVal emri As String) As String
+        For Each c As Char In System.IO.Path.GetInvalidFileNameChars()
+            emri = emri.Replace(c, "_"c)
+        Next
+        Return emri
+    End Function
+
 
     Private Sub btn_XML_Click(sender As System.Object, e As System.EventArgs) Handles btn_XML.Click
         _Krijo_XML(OldFID)
-        MsgBox("XML - File е креиран во избраниот Фолдер , преку системот на Е-ПДД ќе можете да го прикачете на системот за автоматско пополнување на Е-ПДД", MsgBoxStyle.OkOnly, "XML EXPORT")
+        If _xmlKreiran Then
+            MsgBox("XML - File е креиран во избраниот Фолдер , преку системот на Е-ПДД ќе можете да го прикачете на системот за автоматско пополнување на Е-ПДД", MsgBoxStyle.OkOnly, "XML EXPORT")
+        End If
     End Sub
 
     Private Sub c_datado_Leave(sender As System.Object, e As System.EventArgs) Handles c_datado.Leave
