@@ -46,11 +46,12 @@ Partial Public Class plt_Vraboteni
 
         Catch myerror As Exception
 
-            ' If the query fails, the error is shown and the code still continues to bind whatever
-            ' ds holds.
+            ' If the query fails, the error is shown and the list is not bound.
             MsgBox(myerror.ToString)
+            Exit Sub
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         C_opstina.DataSource = ds
@@ -102,8 +103,10 @@ Partial Public Class plt_Vraboteni
         Catch myerror As Exception
 
             MsgBox(myerror.ToString)
+            Exit Sub
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         c_VidStaz.DataSource = ds
@@ -149,7 +152,8 @@ Partial Public Class plt_Vraboteni
 
             MsgBox(myerror.ToString)
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         c_VrstaDejnost.DataSource = ds
@@ -197,8 +201,10 @@ Partial Public Class plt_Vraboteni
         Catch myerror As Exception
 
             MsgBox(myerror.ToString)
+            Exit Sub
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         c_pddOrgan.DataSource = ds
@@ -247,7 +253,8 @@ Partial Public Class plt_Vraboteni
 
             MsgBox(myerror.ToString)
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         C_BolOrgan.DataSource = ds
@@ -296,7 +303,8 @@ Partial Public Class plt_Vraboteni
 
             MsgBox(myerror.ToString)
 
-
+        Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
         c_oznakaZO.DataSource = ds
