@@ -289,6 +289,7 @@ Partial Public Class plt_Vraboteni
           " WHERE Vrb_ID=@Vrb_ID"
 
 
+            Try
             myCon.Open()
             With Command
                 .CommandText = Query
@@ -344,7 +345,11 @@ Partial Public Class plt_Vraboteni
                 ' nothing is reported.
                 .ExecuteNonQuery()
             End With
-            myCon.Close()
+            Finally
+                myCon.Close()
+                Command.Dispose()
+                myCon.Dispose()
+            End Try
         Catch myerror As Exception
             ' Any failure, including failing to open the connection, is only shown to the user as
             ' the full exception text. The caller gets no signal that the save did not happen.
