@@ -64,7 +64,7 @@ Partial Public Class plt_Vraboteni
 
         IznosDanok = 10
 
-        min_plata = 12135
+        min_plata = 14500
 
         osnovica = 19160
         PenZioIznos = osnovica * PenZioOsig / 100
@@ -221,7 +221,7 @@ Partial Public Class plt_Vraboteni
             If DG.Rows.Count > 0 Then
                 ' An empty first cell in the current row means there is no saved employee, so the
                 ' fields are cleared instead of loaded.
-                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) = True Or DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
+                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) = True OrElse DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
                     Call pasterfushat()
                 Else
                     ' The account list is filled for the company in C_firma before the employee's
@@ -233,7 +233,8 @@ Partial Public Class plt_Vraboteni
             End If
 
         Catch ex As Exception
-
+            Call pasterfushat()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -253,8 +254,9 @@ Partial Public Class plt_Vraboteni
                     "WHERE plt_vraboteni.Vrb_EMBG = @embg AND plt_vraboteni.Vrb_Firma = plt_firma.Firma_ID "
 
 
+        Dim conection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim conection As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            conection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             conection.Open()
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
 
@@ -265,14 +267,15 @@ Partial Public Class plt_Vraboteni
             ' SQL.
             da.SelectCommand.Parameters.AddWithValue("@embg", cmb_embg.Text)
             da.Fill(dt_Studenti, "TABELA")
-            ' If the query fails, the message is shown and the combo is still bound to the empty
-            ' DataSet below.
+            ' If the query fails, the message is shown and the combo is left as it was.
             conection.Close()
         Catch ex As Exception
+            If conection IsNot Nothing Then conection.Close()
             MsgBox(ex.ToString)
 
         End Try
 
+        If dt_Studenti.Tables.Count = 0 Then Exit Sub
         With cmb_embg
             .DataSource = dt_Studenti
             .DataMember = ("")
@@ -395,6 +398,10 @@ Partial Public Class plt_Vraboteni
             ' is 19339.10. Tax is 10% of (19339.10 - 8228) = 1111.11, so net is 18227.99.
             obracuna = bruto - Vkupno
             obracunaBruto = obracuna - Iznos
+            If obracunaBruto < 0 Then
+                t_Neto.Value = bruto - (18.8 + 7.5 + 0.5 + 1.2) * 19160 / 100
+                Exit Sub
+            End If
 
             IznosZaDanoki = obracunaBruto * IznosDanok / 100
 
@@ -418,9 +425,11 @@ Partial Public Class plt_Vraboteni
         Dim dt_Studenti As DataTable
         dt_Studenti = New DataTable
 
+        Dim conection As MySql.Data.MySqlClient.MySqlConnection = Nothing
+        Dim conectionTabela As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
 
-            Dim conection As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            conection = New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             conection.Open()
             Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -457,7 +466,7 @@ Partial Public Class plt_Vraboteni
 
             ' Only analytic accounts starting with 240 are offered.
             Sql = "SELECT Anal_konto, CONCAT(Anal_konto,' - ', Anal_Emri) as KONTO FROM konplan_anal WHERE Anal_konto like '240%';"
-            Dim conectionTabela As New MySql.Data.MySqlClient.MySqlConnection(DataBaseName)
+            conectionTabela = New MySql.Data.MySqlClient.MySqlConnection(DataBaseName)
             conectionTabela.Open()
             Dim cmdTabela As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
             Dim daTabela As MySql.Data.MySqlClient.MySqlDataAdapter
@@ -494,7 +503,9 @@ Partial Public Class plt_Vraboteni
 
 
         Catch ex As Exception
-
+            If conection IsNot Nothing Then conection.Close()
+            If conectionTabela IsNot Nothing Then conectionTabela.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
