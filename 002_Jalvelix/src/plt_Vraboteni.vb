@@ -74,7 +74,7 @@ Partial Public Class plt_Vraboteni
 
 
         Dim cmd As New MySqlCommand
-        Dim SQLConn As MySqlConnection
+        Dim SQLConn As MySqlConnection = Nothing
 
         Try
 
@@ -92,6 +92,8 @@ Partial Public Class plt_Vraboteni
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If SQLConn IsNot Nothing Then SQLConn.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -131,7 +133,7 @@ Partial Public Class plt_Vraboteni
 
 
         Dim cmd As New MySqlCommand
-        Dim SQLConn As MySqlConnection
+        Dim SQLConn As MySqlConnection = Nothing
 
         Try
 
@@ -146,6 +148,8 @@ Partial Public Class plt_Vraboteni
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If SQLConn IsNot Nothing Then SQLConn.Dispose()
         End Try
 
     End Sub
@@ -195,7 +199,7 @@ Partial Public Class plt_Vraboteni
               " INSERT INTO `plt_vid_organ` VALUES ('405', 'Субвенционирањето на придонесите за зголемувањето на платите'); "
 
         Dim cmd As New MySqlCommand
-        Dim SQLConn As MySqlConnection
+        Dim SQLConn As MySqlConnection = Nothing
 
 
         Try
@@ -211,6 +215,8 @@ Partial Public Class plt_Vraboteni
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If SQLConn IsNot Nothing Then SQLConn.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -226,7 +232,7 @@ Partial Public Class plt_Vraboteni
         Dim dsUps As New DataSet
         Dim dr As MySqlDataAdapter
         Dim cmd As MySqlCommand
-        Dim SQLConn As MySqlConnection
+        Dim SQLConn As MySqlConnection = Nothing
 
         Try
 
@@ -234,8 +240,7 @@ Partial Public Class plt_Vraboteni
             SQLConn.Open()
 
             cmd = New MySqlCommand
-            ' If Fill throws, dsUps stays an empty DataSet and the binding below still runs
-            ' against it.
+            ' If Fill throws, the error is shown and the binding below is skipped.
             dsUps.Clear()
             dr = New MySqlDataAdapter(SS, SQLConn)
             ' The table name "TABELA" is only a label here, because the binding below uses an
@@ -245,6 +250,9 @@ Partial Public Class plt_Vraboteni
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If SQLConn IsNot Nothing Then SQLConn.Dispose()
         End Try
 
         C_firma.DataSource = dsUps
