@@ -19,7 +19,7 @@ Partial Public Class plt_Vraboteni
 
             Dim sqlserver9 As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & _
                                         ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
-            Dim conn9 As New MySql.Data.MySqlClient.MySqlConnection(sqlserver9)
+            Using conn9 As New MySql.Data.MySqlClient.MySqlConnection(sqlserver9)
             Dim Query9 As String
             Dim sqlComm9 As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -95,6 +95,7 @@ Partial Public Class plt_Vraboteni
                 .ExecuteNonQuery()
             End With
             conn9.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -110,7 +111,7 @@ Partial Public Class plt_Vraboteni
                   " WHERE plt_vraboteni.Vrb_Firma = " & firma & " ORDER BY plt_vraboteni.Vrb_Emri ASC "
 
         Try
-            Dim Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim dt0 As New DataTable
             Konektimi.Open()
             dt0.Clear()
@@ -128,6 +129,7 @@ Partial Public Class plt_Vraboteni
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -229,7 +231,7 @@ Partial Public Class plt_Vraboteni
                                 " FROM plt_vraboteni WHERE plt_vraboteni.Vrb_ID = " & puntorID
 
         Try
-            Dim Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim dt0 As New DataTable
             Konektimi.Open()
             dt0.Clear()
@@ -305,6 +307,7 @@ Partial Public Class plt_Vraboteni
                 cmb_konto_vrab.Value = NotNull(dt0.Rows(0).Item(39), "")
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -334,7 +337,7 @@ Partial Public Class plt_Vraboteni
         ' use the form's sqlserver string.
         Dim Konektimibaze0 = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
         Try
-            Dim conn0 As New MySql.Data.MySqlClient.MySqlConnection(Konektimibaze0)
+            Using conn0 As New MySql.Data.MySqlClient.MySqlConnection(Konektimibaze0)
             conn0.Open()
             With Komand0
                 .CommandText = sqlquery0
@@ -343,6 +346,7 @@ Partial Public Class plt_Vraboteni
                 .ExecuteNonQuery()
             End With
             conn0.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
