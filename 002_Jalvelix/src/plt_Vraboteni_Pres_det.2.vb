@@ -67,6 +67,8 @@ Partial Public Class plt_Vraboteni_Pres_det
             ' The error is only shown, not rethrown, so the caller carries on without knowing
             ' whether the table was rebuilt.
             MsgBox(ex.ToString)
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
     End Sub
@@ -111,6 +113,8 @@ Partial Public Class plt_Vraboteni_Pres_det
             ' Shown and swallowed like the other rebuilds, so the table may already be dropped
             ' when this message appears.
             MsgBox(ex.ToString)
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
     End Sub
@@ -174,6 +178,8 @@ Partial Public Class plt_Vraboteni_Pres_det
             ' Only reported to the user, so callers cannot tell a failed rebuild from a successful
             ' one.
             MsgBox(ex.ToString)
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
     End Sub
@@ -215,11 +221,14 @@ Partial Public Class plt_Vraboteni_Pres_det
             DBDataAdapter = New MySqlDataAdapter(commandString, myConn1)
 
             ' The result lands in table "TABELA". If the query throws, the message is shown and
-            ' the DataSet is still bound below with no table in it.
+            ' the combo is left unbound.
             DBDataAdapter.Fill(ds, "TABELA")
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
@@ -287,6 +296,9 @@ Partial Public Class plt_Vraboteni_Pres_det
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
@@ -349,6 +361,9 @@ Partial Public Class plt_Vraboteni_Pres_det
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
@@ -411,6 +426,9 @@ Partial Public Class plt_Vraboteni_Pres_det
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
@@ -473,6 +491,9 @@ Partial Public Class plt_Vraboteni_Pres_det
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
@@ -534,6 +555,9 @@ Partial Public Class plt_Vraboteni_Pres_det
             myConn1.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
+        Finally
+            If myConn1 IsNot Nothing Then myConn1.Close()
         End Try
 
         'inicializiram dataset kade sto si go naveduvam komboto . datasource
