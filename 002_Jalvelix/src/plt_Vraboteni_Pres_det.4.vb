@@ -22,7 +22,7 @@ Partial Public Class plt_Vraboteni_Pres_det
 
         Try
             Dim da As MySqlDataAdapter
-            Dim mySqlonnection As New MySqlConnection(sqlserver)
+            Using mySqlonnection As New MySqlConnection(sqlserver)
             Dim vrabotenitable As New DataTable
             mySqlonnection.Open()
             vrabotenitable.Clear()
@@ -50,12 +50,12 @@ Partial Public Class plt_Vraboteni_Pres_det
                 Me.c_VidRabOdnosDO.Text = fixdbnull(vrabotenitable.Rows(0).Item(23))
                 Me.c_VidStaz.Value = vrabotenitable.Rows(0).Item(15)
                 ' For 0050 the field is a fixed 100 shown as a percentage. For every other code,
-                ' column 24 is shown as hours.
+                ' column 24 is shown with the label that c_VidStaz_Leave sets for that code.
                 If c_VidStaz.Value = "0050" Then
                     lbl_proc.Text = "%"
                     t_procent.Value = 100
                 Else
-                    lbl_proc.Text = "часа"
+                    c_VidStaz_Leave(Me, EventArgs.Empty)
                     t_procent.Value = vrabotenitable.Rows(0).Item(24)
                 End If
 
@@ -82,8 +82,9 @@ Partial Public Class plt_Vraboteni_Pres_det
                 Me.c_oznakaZO.Value = fixdbnull(vrabotenitable.Rows(0).Item(37))
                 ' The stored value is used as a CheckState: 0 is unchecked, 1 is checked and 2 is
                 ' indeterminate.
-                Me.chk_Pres_OD_Bruto.CheckState = CInt(fixdbnull(vrabotenitable.Rows(0).Item(38)))
+                Me.chk_Pres_OD_Bruto.CheckState = CInt(Val(fixdbnull(vrabotenitable.Rows(0).Item(38))))
             End If
+            End Using
         Catch ex As Exception
             ' Any failure while loading, including a connection or conversion error, is shown to
             ' the user in full and is not rethrown.
