@@ -77,7 +77,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("N", "Н")
 
         result = converted
-        converted = result.Replace("NJ", "Њ")
+        converted = result.Replace("НЈ", "Њ")
 
         result = converted
         converted = result.Replace("O", "О")
@@ -95,7 +95,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("T", "Т")
 
         result = converted
-        converted = result.Replace("GJ", "Ѓ")
+        converted = result.Replace("ГЈ", "Ѓ")
 
         result = converted
         converted = result.Replace("U", "У")
@@ -113,7 +113,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Ç", "Ч")
 
         result = converted
-        converted = result.Replace("XH", "Џ")
+        converted = result.Replace("XХ", "Џ")
 
         result = converted
         converted = result.Replace("ZH", "Ж")
@@ -277,10 +277,10 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Н", Chr(205))
 
         result = converted
-        converted = result.Replace("NJ", Chr(140))
+        converted = result.Replace(Chr(205) & Chr(163), Chr(140))
 
         result = converted
-        converted = result.Replace("Њ", Chr(202))
+        converted = result.Replace("Њ", Chr(140))
 
         result = converted
         converted = result.Replace("O", Chr(206))
@@ -394,7 +394,7 @@ Partial Module Funkcionet_Perbashketa
         result = result.ToUpper
         Dim converted As String = Nothing
 
-        converted = result.Replace("A", "A")
+        converted = result.Replace("А", "A")
 
         result = converted
         converted = result.Replace("Б", "B")
@@ -412,7 +412,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Ж", "Ž")
 
         result = converted
-        converted = result.Replace("E", "Е")
+        converted = result.Replace("Е", "E")
 
         result = converted
         converted = result.Replace("Ч", "Č")
@@ -675,7 +675,7 @@ Partial Module Funkcionet_Perbashketa
     ''' </summary>
     Public Sub Delete_Promet_Out(ByVal FID As String, ByVal MatProm_ProdMesto As String)
         Try
-            Dim ConnSql As New MySqlConnection(My.Settings.DBConnStr)
+            Using ConnSql As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim commandSql As New MySqlCommand
             Dim SqlQuery As String
@@ -690,6 +690,7 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             ConnSql.Close()
+            End Using
         Catch ex As Exception
         End Try
 
@@ -737,8 +738,8 @@ Partial Module Funkcionet_Perbashketa
 
         Dim Vlez As Double
 
-        ' Rows are grouped by date, so each date contributes its summed quantity at the single
-        ' NabCena value returned for that row.
+        ' Rows are grouped by date and price, so each row contributes its summed quantity at its
+        ' own NabCena value.
         Dim CommandText As String = "SELECT Mat_ST_IN_Datum AS datum, " & _
                                 "Sum(Mat_ST_IN_Kol) AS Vlez, " & _
                                 "Mat_ST_IN_KEdinCenBezDDV AS NabCena, " & _
@@ -747,9 +748,10 @@ Partial Module Funkcionet_Perbashketa
            "Mat_ST_IN_Sifra = @Sifraart" & _
            " AND Mat_ST_IN_Pr1 LIKE @ProdMesto" & _
            " AND YEAR(Mat_ST_IN_Datum) = @Godina" & _
-           " GROUP BY mat_stavki_in.Mat_ST_IN_Datum ORDER BY mat_stavki_in.Mat_ST_IN_DataTimeRec"
+           " GROUP BY mat_stavki_in.Mat_ST_IN_Datum, mat_stavki_in.Mat_ST_IN_KEdinCenBezDDV ORDER BY mat_stavki_in.Mat_ST_IN_DataTimeRec"
 
 
+        Try
         DBConn.Open()
         Adapter = New MySqlDataAdapter(CommandText, DBConn)
         Adapter.SelectCommand.Parameters.AddWithValue("@Sifraart", Sifraart)
@@ -759,7 +761,9 @@ Partial Module Funkcionet_Perbashketa
         Adapter.SelectCommand.Parameters.AddWithValue("@Godina", Godina)
 
         Adapter.Fill(TmpTable1)
-        DBConn.Close()
+        Finally
+            DBConn.Close()
+        End Try
 
         KolInventura = 0
         KolObnova = 0
@@ -879,6 +883,7 @@ Partial Module Funkcionet_Perbashketa
             DBConn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
 
         End Try
 
@@ -900,7 +905,9 @@ Partial Module Funkcionet_Perbashketa
                 ' GetUpperBound(0) > 0 requires at least two bytes. Empty or one-byte arrays, and
                 ' data that cannot be decoded, return Nothing.
                 If byteArr.GetUpperBound(0) > 0 Then
-                    Return Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        Return New Bitmap(img)
+                    End Using
                 End If
             Catch ex As Exception
 
