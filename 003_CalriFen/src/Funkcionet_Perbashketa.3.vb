@@ -11,7 +11,7 @@ Partial Module Funkcionet_Perbashketa
     Friend Function Kthe_Emrin_Mbiemrin_Username(ByVal UserID As Integer) As String
         Kthe_Emrin_Mbiemrin_Username = ""
         Try
-            Dim ogdbConverter As New MySql.Data.MySqlClient.MySqlConnection
+            Using ogdbConverter As New MySql.Data.MySqlClient.MySqlConnection
             Dim oDAdapt As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dttable As New DataTable
             Dim str As String
@@ -34,19 +34,20 @@ Partial Module Funkcionet_Perbashketa
                 Kthe_Emrin_Mbiemrin_Username = NotNull(dttable.Rows(0)(0), "") & " " & NotNull(dttable.Rows(0)(1), "")
             End If
             ogdbConverter.Close()
+            End Using
         Catch ex As Exception
 
         End Try
     End Function
     ''' <summary>
     ''' Removes every mat_promet row whose FID and point of sale both match, not just one row.
-    ''' Errors are caught and discarded, so the caller gets no signal that nothing was deleted.
+    ''' Errors are passed on to the caller, so a failed delete is reported.
     ''' </summary>
     Public Sub Promet_Delete_Old(ByVal Promet_FID_GUI As String, ByVal ProdMesto As String)
         Dim sql As String = " DELETE FROM mat_promet WHERE MatProm_FID=@MatProm_FID and  MatProm_ProdMesto = @MatProm_ProdMesto"
         Dim oCmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
-            Dim cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             With oCmd
                 .CommandText = sql
@@ -56,19 +57,20 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
-    ''' Deletes by primary key. Errors are caught and discarded, so a missing ID and a failed
-    ''' connection look the same to the caller.
+    ''' Deletes by primary key. Errors are passed on to the caller, so a failed connection is
+    ''' not mistaken for a missing ID.
     ''' </summary>
     Public Sub Promet_Delete_BYID_Old(ByVal Promet_ID As String)
         Dim sql As String = " DELETE FROM mat_promet WHERE MatProm_ID= @MatProm_ID"
         Dim oCmd As New MySql.Data.MySqlClient.MySqlCommand
         Try
-            Dim cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             cn.Open()
             With oCmd
                 .CommandText = sql
@@ -77,14 +79,15 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
     ''' Writes one money movement row. Dolzi and Pobaruva are taken as given, so the sign and which
-    ''' side carries the amount are decided by the caller. Any exception is discarded, so a failed
-    ''' insert leaves no row and reports nothing.
+    ''' side carries the amount are decided by the caller. Any exception is passed on to the caller,
+    ''' so a failed insert is reported.
     ''' </summary>
     Public Sub Promet_Incizo(ByVal MatProm_TipDok As String, ByVal MatProm_ProdMesto As String, ByVal MatProm_Klient As String, _
                              ByVal MatProm_VidPlac As String, ByVal MatProm_DataEvd As Date, ByVal MatProm_IntBr As Integer, _
@@ -104,6 +107,7 @@ Partial Module Funkcionet_Perbashketa
                 " @MatProm_TipDok,@MatProm_ProdMesto,@MatProm_VidPlac,@MatProm_DataEvd,@MatProm_IntBr, " & _
                 " @MatProm_Opis,@MatProm_Dolzi,@MatProm_Pobaruva,@MatProm_FID, @MatProm_User, @MatProm_DateTime, @MatProm_Klient, @MatProm_DP, @MatProm_Dena , @MatProm_Komercialist, @MatProm_Klient_ID " & _
                 " ) "
+            Using cn
             cn.Open()
             With cmd
                 .CommandText = sql
@@ -129,8 +133,9 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             cn.Close()
+            End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -168,6 +173,7 @@ Partial Module Funkcionet_Perbashketa
             Dim objAdap As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim cn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dtbl As New DataTable
+            Using cn
             cn.Open()
             Dim cmm As New MySql.Data.MySqlClient.MySqlCommand
             ' IDja is an Integer, so only a number is appended to the SQL text.
@@ -176,6 +182,7 @@ Partial Module Funkcionet_Perbashketa
             objAdap = New MySql.Data.MySqlClient.MySqlDataAdapter(sql, cn)
             objAdap.Fill(dtbl)
             cn.Close()
+            End Using
             Try
                 If dtbl.Rows.Count = 1 Then
                     Kthe_Kond_Grupen = dtbl.Rows(0)(0)
