@@ -27,7 +27,7 @@ Partial Module Funkcionet_Perbashketa
                 " OR mat_promet.MatProm_TipDok LIKE '000005' OR mat_promet.MatProm_TipDok LIKE '663556');"
             Dim dt As New DataTable
             Try
-                Dim mySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
+                Using mySqlConnection As New MySqlConnection(My.Settings.DBConnStr)
                 mySqlConnection.Open()
                 Dim cmd0 As New MySqlCommand
                 dt.Clear()
@@ -35,6 +35,7 @@ Partial Module Funkcionet_Perbashketa
                 Adaptert3 = New MySqlDataAdapter(sqlStr, mySqlConnection)
                 Adaptert3.Fill(dt)
                 mySqlConnection.Close()
+                End Using
             Catch ex As Exception
 
             End Try
@@ -43,7 +44,7 @@ Partial Module Funkcionet_Perbashketa
                 If IsDBNull(dt.Rows(0).Item(0)) Then
                     Return 0
                 Else
-                    Return CInt(dt.Rows(0).Item(0))
+                    Return CDbl(dt.Rows(0).Item(0))
                 End If
 
             Else
@@ -77,7 +78,7 @@ Partial Module Funkcionet_Perbashketa
                 Dim dtSaldo As New DataTable
                 Try
 
-                    Dim mySqlConnectionT As New MySqlConnection(My.Settings.DBConnStr)
+                    Using mySqlConnectionT As New MySqlConnection(My.Settings.DBConnStr)
                     mySqlConnectionT.Open()
                     Dim cmdT As New MySqlCommand
                     dtSaldo.Clear()
@@ -88,7 +89,9 @@ Partial Module Funkcionet_Perbashketa
                     AdaptertT.SelectCommand.Parameters.AddWithValue("@Klient_Id", Klient_Id & "%")
                     AdaptertT.Fill(dtSaldo)
                     mySqlConnectionT.Close()
+                    End Using
                 Catch ex As Exception
+                    Throw
 
 
                 End Try
@@ -98,9 +101,8 @@ Partial Module Funkcionet_Perbashketa
                     Else
                         ' Column 4 is Saldo. Rows are ordered by subkonto, so when the prefix
                         ' matches several subaccounts only the lowest one's balance is returned.
-                        ' CInt rounds half to even, so 1234.5 becomes 1234 and 1235.5 becomes
-                        ' 1236.
-                        Return CInt(dtSaldo.Rows(0).Item(4))
+                        ' The balance keeps its decimals.
+                        Return CDbl(dtSaldo.Rows(0).Item(4))
                     End If
                 Else
                     Return 0
@@ -132,6 +134,7 @@ Partial Module Funkcionet_Perbashketa
                     AdaptertT.Fill(dtSaldo)
                     mySqlConnectionT.Close()
                 Catch ex As Exception
+                    Throw
 
 
                 End Try
@@ -140,8 +143,8 @@ Partial Module Funkcionet_Perbashketa
                         Return 0
                     Else
                         ' This is the same rule as the subaccount branch: the lowest matching
-                        ' analytic ID's Saldo, rounded by CInt.
-                        Return CInt(dtSaldo.Rows(0).Item(4))
+                        ' analytic ID's Saldo, with its decimals.
+                        Return CDbl(dtSaldo.Rows(0).Item(4))
                     End If
                 Else
                     Return 0
@@ -285,8 +288,10 @@ Partial Module Funkcionet_Perbashketa
             conn = New MySqlConnection(My.Settings.DBConnStr)
             cmd = New MySqlCommand("SELECT firma.Firma_Logo FROM firma WHERE firma.Firma_ID = 1", conn)
 
+            Using conn
             conn.Open()
             reader = cmd.ExecuteReader
+            Using reader
             reader.Read()
 
             ' With a null buffer GetBytes returns the field's length, so the array gets exactly
@@ -295,12 +300,16 @@ Partial Module Funkcionet_Perbashketa
             ReDim Buffer(CInt(reader.GetBytes(Index, 0, Nothing, 0, Integer.MaxValue) - 1)) 'make room 
             reader.GetBytes(Index, 0, Buffer, 0, Buffer.Length) 'grab the file 
             reader.Close()
+            End Using
             conn.Close()
+            End Using
 
             ' FileMode.Create replaces any existing file at this path.
             FS = New FileStream(DestFilePath, FileMode.Create, FileAccess.Write)
+            Using FS
             FS.Write(Buffer, 0, Buffer.Length)   ' Write Buffer To BlobFile 
             FS.Close()
+            End Using
         Catch ex As Exception
 
         End Try
