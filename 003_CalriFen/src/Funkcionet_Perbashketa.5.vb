@@ -20,7 +20,7 @@ Partial Module Funkcionet_Perbashketa
         End If
         Try
             Dim SDA As MySql.Data.MySqlClient.MySqlDataAdapter
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim dbDataSet As New DataTable
             conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
@@ -32,6 +32,7 @@ Partial Module Funkcionet_Perbashketa
             conn.Close()
 
             result = NotNull(dbDataSet.Rows(0).Item(0), "")
+            End Using
 
         Catch ex As Exception
         End Try
@@ -99,7 +100,7 @@ Partial Module Funkcionet_Perbashketa
                 End If
             End Try
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -108,7 +109,7 @@ Partial Module Funkcionet_Perbashketa
         "WHERE 	mat_stavki_in.Mat_ST_IN_TipDok = @tipdok AND mat_stavki_in.Mat_ST_IN_Pr1 = @Prodmes AND  YEAR(mat_stavki_in.Mat_ST_IN_Datum) = '" & datumi.Year.ToString & "' ORDER BY mat_stavki_in.Mat_ST_IN_BrDok DESC"
         Dim Tabela As New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SDA As MySql.Data.MySqlClient.MySqlDataAdapter
             conn.Open()
 
@@ -122,12 +123,13 @@ Partial Module Funkcionet_Perbashketa
             SDA.Fill(Tabela)
 
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
 
         End Try
-        If IsDBNull(Tabela.Rows(0).Item(0)) Then
+        If Tabela.Rows.Count = 0 OrElse IsDBNull(Tabela.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CInt(Tabela.Rows(0).Item(0)) + 1
@@ -174,7 +176,7 @@ Partial Module Funkcionet_Perbashketa
 
         Tabela = New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SDA As MySql.Data.MySqlClient.MySqlDataAdapter
             conn.Open()
 
@@ -188,6 +190,7 @@ Partial Module Funkcionet_Perbashketa
             SDA.Fill(Tabela)
 
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -216,7 +219,7 @@ Partial Module Funkcionet_Perbashketa
 
         Tabela = New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SDA As MySql.Data.MySqlClient.MySqlDataAdapter
             conn.Open()
 
@@ -230,6 +233,7 @@ Partial Module Funkcionet_Perbashketa
             SDA.Fill(Tabela)
 
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -237,7 +241,7 @@ Partial Module Funkcionet_Perbashketa
 
         End Try
 
-        If IsDBNull(Tabela.Rows(0).Item(0)) Then
+        If Tabela.Rows.Count = 0 OrElse IsDBNull(Tabela.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CInt(Tabela.Rows(0).Item(0)) + 1
@@ -252,7 +256,7 @@ Partial Module Funkcionet_Perbashketa
 
         Tabela = New DataTable
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim SDA As MySql.Data.MySqlClient.MySqlDataAdapter
             conn.Open()
 
@@ -265,6 +269,7 @@ Partial Module Funkcionet_Perbashketa
             SDA.Fill(Tabela)
 
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -272,7 +277,7 @@ Partial Module Funkcionet_Perbashketa
 
         End Try
 
-        If IsDBNull(Tabela.Rows(0).Item(0)) Then
+        If Tabela.Rows.Count = 0 OrElse IsDBNull(Tabela.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CInt(Tabela.Rows(0).Item(0)) + 1
