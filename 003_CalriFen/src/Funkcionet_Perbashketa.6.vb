@@ -43,8 +43,8 @@ Partial Module Funkcionet_Perbashketa
         Kupuvac_Rabat = 0
         Kupuvac_Email = ""
         Dim dt As New DataTable
+        Dim MyConnection As MySqlConnection = Nothing
         Try
-            Dim MyConnection As MySqlConnection
             Dim dataAdapter As MySqlDataAdapter
             MyConnection = New MySqlConnection(My.Settings.DBConnStr)
             MyConnection.Open()
@@ -165,6 +165,8 @@ Partial Module Funkcionet_Perbashketa
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -180,8 +182,9 @@ Partial Module Funkcionet_Perbashketa
         Else
             prGd = datum.Year.ToString
         End If
+        Dim MyConnection As MySqlConnection = Nothing
         Try
-            Dim MyConnection As New MySqlConnection(My.Settings.DBConnStr)
+            MyConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim dataAdapter As MySqlDataAdapter
             Dim sqlComm As New MySqlCommand
             ' A MEMORY table is emptied when the MySQL server restarts, so the stock must be
@@ -240,6 +243,8 @@ Partial Module Funkcionet_Perbashketa
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If MyConnection IsNot Nothing Then MyConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
@@ -259,11 +264,16 @@ Partial Module Funkcionet_Perbashketa
         ' message box.
         Dim sqlCmd As String = " DROP TABLE IF EXISTS `art_zaliha`;CREATE TABLE `art_zaliha` (`Zaliha_ID` int(6) NOT NULL AUTO_INCREMENT,`Zaliha_PrMesto` double DEFAULT '0',`Zaliha_Sifra` varchar(6) DEFAULT '',`Zaliha_Kol` double DEFAULT '0',PRIMARY KEY (`Zaliha_ID`)) ENGINE=MEMORY DEFAULT CHARSET=utf8; "
         MyConnection.Open()
-        With sqlComm
-            .CommandText = sqlCmd
-            .Connection = MyConnection
-            .ExecuteNonQuery()
-        End With
+        Try
+            With sqlComm
+                .CommandText = sqlCmd
+                .Connection = MyConnection
+                .ExecuteNonQuery()
+            End With
+        Catch
+            MyConnection.Dispose()
+            Throw
+        End Try
         MyConnection.Close()
         Try
             MyConnection.Open()
