@@ -411,7 +411,7 @@ Module Gjuhet_MKSQ
     Friend _MKSQ_NazivDokument2l As String = "Назив Док." & vbCrLf & "Emri Dok."
 
     Friend _MKSQ_VkupnoVlez As String = "Вкупно Влез / Gjith. Hyrje"
-    Friend _MKSQ_VkupnoVlez2l As String = "Вкупно ВлезGjith. Hyrje"
+    Friend _MKSQ_VkupnoVlez2l As String = "Вкупно Влез" & vbCrLf & "Gjith. Hyrje"
 
     Friend _MKSQ_CkupnoIzlez As String = "Вкупно Излез / Gjith. Dalje"
     Friend _MKSQ_VkupnoIzlez2l As String = "Вкупно Излез" & vbCrLf & "Gjith. Dalje"
