@@ -184,13 +184,14 @@ Public Class Jalvelix_New_Start
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
 
     Public Sub _Username_Lexo_Shkruj(ByVal userid As Integer)
+        Dim conn As New MySql.Data.MySqlClient.MySqlConnection
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection
             Dim DA As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim DT As New DataTable
             Dim SQL As String
@@ -207,6 +208,9 @@ Public Class Jalvelix_New_Start
             End If
             conn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -310,7 +314,11 @@ Public Class Jalvelix_New_Start
                 .WindowStyle = ProcessWindowStyle.Normal
             End With
         End If
-        notepadProcess.Start()
+        Try
+            notepadProcess.Start()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Public Sub anydesk()
         Dim notepadProcess As New Process()
@@ -398,21 +406,21 @@ Public Class Jalvelix_New_Start
         Try
             Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "RES" Then
-                Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
-                Dim command As New MySqlCommand
-                DT.Clear()
-                da = New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, conn)
-                da.Fill(DT)
-                conn.Close()
+                Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                    conn.Open()
+                    Dim command As New MySqlCommand
+                    DT.Clear()
+                    da = New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, conn)
+                    da.Fill(DT)
+                End Using
             Else
-                Dim conn As New MySqlConnection(konstr)
-                conn.Open()
-                Dim command As New MySqlCommand
-                DT.Clear()
-                da = New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, conn)
-                da.Fill(DT)
-                conn.Close()
+                Using conn As New MySqlConnection(konstr)
+                    conn.Open()
+                    Dim command As New MySqlCommand
+                    DT.Clear()
+                    da = New MySql.Data.MySqlClient.MySqlDataAdapter(SQL, conn)
+                    da.Fill(DT)
+                End Using
             End If
 
         Catch ex As Exception
@@ -449,33 +457,34 @@ Public Class Jalvelix_New_Start
         If _param.ShowDialog(titulli, pershkrimi, "", memo, False) = DialogResult.Cancel Then Exit Sub
         Try
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Then
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  ) " & " VALUES ( @memo_memo  ); "
-                conn.Open()
-                With command
-                    .CommandText = sSQL
-                    .Connection = conn
-                    .Parameters.AddWithValue("@memo_memo", memo)
-                    .ExecuteNonQuery()
-                End With
-                conn.Close()
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  ) " & " VALUES ( @memo_memo  ); "
+                    conn.Open()
+                    With command
+                        .CommandText = sSQL
+                        .Connection = conn
+                        .Parameters.AddWithValue("@memo_memo", memo)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
             Else
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(konstr)
-                Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  ) " & " VALUES ( @memo_memo  ); "
-                conn.Open()
-                With command
-                    .CommandText = sSQL
-                    .Connection = conn
-                    .Parameters.AddWithValue("@memo_memo", memo)
-                    .ExecuteNonQuery()
-                End With
-                conn.Close()
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(konstr)
+                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  ) " & " VALUES ( @memo_memo  ); "
+                    conn.Open()
+                    With command
+                        .CommandText = sSQL
+                        .Connection = conn
+                        .Parameters.AddWithValue("@memo_memo", memo)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
             End If
 
             Call Mbush_Memo()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
