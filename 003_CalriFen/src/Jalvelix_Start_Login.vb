@@ -115,17 +115,21 @@ Public Class Jalvelix_Start_Login
         Dim table As New DataTable
 
         Try
-            Dim conn2 As New MySqlConnection(My.Settings.DBConnStr)
-            conn2.Open()
+            Using conn2 As New MySqlConnection(My.Settings.DBConnStr)
+                conn2.Open()
 
-            Dim cmd52 As New MySqlCommand
+                Dim cmd52 As New MySqlCommand
 
-            table.Clear()
-            Dim adp As New MySqlDataAdapter(sql, conn2)
-            adp.SelectCommand.Parameters.AddWithValue("@pass", t_Pass.Text)
-            adp.Fill(table)
-            conn2.Close()
+                table.Clear()
+                Using adp As New MySqlDataAdapter(sql, conn2)
+                    adp.SelectCommand.Parameters.AddWithValue("@pass", t_Pass.Text)
+                    adp.Fill(table)
+                End Using
+                conn2.Close()
+            End Using
         Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         If table.Rows.Count = 0 Then
             t_Pass.Text = ""
