@@ -21,6 +21,7 @@ Public Class MatEX_Fiscal_Izv_Po_Art
     ''' </summary>
     Public Sub mbush_DG_Filter()
         DG.Rows.Clear()
+        Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
         ' ProdCena is worked out per sale as gross amount / quantity, and the grouping uses it. A
         ' sale of 2 pieces for 100 and one of 1 piece for 50 both give 50 and merge into one line
         ' with quantity 3. The same article at two prices stays on two lines. A quantity of 0
@@ -28,7 +29,6 @@ Public Class MatEX_Fiscal_Izv_Po_Art
         Dim s As String = "SELECT mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_ProdMesto, concat(prg_user.User_Emri, ' '  , prg_user.User_Mbiemri), mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Sifra, mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Naziv, Sum(mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Kolicina) AS Kolicina, ((mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_IznosSoDDV ) / mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Kolicina) as ProdCena, mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save, Mat_Stavki_Out_Kasa_DDVStapka, Mat_Stavki_Out_Kasa_EdMera, Mat_Stavki_Out_Kasa_Usluga, Mat_Stavki_Out_Kasa_Art_Opis FROM mat_stavki_out_kasa , prg_user  WHERE mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_User = prg_user.User_ID  AND Mat_Stavki_Out_Kasa_ProdMesto = @ProdMesto  AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_BrKasa = @BrKasa GROUP BY mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Sifra, prodcena, mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save, Mat_Stavki_Out_Kasa_Art_Opis "
 
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myTable As New DataTable
             Dim SQD As MySqlDataAdapter
             myConnection.Open()
@@ -90,6 +90,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
             t_Vkupno.Value = mbushgjithsejt()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            myConnection.Close()
         End Try
 
     End Sub
@@ -259,8 +261,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
 
     Public Sub incizoStavki(ProdMesto As String, Useri As String, Art_Sifra As String, Art_Emri As String, Kol As Double, cena As Double, iznos As Double, Vid As String, Art_Opis As String)
         Dim s As String
+        Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myCommand As New MySqlCommand
 
             s = "INSERT INTO mat_prom_art ( Prom_Art_OE, Prom_Art_User, Prom_Art_Sifra, Prom_Art_ArtEmri, Prom_Art_Kol, Prom_Art_Cena, Prom_art_Iznos, Prom_Vid, Prom_Art_Opis  " &
@@ -287,6 +289,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            myConnection.Close()
         End Try
     End Sub
 
@@ -392,9 +396,9 @@ Public Class MatEX_Fiscal_Izv_Po_Art
     ''' </summary>
     Public Sub Insert_Incizo_Stavki_OUT(Out_ProdMesto As String, Out_Kupuvac As String, Out_TipDok As String, Out_Datum As DateTime, Out_Rok As Integer, Out_DatumDO As DateTime, Out_BrDok As Integer, Out_BrFakt As String, Out_Clen32 As Integer, Out_Rbr As Integer, Out_Sifra As String, Out_Naziv As String, Out_EdMera As String, Out_Kolicina As Double, Out_CenaBezDDV As Double, Out_CenaSoDDV As Double, Out_RabatPos As Double, Out_RabatDen As Double, Out_ProCenaBezDDV As Double, Out_ProCenaSoDDV As Double, Out_IznosBezDDV As Double, Out_IznosSoDDV As Double, Out_PresDDV As Double, Out_Usluga As Double, Out_DDVStapka As Double, Out_FID As String, Out_User As Integer, Out_DateTimeRec As Date, dataora As String, Opisi As String, ArtOpis As String)
         Dim s As String
+        Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
 
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myCommand As New MySqlCommand
             s = "INSERT INTO mat_stavki_Out ( " &
                 "Mat_Stavki_Out_ProdMesto, " &
@@ -503,6 +507,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
             myConnection.Close()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            myConnection.Close()
         End Try
     End Sub
 
