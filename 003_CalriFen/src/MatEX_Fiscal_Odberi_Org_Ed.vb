@@ -9,7 +9,7 @@ Public Class MatEX_Fiscal_Odberi_Org_Ed
         Dim Adapter As MySqlDataAdapter
         Dim Tabela As New DataSet
         Try
-            Dim Konekcija As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcija As New MySqlConnection(My.Settings.DBConnStr)
             Konekcija.Open()
 
             Dim Komanda As New MySqlCommand
@@ -18,8 +18,10 @@ Public Class MatEX_Fiscal_Odberi_Org_Ed
             Adapter = New MySqlDataAdapter(kveri, Konekcija)
             Adapter.Fill(Tabela, "TABELA")
             Konekcija.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
         cmb_OE.DataSource = Tabela
         cmb_OE.DataMember = ""
