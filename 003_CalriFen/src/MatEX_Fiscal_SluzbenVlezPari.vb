@@ -144,19 +144,29 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
                 Dim _port As Integer
 
                 _port = My.Settings.Fiskalna_ComPort
-                Dim oRazvigorec As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(_port)
+                Try
+                    Dim oRazvigorec As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(_port)
 
-                ' Assigning Value to an Integer rounds any fraction.
-                Dim amount As Integer = t_iznos.Value
+                    ' Assigning Value to an Integer rounds any fraction.
+                    Dim amount As Integer = t_iznos.Value
 
-                ' The device takes only a positive amount, so the sign selects CacheIn or CacheOut
-                ' instead. Zero falls to CacheOut with 0. For example, -500 becomes CacheOut(500).
-                If amount > 0 Then
-                    oRazvigorec.CacheIn(amount, DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.PaymentType.Cash) 'plus
-                Else
-                    amount = amount * -1
-                    oRazvigorec.CacheOut(amount, DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.PaymentType.Cash) 'minus
-                End If
+                    ' The device takes only a positive amount, so the sign selects CacheIn or CacheOut
+                    ' instead. Zero falls to CacheOut with 0. For example, -500 becomes CacheOut(500).
+                    If amount > 0 Then
+                        oRazvigorec.CacheIn(amount, DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.PaymentType.Cash) 'plus
+                    Else
+                        amount = amount * -1
+                        oRazvigorec.CacheOut(amount, DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.PaymentType.Cash) 'minus
+                    End If
+                Catch ex As Exception
+                    Dim _jaz_saat = _gjuha()
+
+                    If _jaz_saat = "mk" Then
+                        MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                    ElseIf _jaz_saat = "sq" Then
+                        MsgBox("Ju lutemi kontrolloni aparatin fiskal, Ndodhi ndonjë gabim ,  Kabli , COM porti ", MsgBoxStyle.Critical, "KUJDES !!!!")
+                    End If
+                End Try
 
             Case 3 'Za Eltrade ET-1000CR
                 Dim ammount As Double = t_iznos.Value
@@ -242,7 +252,7 @@ Public Class MatEX_Fiscal_SluzbenVlezPari
     End Sub
 
     Private Sub btn_prodolzi_Click(sender As System.Object, e As System.EventArgs) Handles btn_prodolzi.Click
-        ' Errors are caught inside Sluzben_Vlez for every case but 5. After a caught failure the
+        ' Errors are caught inside Sluzben_Vlez for every case. After a caught failure the
         ' warning is shown and the dialog still closes.
         Sluzben_Vlez()
         Me.Close()
