@@ -176,7 +176,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataSet
             Dim Query As String
@@ -224,6 +224,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -311,7 +312,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                                         Me.t_Nacin.Text = "Фактура + Фискална"
                                 End Select
                             ElseIf lang = "sq" Then
-                                Select Case dbDataSet.Tables(0).Rows(0).Item(2)
+                                Select Case dbDataSet.Tables(0).Rows(i).Item(2)
                                     Case 0
                                         Me.t_Nacin.Text = "Llogari Fiskale ( Kesh )"
                                     Case 1
@@ -333,7 +334,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                                         Me.t_Nacin.Text = "Фактура + Фискална"
                                 End Select
                             ElseIf lang = "sq" Then
-                                Select Case dbDataSet.Tables(0).Rows(0).Item(2)
+                                Select Case dbDataSet.Tables(0).Rows(i).Item(2)
                                     Case 0
                                         Me.t_Nacin.Text = " Kesh  Tjeter "
 
@@ -663,6 +664,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Dim imgPrint As Image
                 imgPrint = Image.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(imgPrint, 0, 0, imageWidth, 100)
+                imgPrint.Dispose()
                 yPosy = 100
 
             End If
@@ -704,6 +706,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
 
 
             Next
+            printFont2.Dispose()
 
         End If
 
