@@ -25,7 +25,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Try
 
-            Dim connection As New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As New MySqlConnection(My.Settings.DBConnStr)
             Dim commandDatabase As New MySqlCommand
 
             ' Columns and @placeholders are matched by position across the two lists and by name
@@ -101,6 +101,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End With
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -116,7 +117,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Public Sub Insert_Incizo_Stavki_Ispratnica(ByVal Out_Select As Integer, ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As DateTime, ByVal Out_BrDok As Integer, ByVal Out_IspBr As String, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String, ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double, ByVal Out_RabatDen As Double, ByVal Out_ProdCenaBezDDV As Double, ByVal Out_ProdCenaSoDDV As Double, ByVal Out_ProdIznosBezDDV As Double, ByVal Out_ProdIznosSoDDV As Double, ByVal Out_PresmDDV As Double, ByVal Out_Usluga As Integer, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As DateTime, ByVal Out_Fakt As Integer, ByVal dataora As String, ByVal Opisi As String, ByVal Art_Opis As String, ByVal GUI As String, ByVal artpaket As Double, ByVal Out_Valuta As String, ByVal out_kurs As Double, ByVal out_dev_Cena As Double, ByVal out_dev_Iznos As Double, ByVal KupEmri As String, ByVal kupAdresa As String, ByVal KupMesto As String, ByVal Out_Komercialist As String, ByVal OutIspOpis As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As String, ByVal Multiooe As Integer, ByVal Clen32 As Byte, ByVal SubKupuvac As String, ByVal Nab_Cena_BezDDV As Double, ByVal Nab_Cena_SoDDV As Double)
         Try
 
-            Dim connection As New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim commandDatabase As New MySqlCommand
 
@@ -196,6 +197,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End With
 
             connection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
