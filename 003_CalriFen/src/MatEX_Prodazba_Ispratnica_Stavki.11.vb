@@ -61,6 +61,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If connection3 IsNot Nothing Then connection3.Dispose()
         End Try
     End Sub
 
@@ -243,6 +245,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End If
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If dbcon IsNot Nothing Then dbcon.Dispose()
         End Try
 
     End Sub
@@ -310,7 +314,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     ''' </summary>
     Public Sub Stavki_Plateno(ByVal FIDJA As String, ByVal Prodmest As String)
 
-        Dim dbcon As MySqlConnection
+        Dim dbcon As MySqlConnection = Nothing
         Dim sqljob As String
         Dim sqlComm As MySqlCommand
 
@@ -332,6 +336,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             dbcon.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If dbcon IsNot Nothing Then dbcon.Dispose()
         End Try
 
     End Sub
