@@ -116,6 +116,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         ElseIf My.Settings.Fiskalna_tip = 4 Then
             '4ACCENT   FP 55
             '-------------------------------------------------------
+            Dim Nova As ecr.Ecr = Nothing
             Try
                 Dim thlr As Integer
                 Dim flref As Integer
@@ -129,7 +130,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Dim asciispoj As String
                 Dim asciispoj1, asciispoj2 As String
                 Dim TVSH_DDV As String
-                Dim Nova As ecr.Ecr
 
                 ' The port name is "COM" plus the configured number, opened at 9600 baud. Tips 3,
                 ' 6 and 7 open the port the same way.
@@ -176,6 +176,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 a_U_Shtyp_Fiskalna = True
             Catch ex As Exception
                 a_U_Shtyp_Fiskalna = False
+                If Nova IsNot Nothing Then
+                    Try
+                        Nova.ClosePort()
+                    Catch
+                    End Try
+                End If
                 If _gjuha() = "mk" = True Then
                     MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                 ElseIf _gjuha() = "sq" = True Then
@@ -191,6 +197,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         ElseIf My.Settings.Fiskalna_tip = 6 Then
             '6ACCENT  FP 700
             '------------------------------------------------------
+            Dim Nova As ecr.Ecr = Nothing
             Try
                 Dim flref As Integer
                 Dim unitpr As Double
@@ -204,7 +211,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Dim asciispoj1, asciispoj2 As String
                 Dim TVSH_DDV As String
-                Dim Nova As ecr.Ecr
                 Dim Fiv As String
                 Dim decvoluminozno As String
 
@@ -270,6 +276,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 a_U_Shtyp_Fiskalna = True
             Catch ex As Exception
                 a_U_Shtyp_Fiskalna = False
+                If Nova IsNot Nothing Then
+                    Try
+                        Nova.ClosePort()
+                    Catch
+                    End Try
+                End If
                 If _gjuha() = "mk" = True Then
                     MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                 ElseIf _gjuha() = "sq" = True Then
@@ -367,6 +379,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         ElseIf My.Settings.Fiskalna_tip = 3 Then
             'ACCENT_PF_55
             '---------------------------------------------------
+            Dim Nova As ecr.Ecr = Nothing
             Try
                 Dim flref As Integer
                 Dim unitpr As Double
@@ -380,7 +393,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Dim asciispoj1, asciispoj2 As String
                 Dim TVSH_DDV As String
-                Dim Nova As ecr.Ecr
 
                 Dim decvol As String
                 Dim rabatznak As String
@@ -447,6 +459,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 a_U_Shtyp_Fiskalna = True
             Catch ex As Exception
                 a_U_Shtyp_Fiskalna = False
+                If Nova IsNot Nothing Then
+                    Try
+                        Nova.ClosePort()
+                    Catch
+                    End Try
+                End If
                 If _gjuha() = "mk" = True Then
                     MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                 ElseIf _gjuha() = "sq" = True Then
@@ -463,6 +481,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         ElseIf My.Settings.Fiskalna_tip = 7 Then
             'ACCENT_DATEKS_FP700_KS
             '---------------------------------------------------
+            Dim Nova As ecr.Ecr = Nothing
             Try
                 Dim flref As Integer
                 Dim unitpr As Double
@@ -472,7 +491,6 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Dim asciispoj As String
 
                 Dim TVSH_DDV As String
-                Dim Nova As ecr.Ecr
 
                 Nova = New ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                 Nova.OpenPort()
@@ -496,14 +514,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
 
                         ' Sells by item code rather than by name. After "D" comes the column 1
-                        ' value, left-padded with zeros to 8 characters. The "N" formats follow
-                        ' the current culture, so under en-US item 123 with quantity 2 and price
-                        ' 150 becomes "D00000123*2.000#150.00". Quantities of 1000 or more gain a
-                        ' group separator.
+                        ' value, left-padded with zeros to 8 characters. The "F" formats use
+                        ' the invariant culture, so item 123 with quantity 2 and price
+                        ' 150 becomes "D00000123*2.000#150.00". No group separator is
+                        ' inserted.
                         Nova.WriteCommand(ecr.CommandCode.SellPlu,
                         "D" & asciispoj.PadLeft(8, "0"c) & "*" & _
-                            Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString("N3") & "#" & _
-                            Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString("N2"))
+                            Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & _
+                            Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                     End If
                 Next
                 Nova.WriteCommand(ecr.CommandCode.Total, "")
@@ -512,6 +530,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 a_U_Shtyp_Fiskalna = True
             Catch ex As Exception
                 a_U_Shtyp_Fiskalna = False
+                If Nova IsNot Nothing Then
+                    Try
+                        Nova.ClosePort()
+                    Catch
+                    End Try
+                End If
                 If _gjuha() = "mk" = True Then
                     MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                 ElseIf _gjuha() = "sq" = True Then
