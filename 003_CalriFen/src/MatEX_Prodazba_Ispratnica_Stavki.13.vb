@@ -13,8 +13,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         Dim mySqlStr As String = " SELECT 0 as OE, MAX(mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_BrDok ) FROM mat_stavki_out_kasa WHERE mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_TipDok = @tipdok AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save = " & tipsave & " ;"
         Dim mydata As DataSet
         mydata = New DataSet
+        Dim mySQLConn As MySqlConnection = Nothing
         Try
-            Dim mySQLConn As MySqlConnection
             Dim sAdapter As MySqlDataAdapter
             Dim mySqlComm As MySqlCommand
             mySQLConn = New MySqlConnection(My.Settings.DBConnStr)
@@ -29,6 +29,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         Catch ex As Exception
             ' After an error the method still goes on to read the result table.
             MsgBox(ex.ToString)
+        Finally
+            If mySQLConn IsNot Nothing Then mySQLConn.Close()
         End Try
 
         If (mydata.Tables(0).Rows.Count > 0) Then
@@ -119,7 +121,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                     ' The form closes only after Incizo_BTN_F9 returns; an exception anywhere in
-                    ' this handler is caught below without a message, and the form stays open.
+                    ' this handler is caught below and shown, and the form stays open.
                     Me.UseWaitCursor = True
                     Incizo_BTN_F9()
                     Me.UseWaitCursor = False
@@ -133,6 +135,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
             End Select
         Catch ex As Exception
+            Me.UseWaitCursor = False
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -239,13 +243,16 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Dim connStr As New MySqlConnection(My.Settings.DBConnStr)
                 Dim dataTabl As New DataTable
                 connStr.Open()
+                Try
                 dataTabl.Clear()
                 Dim strSql As String = "SELECT Art_ID FROM art WHERE Art_NrIntern = @nrintern;"
                 Dim sqlComm As New MySqlCommand(strSql, connStr)
                 sqlComm.Parameters.AddWithValue("@nrintern", Convert.ToString(DG.Item(1, DG.CurrentRow.Index).Value))
                 Dim myDataAdapt As New MySqlDataAdapter(sqlComm)
                 myDataAdapt.Fill(dataTabl)
-                connStr.Close()
+                Finally
+                    connStr.Close()
+                End Try
 
                 Dim MP As Double = 1
                 Dim Fis As Double = 0
