@@ -147,17 +147,17 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         ' Klient_Konto_Sub otherwise. Both queries alias it as Anal_konto, which ValueMember
         ' relies on, so keep that alias in any new query.
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
-            ' In MySQL, CONCAT returns NULL if any part is NULL, so a customer with no
-            ' Klient_Vendi shows an empty name. Example: "Name" and "Place" give "Name - Place".
-            PershkrimiArtikullit = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Emri , ' - ', klient.Klient_Vendi" & " ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
+            ' In MySQL, CONCAT returns NULL if any part is NULL, so a missing Klient_Vendi is
+            ' read as empty text. Example: "Name" and "Place" give "Name - Place".
+            PershkrimiArtikullit = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Emri , ' - ', IFNULL(klient.Klient_Vendi, '')" & " ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
         Else
             ' Klient_Emri keeps its own name here instead of Anal_Emri. The layout below hides it
             ' by position, not by name, so this does not matter.
-            PershkrimiArtikullit = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Emri , ' - ' , klient.Klient_Vendi) AS EMRI" & " FROM klient WHERE klient.Klient_KD = 'K' ;"
+            PershkrimiArtikullit = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Emri , ' - ' , IFNULL(klient.Klient_Vendi, '')) AS EMRI" & " FROM klient WHERE klient.Klient_KD = 'K' ;"
 
         End If
-        ' On any error during the query, the exception is dropped and this DataSet is still bound
-        ' below, with nothing filled in.
+        ' On any error during the query, the message is shown and the combo is left
+        ' without binding.
         Dim ds11 As New DataSet
 
         Try
@@ -165,6 +165,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Dim MySqlCommand2 As MySqlCommand
             Dim da11 As MySqlDataAdapter
             MyConnection2 = New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection2
             MyConnection2.Open()
             MySqlCommand2 = New MySqlCommand()
             ds11.Clear()
@@ -173,8 +174,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             ' Only the table "TABELA" is filled, so the combo binds to the DataSet's single table.
             da11.Fill(ds11, "TABELA")
             MyConnection2.Close()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = ds11
@@ -214,6 +217,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Dim MySqlCommand2 As MySqlCommand
             Dim da11 As MySqlDataAdapter
             MyConnection2 = New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection2
             MyConnection2.Open()
             MySqlCommand2 = New MySqlCommand()
             ds11.Clear()
@@ -221,8 +225,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             da11 = New MySqlDataAdapter(PershkrimiArtikullit, MyConnection2)
             da11.Fill(ds11, "TABELA")
             MyConnection2.Close()
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         cmb_SubKupuvac.DataSource = ds11
