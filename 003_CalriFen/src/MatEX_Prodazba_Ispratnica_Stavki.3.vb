@@ -280,7 +280,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                        " ORDER BY mat_stavki_isprat_out.Mat_Isprat_Out_Rbr ASC"
 
         Try
-            Dim Konekcioni As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcioni As New MySqlConnection(My.Settings.DBConnStr)
             Dim Tabelan As New DataTable
             Dim CmdDB As MySqlCommand
             Dim Dataadaptermsi As MySqlDataAdapter
@@ -329,6 +329,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                     Me.DG.Item(21, i).Value = Tabelan.Rows(i).Item(17)  'MKart
                     Me.DG.Item(20, i).Value = Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Me.txt_PR1_konto.Text, Tabelan.Rows(i).Item(1))
+                    Me.DG.Item(24, i).Value = Tabelan.Rows(i).Item(21)
 
                     If IsNumeric(DG.Item(24, i).Value) = True Then
                         If DG.Item(24, i).Value = 0 Then
@@ -373,6 +374,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     DG.Item(30, i).Value = Tabelan.Rows(i).Item(28)
                 Next
             End If
+            End Using
 
 
         Catch ex As Exception
@@ -390,7 +392,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         Dim Tabela As New DataSet
 
         Try
-            Dim Konekcioni As New MySqlConnection(My.Settings.DBConnStr)
+            Using Konekcioni As New MySqlConnection(My.Settings.DBConnStr)
             Dim Dataadaptermsi As MySqlDataAdapter
 
 
@@ -401,6 +403,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Dataadaptermsi = New MySqlDataAdapter(strQue, Konekcioni)
             Dataadaptermsi.Fill(Tabela, "TABELA")
             Konekcioni.Close()
+            End Using
 
 
         Catch ex As Exception
