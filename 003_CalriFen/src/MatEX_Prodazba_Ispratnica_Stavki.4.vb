@@ -26,8 +26,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         DT1 = New DataTable
 
 
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim conn As MySql.Data.MySqlClient.MySqlConnection
             conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
 
             conn.Open()
@@ -63,6 +63,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Sq1 = Nothing
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Function
@@ -130,6 +132,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     ' A quantity of zero deletes the row.
                     If DG.Item(4, rows).Value = 0 Then
                         DG.Rows.RemoveAt(rows)
+                        mat_Shumat_Gjithsej()
+                        Exit Sub
                     Else
 
                         ' Warns when current stock is below the entered quantity. The stock is
@@ -241,8 +245,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         DT1 = New DataTable
 
 
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Try
-            Dim conn As MySql.Data.MySqlClient.MySqlConnection
             conn = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim Sq1 As New MySql.Data.MySqlClient.MySqlCommand(sSql, conn)
@@ -271,6 +275,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Sq1 = Nothing
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
 
