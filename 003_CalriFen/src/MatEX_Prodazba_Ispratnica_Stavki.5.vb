@@ -190,7 +190,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
                     DG.Rows(cRed).Cells(17).Value = data.Rows(0).Item(7)
                     DG.Rows(cRed).Cells(18).Value = data.Rows(0).Item(8)
@@ -246,7 +246,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Rows(cRed).Cells(10).Value = data.Rows(0).Item(13)
                         DG.Rows(cRed).Cells(11).Value = data.Rows(0).Item(12)
                         DG.Rows(cRed).Cells(12).Value = data.Rows(0).Item(13)
-                        DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(12) - data.Rows(0).Item(13)
+                        DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(13) - data.Rows(0).Item(12)
                         DG.Rows(cRed).Cells(27).Value = data.Rows(0).Item(13)
                         DG.Rows(cRed).Cells(28).Value = data.Rows(0).Item(12)
 
@@ -265,7 +265,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
                     DG.Rows(cRed).Cells(17).Value = data.Rows(0).Item(7)
                     DG.Rows(cRed).Cells(18).Value = data.Rows(0).Item(8)
@@ -330,7 +330,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG.Rows(cRed).Cells(10).Value = data.Rows(0).Item(7)
                             DG.Rows(cRed).Cells(11).Value = data.Rows(0).Item(7)
                             DG.Rows(cRed).Cells(12).Value = data.Rows(0).Item(7)
-                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(7) - data.Rows(0).Item(8)
+                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(7) - data.Rows(0).Item(7)
                         Else
                             DG.Rows(cRed).Cells(9).Value = data.Rows(0).Item(7)
                             DG.Rows(cRed).Cells(10).Value = data.Rows(0).Item(8)
@@ -348,7 +348,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Rows(cRed).Cells(15).Value = 0
                     End If
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
 
                     If My.Settings.Prg_Odluka_NabCeni = 3 Then
@@ -442,7 +442,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
 
                     If My.Settings.Prg_Odluka_NabCeni = 3 Then
@@ -531,7 +531,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Rows(cRed).Cells(15).Value = 0
                     End If
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
 
                     If My.Settings.Prg_Odluka_NabCeni = 3 Then
@@ -593,7 +593,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Rows(cRed).Cells(15).Value = 0
                     End If
 
-                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(16).Value = True
+                    If data.Rows(0).Item(10) = 1 Then DG.Rows(cRed).Cells(14).Value = True
                     DG.Rows(cRed).Cells(16).Value = data.Rows(0).Item(0)
 
                     DG.Rows(cRed).Cells(17).Value = data.Rows(0).Item(7)
