@@ -312,7 +312,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             If M_Gar_Cena <> 0 AndAlso M_ProdCena_soDDV < M_Gar_Cena Then
                 M_ProdCena_soDDV = M_Gar_Cena
                 M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = ((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100
             End If
 
