@@ -41,11 +41,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Else
                 M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
             End If
-            ' Here Rabat_den is the discount on the whole line, so it is divided by quantity to
-            ' get the sale price per unit. Price 100, quantity 4 and 10% give Rabat_den 40 and a
-            ' sale price of 100 - 40/4 = 90. At 18% VAT the price with VAT is 106.2, the totals
-            ' are 360 and 424.8, and VAT is 64.8.
-            M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+            ' Here Rabat_den is the discount on the whole line, while the sale price per unit takes
+            ' the percent off the list price, so a zero quantity gives no 0/0. Price 100, quantity 4
+            ' and 10% give Rabat_den 40 and a sale price of 90. At 18% VAT the price with VAT is
+            ' 106.2, the totals are 360 and 424.8, and VAT is 64.8.
+            M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
             If chk_clen32.Checked = True Then
                 M_ProdCena_soDDV = M_ProdCena_bezDDV
             Else
@@ -110,6 +110,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Else
                 M_DDVStapka = DG.Rows(Row).Cells(15).Value 'od frmMagAvansZapis_Robna 25.5.2018
             End If
+            If chk_clen32.Checked = True Then
+                M_cena_soDDV = M_cena_bezDDV
+            Else
+                M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
+            End If
             'GARANTNA CENA ZA BUTIKI I PRODAVNICI
             If M_Gar_Cena <> 0 Then
                 ' The guaranteed price is held with VAT, so it is first turned into a net floor:
@@ -117,9 +122,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 ' to it, and the discount is worked back from the list price in cell 5.
                 If M_ProdCena_bezDDV < NumDec2(M_Gar_Cena / (M_DDVStapka / 100 + 1), 4) Then
                     M_ProdCena_bezDDV = NumDec2(M_Gar_Cena / (M_DDVStapka / 100 + 1), 4)
-                    M_Rabat_den = M_cena_bezDDV - NumDec2(M_Gar_Cena / (M_DDVStapka / 100 + 1), 4)
+                    M_Rabat_den = (M_cena_bezDDV - NumDec2(M_Gar_Cena / (M_DDVStapka / 100 + 1), 4)) * M_kolicina
                     ' The discount percent is measured against the list price: list price 125
-                    ' against a floor of 100 gives Rabat_den 25 and 20%.
+                    ' against a floor of 100 gives 25 a unit and 20%.
                     M_RabatPosto = (M_cena_bezDDV - NumDec2(M_Gar_Cena / (M_DDVStapka / 100 + 1), 4)) / M_cena_bezDDV * 100
                     If chk_clen32.Checked = True Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -135,9 +140,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Rows(Row).Cells(14).Value = False
                     End If
                 Else
-                    ' In this method the discount amount is per unit: a list price of 100 and an
-                    ' entered net price of 90 give Rabat_den 10 and 10%.
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    ' The discount amount is for the whole line, as in Matematika_DDVMK_7: a list
+                    ' price of 100, an entered net price of 90 and quantity 4 give Rabat_den 40 and 10%.
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     If chk_clen32.Checked = True Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -154,7 +159,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End If
             Else
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                 If chk_clen32.Checked = True Then
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -224,7 +229,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     M_ProdCena_soDDV = M_Gar_Cena
                     M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     If chk_clen32.Checked = True Then
                         M_cena_soDDV = M_cena_bezDDV
@@ -242,7 +247,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Else
                     M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     If chk_clen32.Checked = True Then
                         M_cena_soDDV = M_cena_bezDDV
@@ -261,7 +266,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Else
                 M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                 M_ProdCena_bezDDV = M_ProdCena_soDDV / (M_DDVStapka / 100 + 1)
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                 If chk_clen32.Checked = True Then
                     M_cena_soDDV = M_cena_bezDDV
