@@ -131,9 +131,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 DG.Item(12, Row).Value = M_Iznos_soDDV
                 DG.Item(13, Row).Value = M_DDV
 
-                ' Column 25 is overwritten with the discounted VAT-inclusive price, rounded to 4
-                ' decimals. Running this again on the same row starts from that discounted value.
-                DG.Item(25, Row).Value = NUmDec2(M_ProdCena_soDDV / txt_kurs.Value, 4)
+                ' Column 25 is overwritten with the VAT-inclusive price before discount, rounded to 4
+                ' decimals. Running this again on the same row starts from that same value.
+                DG.Item(25, Row).Value = NUmDec2(M_cena_soDDV / txt_kurs.Value, 4)
                 DG.Item(26, Row).Value = NUmDec2(((M_ProdCena_soDDV / txt_kurs.Value) * M_kolicina), 4)
 
                 Dim Spoed_Gl As Double
@@ -142,9 +142,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 Spoed_Rbr = M_ProdCena_bezDDV
                 ' Highlights the row when the net sale price is below the value in column 17.
                 If Spoed_Rbr < Spoed_Gl Then
-                    DG.CurrentRow.DefaultCellStyle.BackColor = System.Drawing.Color.LightSalmon
+                    DG.Rows(Row).DefaultCellStyle.BackColor = System.Drawing.Color.LightSalmon
                 Else
-                    DG.CurrentRow.DefaultCellStyle.BackColor = System.Drawing.Color.White
+                    DG.Rows(Row).DefaultCellStyle.BackColor = System.Drawing.Color.White
                 End If
             Else
 
@@ -290,6 +290,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             VV_Rabat.Value = M_Rabat
             VV_Dev_Iznos.Value = M_DevIznos
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
