@@ -12,7 +12,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim Cmd As New MySqlCommand
         Try
 
-            Dim ConnMy As New MySqlConnection(My.Settings.DBConnStr)
+            Using ConnMy As New MySqlConnection(My.Settings.DBConnStr)
             ConnMy.Open()
             With Cmd
                 .CommandText = StringQuery
@@ -22,6 +22,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End With
 
             ConnMy.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -116,7 +117,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim MyQuery As String = "SELECT (SUM(mat_promet.MatProm_Dolzi) - SUM(mat_promet.MatProm_Pobaruva)) FROM mat_promet WHERE mat_promet.MatProm_Klient = @Klient_Id AND (mat_promet.MatProm_TipDok LIKE '663550' OR mat_promet.MatProm_TipDok LIKE '663660' OR mat_promet.MatProm_TipDok LIKE '663552'  OR mat_promet.MatProm_TipDok LIKE '000005');"
         Dim MyTable As New DataTable
         Try
-            Dim ConnMy As New MySqlConnection(My.Settings.DBConnStr)
+            Using ConnMy As New MySqlConnection(My.Settings.DBConnStr)
             ConnMy.Open()
             Dim Cmd As New MySqlCommand
             Dim MySqlDapter As MySqlDataAdapter
@@ -125,15 +126,16 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             MySqlDapter.SelectCommand.Parameters.AddWithValue("@Klient_Id", Klient_Id)
             MySqlDapter.Fill(MyTable)
             ConnMy.Close()
+            End Using
         Catch ex As Exception : MsgBox(ex.ToString)
         End Try
         If MyTable.Rows.Count > 0 Then
             If IsDBNull(MyTable.Rows(0).Item(0)) Then
                 Return 0
             Else
-                Return CInt(MyTable.Rows(0).Item(0))
+                Return CDbl(MyTable.Rows(0).Item(0))
             End If
-        Else : Return CInt(MyTable.Rows(0).Item(0))
+        Else : Return 0
         End If
     End Function
 
@@ -144,7 +146,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Public Sub Stavki_Plateno(ByVal FIDJA As String, Prodmest As String)
         Try
             Dim StringQuery As String
-            Dim ConnMy As New MySqlConnection(My.Settings.DBConnStr)
+            Using ConnMy As New MySqlConnection(My.Settings.DBConnStr)
             Dim Cmd As New MySqlCommand
 
             StringQuery = "UPDATE mat_stavki_out SET mat_stavki_out.Mat_Stavki_Out_Plateno = 1 WHERE Mat_Stavki_Out_FID = @Mat_Stavki_Out_FID and Mat_Stavki_Out_ProdMesto = @Mat_Stavki_Out_ProdMesto ;"
@@ -161,6 +163,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End With
 
             ConnMy.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -337,9 +340,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             Try
                                 CeneNova = NUmDec2(DG.Item(25, Br).Value, 2)
                                 ' The old unit price is the line total divided by the quantity,
-                                ' each rounded to 2 decimals, and is compared with the new price
-                                ' in column 25.
-                                CeneStara = NUmDec2(DG.Item(12, Br).Value, 2) / NUmDec2(DG.Item(4, Br).Value, 2)
+                                ' each and the quotient rounded to 2 decimals, and is compared
+                                ' with the new price in column 25.
+                                CeneStara = NUmDec2(NUmDec2(DG.Item(12, Br).Value, 2) / NUmDec2(DG.Item(4, Br).Value, 2), 2)
                                 KolNew = DG.Item(4, Br).Value
 
                                 If CeneNova <> CeneStara Then
@@ -406,7 +409,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             Dim MyTable As New DataTable
             Try
-                Dim ConnMy As New MySqlConnection(My.Settings.DBConnStr)
+                Using ConnMy As New MySqlConnection(My.Settings.DBConnStr)
                 ConnMy.Open()
 
                 Dim Cmd As New MySqlCommand
@@ -418,18 +421,19 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 MySqlDapter.Fill(MyTable)
 
                 ConnMy.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
+                Throw
             End Try
-            ' When no row matches, the GROUP BY returns no rows, Rows(0) throws, and the outer
-            ' Catch ends the function, which then returns False, the Boolean default.
-            If IsDBNull(MyTable.Rows(0).Item(0)) Then
+            ' When no row matches, the GROUP BY returns no rows and False is returned.
+            If MyTable.Rows.Count = 0 OrElse IsDBNull(MyTable.Rows(0).Item(0)) Then
                 Return False
             Else
                 Return True
             End If
         Catch ex As Exception
-            ex.ToString()
+            Throw
         End Try
     End Function
 
