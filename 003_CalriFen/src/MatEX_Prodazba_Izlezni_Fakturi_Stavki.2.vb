@@ -56,7 +56,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
     ''' <summary>
     ''' F5 and F9 run their handlers. F6 to F8 are matched but do nothing. Any exception from the
-    ''' handlers is caught and ends here with no message.
+    ''' handlers is caught here and shown in a message.
     ''' </summary>
     Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
@@ -74,7 +74,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -82,7 +82,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
     ''' <summary>
     ''' Fills the salesperson combo with rows where Komerc_delete = 0, sorted by first name. If the
-    ''' query fails, the message is shown and the combo is bound to a DataSet with no table.
+    ''' query fails, the message is shown and the combo is left unbound.
     ''' </summary>
     Sub mbush_cmb_komercialist()
         Dim sSQL1 As String = _
@@ -90,15 +90,17 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Dim DS As DataSet = New DataSet
         Try
-            Dim MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn01.Open()
             Dim MyCmnd01 As New MySqlCommand
             DS.Clear()
             Dim MyDa01 As New MySql.Data.MySqlClient.MySqlDataAdapter(sSQL1, MyConn01)
             MyDa01.Fill(DS, "TABELA")
             MyConn01.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_komercialist.DataSource = DS
@@ -299,7 +301,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim Tabela_CMD As String = " SELECT konplan_anal.Anal_Emri FROM konplan_anal WHERE konplan_anal.Anal_konto = @konto;"
         Dim MyTable As DataTable = New DataTable
         Try
-            Dim MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn01.Open()
             Dim MyCmnd01 As New MySqlCommand
             MyTable.Clear()
@@ -308,6 +310,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             MyDa01.Fill(MyTable)
             MyConn01.Close()
+            End Using
             If MyTable.Rows.Count = 1 Then
                 Return MyTable.Rows(0).Item(0)
             Else
@@ -327,7 +330,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim Tabela_CMD As String = "SELECT KlientSub_Emri FROM	klient_sub WHERE KlientSub_ID = @subid;"
         Dim MyTable As DataTable = New DataTable
         Try
-            Dim MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyConn01 As New MySqlConnection(My.Settings.DBConnStr)
             MyConn01.Open()
             Dim MyCmnd01 As New MySqlCommand
             MyTable.Clear()
@@ -336,6 +339,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             MyDa01.Fill(MyTable)
             MyConn01.Close()
+            End Using
             If MyTable.Rows.Count = 1 Then
                 Return MyTable.Rows(0).Item(0)
             Else
