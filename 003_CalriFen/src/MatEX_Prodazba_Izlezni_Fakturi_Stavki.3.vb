@@ -59,7 +59,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                     Emri = "Nuk ka rezerva të mjaftueshme.     Rezerva : "
                                     Artikull_Emri_Val = "ВНИМАНИЕ !!!!!"
                             End Select
-                            MessageBox.Show(Emri & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, M), Artikull_Emri_Val, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            MessageBox.Show(Emri & Mat_Zaliha_Momentalno_Sifra_Art_Zaliha(Par_ProdaznoMesto, DG.Item(1, DG.CurrentRow.Index).Value), Artikull_Emri_Val, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         End If
 
@@ -288,7 +288,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     ' quantity. Example: 3 packages of 6 give 18, which is then checked against
                     ' stock.
                     Dim ML_sasia_gr_boca As Double = DG.Item(23, _RowSelected).Value
-                    Dim ML_sasia_total As Double = ML_sasia_gr_boca * DG.Item(24, _RowSelected).Value
+                    Dim ML_sasia_total As Double = ML_sasia_gr_boca * NotNull(DG.Item(24, _RowSelected).Value, 0)
                     DG.Item(4, _RowSelected).Value = ML_sasia_total
                     DG.Item(23, _RowSelected).Value = ML_sasia_gr_boca
 
@@ -378,7 +378,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         sqladap_organizata_njesia_pune.Fill(Tabela_organizata_njesia_pune)
         Konekt_organizata_njesia_pune.Close()
         ' No match clears the code and name, and exactly one match fills both. With several
-        ' matches the cells keep what was typed.
+        ' matches an exact code fills both, otherwise the cells keep what was typed.
         If Tabela_organizata_njesia_pune.Rows.Count = 0 Then
             MsgBox("Во Параметри -> Организациони Единици на претпријатието немате внесено Организациона Единица", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
             DG.Item(33, DG.CurrentRow.Index).Value = ""
@@ -386,6 +386,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ElseIf Tabela_organizata_njesia_pune.Rows.Count = 1 Then
             DG.Item(33, DG.CurrentRow.Index).Value = Tabela_organizata_njesia_pune.Rows(0)(0)
             DG.Item(34, DG.CurrentRow.Index).Value = Tabela_organizata_njesia_pune.Rows(0)(1)
+        Else
+            For Each _Red As DataRow In Tabela_organizata_njesia_pune.Rows
+                If _Red(0).ToString() = _OE Then
+                    DG.Item(33, DG.CurrentRow.Index).Value = _Red(0)
+                    DG.Item(34, DG.CurrentRow.Index).Value = _Red(1)
+                End If
+            Next
         End If
     End Sub
 
@@ -433,7 +440,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         ' digits and must equal Art_NrIntern exactly.
         For i As Integer = 0 To DG.Rows.Count - 1
             If IsNumeric(DG.Item(4, i).Value) Then
-                M_Bar_Kod = DG.Item(1, i).Value
+                M_Bar_Kod = NotNull(DG.Item(1, i).Value, "")
                 ArtID_Kerko_POS(M_Bar_Kod.PadLeft(6, "0"), i)
             End If
         Next
@@ -508,13 +515,21 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             tvsh = pakic_m_TVSH * qty * Cmimi_sh_DDV / 100
             DG.Item(8, i).Value = tvsh
 
-            ' A quantity of 0 divides 0 by 0, which for Double gives NaN in columns 9 to 13
-            ' instead of throwing.
-            DG.Item(9, i).Value = ((pakic_m_TVSH * qty) - (tvsh)) / (qty)
-            DG.Item(10, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1)
-            DG.Item(11, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * (qty)
-            DG.Item(12, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1) * (qty)
-            DG.Item(13, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1) * (qty) - (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * (qty)
+            ' A quantity of 0 is not divided by: the unit prices in columns 9 and 10 come from the
+            ' net price and the percentage, and columns 11 to 13 are 0.
+            If qty <> 0 Then
+                DG.Item(9, i).Value = ((pakic_m_TVSH * qty) - (tvsh)) / (qty)
+                DG.Item(10, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1)
+                DG.Item(11, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * (qty)
+                DG.Item(12, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1) * (qty)
+                DG.Item(13, i).Value = (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * ((M_Tatimi_Per_produkt / 100) + 1) * (qty) - (((pakic_m_TVSH * qty) - (tvsh)) / (qty)) * (qty)
+            Else
+                DG.Item(9, i).Value = pakic_m_TVSH * (1 - Cmimi_sh_DDV / 100)
+                DG.Item(10, i).Value = pakic_m_TVSH * (1 - Cmimi_sh_DDV / 100) * ((M_Tatimi_Per_produkt / 100) + 1)
+                DG.Item(11, i).Value = 0
+                DG.Item(12, i).Value = 0
+                DG.Item(13, i).Value = 0
+            End If
             DG.Item(14, i).Value = False
             If DDVMK Then
                 DG.Item(15, i).Value = Tabela_Anar.Rows(0)(11)
