@@ -46,6 +46,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             "art.Art_Cmimi_Shumic_DDV, Art_Paket_Sasia, Art_Cmimi_Plan_Furn, Art_Cmim_Shites_Gar, Art_TipCena FROM " & vbTab & "art, " & vbTab & "llojtatimesh   " & _
             "WHERE " & vbTab & "art.Art_ID = @artikulli_id  AND art.Art_Tatim_ID = llojtatimesh.Tatim_ID "
         End If
+        Try
         Konekcioni.Open()
 
         adapter = New MySqlDataAdapter(SelectQuery, Konekcioni)
@@ -54,10 +55,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         adapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         ' Only row 0 is ever read. If the code matches several articles, the rest are ignored.
         adapter.Fill(dt)
-
+        Finally
         ' Closed before the grid is touched, so the connection is not held while the row is filled
         ' and the cost and stock lookups run.
         Konekcioni.Close()
+        End Try
         ' In this mode prices keep separate with-VAT and without-VAT columns, and column 13 holds
         ' the VAT amount. In the Else part every price column takes a single price and column 13
         ' is 0.
@@ -586,10 +588,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         End If
                         DG(23, RowIndx).Value = 0   'Se Sledi Koeficient
                         DG(24, RowIndx).Value = dt.Rows(0)(14)   'Se Sledi Paket Sasija
-                        ' Here column 25 receives the supplier price without VAT, and column 26
-                        ' the one with VAT.
-                        DG(25, RowIndx).Value = dt.Rows(0)(7)   'Orig Kolicina     - BEZ DTM
-                        DG(26, RowIndx).Value = dt.Rows(0)(8)   'Orig Cena Po EDM  - BEZ DTM
+                        ' Here column 25 receives the supplier price with VAT, and column 26
+                        ' the one without VAT.
+                        DG(25, RowIndx).Value = dt.Rows(0)(8)   'Orig Kolicina     - BEZ DTM
+                        DG(26, RowIndx).Value = dt.Rows(0)(7)   'Orig Cena Po EDM  - BEZ DTM
 
                         If My.Settings.Prg_Odluka_NabCeni = 3 Then
                             DG(31, RowIndx).Value = dt.Rows(0)(15)   'AngazNab Rasp Art
