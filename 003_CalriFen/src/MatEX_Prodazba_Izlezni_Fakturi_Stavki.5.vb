@@ -348,7 +348,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 If M_ProdCena_soDDV < M_Gar_cen Then
                     M_ProdCena_soDDV = M_Gar_cen
                     M_ProdCena_bezDDV = M_ProdCena_soDDV / ((M_DDVStapka / 100) + 1)
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (((M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV) * 100)
                 End If
             End If
@@ -360,7 +360,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             M_Plan_Iznos = M_Plan_Cena * M_kolicina
             ' Column 19 holds the service flag. It decides whether column 14 is set.
-            If DG(19, Row).Value = 1 Then
+            If DG(19, Row).Value = 1 OrElse DG(19, Row).Value = True Then
                 DG(14, Row).Value = True
             Else
                 DG(14, Row).Value = False
@@ -453,7 +453,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
           
-            If DG(19, Row).Value = 1 Then
+            If DG(19, Row).Value = 1 OrElse DG(19, Row).Value = True Then
                 DG(14, Row).Value = True
             Else
                 DG(14, Row).Value = False
