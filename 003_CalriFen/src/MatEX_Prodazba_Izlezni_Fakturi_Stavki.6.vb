@@ -127,6 +127,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -143,7 +144,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Else
                 M_DDVStapka = DG.Rows(Row).Cells(15).Value
             End If
-            M_Gar_cen = DG.Rows(Row).Cells(36).Value
+            M_Gar_cen = Funkcionet_Perbashketa.NotNull(Of Object)(DG.Rows(Row).Cells(36).Value, 0)
             If M_Gar_cen <> 0 Then
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -231,6 +232,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -315,6 +317,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -405,6 +408,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End If
             End If
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
