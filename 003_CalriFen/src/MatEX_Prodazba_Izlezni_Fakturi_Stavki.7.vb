@@ -228,7 +228,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             VV_Rabat.Value = V_Rabat
             VV_Plan_Iznos.Value = V_Plan_Iznos
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -265,7 +265,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
         Try
-            Dim connect As New MySqlConnection(My.Settings.DBConnStr)
+            Using connect As New MySqlConnection(My.Settings.DBConnStr)
             connect.Open()
             cmd = New MySqlCommand
             ds.Clear()
@@ -275,6 +275,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             dataadapter.Fill(ds)
 
             connect.Close()
+            End Using
             ' Fields are filled only when exactly one client matches. With zero or several
             ' matches, all Fak_Kupuvac fields keep their previous values.
             If ds.Rows.Count = 1 Then
