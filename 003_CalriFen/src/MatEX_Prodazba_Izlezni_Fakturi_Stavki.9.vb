@@ -29,9 +29,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                              DevIznos As Double, DevKurs As Double, DevValuta As String, Out_Serija As String, Out_RokUpot As String, plan_Cena As Double, plan_Iznos As Double,
                              Klient_ID As Integer, MultiOE As Integer, SubKupuvac As String, Mat_Stavki_Out_Nab_Cena_BezDDV As Double, Mat_Stavki_Out_Nab_Cena_SoDDV As Double)
 
+        Dim DBConnection2 As MySqlConnection = Nothing
         Try
             'Incizo ne Dokument
-            Dim DBConnection2 As New MySqlConnection(My.Settings.DBConnStr)
+            DBConnection2 = New MySqlConnection(My.Settings.DBConnStr)
             Dim MySqlCommand2 As New MySqlCommand
 
             Dim Query As String
@@ -133,6 +134,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ' Any failure only shows a message box and returns normally. The caller cannot tell
             ' that the row was not written.
             MsgBox(ex.ToString)
+        Finally
+            If DBConnection2 IsNot Nothing Then DBConnection2.Dispose()
         End Try
     End Sub
 
@@ -217,8 +220,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                              " FROM	mat_stavki_out WHERE mat_stavki_out.Mat_Stavki_Out_FID = @FID and Mat_Stavki_Out_ProdMesto like @PrMesto " & _
                              " AND Mat_Stavki_Out_DDVStapka = " & _DDVStapka & " AND Mat_Stavki_Out_Usluga = " & _Usluga & " GROUP BY mat_stavki_out.Mat_Stavki_Out_DDVStapka, mat_stavki_out.Mat_Stavki_Out_Usluga; "
         Dim dt As DataTable = New DataTable
+        Dim DBConnection2 As MySqlConnection = Nothing
         Try
-            Dim DBConnection2 As New MySqlConnection(My.Settings.DBConnStr)
+            DBConnection2 = New MySqlConnection(My.Settings.DBConnStr)
             DBConnection2.Open()
 
             Dim MySqlCommand2 As New MySqlCommand(_SQL, DBConnection2)
@@ -237,16 +241,15 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             If dt.Rows.Count > 0 Then
                 ' For type "663552" the net and gross sums change sign and the plan sum does not.
                 If Par_TipDok = "663552" Then
-                    ' CInt rounds to a whole number, half to even: 10.5 becomes 10, 11.5 becomes
-                    ' 12, and 10.4 becomes 10. A NULL sum throws here, and the error ends in the
-                    ' message box below.
-                    _Nab_Iznos_Bez_DDV = CInt(dt.Rows(0).Item(0)) * -1
-                    _Nab_Iznos_So_DDV = CInt(dt.Rows(0).Item(1)) * -1
-                    _Plan_Iznos = CInt(dt.Rows(0).Item(4))
+                    ' CDbl keeps the decimal part of the sums. A NULL sum throws here, and the
+                    ' error ends in the message box below.
+                    _Nab_Iznos_Bez_DDV = CDbl(dt.Rows(0).Item(0)) * -1
+                    _Nab_Iznos_So_DDV = CDbl(dt.Rows(0).Item(1)) * -1
+                    _Plan_Iznos = CDbl(dt.Rows(0).Item(4))
                 Else
-                    _Nab_Iznos_Bez_DDV = CInt(dt.Rows(0).Item(0))
-                    _Nab_Iznos_So_DDV = CInt(dt.Rows(0).Item(1))
-                    _Plan_Iznos = CInt(dt.Rows(0).Item(4))
+                    _Nab_Iznos_Bez_DDV = CDbl(dt.Rows(0).Item(0))
+                    _Nab_Iznos_So_DDV = CDbl(dt.Rows(0).Item(1))
+                    _Plan_Iznos = CDbl(dt.Rows(0).Item(4))
                 End If
             Else
                 _Nab_Iznos_Bez_DDV = 0
@@ -256,6 +259,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If DBConnection2 IsNot Nothing Then DBConnection2.Dispose()
         End Try
     End Sub
 
