@@ -171,8 +171,9 @@ Partial Class Mat_EX_Print_Faktura
         End If
 
         If System.IO.File.Exists(Variables.AppStartup & "\Pecat_" & My.MySettings.Default.Firma_Emri & ".jpg") = True Then
-            Me.pic_Pecat.Value = Image.FromFile(Variables.AppStartup & "\Pecat_" & My.MySettings.Default.Firma_Emri & ".jpg")
-            Me.pic_Pecat_Footer.Value = Image.FromFile(Variables.AppStartup & "\Pecat_" & My.MySettings.Default.Firma_Emri & ".jpg")
+            Dim pecatImg As Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Variables.AppStartup & "\Pecat_" & My.MySettings.Default.Firma_Emri & ".jpg")))
+            Me.pic_Pecat.Value = pecatImg
+            Me.pic_Pecat_Footer.Value = pecatImg
         Else
             Me.pic_Pecat.Value = Nothing
             Me.pic_Pecat_Footer.Value = Nothing
