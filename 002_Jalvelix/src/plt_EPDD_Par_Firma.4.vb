@@ -64,10 +64,10 @@ Partial Public Class plt_EPDD_Par_Firma
         ' A gross amount of zero is rejected, so an entry must carry some gross value before it is
         ' saved.
         If t_bruto.Value = 0 Then
-            t_bruto_regres.Appearance.BackColor = Color.LightSalmon
+            t_bruto.Appearance.BackColor = Color.LightSalmon
             Return False
         Else
-            t_bruto_regres.Appearance.BackColor = Color.White
+            t_bruto.Appearance.BackColor = Color.White
         End If
         If t_trans_smet.Text = Nothing Then
             t_trans_smet.Appearance.BackColor = Color.LightSalmon
