@@ -469,12 +469,11 @@ Partial Public Class plt_EPDD_Par_Firma
                                            dtSmetkat.Rows(k)(1), _
                                            Folio)
 
+                                ' Advances once per written line.
+                                slogr = slogr + 1
                             Next
                         End If
                 End Select
-
-                ' Advances once per account row, whatever its type.
-                slogr = slogr + 1
 
             Next
 
