@@ -76,7 +76,7 @@ Partial Public Class Kooperant_main
                     XMLfile = XMLfile & "         <ppfTaxpayer>" & vbCrLf
                     XMLfile = XMLfile & "         <edb>" & My.Settings.Firma_EDB & "</edb>" & vbCrLf
                     XMLfile = XMLfile & "         </ppfTaxpayer>" & vbCrLf
-                    XMLfile = XMLfile & "         <name>" & My.Settings.Firma_Emri & "</name>" & vbCrLf
+                    XMLfile = XMLfile & "         <name>" & System.Security.SecurityElement.Escape(My.Settings.Firma_Emri & "") & "</name>" & vbCrLf
                     ' The file name takes the first farmer's tax number. With no rows this stays
                     ' empty, the name becomes "E-PDD_.xml" and the file holds only the XML
                     ' declaration.

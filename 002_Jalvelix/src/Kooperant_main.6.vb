@@ -162,7 +162,7 @@ Partial Public Class Kooperant_main
                 sql &= "         <ppfTaxpayer>" & vbNewLine
                 sql &= "         <edb>" & My.Settings.Firma_EDB & "</edb>" & vbNewLine
                 sql &= "         </ppfTaxpayer>" & vbNewLine
-                sql &= "         <name>" & My.Settings.Firma_Emri & "</name>" & vbNewLine
+                sql &= "         <name>" & System.Security.SecurityElement.Escape(My.Settings.Firma_Emri & "") & "</name>" & vbNewLine
                 Klient_Emri = dta.Rows(0).Item(0)
                 ' The company account always gets the "MK" prefix.
                 sql &= "         <pca_bank_account>MK" & My.Settings.Firma_Ziro1 & "</pca_bank_account>" & vbNewLine
