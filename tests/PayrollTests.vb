@@ -469,6 +469,7 @@ Public Class PayrollTests
         Leave(f, "c_subtip")
         Click(f, "btn_snimi")
         Assert.Equal(0L, CLng(Q("SELECT COUNT(*) FROM plt_epdd_pres").Rows(0)(0)))
+        Assert.Equal(Drawing.Color.LightSalmon, Ctl(f, "t_bruto").Appearance.BackColor)
         Ctl(f, "t_bruto").Value = 10000.0
         Leave(f, "t_bruto")
         ' 1008 (other taxable income of employees): 10% tax, no allowance
@@ -480,6 +481,21 @@ Public Class PayrollTests
         Assert.Equal(1000.0, CDbl(saved.Rows(0)(2)))
         Assert.False(String.IsNullOrEmpty(Convert.ToString(saved.Rows(0)(4))))
         Assert.Single(Rows(f, "DG").Where(Function(r) r(1) IsNot Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub E_PDD_tax_order_numbers_each_municipality_line()
+        X("DELETE FROM plt_epdd_pres")
+        X("INSERT INTO plt_g_smetkipridones (Smetki_FirmaID, Smetki_VidSmetka, Smetki_Primatel, Smetki_ZiroSmetka) VALUES (1, 'PREPD', 'УЈП', '100000000063095')")
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        Dim fid = CStr(GetType(Jalvelix.plt_EPDD_Par_Firma).GetField("NewFID", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+        X("INSERT INTO plt_epdd_pres (PDD_FID, PDD_Opstina, PDD_PddIznos) VALUES ('" & fid & "', 1, 1200), ('" & fid & "', 1, 800), ('" & fid & "', 2, 500)")
+        _answer = Sub(d) d.Close()
+        f.Krijo_Nalog_70("12")
+        ' one order a municipality, numbered 1 and 2 within the request
+        Dim lines = Q("SELECT Trz_2SlogRedenBr, Trz_9Iznos FROM plt_g_trezor ORDER BY Trz_9Iznos DESC")
+        Assert.Equal({1, 2}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+        Assert.Equal({2000.0, 500.0}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r(1))).ToArray())
     End Sub
 
     <Fact>
