@@ -499,6 +499,31 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub E_PDD_XML_export_escapes_its_texts_and_reports_only_a_written_file()
+        X("DELETE FROM plt_epdd_pres")
+        X("INSERT INTO plt_epdd_pres (PDD_FID, PDD_Firma_Ime, PDD_FZabeleshka, PDD_FDatumOD, PDD_FDatum_DO, PDD_EMBG, PDD_Ime, PDD_Prezime) VALUES ('x1', 'Алфа & Бета', 'a < b', '2024-01-01', '2024-01-31', '0101980450001', 'Петар', 'Петровски')")
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        f.mbush_DG_Filter("x1")
+        _answer = Sub(d) d.Close()
+        Click(f, "btn_XML")
+        Assert.Empty(_messages)
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        _answer = Sub(d)
+                      Dim owner = d.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                      GetType(FolderBrowserDialog).GetField("selectedPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(owner, dir)
+                      d.DialogResult = DialogResult.OK
+                  End Sub
+        Click(f, "btn_XML")
+        Dim doc As New Xml.XmlDocument
+        doc.Load(dir & "\E-PDD_Алфа & Бета.xml")
+        Assert.Equal("Алфа & Бета", doc.SelectSingleNode("/ujp_ppf_acc_calc/name").InnerText)
+        Assert.Equal("a < b", doc.SelectSingleNode("/ujp_ppf_acc_calc/comment").InnerText)
+        Assert.Single(_messages)
+        IO.Directory.Delete(dir, True)
+    End Sub
+
+    <Fact>
     Public Sub E_PDD_net_entry_before_2019_grosses_up_by_a_ninth()
         Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
         Ctl(f, "c_datado").Value = New Date(2018, 12, 31)
