@@ -151,6 +151,7 @@ Partial Public Class plt_Vraboteni
         Catch myerror As Exception
 
             MsgBox(myerror.ToString)
+            Exit Sub
 
         Finally
             If connection IsNot Nothing Then connection.Close()
@@ -252,6 +253,7 @@ Partial Public Class plt_Vraboteni
         Catch myerror As Exception
 
             MsgBox(myerror.ToString)
+            Exit Sub
 
         Finally
             If connection IsNot Nothing Then connection.Close()
@@ -302,6 +304,7 @@ Partial Public Class plt_Vraboteni
         Catch myerror As Exception
 
             MsgBox(myerror.ToString)
+            Exit Sub
 
         Finally
             If connection IsNot Nothing Then connection.Close()
