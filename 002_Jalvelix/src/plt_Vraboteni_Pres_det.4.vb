@@ -234,12 +234,17 @@ Partial Public Class plt_Vraboteni_Pres_det
             ' 11.111% added on the net side, because 1.1111 * 0.9 is about 1.
             difbrutoNeoa = vkupenbruto - zbirdodback
             difbrutoNeto = difbrutoNeoa - t_prevozar
+            ' Below the 8228 threshold no tax is due and the contributions are 28% of the 19160
+            ' base, as t_Neto_Leave adds them.
+            If difbrutoNeto < 0 Then
+                Me.t_Neto.Value = vkupenbruto - (procBonDopriPIO + procBonDopriZoden + procBonDopriNezvrab + procBonDopriPovr) * 19160 / 100
+                Exit Sub
+            End If
             rezultprocos = difbrutoNeto * procdodeth / 100
             rezultbrutonetodohzajavapribK = (rezultprocos + zbirdodback)
             ' For a gross of 29594.42: 28% = 8286.44, the remainder is 21307.98, the excess is
             ' 13079.98, and 10% of it = 1308.00. So the net is 29594.42 - 9594.44 = 20000
-            ' (rounded). This holds only above the 8228 threshold. Below it, the two directions do
-            ' not round-trip.
+            ' (rounded).
             Me.t_Neto.Value = vkupenbruto - rezultbrutonetodohzajavapribK
 
         Catch ex As Exception
