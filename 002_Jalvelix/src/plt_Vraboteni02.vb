@@ -151,7 +151,7 @@ Partial Public Class plt_Vraboteni
             If DG.Rows.Count > 0 Then
                 ' A row with an empty ID cell clears the form. Any other row loads that employee
                 ' into the form.
-                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) Or DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
+                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) OrElse DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
                     pasterfushat()
                 Else
                     mbush_Fushat(C_firma.Value, DG.Item(0, DG.CurrentRow.Index).Value)
