@@ -269,12 +269,13 @@ Partial Public Class plt_Vraboteni
 
 
                 ' Only the stored code "0050" shows the value as a percent and forces it to 100;
-                ' any other code shows the stored Vrb_Proc_Plac with the unit label "часа".
+                ' any other code shows the stored Vrb_Proc_Plac with the label that c_VidStaz_Leave
+                ' sets for that code.
                 If c_VidStaz.Value = "0050" Then
                     lbl_proc.Text = "%"
                     t_procent.Value = 100
                 Else
-                    lbl_proc.Text = "часа"
+                    c_VidStaz_Leave(Me, EventArgs.Empty)
                     t_procent.Value = dt0.Rows(0).Item(24)
                 End If
 
@@ -303,7 +304,7 @@ Partial Public Class plt_Vraboteni
                 c_BolDataDO.Text = fixdbnull(dt0.Rows(0).Item(35))
                 C_BolOrgan.Value = fixdbnull(dt0.Rows(0).Item(36))
                 c_oznakaZO.Value = fixdbnull(dt0.Rows(0).Item(37))
-                chk_Pres_OD_Bruto.Checked = fixdbnull(dt0.Rows(0).Item(38))
+                chk_Pres_OD_Bruto.Checked = Val(fixdbnull(dt0.Rows(0).Item(38)))
                 cmb_konto_vrab.Value = NotNull(dt0.Rows(0).Item(39), "")
             End If
             DG.Focus()
