@@ -308,6 +308,14 @@ Public Class PayrollTests
         Ctl(d, "t_Neto").Value = 12000.0
         Leave(d, "t_Neto")
         Assert.Contains(_messages, Function(m) m.StartsWith("Минимална плата во РМ"))
+        ' a gross whose 72% stays under 8228 owes no tax: the net is what is left after 28% of the
+        ' 19160 base, as the net side adds it (10000 - 5364.8), on both employee forms
+        Dim v = Open(New Jalvelix.plt_Vraboteni)
+        For Each f As Form In {d, v}
+            Ctl(f, "t_Bruto").Value = 10000.0
+            Leave(f, "t_Bruto")
+            Assert.Equal(4635.0, Math.Round(CDbl(Ctl(f, "t_Neto").Value)))
+        Next
     End Sub
 
     <Fact>
