@@ -124,7 +124,7 @@ Partial Module Funkcionet_Perbashketa
                 Dim dtSaldo As New DataTable
                 Try
 
-                    Dim mySqlConnectionT As New MySqlConnection(My.Settings.DBConnStr)
+                    Using mySqlConnectionT As New MySqlConnection(My.Settings.DBConnStr)
                     mySqlConnectionT.Open()
                     Dim cmdT As New MySqlCommand
                     dtSaldo.Clear()
@@ -133,6 +133,7 @@ Partial Module Funkcionet_Perbashketa
                     AdaptertT.SelectCommand.Parameters.AddWithValue("@Klient_Id", Klient_Id & "%")
                     AdaptertT.Fill(dtSaldo)
                     mySqlConnectionT.Close()
+                    End Using
                 Catch ex As Exception
                     Throw
 
@@ -327,8 +328,10 @@ Partial Module Funkcionet_Perbashketa
             conn = New MySqlConnection(My.Settings.DBConnStr)
             cmd = New MySqlCommand("SELECT firma.Firma_Logo_Memo FROM firma WHERE firma.Firma_ID = 1", conn)
 
+            Using conn
             conn.Open()
             reader = cmd.ExecuteReader
+            Using reader
             reader.Read()
 
             ' This uses the same sizing as SqlBlob2File. An empty blob gives ReDim Buffer(-1), and
@@ -336,11 +339,15 @@ Partial Module Funkcionet_Perbashketa
             ReDim Buffer(CInt(reader.GetBytes(Index, 0, Nothing, 0, Integer.MaxValue) - 1)) 'make room 
             reader.GetBytes(Index, 0, Buffer, 0, Buffer.Length) 'grab the file 
             reader.Close()
+            End Using
             conn.Close()
+            End Using
 
             FS = New FileStream(DestFilePath, FileMode.Create, FileAccess.Write)
+            Using FS
             FS.Write(Buffer, 0, Buffer.Length)   ' Write Buffer To BlobFile 
             FS.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -358,8 +365,10 @@ Partial Module Funkcionet_Perbashketa
             conn = New MySqlConnection(My.Settings.DBConnStr)
             cmd = New MySqlCommand("SELECT firma.Firma_Logo_Pecat FROM firma WHERE firma.Firma_ID = 1", conn)
 
+            Using conn
             conn.Open()
             reader = cmd.ExecuteReader
+            Using reader
             reader.Read()
 
             ' This uses the same sizing as SqlBlob2File. Any failure is swallowed, so callers
@@ -367,11 +376,15 @@ Partial Module Funkcionet_Perbashketa
             ReDim Buffer(CInt(reader.GetBytes(Index, 0, Nothing, 0, Integer.MaxValue) - 1)) 'make room 
             reader.GetBytes(Index, 0, Buffer, 0, Buffer.Length) 'grab the file 
             reader.Close()
+            End Using
             conn.Close()
+            End Using
 
             FS = New FileStream(DestFilePath, FileMode.Create, FileAccess.Write)
+            Using FS
             FS.Write(Buffer, 0, Buffer.Length)   ' Write Buffer To BlobFile 
             FS.Close()
+            End Using
         Catch ex As Exception
 
         End Try
