@@ -302,6 +302,8 @@ Partial Module Funkcionet_Perbashketa
             MyConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            MyConnection.Dispose()
         End Try
     End Sub
     ''' <summary>
