@@ -313,7 +313,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Т", Chr(210))
 
         result = converted
-        converted = result.Replace("GJ", Chr(141))
+        converted = result.Replace(Chr(195) & Chr(163), Chr(141))
 
         result = converted
         converted = result.Replace("Ѓ", Chr(141))
@@ -349,7 +349,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Ч", Chr(215))
 
         result = converted
-        converted = result.Replace("XH", Chr(143))
+        converted = result.Replace("X" & Chr(213), Chr(143))
 
         result = converted
         converted = result.Replace("Џ", Chr(143))
