@@ -225,7 +225,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("N", "Н")
         original_1 = source
 
-        source = original_1.Replace("NJ", "Њ")
+        source = original_1.Replace("НЈ", "Њ")
         original_1 = source
 
         source = original_1.Replace("O", "О")
@@ -243,7 +243,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("T", "Т")
         original_1 = source
 
-        source = original_1.Replace("GJ", "Ѓ")
+        source = original_1.Replace("ГЈ", "Ѓ")
         original_1 = source
 
         source = original_1.Replace("U", "У")
@@ -262,7 +262,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Ç", "Ч")
         original_1 = source
 
-        source = original_1.Replace("XH", "Џ")
+        source = original_1.Replace("XХ", "Џ")
         original_1 = source
 
         source = original_1.Replace("ZH", "Ж")
@@ -434,10 +434,10 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Н", Chr(205))
         original_1 = source
 
-        source = original_1.Replace("NJ", Chr(140))
+        source = original_1.Replace(Chr(205) & Chr(163), Chr(140))
         original_1 = source
 
-        source = original_1.Replace("Њ", Chr(202))
+        source = original_1.Replace("Њ", Chr(140))
         original_1 = source
 
         source = original_1.Replace("O", Chr(206))
@@ -470,7 +470,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Т", Chr(210))
         original_1 = source
 
-        source = original_1.Replace("GJ", Chr(141))
+        source = original_1.Replace(Chr(195) & Chr(163), Chr(141))
         original_1 = source
 
         source = original_1.Replace("Ѓ", Chr(141))
@@ -506,7 +506,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Ч", Chr(215))
         original_1 = source
 
-        source = original_1.Replace("XH", Chr(143))
+        source = original_1.Replace("X" & Chr(213), Chr(143))
         original_1 = source
 
         source = original_1.Replace("Џ", Chr(143))
@@ -863,7 +863,7 @@ Partial Module Funkcionet_Perbashketa
     Public Sub Delete_Promet_Out(ByVal FID As String, ByVal MatProm_ProdMesto As String)
         Try
 
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm As New MySqlCommand
             Dim sql As String
             sql = "DELETE FROM mat_promet " & _
@@ -877,6 +877,7 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
         End Try
     End Sub
