@@ -481,23 +481,25 @@ Partial Module Funkcionet_Perbashketa
 
         dsTabela.Clear() 'Clear dataset (table) before filing
         Dim SqlStr As String
-        ' Quantities are summed per date, but each date's price comes from a single row of that
-        ' date's group, so one day's purchases at different prices count at one price. The year
-        ' check compares YEAR() with Godina as text.
+        ' Quantities are summed per date and price, so one day's purchases at different prices
+        ' each count at their own price. The year check compares YEAR() with Godina as text.
         SqlStr = "SELECT Mat_ST_IN_Datum AS datum, Sum(Mat_ST_IN_Kol) AS Vlez, Mat_ST_IN_KEdinCenBezDDV AS NabCena, Mat_ST_IN_KEdinCenaSoDDV " & _
         "FROM mat_stavki_in " & _
         "WHERE  Mat_ST_IN_Sifra = @Sifraart AND Mat_ST_IN_Pr1 LIKE CONCAT(@ProdMesto, '%') AND YEAR(Mat_ST_IN_Datum) = '" & _
         Godina & "' " & _
-        "GROUP BY mat_stavki_in.Mat_ST_IN_Datum " & _
+        "GROUP BY mat_stavki_in.Mat_ST_IN_Datum, mat_stavki_in.Mat_ST_IN_KEdinCenBezDDV " & _
         "ORDER BY mat_stavki_in.Mat_ST_IN_DataTimeRec"
 
 
+        Try
         cn.Open() ' open connection
         da = New MySqlDataAdapter(SqlStr, cn)
         da.SelectCommand.Parameters.AddWithValue("@Sifraart", Sifraart)
         da.SelectCommand.Parameters.AddWithValue("@ProdMesto", ProdMesto)
         da.Fill(dsTabela)
-        cn.Close() 'END disconnect from DB
+        Finally
+            cn.Close() 'END disconnect from DB
+        End Try
 
         Dim Vkupno_Nab_Cena As Double = 0
         Dim Vkupno_Vlez_Cena As Double = 0
@@ -590,12 +592,15 @@ Prekini:
                 " ORDER BY mat_stavki_out.Mat_Stavki_Out_DateTimeRec )" & _
                 ") AS A " & _
                " ORDER BY a.datum ASC "
+        Try
         cn.Open() ' open connection
         da = New MySqlDataAdapter(SqlStr, cn)
         da.SelectCommand.Parameters.AddWithValue("@Sifraart", Sifraart)
         da.SelectCommand.Parameters.AddWithValue("@ProdMesto", ProdMesto)
         da.Fill(dsTabela)
-        cn.Close() 'END disconnect from DB
+        Finally
+            cn.Close() 'END disconnect from DB
+        End Try
 
         Dim Vkupno_Nab_Cena As Double = 0
         Dim Vkupno_Vlez_Cena As Double = 0
