@@ -47,6 +47,7 @@ Partial Module Funkcionet_Perbashketa
             End Try
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
 
         ' MAX over no matching rows still returns one row holding NULL. That NULL means no
