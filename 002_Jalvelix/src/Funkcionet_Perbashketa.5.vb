@@ -122,7 +122,7 @@ Partial Module Funkcionet_Perbashketa
         Dim sql As String = " DELETE FROM mat_promet WHERE MatProm_FID=@FID and  MatProm_ProdMesto = @ProdMesto"
         Dim cmd2 As New MySql.Data.MySqlClient.MySqlCommand
         Try
-            Dim dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             dbConn2.Open()
 
             With cmd2
@@ -134,6 +134,7 @@ Partial Module Funkcionet_Perbashketa
             End With
 
             dbConn2.Close()
+            End Using
         Catch ex As Exception
             Throw
         End Try
@@ -145,7 +146,7 @@ Partial Module Funkcionet_Perbashketa
         Dim sql As String = " DELETE FROM mat_promet WHERE MatProm_ID= @ID"
         Dim cmd2 As New MySql.Data.MySqlClient.MySqlCommand
         Try
-            Dim dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using dbConn2 As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             dbConn2.Open()
             With cmd2
                 .CommandText = sql
@@ -155,6 +156,7 @@ Partial Module Funkcionet_Perbashketa
             End With
 
             dbConn2.Close()
+            End Using
         Catch ex As Exception
             Throw
         End Try
