@@ -281,10 +281,8 @@ Partial Module Funkcionet_Perbashketa
                 If IsDBNull(DtKartelaJson.Rows(0).Item(0)) = True Then
                     Return 0
                 Else
-                    ' CInt rounds the sum to a whole number with banker's rounding before it is
-                    ' returned as Double. For example, 1800.50 becomes 1800 and 1801.50 becomes
-                    ' 1802.
-                    Rezultati = CInt(DtKartelaJson.Rows(0).Item(0))
+                    ' The balance keeps its decimals.
+                    Rezultati = CDbl(DtKartelaJson.Rows(0).Item(0))
                     Return Rezultati
                 End If
             Else
@@ -349,7 +347,7 @@ Partial Module Funkcionet_Perbashketa
                     If IsDBNull(DtKartelaJson.Rows(0).Item(0)) = True Then
                         Return 0
                     Else
-                        Rezultati = CInt(DtKartelaJson.Rows(0).Item(4))
+                        Rezultati = CDbl(DtKartelaJson.Rows(0).Item(4))
                         Return Rezultati
                     End If
                 Else
@@ -390,9 +388,9 @@ Partial Module Funkcionet_Perbashketa
                     If IsDBNull(DtKartelaJson.Rows(0).Item(0)) = True Then
                         Return 0
                     Else
-                        ' As above, only the Saldo of the lowest matching analytic ID is returned.
-                        ' It is rounded to a whole number by CInt.
-                        rezultati = CInt(DtKartelaJson.Rows(0).Item(4))
+                        ' As above, only the Saldo of the lowest matching analytic ID is returned,
+                        ' with its decimals.
+                        rezultati = CDbl(DtKartelaJson.Rows(0).Item(4))
                         Return rezultati
                     End If
 
