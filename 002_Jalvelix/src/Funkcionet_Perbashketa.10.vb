@@ -51,9 +51,10 @@ Partial Module Funkcionet_Perbashketa
             End Using
 
             ' FileMode.Create overwrites an existing file at this path.
-            Dim fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+            Using fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             fs.Write(arrImage, 0, arrImage.Length)
             fs.Close()
+            End Using
 
         Catch ex As Exception
         End Try
@@ -86,9 +87,10 @@ Partial Module Funkcionet_Perbashketa
             con.Close()
             End Using
 
-            Dim fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
+            Using fs As New System.IO.FileStream(DestFilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
             fs.Write(arrImage, 0, arrImage.Length)
             fs.Close()
+            End Using
 
         Catch ex As Exception
         End Try

@@ -378,9 +378,10 @@ Partial Module Funkcionet_Perbashketa
             CN.Close()
 
             ' FileMode.Create overwrites any existing file at DestFilePath.
-            Dim fs As New FileStream(DestFilePath, FileMode.Create, FileAccess.Write)
+            Using fs As New FileStream(DestFilePath, FileMode.Create, FileAccess.Write)
             fs.Write(Logo, 0, Logo.Length)
             fs.Close()
+            End Using
         Catch ex As Exception
 
         Finally
