@@ -265,7 +265,7 @@ Partial Module Funkcionet_Perbashketa
         End If
 
         Try
-            Dim connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using connection As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim dt As DataTable = New DataTable
             connection.Open()
 
@@ -279,6 +279,7 @@ Partial Module Funkcionet_Perbashketa
 
             connection.Close()
             _value = NotNull(dt.Rows(0).Item(0), "")
+            End Using
         Catch ex As Exception
         End Try
 
@@ -413,8 +414,8 @@ Partial Module Funkcionet_Perbashketa
         End Try
 
         ' MAX over no matching rows still returns one row holding NULL, which maps to 1. After a
-        ' failed query the table has no rows, so indexing row 0 throws to the caller.
-        If IsDBNull(dt.Rows(0).Item(0)) Then
+        ' failed query the table has no rows, which maps to 1 too.
+        If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CType(dt.Rows(0).Item(0), Integer) + 1
@@ -523,7 +524,7 @@ Partial Module Funkcionet_Perbashketa
 
         End Try
 
-        If IsDBNull(dt.Rows(0).Item(0)) Then
+        If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CType(dt.Rows(0).Item(0), Integer) + 1
@@ -560,7 +561,7 @@ Partial Module Funkcionet_Perbashketa
 
         End Try
 
-        If IsDBNull(dt.Rows(0).Item(0)) Then
+        If dt.Rows.Count = 0 OrElse IsDBNull(dt.Rows(0).Item(0)) Then
             Return 1
         Else
             Return CType(dt.Rows(0).Item(0), Integer) + 1
