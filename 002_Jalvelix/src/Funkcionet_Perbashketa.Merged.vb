@@ -71,7 +71,7 @@ Partial Module Funkcionet_Perbashketa
             ' The server comes from the Prg_* settings, not from the DBConnStr that the local
             ' routines use. The port is fixed at 3306 whatever server the settings name.
             Dim source As String = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
-            Dim SQLconnection As New MySqlConnection(source)
+            Using SQLconnection As New MySqlConnection(source)
 
             Dim SQLcommand As New MySqlCommand
             Dim query As String
@@ -295,6 +295,7 @@ Partial Module Funkcionet_Perbashketa
                 .ExecuteNonQuery()
             End With
             SQLconnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
 
@@ -309,7 +310,7 @@ Partial Module Funkcionet_Perbashketa
         Dim query As String
         query = "TRUNCATE TABLE mat_stavki_out;"
         Dim SQLcommand As New MySqlCommand
-        Dim SQLconnection As MySqlConnection
+        Dim SQLconnection As MySqlConnection = Nothing
         Try
             SQLconnection = New MySqlConnection(My.Settings.DBConnStr)
             SQLconnection.Open()
@@ -322,6 +323,8 @@ Partial Module Funkcionet_Perbashketa
         Catch ex As Exception
             MsgBox(ex.ToString)
 
+        Finally
+            If SQLconnection IsNot Nothing Then SQLconnection.Dispose()
         End Try
     End Sub
 
