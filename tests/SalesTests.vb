@@ -2531,11 +2531,29 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' The average purchase price that the invoices carry: two purchases of one day at different
+    ' prices each count at their own price.
+    <Fact>
+    Public Sub AveragePurchasePriceWeighsEachPriceOfADay()
+        Try
+            Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_Datum, Mat_ST_IN_DataTimeRec) VALUES ('99902', 'T9103', 10, 2.5, '2021-03-01', '2021-03-01 08:00:00'), ('99902', 'T9103', 30, 3, '2021-03-01', '2021-03-01 09:00:00')")
+            Assert.Equal(2.875, Jalvelix.Funkcionet_Perbashketa.Prosecna_Nabavna_Cena("T9103", "99902", 2021))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = 'T9103'")
+        End Try
+    End Sub
+
     ' The Cyrillic copies of names on invoices: Latin letter pairs first, case kept.
     <Fact>
     Public Sub LatinNamesGetTheirCyrillicCopy()
         Assert.Equal("Љубљана Скопје ЏЏ", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Ljubljana Skopje DŽDž"))
         Assert.Equal("Ѓорѓи Ќосе 12", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Gjorgji Kjose 12"))
+    End Sub
+
+    ' The names that go to the fiscal printer: the Latin letter pairs NJ, GJ and XH become one letter.
+    <Fact>
+    Public Sub LatinLetterPairsGoToTheFiscalPrinterAsOneLetter()
+        Assert.Equal("КОЊАК ЃУБРЕ ЏЕМПЕР", Jalvelix.Funkcionet_Perbashketa.david_char_convert("Konjak Gjubre Xhemper"))
     End Sub
 
 End Class
