@@ -333,7 +333,11 @@ Public Class Jalvelix_New_Start
                 .WindowStyle = ProcessWindowStyle.Normal
             End With
         End If
-        notepadProcess.Start()
+        Try
+            notepadProcess.Start()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Public Function Admin_logini(ByVal passwordi As String) As Byte
         Dim SQL As String
