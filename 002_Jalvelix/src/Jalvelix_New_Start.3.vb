@@ -338,6 +338,7 @@ Partial Public Class Jalvelix_New_Start
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -371,6 +372,7 @@ Partial Public Class Jalvelix_New_Start
             End If
             ConnDB.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ConnDB.Dispose()
         End Try

@@ -30,7 +30,11 @@ Partial Public Class Jalvelix_New_Start
                 .WindowStyle = ProcessWindowStyle.Normal
             End With
         End If
-        proc.Start()
+        Try
+            proc.Start()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Sub anydesk()
         Dim proc As New Process
@@ -45,7 +49,11 @@ Partial Public Class Jalvelix_New_Start
                 .WindowStyle = ProcessWindowStyle.Normal
             End With
         End If
-        proc.Start()
+        Try
+            proc.Start()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     Sub kontrollo_Sint(ByVal SIntetika As String)
         Try

@@ -572,26 +572,26 @@ Partial Public Class Jalvelix_New_Start
             ' well.
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "RES" Then
 
-                Dim conn As New MySqlConnection(My.Settings.DBConnStr)
-                conn.Open()
+                Using conn As New MySqlConnection(My.Settings.DBConnStr)
+                    conn.Open()
 
-                Dim cmd As New MySqlCommand
+                    Dim cmd As New MySqlCommand
 
-                dtPar.Clear()
-                Dim da As New MySqlDataAdapter(sSQL, conn)
-                da.Fill(dtPar)
-                conn.Close()
+                    dtPar.Clear()
+                    Dim da As New MySqlDataAdapter(sSQL, conn)
+                    da.Fill(dtPar)
+                End Using
 
             Else
 
-                Dim cn As New MySqlConnection(konstr)
-                cn.Open()
-                Dim cmd As New MySqlCommand
+                Using cn As New MySqlConnection(konstr)
+                    cn.Open()
+                    Dim cmd As New MySqlCommand
 
-                dtPar.Clear()
-                Dim da As New MySqlDataAdapter(sSQL, cn)
-                da.Fill(dtPar)
-                cn.Close()
+                    dtPar.Clear()
+                    Dim da As New MySqlDataAdapter(sSQL, cn)
+                    da.Fill(dtPar)
+                End Using
 
             End If
         Catch ex As Exception
@@ -656,42 +656,41 @@ Partial Public Class Jalvelix_New_Start
                                   "", Memo, False) = Windows.Forms.DialogResult.Cancel Then Return
 
 
-        ' Any exception from the insert or the following reload is discarded without a message. On
-        ' failure the user gets no feedback, and the list may or may not have been reloaded.
+        ' Any exception from the insert or the following reload is shown to the user.
         Try
 
             ' Only DIC and DICX insert through DBConnStr; every other program type, RES included,
             ' goes through konstr. memo_ID is not supplied, so its value comes from the prg_memo
             ' column definition.
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Then
-                Dim con As New MySqlConnection(My.Settings.DBConnStr)
-                Dim cmd As New MySqlCommand
-                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
+                Using con As New MySqlConnection(My.Settings.DBConnStr)
+                    Dim cmd As New MySqlCommand
+                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
 
-                con.Open()
-                With cmd
-                    .CommandText = sSQL
-                    .Connection = con
-                    ' The memo text goes in as a parameter, so quotes or SQL keywords typed by the
-                    ' user are stored as plain text.
-                    .Parameters.AddWithValue("@memo_memo", Memo)
-                    .ExecuteNonQuery()
-                End With
-                con.Close()
+                    con.Open()
+                    With cmd
+                        .CommandText = sSQL
+                        .Connection = con
+                        ' The memo text goes in as a parameter, so quotes or SQL keywords typed by the
+                        ' user are stored as plain text.
+                        .Parameters.AddWithValue("@memo_memo", Memo)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
             Else
-                Dim cn As New MySqlConnection(konstr)
-                Dim cmd As New MySqlCommand
+                Using cn As New MySqlConnection(konstr)
+                    Dim cmd As New MySqlCommand
 
-                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
+                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
 
-                cn.Open()
-                With cmd
-                    .CommandText = sSQL
-                    .Connection = cn
-                    .Parameters.AddWithValue("@memo_memo", Memo)
-                    .ExecuteNonQuery()
-                End With
-                cn.Close()
+                    cn.Open()
+                    With cmd
+                        .CommandText = sSQL
+                        .Connection = cn
+                        .Parameters.AddWithValue("@memo_memo", Memo)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
 
             End If
 
@@ -701,7 +700,7 @@ Partial Public Class Jalvelix_New_Start
             Mbush_Memo()
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
 
