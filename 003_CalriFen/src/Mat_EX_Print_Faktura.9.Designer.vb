@@ -270,7 +270,7 @@ Partial Class Mat_EX_Print_Faktura
             Me.PicMemo.Visible = True
 
             If System.IO.File.Exists(Variables.AppStartup & "\MemoLogo_" & My.MySettings.Default.Firma_Emri & ".jpg") = True Then
-                Me.PicMemo.Value = Image.FromFile(Variables.AppStartup & "\MemoLogo_" & My.MySettings.Default.Firma_Emri & ".jpg")
+                Me.PicMemo.Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Variables.AppStartup & "\MemoLogo_" & My.MySettings.Default.Firma_Emri & ".jpg")))
             End If
 
             Me.PicMemo.Height = New Telerik.Reporting.Drawing.Unit(My.Settings.Prg_Print_Memo_Fakt_Cm, Telerik.Reporting.Drawing.UnitType.Cm)
@@ -281,7 +281,7 @@ Partial Class Mat_EX_Print_Faktura
             Me.PicMemo.Visible = False
 
             If System.IO.File.Exists(Variables.AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg") = True Then
-                Me.PictureBox1.Value = Image.FromFile(Variables.AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")
+                Me.PictureBox1.Value = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Variables.AppStartup & "\" & My.MySettings.Default.Firma_Emri & ".jpg")))
 
             End If
         End If
