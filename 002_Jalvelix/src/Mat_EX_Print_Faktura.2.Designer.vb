@@ -370,7 +370,7 @@ Partial Class Mat_EX_Print_Faktura
         formattingRule4.Style.Visible = False
         Me.t_art_serija.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
         Me.t_art_serija.Format = ""
-        Me.t_art_serija.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(26.999998092651367R), Telerik.Reporting.Drawing.Unit.Mm(4.736992835998535R))
+        Me.t_art_serija.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Mm(55.0R), Telerik.Reporting.Drawing.Unit.Mm(4.736992835998535R))
         Me.t_art_serija.Name = "t_art_serija"
         Me.t_art_serija.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(30.997997283935547R), Telerik.Reporting.Drawing.Unit.Mm(3.7410242557525635R))
         Me.t_art_serija.Style.Font.Bold = False
