@@ -456,6 +456,7 @@ Public Class Jalvelix_New_Start_ObveLix
             End If
             cnn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             cnn.Close()
         End Try
