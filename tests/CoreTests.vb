@@ -141,6 +141,25 @@ Public Class CoreTests
         End Using
     End Sub
 
+    ' Login with the database out of reach: the user is told, and the PIN stays for another try.
+    <Fact>
+    Public Sub LoginTellsWhenTheDatabaseCannotBeReached()
+        OnUi(Sub()
+                 Jalvelix.My.Settings.Reset()
+                 Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+                 Dim answers As New Answers()
+                 Dim login As New Jalvelix.Jalvelix_Start_Login()
+                 login.t_Pass.Text = "4321"
+                 login.logini()
+                 answers.Stop()
+                 Jalvelix.My.Settings.Reset()
+                 Assert.Equal(1, answers.Messages.Count)
+                 Assert.Equal("4321", login.t_Pass.Text)
+                 Assert.NotEqual(DialogResult.Yes, login.DialogResult)
+                 login.Dispose()
+             End Sub)
+    End Sub
+
     ' Switching user (RB89): the ribbon falls back to the login tab, the new user's login brings the
     ' edition back and the status bar names the new user (RB88 logs in again the same way).
     <Fact>
@@ -295,6 +314,21 @@ Public Class CoreTests
                  Assert.False(s.LBFin.Enabled)
                  Assert.Equal(Telerik.WinControls.ElementVisibility.Hidden, s.RibbonTab6.Visibility)
                  s.Dispose()
+             End Sub)
+    End Sub
+
+    ' Remote support (RB91) when the tool is not installed at its path: a message, not an exception
+    ' out of the button.
+    <Fact>
+    Public Sub RemoteSupportWithoutTheToolTellsTheUser()
+        OnUi(Sub()
+                 Jalvelix.My.Settings.Reset()
+                 Dim answers As New Answers()
+                 Dim w As New Jalvelix.Jalvelix_New_Start()
+                 w.RadButtonElement91.PerformClick()
+                 answers.Stop()
+                 Assert.Equal(1, answers.Messages.Count)
+                 w.Dispose()
              End Sub)
     End Sub
 
