@@ -147,14 +147,16 @@ Public Class MatEX_Fiscal_Izveshtaj
 
                 Dim ecr As Accent.Ecr.Ecr
 
-                ' Case 3 has no Try, so any error from this branch reaches btn_stavki_Click.
+                ' Case 3 has no Catch, so any error from this branch reaches btn_stavki_Click.
                 ecr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                 ecr.OpenPort()
 
-                ecr.WriteCommand(&H45, "X" & vbTab)
-
-                ecr.ClosePort()
+                Try
+                    ecr.WriteCommand(&H45, "X" & vbTab)
+                Finally
+                    ecr.ClosePort()
+                End Try
 
             Case 7
                 Dim ecr As Accent.Ecr.Ecr
