@@ -66,8 +66,7 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
     ''' <summary>
     ''' Sends the short-report command for the configured model. Serial models use command 79 and
     ''' the file model uses the prefix "7O". print_Detalen uses 94 and "7^" in the same places, so
-    ''' change each pair together. Errors are shown as a message box and not rethrown, except on the
-    ''' Razvigorec branch.
+    ''' change each pair together. Errors are shown as a message box and not rethrown.
     ''' </summary>
     Public Sub print_Skraten(ByVal OdData As Date, ByVal dodata As Date)
         Select Case My.Settings.Fiskalna_tip
@@ -170,17 +169,26 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
                     End Select
                 End Try
             ' This model takes the dates from the two editors, not from the parameters, so dates
-            ' passed in by other callers are ignored here. There is no Try, so an exception
-            ' reaches b_prodolzi_Click, and the dialog then does not close.
+            ' passed in by other callers are ignored here. Errors are shown as a message box, as
+            ' on the other branches.
             Case 5 '5 Razvigorec
-                Dim port As Integer
-                port = My.Settings.Fiskalna_ComPort
-                Dim [myClass] As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(port)
-                Dim vOd As Date
-                Dim vDo As Date
-                vOd = CDate(c_od.Value)
-                vDo = CDate(c_do.Value)
-                [myClass].Izvestaj_Periodicen(vOd, vDo)
+                Try
+                    Dim port As Integer
+                    port = My.Settings.Fiskalna_ComPort
+                    Dim [myClass] As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(port)
+                    Dim vOd As Date
+                    Dim vDo As Date
+                    vOd = CDate(c_od.Value)
+                    vDo = CDate(c_do.Value)
+                    [myClass].Izvestaj_Periodicen(vOd, vDo)
+                Catch ex As Exception
+                    Select Case _gjuha()
+                        Case "mk"
+                            MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                        Case "sq"
+                            MsgBox("Ju lutemi kontrolloni aparatin fiskal, Ndodhi ndonjë gabim ,  Kabli , COM porti ", MsgBoxStyle.Critical, "KUJDES !!!!")
+                    End Select
+                End Try
             Case 3 '3 Daisy
                 Dim myComm As Accent.Ecr.Ecr = Nothing
                 Try
