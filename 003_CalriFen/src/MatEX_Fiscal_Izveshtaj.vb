@@ -140,8 +140,17 @@ Public Class MatEX_Fiscal_Izveshtaj
                 ' This driver takes the bare port number instead of a "COM" string, and
                 ' Fiskalna_Speed is not passed.
                 Dim COM_PORTI As Integer = My.Settings.Fiskalna_ComPort
-                Dim NovaFiskalna As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(COM_PORTI)
-                NovaFiskalna.Izvestaj_X(Date.MinValue, Date.MinValue)
+                Try
+                    Dim NovaFiskalna As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(COM_PORTI)
+                    NovaFiskalna.Izvestaj_X(Date.MinValue, Date.MinValue)
+                Catch ex As Exception
+                    Select Case _gjuha()
+                        Case "mk"
+                            MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                        Case "sq"
+                            MsgBox("Ju lutemi kontrolloni aparatin fiskal, Ndodhi ndonjë gabim ,  Kabli , COM porti ", MsgBoxStyle.Critical, "KUJDES !!!!")
+                    End Select
+                End Try
 
             Case 3
 
