@@ -103,13 +103,13 @@ Public Class MatEX_Fiscal_Izv_Po_Art
     ''' </summary>
     Public Sub mbush_DG_Filter_User(useri As Integer)
         DG.Rows.Clear()
+        Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
         ' The article name comes from art through an inner join on the code, so sales whose code
         ' has no art row are left out. The price is the stored ProCenaSoDDV. SQL column 6 is never
         ' read, because the grid recomputes the total from columns 4 and 5.
         Dim s As String = "SELECT Mat_Stavki_Out_Kasa_ProdMesto, CONCAT(User_Emri, ' ' , User_Mbiemri), Mat_Stavki_Out_Kasa_Sifra, CONCAT(art.Art_Emri, ' ' , IFNULL(art.Art_Model,'')), Sum(Mat_Stavki_Out_Kasa_Kolicina), Mat_Stavki_Out_Kasa_ProCenaSoDDV,  Sum(Mat_Stavki_Out_Kasa_Kolicina) * Mat_Stavki_Out_Kasa_ProCenaSoDDV, Mat_Stavki_Out_Kasa_Save, Mat_Stavki_Out_Kasa_Art_Opis FROM mat_stavki_out_kasa , prg_user, art WHERE  Mat_Stavki_Out_Kasa_User = prg_user.User_ID and Mat_Stavki_Out_Kasa_Sifra = Art_NrIntern AND  Mat_Stavki_Out_Kasa_User = " & useri & " AND Mat_Stavki_Out_Kasa_ProdMesto = @ProdMesto GROUP BY Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_Naziv, Mat_Stavki_Out_Kasa_ProCenaSoDDV, Mat_Stavki_Out_Kasa_Save, Mat_Stavki_Out_Kasa_Art_Opis"
 
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myTable As New DataTable
             Dim SQD As MySqlDataAdapter
             myConnection.Open()
@@ -154,6 +154,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
             t_Vkupno.Value = mbushgjithsejt()
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            myConnection.Close()
         End Try
     End Sub
 
@@ -523,8 +525,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
                                        IN_PDDVIznosIzlez As Double, IN_FID As String, IN_VI As Char, IN_User As String, IN_DataTimeRec As Date, Mat_Oprema As Byte,
                                        Mat_Uslugi As Byte, IN_Rokdena As Integer, dataora As String, IN_Plateno As Byte, IN_DobDDV As Byte, IN_EmriART As String, IN_Troshak As Double)
         Dim s As String
+        Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
         Try
-            Dim myConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim myCommand As New MySqlCommand
             s = "INSERT INTO mat_stavki_in ( Mat_ST_IN_TipDok, Mat_ST_IN_Pr1, Mat_ST_IN_Pr2, Mat_ST_IN_Pr3, Mat_ST_IN_Dobavuvac,  Mat_ST_IN_BrDok, Mat_ST_IN_BrFaktura, Mat_ST_IN_Osnovica5, Mat_ST_IN_Osnovica18, Mat_ST_IN_Osnovica0, " &
                   " Mat_ST_IN_Datum, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_EdMera, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, " &
@@ -599,6 +601,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+        Finally
+            myConnection.Close()
         End Try
 
     End Sub
