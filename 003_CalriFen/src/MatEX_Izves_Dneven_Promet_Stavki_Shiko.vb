@@ -131,7 +131,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         " AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Datum like '" & Format(PDatum, "yyyy-MM-dd") & "%' " & _
         " and mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save = " & SmetSave & ";"
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -149,6 +149,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
             Else
                 Return False
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -263,7 +264,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataSet
             Dim Query As String
@@ -360,6 +361,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
 
             DG.Focus()
 
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -762,7 +764,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -809,6 +811,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -838,7 +841,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -884,6 +887,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -915,7 +919,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -961,6 +965,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
