@@ -186,6 +186,32 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub A_razvigorec_printer_that_fails_shows_the_printer_message_and_the_fiscal_dialogs_close()
+        ' fiscal.log made a folder: the Razvigorec stand-in cannot write, as a printer that doesn't answer.
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Directory.CreateDirectory(log)
+        Dim kultura = Threading.Thread.CurrentThread.CurrentUICulture
+        Try
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk")
+            Postavi("Fiskalna_tip", 5) : Postavi("Fiskalna_ComPort", 3)
+            Dim i = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Izveshtaj)()
+            Klik(i, "btn_stavki")
+            Dim s = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Skraten_Izveshtaj)(Sub(f) f.Par_llojforme = "Skraten")
+            Klik(s, "b_prodolzi")
+            Dim v = Otvori(Of Global.Jalvelix.MatEX_Fiscal_SluzbenVlezPari)()
+            Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(v, "t_iznos").Value = 1500
+            Klik(v, "btn_prodolzi")
+            Assert.False(i.Visible Or s.Visible Or v.Visible)
+            Assert.Equal(3, Poraki.Count)
+            Assert.All(Poraki, Sub(p) Assert.StartsWith("Проблеми со фискалниот апарат", p))
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = kultura
+            Directory.Delete(log)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Change_and_card_split_are_computed_and_a_card_above_the_total_is_refused()
         Postavi("Firma_RumbDec", "2")
         Dim k = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
