@@ -128,14 +128,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
 
         Dim TabelaPagesa As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -172,14 +172,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
 
         Dim TabelaPagesa As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString & "cmbklient")
         End Try
@@ -192,8 +192,11 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         cmb_Kupuvac.DisplayMember = "EMRI"
         cmb_Kupuvac.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.Default
         cmb_Kupuvac.DisplayLayout.Bands(0).Columns(0).Hidden = True
-        cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Width = 450
-        cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Header.Caption = "          "
+        If My.Settings.Prg_Fin_Subanalitika <> 0 Then
+            cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Hidden = True
+        End If
+        cmb_Kupuvac.DisplayLayout.Bands(0).Columns("EMRI").Width = 450
+        cmb_Kupuvac.DisplayLayout.Bands(0).Columns("EMRI").Header.Caption = "          "
         cmb_Kupuvac.MaxDropDownItems = 20
         filter = New IComboFilter(cmb_Kupuvac, "EMRI")
 
@@ -208,14 +211,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         Dim TabelaPagesa As New DataSet
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -241,14 +244,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         query = "SELECT KlientSub_ID, KlientSub_Emri, CONCAT(KlientSub_ID, ' - ' , KlientSub_Emri) AS EMRI FROM  klient_sub ;"
         Dim TabelaSub_Kupuvac As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaSub_Kupuvac.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaSub_Kupuvac, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -354,7 +357,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
 
         Dim TableFatkura As New DataTable
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
@@ -363,7 +366,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             adapterPageses.SelectCommand.Parameters.AddWithValue("@tipdok", tipdok)
             adapterPageses.SelectCommand.Parameters.AddWithValue("@fidja", Fidja)
             adapterPageses.Fill(TableFatkura)
-            conn.Close()
+            End Using
 
             ' If no stored invoice matches, the fields keep their current values.
             If TableFatkura.Rows.Count > 0 Then
@@ -583,8 +586,10 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
                 End If
 
                 Dim d2 As Date
-                d2 = datumFakt.AddDays(txt_rokplacanje.Value)
-                cmb_DataDo.Value = d2
+                If IsNumeric(txt_rokplacanje.Value) Then
+                    d2 = datumFakt.AddDays(txt_rokplacanje.Value)
+                    cmb_DataDo.Value = d2
+                End If
         End Select
     End Sub
 
@@ -679,7 +684,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         Dim Tabela As New DataTable
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
@@ -687,7 +692,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             Dim adapterPageses As New MySqlDataAdapter(ky_query, conn)
             adapterPageses.SelectCommand.Parameters.AddWithValue("@kupuvaci", kupuvaci)
             adapterPageses.Fill(Tabela)
-            conn.Close()
+            End Using
             If Tabela.Rows.Count = 0 Then  ' pasi munden kur ti shtojme nje klient te ri ti shtoj mua   e para sa klient e paguese ne tabelen klent
                 Return 30
             End If
