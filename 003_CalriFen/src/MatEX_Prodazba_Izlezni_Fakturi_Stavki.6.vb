@@ -94,7 +94,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
 
             ' Cell 14 follows cell 19: a value of 1 sets it to True. Otherwise it is False.
-            If DG.Rows(Row).Cells(19).Value = 1 Then
+            If DG.Rows(Row).Cells(19).Value = 1 OrElse DG.Rows(Row).Cells(19).Value = True Then
                 DG.Rows(Row).Cells(14).Value = True
             Else
                 DG.Rows(Row).Cells(14).Value = False
@@ -201,7 +201,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
 
-            If DG.Rows(Row).Cells(19).Value = 1 Then
+            If DG.Rows(Row).Cells(19).Value = 1 OrElse DG.Rows(Row).Cells(19).Value = True Then
                 DG.Rows(Row).Cells(14).Value = True
             Else
                 DG.Rows(Row).Cells(14).Value = False
@@ -250,16 +250,17 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_DDVStapka = DG.Rows(Row).Cells(15).Value
             End If
             M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
-            M_Gar_cen = DG.Rows(Row).Cells(36).Value
+            M_Gar_cen = Funkcionet_Perbashketa.NotNull(Of Object)(DG.Rows(Row).Cells(36).Value, 0)
             If M_Gar_cen <> 0 Then
                 ' The guaranteed price is gross, so it is turned into a net price before the
                 ' comparison. Example: guaranteed 118 at 18% gives a minimum net sale price of
                 ' 100.
                 If M_ProdCena_bezDDV < (M_Gar_cen / ((M_DDVStapka / 100) + 1)) Then
                     M_ProdCena_bezDDV = (M_Gar_cen / ((M_DDVStapka / 100) + 1))
-                    ' This discount is per unit: list price minus sale price. Example: 100 and 90
-                    ' give 10 and 10%. A net list price of 0 makes the percentage NaN or infinite.
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    ' The discount is list price minus sale price for each piece of the line.
+                    ' Example: 100 and 90 give 10 a piece and 10%. A net list price of 0 makes the
+                    ' percentage NaN or infinite.
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -267,7 +268,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_Iznos_soDDV = M_ProdCena_soDDV * M_kolicina
                     M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
                 Else
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -276,7 +277,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
                 End If
             Else
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_ProdCena_soDDV = M_ProdCena_bezDDV * ((M_DDVStapka / 100) + 1)
@@ -285,7 +286,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
             End If
 
-            If DG.Rows(Row).Cells(19).Value = 1 Then
+            If DG.Rows(Row).Cells(19).Value = 1 OrElse DG.Rows(Row).Cells(19).Value = True Then
                 DG.Rows(Row).Cells(14).Value = True
             Else
                 DG.Rows(Row).Cells(14).Value = False
@@ -327,7 +328,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Public Sub Matematika_DDVMK_10(ByVal Row As Integer)
         Try
             M_ProdCena_soDDV = DG.Rows(Row).Cells(10).Value
-            M_Gar_cen = DG.Rows(Row).Cells(36).Value
+            M_Gar_cen = Funkcionet_Perbashketa.NotNull(Of Object)(DG.Rows(Row).Cells(36).Value, 0)
 
             If chkbox_clen32.Checked = True Then
                 M_DDVStapka = 0
@@ -344,7 +345,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                     M_kolicina = DG.Rows(Row).Cells(4).Value
 
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -357,7 +358,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                     M_kolicina = DG.Rows(Row).Cells(4).Value
 
-                    M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                    M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                     M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                     M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                     M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -369,7 +370,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_cena_bezDDV = DG.Rows(Row).Cells(5).Value
                 M_kolicina = DG.Rows(Row).Cells(4).Value
 
-                M_Rabat_den = M_cena_bezDDV - M_ProdCena_bezDDV
+                M_Rabat_den = (M_cena_bezDDV - M_ProdCena_bezDDV) * M_kolicina
                 M_RabatPosto = (M_cena_bezDDV - M_ProdCena_bezDDV) / M_cena_bezDDV * 100
                 M_cena_soDDV = M_cena_bezDDV * ((M_DDVStapka / 100) + 1)
                 M_Iznos_bezDDV = M_ProdCena_bezDDV * M_kolicina
@@ -377,7 +378,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 M_DDV = M_Iznos_soDDV - M_Iznos_bezDDV
             End If
 
-            If DG.Rows(Row).Cells(19).Value = 1 Then
+            If DG.Rows(Row).Cells(19).Value = 1 OrElse DG.Rows(Row).Cells(19).Value = True Then
                 DG.Rows(Row).Cells(14).Value = True
             Else
                 DG.Rows(Row).Cells(14).Value = False
