@@ -55,17 +55,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 ' Only the two sums without and with VAT are negated for a storno. _Plan_Iznos is
                 ' copied with its stored sign in both branches.
                 If Par_TipDok = "663552" Then '  Fakturi Storno
-                    ' CInt rounds to the nearest integer, with halves going to the even neighbour.
-                    ' A sum of 1234.56 becomes 1235 and 2.5 becomes 2, so the decimals never reach
-                    ' these totals.
-                    _Nab_Iznos_Bez_DDV = CInt(dt_FAKTURA.Rows(0).Item(0)) * (-1)
-                    _Nab_Iznos_So_DDV = CInt(dt_FAKTURA.Rows(0).Item(1)) * (-1)
-                    _Plan_Iznos = CInt(dt_FAKTURA.Rows(0).Item(4))
+                    _Nab_Iznos_Bez_DDV = CDbl(dt_FAKTURA.Rows(0).Item(0)) * (-1)
+                    _Nab_Iznos_So_DDV = CDbl(dt_FAKTURA.Rows(0).Item(1)) * (-1)
+                    _Plan_Iznos = CDbl(dt_FAKTURA.Rows(0).Item(4))
 
                 Else
-                    _Nab_Iznos_Bez_DDV = CInt(dt_FAKTURA.Rows(0).Item(0))
-                    _Nab_Iznos_So_DDV = CInt(dt_FAKTURA.Rows(0).Item(1))
-                    _Plan_Iznos = CInt(dt_FAKTURA.Rows(0).Item(4))
+                    _Nab_Iznos_Bez_DDV = CDbl(dt_FAKTURA.Rows(0).Item(0))
+                    _Nab_Iznos_So_DDV = CDbl(dt_FAKTURA.Rows(0).Item(1))
+                    _Plan_Iznos = CDbl(dt_FAKTURA.Rows(0).Item(4))
 
                 End If
             Else
