@@ -280,8 +280,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     End Sub
     ''' <summary>
     ''' Debt is the sum of debits minus the sum of credits over the four listed document types for
-    ''' this client. With no matching rows SUM yields NULL, and 0 is returned. CInt rounds to a
-    ''' whole number, so 1234.56 comes back as 1235.
+    ''' this client. With no matching rows SUM yields NULL, and 0 is returned.
     ''' </summary>
     Public Function kthe_Borxhin(ByVal Klient_Id As String) As Double
         Dim S As String
@@ -312,7 +311,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             If IsDBNull(MatDs.Rows(0).Item(0)) Then
                 Return 0
             Else
-                Return CInt(MatDs.Rows(0).Item(0))
+                Return CDbl(MatDs.Rows(0).Item(0))
             End If
         Else
             Return 0
