@@ -175,15 +175,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 _Adapter.Fill(_Tbl)
                 _Conn.Close()
             Catch ex As Exception
-                ' After a database error a message is shown and the code goes on with an empty
-                ' table.
+                ' After a database error a message is shown and the error goes on to the caller.
                 _Conn.Close()
                 MsgBox(ex.ToString)
+                Throw
             End Try
 
-            ' An empty result makes Rows(0) throw. The outer Catch swallows that, so the function
-            ' returns its default False, both when no match is found and after a database error.
-            If IsDBNull(_Tbl.Rows(0).Item(0)) Then
+            ' An empty result means the number is free.
+            If _Tbl.Rows.Count = 0 OrElse IsDBNull(_Tbl.Rows(0).Item(0)) Then
                 Return False
 
             Else
@@ -192,7 +191,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End If
 
         Catch ex As Exception
-            ex.ToString()
+            Throw
 
         End Try
     End Function
