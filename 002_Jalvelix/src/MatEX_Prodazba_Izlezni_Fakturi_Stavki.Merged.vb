@@ -57,6 +57,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Dim progres As frm_progress = New frm_progress
         progres.Show()
+        Try
         ' The range runs from 0 to the row count, but the loop reports i, so with 5 rows the bar
         ' stops at 4.
         progres.progress(0, DG.Rows.Count)
@@ -136,10 +137,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                                 If txt_PR1_konto.Text = Nothing Or txt_PR1_konto.Text = "" Then
                                 Else
-                                    ' The length check above keeps Substring away from an empty
-                                    ' account. Only accounts starting with "663" are booked to the
+                                    ' The check above skips an empty account, and Left accepts
+                                    ' shorter ones. Only accounts starting with "663" are booked to the
                                     ' sales ledger.
-                                    temp_kon_663 = txt_PR1_konto.Text.Substring(0, 3)
+                                    temp_kon_663 = Microsoft.VisualBasic.Strings.Left(txt_PR1_konto.Text, 3)
                                     If temp_kon_663 = "663" Then
                                         ' A zero total creates no ledger entry.
                                         If VV_Vkupno.Value = 0 Then
@@ -199,7 +200,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                                 If txt_PR1_konto.Text = Nothing Or txt_PR1_konto.Text = "" Then
                                 Else
-                                    temp_kon_663 = txt_PR1_konto.Text.Substring(0, 3)
+                                    temp_kon_663 = Microsoft.VisualBasic.Strings.Left(txt_PR1_konto.Text, 3)
                                     If temp_kon_663 = "663" Then
                                         If VV_Vkupno.Value = 0 Then
                                         Else
@@ -219,7 +220,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 End Select
         End Select
 
-        progres.Close()
+        Finally
+            progres.Close()
+        End Try
 
     End Sub
     ''' <summary>
