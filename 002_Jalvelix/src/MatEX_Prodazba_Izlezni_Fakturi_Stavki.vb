@@ -143,8 +143,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             MyConn1.Close()
             End Using
         Catch e As Exception
-            ' After this message, the binding below still runs against an empty DataSet.
+            ' After this message the combo is left unbound.
             MsgBox(e.ToString)
+            Exit Sub
         End Try
         cmb_komercialist.DataSource = DS_Read
         cmb_komercialist.DataMember = ""

@@ -138,6 +138,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_ProdMesto.DataSource = TabelaPagesa
@@ -182,6 +183,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString & "cmbklient")
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = TabelaPagesa
@@ -221,6 +223,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_komercialist.DataSource = TabelaPagesa
