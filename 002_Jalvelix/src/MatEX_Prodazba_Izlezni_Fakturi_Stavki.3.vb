@@ -359,7 +359,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     Pom_K_Pak = DG.Item(23, i).Value
                     ' Quantity is the package count times units per package, for example 4 × 6 =
                     ' 24. The stock check and VAT then run on that quantity.
-                    Pom_Kol_Art = Pom_K_Pak * DG.Item(24, i).Value
+                    Pom_Kol_Art = Pom_K_Pak * NotNull(DG.Item(24, i).Value, 0)
                     DG.Item(4, i).Value = Pom_Kol_Art
                     DG.Item(23, i).Value = Pom_K_Pak
                     If DG.Item(14, DG.CurrentRow.Index).Value = False Then 'SE PROVERUVA ZALIHA SAMO ZA ARTIKLI KOI NE SE USLUGI
@@ -503,7 +503,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim M_Sif_Art As String
         For i = 0 To DG.Rows.Count - 1
             If IsNumeric(DG.Item(4, i).Value) Then
-                M_Sif_Art = DG.Item(1, i).Value
+                M_Sif_Art = NotNull(DG.Item(1, i).Value, "")
                 ArtID_Kerko_POS(M_Sif_Art.PadLeft(6, "0"), i)
             End If
         Next
