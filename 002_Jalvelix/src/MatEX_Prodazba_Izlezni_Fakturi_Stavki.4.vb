@@ -60,12 +60,22 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             Rabati = ((Cmimi_Pakic_Stavke * Sasia * Cmimi_Shites_Gar) / 100)
             DG.Item(8, i).Value = Rabati
             ' Columns 9 to 13 hold net unit price, gross unit price, net line, gross line and the
-            ' VAT amount. Continuing the example at 18%: 90, 106.2, 180, 212.4, 32.4.
-            DG.Item(9, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia)
-            DG.Item(10, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)
-            DG.Item(11, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia
-            DG.Item(12, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia
-            DG.Item(13, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia - ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia)
+            ' VAT amount. Continuing the example at 18%: 90, 106.2, 180, 212.4, 32.4. A quantity of
+            ' 0 is not divided by: the unit prices come from the price and the percentage, and
+            ' columns 11 to 13 are 0.
+            If Sasia <> 0 Then
+                DG.Item(9, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia)
+                DG.Item(10, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)
+                DG.Item(11, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia
+                DG.Item(12, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia
+                DG.Item(13, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia - ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia)
+            Else
+                DG.Item(9, i).Value = Cmimi_Pakic_Stavke * (1 - Cmimi_Shites_Gar / 100)
+                DG.Item(10, i).Value = Cmimi_Pakic_Stavke * (1 - Cmimi_Shites_Gar / 100) * ((Tats / 100) + 1)
+                DG.Item(11, i).Value = 0
+                DG.Item(12, i).Value = 0
+                DG.Item(13, i).Value = 0
+            End If
             DG.Item(14, i).Value = False
             If DDVMK = True Then
                 DG.Item(15, i).Value = ds.Rows(0).Item(11)
