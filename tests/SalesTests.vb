@@ -931,6 +931,53 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' the sums of the work unit's lines keep their decimals until the posting rounds them, so a piece at
+    ' 2.95 with VAT posts its 2.50 as 3 and the order balances.
+    <Fact>
+    Public Sub InvoiceOfSeveralWorkUnitsPostsTheDecimalsOfItsSums()
+        Dim klient = NewClient("SalesDec" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_MultiOE = 1
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 11)
+                     f.Par_DatumDO = New Date(2001, 10, 26)
+                     f.Par_BrDok = 9904
+                     f.Par_FakturaBr = "990410/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9204", "Sales decimal", 1)
+                     f.DG.Item(6, 0).Value = 2.95
+                     f.Matematika_DDVMK_4(0)
+                     f.DG.Item(33, 0).Value = "663000"
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(3.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
+            Assert.Equal("6/6", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ''' <summary>A new document of the bookkeeping edition's invoice header form (KNIG, a VAT firm) for a customer account of
     ''' its own, opened as the invoice list opens it, filled in by fill and saved; check gets the FID of the order it posted.</summary>
     Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String))
