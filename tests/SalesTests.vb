@@ -583,6 +583,20 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), from the point of sale: the invoice header opened as the POS window
+    ' opens it takes a cleared payment term as none, so the invoice falls due on its date.
+    <Fact>
+    Public Sub InvoiceHeaderFromThePosTakesAClearedTerm()
+        OnUi(Sub()
+                 Dim forma As New Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par
+                 forma.Par_llojforme = "insertPOS"
+                 forma.Show()
+                 forma.txt_rokplacanje.Text = ""
+                 Assert.Equal(Today, CDate(forma.cmb_DataDo.Value))
+                 forma.btn_otkazi.PerformClick()
+             End Sub)
+    End Sub
+
     ''' <summary>A new document of the delivery-note form (delivery note 663660, pro-forma 000111) opened as its list opens one, with two lines of 59 a piece (quantities 1 and 2).</summary>
     Private Shared Function NoteOfTwoLines(tipDok As String, konto As String, datum As Date, brDok As Integer, naziv As String) As Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
         Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
