@@ -298,7 +298,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
             M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
 
-            M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+            M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
             If chk_clen32.Checked Then
                 M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -394,7 +394,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                     If chk_clen32.Checked Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -422,7 +422,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                     If chk_clen32.Checked Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -454,7 +454,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                 End If
 
-                M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                 If chk_clen32.Checked Then
                     M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -539,7 +539,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                     If chk_clen32.Checked Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -567,7 +567,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                     End If
 
-                    M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                    M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                     If chk_clen32.Checked Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -597,7 +597,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     M_cena_soDDV = M_cena_bezDDV * (M_DDVStapka / 100 + 1)
                 End If
 
-                M_ProdCena_bezDDV = M_cena_bezDDV - M_Rabat_den / M_kolicina
+                M_ProdCena_bezDDV = M_cena_bezDDV - M_cena_bezDDV * M_RabatPosto / 100
 
                 If chk_clen32.Checked Then
                     M_ProdCena_soDDV = M_ProdCena_bezDDV

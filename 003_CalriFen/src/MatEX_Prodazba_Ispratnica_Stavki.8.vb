@@ -48,10 +48,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                         End If
                         M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
-                        ' With quantity 0 this becomes 0/0, which gives NaN for Double rather than
-                        ' an exception. Example: net 100, quantity 2, discount 10 gives a discount
-                        ' of 20 and a sale price of 90.
-                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                        ' The percent is taken off the unit price, so quantity 0 gives no 0/0.
+                        ' Example: net 100, quantity 2, discount 10 gives a discount of 20 and a
+                        ' sale price of 90.
+                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
                         If chk_clen32.Checked = True Then
                             M_ProdCena_soDDV = M_ProdCena_bezDDV
                         Else
@@ -75,7 +75,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                         End If
                         M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
-                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                        M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
                         If chk_clen32.Checked = True Then
                             M_ProdCena_soDDV = M_ProdCena_bezDDV
@@ -100,7 +100,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
                     End If
                     M_Rabat_den = ((M_cena_bezDDV * M_kolicina) * M_RabatPosto) / 100
-                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_Rabat_den / M_kolicina)
+                    M_ProdCena_bezDDV = M_cena_bezDDV - (M_cena_bezDDV * M_RabatPosto / 100)
 
                     If chk_clen32.Checked = True Then
                         M_ProdCena_soDDV = M_ProdCena_bezDDV
