@@ -10,7 +10,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As Date, ByVal Out_Rok As Integer, ByVal Out_DatumDO As Date, ByVal Out_BrDok As Integer, ByVal Out_BrFakt As String, ByVal Out_Clen32 As Integer, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String, ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double, ByVal Out_RabatDen As Double, ByVal Out_ProCenaBezDDV As Double, ByVal Out_ProCenaSoDDV As Double, ByVal Out_IznosBezDDV As Double, ByVal Out_IznosSoDDV As Double, ByVal Out_PresDDV As Double, ByVal Out_Usluga As Double, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal dataora As String, ByVal Opisi As String, ByVal Art_Opis As String, ByVal GUI As String, ByVal art_Paket As Double, ByVal Out_Valuta As String, ByVal Out_Kurs As Double, ByVal Out_Dev_Cena As Double, ByVal Out_Dev_Iznos As Double, ByVal Out_Komercialist As String, ByVal Out_OpisIsp As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As Integer, ByVal Multioe As Integer, ByVal SubKupuvac As String, ByVal Nab_Cena_BezDDV As Double, ByVal Nab_Cena_SoDDV As Double)
         Try
-            Dim MyKonekcijaString As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyKonekcijaString As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim MyCommand As New MySqlCommand
             Dim MyQuery As String
@@ -106,6 +106,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
             'Close Connection
             MyKonekcijaString.Close()
+            End Using
 
         Catch myerror As Exception
             ' The full exception text, including the stack trace, is shown. Execution then leaves
@@ -121,7 +122,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     ''' </summary>
     Sub Insert_Incizo_Stavki_Ispratnica(ByVal Out_Select As Integer, ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As Date, ByVal Out_BrDok As Integer, ByVal Out_IspBr As String, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String, ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double, ByVal Out_RabatDen As Double, ByVal Out_ProdCenaBezDDV As Double, ByVal Out_ProdCenaSoDDV As Double, ByVal Out_ProdIznosBezDDV As Double, ByVal Out_ProdIznosSoDDV As Double, ByVal Out_PresmDDV As Double, ByVal Out_Usluga As Integer, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal Out_Fakt As Integer, ByVal dataora As String, ByVal Opisi As String, ByVal Art_Opis As String, ByVal GUI As String, ByVal artpaket As Double, ByVal Out_Valuta As String, ByVal out_kurs As Double, ByVal out_dev_Cena As Double, ByVal out_dev_Iznos As Double, ByVal KupEmri As String, ByVal kupAdresa As String, ByVal KupMesto As String, ByVal Out_Komercialist As String, ByVal OutIspOpis As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As String, ByVal Multiooe As Integer, ByVal Clen32 As Byte, ByVal SubKupuvac As String, ByVal Nab_Cena_BezDDV As Double, ByVal Nab_Cena_SoDDV As Double)
         Try
-            Dim MyKonekcijaString As New MySqlConnection(My.Settings.DBConnStr)
+            Using MyKonekcijaString As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim MyCommand As New MySqlCommand
             Dim MyQuery As String
@@ -206,6 +207,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
             'Close Connection
             MyKonekcijaString.Close()
+            End Using
 
         Catch myerror As Exception
             ' Reported and swallowed the same way as in the invoice insert.
