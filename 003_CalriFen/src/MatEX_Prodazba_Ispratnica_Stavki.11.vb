@@ -87,6 +87,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If connection3 IsNot Nothing Then connection3.Dispose()
         End Try
     End Sub
 
@@ -112,6 +114,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If connection3 IsNot Nothing Then connection3.Dispose()
         End Try
     End Sub
 
