@@ -64,11 +64,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         If Naziv_Znaci.Length >= 30 Then
                             Dim Naziv1 As String = Naziv_Znaci.Substring(0, 30)
                             Dim Naziv2 As String = ""
-                            St = St + Chr(R1 + 1) & "1" & Naziv1 & vbLf & Naziv2 & vbTab & cc & NUmDec2(Kol, 2) & "*" & NUmDec2(Cena, 3) & "," & NUmDec2(Popust * (-1), 2) & vbNewLine
+                            St = St + Chr(R1 + 1) & "1" & Naziv1 & vbLf & Naziv2 & vbTab & cc & NUmDec2(Kol, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cena, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(Popust * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbNewLine
                         Else
                             Dim Naziv1 As String = Naziv_Znaci
                             Dim Naziv2 As String = ""
-                            St = St + Chr(R1 + 1) & "1" & Naziv1 & vbLf & Naziv2 & vbTab & cc & NUmDec2(Kol, 2) & "*" & NUmDec2(Cena, 3) & "," & NUmDec2(Popust * (-1), 2) & vbNewLine
+                            St = St + Chr(R1 + 1) & "1" & Naziv1 & vbLf & Naziv2 & vbTab & cc & NUmDec2(Kol, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Cena, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(Popust * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbNewLine
                         End If
                         R1 = R1 + 1
                         Br = Br + 1
@@ -97,10 +97,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End Try
             Case 4
+                Dim accdevice As Accent.Ecr.Ecr = Nothing
                 Try
                     ' The port name is built from the numeric setting, so 3 gives "COM3". The
                     ' speed is fixed at 9600.
-                    Dim accdevice As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    accdevice = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     accdevice.OpenPort()
                     accdevice.WriteCommand(AscW("0"), "1" & "," & My.Settings.Fiskalna_Lozinka & ",1")
                     Dim R As Integer = AscW("1")
@@ -128,14 +129,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         If Naziv_Znaci.Length >= 30 Then
                             Dim Naziv1 As String = Naziv_Znaci.Substring(0, 30)
                             Dim Naziv2 As String = Naziv_Znaci.Substring(30, (Naziv_Znaci.Length - 30))
-                            accdevice.WriteCommand(AscW("1"), Naziv1 & vbLf & Naziv2 & vbTab & cb & NUmDec2(Cena, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(Atribut * (-1), 2))
+                            accdevice.WriteCommand(AscW("1"), Naziv1 & vbLf & Naziv2 & vbTab & cb & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(Atribut * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         Else
-                            accdevice.WriteCommand(AscW("1"), Naziv_Znaci & vbTab & cb & NUmDec2(Cena, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(Atribut * (-1), 2))
+                            accdevice.WriteCommand(AscW("1"), Naziv_Znaci & vbTab & cb & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(Atribut * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         End If
                         R = R + 1
                     Next
                     ' The items are followed by the payment command and then the closing command.
-                    ' The port is closed only after both succeed.
+                    ' The port is closed after both, or in the Catch on an error.
                     accdevice.WriteCommand(AscW("5"), vbTab)
                     accdevice.WriteCommand(AscW("8"), "")
                     accdevice.ClosePort()
@@ -143,6 +144,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If accdevice IsNot Nothing Then
+                        Try
+                            accdevice.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -154,8 +161,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End Try
             Case 6
+                Dim bb As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim bb As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    bb = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     bb.OpenPort()
                     bb.WriteCommand(AscW("0"), "01" & "," & My.Settings.Fiskalna_Lozinka & ",1")
                     Dim Atribut As Double
@@ -190,7 +198,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         ' discount is not zero. It is sent negated, so a discount of 10 goes as
                         ' minus 10 with two decimals.
                         If Popust <> 0 Then
-                            popust1 = "," & Funkcionet_Perbashketa.NUmDec2((Popust * (-1)), 2)
+                            popust1 = "," & Funkcionet_Perbashketa.NUmDec2((Popust * (-1)), 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             popust1 = Nothing
                         End If
@@ -199,9 +207,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         If Naziv_Znaci.Length >= 23 Then
                             Dim Naziv1 As String = Naziv_Znaci.Substring(0, 23)
                             Dim Naziv2 As String = Naziv_Znaci.Substring(23, (Naziv_Znaci.Length - 23))
-                            bb.WriteCommand(AscW("1"), Naziv1 & vbLf & Naziv2 & vbTab & t & cb & "+" & NUmDec2(Cena, 2) & "*" & NUmDec2(Kol, 3) & popust1)
+                            bb.WriteCommand(AscW("1"), Naziv1 & vbLf & Naziv2 & vbTab & t & cb & "+" & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & popust1)
                         Else
-                            bb.WriteCommand(AscW("1"), Naziv_Znaci & vbLf & vbTab & t & cb & "+" & NUmDec2(Cena, 2) & "*" & NUmDec2(Kol, 3) & popust1)
+                            bb.WriteCommand(AscW("1"), Naziv_Znaci & vbLf & vbTab & t & cb & "+" & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & popust1)
                         End If
                     Next
                     ' Command "3" with "11" is sent after all the items and before the payment and
@@ -215,6 +223,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If bb IsNot Nothing Then
+                        Try
+                            bb.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -301,8 +315,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End Try
             Case 3
+                Dim accdevice As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim accdevice As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    accdevice = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     accdevice.OpenPort()
                     Dim str As String = ""
                     ' This model takes tab-separated fields, each followed by a tab. Its opening
@@ -337,7 +352,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         ' A nonzero discount is sent negated with two decimals, with discount type
                         ' "2". Without a discount, both fields are "0".
                         If Atribut <> 0 Then
-                            z = NUmDec2((Atribut * -1), 2)
+                            z = NUmDec2((Atribut * -1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             cc = "2"
                         Else
                             z = "0"
@@ -348,9 +363,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         If Naziv_Znaci.Length >= 23 Then
                             Dim Naziv1 As String = Naziv_Znaci.Substring(0, 23)
                             Dim Naziv2 As String = Naziv_Znaci.Substring(23, (Naziv_Znaci.Length - 23))
-                            accdevice.WriteCommand(AscW("1"), Naziv1 & vbTab & cb & vbTab & NUmDec2(Cena, 2) & vbTab & NUmDec2(Kol, 3) & vbTab & g & vbTab & cc & vbTab & z & vbTab)
+                            accdevice.WriteCommand(AscW("1"), Naziv1 & vbTab & cb & vbTab & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & g & vbTab & cc & vbTab & z & vbTab)
                         Else
-                            accdevice.WriteCommand(AscW("1"), Naziv_Znaci & vbTab & cb & vbTab & NUmDec2(Cena, 2) & vbTab & NUmDec2(Kol, 3) & vbTab & g & vbTab & cc & vbTab & z & vbTab)
+                            accdevice.WriteCommand(AscW("1"), Naziv_Znaci & vbTab & cb & vbTab & NUmDec2(Cena, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & g & vbTab & cc & vbTab & z & vbTab)
                         End If
                     Next
                     ' The payment command uses the same trailing-tab field layout as the items.
@@ -360,6 +375,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If accdevice IsNot Nothing Then
+                        Try
+                            accdevice.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -371,8 +392,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
                 End Try
             Case 7
+                Dim bb As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim bb As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    bb = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     bb.OpenPort()
                     ' Command "B" is sent before the opening command. Fields in the opening
                     ' command are separated by semicolons.
@@ -395,9 +417,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         R_Cena = CType(DG(10, I).Value, Double)
                         davk = CType(DG(15, I).Value, Double)
                         cb = Fiskall_DATEKS_FP700_KS_KtheTVSH(davk)
-                        ' The "N3" and "N2" formats use the current culture's group and decimal
-                        ' separators, so 1234.5 becomes "1,234.500" under en-US.
-                        bb.WriteCommand(AscW(":"), "D" & artikal_sifra.PadLeft(8, "0"c) & "*" & NUmDec2(Kol, 3).ToString("N3") & "#" & NUmDec2(R_Cena, 2).ToString("N2"))
+                        ' The "F3" and "F2" formats use the invariant culture, with no group
+                        ' separator, so 1234.5 becomes "1234.500" whatever the current culture.
+                        bb.WriteCommand(AscW(":"), "D" & artikal_sifra.PadLeft(8, "0"c) & "*" & NUmDec2(Kol, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(R_Cena, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
                     Next
                     bb.WriteCommand(AscW("5"), "")
                     bb.WriteCommand(AscW("8"), "")
@@ -407,6 +429,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If bb IsNot Nothing Then
+                        Try
+                            bb.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
