@@ -70,14 +70,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             asciispoj2 = ""
 
 
-                            Broj_na_novata_fiskalna = Broj_na_novata_fiskalna & Chr(thlr + 1) & "1" & asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2) & vbCrLf
+                            Broj_na_novata_fiskalna = Broj_na_novata_fiskalna & Chr(thlr + 1) & "1" & asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                         Else
                             asciispoj1 = asciispoj
 
                             asciispoj2 = ""
 
 
-                            Broj_na_novata_fiskalna = Broj_na_novata_fiskalna & Chr(thlr + 1) & "1" & asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2) & vbCrLf
+                            Broj_na_novata_fiskalna = Broj_na_novata_fiskalna & Chr(thlr + 1) & "1" & asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbCrLf
                         End If
                         thlr = thlr + 1
                         Frl = Frl + 1
@@ -161,9 +161,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             ' vbLf instead of being dropped. At exactly 30 characters that part is
                             ' empty.
                             asciispoj2 = asciispoj.Substring(30, asciispoj.Length - 30)
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & "," & Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2))
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbLf & asciispoj2 & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         Else
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & "," & Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2))
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbTab & TVSH_DDV & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         End If
                         thlr = thlr + 1
                     End If
@@ -245,7 +245,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         ' The discount is negated before formatting, so 5 in column 7 is sent as
                         ' -5.
                         If popustiznos <> 0 Then
-                            Fiv = "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2)
+                            Fiv = "," & Funkcionet_Perbashketa.NUmDec2(popustiznos * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             Fiv = Nothing
                         End If
@@ -255,12 +255,12 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         If asciispoj.Length >= 23 Then
                             asciispoj1 = asciispoj.Substring(0, 23)
                             asciispoj2 = asciispoj.Substring(23, asciispoj.Length - 23)
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbLf & asciispoj2 & vbTab & decvoluminozno & TVSH_DDV + "+" & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & Fiv)
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbLf & asciispoj2 & vbTab & decvoluminozno & TVSH_DDV + "+" & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Fiv)
 
                         Else
                             ' Short names still carry vbLf before the tab, so the fields after it
                             ' sit where they do in the split case.
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbLf & vbTab & decvoluminozno & TVSH_DDV & "+" & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3) & Fiv)
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbLf & vbTab & decvoluminozno & TVSH_DDV & "+" & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & Fiv)
 
                         End If
                     End If
@@ -426,7 +426,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         End If
 
                         If rabat <> 0 Then
-                            rabatflag = Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2)
+                            rabatflag = Funkcionet_Perbashketa.NUmDec2(rabat * (-1), 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             rabatznak = "2"
                         Else
                             rabatflag = "0"
@@ -442,9 +442,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             ' price, quantity, the column 21 flag as "1" or "0", then rabatznak
                             ' and rabatflag. With a discount these are "2" and the negated amount;
                             ' without one, both are "0".
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbTab & TVSH_DDV & vbTab & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(kol, 3) & vbTab & decvol & vbTab & rabatznak & vbTab & rabatflag & vbTab)
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj1 & vbTab & TVSH_DDV & vbTab & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & decvol & vbTab & rabatznak & vbTab & rabatflag & vbTab)
                         Else
-                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbTab & TVSH_DDV & vbTab & Funkcionet_Perbashketa.NUmDec2(unitpr, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(kol, 3) & vbTab & decvol & vbTab & rabatznak & vbTab & rabatflag & vbTab)
+                            Nova.WriteCommand(ecr.CommandCode.Sell, asciispoj & vbTab & TVSH_DDV & vbTab & Funkcionet_Perbashketa.NUmDec2(unitpr, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & decvol & vbTab & rabatznak & vbTab & rabatflag & vbTab)
 
                         End If
                     End If
