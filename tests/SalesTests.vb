@@ -1286,6 +1286,22 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 26, delivery note (RB17), printed on the FP700 fiscal printer (type 7) under the Macedonian
+    ' settings: each line goes to the printer with a decimal point, as the printer reads it.
+    <Fact>
+    Public Sub FiscalDeliveryNoteSendsTheFp700PrinterADecimalPoint()
+        Dim log = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        IO.File.Delete(log)
+        OnUi(Sub()
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Jalvelix.My.Settings.Fiskalna_tip = CByte(7)
+                 Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9906, "Sales fp700 ")
+                 f.Print_Fiskall()
+                 f.Close()
+             End Sub)
+        Assert.Contains("*2.000#59.00", IO.File.ReadAllText(log))
+    End Sub
+
     ' Job 26, delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
     ' discount for the whole line, as a discount percent typed in does.
     <Fact>
