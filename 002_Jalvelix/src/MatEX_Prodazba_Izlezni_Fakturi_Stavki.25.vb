@@ -86,14 +86,14 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             ' formatting. Names of 30 or more characters are cut to their first
                             ' 30, and the part after the line feed stays empty.
                             Str_TMP = Str_TMP & Chr(i1 + 1 + 0) & "1" & Par_Naz & vbLf & Par_Naz_2 & vbTab & KtheTVSH & _
-                                     NUmDec2(Cena_1, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(VK_VO_ovoj_D * -1, 2) & vbNewLine
+                                     NUmDec2(Cena_1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VK_VO_ovoj_D * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbNewLine
                         Else
 
                             Dim Par_Naz As String = Tmp_NazIN
                             Dim Par_Naz_2 As String = ""
 
                             Str_TMP = Str_TMP & Chr(i1 + 1 + 0) & "1" & Par_Naz & vbLf & Par_Naz_2 & vbTab & KtheTVSH & _
-                                  NUmDec2(Cena_1, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(VK_VO_ovoj_D * -1, 2) & vbNewLine
+                                  NUmDec2(Cena_1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VK_VO_ovoj_D * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbNewLine
 
                         End If
 
@@ -171,9 +171,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             Tmp_Naz_2 = Tmp_Naz.Substring(30, Tmp_Naz.Length - 30)
                             Tmp_Naz = Tmp_Naz.Substring(0, 30)
 
-                            Port.WriteCommand(49, Tmp_Naz & vbLf & Tmp_Naz_2 & vbTab & KtheTVSH & NUmDec2(VK_VO_ovoj_D, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2))
+                            Port.WriteCommand(49, Tmp_Naz & vbLf & Tmp_Naz_2 & vbTab & KtheTVSH & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         Else
-                            Port.WriteCommand(49, Tmp_Naz & vbTab & KtheTVSH & NUmDec2(VK_VO_ovoj_D, 2) & "*" & NUmDec2(Kol, 3) & "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2))
+                            Port.WriteCommand(49, Tmp_Naz & vbTab & KtheTVSH & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                         End If
                     Next
 
@@ -242,7 +242,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         ' The discount field, including its comma, is appended only when column 7
                         ' is nonzero. For 12.5 it is ",-12.5" before formatting.
                         If VK_VO_ovoj_D_Zbiran <> 0 Then
-                            ZNAKA_RABAT = "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2)
+                            ZNAKA_RABAT = "," & NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             ZNAKA_RABAT = Nothing
                         End If
@@ -253,11 +253,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             Tmp_Naz_1 = Tmp_Naz.Substring(0, 23)
                             Tmp_Naz_2 = Tmp_Naz.Substring(23, Tmp_Naz.Length - 23)
 
-                            Port.WriteCommand(49, Tmp_Naz_1 & vbLf & Tmp_Naz_2 & vbTab & ZNAKa_PLUS_ILI_NE & KtheTVSH & "+" & NUmDec2(VK_VO_ovoj_D, 2) & "*" & NUmDec2(Kol, 3) & ZNAKA_RABAT)
+                            Port.WriteCommand(49, Tmp_Naz_1 & vbLf & Tmp_Naz_2 & vbTab & ZNAKa_PLUS_ILI_NE & KtheTVSH & "+" & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & ZNAKA_RABAT)
                         Else
                             ' Short names still get the line feed, leaving the second name line
                             ' empty.
-                            Port.WriteCommand(49, Tmp_Naz & vbLf & vbTab & ZNAKa_PLUS_ILI_NE & KtheTVSH & "+" & NUmDec2(VK_VO_ovoj_D, 2) & "*" & NUmDec2(Kol, 3) & ZNAKA_RABAT)
+                            Port.WriteCommand(49, Tmp_Naz & vbLf & vbTab & ZNAKa_PLUS_ILI_NE & KtheTVSH & "+" & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & ZNAKA_RABAT)
                         End If
 
                     Next
@@ -426,7 +426,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         ' A nonzero column 7 is sent with flag "2" and the amount negated.
                         ' Otherwise flag and amount are both "0".
                         If VK_VO_ovoj_D_Zbiran <> 0 Then
-                            StapkaRabat = NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2)
+                            StapkaRabat = NUmDec2(VK_VO_ovoj_D_Zbiran * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             RabatZnak = "2"
                         Else
                             StapkaRabat = "0"
@@ -439,10 +439,10 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                             TMPCommand = Tmp_Naz.Substring(0, 23)
                             Tmp_Naz_2 = Tmp_Naz.Substring(23, Tmp_Naz.Length - 23)
 
-                            Port.WriteCommand(49, TMPCommand & vbTab & KtheTVSH & vbTab & NUmDec2(VK_VO_ovoj_D, 2) & vbTab & NUmDec2(Kol, 3) & vbTab & StapkaVak & vbTab & RabatZnak & vbTab & StapkaRabat & vbTab) '1-0
+                            Port.WriteCommand(49, TMPCommand & vbTab & KtheTVSH & vbTab & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & StapkaVak & vbTab & RabatZnak & vbTab & StapkaRabat & vbTab) '1-0
 
                         Else
-                            Port.WriteCommand(49, Tmp_Naz & vbTab & KtheTVSH & vbTab & NUmDec2(VK_VO_ovoj_D, 2) & vbTab & NUmDec2(Kol, 3) & vbTab & StapkaVak & vbTab & RabatZnak & vbTab & StapkaRabat & vbTab)  '^David   1-0
+                            Port.WriteCommand(49, Tmp_Naz & vbTab & KtheTVSH & vbTab & NUmDec2(VK_VO_ovoj_D, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & NUmDec2(Kol, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & StapkaVak & vbTab & RabatZnak & vbTab & StapkaRabat & vbTab)  '^David   1-0
                         End If
 
                     Next
