@@ -178,7 +178,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         Dim ds As New DataSet
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
@@ -187,6 +187,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             da.Fill(ds, "TABELA")
 
             Conn.Close()
+            End Using
         Catch ex As Exception
         End Try
         Me.cmb_Kupuvac.DataSource = ds
@@ -216,7 +217,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         Dim ds As New DataSet
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
@@ -225,6 +226,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             da.Fill(ds, "TABELA")
 
             Conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -254,7 +256,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         Dim ds As New DataSet
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -264,6 +266,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             da.Fill(ds, "TABELA")
 
             Conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -289,7 +292,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         Dim ds As New DataSet()
 
         Try
-            Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Conn.Open()
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
             ds.Clear()
@@ -297,6 +300,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter(sqlStr, Conn)
             da.Fill(ds, "TABELA")
             Conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -331,7 +335,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
 
         Dim ds As New DataSet
         Dim da As MySql.Data.MySqlClient.MySqlDataAdapter
-        Dim conn As MySql.Data.MySqlClient.MySqlConnection
+        Dim conn As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim cmd As MySql.Data.MySqlClient.MySqlCommand
 
         Try
@@ -348,6 +352,9 @@ Public Class MatEX_Prodazba_Ispratnica_Par
             Conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
         If ds.Tables(0).Rows.Count > 0 Then
