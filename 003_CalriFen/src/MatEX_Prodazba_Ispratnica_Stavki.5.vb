@@ -336,7 +336,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG.Rows(cRed).Cells(10).Value = data.Rows(0).Item(8)
                             DG.Rows(cRed).Cells(11).Value = data.Rows(0).Item(7)
                             DG.Rows(cRed).Cells(12).Value = data.Rows(0).Item(8)
-                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(7) - data.Rows(0).Item(8)
+                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(8) - data.Rows(0).Item(7)
                         End If
 
                     End If
@@ -429,7 +429,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                             DG.Rows(cRed).Cells(10).Value = data.Rows(0).Item(8)
                             DG.Rows(cRed).Cells(11).Value = data.Rows(0).Item(7)
                             DG.Rows(cRed).Cells(12).Value = data.Rows(0).Item(8)
-                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(7) - data.Rows(0).Item(8)
+                            DG.Rows(cRed).Cells(13).Value = data.Rows(0).Item(8) - data.Rows(0).Item(7)
                         End If
                     End If
 
