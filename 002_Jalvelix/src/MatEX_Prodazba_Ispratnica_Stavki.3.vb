@@ -134,6 +134,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     ' A quantity of zero deletes the whole line.
                     If DG.Item(4, i).Value = 0 Then
                         DG.Rows.RemoveAt(i)
+                        mat_Shumat_Gjithsej()
+                        Exit Sub
                     Else
                         ' A stock shortfall only produces a warning. The entered quantity is kept.
                         If Mat_Zaliha_Momentalno_Sifra(txt_PR1_konto.Text, DG.Item(1, i).Value, cmb_DataOD.Value) < DG.Item(4, i).Value Then
