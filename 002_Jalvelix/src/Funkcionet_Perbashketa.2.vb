@@ -416,7 +416,7 @@ Partial Module Funkcionet_Perbashketa
         source = original_1.Replace("Л", Chr(203))
         original_1 = source
 
-        source = original_1.Replace("ЛЈ", Chr(138))
+        source = original_1.Replace(Chr(203) & Chr(163), Chr(138))
         original_1 = source
 
         source = original_1.Replace("Љ", Chr(138))

@@ -259,7 +259,7 @@ Partial Module Funkcionet_Perbashketa
         converted = result.Replace("Л", Chr(203))
 
         result = converted
-        converted = result.Replace("ЛЈ", Chr(138))
+        converted = result.Replace(Chr(203) & Chr(163), Chr(138))
 
         result = converted
         converted = result.Replace("Љ", Chr(138))
