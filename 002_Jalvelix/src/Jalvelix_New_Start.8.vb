@@ -733,21 +733,21 @@ Partial Public Class Jalvelix_New_Start
                 ' Only DICX and DIC write through DBConnStr here; every other program type, RES
                 ' included, goes through konstr.
                 If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
-                    Dim con As New MySqlConnection(My.Settings.DBConnStr)
+                    Using con As New MySqlConnection(My.Settings.DBConnStr)
 
-                    Dim cmd As New MySqlCommand
+                        Dim cmd As New MySqlCommand
 
-                    Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
+                        Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
 
-                    con.Open()
-                    With cmd
-                        .CommandText = sSQL
-                        .Connection = con
-                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                        .ExecuteNonQuery()
-                    End With
+                        con.Open()
+                        With cmd
+                            .CommandText = sSQL
+                            .Connection = con
+                            .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                            .ExecuteNonQuery()
+                        End With
 
-                    con.Close()
+                    End Using
 
                     ' The index is reset only after ExecuteNonQuery succeeds. This stops a second
                     ' click from issuing another DELETE for the same ID. If the delete throws,
@@ -755,18 +755,18 @@ Partial Public Class Jalvelix_New_Start
                     _RLVIndex = 0
 
                 Else
-                    Dim cn As New MySqlConnection(konstr)
-                    Dim cmd As New MySqlCommand
-                    Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
+                    Using cn As New MySqlConnection(konstr)
+                        Dim cmd As New MySqlCommand
+                        Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
 
-                    cn.Open()
-                    With cmd
-                        .CommandText = sSQL
-                        .Connection = cn
-                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                        .ExecuteNonQuery()
-                    End With
-                    cn.Close()
+                        cn.Open()
+                        With cmd
+                            .CommandText = sSQL
+                            .Connection = cn
+                            .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                            .ExecuteNonQuery()
+                        End With
+                    End Using
 
                     _RLVIndex = 0
 

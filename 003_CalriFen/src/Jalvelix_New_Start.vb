@@ -507,31 +507,31 @@ Public Class Jalvelix_New_Start
         If _RLVIndex = Nothing Or _RLVIndex = Nothing Then Exit Sub
         Try
             If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
-                conn.Open()
-                With command
-                    .CommandText = sSQL
-                    .Connection = conn
-                    .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                    .ExecuteNonQuery()
-                End With
-                conn.Close()
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                    Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
+                    conn.Open()
+                    With command
+                        .CommandText = sSQL
+                        .Connection = conn
+                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
 
                 _RLVIndex = 0
             Else
-                Dim conn As New MySql.Data.MySqlClient.MySqlConnection(konstr)
-                Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
-                conn.Open()
-                With command
-                    .CommandText = sSQL
-                    .Connection = conn
-                    .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                    .ExecuteNonQuery()
-                End With
-                conn.Close()
+                Using conn As New MySql.Data.MySqlClient.MySqlConnection(konstr)
+                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                    Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
+                    conn.Open()
+                    With command
+                        .CommandText = sSQL
+                        .Connection = conn
+                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                        .ExecuteNonQuery()
+                    End With
+                End Using
 
                 _RLVIndex = 0
             End If
