@@ -170,9 +170,9 @@ Public Class MatEX_Prodazba_Ispratnica_Par
     Public Sub mbush_cmb_Kupuvac()
         Dim sqlStr As String
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
-            sqlStr = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Konto, ' - ', klient.Klient_Emri , ' - ', klient.Klient_Vendi ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
+            sqlStr = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Konto, ' - ', klient.Klient_Emri , ' - ', IFNULL(klient.Klient_Vendi, '') ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
         Else
-            sqlStr = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , klient.Klient_Vendi) AS EMRI FROM klient ;"
+            sqlStr = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , IFNULL(klient.Klient_Vendi, '')) AS EMRI FROM klient ;"
         End If
 
         Dim ds As New DataSet

@@ -166,9 +166,9 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         ' Anal_konto so ValueMember works either way. kthe_rokDena must look the buyer up by the
         ' same column.
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
-            query = "SELECT Klient_Konto as Anal_konto, CONCAT(  Klient_Konto,' - ', Klient_Emri, ' - ', Klient_Vendi) AS EMRI FROM klient WHERE Klient_KD = 'K'"
+            query = "SELECT Klient_Konto as Anal_konto, CONCAT(  Klient_Konto,' - ', Klient_Emri, ' - ', IFNULL(Klient_Vendi, '')) AS EMRI FROM klient WHERE Klient_KD = 'K'"
         Else
-            query = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , klient.Klient_Vendi) AS EMRI FROM klient WHERE klient.Klient_Konto_Zemja = 'D'"
+            query = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , IFNULL(klient.Klient_Vendi, '')) AS EMRI FROM klient WHERE klient.Klient_Konto_Zemja = 'D'"
         End If
 
         Dim TabelaPagesa As New DataSet
