@@ -217,9 +217,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
             ' Only klient rows with Klient_KD = 'K' are listed. The display text joins name and
             ' place: name "A" and place "B" give "A - B".
-            SelectKomanda = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Emri , ' - ', klient.Klient_Vendi ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
+            SelectKomanda = "SELECT klient.Klient_Konto as Anal_konto,  klient.Klient_Emri as Anal_Emri, CONCAT( klient.Klient_Emri , ' - ', IFNULL(klient.Klient_Vendi, '') ) AS EMRI FROM  klient  WHERE klient.Klient_KD = 'K' ;"
         Else
-            SelectKomanda = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Emri , ' - ' , klient.Klient_Vendi) AS EMRI FROM klient WHERE klient.Klient_KD = 'K' ;"
+            SelectKomanda = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Emri , ' - ' , IFNULL(klient.Klient_Vendi, '')) AS EMRI FROM klient WHERE klient.Klient_KD = 'K' ;"
         End If
 
         rsKupuvac = New DataSet
