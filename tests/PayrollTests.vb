@@ -308,6 +308,14 @@ Public Class PayrollTests
         Ctl(d, "t_Neto").Value = 12000.0
         Leave(d, "t_Neto")
         Assert.Contains(_messages, Function(m) m.StartsWith("Минимална плата во РМ"))
+        ' a gross whose 72% stays under 8228 owes no tax: the net is what is left after 28% of the
+        ' 19160 base, as the net side adds it (10000 - 5364.8), on both employee forms
+        Dim v = Open(New Jalvelix.plt_Vraboteni)
+        For Each f As Form In {d, v}
+            Ctl(f, "t_Bruto").Value = 10000.0
+            Leave(f, "t_Bruto")
+            Assert.Equal(4635.0, Math.Round(CDbl(Ctl(f, "t_Neto").Value)))
+        Next
     End Sub
 
     <Fact>
@@ -469,6 +477,7 @@ Public Class PayrollTests
         Leave(f, "c_subtip")
         Click(f, "btn_snimi")
         Assert.Equal(0L, CLng(Q("SELECT COUNT(*) FROM plt_epdd_pres").Rows(0)(0)))
+        Assert.Equal(Drawing.Color.LightSalmon, Ctl(f, "t_bruto").Appearance.BackColor)
         Ctl(f, "t_bruto").Value = 10000.0
         Leave(f, "t_bruto")
         ' 1008 (other taxable income of employees): 10% tax, no allowance
@@ -480,6 +489,46 @@ Public Class PayrollTests
         Assert.Equal(1000.0, CDbl(saved.Rows(0)(2)))
         Assert.False(String.IsNullOrEmpty(Convert.ToString(saved.Rows(0)(4))))
         Assert.Single(Rows(f, "DG").Where(Function(r) r(1) IsNot Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub E_PDD_tax_order_numbers_each_municipality_line()
+        X("DELETE FROM plt_epdd_pres")
+        X("INSERT INTO plt_g_smetkipridones (Smetki_FirmaID, Smetki_VidSmetka, Smetki_Primatel, Smetki_ZiroSmetka) VALUES (1, 'PREPD', 'УЈП', '100000000063095')")
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        Dim fid = CStr(GetType(Jalvelix.plt_EPDD_Par_Firma).GetField("NewFID", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+        X("INSERT INTO plt_epdd_pres (PDD_FID, PDD_Opstina, PDD_PddIznos) VALUES ('" & fid & "', 1, 1200), ('" & fid & "', 1, 800), ('" & fid & "', 2, 500)")
+        _answer = Sub(d) d.Close()
+        f.Krijo_Nalog_70("12")
+        ' one order a municipality, numbered 1 and 2 within the request
+        Dim lines = Q("SELECT Trz_2SlogRedenBr, Trz_9Iznos FROM plt_g_trezor ORDER BY Trz_9Iznos DESC")
+        Assert.Equal({1, 2}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r(0))).ToArray())
+        Assert.Equal({2000.0, 500.0}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CDbl(r(1))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub E_PDD_XML_export_escapes_its_texts_and_reports_only_a_written_file()
+        X("DELETE FROM plt_epdd_pres")
+        X("INSERT INTO plt_epdd_pres (PDD_FID, PDD_Firma_Ime, PDD_FZabeleshka, PDD_FDatumOD, PDD_FDatum_DO, PDD_EMBG, PDD_Ime, PDD_Prezime) VALUES ('x1', 'Алфа & Бета', 'a < b', '2024-01-01', '2024-01-31', '0101980450001', 'Петар', 'Петровски')")
+        Dim f = Open(New Jalvelix.plt_EPDD_Par_Firma)
+        f.mbush_DG_Filter("x1")
+        _answer = Sub(d) d.Close()
+        Click(f, "btn_XML")
+        Assert.Empty(_messages)
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        _answer = Sub(d)
+                      Dim owner = d.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d)
+                      GetType(FolderBrowserDialog).GetField("selectedPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(owner, dir)
+                      d.DialogResult = DialogResult.OK
+                  End Sub
+        Click(f, "btn_XML")
+        Dim doc As New Xml.XmlDocument
+        doc.Load(dir & "\E-PDD_Алфа & Бета.xml")
+        Assert.Equal("Алфа & Бета", doc.SelectSingleNode("/ujp_ppf_acc_calc/name").InnerText)
+        Assert.Equal("a < b", doc.SelectSingleNode("/ujp_ppf_acc_calc/comment").InnerText)
+        Assert.Single(_messages)
+        IO.Directory.Delete(dir, True)
     End Sub
 
     <Fact>

@@ -583,6 +583,20 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), from the point of sale: the invoice header opened as the POS window
+    ' opens it takes a cleared payment term as none, so the invoice falls due on its date.
+    <Fact>
+    Public Sub InvoiceHeaderFromThePosTakesAClearedTerm()
+        OnUi(Sub()
+                 Dim forma As New Jalvelix.MatEX_Prodazba_Izlezna_Faktura_Par
+                 forma.Par_llojforme = "insertPOS"
+                 forma.Show()
+                 forma.txt_rokplacanje.Text = ""
+                 Assert.Equal(Today, CDate(forma.cmb_DataDo.Value))
+                 forma.btn_otkazi.PerformClick()
+             End Sub)
+    End Sub
+
     ''' <summary>A new document of the delivery-note form (delivery note 663660, pro-forma 000111) opened as its list opens one, with two lines of 59 a piece (quantities 1 and 2).</summary>
     Private Shared Function NoteOfTwoLines(tipDok As String, konto As String, datum As Date, brDok As Integer, naziv As String) As Jalvelix.MatEX_Prodazba_Ispratnica_Stavki
         Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
@@ -931,6 +945,53 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' the sums of the work unit's lines keep their decimals until the posting rounds them, so a piece at
+    ' 2.95 with VAT posts its 2.50 as 3 and the order balances.
+    <Fact>
+    Public Sub InvoiceOfSeveralWorkUnitsPostsTheDecimalsOfItsSums()
+        Dim klient = NewClient("SalesDec" & Guid.NewGuid().ToString("N").Substring(0, 6))
+        Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
+        Dim fid As String = ""
+        Try
+            Dim msgs = OnUi(Sub()
+                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
+                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     f.Par_llojForme = "Insert"
+                     f.Par_TipDok = "663550"
+                     f.Par_ProdaznoMesto = "663000"
+                     f.Par_MultiOE = 1
+                     f.Par_Kupuvac = konto
+                     f.Par_DatumOD = New Date(2001, 10, 11)
+                     f.Par_DatumDO = New Date(2001, 10, 26)
+                     f.Par_BrDok = 9904
+                     f.Par_FakturaBr = "990410/2001"
+                     f.Par_RokDena = 15
+                     f.Par_Opis = "SalesTest"
+                     f.Show()
+                     Application.DoEvents()
+                     OneLine(f, "T9204", "Sales decimal", 1)
+                     f.DG.Item(6, 0).Value = 2.95
+                     f.Matematika_DDVMK_4(0)
+                     f.DG.Item(33, 0).Value = "663000"
+                     f.mat_Shumat_Gjithsej()
+                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
+                 End Sub)
+            Assert.Empty(msgs)
+            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            Assert.Equal(3.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
+            Assert.Equal("6/6", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)
+            Sql("DELETE FROM mat_promet WHERE MatProm_Klient_ID = @p0 OR MatProm_Klient = @p1", klient, konto)
+            Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
+        End Try
+    End Sub
+
     ''' <summary>A new document of the bookkeeping edition's invoice header form (KNIG, a VAT firm) for a customer account of
     ''' its own, opened as the invoice list opens it, filled in by fill and saved; check gets the FID of the order it posted.</summary>
     Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String))
@@ -1223,6 +1284,22 @@ Public Class SalesTests
             If fid IsNot Nothing Then Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
             Sql("DELETE FROM klient WHERE Klient_ID = @p0", klient)
         End Try
+    End Sub
+
+    ' Job 26, delivery note (RB17), printed on the FP700 fiscal printer (type 7) under the Macedonian
+    ' settings: each line goes to the printer with a decimal point, as the printer reads it.
+    <Fact>
+    Public Sub FiscalDeliveryNoteSendsTheFp700PrinterADecimalPoint()
+        Dim log = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        IO.File.Delete(log)
+        OnUi(Sub()
+                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("mk-MK")
+                 Jalvelix.My.Settings.Fiskalna_tip = CByte(7)
+                 Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9906, "Sales fp700 ")
+                 f.Print_Fiskall()
+                 f.Close()
+             End Sub)
+        Assert.Contains("*2.000#59.00", IO.File.ReadAllText(log))
     End Sub
 
     ' Job 26, delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
@@ -2531,11 +2608,29 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' The average purchase price that the invoices carry: two purchases of one day at different
+    ' prices each count at their own price.
+    <Fact>
+    Public Sub AveragePurchasePriceWeighsEachPriceOfADay()
+        Try
+            Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_Datum, Mat_ST_IN_DataTimeRec) VALUES ('99902', 'T9103', 10, 2.5, '2021-03-01', '2021-03-01 08:00:00'), ('99902', 'T9103', 30, 3, '2021-03-01', '2021-03-01 09:00:00')")
+            Assert.Equal(2.875, Jalvelix.Funkcionet_Perbashketa.Prosecna_Nabavna_Cena("T9103", "99902", 2021))
+        Finally
+            Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = 'T9103'")
+        End Try
+    End Sub
+
     ' The Cyrillic copies of names on invoices: Latin letter pairs first, case kept.
     <Fact>
     Public Sub LatinNamesGetTheirCyrillicCopy()
         Assert.Equal("Љубљана Скопје ЏЏ", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Ljubljana Skopje DŽDž"))
         Assert.Equal("Ѓорѓи Ќосе 12", Jalvelix.Funkcionet_Perbashketa.ixmelix_char_convert("Gjorgji Kjose 12"))
+    End Sub
+
+    ' The names that go to the fiscal printer: the Latin letter pairs NJ, GJ and XH become one letter.
+    <Fact>
+    Public Sub LatinLetterPairsGoToTheFiscalPrinterAsOneLetter()
+        Assert.Equal("КОЊАК ЃУБРЕ ЏЕМПЕР", Jalvelix.Funkcionet_Perbashketa.david_char_convert("Konjak Gjubre Xhemper"))
     End Sub
 
 End Class

@@ -19,7 +19,7 @@ Partial Public Class plt_Vraboteni
 
             Dim sqlserver9 As String = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & _
                                         ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
-            Dim conn9 As New MySql.Data.MySqlClient.MySqlConnection(sqlserver9)
+            Using conn9 As New MySql.Data.MySqlClient.MySqlConnection(sqlserver9)
             Dim Query9 As String
             Dim sqlComm9 As New MySql.Data.MySqlClient.MySqlCommand
 
@@ -95,6 +95,7 @@ Partial Public Class plt_Vraboteni
                 .ExecuteNonQuery()
             End With
             conn9.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -110,7 +111,7 @@ Partial Public Class plt_Vraboteni
                   " WHERE plt_vraboteni.Vrb_Firma = " & firma & " ORDER BY plt_vraboteni.Vrb_Emri ASC "
 
         Try
-            Dim Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim dt0 As New DataTable
             Konektimi.Open()
             dt0.Clear()
@@ -128,6 +129,7 @@ Partial Public Class plt_Vraboteni
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -149,7 +151,7 @@ Partial Public Class plt_Vraboteni
             If DG.Rows.Count > 0 Then
                 ' A row with an empty ID cell clears the form. Any other row loads that employee
                 ' into the form.
-                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) Or DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
+                If IsDBNull(DG.Item(0, DG.CurrentRow.Index).Value) OrElse DG.Item(0, DG.CurrentRow.Index).Value = Nothing Then
                     pasterfushat()
                 Else
                     mbush_Fushat(C_firma.Value, DG.Item(0, DG.CurrentRow.Index).Value)
@@ -229,7 +231,7 @@ Partial Public Class plt_Vraboteni
                                 " FROM plt_vraboteni WHERE plt_vraboteni.Vrb_ID = " & puntorID
 
         Try
-            Dim Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
+            Using Konektimi As New MySql.Data.MySqlClient.MySqlConnection(sqlserver)
             Dim dt0 As New DataTable
             Konektimi.Open()
             dt0.Clear()
@@ -267,12 +269,13 @@ Partial Public Class plt_Vraboteni
 
 
                 ' Only the stored code "0050" shows the value as a percent and forces it to 100;
-                ' any other code shows the stored Vrb_Proc_Plac with the unit label "часа".
+                ' any other code shows the stored Vrb_Proc_Plac with the label that c_VidStaz_Leave
+                ' sets for that code.
                 If c_VidStaz.Value = "0050" Then
                     lbl_proc.Text = "%"
                     t_procent.Value = 100
                 Else
-                    lbl_proc.Text = "часа"
+                    c_VidStaz_Leave(Me, EventArgs.Empty)
                     t_procent.Value = dt0.Rows(0).Item(24)
                 End If
 
@@ -301,10 +304,11 @@ Partial Public Class plt_Vraboteni
                 c_BolDataDO.Text = fixdbnull(dt0.Rows(0).Item(35))
                 C_BolOrgan.Value = fixdbnull(dt0.Rows(0).Item(36))
                 c_oznakaZO.Value = fixdbnull(dt0.Rows(0).Item(37))
-                chk_Pres_OD_Bruto.Checked = fixdbnull(dt0.Rows(0).Item(38))
+                chk_Pres_OD_Bruto.Checked = Val(fixdbnull(dt0.Rows(0).Item(38)))
                 cmb_konto_vrab.Value = NotNull(dt0.Rows(0).Item(39), "")
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -334,7 +338,7 @@ Partial Public Class plt_Vraboteni
         ' use the form's sqlserver string.
         Dim Konektimibaze0 = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;database=jalvelix_system;"
         Try
-            Dim conn0 As New MySql.Data.MySqlClient.MySqlConnection(Konektimibaze0)
+            Using conn0 As New MySql.Data.MySqlClient.MySqlConnection(Konektimibaze0)
             conn0.Open()
             With Komand0
                 .CommandText = sqlquery0
@@ -343,6 +347,7 @@ Partial Public Class plt_Vraboteni
                 .ExecuteNonQuery()
             End With
             conn0.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

@@ -131,7 +131,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         " AND mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Datum like '" & Format(PDatum, "yyyy-MM-dd") & "%' " & _
         " and mat_stavki_out_kasa.Mat_Stavki_Out_Kasa_Save = " & SmetSave & ";"
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -149,6 +149,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
             Else
                 Return False
             End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -176,7 +177,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataSet
             Dim Query As String
@@ -224,6 +225,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -262,7 +264,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataSet
             Dim Query As String
@@ -311,7 +313,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                                         Me.t_Nacin.Text = "Фактура + Фискална"
                                 End Select
                             ElseIf lang = "sq" Then
-                                Select Case dbDataSet.Tables(0).Rows(0).Item(2)
+                                Select Case dbDataSet.Tables(0).Rows(i).Item(2)
                                     Case 0
                                         Me.t_Nacin.Text = "Llogari Fiskale ( Kesh )"
                                     Case 1
@@ -333,7 +335,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                                         Me.t_Nacin.Text = "Фактура + Фискална"
                                 End Select
                             ElseIf lang = "sq" Then
-                                Select Case dbDataSet.Tables(0).Rows(0).Item(2)
+                                Select Case dbDataSet.Tables(0).Rows(i).Item(2)
                                     Case 0
                                         Me.t_Nacin.Text = " Kesh  Tjeter "
 
@@ -359,6 +361,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
 
             DG.Focus()
 
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -663,6 +666,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Dim imgPrint As Image
                 imgPrint = Image.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(imgPrint, 0, 0, imageWidth, 100)
+                imgPrint.Dispose()
                 yPosy = 100
 
             End If
@@ -704,6 +708,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
 
 
             Next
+            printFont2.Dispose()
 
         End If
 
@@ -759,7 +764,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -806,6 +811,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -835,7 +841,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -881,6 +887,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -912,7 +919,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
         Dim NewDatum As Date
 
         Try
-            Dim MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using MySqlConn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter
             Dim dbDataSet As New DataTable
             Dim Query As String
@@ -958,6 +965,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
                 Next
             End If
             DG.Focus()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try

@@ -128,16 +128,17 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
 
         Dim TabelaPagesa As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_ProdMesto.DataSource = TabelaPagesa
@@ -165,23 +166,24 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         ' Anal_konto so ValueMember works either way. kthe_rokDena must look the buyer up by the
         ' same column.
         If My.Settings.Prg_Fin_Subanalitika = 0 Then
-            query = "SELECT Klient_Konto as Anal_konto, CONCAT(  Klient_Konto,' - ', Klient_Emri, ' - ', Klient_Vendi) AS EMRI FROM klient WHERE Klient_KD = 'K'"
+            query = "SELECT Klient_Konto as Anal_konto, CONCAT(  Klient_Konto,' - ', Klient_Emri, ' - ', IFNULL(Klient_Vendi, '')) AS EMRI FROM klient WHERE Klient_KD = 'K'"
         Else
-            query = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , klient.Klient_Vendi) AS EMRI FROM klient WHERE klient.Klient_Konto_Zemja = 'D'"
+            query = "SELECT klient.Klient_Konto_Sub as Anal_konto, klient.Klient_Emri, CONCAT(klient.Klient_Konto_Sub, ' - ' ,klient.Klient_Emri , ' - ' , IFNULL(klient.Klient_Vendi, '')) AS EMRI FROM klient WHERE klient.Klient_Konto_Zemja = 'D'"
         End If
 
         Dim TabelaPagesa As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString & "cmbklient")
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = TabelaPagesa
@@ -192,8 +194,11 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         cmb_Kupuvac.DisplayMember = "EMRI"
         cmb_Kupuvac.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.Default
         cmb_Kupuvac.DisplayLayout.Bands(0).Columns(0).Hidden = True
-        cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Width = 450
-        cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Header.Caption = "          "
+        If My.Settings.Prg_Fin_Subanalitika <> 0 Then
+            cmb_Kupuvac.DisplayLayout.Bands(0).Columns(1).Hidden = True
+        End If
+        cmb_Kupuvac.DisplayLayout.Bands(0).Columns("EMRI").Width = 450
+        cmb_Kupuvac.DisplayLayout.Bands(0).Columns("EMRI").Header.Caption = "          "
         cmb_Kupuvac.MaxDropDownItems = 20
         filter = New IComboFilter(cmb_Kupuvac, "EMRI")
 
@@ -208,16 +213,17 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         Dim TabelaPagesa As New DataSet
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaPagesa.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaPagesa, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_komercialist.DataSource = TabelaPagesa
@@ -241,14 +247,14 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         query = "SELECT KlientSub_ID, KlientSub_Emri, CONCAT(KlientSub_ID, ' - ' , KlientSub_Emri) AS EMRI FROM  klient_sub ;"
         Dim TabelaSub_Kupuvac As New DataSet
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
             TabelaSub_Kupuvac.Clear()
             Dim adapterPageses As New MySqlDataAdapter(query, conn)
             adapterPageses.Fill(TabelaSub_Kupuvac, "TABELA")
-            conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
             Exit Sub
@@ -354,7 +360,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
 
         Dim TableFatkura As New DataTable
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
@@ -363,7 +369,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             adapterPageses.SelectCommand.Parameters.AddWithValue("@tipdok", tipdok)
             adapterPageses.SelectCommand.Parameters.AddWithValue("@fidja", Fidja)
             adapterPageses.Fill(TableFatkura)
-            conn.Close()
+            End Using
 
             ' If no stored invoice matches, the fields keep their current values.
             If TableFatkura.Rows.Count > 0 Then
@@ -583,8 +589,10 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
                 End If
 
                 Dim d2 As Date
-                d2 = datumFakt.AddDays(txt_rokplacanje.Value)
-                cmb_DataDo.Value = d2
+                If IsNumeric(txt_rokplacanje.Value) Then
+                    d2 = datumFakt.AddDays(txt_rokplacanje.Value)
+                    cmb_DataDo.Value = d2
+                End If
         End Select
     End Sub
 
@@ -679,7 +687,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
         Dim Tabela As New DataTable
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             Dim comm As MySqlCommand
             comm = New MySqlCommand
@@ -687,7 +695,7 @@ Public Class MatEX_Prodazba_Izlezna_Faktura_Par
             Dim adapterPageses As New MySqlDataAdapter(ky_query, conn)
             adapterPageses.SelectCommand.Parameters.AddWithValue("@kupuvaci", kupuvaci)
             adapterPageses.Fill(Tabela)
-            conn.Close()
+            End Using
             If Tabela.Rows.Count = 0 Then  ' pasi munden kur ti shtojme nje klient te ri ti shtoj mua   e para sa klient e paguese ne tabelen klent
                 Return 30
             End If
