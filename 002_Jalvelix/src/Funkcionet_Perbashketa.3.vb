@@ -498,7 +498,7 @@ Partial Module Funkcionet_Perbashketa
         da.SelectCommand.Parameters.AddWithValue("@ProdMesto", ProdMesto)
         da.Fill(dsTabela)
         Finally
-            cn.Close() 'END disconnect from DB
+        cn.Close() 'END disconnect from DB
         End Try
 
         Dim Vkupno_Nab_Cena As Double = 0
@@ -599,7 +599,7 @@ Prekini:
         da.SelectCommand.Parameters.AddWithValue("@ProdMesto", ProdMesto)
         da.Fill(dsTabela)
         Finally
-            cn.Close() 'END disconnect from DB
+        cn.Close() 'END disconnect from DB
         End Try
 
         Dim Vkupno_Nab_Cena As Double = 0

@@ -31,7 +31,7 @@ Partial Public Class Jalvelix_New_Start
             End With
         End If
         Try
-            proc.Start()
+        proc.Start()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -50,7 +50,7 @@ Partial Public Class Jalvelix_New_Start
             End With
         End If
         Try
-            proc.Start()
+        proc.Start()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -573,24 +573,26 @@ Partial Public Class Jalvelix_New_Start
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "RES" Then
 
                 Using conn As New MySqlConnection(My.Settings.DBConnStr)
-                    conn.Open()
+                conn.Open()
 
-                    Dim cmd As New MySqlCommand
+                Dim cmd As New MySqlCommand
 
-                    dtPar.Clear()
-                    Dim da As New MySqlDataAdapter(sSQL, conn)
-                    da.Fill(dtPar)
+                dtPar.Clear()
+                Dim da As New MySqlDataAdapter(sSQL, conn)
+                da.Fill(dtPar)
+                conn.Close()
                 End Using
 
             Else
 
                 Using cn As New MySqlConnection(konstr)
-                    cn.Open()
-                    Dim cmd As New MySqlCommand
+                cn.Open()
+                Dim cmd As New MySqlCommand
 
-                    dtPar.Clear()
-                    Dim da As New MySqlDataAdapter(sSQL, cn)
-                    da.Fill(dtPar)
+                dtPar.Clear()
+                Dim da As New MySqlDataAdapter(sSQL, cn)
+                da.Fill(dtPar)
+                cn.Close()
                 End Using
 
             End If
@@ -664,32 +666,34 @@ Partial Public Class Jalvelix_New_Start
             ' column definition.
             If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Then
                 Using con As New MySqlConnection(My.Settings.DBConnStr)
-                    Dim cmd As New MySqlCommand
-                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
+                Dim cmd As New MySqlCommand
+                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
 
-                    con.Open()
-                    With cmd
-                        .CommandText = sSQL
-                        .Connection = con
-                        ' The memo text goes in as a parameter, so quotes or SQL keywords typed by the
-                        ' user are stored as plain text.
-                        .Parameters.AddWithValue("@memo_memo", Memo)
-                        .ExecuteNonQuery()
-                    End With
+                con.Open()
+                With cmd
+                    .CommandText = sSQL
+                    .Connection = con
+                    ' The memo text goes in as a parameter, so quotes or SQL keywords typed by the
+                    ' user are stored as plain text.
+                    .Parameters.AddWithValue("@memo_memo", Memo)
+                    .ExecuteNonQuery()
+                End With
+                con.Close()
                 End Using
             Else
                 Using cn As New MySqlConnection(konstr)
-                    Dim cmd As New MySqlCommand
+                Dim cmd As New MySqlCommand
 
-                    Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
+                Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
 
-                    cn.Open()
-                    With cmd
-                        .CommandText = sSQL
-                        .Connection = cn
-                        .Parameters.AddWithValue("@memo_memo", Memo)
-                        .ExecuteNonQuery()
-                    End With
+                cn.Open()
+                With cmd
+                    .CommandText = sSQL
+                    .Connection = cn
+                    .Parameters.AddWithValue("@memo_memo", Memo)
+                    .ExecuteNonQuery()
+                End With
+                cn.Close()
                 End Using
 
             End If
@@ -735,18 +739,19 @@ Partial Public Class Jalvelix_New_Start
                 If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
                     Using con As New MySqlConnection(My.Settings.DBConnStr)
 
-                        Dim cmd As New MySqlCommand
+                    Dim cmd As New MySqlCommand
 
-                        Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
+                    Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
 
-                        con.Open()
-                        With cmd
-                            .CommandText = sSQL
-                            .Connection = con
-                            .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                            .ExecuteNonQuery()
-                        End With
+                    con.Open()
+                    With cmd
+                        .CommandText = sSQL
+                        .Connection = con
+                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                        .ExecuteNonQuery()
+                    End With
 
+                    con.Close()
                     End Using
 
                     ' The index is reset only after ExecuteNonQuery succeeds. This stops a second
@@ -756,16 +761,17 @@ Partial Public Class Jalvelix_New_Start
 
                 Else
                     Using cn As New MySqlConnection(konstr)
-                        Dim cmd As New MySqlCommand
-                        Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
+                    Dim cmd As New MySqlCommand
+                    Dim sSQL As String = "DELETE FROM prg_memo WHERE memo_ID=@memo_ID; "
 
-                        cn.Open()
-                        With cmd
-                            .CommandText = sSQL
-                            .Connection = cn
-                            .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                            .ExecuteNonQuery()
-                        End With
+                    cn.Open()
+                    With cmd
+                        .CommandText = sSQL
+                        .Connection = cn
+                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                        .ExecuteNonQuery()
+                    End With
+                    cn.Close()
                     End Using
 
                     _RLVIndex = 0

@@ -144,12 +144,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    If accdevice IsNot Nothing Then
-                        Try
-                            accdevice.ClosePort()
-                        Catch
-                        End Try
-                    End If
+                    Try
+                        If accdevice IsNot Nothing Then accdevice.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -223,12 +221,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    If bb IsNot Nothing Then
-                        Try
-                            bb.ClosePort()
-                        Catch
-                        End Try
-                    End If
+                    Try
+                        If bb IsNot Nothing Then bb.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -375,12 +371,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    If accdevice IsNot Nothing Then
-                        Try
-                            accdevice.ClosePort()
-                        Catch
-                        End Try
-                    End If
+                    Try
+                        If accdevice IsNot Nothing Then accdevice.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -429,12 +423,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    If bb IsNot Nothing Then
-                        Try
-                            bb.ClosePort()
-                        Catch
-                        End Try
-                    End If
+                    Try
+                        If bb IsNot Nothing Then bb.ClosePort()
+                    Catch
+                    End Try
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then

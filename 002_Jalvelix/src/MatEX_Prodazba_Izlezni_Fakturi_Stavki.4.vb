@@ -64,11 +64,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ' 0 is not divided by: the unit prices come from the price and the percentage, and
             ' columns 11 to 13 are 0.
             If Sasia <> 0 Then
-                DG.Item(9, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia)
-                DG.Item(10, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)
-                DG.Item(11, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia
-                DG.Item(12, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia
-                DG.Item(13, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia - ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia)
+            DG.Item(9, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia)
+            DG.Item(10, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)
+            DG.Item(11, i).Value = (((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia
+            DG.Item(12, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia
+            DG.Item(13, i).Value = ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * ((Tats / 100) + 1)) * Sasia - ((((Cmimi_Pakic_Stavke * Sasia) - Rabati) / Sasia) * Sasia)
             Else
                 DG.Item(9, i).Value = Cmimi_Pakic_Stavke * (1 - Cmimi_Shites_Gar / 100)
                 DG.Item(10, i).Value = Cmimi_Pakic_Stavke * (1 - Cmimi_Shites_Gar / 100) * ((Tats / 100) + 1)

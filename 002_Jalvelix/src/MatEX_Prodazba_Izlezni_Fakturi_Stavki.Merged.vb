@@ -221,7 +221,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End Select
 
         Finally
-            progres.Close()
+        progres.Close()
         End Try
 
     End Sub

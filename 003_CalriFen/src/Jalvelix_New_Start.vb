@@ -508,29 +508,31 @@ Public Class Jalvelix_New_Start
         Try
             If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
                 Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
-                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                    Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
-                    conn.Open()
-                    With command
-                        .CommandText = sSQL
-                        .Connection = conn
-                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                        .ExecuteNonQuery()
-                    End With
+                Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
+                conn.Open()
+                With command
+                    .CommandText = sSQL
+                    .Connection = conn
+                    .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                    .ExecuteNonQuery()
+                End With
+                conn.Close()
                 End Using
 
                 _RLVIndex = 0
             Else
                 Using conn As New MySql.Data.MySqlClient.MySqlConnection(konstr)
-                    Dim command As New MySql.Data.MySqlClient.MySqlCommand
-                    Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
-                    conn.Open()
-                    With command
-                        .CommandText = sSQL
-                        .Connection = conn
-                        .Parameters.AddWithValue("@memo_ID", _RLVIndex)
-                        .ExecuteNonQuery()
-                    End With
+                Dim command As New MySql.Data.MySqlClient.MySqlCommand
+                Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "
+                conn.Open()
+                With command
+                    .CommandText = sSQL
+                    .Connection = conn
+                    .Parameters.AddWithValue("@memo_ID", _RLVIndex)
+                    .ExecuteNonQuery()
+                End With
+                conn.Close()
                 End Using
 
                 _RLVIndex = 0

@@ -141,8 +141,8 @@ Public Class MatEX_Fiscal_Izveshtaj
                 ' Fiskalna_Speed is not passed.
                 Dim COM_PORTI As Integer = My.Settings.Fiskalna_ComPort
                 Try
-                    Dim NovaFiskalna As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(COM_PORTI)
-                    NovaFiskalna.Izvestaj_X(Date.MinValue, Date.MinValue)
+                Dim NovaFiskalna As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(COM_PORTI)
+                NovaFiskalna.Izvestaj_X(Date.MinValue, Date.MinValue)
                 Catch ex As Exception
                     Select Case _gjuha()
                         Case "mk"
@@ -162,9 +162,9 @@ Public Class MatEX_Fiscal_Izveshtaj
                 ecr.OpenPort()
 
                 Try
-                    ecr.WriteCommand(&H45, "X" & vbTab)
+                ecr.WriteCommand(&H45, "X" & vbTab)
                 Finally
-                    ecr.ClosePort()
+                ecr.ClosePort()
                 End Try
 
             Case 7

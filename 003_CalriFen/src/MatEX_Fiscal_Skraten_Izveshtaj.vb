@@ -173,14 +173,14 @@ Public Class MatEX_Fiscal_Skraten_Izveshtaj
             ' on the other branches.
             Case 5 '5 Razvigorec
                 Try
-                    Dim port As Integer
-                    port = My.Settings.Fiskalna_ComPort
-                    Dim [myClass] As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(port)
-                    Dim vOd As Date
-                    Dim vDo As Date
-                    vOd = CDate(c_od.Value)
-                    vDo = CDate(c_do.Value)
-                    [myClass].Izvestaj_Periodicen(vOd, vDo)
+                Dim port As Integer
+                port = My.Settings.Fiskalna_ComPort
+                Dim [myClass] As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec(port)
+                Dim vOd As Date
+                Dim vDo As Date
+                vOd = CDate(c_od.Value)
+                vDo = CDate(c_do.Value)
+                [myClass].Izvestaj_Periodicen(vOd, vDo)
                 Catch ex As Exception
                     Select Case _gjuha()
                         Case "mk"
