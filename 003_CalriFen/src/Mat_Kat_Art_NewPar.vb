@@ -21,6 +21,7 @@ Public Class Mat_Kat_Art_NewPar
     Public Property Lloj_Forme As String
 
     Dim Art_NRIntern As String
+    Dim Art_Incizuar As Boolean
 
 
     ''' <summary>
@@ -84,10 +85,13 @@ Public Class Mat_Kat_Art_NewPar
         Dim query As String = " SELECT art.Art_ID, art.Art_NrIntern,  art.Art_Emri, art.Art_Tatim_ID " & _
                               "FROM art WHERE art.Art_NrIntern = @artikulli_id "
         Dbconn.Open()
+        Try
         Daadapter = New MySqlDataAdapter(query, Dbconn)
         Daadapter.SelectCommand.Parameters.AddWithValue("@artikulli_id", artikulli_id)
         Daadapter.Fill(DT)
+        Finally
         Dbconn.Close()
+        End Try
         If DT.Rows.Count > 0 Then Return True Else Return False
     End Function
 
@@ -613,18 +617,28 @@ Public Class Mat_Kat_Art_NewPar
 
         Select Case Me.Lloj_Forme
             Case "Insert"
-                ' If the internal code was taken since it was checked, nothing is saved and no
-                ' message is shown.
+                ' If the internal code is already taken, nothing is saved and a message is
+                ' shown.
                 If Art_ID_nrintern_Egziston(txt_Sifra.Text) = False Then
                     incizo_ART(artMK, usluga, sopstvenp, fotoID, barkod)
 
-                    ' incizo_ART returns no status, so these values and DialogResult OK are set
-                    ' whenever it returns.
+                    ' These values and DialogResult OK are set only when the insert succeeded.
+                    If Not Art_Incizuar Then Exit Sub
                     Variables.AABrowse = Me.txt_Sifra.Text
                     Variables.AABarkodBrowse = Me.txt_Bkode.Text
 
                     Me.DialogResult = Windows.Forms.DialogResult.OK
                     Me.Close()
+                Else
+                    If Funkcionet_Perbashketa._gjuha() = "mk" Then
+                        MsgBox("Артикал со оваа шифра веќе постои, Ве молиме променете шифра на артикал", vbCritical, "ВНИМАНИЕ !!!")
+                    ElseIf Funkcionet_Perbashketa._gjuha() = "sq" Then
+                        MsgBox("Artikull me këtë shifër egziston në Katalog, Ju lutemi ndroni Shifrën", vbCritical, "KUJDES !!!")
+                    ElseIf Funkcionet_Perbashketa._gjuha() = "tr" Then
+                        MsgBox("Artikull me këtë shifër egziston në Katalog, Ju lutemi ndroni Shifrën", vbCritical, "KUJDES !!!")
+                    Else
+                        MsgBox("Артикал со оваа шифра веќе постои, Ве молиме променете шифра на артикал", vbCritical, "ВНИМАНИЕ !!!")
+                    End If
                 End If
 
         End Select
@@ -663,8 +677,10 @@ Public Class Mat_Kat_Art_NewPar
 
     Sub incizo_ART(ByVal artMK As Integer, ByVal usluga As Integer, ByVal sopstvenp As Byte, ByVal fotoID As String, ByVal ArtID As String)
 
+        Art_Incizuar = False
+        Dim conn As New MySqlConnection
         Try
-            Dim conn As New MySqlConnection(My.Settings.dbConnStr)
+            conn.ConnectionString = My.Settings.dbConnStr
             Dim command As New MySqlCommand
             Dim commandText As String = "INSERT INTO art ( Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID, Art_Njesia, " & _
                                         "Art_Cmimi_Pakic, Art_MinZaliha, Art_Prodhim,  Art_Cmimi_Furnizues, Art_Cmimi_Shumic, " & _
@@ -755,11 +771,14 @@ Public Class Mat_Kat_Art_NewPar
 
                 .ExecuteNonQuery()
             End With
+            Art_Incizuar = True
 
             conn.Close()
 
         Catch ex As Exception
             MsgBox(ex.ToString + "2")
+        Finally
+            conn.Dispose()
         End Try
     End Sub
 
