@@ -130,7 +130,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim i As Integer
 
         Try
-            Dim mycon As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using mycon As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             mycon.Open()
             Dim sqlComm As New MySqlCommand
             Dt.Clear()
@@ -138,6 +138,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             da.SelectCommand.Parameters.AddWithValue("@Klient_ID", Klient_ID)
             da.Fill(Dt)
             mycon.Close()
+            End Using
             ' Only an exact single match fills the form; no match or duplicates leave every field
             ' as it was.
             If Dt.Rows.Count = 1 Then
@@ -218,7 +219,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim i As Integer
 
         Try
-            Dim mycon As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using mycon As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             mycon.Open()
             Dim sqlComm As New MySqlCommand
             Dt.Clear()
@@ -226,6 +227,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             da.SelectCommand.Parameters.AddWithValue("@Konto", konto)
             da.Fill(Dt)
             mycon.Close()
+            End Using
             If Dt.Rows.Count = 1 Then
                 t_id.Text = CStr(Dt.Rows(0).Item(0))
                 t_emri.Text = CStr(Dt.Rows(0).Item(1))
