@@ -17,7 +17,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim msDt As New DataTable
         Try
 
-            Dim Sql_con As New MySqlConnection(My.Settings.DBConnStr)
+            Using Sql_con As New MySqlConnection(My.Settings.DBConnStr)
             Sql_con.Open()
 
             Dim cmd As New MySqlCommand
@@ -27,6 +27,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             mSDa.SelectCommand.Parameters.AddWithValue("@konto", konto)
             mSDa.Fill(msDt)
             Sql_con.Close()
+            End Using
 
             ' Only an exact single match fills the editors. With zero rows, or several rows
             ' sharing the sub-account, every editor keeps its previous content.
