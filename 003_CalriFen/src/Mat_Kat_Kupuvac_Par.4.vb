@@ -93,9 +93,9 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
             Case "Update"
 
-                ' This runs before incizo_KontenplanANAL writes the account again, and that write
-                ' only happens when Prg_Fin_Subanalitika is 0.
-                delete_Konto_ID(t_konto.Text)
+                ' This runs before incizo_KontenplanANAL writes the account again, and both
+                ' only happen when Prg_Fin_Subanalitika is 0.
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
 
                 Dim Dtr_Skadenca As String
 
@@ -299,7 +299,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
                     ' A new partner has no id in t_id, so the id is looked up afterwards. This
                     ' call therefore has to stay after incizo_ART has written the klient row.
-                    If Lloj_Forme = "Insert" Then
+                    If Lloj_Forme = "Insert" Or Lloj_Forme = "Konto" Or (Lloj_Forme = "Nalog" And Not IsNumeric(t_id.Value)) Then
                         incizo_KlientArt(_kthe_KlinetID, DG.Rows(Ls).Cells(0).Value, DG.Rows(Ls).Cells(1).Value, DG.Rows(Ls).Cells(2).Value, DG.Rows(Ls).Cells(3).Value, _
                                          DG.Rows(Ls).Cells(4).Value, DG.Rows(Ls).Cells(5).Value, DG.Rows(Ls).Cells(6).Value)
                     Else
@@ -331,7 +331,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim dt_kthe_ID As New DataTable
 
         Try
-            Dim cnn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cnn As New MySqlConnection(My.Settings.DBConnStr)
             Dim da_kthe_id As MySqlDataAdapter
             cnn.Open()
 
@@ -343,6 +343,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             da_kthe_id.SelectCommand.Parameters.AddWithValue("@schema", My.Settings.Prg_Database)
             da_kthe_id.Fill(dt_kthe_ID)
             cnn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
