@@ -23,7 +23,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                          ByVal Klinet_Finance As Integer, ByVal klient_rok As Integer)
 
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm_ARTICLE As New MySqlCommand
             Dim sql_INSERT_ART As String = "INSERT INTO klient ( Klient_Emri, Klient_Vendi, Klient_Rruga, Klient_Tel, Klient_PersonKontakt, Klient_PersonKontaktTel, " & _
             " Klient_ZiroLlog1, Klient_Deponen1, Klient_NrTatimor, Klient_NrBiznisit, Klient_Konto, Klient_Konto_Sub, Klient_KlubCardID, Klient_perqindja, " & _
@@ -72,6 +72,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
             ' The error is shown and not rethrown, so the caller carries on as though the insert
             ' ran.
@@ -89,7 +90,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                           ByVal Max_Zaost_Dolg As Double, ByVal KlientTip As Byte, ByVal klient_fin As Integer, ByVal klient_rok As Integer)
 
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim comm_ARTICLE As New MySqlCommand
             Dim sql_update_ART As String = "UPDATE  klient SET  Klient_Emri=@Klient_Emri, Klient_Vendi=@Klient_Vendi, Klient_Rruga=@Klient_Rruga, " & _
@@ -133,6 +134,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
             ' The error is shown and not rethrown, so the caller carries on as though the update
             ' ran.
@@ -337,9 +339,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
-            ' Exit Function returns the Boolean default False, so a failed query reads as "not
-            ' used".
-            Exit Function
+            ' A failed query returns True, so the client reads as used.
+            Return True
 
         End Try
 
@@ -347,7 +348,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
     ''' <summary>
     ''' Returns True when any outgoing stock line names this client as buyer. On error it returns
-    ''' False in the same way as kontrollo_Klient_perdoret.
+    ''' True in the same way as kontrollo_Klient_perdoret.
     ''' </summary>
     Public Function kontrollo_Klient_perdoret_Out(ByVal Klient_IDja As String) As Boolean
         Dim sql As String
@@ -376,7 +377,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString & " &&&&")
-            Exit Function
+            Return True
 
         End Try
 
@@ -384,7 +385,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
     ''' <summary>
     ''' Returns True when any ledger line's analytic ID equals this client ID. On error it returns
-    ''' False.
+    ''' True.
     ''' </summary>
     Public Function kontrollo_Klient_perdoret_FinDok(ByVal Klient_IDja As String) As Boolean
         Dim sql As String
@@ -412,7 +413,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
-            Exit Function
+            Return True
 
         End Try
 
@@ -516,6 +517,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             conn.Close()
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Return Nothing
         End Try
 
         Dim Sub_Konto As String = ""
