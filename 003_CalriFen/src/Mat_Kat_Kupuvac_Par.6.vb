@@ -93,11 +93,11 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 DG(4, k).Value = DataSet.Rows(i)(4)
                 DG(5, k).Value = DataSet.Rows(i)(5)
                 DG(6, k).Value = DataSet.Rows(i)(6)
-                ' Any error stops loading without a message, keeping the lines inserted so far.
+                ' Any error stops loading with a message, keeping the lines inserted so far.
                 k = k + 1
             Next
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
