@@ -233,7 +233,9 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                 If t_zemja.Value = "D" Then
                     _par_kup_dob = "K"
                 ElseIf t_zemja.Value = "N" Then
-                    t_konto.Text = Next_Konto("121")
+                    If My.Settings.Prg_Fin_Subanalitika = 0 Then
+                        t_konto.Text = Next_Konto("121")
+                    End If
                 ElseIf t_zemja.Value = "DZ" Then
                     _par_kup_dob = "D"
                 ElseIf t_zemja.Value = "DS" Then
@@ -253,6 +255,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                         t_konto.Text = Next_Konto("220")
                     ElseIf t_zemja.Value = "DS" Then
                         t_konto.Text = Next_Konto("221")
+                    End If
+                    If String.IsNullOrEmpty(t_konto.Text) Then
+                        MsgBox("Проверете ги полињата... ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
+                        Return
                     End If
                 End If
 
@@ -288,8 +294,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                            0,
                            CByte(opt_tip.Value), tipkupuvac)
 
-                ' incizo_ART shows its own errors and returns normally. This insert therefore runs
-                ' even when the client insert failed.
+                ' incizo_ART shows its own errors and returns normally, so a failed client insert
+                ' is checked here before the ledger row is written.
+                If _Art_Greska Then Return
+
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
 
                     incizo_KontenplanANAL(t_emri.Text,
@@ -317,6 +325,8 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
 
 #Region " incizo_ART "
 
+    Private _Art_Greska As Boolean
+
     Public Sub incizo_ART(ByVal _Emri As String,
                           ByVal _Vendi As String,
                           ByVal _Rruga As String,
@@ -341,11 +351,14 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                           ByVal _klienttip As Byte,
                           ByVal Klinet_Finance As Integer)
 
+        _Art_Greska = False
+
+        ' Each call opens its own connection. The client row and the ledger row are written in
+        ' separate statements, not as one unit.
+        Dim myconn_srv_zalsatec_net_zalsatec As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
+
         Try
 
-            ' Each call opens its own connection. The client row and the ledger row are written in
-            ' separate statements, not as one unit.
-            Dim myconn_srv_zalsatec_net_zalsatec As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
             Dim mycmd_srv_zalsatec_net_zalsatec As New MySqlCommand
 
             Dim sqlincizo_klient As String = _
@@ -441,7 +454,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
             End With
             myconn_srv_zalsatec_net_zalsatec.Close()
         Catch exArtiklc As Exception
+            _Art_Greska = True
             MsgBox(exArtiklc.ToString)
+        Finally
+            myconn_srv_zalsatec_net_zalsatec.Close()
         End Try
     End Sub
 
@@ -452,9 +468,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
     Public Sub incizo_KontenplanANAL(ByVal _Emri As String,
                                      ByVal _Konto As String)
 
+        Dim myconn_srv_zalsatec_net As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
+
         Try
 
-            Dim myconn_srv_zalsatec_net As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
             Dim mycmd_srv_zalsatec_net As New MySqlCommand
 
             Dim sqlincizo As String = _
@@ -477,6 +494,8 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
             myconn_srv_zalsatec_net.Close()
         Catch exp As Exception
             MsgBox(exp.ToString)
+        Finally
+            myconn_srv_zalsatec_net.Close()
         End Try
     End Sub
 
@@ -541,10 +560,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                                    " WHERE Klient_Konto = '" & convar & "' " & _
                                    " GROUP BY klient.Klient_Konto;"
 
+                    Dim myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
                     Try
 
                         Dim dtKonto_analitika As New DataTable
-                        Dim myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
                         myconn.Open()
                         dtKonto_analitika.Clear()
                         Dim dad As New MySqlDataAdapter(sqlproveri_Deponent_konto, myconn)
@@ -557,12 +576,14 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
 
                     Catch exp_err_kartica_mag As Exception
                         MsgBox(exp_err_kartica_mag.ToString)
+                    Finally
+                        myconn.Close()
                     End Try
 
                 End If
             Next
         Catch ex As Exception
-            ex.ToString()
+            MsgBox(ex.ToString)
         End Try
 
     End Function
@@ -620,11 +641,15 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                 " FROM klient" & _
                 " WHERE klient.Klient_Konto_Sub LIKE @Klient_Konto_Sub "
 
+        Try
         myconn_srv_zalsatec_net_zalsatec.Open()
         Dim dad As New MySqlDataAdapter(sqlSelect_, myconn_srv_zalsatec_net_zalsatec)
         dad.SelectCommand.Parameters.AddWithValue("@Klient_Konto_Sub", artikulli_id)
         dad.Fill(xtableKart)
         myconn_srv_zalsatec_net_zalsatec.Close()
+        Finally
+            myconn_srv_zalsatec_net_zalsatec.Close()
+        End Try
 
         If xtableKart.Rows.Count > 0 Then
             Return True
@@ -666,7 +691,7 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
 
     ''' <summary>
     ''' Returns the lowest free six-digit sub code, starting at 000001. For example, if 000001 to
-    ''' 000036 exist it returns "000037". If the load fails the table stays empty and "000001" comes
+    ''' 000036 exist it returns "000037". If the load fails the error is shown and Nothing comes
     ''' back. If all 999999 codes are taken the loop ends and Nothing is returned.
     ''' </summary>
     Public Function Next_Konto_Sub() As String
@@ -676,9 +701,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
 
         Dim dt_kl_Deponent As New DataTable
 
+        Dim myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
+
         Try
 
-            Dim myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
             myconn.Open()
             Dim mycmd As New MySqlCommand
             dt_kl_Deponent.Clear()
@@ -687,6 +713,10 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
             myconn.Close()
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Return Nothing
+        Finally
+            myconn.Close()
         End Try
 
         Dim convar As String
