@@ -42,7 +42,7 @@ Public Class Mat_Kat_Proizvoditel_Par
     Sub incizo_ART(ByVal _Emri As String, ByVal _Pershkrim As String)
 
         Try
-            Dim DBConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using DBConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim SQLString As String
             Dim sqlCmd As New MySqlCommand
             SQLString = "INSERT INTO kat_proiz ( Proiz_Emri, Proiz_Persh  )  VALUES (  @Proiz_Emri, @Proiz_Persh  ) "
@@ -55,6 +55,7 @@ Public Class Mat_Kat_Proizvoditel_Par
                 .ExecuteNonQuery()
             End With
             DBConnection.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
@@ -79,7 +80,9 @@ Public Class Mat_Kat_Proizvoditel_Par
             Case "Update"
                 ' t_id is read-only and is filled only by update_Mbush. This keeps the row being
                 ' updated the same as the one loaded.
+                If t_id.Text <> "" Then
                 Update_ART(t_id.Text, t_emri.Text, t_opis.Text)
+                End If
                 Me.Close()
         End Select
     End Sub
@@ -102,7 +105,7 @@ Public Class Mat_Kat_Proizvoditel_Par
         sqlString = "SELECT Proiz_ID,Proiz_Emri, Proiz_Persh FROM kat_proiz WHERE Proiz_ID = @Proiz_ID;"
         Dim Tabela As New DataTable
         Try
-            Dim DBConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using DBConnection As New MySqlConnection(My.Settings.DBConnStr)
             DBConnection.Open()
             Dim SqlCommand As New MySqlCommand
             '' LOAD DATA
@@ -114,6 +117,7 @@ Public Class Mat_Kat_Proizvoditel_Par
             SqlAdapter.Fill(Tabela)
 
             DBConnection.Close()
+            End Using
             ' The fields are filled only when exactly one row matches, so an unknown ID leaves the
             ' form blank.
             If Tabela.Rows.Count = 1 Then
@@ -133,7 +137,7 @@ Public Class Mat_Kat_Proizvoditel_Par
 
 
         Try
-            Dim DBConnection As New MySqlConnection(My.Settings.DBConnStr)
+            Using DBConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim SQLString As String
             Dim sqlCmd As New MySqlCommand
             SQLString = "UPDATE kat_proiz  SET  Proiz_Emri=@Proiz_Emri, Proiz_Persh=@Proiz_Persh   " & _
@@ -151,6 +155,7 @@ Public Class Mat_Kat_Proizvoditel_Par
                 .ExecuteNonQuery()
             End With
             DBConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
