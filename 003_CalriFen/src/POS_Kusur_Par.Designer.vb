@@ -49,7 +49,7 @@ Partial Class POS_Kusur_Par
         't_zaNaplata
         '
         resources.ApplyResources(Me.t_zaNaplata, "t_zaNaplata")
-        Me.t_zaNaplata.MaskInput = "nnn.nn"
+        Me.t_zaNaplata.MaskInput = "nnn,nnn.nn"
         Me.t_zaNaplata.Name = "t_zaNaplata"
         Me.t_zaNaplata.NumericType = Infragistics.Win.UltraWinEditors.NumericType.Double
         Me.t_zaNaplata.PromptChar = Global.Microsoft.VisualBasic.ChrW(32)
