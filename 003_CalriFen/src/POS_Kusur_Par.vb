@@ -30,9 +30,9 @@ Public Class POS_Kusur_Par
             Me.t_uplata.MaskInput = "-nnn,nnn.nnn"
             Me.t_kusur.MaskInput = "-nnn,nnn.nnn"
         ElseIf My.Settings.Firma_RumbDec = 4 Then
-            Me.t_zaNaplata.MaskInput = "-nnn,nnn.nnn"
-            Me.t_uplata.MaskInput = "-nnn,nnn.nnn"
-            Me.t_kusur.MaskInput = "-nnn,nnn.nnn"
+            Me.t_zaNaplata.MaskInput = "-nnn,nnn.nnnn"
+            Me.t_uplata.MaskInput = "-nnn,nnn.nnnn"
+            Me.t_kusur.MaskInput = "-nnn,nnn.nnnn"
         End If
 
         ' Par_BrDOk must be set before the form loads, because the amount due is copied here only
@@ -64,7 +64,7 @@ Public Class POS_Kusur_Par
             ' the masks allows.
             t_kusur.Value = t_uplata.Value - t_zaNaplata.Value
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
