@@ -32,7 +32,7 @@ Public Class Par_Llogaria_Forma
         t_lloggjersi.Value = My.Settings.llog_gjeresia
 
 
-        If My.Settings.Llog_PicBox = Nothing Then
+        If My.Settings.Llog_PicBox = Nothing OrElse Not System.IO.File.Exists(My.Settings.Llog_PicBox) Then
             Pic_Box.Image = Nothing
         Else
             ' Image.FromFile keeps the file open for as long as the image lives.
@@ -77,7 +77,9 @@ Public Class Par_Llogaria_Forma
         Me.OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim fullPathName As String = OpenFileDialog1.FileName
+        Dim oldImage As Image = Me.Pic_Box.Image
         Me.Pic_Box.Image = Image.FromFile(fullPathName)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Me.lbl_PicSelect.Text = fullPathName
 
     End Sub
@@ -110,9 +112,10 @@ Public Class Par_Llogaria_Forma
 
                 ' Stretches the logo to exactly 200 by 100 pixels without keeping its aspect
                 ' ratio, whatever size the chosen file has.
-                Dim img As System.Drawing.Image = ResizeImage(Pic_Box.Image, 200, 100)
+                Using img As System.Drawing.Image = ResizeImage(Pic_Box.Image, 200, 100)
 
                 img.Save(myString, Drawing.Imaging.ImageFormat.Png)
+                End Using
 
                 ' The path is stored only after the PNG was written. If any step throws, the empty
                 ' Catch keeps the previous path.
