@@ -121,7 +121,7 @@ Public Class Par_Program_Par
         Try
             ' This uses the local database from the settings, not the server connection that the
             ' client-limit methods use.
-            Dim conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
             conn.Open()
             With cmd
                 .CommandText = sql
@@ -129,6 +129,7 @@ Public Class Par_Program_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -152,8 +153,9 @@ Public Class Par_Program_Par
                 sda_a.Fill(t_table)
                 conn.Close()
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
-            ' A failed query leaves the table empty, and it is still bound, so the combo just
+            ' A failed query leaves the table empty, and it is still bound, so the combo
             ' shows no clients.
             With Me.c_firma
                 .DataSource = t_table
@@ -191,6 +193,7 @@ Public Class Par_Program_Par
 
         Try
             conn = New MySqlConnection(connstring)
+            Using conn
             dt = New DataTable
 
             conn.Open()
@@ -199,13 +202,14 @@ Public Class Par_Program_Par
             da = New MySqlDataAdapter(sql, conn)
             da.Fill(dt)
             conn.Close()
+            End Using
             rr = 0
 
             If dt.Rows.Count > 0 Then
                 For i = 0 To dt.Rows.Count - 1
                     ' Inserting at rr, which grows by one each pass, keeps rows in query order.
-                    ' Grid columns follow the SELECT order, which DG_CellMouseClick and b_minus
-                    ' read by index.
+                    ' Grid columns follow the SELECT order, which DG_CellMouseClick reads by
+                    ' index.
                     DG.Rows.Insert(rr, {})
                     DG.Item(0, rr).Value = dt.Rows.Item(i)(0)
                     DG.Item(1, rr).Value = dt.Rows.Item(i)(1)
@@ -217,6 +221,7 @@ Public Class Par_Program_Par
             End If
             DG.Focus()
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -260,7 +265,7 @@ Public Class Par_Program_Par
                       & "@klientlimit); "
 
         Try
-            Dim conn As New MySqlConnection(connstring)
+            Using conn As New MySqlConnection(connstring)
             conn.Open()
             With cmd
                 .CommandText = sql
@@ -271,12 +276,14 @@ Public Class Par_Program_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
             ' t_id goes back to 0 so another + press inserts a further row. Firm and limit stay
             ' for the next entry.
             t_id.Value = 0
             t_gui.Text = ""
             refreshgrid(c_firma.Value)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
     Public Sub update(ByVal evd_id As Integer, ByVal klinetID As Integer, ByVal klientGUI As String, ByVal klientlimit As Double)
@@ -291,7 +298,7 @@ Public Class Par_Program_Par
                     & " WHERE EvdID = @evd_id; "
 
         Try
-            Dim conn As New MySqlConnection(connstring)
+            Using conn As New MySqlConnection(connstring)
             conn.Open()
             With cmd
                 .CommandText = sql
@@ -303,17 +310,18 @@ Public Class Par_Program_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
             refreshgrid(c_firma.Value)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
     Private Sub b_minus_Click(sender As System.Object, e As System.EventArgs) Handles b_minus.Click
-        ' Nothing is deleted while t_id is 0. The id deleted comes from the grid's current row,
-        ' not from t_id.
+        ' Nothing is deleted while t_id is 0. The id deleted is the one held in t_id.
         If t_id.Value = 0 Then
         Else
-            delete(DG.Item(0, DG.CurrentRow.Index).Value)
+            delete(t_id.Value)
         End If
     End Sub
 
@@ -325,7 +333,7 @@ Public Class Par_Program_Par
         ' evd_id is an Integer, so the joined text holds only digits.
         sql = "DELETE FROM  mat_evd_zalsatec WHERE EvdID = " & evd_id & "; "
         Try
-            Dim conn As New MySqlConnection(connstring)
+            Using conn As New MySqlConnection(connstring)
             conn.Open()
             With cmd
                 .CommandText = sql
@@ -333,8 +341,10 @@ Public Class Par_Program_Par
                 .ExecuteNonQuery()
             End With
             conn.Close()
+            End Using
             refreshgrid(c_firma.Value)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
