@@ -99,8 +99,7 @@ Public Class Pomos_Par_Prog
         Dim _myOleDbCommand As New MySql.Data.MySqlClient.MySqlCommand
 
         Try
-            Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection
-            MyConnection = New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
+            Using MyConnection As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             MyConnection.Open()
             With _myOleDbCommand
                 .CommandText = query
@@ -108,6 +107,7 @@ Public Class Pomos_Par_Prog
                 .ExecuteNonQuery()
             End With
             MyConnection.Close()
+            End Using
         Catch ex As Exception
             ' A failure here is only shown. The save below still goes ahead and the form still
             ' closes.
