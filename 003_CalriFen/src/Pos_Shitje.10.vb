@@ -33,12 +33,13 @@ Partial Public Class Pos_Shitje
             Case 0
 
             Case 1
+                Dim ecrObj As Ecr = Nothing
                 Try
                     ' The port name comes from the setting, so a value of 3 gives "COM3". The
                     ' speed is fixed at 9600.
                     Dim port As String = "COM" & My.Settings.Fiskalna_ComPort
                     Dim baudRate As Integer = 9600
-                    Dim ecrObj As Ecr = New Ecr(port, baudRate)
+                    ecrObj = New Ecr(port, baudRate)
 
                     Dim mesage As String
                     Dim lloji_vleres As String
@@ -59,7 +60,7 @@ Partial Public Class Pos_Shitje
 
                         ' Rows whose column 1 is empty or DBNull are skipped and never reach the
                         ' printer.
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         mesage = DG.Item(2, i).Value
                         Vlera_ = DG.Item(3, i).Value
@@ -105,6 +106,7 @@ Partial Public Class Pos_Shitje
                     ' Any failure, from opening the port to the last command, lands here. The
                     ' warning follows _gjuha, and an unknown code gets the same text as "mk".
                     a_U_Shtyp_Fiskalna = False
+                    Mbyll_Port(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -147,7 +149,7 @@ Partial Public Class Pos_Shitje
 
                     For i As Integer = 0 To DG.RowCount - 1
 
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         mesage = DG.Item(2, i).Value
                         Vlera_ = DG.Item(3, i).Value
@@ -214,10 +216,11 @@ Partial Public Class Pos_Shitje
 
             Case 4
 
+                Dim ecrObj As Ecr = Nothing
                 Try
                     Dim port As String = "COM" & My.Settings.Fiskalna_ComPort
                     Dim baudRate As Integer = 9600
-                    Dim ecrObj As Ecr = New Ecr(port, baudRate)
+                    ecrObj = New Ecr(port, baudRate)
 
                     Dim mesage As String
                     Dim lloji_vleres As String
@@ -234,7 +237,7 @@ Partial Public Class Pos_Shitje
                     ecrObj.WriteCommand(48, "1," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
 
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         mesage = DG.Item(2, i).Value
                         Vlera_ = DG.Item(3, i).Value
@@ -268,6 +271,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Mbyll_Port(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -284,10 +288,11 @@ Partial Public Class Pos_Shitje
                 End If
 
             Case 6 'Fiskalna ACCENT FP700-KS-  Cashregister
+                Dim ecrObj As Ecr = Nothing
                 Try
                     Dim port As String = "COM" & My.Settings.Fiskalna_ComPort
                     Dim baudRate As Integer = 9600
-                    Dim ecrObj As Ecr = New Ecr(port, baudRate)
+                    ecrObj = New Ecr(port, baudRate)
 
 
                     Dim mesage As String
@@ -307,7 +312,7 @@ Partial Public Class Pos_Shitje
                     ecrObj.WriteCommand(48, "01," & My.Settings.Fiskalna_Lozinka & ",1")
                     For i As Integer = 0 To DG.RowCount - 1
 
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         mesage = DG.Item(2, i).Value
                         Vlera_ = DG.Item(3, i).Value
@@ -355,6 +360,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Mbyll_Port(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -373,10 +379,11 @@ Partial Public Class Pos_Shitje
 
             Case 3 'Fiskalna ACCENT PF55 
 
+                Dim ecrObj As Ecr = Nothing
                 Try
                     Dim port As String = "COM" & My.Settings.Fiskalna_ComPort
                     Dim baudRate As Integer = 9600
-                    Dim ecrObj As Ecr = New Ecr(port, baudRate)
+                    ecrObj = New Ecr(port, baudRate)
 
 
                     Dim mesage As String
@@ -398,7 +405,7 @@ Partial Public Class Pos_Shitje
                     ecrObj.WriteCommand(48, "1" & vbTab & "1" & vbTab & vbTab & "0" & vbTab)
                     For i As Integer = 0 To DG.RowCount - 1
 
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         mesage = DG.Item(2, i).Value
                         Vlera_ = DG.Item(3, i).Value
@@ -419,7 +426,7 @@ Partial Public Class Pos_Shitje
                         ' A nonzero discount sends "2" followed by the negated amount, while no
                         ' discount sends "0" in both fields.
                         If zbritje <> 0 Then
-                            Zbr = Funkcionet_Perbashketa.NUmDec2(zbritje * -1, 2)
+                            Zbr = Funkcionet_Perbashketa.NUmDec2(zbritje * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Rr = "2"
                         Else
                             Zbr = "0"
@@ -430,16 +437,16 @@ Partial Public Class Pos_Shitje
                             sasias = sasija_up.Substring(0, 23)
                             tmp = sasija_up.Substring(23, sasija_up.Length - 23)
 
-                            ecrObj.WriteCommand(49, sasias & vbTab & lloji_vleres & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3) & vbTab & Fr_SR & vbTab & Rr & vbTab & Zbr & vbTab)
+                            ecrObj.WriteCommand(49, sasias & vbTab & lloji_vleres & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Fr_SR & vbTab & Rr & vbTab & Zbr & vbTab)
                         Else
-                            ecrObj.WriteCommand(49, sasija_up & vbTab & lloji_vleres & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera, 2) & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3) & vbTab & Fr_SR & vbTab & Rr & vbTab & Zbr & vbTab)
+                            ecrObj.WriteCommand(49, sasija_up & vbTab & lloji_vleres & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab & Fr_SR & vbTab & Rr & vbTab & Zbr & vbTab)
                         End If
 
                     Next
 
-                    ' The card amount is concatenated directly rather than through NUmDec2, so its
-                    ' text comes from the default Double-to-string conversion.
-                    ecrObj.WriteCommand(53, "1" & vbTab & CC_Vlera & vbTab)
+                    ' The card amount is rounded through NUmDec2 and sent with a point as the
+                    ' decimal separator, whatever the current culture.
+                    ecrObj.WriteCommand(53, "1" & vbTab & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab)
                     ecrObj.WriteCommand(53, "0" & vbTab & vbTab)
                     ecrObj.WriteCommand(56, "")
 
@@ -450,6 +457,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Mbyll_Port(ecrObj)
 
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -471,10 +479,11 @@ Partial Public Class Pos_Shitje
                 End If
             Case 7 'Datecs FP-700-KS
 
+                Dim ecrObj As Ecr = Nothing
                 Try
                     Dim port As String = "COM" & My.Settings.Fiskalna_ComPort
                     Dim baudRate As Integer = 9600
-                    Dim ecrObj As Ecr = New Ecr(port, baudRate)
+                    ecrObj = New Ecr(port, baudRate)
 
                     Dim Vlera As Double
                     Dim Vlera_ As Double
@@ -492,7 +501,7 @@ Partial Public Class Pos_Shitje
                     sasiaName = ""
                     For i As Integer = 0 To DG.RowCount - 1
 
-                        If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i).Value) = True Then Continue For
+                        If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
 
                         ' This model identifies items by column 12 rather than by name,
                         ' left-padded with zeros to 8 characters, so "123" becomes "00000123".
@@ -504,15 +513,15 @@ Partial Public Class Pos_Shitje
                         Dim zbritje_ As Double = DG.Item(14, i).Value
                         sasiaPara = Funkcionet_Perbashketa.Fiskall_DATEKS_FP700_KS_KtheTVSH(tvsh_vlera)
                         If zbritje_ <> 0 Then
-                            Fiskalna_Sasija_Zbrities = "," & Funkcionet_Perbashketa.NUmDec2(zbritje_ * -1, 2)
+                            Fiskalna_Sasija_Zbrities = "," & Funkcionet_Perbashketa.NUmDec2(zbritje_ * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             Fiskalna_Sasija_Zbrities = Nothing
                         End If
 
 
-                        ' The N3 and N2 formats add the current culture's group separators, so
-                        ' under en-US 1234.5 becomes "1,234.500".
-                        ecrObj.WriteCommand(58, "D" & sasiaName.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3).ToString("N3") & "#" & Funkcionet_Perbashketa.NUmDec2(Vlera, 2).ToString("N2"))
+                        ' The quantity and price use a point as the decimal separator and no group
+                        ' separators, so 1234.5 becomes "1234.500". A nonzero discount follows.
+                        ecrObj.WriteCommand(58, "D" & sasiaName.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Vlera_, 3).ToString("0.000", System.Globalization.CultureInfo.InvariantCulture) & "#" & Funkcionet_Perbashketa.NUmDec2(Vlera, 2).ToString("0.00", System.Globalization.CultureInfo.InvariantCulture) & Fiskalna_Sasija_Zbrities)
 
 
 
@@ -528,6 +537,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Mbyll_Port(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -552,6 +562,14 @@ Partial Public Class Pos_Shitje
                 End If
 
         End Select
+    End Sub
+
+    Private Sub Mbyll_Port(ByVal ecrObj As Ecr)
+        If ecrObj Is Nothing Then Return
+        Try
+            ecrObj.ClosePort()
+        Catch
+        End Try
     End Sub
 
 #End Region
