@@ -43,6 +43,7 @@ Partial Public Class Pos_Shitje
                 End If
             Catch ex As Exception
             End Try
+            listbox1.Items.Clear()
             ' Runs after printing, even when printing failed or was turned off.
             F11_Storni_Snimi()
             DG.Select() : DG.Focus() : DG.CurrentCell = DG.Rows(0).Cells(1)
@@ -236,7 +237,7 @@ Partial Public Class Pos_Shitje
         End If
         Dim _Data As Date = Now
         ' The fields fill 10+2+10+2+10 = 34 characters, the width of the rule line.
-        p_us = String.Format("{0,-10}{1,2}{2,-10}{3,2}{4,10}", p_ls_q, " ", p_ldok, " ", Format(_Data, "hh:mm"))
+        p_us = String.Format("{0,-10}{1,2}{2,-10}{3,2}{4,10}", p_ls_q, " ", p_ldok, " ", Format(_Data, "HH:mm"))
 
         p_total = "----------------------------------"
 
@@ -294,7 +295,7 @@ Partial Public Class Pos_Shitje
         p_draft = String.Format("{0,-10}{1,13}", p_nr, p_nrdok)
 
         p_us = ""
-        p_us = (String.Format("{0,-7}{1,16}", p_dt, Format(Now, "dd.MM.yyyy hh:mm")))
+        p_us = (String.Format("{0,-7}{1,16}", p_dt, Format(Now, "dd.MM.yyyy HH:mm")))
 
         Dim p_empty2, p_nrdr2 As String
         p_empty2 = ""
@@ -377,7 +378,7 @@ Partial Public Class Pos_Shitje
         End If
         Dim _Data As Date = Now
         p_us = ""
-        p_us = (String.Format("{0,-10}{1,2}{2,-10}{3,2}{4,10}", p_ls_q, " ", p_ldok, " ", Format(_Data, "hh:mm")))
+        p_us = (String.Format("{0,-10}{1,2}{2,-10}{3,2}{4,10}", p_ls_q, " ", p_ldok, " ", Format(_Data, "HH:mm")))
         Dim p_total As String = ""
         p_total = "----------------------------------"
         '-------------- SHITJET ------------------
@@ -438,7 +439,7 @@ Partial Public Class Pos_Shitje
 
             p_nr_dok_dokumenti = ""
             ' 7 + 17 = 24 characters, one wider than the ordinary narrow header.
-            p_nr_dok_dokumenti = (String.Format("{0,-7}{1,17}", p_dt, Format(Now, "dd.MM.yyyy hh:mm")))
+            p_nr_dok_dokumenti = (String.Format("{0,-7}{1,17}", p_dt, Format(Now, "dd.MM.yyyy HH:mm")))
 
             Dim p_empty2, p_nrdr2 As String
             p_empty2 = ""
