@@ -145,6 +145,7 @@ Partial Public Class Pos_Shitje
                 Dim savedimage As Image
                 savedimage = Image.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(savedimage, 0, 0)
+                savedimage.Dispose()
                 jur = 105
             End If
 
@@ -181,6 +182,7 @@ Partial Public Class Pos_Shitje
                 End If
 
             Next
+            prgFont.Dispose()
         End If
 
     End Sub
@@ -251,7 +253,7 @@ Partial Public Class Pos_Shitje
         ' One ledger posting of the net signed sum, made only if at least one row differed.
         ' Opposite differences can net to zero and are still posted.
         If IsNivelacijaExecute = 1 Then
-            Funkcionet_Perbashketa.PRG_Incizo_Mat_Knig_ETU(t_ProdMesto.Text, Today, "663140", Funkcionet_Perbashketa.ETU_Br_na_Etu(t_ProdMesto.Text, 0), "Нивелација " & NivelID, Today, 0, Shuma_Nivelacija, 0, "", 0, 0, 0, Krijo_FID(), 0)
+            Funkcionet_Perbashketa.PRG_Incizo_Mat_Knig_ETU(t_ProdMesto.Text, Today, "663140", Funkcionet_Perbashketa.ETU_Br_na_Etu(t_ProdMesto.Text, 0), "Нивелација " & NivelID, Today, 0, Shuma_Nivelacija, 0, "", 0, 0, 0, FID, 0)
         End If
 
     End Sub
@@ -372,6 +374,7 @@ Partial Public Class Pos_Shitje
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         cmb_Kupuvac.DataSource = SQLDS
@@ -431,6 +434,7 @@ Partial Public Class Pos_Shitje
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return False
         End Try
 
         ' Any number of matches counts as existing, but kthe_Klient_Klub accepts exactly one. A
@@ -546,11 +550,11 @@ Partial Public Class Pos_Shitje
             DialogHeader = "Внесете ИД на Картичка"
             DialogLabel = "ИД на Клуб Картичка"
         ElseIf _gjuha() = "sq" Then
-            DialogHeader = "Bir Kart Kimliği Girin"
-            DialogLabel = "Club Card Kimliği"
-        ElseIf _gjuha() = "tr" Then
             DialogHeader = "Vendosni Vendosni Nr e Karteles"
             DialogLabel = "Vendosni Nr e Klub Karteles"
+        ElseIf _gjuha() = "tr" Then
+            DialogHeader = "Bir Kart Kimliği Girin"
+            DialogLabel = "Club Card Kimliği"
         Else
             DialogHeader = "Внесете ИД на Картичка"
             DialogLabel = "ИД на Клуб Картичка"
@@ -580,9 +584,9 @@ Partial Public Class Pos_Shitje
             ElseIf _gjuha() = "sq" Then
                 MsgBox(" ", MsgBoxStyle.Critical, "KUJDES !!!")
             ElseIf _gjuha() = "tr" Then
-                MsgBox(" ", MsgBoxStyle.Critical, "KUJDES !!!")
+                MsgBox("Bu kart sistemde bulunmuyor, lütfen kontrol edin", MsgBoxStyle.Critical, "KUJDES !!!")
             Else
-                MsgBox(" ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                MsgBox("Непостои оваа Картичка на Системот, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
             End If
             ' Only the client fields are reset; t_rabat_komplet and the row prices keep any
             ' discount already applied.
