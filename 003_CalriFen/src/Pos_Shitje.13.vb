@@ -85,6 +85,7 @@ Partial Public Class Pos_Shitje
         ' One scanner type is passed, the count being opStatus = 1. opStatus is reused afterwards
         ' as the command code.
         pCC.Open(0, scannerIDList, opStatus, status)
+        Try
         strOutXML = ""
         strXML = ""
         opStatus = 2018
@@ -103,6 +104,9 @@ Partial Public Class Pos_Shitje
         Else
             Return ReadXmlString_Scale(strOutXML)
         End If
+        Finally
+            pCC.Close(0, status)
+        End Try
 
     End Function
     Public Sub OnBarcodeEvent(ByVal eventType As Short, ByRef pscanData As String)
@@ -169,8 +173,9 @@ Partial Public Class Pos_Shitje
     Sub f1_Faktura()
 
         ' Callees read My.Settings.DBConnStr, so everything below works against the central
-        ' server. The local string is put back only when execution reaches the end of this method.
+        ' server. The local string is put back when this method ends, also after an error.
         My.Settings.DBConnStr = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True" & ";SslMode=Preferred"
+        Try
         
         ' The last row is the entry row, so more than one row means at least one item.
         If DG.Rows.Count > 1 Then
@@ -318,12 +323,14 @@ Partial Public Class Pos_Shitje
 
             End Select
         End If
+        Finally
         My.Settings.DBConnStr = "server=" & My.Settings.Prg_Local_Server & ";Port=3306;User Id=" & My.Settings.Prg_Local_User & ";password=" & My.Settings.Prg_Local_Pass & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True" & ";SslMode=Preferred"
+        End Try
       
     End Sub
 
     Sub incizo_DB_Temp(ByVal ProdMesto As String, ByVal Kupuvac As String, ByVal BrKasa As Double, ByVal User As Integer, ByVal BrDok As Double, ByVal Datum As DateTime, ByVal Rbr As Double, ByVal Sifra As String, ByVal Kolicina As Double, ByVal ProCenaSoDDV As Double, ByVal IznosSoDDV As Double, ByVal KlientID As Integer, ByVal Art_Opis As String)
-        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection
+        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim cmd As MySql.Data.MySqlClient.MySqlCommand
         Dim TextSQL As String
 
@@ -367,6 +374,7 @@ Partial Public Class Pos_Shitje
             sqlConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            If sqlConnection IsNot Nothing Then sqlConnection.Close()
         End Try
 
     End Sub
