@@ -150,6 +150,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
@@ -196,6 +197,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
