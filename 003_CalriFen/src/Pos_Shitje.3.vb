@@ -326,7 +326,7 @@ Partial Public Class Pos_Shitje
                                             DG.Item(5, _RowIndex).Value = aaa1
                                             DG.Item(14, _RowIndex).Value = 0
                                             DG.Item(15, _RowIndex).Value = 0
-                                            DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                            DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                             Exit Try
                                         End If
 
@@ -340,7 +340,7 @@ Partial Public Class Pos_Shitje
                                             MsgBox("Продажната цена неможе да биде помала од набавната цена ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                                         End If
                                         DG.Rows.Remove(DG.CurrentRow)
-                                        DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                        DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                         Exit Try
                                     Else
 
@@ -350,7 +350,7 @@ Partial Public Class Pos_Shitje
                                         DG.Item(5, _RowIndex).Value = aaa1
                                         DG.Item(14, _RowIndex).Value = 0
                                         DG.Item(15, _RowIndex).Value = 0
-                                        DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                        DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                         Exit Try
                                     End If
                                 Else
@@ -359,10 +359,11 @@ Partial Public Class Pos_Shitje
                                     DG.Item(5, _RowIndex).Value = aaa1
                                     DG.Item(14, _RowIndex).Value = 0
                                     DG.Item(15, _RowIndex).Value = 0
-                                    DG.CurrentCell = DG.Item(1, DG.Rows.Count)
+                                    DG.CurrentCell = DG.Item(1, DG.NewRowIndex)
                                     Exit Try
                                 End If
                             Catch ex As Exception
+                                Throw
                             End Try
                         Else
                             If _gjuha() = "mk" Then
@@ -379,7 +380,7 @@ Partial Public Class Pos_Shitje
 
                 Case 14
                     Dim Rabati, CmimiPaTvsh, CmimiMeTvsh, Total As Double
-                    Dim _RowIndex As Byte
+                    Dim _RowIndex As Integer
                     Dim CMimiNeto, RabatiNeto As Double
                     CMimiNeto = DG.Item(21, DG.CurrentRow.Index).Value
                     _RowIndex = DG.CurrentRow.Index
@@ -431,7 +432,7 @@ Partial Public Class Pos_Shitje
                 Case 15
 
                     Dim Rabati, CmimiMeTvsh, CmimiPaTvsh, CmimiNeto, Total As Double
-                    Dim _RowIndex As Byte
+                    Dim _RowIndex As Integer
                     _RowIndex = DG.CurrentRow.Index
                     Dim CmimiNetoMinimal As Double
 
