@@ -53,8 +53,8 @@ Partial Public Class Pos_Shitje
             For I = 0 To DG.Rows.Count - 1 Step 1
                 ' Rows with no value in column 1 are skipped and booked neither as a line nor in
                 ' stock.
-                If DG.Item(1, I).Value = Nothing Or _
-                   IsDBNull(DG.Item(1, I)) = True Then
+                If IsDBNull(DG.Item(1, I).Value) OrElse _
+                   DG.Item(1, I).Value = Nothing Then
                 Else
 
                     ' Column 5 holds the line amount with VAT, column 3 the quantity and column 6
@@ -169,10 +169,11 @@ Partial Public Class Pos_Shitje
                          KlientID As Integer, _
                          Art_Opis As String)
 
+        Dim conn As MySqlConnection = Nothing
         Try
 
             ' A new connection is opened for every line.
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd__insert As MySqlCommand = New MySqlCommand
             Dim sqlQuery As String
             sqlQuery = "INSERT INTO mat_stavki_out_kasa ( Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Kupuvac, Mat_Stavki_Out_Kasa_TipDok, Mat_Stavki_Out_Kasa_BrKasa, Mat_Stavki_Out_Kasa_User, Mat_Stavki_Out_Kasa_BrDok, Mat_Stavki_Out_Kasa_Datum, Mat_Stavki_Out_Kasa_Rbr, Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_Naziv, Mat_Stavki_Out_Kasa_EdMera, " & _
@@ -236,6 +237,8 @@ Partial Public Class Pos_Shitje
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
 
     End Sub
