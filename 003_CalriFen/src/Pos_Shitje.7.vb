@@ -96,7 +96,7 @@ Partial Public Class Pos_Shitje
                             _Incizo_Temp()
                             mbush_Gjithsejt()
 
-                            DG.CurrentCell = DG(1, DG.Rows.Count)
+                            DG.CurrentCell = DG(1, DG.Rows.Count - 1)
                         End If
 
                     Case Keys.PageDown
@@ -114,7 +114,7 @@ Partial Public Class Pos_Shitje
                                 mbush_Gjithsejt()
 
 
-                                DG.CurrentCell = DG(1, DG.Rows.Count)
+                                DG.CurrentCell = DG(1, DG.Rows.Count - 1)
                             End If
                         End If
                 End Select
@@ -139,7 +139,7 @@ Partial Public Class Pos_Shitje
 
                             _Incizo_Temp()
                             mbush_Gjithsejt()
-                            DG.CurrentCell = DG(1, DG.Rows.Count)
+                            DG.CurrentCell = DG(1, DG.Rows.Count - 1)
                         End If
 
                     Case Keys.PageDown
@@ -159,7 +159,7 @@ Partial Public Class Pos_Shitje
 
                                 _Incizo_Temp()
                                 mbush_Gjithsejt()
-                                DG.CurrentCell = DG(1, DG.Rows.Count)
+                                DG.CurrentCell = DG(1, DG.Rows.Count - 1)
                             End If
                         End If
                 End Select
@@ -305,6 +305,7 @@ Partial Public Class Pos_Shitje
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -329,8 +330,11 @@ Partial Public Class Pos_Shitje
 
             DT_temp.Clear()
 
+            Try
             SQLcomm.Fill(DT_temp)
+            Finally
             SQLconn.Close()
+            End Try
 
             If Not DT_temp.Rows.Count = 0 Then
                 If DT_temp.Rows(0)(0) = 0 Then
@@ -386,8 +390,11 @@ Partial Public Class Pos_Shitje
             DT_PRODUKTI.Clear()
             Dim SQLdata As New MySqlDataAdapter(Query, SQLConn)
             SQLdata.SelectCommand.Parameters.AddWithValue("@passi", passi)
+            Try
             SQLdata.Fill(DT_PRODUKTI)
+            Finally
             SQLConn.Close()
+            End Try
 
 
         Catch ex As Exception
@@ -439,6 +446,9 @@ Partial Public Class Pos_Shitje
                 Case "tr"
                     msg = "Finans Kanunu’na göre " & My.Settings.Prg_Fiscal_limit & "’in üzerinde mali için yazdıramazsınız."
                     tit = "ÖNLEM !!!!"
+                Case Else
+                    msg = "Според закон за Финансии на РСМ фискални повеќе од " & My.Settings.Prg_Fiscal_limit & " ден не сте во мозност да испечатите."
+                    tit = "ВНИМАНИЕ !!!!"
 
             End Select
             MsgBox(msg, MsgBoxStyle.Critical, tit)
