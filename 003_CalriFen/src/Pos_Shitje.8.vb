@@ -68,7 +68,7 @@ Partial Public Class Pos_Shitje
 
                         ' Rows whose column 1 is Nothing, an empty string or DBNull are not sent,
                         ' such as an unfilled row. Everything else in the row is read as an item.
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             ' The grid columns are read by position: 2 name, 3 quantity, 4 price,
@@ -111,6 +111,12 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If ecr1 IsNot Nothing Then
+                        Try
+                            ecr1.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     ' Option Compare Text makes these comparisons case-insensitive, so "MK"
                     ' matches too. Any unrecognised language gets the same text as "mk".
                     If _gjuha() = "mk" Then
@@ -703,10 +709,10 @@ Partial Public Class Pos_Shitje
 
                             ' The item is identified by the code in column 12, left-padded with
                             ' zeros to 8 characters: "123" becomes "00000123". Longer codes are
-                            ' sent whole. The N3/N2 formats follow the current culture and include
-                            ' group separators, so a price of 1234.5 becomes "1,234.50" under
-                            ' en-US.
-                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("N3") & "#" & NUmDec2(Cmimi, 2).ToString("N2"))
+                            ' sent whole. The F3/F2 formats in the invariant culture have no
+                            ' group separators, so a price of 1234.5 becomes "1234.50" under
+                            ' any culture.
+                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
 
                         End If
 
