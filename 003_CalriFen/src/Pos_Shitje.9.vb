@@ -33,6 +33,7 @@ Partial Public Class Pos_Shitje
                     ' baud, e.g. port 3 gives "COM3".
                     Dim fiscalEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     fiscalEcr.OpenPort()
+                    Try
                     fiscalEcr.WriteCommand(&H30, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
                     For i As Integer = 0 To DG.RowCount - 1
                         ' Rows with an empty or DBNull column 1 are not sent.
@@ -70,7 +71,9 @@ Partial Public Class Pos_Shitje
                         fiscalEcr.WriteCommand(&H35, Chr(9))
                     End If
                     fiscalEcr.WriteCommand(&H38, "")
+                    Finally
                     fiscalEcr.ClosePort()
+                    End Try
                     ' The flag is set only after the port is closed, so an exception in any
                     ' command leaves it False through the Catch.
                     a_U_Shtyp_Fiskalna = True
@@ -147,6 +150,7 @@ Partial Public Class Pos_Shitje
                     _Print_Fiskalna_File()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -438,7 +442,7 @@ Partial Public Class Pos_Shitje
                         rabat1 = DG.Rows(i).Cells(14).Value
                         Dim TPDDV As String = Fiskall_DATEKS_FP700_KS_KtheTVSH(ddv)
                         If rabat1 <> 0 Then
-                            Iznosi_Tip = "," & NUmDec2(rabat1 * -1, 2)
+                            Iznosi_Tip = "," & NUmDec2(rabat1 * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         Else
                             Iznosi_Tip = Nothing
                         End If
@@ -446,7 +450,7 @@ Partial Public Class Pos_Shitje
                         ' "00000123", and longer codes go through unchanged. The "N3" and "N2"
                         ' formats follow the current culture and include group separators, e.g.
                         ' 1234.5 becomes "1,234.500" under en-US.
-                        fiscalEcr.WriteCommand(&H3A, "D^" & artikal_5.PadLeft(8, "0"c) & "*" & NUmDec2(qty, 3).ToString("N3") & "#" & (NUmDec2(cena, 2)).ToString("N2"))
+                        fiscalEcr.WriteCommand(&H3A, "D^" & artikal_5.PadLeft(8, "0"c) & "*" & NUmDec2(qty, 3).ToString("N3") & "#" & (NUmDec2(cena, 2)).ToString("N2") & Iznosi_Tip)
                     Next
                     If _tip = "K" Then
                         fiscalEcr.WriteCommand(&H35, "") 'Kes
