@@ -18,9 +18,9 @@ Partial Public Class Mat_Kat_Art_NewPar
     ''' <summary>
     ''' Inserts a new art row from the form fields. ArtID, artMK, usluga, sopstvenp and fotoID are
     ''' stored as given in Art_ID, Art_MK, Art_Sherbim, Art_Prodhim and Art_Foto_ID. Art_Delete is
-    ''' always 0.
+    ''' always 0. Returns False when the insert failed.
     ''' </summary>
-    Public Sub incizo_ART(ByVal artMK As Integer, ByVal usluga As Integer, ByVal sopstvenp As Byte, ByVal fotoID As String, ByVal ArtID As String)
+    Public Function incizo_ART(ByVal artMK As Integer, ByVal usluga As Integer, ByVal sopstvenp As Byte, ByVal fotoID As String, ByVal ArtID As String) As Boolean
         Dim conn As MySqlConnection = Nothing
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
@@ -211,7 +211,7 @@ Partial Public Class Mat_Kat_Art_NewPar
             ' returns. Picture handling below runs only when the row was written.
             If conn IsNot Nothing Then conn.Close()
             MsgBox(ex.ToString() & "2")
-            Exit Sub
+            Return False
         End Try
 
         ' The main photo and the four extra pictures are attached only after the art row has been
@@ -223,7 +223,8 @@ Partial Public Class Mat_Kat_Art_NewPar
         setpicture2(ArtID)
         setpicture3(ArtID)
         setpicture4(ArtID)
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Returns one more than the highest Art_Rest_Poz among scale articles (Art_Vaga = 1). For
