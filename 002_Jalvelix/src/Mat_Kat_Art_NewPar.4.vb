@@ -212,13 +212,22 @@ Partial Public Class Mat_Kat_Art_NewPar
                     'Kontollo nese ka shifer te njejte MESHE 
                     If Not Art_ID_nrintern_Egziston(txt_Sifra.Text) Then
                         'Incizo ART_ID
-                        incizo_ART(K1, K2, K3, Smetka, txt_Bkode.Text)
+                        If Not incizo_ART(K1, K2, K3, Smetka, txt_Bkode.Text) Then Exit Sub
                         AABrowse = txt_Sifra.Text
                         AABarkodBrowse = txt_Bkode.Text
+                    Else
+                        If _gjuha() = "mk" Then
+                            MsgBox("Артикал со оваа шифра веќе постои, Ве молиме променете шифра на артикал", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                        ElseIf _gjuha() = "sq" Then
+                            MsgBox("Artikull me këtë shifër egziston në Katalog, Ju lutemi ndroni Shifrën", MsgBoxStyle.Critical, "KUJDES !!!")
+                        ElseIf _gjuha() = "tr" Then
+                            MsgBox("Artikull me këtë shifër egziston në Katalog, Ju lutemi ndroni Shifrën", MsgBoxStyle.Critical, "KUJDES !!!")
+                        Else
+                            MsgBox("Артикал со оваа шифра веќе постои, Ве молиме променете шифра на артикал", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                        End If
+                        Exit Sub
                     End If
                 End If
-                ' The dialog closes even when the internal code already existed and nothing was
-                ' inserted. No message is shown in that case.
                 Me.Close()
 
                 '=============================================================================================
