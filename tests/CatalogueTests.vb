@@ -501,14 +501,14 @@ Public Class CatalogueTests
     End Sub
 
     ' Job 44: a new article on its card (Mat_Kat_art, Нов -> Mat_Kat_Art_NewPar "Insert") is saved with its code, name,
-    ' unit and VAT rate; a card without a barcode is refused with the message.
+    ' unit and VAT rate; a card without a barcode, or with an internal code already taken, is refused with a message.
     <Fact>
     Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO kat_proiz (Proiz_Emri) VALUES ('Сопствен'); INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18), (2, 'ДДВ 5', 5)")
         Dim boxes As New List(Of String)
         OnUi(Sub()
-                 For Each a In {({"5310001", "000001", "Леб"}), ({"5310002", "000002", "Кифла"}), ({"", "000003", "Бурек"})}
+                 For Each a In {({"5310001", "000001", "Леб"}), ({"5310002", "000002", "Кифла"}), ({"", "000003", "Бурек"}), ({"5310004", "000001", "Погача"})}
                      Dim f = Make("Mat_Kat_Art_NewPar")
                      SetM(f, "Lloj_Forme", "Insert")
                      SetM(f, "Art_ID", "")
@@ -523,6 +523,7 @@ Public Class CatalogueTests
              End Sub, boxes)
         Assert.Equal("5310001|000001|Леб|парче|1,5310002|000002|Кифла|парче|1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID) ORDER BY Art_NrIntern) FROM art")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
+        Assert.Single(boxes.Where(Function(b) b.Contains("шифра веќе постои")))
     End Sub
 
     ' Job 44: the pictures of a new article (its picture and a small one) are stored as the PNG they are, ending
