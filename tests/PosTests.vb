@@ -213,6 +213,11 @@ Public Class PosTests
 
     <Fact>
     Public Sub Change_and_card_split_are_computed_and_a_card_above_the_total_is_refused()
+        ' with four rounding decimals the change keeps all four
+        Postavi("Firma_RumbDec", "4")
+        Dim k4 = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k4, "t_uplata").Value = 100.1234
+        Assert.Equal(26.6234, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k4, "t_kusur").Value))
         Postavi("Firma_RumbDec", "2")
         Dim k = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
         Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k, "t_uplata").Value = 100
