@@ -44,7 +44,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 If t_zemja.Value = "D" Then
                     Tipi_KasaVirman = "K"
                 ElseIf t_zemja.Value = "N" Then
-                    t_konto.Text = Next_Konto("121")
+                    If My.Settings.Prg_Fin_Subanalitika = 0 Then t_konto.Text = Next_Konto("121")
                 ElseIf t_zemja.Value = "DZ" Then
                     Tipi_KasaVirman = "D"
                 ElseIf t_zemja.Value = "DS" Then
@@ -128,7 +128,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
             Case "Konto"
 
-                delete_Konto_ID(t_konto.Text)
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
                 Dim Tipi_KasaVirman As String
 
                 ' In Konto mode the type depends only on the country code. "N" also takes the next
@@ -182,7 +182,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 Call Me.Close()
 
             Case "Nalog"
-                delete_Konto_ID(t_konto.Text)
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
 
                 Dim Dtr_Skadenca As String
 
