@@ -34,7 +34,10 @@ Public Class CatalogueTests
         "CREATE TABLE `kat_proiz` ( `Proiz_ID` int(11) NOT NULL AUTO_INCREMENT,  `Proiz_Emri` varchar(255) DEFAULT '',  `Proiz_Persh` varchar(255) DEFAULT '',  PRIMARY KEY (`Proiz_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
         "CREATE TABLE `kat_boja` (  `Kon_Boja_ID` varchar(2) NOT NULL,  `Kon_Boja_Ime` varchar(250) DEFAULT '',  PRIMARY KEY (`Kon_Boja_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
         "CREATE TABLE `llojdokumenti` (`Dok_Sifra` varchar(6) NOT NULL DEFAULT '',`Dok_Emri` varchar(50) DEFAULT '',`Dok_Pershkrim` varchar(150) DEFAULT '',`Dok_Delete` tinyint(4) DEFAULT '0',  PRIMARY KEY (`Dok_Sifra`) USING BTREE  ) ENGINE=InnoDB DEFAULT CHARSET=utf8 ROW_FORMAT=DYNAMIC;" &
-        "CREATE TABLE `klient_sub`(`KlientSub_ID` int(11) NOT NULL AUTO_INCREMENT,`KlientSub_Emri` varchar(100) DEFAULT '',`KlientSub_Vendi` varchar(50) DEFAULT '',`KlientSub_Rruga` varchar(50) DEFAULT '',`KlientSub_Tel` varchar(100) DEFAULT '',`KlientSub_PersonKontakt` varchar(50) DEFAULT '',`KlientSub_PersonKontaktTel` varchar(100) DEFAULT '',`KlientSub_Pershkrim` varchar(200) DEFAULT '',`KlientSub_Email` varchar(100) DEFAULT '',PRIMARY KEY (`KlientSub_ID`)) ENGINE=InnoDB AUTO_INCREMENT=1 DEFAULT CHARSET=utf8;"
+        "CREATE TABLE `klient_sub`(`KlientSub_ID` int(11) NOT NULL AUTO_INCREMENT,`KlientSub_Emri` varchar(100) DEFAULT '',`KlientSub_Vendi` varchar(50) DEFAULT '',`KlientSub_Rruga` varchar(50) DEFAULT '',`KlientSub_Tel` varchar(100) DEFAULT '',`KlientSub_PersonKontakt` varchar(50) DEFAULT '',`KlientSub_PersonKontaktTel` varchar(100) DEFAULT '',`KlientSub_Pershkrim` varchar(200) DEFAULT '',`KlientSub_Email` varchar(100) DEFAULT '',PRIMARY KEY (`KlientSub_ID`)) ENGINE=InnoDB AUTO_INCREMENT=1 DEFAULT CHARSET=utf8;" &
+        "CREATE TABLE `klient_art` (`Klient_Art_ID` int(11) NOT NULL AUTO_INCREMENT,`Klient_Art_Klient_ID` int(11) DEFAULT NULL,`Klient_Art_ID_Konto` varchar(6) DEFAULT '',`Klient_Art_Emri` varchar(100) DEFAULT '',`Klient_Art_Sasia` double DEFAULT '0', `Klient_Art_Cmimi` double DEFAULT '0', `Klinet_Art_DDV` double DEFAULT '0', `Klient_Art_Shuma` double DEFAULT '0', PRIMARY KEY (`Klient_Art_ID`) ) ENGINE=InnoDB DEFAULT CHARSET=utf8;" &
+        "ALTER TABLE `klient_art` ADD `Klient_Art_Opis` varchar(251) DEFAULT '';" &
+        "CREATE TABLE `klient_clubid_grup` (  `Klient_ClubID_Grup_ID` int(11) NOT NULL AUTO_INCREMENT,  `Klient_ClubID_Grup_Klient_ID` int(11) DEFAULT '0',  `Klient_ClubID_Grup_Konto` varchar(6) DEFAULT '',  `Klient_ClubID_Grup_Grup_ID` int(11) DEFAULT '0',  `Klient_ClubID_Grup_Kampanja` int(11) DEFAULT '0',  `Klient_ClubID_Grup_Posto` double DEFAULT '0',  PRIMARY KEY (`Klient_ClubID_Grup_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8;"
 
     ''' <summary>A company database of its own with the schema; the program's settings point at it.</summary>
     Private Shared Function NewDatabase() As String
@@ -1115,6 +1118,33 @@ Public Class CatalogueTests
         Assert.Equal({"Маркет ДООЕЛ"}, customers.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Назив"))).ToArray())
         Assert.Equal(0, suppliers.Rows.Count)
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги полињата")))
+    End Sub
+
+    ' A customer's card changed under sub-analytics (Prg_Fin_Subanalitika 1) keeps its account in the chart: the card
+    ' writes the account again only with the setting 0, so it must not delete it under 1 either.
+    <Fact>
+    Public Sub A_customer_changed_under_sub_analytics_keeps_its_account()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_Konto_Zemja, Klient_KD) VALUES (1, 'Маркет', '120001', '000001', 'D', 'K');" &
+                   "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('120001', 'Маркет')")
+        Dim before = Settings()("Prg_Fin_Subanalitika")
+        Settings()("Prg_Fin_Subanalitika") = CByte(1)
+        Dim boxes As New List(Of String)
+        Try
+            OnUi(Sub()
+                     Dim f = Make("Mat_Kat_Kupuvac_Par")
+                     SetM(f, "Lloj_Forme", "Update")
+                     SetM(f, "Klient_ID", "1")
+                     f.Show()
+                     CType(GetM(f, "t_emri"), Control).Text = "Маркет ДООЕЛ"
+                     CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                 End Sub, boxes, "mk-MK")
+        Finally
+            Settings()("Prg_Fin_Subanalitika") = before
+        End Try
+        Assert.True(boxes.Count = 0, String.Join(vbLf, boxes))
+        Assert.Equal("Маркет ДООЕЛ", CStr(Scalar(conn, "SELECT Klient_Emri FROM klient WHERE Klient_ID = 1")))
+        Assert.Equal("Маркет", CStr(Scalar(conn, "SELECT Anal_Emri FROM konplan_anal WHERE Anal_konto = '120001'")))
     End Sub
 
     ' Row 32, production by normative (MatEX__Proizvod_Presm_Browse "Normativ" -> MatEX__Proizvod_Presm_Stavki, kind
