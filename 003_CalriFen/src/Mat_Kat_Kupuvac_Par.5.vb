@@ -14,6 +14,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         InitializeComponent()
     End Sub
 
+    Private _Art_Greska As Boolean
+
     Public Sub incizo_ART(ByVal _Emri As String, ByVal _Vendi As String, ByVal _Rruga As String, _
                          ByVal _Tel As String, ByVal _PersonKontakt As String, ByVal _PersonKontaktTel As String, _
                          ByVal _ZiroLlog1 As String, ByVal _Deponen1 As String, ByVal _NrTatimor As String, ByVal _NrBiznisit As String, _
@@ -22,6 +24,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                          ByVal _KupDob As String, ByVal _datarac As String, ByVal _newsleter As Integer, ByVal _MaxZaosDolg As Double, ByVal _klienttip As Byte, _
                          ByVal Klinet_Finance As Integer, ByVal klient_rok As Integer)
 
+        _Art_Greska = False
         Try
             Using connDB As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm_ARTICLE As New MySqlCommand
@@ -74,8 +77,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             connDB.Close()
             End Using
         Catch ex As Exception
-            ' The error is shown and not rethrown, so the caller carries on as though the insert
-            ' ran.
+            ' The error is shown and not rethrown; the caller reads _Art_Greska before it goes on.
+            _Art_Greska = True
             MsgBox(ex.ToString)
         End Try
 
@@ -189,7 +192,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     Public Sub incizo_KontenplanANAL(ByVal _Emri As String, ByVal _Konto As String)
 
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm_ARTICLE As New MySqlCommand
 
             Dim sql_INSERT_KONTOANAL As String = "INSERT INTO konplan_anal (Anal_konto, Anal_Emri  ) " & _
@@ -205,6 +208,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -280,7 +284,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     ' stops at the first one no client holds.
                     Try
                         Dim DT_Konto As New DataTable
-                        Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+                        Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
                         Dim DA As MySqlDataAdapter
                         conn.Open()
 
@@ -289,6 +293,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                         DA.SelectCommand.Parameters.AddWithValue("@Klient_Konto", tekovenKonto)
                         DA.Fill(DT_Konto)
                         conn.Close()
+                        End Using
 
                         If DT_Konto.Rows.Count <= 0 Then
                             Next_Konto = tekovenKonto
@@ -454,7 +459,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     ''' passed code carries no wildcard, so LIKE acts as an exact match.
     ''' </summary>
     Public Function Sub_Egziston(ByVal artikulli_id As String) As Boolean
-        Dim connDB As New MySqlConnection
+        Using connDB As New MySqlConnection
         Dim DA As MySqlDataAdapter
         Dim DT As New DataTable
 
@@ -471,6 +476,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Else
             Return False
         End If
+        End Using
     End Function
 
     Private Sub t_Id_SubAnal_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_Id_SubAnal.Leave
@@ -506,7 +512,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim DT_Konto_Sub As New DataTable
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim DA As MySqlDataAdapter
 
             conn.Open()
@@ -515,6 +521,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             DA = New MySqlDataAdapter(sql_konta, conn)
             DA.Fill(DT_Konto_Sub)
             conn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)
