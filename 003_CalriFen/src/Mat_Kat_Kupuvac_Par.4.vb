@@ -65,6 +65,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     ElseIf t_zemja.Value = "DS" Then
                         t_konto.Text = Next_Konto("221")
                     End If
+                    If t_konto.Text = "" Then MsgBox("Проверете ги полињата... ", vbCritical, "ВНИМАНИЕ !!!!") : Exit Sub
 
                 End If
 
@@ -79,6 +80,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                            t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                If _Art_Greska Then Exit Sub
 
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then incizo_KontenplanANAL(t_emri.Text, t_konto.Text)
@@ -172,6 +174,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                          t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                If _Art_Greska Then Exit Sub
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then incizo_KontenplanANAL(t_emri.Text, t_konto.Text)
                 _Klinet_Incizoj_NeBaz_artikujt()
@@ -217,6 +220,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                            t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                    If _Art_Greska Then Exit Sub
 
                 Else
 
