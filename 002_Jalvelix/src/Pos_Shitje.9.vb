@@ -379,7 +379,7 @@ Partial Public Class Pos_Shitje
                         End If
 
                     Next
-                    Cmd_Message_Tatimor.WriteCommand(53, "1" & vbTab & CC_Vlera.ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab)
+                    Cmd_Message_Tatimor.WriteCommand(53, "1" & vbTab & Funkcionet_Perbashketa.NUmDec2(CC_Vlera, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & vbTab)
                     Cmd_Message_Tatimor.WriteCommand(53, "0" & vbTab & vbTab)
                     Cmd_Message_Tatimor.WriteCommand(56, "")
                     Cmd_Message_Tatimor.ClosePort()
@@ -439,8 +439,8 @@ Partial Public Class Pos_Shitje
                             Cmimi_Tvsh = Nothing
                         End If
                         ' F3 and F2 use the invariant culture, so 1234.5 goes out as "1234.500".
-                        ' Only barcode, quantity and the column 4 price are sent on this line.
-                        Cmd_Message_Tatimor.WriteCommand(58, "D" & Barkodi_Artikullit.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia_Artikullit, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & Funkcionet_Perbashketa.NUmDec2(Cmimi_pa_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
+                        ' A nonzero column 14 discount follows the column 4 price.
+                        Cmd_Message_Tatimor.WriteCommand(58, "D" & Barkodi_Artikullit.PadLeft(8, "0"c) & "*" & Funkcionet_Perbashketa.NUmDec2(Sasia_Artikullit, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & Funkcionet_Perbashketa.NUmDec2(Cmimi_pa_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & Cmimi_Tvsh)
 
                     Next
 
