@@ -705,6 +705,35 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub A_discounted_line_goes_to_the_fp700_printer_with_its_discount_on_sale_card_payment_and_storno()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        Postavi("Fiskalna_tip", 7) : Postavi("Prg_Fiscal_limit", "50000")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 14, "10")
+        Klik(f, "btn_F5")
+        Assert.Contains("data=D00000020*1.000#40.00,-10", File.ReadAllText(log))
+        File.Delete(log)
+        Vnesi(f, 1, "000020")
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_rabat_komplet").Value = 10
+        Application.DoEvents()
+        Odgovori("POS_CC_Par") = Sub(d)
+                                     Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(d, "t_cc").Value = 36
+                                     Klik(d, "btn_prodolzi")
+                                 End Sub
+        Klik(f, "btn_F8")
+        ' Caj at 40 with 10% off: the receipt line carries the discount that the saved line has.
+        Assert.Contains("data=D00000020*1.000#40.00,-10", File.ReadAllText(log))
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 14, "10")
+        Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+        Klik(f, "btn_F10")
+        Assert.Contains("data=D^00000020*1.000#40.00,-10", File.ReadAllText(log))
+    End Sub
+
+    <Fact>
     Public Sub Pos_sale_by_name_takes_the_only_match_or_the_article_picked_in_the_browser()
         Dim folder = Path.Combine(Path.GetTempPath(), Db)
         Logo_I_Art(folder)
