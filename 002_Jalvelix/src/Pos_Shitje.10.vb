@@ -350,8 +350,7 @@ Partial Class Pos_Shitje
         Dim STime As Date
         STime = Now
         Dim format2 As String = "{0,-10}{1,2}{2,-10}{3,2}{4,10}"
-        ' hh gives a 12-hour clock with no AM or PM marker.
-        Teke2 = String.Format(format2, Llog_perdoruesi, " ", App_User_Login, " ", Format(STime, "hh:mm"))
+        Teke2 = String.Format(format2, Llog_perdoruesi, " ", App_User_Login, " ", Format(STime, "HH:mm"))
 
         ' The 34 dashes match the wide layout: 8+4+6+5+9+2 for the caption and item lines, and
         ' item names cut to 34.
@@ -421,7 +420,7 @@ Partial Class Pos_Shitje
 
         Teke2 = ""
         ' A Llog_data longer than 7 characters widens this line, since padding never truncates.
-        Teke2 = String.Format("{0,-7}{1,16}", Llog_data, Format(Now, "dd.MM.yyyy hh:mm"))
+        Teke2 = String.Format("{0,-7}{1,16}", Llog_data, Format(Now, "dd.MM.yyyy HH:mm"))
 
         Dim Teke As String = ""
         ' 25 dashes frame the narrow layout. The number and date lines are 23 wide, and the
@@ -514,7 +513,7 @@ Partial Class Pos_Shitje
         Teke2 = ""
 
         Dim format2 As String = "{0,-10}{1,2}{2,-10}{3,2}{4,10}"
-        Teke2 = String.Format(format2, Llog_perdoruesi, " ", App_User_Login, " ", Format(STime, "hh:mm"))
+        Teke2 = String.Format(format2, Llog_perdoruesi, " ", App_User_Login, " ", Format(STime, "HH:mm"))
 
 
         Dim Teke As String = ""
@@ -583,7 +582,7 @@ Partial Class Pos_Shitje
 
             Teke2 = ""
             ' This line is one column wider than in the sale header: 7+17 = 24.
-            Teke2 = String.Format("{0,-7}{1,17}", Llog_data, Format(Now, "dd.MM.yyyy hh:mm"))
+            Teke2 = String.Format("{0,-7}{1,17}", Llog_data, Format(Now, "dd.MM.yyyy HH:mm"))
             Dim Teke As String = ""
             Teke = "-------------------------"
 
