@@ -268,7 +268,7 @@ Partial Public Class Pos_Shitje
         ' A single ledger entry carries the signed sum of all row differences. It is written only
         ' when at least one row differed.
         If hyr_ndryshim_kolon = 1 Then
-            PRG_Incizo_Mat_Knig_ETU(Me.t_ProdMesto.Text, Today, "663140", ETU_Br_na_Etu(Me.t_ProdMesto.Text, 0), "Нивелација " & NIVELACIJA_NR, Today, 0, DI_SHUMA, 0, "", 0, 0, 0, Krijo_FID(), 0)
+            PRG_Incizo_Mat_Knig_ETU(Me.t_ProdMesto.Text, Today, "663140", ETU_Br_na_Etu(Me.t_ProdMesto.Text, 0), "Нивелација " & NIVELACIJA_NR, Today, 0, DI_SHUMA, 0, "", 0, 0, 0, FID_VB, 0)
         End If
 
     End Sub
