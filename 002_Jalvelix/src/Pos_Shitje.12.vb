@@ -176,9 +176,9 @@ Partial Public Class Pos_Shitje
                 ElseIf _gjuha() = "sq" Then
                     MsgBox(" ", MsgBoxStyle.Critical, "KUJDES !!!")
                 ElseIf _gjuha() = "tr" Then
-                    MsgBox(" ", MsgBoxStyle.Critical, "KUJDES !!!")
+                    MsgBox("Bu kart sistemde bulunmuyor, lütfen kontrol edin", MsgBoxStyle.Critical, "KUJDES !!!")
                 Else
-                    MsgBox(" ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                    MsgBox("Непостои оваа Картичка на Системот, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
                 End If
                 ' An unknown card resets to the default customer 120999 with zero discount, the
                 ' same as a failed lookup.
