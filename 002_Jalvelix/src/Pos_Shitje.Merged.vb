@@ -116,7 +116,7 @@ Partial Public Class Pos_Shitje
         End If
     End Sub
     Sub incizo_DB_Temp(ByVal ProdMesto As String, ByVal Kupuvac As String, ByVal BrKasa As Double, ByVal User As Integer, ByVal BrDok As Double, ByVal Datum As DateTime, ByVal Rbr As Double, ByVal Sifra As String, ByVal Kolicina As Double, ByVal ProCenaSoDDV As Double, ByVal IznosSoDDV As Double, ByVal KlientID As Integer, ByVal Art_Opis As String)
-        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection
+        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim cmd As MySql.Data.MySqlClient.MySqlCommand
         Dim TextSQL As String
 
@@ -160,6 +160,7 @@ Partial Public Class Pos_Shitje
             sqlConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            If sqlConnection IsNot Nothing Then sqlConnection.Close()
         End Try
 
     End Sub
