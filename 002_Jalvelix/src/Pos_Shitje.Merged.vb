@@ -282,7 +282,7 @@ Partial Public Class Pos_Shitje
 
             ' -r writes the dump straight to backupFile. utf8 matches the charset the restore
             ' uses.
-            Dim Fileexe As String = " -u " & My.Settings.Prg_Username & " -p" & My.Settings.Prg_Password & " -h " & My.Settings.Prg_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & " " & tabela & " -r " & backupFile
+            Dim Fileexe As String = " -u " & My.Settings.Prg_Username & " -p" & My.Settings.Prg_Password & " -h " & My.Settings.Prg_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & " " & tabela & " -r """ & backupFile & """"
 
             Dim sFileName As String = Variables.AppStartup & "\mysqldump.exe"
             Dim sArguments As String = Fileexe
@@ -299,6 +299,9 @@ Partial Public Class Pos_Shitje
             procCommand.Start()
             ' Blocks until mysqldump exits, so the file is complete before the restore reads it.
             procCommand.WaitForExit()
+            If procCommand.ExitCode <> 0 Then
+                System.IO.File.Delete(backupFile)
+            End If
         Catch EX As Exception
             MsgBox(EX.ToString)
         End Try
@@ -312,7 +315,7 @@ Partial Public Class Pos_Shitje
 
             backupFile = Variables.AppStartup & "\" & tabela & ".sql"
 
-            Dim Fileexe As String = " -u " & My.Settings.Prg_Local_User & " -p" & My.Settings.Prg_Local_Pass & " -h " & My.Settings.Prg_Local_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & "  <  " & backupFile
+            Dim Fileexe As String = " -u " & My.Settings.Prg_Local_User & " -p" & My.Settings.Prg_Local_Pass & " -h " & My.Settings.Prg_Local_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & "  <  """ & backupFile & """"
 
 
             ' The "<" redirection needs the command shell, so the restore runs as a batch file
@@ -345,8 +348,8 @@ Partial Public Class Pos_Shitje
                 .WindowStyle = ProcessWindowStyle.Hidden
             End With
             _process.Start()
-            ' This returns after at most one second, whether or not mysql has finished.
-            _process.WaitForExit(1000)
+            ' This returns only after mysql has finished.
+            _process.WaitForExit()
 
 
         Catch EX As Exception
