@@ -652,6 +652,20 @@ Public Class PosTests
             ' 10% off Caj (40) with the card, the full price again after the unknown one
             Assert.Equal(If(k = "777", 36.0, 40.0), CDbl(vkupno.Value))
         Next
+        ' under the program's own culture (mk-MK, neither "mk" nor "sq") the unknown card is told in words
+        Dim kultura = Threading.Thread.CurrentThread.CurrentUICulture
+        Try
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk-MK")
+            Poraki.Clear()
+            Odgovori("Par_Input_Custom") = Sub(d)
+                                               Ctl(Of TextBox)(d, "txt_Pass").Text = "999"
+                                               Klik(d, "btn_OK")
+                                           End Sub
+            Klik(f, "btn_ClubCard")
+            Assert.Equal("Непостои оваа Картичка на Системот, Ве молиме Проверете", Assert.Single(Poraki))
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = kultura
+        End Try
     End Sub
 
     <Fact>
