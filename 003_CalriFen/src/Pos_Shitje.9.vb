@@ -37,7 +37,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.WriteCommand(&H30, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
                     For i As Integer = 0 To DG.RowCount - 1
                         ' Rows with an empty or DBNull column 1 are not sent.
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -107,7 +107,7 @@ Partial Public Class Pos_Shitje
                     ' "!".
                     Dim ostatok_Buffer As String = "!01," & My.Settings.Fiskalna_Lozinka & ",1,R" & Chr(13) & Chr(10)
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -170,7 +170,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.OpenPort()
                     fiscalEcr.WriteCommand(&H30, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -224,7 +224,7 @@ Partial Public Class Pos_Shitje
                     ' comma-separated open used in Cases 1 and 4.
                     fiscalEcr.WriteCommand(&H30, "1" & Chr(9) & "1" & Chr(9) & "" & Chr(9) & "1" & Chr(9))
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -295,7 +295,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.OpenPort()
                     fiscalEcr.WriteCommand(&H55, "01" & "," & My.Settings.Fiskalna_Lozinka & "," & "1")
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -352,7 +352,7 @@ Partial Public Class Pos_Shitje
                     Dim SeznamNaStavki As New List(Of DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka)
                     Dim predmetStavka As New DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.Stavka
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         artikal_1 = DG.Rows(i).Cells(2).Value
@@ -430,7 +430,7 @@ Partial Public Class Pos_Shitje
                     Dim Iznosi_Tip As String
                     Dim artikal_5 As String = ""
                     For i As Integer = 0 To DG.RowCount - 1
-                        If DG.Rows(i).Cells(1).Value = Nothing Or IsDBNull(DG.Rows(i).Cells(1).Value) Then
+                        If IsDBNull(DG.Rows(i).Cells(1).Value) OrElse DG.Rows(i).Cells(1).Value = Nothing Then
                             Continue For
                         End If
                         ' This printer gets the item code from column 12 rather than a name, and
@@ -447,10 +447,10 @@ Partial Public Class Pos_Shitje
                             Iznosi_Tip = Nothing
                         End If
                         ' The code is left-padded with zeros to 8 characters, so "123" becomes
-                        ' "00000123", and longer codes go through unchanged. The "N3" and "N2"
-                        ' formats follow the current culture and include group separators, e.g.
-                        ' 1234.5 becomes "1,234.500" under en-US.
-                        fiscalEcr.WriteCommand(&H3A, "D^" & artikal_5.PadLeft(8, "0"c) & "*" & NUmDec2(qty, 3).ToString("N3") & "#" & (NUmDec2(cena, 2)).ToString("N2") & Iznosi_Tip)
+                        ' "00000123", and longer codes go through unchanged. The "F3" and "F2"
+                        ' formats in the invariant culture have no group separators, e.g.
+                        ' 1234.5 becomes "1234.500" under any culture.
+                        fiscalEcr.WriteCommand(&H3A, "D^" & artikal_5.PadLeft(8, "0"c) & "*" & NUmDec2(qty, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & (NUmDec2(cena, 2)).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & Iznosi_Tip)
                     Next
                     If _tip = "K" Then
                         fiscalEcr.WriteCommand(&H35, "") 'Kes
