@@ -176,7 +176,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -271,7 +271,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -359,7 +359,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -464,7 +464,7 @@ Partial Public Class Pos_Shitje
                     Stavka_x = New Stavka
 
                     For c = 0 To DG.RowCount - 1
-                        If DG(1, c).Value = Nothing Or IsDBNull(DG(1, c).Value) = True Then
+                        If IsDBNull(DG(1, c).Value) = True OrElse DG(1, c).Value = Nothing Then
                         Else
                             Art_Name = DG(2, c).Value
                             Sasia = DG(3, c).Value
@@ -581,7 +581,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value 'ProductName
@@ -688,11 +688,11 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
-                            ' Each line carries only the code, quantity and price. The name is not
-                            ' read for this model.
+                            ' Each line carries the code, quantity, price and any discount. The name
+                            ' is not read for this model.
                             NameCode = DG(12, i).Value
                             Sasia = DG(3, i).Value
                             Cmimi = DG(4, i).Value
@@ -702,7 +702,7 @@ Partial Public Class Pos_Shitje
                             TipiTvsh = Fiskall_DATEKS_FP700_KS_KtheTVSH(Vcvt1)
 
                             If Vleresimi_Artikujve <> 0 Then
-                                Price = ("," & NUmDec2(Vleresimi_Artikujve * -1, 2))
+                                Price = ("," & NUmDec2(Vleresimi_Artikujve * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
                                 Price = Nothing
                             End If
@@ -712,7 +712,7 @@ Partial Public Class Pos_Shitje
                             ' sent whole. The F3/F2 formats in the invariant culture have no
                             ' group separators, so a price of 1234.5 becomes "1234.50" under
                             ' any culture.
-                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
+                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & Price)
 
                         End If
 
