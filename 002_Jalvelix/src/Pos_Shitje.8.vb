@@ -608,7 +608,7 @@ Partial Public Class Pos_Shitje
                             End If
                             ' "F3" and "F2" use the invariant culture, so 1234.5 becomes
                             ' "1234.500" whatever the Windows regional settings.
-                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
+                            myEcr.WriteCommand(CByte(58), "D^" & kod_mallit.PadLeft(8, "0"c) & "*" & NUmDec2(kolic_fisk, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(cena_pa_tvsh, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & cmd1)
                         End If
                     Next
                     ' Here "C" sends "D" for cheque, and other values send an empty Total.
