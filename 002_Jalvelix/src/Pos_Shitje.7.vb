@@ -633,7 +633,7 @@ Partial Public Class Pos_Shitje
 
                             Dim Rabati As String
                             If VleraFiskalna <> 0 Then
-                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2)
+                                Rabati = "," & NUmDec2(VleraFiskalna * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 Rabati = Nothing
                             End If
@@ -642,7 +642,7 @@ Partial Public Class Pos_Shitje
                             ' "D00000123*2.000#50.00" under any culture. "F3" and "F2" use the
                             ' invariant culture, so the decimal separator is always a point and
                             ' no group separators are sent.
-                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture))
+                            ecrPrinter.WriteCommand(58, "D" & _Kodi_Fiskalna.PadLeft(8, "0"c) & "*" & NUmDec2(Cmimi_me_TVSH, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi_para_TVSH, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & Rabati)
                         End If
                     Next
                     '#################################################################################################################
