@@ -627,16 +627,16 @@ Partial Public Class Pos_Shitje
         Dim appx As String = ""
         Dim appx1, appx4 As String
 
-        ' Input shorter than two characters makes Substring throw here, before either lookup runs.
-        _1OE = artikulli_id.Substring(0, 2)
+        ' Input shorter than two characters gives a shorter prefix, which matches no barcode prefix.
+        _1OE = artikulli_id.Substring(0, Math.Min(2, artikulli_id.Length))
         appx1 = ""
         appx4 = ""
 
         ' Weighed-goods barcodes are read by position. Characters 2-6 are the internal number,
         ' padded to 6 digits. Characters 7-8 are the whole part of the quantity and 9-11 its three
         ' decimals. For "2712345012500" this gives number "012345" and quantity 1.250. The code
-        ' needs at least 12 characters, or Substring throws.
-        If _1OE = "02" Or _1OE = "27" Or _1OE = "01" Or _1OE = "20" Or _1OE = "25" Or _1OE = "26" Then
+        ' needs at least 12 characters; a shorter one is looked up as an Art_ID.
+        If (_1OE = "02" Or _1OE = "27" Or _1OE = "01" Or _1OE = "20" Or _1OE = "25" Or _1OE = "26") AndAlso artikulli_id.Length >= 12 Then
             ' Loje qe zakonisht vendoset para barkodit
             appx = artikulli_id.Substring(2, 5)
             appx = appx.PadLeft(6, "0")
@@ -650,11 +650,11 @@ Partial Public Class Pos_Shitje
 
                 DG.Item(1, DG.CurrentRow.Index).Value = dr.Item(0)
                 DG.Item(2, DG.CurrentRow.Index).Value = dr.Item(2)
-                DG.Item(3, DG.CurrentRow.Index).Value = CDbl(appx1 & "." & appx4)
+                DG.Item(3, DG.CurrentRow.Index).Value = Val(appx1 & "." & appx4)
                 DG.Item(4, DG.CurrentRow.Index).Value = dr.Item(5)
                 ' The line sum is quantity times the VAT-inclusive price and is not rounded here;
                 ' 1.250 at 80.00 gives 100.00.
-                DG.Item(5, DG.CurrentRow.Index).Value = CDbl(appx1 & "." & appx4) * dr.Item(5)
+                DG.Item(5, DG.CurrentRow.Index).Value = Val(appx1 & "." & appx4) * dr.Item(5)
 
                 ' With Firma_EdbMK at 0 every line gets tax percent 0.
                 If CDbl(My.Settings.Firma_EdbMK) = 0 Then
@@ -674,12 +674,12 @@ Partial Public Class Pos_Shitje
                 DG.Item(15, DG.CurrentRow.Index).Value = 0
                 DG.Item(16, DG.CurrentRow.Index).Value = 0
                 If CDbl(My.Settings.Prg_Kasa_Art_Model) = 1 Then
-                    DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
+                    DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(11), "")
                 Else
                     DG.Item(19, DG.CurrentRow.Index).Value = ""
                 End If
                 If CDbl(My.Settings.Prg_Kasa_GrupaArt) = 1 Then
-                    DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(13), "")
+                    DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
                 Else
                     DG.Item(20, DG.CurrentRow.Index).Value = ""
                 End If
@@ -738,12 +738,12 @@ Partial Public Class Pos_Shitje
                     DG.Item(15, DG.CurrentRow.Index).Value = 0
                     DG.Item(16, DG.CurrentRow.Index).Value = dr.Item(14)
                     If CDbl(My.Settings.Prg_Kasa_Art_Model) = 1 Then
-                        DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
+                        DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(11), "")
                     Else
                         DG.Item(19, DG.CurrentRow.Index).Value = ""
                     End If
                     If CDbl(My.Settings.Prg_Kasa_GrupaArt) = 1 Then
-                        DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(13), "")
+                        DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
                     Else
                         DG.Item(20, DG.CurrentRow.Index).Value = ""
                     End If
