@@ -502,6 +502,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
@@ -547,6 +548,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
