@@ -37,7 +37,7 @@ Partial Public Class Pos_Shitje
                     ' the row amount divided by its quantity. For example, 236 for 2 pieces at 18%
                     ' gives unit prices -100 and -118, and amounts -200 and -236. Each line
                     ' carries Storno = 1 and Save = 0.
-                    If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) Then
+                    If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then
                     Else
 
 
