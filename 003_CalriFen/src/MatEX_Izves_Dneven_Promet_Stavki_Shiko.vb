@@ -658,7 +658,7 @@ Public Class MatEX_Izves_Dneven_Promet_Stavki_Shiko
 
             Dim yPosy As Integer = e.PageBounds.Top
             ''logo
-            If My.Settings.Llog_PicBox = Nothing Then
+            If My.Settings.Llog_PicBox = Nothing OrElse Not System.IO.File.Exists(My.Settings.Llog_PicBox) Then
             Else
                 ' The logo is stretched to the printable width and a fixed height of 100, and text
                 ' starts below it. Without a logo, text starts at the page top.
