@@ -908,6 +908,14 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub Receipt_layout_opens_without_its_logo_when_the_stored_logo_file_is_gone()
+        Postavi("Llog_PicBox", Path.Combine(Path.GetTempPath(), Db, "gone.png"))
+        Dim l = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
+        Assert.True(l.Visible)
+        Assert.Null(Ctl(Of PictureBox)(l, "Pic_Box").Image)
+    End Sub
+
+    <Fact>
     Public Sub Main_window_buttons_open_the_pos_and_administration_windows()
         Dim otvoreni As New List(Of String)
         For Each ime In {"MatEX_Prod_ZatDnevProm", "Par_Korisnici_Browse", "Par_Beckup", "Pomos_Avtor", "Rest_Kat_IntMagacin"}
