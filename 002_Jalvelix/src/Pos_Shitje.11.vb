@@ -138,7 +138,7 @@ Partial Public Class Pos_Shitje
 
             ' When a logo file is set, it is drawn at the top-left corner and the text starts 105
             ' units lower so the two do not overlap.
-            If My.Settings.Llog_PicBox = Nothing Then
+            If My.Settings.Llog_PicBox = Nothing OrElse Not System.IO.File.Exists(My.Settings.Llog_PicBox) Then
             Else
                 MyImage = System.Drawing.Bitmap.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(MyImage, 0, 0)

@@ -140,7 +140,7 @@ Partial Public Class Pos_Shitje
             Dim jur As Integer = e.PageBounds.Top()
             ' With a logo, text starts at a fixed y of 105 below it; without one, it starts at the
             ' page top.
-            If (My.Settings.Llog_PicBox = Nothing) Then
+            If (My.Settings.Llog_PicBox = Nothing) OrElse Not System.IO.File.Exists(My.Settings.Llog_PicBox) Then
             Else
                 Dim savedimage As Image
                 savedimage = Image.FromFile(My.Settings.Llog_PicBox)
