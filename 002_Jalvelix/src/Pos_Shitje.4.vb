@@ -34,7 +34,7 @@ Partial Public Class Pos_Shitje
             For j = 0 To DG.Rows.Count - 1
                 ' Nëse gjendem në rresht bosh atëherë kaloj në tjetrin
 
-                If DG.Item(1, j).Value = Nothing Or IsDBNull(DG.Item(1, j)) Then
+                If IsDBNull(DG.Item(1, j).Value) OrElse DG.Item(1, j).Value = Nothing Then
                     Continue For
                 End If
 
@@ -109,7 +109,7 @@ Partial Public Class Pos_Shitje
             For j = 0 To DG.Rows.Count - 1
                 ' Nëse gjendem në rresht bosh atëherë kaloj në tjetrin
 
-                If DG.Item(1, j).Value = Nothing Or IsDBNull(DG.Item(1, j)) Then
+                If IsDBNull(DG.Item(1, j).Value) OrElse DG.Item(1, j).Value = Nothing Then
                     Continue For
                 End If
                 If DG.Item(8, j).Value = 1 Then
@@ -208,7 +208,7 @@ Partial Public Class Pos_Shitje
             For j = 0 To DG.Rows.Count - 1
                 ' Nëse gjendem në rresht bosh atëherë kaloj në tjetrin
 
-                If DG.Item(1, j).Value = Nothing Or IsDBNull(DG.Item(1, j)) Then
+                If IsDBNull(DG.Item(1, j).Value) OrElse DG.Item(1, j).Value = Nothing Then
                     Continue For
                 End If
                 If DG.Item(8, j).Value = 1 Then

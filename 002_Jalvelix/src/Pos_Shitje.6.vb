@@ -82,7 +82,7 @@ Partial Public Class Pos_Shitje
                         End If
                 End Select
             End If
-            If DG.Item(1, DG.CurrentRow.Index).Value = Nothing Or IsDBNull(DG.Item(1, DG.CurrentRow.Index).Value) Then
+            If IsDBNull(DG.Item(1, DG.CurrentRow.Index).Value) OrElse DG.Item(1, DG.CurrentRow.Index).Value = Nothing Then
                 Select Case e.KeyCode
                     Case Keys.PageUp
                         If DG.CurrentRow.Index > 0 Then
@@ -147,7 +147,7 @@ Partial Public Class Pos_Shitje
                         End If
                 End Select
             End If
-            If DG.Item(1, DG.CurrentRow.Index).Value = Nothing Or IsDBNull(DG.Item(1, DG.CurrentRow.Index).Value) Then
+            If IsDBNull(DG.Item(1, DG.CurrentRow.Index).Value) OrElse DG.Item(1, DG.CurrentRow.Index).Value = Nothing Then
                 Select Case e.KeyCode
                     Case Keys.Right
                 End Select

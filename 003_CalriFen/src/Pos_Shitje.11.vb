@@ -125,7 +125,7 @@ Partial Public Class Pos_Shitje
         If DG.Rows.Count > 0 Then
             For i = 0 To DG.Rows.Count - 1
                 ' Rows with no value in column 1, such as the blank entry row, are not saved.
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) Then Continue For
+                If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then Continue For
                 ' Amounts are negated for the cancellation. Column 5 is the line total, 3 the
                 ' quantity and 6 the tax percent. For total 118, quantity 2 and rate 18, the saved
                 ' values are quantity -2, net unit -50, unit -59, net total -100 and total -118.

@@ -88,7 +88,7 @@ Partial Public Class Pos_Shitje
         If DG.Rows.Count > 0 Then
             For i As Integer = 0 To DG.Rows.Count - 1
                 ' Rows with an empty column 1 are skipped, so they produce no database line.
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) = True Then
+                If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then
                     Continue For
                 End If
                 ' Column 5 is the gross line total, column 3 the quantity and column 6 the VAT
@@ -172,7 +172,7 @@ Partial Public Class Pos_Shitje
         'lruaj tabelin
         If DG.Rows.Count > 0 Then
             For i As Integer = 0 To DG.Rows.Count - 1
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) = True Then
+                If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then
                     Continue For
                 End If
                 incizo_DB(t_ProdMesto.Text, txt_KlientID.Text, "663102", _
@@ -248,7 +248,7 @@ Partial Public Class Pos_Shitje
         'lruaj tabelin
         If DG.Rows.Count > 0 Then
             For i As Integer = 0 To DG.Rows.Count - 1
-                If DG.Item(1, i).Value = Nothing Or IsDBNull(DG.Item(1, i)) = True Then
+                If IsDBNull(DG.Item(1, i).Value) OrElse DG.Item(1, i).Value = Nothing Then
                     Continue For
                 End If
                 incizo_DB(t_ProdMesto.Text, txt_KlientID.Text, "663102", _
