@@ -242,9 +242,10 @@ Partial Public Class Mat_Kat_Art_NewPar
                 End If
 
                 ' Update deletes the old row for Art_ID and then inserts it again. The item is
-                ' absent between the two calls, so a failed insert leaves it removed.
+                ' absent between the two calls, so after a failed insert the card stays open to be
+                ' saved again.
                 delete_art_ID(Art_ID)
-                incizo_ART(K1, K2, K3, Smetka, txt_Bkode.Text)
+                If Not incizo_ART(K1, K2, K3, Smetka, txt_Bkode.Text) Then Exit Sub
                 If My.Settings.Prg_llojProgrami = "KON" Or My.Settings.Prg_llojProgrami = "KONX" Then
                     AABarkodBrowse = Me.txt_Bkode.Text
                     AABrowse = Me.txt_Sifra.Text
