@@ -520,7 +520,7 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
             Dim convar As String
 
             Try
-                Dim myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
+                Using myconn As New MySqlConnection(DB_Conn_srv_zalsatec_net_zalsatec)
                 myconn.Open()
                 Dim mycmd As New MySqlCommand
                 dsKonto.Clear()
@@ -528,6 +528,7 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
                 dad.FillSchema(dsKonto, SchemaType.Source, "Konto")
                 dad.Fill(dsKonto, "Konto")
                 myconn.Close()
+                End Using
             Catch exp_konto As Exception
                 MsgBox(exp_konto.ToString)
             End Try
