@@ -233,7 +233,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             Dim DS As DataSet = New DataSet
 
             Try
-                Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+                Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
                 Dim DA As MySqlDataAdapter
                 conn.Open()
                 Dim comm As MySqlCommand = New MySqlCommand
@@ -245,6 +245,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 DA.FillSchema(DS, SchemaType.Source, "konplan_anal")
                 DA.Fill(DS, "konplan_anal")
                 conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
