@@ -53,7 +53,7 @@ Partial Public Class Pos_Shitje
                 Restore_Beckup("artsubgrup")
 
 
-                ' The dump files are removed only after every restore has been launched. A missing
+                ' The dump files are removed only after every restore has finished. A missing
                 ' file is skipped.
                 DeleteFile("art")
                 DeleteFile("art_oe")
