@@ -213,6 +213,11 @@ Public Class PosTests
 
     <Fact>
     Public Sub Change_and_card_split_are_computed_and_a_card_above_the_total_is_refused()
+        ' with four rounding decimals the change keeps all four
+        Postavi("Firma_RumbDec", "4")
+        Dim k4 = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k4, "t_uplata").Value = 100.1234
+        Assert.Equal(26.6234, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k4, "t_kusur").Value))
         Postavi("Firma_RumbDec", "2")
         Dim k = Otvori(Of Global.Jalvelix.POS_Kusur_Par)(Sub(f) f.Par_BrDOk = 73.5)
         Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(k, "t_uplata").Value = 100
@@ -647,6 +652,20 @@ Public Class PosTests
             ' 10% off Caj (40) with the card, the full price again after the unknown one
             Assert.Equal(If(k = "777", 36.0, 40.0), CDbl(vkupno.Value))
         Next
+        ' under the program's own culture (mk-MK, neither "mk" nor "sq") the unknown card is told in words
+        Dim kultura = Threading.Thread.CurrentThread.CurrentUICulture
+        Try
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk-MK")
+            Poraki.Clear()
+            Odgovori("Par_Input_Custom") = Sub(d)
+                                               Ctl(Of TextBox)(d, "txt_Pass").Text = "999"
+                                               Klik(d, "btn_OK")
+                                           End Sub
+            Klik(f, "btn_ClubCard")
+            Assert.Equal("Непостои оваа Картичка на Системот, Ве молиме Проверете", Assert.Single(Poraki))
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = kultura
+        End Try
     End Sub
 
     <Fact>
@@ -697,6 +716,35 @@ Public Class PosTests
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = kultura
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_discounted_line_goes_to_the_fp700_printer_with_its_discount_on_sale_card_payment_and_storno()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        Postavi("Fiskalna_tip", 7) : Postavi("Prg_Fiscal_limit", "50000")
+        Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
+        File.Delete(log)
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 14, "10")
+        Klik(f, "btn_F5")
+        Assert.Contains("data=D00000020*1.000#40.00,-10", File.ReadAllText(log))
+        File.Delete(log)
+        Vnesi(f, 1, "000020")
+        Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_rabat_komplet").Value = 10
+        Application.DoEvents()
+        Odgovori("POS_CC_Par") = Sub(d)
+                                     Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(d, "t_cc").Value = 36
+                                     Klik(d, "btn_prodolzi")
+                                 End Sub
+        Klik(f, "btn_F8")
+        ' Caj at 40 with 10% off: the receipt line carries the discount that the saved line has.
+        Assert.Contains("data=D00000020*1.000#40.00,-10", File.ReadAllText(log))
+        Vnesi(f, 1, "000020")
+        Vnesi(f, 14, "10")
+        Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+        Klik(f, "btn_F10")
+        Assert.Contains("data=D^00000020*1.000#40.00,-10", File.ReadAllText(log))
     End Sub
 
     <Fact>
@@ -857,6 +905,14 @@ Public Class PosTests
         Assert.Equal(42, CInt(Procitaj("llog_gjatsia")))
         Dim l2 = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
         Assert.Equal("Smetka br.", Ctl(Of TextBox)(l2, "t_llogaria").Text)
+    End Sub
+
+    <Fact>
+    Public Sub Receipt_layout_opens_without_its_logo_when_the_stored_logo_file_is_gone()
+        Postavi("Llog_PicBox", Path.Combine(Path.GetTempPath(), Db, "gone.png"))
+        Dim l = Otvori(Of Global.Jalvelix.Par_Llogaria_Forma)()
+        Assert.True(l.Visible)
+        Assert.Null(Ctl(Of PictureBox)(l, "Pic_Box").Image)
     End Sub
 
     <Fact>

@@ -138,7 +138,7 @@ Partial Public Class Pos_Shitje
 
             ' When a logo file is set, it is drawn at the top-left corner and the text starts 105
             ' units lower so the two do not overlap.
-            If My.Settings.Llog_PicBox = Nothing Then
+            If My.Settings.Llog_PicBox = Nothing OrElse Not System.IO.File.Exists(My.Settings.Llog_PicBox) Then
             Else
                 MyImage = System.Drawing.Bitmap.FromFile(My.Settings.Llog_PicBox)
                 e.Graphics.DrawImage(MyImage, 0, 0)
@@ -268,7 +268,7 @@ Partial Public Class Pos_Shitje
         ' A single ledger entry carries the signed sum of all row differences. It is written only
         ' when at least one row differed.
         If hyr_ndryshim_kolon = 1 Then
-            PRG_Incizo_Mat_Knig_ETU(Me.t_ProdMesto.Text, Today, "663140", ETU_Br_na_Etu(Me.t_ProdMesto.Text, 0), "Нивелација " & NIVELACIJA_NR, Today, 0, DI_SHUMA, 0, "", 0, 0, 0, Krijo_FID(), 0)
+            PRG_Incizo_Mat_Knig_ETU(Me.t_ProdMesto.Text, Today, "663140", ETU_Br_na_Etu(Me.t_ProdMesto.Text, 0), "Нивелација " & NIVELACIJA_NR, Today, 0, DI_SHUMA, 0, "", 0, 0, 0, FID_VB, 0)
         End If
 
     End Sub

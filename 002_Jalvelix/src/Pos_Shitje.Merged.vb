@@ -116,7 +116,7 @@ Partial Public Class Pos_Shitje
         End If
     End Sub
     Sub incizo_DB_Temp(ByVal ProdMesto As String, ByVal Kupuvac As String, ByVal BrKasa As Double, ByVal User As Integer, ByVal BrDok As Double, ByVal Datum As DateTime, ByVal Rbr As Double, ByVal Sifra As String, ByVal Kolicina As Double, ByVal ProCenaSoDDV As Double, ByVal IznosSoDDV As Double, ByVal KlientID As Integer, ByVal Art_Opis As String)
-        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection
+        Dim sqlConnection As MySql.Data.MySqlClient.MySqlConnection = Nothing
         Dim cmd As MySql.Data.MySqlClient.MySqlCommand
         Dim TextSQL As String
 
@@ -160,6 +160,7 @@ Partial Public Class Pos_Shitje
             sqlConnection.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            If sqlConnection IsNot Nothing Then sqlConnection.Close()
         End Try
 
     End Sub
@@ -231,7 +232,7 @@ Partial Public Class Pos_Shitje
                 Restore_Beckup("artsubgrup")
 
 
-                ' The dump files are removed only after every restore has been launched. A missing
+                ' The dump files are removed only after every restore has finished. A missing
                 ' file is skipped.
                 DeleteFile("art")
                 DeleteFile("art_oe")
@@ -281,7 +282,7 @@ Partial Public Class Pos_Shitje
 
             ' -r writes the dump straight to backupFile. utf8 matches the charset the restore
             ' uses.
-            Dim Fileexe As String = " -u " & My.Settings.Prg_Username & " -p" & My.Settings.Prg_Password & " -h " & My.Settings.Prg_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & " " & tabela & " -r " & backupFile
+            Dim Fileexe As String = " -u " & My.Settings.Prg_Username & " -p" & My.Settings.Prg_Password & " -h " & My.Settings.Prg_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & " " & tabela & " -r """ & backupFile & """"
 
             Dim sFileName As String = Variables.AppStartup & "\mysqldump.exe"
             Dim sArguments As String = Fileexe
@@ -298,6 +299,9 @@ Partial Public Class Pos_Shitje
             procCommand.Start()
             ' Blocks until mysqldump exits, so the file is complete before the restore reads it.
             procCommand.WaitForExit()
+            If procCommand.ExitCode <> 0 Then
+                System.IO.File.Delete(backupFile)
+            End If
         Catch EX As Exception
             MsgBox(EX.ToString)
         End Try
@@ -311,7 +315,7 @@ Partial Public Class Pos_Shitje
 
             backupFile = Variables.AppStartup & "\" & tabela & ".sql"
 
-            Dim Fileexe As String = " -u " & My.Settings.Prg_Local_User & " -p" & My.Settings.Prg_Local_Pass & " -h " & My.Settings.Prg_Local_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & "  <  " & backupFile
+            Dim Fileexe As String = " -u " & My.Settings.Prg_Local_User & " -p" & My.Settings.Prg_Local_Pass & " -h " & My.Settings.Prg_Local_Server & " --default-character-set=utf8  " & My.Settings.Prg_Database & "  <  """ & backupFile & """"
 
 
             ' The "<" redirection needs the command shell, so the restore runs as a batch file
@@ -344,8 +348,8 @@ Partial Public Class Pos_Shitje
                 .WindowStyle = ProcessWindowStyle.Hidden
             End With
             _process.Start()
-            ' This returns after at most one second, whether or not mysql has finished.
-            _process.WaitForExit(1000)
+            ' This returns only after mysql has finished.
+            _process.WaitForExit()
 
 
         Catch EX As Exception
@@ -498,6 +502,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
@@ -543,6 +548,7 @@ Partial Public Class Pos_Shitje
 
                 DBConn.Close()
             Catch myerror As Exception
+                If DBConn IsNot Nothing Then DBConn.Close()
                 MsgBox(myerror.ToString)
 
             End Try
@@ -623,16 +629,16 @@ Partial Public Class Pos_Shitje
         Dim appx As String = ""
         Dim appx1, appx4 As String
 
-        ' Input shorter than two characters makes Substring throw here, before either lookup runs.
-        _1OE = artikulli_id.Substring(0, 2)
+        ' Input shorter than two characters gives a shorter prefix, which matches no barcode prefix.
+        _1OE = artikulli_id.Substring(0, Math.Min(2, artikulli_id.Length))
         appx1 = ""
         appx4 = ""
 
         ' Weighed-goods barcodes are read by position. Characters 2-6 are the internal number,
         ' padded to 6 digits. Characters 7-8 are the whole part of the quantity and 9-11 its three
         ' decimals. For "2712345012500" this gives number "012345" and quantity 1.250. The code
-        ' needs at least 12 characters, or Substring throws.
-        If _1OE = "02" Or _1OE = "27" Or _1OE = "01" Or _1OE = "20" Or _1OE = "25" Or _1OE = "26" Then
+        ' needs at least 12 characters; a shorter one is looked up as an Art_ID.
+        If (_1OE = "02" Or _1OE = "27" Or _1OE = "01" Or _1OE = "20" Or _1OE = "25" Or _1OE = "26") AndAlso artikulli_id.Length >= 12 Then
             ' Loje qe zakonisht vendoset para barkodit
             appx = artikulli_id.Substring(2, 5)
             appx = appx.PadLeft(6, "0")
@@ -646,11 +652,11 @@ Partial Public Class Pos_Shitje
 
                 DG.Item(1, DG.CurrentRow.Index).Value = dr.Item(0)
                 DG.Item(2, DG.CurrentRow.Index).Value = dr.Item(2)
-                DG.Item(3, DG.CurrentRow.Index).Value = CDbl(appx1 & "." & appx4)
+                DG.Item(3, DG.CurrentRow.Index).Value = Val(appx1 & "." & appx4)
                 DG.Item(4, DG.CurrentRow.Index).Value = dr.Item(5)
                 ' The line sum is quantity times the VAT-inclusive price and is not rounded here;
                 ' 1.250 at 80.00 gives 100.00.
-                DG.Item(5, DG.CurrentRow.Index).Value = CDbl(appx1 & "." & appx4) * dr.Item(5)
+                DG.Item(5, DG.CurrentRow.Index).Value = Val(appx1 & "." & appx4) * dr.Item(5)
 
                 ' With Firma_EdbMK at 0 every line gets tax percent 0.
                 If CDbl(My.Settings.Firma_EdbMK) = 0 Then
@@ -670,12 +676,12 @@ Partial Public Class Pos_Shitje
                 DG.Item(15, DG.CurrentRow.Index).Value = 0
                 DG.Item(16, DG.CurrentRow.Index).Value = 0
                 If CDbl(My.Settings.Prg_Kasa_Art_Model) = 1 Then
-                    DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
+                    DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(11), "")
                 Else
                     DG.Item(19, DG.CurrentRow.Index).Value = ""
                 End If
                 If CDbl(My.Settings.Prg_Kasa_GrupaArt) = 1 Then
-                    DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(13), "")
+                    DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
                 Else
                     DG.Item(20, DG.CurrentRow.Index).Value = ""
                 End If
@@ -734,12 +740,12 @@ Partial Public Class Pos_Shitje
                     DG.Item(15, DG.CurrentRow.Index).Value = 0
                     DG.Item(16, DG.CurrentRow.Index).Value = dr.Item(14)
                     If CDbl(My.Settings.Prg_Kasa_Art_Model) = 1 Then
-                        DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
+                        DG.Item(19, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(11), "")
                     Else
                         DG.Item(19, DG.CurrentRow.Index).Value = ""
                     End If
                     If CDbl(My.Settings.Prg_Kasa_GrupaArt) = 1 Then
-                        DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(13), "")
+                        DG.Item(20, DG.CurrentRow.Index).Value = Funkcionet_Perbashketa.NotNull(dr.Item(12), "")
                     Else
                         DG.Item(20, DG.CurrentRow.Index).Value = ""
                     End If

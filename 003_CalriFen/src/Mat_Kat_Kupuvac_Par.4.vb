@@ -44,7 +44,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 If t_zemja.Value = "D" Then
                     Tipi_KasaVirman = "K"
                 ElseIf t_zemja.Value = "N" Then
-                    t_konto.Text = Next_Konto("121")
+                    If My.Settings.Prg_Fin_Subanalitika = 0 Then t_konto.Text = Next_Konto("121")
                 ElseIf t_zemja.Value = "DZ" Then
                     Tipi_KasaVirman = "D"
                 ElseIf t_zemja.Value = "DS" Then
@@ -65,6 +65,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     ElseIf t_zemja.Value = "DS" Then
                         t_konto.Text = Next_Konto("221")
                     End If
+                    If t_konto.Text = "" Then MsgBox("Проверете ги полињата... ", vbCritical, "ВНИМАНИЕ !!!!") : Exit Sub
 
                 End If
 
@@ -79,6 +80,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                            t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                If _Art_Greska Then Exit Sub
 
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then incizo_KontenplanANAL(t_emri.Text, t_konto.Text)
@@ -93,9 +95,9 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
             Case "Update"
 
-                ' This runs before incizo_KontenplanANAL writes the account again, and that write
-                ' only happens when Prg_Fin_Subanalitika is 0.
-                delete_Konto_ID(t_konto.Text)
+                ' This runs before incizo_KontenplanANAL writes the account again, and both
+                ' only happen when Prg_Fin_Subanalitika is 0.
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
 
                 Dim Dtr_Skadenca As String
 
@@ -128,7 +130,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
             Case "Konto"
 
-                delete_Konto_ID(t_konto.Text)
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
                 Dim Tipi_KasaVirman As String
 
                 ' In Konto mode the type depends only on the country code. "N" also takes the next
@@ -172,6 +174,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                          t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                If _Art_Greska Then Exit Sub
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then incizo_KontenplanANAL(t_emri.Text, t_konto.Text)
                 _Klinet_Incizoj_NeBaz_artikujt()
@@ -182,7 +185,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 Call Me.Close()
 
             Case "Nalog"
-                delete_Konto_ID(t_konto.Text)
+                If My.Settings.Prg_Fin_Subanalitika = 0 Then delete_Konto_ID(t_konto.Text)
 
                 Dim Dtr_Skadenca As String
 
@@ -217,6 +220,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     incizo_ART(t_emri.Text, t_Vendi.Text, t_adresa.Text, t_tel.Text, t_lice.Text, t_liceTel.Text, t_Ziro.Text, t_deponent.Text, t_edb.Text, _
                            t_embs.Text, t_konto.Text, t_Id_SubAnal.Text, txt_KlubKardID.Text, txt_klubkardPosto.Value, t_zemja.Value, t_email.Value, _
                          1, Tipi_KasaVirman, Dtr_Skadenca, opt_newsletter.Value, txt_Max_Zaosta_Dolg.Value, opt_tip.Value, Llogarit_TVSH, t_rok.Value)
+                    If _Art_Greska Then Exit Sub
 
                 Else
 
@@ -299,7 +303,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
                     ' A new partner has no id in t_id, so the id is looked up afterwards. This
                     ' call therefore has to stay after incizo_ART has written the klient row.
-                    If Lloj_Forme = "Insert" Then
+                    If Lloj_Forme = "Insert" Or Lloj_Forme = "Konto" Or (Lloj_Forme = "Nalog" And Not IsNumeric(t_id.Value)) Then
                         incizo_KlientArt(_kthe_KlinetID, DG.Rows(Ls).Cells(0).Value, DG.Rows(Ls).Cells(1).Value, DG.Rows(Ls).Cells(2).Value, DG.Rows(Ls).Cells(3).Value, _
                                          DG.Rows(Ls).Cells(4).Value, DG.Rows(Ls).Cells(5).Value, DG.Rows(Ls).Cells(6).Value)
                     Else
@@ -331,7 +335,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim dt_kthe_ID As New DataTable
 
         Try
-            Dim cnn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cnn As New MySqlConnection(My.Settings.DBConnStr)
             Dim da_kthe_id As MySqlDataAdapter
             cnn.Open()
 
@@ -343,6 +347,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             da_kthe_id.SelectCommand.Parameters.AddWithValue("@schema", My.Settings.Prg_Database)
             da_kthe_id.Fill(dt_kthe_ID)
             cnn.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.ToString)

@@ -14,6 +14,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         InitializeComponent()
     End Sub
 
+    Private _Art_Greska As Boolean
+
     Public Sub incizo_ART(ByVal _Emri As String, ByVal _Vendi As String, ByVal _Rruga As String, _
                          ByVal _Tel As String, ByVal _PersonKontakt As String, ByVal _PersonKontaktTel As String, _
                          ByVal _ZiroLlog1 As String, ByVal _Deponen1 As String, ByVal _NrTatimor As String, ByVal _NrBiznisit As String, _
@@ -22,8 +24,9 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                          ByVal _KupDob As String, ByVal _datarac As String, ByVal _newsleter As Integer, ByVal _MaxZaosDolg As Double, ByVal _klienttip As Byte, _
                          ByVal Klinet_Finance As Integer, ByVal klient_rok As Integer)
 
+        _Art_Greska = False
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm_ARTICLE As New MySqlCommand
             Dim sql_INSERT_ART As String = "INSERT INTO klient ( Klient_Emri, Klient_Vendi, Klient_Rruga, Klient_Tel, Klient_PersonKontakt, Klient_PersonKontaktTel, " & _
             " Klient_ZiroLlog1, Klient_Deponen1, Klient_NrTatimor, Klient_NrBiznisit, Klient_Konto, Klient_Konto_Sub, Klient_KlubCardID, Klient_perqindja, " & _
@@ -72,9 +75,10 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
-            ' The error is shown and not rethrown, so the caller carries on as though the insert
-            ' ran.
+            ' The error is shown and not rethrown; the caller reads _Art_Greska before it goes on.
+            _Art_Greska = True
             MsgBox(ex.ToString)
         End Try
 
@@ -89,7 +93,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                           ByVal Max_Zaost_Dolg As Double, ByVal KlientTip As Byte, ByVal klient_fin As Integer, ByVal klient_rok As Integer)
 
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
 
             Dim comm_ARTICLE As New MySqlCommand
             Dim sql_update_ART As String = "UPDATE  klient SET  Klient_Emri=@Klient_Emri, Klient_Vendi=@Klient_Vendi, Klient_Rruga=@Klient_Rruga, " & _
@@ -133,6 +137,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
             ' The error is shown and not rethrown, so the caller carries on as though the update
             ' ran.
@@ -187,7 +192,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     Public Sub incizo_KontenplanANAL(ByVal _Emri As String, ByVal _Konto As String)
 
         Try
-            Dim connDB As New MySqlConnection(My.Settings.DBConnStr)
+            Using connDB As New MySqlConnection(My.Settings.DBConnStr)
             Dim comm_ARTICLE As New MySqlCommand
 
             Dim sql_INSERT_KONTOANAL As String = "INSERT INTO konplan_anal (Anal_konto, Anal_Emri  ) " & _
@@ -203,6 +208,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .ExecuteNonQuery()
             End With
             connDB.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -227,7 +233,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             Dim DS As DataSet = New DataSet
 
             Try
-                Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+                Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
                 Dim DA As MySqlDataAdapter
                 conn.Open()
                 Dim comm As MySqlCommand = New MySqlCommand
@@ -239,6 +245,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 DA.FillSchema(DS, SchemaType.Source, "konplan_anal")
                 DA.Fill(DS, "konplan_anal")
                 conn.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(ex.ToString)
             End Try
@@ -278,7 +285,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                     ' stops at the first one no client holds.
                     Try
                         Dim DT_Konto As New DataTable
-                        Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+                        Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
                         Dim DA As MySqlDataAdapter
                         conn.Open()
 
@@ -287,6 +294,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                         DA.SelectCommand.Parameters.AddWithValue("@Klient_Konto", tekovenKonto)
                         DA.Fill(DT_Konto)
                         conn.Close()
+                        End Using
 
                         If DT_Konto.Rows.Count <= 0 Then
                             Next_Konto = tekovenKonto
@@ -337,9 +345,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
-            ' Exit Function returns the Boolean default False, so a failed query reads as "not
-            ' used".
-            Exit Function
+            ' A failed query returns True, so the client reads as used.
+            Return True
 
         End Try
 
@@ -347,7 +354,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
     ''' <summary>
     ''' Returns True when any outgoing stock line names this client as buyer. On error it returns
-    ''' False in the same way as kontrollo_Klient_perdoret.
+    ''' True in the same way as kontrollo_Klient_perdoret.
     ''' </summary>
     Public Function kontrollo_Klient_perdoret_Out(ByVal Klient_IDja As String) As Boolean
         Dim sql As String
@@ -376,7 +383,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString & " &&&&")
-            Exit Function
+            Return True
 
         End Try
 
@@ -384,7 +391,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
     ''' <summary>
     ''' Returns True when any ledger line's analytic ID equals this client ID. On error it returns
-    ''' False.
+    ''' True.
     ''' </summary>
     Public Function kontrollo_Klient_perdoret_FinDok(ByVal Klient_IDja As String) As Boolean
         Dim sql As String
@@ -412,7 +419,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
 
         Catch ex As Exception
             MsgBox(ex.ToString)
-            Exit Function
+            Return True
 
         End Try
 
@@ -453,7 +460,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     ''' passed code carries no wildcard, so LIKE acts as an exact match.
     ''' </summary>
     Public Function Sub_Egziston(ByVal artikulli_id As String) As Boolean
-        Dim connDB As New MySqlConnection
+        Using connDB As New MySqlConnection
         Dim DA As MySqlDataAdapter
         Dim DT As New DataTable
 
@@ -470,6 +477,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Else
             Return False
         End If
+        End Using
     End Function
 
     Private Sub t_Id_SubAnal_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_Id_SubAnal.Leave
@@ -505,7 +513,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
         Dim DT_Konto_Sub As New DataTable
 
         Try
-            Dim conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
+            Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
             Dim DA As MySqlDataAdapter
 
             conn.Open()
@@ -514,8 +522,11 @@ Partial Public Class Mat_Kat_Kupuvac_Par
             DA = New MySqlDataAdapter(sql_konta, conn)
             DA.Fill(DT_Konto_Sub)
             conn.Close()
+            End Using
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
+            Return Nothing
         End Try
 
         Dim Sub_Konto As String = ""

@@ -68,7 +68,7 @@ Partial Public Class Pos_Shitje
 
                         ' Rows whose column 1 is Nothing, an empty string or DBNull are not sent,
                         ' such as an unfilled row. Everything else in the row is read as an item.
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             ' The grid columns are read by position: 2 name, 3 quantity, 4 price,
@@ -111,6 +111,12 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    If ecr1 IsNot Nothing Then
+                        Try
+                            ecr1.ClosePort()
+                        Catch
+                        End Try
+                    End If
                     ' Option Compare Text makes these comparisons case-insensitive, so "MK"
                     ' matches too. Any unrecognised language gets the same text as "mk".
                     If _gjuha() = "mk" Then
@@ -170,7 +176,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -265,7 +271,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -353,7 +359,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value
@@ -458,7 +464,7 @@ Partial Public Class Pos_Shitje
                     Stavka_x = New Stavka
 
                     For c = 0 To DG.RowCount - 1
-                        If DG(1, c).Value = Nothing Or IsDBNull(DG(1, c).Value) = True Then
+                        If IsDBNull(DG(1, c).Value) = True OrElse DG(1, c).Value = Nothing Then
                         Else
                             Art_Name = DG(2, c).Value
                             Sasia = DG(3, c).Value
@@ -575,7 +581,7 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
                             Art_Name = DG(2, i).Value 'ProductName
@@ -682,11 +688,11 @@ Partial Public Class Pos_Shitje
 
                     For i = 0 To DG.RowCount - 1
 
-                        If DG(1, i).Value = Nothing Or IsDBNull(DG(1, i).Value) = True Then
+                        If IsDBNull(DG(1, i).Value) = True OrElse DG(1, i).Value = Nothing Then
 
                         Else
-                            ' Each line carries only the code, quantity and price. The name is not
-                            ' read for this model.
+                            ' Each line carries the code, quantity, price and any discount. The name
+                            ' is not read for this model.
                             NameCode = DG(12, i).Value
                             Sasia = DG(3, i).Value
                             Cmimi = DG(4, i).Value
@@ -696,17 +702,17 @@ Partial Public Class Pos_Shitje
                             TipiTvsh = Fiskall_DATEKS_FP700_KS_KtheTVSH(Vcvt1)
 
                             If Vleresimi_Artikujve <> 0 Then
-                                Price = ("," & NUmDec2(Vleresimi_Artikujve * -1, 2))
+                                Price = ("," & NUmDec2(Vleresimi_Artikujve * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture))
                             Else
                                 Price = Nothing
                             End If
 
                             ' The item is identified by the code in column 12, left-padded with
                             ' zeros to 8 characters: "123" becomes "00000123". Longer codes are
-                            ' sent whole. The N3/N2 formats follow the current culture and include
-                            ' group separators, so a price of 1234.5 becomes "1,234.50" under
-                            ' en-US.
-                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("N3") & "#" & NUmDec2(Cmimi, 2).ToString("N2"))
+                            ' sent whole. The F3/F2 formats in the invariant culture have no
+                            ' group separators, so a price of 1234.5 becomes "1234.50" under
+                            ' any culture.
+                            ecr1.WriteCommand(&H3A, "D" & NameCode.PadLeft(8, "0"c) & "*" & NUmDec2(Sasia, 3).ToString("F3", System.Globalization.CultureInfo.InvariantCulture) & "#" & NUmDec2(Cmimi, 2).ToString("F2", System.Globalization.CultureInfo.InvariantCulture) & Price)
 
                         End If
 
