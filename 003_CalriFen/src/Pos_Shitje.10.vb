@@ -106,7 +106,7 @@ Partial Public Class Pos_Shitje
                     ' Any failure, from opening the port to the last command, lands here. The
                     ' warning follows _gjuha, and an unknown code gets the same text as "mk".
                     a_U_Shtyp_Fiskalna = False
-                    Mbyll_Port(ecrObj)
+                    Fiskalna_MbyllPortin(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -271,7 +271,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    Mbyll_Port(ecrObj)
+                    Fiskalna_MbyllPortin(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -360,7 +360,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    Mbyll_Port(ecrObj)
+                    Fiskalna_MbyllPortin(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -457,7 +457,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    Mbyll_Port(ecrObj)
+                    Fiskalna_MbyllPortin(ecrObj)
 
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -537,7 +537,7 @@ Partial Public Class Pos_Shitje
 
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
-                    Mbyll_Port(ecrObj)
+                    Fiskalna_MbyllPortin(ecrObj)
                     If Funkcionet_Perbashketa._gjuha = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf Funkcionet_Perbashketa._gjuha = "sq" Then
@@ -564,10 +564,10 @@ Partial Public Class Pos_Shitje
         End Select
     End Sub
 
-    Private Sub Mbyll_Port(ByVal ecrObj As Ecr)
-        If ecrObj Is Nothing Then Return
+    Private Sub Fiskalna_MbyllPortin(ByVal ecrPrinter As Ecr)
+        If ecrPrinter Is Nothing Then Return
         Try
-            ecrObj.ClosePort()
+            ecrPrinter.ClosePort()
         Catch
         End Try
     End Sub
