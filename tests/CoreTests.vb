@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' The start and the main window's own jobs (issue: core and start), through the program's classes as
+' The start and the main window's own jobs, through the program's classes as
 ' its start joins them: the splash screen tests the server, the main window logs in through
 ' Jalvelix_Start_Login, the ribbon's buttons open their windows. Against the MariaDB of
 ' 002_Jalvelix/db (the program's default settings point at it).

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' POS, fiscal printer, restaurant and administration (issue 13): the jobs through the program's own
+' POS, fiscal printer, restaurant and administration: the jobs through the program's own
 ' forms, each on a company database of its own loaded from 002_Jalvelix/db/company.sql, under Xvfb.
 ' The fiscal printer is the Accent.Ecr stand-in, which writes fiscal.log beside the program.
 <Collection("Jalvelix forms")>
