@@ -2,7 +2,7 @@
 # Starts DownUpdate on this machine against the stand-in update server (stubs/UpdateServer).
 # The vendor's server can't be had: the stand-in serves a folder of files made here (the built
 # DownUpdate.exe, the jalvelix.exe stand-in, small placeholders for the rest) as a HTTP proxy, and
-# http_proxy points DownUpdate at it; the URLs in Form1 stay. Needs a display (xvfb-run -a here).
+# http_proxy points DownUpdate at it; the URLs in UpdateForm stay. Needs a display (xvfb-run -a here).
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all

@@ -19,7 +19,7 @@ Public Class DownUpdateTests
         ready.WaitOne()
     End Sub
 
-    ' Update: Form1 downloads the eight files of GetTable from the update server (the stand-in,
+    ' Update: UpdateForm downloads the eight files of GetTable from the update server (the stand-in,
     ' reached through http_proxy as in 001_DownUpdate/run.sh), puts each in its place and starts jalvelix.exe.
     <Fact>
     Public Sub UpdateDownloadsPlacesTheFilesAndStartsJalvelix()
@@ -62,12 +62,12 @@ Public Class DownUpdateTests
             Dim ui As New Thread(
                 Sub()
                     Try
-                        Dim form As New DownUpdate.Form1()
+                        Dim form As New DownUpdate.UpdateForm()
                         form.AppStartup = app
                         form.Show()
                         System.Windows.Forms.Application.DoEvents()
                         form.btnDownload.PerformClick()
-                        Assert.True(form.IsDisposed, "Form1 closes when the update is done")
+                        Assert.True(form.IsDisposed, "UpdateForm closes when the update is done")
                     Catch ex As Exception
                         failure = ex
                     End Try
@@ -137,12 +137,12 @@ Public Class DownUpdateTests
                             Next
                         End Sub
                     Try
-                        Dim form As New DownUpdate.Form1()
+                        Dim form As New DownUpdate.UpdateForm()
                         form.AppStartup = app
                         form.Show()
                         watch.Start()
                         form.btnDownload.PerformClick()
-                        Assert.True(form.IsDisposed, "Form1 closes when the update stops")
+                        Assert.True(form.IsDisposed, "UpdateForm closes when the update stops")
                     Catch ex As Exception
                         failure = ex
                     Finally

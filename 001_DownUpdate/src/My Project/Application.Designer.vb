@@ -1,6 +1,6 @@
 Namespace My
 
-    'Start of DownUpdate: the application framework opens Form1 and ends when it closes.
+    'Start of DownUpdate: the application framework opens UpdateForm and ends when it closes.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
@@ -14,7 +14,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.DownUpdate.Form1
+            Me.MainForm = Global.DownUpdate.UpdateForm
         End Sub
     End Class
 

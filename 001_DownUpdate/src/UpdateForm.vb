@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.IO
 Imports System.Diagnostics
 
-Public Class Form1
+Public Class UpdateForm
     Public Sub DownloadComplete(ByVal cancelled As Boolean)
         btnDownload.Enabled = True
         btnCancel.Enabled = False
