@@ -2,7 +2,7 @@ Option Compare Text
 
 ''' <summary>
 ''' The header values that Mat_Vlezni_Priemnici_Par hands to the items form; their backing fields stand
-''' in Mat_Vlezni_Priemnici_Stavki.2.vb and Prenesen5DDV shows the form they take.
+''' in Mat_Vlezni_Priemnici_Stavki.FormLoadAndTotals.vb and Prenesen5DDV shows the form they take.
 ''' </summary>
 Partial Class Mat_Vlezni_Priemnici_Stavki
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,5 @@
 ' Stand-in for GemBox.Email (a commercial mail component that can't be had here): the members that
-' Funkcionet_Perbashketa.5 and Pomos_Par_Prog call, written from those callers. Mail really goes out
+' Funkcionet_Perbashketa and Pomos_Par_Prog call, written from those callers. Mail really goes out
 ' through SMTP with MailKit to the host the code names ("host" or "host:port"; port 25 when none is
 ' given, STARTTLS when the server offers it). SetLicense keeps the key and checks nothing: the key is
 ' GemBox's own, not this program's licence.

@@ -1,6 +1,0 @@
-Option Compare Text
-
-Partial Class Bilans_Budget_Folmurari
-    Inherits System.Windows.Forms.Form
-
-End Class

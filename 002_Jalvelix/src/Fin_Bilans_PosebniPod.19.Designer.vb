@@ -1,4 +1,0 @@
-Partial Class Fin_Bilans_PosebniPod
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class MatEX_PLT_Stavki
-    Inherits System.Windows.Forms.Form
-
-End Class

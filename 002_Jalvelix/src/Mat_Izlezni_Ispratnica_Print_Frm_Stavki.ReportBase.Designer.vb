@@ -1,4 +1,0 @@
-Partial Class Mat_Izlezni_Ispratnica_Print_Frm_Stavki
-    Inherits Telerik.Reporting.Report
-
-End Class
