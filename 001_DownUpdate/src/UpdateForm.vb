@@ -63,7 +63,7 @@ Public Class UpdateForm
     End Function
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UpdateForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim table As DataTable = GetTable()
         DG.DataSource = table

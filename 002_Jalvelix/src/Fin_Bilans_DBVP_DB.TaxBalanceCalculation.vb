@@ -301,7 +301,7 @@ Partial Public Class Fin_Bilans_DBVP_DB
     ''' d04 is also listed in d_ValueChanged, so a change to d04 runs mamatika twice. That gives the
     ''' same result because mamatika only recomputes from the current values.
     ''' </summary>
-    Private Sub d03_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles d04.ValueChanged
+    Private Sub d04_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles d04.ValueChanged
 
         mamatika()
     End Sub

@@ -12,8 +12,9 @@ Partial Public Class Fin_Bilans_Formulari
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Replaces the profit-and-loss rows: fshi_PP runs before any insert, so the rows written below
-    ''' stand in place of those already in the table rather than being added to them.
+    ''' Replaces the special-data rows (pp601-724, bilans_pospod): fshi_PP runs before any insert,
+    ''' so the rows written below stand in place of those already in the table rather than being
+    ''' added to them.
     ''' </summary>
     Public Sub incizodb_PP()
         'call the delete function

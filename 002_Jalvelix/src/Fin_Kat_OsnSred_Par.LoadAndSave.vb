@@ -301,7 +301,7 @@ Partial Public Class Fin_Kat_OsnSred_Par
     ''' The combos are filled before update_Mbush runs, so the stored account and group values are
     ''' set against rows that are already bound.
     ''' </summary>
-    Private Sub Mat_Kat_Kupuvac_Par_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Fin_Kat_OsnSred_Par_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         mbush_c_Location()
         mbush_c_Dobavuvac()

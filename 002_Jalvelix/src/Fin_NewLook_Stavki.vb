@@ -120,7 +120,7 @@ Partial Public Class Fin_NewLook_Stavki
                 End If
         End Select
     End Sub
-    Private Sub Fin_Nov_Nalog_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Fin_NewLook_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         ' With "6" the designer's maximum input length is kept.
         If My.Settings.Firma_AnalitikaBrKAr = "6" Then

@@ -182,7 +182,7 @@ Partial Public Class Fin_Osn_Presmetka_browse_Par
     ''' All lists are filled before mbushTedhenatAmortID runs, so the combos already hold their rows
     ''' when the record's values are loaded into them.
     ''' </summary>
-    Private Sub Mat_Kat_Kupuvac_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Fin_Osn_Presmetka_browse_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         mbush_cmb_revalor()
         mbush_cmb_Konto()
         mbush_cmb_Kontokorekcija()

@@ -334,7 +334,7 @@ Public Class Jalvelix_New_Start_ObveLix
 
     End Sub
 
-    Private Sub Jalvelix_New_Start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Jalvelix_New_Start_ObveLix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _GjuhaMenuMajt()
 
 

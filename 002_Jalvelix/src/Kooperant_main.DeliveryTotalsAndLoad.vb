@@ -32,7 +32,7 @@ Partial Public Class Kooperant_main
     End Sub
 
 #End Region
-    Private Sub UltraButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_odbitoci.Click
+    Private Sub b_odbitoci_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_odbitoci.Click
         ' The dialog opens only once a supplier has been loaded into t_id_kooperant.
         If t_id_kooperant.Text = "" Or t_id_kooperant.Text = Nothing Then
         Else

@@ -190,7 +190,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         End Try
     End Sub
 
-    Private Sub Mat_Izlezni_Fakturi_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX_DeviznaFakturi_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' A new FID is created on every load, in Update mode too.
         newFID = Krijo_FID()
 

@@ -74,7 +74,7 @@ Partial Public Class MatEX_Financii_Kupuvaci_Browse
         Me.cmb_OE.DisplayLayout.Bands(0).Columns(2).Header.Caption = "   "
         Me.cmb_OE.MaxDropDownItems = 20
     End Sub
-    Private Sub MatEX_Financii_Blagajna_Browse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Financii_Kupuvaci_Browse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lexo_Fillimin()
         mbush_cmb_ProdaznoMesto()
         mbush_cmb_Klient()

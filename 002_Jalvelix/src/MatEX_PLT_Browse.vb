@@ -44,7 +44,7 @@ Partial Public Class MatEX_PLT_Browse
 
 
     End Sub
-    Private Sub Mat_Kalkulacija_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX_PLT_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Font = New Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         cmb_DokTip.Value = "663001"
         Fillimi_Formes()

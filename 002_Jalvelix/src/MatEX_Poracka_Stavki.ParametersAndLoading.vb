@@ -228,7 +228,7 @@ Partial Public Class MatEX_Poracka_Stavki
         End If
     End Sub
 
-    Private Sub Mat_Ispratnica_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Poracka_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Lexo_Fillim must run first, because selecting cell (1, 0) needs row 0 to exist in DG.
         Lexo_Fillim()
         DG.Focus()

@@ -84,7 +84,7 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
     Public Property Par_RokDena As Integer
 
-    Private Sub MatEX_PLT_Stavki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Povratnica_PLT_Stavki_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Font = New Drawing.Font(Font.FontFamily, My.MySettings.Default.Prg_MadhsiaFont)
 

@@ -258,7 +258,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Browse
     End Sub
 
     'Fillimi - Loading Events/Calls
-    Private Sub Mat_Ispratnica_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Ispratnica_Browse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Column 0 gets a checkbox header, so data is written from column 1.
         DG.Columns(0).HeaderCell = New checkHeaderCell()
         DG.Columns(0).HeaderCell.Value = ""

@@ -3,7 +3,7 @@ Option Compare Text
 Partial Class MatEX_Prodazba_Ispratnica_Stavki
     Inherits System.Windows.Forms.Form
 
-    Private Sub Mat_Ispratnica_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Ispratnica_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
  
         DG.Rows.Clear()

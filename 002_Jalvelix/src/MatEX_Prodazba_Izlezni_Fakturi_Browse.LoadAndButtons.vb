@@ -107,7 +107,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Browse
     End Sub
 
 
-    Private Sub Mat_Izlezni_Fakturi_Browse_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Browse_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "999" starts the screen with all three document types selected. These values are set
         ' before Fillimi_Formes runs.
         cmb_vrsta_Dok.Value = "999"

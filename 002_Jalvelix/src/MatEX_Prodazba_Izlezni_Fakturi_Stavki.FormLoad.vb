@@ -21,7 +21,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     ''' Runs on every open, so each opening of the form gets a new FID and GUID even when an
     ''' existing document is loaded.
     ''' </summary>
-    Private Sub Mat_Izlezni_Fakturi_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         newFID = Krijo_FID()
 

@@ -273,7 +273,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 #End Region
 
 
-    Private Sub Mat_Vlezni_Priemnici_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX__Proizvod_Presm_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Dim lblUser As String = llojforme
         ' llojforme must be "Insert", "Update" or "UpdateP". With any other value, no setup runs

@@ -4,7 +4,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Par
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Mat_Vlezni_Priemnici_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX__Vlezni_Priemnici_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Font size comes from the user setting, applied before the combos are filled.
         Font = New Drawing.Font(Font.FontFamily, My.Settings.Prg_MadhsiaFont)
         ' Date only, no time part, so the default document date is today at midnight.

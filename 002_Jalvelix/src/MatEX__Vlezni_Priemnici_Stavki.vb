@@ -58,7 +58,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
     Public Property Datanal As DateTime
     Public Property Usluga As String
 
-    Private Sub Mat_Vlezni_Priemnici_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX__Vlezni_Priemnici_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Par_Plateno must be set before the form loads.
         plateno_Opt_Box.Value = Par_Plateno
         ' Option Compare Text makes these matches case-insensitive. Any other value skips all of

@@ -59,10 +59,9 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this method fills cmb_Usluga18, not cmb_Usluga5. btn_usl18_Click calls it
-    ''' to reload cmb_Usluga18.
+    ''' Fills cmb_Usluga18. btn_usl18_Click calls it to reload cmb_Usluga18.
     ''' </summary>
-    Public Sub mbush_cmb_Usluga5()  'popolnivka na gridot 
+    Public Sub mbush_cmb_Usluga18()  'popolnivka na gridot 
         Dim sqlstring As String
 
         sqlstring = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto like '7%'"
@@ -147,10 +146,9 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this method fills cmb_Usluga5, not cmb_Usluga18. The button handlers call
-    ''' it by this name to reload cmb_Usluga5, so renaming it means swapping its callers too.
+    ''' Fills cmb_Usluga5. The button handlers call it to reload cmb_Usluga5.
     ''' </summary>
-    Public Sub mbush_cmb_Usluga18()  'popolnivka na gridot 
+    Public Sub mbush_cmb_Usluga5()  'popolnivka na gridot 
         Dim sqlstring As String
 
         sqlstring = " SELECT konplan_anal.Anal_konto, konplan_anal.Anal_Emri, CONCAT(konplan_anal.Anal_konto, ' - ',konplan_anal.Anal_Emri) as EMRI FROM konplan_anal WHERE  konplan_anal.Anal_konto like '7%'"
@@ -320,8 +318,8 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         mbush_cmb_7_18()
         mbush_cmb_7_5()
         mbush_cmb_Usluga0()
-        mbush_cmb_Usluga18()
         mbush_cmb_Usluga5()
+        mbush_cmb_Usluga18()
         mbush_cmb_ProdMesto()
         ' The sub-ledger combo is filled and editable only when Prg_Fin_Subanalitika is 1.
         ' Otherwise it stays unfilled, read-only and skipped by Tab.
@@ -357,7 +355,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         Me.Close()
     End Sub
     ''' <summary>
-    ''' Handles both btn_usl5 and UltraButton6. mbush_cmb_Usluga18 reloads cmb_Usluga5, so both
+    ''' Handles both btn_usl5 and UltraButton6. mbush_cmb_Usluga5 reloads cmb_Usluga5, so both
     ''' buttons refresh that combo after the account dialog closes.
     ''' </summary>
     Private Sub btn_usl5_Click(sender As Object, e As EventArgs) Handles btn_usl5.Click, UltraButton6.Click
@@ -365,16 +363,16 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
         ' ShowDialog blocks until the account dialog is closed, so the reload below runs only
         ' after that and picks up rows added in the meantime.
         f.ShowDialog()
-        mbush_cmb_Usluga18()
+        mbush_cmb_Usluga5()
     End Sub
 
     ''' <summary>
-    ''' Reloads cmb_Usluga18 through mbush_cmb_Usluga5.
+    ''' Reloads cmb_Usluga18 through mbush_cmb_Usluga18.
     ''' </summary>
     Private Sub btn_usl18_Click(sender As Object, e As EventArgs) Handles btn_usl18.Click
         Dim f As New Mat_VlezniFak_NewKonto
         f.ShowDialog()
-        mbush_cmb_Usluga5()
+        mbush_cmb_Usluga18()
     End Sub
 
     Private Sub UltraButton4_Click(sender As Object, e As EventArgs) Handles UltraButton4.Click
@@ -407,9 +405,9 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     End Sub
 
     ''' <summary>
-    ''' Despite the name, this clears cmb_Usluga5, the only control it handles.
+    ''' Clears cmb_Usluga5, the only control it handles.
     ''' </summary>
-    Private Sub cmb_Usluga18_EditorButtonClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga5.EditorButtonClick
+    Private Sub cmb_Usluga5_EditorButtonClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga5.EditorButtonClick
         ' Clearing assigns an empty string, not Nothing.
         cmb_Usluga5.Value = ""
     End Sub
@@ -418,7 +416,7 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
     ''' Shared by cmb_Usluga18 and cmb_subAnal. The sender decides which one is cleared, and any
     ''' other sender clears cmb_Usluga18.
     ''' </summary>
-    Private Sub cmb_Usluga5_EditorButtonClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga18.EditorButtonClick, cmb_subAnal.EditorButtonClick
+    Private Sub cmb_Usluga18_EditorButtonClick(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Usluga18.EditorButtonClick, cmb_subAnal.EditorButtonClick
         If sender Is cmb_subAnal Then
             cmb_subAnal.Value = ""
         Else

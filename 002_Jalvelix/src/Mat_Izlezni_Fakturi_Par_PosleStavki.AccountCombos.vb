@@ -329,7 +329,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         e.SuppressKeyPress = e.Alt AndAlso e.KeyCode = Keys.F4
     End Sub
 
-    Private Sub Mat_Izlezni_Fakturi_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Mat_Izlezni_Fakturi_Par_PosleStavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The font size comes from the program settings, so every control that inherits the form
         ' font scales with it.
         Me.Font = New Font(Me.Font.FontFamily, CSng(My.Settings.Prg_MadhsiaFont))

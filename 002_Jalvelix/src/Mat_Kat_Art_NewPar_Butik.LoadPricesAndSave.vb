@@ -22,7 +22,7 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
     Private kon_Sifra As String
     Private kon_barkod_ID As String
 
-    Private Sub Mat_Kat_Art_NewPar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Mat_Kat_Art_NewPar_Butik_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only "Insert" and "Update" open the form. With Option Compare Text, case does not
         ' matter. Any other value closes the form at once.
         If Lloj_Forme = "Insert" Or Lloj_Forme = "Update" Then

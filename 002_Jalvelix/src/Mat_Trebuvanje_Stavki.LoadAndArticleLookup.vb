@@ -57,7 +57,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
         End Set
     End Property
 
-    Private Sub Mat_Ispratnica_Stavki_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Mat_Trebuvanje_Stavki_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Font = New System.Drawing.Font(Me.Font.FontFamily, My.Settings.Prg_MadhsiaFont)
 
         Select Case Par_llojForme

@@ -85,7 +85,7 @@ Partial Public Class Plt_Buxhet_Firma
 
     End Sub
 
-    Private Sub Plt_Firma_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Plt_Buxhet_Firma_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' The lookups are bound before the grid is filled, so mbush_Fushat can later set the combo
         ' Values by ID against lists that are already loaded.

@@ -131,11 +131,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
     Private Sub cmb_Spediter_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_Spediter.EditorButtonClick
         Me.cmb_Spediter.Value = Nothing
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handler is wired to cmb_SpediterskiTroshoci. cmb_SpediterskiUslugi is
-    ''' cleared by cmb_SpediterskiUslugi_EditorButtonClick1.
-    ''' </summary>
-    Private Sub cmb_SpediterskiUslugi_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_SpediterskiTroshoci.EditorButtonClick
+    Private Sub cmb_SpediterskiTroshoci_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_SpediterskiTroshoci.EditorButtonClick
         Me.cmb_SpediterskiTroshoci.Value = Nothing
     End Sub
     Private Sub cmb_transport_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_transport.EditorButtonClick
@@ -186,7 +182,7 @@ Partial Public Class Vlezni_Devizni_Kal_Par
     ''' <summary>
     ''' Clears the forwarder-services picker. The forwarder-costs picker has its own handler above.
     ''' </summary>
-    Private Sub cmb_SpediterskiUslugi_EditorButtonClick1(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_SpediterskiUslugi.EditorButtonClick
+    Private Sub cmb_SpediterskiUslugi_EditorButtonClick(sender As System.Object, e As Infragistics.Win.UltraWinEditors.EditorButtonEventArgs) Handles cmb_SpediterskiUslugi.EditorButtonClick
         Me.cmb_SpediterskiUslugi.Value = Nothing
     End Sub
 End Class

@@ -10,17 +10,16 @@ Partial Public Class fin_DDV_prijava
     ''' </summary>
     Public Function kontrollo_Stavki() As Boolean
         Dim orig As Double = 0
-        Dim danoc As Double = 0
-        Dim baza As Double = 0
+        Dim max_baza As Double = 0
+        Dim min_baza As Double = 0
         'estimated 18
         If a2.Value > 0 Then
             ' The base must lie between tax / rate / 1.05 and tax / rate * 1.05, each passed
             ' through rumb. For example, at 18% a tax of 18 allows a base from about 95.24 to 105.
-            ' Despite the names, danoc holds the upper bound and baza the lower one.
-            danoc = Funkcionet_Perbashketa.rumb(a2.Value / 0.18 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a2.Value / 0.18 / 1.05)
+            max_baza = Funkcionet_Perbashketa.rumb(a2.Value / 0.18 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a2.Value / 0.18 / 1.05)
             ' Both bounds are inclusive, so a base exactly on the rounded bound passes.
-            If a1.Value <= danoc AndAlso a1.Value >= baza Then
+            If a1.Value <= max_baza AndAlso a1.Value >= min_baza Then
                 a1.Appearance.BackColor = Color.White
                 a2.Appearance.BackColor = Color.White
             Else
@@ -30,12 +29,12 @@ Partial Public Class fin_DDV_prijava
             End If
         End If
         'import 18
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a4.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a4.Value / 0.1 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a4.Value / 0.1 / 1.05)
-            If a3.Value <= danoc AndAlso a3.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a4.Value / 0.1 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a4.Value / 0.1 / 1.05)
+            If a3.Value <= max_baza AndAlso a3.Value >= min_baza Then
                 a3.Appearance.BackColor = Color.White
                 a4.Appearance.BackColor = Color.White
             Else
@@ -47,12 +46,12 @@ Partial Public Class fin_DDV_prijava
 
 
         'UK 5%
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a6.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a6.Value / 0.05 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a6.Value / 0.05 / 1.05)
-            If a5.Value <= danoc AndAlso a5.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a6.Value / 0.05 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a6.Value / 0.05 / 1.05)
+            If a5.Value <= max_baza AndAlso a5.Value >= min_baza Then
                 a5.Appearance.BackColor = Color.White
                 a6.Appearance.BackColor = Color.White
             Else
@@ -63,12 +62,12 @@ Partial Public Class fin_DDV_prijava
         End If
 
         'Usluga 18
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a13.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a13.Value / 0.18 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a13.Value / 0.18 / 1.05)
-            If a12.Value <= danoc AndAlso a12.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a13.Value / 0.18 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a13.Value / 0.18 / 1.05)
+            If a12.Value <= max_baza AndAlso a12.Value >= min_baza Then
                 a12.Appearance.BackColor = Color.White
                 a13.Appearance.BackColor = Color.White
             Else
@@ -78,12 +77,12 @@ Partial Public Class fin_DDV_prijava
             End If
         End If
         'Usluga 18 ima nabaveni sredstva
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a17.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a17.Value / 0.18 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a17.Value / 0.18 / 1.05)
-            If a16.Value <= danoc AndAlso a16.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a17.Value / 0.18 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a17.Value / 0.18 / 1.05)
+            If a16.Value <= max_baza AndAlso a16.Value >= min_baza Then
                 a17.Appearance.BackColor = Color.White
                 a16.Appearance.BackColor = Color.White
             Else
@@ -94,12 +93,12 @@ Partial Public Class fin_DDV_prijava
         End If
 
         'Usluga 5 
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a15.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a15.Value / 0.05 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a15.Value / 0.05 / 1.05)
-            If a14.Value <= danoc AndAlso a14.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a15.Value / 0.05 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a15.Value / 0.05 / 1.05)
+            If a14.Value <= max_baza AndAlso a14.Value >= min_baza Then
                 a14.Appearance.BackColor = Color.White
                 a15.Appearance.BackColor = Color.White
             Else
@@ -110,12 +109,12 @@ Partial Public Class fin_DDV_prijava
         End If
 
         'UK 5% ima nabaveni sredstva
-        danoc = 0
-        baza = 0
+        max_baza = 0
+        min_baza = 0
         If a19.Value > 0 Then
-            danoc = Funkcionet_Perbashketa.rumb(a19.Value / 0.05 * 1.05)
-            baza = Funkcionet_Perbashketa.rumb(a19.Value / 0.05 / 1.05)
-            If a18.Value <= danoc AndAlso a18.Value >= baza Then
+            max_baza = Funkcionet_Perbashketa.rumb(a19.Value / 0.05 * 1.05)
+            min_baza = Funkcionet_Perbashketa.rumb(a19.Value / 0.05 / 1.05)
+            If a18.Value <= max_baza AndAlso a18.Value >= min_baza Then
                 a18.Appearance.BackColor = Color.White
                 a19.Appearance.BackColor = Color.White
             Else

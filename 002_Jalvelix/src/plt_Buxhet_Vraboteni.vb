@@ -60,7 +60,7 @@ Partial Public Class plt_Buxhet_Vraboteni
     ''' Order matters: the filter checkbox and every lookup list are set before mbush_DG, which
     ''' reads the company, name and coefficient filters to fill the grid.
     ''' </summary>
-    Private Sub plt_Vraboteni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub plt_Buxhet_Vraboteni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         C_firma.Value = My.Settings.Prg_SystemAktivFirma
         f_Aktivni.Checked = True
         mbush_F_Koeficient()

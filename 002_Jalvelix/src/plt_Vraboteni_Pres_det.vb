@@ -81,7 +81,7 @@ Partial Public Class plt_Vraboteni_Pres_det
     Private _Par_Vrb_ID As Integer
 
     'evenet od loadot za presmetki
-    Private Sub plt_Vraboteni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub plt_Vraboteni_Pres_det_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'bazi od plati
         Rregullo_Baza_Oslob()
         Rregullo_Baza_VrstDejn()

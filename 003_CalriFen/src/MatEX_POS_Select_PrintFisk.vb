@@ -26,7 +26,7 @@ Public Class MatEX_POS_Select_PrintFisk
     ''' Reset on every load, so a close that comes from no button leaves "X" instead of the previous
     ''' sale's choice.
     ''' </summary>
-    Private Sub MatEX_Prodazba_Select_PrintFisk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_POS_Select_PrintFisk_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Nacin_Print = "X"
     End Sub
 

@@ -376,7 +376,7 @@ Public Class MatEX_Prodazba_Ispratnica_Par
         Me.cmb_Kupuvac.Value = Nothing
     End Sub
 
-    Private Sub Mat_Ispratnica_Par_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Ispratnica_Par_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Disabled before load_Fillimi, which enables it again only for the two pro-forma codes.
         Me.cmb_Vrsta_Dok.Enabled = False
         Me.load_Fillimi()

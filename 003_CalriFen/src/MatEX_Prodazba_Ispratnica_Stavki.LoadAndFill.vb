@@ -7,7 +7,7 @@ Imports Infragistics.Win.UltraWinEditors
 Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Inherits System.Windows.Forms.Form
 
-    Private Sub Mat_Ispratnica_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Ispratnica_Stavki_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.DG.Rows.Clear()
         Me.txt_Opis.Text = Par_Opis

@@ -125,7 +125,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     End Sub
 
 
-    Private Sub Mat_Izlezni_Fakturi_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MatEX_Prodazba_Izlezni_Fakturi_Stavki_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         newFID = Krijo_FID()
         newFIDGUI = System.Guid.NewGuid.ToString
 

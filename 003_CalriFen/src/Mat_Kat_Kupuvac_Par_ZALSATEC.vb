@@ -113,7 +113,7 @@ Public Class Mat_Kat_Kupuvac_Par_ZALSATEC
     ''' The prefix follows the country value the combo holds at load. If no listed value matches, it
     ''' stays empty.
     ''' </summary>
-    Private Sub Mat_Kat_Kupuvac_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Mat_Kat_Kupuvac_Par_ZALSATEC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Zemja_Konto As String = ""
 
         If My.Settings.Prg_Fin_Subanalitika = 0 Then

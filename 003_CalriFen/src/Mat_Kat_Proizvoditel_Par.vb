@@ -27,7 +27,7 @@ Public Class Mat_Kat_Proizvoditel_Par
         Me.Close()
     End Sub
 
-    Private Sub Mat_Kat_OrgEdinica_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Mat_Kat_Proizvoditel_Par_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Select Case Par_LlojForme
             Case "Insert"
                 t_emri.Text = ""

@@ -33,7 +33,7 @@ Public Class POS_CC_Par
     ''' Par_BrDOk must be set before showing the dialog. Setting t_cc fires ValueChanged while
     ''' t_uplata is still unset, so t_pari is reset to 0 afterwards.
     ''' </summary>
-    Private Sub POS_Kusur_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub POS_CC_Par_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         t_cc.Value = Par_BrDOk
         t_cc.Focus()
         t_cc.Select()

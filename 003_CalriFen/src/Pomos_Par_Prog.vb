@@ -127,7 +127,7 @@ Public Class Pomos_Par_Prog
     End Sub
 
 
-    Private Sub Par_Program_Par_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Pomos_Par_Prog_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Add list of installed printers found to the combo box.
         PopulateInstalledPrintersCombo()
 
