@@ -1061,7 +1061,7 @@ Public Class CatalogueTests
     End Sub
 
     ' Row 32, production by quantity: an organisational unit that does not exist, typed into the materials grid and
-    ' ended with Enter (which the grid, Driveddrv, turns into a move to the next cell), is refused with the message
+    ' ended with Enter (which the grid, EnterAsTabDataGridView, turns into a move to the next cell), is refused with the message
     ' and its row removed; the form goes on.
     <Fact>
     Public Sub Production_by_quantity_refuses_an_unknown_unit_and_removes_its_row()

@@ -2234,7 +2234,7 @@ Public Class SalesTests
                      f.DG.CurrentCell = f.DG.Item(4, 0)
                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
                      AddHandler timer.Tick, Sub()
-                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFO_ceni)().ToList()
                                                     If w.Visible Then w.btn_ok.PerformClick()
                                                 Next
                                             End Sub
@@ -2400,7 +2400,7 @@ Public Class SalesTests
                      f.DG.CurrentCell = f.DG.Item(4, 0)
                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
                      AddHandler timer.Tick, Sub()
-                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFО_ceni)().ToList()
+                                                For Each w In Application.OpenForms.OfType(Of Jalvelix.Mat_EX_Prodazba_FIFO_ceni)().ToList()
                                                     If w.Visible Then w.btn_ok.PerformClick()
                                                 Next
                                             End Sub
@@ -2580,7 +2580,7 @@ Public Class SalesTests
             Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999007', 'T9101', 10, 100, '2021-01-01'), ('999007', 'T9101', 10, 120, '2021-02-01'), ('999007', 'T9101', 10, 150, '2021-03-01')")
             Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_TipDok) VALUES ('999007', 'T9101', 8, '663550')")
             OnUi(Sub()
-                     Dim t = Jalvelix.Mat_EX_Prodazba_FIFО_ceni.Presmetaj_FIFO("999007", "T9101", 7)
+                     Dim t = Jalvelix.Mat_EX_Prodazba_FIFO_ceni.Presmetaj_FIFO("999007", "T9101", 7)
                      Assert.Equal(2, t.Rows.Count)
                      Assert.Equal(2.0, CDbl(t.Rows(0)(0)))
                      Assert.Equal(100.0, CDbl(t.Rows(0)(1)))

@@ -24,7 +24,7 @@ Partial Class Fin_NewLook_Stavki
     Friend WithEvents txt_tipNalog As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_nalogbr As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_tipnalogime As Infragistics.Win.UltraWinEditors.UltraTextEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents lbl_kontoemri As System.Windows.Forms.Label
     Friend WithEvents lbl_konto As System.Windows.Forms.Label
     Friend WithEvents b_DnevenPromet As Infragistics.Win.Misc.UltraButton

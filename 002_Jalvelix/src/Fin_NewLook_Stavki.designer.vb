@@ -62,7 +62,7 @@ Partial Class Fin_NewLook_Stavki
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ИзмениИмеНаКонтоToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ИзмениИмеНаСубКонтоToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column9 = New Infragistics.Win.UltraDataGridView.UltraDateTimeEditorColumn(Me.components)
         Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()

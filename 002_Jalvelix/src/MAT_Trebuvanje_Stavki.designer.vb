@@ -99,7 +99,7 @@ Partial Class Mat_Trebuvanje_Stavki
         Me.txt_Kup_Konto = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.txt_Usluga_Konto = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.txt_Br_Dok = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

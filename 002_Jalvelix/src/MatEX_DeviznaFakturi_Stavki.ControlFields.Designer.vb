@@ -16,7 +16,7 @@ Partial Class MatEX_DeviznaFakturi_Stavki
     Friend WithEvents txt_Kup_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents VV_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents VV_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel

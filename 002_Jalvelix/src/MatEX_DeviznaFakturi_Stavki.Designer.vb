@@ -104,7 +104,7 @@ Partial Class MatEX_DeviznaFakturi_Stavki
         Me.txt_valuta = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.txt_Adresa = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.txt_Vendi = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -65,7 +65,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             Case 4
                 If Funkcionet_Perbashketa.NotNull(DG.Item(19, DG.CurrentRow.Index).Value, "") = "FIFO" Then
                     If IsNumeric(DG.Item(4, DG.CurrentRow.Index).Value) = True Then
-                        Dim frm As New Mat_EX_Prodazba_FIFО_ceni
+                        Dim frm As New Mat_EX_Prodazba_FIFO_ceni
                         frm.Par_ProdMesto = txt_PR1_konto.Text
                         frm.Par_Sifra = DG.Item(1, DG.CurrentRow.Index).Value
                         frm.Par_Kolicina = DG.Item(4, DG.CurrentRow.Index).Value

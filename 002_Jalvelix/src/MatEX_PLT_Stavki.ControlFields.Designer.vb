@@ -13,7 +13,7 @@ Partial Class MatEX_PLT_Stavki
     Friend WithEvents txt_Faktura_BR As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Dob_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Kalk As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents txt_Dob_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel28 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents A_IznosDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
@@ -64,5 +64,5 @@ Partial Class MatEX_PLT_Stavki
     Friend WithEvents Grp_Vkupno As Infragistics.Win.Misc.UltraGroupBox
     Friend WithEvents chkTovaren As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents UltraButton1 As Infragistics.Win.Misc.UltraButton
-    Friend WithEvents DG_TatimeOUT As Jalvelix.Driveddrv
+    Friend WithEvents DG_TatimeOUT As Jalvelix.EnterAsTabDataGridView
 End Class

@@ -8,7 +8,7 @@ Imports Infragistics.Win.UltraWinStatusBar
 Partial Public Class MatEX_PLT_Stavki
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DG_TatimeIN As Driveddrv
+    Friend WithEvents DG_TatimeIN As EnterAsTabDataGridView
     Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn

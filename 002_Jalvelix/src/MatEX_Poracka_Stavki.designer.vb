@@ -162,7 +162,7 @@ Partial Class MatEX_Poracka_Stavki
         Me.cmb_Kupuvac = New Infragistics.Win.UltraWinGrid.UltraCombo()
         Me.cmb_data_porosi = New Infragistics.Win.UltraWinEditors.UltraDateTimeEditor()
         Me.UltraLabel17 = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

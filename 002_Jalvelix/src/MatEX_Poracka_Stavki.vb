@@ -37,7 +37,7 @@ Partial Public Class MatEX_Poracka_Stavki
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_VidDOK As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents txt_Opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel

@@ -13,7 +13,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
     Friend WithEvents txt_Faktura_BR As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Dob_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Kalk As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents txt_Dob_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents lbl_o5 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel28 As Infragistics.Win.Misc.UltraLabel

@@ -95,7 +95,7 @@ Partial Class MatEX_Povratnica_PLT_Stavki
         Me.txt_Rok = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.UltraLabel6 = New Infragistics.Win.Misc.UltraLabel()
         Me.chkTovaren = New Infragistics.Win.UltraWinEditors.UltraCheckEditor()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

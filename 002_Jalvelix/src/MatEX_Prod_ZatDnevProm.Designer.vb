@@ -22,7 +22,7 @@ Partial Class MatEX_Prod_ZatDnevProm
     Private Sub InitializeComponent()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.cmb_ProdMesto = New Infragistics.Win.UltraWinGrid.UltraCombo()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.UltraLabel2 = New Infragistics.Win.Misc.UltraLabel()
         Me.t_vkupno = New Infragistics.Win.Misc.UltraLabel()
         Me.btn_zatvori_promet = New Infragistics.Win.Misc.UltraButton()
@@ -115,7 +115,7 @@ Partial Class MatEX_Prod_ZatDnevProm
     End Sub
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents cmb_ProdMesto As Infragistics.Win.UltraWinGrid.UltraCombo
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents t_vkupno As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents btn_zatvori_promet As Infragistics.Win.Misc.UltraButton

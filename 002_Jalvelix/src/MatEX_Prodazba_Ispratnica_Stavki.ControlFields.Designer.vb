@@ -31,7 +31,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Usluga_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents txt_Opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents chkTovaren As Infragistics.Win.UltraWinEditors.UltraCheckEditor
@@ -54,7 +54,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
     Friend WithEvents Menu_DG As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ПромениДеталиНаАртикалToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmb_Kupuvac As Infragistics.Win.UltraWinGrid.UltraCombo
-    Friend WithEvents DG_Tatime As Jalvelix.Driveddrv
+    Friend WithEvents DG_Tatime As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents Column35 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column36 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column37 As System.Windows.Forms.DataGridViewTextBoxColumn

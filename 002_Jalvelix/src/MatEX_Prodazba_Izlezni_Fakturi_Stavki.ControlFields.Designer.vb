@@ -14,7 +14,7 @@ Partial Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Friend WithEvents txt_Kup_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents VV_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents VV_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
@@ -54,7 +54,7 @@ Partial Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
     Friend WithEvents txt_kupuvac_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents DG_Menu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ПромениДеталиНаАртикалToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DG_Tatime As Jalvelix.Driveddrv
+    Friend WithEvents DG_Tatime As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents VV_UslDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents VV_DDV10 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents VV_DDV5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor

@@ -127,13 +127,13 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         ' (column 33) when txt_PR1_konto is empty. Otherwise it is the text box
                         ' value.
                         If txt_PR1_konto.Text = "" Or txt_PR1_konto.Text = Nothing Then
-                            Dim frm3 As New Mat_EX_Prodazba_FIFО_ceni
+                            Dim frm3 As New Mat_EX_Prodazba_FIFO_ceni
                             frm3.Par_ProdMesto = DG.Item(33, DG.CurrentRow.Index).Value
                             frm3.Par_Sifra = DG.Item(1, DG.CurrentRow.Index).Value
                             frm3.Par_Kolicina = DG.Item(4, DG.CurrentRow.Index).Value
                             frm3.ShowDialog()
                         Else
-                            Dim frm3 As New Mat_EX_Prodazba_FIFО_ceni
+                            Dim frm3 As New Mat_EX_Prodazba_FIFO_ceni
                             frm3.Par_ProdMesto = txt_PR1_konto.Text
                             frm3.Par_Sifra = DG.Item(1, DG.CurrentRow.Index).Value
                             frm3.Par_Kolicina = DG.Item(4, DG.CurrentRow.Index).Value

@@ -14,7 +14,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
     Friend WithEvents A_rbr As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents A_sifra As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
-    Friend WithEvents DG2 As Jalvelix.Driveddrv
+    Friend WithEvents DG2 As Jalvelix.EnterAsTabDataGridView
 
     Private PrintFID As String
 

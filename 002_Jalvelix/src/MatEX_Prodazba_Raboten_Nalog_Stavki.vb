@@ -40,7 +40,7 @@ Partial Public Class MatEX_Prodazba_Raboten_Nalog_Stavki
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Usluga_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
 
     Dim DDVMK As Boolean
 

@@ -33,15 +33,15 @@ Partial Class MatEX__Proizvod_Presm_Stavki
     Friend WithEvents txt_Br_Kalk As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents V_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents V_DDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel
-    Friend WithEvents DG2 As Jalvelix.Driveddrv
+    Friend WithEvents DG2 As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraPanel2 As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents UltraPanel5 As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents UltraPanel4 As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG3 As Jalvelix.Driveddrv
+    Friend WithEvents DG3 As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
@@ -52,7 +52,7 @@ Partial Class MatEX__Proizvod_Presm_Stavki
     Friend WithEvents Column9 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents UltraPanel7 As Infragistics.Win.Misc.UltraPanel
-    Friend WithEvents DG4 As Jalvelix.Driveddrv
+    Friend WithEvents DG4 As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraLabel8 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraPanel9 As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents UltraPanel11 As Infragistics.Win.Misc.UltraPanel

@@ -8,8 +8,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     Friend WithEvents cmb_Data As Infragistics.Win.UltraWinEditors.UltraDateTimeEditor
     Friend WithEvents txt_PR1_konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Kalk As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Driveddrv
-    Friend WithEvents DG2 As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
+    Friend WithEvents DG2 As EnterAsTabDataGridView
 
     Dim Stavki_FID As String
     Dim NewFID As String

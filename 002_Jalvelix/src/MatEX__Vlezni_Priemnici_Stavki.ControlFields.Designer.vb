@@ -42,7 +42,7 @@ Partial Class MatEX__Vlezni_Priemnici_Stavki
     Friend WithEvents Vkup_Osn5 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents Vkup_osn_0 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel
     Friend WithEvents plateno_Opt_Box As Infragistics.Win.UltraWinEditors.UltraOptionSet
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel

@@ -100,7 +100,7 @@ Partial Class MatEX__Vlezni_Priemnici_Stavki
         Me.txt_Br_Kalk = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.plateno_Opt_Box = New Infragistics.Win.UltraWinEditors.UltraOptionSet()
         Me.UltraLabel5 = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

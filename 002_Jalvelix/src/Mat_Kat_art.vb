@@ -18,8 +18,8 @@ Partial Public Class Mat_Kat_art
     Friend WithEvents _Mat_Kat_art_Toolbars_Dock_Area_Bottom As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents _Mat_Kat_art_Toolbars_Dock_Area_Top As Infragistics.Win.UltraWinToolbars.UltraToolbarsDockArea
     Friend WithEvents DG As System.Windows.Forms.DataGridView
-    Friend WithEvents DG2 As Jalvelix.Driveddrv
-    Friend WithEvents DG3 As Jalvelix.Driveddrv
+    Friend WithEvents DG2 As Jalvelix.EnterAsTabDataGridView
+    Friend WithEvents DG3 As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -13,7 +13,7 @@ Partial Class Mat_VlezniFakt_Stavki_663660
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents lbl_tt5 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents lbl_tt18 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents V_Vred_BezDDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents V_Rabat As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents V_Nab_Vred As Infragistics.Win.UltraWinEditors.UltraNumericEditor

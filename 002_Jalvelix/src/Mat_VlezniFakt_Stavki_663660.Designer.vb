@@ -158,7 +158,7 @@ Partial Class Mat_VlezniFakt_Stavki_663660
         Me.Opt_Dob_ddv = New Infragistics.Win.UltraWinEditors.UltraOptionSet()
         Me.txt_Vlezen_10 = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.UltraLabel26 = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -59,7 +59,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
     Friend WithEvents txt_Iznos_faktura_Bez_DDV As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents Vkup_osn_0 As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel6 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents txt_VkupTroshoci As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel7 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel

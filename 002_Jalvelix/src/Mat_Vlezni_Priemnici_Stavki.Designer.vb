@@ -166,7 +166,7 @@ Partial Class Mat_Vlezni_Priemnici_Stavki
         Me.UltraLabel30 = New Infragistics.Win.Misc.UltraLabel()
         Me.txt_Vlezen_10 = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.UltraLabel33 = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -22,7 +22,7 @@ Partial Class POS_Kerko_Art_Kon
     Private Sub InitializeComponent()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.txt_sifra = New System.Windows.Forms.TextBox()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_izberi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_otkazi = New Infragistics.Win.Misc.UltraButton()
         CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -98,7 +98,7 @@ Partial Class POS_Kerko_Art_Kon
     End Sub
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents txt_sifra As System.Windows.Forms.TextBox
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_izberi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
 End Class

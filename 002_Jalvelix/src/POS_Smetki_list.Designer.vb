@@ -21,8 +21,8 @@ Partial Class POS_Smetki_list
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lbl_info = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Driveddrv()
-        Me.DG_Stavki = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
+        Me.DG_Stavki = New EnterAsTabDataGridView()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.t_vkupno = New Infragistics.Win.Misc.UltraLabel()
         Me.btn_zatvori = New Infragistics.Win.Misc.UltraButton()
@@ -108,8 +108,8 @@ Partial Class POS_Smetki_list
 
     End Sub
     Friend WithEvents lbl_info As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Driveddrv
-    Friend WithEvents DG_Stavki As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
+    Friend WithEvents DG_Stavki As EnterAsTabDataGridView
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents t_vkupno As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents btn_zatvori As Infragistics.Win.Misc.UltraButton

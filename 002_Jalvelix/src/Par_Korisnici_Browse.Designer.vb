@@ -20,7 +20,7 @@ Partial Class Par_Korisnici_Browse
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
         Me.txt_Emri = New Infragistics.Win.UltraWinEditors.UltraTextEditor()
         Me.UltraLabel2 = New Infragistics.Win.Misc.UltraLabel()
@@ -236,7 +236,7 @@ Partial Class Par_Korisnici_Browse
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents txt_Emri As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel

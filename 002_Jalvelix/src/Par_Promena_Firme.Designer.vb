@@ -20,7 +20,7 @@ Partial Class Par_Promena_Firme
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_izberi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_otkazi = New Infragistics.Win.Misc.UltraButton()
         Me.UltraLabel1 = New Infragistics.Win.Misc.UltraLabel()
@@ -133,7 +133,7 @@ Partial Class Par_Promena_Firme
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_izberi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel

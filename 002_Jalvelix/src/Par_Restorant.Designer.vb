@@ -34,7 +34,7 @@ Partial Class Par_Restorant
         Me.UltraLabel4 = New Infragistics.Win.Misc.UltraLabel()
         Me.num_Muzika_Art = New Infragistics.Win.UltraWinEditors.UltraNumericEditor()
         Me.UltraLabel5 = New Infragistics.Win.Misc.UltraLabel()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_Snimi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Otkazi = New Infragistics.Win.Misc.UltraButton()
         CType(Me.chk_Active, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -238,7 +238,7 @@ Partial Class Par_Restorant
     Friend WithEvents UltraLabel4 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents num_Muzika_Art As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_Snimi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Otkazi As Infragistics.Win.Misc.UltraButton
 End Class

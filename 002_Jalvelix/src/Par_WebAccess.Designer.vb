@@ -24,7 +24,7 @@ Partial Class Par_WebAccess
         Me.txt_Filter = New System.Windows.Forms.TextBox()
         Me.btn_Site = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Nitu = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_Snimi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Otkazi = New Infragistics.Win.Misc.UltraButton()
         CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -116,7 +116,7 @@ Partial Class Par_WebAccess
     Friend WithEvents txt_Filter As System.Windows.Forms.TextBox
     Friend WithEvents btn_Site As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Nitu As Infragistics.Win.Misc.UltraButton
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_Snimi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Otkazi As Infragistics.Win.Misc.UltraButton
 End Class

@@ -167,7 +167,7 @@ Partial Class Plt_Buxhet_Firma
         Me.btn_NovUpis = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Brisi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_izlez = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()

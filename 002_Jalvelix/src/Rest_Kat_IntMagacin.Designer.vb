@@ -20,7 +20,7 @@ Partial Class Rest_Kat_IntMagacin
     'NOTE: The following procedure is required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_Snimi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Brishi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Izlez = New Infragistics.Win.Misc.UltraButton()
@@ -83,7 +83,7 @@ Partial Class Rest_Kat_IntMagacin
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_Snimi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Brishi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Izlez As Infragistics.Win.Misc.UltraButton

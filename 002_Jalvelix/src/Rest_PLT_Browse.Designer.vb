@@ -27,7 +27,7 @@ Partial Class Rest_PLT_Browse
         Me.UltraLabel3 = New Infragistics.Win.Misc.UltraLabel()
         Me.cmb_Magacin = New Infragistics.Win.UltraWinGrid.UltraCombo()
         Me.btn_Prikazi = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New Driveddrv()
+        Me.DG = New EnterAsTabDataGridView()
         Me.btn_Nov = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Otvori = New Infragistics.Win.Misc.UltraButton()
         Me.btn_Izlez = New Infragistics.Win.Misc.UltraButton()
@@ -166,7 +166,7 @@ Partial Class Rest_PLT_Browse
     Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents cmb_Magacin As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents btn_Prikazi As Infragistics.Win.Misc.UltraButton
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_Nov As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Otvori As Infragistics.Win.Misc.UltraButton
     Friend WithEvents btn_Izlez As Infragistics.Win.Misc.UltraButton

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The rest of the Variables module: what the cash payment dialog (MatEX_Financii_Blagajna_Par),
-''' the FIFO price dialog (Mat_EX_Prodazba_FIFО_ceni) and the area calculator (Mat_Kalk_m2) hand back
+''' the FIFO price dialog (Mat_EX_Prodazba_FIFO_ceni) and the area calculator (Mat_Kalk_m2) hand back
 ''' to the invoice, delivery-note and purchase forms that open them. (The payment amount,
 ''' _Iznos_Drugi, and the waybill goods, TovarenList_Artikli, are in Variables.vb.)
 ''' </summary>

@@ -66,7 +66,7 @@ Partial Class fin_DDV_prijava
     Friend WithEvents IPDO_P_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel108 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel110 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG_Zal As Jalvelix.Driveddrv
+    Friend WithEvents DG_Zal As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -63,7 +63,7 @@ Partial Class plt_Buxhet_Vraboteni
     Friend WithEvents C_firma As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents UltraLabel3 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents C_koeficient As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents UltraLabel26 As Infragistics.Win.Misc.UltraLabel
 End Class

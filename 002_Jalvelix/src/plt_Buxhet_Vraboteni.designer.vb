@@ -322,7 +322,7 @@ Partial Class plt_Buxhet_Vraboteni
         Me.t_casa = New Infragistics.Win.UltraWinEditors.UltraNumericEditor
         Me.UltraLabel45 = New Infragistics.Win.Misc.UltraLabel
         Me.UltraPanel1 = New Infragistics.Win.Misc.UltraPanel
-        Me.DG = New Jalvelix.Driveddrv
+        Me.DG = New Jalvelix.EnterAsTabDataGridView
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -103,7 +103,7 @@ Partial Class plt_Buxhet_elkNalozi
         Me.L_TRZ_ID = New Infragistics.Win.Misc.UltraLabel
         Me.l_Int_tip = New Infragistics.Win.Misc.UltraLabel
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
-        Me.DG = New Jalvelix.Driveddrv
+        Me.DG = New Jalvelix.EnterAsTabDataGridView
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn

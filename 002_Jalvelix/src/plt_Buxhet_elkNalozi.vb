@@ -54,7 +54,7 @@ Partial Public Class plt_Buxhet_elkNalozi
     ''' DG is the only field whose type comes from the Jalvelix namespace rather than from Windows
     ''' Forms or Infragistics.
     ''' </summary>
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents btn_NovUpis As Infragistics.Win.Misc.UltraButton
     Friend WithEvents v_KontrolnaSuma As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents btn_smimi As Infragistics.Win.Misc.UltraButton

@@ -1,7 +1,7 @@
 Partial Class plt_Vraboteni
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents C_firma As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn

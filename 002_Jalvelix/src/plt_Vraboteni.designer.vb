@@ -287,7 +287,7 @@ Partial Class plt_Vraboteni
         Me.UltraLabel30 = New Infragistics.Win.Misc.UltraLabel()
         Me.UltraButton1 = New Infragistics.Win.Misc.UltraButton()
         Me.cmb_embg = New Infragistics.Win.UltraWinGrid.UltraCombo()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -32,7 +32,7 @@ Partial Class MatEX_Fiscal_Izv_Po_Art
         Me.b_Print = New Infragistics.Win.Misc.UltraButton()
         Me.b_Prodolzi = New Infragistics.Win.Misc.UltraButton()
         Me.btn_prodolzi_bezPrint = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -198,7 +198,7 @@ Partial Class MatEX_Fiscal_Izv_Po_Art
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DG As Jalvelix.Driveddrv
+    Friend WithEvents DG As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents t_Vkupno As Infragistics.Win.UltraWinEditors.UltraNumericEditor
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents b_Print As Infragistics.Win.Misc.UltraButton

@@ -32,7 +32,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
     Friend WithEvents txt_Kup_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Usluga_Konto As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents txt_Br_Dok As Infragistics.Win.UltraWinEditors.UltraNumericEditor
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents txt_Opis As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents UltraLabel16 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents UltraPanel1 As Infragistics.Win.Misc.UltraPanel
@@ -53,7 +53,7 @@ Partial Class MatEX_Prodazba_Ispratnica_Stavki
     Friend WithEvents Menu_DG As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ПромениДеталиНаАртикалToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmb_Kupuvac As Infragistics.Win.UltraWinGrid.UltraCombo
-    Friend WithEvents DG_Tatime As Driveddrv
+    Friend WithEvents DG_Tatime As EnterAsTabDataGridView
     Friend WithEvents Column35 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column36 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column37 As System.Windows.Forms.DataGridViewTextBoxColumn

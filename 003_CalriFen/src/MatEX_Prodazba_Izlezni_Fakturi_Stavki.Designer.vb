@@ -115,12 +115,12 @@ Partial Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Me.txt_Sub_Kupuvac = New Infragistics.Win.UltraWinEditors.UltraTextEditor
         Me.txt_Sub_Kupuvac_IME = New Infragistics.Win.UltraWinEditors.UltraTextEditor
         Me.UltraLabel5 = New Infragistics.Win.Misc.UltraLabel
-        Me.DG_Tatime = New Driveddrv
+        Me.DG_Tatime = New EnterAsTabDataGridView
         Me.Column35 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column36 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column37 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column38 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DG = New Driveddrv
+        Me.DG = New EnterAsTabDataGridView
         Me.Column13 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -159,7 +159,7 @@ Partial Class Mat_Kat_Kupuvac_Par
         Me.grp_IDCard = New Infragistics.Win.Misc.UltraGroupBox
         Me.UltraButton1 = New Infragistics.Win.Misc.UltraButton
         Me.b_vcitaj_grupi = New Infragistics.Win.Misc.UltraButton
-        Me.DG_popust = New Driveddrv
+        Me.DG_popust = New EnterAsTabDataGridView
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn
         Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -33,7 +33,7 @@ Partial Class Mat_Kat_Kupuvac_Par
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DG_popust As Jalvelix.Driveddrv
+    Friend WithEvents DG_popust As Jalvelix.EnterAsTabDataGridView
     Friend WithEvents UltraLabel19 As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents opt_finance As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents DataGridViewCheckBoxColumn1 As System.Windows.Forms.DataGridViewCheckBoxColumn

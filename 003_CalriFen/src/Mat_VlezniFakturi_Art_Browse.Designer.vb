@@ -30,7 +30,7 @@ Partial Class Mat_VlezniFakturi_Art_Browse
         Me.btn_otkazi = New Infragistics.Win.Misc.UltraButton()
         Me.txt_sifra = New System.Windows.Forms.TextBox()
         Me.btn_Insert = New Infragistics.Win.Misc.UltraButton()
-        Me.DG = New Jalvelix.Driveddrv()
+        Me.DG = New Jalvelix.EnterAsTabDataGridView()
         Me.UltraPanel1.ClientArea.SuspendLayout()
         Me.UltraPanel1.SuspendLayout()
         CType(Me.DG, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -101,7 +101,7 @@ Partial Class Mat_VlezniFakturi_Art_Browse
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DG As Driveddrv
+    Friend WithEvents DG As EnterAsTabDataGridView
     Friend WithEvents btn_otkazi As Infragistics.Win.Misc.UltraButton
     Friend WithEvents txt_sifra As System.Windows.Forms.TextBox
     Friend WithEvents UltraLabel1 As Infragistics.Win.Misc.UltraLabel

@@ -9,7 +9,7 @@ Imports MySql.Data.MySqlClient
 ''' Прифати hands the layers to the invoice in _art_Fifo_Ceni (quantity, price with VAT); Откажи
 ''' hands back none, and the invoice then sets the quantity to 0.
 ''' </summary>
-Partial Public Class Mat_EX_Prodazba_FIFО_ceni
+Partial Public Class Mat_EX_Prodazba_FIFO_ceni
     Inherits System.Windows.Forms.Form
 
     Public Par_ProdMesto As String
@@ -71,7 +71,7 @@ Partial Public Class Mat_EX_Prodazba_FIFО_ceni
         Return rez
     End Function
 
-    Private Sub Mat_EX_Prodazba_FIFО_ceni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Mat_EX_Prodazba_FIFO_ceni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _art_Fifo_Ceni = New DataTable
         lbl_Artikl.Text = Par_Sifra & "   " & Par_Kolicina
         _Sloevi = Presmetaj_FIFO(Par_ProdMesto, Par_Sifra, Par_Kolicina)

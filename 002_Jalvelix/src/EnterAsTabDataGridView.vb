@@ -1,5 +1,5 @@
 Imports Infragistics.Win.UltraWinGrid
-Public Class Driveddrv
+Public Class EnterAsTabDataGridView
     Inherits Windows.Forms.DataGridView
    
 

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Mat_EX_Prodazba_FIFО_ceni
+Partial Class Mat_EX_Prodazba_FIFO_ceni
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -77,13 +77,13 @@ Partial Class Mat_EX_Prodazba_FIFО_ceni
         Me.btn_exit.TabIndex = 3
         Me.btn_exit.Text = "Откажи"
         '
-        'Mat_EX_Prodazba_FIFО_ceni
+        'Mat_EX_Prodazba_FIFO_ceni
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(520, 360)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lbl_Artikl, Me.DG, Me.btn_ok, Me.btn_exit})
-        Me.Name = "Mat_EX_Prodazba_FIFО_ceni"
+        Me.Name = "Mat_EX_Prodazba_FIFO_ceni"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "FIFO цени"
         CType(Me.DG, System.ComponentModel.ISupportInitialize).EndInit()
