@@ -4,8 +4,8 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 dotnet build Jalvelix.slnx -v q -clp:NoSummary -nologo
-# the tests open forms (Xvfb) and use the MariaDB of 002_Jalvelix/db (started here when it ships)
-if [ -x 002_Jalvelix/db/start-mariadb.sh ]; then 002_Jalvelix/db/start-mariadb.sh; fi
+# the tests open forms (Xvfb) and use the MariaDB of Jalvelix/db (started here when it ships)
+if [ -x Jalvelix/db/start-mariadb.sh ]; then Jalvelix/db/start-mariadb.sh; fi
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 rc=0
 # the program's user settings (Mono keeps them under XDG_DATA_HOME) start afresh for each run

@@ -7,7 +7,7 @@ Imports Xunit
 
 ' Catalogues, orders, production and cooperants: the program's own forms (Jalvelix.exe, which the test project
 ' references; their members are Friend, so they are reached by reflection) against a database of their own with
-' the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a
+' the shipped schema (Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window runs on a
 ' thread of its own; the message boxes it shows are read and closed.
 Public Class CatalogueTests
     Implements IDisposable
@@ -49,7 +49,7 @@ Public Class CatalogueTests
         Dim conn = Server & ";database=" & db
         Using c As New MySqlConnection(conn)
             c.Open()
-            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql")) & CodeTables).Execute()
+            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "Jalvelix", "db", "company.sql")) & CodeTables).Execute()
         End Using
         Settings()("DBConnStr") = conn
         Return conn

@@ -6,7 +6,7 @@ Imports Xunit
 ' The start and the main window's own jobs, through the program's classes as
 ' its start joins them: the splash screen tests the server, the main window logs in through
 ' Jalvelix_Start_Login, the ribbon's buttons open their windows. Against the MariaDB of
-' 002_Jalvelix/db (the program's default settings point at it).
+' Jalvelix/db (the program's default settings point at it).
 Public Class CoreTests
 
     Private Shared ReadOnly Db As String = "server=127.0.0.1;Port=3306;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 Imports MySql.Data.MySqlClient
 Imports Xunit
 
-' The shipped schema (002_Jalvelix/db) against the MariaDB that 002_Jalvelix/db/start-mariadb.sh starts
+' The shipped schema (Jalvelix/db) against the MariaDB that Jalvelix/db/start-mariadb.sh starts
 ' (build.sh runs it before the tests): company.sql goes into a database of the test's own, and the program's
 ' own login (Jalvelix_Start_Login.logini) and start (lexodb, which first runs the upgrade
 ' Mod_Ndrime_Ne_Baze.Ndro_Databazat) run against it. The program connects as an account of the test's own,
@@ -16,11 +16,11 @@ Public Class DatabaseTests
 
     Private Shared Function SchemaFile(name As String) As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", name))
+        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "Jalvelix", "db", name))
             dir = dir.Parent
         End While
         Assert.NotNull(dir)
-        Return Path.Combine(dir.FullName, "002_Jalvelix", "db", name)
+        Return Path.Combine(dir.FullName, "Jalvelix", "db", name)
     End Function
 
     Private Shared Sub Exec(conn As MySqlConnection, sql As String)

@@ -20,7 +20,7 @@ Public Class DownUpdateTests
     End Sub
 
     ' Update: UpdateForm downloads the eight files of GetTable from the update server (the stand-in,
-    ' reached through http_proxy as in 001_DownUpdate/run.sh), puts each in its place and starts jalvelix.exe.
+    ' reached through http_proxy as in DownUpdate/run.sh), puts each in its place and starts jalvelix.exe.
     <Fact>
     Public Sub UpdateDownloadsPlacesTheFilesAndStartsJalvelix()
         Dim root As String = Path.Combine(Path.GetTempPath(), "downupdate-" & Guid.NewGuid().ToString("N"))

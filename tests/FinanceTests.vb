@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Imports Xunit
 
 ' Finance: the program's own forms and modules (Jalvelix.exe, loaded from its build folder) against a database of
-' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Windows run
+' their own with the shipped schema (Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Windows run
 ' on a thread of their own; the message boxes they show are read and closed.
 Public Class FinanceTests
 
@@ -15,7 +15,7 @@ Public Class FinanceTests
     Private Const BadKonto As String = "Ве молиме напишете валиден Конто број од контен План."
 
     Private Shared ReadOnly Root As String = FindRoot()
-    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
 
     ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
     ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
@@ -36,7 +36,7 @@ Public Class FinanceTests
         Dim conn = Server & ";database=" & db
         Using c As New MySqlConnection(conn)
             c.Open()
-            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql"))).Execute()
+            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "Jalvelix", "db", "company.sql"))).Execute()
         End Using
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         settings("DBConnStr") = conn

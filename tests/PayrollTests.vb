@@ -6,7 +6,7 @@ Imports Xunit
 ' the MySQL provider and the connection names that it registers.
 '
 ' Payroll: the jobs of the payroll companies and of the budget users (PLTB), run through the program's
-' own forms against jalvelix_system on the MariaDB that build.sh starts (002_Jalvelix/db). The payroll
+' own forms against jalvelix_system on the MariaDB that build.sh starts (Jalvelix/db). The payroll
 ' keeps its data for the active firm of the settings (Prg_SystemAktivFirma, 1 by default): each test
 ' starts from an empty payroll of that firm. Message boxes are closed as they come and their texts
 ' are kept, so a refused entry can be checked by the code's message.

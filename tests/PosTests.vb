@@ -5,7 +5,7 @@ Imports MySql.Data.MySqlClient
 Imports Xunit
 
 ' POS, fiscal printer, restaurant and administration: the jobs through the program's own
-' forms, each on a company database of its own loaded from 002_Jalvelix/db/company.sql, under Xvfb.
+' forms, each on a company database of its own loaded from Jalvelix/db/company.sql, under Xvfb.
 ' The fiscal printer is the Accent.Ecr stand-in, which writes fiscal.log beside the program.
 <Collection("Jalvelix forms")>
 Public Class PosTests
@@ -80,10 +80,10 @@ Public Class PosTests
 
     Private Shared Function SchemaFile(name As String) As String
         Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "002_Jalvelix", "db", name))
+        While dir IsNot Nothing AndAlso Not File.Exists(Path.Combine(dir.FullName, "Jalvelix", "db", name))
             dir = dir.Parent
         End While
-        Return Path.Combine(dir.FullName, "002_Jalvelix", "db", name)
+        Return Path.Combine(dir.FullName, "Jalvelix", "db", name)
     End Function
 
     ' My.Settings and the Variables module are Friend in the program: reached by name.

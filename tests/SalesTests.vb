@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 Imports Xunit
 
 ' Sales, payments and ObveLix, through the program's own forms, created as the main
-' window's handlers create them, against the MariaDB of 002_Jalvelix/db (the program's default
+' window's handlers create them, against the MariaDB of Jalvelix/db (the program's default
 ' settings point at it). Each test writes rows of its own, marked by a code no other row holds,
 ' and removes them. Compiled with the test project, which references Jalvelix.vbproj.
 Public Class SalesTests

@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Imports Xunit
 
 ' Purchases and stock, the jobs' forms: the program's own forms (Jalvelix.exe, loaded from its build folder) against a database of
-' their own with the shipped schema (002_Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window
+' their own with the shipped schema (Jalvelix/db/company.sql), on the MariaDB that build.sh starts. Each window
 ' runs on a thread of its own; the message boxes it shows are read and closed.
 Public Class StockJobsTests
 
@@ -14,7 +14,7 @@ Public Class StockJobsTests
     Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Private Shared ReadOnly Root As String = FindRoot()
-    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "002_Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
+    Private Shared ReadOnly Program As Assembly = Assembly.LoadFrom(Path.Combine(Root, "Jalvelix", "src", "bin", "Debug", "Jalvelix.exe"))
 
     ' The program registers MySql.Data for the report data sources in its app.config, which this test run does not
     ' read; the same entry goes into the provider table that Mono's DbProviderFactories keeps.
@@ -35,7 +35,7 @@ Public Class StockJobsTests
         Dim conn = Server & ";database=" & db
         Using c As New MySqlConnection(conn)
             c.Open()
-            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "002_Jalvelix", "db", "company.sql"))).Execute()
+            Call New MySqlScript(c, File.ReadAllText(Path.Combine(Root, "Jalvelix", "db", "company.sql"))).Execute()
         End Using
         Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         settings("DBConnStr") = conn

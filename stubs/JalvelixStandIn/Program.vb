@@ -1,4 +1,4 @@
-' Stand-in for the jalvelix.exe that the stand-in update server (stubs/UpdateServer) serves to DownUpdate (001),
+' Stand-in for the jalvelix.exe that the stand-in update server (stubs/UpdateServer) serves to DownUpdate,
 ' which starts it when the update is done. It only notes that it was started: it writes
 ' jalvelix-started.txt beside itself (time and arguments) and ends.
 Imports System.IO

@@ -3,7 +3,7 @@
 ' its SelectCommand: through System.Data.Common.DbProviderFactories (ProviderName, registered in
 ' the program's app.config) against ConnectionString, which may also be the name of a connection
 ' string or of a setting of the program (e.g. "Jalvelix.My.MySettings.MYSQLCONNSTR").
-' Written from the calls in 002_Jalvelix and 003_CalriFen.
+' Written from the calls in Jalvelix and CalriFen.
 
 Imports System.ComponentModel
 Imports System.Configuration

@@ -1,6 +1,6 @@
 ' Stand-in for Telerik Reporting's Telerik.Reporting.Drawing namespace (units, points, sizes,
 ' margins, styles, style rules and selectors). It only holds what the report classes set; no
-' layout or drawing is done with it. Written from the calls in 002_Jalvelix and 003_CalriFen.
+' layout or drawing is done with it. Written from the calls in Jalvelix and CalriFen.
 
 Namespace Telerik.Reporting.Drawing
 

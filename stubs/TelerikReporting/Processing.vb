@@ -1,7 +1,7 @@
 ' Stand-in for Telerik Reporting's report processing (Telerik.Reporting.Processing.ReportProcessor
 ' and RenderingResult). No layout engine: a report is rendered as a plain text document (its name,
 ' its parameters and the rows its data source gives); printing writes that document to a file
-' beside the program. Written from the calls in 002_Jalvelix and 003_CalriFen.
+' beside the program. Written from the calls in Jalvelix and CalriFen.
 
 Imports System.Drawing.Printing
 Imports System.IO

@@ -1,7 +1,7 @@
 ' Stand-in for Telerik Reporting's report object model (Telerik.Reporting): Report, its sections
 ' and items (TextBox, HtmlTextBox, Panel, PictureBox, Barcode, SubReport), groups, filters,
 ' sortings and report parameters. It holds what the report classes' designer files and the
-' program set; nothing is laid out or drawn. Written from the calls in 002_Jalvelix and 003_CalriFen.
+' program set; nothing is laid out or drawn. Written from the calls in Jalvelix and CalriFen.
 
 Imports System.ComponentModel
 Imports Telerik.Reporting.Drawing

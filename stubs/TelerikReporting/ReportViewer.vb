@@ -1,8 +1,8 @@
 ' Stand-in for Telerik's WinForms report viewer (Telerik.ReportViewer.WinForms.ReportViewer). No
 ' layout engine: given a report source, RefreshReport shows the report's name in a label and, in a
 ' grid, the rows that the report's data source gives (its SqlDataSource's SelectCommand run with
-' the parameters the code set, or the table the code set). Written from the calls in 002_Jalvelix
-' and 003_CalriFen.
+' the parameters the code set, or the table the code set). Written from the calls in Jalvelix
+' and CalriFen.
 
 Imports System.Windows.Forms
 Imports Telerik.Reporting.Processing

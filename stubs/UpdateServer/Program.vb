@@ -1,4 +1,4 @@
-' Stand-in update server for DownUpdate (001): see ProxyServer.vb.
+' Stand-in update server for DownUpdate: see ProxyServer.vb.
 ' Usage: mono UpdateServer.exe PORT FOLDER   (then http_proxy=http://127.0.0.1:PORT for DownUpdate)
 Module Program
     Function Main(args As String()) As Integer

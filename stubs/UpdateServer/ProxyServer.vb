@@ -1,4 +1,4 @@
-' Stand-in for the vendor's update server that DownUpdate (001) downloads the program's files from
+' Stand-in for the vendor's update server that DownUpdate downloads the program's files from
 ' (the URLs in UpdateForm.GetTable). That server can't be had: this is a plain HTTP proxy on 127.0.0.1 that
 ' answers the absolute-URI GET requests a client sends through a proxy ("GET http://host/prg/x HTTP/1.1")
 ' with the file at the URL's path under a local folder, with Content-Length so the download shows progress.

@@ -1,6 +1,6 @@
 Option Compare Text
-' Members that only 003_CalriFen's copy of Funkcionet_Perbashketa holds, merged into the copy that is built
-' (002_Jalvelix's; the other copy is left out of the build, README).
+' Members that only CalriFen's copy of Funkcionet_Perbashketa holds, merged into the copy that is built
+' (Jalvelix's; the other copy is left out of the build, README).
 
 Imports GemBox
 Imports GemBox.Email

@@ -1,7 +1,7 @@
 Module Variables
 
     ' The vendor's register (debt check, licence register): app.config's connection string of this
-    ' name points it at a database on this machine's server (002_Jalvelix/db/vendor.sql).
+    ' name points it at a database on this machine's server (Jalvelix/db/vendor.sql).
     Friend DB_Conn_srv_zalsatec_net_zalsatec As String = Global.System.Configuration.ConfigurationManager.ConnectionStrings("Jalvelix.My.MySettings.DB_Conn_srv_zalsatec_net_zalsatec")?.ConnectionString
 
     ''' <summary>

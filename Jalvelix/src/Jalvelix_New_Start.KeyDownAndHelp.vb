@@ -1,6 +1,6 @@
 Option Compare Text
-' Members that only 003_CalriFen's copy of Jalvelix_New_Start holds, merged into the copy that is built
-' (002_Jalvelix's; the other copy is left out of the build, README).
+' Members that only CalriFen's copy of Jalvelix_New_Start holds, merged into the copy that is built
+' (Jalvelix's; the other copy is left out of the build, README).
 
 Imports MySql.Data.MySqlClient
 
@@ -37,7 +37,7 @@ Partial Public Class Jalvelix_New_Start
         Pomos.Show()
     End Sub
 
-    ' 003's copy wires RadButtonElement1 to the local-copy settings; 002's RadButtonElement1_Click
+    ' CalriFen's copy wires RadButtonElement1 to the local-copy settings; Jalvelix's RadButtonElement1_Click
     ' (Mat_Kalkulacija) is not wired, so this one keeps the name the designer gives a second handler.
     Private Sub RadButtonElement1_Click_1(sender As Object, e As EventArgs) Handles RadButtonElement1.Click
         Dim forma As New Pomos_Settings

@@ -7,13 +7,13 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 port=${DOWNUPDATE_PORT:-18480}
-for p in 001_DownUpdate/src/DownUpdate.vbproj stubs/UpdateServer/UpdateServer.vbproj stubs/JalvelixStandIn/JalvelixStandIn.vbproj; do
+for p in DownUpdate/src/DownUpdate.vbproj stubs/UpdateServer/UpdateServer.vbproj stubs/JalvelixStandIn/JalvelixStandIn.vbproj; do
   dotnet build "$p" -v q -clp:NoSummary -nologo >/dev/null
 done
 tmp=$(mktemp -d)
 served=$tmp/prg
 mkdir -p "$served/sq" "$served/mk" "$served/mk-MK"
-cp 001_DownUpdate/src/bin/Debug/DownUpdate.exe "$served/DownUpdate.exe"
+cp DownUpdate/src/bin/Debug/DownUpdate.exe "$served/DownUpdate.exe"
 cp stubs/JalvelixStandIn/bin/Debug/JalvelixStandIn.exe "$served/Jalvelix.exe"
 for f in mysql.exe newfirma.sql sq/Jalvelix.resources.dll mk/Jalvelix.resources.dll mk-MK/Jalvelix.resources.dll itextsharp.dll; do
   echo "placeholder $f served by the stand-in update server (stubs/UpdateServer)" > "$served/$f"
@@ -23,4 +23,4 @@ server=$!
 trap 'kill $server; rm -rf "$tmp"' EXIT
 sleep 1
 export http_proxy=http://127.0.0.1:$port
-mono 001_DownUpdate/src/bin/Debug/DownUpdate.exe "$@"
+mono DownUpdate/src/bin/Debug/DownUpdate.exe "$@"

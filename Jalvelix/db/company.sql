@@ -1233,7 +1233,7 @@ CREATE TABLE `zaklucen_list_pred` (
   `Zakl_List_Vkup_Pob` double NOT NULL DEFAULT '0'
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8;
 
--- The four stored procedures, from the scripts that Funkcionet_Perbashketa (002, file .4)
+-- The four stored procedures, from the scripts that Funkcionet_Perbashketa (Jalvelix/src/Funkcionet_Perbashketa.DatabaseProcedures.vb)
 -- writes out and runs through mysql.exe (krijo_Proceduren_AddColumnUnlessExists,
 -- krijo_Proceduren_SaldoKonto_sub); the bodies are the code's own.
 DELIMITER //
