@@ -389,14 +389,14 @@ Public Class FinanceTests
                 {"Fin_Bilans_Formulari", Sub(d)
                                              ' the current year's check (UltraButton4): assets against liabilities, then balanced
                                              For Each pasiva In {7800.0, 6800.0}
-                                                 CType(GetM(d, "bs063"), Object).Value = 6800.0
-                                                 CType(GetM(d, "bs111"), Object).Value = pasiva
-                                                 CType(GetM(d, "bu258"), Object).Value = 12.0
+                                                 GetM(d, "bs063").Value = 6800.0
+                                                 GetM(d, "bs111").Value = pasiva
+                                                 GetM(d, "bu258").Value = 12.0
                                                  boxes.Clear()
                                                  CType(GetM(d, "UltraButton4"), Button).PerformClick()
                                                  checks.Add(boxes.ToArray())
                                              Next
-                                             CType(GetM(d, "bu201"), Object).Value = 1500.0
+                                             GetM(d, "bu201").Value = 1500.0
                                              CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              d.Close()
                                          End Sub}}
@@ -439,7 +439,7 @@ Public Class FinanceTests
             Dim shown As Double() = Nothing
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Bilans_Budget_Folmurari", Sub(d)
-                                                shown = {"bs126", "bs162", "tvkupaktiva", "tvkuppas", "trazlika"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
+                                                shown = {"bs126", "bs162", "tvkupaktiva", "tvkuppas", "trazlika"}.Select(Function(n) CDbl(GetM(d, n).Value)).ToArray()
                                                 d.Close()
                                             End Sub}}
             OnUi(Sub()
@@ -477,7 +477,7 @@ Public Class FinanceTests
                      Dim f = Make("Fin_Bilans_form")
                      f.Show() : Application.DoEvents()
                      CType(GetM(f, "UltraButton7"), Button).PerformClick()
-                     If production Then CType(GetM(f, "chk_600"), Object).Checked = True
+                     If production Then GetM(f, "chk_600").Checked = True
                      CallM(f, "btn_prodolzi_Click", Nothing, EventArgs.Empty)
                  End Sub, boxes, dialogs)
         Finally
@@ -506,11 +506,11 @@ Public Class FinanceTests
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_ORG_DB", Sub(d) CType(GetM(d, "UltraButton1"), Button).PerformClick()},
                 {"Fin_Bilans_Org_Formulari", Sub(d)
-                                                 lists = {"SPD_EMRI1", "c612", "c633"}.Select(Function(n) CType(CType(GetM(d, n), Object).DataSource, DataSet).Tables(0).Rows.Count).ToArray()
-                                                 CType(GetM(d, "c612"), Object).Value = "407000"
-                                                 CType(GetM(d, "c633"), Object).Value = "730100"
-                                                 lines = {"pp612", "pp633"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
-                                                 CType(GetM(d, "bu201"), Object).Value = 1000.0
+                                                 lists = {"SPD_EMRI1", "c612", "c633"}.Select(Function(n) CType(GetM(d, n).DataSource, DataSet).Tables(0).Rows.Count).ToArray()
+                                                 GetM(d, "c612").Value = "407000"
+                                                 GetM(d, "c633").Value = "730100"
+                                                 lines = {"pp612", "pp633"}.Select(Function(n) CDbl(GetM(d, n).Value)).ToArray()
+                                                 GetM(d, "bu201").Value = 1000.0
                                                  CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                              End Sub}}
             Dim saldo = YearEnd(conn, "O", boxes, dialogs)
@@ -541,7 +541,7 @@ Public Class FinanceTests
                  "(10, 5, '810000', '" & Today.Year & "-04-01', 'аконтација', 150, 0), (10, 5, '100000', '" & Today.Year & "-04-01', 'аконтација', 0, 150)")
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_ORG_DB", Sub(d)
-                                          CType(GetM(d, "d02"), Object).Value = 1000.0
+                                          GetM(d, "d02").Value = 1000.0
                                           CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                       End Sub},
                 {"Fin_Bilans_Org_Formulari", Sub(d) d.Close()}}
@@ -568,9 +568,9 @@ Public Class FinanceTests
             OnUi(Sub()
                      Dim f = Make("Fin_Bilans_ORG_DB")
                      f.Show() : Application.DoEvents()
-                     CType(GetM(f, "d02"), Object).Value = 100.0
-                     CType(GetM(f, "d27"), Object).Value = 150.0
-                     shown = {"d28", "d31", "d43"}.Select(Function(n) CDbl(CType(GetM(f, n), Object).Value)).ToArray()
+                     GetM(f, "d02").Value = 100.0
+                     GetM(f, "d27").Value = 150.0
+                     shown = {"d28", "d31", "d43"}.Select(Function(n) CDbl(GetM(f, n).Value)).ToArray()
                  End Sub, boxes)
             Assert.Equal({0.0, 0.0, -50.0}, shown)
         Finally
@@ -594,7 +594,7 @@ Public Class FinanceTests
                                               CType(GetM(d, "btn_Prodolzi"), Button).PerformClick()
                                           End Sub},
                 {"Fin_Bilans_DBVP_DB", Sub(d)
-                                           taxForm = CDbl(CType(GetM(d, "d01"), Object).Value) = 400.0
+                                           taxForm = CDbl(GetM(d, "d01").Value) = 400.0
                                            CType(GetM(d, "UltraButton1"), Button).PerformClick()
                                        End Sub},
                 {"Fin_Bilans_Formulari", Sub(d)
@@ -681,7 +681,7 @@ Public Class FinanceTests
             Dim shown As Double() = Nothing
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_TP_PrihodiRashodi", Sub(d)
-                                                     shown = {"d02", "d01", "d07", "d06", "d23", "a01"}.Select(Function(n) CDbl(CType(GetM(d, n), Object).Value)).ToArray()
+                                                     shown = {"d02", "d01", "d07", "d06", "d23", "a01"}.Select(Function(n) CDbl(GetM(d, n).Value)).ToArray()
                                                      d.Close()
                                                  End Sub}}
             Dim saldo = YearEnd(conn, "S", boxes, dialogs)
@@ -874,7 +874,7 @@ Public Class FinanceTests
                                                    k.Close()
                                                End Sub},
                 {"MatEX_Prodazba_Print", Sub(p)
-                                             ledger = CType(GetM(p, "ReportViewer1"), Object).Rows
+                                             ledger = GetM(p, "ReportViewer1").Rows
                                              p.Close()
                                          End Sub}}
             OnUi(Sub()
@@ -933,7 +933,7 @@ Public Class FinanceTests
                                                  s.Close()
                                              End Sub},
                 {"MatEX_Prodazba_Print", Sub(p)
-                                             printed.Add(CType(GetM(p, "ReportViewer1"), Object).Rows.Rows.Count)
+                                             printed.Add(GetM(p, "ReportViewer1").Rows.Rows.Count)
                                              p.Close()
                                          End Sub}}
             OnUi(Sub()
@@ -1020,7 +1020,7 @@ Public Class FinanceTests
             ' the first asset corrected to 6 months: half a year at the same monthly amount
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Osn_Presmetka_browse_Par", Sub(d)
-                                                     CType(GetM(d, "t_Meseci"), Object).Value = 6
+                                                     GetM(d, "t_Meseci").Value = 6
                                                      CallM(d, "t_nabvred_Leave", GetM(d, "t_Meseci"), EventArgs.Empty)
                                                      CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
                                                  End Sub}}
@@ -1115,7 +1115,7 @@ Public Class FinanceTests
                                             CType(GetM(d, "f2"), Control).Text = "130TD"
                                             CallM(d, "Button6_Click", Nothing, EventArgs.Empty)
                                         End If
-                                        fields.Add({CDbl(CType(GetM(d, "a1"), Object).Value), CDbl(CType(GetM(d, "a2"), Object).Value)})
+                                        fields.Add({CDbl(GetM(d, "a1").Value), CDbl(GetM(d, "a2").Value)})
                                         CallM(d, "Button1_Click", Nothing, EventArgs.Empty)
                                         CallM(d, "Button2_Click", Nothing, EventArgs.Empty)
                                     End Sub}}
@@ -1151,9 +1151,9 @@ Public Class FinanceTests
         Dim f = Make("fin_DDV_prijava")
         CType(f, Object).Par_Llojforme = "insert"
         CType(f, Object).Par_Kvartal = "1"
-        CType(GetM(f, "cmb_OD"), Object).Value = New Date(y, 1, 1)
-        CType(GetM(f, "cmb_Do"), Object).Value = New Date(y, 3, 31)
-        CType(GetM(f, "cmb_rok"), Object).Value = New Date(y, 4, 25)
+        GetM(f, "cmb_OD").Value = New Date(y, 1, 1)
+        GetM(f, "cmb_Do").Value = New Date(y, 3, 31)
+        GetM(f, "cmb_rok").Value = New Date(y, 4, 25)
         f.Show() : Application.DoEvents()
         Return f
     End Function
@@ -1174,8 +1174,8 @@ Public Class FinanceTests
                      CType(GetM(f, "f1"), Control).Text = "230TP"
                      CType(GetM(f, "f2"), Control).Text = ""
                      CallM(f, "Refresh_TeDhenat")
-                     a1 = CDbl(CType(GetM(f, "a1"), Object).Value)
-                     a2 = CDbl(CType(GetM(f, "a2"), Object).Value)
+                     a1 = CDbl(GetM(f, "a1").Value)
+                     a2 = CDbl(GetM(f, "a2").Value)
                      f.Close()
                  End Sub, boxes)
             Assert.Equal(181.0, a1)
@@ -1273,8 +1273,8 @@ Public Class FinanceTests
             Dim names As New Queue(Of String)({"Компјутер", "Возило"})
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Kat_OsnSred_Par", Sub(d)
-                                            CType(GetM(d, "t_dataupot"), Object).Value = New Date(Today.Year, 1, 15)
-                                            CType(GetM(d, "t_nabvred"), Object).Value = 1000.0
+                                            GetM(d, "t_dataupot").Value = New Date(Today.Year, 1, 15)
+                                            GetM(d, "t_nabvred").Value = 1000.0
                                             If names.Count = 1 Then CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)
                                             CType(GetM(d, "t_emri"), Control).Text = names.Dequeue()
                                             CallM(d, "BTN_PRODOLZI_Click", Nothing, EventArgs.Empty)

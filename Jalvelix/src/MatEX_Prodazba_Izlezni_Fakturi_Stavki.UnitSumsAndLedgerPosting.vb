@@ -145,7 +145,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     ' Accounts beginning with "120" get cmb_DatumDO as the extra date; every other
                     ' account gets an empty string. Substring(0, 3) throws for an account shorter
                     ' than three characters, and nothing in this method catches it.
-                    If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = CStr("120") Then
+                    If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = "120" Then
 
                         ' idx + 1 is the line sequence number, starting at 1.
                         _Incizo_Nalog_stavka(dt_nalog_Fin_Mat.Rows(idx).Item(6), "Излезна Фактура", dt_nalog_Fin_Mat.Rows(idx).Item(7), dt_nalog_Fin_Mat.Rows(idx).Item(9), (idx + 1), dt_nalog_Fin_Mat.Rows(idx).Item(0), dt_nalog_Fin_Mat.Rows(idx).Item(1), dt_nalog_Fin_Mat.Rows(idx).Item(2), dt_nalog_Fin_Mat.Rows(idx).Item(3), Iznos, Zad_Raz, PrintFID, DatumKniz.Month, DatumKniz.Year, cmb_DatumDO.Value)
@@ -217,7 +217,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 End If
                             End If
 
-                            If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = CStr("120") Then
+                            If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = "120" Then
                                 _Incizo_Nalog_stavka(dt_nalog_Fin_Mat.Rows(idx).Item(6), "Излезна Фактура", dt_nalog_Fin_Mat.Rows(idx).Item(7), dt_nalog_Fin_Mat.Rows(idx).Item(9), (idx + 1), dt_nalog_Fin_Mat.Rows(idx).Item(0), dt_nalog_Fin_Mat.Rows(idx).Item(1), dt_nalog_Fin_Mat.Rows(idx).Item(2), dt_nalog_Fin_Mat.Rows(idx).Item(3), Iznos, Zad_Raz, PrintFID, DatumKniz.Month, DatumKniz.Year, cmb_DatumDO.Value)
                             Else
                                 _Incizo_Nalog_stavka(dt_nalog_Fin_Mat.Rows(idx).Item(6), "Излезна Фактура", dt_nalog_Fin_Mat.Rows(idx).Item(7), dt_nalog_Fin_Mat.Rows(idx).Item(9), (idx + 1), dt_nalog_Fin_Mat.Rows(idx).Item(0), dt_nalog_Fin_Mat.Rows(idx).Item(1), dt_nalog_Fin_Mat.Rows(idx).Item(2), dt_nalog_Fin_Mat.Rows(idx).Item(3), Iznos, Zad_Raz, PrintFID, DatumKniz.Month, DatumKniz.Year, "")
@@ -278,7 +278,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                 End If
                             End If
 
-                            If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = CStr("120") Then
+                            If dt_nalog_Fin_Mat.Rows(idx).Item(1).Substring(0, 3) = "120" Then
 
                                 _Incizo_Nalog_stavka(dt_nalog_Fin_Mat.Rows(idx).Item(6), "Излезна Фактура", dt_nalog_Fin_Mat.Rows(idx).Item(7), dt_nalog_Fin_Mat.Rows(idx).Item(9), (idx + 1), dt_nalog_Fin_Mat.Rows(idx).Item(0), dt_nalog_Fin_Mat.Rows(idx).Item(1), dt_nalog_Fin_Mat.Rows(idx).Item(2), dt_nalog_Fin_Mat.Rows(idx).Item(3), Iznos, Zad_Raz, PrintFID, DatumKniz.Month, DatumKniz.Year, cmb_DatumDO.Value)
                             Else
