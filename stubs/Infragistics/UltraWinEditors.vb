@@ -170,12 +170,12 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Private _numericType As NumericType = NumericType.Integer
         Private _maskInput As String
-        Private _last As Object
+        Private _lastValue As Object
 
         Public Sub New()
             TextAlign = HorizontalAlignment.Right
             Text = "0"
-            _last = Value
+            _lastValue = Value
         End Sub
 
         Public Property NumericType As NumericType
@@ -282,8 +282,8 @@ Namespace Infragistics.Win.UltraWinEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             Dim v = Value
-            Dim same = If(IsDBNull(v) OrElse IsDBNull(_last) OrElse _last Is Nothing, Object.Equals(v, _last), Convert.ToDecimal(v) = Convert.ToDecimal(_last))
-            _last = v
+            Dim same = If(IsDBNull(v) OrElse IsDBNull(_lastValue) OrElse _lastValue Is Nothing, Object.Equals(v, _lastValue), Convert.ToDecimal(v) = Convert.ToDecimal(_lastValue))
+            _lastValue = v
             If Not same Then OnValueChanged(e)
         End Sub
 
