@@ -585,8 +585,8 @@ Namespace Infragistics.Win.UltraWinChart
             For ci = 0 To numCols.Count - 1
                 Dim col = numCols(ci)
                 Dim pts = Enumerable.Range(0, n).Select(Function(i)
-                                                            Dim r = _table.Rows(i)(col)
-                                                            Dim v = If(IsDBNull(r), 0.0, Convert.ToDouble(r))
+                                                            Dim cell = _table.Rows(i)(col)
+                                                            Dim v = If(IsDBNull(cell), 0.0, Convert.ToDouble(cell))
                                                             Return New PointF(area.Left + If(n = 1, area.Width / 2.0F, CSng(i * area.Width / (n - 1))), CSng(area.Bottom - (v - min) / (max - min) * area.Height))
                                                         End Function).ToArray()
                 Using p As New Pen(colors(ci Mod colors.Length), 2)
