@@ -64,8 +64,7 @@ Namespace Telerik.Reporting.Processing
         ''' <summary>The report as a plain text document: title, parameters, then one line per row.</summary>
         Public Shared Function ToText(report As Telerik.Reporting.Report, rows As DataTable) As String
             Dim sb As New StringBuilder()
-            Dim title = If(report Is Nothing, "", report.Name)
-            sb.AppendLine(title)
+            sb.AppendLine(If(report Is Nothing, "", report.Name))
             If report IsNot Nothing Then
                 For Each p In report.ReportParameters
                     sb.AppendLine(p.Name & " = " & Convert.ToString(p.Value))
@@ -91,9 +90,8 @@ Namespace Telerik.Reporting.Processing
         ''' <summary>The report as a plain text document (UTF-8), whatever format is asked for.</summary>
         Public Function RenderReport(format As String, reportSource As Telerik.Reporting.ReportSource, deviceInfo As Hashtable) As RenderingResult
             Dim report = If(reportSource Is Nothing, Nothing, reportSource.Report)
-            Dim text = ReportData.ToText(report, ReportData.GetRows(report))
             Return New RenderingResult With {
-                .DocumentBytes = Encoding.UTF8.GetBytes(text),
+                .DocumentBytes = Encoding.UTF8.GetBytes(ReportData.ToText(report, ReportData.GetRows(report))),
                 .DocumentName = If(report Is Nothing, "", report.Name),
                 .Extension = "txt"}
         End Function
