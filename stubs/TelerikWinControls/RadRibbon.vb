@@ -172,8 +172,8 @@ Namespace Telerik.WinControls.UI
         End Sub
 
         Private Sub FitBox(sender As Object, e As EventArgs)
-            Dim caption = TextRenderer.MeasureText(_box.Text, _box.Font).Width + 16
-            _box.Size = New Size(Math.Max(_flow.Width + 8, caption), _flow.Height + 24)
+            Dim captionWidth = TextRenderer.MeasureText(_box.Text, _box.Font).Width + 16
+            _box.Size = New Size(Math.Max(_flow.Width + 8, captionWidth), _flow.Height + 24)
         End Sub
 
         Friend Overrides Function GetView() As Control
