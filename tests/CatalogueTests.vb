@@ -270,7 +270,7 @@ Public Class CatalogueTests
         CType(GetM(f, "t_id_kooperant"), Control).Text = "7"
     End Sub
 
-    ' Job 44: article groups (RB4). Two groups are saved and read back; one without a name is refused with the message.
+    ' Article groups (RB4). Two groups are saved and read back; one without a name is refused with the message.
     <Fact>
     Public Sub Article_groups_are_saved_and_a_nameless_one_is_refused()
         Dim conn = NewDatabase()
@@ -294,7 +294,7 @@ Public Class CatalogueTests
         Assert.Contains(boxes, Function(b) b.Contains("назив на групата"))
     End Sub
 
-    ' Jobs 44 and 45, the catalogues kept in a grid: VAT rates (RB75), colours (RB121), document kinds (RB8), sales reps
+    ' The catalogues kept in a grid: VAT rates (RB75), colours (RB121), document kinds (RB8), sales reps
     ' (RB148), customer sub-accounts (RB106). Two rows entered are saved and read back as the program's lists read them
     ' (document kinds and sales reps not marked deleted); a row without its required field is refused with the message.
     <Theory>
@@ -326,7 +326,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains(message)))
     End Sub
 
-    ' Job 45: organisational units (RB80). Two units are entered on their card, the list shows them and each is an
+    ' Organisational units (RB80). Two units are entered on their card, the list shows them and each is an
     ' account, where the documents look a unit up; a code that is taken already is refused with the message; Update
     ' changes the chosen unit.
     <Fact>
@@ -503,7 +503,7 @@ Public Class CatalogueTests
         Assert.Contains(boxes, Function(b) b.Contains("нема IP адреса"))
     End Sub
 
-    ' Job 44: a new article on its card (Mat_Kat_art, Нов -> Mat_Kat_Art_NewPar "Insert") is saved with its code, name,
+    ' A new article on its card (Mat_Kat_art, Нов -> Mat_Kat_Art_NewPar "Insert") is saved with its code, name,
     ' unit and VAT rate; a card without a barcode, or with an internal code already taken, is refused with a message.
     <Fact>
     Public Sub A_new_article_is_saved_and_one_without_barcode_is_refused()
@@ -529,7 +529,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("шифра веќе постои")))
     End Sub
 
-    ' Job 44: the pictures of a new article (its picture and a small one) are stored as the PNG they are, ending
+    ' The pictures of a new article (its picture and a small one) are stored as the PNG they are, ending
     ' with its end chunk, without the unused bytes of the stream they were written to.
     <Fact>
     Public Sub A_new_article_stores_its_pictures_as_whole_PNGs()
@@ -562,7 +562,7 @@ Public Class CatalogueTests
         Next
     End Sub
 
-    ' Job 44, boutique edition (Mat_Kat_art, Измени -> Mat_Kat_Art_NewPar_Butik "Update"): an article without a picture
+    ' Articles, boutique edition (Mat_Kat_art, Измени -> Mat_Kat_Art_NewPar_Butik "Update"): an article without a picture
     ' path (NULL) is loaded whole and saved back with its description and weight.
     <Fact>
     Public Sub A_boutique_article_without_a_picture_is_saved_back_with_its_description_and_weight()
@@ -607,7 +607,7 @@ Public Class CatalogueTests
         CallM(f, finish)
     End Sub
 
-    ' Job 44, price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
+    ' The price list (RB74 -> Mat_Kat_art, Штампај -> MatEX_Prodazba_Print "Katalog_Artikli"): the articles the
     ' catalogue lists are printed with their prices; the list's toolbar is not covered by its grids.
     <Fact>
     Public Sub The_price_list_prints_the_listed_articles_with_their_prices()
@@ -628,7 +628,7 @@ Public Class CatalogueTests
         Assert.Equal({"000001|Леб|30", "000002|Кифла|15"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("art_kat_print_art_nrintern")) & "|" & CStr(r("Art_Emri")) & "|" & CDbl(r("art_kat_print_art_ProcenaDDV"))).OrderBy(Function(x) x).ToArray())
     End Sub
 
-    ' Job 44, barcodes (Mat_Kat_art, Bar Code -> Mat_Kat_Art_Barcode): articles are added by code or barcode, an unknown
+    ' Barcodes (Mat_Kat_art, Bar Code -> Mat_Kat_Art_Barcode): articles are added by code or barcode, an unknown
     ' code is refused with the message, and each article prints as many labels as asked.
     <Fact>
     Public Sub Barcode_labels_are_printed_as_many_as_asked_and_an_unknown_code_is_refused()
@@ -658,7 +658,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("999999 не постои")))
     End Sub
 
-    ' Job 44, the articles' list (Mat_Kat_art): a model typed in the list's model column keeps the articles of that
+    ' The articles' list (Mat_Kat_art): a model typed in the list's model column keeps the articles of that
     ' model; the down arrow moves an article down one place, and leaves the last article and the grid's new row below
     ' it where they are.
     <Fact>
@@ -689,7 +689,7 @@ Public Class CatalogueTests
         Assert.Empty(boxes)
     End Sub
 
-    ' Job 44, deleting from the articles' list (Mat_Kat_art, Бриши): an article that no document uses goes; one that a
+    ' Deleting from the articles' list (Mat_Kat_art, Бриши): an article that no document uses goes; one that a
     ' receipt uses stays.
     <Fact>
     Public Sub An_unused_article_is_deleted_and_one_in_a_receipt_is_kept()
@@ -710,7 +710,7 @@ Public Class CatalogueTests
         Assert.Equal("000002", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Art_NrIntern) FROM art")))
     End Sub
 
-    ' Job 44, the articles sent to the fiscal register (Mat_Kat_art, -> Fiscal, register type 7): each price goes with a
+    ' The articles sent to the fiscal register (Mat_Kat_art, -> Fiscal, register type 7): each price goes with a
     ' decimal point and no thousands separator, whatever the regional settings, as the commas part the command's fields.
     <Fact>
     Public Sub Articles_go_to_the_fiscal_register_with_their_prices_in_its_format()
@@ -736,7 +736,7 @@ Public Class CatalogueTests
         Assert.Contains("data=C000000001,1234.50" & Environment.NewLine, lg)
     End Sub
 
-    ' Job 31: an order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
+    ' An order from a customer (MatEX_Naracka, Нов -> MatEX_Poracka_Stavki, kind 000222) is saved line by line
     ' with quantity times price with VAT, and the orders' list shows it with its total.
     <Fact>
     Public Sub A_customer_order_is_saved_and_listed_with_its_total()
@@ -769,7 +769,7 @@ Public Class CatalogueTests
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
     End Sub
 
-    ' Job 31: an order dated in an earlier year (28 December of last year) is numbered with that year, as its number
+    ' An order dated in an earlier year (28 December of last year) is numbered with that year, as its number
     ' counts within the year of its date; a line whose quantity is still 0 gets its unit prices, the customer's discount
     ' taken off.
     <Fact>
@@ -806,7 +806,7 @@ Public Class CatalogueTests
         Assert.Equal("112/" & day.Year & "POR", CStr(Scalar(conn, "SELECT Mat_Isprat_Out_IspBr FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_TipDok = '000222'")))
     End Sub
 
-    ' Job 31: an order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
+    ' An order to a supplier (RB7 -> MatEX_Poracka, Нов -> MatEX_Poracka_Stavki, kind 000333) is priced at the
     ' supplier's prices, saved line by line by its short print (Rpt_Poracka_Od_Klienti), which lists its lines, and the
     ' orders' list shows it; Нов without unit and supplier is refused.
     <Fact>
@@ -838,7 +838,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("организациона единица и партнер")))
     End Sub
 
-    ' Row 31, requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
+    ' Requisitions: a requisition (Mat_trebuvanje_Browse, Нов -> Mat_Trebuvanje_Stavki, kind 000150) is saved
     ' line by line and the requisitions' list shows it with its lines; articles out of stock are warned of.
     <Fact>
     Public Sub A_requisition_is_saved_and_listed()
@@ -883,7 +883,7 @@ Public Class CatalogueTests
         Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
     End Sub
 
-    ' Row 31, requisitions with VAT (Firma_EdbMK 1): an article typed by its name gets its purchase price and the price
+    ' Requisitions with VAT (Firma_EdbMK 1): an article typed by its name gets its purchase price and the price
     ' with VAT at its rate; a code not in the catalogue whose browse is cancelled leaves its line without an article.
     <Fact>
     Public Sub A_requisition_line_takes_the_vat_rate_and_a_cancelled_browse_picks_no_article()
@@ -926,7 +926,7 @@ Public Class CatalogueTests
         Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
     End Sub
 
-    ' Job 45, cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
+    ' Cooperants (RB105 -> Mat_Kat_KooperantKat): two cooperants entered in the list are saved and the purchases
     ' window it opens (Откуп -> Kooperant_main) lists them; one without a name is refused with the message.
     <Fact>
     Public Sub Cooperants_are_saved_and_the_purchases_window_lists_them()
@@ -976,7 +976,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
     End Sub
 
-    ' Row 32, production by quantity (MatEX__Proizvod_Presm_Browse "Kolicina" -> MatEX__Proizvod_Presm_Stavki_Kolicina):
+    ' Production by quantity (MatEX__Proizvod_Presm_Browse "Kolicina" -> MatEX__Proizvod_Presm_Stavki_Kolicina):
     ' the materials used leave their organisational unit at their purchase price, the product comes in with their
     ' value spread over its quantity; a document without materials is refused with the message.
     <Fact>
@@ -1020,7 +1020,7 @@ Public Class CatalogueTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
     End Sub
 
-    ' Row 32, production by quantity: a product line deleted with the Delete key gives its share of the materials'
+    ' Production by quantity: a product line deleted with the Delete key gives its share of the materials'
     ' value back to the lines that stay, though the grid's empty new line is then the current one.
     <Fact>
     Public Sub Production_by_quantity_reprices_the_products_left_after_a_delete()
@@ -1060,7 +1060,7 @@ Public Class CatalogueTests
         Assert.Equal("000041|40|5|200", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_KIznosBezDDV)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'")))
     End Sub
 
-    ' Row 32, production by quantity: an organisational unit that does not exist, typed into the materials grid and
+    ' Production by quantity: an organisational unit that does not exist, typed into the materials grid and
     ' ended with Enter (which the grid, EnterAsTabDataGridView, turns into a move to the next cell), is refused with the message
     ' and its row removed; the form goes on.
     <Fact>
@@ -1088,7 +1088,7 @@ Public Class CatalogueTests
         Assert.Equal({"True|"}, left)
     End Sub
 
-    ' Job 45: a customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
+    ' A customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
     ' customer and the customers' list shows it, not the suppliers'; a card without a name is refused with the message.
     <Fact>
     Public Sub A_customer_is_saved_and_listed_and_a_nameless_one_is_refused()
@@ -1147,7 +1147,7 @@ Public Class CatalogueTests
         Assert.Equal("Маркет", CStr(Scalar(conn, "SELECT Anal_Emri FROM konplan_anal WHERE Anal_konto = '120001'")))
     End Sub
 
-    ' Row 32, production by normative (MatEX__Proizvod_Presm_Browse "Normativ" -> MatEX__Proizvod_Presm_Stavki, kind
+    ' Production by normative (MatEX__Proizvod_Presm_Browse "Normativ" -> MatEX__Proizvod_Presm_Stavki, kind
     ' 633001): the product comes in and the components of its normative go out of their unit in proportion to it.
     <Fact>
     Public Sub Production_by_normative_takes_the_components_out()
@@ -1182,7 +1182,7 @@ Public Class CatalogueTests
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
     End Sub
 
-    ' Row 32, production by normative at plan prices (Prg_Odluka_NabCeni 3): its save gives the product the plan
+    ' Production by normative at plan prices (Prg_Odluka_NabCeni 3): its save gives the product the plan
     ' prices, with VAT at the product's rate.
     <Fact>
     Public Sub Production_by_normative_prices_the_product_at_its_vat_rate()
@@ -1288,7 +1288,7 @@ Public Class CatalogueTests
         Assert.Equal(2, boxes.Where(Function(b) b.Contains("XML EXPORT")).Count())
     End Sub
 
-    ' Row 32, the production print (MatEX__Proizvod_Presm_Stavki_Kolicina, Печати -> MatEX_Prodazba_Print
+    ' The production print (MatEX__Proizvod_Presm_Stavki_Kolicina, Печати -> MatEX_Prodazba_Print
     ' "Proizvok_Kalk_RabNal"): the document is saved and its print lists the products that came in (costing
     ' sub-report, Rpt_Mat_Proizvod_Presmetka) and the materials that went out (work-order sub-report).
     <Fact>

@@ -151,7 +151,7 @@ Public Class FinanceTests
         If failure IsNot Nothing Then Throw New Exception("on the window thread", failure)
     End Sub
 
-    ' Job 1: chart of accounts (RB10). Two analytic accounts are saved and read back; a row without an account
+    ' Chart of accounts (RB10). Two analytic accounts are saved and read back; a row without an account
     ' number is refused with the code's message and nothing of it is written.
     <Fact>
     Public Sub Analytic_accounts_are_saved_and_one_without_a_number_is_refused()
@@ -183,7 +183,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 6: account balances (RB49). The list's query sums the opening balances and the entries of the period per
+    ' Account balances (RB49). The list's query sums the opening balances and the entries of the period per
     ' account; an entry outside the period is left out and the balance is debit less credit. A period that starts
     ' after it ends is refused with the code's message.
     <Fact>
@@ -223,7 +223,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 16: account change (RB115). The postings of one account move to another, the entries and the opening
+    ' Account change (RB115). The postings of one account move to another, the entries and the opening
     ' balances alike; the others stay. A new account that isn't in the chart is refused by the change window with the
     ' code's message, and nothing moves.
     <Fact>
@@ -254,7 +254,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 2 and 17: entry types are saved, a type without its number is refused; a payment order without a payee is
+    ' Entry types are saved, a type without its number is refused; a payment order without a payee is
     ' refused with the code's message.
     <Fact>
     Public Sub Entry_types_are_saved_and_a_payment_order_needs_a_payee()
@@ -289,7 +289,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 17: payment orders (RB67-73). The payer (F_Upis, refused without an account) and two payees (D_Upis), opened
+    ' Payment orders (RB67-73). The payer (F_Upis, refused without an account) and two payees (D_Upis), opened
     ' from the main window's Финансии tab, are saved in Nalozi.ini; PP_10 takes the payer and offers the payees, and each
     ' of two orders takes its payee's account and bank and goes to the print preview; one without an amount is refused.
     <Fact>
@@ -351,7 +351,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12: annual accounts, the checks before the closing entries. The period's postings (fin_bilans) are summed
+    ' Annual accounts, the checks before the closing entries. The period's postings (fin_bilans) are summed
     ' per account for the accounts of a step (cash: 10...), and the posted accounts that the chart lacks are listed.
     <Fact>
     Public Sub Annual_account_checks_sum_the_postings_and_list_accounts_missing_from_the_chart()
@@ -374,7 +374,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12: annual accounts, the statements that the annual-accounts window opens (Fin_Bilans_Formulari). It fills the balance-sheet lines from
+    ' Annual accounts, the statements that the annual-accounts window opens (Fin_Bilans_Formulari). It fills the balance-sheet lines from
     ' the closing sheet's balances (less the write-offs), and Снима АОП stores every line in bilans_bs and the income statement's in bilans_bu.
     <Fact>
     Public Sub Annual_statements_fill_from_the_closing_sheet_and_store_their_lines()
@@ -426,7 +426,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, budget users (RB52 with Firma_Tip "B"): the start window builds the closing sheet of the period and the
+    ' Annual accounts, budget users (RB52 with Firma_Tip "B"): the start window builds the closing sheet of the period and the
     ' budget balance sheet shows its totals per group, assets against liabilities; a reversed period is refused.
     <Fact>
     Public Sub Budget_balance_sheet_shows_the_closing_sheets_totals()
@@ -487,7 +487,7 @@ Public Class FinanceTests
             Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r(0)), Function(r) CDbl(r(1)))
     End Function
 
-    ' Job 12, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
+    ' Annual accounts, organisations (Firma_Tip "O"): the closing entries close class 4 and class 7 into 790 and the surplus
     ' through 800 ... 826 into 296; the profit-tax form (Fin_Bilans_ORG_DB) and the organisations' statements
     ' (Fin_Bilans_Org_Formulari) are saved in dan_bilans, bilans_bu and bilans_pospod. The statements open with the
     ' activities and, on each special-data line, the accounts its label names (407д: 407..., 730д: 730...), whose
@@ -529,7 +529,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, organisations with a profit tax: an advance paid on 810 larger than the year's tax (10% of the
+    ' Annual accounts, organisations with a profit tax: an advance paid on 810 larger than the year's tax (10% of the
     ' 1000 entered on the tax form) is closed, the tax against it and the rest to 170010, and the entries balance.
     <Fact>
     Public Sub Organisations_closing_entries_close_an_advance_larger_than_the_tax()
@@ -554,7 +554,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, organisations, on a loss: the profit-tax form's tax base (AOP 28, AOP 01 - AOP 27 >= 0) stays at 0 and
+    ' Annual accounts, organisations, on a loss: the profit-tax form's tax base (AOP 28, AOP 01 - AOP 27 >= 0) stays at 0 and
     ' no tax is computed; the loss goes to the tax credit line (AOP 43) alone.
     <Fact>
     Public Sub Organisations_profit_tax_form_takes_no_tax_on_a_loss()
@@ -579,7 +579,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, companies (Firma_Tip "F"): the closing entries close class 4 through 491 into 700 and class 7 into 800;
+    ' Annual accounts, companies (Firma_Tip "F"): the closing entries close class 4 through 491 into 700 and class 7 into 800;
     ' the profit-tax form (Fin_Bilans_DBVP_DB, chosen in Fin_Bilans_DBVPDB_par) takes its 10% of the profit, which the
     ' entries book on 233 with the rest of the profit on 951, and the statements that follow are saved.
     <Fact>
@@ -615,7 +615,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, companies with production (chk_600): class 4 goes through 600 to the 630 accounts, and the balances of
+    ' Annual accounts, companies with production (chk_600): class 4 goes through 600 to the 630 accounts, and the balances of
     ' all of them close against 700000, so the closing entries balance.
     <Fact>
     Public Sub Production_companies_close_every_630_account_into_700()
@@ -641,7 +641,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, companies: the user who leaves the review of the closing entries without saving stops the closing, and
+    ' Annual accounts, companies: the user who leaves the review of the closing entries without saving stops the closing, and
     ' no statements follow, also where the closing ends with them (Prg_Fin_Zavrshna 0).
     <Fact>
     Public Sub Leaving_the_review_of_the_closing_entries_opens_no_statements()
@@ -670,7 +670,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 12, small companies (Firma_Tip "S"): the closing entries book the profit on 951 (the account the closing
+    ' Annual accounts, small companies (Firma_Tip "S"): the closing entries book the profit on 951 (the account the closing
     ' adds to the chart, or the review would drop its line) and the income-expense form shows the period's income,
     ' expenses and profit from the closing sheet.
     <Fact>
@@ -730,7 +730,7 @@ Public Class FinanceTests
         If dolzi > 0 Then Typed(f, row, 5, 0.0) : Typed(f, row, 4, dolzi) Else Typed(f, row, 4, 0.0) : Typed(f, row, 5, pobaruva)
     End Sub
 
-    ' Jobs 3, 4 and 5: journal entries. Two entries are entered through the new-entry form; the second is first
+    ' Journal entries. Two entries are entered through the new-entry form; the second is first
     ' saved with a line without description, which the code refuses, and is then saved unbalanced: the list of
     ' unbalanced entries shows it. Corrected through the correction form, it leaves the list; the first entry is
     ' corrected too.
@@ -808,7 +808,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 3 with debit and credit kept side by side (Prg_Opt_FinStavki_DolziPobaruva 1): a line with equal debit and
+    ' Journal entries with debit and credit kept side by side (Prg_Opt_FinStavki_DolziPobaruva 1): a line with equal debit and
     ' credit is stored with its own amount, not the amount of the line above.
     <Fact>
     Public Sub A_two_sided_line_with_equal_debit_and_credit_stores_its_own_amount()
@@ -853,7 +853,7 @@ Public Class FinanceTests
         End Using
     End Sub
 
-    ' Jobs 7 and 8: the account card lists the opening balance and the postings of one account with the running
+    ' The account card lists the opening balance and the postings of one account with the running
     ' balance; the general ledger lists the postings of the period. A card without an account number and a ledger
     ' whose period starts after it ends are refused with the code's messages.
     <Fact>
@@ -905,7 +905,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Jobs 9 and 11: the closing sheet sums the opening balances and the postings per account into zaklucen_list and
+    ' The closing sheet sums the opening balances and the postings per account into zaklucen_list and
     ' lists them, and each of its views prints the listed rows (RadMenuItem3); the year-end carry-over writes the
     ' balances of the balance-sheet accounts (two here) into the next year's database as its opening balances (the
     ' income account stays). A reversed period and a carry-over without the new year's database are refused with the
@@ -971,7 +971,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 10: opening balances are typed in their list and saved; an unbalanced list is refused with the code's
+    ' Opening balances are typed in their list and saved; an unbalanced list is refused with the code's
     ' message and writes nothing.
     <Fact>
     Public Sub Opening_balances_are_saved_and_an_unbalanced_list_refused()
@@ -1005,7 +1005,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 13: depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
+    ' Depreciation of the year. Each fixed asset in use by the year is written off at its rate over 12 months
     ' from its current value (cost plus revaluation less what earlier years wrote off: last year's figure, else the
     ' card's total, not its year), in whole amounts; an asset put in use in a later year is left out.
     <Fact>
@@ -1051,7 +1051,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 15: foreign-currency bank statements. Each line is valued in denars at the document's and at the bank's rate;
+    ' Foreign-currency bank statements. Each line is valued in denars at the document's and at the bank's rate;
     ' the difference is the exchange difference and the bank's fee is valued at the bank's rate. Two statements are
     ' saved and listed; a line without the bank's rate is refused with the code's message.
     <Fact>
@@ -1093,7 +1093,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 14: the VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
+    ' The VAT return of a quarter takes each field from its formula (fin_formula, For_TIP 'DDV': an account
     ' and the part of the closing sheet, e.g. "230TP" the credit of the period on 230...) over the quarter's
     ' postings, and is saved and listed. The formulas are set in the first return's editor (Button6), which stores
     ' them in the rows the schema ships, and the second return reads them from there. The first return's check
@@ -1208,7 +1208,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 16b: account conversion (RB115). Each row of the grid moves an old account's postings to its new account;
+    ' Account conversion (RB115). Each row of the grid moves an old account's postings to its new account;
     ' a row whose new account isn't in the chart is refused before anything moves.
     <Fact>
     Public Sub An_account_conversion_moves_each_row_and_refuses_an_account_outside_the_chart()
@@ -1238,7 +1238,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 4b: the correction form refuses an entry type and number that has no lines, and opens nothing.
+    ' The correction form refuses an entry type and number that has no lines, and opens nothing.
     <Fact>
     Public Sub The_correction_form_refuses_an_entry_that_does_not_exist()
         Dim conn = NewDatabase()
@@ -1262,7 +1262,7 @@ Public Class FinanceTests
         End Try
     End Sub
 
-    ' Job 18: fixed assets (RB98/RB147). Two assets are entered through the list's "new" window and listed; one
+    ' Fixed assets (RB98/RB147). Two assets are entered through the list's "new" window and listed; one
     ' without a name is refused with the code's message and the window stays open until it has one.
     <Fact>
     Public Sub Fixed_assets_are_entered_and_listed_and_one_without_a_name_is_refused()

@@ -191,7 +191,7 @@ Public Class StockJobsTests
         Next
     End Sub
 
-    ' Jobs 19-21, 23, 24, 33-37 start from the main window: each stock button's handler opens its job's window (in the
+    ' The stock windows start from the main window: each stock button's handler opens its window (in the
     ' KNIG edition the calculation button opens Mat_Kalkulacija and RB96 the cost invoices).
     <Fact>
     Public Sub The_main_windows_stock_buttons_open_their_jobs_windows()
@@ -233,7 +233,7 @@ Public Class StockJobsTests
         Assert.True(Not boxes.Any(Function(b) b.Contains("Exception")), String.Join(" // ", boxes))
     End Sub
 
-    ' Job 36: material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
+    ' Material card (RB30). The article's movements at the sales point (receipts in, an invoice and a till sale
     ' out) come in date order with the quantity and value balances after each, for the article picked from the list; an
     ' article not chosen is refused.
     <Fact>
@@ -274,7 +274,7 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(b) b.Contains("Провберете ги полињата")))
     End Sub
 
-    ' Job 36, the material card's print in both languages (Prg_Print_Jazik MKSQ), with the value columns and without
+    ' The material card's print in both languages (Prg_Print_Jazik MKSQ), with the value columns and without
     ' them (Prg_Fin_Nalozi 1 and 0): the output total is captioned as the output total.
     <Fact>
     Public Sub Material_cards_bilingual_print_captions_the_output_total()
@@ -311,7 +311,7 @@ Public Class StockJobsTests
         Assert.Equal(Enumerable.Repeat("Вкупно Влез / Gjith. Hyrje | Вкупно Излез / Gjith. Dalje", 2), captions)
     End Sub
 
-    ' Job 21: foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
+    ' Foreign-currency purchase calculation (RB22). Two lines in euros are turned into denars at the rate, the
     ' customs and the costs are spread by value and the lines and the document are saved, listed and printed; a line
     ' without a quantity is refused with the message.
     <Fact>
@@ -376,7 +376,7 @@ Public Class StockJobsTests
         Assert.Equal("EUR", CStr(Scalar(conn, "SELECT Mat_FinDok_DevValuta FROM mat_findok WHERE Mat_FinDok_TipDok = '000007'")))
     End Sub
 
-    ' Job 21, the calculations list (RB22): the costing of the list's first row is printed from its menu item, and the
+    ' The foreign-currency purchase calculations' list (RB22): the costing of the list's first row is printed from its menu item, and the
     ' equipment picker offers the 013 accounts with the 010-012 ones.
     <Fact>
     Public Sub Foreign_currency_calculations_list_prints_its_first_row_and_offers_the_013_equipment_accounts()
@@ -405,7 +405,7 @@ Public Class StockJobsTests
         Assert.True(pecaten = "D1", String.Join(" // ", boxes))
     End Sub
 
-    ' Jobs 23 and 24: goods receipts (RB128) and cost invoices (LBFin 14). The receipts list shows one row per
+    ' Goods receipts (RB128) and cost invoices (LBFin 14). The receipts list shows one row per
     ' document with its total; the cost invoices list shows the cost documents of the period and not the others; a
     ' receipt header without its fields is refused with the message.
     <Fact>
@@ -441,7 +441,7 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
-    ' Job 23, a receipt opened again from the list: its header shows the stored document type (one of the 500000
+    ' A receipt opened again from the list: its header shows the stored document type (one of the 500000
     ' accounts), not the 000005 that a new receipt starts with.
     <Fact>
     Public Sub A_receipt_opened_again_keeps_its_document_type()
@@ -463,7 +463,7 @@ Public Class StockJobsTests
         Assert.True("5000001" = CStr(tip), CStr(tip) & " // " & String.Join(" // ", boxes))
     End Sub
 
-    ' Job 23, a receipt line whose quantity is typed as 0, then its price with VAT: the net unit price follows the
+    ' A receipt line whose quantity is typed as 0, then its price with VAT: the net unit price follows the
     ' prices (no discount here), not 0 / 0.
     <Fact>
     Public Sub A_receipt_line_of_quantity_zero_keeps_its_net_unit_price()
@@ -493,7 +493,7 @@ Public Class StockJobsTests
         Assert.True({50.0, 50.0, 118.0}.SequenceEqual(neto.Select(Function(x) CDbl(x))), String.Join(" ", neto) & " // " & String.Join(" // ", boxes))
     End Sub
 
-    ' Job 23 in the KNIG edition (Mat_Vlezni_Priemnici_Par, a VAT-registered company): a receipt header at a 660 account
+    ' Goods receipts in the KNIG edition (Mat_Vlezni_Priemnici_Par, a VAT-registered company): a receipt header at a 660 account
     ' with all four 669 parts, once from a supplier outside VAT (no bases) and once with an 18% base, is posted as a
     ' balanced journal entry, the 660 cost and 669000 taking the same 669 parts.
     <Fact>
@@ -534,7 +534,7 @@ Public Class StockJobsTests
         Assert.Equal(106.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = '669000'")))
     End Sub
 
-    ' Job 23 in the KNIG edition (LBFin 13, Mat_Vlezni_Priemnici_Browse -> _Par -> Mat_Vlezni_Priemnici_Stavki), a receipt
+    ' Goods receipts in the KNIG edition (LBFin 13, Mat_Vlezni_Priemnici_Browse -> _Par -> Mat_Vlezni_Priemnici_Stavki), a receipt
     ' of a 660 shop with transport costs and plan prices (Prg_Odluka_NabCeni 3): a first line whose article has no price
     ' yet costs 0, not 0 / 0; the plan differences are amount less plan; the line's VAT under the grid is the unit VAT;
     ' and a plan price typed on one line leaves the other line's VAT rate as it was.
@@ -585,7 +585,7 @@ Public Class StockJobsTests
                     String.Join(" ", seen) & " // " & String.Join(" // ", boxes))
     End Sub
 
-    ' Job 19: incoming goods calculation (RB20). The calculations of the period are listed one row per document with
+    ' Incoming goods calculation (RB20). The calculations of the period are listed one row per document with
     ' their totals; a calculation header without a supplier is refused with the message.
     <Fact>
     Public Sub Calculations_are_listed_and_a_header_without_supplier_is_refused()
@@ -618,7 +618,7 @@ Public Class StockJobsTests
         Assert.Contains(boxes, Function(x) x.Contains("Провберете ги полињата"))
     End Sub
 
-    ' Job 19, paying a calculation from the list (UltraButton1 -> MatEX_Financii_Blagajna_Par): the payment saved in the
+    ' Paying a calculation from the list (UltraButton1 -> MatEX_Financii_Blagajna_Par): the payment saved in the
     ' cash dialog replaces the document's earlier payment and marks it paid; a dialog closed without an amount leaves
     ' the earlier payment as it was.
     <Fact>
@@ -653,7 +653,7 @@ Public Class StockJobsTests
         Assert.Equal(118.0, CDbl(Scalar(conn, "SELECT SUM(MatProm_Pobaruva) FROM mat_promet WHERE MatProm_FID = 'P1'")))
     End Sub
 
-    ' Job 35: stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
+    ' Stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
     ' print lists the same rows.
     <Fact>
     Public Sub Stock_report_gives_what_came_in_less_what_went_out()
@@ -695,7 +695,7 @@ Public Class StockJobsTests
         Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
     End Sub
 
-    ' Job 35: the stock report beside the customers' orders (kind 000333). An article stocked at two sales points gets
+    ' The stock report beside the customers' orders (kind 000333). An article stocked at two sales points gets
     ' its ordered quantity on both rows, an ordered article without stock is added with its order, and the column,
     ' hidden for a period without orders, shows again for a period with orders.
     <Fact>
@@ -732,7 +732,7 @@ Public Class StockJobsTests
         Assert.Empty(boxes)
     End Sub
 
-    ' Job 19: incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
+    ' Incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
     ' by its code comes in with its prices; with a quantity and a purchase price the calculation is saved with its number
     ' and read back by the list.
     <Fact>
@@ -772,7 +772,7 @@ Public Class StockJobsTests
         Assert.Equal("500 / 1000", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_Knig_ETnabvredSoDDV), ' / ', ROUND(Mat_Knig_ETprodvredsoDDV)) FROM mat_knig_etu")))
     End Sub
 
-    ' Job 19, its prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists
+    ' The incoming goods calculation's prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists
     ' its lines and the label print (MatEX_Prodazba_Print "TiketS") lists the labels of its articles with their prices.
     <Fact>
     Public Sub A_calculation_prints_its_lines_and_the_labels_of_its_articles()
@@ -823,7 +823,7 @@ Public Class StockJobsTests
         Assert.Equal(prices.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r(0))).ToArray(), labels.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("ArtTik_Cmimi"))).ToArray())
     End Sub
 
-    ' Job 19, a line given away (its money discount, column 8, equal to its price): the line costs 0, its margin percent
+    ' The incoming goods calculation, a line given away (its money discount, column 8, equal to its price): the line costs 0, its margin percent
     ' is its net sale price as in the calculation's other steps, and the calculation is saved.
     <Fact>
     Public Sub A_calculation_with_a_line_discounted_to_nothing_is_saved()
@@ -853,7 +853,7 @@ Public Class StockJobsTests
         Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
     End Sub
 
-    ' Job 19's print with subanalytics kept (Prg_Fin_Subanalitika 1): the calculation's print still lists its lines with
+    ' The incoming goods calculation's print with subanalytics kept (Prg_Fin_Subanalitika 1): the calculation's print still lists its lines with
     ' the supplier's account.
     <Fact>
     Public Sub A_calculation_prints_its_lines_with_subanalytics_kept()
@@ -893,7 +893,7 @@ Public Class StockJobsTests
         Assert.Equal("000011 / 300-1", CStr(kalk.Rows(0)("Mat_ST_IN_Sifra")) & " / " & CStr(kalk.Rows(0)("Klient_ZiroLlog1")))
     End Sub
 
-    ' Job 19 for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
+    ' The incoming goods calculation for a VAT-registered company buying from a supplier outside VAT (Par_DobDDV 0): the line's price is taken
     ' as it stands and stays so however often the line is recalculated (its quantity typed again), and it is saved so.
     <Fact>
     Public Sub A_calculation_from_a_supplier_outside_VAT_keeps_its_price_through_recalculation()
@@ -962,7 +962,7 @@ Public Class StockJobsTests
         edit.Invoke(f, {g, New DataGridViewCellEventArgs(column, row)})
     End Sub
 
-    ' Job 19 in the KNIG edition (Mat_Kalkulacija → Mat_VlezniFakt_Par → Mat_VlezniFakt_Stavki_663660), a VAT-registered
+    ' The incoming goods calculation in the KNIG edition (Mat_Kalkulacija → Mat_VlezniFakt_Par → Mat_VlezniFakt_Stavki_663660), a VAT-registered
     ' company: a line discounted by 10 % whose price with VAT is typed (118), and a line discounted by 20 in money, keep
     ' their unit price with VAT equal to the discounted net unit price and its VAT (106.2 and 112.1; they were 108 and 113),
     ' and are saved so.
@@ -1003,7 +1003,7 @@ Public Class StockJobsTests
         Assert.Equal(106.2, CDbl(saved.Rows(0)(0)), 3)
     End Sub
 
-    ' Job 19 in the KNIG edition, with and without VAT (Firma_EdbMK 1 and 0): an invoice whose second line cannot be
+    ' The incoming goods calculation in the KNIG edition, with and without VAT (Firma_EdbMK 1 and 0): an invoice whose second line cannot be
     ' written (its quantity erased) is not saved in part, new or edited: a new one's first line is removed again and it
     ' gets no financial document (it was saved with one line and its document), and an edited one keeps its old lines
     ' and document (they were deleted first, and it was saved with one line).
@@ -1044,7 +1044,7 @@ Public Class StockJobsTests
         Assert.Equal(String.Join(",", fids), CStr(Scalar(conn, "SELECT GROUP_CONCAT(Mat_FinDok_FID ORDER BY Mat_FinDok_ID) FROM mat_findok")))
     End Sub
 
-    ' Job 19 in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
+    ' The incoming goods calculation in the KON edition, where the code column is hidden: an article ID typed into the package column (32) is
     ' looked up as the article, not taken for a package, and the line is saved with it.
     <Fact>
     Public Sub A_KON_calculation_takes_an_article_ID_typed_into_the_package_column()
@@ -1084,7 +1084,7 @@ Public Class StockJobsTests
         Assert.Equal(3.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
     End Sub
 
-    ' Job 19 in the KNIG edition, the calculation's lines (Mat_VlezniFakt_Stavki_663660, as Mat_VlezniFakt_Par opens it) at
+    ' The incoming goods calculation in the KNIG edition, the calculation's lines (Mat_VlezniFakt_Stavki_663660, as Mat_VlezniFakt_Par opens it) at
     ' a company outside VAT (Firma_EdbMK 0) with a VAT rate typed on the line: a line discounted 10 % gives its unit
     ' price and amount with VAT as the net ones plus the VAT beside them, whether the discount (a 663 place) or the
     ' price (a 660 place) is typed last (the net discount was taken off the gross: 54, not 45 + 8.1).
@@ -1128,7 +1128,7 @@ Public Class StockJobsTests
         Next
     End Sub
 
-    ' Job 19's KNIG header (Mat_VlezniFakt_Par, as Mat_Kalkulacija's New opens it) when its database cannot be reached: each
+    ' The incoming goods calculation's KNIG header (Mat_VlezniFakt_Par, as Mat_Kalkulacija's New opens it) when its database cannot be reached: each
     ' picker's load error is shown and the window still opens, its pickers empty (the pickers were set up on a DataSet
     ' without a table, and the index error ended the window's load).
     <Fact>
@@ -1152,7 +1152,7 @@ Public Class StockJobsTests
         Assert.Equal(3, errors)
     End Sub
 
-    ' Job 24: incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
+    ' Incoming cost invoices (LBFin 14). A cost invoice entered on its header is saved with its number and
     ' amounts and the cost invoices list shows it; one without a supplier is refused with the message.
     <Fact>
     Public Sub A_cost_invoice_is_saved_and_listed_and_one_without_supplier_is_refused()
@@ -1283,7 +1283,7 @@ Public Class StockJobsTests
         Assert.Equal(53.1, Math.Round(CDbl(lines(2)(10)), 2))
     End Sub
 
-    ' Job 20: return to supplier (LBMat 15: MatEX_PLT_Browse of 663201, New → MatEX_PLT_Par → MatEX_PLT_Stavki). The
+    ' Return to supplier (LBMat 15: MatEX_PLT_Browse of 663201, New → MatEX_PLT_Par → MatEX_PLT_Stavki). The
     ' return's lines go to mat_stavki_in with their signs turned, so the stock falls; the list shows it, Change reopens
     ' it with the quantities as typed, and its print saves it again (signs kept) and lists its lines. The material card
     ' gives the article's balance after the calculation and after the return, in quantity and value. (A window that an
@@ -1359,7 +1359,7 @@ Public Class StockJobsTests
         Assert.Equal({500.0, 350.0}, card.Select(Function(r) CDbl(r(12))).ToArray())
     End Sub
 
-    ' Job 20, the print of a return to a supplier kept by its sub-account (MatEX_Prodazba_Print "PovratnicaDob", as the
+    ' The print of a return to a supplier kept by its sub-account (MatEX_Prodazba_Print "PovratnicaDob", as the
     ' SPLT return prints it): the supplier's address and place come from the customer row of that sub-account.
     <Fact>
     Public Sub A_returns_print_gives_the_address_of_a_supplier_kept_by_its_sub_account()
@@ -1383,7 +1383,7 @@ Public Class StockJobsTests
         Assert.Equal({"Партизанска", "Скопје"}, {pecaten.Rows(0)("DobavuvacAdresa").ToString(), pecaten.Rows(0)("DobavuvacMesto").ToString()})
     End Sub
 
-    ' Job 20, the return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
+    ' The return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
     ' total shows no box and, at account 660, its sale price in column 19 and its sale total in column 20; the margin
     ' percent of a line without a purchase price is 0, not the line's before; the return with a discount is posted
     ' as a balanced journal entry.
@@ -1441,7 +1441,7 @@ Public Class StockJobsTests
         Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
     End Sub
 
-    ' Job 34: stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
+    ' Stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts
     ' one row per document with the counted less the booked quantity; a stocktaking list asked without a sales point is refused.
     <Fact>
     Public Sub Stocktaking_lines_and_control_counts_are_listed()
@@ -1481,7 +1481,7 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(x) x.Contains("Провберете ги полињата")))
     End Sub
 
-    ' Job 23: goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
+    ' Goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
     ' An article typed by its code and a quantity are saved as a receipt of the warehouse, its print (Btn_Print) lists the
     ' line and the receipts list shows it.
     <Fact>
@@ -1537,7 +1537,7 @@ Public Class StockJobsTests
         Assert.DoesNotContain("query box", boxes)
     End Sub
 
-    ' Job 23, the KNIG edition's receipt lines (Mat_Vlezni_Priemnici_Par → Mat_Vlezni_Priemnici_Stavki): a line whose cost
+    ' The KNIG edition's receipt lines (Mat_Vlezni_Priemnici_Par → Mat_Vlezni_Priemnici_Stavki): a line whose cost
     ' cell the user emptied cannot be saved; a new receipt then leaves no lines, document or journal entries behind, and
     ' a stored receipt saved again keeps its lines, document and journal entries instead of losing them to a rebuilt one.
     <Fact>
@@ -1577,7 +1577,7 @@ Public Class StockJobsTests
         Assert.Equal("F7 F7", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Fin_Stav_pershkrim SEPARATOR ' ') FROM fin_stav")))
     End Sub
 
-    ' Job 23, a KNIG receipt paid in cash, with and without separate VAT lines (Firma_EdbMK 1 and 0): the supplier's
+    ' A KNIG receipt paid in cash, with and without separate VAT lines (Firma_EdbMK 1 and 0): the supplier's
     ' debit that settles it carries the partner analytic of its credit, so the supplier's balance under it is closed.
     <Fact>
     Public Sub A_KNIG_cash_receipt_settles_the_supplier_under_its_analytic()
