@@ -168,7 +168,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 41, cash book (RB136): a receipt and a payout saved through MatEX_Financii_Blagajna_Par are
+    ' Cash book (RB136): a receipt and a payout saved through MatEX_Financii_Blagajna_Par are
     ' listed by MatEX_Financii_Blagajna_Browse with the balance; an amount of 0 is refused with the
     ' code's message and saves nothing.
     <Fact>
@@ -211,7 +211,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 41, supplier payments (RB139): two payments entered from the supplier list's New button are
+    ' Supplier payments (RB139): two payments entered from the supplier list's New button are
     ' saved for the supplier and listed there with their total, while a customer's entry is not; one
     ' entered without a supplier is refused with the code's message.
     <Fact>
@@ -261,7 +261,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 41, giro account (RB137): the giro list shows the entries paid through the bank only; an
+    ' Giro account (RB137): the giro list shows the entries paid through the bank only; an
     ' inflow entered from its New button without a partner is refused with the code's message.
     <Fact>
     Public Sub GiroAccountListsOnlyBankEntries()
@@ -293,7 +293,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 41, customer payments (RB138): each of two payments saved through MatEX_Financii_Kupuvaci_Par
+    ' Customer payments (RB138): each of two payments saved through MatEX_Financii_Kupuvaci_Par
     ' is a credit of the customer under the invoice type, and its amount is handed back. The list's
     ' chart of the chosen customer sums its own payments only, not another customer's at the outlet.
     <Fact>
@@ -332,7 +332,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 40, customer card (RB87): the opening balance of what came before the period, then the
+    ' Customer card (RB87): the opening balance of what came before the period, then the
     ' period's entries with the running balance; the cash-book rows stay out. Printed with no client
     ' chosen, it is refused with the code's message.
     <Fact>
@@ -361,7 +361,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 39, turnover report (RB124): the period's invoice lines summed per article, a foreign
+    ' Turnover report (RB124): the period's invoice lines summed per article, a foreign
     ' invoice's at its value in denars; one article group takes its articles by their code; printed
     ' with no start date, it is refused with the code's message.
     <Fact>
@@ -394,7 +394,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 38, daily turnover (RB31): the day's two invoices as mat_promet holds them, with the total.
+    ' Daily turnover (RB31): the day's two invoices as mat_promet holds them, with the total.
     <Fact>
     Public Sub DailyTurnoverListsTheDaysInvoices()
         Dim fid = "SalesDn" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -413,7 +413,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 30, waybills (RB133): two lines saved through MatEX__Tovarni_List_Par, listed as one
+    ' Waybills (RB133): two lines saved through MatEX__Tovarni_List_Par, listed as one
     ' waybill; a waybill without a carrier is refused with the code's message.
     <Fact>
     Public Sub WaybillSavesItsLinesAndNeedsACarrier()
@@ -458,7 +458,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 22, 28, 29, 30 and 42 (RB130, RB145, RB127, RB112, RB143): the document lists show the
+    ' The document lists (RB130, RB145, RB127, RB112, RB143) show the
     ' documents of their own type only, one row per document with its totals. The header that the
     ' New button of the foreign-currency, returns and shipping lists opens refuses to go on without a
     ' customer, with the code's message.
@@ -506,7 +506,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 27 and 31 (RB18, RB95): pro-formas and work orders, listed from the delivery-note lines of
+    ' Pro-formas and work orders (RB18, RB95), listed from the delivery-note lines of
     ' their own type, one row per document (two here) with its total.
     <Theory>
     <InlineData("000111")>
@@ -534,7 +534,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 30, carriers (RB134): two carriers typed into the list are saved; one without a name is
+    ' Carriers (RB134): two carriers typed into the list are saved; one without a name is
     ' refused with the code's message.
     <Fact>
     Public Sub CarriersAreSavedWithTheirName()
@@ -559,7 +559,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16): the invoice header opened as the invoice list opens it for a
+    ' Outgoing invoice (RB16): the invoice header opened as the invoice list opens it for a
     ' new invoice numbers it after the unit's last invoice and dates its due date by the term; its
     ' Cancel button closes it.
     <Fact>
@@ -583,7 +583,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16), from the point of sale: the invoice header opened as the POS window
+    ' Outgoing invoice (RB16), from the point of sale: the invoice header opened as the POS window
     ' opens it takes a cleared payment term as none, so the invoice falls due on its date.
     <Fact>
     Public Sub InvoiceHeaderFromThePosTakesAClearedTerm()
@@ -634,7 +634,7 @@ Public Class SalesTests
         Return f
     End Function
 
-    ' Job 26, delivery note (RB17): the header opened as the delivery-note list opens it for a new
+    ' Delivery note (RB17): the header opened as the delivery-note list opens it for a new
     ' note numbers it after the unit's last note and marks its number as a delivery note.
     <Fact>
     Public Sub NewDeliveryNoteHeaderIsNumbered()
@@ -673,7 +673,7 @@ Public Class SalesTests
         f.Matematika_DDVMK_4(0)
     End Sub
 
-    ' Job 25, outgoing invoice (RB16): lines entered in the invoice form are saved under one document
+    ' Outgoing invoice (RB16): lines entered in the invoice form are saved under one document
     ' with their amounts, and the invoice list shows the document with its total.
     <Fact>
     Public Sub InvoiceIsSavedAndListed()
@@ -730,7 +730,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, the invoice list (RB16): its grid menu's "release changes" item, chosen on a list without
+    ' The invoice list (RB16): its grid menu's "release changes" item, chosen on a list without
     ' documents, does nothing.
     <Fact>
     Public Sub InvoiceListReleasesNothingWhenEmpty()
@@ -747,7 +747,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 25, outgoing invoice (RB16), and the customer's return (RB127): a company outside the VAT system
+    ' Outgoing invoice (RB16), and the customer's return (RB127): a company outside the VAT system
     ' (Firma_EdbMK 0) prints the document's base in the 18 % row with no VAT, and that row is shown.
     <Theory>
     <InlineData("Faktura")>
@@ -780,7 +780,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16), posted by a VAT firm that keeps ledger orders: an invoice of a 660
+    ' Outgoing invoice (RB16), posted by a VAT firm that keeps ledger orders: an invoice of a 660
     ' sales point credits its 18 % goods to 741018, and its financial document names that account.
     <Fact>
     Public Sub InvoiceOf660SalesPointNamesTheAccountItIsPostedTo()
@@ -848,7 +848,7 @@ Public Class SalesTests
                     End Sub)
     End Function
 
-    ' Job 25, outgoing invoice, posted through the posting dialog: goods of a 660 sales point at 0 % are
+    ' Outgoing invoice, posted through the posting dialog: goods of a 660 sales point at 0 % are
     ' credited to the sales point as they are debited to 701000, so the order balances.
     <Fact>
     Public Sub PostingDialogBalancesZeroRateGoodsOfA660SalesPoint()
@@ -865,7 +865,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25: the storno of an invoice of services alone, whose sales point is set as the invoice form
+    ' The storno of an invoice of services alone, whose sales point is set as the invoice form
     ' sets it, reverses the service's revenue, VAT and debt.
     <Fact>
     Public Sub PostingDialogReversesAServiceInvoiceThroughItsServiceAccounts()
@@ -885,7 +885,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25: a goods invoice sent on without a sales point is refused before the invoice's earlier
+    ' A goods invoice sent on without a sales point is refused before the invoice's earlier
     ' posting is removed.
     <Fact>
     Public Sub PostingDialogWithoutASalesPointKeepsTheEarlierPosting()
@@ -900,7 +900,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' Outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
     ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
     <Fact>
     Public Sub ServiceInvoiceOfSeveralWorkUnitsPostsItsVat()
@@ -945,7 +945,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
+    ' Outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
     ' the sums of the work unit's lines keep their decimals until the posting rounds them, so a piece at
     ' 2.95 with VAT posts its 2.50 as 3 and the order balances.
     <Fact>
@@ -1023,7 +1023,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice of the bookkeeping edition: an export invoice (customer 121...) with a
+    ' Outgoing invoice of the bookkeeping edition: an export invoice (customer 121...) with a
     ' zero-rate base credits that base and posts a balanced order.
     <Fact>
     Public Sub ExportInvoiceWithAZeroRateBaseBalancesItsOrder()
@@ -1040,7 +1040,7 @@ Public Class SalesTests
                     End Sub)
     End Sub
 
-    ' Job 25, the same form's storno invoice (663552) of a 740 sales point, services only: the customer is
+    ' The same form's storno invoice (663552) of a 740 sales point, services only: the customer is
     ' credited back, so the storno's order balances.
     <Fact>
     Public Sub StornoInvoiceOf740SalesPointBalancesItsOrder()
@@ -1056,7 +1056,7 @@ Public Class SalesTests
                     End Sub)
     End Sub
 
-    ' Job 25, the same form's domestic invoice at a sales point whose type starts with 0: its 10 % goods
+    ' The same form's domestic invoice at a sales point whose type starts with 0: its 10 % goods
     ' and their VAT are credited, so the order balances.
     <Fact>
     Public Sub InvoiceOfAType0SalesPointPostsItsTenPercentGoods()
@@ -1072,7 +1072,7 @@ Public Class SalesTests
                     End Sub)
     End Sub
 
-    ' Job 25, outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
+    ' Outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:
     ' the storno of a service kept under its sales point (sub-analytics) is posted as the service was,
     ' to the customer, the VAT and the service's account, with none of a goods sale's lines.
     <Fact>
@@ -1113,7 +1113,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26, delivery note (RB17): lines entered in the delivery-note form are saved under one document,
+    ' Delivery note (RB17): lines entered in the delivery-note form are saved under one document,
     ' both as stock lines and as the note's own lines, and the note's print lists them.
     <Fact>
     Public Sub DeliveryNoteIsSavedAndPrinted()
@@ -1152,7 +1152,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26, delivery note (RB17): a note printed without discounts (as the PP30 blank prints it) under article 32
+    ' Delivery note (RB17): a note printed without discounts (as the PP30 blank prints it) under article 32
     ' ends with the company's note text and the line that the prices are without VAT.
     <Fact>
     Public Sub DeliveryNoteWithoutDiscountsPrintsTheVatLine()
@@ -1179,7 +1179,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26 with job 25: a delivery note invoiced from its list brings all its lines into the invoice,
+    ' A delivery note invoiced from its list brings all its lines into the invoice,
     ' also when the note holds no invoice description.
     <Fact>
     Public Sub InvoicedDeliveryNoteBringsAllItsLines()
@@ -1209,7 +1209,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26, the delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
+    ' The delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
     ' description item of the menu that a right-click opens is written to the note right-clicked, not to the
     ' note the grid's cursor is on.
     <Fact>
@@ -1262,7 +1262,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26, delivery note (RB17), saved as the fiscal point of sale saves it: all its lines keep the
+    ' Delivery note (RB17), saved as the fiscal point of sale saves it: all its lines keep the
     ' one number that the note is printed under.
     <Fact>
     Public Sub FiscalDeliveryNoteKeepsOneNumberForAllItsLines()
@@ -1286,7 +1286,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 26, delivery note (RB17), printed on the FP700 fiscal printer (type 7) under the Macedonian
+    ' Delivery note (RB17), printed on the FP700 fiscal printer (type 7) under the Macedonian
     ' settings: each line goes to the printer with a decimal point, as the printer reads it.
     <Fact>
     Public Sub FiscalDeliveryNoteSendsTheFp700PrinterADecimalPoint()
@@ -1302,7 +1302,7 @@ Public Class SalesTests
         Assert.Contains("*2.000#59.00", IO.File.ReadAllText(log))
     End Sub
 
-    ' Job 26, delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
+    ' Delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
     ' discount for the whole line, as a discount percent typed in does.
     <Fact>
     Public Sub DeliveryNoteLineWithATypedSalePriceKeepsItsListPriceAndLineDiscount()
@@ -1318,7 +1318,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 27, pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
+    ' Pro-forma invoice (RB18): two lines entered in the delivery-note form under the pro-forma
     ' type are refused by its Save button with the code's message while a cell holds no number (NaN);
     ' saved, they are kept as the note's lines only (no stock lines, nothing owed), and the
     ' pro-forma list shows the document with its total.
@@ -1363,7 +1363,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 27, pro-forma invoice (RB18): two lines saved with the form's Print button (print chosen) open
+    ' Pro-forma invoice (RB18): two lines saved with the form's Print button (print chosen) open
     ' the pro-forma's print, which lists both lines of the document with their amounts.
     <Fact>
     Public Sub ProFormaPrintListsItsLines()
@@ -1407,7 +1407,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 29, customer returns (RB127): two returned lines entered in the invoice form as the return
+    ' Customer returns (RB127): two returned lines entered in the invoice form as the return
     ' header opens it (storno) are refused by its Save button with the code's message while a cell holds
     ' no number (NaN); saved, they are kept under one document with the opposite sign, the returns
     ' list shows it with its total and the customer's debt is reduced by it.
@@ -1512,7 +1512,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 29: a return of services at both VAT rates, whose financial document holds the services
+    ' A return of services at both VAT rates, whose financial document holds the services
     ' alone (the firm's service setting), reverses each rate's service amount and VAT in its own column.
     <Fact>
     Public Sub ServiceReturnReversesEachRateInItsOwnColumns()
@@ -1557,7 +1557,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 29: a VAT firm's return at a 351 sales point, posted by the bookkeeping edition through its
+    ' A VAT firm's return at a 351 sales point, posted by the bookkeeping edition through its
     ' posting dialog, reverses its goods at the 0 % rate on their own account, so the entry balances.
     <Fact>
     Public Sub ReturnAtA351SalesPointReversesItsZeroRateGoods()
@@ -1605,7 +1605,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 31, work orders (RB95): a work order of two lines, opened as the work-order list opens a new
+    ' Work orders (RB95): a work order of two lines, opened as the work-order list opens a new
     ' one, is refused with the code's message while a cell holds no number (NaN), then saved with its
     ' Save button under the work-order type and listed with its total.
     <Fact>
@@ -1671,7 +1671,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 31, work orders: a line whose article has no service flag (Art_Sherbim NULL) is taken as
+    ' Work orders: a line whose article has no service flag (Art_Sherbim NULL) is taken as
     ' goods: it goes out of stock and its purchase value is booked with the order's total.
     <Fact>
     Public Sub WorkOrderLineWithoutServiceFlagIsIssuedAndCosted()
@@ -1713,7 +1713,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 31, work orders: a quantity typed on a line is checked against the stock of that line's
+    ' Work orders: a quantity typed on a line is checked against the stock of that line's
     ' article, not of the article entered last on another line.
     <Fact>
     Public Sub WorkOrderLineWarnsOfTheStockOfItsOwnArticle()
@@ -1749,7 +1749,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 28, monthly invoicing (RB145): the list's New button makes a monthly invoice (663556) for
+    ' Monthly invoicing (RB145): the list's New button makes a monthly invoice (663556) for
     ' each of two customers through the invoice header and lines; one opened from the list is changed
     ' (quantity 1 to 2) and saved; Книжи posts the month of the list's last day: each invoice to its
     ' customer under journal type 146. None of them is posted as an invoice of its own.
@@ -1816,7 +1816,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 42, online transfer (RB143): a transfer of two lines from the list's unit to the receiving
+    ' Online transfer (RB143): a transfer of two lines from the list's unit to the receiving
     ' unit, started from the list's New button, is refused with the code's message while a cell holds
     ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
     ' and the sending unit's list shows it with its total.
@@ -1882,7 +1882,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16): an invoice of two lines saved with the form's Print button asks how
+    ' Outgoing invoice (RB16): an invoice of two lines saved with the form's Print button asks how
     ' to print, shows the print, and then is posted: the customer owes the total and the till has it.
     <Fact>
     Public Sub InvoiceSavedFromItsPrintButtonIsPosted()
@@ -1954,7 +1954,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16): an invoice saved (Print button, save only) and opened again as the
+    ' Outgoing invoice (RB16): an invoice saved (Print button, save only) and opened again as the
     ' invoice list opens it for an update shows its two lines; a quantity changed and saved again
     ' replaces the lines and the customer's debt instead of adding to them.
     <Fact>
@@ -2032,7 +2032,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25 with job 41, outgoing invoice paid in cash (RB16): an invoice of two lines saved from its
+    ' Outgoing invoice paid in cash (RB16): an invoice of two lines saved from its
     ' Print button as paid in cash opens the cash-book entry with the invoice's amount and customer;
     ' saved, the cash book has the receipt, the invoice is marked paid and the customer owes nothing.
     <Fact>
@@ -2108,7 +2108,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 22, foreign-currency invoice (RB130): each line's price after discount is carried into the
+    ' Foreign-currency invoice (RB130): each line's price after discount is carried into the
     ' currency by the rate; the lines are saved with both amounts and the customer owes the total.
     <Fact>
     Public Sub ForeignCurrencyInvoiceIsSavedInBothCurrencies()
@@ -2175,7 +2175,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 22: a foreign-currency invoice made from a goods receipt (the purchase calculation's menu)
+    ' A foreign-currency invoice made from a goods receipt (the purchase calculation's menu)
     ' takes over the receipt's lines, each showing the article's stock at the sales point.
     <Fact>
     Public Sub ForeignCurrencyInvoiceFromAReceiptShowsTheStockOfEachLine()
@@ -2206,7 +2206,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 22: the quantity of a FIFO-priced article entered in a line is split over the receipts it
+    ' The quantity of a FIFO-priced article entered in a line is split over the receipts it
     ' comes from, one line a receipt at that receipt's price, and no empty line is left behind.
     <Fact>
     Public Sub ForeignCurrencyInvoiceSplitsAFifoQuantityOverItsReceipts()
@@ -2251,7 +2251,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice (RB16): an article name typed into an invoice line that more than one
+    ' Outgoing invoice (RB16): an article name typed into an invoice line that more than one
     ' article starts with opens the article list on the catalogue's matches; the one picked there
     ' goes into the line.
     <Fact>
@@ -2296,7 +2296,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 25, outgoing invoice: a line's prices and amounts as the invoice computes them from the price
+    ' Outgoing invoice: a line's prices and amounts as the invoice computes them from the price
     ' with VAT, the quantity, the discount and the rate; under article 32 the line carries no VAT.
     <Fact>
     Public Sub InvoiceLineComputesDiscountAndVat()
@@ -2329,7 +2329,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 25, outgoing invoice: a line of two held at the article's guaranteed price carries the whole
+    ' Outgoing invoice: a line of two held at the article's guaranteed price carries the whole
     ' line's discount, whether its price with VAT or its sale price was entered.
     <Fact>
     Public Sub InvoiceLineHeldAtTheGuaranteedPriceCarriesTheLinesDiscount()
@@ -2356,7 +2356,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 25, outgoing invoice: for a firm outside the VAT system a 0 % line counts with the 5 % lines,
+    ' Outgoing invoice: for a firm outside the VAT system a 0 % line counts with the 5 % lines,
     ' and the VAT of the 5 % lines before it stays in the invoice's 5 % VAT.
     <Fact>
     Public Sub InvoiceFivePercentVatKeepsItsLinesBeforeAZeroRateLine()
@@ -2380,7 +2380,7 @@ Public Class SalesTests
              End Sub)
     End Sub
 
-    ' Job 25, outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
+    ' Outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
     ' from, one line a receipt at that receipt's price, and no empty line is left behind.
     <Fact>
     Public Sub InvoiceSplitsAFifoQuantityOverItsReceipts()
@@ -2416,7 +2416,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 58, ObveLix invoices (O RB2): a building's month is invoiced from its charges (two clients),
+    ' ObveLix invoices (O RB2): a building's month is invoiced from its charges (two clients),
     ' each with the client's debt so far and posted to the client; the same month is not invoiced twice.
     <Fact>
     Public Sub ObveLixMonthIsInvoicedOnceWithTheDebt()
@@ -2450,7 +2450,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 58, ObveLix clients and buildings (O RB1, O RB121): two rows added with Нов and typed into each
+    ' ObveLix clients and buildings (O RB1, O RB121): two rows added with Нов and typed into each
     ' catalogue's grid are saved with its Save button (the clients as customers); a building without its code and a
     ' client without a name are refused with the code's messages and saved not.
     <Fact>
@@ -2491,7 +2491,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Jobs 59 and 60, ObveLix debtors and reminders (O RB31, O RB3): the clients of the building whose
+    ' ObveLix debtors and reminders (O RB31, O RB3): the clients of the building whose
     ' balance is above the amount are listed for the print and get a reminder with their debt; both
     ' windows refuse to print without a date, and the reminders with no debtors, with the code's messages.
     <Fact>
@@ -2540,7 +2540,7 @@ Public Class SalesTests
         End Try
     End Sub
 
-    ' Job 61, ObveLix cash receipts (O RB10): the clients' payments of the monthly invoices are listed;
+    ' ObveLix cash receipts (O RB10): the clients' payments of the monthly invoices are listed;
     ' a receipt of 0 entered from the list's New button is refused with the code's message.
     <Fact>
     Public Sub ObveLixCashReceiptsAreListed()
