@@ -136,7 +136,7 @@ Public Class SalesTests
         For Each d In dialogs : d.Dispose() : Next
     End Sub
 
-    ' The main windows' sales buttons (shared/JOBS.md rows 22, 25-31, 38-42, 58-61) open the windows of
+    ' The main windows' sales buttons open the windows of
     ' their jobs.
     <Fact>
     Public Sub MainWindowButtonsOpenTheSalesWindows()
