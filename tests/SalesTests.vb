@@ -2421,7 +2421,7 @@ Public Class SalesTests
     <Fact>
     Public Sub ObveLixMonthIsInvoicedOnceWithTheDebt()
         Dim konto = "S" & New Random().Next(10000, 99999)
-        Dim klient = CInt(0)
+        Dim klient = 0
         Sql("INSERT INTO klient (Klient_Emri, Klient_Konto_Sub, Klient_KD) VALUES ('SalesObv', @p0, 'K')", konto)
         klient = CInt(Scalar("SELECT Klient_ID FROM klient WHERE Klient_Konto_Sub = @p0", konto))
         Dim konto2 = konto.Substring(0, 5) & "X"
