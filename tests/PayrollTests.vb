@@ -356,8 +356,7 @@ Public Class PayrollTests
         Click(p, "btn_Vcitaj")
         Assert.Contains(Rows(p, "DG"), Function(r) CDbl(r(5)) = 20000.0 AndAlso CDbl(r(6)) = 11319.0)
         Click(p, "btn_Print")
-        Dim viewer = Ctl(p, "ReportViewer1")
-        Assert.Equal(2, viewer.Rows.Rows.Count)
+        Assert.Equal(2, Ctl(p, "ReportViewer1").Rows.Rows.Count)
     End Sub
 
     <Fact>

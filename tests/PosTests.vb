@@ -540,8 +540,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub Pos_sale_by_code_and_barcode_prints_the_fiscal_receipt_and_saves_the_till_lines()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Fiscal_limit", "50000")
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
         File.Delete(log)
@@ -564,8 +563,7 @@ Public Class PosTests
     ' point, since its fields are separated by commas.
     <Fact>
     Public Sub A_weighed_barcode_under_a_comma_culture_sells_its_weight_and_prints_it_with_a_point()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Fiscal_limit", "50000") : Postavi("Prg_Cena_Org_ED", "1")
         X("CREATE TABLE IF NOT EXISTS `art_oe` (`artoe_ID` int(11) NOT NULL AUTO_INCREMENT,`artoe_OE` varchar(6) DEFAULT '',`artoe_SHIFRA` varchar(6) DEFAULT '',`artoe_CENA` double DEFAULT '0',PRIMARY KEY (`artoe_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8")
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
@@ -585,8 +583,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub A_price_typed_on_a_line_is_taken_and_the_cursor_goes_to_the_empty_line()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
         Vnesi(f, 1, "000020")
         Vnesi(f, 4, "45")
@@ -615,8 +612,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub Receipt_discount_keeps_the_floor_price_and_the_fiscal_limit_stops_the_receipt()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Fiscal_limit", "100")
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
         File.Delete(log)
@@ -670,8 +666,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub Pos_card_payment_and_storno_go_to_the_fiscal_printer_and_the_till()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Fiscal_limit", "50000")
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
         File.Delete(log)
@@ -749,8 +744,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub Pos_sale_by_name_takes_the_only_match_or_the_article_picked_in_the_browser()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Njesia,Art_Cmimi_Pakic,Art_Cmimi_Pakic_DDV,Art_Tatim_ID,Art_Grup_ID) VALUES ('5310000000037','000037','Sok','kom',50.85,60,1,1)")
         Dim ponudeni As String() = Nothing
         Dim dijalog As Form = Nothing
@@ -768,15 +762,13 @@ Public Class PosTests
         Vnesi(f, 1, "a")
         dijalog.Dispose()
         Assert.Equal({"Caj", "Kafe"}, ponudeni)
-        Dim dgf = Ctl(Of DataGridView)(f, "DG")
-        Assert.Equal({"Caj", "Kafe"}, dgf.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(2).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
+        Assert.Equal({"Caj", "Kafe"}, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(2).Value IsNot Nothing).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
         Assert.Equal(90.0, CDbl(Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(f, "t_gjithsejt").Value))
     End Sub
 
     <Fact>
     Public Sub A_sale_becomes_a_delivery_note_or_an_invoice_for_the_chosen_customer_with_its_lines()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Fin_Subanalitika", 0)
         X("INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto, Klient_Konto_Sub, Klient_KD, Klient_Vendi) VALUES (7, 'Kupuvac', '120007', '120007', 'K', 'Skopje')")
         ' The tables the delivery note reads (klient_sub, kurs) are made by the schema upgrade of the first login, as there.
@@ -839,8 +831,7 @@ Public Class PosTests
 
     <Fact>
     Public Sub Weight_from_the_scale_becomes_the_quantity_of_the_line()
-        Dim folder = Path.Combine(Path.GetTempPath(), Db)
-        Logo_I_Art(folder)
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Prg_Kasa_F7", "1")
         ' totals kept to two decimals (the company's rounding)
         Postavi("Firma_RumbDec", "2")
