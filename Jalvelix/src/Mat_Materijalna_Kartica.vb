@@ -51,7 +51,7 @@ Partial Public Class Mat_Materijalna_Kartica
 
     ''' <summary>
     ''' Articles by their internal code (Art_NrIntern, the code the stock lines carry). The shown text is trimmed: the
-    ''' combo's filter compares it without its trailing blanks, so a text ending in one (no model) lost the pick.
+    ''' combo's filter compares it without its trailing blanks, so a text ending in one (no model) would lose the pick.
     ''' </summary>
     Sub mbush_cmb_Art()
         Dim TxtSQLQuery As String = " SELECT art.Art_NrIntern, art.Art_Emri, TRIM(CONCAT(art.Art_NrIntern, ' - ', art.Art_Emri, ' ', IFNULL(art.Art_Model,''))) AS EMRI FROM art ORDER BY art.Art_Emri "
