@@ -1,4 +1,4 @@
-' What Koop_Poedinecno's files use and none declares: the report items that its InitializeComponent
+' The report items that Koop_Poedinecno's InitializeComponent
 ' (Koop_Poedinecno.Designer.vb and its parts) creates.
 Partial Class Koop_Poedinecno
 

@@ -1,4 +1,4 @@
-' What Mat_Kat_Art_NewPar_Butik's files use and none declares: the controls that its InitializeComponent
+' The controls that Mat_Kat_Art_NewPar_Butik's InitializeComponent
 ' (Mat_Kat_Art_NewPar_Butik.Designer.vb) creates.
 Partial Class Mat_Kat_Art_NewPar_Butik
 

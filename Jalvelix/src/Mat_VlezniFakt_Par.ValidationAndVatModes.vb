@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Members of the incoming-invoice header that its pieces call and none of them held: the field
+''' Members of the incoming-invoice header: the field
 ''' check before the items open, the set-up for a firm outside VAT and for a return, the 10% gross
 ''' entry and the supplier-outside-VAT switch.
 ''' </summary>

@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Fields that the pieces of this form assign and read but none declared: the order number of the ledger entry (the invoice month) and the FID of the lines loaded for an update.
+''' The order number of the ledger entry (the invoice month) and the FID of the lines loaded for an update.
 ''' </summary>
 Partial Public Class Mat_VlezniFakt_Stavki_663660
     Inherits System.Windows.Forms.Form
