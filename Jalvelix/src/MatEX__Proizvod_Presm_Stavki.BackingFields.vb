@@ -1,4 +1,4 @@
-' What MatEX__Proizvod_Presm_Stavki's files use and none declares: the fields behind its properties, the VAT
+' The fields behind MatEX__Proizvod_Presm_Stavki's properties, the VAT
 ' switch that Lexo_Fillim_Insert/_Update set from Firma_EdbMK, and the FID of the loaded lines that saving deletes by.
 Partial Class MatEX__Proizvod_Presm_Stavki
 

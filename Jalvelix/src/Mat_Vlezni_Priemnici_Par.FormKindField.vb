@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Backing field of the llojforme property (insert, update, updateP); declared by no piece.
+''' Backing field of the llojforme property (insert, update, updateP).
 ''' </summary>
 Partial Public Class Mat_Vlezni_Priemnici_Par
     Inherits System.Windows.Forms.Form
