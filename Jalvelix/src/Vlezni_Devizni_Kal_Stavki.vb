@@ -324,7 +324,7 @@ Partial Public Class Vlezni_Devizni_Kal_Stavki
                             .AddWithValue("@kurs", Par_Kurs)
                             .AddWithValue("@troshoci", Broj(DG.Item(7, r).Value) + Broj(DG.Item(8, r).Value))
                             .AddWithValue("@fid", NewFID)
-                            .AddWithValue("@user", CStr(My.Settings.App_user_id))
+                            .AddWithValue("@user", My.Settings.App_user_id)
                             .AddWithValue("@sega", Now)
                             .AddWithValue("@analitika", If(Par_Analitika, ""))
                             .AddWithValue("@devcena", Broj(DG.Item(4, r).Value))
