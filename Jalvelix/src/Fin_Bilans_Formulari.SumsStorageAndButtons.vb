@@ -2,8 +2,8 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' What the statements window (balance sheet bsNNN/pbsNNN, income statement buNNN/pbuNNN and the
-''' statistical form ppNNN/pppNNN, current and previous year) needs beside its own pieces: the
+''' For the statements window (balance sheet bsNNN/pbsNNN, income statement buNNN/pbuNNN and the
+''' statistical form ppNNN/pppNNN, current and previous year): the
 ''' account sums it fills from, the AOP rows it saves (bilans_bs, bilans_pospod), its start and
 ''' its buttons. The sums come from the closing sheet (zaklucen_list) that Fin_Zaklucen_List_Stavki
 ''' stores.

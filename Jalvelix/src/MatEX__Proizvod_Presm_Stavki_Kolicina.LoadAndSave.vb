@@ -3,7 +3,7 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' What MatEX__Proizvod_Presm_Stavki_Kolicina's other files call and none holds: how the form is opened (llojforme
+''' How MatEX__Proizvod_Presm_Stavki_Kolicina is opened (llojforme
 ''' "Insert", "Update" or "UpdateP", the document's number, organisational unit, date and, for a saved one, its FID),
 ''' its loading, saving and checks, the article look-ups of both grids (DG: the products made, DG2: the materials
 ''' used, by organisational unit) and the totals. The pieces follow MatEX__Proizvod_Presm_Stavki, the production form

@@ -1,5 +1,5 @@
-' What Mat_Kat_Art_NewPar's files use and none declares: the controls that its InitializeComponent
-' (Mat_Kat_Art_NewPar.Designer.vb) creates.
+' The fields of the controls that Mat_Kat_Art_NewPar's InitializeComponent (Mat_Kat_Art_NewPar.Designer.vb) creates
+' and its other files use.
 Partial Class Mat_Kat_Art_NewPar
 
     Friend WithEvents UltraGroupBox2 As Infragistics.Win.Misc.UltraGroupBox

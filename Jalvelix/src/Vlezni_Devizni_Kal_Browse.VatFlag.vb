@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Set by Fillimi_Formes from Firma_EdbMK (True for a VAT-registered firm), as in MatEX_PLT_Browse; declared by no piece.
+''' Set by Fillimi_Formes from Firma_EdbMK (True for a VAT-registered firm), as in MatEX_PLT_Browse.
 ''' </summary>
 Partial Public Class Vlezni_Devizni_Kal_Browse
     Inherits System.Windows.Forms.Form
