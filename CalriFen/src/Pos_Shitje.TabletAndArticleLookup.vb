@@ -180,7 +180,7 @@ Partial Public Class Pos_Shitje
 
                 ' With Firma_EdbMK at 0 every line gets tax percent 0.
                 If CDbl(My.Settings.Firma_EdbMK) = 0 Then
-                    DG.Item(6, DG.CurrentRow.Index).Value = CInt(0)
+                    DG.Item(6, DG.CurrentRow.Index).Value = 0
                 Else
                     DG.Item(6, DG.CurrentRow.Index).Value = dr.Item(10)
                 End If
@@ -239,12 +239,12 @@ Partial Public Class Pos_Shitje
                 Else
                     DG.Item(1, DG.CurrentRow.Index).Value = dr.Item(0)
                     DG.Item(2, DG.CurrentRow.Index).Value = dr.Item(2)
-                    DG.Item(3, DG.CurrentRow.Index).Value = CInt(1)
+                    DG.Item(3, DG.CurrentRow.Index).Value = 1
                     DG.Item(4, DG.CurrentRow.Index).Value = dr.Item(5)
                     DG.Item(5, DG.CurrentRow.Index).Value = dr.Item(5)
                     '
                     If CDbl(My.Settings.Firma_EdbMK) = 0 Then
-                        DG.Item(6, DG.CurrentRow.Index).Value = CInt(0)
+                        DG.Item(6, DG.CurrentRow.Index).Value = 0
                     Else
                         DG.Item(6, DG.CurrentRow.Index).Value = dr.Item(10)
                     End If
@@ -335,7 +335,7 @@ Partial Public Class Pos_Shitje
                 DG.Item(5, row).Value = dr.Item(5)
                 '
                 If CDbl(My.Settings.Firma_EdbMK) = 0 Then
-                    DG.Item(6, row).Value = CInt(0)
+                    DG.Item(6, row).Value = 0
                 Else
                     DG.Item(6, row).Value = dr.Item(10)
                 End If

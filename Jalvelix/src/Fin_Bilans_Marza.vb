@@ -3,7 +3,7 @@ Option Compare Text
 ''' <summary>
 ''' Annual-accounts step without sub-accounts: the margins that the closing entries book
 ''' (Bilans_MarzaDok633 for products, Bilans_MarzaDok660/663 for goods), proposed from the credit
-''' balance of the margin accounts 639 and 669 of the period and changeable.
+''' balance of the margin accounts 639 and 6690 of the period and changeable.
 ''' </summary>
 Partial Public Class Fin_Bilans_Marza
     Inherits System.Windows.Forms.Form

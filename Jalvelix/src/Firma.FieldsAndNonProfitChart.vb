@@ -1,4 +1,4 @@
-' What Firma's files use and none declares: the controls that its InitializeComponent
+' Firma's control fields: the controls that its InitializeComponent
 ' (Firma.Designer.vb) creates, the designer's mark that makes its constructor call
 ' InitializeComponent, and the chart of accounts for type O (non-profit).
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

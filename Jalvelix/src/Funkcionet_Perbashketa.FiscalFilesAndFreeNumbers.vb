@@ -97,7 +97,7 @@ Partial Module Funkcionet_Perbashketa
                 .Parameters.AddWithValue("@Fin_Stav_tip_nal_emri", CStr(tipnalemri))
                 .Parameters.AddWithValue("@Fin_Stav_Br_nalog", CInt(brnal))
                 ' The line's order number is always written as 0 here.
-                .Parameters.AddWithValue("@Fin_Stav_Nr_rend", CInt(0))
+                .Parameters.AddWithValue("@Fin_Stav_Nr_rend", 0)
                 .Parameters.AddWithValue("@Fin_Stav_Datum_nal", CDate(datumnal))
                 .Parameters.AddWithValue("@Fin_Stav_Datum_evid", CDate(datumevd))
                 .Parameters.AddWithValue("@Fin_Stav_KonPlan_Anal_ID", CStr(konto))

@@ -1,7 +1,7 @@
 Option Compare Text
 
 ''' <summary>
-''' Members of the incoming calculation that its pieces call and none of them held: the per-rate
+''' Members of the incoming calculation that its pieces call: the per-rate
 ''' base and output VAT read from the rate grids, the financial order of a saved calculation, the
 ''' save of a weighbridge note's lines, and the handlers of the all-lines label button and the
 ''' article-details menu item.

@@ -64,9 +64,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
         Dim oe_kon As String = ""
 
-        ' Option Compare Text makes these string cases case-insensitive. Only "insertPOS" with
-        ' type "663550" saves anything; every other mode only opens and closes the progress
-        ' window.
+        ' Option Compare Text makes these string cases case-insensitive.
         ' Every mode that saves a document writes its lines; a changed document's old lines give way
         ' to the ones in the grid first.
         Select Case Par_llojForme

@@ -1,4 +1,4 @@
-' What MatEX__Proizvod_Presm_Stavki_Kolicina's files use and none declares: the controls that its
+' MatEX__Proizvod_Presm_Stavki_Kolicina's control fields: the controls that its
 ' InitializeComponent (MatEX__Proizvod_Presm_Stavki_Kolicina.Designer.vb) creates.
 Partial Class MatEX__Proizvod_Presm_Stavki_Kolicina
 

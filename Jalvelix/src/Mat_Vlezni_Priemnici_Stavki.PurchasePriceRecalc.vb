@@ -78,7 +78,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' costs. For example 90 at 18 percent gives 16.2.
                     If Par_DobDDVMK = 1 Then
                         'ddv cena
-                        M_DDV_Ed_Cena_Vlezen = CDbl(0.0)
+                        M_DDV_Ed_Cena_Vlezen = 0.0
                     Else
                         'ddv cena
                         M_DDV_Ed_Cena_Vlezen = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100))
@@ -101,8 +101,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                         ' Otherwise the sale price is forced to equal cost, so the margin is zero
                         ' and the row ends up grey.
-                        M_Marza_Den = CDbl(0.0)
-                        M_Marza_Pos = CDbl(0.0)
+                        M_Marza_Den = 0.0
+                        M_Marza_Pos = 0.0
                         M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                         M_Prod_CenaSODDV = (M_Edin_Cena_So_DDV * (M_Stapka_DDV / 100 + 1))
                         M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
@@ -199,7 +199,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     If Par_DobDDVMK = 1 Then
                         'ddv cena
-                        M_DDV_Ed_Cena_Vlezen = CDbl(0.0)
+                        M_DDV_Ed_Cena_Vlezen = 0.0
                     Else
                         'ddv cena
                         M_DDV_Ed_Cena_Vlezen = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100))
@@ -212,8 +212,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' Outside account 660 the sale price always equals cost, so the margin is zero
                     ' and the negative highlight below never applies.
-                    M_Marza_Den = CDbl(0.0)
-                    M_Marza_Pos = CDbl(0.0)
+                    M_Marza_Den = 0.0
+                    M_Marza_Pos = 0.0
                     M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
 
                     ' For example cost 94.5 at 18 percent gives 111.51.
@@ -327,7 +327,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     ' applied to the discounted unit net price without extra costs.
                     If Par_DobDDVMK = 1 Then
                         'ddv cena
-                        M_DDV_Ed_Cena_Vlezen = CDbl(0.0)
+                        M_DDV_Ed_Cena_Vlezen = 0.0
                     Else
                         'ddv cena
                         M_DDV_Ed_Cena_Vlezen = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100))
@@ -347,8 +347,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     Else
 
                         ' The sale price is set to cost, so the margin is zero.
-                        M_Marza_Den = CDbl(0.0)
-                        M_Marza_Pos = CDbl(0.0)
+                        M_Marza_Den = 0.0
+                        M_Marza_Pos = 0.0
                         M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                         M_Prod_CenaSODDV = (M_Edin_Cena_So_DDV * (M_Stapka_DDV / 100 + 1))
                         M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
@@ -447,7 +447,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     If Par_DobDDVMK = 1 Then
                         'ddv cena
-                        M_DDV_Ed_Cena_Vlezen = CDbl(0.0)
+                        M_DDV_Ed_Cena_Vlezen = 0.0
                     Else
                         'ddv cena
                         M_DDV_Ed_Cena_Vlezen = CDbl(((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (M_Stapka_DDV / 100))
@@ -459,8 +459,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     ' The sale price always equals cost here, so the margin check below always
                     ' comes out grey.
-                    M_Marza_Den = CDbl(0.0)
-                    M_Marza_Pos = CDbl(0.0)
+                    M_Marza_Den = 0.0
+                    M_Marza_Pos = 0.0
                     M_ProdCenaBezDDV = M_Edin_Cena_So_DDV
                     M_Prod_CenaSODDV = (M_Edin_Cena_So_DDV * (M_Stapka_DDV / 100 + 1))
                     M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina

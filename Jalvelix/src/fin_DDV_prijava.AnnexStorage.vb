@@ -2,7 +2,7 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 ''' <summary>
-''' What the VAT return needs beside its own pieces: the totals of its three schedules (stock,
+''' The VAT return's schedules: the totals of its three schedules (stock,
 ''' IPDO, IPDO-P), their save under the return's FID (fin_ddv_prijava_shtojc, as
 ''' _mbush_update_shtojc_* read them back), the save of a changed return, and the two loads of the
 ''' schedules from the material documents of the period.
