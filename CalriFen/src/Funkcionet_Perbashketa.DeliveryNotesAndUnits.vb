@@ -376,7 +376,7 @@ Partial Module Funkcionet_Perbashketa
         Dim conn As New MySqlConnection
         ' The port is fixed at 3306 whatever the server setting says. This line sits outside the
         ' Try, so a malformed connection string throws to the caller instead of returning False.
-        conn.ConnectionString = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+        conn.ConnectionString = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
         Try
             conn.Open()
             conn.Close()

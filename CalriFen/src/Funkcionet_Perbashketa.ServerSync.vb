@@ -60,7 +60,7 @@ Partial Module Funkcionet_Perbashketa
 
             ' The server comes from the Prg_* settings, not from the DBConnStr that the local
             ' routines use. The port is fixed at 3306 whatever server the settings name.
-            Dim source As String = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            Dim source As String = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
             Using SQLconnection As New MySqlConnection(source)
 
             Dim SQLcommand As New MySqlCommand

@@ -2,7 +2,7 @@ Option Compare Text
 Imports MySql.Data.MySqlClient
 
 Public Class Jalvelix_New_Start
-    Dim konstr As String = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + "jalvelix_system" + ";respect binary flags=false;" + "Persist Security Info=True;" + "SslMode=none"
+    Dim konstr As String = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + "jalvelix_system" + ";respect binary flags=false;" + "Persist Security Info=True;" + "SslMode=Preferred"
     Sub New()
         Call InitializeComponent()
     End Sub

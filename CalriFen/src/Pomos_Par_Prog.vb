@@ -35,7 +35,7 @@ Public Class Pomos_Par_Prog
                & "password=" & txt_Password.Text & ";" _
                & "respect binary flags=false;" _
                & "Persist Security Info=True;" _
-               & "SslMode=none;" _
+               & "SslMode=Preferred;" _
            & "database=" + My.Settings.Prg_Database
 
 

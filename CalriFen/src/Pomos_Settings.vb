@@ -38,14 +38,14 @@ Public Class Pomos_Settings
             My.Settings.Prg_Work_Local_Server = 1
             ' Persist Security Info=True leaves the password in the ConnectionString property
             ' after the connection opens. The port is always 3306.
-            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
             ' Only the local branch writes the INI file, so DBConnStrLocal keeps its last local
             ' value after switching back to the main server. This call also closes the form.
             _Incizo_INI_Settings(My.Settings.DBConnStr)
         Else
             ' The main-server text boxes are not read here; this string uses the stored
             ' Prg_Server, Prg_Username and Prg_Password.
-            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
             My.Settings.Prg_Work_Local_Server = 0
         End If
         My.Settings.Save()
@@ -163,9 +163,9 @@ Public Class Pomos_Settings
         ' The rest of UltraButton1_Click's saving steps, run after the copy.
         If chk_localServ.Checked Then
             My.Settings.Prg_Work_Local_Server = 1
-            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
         Else
-            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            My.Settings.DBConnStr = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
             My.Settings.Prg_Work_Local_Server = 0
         End If
         My.Settings.Save()
@@ -182,7 +182,7 @@ Public Class Pomos_Settings
     Function _Kontrollo_a_Egziston_Baza() As Boolean
 
         Dim str, sqlc As String
-        sqlc = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+        sqlc = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
         str = "SHOW databases like @dbname;"
 
         Dim dt As New DataTable()
@@ -219,7 +219,7 @@ Public Class Pomos_Settings
     Sub _Krijo_Databazen()
         Try
             Dim sqlc As String
-            sqlc = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            sqlc = "server=" + My.Settings.Prg_Local_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Local_User + ";password=" + My.Settings.Prg_Local_Pass + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
             Dim sqlconn As MySqlConnection
             sqlconn = New MySqlConnection(sqlc)
@@ -239,7 +239,7 @@ Public Class Pomos_Settings
     Sub Krijo_Beckup_TB(tabela As String)
         Try
             Dim strtb, sqlc, strbackup, strCommand As String
-            sqlc = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            sqlc = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
             ' One file per table, named after the table; Restore_Beckup and DeleteFile build the
             ' same path, so the three must stay in step.
@@ -277,7 +277,7 @@ Public Class Pomos_Settings
     Sub Krijo_Beckup_TB_NoData(tabela As String)
         Try
             Dim strtb, sqlc, strbackup, strCommand As String
-            sqlc = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            sqlc = "server=" + My.Settings.Prg_Server + ";Port=3306" + ";User Id=" + My.Settings.Prg_Username + ";password=" + My.Settings.Prg_Password + ";database=" + Prg_database + ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
             Dim newPath = Variables.AppStartup + "\" & tabela & ".sql"
 

@@ -32,7 +32,7 @@ Partial Public Class Pos_Shitje
             If Kontrollo_Server = True Then
 
                 ''Ndryshojme  edhe connection StRING te App.config
-                My.Settings.DBConnStr = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+                My.Settings.DBConnStr = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
 
                 ' All five tables are dumped from the main server before any restore starts. Each
@@ -66,7 +66,7 @@ Partial Public Class Pos_Shitje
 
                 ' This switches DBConnStr back to the local server. An exception before this line
                 ' leaves it pointing at the main server.
-                My.Settings.DBConnStr = "server=" & My.Settings.Prg_Local_Server & ";Port=3306;User Id=" & My.Settings.Prg_Local_User & ";password=" & My.Settings.Prg_Local_Pass & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+                My.Settings.DBConnStr = "server=" & My.Settings.Prg_Local_Server & ";Port=3306;User Id=" & My.Settings.Prg_Local_User & ";password=" & My.Settings.Prg_Local_Pass & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
 
             Else
@@ -95,7 +95,7 @@ Partial Public Class Pos_Shitje
         Try
             Dim conStr As String
             Dim backupFile As String
-            conStr = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            conStr = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
 
             ' The file name depends only on the table name. Restore_Beckup and DeleteFile build

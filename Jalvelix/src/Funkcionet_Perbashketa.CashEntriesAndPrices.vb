@@ -452,7 +452,7 @@ Partial Module Funkcionet_Perbashketa
         Dim da As MySqlDataAdapter
         Dim dsTabela As DataTable = New DataTable
         cn.ConnectionString = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & _
-            ";respect binary flags=false;Persist Security Info=True;SslMode=none;database=jalvelix_system;"
+            ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred;database=jalvelix_system;"
         Dim SqlStr As String 'SQL string
         SqlStr = "show tables like @emriTabeles;"
         cn.Open() ' open connection

@@ -556,7 +556,7 @@ Partial Module Funkcionet_Perbashketa
     Friend Sub Ndro_Tipin_e_Kolones_Jalvelix_System(tabela As String, kolona As String, tipiikolones As String)
         Dim SQLString As String
         Dim server As String
-        server = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=none;database=jalvelix_system;"
+        server = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred;database=jalvelix_system;"
 
         SQLString = "ALTER TABLE  " & tabela & " CHANGE " & kolona & "  " & kolona & "  " & tipiikolones
         Dim dbCmd As New MySqlCommand

@@ -499,7 +499,7 @@ Partial Module Funkcionet_Perbashketa
         ' In VB the & operator binds looser than subtraction, so the year is decremented before
         ' joining. With Prg_Rabotna_Godina = 2024 and "shop", the database becomes "2023_shop".
         ' The port is always 3306, whatever Prg_Server is.
-        sql = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=none;database=" & My.Settings.Prg_Rabotna_Godina - 1 & "_" & PrethDBName2 & ";"
+        sql = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred;database=" & My.Settings.Prg_Rabotna_Godina - 1 & "_" & PrethDBName2 & ";"
 
         Try
             mysqlconn = New MySqlConnection(sql)

@@ -49,7 +49,7 @@ Partial Module Funkcionet_Perbashketa
         Dim conn As New MySqlConnection
         ' The port is fixed at 3306 whatever the server setting says. This line sits outside the
         ' Try, so a malformed connection string throws to the caller instead of returning False.
-        conn.ConnectionString = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+        conn.ConnectionString = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
         Try
             conn.Open()
             conn.Close()
@@ -70,7 +70,7 @@ Partial Module Funkcionet_Perbashketa
 
             ' The server comes from the Prg_* settings, not from the DBConnStr that the local
             ' routines use. The port is fixed at 3306 whatever server the settings name.
-            Dim source As String = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+            Dim source As String = "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";database=" & My.Settings.Prg_Database & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
             Using SQLconnection As New MySqlConnection(source)
 
             Dim SQLcommand As New MySqlCommand

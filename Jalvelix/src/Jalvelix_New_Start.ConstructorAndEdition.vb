@@ -19,7 +19,7 @@ Partial Public Class Jalvelix_New_Start
     Private konstr As String = "server=" + My.Settings.Prg_Server +
         ";Port=3306;User Id=" + My.Settings.Prg_Username +
         ";password=" + My.Settings.Prg_Password +
-        ";database=jalvelix_system;respect binary flags=false;Persist Security Info=True;SslMode=none"
+        ";database=jalvelix_system;respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
 
     ''' <summary>
     ''' Lloj_Programi sets properties on the controls created here, so it may run only after this

@@ -406,7 +406,7 @@ Partial Public Class Jalvelix_New_Start
         Try
             ' This string is stored in DBConnStr before Shkruaj_Emrin and _Username_Lexo_Shkruj
             ' run, because both read their connection from that setting.
-            tmp_cs = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=none;database=" & My.Settings.Prg_Database
+            tmp_cs = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred;database=" & My.Settings.Prg_Database
             My.Settings.DBConnStr = tmp_cs
         Catch ex As Exception
         End Try

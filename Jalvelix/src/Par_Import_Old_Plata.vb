@@ -8,7 +8,7 @@ Imports MySql.Data.MySqlClient
 Public Class Par_Import_Old_Plata
 
     Public Shared Function Sistem_Konekcija() As String
-        Return "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;SslMode=none;database=jalvelix_system;"
+        Return "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & "; Persist Security Info=True;SslMode=Preferred;database=jalvelix_system;"
     End Function
 
     Private Sub Par_Import_Old_Plata_Load(sender As Object, e As EventArgs) Handles MyBase.Load

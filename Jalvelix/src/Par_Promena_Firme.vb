@@ -11,7 +11,7 @@ Public Class Par_Promena_Firme
     Shared ReadOnly Tabeli_Kopiraj As String() = {"firma", "prg_user", "njesia_pune", "llojtatimesh", "artgrup", "fin_tip_nal"}
 
     Private Function Server_Konekcija() As String
-        Return "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=none"
+        Return "server=" & My.Settings.Prg_Server & ";Port=3306;User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred"
     End Function
 
     Private Sub Par_Promena_Firme_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -65,7 +65,7 @@ Public Class Par_Promena_Firme
     Public Sub Izberi_Baza(ByVal Baza As String)
         My.Settings.Prg_Database = Baza
         My.Settings.Prg_Rabotna_Godina = Baza.Substring(0, 4)
-        My.Settings.DBConnStr = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=none;database=" & Baza
+        My.Settings.DBConnStr = "server=" & My.Settings.Prg_Server & ";User Id=" & My.Settings.Prg_Username & ";password=" & My.Settings.Prg_Password & ";respect binary flags=false;Persist Security Info=True;SslMode=Preferred;database=" & Baza
         My.Settings.Save()
     End Sub
 
