@@ -200,6 +200,11 @@ Public Class CoreTests
                      Application.DoEvents()
                      If answers.Messages.Count > 0 Then Throw New Exception(answers.Messages(0))
                      Assert.Equal(oldName, f.txt_emri.Text)
+                     ' the decision image's save with no image loaded does nothing
+                     f.UltraTabControl1.Tabs(1).Selected = True
+                     Application.DoEvents()
+                     f.pic_Box_Odluka.Image = Nothing
+                     f.btn_Snimi_odluka.PerformClick()
                      f.txt_emri.Text = "Proba Firma"
                      f.Button1.PerformClick()
                      answers.Stop()
