@@ -113,7 +113,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End If
         If Rumb(VV_DDV10.Value) <> 0 Then
             dt_nalog_Fin_Mat.Rows.Add((DataOD), ("230010"), (""), (_Opis), (0), (Rumb(VV_DDV10.Value)), (101), (MESEC), (PrintFID), (DATUMVALUTA), (Par_OldFID))
-            Fin_DDV5 = VV_DDV5.Value
+            Fin_DDV10 = VV_DDV10.Value
         End If
         If Rumb(VV_DDV18.Value + VV_UslDDV.Value) <> 0 Then
             ' The 18% VAT line also carries the services VAT. It is posted when the goods VAT
