@@ -1138,6 +1138,10 @@ Public Class SalesTests
                      Dim lines = rpt.RPT_SQL.GetData()
                      Assert.Equal({"Sales ispratnica 1", "Sales ispratnica 2"}, lines.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Mat_Isprat_Out_Naziv"))).OrderBy(Function(n) n).ToArray())
                      frm.Close()
+                     ' with the database out of reach the customer's debt on the note is 0
+                     Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+                     Assert.Equal(0.0, Jalvelix.Funkcionet_Perbashketa._kthe_Print_Borxhin(konto))
+                     Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))

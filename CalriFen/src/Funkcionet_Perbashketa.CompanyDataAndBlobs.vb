@@ -48,7 +48,7 @@ Partial Module Funkcionet_Perbashketa
                 End If
 
             Else
-                Return CInt(dt.Rows(0).Item(0))
+                Return 0
             End If
         ElseIf My.Settings.Prg_llojProgrami = "KNIG" Or My.Settings.Prg_llojProgrami = "OBVELIX" Then
 

@@ -286,7 +286,7 @@ Partial Module Funkcionet_Perbashketa
                     Return Rezultati
                 End If
             Else
-                Rezultati = CInt(DtKartelaJson.Rows(0).Item(0))
+                Rezultati = 0
                 Return Rezultati
             End If
 
