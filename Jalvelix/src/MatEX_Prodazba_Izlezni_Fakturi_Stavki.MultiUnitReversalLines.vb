@@ -89,7 +89,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         End If
         If rumb(VV_DDV10.Value) <> 0 Then
             dt_nalog_Fin_Mat.Rows.Add(DATUM_Final, "230010", "", Final_Naod, 0, rumb(VV_DDV10.Value) * -1, 101, Mesec, PrintFID, NOVdatum_AGR, Par_OldFID)
-            Fin_DDV5 = CDbl(VV_DDV5.Value)
+            Fin_DDV10 = CDbl(VV_DDV10.Value)
         End If
         If rumb(VV_DDV18.Value + VV_UslDDV.Value) <> 0 Then
             ' Service VAT is added into the 18% line and gets no row of its own. It is posted when
