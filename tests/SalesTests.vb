@@ -1823,12 +1823,16 @@ Public Class SalesTests
     ' Online transfer (RB143): a transfer of two lines from the list's unit to the receiving
     ' unit, started from the list's New button, is refused with the code's message while a cell holds
     ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
-    ' and the sending unit's list shows it with its total.
+    ' and the sending unit's list shows it with its total. With VAT and prices kept per unit, an article
+    ' that the sending unit keeps no price for comes in at its retail price, net in column 5 and gross in 6.
     <Fact>
     Public Sub OnlineTransferIssuesAndReceivesTheGoods()
         Dim prima = "6639" & New Random().Next(10, 99)
         Sql("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES (@p0, 'SalesOE')", prima)
+        Dim ceni As Double() = Nothing
         Try
+            Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
+            Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV) VALUES ('993444', '993444', 'Sales prenos OE', 'KOM', 9901, 100, 118)")
             Dim msgs = OnUi(Sub()
                      Dim b As New Jalvelix.MatEX_PrenosOnline_Browse
                      b.Show()
@@ -1875,7 +1879,20 @@ Public Class SalesTests
                      Dim row = b.DG.Rows.Cast(Of DataGridViewRow)().Single(Function(x) CStr(x.Cells(5).Value) = prima)
                      Assert.Equal(590.0, CDbl(row.Cells(9).Value), 2)
                      b.Close()
+                     ' the schema upgrade that the login runs makes the per-unit price and stock tables
+                     Jalvelix.Mod_Ndrime_Ne_Baze.Ndro_Databazat()
+                     Jalvelix.My.Settings.Firma_EdbMK = "1"
+                     Jalvelix.My.Settings.Prg_Cena_Org_ED = "1"
+                     Dim p As New Jalvelix.MatEX_PLT_Stavki With {.Par_llojFormulari = "ONLINEprenos", .Par_llojforme = "Insert", .Par_TipDok = "663444", .Par_dobavuvac = prima, .Par_Pr1 = "663000", .Par_Datanal = Now, .Par_FakturaBr = ""}
+                     p.Show()
+                     p.DG.Rows.Clear()
+                     p.DG.Rows.Add()
+                     p.DG.CurrentCell = p.DG.Item(1, 0)
+                     p._Art_ID_Prenos("993444")
+                     ceni = {Math.Round(CDbl(p.DG.Item(5, 0).Value), 2), Math.Round(CDbl(p.DG.Item(6, 0).Value), 2)}
+                     p.Close()
                  End Sub)
+            Assert.Equal({100.0, 118.0}, ceni)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_ProdMesto = '663000' AND Mat_Stavki_Out_Kupuvac = @p0", prima)))
             Assert.Equal(5.0, CDbl(Scalar("SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)))
@@ -1883,6 +1900,8 @@ Public Class SalesTests
             Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_Kupuvac = @p0", prima)
             Sql("DELETE FROM njesia_pune WHERE NjesiaPune_Konto = @p0", prima)
+            Sql("DELETE FROM art WHERE Art_ID = '993444'")
+            Sql("DELETE FROM llojtatimesh WHERE Tatim_ID = 9901")
         End Try
     End Sub
 

@@ -77,8 +77,8 @@ Partial Public Class MatEX_PLT_Stavki
             '---cmimi per njesi me tvsh
             If (dt_art.Rows(0).Item(5) = 0) Then
                 ' Net from gross: 118 at 18% gives 118 / 1.18 = 100.
-                DG.Item(6, i).Value = dt_art.Rows(0).Item(6) / ((DG.Item(15, i).Value / 100) + 1) 'Cmimi Per Njesi
-                DG.Item(5, i).Value = dt_art.Rows(0).Item(6) 'Cmimi Per Njesi me TVSH
+                DG.Item(5, i).Value = dt_art.Rows(0).Item(6) / ((DG.Item(15, i).Value / 100) + 1) 'Cmimi Per Njesi
+                DG.Item(6, i).Value = dt_art.Rows(0).Item(6) 'Cmimi Per Njesi me TVSH
                 DG.Item(9, i).Value = dt_art.Rows(0).Item(6) / ((DG.Item(15, i).Value / 100) + 1) 'Cmimi Per Njesi
                 DG.Item(10, i).Value = dt_art.Rows(0).Item(6) 'Tot,vlera
             Else
