@@ -1386,7 +1386,7 @@ Public Class StockJobsTests
     ' The return's lines (MatEX_Povratnica_PLT_Stavki, KNIG, a company without VAT): a line recalculated from its
     ' total shows no box and, at account 660, its sale price in column 19 and its sale total in column 20; the margin
     ' percent of a line without a purchase price is 0, not the line's before; the return with a discount is posted
-    ' as a balanced journal entry.
+    ' as a balanced journal entry, and its document's base total is its base without VAT.
     <Fact>
     Public Sub A_returns_lines_are_recalculated_in_their_own_columns_and_posted_balanced()
         Dim conn = NewDatabase()
@@ -1430,6 +1430,10 @@ Public Class StockJobsTests
                      edit(1, 19, 60)
                      margin = CDbl(g.Item(16, 1).Value)
                      edit(0, 7, 10)
+                     ' a line with a VAT rate typed on it: its amount with VAT is above its amount without
+                     TypeLines(f, {({"11", 1})})
+                     edit(2, 15, 18)
+                     edit(2, 4, 1)
                      Click(f, "Btn_Snimi")
                  Next
                  settings("Prg_llojProgrami") = edition
@@ -1439,6 +1443,8 @@ Public Class StockJobsTests
         Assert.Equal(0.0, margin)
         Assert.Equal(0.0, CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
         Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
+        ' the return's document: its base total is the sum of its bases, the one without VAT (it was the amount with VAT)
+        Assert.Equal("-195 / -195", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_FinDok_Osn0), ' / ', ROUND(Mat_FinDok_OsnVkupno)) FROM mat_findok")))
     End Sub
 
     ' Stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts

@@ -289,12 +289,12 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
 
                     .Parameters.AddWithValue("@Mat_FinDok_Osn5", 0)
                     .Parameters.AddWithValue("@Mat_FinDok_Osn18", 0)
-                    ' The no-VAT base is taken from the amount without VAT, while OsnVkupno below
-                    ' is taken from the amount with VAT.
+                    ' The no-VAT base is taken from the amount without VAT, and so is OsnVkupno
+                    ' below, the sum of the bases.
                     .Parameters.AddWithValue("@Mat_FinDok_Osn0", Me.txt_Iznos_faktura_Bez_DDV.Value * (-1))
                     .Parameters.AddWithValue("@Mat_FinDok_Osn25", 0)
                     .Parameters.AddWithValue("@Mat_FinDok_Osn218", 0)
-                    .Parameters.AddWithValue("@Mat_FinDok_OsnVkupno", Me.txt_Iznos_Faktura_SoDDB.Value * (-1))
+                    .Parameters.AddWithValue("@Mat_FinDok_OsnVkupno", Me.txt_Iznos_faktura_Bez_DDV.Value * (-1))
 
                     .Parameters.AddWithValue("@Mat_FinDok_5_Marza", 0)
                     .Parameters.AddWithValue("@Mat_FinDok_5_ProdVred", 0)
