@@ -1291,7 +1291,8 @@ Public Class SalesTests
     End Sub
 
     ' Delivery note (RB17), printed on the FP700 fiscal printer (type 7) under the Macedonian
-    ' settings: each line goes to the printer with a decimal point, as the printer reads it.
+    ' settings: each line goes to the printer with a decimal point, as the printer reads it. On the
+    ' Razvigorec printer (type 5) with VAT, a 10 % line goes to group D, as the POS sends it.
     <Fact>
     Public Sub FiscalDeliveryNoteSendsTheFp700PrinterADecimalPoint()
         Dim log = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
@@ -1304,6 +1305,18 @@ Public Class SalesTests
                  f.Close()
              End Sub)
         Assert.Contains("*2.000#59.00", IO.File.ReadAllText(log))
+        IO.File.Delete(log)
+        OnUi(Sub()
+                 Jalvelix.My.Settings.Fiskalna_tip = CByte(5)
+                 Jalvelix.My.Settings.Firma_EdbMK = "1"
+                 Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9907, "Sales razv ")
+                 f.DG.Item(15, 1).Value = 10.0
+                 f.Print_Fiskall()
+                 f.Close()
+                 Jalvelix.My.Settings.Fiskalna_tip = CByte(7)
+             End Sub)
+        Assert.Matches("Artikal=""Sales razv 1"".* DDV=A", IO.File.ReadAllText(log))
+        Assert.Matches("Artikal=""Sales razv 2"".* DDV=D", IO.File.ReadAllText(log))
     End Sub
 
     ' Delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a

@@ -326,7 +326,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         stavka.Cena = Funkcionet_Perbashketa.NUmDec2(Cena, 3)
 
                         ' With Firma_EdbMK set to 1, the VAT group follows the rate in column 15.
-                        ' Only the exact values 18, 5 and 0 select a group here. With 0, every
+                        ' Only the exact values 18, 5, 10 and 0 select a group here. With 0, every
                         ' item goes to Opsta.
                         Select Case My.Settings.Firma_EdbMK
                             Case 1
@@ -335,6 +335,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                         stavka.DDV = Razvigorec.clsRazvigorec.VATgroup.Opsta
                                     Case 5
                                         stavka.DDV = Razvigorec.clsRazvigorec.VATgroup.Sniza
+                                    Case 10
+                                        stavka.DDV = Razvigorec.clsRazvigorec.VATgroup.D
                                     Case 0
                                         stavka.DDV = Razvigorec.clsRazvigorec.VATgroup.Nulta
                                 End Select

@@ -374,13 +374,15 @@ Partial Public Class Pos_Shitje
                         Select Case My.Settings.Firma_EdbMK
                             Case 1
                                 ' With Firma_EdbMK = 1 the VAT group comes from column 6, and only
-                                ' rates 18, 5 and 0 assign a group. With Firma_EdbMK = 0 every
+                                ' rates 18, 5, 10 and 0 assign a group. With Firma_EdbMK = 0 every
                                 ' item is group 18.
                                 Select Case cena
                                     Case 18
                                         predmetStavka.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.DDV_18
                                     Case 5
                                         predmetStavka.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.DDV_5
+                                    Case 10
+                                        predmetStavka.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.D
                                     Case 0
                                         predmetStavka.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.DDV_0
                                 End Select

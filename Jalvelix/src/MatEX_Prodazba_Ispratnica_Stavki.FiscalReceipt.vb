@@ -267,8 +267,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         itm.Kolicina = NUmDec2(Kol, 3)
                         itm.Cena = NUmDec2(Cena, 3)
                         ' With Firma_EdbMK = 1 the VAT group follows the rate: 18 maps to A, 5 to
-                        ' B and 0 to C. Any other rate leaves itm.DDV as it was. With Firma_EdbMK
-                        ' = 0 every line goes to group A.
+                        ' B, 10 to D and 0 to C. Any other rate leaves itm.DDV as it was. With
+                        ' Firma_EdbMK = 0 every line goes to group A.
                         Select Case My.Settings.Firma_EdbMK
                             Case 1
                                 Select Case davk
@@ -276,6 +276,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                         itm.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.A
                                     Case 5
                                         itm.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.B
+                                    Case 10
+                                        itm.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.D
                                     Case 0
                                         itm.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.C
                                 End Select

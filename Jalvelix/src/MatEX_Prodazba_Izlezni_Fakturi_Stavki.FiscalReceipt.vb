@@ -328,7 +328,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
                         ' With Firma_EdbMK = 1 the VAT group follows the rate in column 15: 18
-                        ' gives A, 5 gives B, 0 gives C. With 0 every item goes into group A.
+                        ' gives A, 5 gives B, 10 gives D, 0 gives C. With 0 every item goes into
+                        ' group A.
                         Select Case My.Settings.Firma_EdbMK
                             Case 1
                                 'MakedonskiProizvod
@@ -340,6 +341,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                         stavkaRed.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.A
                                     Case 5
                                         stavkaRed.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.B
+                                    Case 10
+                                        stavkaRed.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.D
                                     Case 0
                                         stavkaRed.DDV = DunaComputers.Fiscal.Razvigorec.DunaComputers.Fiscal.Razvigorec.clsRazvigorec.VATgroup.C
                                 End Select
