@@ -185,7 +185,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 "              SUM(Mat_Isprat_Out_Kolicina), Mat_Isprat_Out_CenaBezDDV, Mat_Isprat_Out_CenaSoDDV, Mat_Isprat_Out_RabatPos, Mat_Isprat_Out_RabatDen, Mat_Isprat_Out_ProdCenaBezDDV, " & _
                 "              Mat_Isprat_Out_ProdCenaSoDDV, Mat_Isprat_Out_ProdIznosBezDDV, Mat_Isprat_Out_ProdIznosSoDDV, Mat_Isprat_Out_PresmDDV, Mat_Isprat_Out_Usluga, Mat_Isprat_Out_DDVStapka, " & _
                 "              Mat_Isprat_Out_FID, Mat_Isprat_Out_Opis_Art_Opis, Mat_Isprat_Out_PaketKol, Art_Paket_Sasia, Mat_Isprat_Out_Opis_Faktura, Mat_Isprat_Out_Col_Serija, Mat_Isprat_Out_Col_Rok " & _
-                "              ,Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV FROM mat_stavki_isprat_temp ,  art " & _
+                "              ,Art_Cmimi_Pakic_DDV, Art_Cmimi_Pakic, Art_Cmimi_Furnizues, Art_Cmimi_Furnizues_DDV, Art_Cmim_Shites_Gar FROM mat_stavki_isprat_temp ,  art " & _
                 "              WHERE  Art_NrIntern = Mat_Isprat_Out_Sifra GROUP BY Mat_Isprat_Out_Sifra ORDER BY Mat_Isprat_Out_Sifra Asc;"
 
         Dim dt As DataTable
