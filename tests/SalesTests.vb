@@ -1207,14 +1207,15 @@ Public Class SalesTests
                      f.Close()
                  End Sub)
             Assert.Equal({"T9951", "T9952"}, lines)
-            ' Grouped by article, the note brings all its lines too.
+            ' Grouped by article, and opened to change, the note brings all its lines too.
             Dim loaded As New List(Of String())
             OnUi(Sub()
                      Jalvelix.My.Settings.Prg_IspToFakt_Grup = "1"
-                     For Each mode In {"faktura"}
+                     For Each mode In {"faktura", "updateISPRATNICA"}
                          Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
                          f.Par_llojForme = mode
                          f.Par_IspFakt = {fid}
+                         f.Par_OldFID = fid
                          f.Par_TipDok = "663550"
                          f.Par_ProdaznoMesto = "663000"
                          f.Par_Kupuvac = ""
@@ -1227,6 +1228,7 @@ Public Class SalesTests
                      Next
                  End Sub)
             Assert.Equal({"T9951", "T9952"}, loaded(0))
+            Assert.Equal({"T9951", "T9952"}, loaded(1))
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
             Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")

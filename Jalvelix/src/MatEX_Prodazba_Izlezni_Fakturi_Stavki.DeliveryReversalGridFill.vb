@@ -128,7 +128,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     ' last line in Rbr order are the ones left on the form.
                     txt_GUI.Text = dt.Rows(i).Item(27)
                     cmb_komercialist.Value = dt.Rows(i).Item(28)
-                    txt_fakturaOpis.Text = dt.Rows(i).Item(29)
+                    txt_fakturaOpis.Text = dt.Rows(i).Item(29).ToString()
 
                     ' Column 35 is column 20 divided by the package size in column 24, e.g. 24 /
                     ' 12 = 2. It is set to 0 when the package size is 0 or not numeric, so a
