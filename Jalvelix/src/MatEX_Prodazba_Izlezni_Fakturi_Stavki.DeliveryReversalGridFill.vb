@@ -80,31 +80,31 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                     ' The article's costing tag decides how cost columns 17 and 18 are filled, and
                     ' column 37 keeps the tag itself.
-                    If NotNull(dt.Rows(0).Item(31), "") = "PROS" Then
-                        DG.Item(17, i).Value = Prosecna_Nabavna_Cena(dt.Rows(0).Item(1), txt_PR1_konto.Text, CDate(cmb_DataOD.Value).Year)
+                    If NotNull(dt.Rows(i).Item(31), "") = "PROS" Then
+                        DG.Item(17, i).Value = Prosecna_Nabavna_Cena(dt.Rows(i).Item(1), txt_PR1_konto.Text, CDate(cmb_DataOD.Value).Year)
                         ' The cost with VAT is the average cost scaled by the VAT rate in column
                         ' 15, e.g. 100 at a rate of 18 gives 100 * 1.18 = 118.
-                        DG.Item(18, i).Value = Prosecna_Nabavna_Cena(dt.Rows(0).Item(1), txt_PR1_konto.Text, CDate(cmb_DataOD.Value).Year) * ((DG.Item(15, i).Value / 100) + 1)
-                        DG.Item(37, i).Value = NotNull(dt.Rows(0).Item(31), "")
+                        DG.Item(18, i).Value = Prosecna_Nabavna_Cena(dt.Rows(i).Item(1), txt_PR1_konto.Text, CDate(cmb_DataOD.Value).Year) * ((DG.Item(15, i).Value / 100) + 1)
+                        DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                     Else
-                        If NotNull(dt.Rows(0).Item(31), "") = "FIFO" Then
-                            DG.Item(37, i).Value = NotNull(dt.Rows(0).Item(31), "")
+                        If NotNull(dt.Rows(i).Item(31), "") = "FIFO" Then
+                            DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                             DG.Item(4, i).Value = 0
 
                         Else
-                            If NotNull(dt.Rows(0).Item(31), "") = "LIFO" Then
-                                DG.Item(17, i).Value = dt.Rows(0).Item(7) 'Nabavna Cena
-                                DG.Item(18, i).Value = dt.Rows(0).Item(8) 'Nabavna Cena so DDV
-                                DG.Item(37, i).Value = NotNull(dt.Rows(0).Item(31), "")
+                            If NotNull(dt.Rows(i).Item(31), "") = "LIFO" Then
+                                DG.Item(17, i).Value = dt.Rows(i).Item(7) 'Nabavna Cena
+                                DG.Item(18, i).Value = dt.Rows(i).Item(8) 'Nabavna Cena so DDV
+                                DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                             Else
-                                If NotNull(dt.Rows(0).Item(31), "") = "PLAN" Then
-                                    DG.Item(17, i).Value = dt.Rows(0).Item(15)
-                                    DG.Item(18, i).Value = dt.Rows(0).Item(15)
-                                    DG.Item(37, i).Value = NotNull(dt.Rows(0).Item(31), "")
+                                If NotNull(dt.Rows(i).Item(31), "") = "PLAN" Then
+                                    DG.Item(17, i).Value = dt.Rows(i).Item(15)
+                                    DG.Item(18, i).Value = dt.Rows(i).Item(15)
+                                    DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                                 Else
-                                    DG.Item(17, i).Value = dt.Rows(0).Item(7)
-                                    DG.Item(18, i).Value = dt.Rows(0).Item(8)
-                                    DG.Item(37, i).Value = NotNull(dt.Rows(0).Item(31), "")
+                                    DG.Item(17, i).Value = dt.Rows(i).Item(7)
+                                    DG.Item(18, i).Value = dt.Rows(i).Item(8)
+                                    DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                                 End If
                             End If
                         End If
