@@ -1208,9 +1208,9 @@ Public Class SalesTests
                  End Sub)
             Assert.Equal({"T9951", "T9952"}, lines)
             ' Grouped by article, and opened to change, the note brings all its lines too; opened to change, it costs
-            ' each line by its own article's method.
-            Sql("UPDATE art SET Art_TipCena = 'LIFO' WHERE Art_ID = 'T9951'")
-            Dim loaded As New List(Of String()), tags As String() = Nothing
+            ' each line by its own article's method, the LIFO one at its supplier price.
+            Sql("UPDATE art SET Art_TipCena = 'LIFO', Art_Cmimi_Furnizues = 40, Art_Cmimi_Furnizues_DDV = 47.2 WHERE Art_ID = 'T9951'")
+            Dim loaded As New List(Of String()), tags As String() = Nothing, cena As String() = Nothing
             OnUi(Sub()
                      Jalvelix.My.Settings.Prg_IspToFakt_Grup = "1"
                      For Each mode In {"faktura", "updateISPRATNICA"}
@@ -1226,13 +1226,14 @@ Public Class SalesTests
                          f.Show()
                          Application.DoEvents()
                          loaded.Add(Cells(f.DG, 1))
-                         tags = Cells(f.DG, 37)
+                         tags = Cells(f.DG, 37) : cena = Cells(f.DG, 17)
                          f.Close()
                      Next
                  End Sub)
             Assert.Equal({"T9951", "T9952"}, loaded(0))
             Assert.Equal({"T9951", "T9952"}, loaded(1))
             Assert.Equal({"LIFO", "PROS"}, tags)
+            Assert.Equal(40.0, CDbl(cena(0)))
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
             Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")

@@ -93,8 +93,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
                         Else
                             If NotNull(dt.Rows(i).Item(31), "") = "LIFO" Then
-                                DG.Item(17, i).Value = dt.Rows(i).Item(7) 'Nabavna Cena
-                                DG.Item(18, i).Value = dt.Rows(i).Item(8) 'Nabavna Cena so DDV
+                                DG.Item(17, i).Value = dt.Rows(i).Item(17) 'Nabavna Cena
+                                DG.Item(18, i).Value = dt.Rows(i).Item(18) 'Nabavna Cena so DDV
                                 DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                             Else
                                 If NotNull(dt.Rows(i).Item(31), "") = "PLAN" Then
@@ -102,8 +102,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                                     DG.Item(18, i).Value = dt.Rows(i).Item(15)
                                     DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                                 Else
-                                    DG.Item(17, i).Value = dt.Rows(i).Item(7)
-                                    DG.Item(18, i).Value = dt.Rows(i).Item(8)
+                                    DG.Item(17, i).Value = dt.Rows(i).Item(17)
+                                    DG.Item(18, i).Value = dt.Rows(i).Item(18)
                                     DG.Item(37, i).Value = NotNull(dt.Rows(i).Item(31), "")
                                 End If
                             End If
