@@ -1190,32 +1190,17 @@ Public Class SalesTests
         Dim fid = "T9951FID" & New Random().Next(10000, 99999)
         Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9951', 'T9951', 'Sales fakturirana 1', 'KOM'), ('T9952', 'T9952', 'Sales fakturirana 2', 'KOM')")
         Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_Opis_Faktura) VALUES (@p0, '663000', 1, 'T9951', 'Sales fakturirana 1', 1, NULL), (@p0, '663000', 2, 'T9952', 'Sales fakturirana 2', 2, NULL)", fid)
+        ' Grouped by article too, and opened to change, the note brings all its lines; opened to change, it costs
+        ' each line by its own article's method, the LIFO one at its supplier price.
+        Sql("UPDATE art SET Art_TipCena = 'LIFO', Art_Cmimi_Furnizues = 40, Art_Cmimi_Furnizues_DDV = 47.2 WHERE Art_ID = 'T9951'")
         Try
-            Dim lines As String() = Nothing
-            OnUi(Sub()
-                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
-                     f.Par_llojForme = "faktura"
-                     f.Par_IspFakt = {fid}
-                     f.Par_TipDok = "663550"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_Kupuvac = ""
-                     f.Par_DatumOD = New Date(2001, 10, 12)
-                     f.Par_DatumDO = New Date(2001, 10, 12)
-                     f.Show()
-                     Application.DoEvents()
-                     lines = Cells(f.DG, 1)
-                     f.Close()
-                 End Sub)
-            Assert.Equal({"T9951", "T9952"}, lines)
-            ' Grouped by article, and opened to change, the note brings all its lines too; opened to change, it costs
-            ' each line by its own article's method, the LIFO one at its supplier price.
-            Sql("UPDATE art SET Art_TipCena = 'LIFO', Art_Cmimi_Furnizues = 40, Art_Cmimi_Furnizues_DDV = 47.2 WHERE Art_ID = 'T9951'")
             Dim loaded As New List(Of String()), tags As String() = Nothing, cena As String() = Nothing
             OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_IspToFakt_Grup = "1"
-                     For Each mode In {"faktura", "updateISPRATNICA"}
+                     Dim grup = Jalvelix.My.Settings.Prg_IspToFakt_Grup
+                     For Each pass In {New String() {grup, "faktura"}, New String() {"1", "faktura"}, New String() {"1", "updateISPRATNICA"}}
+                         Jalvelix.My.Settings.Prg_IspToFakt_Grup = pass(0)
                          Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
-                         f.Par_llojForme = mode
+                         f.Par_llojForme = pass(1)
                          f.Par_IspFakt = {fid}
                          f.Par_OldFID = fid
                          f.Par_TipDok = "663550"
@@ -1229,9 +1214,11 @@ Public Class SalesTests
                          tags = Cells(f.DG, 37) : cena = Cells(f.DG, 17)
                          f.Close()
                      Next
+                     Jalvelix.My.Settings.Prg_IspToFakt_Grup = grup
                  End Sub)
-            Assert.Equal({"T9951", "T9952"}, loaded(0))
-            Assert.Equal({"T9951", "T9952"}, loaded(1))
+            For Each lines In loaded
+                Assert.Equal({"T9951", "T9952"}, lines)
+            Next
             Assert.Equal({"LIFO", "PROS"}, tags)
             Assert.Equal(40.0, CDbl(cena(0)))
         Finally
