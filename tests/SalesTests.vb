@@ -1321,6 +1321,7 @@ Public Class SalesTests
         Assert.Contains("*2.000#59.00", IO.File.ReadAllText(log))
         IO.File.Delete(log)
         OnUi(Sub()
+                 Dim edbMK = Jalvelix.My.Settings.Firma_EdbMK
                  Jalvelix.My.Settings.Fiskalna_tip = CByte(5)
                  Jalvelix.My.Settings.Firma_EdbMK = "1"
                  Dim f = NoteOfTwoLines("663660", "", New Date(2003, 10, 12), 9907, "Sales razv ")
@@ -1328,6 +1329,7 @@ Public Class SalesTests
                  f.Print_Fiskall()
                  f.Close()
                  Jalvelix.My.Settings.Fiskalna_tip = CByte(7)
+                 Jalvelix.My.Settings.Firma_EdbMK = edbMK
              End Sub)
         Assert.Matches("Artikal=""Sales razv 1"".* DDV=A", IO.File.ReadAllText(log))
         Assert.Matches("Artikal=""Sales razv 2"".* DDV=D", IO.File.ReadAllText(log))
@@ -1908,6 +1910,7 @@ Public Class SalesTests
                      b.Close()
                      ' the schema upgrade that the login runs makes the per-unit price and stock tables
                      Jalvelix.Mod_Ndrime_Ne_Baze.Ndro_Databazat()
+                     Dim edbMK = Jalvelix.My.Settings.Firma_EdbMK, cenaOE = Jalvelix.My.Settings.Prg_Cena_Org_ED
                      Jalvelix.My.Settings.Firma_EdbMK = "1"
                      Jalvelix.My.Settings.Prg_Cena_Org_ED = "1"
                      Dim p As New Jalvelix.MatEX_PLT_Stavki With {.Par_llojFormulari = "ONLINEprenos", .Par_llojforme = "Insert", .Par_TipDok = "663444", .Par_dobavuvac = prima, .Par_Pr1 = "663000", .Par_Datanal = Now, .Par_FakturaBr = ""}
@@ -1918,6 +1921,8 @@ Public Class SalesTests
                      p._Art_ID_Prenos("993444")
                      ceni = {Math.Round(CDbl(p.DG.Item(5, 0).Value), 2), Math.Round(CDbl(p.DG.Item(6, 0).Value), 2)}
                      p.Close()
+                     Jalvelix.My.Settings.Firma_EdbMK = edbMK
+                     Jalvelix.My.Settings.Prg_Cena_Org_ED = cenaOE
                  End Sub)
             Assert.Equal({100.0, 118.0}, ceni)
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
