@@ -1443,7 +1443,7 @@ Public Class StockJobsTests
         Assert.Equal(0.0, margin)
         Assert.Equal(0.0, CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
         Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
-        ' the return's document: its base total is the sum of its bases, the one without VAT (it was the amount with VAT)
+        ' the return's document: its base total is the sum of its bases, the one without VAT
         Assert.Equal("-195 / -195", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_FinDok_Osn0), ' / ', ROUND(Mat_FinDok_OsnVkupno)) FROM mat_findok")))
     End Sub
 

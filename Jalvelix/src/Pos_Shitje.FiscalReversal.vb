@@ -514,8 +514,8 @@ Partial Public Class Pos_Shitje
                             nov_Fisk_Stavki.Cena = NUmDec2(cena_me_tvsh, 3)
 
                             ' When Firma_EdbMK is 1, the group follows the rate: 18 gives A, 5
-                            ' gives B, 10 gives D, 0 gives C. Any other rate, or a Firma_EdbMK other than 0 or
-                            ' 1, leaves DDV unset. With 0, every item is group A.
+                            ' gives B, 10 gives D, 0 gives C. Any other rate, or a Firma_EdbMK
+                            ' other than 0 or 1, leaves DDV unset. With 0, every item is group A.
                             Select Case My.Settings.Firma_EdbMK
                                 Case Is = 1
                                     Select Case sas_ddv
