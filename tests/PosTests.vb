@@ -186,8 +186,8 @@ Public Class PosTests
     End Sub
 
     <Fact>
-    Public Sub A_razvigorec_printer_that_fails_shows_the_printer_message_and_the_fiscal_dialogs_close()
-        ' fiscal.log made a folder: the Razvigorec stand-in cannot write, as a printer that doesn't answer.
+    Public Sub A_fiscal_printer_that_fails_shows_the_printer_message_and_the_fiscal_dialogs_close()
+        ' fiscal.log made a folder: the Razvigorec and Ecr stand-ins cannot write, as a printer that doesn't answer.
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")
         File.Delete(log)
         Directory.CreateDirectory(log)
@@ -202,8 +202,12 @@ Public Class PosTests
             Dim v = Otvori(Of Global.Jalvelix.MatEX_Fiscal_SluzbenVlezPari)()
             Ctl(Of Infragistics.Win.UltraWinEditors.UltraNumericEditor)(v, "t_iznos").Value = 1500
             Klik(v, "btn_prodolzi")
-            Assert.False(i.Visible Or s.Visible Or v.Visible)
-            Assert.Equal(3, Poraki.Count)
+            ' the control report on a register of type 3 as well
+            Postavi("Fiskalna_tip", 3)
+            Dim d = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Izveshtaj)()
+            Klik(d, "btn_stavki")
+            Assert.False(i.Visible Or s.Visible Or v.Visible Or d.Visible)
+            Assert.Equal(4, Poraki.Count)
             Assert.All(Poraki, Sub(p) Assert.StartsWith("Проблеми со фискалниот апарат", p))
         Finally
             Threading.Thread.CurrentThread.CurrentUICulture = kultura

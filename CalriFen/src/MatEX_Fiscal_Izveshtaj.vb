@@ -13,7 +13,7 @@ Public Class MatEX_Fiscal_Izveshtaj
             Case 0
                 print_Bez()
                 ' The form closes even when printing failed, because print_Bez catches and reports
-                ' most errors itself.
+                ' the errors itself.
                 Me.Close()
 
         End Select
@@ -156,7 +156,7 @@ Public Class MatEX_Fiscal_Izveshtaj
 
                 Dim ecr As Accent.Ecr.Ecr
 
-                ' Case 3 has no Catch, so any error from this branch reaches btn_stavki_Click.
+                Try
                 ecr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, My.Settings.Fiskalna_Speed)
 
                 ecr.OpenPort()
@@ -165,6 +165,14 @@ Public Class MatEX_Fiscal_Izveshtaj
                 ecr.WriteCommand(&H45, "X" & vbTab)
                 Finally
                 ecr.ClosePort()
+                End Try
+                Catch ex As Exception
+                    Select Case _gjuha()
+                        Case "mk"
+                            MsgBox("Проблеми со фискалниот апарат, Ве молиме проверете го Фискалниот апарат, Кабелот, КОМ портот", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
+                        Case "sq"
+                            MsgBox("Ju lutemi kontrolloni aparatin fiskal, Ndodhi ndonjë gabim ,  Kabli , COM porti ", MsgBoxStyle.Critical, "KUJDES !!!!")
+                    End Select
                 End Try
 
             Case 7
