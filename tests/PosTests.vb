@@ -695,6 +695,16 @@ Public Class PosTests
         Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
+        ' a storno whose line cannot be saved (the database gone) stops there and keeps the line on the grid
+        Vnesi(f, 1, "000020")
+        Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_Kesh")
+        Postavi("DBConnStr", Server.Replace("Port=3306", "Port=1") & ";database=" & Db)
+        Try
+            Klik(f, "btn_F10")
+        Finally
+            Postavi("DBConnStr", Server & ";database=" & Db)
+        End Try
+        Assert.Equal(1, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
     End Sub
 
     <Fact>

@@ -61,8 +61,10 @@ Partial Public Class Pos_Shitje
                     ' the VAT rate in percent; every amount is negated. Example: 118, 2 and 18
                     ' give quantity -2, unit price with VAT -59, unit price without VAT -50,
                     ' amount without VAT -100 and amount with VAT -118. Both unit prices divide by
-                    ' column 3, so booked rows need a nonzero quantity.
-                    incizo_DB(ProdMesto:=t_ProdMesto.Text, _
+                    ' column 3, so booked rows need a nonzero quantity. A line that fails to save
+                    ' stops the storno: the lines saved before it stay, no total is booked and the
+                    ' grid keeps its rows.
+                    If Not incizo_DB(ProdMesto:=t_ProdMesto.Text, _
                               Kupuvac:=txt_KlientID.Text, _
                               TipDok:="663102", _
                               BrKasa:=My.Settings.Firma_Arka, _
@@ -87,7 +89,7 @@ Partial Public Class Pos_Shitje
                               RabPosto:=DG.Item(14, I).Value, _
                               RabDen:=DG.Item(15, I).Value, _
                               FID:=fid, KlientID:=Klient_IDja, _
-                              Art_Opis:=NotNull(DG.Item(19, I).Value, ""))
+                              Art_Opis:=NotNull(DG.Item(19, I).Value, "")) Then Exit Sub
 
 
                 End If
@@ -137,10 +139,10 @@ Partial Public Class Pos_Shitje
 #Region "incizimi ne DB"
     ''' <summary>
     ''' Writes one receipt line to mat_stavki_out_kasa and, when Prg_Zaliha_Kasa is 1, moves stock
-    ''' by the same quantity. A failure is shown to the user and not rethrown, so the caller goes on
-    ''' with the remaining rows and the total.
+    ''' by the same quantity. A failure is shown to the user and returns False, on which F5_Storno
+    ''' stops before the remaining rows and the total.
     ''' </summary>
-    Public Sub incizo_DB(ProdMesto As String, _
+    Public Function incizo_DB(ProdMesto As String, _
                          Kupuvac As String, _
                          TipDok As String, _
                          BrKasa As Double, _
@@ -167,7 +169,7 @@ Partial Public Class Pos_Shitje
                          RabDen As Double, _
                          FID As String, _
                          KlientID As Integer, _
-                         Art_Opis As String)
+                         Art_Opis As String) As Boolean
 
         Dim conn As MySqlConnection = Nothing
         Try
@@ -237,11 +239,13 @@ Partial Public Class Pos_Shitje
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return False
         Finally
             If conn IsNot Nothing Then conn.Dispose()
         End Try
 
-    End Sub
+        Return True
+    End Function
 #End Region
 
 

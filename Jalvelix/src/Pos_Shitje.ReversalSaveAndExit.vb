@@ -52,7 +52,9 @@ Partial Public Class Pos_Shitje
                         End If
 
                         'INCIZO KULIZO ZASEBNA NA ARTIKAL
-                        incizo_DB(t_ProdMesto.Text, txt_KlientID.Text, "663102", My.Settings.Firma_Arka, My.Settings.App_user_id, BrDok, DateVar, DG.Item(0, i).Value, DG.Item(12, i).Value, DG.Item(2, i).Value, DG.Item(10, i).Value, DG.Item(3, i).Value * -1, (DG.Item(5, i).Value / DG.Item(3, i).Value) / ((DG.Item(6, i).Value / 100) + 1) * -1, (DG.Item(5, i).Value / DG.Item(3, i).Value) * -1, DG.Item(5, i).Value / ((DG.Item(6, i).Value / 100) + 1) * -1, DG.Item(5, i).Value * -1, DG.Item(8, i).Value, DG.Item(6, i).Value, 0, DateVar, 1, DG.Item(9, i).Value, 0, DG.Item(14, i).Value, DG.Item(15, i).Value, FID, Klient_IDja, NotNull(DG.Item(19, i).Value, ""))
+                        ' A line that fails to save stops the storno here: the lines saved before it
+                        ' stay, no turnover is written and the grid keeps its rows.
+                        If Not incizo_DB(t_ProdMesto.Text, txt_KlientID.Text, "663102", My.Settings.Firma_Arka, My.Settings.App_user_id, BrDok, DateVar, DG.Item(0, i).Value, DG.Item(12, i).Value, DG.Item(2, i).Value, DG.Item(10, i).Value, DG.Item(3, i).Value * -1, (DG.Item(5, i).Value / DG.Item(3, i).Value) / ((DG.Item(6, i).Value / 100) + 1) * -1, (DG.Item(5, i).Value / DG.Item(3, i).Value) * -1, DG.Item(5, i).Value / ((DG.Item(6, i).Value / 100) + 1) * -1, DG.Item(5, i).Value * -1, DG.Item(8, i).Value, DG.Item(6, i).Value, 0, DateVar, 1, DG.Item(9, i).Value, 0, DG.Item(14, i).Value, DG.Item(15, i).Value, FID, Klient_IDja, NotNull(DG.Item(19, i).Value, "")) Then Exit Sub
 
                     End If
 
@@ -167,9 +169,9 @@ Partial Public Class Pos_Shitje
 
     ''' <summary>
     ''' Inserts one till line. The four price and amount fields pass through NUmDec2 with 4 before
-    ''' storing.
+    ''' storing. Returns False when the insert failed.
     ''' </summary>
-    Sub incizo_DB(ProdMesto As String,
+    Function incizo_DB(ProdMesto As String,
               Kupuvac As String,
               TipDok As String,
               BrKasa As Double,
@@ -197,7 +199,7 @@ Partial Public Class Pos_Shitje
               FID As String,
               KlientID As Integer,
               Art_Opis As String
-              )
+              ) As Boolean
 
 
 
@@ -271,9 +273,11 @@ Partial Public Class Pos_Shitje
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Return False
         End Try
 
-    End Sub
+        Return True
+    End Function
 
     Sub DILEXIT()
 
