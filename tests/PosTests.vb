@@ -708,6 +708,34 @@ Public Class PosTests
     End Sub
 
     <Fact>
+    Public Sub A_line_removed_from_the_receipt_is_logged_and_stays_when_the_log_cannot_be_written()
+        Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
+        ' mat_kasadel is made by the schema upgrade at start (Mod_Ndrime_Ne_Baze), as there.
+        X("CREATE TABLE `mat_kasadel` (`KasaArtDel_ID` int(11) NOT NULL AUTO_INCREMENT,`KasaArtDel_OE` varchar(12) DEFAULT '',`KasaArtDel_User` int(11) DEFAULT '0',`KasaArtDel_Kasa` int(11) DEFAULT '0',`KasaArtDel_BrDok` int(11) DEFAULT '0',`KasaArtDel_Datum` datetime DEFAULT NULL,`KasaArtDel_Rbr` int(11) DEFAULT '0',`KasaArtDel_Sifra` varchar(12) DEFAULT '',`KasaArtDel_Kolicina` double DEFAULT '0',`KasaArtDel_Cena` double DEFAULT '0',PRIMARY KEY (`KasaArtDel_ID`)) ENGINE=InnoDB DEFAULT CHARSET=utf8")
+        Dim f = Otvori(Of Global.Jalvelix.Pos_Shitje)()
+        Vnesi(f, 1, "000011")
+        Vnesi(f, 1, "000020")
+        Dim dg = Ctl(Of DataGridView)(f, "DG")
+        Dim brisi = Sub()
+                        dg.CurrentCell = dg.Item(1, 0)
+                        f.GetType.GetMethod("DG_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {dg, New KeyEventArgs(Keys.Delete)})
+                        Application.DoEvents()
+                    End Sub
+        Postavi("DBConnStr", Server.Replace("Port=3306", "Port=1") & ";database=" & Db)
+        Poraki.Clear()
+        Try
+            brisi()
+        Finally
+            Postavi("DBConnStr", Server & ";database=" & Db)
+        End Try
+        Assert.Single(Poraki)
+        Assert.Equal(2, dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        brisi()
+        Assert.Equal(1, dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Assert.Equal("000011", CStr(Q("SELECT KasaArtDel_Sifra FROM mat_kasadel")))
+    End Sub
+
+    <Fact>
     Public Sub A_storno_on_the_fp700_printer_sends_quantity_and_price_with_a_decimal_point_under_the_macedonian_settings()
         Logo_I_Art(Path.Combine(Path.GetTempPath(), Db))
         Postavi("Fiskalna_tip", 7)

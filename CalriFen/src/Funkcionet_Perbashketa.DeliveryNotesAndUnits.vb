@@ -333,7 +333,7 @@ Partial Module Funkcionet_Perbashketa
 
     ''' <summary>
     ''' Logs an item deleted at the till. Quantity and price go through NUmDec2 with 3 places, and
-    ''' any error is silently dropped, so a failed log entry leaves no trace.
+    ''' any error is passed on to the caller, whose key handler shows it and keeps the item.
     ''' </summary>
     Sub _Incizo_Kasa_del_Art(ByVal KasaArtDel_OE As String, ByVal KasaArtDel_User As Integer, ByVal KasaArtDel_Kasa As Integer, ByVal KasaArtDel_BrDok As Integer, ByVal KasaArtDel_Datum As Date, ByVal KasaArtDel_Rbr As Integer, ByVal KasaArtDel_Sifra As String, ByVal KasaArtDel_Kolicina As Double, ByVal KasaArtDel_Cena As Double)
 
@@ -364,6 +364,7 @@ Partial Module Funkcionet_Perbashketa
             End With
             conn.Close()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 

@@ -15,8 +15,8 @@ Partial Module Funkcionet_Perbashketa
     Public Sub _Incizo_Kasa_del_Art(ByVal KasaArtDel_OE As String, ByVal KasaArtDel_User As Integer, ByVal KasaArtDel_Kasa As Integer, _
                                ByVal KasaArtDel_BrDok As Integer, ByVal KasaArtDel_Datum As Date, ByVal KasaArtDel_Rbr As Integer, _
                                ByVal KasaArtDel_Sifra As String, ByVal KasaArtDel_Kolicina As Double, ByVal KasaArtDel_Cena As Double)
-        ' Any exception, whether from opening the connection or from the insert, is caught and
-        ' dropped here. The caller is never told, and no row is written.
+        ' Any exception, whether from opening the connection or from the insert, is passed on to
+        ' the caller, whose key handler shows it and leaves the article on the receipt.
         Try
             Using Sqlconn As New MySqlConnection(My.Settings.DBConnStr)
             Using Sqlcmd As New MySqlCommand
@@ -66,6 +66,7 @@ Partial Module Funkcionet_Perbashketa
             End Using
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     '//////////////////// KASA ///////////////////////
