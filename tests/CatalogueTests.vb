@@ -563,9 +563,10 @@ Public Class CatalogueTests
     End Sub
 
     ' Articles, boutique edition (Mat_Kat_art, Измени -> Mat_Kat_Art_NewPar_Butik "Update"): an article without a picture
-    ' path (NULL) is loaded whole and saved back with its description and weight.
+    ' path (NULL) is loaded whole and saved back with its description and weight. Under RES the same form's insert
+    ' (incizo_ART) stores a new article with its purchase price in the Extra columns.
     <Fact>
-    Public Sub A_boutique_article_without_a_picture_is_saved_back_with_its_description_and_weight()
+    Public Sub A_boutique_article_without_a_picture_is_saved_back_and_one_inserted_under_RES_is_stored()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri, ArtGrup_Od, ArtGrup_Do) VALUES (1, 'Кошули', 36, 40); INSERT INTO kat_boja VALUES ('05', 'Бела');" &
                    "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID, Art_Njesia, Art_Foto_ID, Art_Pershkrim, Art_BrutoTezina) VALUES ('1234510503801', '100000', 'Кошула', 1, 1, 'парче', NULL, 'Памук!@#$долги ракави', 0.3)")
@@ -579,11 +580,22 @@ Public Class CatalogueTests
                      SetM(f, "Art_ID", "1234510503801")
                      f.Show()
                      CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
+                     Settings()("Prg_llojProgrami") = "RES"
+                     Dim n = Make("Mat_Kat_Art_NewPar_Butik")
+                     SetM(n, "Lloj_Forme", "Insert")
+                     SetM(n, "Art_ID", "")
+                     n.Show()
+                     CType(GetM(n, "txt_Sifra"), Control).Text = "100001"
+                     CType(GetM(n, "txt_naziv"), Control).Text = "Блуза"
+                     SetM(GetM(n, "txt_Tarifa"), "Value", 1)
+                     SetM(GetM(n, "txt_nabCena"), "Value", 50)
+                     CallM(n, "incizo_ART", 0, 0, CByte(0), "", "1234510503901")
                  End Sub, boxes)
         Finally
             Settings()("Prg_llojProgrami") = edition
         End Try
-        Assert.Equal("Памук!@#$долги ракави|0.3", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Art_Pershkrim, Art_BrutoTezina) FROM art")))
+        Assert.Equal("Памук!@#$долги ракави|0.3", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Art_Pershkrim, Art_BrutoTezina) FROM art WHERE Art_ID = '1234510503801'")))
+        Assert.Equal("100001|Блуза|0|50", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Art_NrIntern, Art_Emri, Art_Cmimi_Furnizues, Art_Cmimi_Extra) FROM art WHERE Art_ID = '1234510503901'")))
         Assert.Empty(boxes)
     End Sub
 

@@ -355,6 +355,8 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
             Dim Pershkrimi As String = txt_Pershkrimi.Text.Replace(vbCrLf, "!@#$")
             ' In RES mode, the purchase prices go into the Extra columns and the supplier columns
             ' get 0. In every other mode it is the other way round.
+            ' The form has no wholesale price and no restaurant (ZaRest) choice, so the weekend
+            ' prices and Art_ZaRest are 0 in both.
             If My.Settings.Prg_llojProgrami = "RES" Then
                 With MSSQLcmd
                     .CommandText = Sql
@@ -376,8 +378,11 @@ Partial Public Class Mat_Kat_Art_NewPar_Butik
                     .Parameters.AddWithValue("@Art_Delete", 0)
                     .Parameters.AddWithValue("@Art_Prodhim", sopstvenp)
                     .Parameters.AddWithValue("@Art_Foto_ID", fotoID)
+                    .Parameters.AddWithValue("@Art_Cmimi_Weekend", 0)
+                    .Parameters.AddWithValue("@Art_Cmimi_Weekend_DDV", 0)
                     .Parameters.AddWithValue("@Art_Cmimi_Extra", NUmDec2(txt_nabCena.Value, 4))
                     .Parameters.AddWithValue("@Art_Cmimi_Extra_DDV", NUmDec2(txt_nabCenaSoDDV.Value, 4))
+                    .Parameters.AddWithValue("@Art_ZaRest", 0)
                     .Parameters.AddWithValue("@Art_Pershkrim", Pershkrimi)
                     .Parameters.AddWithValue("@Art_BrutoTezina", txt_tezina.Value)
                     .ExecuteNonQuery()
