@@ -654,7 +654,7 @@ Public Class StockJobsTests
     End Sub
 
     ' Stock report (RB29). The stock of each article at each sales point is what came in less what went out; its
-    ' print lists the same rows.
+    ' print lists the same rows. With a salesperson chosen, the ins and the outs are both those of that salesperson.
     <Fact>
     Public Sub Stock_report_gives_what_came_in_less_what_went_out()
         Dim conn = NewDatabase()
@@ -662,9 +662,11 @@ Public Class StockJobsTests
         Exec(conn, "INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Пијалоци')")
         Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Grup_ID) VALUES ('4000000000011', '000011', 'Сок', 1)")
         Exec(conn, "INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES ('663100', 'Продавница 1')")
-        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0), ('663001', 2, NOW(), '663100', '000011', 5, 0)")
-        Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0)")
+        Exec(conn, "INSERT INTO komerc (Komerc_ID, Komerc_Emri, Komerc_Mbiemri) VALUES (1, 'Ана', 'Петрова'), (21, 'Иван', 'Иванов')")
+        Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_St_In_Usluga, Mat_ST_IN_Komercialist) VALUES ('663001', 1, NOW(), '663100', '000011', 10, 0, '1'), ('663001', 2, NOW(), '663100', '000011', 5, 0, '21')")
+        Exec(conn, "INSERT INTO mat_stavki_out (Mat_Stavki_Out_TipDok, Mat_Stavki_Out_BrDok, Mat_Stavki_Out_Datum, Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Usluga, Mat_Stavki_Out_Komercialist) VALUES ('663600', 1, NOW(), '663100', '000011', 4, 0, '1')")
         Dim lista As List(Of Object()) = Nothing
+        Dim ana As List(Of Object()) = Nothing
         Dim izvestaj As DataTable = Nothing
         Dim paket As Boolean = True
         OnUi(Sub()
@@ -679,6 +681,9 @@ Public Class StockJobsTests
                  paket = Grid(z).Columns(17).Visible
                  SetValue(z, "cmb_ProdMesto", "663100")
                  Click(z, "UltraButton1")
+                 SetValue(z, "cmb_komercialist", 1)
+                 z.GetType().GetMethod("cmb_komercialist_Leave", Any).Invoke(z, {z, EventArgs.Empty})
+                 ana = Rows(z)
                  z.Close()
              End Sub, New List(Of String), New Dictionary(Of String, Action(Of Form)) From {{"MatEX_Prodazba_Print", Sub(p)
                                                                                                                      izvestaj = Printed(p)
@@ -693,6 +698,9 @@ Public Class StockJobsTests
         Assert.Equal(1, izvestaj.Rows.Count)
         Assert.Equal("000011", CStr(izvestaj.Rows(0)("Zal_Art_Sifra")))
         Assert.Equal(11.0, CDbl(izvestaj.Rows(0)("Zal_Zaliha")))
+        ' salesperson 1: 10 in, 4 out (not the 5 that salesperson 21 took in)
+        Assert.Single(ana)
+        Assert.Equal(6.0, CDbl(ana(0)(5)))
     End Sub
 
     ' The stock report beside the customers' orders (kind 000333). An article stocked at two sales points gets
