@@ -282,6 +282,13 @@ Public Class PayrollTests
         ' net 30000: the part over 8228 carries 10% tax grossed up (x 11.111%), then the 28% contributions:
         ' (30000 + 21772 x 0.11111) / 0.72 = 45026.51, shown in whole denars
         Assert.Equal(45027.0, Math.Round(CDbl(Ctl(d, "t_Bruto").Value)))
+        ' a sick-leave date with only its day typed is refused and marked, and the card stays open
+        Dim bolOd = DirectCast(Ctl(d, "c_BolDataOD"), Control), prazno = bolOd.Text
+        bolOd.Text = "15.."
+        Click(d, "btn_Snimi")
+        Assert.False(d.IsDisposed)
+        Assert.Equal(Drawing.Color.LightSalmon, Ctl(d, "c_BolDataOD").Appearance.BackColor)
+        bolOd.Text = prazno
         Click(d, "btn_Snimi")
         Dim saved = Q("SELECT Vrb_F_Neto_Plata, Vrb_F_Bruto_Plata FROM plt_vraboteni WHERE Vrb_ID = " & vrbId)
         Assert.Equal(30000.0, CDbl(saved.Rows(0)(0)))

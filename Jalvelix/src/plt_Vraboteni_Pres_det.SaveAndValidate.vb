@@ -30,24 +30,25 @@ Partial Public Class plt_Vraboteni_Pres_det
         Dim bolododata As String
 
 
-        ' An empty date mask reads as ".." (its separators only) or as an empty string, and both
-        ' become Nothing. Other dates are written as yyyy-MM-dd so the database gets the same text
-        ' whatever the UI culture.
-        If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then Osl_PDD_od = Nothing Else Osl_PDD_od = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
-        If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then Osl_PDD_do = Nothing Else Osl_PDD_do = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
-
-        Dim data1 As String
-        Dim data2 As String
-
-        If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then data1 = Nothing Else data1 = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
-
-        If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then data2 = Nothing Else data2 = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
-
-        If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then boloddata = Nothing Else boloddata = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
-        If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then bolododata = Nothing Else bolododata = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
-
-
+        ' The dates are converted only once kontrollo has passed, as it refuses a date that is
+        ' partly filled. An empty date mask reads as ".." (its separators only) or as an empty
+        ' string, and both become Nothing. Other dates are written as yyyy-MM-dd so the database
+        ' gets the same text whatever the UI culture.
         If kontrollo() = True Then
+
+            If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then Osl_PDD_od = Nothing Else Osl_PDD_od = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
+            If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then Osl_PDD_do = Nothing Else Osl_PDD_do = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
+
+            Dim data1 As String
+            Dim data2 As String
+
+            If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then data1 = Nothing Else data1 = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
+
+            If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then data2 = Nothing Else data2 = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
+
+            If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then boloddata = Nothing Else boloddata = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
+            If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then bolododata = Nothing Else bolododata = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
+
 
             ' With no record id there is nothing to update. The form is cleared for the next entry
             ' and stays open.
@@ -102,6 +103,11 @@ Partial Public Class plt_Vraboteni_Pres_det
         ' code other than 0057, resets both combos to white.
         If c_VidStaz.Value = "0057" And c_VrstaDejnost.Value <> "123" Then c_VidStaz.Appearance.BackColor = Color.LightSalmon : c_VrstaDejnost.Appearance.BackColor = Color.LightSalmon : c_VrstaDejnost.Focus() : Return False Else c_VidStaz.Appearance.BackColor = Color.White : c_VrstaDejnost.Appearance.BackColor = Color.White
 
+
+        ' A date partly filled (neither empty nor a whole date) is refused like a missing field.
+        For Each datum In {c_DataVrabot, c_dataPrest, c_VidRabOdnosDO, c_pddDatumDo, c_BolDataOD, c_BolDataDO}
+            If datum.Text <> ".." And datum.Text <> "" And Not IsDate(datum.Text) Then datum.Appearance.BackColor = Color.LightSalmon : Return False Else datum.Appearance.BackColor = Color.White
+        Next
 
         Dim dat_1 As Date
         Dim dat_2 As Date
