@@ -600,6 +600,23 @@ Public Class PayrollTests
         GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg2, {New DataGridViewCellEventArgs(8, 0)})
         ' code 02, as for an edit of column 7: net 1000 + personal tax 150 + deductions 100
         Assert.Equal(1250.0, CDbl(dg2(9, 0).Value))
+        ' deductions cleared count as 0: net 1000 + personal tax 150
+        dg2.CurrentCell = dg2(7, 0)
+        dg2(7, 0).Value = ""
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg2, {New DataGridViewCellEventArgs(7, 0)})
+        Assert.Equal(1150.0, CDbl(dg2(9, 0).Value))
+        ' a code cell left blank is looked up and told unknown, as any code not in the list
+        Dim kultura = Threading.Thread.CurrentThread.CurrentUICulture
+        Try
+            Threading.Thread.CurrentThread.CurrentUICulture = New Globalization.CultureInfo("mk")
+            dg2.CurrentCell = dg2(0, 0)
+            dg2(0, 0).Value = Nothing
+            GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dg2, {New DataGridViewCellEventArgs(0, 0)})
+            Pump()
+        Finally
+            Threading.Thread.CurrentThread.CurrentUICulture = kultura
+        End Try
+        Assert.Contains(_messages, Function(m) m.StartsWith("Непостои  Шифра  : 00."))
     End Sub
 
 End Class

@@ -373,11 +373,14 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
         ' targets the row that was edited.
         indexaerror = DG2.CurrentRow.Index
         Try
+            ' An amount in columns 6 to 8 left empty or not a number counts as 0, so column 9 is
+            ' still recomputed below.
+            If DG2.CurrentCell.ColumnIndex >= 6 And DG2.CurrentCell.ColumnIndex <= 8 And Not IsNumeric(DG2.CurrentCell.Value) Then DG2.CurrentCell.Value = 0
             Select Case DG2.CurrentCell.ColumnIndex
                 Case 0
-                    ' A blank code cell has no Value, so ToString throws and the empty Catch drops
-                    ' the edit silently.
-                    Kerko_Vid(DG2.Item(0, DG2.CurrentRow.Index).Value.ToString.PadLeft(2, "0"))
+                    ' A blank code cell reads as "" and is looked up as "00", so the unknown-code
+                    ' message shows as for any other code not in the list.
+                    Kerko_Vid((DG2.Item(0, DG2.CurrentRow.Index).Value & "").PadLeft(2, "0"))
                 Case 1
                 Case 2
                     Kerko_EDB(DG2.Item(2, DG2.CurrentRow.Index).Value)
@@ -396,9 +399,8 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                             Dim nunDanOsl As Double
                             Dim nunPersDan As Double
                             Dim nunNeto As Double
-                            ' Only column 5 is checked with IsNumeric. An empty or non-numeric
-                            ' value in columns 6 to 8 makes the Double conversion throw, and the
-                            ' empty Catch leaves column 9 unchanged with no message.
+                            ' Only column 5 is checked with IsNumeric here. Columns 6 to 8 hold
+                            ' numbers, as an edit there that leaves no number sets the cell to 0.
                             nunBruto = DG2.Item(5, indexaerror).Value
                             nunOdbitoci = DG2.Item(7, indexaerror).Value
                             nunDanOsl = DG2.Item(6, indexaerror).Value
