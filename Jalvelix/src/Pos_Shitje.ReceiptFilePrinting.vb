@@ -205,9 +205,10 @@ Partial Class Pos_Shitje
                 ' divided by the quantity in column 3, and net strips the rate in column 6. For
                 ' example, a total of 240, quantity 2 and rate 20 give unit gross 120, unit net
                 ' 100 and line net 200. These are written with a minus sign, along with quantity
-                ' -2 and total -240. Column 3 must not be zero.
-                incizo_DB(t_ProdMesto.Text, "120999", "663102", My.Settings.Firma_Arka, DG(17, i).Value, NDok_Arka, D,
-                          DG(0, i).Value, DG(12, i).Value, DG(2, i).Value, DG(10, i).Value, DG(3, i).Value * (-1), ((DG(5, i).Value / DG(3, i).Value) / ((DG(6, i).Value / 100) + 1)) * (-1), (DG(5, i).Value / DG(3, i).Value) * (-1), (DG(5, i).Value / ((DG(6, i).Value / 100) + 1)) * (-1), DG(5, i).Value * (-1), DG(8, i).Value, DG(6, i).Value, 1, D, 1, DG(9, i).Value, 0, DG(14, i).Value, DG(15, i).Value, _FID, Klient_IDja, Funkcionet_Perbashketa.NotNull(DG(19, i).Value, ""))
+                ' -2 and total -240. Column 3 must not be zero. A line that fails to save stops the
+                ' void here, and the grid keeps its rows.
+                If Not incizo_DB(t_ProdMesto.Text, "120999", "663102", My.Settings.Firma_Arka, DG(17, i).Value, NDok_Arka, D,
+                          DG(0, i).Value, DG(12, i).Value, DG(2, i).Value, DG(10, i).Value, DG(3, i).Value * (-1), ((DG(5, i).Value / DG(3, i).Value) / ((DG(6, i).Value / 100) + 1)) * (-1), (DG(5, i).Value / DG(3, i).Value) * (-1), (DG(5, i).Value / ((DG(6, i).Value / 100) + 1)) * (-1), DG(5, i).Value * (-1), DG(8, i).Value, DG(6, i).Value, 1, D, 1, DG(9, i).Value, 0, DG(14, i).Value, DG(15, i).Value, _FID, Klient_IDja, Funkcionet_Perbashketa.NotNull(DG(19, i).Value, "")) Then Exit Sub
 
             Next
 
