@@ -118,6 +118,11 @@ Public Class DatabaseTests
                     Assert.Equal(4.5, .Prg_Print_Memo_Fakt_Cm)
                     Assert.Equal("24.02.14.01", .Prg_DB_Version)
                 End With
+                ' The upgrade adds cmd_setting (the values mbush_cmb_settings keeps), which company.sql lacks.
+                Using c As New MySqlConnection(Server & ";database=" & db)
+                    c.Open()
+                    Assert.Equal(1L, CLng(New MySqlCommand("SELECT COUNT(*) FROM information_schema.tables WHERE table_schema = DATABASE() AND table_name = 'cmd_setting'", c).ExecuteScalar()))
+                End Using
 
                 ' The statements that failed on the program's account while it ran (warnings left aside). The upgrade
                 ' inserts journal type 210 twice (Shto_Tip_Nal_200, then Shto_Tip_Nal_210) and lets the second fail.

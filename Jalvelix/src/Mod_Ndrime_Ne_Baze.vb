@@ -231,7 +231,7 @@ Module Mod_Ndrime_Ne_Baze
 
         Call Krijo_Kolona_Ne_Table(My.Settings.Prg_Database, "fin_stav", "Fin_Stav_Edit", "int(11) DEFAULT '0'")
 
-        If Kontrollo_Egziston_Tabela("cmb_setting") = True Then
+        If Kontrollo_Egziston_Tabela("cmd_setting") = False Then
             Call Krijo_Tabela_cmb_setting()
         End If
 
