@@ -1007,35 +1007,41 @@ Public Class PosTests
         End Try
     End Sub
 
+    ' A memo is kept where the main window's list reads it: in the system database, shared by the editions, and for
+    ' RES in the company database (the upgrade makes its prg_memo there, as for DIC and DICX).
     <Fact>
-    Public Sub A_memo_added_on_the_main_window_is_shared_in_the_system_database_and_removed_again()
+    Public Sub A_memo_added_on_the_main_window_is_kept_where_its_list_reads_it_and_removed_again()
         Dim memo = "Memo " & Db
-        Dim sistem = Function(sql As String)
-                         Using c As New MySqlConnection(Server & ";database=jalvelix_system")
-                             c.Open()
-                             Dim cmd As New MySqlCommand(sql, c)
-                             cmd.Parameters.AddWithValue("@m", memo)
-                             Return cmd.ExecuteScalar()
-                         End Using
-                     End Function
-        Postavi("Prg_llojProgrami", "ALL")
-        Dim dijalog As Form = Nothing
-        Odgovori("Par_Input_Custom") = Sub(d)
-                                           dijalog = d
-                                           Ctl(Of TextBox)(d, "txt_Pass").Text = memo
-                                           Klik(d, "btn_OK")
-                                       End Sub
-        Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
-        Dim t = glaven.GetType
-        t.GetMethod("MemoPlus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
-        dijalog.Dispose()
-        Dim id = CInt(sistem("SELECT memo_ID FROM prg_memo WHERE memo_memo = @m"))
-        Dim lista = CType(t.GetField("_RLV2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(glaven), Telerik.WinControls.UI.RadListView)
-        Assert.Equal(id.ToString, lista.Items(0).Key)
-        ' The memo the user clicked (RLV2_MouseClick keeps its key) is the one the minus button removes.
-        t.GetField("_RLVIndex", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(glaven, id)
-        t.GetMethod("MemoMinus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
-        Assert.Equal(0L, CLng(sistem("SELECT COUNT(*) FROM prg_memo WHERE memo_memo = @m")))
+        X("CREATE TABLE prg_memo LIKE jalvelix_system.prg_memo")
+        For Each pass In {({"ALL", "jalvelix_system"}), ({"RES", Db})}
+            Dim baza = pass(1)
+            Dim upit = Function(sql As String)
+                           Using c As New MySqlConnection(Server & ";database=" & baza)
+                               c.Open()
+                               Dim cmd As New MySqlCommand(sql, c)
+                               cmd.Parameters.AddWithValue("@m", memo)
+                               Return cmd.ExecuteScalar()
+                           End Using
+                       End Function
+            Postavi("Prg_llojProgrami", pass(0))
+            Dim dijalog As Form = Nothing
+            Odgovori("Par_Input_Custom") = Sub(d)
+                                               dijalog = d
+                                               Ctl(Of TextBox)(d, "txt_Pass").Text = memo
+                                               Klik(d, "btn_OK")
+                                           End Sub
+            Dim glaven As New Global.Jalvelix.Jalvelix_New_Start
+            Dim t = glaven.GetType
+            t.GetMethod("MemoPlus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+            dijalog.Dispose()
+            Dim id = CInt(upit("SELECT memo_ID FROM prg_memo WHERE memo_memo = @m"))
+            Dim lista = CType(t.GetField("_RLV2", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(glaven), Telerik.WinControls.UI.RadListView)
+            Assert.Equal(id.ToString, lista.Items(0).Key)
+            ' The memo the user clicked (RLV2_MouseClick keeps its key) is the one the minus button removes.
+            t.GetField("_RLVIndex", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(glaven, id)
+            t.GetMethod("MemoMinus_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(glaven, New Object() {glaven, EventArgs.Empty})
+            Assert.Equal(0L, CLng(upit("SELECT COUNT(*) FROM prg_memo WHERE memo_memo = @m")))
+        Next
     End Sub
 
     <Fact>

@@ -460,7 +460,7 @@ Public Class Jalvelix_New_Start
         End If
         If _param.ShowDialog(titulli, pershkrimi, "", memo, False) = DialogResult.Cancel Then Exit Sub
         Try
-            If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Then
+            If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "RES" Then
                 Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                     Dim command As New MySql.Data.MySqlClient.MySqlCommand
                     Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  ) " & " VALUES ( @memo_memo  ); "
@@ -506,7 +506,7 @@ Public Class Jalvelix_New_Start
     Private Sub MemoMinus_Click(sender As Object, e As EventArgs) Handles MemoMinus.Click
         If _RLVIndex = Nothing Or _RLVIndex = Nothing Then Exit Sub
         Try
-            If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
+            If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "RES" Then
                 Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
                 Dim command As New MySql.Data.MySqlClient.MySqlCommand
                 Dim sSQL As String = "DELETE FROM " & "prg_memo" & " WHERE memo_ID=@memo_ID; "

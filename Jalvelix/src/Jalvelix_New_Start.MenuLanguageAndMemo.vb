@@ -661,10 +661,10 @@ Partial Public Class Jalvelix_New_Start
         ' Any exception from the insert or the following reload is shown to the user.
         Try
 
-            ' Only DIC and DICX insert through DBConnStr; every other program type, RES included,
-            ' goes through konstr. memo_ID is not supplied, so its value comes from the prg_memo
-            ' column definition.
-            If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Then
+            ' DIC, DICX and RES insert through DBConnStr, where Mbush_Memo reads them; every other
+            ' program type goes through konstr. memo_ID is not supplied, so its value comes from the
+            ' prg_memo column definition.
+            If My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "RES" Then
                 Using con As New MySqlConnection(My.Settings.DBConnStr)
                 Dim cmd As New MySqlCommand
                 Dim sSQL As String = "INSERT INTO prg_memo ( memo_memo  )  VALUES ( @memo_memo  ); "
@@ -734,9 +734,9 @@ Partial Public Class Jalvelix_New_Start
         ' from here.
         If _RLVIndex <> 0 Then
             Try
-                ' Only DICX and DIC write through DBConnStr here; every other program type, RES
-                ' included, goes through konstr.
-                If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Then
+                ' DICX, DIC and RES write through DBConnStr here, where Mbush_Memo reads them; every
+                ' other program type goes through konstr.
+                If My.Settings.Prg_llojProgrami = "DICX" Or My.Settings.Prg_llojProgrami = "DIC" Or My.Settings.Prg_llojProgrami = "RES" Then
                     Using con As New MySqlConnection(My.Settings.DBConnStr)
 
                     Dim cmd As New MySqlCommand
