@@ -962,12 +962,17 @@ Public Class CatalogueTests
 
     ' Cooperant purchases (RB105 -> Mat_Kat_KooperantKat, Откуп -> Kooperant_main): a cooperant's daily litres for a
     ' month and article are saved with their total and value, and a click on the payouts tab lists them per cooperant;
+    ' the unit's total to pay is the payouts tab's, its article's value less its cooperants' compensation, leaving
+    ' another article's litres at the unit and another unit's cooperant's compensation aside;
     ' a month with litres and no price is refused with the message.
     <Fact>
     Public Sub Cooperant_purchases_of_a_month_are_saved_with_their_total()
         Dim conn = Cooperants()
+        Exec(conn, "INSERT INTO mat_koop (Koop_Koop_ID, Koop_OrgEd, Koop_Godina, Koop_Mesec, Koop_Artikal, Koop_VkupnoLitri, Koop_Cena) VALUES (8, '310010', 2024, 3, '000032', 5, 10), (8, '310020', 2024, 3, '000031', 4, 30);" &
+                   "INSERT INTO kat_kompenzim (Kompenzim_KlientID, Kompenzim_Viti, Kompenzim_Muaji, Kompenzim_Art, Kompenzim_Vlera) VALUES (7, 2024, 3, '000031', 100), (8, 2024, 3, '000031', 40)")
         Dim boxes As New List(Of String)
         Dim payouts As String() = Nothing
+        Dim totals As Double() = Nothing
         OnPurchases(Sub(f)
                         ChooseMonth(f)
                         SetM(GetM(f, "d1"), "Value", 10)
@@ -977,14 +982,17 @@ Public Class CatalogueTests
                         SetM(GetM(f, "t_v_Cmimi"), "Value", 30)
                         CallM(f, "matematika")
                         CType(GetM(f, "B_Snimi"), Button).PerformClick()
+                        Dim total = CDbl(GetM(GetM(f, "t_gjith_pagesa"), "Value"))
                         ' a click on the header of the payouts tab: the tab is chosen, then the control's MouseClick
                         Dim header = CType(GetM(CType(GetM(GetM(f, "UltraTabControl1"), "Tabs"), IList)(1), "Header"), RadioButton)
                         CallM(header, "OnClick", EventArgs.Empty)
                         CallM(header, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
                         payouts = CType(GetM(f, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value) & "|" & CStr(r.Cells(1).Value) & "|" & CStr(r.Cells(2).Value)).ToArray()
+                        totals = {total, CDbl(GetM(GetM(f, "_M_Isplata"), "Value"))}
                     End Sub, boxes)
-        Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop")))
+        Assert.Equal("7|3|2024|000031|10|12|22|30|660", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Koop_Koop_ID, Koop_Mesec, Koop_Godina, Koop_Artikal, Koop_d1, Koop_d2, Koop_VkupnoLitri, Koop_Cena, Koop_VkupnoVlera) FROM mat_koop WHERE Koop_Koop_ID = 7")))
         Assert.Equal({"Петре Петров-Велес|22|660"}, payouts)
+        Assert.Equal({560.0, 560.0}, totals)
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги Податоците")))
     End Sub
 

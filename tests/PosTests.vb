@@ -705,12 +705,14 @@ Public Class PosTests
             Postavi("DBConnStr", Server & ";database=" & Db)
         End Try
         Assert.Equal(1, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        ' so does the F11 void when the database refuses its line
+        ' so does the F11 void (DICX) when the database refuses its line
         X("CREATE TRIGGER odbij BEFORE INSERT ON mat_stavki_out_kasa FOR EACH ROW SIGNAL SQLSTATE '45000'")
+        Postavi("Prg_llojProgrami", "DICX")
         Try
             Klik(f, "btn_F11")
         Finally
             X("DROP TRIGGER odbij")
+            Postavi("Prg_llojProgrami", "ALL")
         End Try
         Assert.Equal(1, Ctl(Of DataGridView)(f, "DG").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
     End Sub

@@ -244,12 +244,13 @@ Partial Public Class Kooperant_main
     ''' 1000 litres at 30 is 30000; minus 2000 deductions and 500 compensation gives 27500.
     ''' </summary>
     Public Sub mbush_Gjithsejt_Pages(ByVal godina As Integer, ByVal muaji As Integer, ByVal oe As String)
-        ' The delivery sums are filtered by point, year and month but not by article. The
-        ' compensation sum is filtered by year, month and article but not by point or supplier.
+        ' The delivery sums are filtered by point, year, month and article. The compensation sum
+        ' is filtered by year, month and article, and taken only for the suppliers who delivered
+        ' that article at the point that month, as the per-supplier grid (mbushDG2) does.
         ' IFNULL turns a missing compensation into 0.
         Dim qry As String = "SELECT SUM(Koop_Cena * Koop_VkupnoLitri) - SUM(Koop_OdbVlera) - IFNULL((select SUM(Kompenzim_Vlera) FROM kat_kompenzim WHERE Kompenzim_Viti = " & godina & _
-            " AND Kompenzim_Muaji = " & muaji & " AND Kompenzim_Art = @art),0) " & _
-            " FROM mat_koop where mat_koop.Koop_OrgEd = @oe AND mat_koop.Koop_Godina = " & godina & " AND mat_koop.Koop_Mesec = " & muaji & "; "
+            " AND Kompenzim_Muaji = " & muaji & " AND Kompenzim_Art = @art AND Kompenzim_KlientID IN (SELECT Koop_Koop_ID FROM mat_koop WHERE Koop_OrgEd = @oe AND Koop_Godina = Kompenzim_Viti AND Koop_Mesec = Kompenzim_Muaji AND Koop_Artikal = Kompenzim_Art)),0) " & _
+            " FROM mat_koop where mat_koop.Koop_OrgEd = @oe AND mat_koop.Koop_Godina = " & godina & " AND mat_koop.Koop_Mesec = " & muaji & " AND mat_koop.Koop_Artikal = @art; "
 
         Dim dt As DataTable
         dt = New DataTable
