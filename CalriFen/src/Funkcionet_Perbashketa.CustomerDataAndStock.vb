@@ -223,7 +223,7 @@ Partial Module Funkcionet_Perbashketa
                             "FROM mat_stavki_out_kasa  WHERE DATE(Mat_Stavki_Out_Kasa_Datum) BETWEEN @OdData AND @DoData  AND Mat_Stavki_Out_Kasa_Usluga = 0 " &
                             "GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto " &
                             " ) AS a " &
-                            "WHERE a.PRODMESTO like CONCAT('%', @Konto) AND  a.PRODMESTO IS NOT NULL AND a.IDs IS NOT NULL GROUP BY a.PRODMESTO, a.IDs ORDER BY a.PRODMESTO , a.IDs ASC;"
+                            "WHERE a.PRODMESTO = @Konto AND  a.PRODMESTO IS NOT NULL AND a.IDs IS NOT NULL GROUP BY a.PRODMESTO, a.IDs ORDER BY a.PRODMESTO , a.IDs ASC;"
                     MyConnection.Open()
                     With sqlComm
                         .CommandText = sqlCmd
