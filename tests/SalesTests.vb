@@ -1336,7 +1336,8 @@ Public Class SalesTests
     End Sub
 
     ' Delivery note (RB17): a line's sale price typed in keeps the list price with VAT and a
-    ' discount for the whole line, as a discount percent typed in does.
+    ' discount for the whole line, as a discount percent typed in does; under article 32 a price
+    ' typed with VAT stays as typed.
     <Fact>
     Public Sub DeliveryNoteLineWithATypedSalePriceKeepsItsListPriceAndLineDiscount()
         OnUi(Sub()
@@ -1347,6 +1348,14 @@ Public Class SalesTests
                  Assert.Equal(118.0, CDbl(f.DG.Item(6, 1).Value), 2)
                  Assert.Equal(20.0, CDbl(f.DG.Item(8, 1).Value), 2)
                  Assert.Equal(180.0, CDbl(f.DG.Item(11, 1).Value), 2)
+                 ' under article 32 (no VAT) the price typed with VAT is the line's price, however
+                 ' often the line is worked out again
+                 f.chk_clen32.Checked = True
+                 f.DG.Item(6, 0).Value = 100.0
+                 f.Matematika_DDVMK_6(0)
+                 f.Matematika_DDVMK_6(0)
+                 Assert.Equal(100.0, CDbl(f.DG.Item(5, 0).Value), 2)
+                 Assert.Equal(100.0, CDbl(f.DG.Item(6, 0).Value), 2)
                  f.Close()
              End Sub)
     End Sub

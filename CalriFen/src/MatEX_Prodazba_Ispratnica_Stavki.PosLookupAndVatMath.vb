@@ -527,9 +527,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                     M_cena_soDDV = M_Gar_Cena
 
-                    ' Net is always derived by dividing by the rate, even when chk_clen32 is
-                    ' checked. The next step then sets gross equal to that net. Example: 118 at
-                    ' 18% with the box checked leaves both columns at 100.
+                    ' A price raised to the guarantee gives its net by dividing by the rate, even
+                    ' when chk_clen32 is checked. The next step then sets gross equal to that net.
+                    ' Example: 118 at 18% with the box checked leaves both columns at 100.
                     M_cena_bezDDV = M_cena_soDDV / (M_DDVStapka / 100 + 1)
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
 
@@ -558,7 +558,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                     End If
 
                 Else
-                    M_cena_bezDDV = M_cena_soDDV / (M_DDVStapka / 100 + 1)
+                    If chk_clen32.Checked Then
+                        M_cena_bezDDV = M_cena_soDDV
+                    Else
+                        M_cena_bezDDV = M_cena_soDDV / (M_DDVStapka / 100 + 1)
+                    End If
                     M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
 
                     If chk_clen32.Checked Then
@@ -588,7 +592,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
             Else
 
-                M_cena_bezDDV = M_cena_soDDV / (M_DDVStapka / 100 + 1)
+                If chk_clen32.Checked Then
+                    M_cena_bezDDV = M_cena_soDDV
+                Else
+                    M_cena_bezDDV = M_cena_soDDV / (M_DDVStapka / 100 + 1)
+                End If
                 M_Rabat_den = M_cena_bezDDV * M_kolicina * M_RabatPosto / 100
 
                 If chk_clen32.Checked Then

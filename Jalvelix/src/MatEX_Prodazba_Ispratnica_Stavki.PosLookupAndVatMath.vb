@@ -512,7 +512,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                         DG.Item(14, Row).Value = False
                     End If
                 Else
-                    M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
+                    If chk_clen32.Checked = True Then
+                        M_cena_bezDDV = M_cena_soDDV
+                    Else
+                        M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
+                    End If
 
                     M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100      'cena_bezDDV = cena bez ddv
 
@@ -544,7 +548,11 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                 End If
 
             Else
-                M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
+                If chk_clen32.Checked = True Then
+                    M_cena_bezDDV = M_cena_soDDV
+                Else
+                    M_cena_bezDDV = M_cena_soDDV / ((M_DDVStapka / 100) + 1)
+                End If
 
                 M_Rabat_den = (M_cena_bezDDV * M_kolicina) * M_RabatPosto / 100      'cena_bezDDV = cena bez ddv
                 If chk_clen32.Checked = True Then
