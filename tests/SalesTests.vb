@@ -1114,7 +1114,8 @@ Public Class SalesTests
     End Sub
 
     ' Delivery note (RB17): lines entered in the delivery-note form are saved under one document,
-    ' both as stock lines and as the note's own lines, and the note's print lists them.
+    ' both as stock lines and as the note's own lines, and the note's print lists them; with the
+    ' database out of reach the save stops and tells its caller.
     <Fact>
     Public Sub DeliveryNoteIsSavedAndPrinted()
         Dim klient = NewClient("SalesIspr" & Guid.NewGuid().ToString("N").Substring(0, 6))
@@ -1142,6 +1143,14 @@ Public Class SalesTests
                      Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
                      Assert.Equal(0.0, Jalvelix.Funkcionet_Perbashketa._kthe_Print_Borxhin(konto))
                      Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
+                     ' and a note saved then stops at its first line and passes the error on to the
+                     ' save that called it, with its progress window closed
+                     Dim g = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), 9908, "Sales nedostapna ")
+                     Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+                     Assert.IsType(Of MySqlException)(Record.Exception(Sub() g.Incizo_BTN_F9()))
+                     Assert.Empty(Application.OpenForms.OfType(Of Jalvelix.frm_progress)())
+                     Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
+                     g.Close()
                  End Sub)
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @p0", fid)))

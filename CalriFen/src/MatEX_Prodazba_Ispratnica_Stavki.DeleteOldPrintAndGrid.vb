@@ -307,7 +307,13 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
     Private Sub Btn_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Print.Click
         Dim PrintZaostanatDolg As Integer = 0
         PrintZaostanatDolg = My.Settings.Prg_Print_Text_ZaostanatDolg
-        _print()
+        ' A failed save stops the print here with its message, and the note stays open.
+        Try
+            _print()
+        Catch ex As Exception
+            UseWaitCursor = False
+            MsgBox(ex.ToString)
+        End Try
 
     End Sub
 

@@ -18,8 +18,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
     ''' <summary>
     ''' Inserts one line item into mat_stavki_Out on its own connection. Each call is a separate
-    ''' statement with no shared transaction. Any exception is shown in a message box and not
-    ''' rethrown, so the caller carries on whether or not the row was stored.
+    ''' statement with no shared transaction. Any exception is shown in a message box and then
+    ''' passed on to the caller.
     ''' </summary>
     Public Sub Insert_Incizo_Stavki(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As DateTime, ByVal Out_Rok As Integer, ByVal Out_DatumDO As DateTime, ByVal Out_BrDok As Integer, ByVal Out_BrFakt As String, ByVal Out_Clen32 As Integer, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String, ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double, ByVal Out_RabatDen As Double, ByVal Out_ProCenaBezDDV As Double, ByVal Out_ProCenaSoDDV As Double, ByVal Out_IznosBezDDV As Double, ByVal Out_IznosSoDDV As Double, ByVal Out_PresDDV As Double, ByVal Out_Usluga As Double, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As DateTime, ByVal dataora As String, ByVal Opisi As String, ByVal Art_Opis As String, ByVal GUI As String, ByVal art_Paket As Double, ByVal Out_Valuta As String, ByVal Out_Kurs As Double, ByVal Out_Dev_Cena As Double, ByVal Out_Dev_Iznos As Double, ByVal Out_Komercialist As String, ByVal Out_OpisIsp As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As Integer, ByVal Multioe As Integer, ByVal SubKupuvac As String, ByVal Nab_Cena_BezDDV As Double, ByVal Nab_Cena_SoDDV As Double)
 
@@ -105,6 +105,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
 
         End Try
 
@@ -201,6 +202,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
 
         End Try
 
@@ -213,11 +215,19 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Exit Sub
         End If
 
-        ' The wait cursor is reset only at ExitResave. The validation exit above returns before it
-        ' is set.
+        ' The wait cursor is reset at ExitResave, or when the save fails below. The validation exit
+        ' above returns before it is set.
         UseWaitCursor = True
         ' Runs after validation passes and before the ledger postings are rewritten.
-        Incizo_BTN_F9()
+        ' A failed line stops the save here with its message, before any posting, and the form
+        ' stays open.
+        Try
+            Incizo_BTN_F9()
+        Catch ex As Exception
+            UseWaitCursor = False
+            MsgBox(ex.ToString)
+            Exit Sub
+        End Try
 
         ' Ledger postings are rewritten only for document type 663660. Any other type runs
         ' Incizo_BTN_F9 and closes the form without touching the ledger.

@@ -30,6 +30,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
         Dim progresi As New frm_progress
         progresi.Show()
+        Try
         progresi.progress(0, DG.Rows.Count)
 
 
@@ -140,9 +141,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             GoTo Nexny
 
                                         Else
-                                            ' A failing row shows the full exception and the loop
-                                            ' goes on with the next row. If the second insert
-                                            ' fails, nothing here undoes the first one.
+                                            ' A failing row shows the full exception, which then
+                                            ' goes on to the caller, so no later row is saved. If
+                                            ' the second insert fails, nothing here undoes the
+                                            ' first one.
                                             Try
                                                 'check
                                                 If DG(14, i).Value = True Then
@@ -167,6 +169,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -212,6 +215,7 @@ Nexny:
 
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -230,7 +234,9 @@ Nexny2:
                 _POS_U_Shtyp_Isp_Fak = 1
         End Select
 
-        progresi.Close()
+        Finally
+            progresi.Close()
+        End Try
 
     End Sub
 

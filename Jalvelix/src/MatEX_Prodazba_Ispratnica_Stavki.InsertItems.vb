@@ -5,8 +5,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
     ''' <summary>
     ''' Writes one outgoing invoice line to mat_stavki_Out. It opens its own connection for each
-    ''' call. Any error is shown in a message box and then swallowed, so the caller cannot tell
-    ''' whether the row was written.
+    ''' call. Any error is shown in a message box and then passed on to the caller.
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As Date, ByVal Out_Rok As Integer, ByVal Out_DatumDO As Date, ByVal Out_BrDok As Integer, ByVal Out_BrFakt As String, ByVal Out_Clen32 As Integer, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String, ByVal Out_EdMera As String, ByVal Out_Kolicina As Double, ByVal Out_CenaBezDDV As Double, ByVal Out_CenaSoDDV As Double, ByVal Out_RabatPos As Double, ByVal Out_RabatDen As Double, ByVal Out_ProCenaBezDDV As Double, ByVal Out_ProCenaSoDDV As Double, ByVal Out_IznosBezDDV As Double, ByVal Out_IznosSoDDV As Double, ByVal Out_PresDDV As Double, ByVal Out_Usluga As Double, ByVal Out_DDVStapka As Double, ByVal Out_FID As String, ByVal Out_User As Integer, ByVal Out_DateTimeRec As Date, ByVal dataora As String, ByVal Opisi As String, ByVal Art_Opis As String, ByVal GUI As String, ByVal art_Paket As Double, ByVal Out_Valuta As String, ByVal Out_Kurs As Double, ByVal Out_Dev_Cena As Double, ByVal Out_Dev_Iznos As Double, ByVal Out_Komercialist As String, ByVal Out_OpisIsp As String, ByVal Out_Col_Serija As String, ByVal Out_Col_Rok As String, ByVal Kupuvac_ID As Integer, ByVal Multioe As Integer, ByVal SubKupuvac As String, ByVal Nab_Cena_BezDDV As Double, ByVal Nab_Cena_SoDDV As Double)
         Try
@@ -109,9 +108,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End Using
 
         Catch myerror As Exception
-            ' The full exception text, including the stack trace, is shown. Execution then leaves
-            ' the Sub normally.
+            ' The full exception text, including the stack trace, is shown. The error then goes on
+            ' to the caller.
             MsgBox(myerror.ToString)
+            Throw
         End Try
 
     End Sub
@@ -210,8 +210,9 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             End Using
 
         Catch myerror As Exception
-            ' Reported and swallowed the same way as in the invoice insert.
+            ' Reported and passed on the same way as in the invoice insert.
             MsgBox(myerror.ToString)
+            Throw
         End Try
     End Sub
 

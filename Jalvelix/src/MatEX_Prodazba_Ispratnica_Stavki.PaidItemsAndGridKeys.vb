@@ -16,7 +16,14 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         Dim Print_Zaostanat_Dolg As Integer = My.Settings.Prg_Print_Text_ZaostanatDolg
         My.Settings.Prg_Print_Text_ZaostanatDolg = chk_zaostanatDolg.Checked
 
-        _print()
+        ' A failed save or numbering stops the print here with its message, and the note stays
+        ' open, as the save button's _Sinimi does.
+        Try
+            _print()
+        Catch ex As Exception
+            UseWaitCursor = False
+            MsgBox(ex.ToString)
+        End Try
 
         _Ispratnica_Edit_mode(Par_OldFID, 0)
         My.Settings.Prg_Print_Text_ZaostanatDolg = Print_Zaostanat_Dolg

@@ -22,7 +22,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         'Ovde go kreiravam FID 
         Dim FID As String = Krijo_FID()
         ' PrintFID is set before any row is saved, so it holds the FID shared by all rows of this
-        ' document even when some rows fail.
+        ' document, also by the rows saved before a failed one.
         Me.PrintFID = FID
 
         ' Taken once, so all rows share the same time string. The Now passed to each insert is
@@ -30,6 +30,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         Dim stavkaTime As String = Format(Now, "HH:mm:ss")
         Dim f As New frm_progress
         f.Show()
+        Try
         f.progress(0, DG.Rows.Count)
 
         Dim DataDatum1 As String = Format(cmb_DataOD.Value, "dd.MM.yyyy")
@@ -120,8 +121,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             ' and is passed in place of the raw cell value.
                                             Dim PODATOTEK_NEVKLOPENO As Integer
                                             ' The Try also covers reading column 14, so a failure
-                                            ' in the flag test drops both inserts for this row but
-                                            ' not the rest of the document.
+                                            ' in the flag test drops both inserts for this row and
+                                            ' ends the save.
                                             Try
                                                 If DG.Item(14, i).Value = True Then
                                                     PODATOTEK_NEVKLOPENO = 1
@@ -133,12 +134,13 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 ' the shipment line for this row is not written. If
                                                 ' Insert_Incizo_Stavki_Ispratnica throws, the stock
                                                 ' line already saved stays. Either way the message
-                                                ' box waits for the user, and the loop then moves on
-                                                ' to the next row.
+                                                ' box waits for the user, and the error then goes on
+                                                ' to the caller, so no later row is saved.
                                                 Insert_Incizo_Stavki(KontoMagacin, txt_Kup_Konto.Text, Par_TipDok, cmb_DataOD.Value, 0, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, kasa32, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -172,6 +174,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -204,6 +207,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -233,6 +237,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -250,8 +255,8 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                 ' Old records are removed by Par_OldFID only when the grid has at
                                 ' least one row, so an empty grid leaves the previous document in
                                 ' place. The deletes run before the row loop and outside its Try.
-                                ' A row that then fails is reported and not written, while its old
-                                ' version is already gone. The rows are written under the new FID,
+                                ' A row that then fails is reported and ends the save, while the old
+                                ' rows are already gone. The rows are written under the new FID,
                                 ' not under Par_OldFID. Update mode does not request a new
                                 ' document number, so txt_Br_Dok keeps its current value.
                                 Delete_Isprat_Out(Par_OldFID)
@@ -279,6 +284,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                     , KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -314,6 +320,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                     , KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -349,6 +356,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, NotNull(DG.Item(22, i).Value, ""), GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -381,6 +389,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, NotNull(DG.Item(22, i).Value, ""), GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -415,6 +424,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -442,6 +452,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -483,6 +494,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
 
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -511,6 +523,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, NotNull(txt_FakturaOpis.Text, ""), NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -561,6 +574,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now, 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -588,6 +602,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                                 Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, NotNull(DG.Item(2, i).Value, ""), NotNull(DG.Item(3, i).Value, ""), DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, NotNull(FID, ""), My.Settings.App_user_id, Now(), 0, stavkaTime, NotNull(txt_Opis.Text, ""), NotNull(DG.Item(22, i).Value, ""), NotNull(GUID_new, ""), NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, NotNull(cmb_komercialist.Value, ""), NotNull(txt_FakturaOpis.Text, ""), NotNull(DG.Item(29, i).Value, ""), NotNull(DG.Item(30, i).Value, ""), Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Throw
                                             End Try
                                         End If
                                     End If
@@ -627,6 +642,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -664,6 +680,7 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
                                             Insert_Incizo_Stavki_Ispratnica(0, KontoMagacin, txt_Kup_Konto.Text, txt_Usluga_Konto.Text, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG.Item(0, i).Value, DG.Item(1, i).Value, DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(4, i).Value, DG.Item(5, i).Value, DG.Item(6, i).Value, DG.Item(7, i).Value, DG.Item(8, i).Value, DG.Item(9, i).Value, DG.Item(10, i).Value, DG.Item(11, i).Value, DG.Item(12, i).Value, DG.Item(13, i).Value, PODATOTEK_NEVKLOPENO, DG.Item(15, i).Value, FID, My.Settings.App_user_id, Now(), 0, stavkaTime, txt_Opis.Text, DG.Item(22, i).Value, GUID_new, NotNull(DG.Item(23, i).Value, 0), cmb_Valuta.Value, txt_kurs.Value, NotNull(DG.Item(25, i).Value, 0), NotNull(DG.Item(26, i).Value, 0), KupuvacEmri, KupuvacAdresa, KupuvacMesto, cmb_komercialist.Value, txt_FakturaOpis.Text, DG.Item(29, i).Value, DG.Item(30, i).Value, Kupuvac_ID, Par_MultiOE, kasa32, NotNull(cmb_SubKupuvac.Value, ""), NotNull(DG.Item(17, i).Value, 0), NotNull(DG.Item(18, i).Value, 0))
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Throw
                                         End Try
                                     End If
                                 End If
@@ -675,16 +692,18 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
         End Select
 
 
-        ' Closed only after the selected branch has finished; failed rows have already been
-        ' reported one by one.
-        f.Close()
+        ' Closed also when a failed row ends the save; its message has been shown and the error
+        ' goes on to the caller.
+        Finally
+            f.Close()
+        End Try
 
         'Na krajot kreiravaj Tovaren List
         TovarenList_Artikli = Funkcionet_Perbashketa.Kthe_Tovaren_Tabelen
 
         ' Cleared so the list holds only the rows of this grid. The list filters on column 4
         ' alone, so a row with a numeric column 4 but an empty column 1 appears here although the
-        ' save loops skipped it. Rows whose insert failed are listed as well.
+        ' save loops skipped it.
         TovarenList_Artikli.Rows.Clear()
         Dim newRow As DataRow
         For i As Integer = 0 To DG.Rows.Count - 1
