@@ -1144,11 +1144,13 @@ Public Class SalesTests
                      Assert.Equal(0.0, Jalvelix.Funkcionet_Perbashketa._kthe_Print_Borxhin(konto))
                      Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
                      ' and a note saved then stops at its first line and passes the error on to the
-                     ' save that called it, with its progress window closed
+                     ' save that called it, with its progress window closed; so does the next
+                     ' cash-document number
                      Dim g = NoteOfTwoLines("663660", konto, New Date(2001, 10, 12), 9908, "Sales nedostapna ")
                      Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
                      Assert.IsType(Of MySqlException)(Record.Exception(Sub() g.Incizo_BTN_F9()))
                      Assert.Empty(Application.OpenForms.OfType(Of Jalvelix.frm_progress)())
+                     Assert.IsType(Of MySqlException)(Record.Exception(Sub() g.Krijo_BrojDok("663102", 0)))
                      Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
                      g.Close()
                  End Sub)

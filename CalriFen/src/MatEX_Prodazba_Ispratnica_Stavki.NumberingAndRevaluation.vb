@@ -27,8 +27,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             mySQLConn.Close()
 
         Catch ex As Exception
-            ' After an error the method still goes on to read the result table.
+            ' After an error its message is shown and the error goes on to the caller, as the
+            ' result table was never filled.
             MsgBox(ex.ToString)
+            Throw
         Finally
             If mySQLConn IsNot Nothing Then mySQLConn.Close()
         End Try

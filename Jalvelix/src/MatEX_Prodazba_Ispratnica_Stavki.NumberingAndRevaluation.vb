@@ -58,7 +58,10 @@ Partial Public Class MatEX_Prodazba_Ispratnica_Stavki
             Da.Fill(Ds, "TABELA")
             Conn.Close()
         Catch myerror As Exception
+            ' The query's own error goes on to the caller after its message; the table was never
+            ' filled.
             MsgBox(myerror.ToString)
+            Throw
         Finally
             If Conn IsNot Nothing Then Conn.Dispose()
         End Try
