@@ -1803,9 +1803,11 @@ Public Class SalesTests
     End Sub
 
     ' Monthly invoicing (RB145): the list's New button makes a monthly invoice (663556) for
-    ' each of two customers through the invoice header and lines; one opened from the list is changed
-    ' (quantity 1 to 2) and saved; Книжи posts the month of the list's last day: each invoice to its
-    ' customer under journal type 146. None of them is posted as an invoice of its own.
+    ' each of two customers through the invoice header and lines, the second with a service and goods
+    ' at the zero rate besides; one opened from the list is changed (quantity 1 to 2) and saved; Книжи
+    ' posts the month of the list's last day: each invoice to its customer under journal type 146, the
+    ' zero-rate amounts credited to their accounts, so the entry balances. None of them is posted as an
+    ' invoice of its own.
     <Fact>
     Public Sub MonthlyInvoicesAreMadeChangedAndPostedForTheListsMonth()
         Dim konta = {"9" & New Random().Next(10000, 99999), "8" & New Random().Next(10000, 99999)}
@@ -1830,6 +1832,22 @@ Public Class SalesTests
                                  Answer(Of Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki)(Sub() h.btn_prodolzi.PerformClick(),
                                      Sub(f)
                                          OneLine(f, "T9301", "Sales mesecno", 1)
+                                         If konto = konta(1) Then
+                                             ' the second invoice also sells a service and goods at the zero rate, 50 each
+                                             For Each usluga In {True, False}
+                                                 Dim r = f.DG.Rows.Add()
+                                                 For c = 0 To f.DG.Columns.Count - 1
+                                                     f.DG.Item(c, r).Value = 0
+                                                 Next
+                                                 f.DG.Item(1, r).Value = "T9302"
+                                                 f.DG.Item(2, r).Value = "Sales mesecno 0%"
+                                                 f.DG.Item(3, r).Value = "KOM"
+                                                 f.DG.Item(4, r).Value = 1
+                                                 f.DG.Item(6, r).Value = 50.0
+                                                 f.Matematika_DDVMK_4(r)
+                                                 f.DG.Item(14, r).Value = usluga
+                                             Next
+                                         End If
                                          f.mat_Shumat_Gjithsej()
                                          f.Btn_Snimi.PerformClick()
                                      End Sub)
@@ -1851,6 +1869,8 @@ Public Class SalesTests
                              f.cmb_ProdMesto.Value = "663000"
                              f.cmb_subAnal.Value = "120000"
                              f.cmb_7_18.Value = "740018"
+                             f.cmb_7_0.Value = "740000"
+                             f.cmb_Usluga0.Value = "740200"
                              f.btn_prodolzi.PerformClick()
                          End Sub)
                      b.Close()
@@ -1861,6 +1881,9 @@ Public Class SalesTests
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_Mesec = 3 AND Fin_Stav_SubAnal IN (@p0, @p1) AND Fin_Stav_KonPlan_Anal_ID = '120000'", konta(0), konta(1))))
             Assert.Equal(236.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal = @p0 AND Fin_Stav_KonPlan_Anal_ID = '120000'", konta(0))), 2)
             Assert.Equal(300.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999 AND Fin_Stav_SubAnal IN (@p0, @p1) AND Fin_Stav_KonPlan_Anal_ID = '740018'", konta(0), konta(1))), 2)
+            ' the zero-rate goods and service are credited to the accounts chosen for them, so the month's entry balances
+            Assert.Equal("50/50", CStr(Scalar("SELECT CONCAT(SUM(IF(Fin_Stav_KonPlan_Anal_ID = '740000', Fin_Stav_Pobaruva, 0)), '/', SUM(IF(Fin_Stav_KonPlan_Anal_ID = '740200', Fin_Stav_Pobaruva, 0))) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")))
+            Assert.Equal(0.0, CDbl(Scalar("SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")))
         Finally
             Sql("DELETE FROM fin_stav WHERE Fin_Stav_tip_nal_ID = 146 AND Fin_Stav_Godina = 1999")
             Sql("DELETE FROM mat_knig_etu WHERE Mat_knig_TipDok = '663556' AND YEAR(Mat_Knig_Datum) = 1999")

@@ -132,6 +132,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_18.Value, konto, opis, Z18, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
+                                If Funkcionet_Perbashketa.rumb(D0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_0.Value, konto, opis, D0, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
                                 If Funkcionet_Perbashketa.rumb(Z18 + Z5) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "703000", konto, opis, Funkcionet_Perbashketa.rumb(Z18 + Z5), "D", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
@@ -150,6 +154,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                 End If
                                 If Funkcionet_Perbashketa.rumb(K23) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "230018", konto, opis, K23, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
+                                If Funkcionet_Perbashketa.rumb(K0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_Usluga0.Value, konto, opis, K0, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
                                 If Funkcionet_Perbashketa.rumb(Z5 + Z18) <> 0 Then
@@ -177,6 +185,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_18.Value, konto, opis, Z18, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
+                                If Funkcionet_Perbashketa.rumb(D0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_0.Value, konto, opis, D0, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
                                 If Funkcionet_Perbashketa.rumb(Z18 + Z5) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "703000", konto, opis, Funkcionet_Perbashketa.rumb(Z18 + Z5), "D", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
@@ -195,6 +207,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                 End If
                                 If Funkcionet_Perbashketa.rumb(K23) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "230018", konto, opis, K23, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
+                                If Funkcionet_Perbashketa.rumb(K0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_Usluga0.Value, konto, opis, K0, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
                                 If Funkcionet_Perbashketa.rumb(Z5 + Z18) <> 0 Then
@@ -230,6 +246,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_18.Value, konto, opis, Z18, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
+                                If Funkcionet_Perbashketa.rumb(D0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_0.Value, konto, opis, D0, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
                                 If Funkcionet_Perbashketa.rumb(Z18 + Z5) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "700000", konto, opis, Funkcionet_Perbashketa.rumb(Z18 + Z5), "D", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
@@ -248,6 +268,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                 End If
                                 If Funkcionet_Perbashketa.rumb(K23) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "230018", konto, opis, K23, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
+                                If Funkcionet_Perbashketa.rumb(K0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_Usluga0.Value, konto, opis, K0, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
                                 If Funkcionet_Perbashketa.rumb(Z5 + Z18 + D5 + D18) <> 0 Then
@@ -275,6 +299,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_18.Value, konto, opis, Z18, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
+                                If Funkcionet_Perbashketa.rumb(D0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_0.Value, konto, opis, D0, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
                                 If Funkcionet_Perbashketa.rumb(Z18 + Z5) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "701000", konto, opis, Funkcionet_Perbashketa.rumb(Z18 + Z5), "D", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
@@ -293,6 +321,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                 End If
                                 If Funkcionet_Perbashketa.rumb(K23) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "230018", konto, opis, K23, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
+                                If Funkcionet_Perbashketa.rumb(K0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_Usluga0.Value, konto, opis, K0, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
                                 If Funkcionet_Perbashketa.rumb(Z5 + Z18) <> 0 Then
@@ -328,6 +360,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_18.Value, konto, opis, Z18, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
+                                If Funkcionet_Perbashketa.rumb(D0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_7_0.Value, konto, opis, D0, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
                                 If Funkcionet_Perbashketa.rumb(Z18 + Z5) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "701000", konto, opis, Funkcionet_Perbashketa.rumb(Z18 + Z5), "D", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
@@ -346,6 +382,10 @@ Partial Public Class Mat_EX_Mesecna_Faktura_Fin_Par
                                 End If
                                 If Funkcionet_Perbashketa.rumb(K23) <> 0 Then
                                     Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, "230018", konto, opis, K23, "P", newfid, Par_Mesec, Par_Godina, "")
+                                    istor_default_id += 1
+                                End If
+                                If Funkcionet_Perbashketa.rumb(K0) <> 0 Then
+                                    Funkcionet_Perbashketa._Incizo_Nalog_stavka(146, "Месечна Излезна Фактура", mesec, Funkcionet_Perbashketa.krijo_Dita_Fund(dat), istor_default_id, dat, cmb_Usluga0.Value, konto, opis, K0, "P", newfid, Par_Mesec, Par_Godina, "")
                                     istor_default_id += 1
                                 End If
                                 If Funkcionet_Perbashketa.rumb(Z5 + Z18 + D18 + D5) <> 0 Then
