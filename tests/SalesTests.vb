@@ -849,20 +849,30 @@ Public Class SalesTests
     End Function
 
     ' Outgoing invoice, posted through the posting dialog: goods of a 660 sales point at 0 % are
-    ' credited to the sales point as they are debited to 701000, so the order balances.
+    ' credited to the sales point as they are debited to 701000, and an article-32 invoice of a 630
+    ' sales point (products) posts its goods' cost to 700000 against the sales point, so each order balances.
     <Fact>
-    Public Sub PostingDialogBalancesZeroRateGoodsOfA660SalesPoint()
-        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
-        Try
-            Assert.Empty(PostThroughTheDialog(fid, Nothing, "663550", "0", "660000", 100.0, Sub(d)
-                                                                                            d.txt_ProdVredBezDDV0.Value = 100.0
-                                                                                            d.cmb_7_0.Value = "740000"
-                                                                                        End Sub))
-            Assert.Equal("200/200", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
-        Finally
-            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
-            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
-        End Try
+    Public Sub PostingDialogBalancesTheOrdersOf660And630SalesPoints()
+        For Each prodMesto In {"660000", "630000"}
+            Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+            Try
+                Assert.Empty(PostThroughTheDialog(fid, Nothing, "663550", "0", prodMesto, 100.0, Sub(d)
+                                                                                                 If prodMesto = "660000" Then
+                                                                                                     d.txt_ProdVredBezDDV0.Value = 100.0
+                                                                                                     d.cmb_7_0.Value = "740000"
+                                                                                                 Else
+                                                                                                     d.chkbox_clen32.Checked = True
+                                                                                                     d.txt_ProdVredBezDDV18.Value = 100.0
+                                                                                                     d.cmb_7_18.Value = "740018"
+                                                                                                 End If
+                                                                                             End Sub))
+                Assert.Equal(100.0, CDbl(Scalar("SELECT COALESCE(SUM(Fin_Stav_Dolzi), 0) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = @p1", fid, If(prodMesto = "660000", "701000", "700000"))), 2)
+                Assert.Equal("200/200", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+            Finally
+                Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+                Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+            End Try
+        Next
     End Sub
 
     ' The storno of an invoice of services alone, whose sales point is set as the invoice form

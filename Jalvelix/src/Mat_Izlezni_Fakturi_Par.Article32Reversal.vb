@@ -166,7 +166,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value)) * -1, "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
-            Case "633"
+            Case "630"
 
                 If rumb(txt_IznosFaktura.Value) <> 0 Then
                     If My.Settings.Prg_Fin_Subanalitika = 0 Then

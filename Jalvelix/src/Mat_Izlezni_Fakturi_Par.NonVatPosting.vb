@@ -119,7 +119,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                 'Приходи по договор
                 If Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV5.Value) + Funkcionet_Perbashketa.rumb(txt_ProdVredBezDDV18.Value), "P", FID, cmb_ProdMesto.Value, "") 'ProdMesto
-            Case "633"
+            Case "630"
                 'Побарувањa
                 If Funkcionet_Perbashketa.rumb(txt_IznosFaktura.Value) <> 0 Then
                     If My.Settings.Prg_Fin_Subanalitika = 0 Then

@@ -113,7 +113,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 If rumb(CDbl(txt_uslugaIznos18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Usluga18.Value, PLT, rumb(CDbl(txt_uslugaIznos18.Value)), "P", FID, cmb_ProdMesto.Value, "")
 
                 If rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)) <> 0 Then Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, rumb(CDbl(txt_ProdVredBezDDV5.Value)) + rumb(CDbl(txt_ProdVredBezDDV18.Value)), "P", FID, cmb_ProdMesto.Value, "")
-            Case "633"
+            Case "630"
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
                     If rumb(CDbl(txt_IznosFaktura.Value)) <> 0 Then
                         Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_Kupuvac.Value, PLT, CDbl(txt_IznosFaktura.Value), "D", FID, SubAnali, CStr(cmb_DataDo.Value))

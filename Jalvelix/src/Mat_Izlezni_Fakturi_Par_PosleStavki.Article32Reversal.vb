@@ -14,8 +14,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     ''' "0" posts nothing and raises no error. All lines share BR_NALOG, Data, PLT and FID.
     ''' </summary>
     Public Sub Nalog_DDVMK_32_120_Storno(ByVal BR_NALOG As Integer, ByVal Data As Date, ByVal PLT As String, ByVal FID As String, ByVal SubAnali As String)
-        ' Fixed accounts by type: 310 and 351 use 703000, 633 uses 700000, and 660 and 663 use
-        ' 701000. Codes starting with "0" also use 701000, in the block below.
+        ' Fixed accounts by type: 310 and 351 use 703000, 633 and 630 use 700000, and 660 and 663
+        ' use 701000. Codes starting with "0" also use 701000, in the block below.
         Select Case pr1_Tip
             Case "310"
                 ' With Prg_Fin_Subanalitika = 0 the customer line goes to cmb_Kupuvac, otherwise
@@ -136,7 +136,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                     Nalog_stavka(101, "Излезна Фактура", BR_NALOG, krijo_Dita_Fund(Data), Data, cmb_ProdMesto.Value, PLT, (rumb(txt_ProdVredBezDDV5.Value) + rumb(txt_ProdVredBezDDV18.Value)) * (-1), "P", FID, cmb_ProdMesto.Value, "")
                 End If
 
-            Case "633"
+            Case "630"
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
                     If rumb(txt_IznosFaktura.Value) <> 0 Then

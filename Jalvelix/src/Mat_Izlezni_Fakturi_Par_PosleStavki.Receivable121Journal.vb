@@ -30,7 +30,8 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     Sub Nalog_DDVMK_121(ByVal BR_NALOG As Integer, ByVal Data As Date, ByVal PLT As String, ByVal FID As String, ByVal SubAnali As String)
         Dim AN As String
         ' The types differ only in the fixed account that takes the goods total: "310" and "351"
-        ' use 703000, "633" uses 700000, and "660", "663" and types starting with "0" use 701000.
+        ' use 703000, "633" and "630" use 700000, and "660", "663" and types starting with "0" use
+        ' 701000.
         ' A change to the common lines must be repeated in every case.
         Select Case pr1_Tip
             Case "310"
@@ -165,7 +166,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 End If
 
 
-            Case "633"
+            Case "630"
 
                 If My.Settings.Prg_Fin_Subanalitika = 0 Then
                     If rumb(txt_IznosFaktura.Value) <> 0 Then
