@@ -1003,8 +1003,9 @@ Public Class SalesTests
     End Sub
 
     ''' <summary>A new document of the bookkeeping edition's invoice header form (KNIG, a VAT firm) for a customer account of
-    ''' its own, opened as the invoice list opens it, filled in by fill and saved; check gets the FID of the order it posted.</summary>
-    Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String))
+    ''' its own, opened as the invoice list opens it, filled in by fill and saved (closed if the save left it open) with as
+    ''' many messages as messages says; check gets the FID of the order it posted ("" if none).</summary>
+    Private Shared Sub KnigInvoice(vrstaDok As String, prodMesto As String, kontoPrefix As String, fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par), check As Action(Of String), Optional messages As Integer = 0)
         Dim konto = kontoPrefix & New Random().Next(100000, 999999)
         Dim fid As String = ""
         Try
@@ -1022,9 +1023,10 @@ Public Class SalesTests
                      f.cmb_Kupuvac.Value = konto
                      fill(f)
                      Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.btn_prodolzi.PerformClick(), Sub(k) Return)
+                     If f.Visible Then f.Close()
                  End Sub)
-            Assert.Empty(msgs)
-            fid = CStr(Scalar("SELECT MAX(Fin_Stav_pershkrim) FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = @p0", konto))
+            Assert.True(msgs.Count = messages, String.Join(" // ", msgs))
+            fid = CStr(Scalar("SELECT COALESCE(MAX(Fin_Stav_pershkrim), '') FROM fin_stav WHERE Fin_Stav_KonPlan_Anal_ID = @p0", konto))
             check(fid)
         Finally
             Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
@@ -1080,6 +1082,24 @@ Public Class SalesTests
                         Assert.Equal(100.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '740010'", fid)), 2)
                         Assert.Equal(110.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)), 2)
                     End Sub)
+    End Sub
+
+    ' The same form's invoice whose record the database refuses: the error is shown and the save
+    ' stops there, so no order is posted for it.
+    <Fact>
+    Public Sub InvoiceWhoseRecordIsRefusedPostsNothing()
+        Sql("CREATE TRIGGER sales_findok_refused BEFORE INSERT ON mat_findok_out FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused invoice'")
+        Try
+            KnigInvoice("663550", "663000", "120", Sub(f)
+                                                       f.cmb_7_18.Value = "740018"
+                                                       f.txt_ProdVredBezDDV18.Value = 100
+                                                       f.txt_DDV18.Value = 18
+                                                       f.txt_IznosFaktura.Value = 118
+                                                   End Sub,
+                        Sub(fid) Assert.Equal("", fid), 1)
+        Finally
+            Sql("DROP TRIGGER IF EXISTS sales_findok_refused")
+        End Try
     End Sub
 
     ' Outgoing invoice (RB16) in the bookkeeping edition, whose list opens Mat_Izlezni_Fakturi_Par:

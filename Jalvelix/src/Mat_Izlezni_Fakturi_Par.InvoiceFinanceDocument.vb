@@ -5,6 +5,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Mat_Izlezni_Fakturi_Par
     Inherits System.Windows.Forms.Form
 
+    Private fakturaZapishana As Boolean
+
     ''' <summary>
     ''' Writes one row to mat_findok_out for an outgoing invoice. NrDok, FIDB, Stavkii and clen32
     ''' are stored as passed in. Every other value is read from the form controls, so they must hold
@@ -32,6 +34,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         End If
 
         Dim conn As MySqlConnection = Nothing
+        fakturaZapishana = False
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim sql As String
@@ -169,6 +172,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 End With
                 conn.Close()
             End If
+            fakturaZapishana = True
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally

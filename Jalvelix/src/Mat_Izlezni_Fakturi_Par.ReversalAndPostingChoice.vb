@@ -41,6 +41,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         End If
 
         Dim conn As MySqlConnection = Nothing
+        fakturaZapishana = False
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySqlCommand
@@ -261,11 +262,11 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                 conn.Close()
 
             End If
-
+            fakturaZapishana = True
 
         Catch ex As Exception
             ' Any failure, including a failed connection, is shown in a message box and not
-            ' rethrown, so the caller gets no sign that no row was written.
+            ' rethrown; fakturaZapishana stays False, so the caller stops before posting.
             MsgBox(ex.ToString)
         Finally
             If conn IsNot Nothing Then conn.Dispose()

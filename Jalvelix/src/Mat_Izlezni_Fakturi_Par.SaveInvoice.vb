@@ -75,6 +75,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         ' FID rather than reusing Par_OldFID.
                         Dim PrgStavkiFID As String = Krijo_NewFID()
                         incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
+                        If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK(txt_brdok.Text, PrgStavkiFID)
                         ' Option Compare Text makes these comparisons case-insensitive. Only
                         ' points of sale with prefix 663 or 633 go into the sales ledger.
@@ -95,6 +96,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                         Dim PrgStavkiFID As String = Krijo_NewFID()
                         incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
+                        If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK_Storno(txt_brdok.Text, PrgStavkiFID)
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
@@ -128,6 +130,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                         Dim PrgStavkiFID As String = Krijo_NewFID()
                         incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
+                        If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK(txt_brdok.Text, PrgStavkiFID)
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
@@ -153,6 +156,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
                         Dim PrgStavkiFID As String = Krijo_NewFID()
                         incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
+                        If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK_Storno(txt_brdok.Text, PrgStavkiFID)
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
