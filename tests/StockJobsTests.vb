@@ -1197,6 +1197,53 @@ Public Class StockJobsTests
         Assert.Single(boxes.Where(Function(x) x.Contains("Проверете ги Податоците")))
     End Sub
 
+    ' Receipt headers and cost invoices of a VAT-registered company: a journal line that the database refuses (here the
+    ' supplier's) stops the save at that line: its error is shown, no line after it is posted (the input VAT line before it
+    ' stays) and the window stays open.
+    <Fact>
+    Public Sub A_refused_journal_line_stops_the_receipt_header_and_the_cost_invoice_there()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('660100', 'Продавница 1'), ('412000', 'Електрична енергија')")
+        Exec(conn, "CREATE TRIGGER fin_stav_refused BEFORE INSERT ON fin_stav FOR EACH ROW IF NEW.Fin_Stav_KonPlan_Anal_ID = '220001' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim edbmk = settings("Firma_EdbMK")
+        settings("Prg_Rabotna_Godina") = CStr(Now.Year)
+        Dim boxes As New List(Of String)
+        Dim open As New List(Of Boolean)
+        Dim posted As New List(Of String)
+        OnUi(Sub()
+                 Upgrade()
+                 boxes.Clear()
+                 settings("Firma_EdbMK") = "1"
+                 For Each forma In {"Mat_Vlezni_Priemnici_Par", "Mat_Vlezni_trosoci_Par"}
+                     Dim p = Make(forma)
+                     SetM(p, "llojforme", "insert")
+                     p.Show()
+                     If forma = "Mat_Vlezni_trosoci_Par" Then
+                         SetValue(p, "cmb_vrsta_Dok", "000003")
+                         SetValue(p, "cmb_usluga", "412000")
+                     Else
+                         SetValue(p, "cmb_usluga", "660100")
+                         p.GetType().GetMethod("cmb_usluga_Leave", Any).Invoke(p, {p, EventArgs.Empty})
+                     End If
+                     SetValue(p, "cmb_Dobavuvac", "220001")
+                     CType(GetM(p, "txt_fakturabr"), Control).Text = "R-1"
+                     SetValue(p, "txt_Pren_DDV18", 180.0)
+                     SetValue(p, "txt_Osn_18", 1000.0)
+                     SetValue(p, "txt_IznosFaktura", 1180.0)
+                     Click(p, "btn_prodolzi")
+                     open.Add(p.Visible)
+                     posted.Add(CStr(Scalar(conn, "SELECT COALESCE(GROUP_CONCAT(Fin_Stav_KonPlan_Anal_ID ORDER BY Fin_Stav_ID), '') FROM fin_stav")))
+                     Exec(conn, "DELETE FROM fin_stav")
+                     p.Close()
+                 Next
+                 settings("Firma_EdbMK") = edbmk
+             End Sub, boxes)
+        Assert.Equal({"130018", "130018"}, posted.ToArray())
+        Assert.Equal({True, True}, open.ToArray())
+        Assert.True(boxes.Count = 2 AndAlso boxes.All(Function(b) b.Contains("refused line")), String.Join(" // ", boxes))
+    End Sub
+
     ' Return to supplier of the KNIG edition (Mat_VlezniFakt_Par with 663201 → MatEX_Povratnica_PLT_Stavki). Articles typed
     ' by their code and quantities are saved as a return with the supplier and the number of the return, and its print
     ' (Btn_Print, MatEX_Prodazba_Print "Povratnica") lists the lines with the supplier.

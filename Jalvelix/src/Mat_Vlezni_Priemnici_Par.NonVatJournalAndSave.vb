@@ -7,6 +7,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
     Private BR_NALOG As Integer
     Private FID As String
     Private brisenje_Greska As Boolean
+    Private nalog_Greska As Boolean
 
 
     Public Sub krijo_Nalog_NoDDVMK()
@@ -68,8 +69,10 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As Date, ByVal datumevd As Date, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, Fidi As String, ByVal datumvaluta As String, ByVal Analitika As String)
 
-        ' Each line is written on its own connection. An error here is only shown in a message
-        ' box, so the caller goes on with the next line either way.
+        ' Each line is written on its own connection. An error here is shown in a message box and
+        ' recorded in nalog_Greska; the lines after it are then not written, and the click handler
+        ' stops before the form closes.
+        If nalog_Greska Then Exit Sub
         Try
         Using MyConnection As New MySqlConnection(My.Settings.DBConnStr)
             Dim MyCommand As New MySqlCommand
@@ -173,6 +176,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
         End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            nalog_Greska = True
         End Try
     End Sub
 
@@ -298,6 +302,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
             cmb_usluga.Focus()
             Return
         End If
+        nalog_Greska = False
         Select Case llojforme
             Case "insert"
                 Dim Usluga As String = ""
@@ -330,6 +335,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
                             End If
                             krijo_Nalog_DDVMK()
+                            If nalog_Greska Then Exit Sub
 
                             PrgTemp_KnigStavki(FID)
 
@@ -346,6 +352,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
 
                             krijo_Nalog_NoDDVMK()
+                            If nalog_Greska Then Exit Sub
 
                             PrgTemp_KnigStavki(FID)
 
@@ -353,7 +360,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
 
                         ' The form closes only after the document and its postings are written.
-                        ' Errors inside those calls do not stop the close.
+                        ' An error in the document's record does not stop the close; a refused
+                        ' posting line stops the save above and leaves the form open.
                         Me.Close()
 
                     Case "002005" 'Tipi na Faktura - Fakura
@@ -388,6 +396,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
                             End If
                             krijo_Nalog_DDVMK()
+                            If nalog_Greska Then Exit Sub
 
                             PrgTemp_KnigStavki(FID)
 
@@ -408,6 +417,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Par
 
                             End If
                             krijo_Nalog_NoDDVMK()
+                            If nalog_Greska Then Exit Sub
 
                             PrgTemp_KnigStavki(FID)
 

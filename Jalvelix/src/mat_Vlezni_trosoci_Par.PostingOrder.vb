@@ -9,6 +9,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
     ''' </summary>
     Dim FID As String
     Dim brisenje_Greska As Boolean
+    Dim nalog_Greska As Boolean
 
     Public Sub krijo_Nalog_DDVMK()
 
@@ -140,9 +141,10 @@ Partial Public Class Mat_Vlezni_trosoci_Par
         End If
     End Sub
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As Date, ByVal datumevd As Date, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal datumvaluta As String, ByVal Analitika As String)
-        ' Each line opens its own connection and no transaction spans a journal. An error is only
-        ' shown in a message box and the caller carries on with the next line. A failure part-way
-        ' leaves only some of the invoice's lines posted.
+        ' Each line opens its own connection and no transaction spans a journal. An error is shown
+        ' in a message box and recorded in nalog_Greska; the lines after it are then not written and
+        ' the click handler stops before the form closes. The lines before it stay posted.
+        If nalog_Greska Then Exit Sub
         Try
             Using conn As New MySql.Data.MySqlClient.MySqlConnection(My.Settings.DBConnStr)
             Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
@@ -212,6 +214,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            nalog_Greska = True
         End Try
     End Sub
     ''' <summary>
@@ -316,6 +319,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
             cmb_usluga.Focus()
             Return
         End If
+        nalog_Greska = False
         Select Case Me.llojforme
             Case "insert"
                 Dim br_dok As Integer
@@ -337,12 +341,14 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                             FID = Krijo_FID()
                             incizo_Fin_Dok_Usluga(Usluga, br_dok, "V", FID, "0")
                             Me.krijo_Nalog_DDVMK()
+                            If nalog_Greska Then Exit Sub
                             PrgTemp_KnigStavki(FID)
                         Else
                             br_dok = Krijo_BrojDok(cmb_vrsta_Dok.Value)
                             FID = Krijo_FID()
                             incizo_Fin_Dok_Usluga(Usluga, br_dok, "V", FID, "0")
                             Me.krijo_Nalog_NoDDVMK()
+                            If nalog_Greska Then Exit Sub
                             PrgTemp_KnigStavki(FID)
                         End If
                         Me.Close()
@@ -370,6 +376,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                             FID = Krijo_FID()
                             update_Fin_Dok_DDVMK(Usluga, FID, BrDok, Dok_ID)
                             Me.krijo_Nalog_DDVMK()
+                            If nalog_Greska Then Exit Sub
                             PrgTemp_KnigStavki(FID)
                         Else
                             brisenje_Greska = False
@@ -378,6 +385,7 @@ Partial Public Class Mat_Vlezni_trosoci_Par
                             FID = Krijo_FID()
                             update_Fin_Dok_DDVMK(Usluga, FID, BrDok, Dok_ID)
                             Me.krijo_Nalog_NoDDVMK()
+                            If nalog_Greska Then Exit Sub
                             PrgTemp_KnigStavki(FID)
                         End If
                         Me.Close()
