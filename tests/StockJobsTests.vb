@@ -742,42 +742,74 @@ Public Class StockJobsTests
 
     ' Incoming goods calculation (RB20, MatEX_PLT_Browse → MatEX_PLT_Par → MatEX_PLT_Stavki). An article typed
     ' by its code comes in with its prices; with a quantity and a purchase price the calculation is saved with its number
-    ' and read back by the list.
+    ' and read back by the list. A calculation with a line that cannot be written stops its save at that line, so the lines
+    ' after it and the trade book's row are not written (they were, beside a document without the line); with the database
+    ' out of reach the first line's error is the only line error shown (each line's insert showed its own and went on).
     <Fact>
     Public Sub A_calculation_is_entered_saved_and_listed()
         Dim conn = NewDatabase()
         Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
-        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50), ('4000000000012', '000012', 'Вода', 'ком', 1, 50, 59, 20)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
         Dim boxes As New List(Of String)
         Dim lista As List(Of Object()) = Nothing
-        OnUi(Sub()
-                 Upgrade()
-                 Dim f = Make("MatEX_PLT_Stavki")
-                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-77"}), ({"Par_OldFid", ""})}
-                     SetM(f, kv(0), kv(1))
-                 Next
-                 SetM(f, "Par_Datanal", Now.Date)
-                 SetM(f, "Par_DatumPLateno", Now.Date)
-                 SetM(f, "Par_DobDDV", 1)
-                 f.Show()
-                 TypeLines(f, {({"11", 10})})
-                 Click(f, "Btn_Snimi")
-                 Dim b = Make("MatEX_PLT_Browse")
-                 b.Show()
-                 SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
-                 SetValue(b, "cmb_Do", Now.Date.AddDays(1))
-                 SetValue(b, "Cmb_OE", Nothing)
-                 b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
-                 lista = Rows(b)
-                 b.Close()
-             End Sub, boxes)
+        Dim lineErrors As New List(Of Integer)
+        Try
+            OnUi(Sub()
+                     Upgrade()
+                     For Each broj In {"F-77", "F-81", "F-82"}
+                         Dim f = Make("MatEX_PLT_Stavki")
+                         For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", broj}), ({"Par_OldFid", ""})}
+                             SetM(f, kv(0), kv(1))
+                         Next
+                         SetM(f, "Par_Datanal", Now.Date)
+                         SetM(f, "Par_DatumPLateno", Now.Date)
+                         SetM(f, "Par_DobDDV", 1)
+                         f.Show()
+                         If broj = "F-77" Then
+                             TypeLines(f, {({"11", 10})})
+                             Click(f, "Btn_Snimi")
+                             Dim b = Make("MatEX_PLT_Browse")
+                             b.Show()
+                             SetValue(b, "cmb_OD", Now.Date.AddDays(-1))
+                             SetValue(b, "cmb_Do", Now.Date.AddDays(1))
+                             SetValue(b, "Cmb_OE", Nothing)
+                             b.GetType().GetMethod("refreshGrid", Any).Invoke(b, Nothing)
+                             lista = Rows(b)
+                             b.Close()
+                             Continue For
+                         End If
+                         TypeLines(f, {({"11", 10}), ({"12", 4}), ({"11", 3})})
+                         Dim shown = boxes.Count
+                         If broj = "F-81" Then
+                             ' the second line's price is no number
+                             Grid(f).Item(5, 1).Value = "x"
+                             Click(f, "Btn_Snimi")
+                         Else
+                             ' F9 in the grid, whose handler also stops on the postings that fail after the lines
+                             settings("DBConnStr") = conn.Replace("Port=3306", "Port=1")
+                             f.GetType().GetMethod("DG_KeyDown", Any).Invoke(f, {Grid(f), New KeyEventArgs(Keys.F9)})
+                             settings("DBConnStr") = conn
+                         End If
+                         SyncLock boxes
+                             lineErrors.Add(boxes.Skip(shown).Where(Function(x) x.Contains("Insert_Incizo_Stavki")).Count())
+                         End SyncLock
+                     Next
+                 End Sub, boxes)
+        Finally
+            settings("DBConnStr") = conn
+        End Try
         Assert.True(lista.Count = 1, String.Join(" // ", boxes))
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(10.0, CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
         Assert.Equal(1, CInt(lista(0)(3)))
         ' the trade book's row carries the calculation's purchase and sale values, which its totals give
         Assert.Equal("500 / 1000", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_Knig_ETnabvredSoDDV), ' / ', ROUND(Mat_Knig_ETprodvredsoDDV)) FROM mat_knig_etu")))
+        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_knig_etu")))
+        Assert.Equal("000011 10", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT(Mat_ST_IN_Sifra, ' ', Mat_ST_IN_Kol)) FROM mat_stavki_in WHERE Mat_ST_IN_BrFaktura = 'F-81'")))
+        Assert.Equal({0, 1}, lineErrors.ToArray())
     End Sub
 
     ' The incoming goods calculation's prints (MatEX_PLT_Stavki, Btn_Print, "print with labels"): the calculation is saved, its report lists

@@ -21,8 +21,8 @@ Partial Public Class MatEX_PLT_Stavki
         Dim V_Datumi As String = ""
         Dim V_Komentar_Stavka As String = ""
         Dim mylinija As Byte = 0
-        ' The form is closed at the very end, also when something outside the per-row Try blocks
-        ' throws.
+        ' The form is closed at the very end, also when a failing row ends the save or something
+        ' outside the per-row Try blocks throws.
         Dim f As New frm_progress
         f.Show()
         Try
@@ -70,11 +70,12 @@ Partial Public Class MatEX_PLT_Stavki
                                             DG(18, kk).Value, DG(19, kk).Value, DG(20, kk).Value, DG(21, kk).Value, DG(22, kk).Value, NewFID, "V", My.Settings.App_user_id, Now(), mylinija, NotNull(DG(38, kk).Value, 0), _
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
-                                                ' A failing row is only reported, and the loop
-                                                ' carries on. The remaining rows are still saved, so
-                                                ' the document can end up holding only some of its
-                                                ' lines.
+                                                ' A failing row is reported and the save stops
+                                                ' there: the rows after it and the ledger entry
+                                                ' below are not written. The rows saved before it
+                                                ' stay, as nothing here undoes them.
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -112,6 +113,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -146,6 +148,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -165,6 +168,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -198,6 +202,7 @@ Partial Public Class MatEX_PLT_Stavki
                                              txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Exit Sub
                                         End Try
                                     End If
                                 End If
@@ -240,6 +245,7 @@ Partial Public Class MatEX_PLT_Stavki
                                              txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Exit Sub
                                         End Try
                                     End If
                                 End If
@@ -273,6 +279,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -304,6 +311,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -331,8 +339,9 @@ Partial Public Class MatEX_PLT_Stavki
                             If DG.Rows.Count > 0 Then
                                 ' Old lines and the ledger entry are removed before any new line
                                 ' is written, and nothing here restores them. A row that throws in
-                                ' the loop below is therefore missing from the document
-                                ' afterwards. With an empty grid nothing is deleted and the stored
+                                ' the loop below ends the save, so it and the rows after it are
+                                ' missing from the document afterwards, and no ledger entry is
+                                ' written. With an empty grid nothing is deleted and the stored
                                 ' lines stay as they were.
                                 Delete_MatStavki_Old(Stavki_FID)
                                 PRG_Delete_Mat_Knig_ETU(Stavki_FID)
@@ -349,6 +358,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -382,6 +392,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -417,6 +428,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -441,6 +453,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -472,6 +485,7 @@ Partial Public Class MatEX_PLT_Stavki
 
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Exit Sub
                                         End Try
                                     End If
                                 End If
@@ -507,6 +521,7 @@ Partial Public Class MatEX_PLT_Stavki
                                     txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            Exit Sub
                                         End Try
                                     End If
                                 End If
@@ -532,6 +547,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -564,6 +580,7 @@ Partial Public Class MatEX_PLT_Stavki
                                             txt_Rok.Value, V_hh_mm_ss, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG(3, kk).Value, ""), NotNull(DG(37, kk).Value, 0), NotNull(DG(40, kk).Value, 0), NotNull(DG(41, kk).Value, 0), Kupuvac_ID, txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                Exit Sub
                                             End Try
                                         End If
                                     End If
@@ -584,7 +601,8 @@ Partial Public Class MatEX_PLT_Stavki
 
 
         Finally
-            ' This runs whether or not anything outside the per-row Try blocks has thrown.
+            ' This runs also when a failing row has ended the save or something outside the
+            ' per-row Try blocks has thrown.
         f.Close()
         End Try
 

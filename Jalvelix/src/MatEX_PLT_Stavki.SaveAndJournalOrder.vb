@@ -235,9 +235,9 @@ Partial Public Class MatEX_PLT_Stavki
             End Using
 
         Catch ex As Exception
-            ' A failure is only shown in a message box and the sub returns normally, so callers
-            ' carry on as if the row was saved.
-            MsgBox(ex.ToString)
+            ' A failure is passed on to the caller, whose per-row Catch shows it; Incizo_BTN_F9
+            ' then stops the save at this row.
+            Throw
         End Try
     End Sub
 
