@@ -1576,7 +1576,8 @@ Public Class StockJobsTests
 
     ' Goods receipts (RB128, MatEX__Priemnici_Browse → MatEX__Vlezni_Priemnici_Par → MatEX__Vlezni_Priemnici_Stavki).
     ' An article typed by its code and a quantity are saved as a receipt of the warehouse, its print (Btn_Print) lists the
-    ' line and the receipts list shows it.
+    ' line and the receipts list shows it. A stored receipt opened to change whose line has no money discount (NULL, as an
+    ' older save can leave it) cannot be summed, and its totals say so (they kept their old values without a word).
     <Fact>
     Public Sub A_goods_receipt_is_entered_printed_and_listed()
         Dim conn = NewDatabase()
@@ -1620,6 +1621,16 @@ Public Class StockJobsTests
                  b.Show()
                  lista = Rows(b)
                  b.Close()
+                 Exec(conn, "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_BrDok, Mat_ST_IN_Datum, Mat_ST_IN_Pr1, Mat_ST_IN_Dobavuvac, Mat_ST_IN_BrFaktura, Mat_ST_IN_FID, Mat_ST_IN_Rbr, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_DDVStapka, Mat_ST_IN_KRabatDen) VALUES " &
+                      "('000005', 7, NOW(), '310100', '220001', 'P-7', 'F7', 1, '000011', 2, 50, 18, NULL)")
+                 Dim u = Make("MatEX__Vlezni_Priemnici_Stavki")
+                 For Each kv In {({"llojforme", "Update"}), ({"TipDok", "000005"}), ({"Pr1", "310100"}), ({"dobavuvac", "220001"}), ({"FakturaBr", "P-7"}), ({"Par_Old_FID", "F7"})}
+                     SetM(u, kv(0), kv(1))
+                 Next
+                 SetM(u, "BrDok", 7)
+                 SetM(u, "Datanal", Now)
+                 u.Show()
+                 u.Close()
              End Sub, boxes, dialogs)
         Assert.True(lista.Count = 1, String.Join(" // ", boxes))
         Assert.Equal("000011", CStr(Scalar(conn, "SELECT Mat_ST_IN_Sifra FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '000005'")))
@@ -1628,6 +1639,8 @@ Public Class StockJobsTests
         Assert.True(pecaten IsNot Nothing, String.Join(" // ", boxes))
         Assert.Equal({"000011"}, pecaten.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Mat_ST_IN_Sifra"))).ToArray())
         Assert.DoesNotContain("query box", boxes)
+        ' one message of the totals, the stored receipt's: the typed line summed without one
+        Assert.Single(boxes.Where(Function(x) x.Contains("mat_Shumat_Gjithsej")))
     End Sub
 
     ' The KNIG edition's receipt lines (Mat_Vlezni_Priemnici_Par → Mat_Vlezni_Priemnici_Stavki): a line whose cost

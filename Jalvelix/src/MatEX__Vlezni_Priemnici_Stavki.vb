@@ -249,8 +249,8 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
     End Function
 
     Sub mat_Shumat_Gjithsej()
-        ' A cell that fails to convert ends the totals quietly. The shown fields are written only
-        ' after both loops, so they keep their earlier values.
+        ' A cell that fails to convert ends the totals with the error shown. The shown fields are
+        ' written only after both loops, so they keep their earlier values.
         Try
             Dim VlerPaDDV As Double = 0
             Dim VlerRabatDen As Double = 0
@@ -323,6 +323,7 @@ Partial Public Class MatEX__Vlezni_Priemnici_Stavki
             Vkup_osn_0.Value = rumb(Osnovica)
 
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
