@@ -2508,6 +2508,25 @@ Public Class SalesTests
              End Sub)
     End Sub
 
+    ' Outgoing invoice, the database out of reach: the cash document of a fiscal receipt (Incizo_Kasa) and the next delivery
+    ' note's number stop with the database's error after its message (they read the table that was never filled and threw
+    ' an index error).
+    <Fact>
+    Public Sub InvoiceNumbersStopWithTheDatabasesError()
+        Dim msgs = OnUi(Sub()
+                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                     Jalvelix.My.Settings.DBConnStr = "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=2019_demo_web;SslMode=none"
+                     Try
+                         Assert.Throws(Of MySqlException)(Sub() f.Incizo_Kasa())
+                         Assert.Throws(Of MySqlException)(Sub() f.Krijo_BrojDok_Ispratnica("663660"))
+                     Finally
+                         Jalvelix.My.Settings.DBConnStr = Db & ";respect binary flags=false;Persist Security Info=True"
+                     End Try
+                     f.Dispose()
+                 End Sub)
+        Assert.Equal(2, msgs.Count)
+    End Sub
+
     ' Outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
     ' from, one line a receipt at that receipt's price, and no empty line is left behind.
     <Fact>

@@ -290,6 +290,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ConnMy.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
         If MyTable.Tables(0).Rows.Count > 0 Then
             If IsDBNull(MyTable.Tables(0).Rows(0).Item(1)) Then

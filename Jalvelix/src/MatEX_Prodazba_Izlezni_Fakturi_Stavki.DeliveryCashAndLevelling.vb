@@ -171,6 +171,7 @@ ByVal Klient_ID As Integer, ByVal MultiOE As Integer, ByVal SubKupuvac As String
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Throw
         End Try
 
         If dt.Tables(0).Rows.Count > 0 Then

@@ -65,6 +65,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             End Using
         Catch ex As Exception '
             MsgBox(ex.ToString)
+            Throw
         End Try
         ' Only row 0 is read. Because of the DESC order in the query, that row holds the highest
         ' number already used for this type.
