@@ -123,6 +123,17 @@ Public Class PayrollTests
         m.Close()
     End Sub
 
+    Private Shared Sub PartDateIsRefused(v As Form, embg As String)
+        Dim bolOd = DirectCast(Ctl(v, "c_BolDataOD"), Control), prazno = bolOd.Text
+        bolOd.Text = "15.."
+        For Each kopce In {"btn_Snimi", "btn_copy"}
+            Click(v, kopce)
+            Assert.Equal(Drawing.Color.LightSalmon, Ctl(v, "c_BolDataOD").Appearance.BackColor)
+        Next
+        Assert.Equal(0L, CLng(Q("SELECT COUNT(*) FROM plt_vraboteni WHERE Vrb_EMBG = '" & embg & "'").Rows(0)(0)))
+        bolOd.Text = prazno
+    End Sub
+
     Private Sub SaveCatalogues()
         Dim k = Open(New Jalvelix.Plt_Buxhet_Kat_Koef)
         For Each pair In {Tuple.Create("Советник", 2.5), Tuple.Create("Помлад соработник", 3.2)}
@@ -172,6 +183,8 @@ Public Class PayrollTests
         Click(v, "btn_Snimi")
         Assert.Equal(0L, CLng(Q("SELECT COUNT(*) FROM plt_vraboteni WHERE Vrb_EMBG = '0303990455003'").Rows(0)(0)))
         DirectCast(Ctl(v, "t_Ime"), Control).Text = "Марија"
+        ' a sick-leave date with only its day typed is refused and marked on save and on copy
+        PartDateIsRefused(v, "0303990455003")
         Click(v, "btn_Snimi")
         Dim saved = Q("SELECT Vrb_Firma, Vrb_Emri, Vrb_Mbiemri, Vrb_F_Neto_Plata, Vrb_Data_Vrab FROM plt_vraboteni WHERE Vrb_EMBG = '0303990455003'")
         Assert.Equal(1, saved.Rows.Count)
@@ -215,6 +228,8 @@ Public Class PayrollTests
         Click(v, "btn_Snimi")
         Assert.Equal(0L, CLng(Q("SELECT COUNT(*) FROM plt_vraboteni WHERE Vrb_EMBG = '0404988455004'").Rows(0)(0)))
         Ctl(v, "c_Vred_Koef").Value = 1
+        ' a sick-leave date with only its day typed is refused and marked on save and on copy
+        PartDateIsRefused(v, "0404988455004")
         Click(v, "btn_Snimi")
         Dim saved = Q("SELECT Vrb_Firma, Vrb_G_Koeficient, Vrb_VredKoef FROM plt_vraboteni WHERE Vrb_EMBG = '0404988455004'")
         Assert.Equal(1, saved.Rows.Count)

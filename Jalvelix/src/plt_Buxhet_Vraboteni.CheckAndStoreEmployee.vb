@@ -29,8 +29,12 @@ Partial Public Class plt_Buxhet_Vraboteni
         If t_embg.Text = Nothing Then t_embg.Appearance.BackColor = Color.LightSalmon : Return False Else t_embg.Appearance.BackColor = Color.White
 
         ' Only the exact text ".." counts as a missing date, and Option Compare Text makes the
-        ' comparison case-insensitive. Any other partial entry passes.
+        ' comparison case-insensitive. A date partly filled (neither empty nor a whole date) is
+        ' refused like a missing field.
         If c_DataVrabot.Text = ".." Then c_DataVrabot.Appearance.BackColor = Color.LightSalmon : Return False Else c_DataVrabot.Appearance.BackColor = Color.White
+        For Each datum In {c_DataVrabot, c_dataPrest, c_F1Datum, c_BolDataOD, c_BolDataDO}
+            If datum.Text <> ".." And datum.Text <> "" And Not IsDate(datum.Text) Then datum.Appearance.BackColor = Color.LightSalmon : Return False Else datum.Appearance.BackColor = Color.White
+        Next
 
         If C_opstina.Value = Nothing Then C_opstina.Appearance.BackColor = Color.LightSalmon : Return False Else C_opstina.Appearance.BackColor = Color.White
 

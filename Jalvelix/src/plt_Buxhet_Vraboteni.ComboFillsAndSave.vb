@@ -435,7 +435,7 @@ Partial Public Class plt_Buxhet_Vraboteni
     End Function
 
     ''' <summary>
-    ''' Saves the form. It converts the dates, validates, then inserts or updates and reloads the
+    ''' Saves the form. It validates, converts the dates, then inserts or updates and reloads the
     ''' list.
     ''' </summary>
     Private Sub btn_Snimi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Snimi.Click
@@ -445,50 +445,46 @@ Partial Public Class plt_Buxhet_Vraboteni
         Dim BolDataOD As String
         Dim BolDataDO As String
 
-        ' The text ".." is treated as no date, the same as empty text. Such a date is passed on as
-        ' Nothing rather than as a formatted string.
-        If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
-            DataVrabot = Nothing
-        Else
-            ' CDate reads the text by the current culture, and Format gives the database form: a
-            ' d.M.yyyy entry becomes yyyy-MM-dd. Text CDate cannot read throws here, before
-            ' kontrollo runs and before anything is saved.
-            DataVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
-        End If
-        If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
-            DataPrest = Nothing
-        Else
-            DataPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
-        End If
-
-
-
-        If c_F1Datum.Text = ".." Or c_F1Datum.Text = "" Then
-            F1Datum = Nothing
-        Else
-            F1Datum = Format(CDate(c_F1Datum.Text), "yyyy-MM-dd")
-        End If
-
-
-        Dim BolDataBolDataOD As String = Nothing
-        If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
-            BolDataOD = Nothing
-        Else
-            BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
-        End If
-
-
-        If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
-            BolDataDO = Nothing
-        Else
-            BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
-        End If
-
-
-
-        ' All five dates are converted before validation, so a failed kontrollo still needs every
-        ' non-empty date to parse.
+        ' The dates are converted only once kontrollo has passed, as it refuses a date that is
+        ' partly filled.
         If kontrollo() = True Then
+            ' The text ".." is treated as no date, the same as empty text. Such a date is passed on as
+            ' Nothing rather than as a formatted string.
+            If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
+                DataVrabot = Nothing
+            Else
+                ' CDate reads the text by the current culture, and Format gives the database form: a
+                ' d.M.yyyy entry becomes yyyy-MM-dd. Text CDate cannot read was refused by kontrollo.
+                DataVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
+            End If
+            If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
+                DataPrest = Nothing
+            Else
+                DataPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
+            End If
+
+
+
+            If c_F1Datum.Text = ".." Or c_F1Datum.Text = "" Then
+                F1Datum = Nothing
+            Else
+                F1Datum = Format(CDate(c_F1Datum.Text), "yyyy-MM-dd")
+            End If
+
+
+            Dim BolDataBolDataOD As String = Nothing
+            If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
+                BolDataOD = Nothing
+            Else
+                BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
+            End If
+
+
+            If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
+                BolDataDO = Nothing
+            Else
+                BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
+            End If
             BoniReadonly()
             ' An empty T_sifra means a new record, so it is inserted. Otherwise the record with
             ' that T_sifra is updated.

@@ -343,41 +343,41 @@ Partial Public Class plt_Buxhet_Vraboteni
 		Dim BolDataDO As String
 		Dim datae1 As String
 
-		' ".." and "" both mean no date. Other text is parsed with CDate under the current culture
-		' and sent as yyyy-MM-dd. For example, 5.3.2020 becomes 2020-03-05 when the culture is
-		' day-first.
-		If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
-			DataVrab = Nothing
-		Else
-			DataVrab = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
-		End If
-		If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
-			datapres = Nothing
-		Else
-			datapres = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
-		End If
-		' datad1 stays Nothing, so Insert_DB always receives no value in this position.
-		Dim datad1 As String = Nothing
-		If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
-			BolDataOD = Nothing
-		Else
-			BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
-		End If
-		If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
-			BolDataDO = Nothing
-		Else
-			BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
-		End If
-
-		If c_F1Datum.Text = ".." Or c_F1Datum.Text = "" Then
-			datae1 = Nothing
-		Else
-			datae1 = Format(CDate(c_F1Datum.Text), "yyyy-MM-dd")
-		End If
-
-		' A new record is inserted only when kontrollo passes. Otherwise focus returns to t_deled
-		' and nothing is written.
+		' A new record is inserted only when kontrollo passes, and the dates are converted only
+		' then, as it refuses a date that is partly filled. Otherwise focus returns to t_deled and
+		' nothing is written.
 		If kontrollo() = True Then
+			' ".." and "" both mean no date. Other text is parsed with CDate under the current culture
+			' and sent as yyyy-MM-dd. For example, 5.3.2020 becomes 2020-03-05 when the culture is
+			' day-first.
+			If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
+				DataVrab = Nothing
+			Else
+				DataVrab = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
+			End If
+			If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
+				datapres = Nothing
+			Else
+				datapres = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
+			End If
+			' datad1 stays Nothing, so Insert_DB always receives no value in this position.
+			Dim datad1 As String = Nothing
+			If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
+				BolDataOD = Nothing
+			Else
+				BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
+			End If
+			If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
+				BolDataDO = Nothing
+			Else
+				BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
+			End If
+
+			If c_F1Datum.Text = ".." Or c_F1Datum.Text = "" Then
+				datae1 = Nothing
+			Else
+				datae1 = Format(CDate(c_F1Datum.Text), "yyyy-MM-dd")
+			End If
 
 			Insert_DB(DataVrab, datapres, datad1, BolDataOD, BolDataDO, datae1)
 

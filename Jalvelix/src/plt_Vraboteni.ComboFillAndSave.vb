@@ -344,45 +344,44 @@ Partial Public Class plt_Vraboteni
     End Function
 
     Private Sub btn_Snimi_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_Snimi.Click
-        ' Every date is converted before kontrollo runs. Text that CDate cannot parse raises an
-        ' error here, before any check or save.
-        Dim datumBolDo, datumBolOd, datumPrest, datumVrabot As String
-        ' Text of ".." (only the separators) or empty text means no date was entered, and the
-        ' value stays Nothing. Otherwise the date is read in the current culture and written as
-        ' yyyy-MM-dd for MySQL.
-        If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
-            datumVrabot = Nothing
-        Else
-            datumVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
-        End If
-        If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
-            datumPrest = Nothing
-        Else
-            datumPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
-        End If
-        Dim datumPddDo, datumRabOdnosDo As String
-        If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then
-            datumRabOdnosDo = Nothing
-        Else
-            datumRabOdnosDo = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
-        End If
-        If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then
-            datumPddDo = Nothing
-        Else
-            datumPddDo = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
-        End If
-        If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
-            datumBolOd = Nothing
-        Else
-            datumBolOd = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
-        End If
-        If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
-            datumBolDo = Nothing
-        Else
-            datumBolDo = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
-        End If
-        ' The save only happens if kontrollo passes. Otherwise focus moves to t_deled.
+        ' The save only happens if kontrollo passes, and the dates are converted only then, as it
+        ' refuses a date that is partly filled. Otherwise focus moves to t_deled.
         If kontrollo() Then
+            Dim datumBolDo, datumBolOd, datumPrest, datumVrabot As String
+            ' Text of ".." (only the separators) or empty text means no date was entered, and the
+            ' value stays Nothing. Otherwise the date is read in the current culture and written as
+            ' yyyy-MM-dd for MySQL.
+            If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
+                datumVrabot = Nothing
+            Else
+                datumVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
+            End If
+            If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
+                datumPrest = Nothing
+            Else
+                datumPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
+            End If
+            Dim datumPddDo, datumRabOdnosDo As String
+            If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then
+                datumRabOdnosDo = Nothing
+            Else
+                datumRabOdnosDo = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
+            End If
+            If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then
+                datumPddDo = Nothing
+            Else
+                datumPddDo = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
+            End If
+            If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
+                datumBolOd = Nothing
+            Else
+                datumBolOd = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
+            End If
+            If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
+                datumBolDo = Nothing
+            Else
+                datumBolDo = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
+            End If
             ' In Visual Basic, a string compared with Nothing also matches an empty string. So an
             ' empty T_sifra means a new record is inserted, and any code in it means an update.
             If T_sifra.Text = Nothing Then

@@ -116,55 +116,54 @@ Partial Public Class plt_Vraboteni
         Dim pddDatumDo As String
         Dim BolDataOD As String
         Dim BolDataDO As String
-        ' ".." is what an empty date mask shows. It and "" both become Nothing, so no date is
-        ' stored.
-        If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
-            DataVrabot = Nothing
-        Else
-
-            ' CDate parses with the current culture. The value is then rewritten as yyyy-MM-dd for
-            ' MySQL.
-            DataVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
-        End If
-        If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
-            dataPrest = Nothing
-        Else
-
-            dataPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
-        End If
-
-
-        If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then
-            VidRabOdnosDO = Nothing
-        Else
-
-            VidRabOdnosDO = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
-        End If
-
-        If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then
-            pddDatumDo = Nothing
-        Else
-
-            pddDatumDo = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
-        End If
-
-        If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
-            BolDataOD = Nothing
-        Else
-
-            BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
-        End If
-
-        If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
-            BolDataDO = Nothing
-        Else
-
-            BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
-        End If
-
-
-        ' When validation fails nothing is inserted and focus moves to t_deled.
+        ' When validation fails nothing is inserted and focus moves to t_deled. The dates are
+        ' converted only once it has passed, as it refuses a date that is partly filled.
         If kontrollo() = True Then
+            ' ".." is what an empty date mask shows. It and "" both become Nothing, so no date is
+            ' stored.
+            If c_DataVrabot.Text = ".." Or c_DataVrabot.Text = "" Then
+                DataVrabot = Nothing
+            Else
+
+                ' CDate parses with the current culture. The value is then rewritten as yyyy-MM-dd for
+                ' MySQL.
+                DataVrabot = Format(CDate(c_DataVrabot.Text), "yyyy-MM-dd")
+            End If
+            If c_dataPrest.Text = ".." Or c_dataPrest.Text = "" Then
+                dataPrest = Nothing
+            Else
+
+                dataPrest = Format(CDate(c_dataPrest.Text), "yyyy-MM-dd")
+            End If
+
+
+            If c_VidRabOdnosDO.Text = ".." Or c_VidRabOdnosDO.Text = "" Then
+                VidRabOdnosDO = Nothing
+            Else
+
+                VidRabOdnosDO = Format(CDate(c_VidRabOdnosDO.Text), "yyyy-MM-dd")
+            End If
+
+            If c_pddDatumDo.Text = ".." Or c_pddDatumDo.Text = "" Then
+                pddDatumDo = Nothing
+            Else
+
+                pddDatumDo = Format(CDate(c_pddDatumDo.Text), "yyyy-MM-dd")
+            End If
+
+            If c_BolDataOD.Text = ".." Or c_BolDataOD.Text = "" Then
+                BolDataOD = Nothing
+            Else
+
+                BolDataOD = Format(CDate(c_BolDataOD.Text), "yyyy-MM-dd")
+            End If
+
+            If c_BolDataDO.Text = ".." Or c_BolDataDO.Text = "" Then
+                BolDataDO = Nothing
+            Else
+
+                BolDataDO = Format(CDate(c_BolDataDO.Text), "yyyy-MM-dd")
+            End If
             Call Insert_DB(DataVrabot, dataPrest, VidRabOdnosDO, pddDatumDo, BolDataOD, BolDataDO)
 
             Call mbush_DG(C_firma.Value)

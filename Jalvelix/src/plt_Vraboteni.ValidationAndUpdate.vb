@@ -183,6 +183,17 @@ Partial Public Class plt_Vraboteni
         End If
 
 
+        ' A date partly filled (neither empty nor a whole date) is refused like a missing field.
+        For Each datum In {c_DataVrabot, c_dataPrest, c_VidRabOdnosDO, c_pddDatumDo, c_BolDataOD, c_BolDataDO}
+            If datum.Text <> ".." And datum.Text <> "" And Not IsDate(datum.Text) Then
+                datum.Appearance.BackColor = Color.LightSalmon
+                Return False
+            Else
+                datum.Appearance.BackColor = Color.White
+            End If
+        Next
+
+
         'bolnicki
         Dim BolnOD As Byte
         Dim BolnDO As Byte
