@@ -380,7 +380,7 @@ Partial Public Class Plt_PDDGI_StavkiKomplet
                 Case 0
                     ' A blank code cell reads as "" and is looked up as "00", so the unknown-code
                     ' message shows as for any other code not in the list.
-                    Kerko_Vid((DG2.Item(0, DG2.CurrentRow.Index).Value & "").PadLeft(2, "0"))
+                    Kerko_Vid(NotNull(DG2.Item(0, DG2.CurrentRow.Index).Value, "").ToString.PadLeft(2, "0"))
                 Case 1
                 Case 2
                     Kerko_EDB(DG2.Item(2, DG2.CurrentRow.Index).Value)
