@@ -1110,9 +1110,13 @@ Public Class CatalogueTests
 
     ' A customer entered on its card (Mat_Kat_Kupuvac, Нов -> Mat_Kat_Kupuvac_Par "Insert") is saved as a
     ' customer and the customers' list shows it, not the suppliers'; a card without a name is refused with the message.
+    ' Its two article lines go to its own id, also when another client inserts a partner (a trigger here) meanwhile.
     <Fact>
     Public Sub A_customer_is_saved_and_listed_and_a_nameless_one_is_refused()
         Dim conn = NewDatabase()
+        Exec(conn, "CREATE TRIGGER other_client AFTER INSERT ON klient_art FOR EACH ROW INSERT INTO klient (Klient_Emri, Klient_KD) VALUES ('Друг', 'X')")
+        Dim dbBefore = Settings()("Prg_Database")
+        Settings()("Prg_Database") = conn.Substring(conn.LastIndexOf("=") + 1)
         Dim boxes As New List(Of String)
         Dim customers As DataTable = Nothing, suppliers As DataTable = Nothing
         OnUi(Sub()
@@ -1124,6 +1128,9 @@ Public Class CatalogueTests
                      f.Show()
                      CType(GetM(f, "t_emri"), Control).Text = name
                      CType(GetM(f, "t_Vendi"), Control).Text = "Скопје"
+                     For Each sifra In {"000011", "000012"}
+                         CType(GetM(f, "DG"), DataGridView).Rows.Add(sifra, "Артикл", 1, 10, 18, 10)
+                     Next
                      CType(GetM(f, "BTN_PRODOLZI"), Button).PerformClick()
                      f.Close()
                  Next
@@ -1134,6 +1141,8 @@ Public Class CatalogueTests
                  d.Show()
                  suppliers = Table(d, "DG")
              End Sub, boxes, "mk-MK")
+        Settings()("Prg_Database") = dbBefore
+        Assert.Equal("1,1", CStr(Scalar(conn, "SELECT GROUP_CONCAT(Klient_Art_Klient_ID ORDER BY Klient_Art_ID) FROM klient_art")))
         Assert.Equal("Маркет ДООЕЛ|Скопје|K", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Klient_Emri, Klient_Vendi, Klient_KD) FROM klient")))
         Assert.Equal({"Маркет ДООЕЛ"}, customers.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Назив"))).ToArray())
         Assert.Equal(0, suppliers.Rows.Count)

@@ -15,6 +15,8 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     End Sub
 
     Private _Art_Greska As Boolean
+    ' The id the last incizo_ART insert gave its klient row; _kthe_KlinetID returns it.
+    Private _Klient_NovID As Integer
 
     Public Sub incizo_ART(ByVal _Emri As String, ByVal _Vendi As String, ByVal _Rruga As String, _
                          ByVal _Tel As String, ByVal _PersonKontakt As String, ByVal _PersonKontaktTel As String, _
@@ -73,6 +75,7 @@ Partial Public Class Mat_Kat_Kupuvac_Par
                 .Parameters.AddWithValue("@Klient_fin", Klinet_Finance)
                 .Parameters.AddWithValue("@Klient_AfatPagese", klient_rok)
                 .ExecuteNonQuery()
+                _Klient_NovID = CInt(.LastInsertedId)
             End With
             connDB.Close()
             End Using

@@ -324,42 +324,11 @@ Partial Public Class Mat_Kat_Kupuvac_Par
     End Sub
 
     ''' <summary>
-    ''' Returns the id of the newest klient row. Auto_increment is the next id the table will hand
-    ''' out, so one less is the id just taken. For example, 57 gives 56. When the value read counts
-    ''' as 0, it returns 1.
+    ''' Returns the id of the klient row that incizo_ART has just written, as its own insert gave it,
+    ''' so a partner another client inserts meanwhile is not taken for it.
     ''' </summary>
     Public Function _kthe_KlinetID() As Integer
-        Dim _SQL_lastID As String = " SELECT Auto_increment FROM information_schema.tables " & _
-                                    "WHERE table_name='klient' AND table_schema=@schema;"
-
-        Dim dt_kthe_ID As New DataTable
-
-        Try
-            Using cnn As New MySqlConnection(My.Settings.DBConnStr)
-            Dim da_kthe_id As MySqlDataAdapter
-            cnn.Open()
-
-            Dim cmd As New MySqlCommand
-            dt_kthe_ID.Clear()
-            da_kthe_id = New MySqlDataAdapter(_SQL_lastID, cnn)
-            ' The schema comes from Prg_Database, so the klient table is read from the configured
-            ' database and not from another schema with the same table name.
-            da_kthe_id.SelectCommand.Parameters.AddWithValue("@schema", My.Settings.Prg_Database)
-            da_kthe_id.Fill(dt_kthe_ID)
-            cnn.Close()
-            End Using
-
-        Catch ex As Exception
-            MsgBox(ex.ToString)
-        End Try
-
-        If NotNull(dt_kthe_ID.Rows(0).Item(0), 0) = 0 Then
-            Return 1
-
-        Else
-            Return dt_kthe_ID.Rows(0).Item(0) - 1
-        End If
-
+        Return _Klient_NovID
     End Function
 
 End Class
