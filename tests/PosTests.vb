@@ -916,6 +916,17 @@ Public Class PosTests
         Assert.True(p.IsDisposed OrElse Not p.Visible)
     End Sub
 
+    ' Saving the program type RES (Krijo_Bazen_Porosia; the save itself is behind the admin password) makes the
+    ' device table and keeps the devices already stored in it.
+    <Fact>
+    Public Sub Restaurant_program_type_makes_the_device_table_and_keeps_its_devices()
+        Dim p As New Global.Jalvelix.Par_Program_Par
+        p.Krijo_Bazen_Porosia()
+        X("INSERT INTO restdevice (Device_ID) VALUES ('T1')")
+        p.Krijo_Bazen_Porosia()
+        Assert.Equal(1, CInt(Q("SELECT COUNT(*) FROM restdevice")))
+    End Sub
+
     <Fact>
     Public Sub Client_settings_store_server_fiscal_port_and_mail_and_refuse_an_empty_password()
         Dim c = Otvori(Of Global.Jalvelix.Pomos_Par_Prog)()

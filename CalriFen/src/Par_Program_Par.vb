@@ -54,8 +54,8 @@ Public Class Par_Program_Par
 
         ' Option Compare Text makes this match regardless of letter case.
         If cmb_programa.Value = "RES" Then
-            ' Every save with RES drops restdevice and creates it again empty, so any device rows
-            ' already stored in it are lost.
+            ' Every save with RES makes restdevice where it is missing; device rows already
+            ' stored in it stay.
             Krijo_Bazen_Porosia()
         End If
         My.Settings.Save()
@@ -107,10 +107,7 @@ Public Class Par_Program_Par
 
     Public Sub Krijo_Bazen_Porosia()
         Dim sql As String
-        ' Both statements go in one command text, so the connection must accept several statements
-        ' per command.
-        sql = " DROP TABLE IF EXISTS `restdevice`; " & _
-              "CREATE TABLE `restdevice` ( " & _
+        sql = "CREATE TABLE IF NOT EXISTS `restdevice` ( " & _
               "`Device_ID` varchar(20) NOT NULL, " & _
               "`Device_Puna` varchar(2) DEFAULT '', " & _
               "`Device_Shank` tinyint(4) DEFAULT '1', " & _
