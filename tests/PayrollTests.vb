@@ -471,6 +471,15 @@ Public Class PayrollTests
             Click(n, "btn_smimi")
         Next
         Assert.Equal(2, Rows(n, "DG").Count)
+        ' with the system database out of reach the order list and an order's load say so
+        Dim server = GetType(Jalvelix.plt_Buxhet_elkNalozi).GetField("sqlserver", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim reach = server.GetValue(n)
+        server.SetValue(n, "server=127.0.0.1;Port=1;User Id=appuser;password=jalvelix;database=jalvelix_system;SslMode=none")
+        _messages.Clear()
+        n.mbush_DG()
+        n.mbush_DG_SipasNalogut(1)
+        Assert.Equal(2, _messages.Count)
+        server.SetValue(n, reach)
         ' the orders' Latin copies hold Latin letters only
         Assert.Equal("OPŠTINA TEST", Q("SELECT DISTINCT Trz_Firma_Lat FROM plt_g_trezor").Rows(0)(0))
         n.Close()

@@ -43,8 +43,8 @@ Partial Public Class plt_Buxhet_elkNalozi
     End Function
 
     Sub mbush_DG()
-        ' The grid is cleared before the query runs. If the query fails, the grid stays empty and
-        ' the sum below is still recomputed.
+        ' The grid is cleared before the query runs. If the query or a row fails, its error is
+        ' shown, the grid keeps the rows filled before it and the sum below is still recomputed.
         DG.Rows.Clear()
         Dim sqlkomanda11 As String = " SELECT Trz_2SlogRedenBr, Trz_11NazivPrimac, Trz_10SmetkaPrimac, Trz_7CelNaDoznaka, Trz_9Iznos, Trz_ID, Trz_InterenTip, Trz_Datum, Trz_DataValuta  FROM plt_g_trezor WHERE " & _
                                       " plt_g_trezor.Trz_Baranje = @baranje AND plt_g_trezor.Trz_Datum = @datum AND plt_g_trezor.Trz_FirmaID = @firma"
@@ -86,6 +86,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
         mbush_KontrolnaSuma()
     End Sub
@@ -117,7 +118,7 @@ Partial Public Class plt_Buxhet_elkNalozi
 
     ''' <summary>
     ''' Fields are filled only when exactly one row matches. With no match, every field keeps the
-    ''' values of the order shown before.
+    ''' values of the order shown before; a failed query shows its error.
     ''' </summary>
     Sub mbush_DG_SipasNalogut(ByVal Nalogid As Integer)
         Dim sqlkomanda10 As String = " SELECT Trz_ID, Trz_Baranje, Trz_Datum, Trz_DataValuta, Trz_VidObraz, Trz_2SlogRedenBr, Trz_3EdinSmetkatrz, Trz_4KorSmetka, " & _
@@ -161,6 +162,7 @@ Partial Public Class plt_Buxhet_elkNalozi
             DG.Focus()
             End Using
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
