@@ -156,6 +156,22 @@ Public Class PosTests
         Assert.Single(Poraki)
     End Sub
 
+    ' The shift's sales per article carried over as stock documents (Incizo_BTN_F9_Prenos_Online): an output line
+    ' that the database refuses stops the carry-over there with its message, before its stock-in line and the
+    ' bookkeeping entry.
+    <Fact>
+    Public Sub Shift_sales_carry_over_stops_at_a_refused_output_line()
+        Smetki_Na_Kasa()
+        X("INSERT INTO prg_user (User_ID, User_Emri, User_Mbiemri) VALUES (1, 'Ana', 'Proba')")
+        X("CREATE TRIGGER out_refused BEFORE INSERT ON mat_stavki_out FOR EACH ROW IF NEW.Mat_Stavki_Out_Sifra = '000002' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Dim f = Otvori(Of Global.Jalvelix.MatEX_Fiscal_Izv_Po_Art)()
+        Poraki.Clear()
+        f.Incizo_BTN_F9_Prenos_Online()
+        Assert.Single(Poraki)
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = '000002'")))
+        Assert.Equal(0, CInt(Q("SELECT COUNT(*) FROM mat_knig_etu")))
+    End Sub
+
     <Fact>
     Public Sub Fiscal_reports_cash_deposit_and_clock_go_to_the_printer()
         Dim log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fiscal.log")

@@ -299,7 +299,9 @@ Public Class MatEX_Fiscal_Izv_Po_Art
     ''' <summary>
     ''' Writes each eligible grid row as an output row and a stock-in row under one document number,
     ''' then one bookkeeping entry for their gross sum. Nothing is written when the grid is empty.
-    ''' The writes are not in a transaction.
+    ''' The writes are not in a transaction: a row that fails ends the run after its message, so
+    ''' neither its stock-in row, the rows after it nor the bookkeeping entry are written, while the
+    ''' rows written before it stay.
     ''' </summary>
     Public Sub Incizo_BTN_F9_Prenos_Online()
         ' de se zacuvaat stavkite
@@ -335,10 +337,8 @@ Public Class MatEX_Fiscal_Izv_Po_Art
                                     ' 300 net, and the 54 difference goes into PresDDV. The same
                                     ' net and VAT values also feed the stock row. Rbr is the grid
                                     ' position i + 1, so skipped rows leave gaps in the numbering.
-                                    ' Each insert opens its own connection and shows and swallows
-                                    ' its own errors. If one insert fails the other still stays
-                                    ' written, and only errors raised while building the arguments
-                                    ' reach the Catch below.
+                                    ' Each insert opens its own connection and passes its errors
+                                    ' on to the Catch below, which shows them and ends the run.
                                     Insert_Incizo_Stavki_OUT(_OD_Org_Edinica_660, DG.Item(0, i).Value, "663444", now2, 0, now2, newid, newid & " - PR", 0, i + 1,
                                     DG.Item(2, i).Value, DG.Item(3, i).Value, DG.Item(9, i).Value, DG.Item(4, i).Value, NUmDec2(DG.Item(5, i).Value / ((DG.Item(8, i).Value / 100) + 1), 4), DG.Item(5, i).Value, 0, 0, NUmDec2(DG.Item(5, i).Value / ((DG.Item(8, i).Value / 100) + 1), 4), DG.Item(5, i).Value, NUmDec2(DG.Item(6, i).Value / ((DG.Item(8, i).Value / 100) + 1), 4), DG.Item(6, i).Value, NUmDec2(DG.Item(6, i).Value - NUmDec2(DG.Item(6, i).Value / ((DG.Item(8, i).Value / 100) + 1), 4), 4), 0, DG.Item(8, i).Value, newFID, My.Settings.App_user_id, Date.Now, CasVnesen, "", "")   ' DDV stapka
                                     '  Incizo Stavki MAT 
@@ -354,6 +354,7 @@ Public Class MatEX_Fiscal_Izv_Po_Art
                             End If
                         Catch myerror As Exception
                             MsgBox(myerror.ToString)
+                            Exit Sub
                         End Try
                     End If
                 End If
@@ -393,8 +394,7 @@ Public Class MatEX_Fiscal_Izv_Po_Art
 
 
     ''' <summary>
-    ''' Inserts one mat_stavki_Out row on its own connection. Errors are shown in a message box and
-    ''' swallowed, so the caller cannot tell that the insert failed.
+    ''' Inserts one mat_stavki_Out row on its own connection. Errors are passed on to the caller.
     ''' </summary>
     Public Sub Insert_Incizo_Stavki_OUT(Out_ProdMesto As String, Out_Kupuvac As String, Out_TipDok As String, Out_Datum As DateTime, Out_Rok As Integer, Out_DatumDO As DateTime, Out_BrDok As Integer, Out_BrFakt As String, Out_Clen32 As Integer, Out_Rbr As Integer, Out_Sifra As String, Out_Naziv As String, Out_EdMera As String, Out_Kolicina As Double, Out_CenaBezDDV As Double, Out_CenaSoDDV As Double, Out_RabatPos As Double, Out_RabatDen As Double, Out_ProCenaBezDDV As Double, Out_ProCenaSoDDV As Double, Out_IznosBezDDV As Double, Out_IznosSoDDV As Double, Out_PresDDV As Double, Out_Usluga As Double, Out_DDVStapka As Double, Out_FID As String, Out_User As Integer, Out_DateTimeRec As Date, dataora As String, Opisi As String, ArtOpis As String)
         Dim s As String
@@ -508,15 +508,15 @@ Public Class MatEX_Fiscal_Izv_Po_Art
             End With
             myConnection.Close()
         Catch myerror As Exception
-            MsgBox(myerror.ToString)
+            Throw
         Finally
             myConnection.Close()
         End Try
     End Sub
 
     ''' <summary>
-    ''' Inserts one mat_stavki_in row on its own connection. Errors are shown and swallowed, as in
-    ''' the output insert.
+    ''' Inserts one mat_stavki_in row on its own connection. Errors are passed on to the caller, as
+    ''' in the output insert.
     ''' </summary>
     Public Sub Insert_Incizo_Stavki(pr1 As String, pr2 As String, pr3 As String, brdok As Integer, tipdokID As String, dob As String, brfakt As String, osn5 As Double, osn18 As Double, osn0 As Double, S_data As DateTime,
                                     IN_Rbr As Integer, IN_Sifra As String, IN_EdMera As String, IN_Kol As Double, IN_KCenaBezDDV As Double, IN_KCenaSoDDV As Double, IN_KRabatPos As Double, IN_KRabatDen As Double, IN_KEdinCenBezDDV As Double,
@@ -600,7 +600,7 @@ Public Class MatEX_Fiscal_Izv_Po_Art
             myConnection.Close()
 
         Catch myerror As Exception
-            MsgBox(myerror.ToString)
+            Throw
         Finally
             myConnection.Close()
         End Try
