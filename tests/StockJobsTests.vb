@@ -864,33 +864,45 @@ Public Class StockJobsTests
     End Sub
 
     ' The incoming goods calculation, a line given away (its money discount, column 8, equal to its price): the line costs 0, its margin percent
-    ' is its net sale price as in the calculation's other steps, and the calculation is saved.
+    ' is its net sale price as in the calculation's other steps, and the calculation is saved. At a 310 warehouse, an article with no supplier
+    ' price keeps the margin percent 0 it comes in with (it got Infinity, which the save could not write).
     <Fact>
     Public Sub A_calculation_with_a_line_discounted_to_nothing_is_saved()
         Dim conn = NewDatabase()
-        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1'), ('310100', 'Магацин 1')")
         Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
-        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES " &
+                   "('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50), ('4000000000013', '000013', 'Мостра', 'ком', 1, 100, 118, 0)")
         Dim boxes As New List(Of String)
+        Dim margin As Object = Nothing
         OnUi(Sub()
                  Upgrade()
-                 Dim f = Make("MatEX_PLT_Stavki")
-                 For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
-                     SetM(f, kv(0), kv(1))
+                 For Each place In {"663100", "310100"}
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", place}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-79"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     Dim g = Grid(f)
+                     If place = "310100" Then
+                         TypeLines(f, {({"13", 10})})
+                         margin = g.Item(16, 0).Value
+                     Else
+                         TypeLines(f, {({"11", 10})})
+                         g.CurrentCell = g.Item(8, 0)
+                         g.Item(8, 0).Value = g.Item(5, 0).Value
+                         f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(8, 0)})
+                     End If
+                     Click(f, "Btn_Snimi")
                  Next
-                 SetM(f, "Par_Datanal", Now.Date)
-                 SetM(f, "Par_DatumPLateno", Now.Date)
-                 SetM(f, "Par_DobDDV", 1)
-                 f.Show()
-                 TypeLines(f, {({"11", 10})})
-                 Dim g = Grid(f)
-                 g.CurrentCell = g.Item(8, 0)
-                 g.Item(8, 0).Value = g.Item(5, 0).Value
-                 f.GetType().GetMethod("DG_CellEndEdit", Any).Invoke(f, {g, New DataGridViewCellEventArgs(8, 0)})
-                 Click(f, "Btn_Snimi")
              End Sub, boxes)
-        Assert.True(10.0 = CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), String.Join(" // ", boxes))
-        Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.True(10.0 = CDbl(Scalar(conn, "SELECT Mat_ST_IN_Kol FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = '000011'")), String.Join(" // ", boxes))
+        Assert.Equal("0 / 100", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KEdinCenBezDDV), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = '000011'")))
+        Assert.Equal(0.0, CDbl(margin))
+        Assert.Equal("10 / 0", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_Kol), ' / ', ROUND(Mat_ST_IN_MarzaPer)) FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = '000013'")))
     End Sub
 
     ' The incoming goods calculation's print with subanalytics kept (Prg_Fin_Subanalitika 1): the calculation's print still lists its lines with

@@ -296,12 +296,11 @@ Partial Public Class MatEX_PLT_Stavki
 
                         Try
                             ' Column 16 becomes the percentage margin of Item(5) over Item(7). For
-                            ' example, 150 over 100 gives (15000 - 10000) / 100 = 50. Division of
-                            ' Doubles by zero does not raise an exception, so a zero Item(7) gives
-                            ' Infinity, or NaN when both prices are 0. The 0 written to column 16
-                            ' earlier remains only if this block throws.
+                            ' example, 150 over 100 gives (15000 - 10000) / 100 = 50. A zero Item(7)
+                            ' has no margin (Double division would give Infinity or NaN), so the 0
+                            ' written to column 16 earlier stays, as in the paths below.
                             Ndryshim = (CmimiFurnPaTVSH * 100 - CmimiFurnMeTVSH * 100) / CmimiFurnMeTVSH
-                            DG.Item(16, Rresht).Value = Ndryshim
+                            If CmimiFurnMeTVSH <> 0 Then DG.Item(16, Rresht).Value = Ndryshim
                         Catch ex As Exception
                             MsgBox(ex.ToString)
                         End Try
@@ -379,7 +378,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim1 = (CmimiFurnPaTVSH2 * 100 - CmimiFurnMeTVSh2 * 100) / CmimiFurnMeTVSh2
 
-                            DG.Item(16, Rresht).Value = Ndryshim1
+                            If CmimiFurnMeTVSh2 <> 0 Then DG.Item(16, Rresht).Value = Ndryshim1
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)
@@ -537,7 +536,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim2 = (CmimiFurnPaTVSH1 * 100 - CmimiFurnMeTVSH1 * 100) / CmimiFurnMeTVSH1
 
-                            DG.Item(16, Rresht).Value = Ndryshim2
+                            If CmimiFurnMeTVSH1 <> 0 Then DG.Item(16, Rresht).Value = Ndryshim2
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)
@@ -603,7 +602,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim4 = (CmimiFurnPaTVSH4 * 100 - CmimiFurnMeTVSh4 * 100) / CmimiFurnMeTVSh4
 
-                            DG.Item(16, Rresht).Value = Ndryshim4
+                            If CmimiFurnMeTVSh4 <> 0 Then DG.Item(16, Rresht).Value = Ndryshim4
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)
@@ -690,7 +689,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim3 = (CmimiFurnPaTVSHShMas * 100 - CmimiFurnMeTVSH1ShMas * 100) / CmimiFurnMeTVSH1ShMas
 
-                            DG.Item(16, Rresht1).Value = Ndryshim3
+                            If CmimiFurnMeTVSH1ShMas <> 0 Then DG.Item(16, Rresht1).Value = Ndryshim3
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)
@@ -759,7 +758,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim1 = (CmimiFurnPaTVSH3 * 100 - CmimiFurnMeTVSh3 * 100) / CmimiFurnMeTVSh3
 
-                            DG.Item(16, Rresht1).Value = Ndryshim1
+                            If CmimiFurnMeTVSh3 <> 0 Then DG.Item(16, Rresht1).Value = Ndryshim1
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)
@@ -816,7 +815,7 @@ Partial Public Class MatEX_PLT_Stavki
                         Try
                             Ndryshim3 = (CmimiFurnPaTVSHShMas1 * 100 - CmimiFurnMeTVSh1ShMas1 * 100) / CmimiFurnMeTVSh1ShMas1
 
-                            DG.Item(16, Rresht1).Value = Ndryshim3
+                            If CmimiFurnMeTVSh1ShMas1 <> 0 Then DG.Item(16, Rresht1).Value = Ndryshim3
 
                         Catch ex As Exception
                             MsgBox(ex.ToString)

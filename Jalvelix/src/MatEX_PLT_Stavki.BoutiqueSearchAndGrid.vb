@@ -102,11 +102,10 @@ Partial Public Class MatEX_PLT_Stavki
                         Dim pp_tap As Double
                         Try
                             ' Margin in percent of the purchase price: retail 120 and purchase 100
-                            ' give (12000 - 10000) / 100 = 20. Division of Doubles does not throw,
-                            ' so a zero purchase price stores Infinity, or NaN when both prices
-                            ' are zero, and the Catch is not reached.
+                            ' give (12000 - 10000) / 100 = 20. A zero purchase price has no margin
+                            ' (Double division would give Infinity or NaN), so column 16 keeps 0.
                             pp_tap = (100 * kkp - 100 * kfp) / kfp
-                            DG(16, rowIndex:=row).Value = pp_tap
+                            If kfp <> 0 Then DG(16, rowIndex:=row).Value = pp_tap
                         Catch ex As Exception
                             MsgBox(ex.ToString)
                         End Try
