@@ -1542,8 +1542,9 @@ Public Class StockJobsTests
         Assert.Equal(0.0, margin)
         Assert.Equal(0.0, CDbl(Scalar(conn, "SELECT ROUND(SUM(Fin_Stav_Dolzi) - SUM(Fin_Stav_Pobaruva), 2) FROM fin_stav")))
         Assert.NotEqual(0.0, CDbl(Scalar(conn, "SELECT SUM(Fin_Stav_Dolzi) FROM fin_stav")))
-        ' the return's document: its base total is the sum of its bases, the one without VAT
-        Assert.Equal("-195 / -195", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_FinDok_Osn0), ' / ', ROUND(Mat_FinDok_OsnVkupno)) FROM mat_findok")))
+        ' the return's document: its base total is the sum of its bases, the one without VAT; the first line's 10 %
+        ' discount comes off each of its three units (3 × 45 + 50; taken once from the line it gave 195)
+        Assert.Equal("-185 / -185", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_FinDok_Osn0), ' / ', ROUND(Mat_FinDok_OsnVkupno)) FROM mat_findok")))
     End Sub
 
     ' Stocktaking and control count (RB34, RB35). The counted lines of a sales point are listed, the control counts

@@ -59,19 +59,11 @@ Partial Public Class MatEX_Povratnica_PLT_Stavki
                             ' This is the discount per unit. Price 100 with 10% gives 10.
                             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                             M_Cena_SO_DDV = (M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1))
-                            ' The per-unit discount is taken once from the line total, not once
-                            ' per unit. Price 100, quantity 4, discount 10: (400 - 10) / 4 = 97.5.
-                            ' A quantity of 0 has nothing to spread over: the line takes the
-                            ' discount once, as a quantity of 1 does, and its amounts are 0.
-                            If M_kolicina = 0 Then
-                                M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
-                                M_edin_cena_So_DDV = M_Cena_SO_DDV - M_Rabatden
-                            Else
-                                M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                                ' Same spreading applied to the VAT-inclusive price. With 18% VAT: 118
-                                ' per unit, (472 - 10) / 4 = 115.5.
-                                M_edin_cena_So_DDV = ((M_Cena_SO_DDV * M_kolicina) - M_Rabatden) / M_kolicina
-                            End If
+                            ' The per-unit discount is taken from each unit, at any quantity, as
+                            ' in the other branches: price 100 with 10% gives 90 per unit, and
+                            ' with 18% VAT 118 - 10 = 108.
+                            M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                            M_edin_cena_So_DDV = M_Cena_SO_DDV - M_Rabatden
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * (M_kolicina)
                             M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
