@@ -1925,7 +1925,9 @@ Public Class SalesTests
     ' Online transfer (RB143): a transfer of two lines from the list's unit to the receiving
     ' unit, started from the list's New button, is refused with the code's message while a cell holds
     ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
-    ' and the sending unit's list shows it with its total. With VAT and prices kept per unit, an article
+    ' and the sending unit's list shows it with its total. A third line whose price is no number stops the
+    ' save there with its message, so no trade book entries are booked for the lines that were not all
+    ' saved (they were, with the full total). With VAT and prices kept per unit, an article
     ' that the sending unit keeps no price for comes in at its retail price, net in column 5 and gross in 6.
     <Fact>
     Public Sub OnlineTransferIssuesAndReceivesTheGoods()
@@ -1950,7 +1952,7 @@ Public Class SalesTests
                                                     timer.Stop()
                                                     dialogs.Add(f)
                                                     f.DG.Rows.Clear()
-                                                    For r = 0 To 1
+                                                    For r = 0 To 2
                                                         f.DG.Rows.Add()
                                                         For c = 0 To f.DG.Columns.Count - 1
                                                             f.DG.Item(c, r).Value = 0
@@ -1966,6 +1968,7 @@ Public Class SalesTests
                                                         f.DG.Item(12, r).Value = 118.0 * (r + 2)
                                                         f.DG.Item(15, r).Value = 18.0
                                                     Next
+                                                    f.DG.Item(5, 2).Value = "x"
                                                     f.DG.Item(8, 1).Value = Double.NaN
                                                     f.Btn_Snimi.PerformClick()
                                                     f.DG.Item(8, 1).Value = 0
@@ -2001,7 +2004,9 @@ Public Class SalesTests
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_ProdMesto = '663000' AND Mat_Stavki_Out_Kupuvac = @p0", prima)))
             Assert.Equal(5.0, CDbl(Scalar("SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_knig_etu WHERE Mat_knig_TipDok = '663444' AND Mat_Knig_ProdMesto = @p0", prima)))
         Finally
+            Sql("DELETE FROM mat_knig_etu WHERE Mat_knig_TipDok = '663444' AND Mat_Knig_ProdMesto IN ('663000', @p0)", prima)
             Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_Kupuvac = @p0", prima)
             Sql("DELETE FROM njesia_pune WHERE NjesiaPune_Konto = @p0", prima)

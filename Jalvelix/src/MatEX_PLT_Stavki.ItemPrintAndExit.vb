@@ -396,9 +396,9 @@ Partial Public Class MatEX_PLT_Stavki
             End Using
             End Using
         Catch ex As Exception
-            ' Any failure while opening or inserting is only shown as a message and is not
-            ' rethrown. The caller goes on as if the line had been stored.
-            MsgBox(ex.ToString)
+            ' A failure is passed on to the caller, whose per-row Catch shows it;
+            ' Incizo_BTN_F9_Prenos_Online then stops the save at this row.
+            Throw
         End Try
     End Sub
 
