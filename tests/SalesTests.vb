@@ -2301,6 +2301,22 @@ Public Class SalesTests
             Assert.Equal(9.2683, CDbl(Scalar("SELECT SUM(Mat_Stavki_Out_Dev_Iznos) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)), 3)
             Assert.Equal(570.0, CDbl(Scalar("SELECT SUM(MatProm_Dolzi) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663700'", konto)), 2)
             Assert.Empty(msgs)
+            ' a new one with the database out of reach: the first line's error is the only line error shown and nothing is
+            ' posted; opened to change, with the second line's price no number: the save stops there, posting no total
+            Dim fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
+            For Each pass In {"Insert", "Update"}
+                msgs = OnUi(Sub()
+                         Dim f As New Jalvelix.MatEX_DeviznaFakturi_Stavki With {.Par_llojForme = pass, .Par_TipDok = "663700", .Par_ProdaznoMesto = "663000", .Par_Kupuvac = konto, .Par_DatumOD = New Date(2001, 10, 15), .Par_BrDok = 9903, .Par_OldFID = fid, .Par_Kurs = 61.5}
+                         f.Show()
+                         Application.DoEvents()
+                         If pass = "Update" Then f.DG.Item(5, 1).Value = "x" Else f.DG.Rows.Add(2) : f.DG.Item(4, 0).Value = 1 : f.DG.Item(4, 1).Value = 1 : Jalvelix.My.Settings.DBConnStr = Db.Replace("Port=3306", "Port=1")
+                         f.Incizo_BTN_F9()
+                         f.Close()
+                     End Sub)
+                If pass = "Insert" Then Assert.Single(msgs.Where(Function(m) m.Contains("Insert_Incizo_Stavki")))
+            Next
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_promet WHERE MatProm_Klient = @p0 AND MatProm_TipDok = '663700'", konto)))
         Finally
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_promet WHERE MatProm_Klient = @p0 OR MatProm_Klient_ID = @p1", konto, klient)

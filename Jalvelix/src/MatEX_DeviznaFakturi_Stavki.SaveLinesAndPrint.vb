@@ -236,9 +236,9 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             End With
             MySqlConnection.Close()
         Catch myerror As Exception
-            ' The exception is shown and not rethrown, so the caller gets no signal and carries on
-            ' after a failed insert.
-            MsgBox(myerror.ToString)
+            ' The exception is passed on to Incizo_BTN_F9, whose per-line Catch shows it and stops
+            ' the save at this line.
+            Throw
         Finally
             MySqlConnection.Dispose()
         End Try

@@ -49,7 +49,7 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
         Return DF
     End Function
     Public Sub Incizo_BTN_F9()
-        ' PrintFID is set before saving, so it still points at newFID even if some lines fail to
+        ' PrintFID is set before saving, so it still points at newFID even if a line fails to
         ' save.
         PrintFID = newFID
         ' One time stamp is taken for the whole save, so every line carries the same value.
@@ -67,13 +67,16 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                         ' still move the progress bar.
                         If IsNumeric(DG(4, I).Value) Then
                             Try
-                                ' If one line fails, a message is shown and the loop carries on
-                                ' with the next row. The last argument is column 18 raised by
-                                ' column 20 as a percent, for example 100 with 18 gives 118.
+                                ' If one line fails, a message is shown and the save stops there:
+                                ' the rows after it and the total are not posted. The last argument
+                                ' is column 18 raised by column 20 as a percent, for example 100
+                                ' with 18 gives 118.
                                 Insert_Incizo_Stavki(txt_PR1_konto.Text, txt_Kup_Konto.Text, Par_TipDok, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG(0, I).Value, Funkcionet_Perbashketa.NotNull(DG(1, I).Value, ""), Funkcionet_Perbashketa.NotNull(DG(2, I).Value, ""), Funkcionet_Perbashketa.NotNull(DG(16, I).Value, ""), DG(3, I).Value, DG(4, I).Value, DG(5, I).Value, DG(6, I).Value, DG(7, I).Value, DG(8, I).Value, DG(9, I).Value, DG(10, I).Value, DG(11, I).Value, DG(12, I).Value, Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Opis.Text), txt_valuta.Text, txt_Kurs.Value, Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Kup_Emri.Text), Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Adresa.Text), Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Vendi.Text), newFID, My.Settings.App_user_id, Now, My.Settings.Firma_Arka, 0, 0, 0, 0, Arka, txt_Neto.Value, txt_bruto.Value, txt_brPaleti.Value, txt_Tablica.Text, Funkcionet_Perbashketa.NotNull(DG(17, I).Value, ""), Funkcionet_Perbashketa.NotNull(txt_Opis_Faktura.Text, ""), Funkcionet_Perbashketa.NotNull(txt_parity.Text, ""), Funkcionet_Perbashketa.NotNull(txt_transporter.Text, ""), txt_VkupKolicina.Value, Funkcionet_Perbashketa.NotNull(DG(18, I).Value, 0), Funkcionet_Perbashketa.NotNull(DG(18, I).Value, 0) * ((Funkcionet_Perbashketa.NotNull(DG(20, I).Value, 0) / 100) + 1))
 
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
+                                Progresi.Close()
+                                Exit Sub
                             End Try
 
                         End If
@@ -87,7 +90,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
             Case "Update"
                 If DG.Rows.Count > 0 Then
                     ' The old lines and postings under Par_OldFID are removed before the new ones
-                    ' are written under newFID. With an empty grid nothing is deleted.
+                    ' are written under newFID, and nothing restores them when a line fails below.
+                    ' With an empty grid nothing is deleted.
                     Delete_MatStavki_Old(Par_OldFID)
                     Promet_Delete_Old(Par_OldFID, txt_PR1_konto.Text)
                     For J = 0 To DG.Rows.Count - 1
@@ -96,6 +100,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                                 Insert_Incizo_Stavki(txt_PR1_konto.Text, txt_Kup_Konto.Text, Par_TipDok, cmb_DataOD.Value, txt_Br_Dok.Value, txt_Faktura_BR.Text, DG(0, J).Value, Funkcionet_Perbashketa.NotNull(DG(1, J).Value, ""), Funkcionet_Perbashketa.NotNull(DG(2, J).Value, ""), Funkcionet_Perbashketa.NotNull(DG(16, J).Value, ""), DG(3, J).Value, DG(4, J).Value, DG(5, J).Value, DG(6, J).Value, DG(7, J).Value, DG(8, J).Value, DG(9, J).Value, DG(10, J).Value, DG(11, J).Value, DG(12, J).Value, Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Opis.Text), txt_valuta.Text, txt_Kurs.Value, Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Kup_Emri.Text), Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Adresa.Text), Funkcionet_Perbashketa.Char_Convert_Kir_To_Lat(txt_Vendi.Text), newFID, My.Settings.App_user_id, Now, My.Settings.Firma_Arka, 0, 0, 0, 0, Arka, txt_Neto.Value, txt_bruto.Value, txt_brPaleti.Value, txt_Tablica.Text, Funkcionet_Perbashketa.NotNull(DG(17, J).Value, ""), Funkcionet_Perbashketa.NotNull(txt_Opis_Faktura.Text, ""), Funkcionet_Perbashketa.NotNull(txt_parity.Text, ""), Funkcionet_Perbashketa.NotNull(txt_transporter.Text, ""), txt_VkupKolicina.Value, Funkcionet_Perbashketa.NotNull(DG(18, J).Value, 0), Funkcionet_Perbashketa.NotNull(DG(18, J).Value, 0) * ((Funkcionet_Perbashketa.NotNull(DG(20, J).Value, 0) / 100) + 1))
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
+                                Progresi.Close()
+                                Exit Sub
                             End Try
 
                         End If
