@@ -441,14 +441,14 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
     End Sub
 
     ''' <summary>
-    ''' Returns the highest net selling price among the matching rows, not the most recent one.
+    ''' Returns the net selling price of the most recent matching row.
     ''' </summary>
     Public Function Kthe_Posledna_Prodazna_Cena(ByVal artikulli_id As String, ByVal Prodmest As String, ByVal tipdok As String) As Double
         Dim cnn As New MySqlConnection
         With cnn
             Dim tbl As New DataTable
             .ConnectionString = My.Settings.DBConnStr
-            Dim strSQL As String = " SELECT Max(mat_stavki_in.Mat_ST_IN_PCenaBezDDV) FROM mat_stavki_in WHERE mat_stavki_in.Mat_ST_IN_TipDok = @tipdok AND mat_stavki_in.Mat_ST_IN_Pr1 = @prodmest AND  mat_stavki_in.Mat_ST_IN_Sifra = @artikulli_id ORDER BY mat_stavki_in.Mat_ST_IN_Datum DESC "
+            Dim strSQL As String = " SELECT mat_stavki_in.Mat_ST_IN_PCenaBezDDV FROM mat_stavki_in WHERE mat_stavki_in.Mat_ST_IN_TipDok = @tipdok AND mat_stavki_in.Mat_ST_IN_Pr1 = @prodmest AND  mat_stavki_in.Mat_ST_IN_Sifra = @artikulli_id ORDER BY mat_stavki_in.Mat_ST_IN_Datum DESC LIMIT 1 "
             .Open()
             Dim da1 As New MySqlDataAdapter(strSQL, cnn)
             da1.SelectCommand.Parameters.AddWithValue("@tipdok", If(tipdok, ""))
@@ -459,7 +459,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             If tbl.Rows.Count = 0 Then
                 Return 0
             Else
-                ' With no matching rows MAX yields NULL, which becomes 0 here.
+                ' A NULL price becomes 0 here.
                 Return NotNull(tbl.Rows(0)(0), 0)
             End If
 
