@@ -1185,7 +1185,7 @@ Public Class CatalogueTests
                    "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('310010', 'Магацин'), ('633010', 'Производство');" &
                    "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Cmimi_Furnizues, Art_Cmimi_Pakic, Art_Tatim_ID, Art_Prodhim) VALUES ('11', '000011', 'Брашно', 'кг', 20, 25, 1, 0), ('12', '000012', 'Квасец', 'кг', 100, 120, 1, 0), ('41', '000041', 'Леб', 'парче', 0, 30, 1, 1);" &
                    "INSERT INTO mat_normativ (normativ_nrintern, normativ_rbr, normativ_sifra, normativ_naziv, normativ_edmera, normativ_kolicina, normativ_cena, normativ_OrgEd) VALUES ('000041', 1, '000011', 'Брашно', 'кг', 0.5, 20, '310010'), ('000041', 2, '000012', 'Квасец', 'кг', 0.01, 100, '310010');" &
-                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_Pr1, Mat_ST_IN_BrDok, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_PCenaBezDDV, Mat_ST_IN_Datum) VALUES ('000001', '310010', 5, '000011', 100, 20, 25, NOW())," &
+                   "INSERT INTO mat_stavki_in (Mat_ST_IN_TipDok, Mat_ST_IN_Pr1, Mat_ST_IN_BrDok, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KEdinCenBezDDV, Mat_ST_IN_PCenaBezDDV, Mat_ST_IN_Datum) VALUES ('000001', '310010', 5, '000011', 100, 20, 25, NOW()), ('000001', '310010', 5, '000012', 10, 100, 120, NOW())," &
                    " ('633001', '633010', 7, '000041', 1, 0, 35, NOW() - INTERVAL 2 DAY), ('633001', '633010', 8, '000041', 1, 0, 32, NOW() - INTERVAL 1 DAY)")
         Dim boxes As New List(Of String)
         OnUi(Sub()
@@ -1212,6 +1212,27 @@ Public Class CatalogueTests
         ' priced at the product's latest sale (32), not its highest (35)
         Assert.Equal("000041|40|32", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaBezDDV) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633001' AND Mat_ST_IN_BrDok = 1")))
         Assert.Equal("000011|20|310010,000012|0.4|310010", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_ProdMesto) ORDER BY Mat_Stavki_Out_Sifra) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
+        ' Opened to change with the database refusing the product's line: its error is shown once, the save stops there
+        ' (no material goes out for it) and the form stays open.
+        Exec(conn, "CREATE TRIGGER in_refused BEFORE INSERT ON mat_stavki_in FOR EACH ROW IF NEW.Mat_ST_IN_Sifra = '000041' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Dim fid = CStr(Scalar(conn, "SELECT Mat_ST_IN_FID FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633001' AND Mat_ST_IN_BrDok = 1"))
+        boxes.Clear()
+        Dim open = False
+        OnUi(Sub()
+                 Dim f = Make("MatEX__Proizvod_Presm_Stavki")
+                 For Each kv In {({"llojforme", "Update"}), ({"TipDok", "633001"}), ({"Pr1", "633010"}), ({"dobavuvac", "633010"}), ({"Par_Old_FID", fid}), ({"FakturaBr", ""}), ({"Usluga", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Datanal", Date.Today)
+                 SetM(f, "BrDok", 1)
+                 f.Show()
+                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                 open = f.Visible
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.True(open)
+        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633001'")))
+        Assert.True(boxes.Count = 1 AndAlso boxes(0).Contains("refused line"), String.Join(" // ", boxes))
     End Sub
 
     ' Production by normative at plan prices (Prg_Odluka_NabCeni 3): its save gives the product the plan

@@ -87,8 +87,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
     End Sub
 
     ''' <summary>
-    ''' Writes one row to mat_stavki_in per call on its own connection. Any error is shown in a
-    ''' message box and not rethrown, so the caller carries on as if the insert succeeded.
+    ''' Writes one row to mat_stavki_in per call on its own connection. Any error is passed on to
+    ''' the caller, whose per-row Catch in Incizo_BTN_F9 shows it and stops the save.
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal pr2 As String, ByVal brdok As Integer, ByVal tipdokID As String, ByVal dob As String, ByVal brfakt As String, ByVal osn5 As Double, ByVal osn18 As Double, ByVal osn0 As Double, ByVal S_data As Date, ByVal Mat_ST_IN_Rbr As Integer, ByVal Mat_ST_IN_Sifra As String, ByVal Mat_ST_IN_EdMera As String, ByVal Mat_ST_IN_Kol As Double, ByVal Mat_ST_IN_KCenaBezDDV As Double, ByVal Mat_ST_IN_KCenaSoDDV As Double, ByVal Mat_ST_IN_KRabatPos As Double, ByVal Mat_ST_IN_KRabatDen As Double, ByVal Mat_ST_IN_KcenaBezDDVBezTrosh As Double, ByVal Mat_ST_IN_KVkupToshak As Double, ByVal Mat_ST_IN_KEdinCenBezDDV As Double, ByVal Mat_ST_IN_KEdinCenaSoDDV As Double, ByVal Mat_ST_IN_KIznosBezDDV As Double, ByVal Mat_ST_IN_KIznosSoDDV As Double, ByVal Mat_ST_IN_KEdinDDVVlez As Double, ByVal Mat_ST_IN_KIznosDDVVlez As Double, ByVal Mat_ST_IN_DDVStapka As Double, ByVal Mat_ST_IN_MarzaPer As Double, ByVal Mat_ST_IN_MarzaDen As Double, ByVal Mat_ST_IN_PCenaBezDDV As Double, ByVal Mat_ST_IN_PCenaSoDDV As Double, ByVal Mat_ST_IN_PIznosBezDDV As Double, ByVal Mat_ST_IN_PIznosSoDDV As Double, ByVal Mat_ST_IN_PDDVEdinIzlez As Double, ByVal Mat_ST_IN_PDDVIznosIzlez As Double, ByVal Mat_ST_IN_RokPlac As Integer, ByVal Mat_ST_IN_FID As String, ByVal Mat_ST_IN_VI As Char, ByVal Mat_ST_IN_User As String, ByVal Mat_ST_IN_DataTimeRec As DateTime, ByVal Ora As String)
         Try
@@ -155,7 +155,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             cn.Close()
             End Using
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            Throw
         End Try
     End Sub
 
@@ -184,7 +184,9 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
         Call Art_Ndrim_Cmim()
         Call Incizo_BTN_F9()
-        ' The form closes after both calls whether or not the insert showed an error.
+        ' A line that could not be written has ended the save with its message; the form then
+        ' stays open.
+        If snimanje_Greska Then Exit Sub
         Me.Close()
     End Sub
 

@@ -242,11 +242,13 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             Case "Insert"
                 Art_Ndrim_Cmim()
                 Incizo_BTN_F9()
+                If snimanje_Greska Then Exit Sub
                 print_Stavki()
                 Me.Close()
             Case "Update"
                 Art_Ndrim_Cmim()
                 Incizo_BTN_F9()
+                If snimanje_Greska Then Exit Sub
                 print_Stavki()
                 Me.Close()
             Case "UpdateP"
@@ -415,8 +417,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
 
     ''' <summary>
-    ''' Inserts one output line. Errors are only shown in a message box, so the caller keeps going
-    ''' even when the row was not written.
+    ''' Inserts one output line. Errors are passed on to the caller, whose per-row Catch in
+    ''' Incizo_BTN_F9 shows them and stops the save.
     ''' </summary>
     Public Sub Insert_Incizo_Stavki_OUT(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As Date, ByVal Out_Rok As Integer, ByVal Out_DatumDO As Date,
                                         ByVal Out_BrDok As Integer, ByVal Out_BrFakt As String, ByVal Out_Clen32 As Integer, ByVal Out_Rbr As Integer, ByVal Out_Sifra As String, ByVal Out_Naziv As String,
@@ -488,7 +490,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
             conn.Close()
 
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            Throw
         Finally
             If conn IsNot Nothing Then conn.Close()
         End Try

@@ -7,11 +7,15 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
     Inherits System.Windows.Forms.Form
 
 
+    Private snimanje_Greska As Boolean
+
     ''' <summary>
     ''' Saves the grid lines of the current document: one stock line per product row in DG and one
-    ''' outgoing line per component of that product.
+    ''' outgoing line per component of that product. A line that cannot be written ends the save
+    ''' after its message and sets snimanje_Greska, so the callers keep the form open.
     ''' </summary>
     Sub Incizo_BTN_F9()
+        snimanje_Greska = False
         ' One FID is created per save and passed to every product and material line written below,
         ' so all lines of this save share it.
         NewFID = Krijo_FID()
@@ -42,9 +46,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                         If Me.DG.Item(1, i).Value = Nothing Then
                                         Else
                                             ' A failure anywhere in this row shows the exception
-                                            ' and the loop moves on to the next product. Material
-                                            ' lines after the failing one are not sent for this
-                                            ' row.
+                                            ' and ends the save: no later line is written, and the
+                                            ' lines written before it stay.
                                             Try
                                                 ' Gross figures are net × (1 + rate/100), with the
                                                 ' rate taken from column 10: a price of 200 at rate
@@ -73,6 +76,10 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                snimanje_Greska = True
+                                                ' Leaves the document's Select; the progress
+                                                ' window is closed at the end.
+                                                Exit Select
                                             End Try
                                         End If
                                     End If
@@ -108,6 +115,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
                                                 Next
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                snimanje_Greska = True
+                                                Exit Select
                                             End Try
                                         End If
                                     End If
@@ -157,6 +166,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                snimanje_Greska = True
+                                                Exit Select
                                             End Try
                                         End If
                                     End If
@@ -201,6 +212,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki
 
                                             Catch ex As Exception
                                                 MsgBox(ex.ToString)
+                                                snimanje_Greska = True
+                                                Exit Select
                                             End Try
                                         End If
                                     End If
