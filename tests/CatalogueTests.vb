@@ -893,6 +893,27 @@ Public Class CatalogueTests
         Assert.Equal("000011|10,000012|4", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina) ORDER BY Mat_Stavki_Out_Rbr) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '000150'")))
         ' nothing is in stock: each article is warned of as it is chosen, and the requisition is still taken
         Assert.Equal(2, boxes.Where(Function(b) b.Contains("За овој Артикал нема Доволна Залиха")).Count())
+        ' Opened to change with the database refusing the first line: its error is shown once, the save stops there (the
+        ' second line is not written either) and the form stays open.
+        Exec(conn, "CREATE TRIGGER out_refused BEFORE INSERT ON mat_stavki_out FOR EACH ROW IF NEW.Mat_Stavki_Out_Sifra = '000011' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Dim fid = CStr(Scalar(conn, "SELECT Mat_Isprat_Out_FID FROM mat_stavki_isprat_out LIMIT 1"))
+        boxes.Clear()
+        Dim open = False
+        OnUi(Sub()
+                 Dim f = Make("Mat_Trebuvanje_Stavki")
+                 For Each kv In {({"Par_llojForme", "update"}), ({"Par_TipDok", "000150"}), ({"Par_ProdaznoMesto", "310010"}), ({"Par_Kupuvac", "5"}), ({"Par_OldFID", fid}), ({"Par_FakturaBr", ""}), ({"Par_vIDCeni", "P"})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_DatumOD", Date.Today)
+                 SetM(f, "Par_BrDok", 1)
+                 f.Show()
+                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                 open = f.Visible
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.True(open)
+        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_isprat_out")))
+        Assert.True(boxes.Count = 1 AndAlso boxes(0).Contains("refused line"), String.Join(" // ", boxes))
     End Sub
 
     ' Requisitions with VAT (Firma_EdbMK 1): an article typed by its name gets its purchase price and the price

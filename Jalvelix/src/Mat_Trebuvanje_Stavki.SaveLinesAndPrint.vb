@@ -51,7 +51,7 @@ Partial Public Class Mat_Trebuvanje_Stavki
     End Sub
     ''' <summary>
     ''' Writes one document line to mat_stavki_Out. Each call opens and closes its own connection,
-    ''' so saving many lines makes one round trip per line.
+    ''' so saving many lines makes one round trip per line. An error goes on to the caller.
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String, ByVal Out_TipDok As String, ByVal Out_Datum As Date, ByVal Out_Rok As Integer, _
                              ByVal Out_DatumDO As Date, ByVal Out_BrDok As Integer, ByVal Out_BrFakt As String, ByVal Out_Clen32 As Integer, ByVal Out_Rbr As Integer, _
@@ -118,8 +118,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
             conn.Close()
             End Using
         Catch ex As Exception
-            ' Failures are only shown. The caller cannot tell that this line was not stored.
-            MsgBox(ex.ToString)
+            ' The row's Catch in Incizo_BTN_F9 shows the failure and ends the save.
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -189,8 +189,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
             conn.Close()
             End Using
         Catch ex As Exception
-            ' Failures are only shown. The caller continues with the next step.
-            MsgBox(ex.ToString)
+            ' Passed on to the caller, as in Insert_Incizo_Stavki.
+            Throw
         End Try
     End Sub
     Private Sub Btn_Snimi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Snimi.Click
@@ -212,8 +212,9 @@ Partial Public Class Mat_Trebuvanje_Stavki
 
         Me.UseWaitCursor = False
 
-        ' The form closes even if an insert reported an error, because the insert routines show
-        ' their errors and do not rethrow them.
+        ' A line that could not be written has ended the save with its message; the form then
+        ' stays open.
+        If snimanje_Greska Then Exit Sub
         Me.Close()
     End Sub
     Function Kontrollo() As Boolean
@@ -342,6 +343,10 @@ Partial Public Class Mat_Trebuvanje_Stavki
         ' rows.
         If Par_llojForme <> "display" Then
             Incizo_BTN_F9()
+            If snimanje_Greska Then
+                Me.UseWaitCursor = False
+                Exit Sub
+            End If
         End If
 
         Dim row As New Mat_Trebuvanje_Print_Stavki

@@ -103,7 +103,11 @@ Partial Public Class Mat_Trebuvanje_Stavki
         Return mFID
     End Function
 
+    ' Set when a line could not be written; the save and print buttons then keep the form open.
+    Private snimanje_Greska As Boolean
+
     Public Sub Incizo_BTN_F9()
+        snimanje_Greska = False
         ' One ID and one time string are taken per save, so every line written by this call shares
         ' them.
         Dim mFID As String = Krijo_FID()
@@ -129,9 +133,10 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                         End If
 
                                         ' Each row has its own Try, so a failure shows the
-                                        ' exception and the loop moves on to the next row. The
-                                        ' requisition entry is written before the dispatch entry,
-                                        ' so if the second call fails the first stays saved.
+                                        ' exception and ends the save at that row; the rows before
+                                        ' it stay saved. The requisition entry is written before
+                                        ' the dispatch entry, so if the second call fails the
+                                        ' first stays saved.
                                         Try
                                             Dim UseDDV As Integer
                                             ' Column 14 is passed as 1 or 0, and anything other
@@ -146,6 +151,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                            DG.Rows(CountR).Cells(15).Value, mFID, CInt(My.Settings.App_user_id), Now, 0, mTime)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
                                     End If
                                 Next
@@ -169,6 +176,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                            DG.Rows(CountR).Cells(15).Value, mFID, CInt(My.Settings.App_user_id), Now, 0, mTime)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
                                     End If
                                 Next
@@ -214,6 +223,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                           DG.Rows(CountR).Cells(15).Value, mFID, CInt(My.Settings.App_user_id), Now, 0, mTime)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
                                     End If
 
@@ -242,6 +253,8 @@ Partial Public Class Mat_Trebuvanje_Stavki
                                           DG.Rows(CountR).Cells(15).Value, mFID, CInt(My.Settings.App_user_id), Now, 0, mTime)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
                                     End If
                                 Next
