@@ -779,6 +779,28 @@ Public Class CatalogueTests
         Assert.Equal(1, listed.Rows.Count)
         Assert.Equal(778.8, CDbl(listed.Rows(0)("Износ")), 2)
         Assert.Equal(2L, CLng(listed.Rows(0)("Ставки")))
+        ' Opened to change with the database refusing the first line: its error is shown once, the save stops there (the
+        ' second line is not written either) and the form stays open.
+        Exec(conn, "CREATE TRIGGER isprat_refused BEFORE INSERT ON mat_stavki_isprat_out FOR EACH ROW IF NEW.Mat_Isprat_Out_Sifra = '000011' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Dim fid = CStr(Scalar(conn, "SELECT Mat_Isprat_Out_FID FROM mat_stavki_isprat_out LIMIT 1"))
+        Dim boxes As New List(Of String)
+        Dim open = False
+        OnUi(Sub()
+                 Dim f = Make("MatEX_Poracka_Stavki")
+                 For Each kv In {({"Par_llojForme", "update"}), ({"Par_TipDok", "000222"}), ({"Par_ProdaznoMesto", "310010"}), ({"Par_Kupuvac", "5"}), ({"Par_OldFID", fid}), ({"Par_komercialist", ""}), ({"Par_Opis", ""}), ({"Par_PorackaBR", ""})}
+                     SetM(f, kv(0), kv(1))
+                 Next
+                 SetM(f, "Par_DatumOD", Date.Today)
+                 SetM(f, "Par_DatumOD_Porosia", Date.Today)
+                 SetM(f, "Par_BrDok", 1)
+                 f.Show()
+                 CallM(f, "_Snimi")
+                 open = f.Visible
+                 f.Close()
+             End Sub, boxes, "mk-MK")
+        Assert.True(open)
+        Assert.Equal(0L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_isprat_out")))
+        Assert.True(boxes.Count = 1 AndAlso boxes(0).Contains("refused line"), String.Join(" // ", boxes))
     End Sub
 
     ' An order dated in an earlier year (28 December of last year) is numbered with that year, as its number

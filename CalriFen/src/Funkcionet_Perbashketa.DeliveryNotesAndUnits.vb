@@ -101,9 +101,8 @@ Partial Module Funkcionet_Perbashketa
             End With
             conn.Close()
         Catch ex As Exception
-            ' Errors are shown to the user and not rethrown, so the caller carries on as if the
-            ' line had been saved.
-            MsgBox(ex.ToString)
+            ' Errors go on to the caller, whose line Catch shows them and ends the save.
+            Throw
         End Try
     End Sub
 

@@ -228,7 +228,8 @@ Partial Module Funkcionet_Perbashketa
             End With
             sqlconn.Close()
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            ' Errors go on to the caller, whose line Catch shows them and ends the save.
+            Throw
         End Try
     End Sub
     Public Sub _Delete_Isprat_Out(IspratFID As String)

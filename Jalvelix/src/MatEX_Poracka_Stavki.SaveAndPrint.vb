@@ -7,6 +7,8 @@ Partial Public Class MatEX_Poracka_Stavki
 
 
     Private PrintFID As String
+    ' Set when a line could not be written; the save and print buttons then keep the form open.
+    Private snimanje_Greska As Boolean
 
 #End Region
 
@@ -63,6 +65,7 @@ Partial Public Class MatEX_Poracka_Stavki
     End Function
 
     Sub Incizo_BTN_F9()
+        snimanje_Greska = False
         Dim F_Data_F_Skadence As Date
         Dim F_Data_Dok As Date
         Dim F_Data_Doknow As Date
@@ -141,8 +144,8 @@ Partial Public Class MatEX_Poracka_Stavki
                                     If DG(1, n).Value = Nothing Then
                                     Else
                                         ' Each row has its own Try. A failing row shows its
-                                        ' exception, and the loop goes on with the next one, so
-                                        ' rows already written stay written.
+                                        ' exception and ends the save there, so the rows after it
+                                        ' are not written and rows already written stay written.
                                         Try
                                             _Insert_Incizo_Stavki_Ispratnica(0, txt_PR1_konto.Text, Kupuvac_Konto, Par_TipDok, F_Data_Dok, txt_Br_Dok.Value,
                                                  txt_Poracka_BR.Text,
@@ -154,6 +157,8 @@ Partial Public Class MatEX_Poracka_Stavki
                                                  NotNull(cmb_komercialist.Value, ""), txt_FakturaOpis.Text, "", "", cmb_Kupuvac.Value, 0, F_Data_Porosi, DG(17, n).Value)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -180,6 +185,8 @@ Partial Public Class MatEX_Poracka_Stavki
                                                  NotNull(cmb_komercialist.Value, ""), txt_FakturaOpis.Text, "", "", cmb_Kupuvac.Value, 0, F_Data_Porosi, DG(17, n).Value)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -216,6 +223,8 @@ Partial Public Class MatEX_Poracka_Stavki
                                                  NotNull(cmb_komercialist.Value, ""), txt_FakturaOpis.Text, "", "", cmb_Kupuvac.Value, 0, F_Data_Porosi, DG(17, n).Value)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -243,6 +252,8 @@ Partial Public Class MatEX_Poracka_Stavki
                                                  NotNull(cmb_komercialist.Value, ""), txt_FakturaOpis.Text, "", "", cmb_Kupuvac.Value, 0, F_Data_Porosi, DG(17, n).Value)
                                         Catch ex As Exception
                                             MsgBox(ex.ToString)
+                                            snimanje_Greska = True
+                                            Exit Sub
                                         End Try
 
                                     End If
@@ -269,10 +280,12 @@ Partial Public Class MatEX_Poracka_Stavki
                 MsgBox("Проверете ги внесените податоци, Маржа нее можно да биде (-) , Неможе 1 ставка да биде и Опрема и Услуга .. ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
             End If
         Else
-            ' The form closes once the save loop ends, even if some rows raised errors there.
+            ' The form closes once the save loop ends; a row that could not be written has ended
+            ' the save with its message and keeps the form open.
             Me.UseWaitCursor = True
             Incizo_BTN_F9()
             Me.UseWaitCursor = False
+            If snimanje_Greska Then Exit Sub
             Me.Close()
         End If
     End Sub
@@ -300,6 +313,7 @@ Partial Public Class MatEX_Poracka_Stavki
             ' The print form is then opened on PrintFID, and this form closes after the dialog
             ' returns.
             Incizo_BTN_F9()
+            If snimanje_Greska Then Exit Sub
 
             Dim _Forma As New MatEX_Prodazba_Print
             _Forma.Par_llojPrint = "Poracka"

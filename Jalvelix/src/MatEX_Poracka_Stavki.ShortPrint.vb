@@ -24,6 +24,7 @@ Partial Public Class MatEX_Poracka_Stavki
             ' Runs only after the check passes, so an order that fails validation is neither saved
             ' nor printed.
             Incizo_BTN_F9()
+            If snimanje_Greska Then Exit Sub
 
             Dim _frmPrint As New MatEX_Prodazba_Print
 
