@@ -537,7 +537,8 @@ Public Class StockJobsTests
     ' Goods receipts in the KNIG edition (LBFin 13, Mat_Vlezni_Priemnici_Browse -> _Par -> Mat_Vlezni_Priemnici_Stavki), a receipt
     ' of a 660 shop with transport costs and plan prices (Prg_Odluka_NabCeni 3): a first line whose article has no price
     ' yet costs 0, not 0 / 0; the plan differences are amount less plan; the line's VAT under the grid is the unit VAT;
-    ' and a plan price typed on one line leaves the other line's VAT rate as it was.
+    ' a plan price typed on one line leaves the other line's VAT rate as it was; and an amount typed under a discount
+    ' becomes the amount after it.
     <Fact>
     Public Sub A_shop_receipt_keeps_each_lines_rate_and_figures_when_its_plan_price_changes()
         Dim conn = NewDatabase()
@@ -573,6 +574,9 @@ Public Class StockJobsTests
                      typeCell(1, 33, 45)
                      seen.AddRange({cell(16, 0), cell(37, 0), cell(37, 1), cell(38, 1)})
                      seen.AddRange({GetM(GetM(f, "A_IznosDDV"), "Value"), GetM(GetM(f, "A_CenaSoDDV"), "Value")})
+                     typeCell(1, 7, 10)
+                     typeCell(1, 12, 100)
+                     seen.AddRange({cell(12, 1), cell(9, 1) * cell(4, 1)})
                      f.Close()
                  End Sub, boxes)
         Finally
@@ -580,8 +584,9 @@ Public Class StockJobsTests
             settings("Prg_Odluka_NabCeni") = was(1)
         End Try
         ' the first line's cost price; the plan differences (amount 0 against plan 4; 50 against 40, then 45; sale 70
-        ' against plan 60); the first line's rate after the plan price; the second line's unit VAT and price with VAT
-        Assert.True({0.0, -4.0, 10.0, 10.0, 5.0, -4.0, 5.0, 10.0, 9.0, 59.0}.SequenceEqual(seen.Select(Function(x) CDbl(x))),
+        ' against plan 60); the first line's rate after the plan price; the second line's unit VAT and price with VAT;
+        ' its amount typed as 100 under a 10 % discount, then the amount after the discount, as unit price times quantity
+        Assert.True({0.0, -4.0, 10.0, 10.0, 5.0, -4.0, 5.0, 10.0, 9.0, 59.0, 90.0, 90.0}.SequenceEqual(seen.Select(Function(x) CDbl(x))),
                     String.Join(" ", seen) & " // " & String.Join(" // ", boxes))
     End Sub
 

@@ -241,7 +241,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
     ''' <summary>
     ''' This does the same recalculation as Matematika_DDVMK_7, except the unit price comes from the
-    ''' amount in column 12 divided by quantity, instead of from column 5.
+    ''' amount in column 12 divided by quantity, instead of from column 5. The discount is then
+    ''' taken off, and column 12 gets the discounted amount.
     ''' </summary>
     Public Sub Matematika_DDVMK_12()
 
@@ -264,6 +265,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     M_ProdCenaBezDDV = DG(19, i).Value
                     M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                     M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV) * M_kolicina - M_Rabatden) / M_kolicina
+                    M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                     ' The extra-charge share is computed the same way as in Matematika_DDVMK_7, so
                     ' it is based on the unit price derived from the amount.
                     M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
@@ -307,8 +309,8 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
                     DG(9, i).Value = NUmDec2(M_Edin_Cena_Bez_DDV, 4)
                     DG(10, i).Value = NUmDec2(M_EdinTrosak, 4)
                     DG(11, i).Value = NUmDec2(M_Edin_Cena_So_DDV, 4)
-                    ' Column 12 is the input here and is written back as read. The discount is
-                    ' applied on top of it rather than being folded into it.
+                    ' Column 12 is the input here. It is written back as the amount after the
+                    ' discount, as Matematika_DDVMK_7 writes it.
                     DG(12, i).Value = NUmDec2(M_Iznos_BezDDV, 4)
                     DG(13, i).Value = NUmDec2(M_Iznos_So_DDV, 4)
                     DG(14, i).Value = NUmDec2(M_DDV_Ed_Cena_Vlezen, 4)
@@ -369,6 +371,7 @@ Partial Public Class Mat_Vlezni_Priemnici_Stavki
 
                     M_Rabatden = M_cena_bez_DDV * M_kolicina * M_Rabatposto / 100
                     M_Edin_Cena_Bez_DDV = ((M_cena_bez_DDV) * M_kolicina - M_Rabatden) / M_kolicina
+                    M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
                     M_EdinTrosak = ((((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina) * (((If(Kthe_Iznosin() = 0, 0, txt_VkupTroshoci.Value / Kthe_Iznosin())) * 100) / 100 + 1)) - (((M_cena_bez_DDV * M_kolicina - M_Rabatden) / M_kolicina)))
                     M_Cena_SO_DDV = M_cena_bez_DDV * ((If(Par_DobDDVMK = 1, 0, M_Stapka_DDV) / 100) + 1)
                     M_Edin_Cena_So_DDV = M_Edin_Cena_Bez_DDV + M_EdinTrosak
