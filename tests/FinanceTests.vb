@@ -672,7 +672,7 @@ Public Class FinanceTests
 
     ' Annual accounts, small companies (Firma_Tip "S"): the closing entries book the profit on 951 (the account the closing
     ' adds to the chart, or the review would drop its line) and the income-expense form shows the period's income,
-    ' expenses and profit from the closing sheet.
+    ' expenses and profit from the closing sheet; its tax base follows the profit when that is typed down to 0.
     <Fact>
     Public Sub Small_companies_closing_entries_book_the_profit_and_show_the_income_and_expenses()
         Dim conn = NewDatabase()
@@ -681,14 +681,18 @@ Public Class FinanceTests
             Dim shown As Double() = Nothing
             Dim dialogs As New Dictionary(Of String, Action(Of Form)) From {
                 {"Fin_Bilans_TP_PrihodiRashodi", Sub(d)
-                                                     shown = {"d02", "d01", "d07", "d06", "d23", "a01"}.Select(Function(n) CDbl(GetM(d, n).Value)).ToArray()
+                                                     shown = {"d02", "d01", "d07", "d06", "d23", "a01", "a20"}.Select(Function(n) CDbl(GetM(d, n).Value)).ToArray()
+                                                     ' the profit typed down to 0: the tax base follows it
+                                                     GetM(d, "d23").Value = 0.0
+                                                     CallM(d, "a_Leave", d, EventArgs.Empty)
+                                                     shown = shown.Concat({CDbl(GetM(d, "a20").Value)}).ToArray()
                                                      d.Close()
                                                  End Sub}}
             Dim saldo = YearEnd(conn, "S", boxes, dialogs)
             Assert.Equal(0.0, saldo("800000"))
             Assert.Equal(-400.0, saldo("951000"))
             Assert.Equal(0.0, saldo.Values.Sum())
-            Assert.Equal({1000.0, 1000.0, 600.0, 600.0, 400.0, 400.0}, shown)
+            Assert.Equal({1000.0, 1000.0, 600.0, 600.0, 400.0, 400.0, 400.0, 0.0}, shown)
         Finally
             Drop(conn)
         End Try

@@ -29,14 +29,16 @@ Partial Public Class Fin_Bilans_TP_PrihodiRashodi
         ' a03 sums a04 to a19. a22a is left out here and is only counted in a21.
         a03.Value = a04.Value + a05.Value + a06.Value + a07.Value + a08.Value + a09.Value + a10.Value + a11.Value + a12.Value + a13.Value + a14.Value + a15.Value + a16.Value + a17.Value + a18.Value + a19.Value
 
-        ' If neither a01 nor a02 is positive, neither block assigns a20, and it keeps whatever
-        ' value it had before.
+        ' If a01 is not positive, a20 starts from a03 alone, and the a02 block below replaces it
+        ' when there is a loss.
         If a01.Value > 0 And a03.Value > 0 Then
             a20.Value = a01.Value + a03.Value
 
         ElseIf a01.Value > 0 Then
             a20.Value = a01.Value
 
+        Else
+            a20.Value = a03.Value
         End If
 
         ' This block runs after the a01 block. When a02 is positive, its result replaces the a20
