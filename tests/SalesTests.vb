@@ -2762,17 +2762,20 @@ Public Class SalesTests
     End Sub
 
     ' The stock that the sales documents check is the sales point's own, not that of a sales point
-    ' whose code begins with its code; the orders, which name no sales point, see them all.
+    ' whose code begins with its code; the orders, which name no sales point, see them all. A till
+    ' sale of an earlier year is not taken from this year's stock.
     <Fact>
     Public Sub StockOfASalesPointLeavesOutTheCodesItBegins()
         Try
             Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_Datum) VALUES ('99901', 'T9102', 10, '2021-01-01'), ('999010', 'T9102', 5, '2021-01-01')")
             Sql("INSERT INTO mat_stavki_out (Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_Datum) VALUES ('99901', 'T9102', 3, '2021-02-01')")
+            Sql("INSERT INTO mat_stavki_out_kasa (Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_Kolicina, Mat_Stavki_Out_Kasa_Datum) VALUES ('99901', 'T9102', 2, '2020-12-30')")
             Assert.Equal(7.0, Jalvelix.Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra("99901", "T9102", New Date(2021, 6, 1)))
             Assert.Equal(12.0, Jalvelix.Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra("", "T9102", New Date(2021, 6, 1)))
         Finally
             Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = 'T9102'")
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Sifra = 'T9102'")
+            Sql("DELETE FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Sifra = 'T9102'")
         End Try
     End Sub
 

@@ -319,9 +319,8 @@ Partial Module Funkcionet_Perbashketa
         Dim Godina As Integer = GodinaIN.Year
 
         ' Stock here is all receipts minus all issues and till sales for one item code. For
-        ' example, 10 received, 3 issued and 2 sold at the till gives 5. Receipts and issues count
-        ' only rows dated in GodinaIN's year, but the till branch has no date filter, so till
-        ' sales from every year are subtracted.
+        ' example, 10 received, 3 issued and 2 sold at the till gives 5. Each branch counts only
+        ' rows dated in GodinaIN's year.
         Dim SqlStatement As String = " SELECT a.PRODMESTO, a.IDs, Sum(a.QTYIN) AS QTYIN, Sum(a.QTYOUT) AS QTYOUT, Sum(a.QTYIN) - Sum(a.QTYOUT) AS ZALIHA " & _
                                  " FROM 	( " & _
                                  "		SELECT Mat_ST_IN_Pr1 AS PRODMESTO, Mat_ST_IN_Sifra AS IDs, SUM(Mat_ST_IN_Kol) AS QTYIN, '' AS QTYOUT FROM mat_stavki_in " & _
@@ -334,6 +333,7 @@ Partial Module Funkcionet_Perbashketa
                                  "		UNION ALL  " & _
                                  "		SELECT Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, " & _
                                  "	0, Sum(Mat_Stavki_Out_Kasa_Kolicina) FROM mat_stavki_out_kasa  " & _
+                                 "		WHERE YEAR(Mat_Stavki_Out_Kasa_Datum) = @godina " & _
                                  "		GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto " & _
                                  "	) AS A " & _
                                  " WHERE " & _
@@ -353,6 +353,7 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             ad = New MySqlDataAdapter(SqlStatement, con)
             ad.SelectCommand.Parameters.AddWithValue("@artSifra", artSifra)
+            ad.SelectCommand.Parameters.AddWithValue("@godina", Godina)
             ' The shop code gets a trailing "%" so it matches by prefix. An empty prodmesto
             ' matches every shop, and because the outer query groups by item only, the result is
             ' then the total across all shops.
@@ -445,7 +446,7 @@ Partial Module Funkcionet_Perbashketa
                                  " UNION ALL  " & _
                                  "  SELECT Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, " & _
                                  "	0, Sum(Mat_Stavki_Out_Kasa_Kolicina) FROM mat_stavki_out_kasa  " & _
-                                 "  WHERE Mat_Stavki_Out_Kasa_Sifra = @artSifra" & _
+                                 "  WHERE Mat_Stavki_Out_Kasa_Sifra = @artSifra AND YEAR(Mat_Stavki_Out_Kasa_Datum) = @godina" & _
                                  " GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto  " & _
                                  " ) AS A WHERE " & _
                                  " a.PRODMESTO LIKE @prodmesto" & _
@@ -463,6 +464,7 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             ad = New MySqlDataAdapter(SqlStatement, con)
             ad.SelectCommand.Parameters.AddWithValue("@artSifra", artSifra)
+            ad.SelectCommand.Parameters.AddWithValue("@godina", Godina)
             ' No "%" is appended here. LIKE then matches the shop code exactly unless the caller
             ' passes wildcards.
             ad.SelectCommand.Parameters.AddWithValue("@prodmesto", prodmesto)

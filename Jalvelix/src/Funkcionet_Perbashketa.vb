@@ -456,10 +456,9 @@ Partial Module Funkcionet_Perbashketa
         Dim Zaliha_Momentalen As Double
         Dim GodinaServerit = GodinaIN.Year()
 
-        ' Stock is incoming minus outgoing quantity for one article. Only the mat_stavki_in and
-        ' mat_stavki_out parts are limited to the year of GodinaIN. The mat_stavki_out_kasa part
-        ' has no year filter, so cash-register sales from every year are subtracted. The ''
-        ' placeholder for QTYOUT in the first part counts as 0 when MySQL sums it.
+        ' Stock is incoming minus outgoing quantity for one article, each part limited to the year
+        ' of GodinaIN. The '' placeholder for QTYOUT in the first part counts as 0 when MySQL sums
+        ' it.
         Dim Sqlstr As String = " SELECT a.PRODMESTO, a.IDs, Sum(a.QTYIN) AS QTYIN, Sum(a.QTYOUT) AS QTYOUT, Sum(a.QTYIN) - Sum(a.QTYOUT) AS ZALIHA " _
             & " FROM " _
         & "	( " _
@@ -475,6 +474,7 @@ Partial Module Funkcionet_Perbashketa
         & "		UNION ALL  " _
         & "		SELECT Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, " _
         & "	0, Sum(Mat_Stavki_Out_Kasa_Kolicina) FROM mat_stavki_out_kasa  " _
+        & "		WHERE YEAR(Mat_Stavki_Out_Kasa_Datum) = @godina " _
         & "		GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto " _
         & "	) AS A " _
         & " WHERE  a.PRODMESTO LIKE @prodmesto AND a.IDs = @artSifra " _
@@ -492,6 +492,7 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             daDonator = New MySql.Data.MySqlClient.MySqlDataAdapter(Sqlstr, ConDonator)
             daDonator.SelectCommand.Parameters.AddWithValue("@artSifra", artSifra)
+            daDonator.SelectCommand.Parameters.AddWithValue("@godina", GodinaServerit)
             ' No % is added to a sales point, so LIKE matches only that one, and the outer query
             ' sums its rows into one. An empty sales point (the orders pass "") takes in all.
             daDonator.SelectCommand.Parameters.AddWithValue("@prodmesto", If(prodmesto = "", "%", prodmesto))
@@ -578,8 +579,7 @@ Partial Module Funkcionet_Perbashketa
             mag = " AND Mat_ST_IN_IntMagacin = " & interenMag
         End If
 
-        ' As in Mat_Zaliha_Momentalno_Sifra, only the input and output parts are limited to the
-        ' year, while the cash-register part counts every year.
+        ' As in Mat_Zaliha_Momentalno_Sifra, each part is limited to the year.
         Dim Sqlstr As String = " SELECT a.PRODMESTO, a.IDs, Sum(a.QTYIN) AS QTYIN, Sum(a.QTYOUT) AS QTYOUT, Sum(a.QTYIN) - Sum(a.QTYOUT) AS ZALIHA" _
         & " FROM" _
         & " ( " _
@@ -595,7 +595,7 @@ Partial Module Funkcionet_Perbashketa
         & " UNION ALL   " _
         & " SELECT Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, " _
         & "	0, Sum(Mat_Stavki_Out_Kasa_Kolicina) FROM mat_stavki_out_kasa  " _
-        & "  WHERE Mat_Stavki_Out_Kasa_Sifra = @artSifra" _
+        & "  WHERE Mat_Stavki_Out_Kasa_Sifra = @artSifra AND YEAR(Mat_Stavki_Out_Kasa_Datum) = @godina" _
         & " GROUP BY Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_ProdMesto  " _
         & " ) AS A" _
         & " WHERE  a.PRODMESTO LIKE @prodmesto" _
@@ -616,6 +616,7 @@ Partial Module Funkcionet_Perbashketa
             dt.Clear()
             daDonator = New MySql.Data.MySqlClient.MySqlDataAdapter(Sqlstr, ConDonator)
             daDonator.SelectCommand.Parameters.AddWithValue("@artSifra", artSifra)
+            daDonator.SelectCommand.Parameters.AddWithValue("@godina", GodinaServerit)
             ' No % is added here, so LIKE matches exactly unless the caller passes wildcards. Rows
             ' are grouped per sales point, sorted ascending, and only the first row is read. With
             ' wildcards the result is the stock of the lowest-sorting matching sales point, not a
