@@ -2763,7 +2763,8 @@ Public Class SalesTests
 
     ' The stock that the sales documents check is the sales point's own, not that of a sales point
     ' whose code begins with its code; the orders, which name no sales point, see them all. A till
-    ' sale of an earlier year is not taken from this year's stock.
+    ' sale of an earlier year is not taken from this year's stock. The restaurant's stock of one
+    ' internal warehouse counts the same.
     <Fact>
     Public Sub StockOfASalesPointLeavesOutTheCodesItBegins()
         Try
@@ -2772,6 +2773,7 @@ Public Class SalesTests
             Sql("INSERT INTO mat_stavki_out_kasa (Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, Mat_Stavki_Out_Kasa_Kolicina, Mat_Stavki_Out_Kasa_Datum) VALUES ('99901', 'T9102', 2, '2020-12-30')")
             Assert.Equal(7.0, Jalvelix.Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra("99901", "T9102", New Date(2021, 6, 1)))
             Assert.Equal(12.0, Jalvelix.Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra("", "T9102", New Date(2021, 6, 1)))
+            Assert.Equal(7.0, Jalvelix.Funkcionet_Perbashketa.Mat_Zaliha_Momentalno_Sifra_restoran("99901", "T9102", New Date(2021, 6, 1), 0))
         Finally
             Sql("DELETE FROM mat_stavki_in WHERE Mat_ST_IN_Sifra = 'T9102'")
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Sifra = 'T9102'")

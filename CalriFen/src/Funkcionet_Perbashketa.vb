@@ -441,7 +441,7 @@ Partial Module Funkcionet_Perbashketa
                                  " GROUP BY Mat_ST_IN_Sifra, Mat_ST_IN_Pr1  " & _
                                  " UNION ALL " & _
                                  " SELECT Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, 0, sum(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out  " & _
-                                 " WHERE YEAR(Mat_Stavki_Out_Datum) = '" & Godina & "' " & sqlKushti & " and Mat_Stavki_Out_Sifra = @artSifra " & _
+                                 " WHERE YEAR(Mat_Stavki_Out_Datum) = '" & Godina & "' " & Replace(sqlKushti, "Mat_ST_IN_IntMagacin", "Mat_Stavki_IntMagacin") & " and Mat_Stavki_Out_Sifra = @artSifra " & _
                                  " GROUP BY Mat_Stavki_Out_Sifra, Mat_Stavki_Out_ProdMesto  " & _
                                  " UNION ALL  " & _
                                  "  SELECT Mat_Stavki_Out_Kasa_ProdMesto, Mat_Stavki_Out_Kasa_Sifra, " & _

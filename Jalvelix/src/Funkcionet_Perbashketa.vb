@@ -589,7 +589,7 @@ Partial Module Funkcionet_Perbashketa
         & " GROUP BY Mat_ST_IN_Sifra, Mat_ST_IN_Pr1  " _
         & " UNION ALL " _
         & " SELECT Mat_Stavki_Out_ProdMesto, Mat_Stavki_Out_Sifra, 0, sum(Mat_Stavki_Out_Kolicina) FROM mat_stavki_out  " _
-        & " WHERE YEAR(Mat_Stavki_Out_Datum) = '" & GodinaServerit & "' " & mag _
+        & " WHERE YEAR(Mat_Stavki_Out_Datum) = '" & GodinaServerit & "' " & Replace(mag, "Mat_ST_IN_IntMagacin", "Mat_Stavki_IntMagacin") _
         & " and Mat_Stavki_Out_Sifra = @artSifra " _
         & " GROUP BY Mat_Stavki_Out_Sifra, Mat_Stavki_Out_ProdMesto  " _
         & " UNION ALL   " _
