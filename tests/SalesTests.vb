@@ -2356,7 +2356,8 @@ Public Class SalesTests
     End Sub
 
     ' The quantity of a FIFO-priced article entered in a line is split over the receipts it
-    ' comes from, one line a receipt at that receipt's price, and no empty line is left behind.
+    ' comes from, one line a receipt at that receipt's price, and no empty line is left behind;
+    ' a second quantity in the line replaces the first one's lines.
     <Fact>
     Public Sub ForeignCurrencyInvoiceSplitsAFifoQuantityOverItsReceipts()
         Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999032', 'T9932', 5, 118, '2001-01-01'), ('999032', 'T9932', 5, 236, '2001-02-01')")
@@ -2388,10 +2389,15 @@ Public Class SalesTests
                                                 Next
                                             End Sub
                      timer.Start()
-                     GetType(Jalvelix.MatEX_DeviznaFakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
-                     timer.Stop()
+                     Dim edit = GetType(Jalvelix.MatEX_DeviznaFakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
                      ' 5 from the first receipt at 118 less 18% VAT, 2 from the second at 236 less VAT
                      Assert.Equal({"5 100", "2 200"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     ' The same line's quantity changed to 8: its new lines replace those of the first split.
+                     f.DG.Item(4, 0).Value = 8
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     Assert.Equal({"5 100", "3 200"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
                      f.Close()
                  End Sub)
             Assert.Empty(msgs)
@@ -2549,7 +2555,8 @@ Public Class SalesTests
     End Sub
 
     ' Outgoing invoice: a FIFO quantity entered in a line is split over the receipts it comes
-    ' from, one line a receipt at that receipt's price, and no empty line is left behind.
+    ' from, one line a receipt at that receipt's price, and no empty line is left behind; a
+    ' second quantity in the line replaces the first one's lines.
     <Fact>
     Public Sub InvoiceSplitsAFifoQuantityOverItsReceipts()
         Sql("INSERT INTO mat_stavki_in (Mat_ST_IN_Pr1, Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_PCenaSoDDV, Mat_ST_IN_Datum) VALUES ('999033', 'T9933', 5, 118, '2001-01-01'), ('999033', 'T9933', 5, 236, '2001-02-01')")
@@ -2573,9 +2580,14 @@ Public Class SalesTests
                                                 Next
                                             End Sub
                      timer.Start()
-                     GetType(Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
-                     timer.Stop()
+                     Dim edit = GetType(Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki).GetMethod("DG_CellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
                      Assert.Equal({"5 118", "2 236"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     ' The same line's quantity changed to 8: its new layers replace those of the first split.
+                     f.DG.Item(4, 0).Value = 8
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     timer.Stop()
+                     Assert.Equal({"5 118", "3 236"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
                      f.Dispose()
                  End Sub)
             Assert.Empty(msgs)

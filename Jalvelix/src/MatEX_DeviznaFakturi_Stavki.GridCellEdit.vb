@@ -64,6 +64,11 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
 
             Case 4
                 If Funkcionet_Perbashketa.NotNull(DG.Item(19, DG.CurrentRow.Index).Value, "") = "FIFO" Then
+                    ' The lines of an earlier split of this line (the FIFO lines below it with its
+                    ' code) go first, so what this edit gives replaces them.
+                    Do While i + 1 < DG.Rows.Count AndAlso Funkcionet_Perbashketa.NotNull(DG.Item(19, i + 1).Value, "") = "FIFO" AndAlso Funkcionet_Perbashketa.NotNull(DG.Item(1, i + 1).Value, "") = Funkcionet_Perbashketa.NotNull(DG.Item(1, i).Value, "")
+                        DG.Rows.RemoveAt(i + 1)
+                    Loop
                     If IsNumeric(DG.Item(4, DG.CurrentRow.Index).Value) = True Then
                         Dim frm As New Mat_EX_Prodazba_FIFO_ceni
                         frm.Par_ProdMesto = txt_PR1_konto.Text

@@ -11,8 +11,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
 
     Private Sub DG_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DG.CellEndEdit
-        ' The row index is taken once, before any edit below. The FIFO split only inserts rows
-        ' after this one, so i keeps pointing at the edited row.
+        ' The row index is taken once, before any edit below. The FIFO split only removes and
+        ' inserts rows after this one, so i keeps pointing at the edited row.
         Dim i = DG.CurrentRow.Index
         Dim Pom_SelectMal_1 As String
         Dim Pom_Zaliha_Ar = 0.0
@@ -122,6 +122,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 ' Column 37 marks the FIFO method. A FIFO quantity is split into price layers
                 ' instead of being checked against stock.
                 If NotNull(DG.Item(37, DG.CurrentRow.Index).Value, "") = "FIFO" Then
+                    ' The layer rows of an earlier split of this row (the FIFO rows below it with
+                    ' its code) go first, so what this edit gives replaces them.
+                    Do While i + 1 < DG.Rows.Count AndAlso NotNull(DG.Item(37, i + 1).Value, "") = "FIFO" AndAlso NotNull(DG.Item(1, i + 1).Value, "") = NotNull(DG.Item(1, i).Value, "")
+                        DG.Rows.RemoveAt(i + 1)
+                    Loop
                     If IsNumeric(DG.Item(4, DG.CurrentRow.Index).Value) Then
                         ' The sales point sent to the FIFO dialog is the row's organisational unit
                         ' (column 33) when txt_PR1_konto is empty. Otherwise it is the text box
