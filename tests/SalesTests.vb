@@ -2398,6 +2398,10 @@ Public Class SalesTests
                      edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
                      timer.Stop()
                      Assert.Equal({"5 100", "3 200"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     ' Its quantity cleared: the line sells none, and no lots of the dialog before come back.
+                     f.DG.Item(4, 0).Value = ""
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     Assert.Equal({"0 100"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
                      f.Close()
                  End Sub)
             Assert.Empty(msgs)
@@ -2588,6 +2592,10 @@ Public Class SalesTests
                      edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
                      timer.Stop()
                      Assert.Equal({"5 118", "3 236"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
+                     ' Its quantity cleared: the line sells none, and no lots of the dialog before come back.
+                     f.DG.Item(4, 0).Value = ""
+                     edit.Invoke(f, {f.DG, New DataGridViewCellEventArgs(4, 0)})
+                     Assert.Equal({"0 118"}, f.DG.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CDbl(r.Cells(4).Value) & " " & CDbl(r.Cells(18).Value)).ToArray())
                      f.Dispose()
                  End Sub)
             Assert.Empty(msgs)

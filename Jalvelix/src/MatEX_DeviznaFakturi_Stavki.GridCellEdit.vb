@@ -77,6 +77,8 @@ Partial Public Class MatEX_DeviznaFakturi_Stavki
                         frm.ShowDialog()
                     Else
                         DG.Item(4, DG.CurrentRow.Index).Value = 0
+                        ' No dialog ran, so the layers of an earlier one are not read below.
+                        _art_Fifo_Ceni = New DataTable
                     End If
                     ' Each row here is one stock lot: item 0 is its quantity and item 1 its
                     ' VAT-inclusive price. The first lot overwrites the edited line, and each

@@ -146,6 +146,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                         End If
                     Else
                         DG.Item(4, DG.CurrentRow.Index).Value = 0
+                        ' No dialog ran, so the layers of an earlier one are not read below.
+                        _art_Fifo_Ceni = New DataTable
                     End If
 
                     ' After the dialog, each row of _art_Fifo_Ceni is read as quantity in Item(0)
