@@ -576,6 +576,14 @@ Public Class PosTests
         Assert.Contains("CloseReceipt", lg)
         Assert.Equal(2, CInt(Q("SELECT COUNT(*) FROM mat_stavki_out_kasa")))
         Assert.Equal(140.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa")))
+        ' a VAT payer (Firma_EdbMK 1) selling an article at 0 % sends it in the 0 % group D
+        X("INSERT INTO llojtatimesh (Tatim_ID, Tatim_Perqin) VALUES (2, 0)")
+        X("INSERT INTO art (Art_ID,Art_NrIntern,Art_Emri,Art_Njesia,Art_Cmimi_Pakic,Art_Cmimi_Pakic_DDV,Art_Tatim_ID,Art_Grup_ID,Art_Cmim_Shites_Gar) VALUES ('5310000000037','000037','Leb','kom',30,30,2,1,0)")
+        Postavi("Firma_EdbMK", 1)
+        File.Delete(log)
+        Vnesi(f, 1, "000037")
+        Klik(f, "btn_F5")
+        Assert.Contains("Sell data=ЛЕБ\tD30*1", File.ReadAllText(log))
     End Sub
 
     ' Under a culture whose decimal mark is a comma (the program's Macedonian one), a weighed-goods

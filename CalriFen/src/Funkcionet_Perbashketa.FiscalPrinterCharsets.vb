@@ -542,7 +542,7 @@ Partial Module Funkcionet_Perbashketa
 
 
     ''' <summary>
-    ''' This table has no 0% case, so under the Macedonian setting a zero rate returns Nothing.
+    ''' Under the Macedonian setting a zero rate gets "Г" or "D", as in Fiskall_DAVID_KtheTVSH.
     ''' Outside that setting the Latin group is "C", not "D".
     ''' </summary>
     Friend Function Fiskall_DUNA_KtheTVSH(ByVal TVSH As Double, ByVal MK As Integer) As String
@@ -556,6 +556,8 @@ Partial Module Funkcionet_Perbashketa
                         Return "Б"
                     Case 10
                         Return "В"
+                    Case 0
+                        Return "Г"
 
                 End Select
             ElseIf MK = 0 Then
@@ -566,6 +568,8 @@ Partial Module Funkcionet_Perbashketa
                         Return "B"
                     Case 10
                         Return "C"
+                    Case 0
+                        Return "D"
 
                 End Select
             End If

@@ -709,7 +709,7 @@ Partial Module Funkcionet_Perbashketa
     End Function
 
     ''' <summary>
-    ''' When Firma_EdbMK is 1 a zero rate is not mapped here and returns Nothing. When Firma_EdbMK
+    ''' When Firma_EdbMK is 1 a zero rate gets "Г" or "D", as in the DAVID variants. When Firma_EdbMK
     ''' is not 1 the code for MK = 0 is "C", where the DAVID variants return "D".
     ''' </summary>
     Friend Function Fiskall_DUNA_KtheTVSH(ByVal TVSH As Double, ByVal MK As Integer) As String
@@ -733,6 +733,8 @@ Partial Module Funkcionet_Perbashketa
                         Return "Б"
                     Case 10
                         Return "В"
+                    Case 0
+                        Return "Г"
                 End Select
             Case 0
                 Select Case TVSH
@@ -742,6 +744,8 @@ Partial Module Funkcionet_Perbashketa
                         Return "B"
                     Case 10
                         Return "C"
+                    Case 0
+                        Return "D"
                 End Select
         End Select
 
