@@ -265,8 +265,12 @@ Partial Public Class Pos_Shitje
                             fiscalEcr.WriteCommand(&H31, artikal_2 & Chr(9) & ddv_Tip & Chr(9) & Funkcionet_Perbashketa.NUmDec2(qty, 2) & Chr(9) & Funkcionet_Perbashketa.NUmDec2(sasija, 3) & Chr(9) & rabat_Tip & Chr(9) & rabat_tp & Chr(9) & rabat1_iznos & Chr(9))
                         End If
                     Next
-                    ' The payment command here is fixed and does not depend on _tip.
-                    fiscalEcr.WriteCommand(&H35, "0" & Chr(9) & Chr(9))
+                    ' A card void ("C") pays with type "1", as the card receipt of this model does.
+                    If _tip = "C" Then
+                        fiscalEcr.WriteCommand(&H35, "1" & Chr(9) & Chr(9))
+                    Else
+                        fiscalEcr.WriteCommand(&H35, "0" & Chr(9) & Chr(9))
+                    End If
                     fiscalEcr.WriteCommand(&H38, "")
                     fiscalEcr.WriteCommand(&H6A, "20")
                     fiscalEcr.ClosePort()
@@ -326,7 +330,12 @@ Partial Public Class Pos_Shitje
                         End If
                     Next
                     fiscalEcr.WriteCommand(&H33, "11")
-                    fiscalEcr.WriteCommand(&H35, "")
+                    ' A card void ("C") pays with "D", as the card receipt of this model does.
+                    If _tip = "C" Then
+                        fiscalEcr.WriteCommand(&H35, Chr(10) & Chr(9) & "D")
+                    Else
+                        fiscalEcr.WriteCommand(&H35, "")
+                    End If
                     fiscalEcr.WriteCommand(&H56, "")
                     fiscalEcr.ClosePort()
                     a_U_Shtyp_Fiskalna = True

@@ -358,7 +358,12 @@ Partial Public Class Pos_Shitje
                             End If
                         End If
                     Next
-                    myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, "0" & vbTab & vbTab) ' deklarojme ne ges
+                    ' A card void ("C") pays with type "1", as the card receipt of this model does.
+                    If _tip = "C" Then
+                        myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, "1" & vbTab & vbTab)
+                    Else
+                        myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, "0" & vbTab & vbTab) ' deklarojme ne ges
+                    End If
 
                     myEcr.WriteCommand(Accent.Ecr.EcrCommands.Close_Bill, "")
                     myEcr.WriteCommand(CByte(106), "20")
@@ -449,7 +454,12 @@ Partial Public Class Pos_Shitje
                         End If
                     Next
                     myEcr.WriteCommand(CByte(51), "11")
-                    myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, "")
+                    ' A card void ("C") pays with "D", as the card receipt of this model does.
+                    If _tip = "C" Then
+                        myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, vbLf & vbTab & "D")
+                    Else
+                        myEcr.WriteCommand(Accent.Ecr.EcrCommands.Total, "")
+                    End If
                     myEcr.WriteCommand(CByte(86), "")
 
                     myEcr.ClosePort()
