@@ -306,6 +306,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecr1)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -412,6 +413,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecr1)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -628,6 +630,7 @@ Partial Public Class Pos_Shitje
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecr1)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then
@@ -724,6 +727,7 @@ Partial Public Class Pos_Shitje
                 Catch ex As Exception
 
                     a_U_Shtyp_Fiskalna = False
+                    Fiskalna_MbyllPortin(ecr1)
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
                     ElseIf _gjuha() = "sq" Then

@@ -165,8 +165,9 @@ Partial Public Class Pos_Shitje
                     Call F5_Storno()
                 End If
             Case 4 '-Premium
+                Dim fiscalEcr As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fiscalEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    fiscalEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     fiscalEcr.OpenPort()
                     fiscalEcr.WriteCommand(&H30, "1," & My.Settings.Fiskalna_Lozinka & ",1,R")
                     For i As Integer = 0 To DG.RowCount - 1
@@ -201,6 +202,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Fiskalna_MbyllPortin(fiscalEcr)
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -217,8 +219,9 @@ Partial Public Class Pos_Shitje
                 End If
             Case 3
                 Dim artikal_5 As String = ""
+                Dim fiscalEcr As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fiscalEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    fiscalEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     fiscalEcr.OpenPort()
                     ' This open command is tab-separated and carries no password, unlike the
                     ' comma-separated open used in Cases 1 and 4.
@@ -276,6 +279,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Fiskalna_MbyllPortin(fiscalEcr)
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -294,8 +298,9 @@ Partial Public Class Pos_Shitje
                     Call F5_Storno()
                 End If
             Case 6  'CASIO FP2000
+                Dim fiscalEcr As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fiscalEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    fiscalEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     fiscalEcr.OpenPort()
                     fiscalEcr.WriteCommand(&H55, "01" & "," & My.Settings.Fiskalna_Lozinka & "," & "1")
                     For i As Integer = 0 To DG.RowCount - 1
@@ -340,6 +345,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Fiskalna_MbyllPortin(fiscalEcr)
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
@@ -433,8 +439,9 @@ Partial Public Class Pos_Shitje
                     Call F5_Storno()
                 End If
             Case 7 'Datex FP700KS
+                Dim fiscalEcr As Accent.Ecr.Ecr = Nothing
                 Try
-                    Dim fiscalEcr As New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
+                    fiscalEcr = New Accent.Ecr.Ecr("COM" & My.Settings.Fiskalna_ComPort, 9600)
                     fiscalEcr.OpenPort()
                     fiscalEcr.WriteCommand(&H42, "1") 'Početno čestićenje  
                     fiscalEcr.WriteCommand(&H30, "1;" & My.Settings.Fiskalna_Lozinka & ";1")
@@ -474,6 +481,7 @@ Partial Public Class Pos_Shitje
                     fiscalEcr.ClosePort()
                     a_U_Shtyp_Fiskalna = True
                 Catch ex As Exception
+                    Fiskalna_MbyllPortin(fiscalEcr)
                     a_U_Shtyp_Fiskalna = False
                     If _gjuha() = "mk" Then
                         MsgBox("Има Проблеми со Фискалниот Принтер, Ве молиме Проверете", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!!")
