@@ -719,15 +719,18 @@ Public Class PosTests
         Assert.Contains("OpenReceipt data=1,0001,1,R", lg)
         Assert.Contains("Sell data=КАФЕ\tC50*1", lg)
         Assert.Equal(-50.0, CDbl(Q("SELECT SUM(Mat_Stavki_Out_Kasa_IznosSoDDV) FROM mat_stavki_out_kasa WHERE Mat_Stavki_Out_Kasa_Storno = 1")))
-        ' a card storno on the PF-55 (3) and the FP-700 (6) pays by card, as their card receipts do
+        ' a card storno on printer types 3 and 6 pays by card, as their card receipts do
         For Each tip In {3, 6}
             Postavi("Fiskalna_tip", tip)
             File.Delete(log)
-            Vnesi(f, 1, "000011")
+            Vnesi(f, 1, "000020")
+            Vnesi(f, 14, "10")
             Odgovori("POS_Storno_Zgjidh") = Sub(d) Klik(d, "b_kart")
             Klik(f, "btn_F10")
             Assert.Contains(If(tip = 3, "Total data=1\t\t", "Total data=\n\tD"), File.ReadAllText(log))
         Next
+        ' the last, type 6, carries the line's discount, as its receipt does
+        Assert.Contains("+40*1,-10", File.ReadAllText(log))
         Postavi("Fiskalna_tip", 1)
         ' a storno whose line cannot be saved (the database gone) stops there and keeps the line on the grid
         Vnesi(f, 1, "000020")

@@ -326,12 +326,16 @@ Partial Public Class Pos_Shitje
                         Else
                             artikal_3 = Nothing
                         End If
+                        ' Column 14 is appended negated after a comma, as on this model's
+                        ' receipt; a zero leaves the part out.
+                        Dim rabat_str As String = Nothing
+                        If rabat1 <> 0 Then rabat_str = "," & Funkcionet_Perbashketa.NUmDec2(rabat1 * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
                         If artikal_2.Length >= 23 Then
                             Dim artikal_5 As String = artikal_2.Substring(0, 23)
                             Dim artikal_4 As String = artikal_2.Substring(23, artikal_2.Length - 23)
-                            fiscalEcr.WriteCommand(&H31, artikal_5 & Chr(10) & artikal_4 & Chr(9) & artikal_3 & FiskallTP & "+" & Funkcionet_Perbashketa.NUmDec2(ddv, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kolicina, 3))
+                            fiscalEcr.WriteCommand(&H31, artikal_5 & Chr(10) & artikal_4 & Chr(9) & artikal_3 & FiskallTP & "+" & Funkcionet_Perbashketa.NUmDec2(ddv, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kolicina, 3) & rabat_str)
                         Else
-                            fiscalEcr.WriteCommand(&H31, artikal_2 & Chr(10) & Chr(9) & artikal_3 & FiskallTP & "+" & Funkcionet_Perbashketa.NUmDec2(ddv, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kolicina, 3))
+                            fiscalEcr.WriteCommand(&H31, artikal_2 & Chr(10) & Chr(9) & artikal_3 & FiskallTP & "+" & Funkcionet_Perbashketa.NUmDec2(ddv, 2) & "*" & Funkcionet_Perbashketa.NUmDec2(kolicina, 3) & rabat_str)
                         End If
                     Next
                     fiscalEcr.WriteCommand(&H33, "11")

@@ -442,14 +442,20 @@ Partial Public Class Pos_Shitje
                                 s1 = Nothing
                             End If
 
+                            ' Column 14 is appended negated after a comma, as on this model's
+                            ' receipt; a zero leaves the part out.
+                            If sasiaFisk <> 0 Then
+                                s4 = "," & NUmDec2(sasiaFisk * -1, 2).ToString(System.Globalization.CultureInfo.InvariantCulture)
+                            Else
+                                s4 = Nothing
+                            End If
+
                             If sta.Length >= 23 Then
                                 s2 = sta.Substring(0, 23)
                                 s3 = sta.Substring(23, sta.Length - 23)
-                                ' Unlike the other models, no column-14 value is appended and
-                                ' nothing is negated here.
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, s2 & vbLf & s3 & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & s4)
                             Else
-                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture))
+                                myEcr.WriteCommand(Accent.Ecr.EcrCommands.Sale, sta & vbLf & vbTab & s1 & back & "+" & NUmDec2(cenaBezDDV, 2).ToString(System.Globalization.CultureInfo.InvariantCulture) & "*" & NUmDec2(kolicTxt, 3).ToString(System.Globalization.CultureInfo.InvariantCulture) & s4)
                             End If
                         End If
                     Next
