@@ -991,6 +991,44 @@ Public Class StockJobsTests
         Assert.Equal(prices(0) * 10, CDbl(Scalar(conn, "SELECT Mat_ST_IN_KIznosBezDDV FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")), 3)
     End Sub
 
+    ' The incoming goods calculation, a line's amount without VAT typed (column 11) under a 10 % discount: the amount comes out less the
+    ' discount (90 of 100), and the amount with VAT is that plus the line's VAT (106.2; it was the typed 100 with VAT, 118, beside a VAT
+    ' of 16.2 from the discounted price), and is saved so.
+    <Fact>
+    Public Sub A_calculation_line_whose_amount_is_typed_under_a_discount_keeps_its_amount_with_VAT_to_the_net_amount_and_its_VAT()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO konplan_anal (Anal_konto, Anal_Emri) VALUES ('220001', 'Добавувач 1'), ('663100', 'Продавница 1')")
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, '18', 18)")
+        Exec(conn, "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV, Art_Cmimi_Furnizues) VALUES ('4000000000011', '000011', 'Сок', 'ком', 1, 100, 118, 50)")
+        Dim settings = CType(Program.GetType("Jalvelix.My.MySettings").GetProperty("Default", Any).GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim firma = settings("Firma_EdbMK")
+        Dim boxes As New List(Of String)
+        Dim line As New List(Of Double)
+        Try
+            settings("Firma_EdbMK") = "1"
+            OnUi(Sub()
+                     Upgrade()
+                     Dim f = Make("MatEX_PLT_Stavki")
+                     For Each kv In {({"Par_llojFormulari", "PLT"}), ({"Par_llojforme", "Insert"}), ({"Par_TipDok", "663001"}), ({"Par_Pr1", "663100"}), ({"Par_dobavuvac", "220001"}), ({"Par_FakturaBr", "F-94"}), ({"Par_OldFid", ""})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Par_Datanal", Now.Date)
+                     SetM(f, "Par_DatumPLateno", Now.Date)
+                     SetM(f, "Par_DobDDV", 1)
+                     f.Show()
+                     TypeLines(f, {({"11", 4})})
+                     EditCell(f, 7, 0, 10)
+                     EditCell(f, 11, 0, 100)
+                     line.AddRange({11, 12, 14}.Select(Function(c) CDbl(Grid(f).Item(c, 0).Value)))
+                     Click(f, "Btn_Snimi")
+                 End Sub, boxes)
+        Finally
+            settings("Firma_EdbMK") = firma
+        End Try
+        Assert.Equal({90.0, 106.2, 16.2}, line.ToArray())
+        Assert.Equal("90.00 / 106.20", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KIznosBezDDV, 2), ' / ', ROUND(Mat_ST_IN_KIznosSoDDV, 2)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+    End Sub
+
     ''' <summary>The items window of an incoming invoice (000001) at the 663100 shop from supplier 220001, set up as
     ''' Mat_VlezniFakt_Par's "insert" sets it up (the KNIG edition's calculation, Mat_Kalkulacija), or its "update" for the saved
     ''' invoice of that FID, and shown.</summary>

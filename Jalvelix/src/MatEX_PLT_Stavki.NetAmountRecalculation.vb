@@ -13,8 +13,8 @@ Partial Public Class MatEX_PLT_Stavki
 
     ''' <summary>
     ''' Recalculates one grid row from quantity (cell 4), discount percent (7), amount without VAT
-    ''' (11) and VAT rate (15), then writes cells 4 to 14 and 16 to 22. Firma_EdbMK values other
-    ''' than 0 and 1 leave the row unchanged.
+    ''' before the discount (11) and VAT rate (15), then writes cells 4 to 14 and 16 to 22.
+    ''' Firma_EdbMK values other than 0 and 1 leave the row unchanged.
     ''' </summary>
     Sub Matematika_DDVMK_11(ByVal Row As Integer)
         Select Case My.Settings.Firma_EdbMK
@@ -47,9 +47,11 @@ Partial Public Class MatEX_PLT_Stavki
                         ' price 25, with VAT 29.5, discount 2.5, net unit 22.5, with VAT 26.55.
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_Iznos_BezDDV = M_Iznos_BezDDV - M_Rabatden * M_kolicina
                         M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * M_Stapka_DDV / 100 + M_Edin_Cena_Bez_DDV
-                        ' The total with VAT is built from cell 11 before discount, while input
-                        ' VAT below is built from the discounted unit price.
+                        ' Cell 11 is written back less the discount (100 less 4 * 2.5 = 90), so
+                        ' the total with VAT and the input VAT below both rest on the
+                        ' discounted price.
                         M_Iznos_So_DDV = M_Iznos_BezDDV * ((M_Stapka_DDV / 100) + 1)
                         M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * M_Stapka_DDV / 100
                         M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
@@ -116,6 +118,7 @@ Partial Public Class MatEX_PLT_Stavki
                         M_Cena_SO_DDV = M_cena_bez_DDV * ((M_Stapka_DDV / 100) + 1)
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_Iznos_BezDDV = M_Iznos_BezDDV - M_Rabatden * M_kolicina
                         M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * M_Stapka_DDV / 100 + M_Edin_Cena_Bez_DDV
                         M_Iznos_So_DDV = M_Iznos_BezDDV * ((M_Stapka_DDV / 100) + 1)
                         M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * M_Stapka_DDV / 100
@@ -205,6 +208,7 @@ Partial Public Class MatEX_PLT_Stavki
 
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_Iznos_BezDDV = M_Iznos_BezDDV - M_Rabatden * M_kolicina
                         If Opt_DobDDV.Value = 0 Then
                             M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                         Else
@@ -284,6 +288,7 @@ Partial Public Class MatEX_PLT_Stavki
 
                         M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                         M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
+                        M_Iznos_BezDDV = M_Iznos_BezDDV - M_Rabatden * M_kolicina
                         If Opt_DobDDV.Value = 0 Then
                             M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV
                         Else
