@@ -1925,8 +1925,9 @@ Public Class SalesTests
     ' Online transfer (RB143): a transfer of two lines from the list's unit to the receiving
     ' unit, started from the list's New button, is refused with the code's message while a cell holds
     ' no number (NaN); saved, it issues the goods from the sending unit, receives them into the other
-    ' and the sending unit's list shows it with its total. A third line whose price is no number stops the
-    ' save there with its message, so no trade book entries are booked for the lines that were not all
+    ' and the sending unit's list shows it with its total. A third line whose margin is no number stops the
+    ' save there with its message, after its outgoing line was written: that line is removed again (it stayed
+    ' without its incoming one), and no trade book entries are booked for the lines that were not all
     ' saved (they were, with the full total). With VAT and prices kept per unit, an article
     ' that the sending unit keeps no price for comes in at its retail price, net in column 5 and gross in 6.
     <Fact>
@@ -1968,7 +1969,7 @@ Public Class SalesTests
                                                         f.DG.Item(12, r).Value = 118.0 * (r + 2)
                                                         f.DG.Item(15, r).Value = 18.0
                                                     Next
-                                                    f.DG.Item(5, 2).Value = "x"
+                                                    f.DG.Item(16, 2).Value = "x"
                                                     f.DG.Item(8, 1).Value = Double.NaN
                                                     f.Btn_Snimi.PerformClick()
                                                     f.DG.Item(8, 1).Value = 0

@@ -402,5 +402,24 @@ Partial Public Class MatEX_PLT_Stavki
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Removes the outgoing line last written under this FID and row number, the half of a row
+    ''' whose incoming line could not be written after it.
+    ''' </summary>
+    Sub Delete_Stavka_Out(ByVal fid As String, ByVal rbr As Integer)
+        Try
+            Using conn As New MySqlConnection(My.Settings.DBConnStr)
+            Using cmd As New MySqlCommand("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_FID = @fid AND Mat_Stavki_Out_Rbr = @rbr ORDER BY Mat_Stavki_Out_ID DESC LIMIT 1", conn)
+                cmd.Parameters.AddWithValue("@fid", fid)
+                cmd.Parameters.AddWithValue("@rbr", rbr)
+                conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            End Using
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        End Try
+    End Sub
+
     
 End Class

@@ -34,17 +34,20 @@ Partial Public Class MatEX_PLT_Stavki
                                 Else
                                     ' A failing row (either insert) shows its message and ends
                                     ' the save there: the rows after it and the book entries
-                                    ' below are not written. Rows saved before it stay, and a
-                                    ' row whose outgoing line was written before its incoming
-                                    ' one failed stays half saved, as nothing here undoes them.
+                                    ' below are not written. Rows saved before it stay; a row
+                                    ' whose outgoing line was written before its incoming one
+                                    ' failed has that outgoing line removed again.
+                                    Dim izlez_Zapishan As Boolean = False
                                     Try
                                         ' Cells 5 and 9 are also passed grossed up by the VAT rate
                                         ' in cell 15. For example, 100 at 18 gives (18 / 100 + 1)
                                         ' * 100 = 118.
                                         Insert_Incizo_Stavki_OUT(txt_PR1_konto.Text, txt_Dob_Konto.Text, Par_TipDok, cmb_Data.Value, txt_Rok.Value, cmb_Data.Value, txt_Br_Kalk.Value, txt_Faktura_BR.Text, 0, DG.Rows(i).Cells(0).Value, DG.Rows(i).Cells(1).Value, DG.Rows(i).Cells(2).Value, DG.Rows(i).Cells(3).Value, DG.Rows(i).Cells(4).Value, DG.Rows(i).Cells(5).Value, (DG.Rows(i).Cells(15).Value / 100 + 1) * DG.Rows(i).Cells(5).Value, 0, 0, DG.Rows(i).Cells(9).Value, (DG.Rows(i).Cells(15).Value / 100 + 1) * DG.Rows(i).Cells(9).Value, DG.Rows(i).Cells(11).Value, DG.Rows(i).Cells(12).Value, DG.Rows(i).Cells(14).Value, 0, DG.Rows(i).Cells(15).Value, NewFID, My.Settings.App_user_id, Now, Dita_Tani, "", "")
+                                        izlez_Zapishan = True
                                         Insert_Incizo_Stavki(txt_Dob_Konto.Text, llogaria_Kontablin, Opis, txt_Br_Kalk.Value, Par_TipDok, txt_PR1_konto.Text, txt_Faktura_BR.Text, Kthe_Osnovica_IN(5), Kthe_Osnovica_IN(18), 0, cmb_Data.Value, DG.Rows(i).Cells(0).Value, DG.Rows(i).Cells(1).Value, DG.Rows(i).Cells(3).Value, DG.Rows(i).Cells(4).Value, DG.Rows(i).Cells(5).Value, DG.Rows(i).Cells(6).Value, DG.Rows(i).Cells(7).Value, DG.Rows(i).Cells(8).Value, DG.Rows(i).Cells(9).Value, DG.Rows(i).Cells(10).Value, DG.Rows(i).Cells(11).Value, DG.Rows(i).Cells(12).Value, DG.Rows(i).Cells(13).Value, DG.Rows(i).Cells(14).Value, DG.Rows(i).Cells(15).Value, DG.Rows(i).Cells(16).Value, DG.Rows(i).Cells(17).Value, DG.Rows(i).Cells(18).Value, DG.Rows(i).Cells(19).Value, DG.Rows(i).Cells(20).Value, DG.Rows(i).Cells(21).Value, DG.Rows(i).Cells(22).Value, NewFID, "V"c, My.Settings.App_user_id, Now, FK, F_Cash, txt_Rok.Value, Dita_Tani, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG.Rows(i).Cells(2).Value, ""), NotNull(DG.Rows(i).Cells(37).Value, 0), NotNull(DG.Rows(i).Cells(40).Value, 0), NotNull(DG.Rows(i).Cells(41).Value, 0), NotNull(Of Integer)(_Klinet_ID, 0), txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                     Catch ex As Exception
                                         MsgBox(ex.ToString)
+                                        If izlez_Zapishan Then Delete_Stavka_Out(NewFID, DG.Rows(i).Cells(0).Value)
                                         Exit Sub
                                     End Try
                                 End If
@@ -104,11 +107,14 @@ Partial Public Class MatEX_PLT_Stavki
                             If IsNumeric(DG.Rows(i).Cells(0).Value) = True Then
                                 If DG.Rows(i).Cells(1).Value = Nothing Then
                                 Else
+                                    Dim izlez_Zapishan As Boolean = False
                                     Try
                                         Insert_Incizo_Stavki_OUT(txt_PR1_konto.Text, txt_Dob_Konto.Text, Par_TipDok, cmb_Data.Value, txt_Rok.Value, cmb_Data.Value, txt_Br_Kalk.Value, txt_Faktura_BR.Text, 0, DG.Rows(i).Cells(0).Value, DG.Rows(i).Cells(1).Value, DG.Rows(i).Cells(2).Value, DG.Rows(i).Cells(3).Value, DG.Rows(i).Cells(4).Value, DG.Rows(i).Cells(5).Value, (DG.Rows(i).Cells(15).Value / 100 + 1) * DG.Rows(i).Cells(5).Value, 0, 0, DG.Rows(i).Cells(9).Value, (DG.Rows(i).Cells(15).Value / 100 + 1) * DG.Rows(i).Cells(9).Value, DG.Rows(i).Cells(11).Value, DG.Rows(i).Cells(12).Value, DG.Rows(i).Cells(14).Value, 0, DG.Rows(i).Cells(15).Value, NewFID, My.Settings.App_user_id, Now, Dita_Tani, "", "")
+                                        izlez_Zapishan = True
                                         Insert_Incizo_Stavki(txt_Dob_Konto.Text, llogaria_Kontablin, Opis, txt_Br_Kalk.Value, Par_TipDok, txt_PR1_konto.Text, txt_Faktura_BR.Text, Kthe_Osnovica_IN(5), Kthe_Osnovica_IN(18), 0, cmb_Data.Value, DG.Rows(i).Cells(0).Value, DG.Rows(i).Cells(1).Value, DG.Rows(i).Cells(3).Value, DG.Rows(i).Cells(4).Value, DG.Rows(i).Cells(5).Value, DG.Rows(i).Cells(6).Value, DG.Rows(i).Cells(7).Value, DG.Rows(i).Cells(8).Value, DG.Rows(i).Cells(9).Value, DG.Rows(i).Cells(10).Value, DG.Rows(i).Cells(11).Value, DG.Rows(i).Cells(12).Value, DG.Rows(i).Cells(13).Value, DG.Rows(i).Cells(14).Value, DG.Rows(i).Cells(15).Value, DG.Rows(i).Cells(16).Value, DG.Rows(i).Cells(17).Value, DG.Rows(i).Cells(18).Value, DG.Rows(i).Cells(19).Value, DG.Rows(i).Cells(20).Value, DG.Rows(i).Cells(21).Value, DG.Rows(i).Cells(22).Value, NewFID, "V"c, My.Settings.App_user_id, Now, FK, F_Cash, txt_Rok.Value, Dita_Tani, plateno_Opt_Box.Value, Opt_DobDDV.Value, NotNull(DG.Rows(i).Cells(2).Value, ""), NotNull(DG.Rows(i).Cells(37).Value, 0), NotNull(DG.Rows(i).Cells(40).Value, 0), NotNull(DG.Rows(i).Cells(41).Value, 0), NotNull(Of Integer)(_Klinet_ID, 0), txt_gjithsejt_harxhime.Value, Par_DatumPLateno, Par_T_DDV5, Par_T_DDV10, Par_T_DDV18)
                                     Catch ex As Exception
                                         MsgBox(ex.ToString)
+                                        If izlez_Zapishan Then Delete_Stavka_Out(NewFID, DG.Rows(i).Cells(0).Value)
                                         Exit Sub
                                     End Try
                                 End If
