@@ -1930,11 +1930,13 @@ Public Class SalesTests
     ' without its incoming one), and no trade book entries are booked for the lines that were not all
     ' saved (they were, with the full total). With VAT and prices kept per unit, an article
     ' that the sending unit keeps no price for comes in at its retail price, net in column 5 and gross in 6.
+    ' A sending or receiving unit whose account is none of the five that the line recalculation knows keeps
+    ' each line's own columns of that side.
     <Fact>
     Public Sub OnlineTransferIssuesAndReceivesTheGoods()
         Dim prima = "6639" & New Random().Next(10, 99)
         Sql("INSERT INTO njesia_pune (NjesiaPune_Konto, NjesiaPune_Emri) VALUES (@p0, 'SalesOE')", prima)
-        Dim ceni As Double() = Nothing
+        Dim ceni As Double() = Nothing, prodazni As New List(Of Double)
         Try
             Sql("INSERT IGNORE INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (9901, 'SalesTest 18', 18)")
             Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia, Art_Tatim_ID, Art_Cmimi_Pakic, Art_Cmimi_Pakic_DDV) VALUES ('993444', '993444', 'Sales prenos OE', 'KOM', 9901, 100, 118)")
@@ -2000,8 +2002,30 @@ Public Class SalesTests
                      p.Close()
                      Jalvelix.My.Settings.Firma_EdbMK = edbMK
                      Jalvelix.My.Settings.Prg_Cena_Org_ED = cenaOE
+                     For Each par In {({"663000", "351000"}), ({"351000", prima})}
+                         Dim q As New Jalvelix.MatEX_PLT_Stavki With {.Par_llojFormulari = "ONLINEprenos", .Par_llojforme = "Insert", .Par_TipDok = "663444", .Par_dobavuvac = par(1), .Par_Pr1 = par(0), .Par_Datanal = Now, .Par_FakturaBr = ""}
+                         q.Show()
+                         q.DG.Rows.Clear()
+                         For r = 0 To 1
+                             q.DG.Rows.Add()
+                             For c = 0 To q.DG.Columns.Count - 1 : q.DG.Item(c, r).Value = 0 : Next
+                             q.DG.Item(4, r).Value = 2
+                             q.DG.Item(5, r).Value = 100.0
+                             q.DG.Item(11, r).Value = 150.0 * (r + 1)
+                             q.DG.Item(18, r).Value = 120.0 * (r + 1)
+                             q.Matematika_DDVMK_4_5_7(r)
+                         Next
+                         q.DG.Item(18, 0).Value = 150.0
+                         q.Matematika_DDVMK_18(0)
+                         prodazni.AddRange({18, 11}.SelectMany(Function(c) {CDbl(q.DG.Item(c, 0).Value), CDbl(q.DG.Item(c, 1).Value)}))
+                         q.Close()
+                     Next
                  End Sub)
             Assert.Equal({100.0, 118.0}, ceni)
+            ' a receiving unit whose account is none of the five the recalculation knows: each line keeps its own sale price,
+            ' also one typed (150), while its cost columns follow its quantity; a sending unit of such an account: each line
+            ' keeps its own cost columns (they got those of the line computed before, or 0 in a window just opened)
+            Assert.Equal({150.0, 240.0, 200.0, 200.0, 150.0, 0.0, 150.0, 300.0}, prodazni.ToArray())
             Assert.Contains(msgs, Function(m) m.Contains("Проверете ги внесените податоците"))
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '663444' AND Mat_Stavki_Out_ProdMesto = '663000' AND Mat_Stavki_Out_Kupuvac = @p0", prima)))
             Assert.Equal(5.0, CDbl(Scalar("SELECT SUM(Mat_ST_IN_Kol) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663444' AND Mat_ST_IN_Pr1 = @p0", prima)))

@@ -349,11 +349,12 @@ Partial Public Class MatEX_PLT_Stavki
             Catch ex As Exception
 
             End Try
+        Else
+            ' A prefix matching none of the five leaves the row as it stands.
+            Exit Sub
         End If
 
-        ' Runs for every prefix, including one matching none of the five above. In that case cells
-        ' 16 to 22 get the values left from the previous call, and only cost and quantity are
-        ' refreshed. NUmDec2 gets 3 here, not the 4 used in Matematika_DDVMK_16.
+        ' NUmDec2 gets 3 here, not the 4 used in Matematika_DDVMK_16.
         DG.Rows(row).Cells(16).Value = NUmDec2(M_Marza_Pos, 3)
         DG.Rows(row).Cells(17).Value = NUmDec2(M_Marza_Den, 3)
         DG.Rows(row).Cells(18).Value = NUmDec2(M_ProdCenaBezDDV, 3)
@@ -361,7 +362,7 @@ Partial Public Class MatEX_PLT_Stavki
         DG.Rows(row).Cells(20).Value = NUmDec2(M_Prod_IznosSoDDV, 3)
         DG.Rows(row).Cells(21).Value = NUmDec2(M_DDVEdinCena_Izlez, 3)
         DG.Rows(row).Cells(22).Value = NUmDec2(M_DDV_Iznos_Izlez, 3)
-        ' Cleared on every call, whichever branch ran.
+        ' Cleared on every call whose prefix matched, whichever branch ran.
         DG.Rows(row).Cells(37).Value = 0
     End Sub
 

@@ -82,9 +82,9 @@ Partial Public Class MatEX_PLT_Stavki
         ' outside any Try, so the exception reaches the caller and the row is not updated.
         konto_Pri = txt_PR1_konto.Text.Substring(0, 3)
         konto_Dob = txt_Dob_Konto.Text.Substring(0, 3)
-        ' Read before the branches so the target stage still has the quantity when the source
-        ' prefix matches none of the five accounts. In that case the cost fields are not assigned
-        ' in this call before they are written back.
+        ' Read before the branches, as the quantity is written back whatever the source prefix. A
+        ' stage whose prefix matches none of the five accounts keeps the row's own cells for its
+        ' fields, so nothing of a row computed earlier is written into this one.
         M_kolicina = DG(4, row).Value
         If konto_Pri = "663" Then
             Try
@@ -313,6 +313,18 @@ Partial Public Class MatEX_PLT_Stavki
             Catch ex As Exception
                 Exit Sub
             End Try
+        Else
+            M_cena_bez_DDV = NotNUmber(DG(5, row).Value, 0)
+            M_Cena_SO_DDV = NotNUmber(DG(6, row).Value, 0)
+            M_Rabatposto = NotNUmber(DG(7, row).Value, 0)
+            M_Rabatden = NotNUmber(DG(8, row).Value, 0)
+            M_Edin_Cena_Bez_DDV = NotNUmber(DG(9, row).Value, 0)
+            M_edin_cena_So_DDV = NotNUmber(DG(10, row).Value, 0)
+            M_Iznos_BezDDV = NotNUmber(DG(11, row).Value, 0)
+            M_Iznos_So_DDV = NotNUmber(DG(12, row).Value, 0)
+            M_DDV_Ed_Cena_Vlezen = NotNUmber(DG(13, row).Value, 0)
+            M_DDV_Iznos_Vlezen = NotNUmber(DG(14, row).Value, 0)
+            M_Troshok = NotNUmber(DG(37, row).Value, 0)
         End If
         '------------------END-------------------------
         '=========================================================================================
@@ -406,6 +418,14 @@ Partial Public Class MatEX_PLT_Stavki
             Catch ex As Exception
 
             End Try
+        Else
+            M_Marza_Pos = NotNUmber(DG(16, row).Value, 0)
+            M_Marza_Den = NotNUmber(DG(17, row).Value, 0)
+            M_ProdCenaBezDDV = NotNUmber(DG(18, row).Value, 0)
+            M_Prod_CenaSODDV = NotNUmber(DG(19, row).Value, 0)
+            M_Prod_IznosSoDDV = NotNUmber(DG(20, row).Value, 0)
+            M_DDVEdinCena_Izlez = NotNUmber(DG(21, row).Value, 0)
+            M_DDV_Iznos_Izlez = NotNUmber(DG(22, row).Value, 0)
         End If
         ' Every computed field is written back through NUmDec2 with 3, including quantity and
         ' cost, which were read from these same cells.
