@@ -993,7 +993,7 @@ Public Class StockJobsTests
 
     ' The incoming goods calculation, a line's amount without VAT typed (column 11) under a 10 % discount: the amount comes out less the
     ' discount (90 of 100), and the amount with VAT is that plus the line's VAT (106.2; it was the typed 100 with VAT, 118, beside a VAT
-    ' of 16.2 from the discounted price), and is saved so.
+    ' of 16.2 from the discounted price), and is saved so. The same for an amount with VAT typed (column 12, 472 gives 424.8; it stayed).
     <Fact>
     Public Sub A_calculation_line_whose_amount_is_typed_under_a_discount_keeps_its_amount_with_VAT_to_the_net_amount_and_its_VAT()
         Dim conn = NewDatabase()
@@ -1016,17 +1016,19 @@ Public Class StockJobsTests
                      SetM(f, "Par_DatumPLateno", Now.Date)
                      SetM(f, "Par_DobDDV", 1)
                      f.Show()
-                     TypeLines(f, {({"11", 4})})
+                     TypeLines(f, {({"11", 4}), ({"11", 4})})
                      EditCell(f, 7, 0, 10)
                      EditCell(f, 11, 0, 100)
-                     line.AddRange({11, 12, 14}.Select(Function(c) CDbl(Grid(f).Item(c, 0).Value)))
+                     EditCell(f, 7, 1, 10)
+                     EditCell(f, 12, 1, 472)
+                     line.AddRange({0, 1}.SelectMany(Function(r) {11, 12, 14}.Select(Function(c) CDbl(Grid(f).Item(c, r).Value))))
                      Click(f, "Btn_Snimi")
                  End Sub, boxes)
         Finally
             settings("Firma_EdbMK") = firma
         End Try
-        Assert.Equal({90.0, 106.2, 16.2}, line.ToArray())
-        Assert.Equal("90.00 / 106.20", CStr(Scalar(conn, "SELECT CONCAT(ROUND(Mat_ST_IN_KIznosBezDDV, 2), ' / ', ROUND(Mat_ST_IN_KIznosSoDDV, 2)) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
+        Assert.Equal({90.0, 106.2, 16.2, 360.0, 424.8, 64.8}, line.ToArray())
+        Assert.Equal("90.00 / 106.20, 360.00 / 424.80", CStr(Scalar(conn, "SELECT GROUP_CONCAT(CONCAT(ROUND(Mat_ST_IN_KIznosBezDDV, 2), ' / ', ROUND(Mat_ST_IN_KIznosSoDDV, 2)) ORDER BY Mat_ST_IN_Rbr SEPARATOR ', ') FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '663001'")))
     End Sub
 
     ''' <summary>The items window of an incoming invoice (000001) at the 663100 shop from supplier 220001, set up as

@@ -4,9 +4,9 @@ Partial Public Class MatEX_PLT_Stavki
 
     ''' <summary>
     ''' Recalculates the grid row at index Row from three inputs: quantity (cell 4), discount
-    ''' percent (cell 7) and the supplier line amount (cell 12). The VAT rate comes from cell 15.
-    ''' Everything else in cells 5 to 22 is derived and overwritten. If Firma_EdbMK is neither 0 nor
-    ''' 1, nothing happens.
+    ''' percent (cell 7) and the supplier line amount before the discount (cell 12). The VAT rate
+    ''' comes from cell 15. Everything else in cells 5 to 22, and cell 12 less the discount, is
+    ''' derived and overwritten. If Firma_EdbMK is neither 0 nor 1, nothing happens.
     ''' </summary>
     Public Overloads Sub Matematika_DDVMK_12(ByVal Row As Integer)
         Select Case My.Settings.Firma_EdbMK
@@ -40,12 +40,13 @@ Partial Public Class MatEX_PLT_Stavki
                             M_Cena_SO_DDV = M_cena_bez_DDV * (M_Stapka_DDV / 100 + 1)
                             ' The discount is taken off the net price, not the gross. Example: 5
                             ' percent of 100 is 5, so the net unit price is 95, the gross is
-                            ' 112.1, the line net is 950 and the input VAT is 17.1 per unit and
-                            ' 171 per line.
+                            ' 112.1, the line net is 950, the line amount 1121 and the input VAT
+                            ' is 17.1 per unit and 171 per line.
                             M_Rabatden = M_cena_bez_DDV * M_Rabatposto / 100
                             M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
                             M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
+                            M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
                             M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
                             M_Prod_IznosSoDDV = M_Prod_CenaSODDV * M_kolicina
@@ -61,10 +62,10 @@ Partial Public Class MatEX_PLT_Stavki
                             ' discount makes the divisor 0 and the result Infinity or NaN.
                             M_Marza_Pos = ((100 * M_ProdCenaBezDDV - 100 * M_Edin_Cena_Bez_DDV) / M_Edin_Cena_Bez_DDV)
 
-                            ' The inputs in cells 4, 7 and 12 are written back rounded to four
-                            ' places. A second recalculation of the same row then starts from the
-                            ' rounded values. Cell 15 is not written. Cells 30 and 31 are only
-                            ' copied into 18 and 19.
+                            ' The inputs in cells 4 and 7 are written back rounded to four
+                            ' places, cell 12 less the discount. A second recalculation of the
+                            ' same row then starts from the rounded values. Cell 15 is not
+                            ' written. Cells 30 and 31 are only copied into 18 and 19.
                             DG.Rows(Row).Cells(4).Value = NUmDec2(M_kolicina, 4)
                             DG.Rows(Row).Cells(5).Value = NUmDec2(M_cena_bez_DDV, 4)
                             DG.Rows(Row).Cells(6).Value = NUmDec2(M_Cena_SO_DDV, 4)
@@ -124,6 +125,7 @@ Partial Public Class MatEX_PLT_Stavki
                             M_Edin_Cena_Bez_DDV = M_cena_bez_DDV - M_Rabatden
                             M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
+                            M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             M_DDV_Ed_Cena_Vlezen = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100)
                             M_DDV_Iznos_Vlezen = M_DDV_Ed_Cena_Vlezen * M_kolicina
 
@@ -235,6 +237,7 @@ Partial Public Class MatEX_PLT_Stavki
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             End If
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
+                            M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             If Opt_DobDDV.Value = 0 Then
                                 ' With no supplier VAT, cells 13 and 14 are 0, but the selling
                                 ' side still uses cells 30 and 31 unchanged.
@@ -322,6 +325,7 @@ Partial Public Class MatEX_PLT_Stavki
                                 M_edin_cena_So_DDV = M_Edin_Cena_Bez_DDV * (M_Stapka_DDV / 100 + 1)
                             End If
                             M_Iznos_BezDDV = M_Edin_Cena_Bez_DDV * M_kolicina
+                            M_Iznos_So_DDV = M_edin_cena_So_DDV * M_kolicina
                             If Opt_DobDDV.Value = 0 Then
                                 M_DDV_Ed_Cena_Vlezen = 0
                             Else
