@@ -90,6 +90,8 @@ Public Class DatabaseTests
                     Call New MySqlScript(c, File.ReadAllText(SchemaFile("company.sql"))).Execute()
                     Exec(c, "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Edit, User_OE, User_Pass) VALUES ('Ana', 'Test', 7, 1, '663001', '4321')")
                     Exec(c, "UPDATE firma SET Firma_Emri = 'Proba', Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1")
+                    ' a document type the user added before the upgrade
+                    Exec(c, "CREATE TABLE llojdokumenti (Dok_Sifra varchar(6) NOT NULL PRIMARY KEY, Dok_Emri varchar(50), Dok_Pershkrim varchar(150), Dok_Delete tinyint DEFAULT 0); INSERT INTO llojdokumenti VALUES ('000150', 'Требување', '', 0)")
                 End Using
                 Directory.CreateDirectory(dir)
                 Jalvelix.My.Settings.Reset()
@@ -122,6 +124,8 @@ Public Class DatabaseTests
                 Using c As New MySqlConnection(Server & ";database=" & db)
                     c.Open()
                     Assert.Equal(1L, CLng(New MySqlCommand("SELECT COUNT(*) FROM information_schema.tables WHERE table_schema = DATABASE() AND table_name = 'cmd_setting'", c).ExecuteScalar()))
+                    ' the user's document type stays beside the program's
+                    Assert.Equal("000150,663550", CStr(New MySqlCommand("SELECT GROUP_CONCAT(Dok_Sifra ORDER BY Dok_Sifra) FROM llojdokumenti WHERE Dok_Sifra IN ('000150', '663550')", c).ExecuteScalar()))
                 End Using
 
                 ' The statements that failed on the program's account while it ran (warnings left aside). The upgrade
