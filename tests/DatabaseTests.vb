@@ -72,7 +72,7 @@ Public Class DatabaseTests
     Public Sub Login_upgrade_and_lexodb_run_against_the_schema()
         Dim db = "dbt_" & Guid.NewGuid().ToString("N").Substring(0, 12)
         Dim account = db
-        Dim logFile As String
+        Dim logFile As String, sqlMode As String = Nothing
         Dim dir = Path.Combine(Path.GetTempPath(), db)
         Using admin As New MySqlConnection(Server)
             admin.Open()
@@ -90,9 +90,13 @@ Public Class DatabaseTests
                     Call New MySqlScript(c, File.ReadAllText(SchemaFile("company.sql"))).Execute()
                     Exec(c, "INSERT INTO prg_user (User_Emri, User_Mbiemri, User_Level, User_Edit, User_OE, User_Pass) VALUES ('Ana', 'Test', 7, 1, '663001', '4321')")
                     Exec(c, "UPDATE firma SET Firma_Emri = 'Proba', Firma_Memo_Fakt_cm = 4.5 WHERE Firma_ID = 1")
-                    ' a document type the user added before the upgrade
+                    ' a document type the user added before the upgrade, and a turnover row without its client's id
                     Exec(c, "CREATE TABLE llojdokumenti (Dok_Sifra varchar(6) NOT NULL PRIMARY KEY, Dok_Emri varchar(50), Dok_Pershkrim varchar(150), Dok_Delete tinyint DEFAULT 0); INSERT INTO llojdokumenti VALUES ('000150', 'Требување', '', 0)")
+                    Exec(c, "INSERT INTO klient (Klient_ID, Klient_Emri, Klient_Konto) VALUES (7, 'Купувач', '120007'); INSERT INTO mat_promet (MatProm_Klient) VALUES ('120007')")
                 End Using
+                ' the strict grouping that MySQL's default mode holds
+                sqlMode = CStr(New MySqlCommand("SELECT @@GLOBAL.sql_mode", admin).ExecuteScalar())
+                Exec(admin, "SET GLOBAL sql_mode = 'ONLY_FULL_GROUP_BY'")
                 Directory.CreateDirectory(dir)
                 Jalvelix.My.Settings.Reset()
                 Jalvelix.My.Settings.DBConnStr = conn
@@ -124,8 +128,9 @@ Public Class DatabaseTests
                 Using c As New MySqlConnection(Server & ";database=" & db)
                     c.Open()
                     Assert.Equal(1L, CLng(New MySqlCommand("SELECT COUNT(*) FROM information_schema.tables WHERE table_schema = DATABASE() AND table_name = 'cmd_setting'", c).ExecuteScalar()))
-                    ' the user's document type stays beside the program's
+                    ' the user's document type stays beside the program's, and the turnover row gets its client's id
                     Assert.Equal("000150,663550", CStr(New MySqlCommand("SELECT GROUP_CONCAT(Dok_Sifra ORDER BY Dok_Sifra) FROM llojdokumenti WHERE Dok_Sifra IN ('000150', '663550')", c).ExecuteScalar()))
+                    Assert.Equal(7, CInt(New MySqlCommand("SELECT MatProm_Klient_ID FROM mat_promet", c).ExecuteScalar()))
                 End Using
 
                 ' The statements that failed on the program's account while it ran (warnings left aside). The upgrade
@@ -144,6 +149,8 @@ Public Class DatabaseTests
                 End Using
                 Assert.True(failed.Count = 0, String.Join(vbLf, failed))
             Finally
+                If sqlMode IsNot Nothing Then Exec(admin, "SET GLOBAL sql_mode = '" & sqlMode & "'")
+                MySqlConnection.ClearAllPools()
                 Exec(admin, "DROP USER '" & account & "'@'%'")
                 Exec(admin, "DROP DATABASE `" & db & "`")
                 If Directory.Exists(dir) Then Directory.Delete(dir, True)

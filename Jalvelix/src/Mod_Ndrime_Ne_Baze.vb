@@ -501,7 +501,7 @@ Module Mod_Ndrime_Ne_Baze
 
         Dim dt As New DataTable, konto As String, Kli_ID_Konto As Integer, KliSub_ID As Integer
 
-        Dim sqlstr As String = "SELECT mat_promet.MatProm_Klient ,mat_promet.MatProm_Klient_ID FROM mat_promet GROUP BY mat_promet.MatProm_Klient"
+        Dim sqlstr As String = "SELECT mat_promet.MatProm_Klient ,MAX(mat_promet.MatProm_Klient_ID) FROM mat_promet GROUP BY mat_promet.MatProm_Klient"
 
         Try
             Dim conn As New MySqlConnection(My.Settings.DBConnStr), cmd As New MySqlCommand
