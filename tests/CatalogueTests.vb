@@ -701,6 +701,28 @@ Public Class CatalogueTests
         Assert.Empty(boxes)
     End Sub
 
+    ' The articles' list of one group (Mat_Kat_art): group 1 lists its own articles and not those of group 10, in the
+    ' list of articles without a normative and in the KON edition's list.
+    <Fact>
+    Public Sub The_article_list_of_a_group_leaves_out_groups_whose_number_begins_alike()
+        Dim conn = NewDatabase()
+        Exec(conn, "INSERT INTO llojtatimesh (Tatim_ID, Tatim_Emri, Tatim_Perqin) VALUES (1, 'ДДВ 18', 18); INSERT INTO artgrup (ArtGrup_ID, ArtGrup_Emri) VALUES (1, 'Обувки'), (10, 'Чанти');" &
+                   "INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Tatim_ID, Art_Grup_ID) VALUES ('5310001101001', '000001', 'Чевли', 1, 1), ('5310002101001', '000002', 'Чанта', 1, 10)")
+        Dim withoutNorm As String() = Nothing, kon As String() = Nothing
+        OnUi(Sub()
+                 Dim f = Make("Mat_Kat_art")
+                 f.Show()
+                 SetM(GetM(f, "cmb_Grupa"), "Value", 1)
+                 CallM(f, "mbush_Fillim_ProzivodBeznorm", "1", 0)
+                 withoutNorm = CType(GetM(f, "DG"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray()
+                 CallM(f, "mbush_Fillim_Kon_Komplet", "1")
+                 kon = CType(GetM(f, "DG2"), DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(8).Value)).ToArray()
+                 f.Close()
+             End Sub, New List(Of String), "mk-MK")
+        Assert.Equal({"000001"}, withoutNorm)
+        Assert.Equal({"000001"}, kon)
+    End Sub
+
     ' Deleting from the articles' list (Mat_Kat_art, Бриши): an article that no document uses goes; one that a
     ' receipt uses stays.
     <Fact>

@@ -284,7 +284,7 @@ Partial Public Class Mat_Kat_art
     End Sub
 
     ''' <summary>
-    ''' Fills DG2 for the clothing layout with articles whose group ID contains the combo value.
+    ''' Fills DG2 for the clothing layout with the articles of the combo's group (all with none chosen).
     ''' </summary>
     Sub mbush_Fillim_Kon_Komplet(ByVal Grupa As String)
         Try
@@ -301,14 +301,13 @@ Partial Public Class Mat_Kat_art
 
             cmd = New MySql.Data.MySqlClient.MySqlCommand
 
-            selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art WHERE Art_Grup_ID like CONCAT('%', @Grupa, '%') ;"
+            selsql = " SELECT art.Art_ID, art.Art_NrIntern, art.Art_Emri, art.Art_Cmimi_Pakic, art.Art_Cmimi_Pakic_DDV  FROM art WHERE Art_Grup_ID like IF(@Grupa = '', '%', @Grupa) ;"
 
             Try
             table.Clear()
             adapter = New MySqlDataAdapter(selsql, mysqlconn)
             ' The filter value comes from cmb_Grupa, not from the Grupa argument. Appending ""
-            ' turns Nothing into an empty string, which gives the pattern '%%' and returns every
-            ' article. A non-empty value is a partial match, so group 1 also matches 10 and 21.
+            ' turns Nothing into an empty string, which returns every article.
             adapter.SelectCommand.Parameters.AddWithValue("@Grupa", cmb_Grupa.Value & "")
             adapter.Fill(table)
             Finally

@@ -62,8 +62,8 @@ Partial Public Class Mat_Kat_art
 
             Table.Clear()
             adapter = New MySqlDataAdapter(selectSQL, conn)
-            ' The group is matched as a prefix, so group 1 also brings in groups 10 and 15.
-            adapter.SelectCommand.Parameters.AddWithValue("@Grupa", Grupa & "%")
+            ' No group chosen matches every group; a chosen group matches itself alone.
+            adapter.SelectCommand.Parameters.AddWithValue("@Grupa", If(Grupa = "", "%", Grupa))
             adapter.Fill(Table)
             conn.Close()
 
