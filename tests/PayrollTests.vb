@@ -478,8 +478,22 @@ Public Class PayrollTests
         _messages.Clear()
         n.mbush_DG()
         n.mbush_DG_SipasNalogut(1)
-        Assert.Equal(2, _messages.Count)
+        n.mbush_Primac(primac)
+        n.mbush_Primac_VRB(1)
+        Assert.Equal(4, _messages.Count)
         server.SetValue(n, reach)
+        _messages.Clear()
+        ' an order with a NULL recipient field loads whole, over the order shown before
+        Dim ids = Q("SELECT Trz_ID FROM plt_g_trezor WHERE Trz_9Iznos IN (12000, 3500) ORDER BY Trz_9Iznos").Rows
+        X("UPDATE plt_g_trezor SET Trz_12PodsmetkaPrimac = NULL WHERE Trz_ID = " & ids(0)(0))
+        n.mbush_DG_SipasNalogut(ids(1)(0))
+        n.mbush_DG_SipasNalogut(ids(0)(0))
+        Assert.Equal(CStr(ids(0)(0)), DirectCast(Ctl(n, "L_TRZ_ID"), Control).Text)
+        ' a recipient with NULL columns fills every recipient field
+        X("UPDATE plt_g_smetkipridones SET Smetki_Banka = NULL, Smetki_UplatSmetka2 = NULL, Smetki_Mesto = NULL, Smetki_LicKarta = 'МК123' WHERE Smetki_ID = " & primac)
+        n.mbush_Primac(primac)
+        Assert.Equal("МК123", DirectCast(Ctl(n, "p_LicnaKarta"), Control).Text)
+        Assert.Empty(_messages)
         ' the orders' Latin copies hold Latin letters only
         Assert.Equal("OPŠTINA TEST", Q("SELECT DISTINCT Trz_Firma_Lat FROM plt_g_trezor").Rows(0)(0))
         n.Close()

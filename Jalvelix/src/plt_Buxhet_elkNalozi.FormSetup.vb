@@ -454,23 +454,24 @@ Partial Public Class plt_Buxhet_elkNalozi
             DAVendi.Fill(DTVendi)
             ConnectioDB.Close()
 
-            ' Fields are filled only when exactly one row comes back. Otherwise, or on any error,
-            ' they keep their earlier values and no message is shown.
+            ' Fields are filled only when exactly one row comes back, a NULL column as empty
+            ' text. Otherwise they keep their earlier values; an error is shown.
             If DTVendi.Rows.Count = 1 Then
                 ' The name is shown as "name - place".
                 p_NazivPrimac.Text = DTVendi.Rows(0).Item(2) & " - " & DTVendi.Rows(0).Item(11)
-                p_SmetkaPrimac.Text = DTVendi.Rows(0).Item(3)
-                p_BankaPrimac.Text = DTVendi.Rows(0).Item(4)
+                p_SmetkaPrimac.Text = DTVendi.Rows(0).Item(3).ToString
+                p_BankaPrimac.Text = DTVendi.Rows(0).Item(4).ToString
                 ' The three parts are joined with no separator, so "123", "45" and "6" give
                 ' "123456".
                 p_UplatSmetka.Text = DTVendi.Rows(0).Item(5) & DTVendi.Rows(0).Item(6) & DTVendi.Rows(0).Item(7)
-                p_Prihodnasmetka.Text = DTVendi.Rows(0).Item(8)
+                p_Prihodnasmetka.Text = DTVendi.Rows(0).Item(8).ToString
                 p_nacin.Value = DTVendi.Rows(0).Item(10)
-                p_DanBroj.Text = DTVendi.Rows(0).Item(12)
-                p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
+                p_DanBroj.Text = DTVendi.Rows(0).Item(12).ToString
+                p_LicnaKarta.Text = DTVendi.Rows(0).Item(13).ToString
             End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 
@@ -492,16 +493,17 @@ Partial Public Class plt_Buxhet_elkNalozi
 
             If DTVendi.Rows.Count = 1 Then
                 p_NazivPrimac.Text = DTVendi.Rows(0).Item(2) & " - " & DTVendi.Rows(0).Item(11)
-                p_SmetkaPrimac.Text = DTVendi.Rows(0).Item(3)
-                p_BankaPrimac.Text = DTVendi.Rows(0).Item(4)
+                p_SmetkaPrimac.Text = DTVendi.Rows(0).Item(3).ToString
+                p_BankaPrimac.Text = DTVendi.Rows(0).Item(4).ToString
                 p_UplatSmetka.Text = DTVendi.Rows(0).Item(5) & DTVendi.Rows(0).Item(6) & DTVendi.Rows(0).Item(7)
-                p_Prihodnasmetka.Text = DTVendi.Rows(0).Item(8)
+                p_Prihodnasmetka.Text = DTVendi.Rows(0).Item(8).ToString
                 p_nacin.Value = DTVendi.Rows(0).Item(10)
-                p_DanBroj.Text = DTVendi.Rows(0).Item(12)
-                p_LicnaKarta.Text = DTVendi.Rows(0).Item(13)
+                p_DanBroj.Text = DTVendi.Rows(0).Item(12).ToString
+                p_LicnaKarta.Text = DTVendi.Rows(0).Item(13).ToString
             End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
     End Sub
 

@@ -118,7 +118,8 @@ Partial Public Class plt_Buxhet_elkNalozi
 
     ''' <summary>
     ''' Fields are filled only when exactly one row matches. With no match, every field keeps the
-    ''' values of the order shown before; a failed query shows its error.
+    ''' values of the order shown before; a failed query shows its error. A NULL text column (a
+    ''' recipient field, say) is shown empty, so the row fills every field.
     ''' </summary>
     Sub mbush_DG_SipasNalogut(ByVal Nalogid As Integer)
         Dim sqlkomanda10 As String = " SELECT Trz_ID, Trz_Baranje, Trz_Datum, Trz_DataValuta, Trz_VidObraz, Trz_2SlogRedenBr, Trz_3EdinSmetkatrz, Trz_4KorSmetka, " & _
@@ -143,19 +144,19 @@ Partial Public Class plt_Buxhet_elkNalozi
                 ' from the joined plt_firma, 7 is Trz_4KorSmetka and 21 is Trz_18Edb.
                 c_Datadospevanost.Value = Sqltabela10.Rows(0).Item(22)
                 C_Smetka.Value = Sqltabela10.Rows(0).Item(7)
-                t_naziv.Text = Sqltabela10.Rows(0).Item(23)
+                t_naziv.Text = Sqltabela10.Rows(0).Item(23).ToString
                 t_Konto.Value = Sqltabela10.Rows(0).Item(8)
-                t_podprograma.Text = Sqltabela10.Rows(0).Item(9)
-                t_celdoznaka.Text = Sqltabela10.Rows(0).Item(10)
-                p_SmetkaPrimac.Text = Sqltabela10.Rows(0).Item(13)
-                p_NazivPrimac.Text = Sqltabela10.Rows(0).Item(14)
-                p_DanBroj.Text = Sqltabela10.Rows(0).Item(21)
+                t_podprograma.Text = Sqltabela10.Rows(0).Item(9).ToString
+                t_celdoznaka.Text = Sqltabela10.Rows(0).Item(10).ToString
+                p_SmetkaPrimac.Text = Sqltabela10.Rows(0).Item(13).ToString
+                p_NazivPrimac.Text = Sqltabela10.Rows(0).Item(14).ToString
+                p_DanBroj.Text = Sqltabela10.Rows(0).Item(21).ToString
                 p_Iznos.Value = Sqltabela10.Rows(0).Item(12)
-                p_UplatSmetka.Text = Sqltabela10.Rows(0).Item(15)
-                p_Prihodnasmetka.Text = Sqltabela10.Rows(0).Item(16)
-                p_Podprogram.Text = Sqltabela10.Rows(0).Item(17)
+                p_UplatSmetka.Text = Sqltabela10.Rows(0).Item(15).ToString
+                p_Prihodnasmetka.Text = Sqltabela10.Rows(0).Item(16).ToString
+                p_Podprogram.Text = Sqltabela10.Rows(0).Item(17).ToString
                 p_nacin.Value = Sqltabela10.Rows(0).Item(20)
-                p_Povikuvanje.Text = Sqltabela10.Rows(0).Item(18)
+                p_Povikuvanje.Text = Sqltabela10.Rows(0).Item(18).ToString
                 L_TRZ_ID.Text = Sqltabela10.Rows(0).Item(0)
             End If
             ' Focus goes back to the grid whether or not a row was found.
