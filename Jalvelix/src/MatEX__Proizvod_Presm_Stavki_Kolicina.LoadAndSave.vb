@@ -185,7 +185,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
         Return Proizvod And Materijal
     End Function
 
-    ''' <summary>Checks, updates the products' prices and saves; a failed check saves nothing and leaves the form open.</summary>
+    ''' <summary>Checks, updates the products' prices and saves; a failed check saves nothing and leaves the form open, as does
+    ''' a save that stopped at an error.</summary>
     Private Sub Btn_Snimi_Click(sender As Object, e As EventArgs) Handles Btn_Snimi.Click
         If Kontrollo() = False Then
             MsgBox("Проверете ги внесените податоци . . . ", MsgBoxStyle.Critical, "ВНИМАНИЕ !!!")
@@ -193,6 +194,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
         End If
         Art_Ndrim_Cmim()
         Incizo_BTN_F9()
+        If snimanje_Greska Then Exit Sub
         Me.Close()
     End Sub
 

@@ -14,8 +14,10 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     Dim Stavki_FID As String
     Dim NewFID As String
     Dim Nab_Cena_Iznos As Double
+    Private snimanje_Greska As Boolean
 
     Public Sub Incizo_BTN_F9()
+        snimanje_Greska = False
         ' A new FID is made on every save and shared by the incoming and outgoing lines written
         ' below. On Update, the old lines are deleted under Stavki_FID and the replacements are
         ' written under this new FID.
@@ -69,10 +71,12 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
             Case "Update"
                 If DG.Rows.Count > 0 Then
                     ' The old lines are removed before the grid is re-inserted; without this step
-                    ' an edited document would hold its lines twice. Each delete reports its own
-                    ' error and returns, so insertion goes on either way.
+                    ' an edited document would hold its lines twice. A delete that fails shows its
+                    ' error and ends the save here (snimanje_Greska), so nothing is inserted twice.
                     Delete_MatStavki_Old(Stavki_FID, txt_Br_Kalk.Value)
+                    If snimanje_Greska Then Exit Select
                     Delete_MatStavki_OUT_Old(Stavki_FID, txt_Br_Kalk.Value)
+                    If snimanje_Greska Then Exit Select
                     For j = 0 To DG.Rows.Count - 1
                         If IsNumeric(DG.Rows(j).Cells(3).Value) Then
                             ' On Update, a row with an empty column 1 is skipped even when its
@@ -168,6 +172,7 @@ Vazhdo:
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            snimanje_Greska = True
             Exit Sub
         End Try
     End Sub
@@ -188,6 +193,7 @@ Vazhdo:
             End Using
         Catch ex As Exception
             MsgBox(ex.ToString)
+            snimanje_Greska = True
             Exit Sub
         End Try
     End Sub
@@ -295,6 +301,8 @@ Vazhdo:
                 ' save so that NewFID holds the FID just written.
                 Art_Ndrim_Cmim()
                 Incizo_BTN_F9()
+                ' A save that stopped at an error keeps the form open.
+                If snimanje_Greska Then Exit Sub
                 print_Stavki()
         End Select
         Close()
