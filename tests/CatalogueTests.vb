@@ -1103,28 +1103,30 @@ Public Class CatalogueTests
         Assert.Equal("000011|10|200|310010", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_Stavki_Out_Sifra, Mat_Stavki_Out_Kolicina, Mat_Stavki_Out_IznosBezDDV, Mat_Stavki_Out_ProdMesto) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633010'")))
         Assert.Equal("000041|40|5|200", CStr(Scalar(conn, "SELECT CONCAT_WS('|', Mat_ST_IN_Sifra, Mat_ST_IN_Kol, Mat_ST_IN_KCenaBezDDV, Mat_ST_IN_KIznosBezDDV) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'")))
         Assert.Single(boxes.Where(Function(b) b.Contains("Проверете ги внесените податоци")))
-        ' Opened to change with the database refusing to delete its old lines: the error is shown once, nothing is
-        ' written a second time and the form stays open.
-        Exec(conn, "CREATE TRIGGER del_refused BEFORE DELETE ON mat_stavki_in FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused delete'")
+        ' Opened to change with the database refusing to delete its old lines, then to write its product line: the
+        ' error is shown once, the save stops there (nothing written twice, no material after the refused product)
+        ' and the form stays open.
         Dim fid = CStr(Scalar(conn, "SELECT Mat_ST_IN_FID FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'"))
-        boxes.Clear()
-        Dim open = False
-        OnUi(Sub()
-                 Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
-                 For Each kv In {({"llojforme", "Update"}), ({"TipDok", "633010"}), ({"Pr1", "633010"}), ({"Par_Old_FID", fid})}
-                     SetM(f, kv(0), kv(1))
-                 Next
-                 SetM(f, "Datanal", Date.Today)
-                 SetM(f, "BrDok", 1)
-                 f.Show()
-                 CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
-                 open = f.Visible
-                 f.Close()
-             End Sub, boxes, "mk-MK")
-        Assert.True(open)
-        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'")))
-        Assert.Equal(1L, CLng(Scalar(conn, "SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633010'")))
-        Assert.True(boxes.Count = 1 AndAlso boxes(0).Contains("refused delete"), String.Join(" // ", boxes))
+        For Each refused In {({"DELETE", "1"}), ({"INSERT", "0"})}
+            Exec(conn, "DROP TRIGGER IF EXISTS refused; CREATE TRIGGER refused BEFORE " & refused(0) & " ON mat_stavki_in FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'")
+            boxes.Clear()
+            Dim open = False
+            OnUi(Sub()
+                     Dim f = Make("MatEX__Proizvod_Presm_Stavki_Kolicina")
+                     For Each kv In {({"llojforme", "Update"}), ({"TipDok", "633010"}), ({"Pr1", "633010"}), ({"Par_Old_FID", fid})}
+                         SetM(f, kv(0), kv(1))
+                     Next
+                     SetM(f, "Datanal", Date.Today)
+                     SetM(f, "BrDok", 1)
+                     f.Show()
+                     CType(GetM(f, "Btn_Snimi"), Button).PerformClick()
+                     open = f.Visible
+                     f.Close()
+                 End Sub, boxes, "mk-MK")
+            Assert.True(open)
+            Assert.Equal(refused(1) & "|" & refused(1), CStr(Scalar(conn, "SELECT CONCAT((SELECT COUNT(*) FROM mat_stavki_in WHERE Mat_ST_IN_TipDok = '633010'), '|', (SELECT COUNT(*) FROM mat_stavki_out WHERE Mat_Stavki_Out_TipDok = '633010'))")))
+            Assert.True(boxes.Count = 1 AndAlso boxes(0).Contains("refused line"), String.Join(" // ", boxes))
+        Next
     End Sub
 
     ' Production by quantity: a product line deleted with the Delete key gives its share of the materials'

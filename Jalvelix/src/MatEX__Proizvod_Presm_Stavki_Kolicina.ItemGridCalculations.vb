@@ -338,8 +338,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
     End Sub
     ''' <summary>
     ''' Inserts one outgoing line on its own connection, so lines saved by earlier calls stay saved
-    ''' if a later call fails. Errors are shown with MsgBox and not rethrown, so the caller carries
-    ''' on.
+    ''' if a later call fails. Errors are passed on to the caller, whose per-row Catch in
+    ''' Incizo_BTN_F9 shows them and stops the save.
     ''' </summary>
     Sub Insert_Incizo_Stavki_OUT(ByVal Out_ProdMesto As String, ByVal Out_Kupuvac As String,
                                  ByVal Out_TipDok As String, ByVal Out_Datum As Date,
@@ -414,7 +414,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
             conn.Close()
             End Using
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            Throw
         End Try
     End Sub
 End Class

@@ -90,7 +90,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
 
     ''' <summary>
     ''' Writes one product line to mat_stavki_in. The total of the materials used (Nab_Iznos) is the sum of DG2's lines,
-    ''' which mat_stavki_out holds, so it is not stored a second time here.
+    ''' which mat_stavki_out holds, so it is not stored a second time here. An error goes on to the caller, whose per-row
+    ''' Catch in Incizo_BTN_F9 shows it and stops the save.
     ''' </summary>
     Sub Insert_Incizo_Stavki(ByVal tipdok As String, ByVal pr1 As String, ByVal dob As String, ByVal brdok As Integer, ByVal brfakt As String, ByVal S_data As Date,
                              ByVal Rbr As Integer, ByVal Sifra As String, ByVal EdMera As String, ByVal Kol As Double, ByVal Kalo_Kolicina As Double, ByVal Kalo_Vrednost As Double,
@@ -153,7 +154,7 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                 Cmd.ExecuteNonQuery()
             End Using
         Catch ex As Exception
-            MsgBox(ex.ToString)
+            Throw
         End Try
     End Sub
 

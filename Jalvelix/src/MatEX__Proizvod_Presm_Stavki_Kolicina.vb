@@ -48,7 +48,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                                 Insert_Incizo_Stavki(TipDok, txt_PR1_konto.Text, txt_PR1_konto.Text, txt_Br_Kalk.Value, "П : " & txt_Br_Kalk.Text, cmb_Data.Value, j + 1, DG.Rows(j).Cells(0).Value, DG.Rows(j).Cells(2).Value, DG.Rows(j).Cells(3).Value, DG.Rows(j).Cells(4).Value, DG.Rows(j).Cells(6).Value, Nab_Cena_Iznos, DG.Rows(j).Cells(7).Value, DG.Rows(j).Cells(5).Value, DG.Rows(j).Cells(5).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(5).Value, DG.Rows(j).Cells(8).Value, DG.Rows(j).Cells(8).Value, DG.Rows(j).Cells(8).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(10).Value, DG.Rows(j).Cells(10).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(9).Value, DG.Rows(j).Cells(10).Value, DG.Rows(j).Cells(11).Value, DG.Rows(j).Cells(12).Value, DG.Rows(j).Cells(13).Value, DG.Rows(j).Cells(14).Value, DG.Rows(j).Cells(15).Value, DG.Rows(j).Cells(16).Value, DG.Rows(j).Cells(17).Value, DG.Rows(j).Cells(18).Value, DG.Rows(j).Cells(19).Value, NewFID, My.Settings.App_user_id, Now, 0, DG.Rows(j).Cells(7).Value * DG.Rows(j).Cells(3).Value)
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
-                                Exit Try
+                                snimanje_Greska = True
+                                Exit Select
                             End Try
                         End If
                         frm_pr.progress(j, DG.Rows.Count)
@@ -63,7 +64,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                                 Insert_Incizo_Stavki_OUT(DG2.Rows(j).Cells(0).Value, txt_PR1_konto.Text, "633010", cmb_Data.Value, 0, cmb_Data.Value, txt_Br_Kalk.Value, "П. : " & txt_Br_Kalk.Value, 0, j + 1, DG2.Rows(j).Cells(2).Value, DG2.Rows(j).Cells(3).Value, DG2.Rows(j).Cells(4).Value, DG2.Rows(j).Cells(6).Value, DG2.Rows(j).Cells(7).Value, DG2.Rows(j).Cells(7).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), 0, 0, DG2.Rows(j).Cells(7).Value, DG2.Rows(j).Cells(7).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), DG2.Rows(j).Cells(7).Value * DG2.Rows(j).Cells(6).Value, DG2.Rows(j).Cells(7).Value * DG2.Rows(j).Cells(6).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), 0, 0, DG2.Rows(j).Cells(11).Value, NewFID, My.Settings.App_user_id, Now(), dataen)
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
-                                Exit Try
+                                snimanje_Greska = True
+                                Exit Select
                             End Try
                         End If
                     Next
@@ -86,7 +88,8 @@ Partial Public Class MatEX__Proizvod_Presm_Stavki_Kolicina
                                 Insert_Incizo_Stavki(TipDok, txt_PR1_konto.Text, txt_PR1_konto.Text, txt_Br_Kalk.Value, "П : " & txt_Br_Kalk.Text, cmb_Data.Value, j + 1, DG.Rows(j).Cells(0).Value, DG.Rows(j).Cells(2).Value, DG.Rows(j).Cells(3).Value, DG.Rows(j).Cells(4).Value, DG.Rows(j).Cells(6).Value, Nab_Cena_Iznos, DG.Rows(j).Cells(7).Value, DG.Rows(j).Cells(5).Value, DG.Rows(j).Cells(5).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(5).Value, DG.Rows(j).Cells(8).Value, DG.Rows(j).Cells(8).Value, DG.Rows(j).Cells(8).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(10).Value, DG.Rows(j).Cells(10).Value * ((DG.Rows(j).Cells(11).Value / 100) + 1), DG.Rows(j).Cells(9).Value, DG.Rows(j).Cells(10).Value, DG.Rows(j).Cells(11).Value, DG.Rows(j).Cells(12).Value, DG.Rows(j).Cells(13).Value, DG.Rows(j).Cells(14).Value, DG.Rows(j).Cells(15).Value, DG.Rows(j).Cells(16).Value, DG.Rows(j).Cells(17).Value, DG.Rows(j).Cells(18).Value, DG.Rows(j).Cells(19).Value, NewFID, My.Settings.App_user_id, Now, 0, DG.Rows(j).Cells(7).Value * DG.Rows(j).Cells(3).Value)
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
-                                Exit Try
+                                snimanje_Greska = True
+                                Exit Select
                             End Try
 Vazhdo:
                         End If
@@ -98,7 +101,8 @@ Vazhdo:
                                 Insert_Incizo_Stavki_OUT(DG2.Rows(j).Cells(0).Value, txt_PR1_konto.Text, "633010", cmb_Data.Value, 0, cmb_Data.Value, txt_Br_Kalk.Value, "П. : " & txt_Br_Kalk.Value, 0, j + 1, DG2.Rows(j).Cells(2).Value, DG2.Rows(j).Cells(3).Value, DG2.Rows(j).Cells(4).Value, DG2.Rows(j).Cells(6).Value, DG2.Rows(j).Cells(7).Value, DG2.Rows(j).Cells(7).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), 0, 0, DG2.Rows(j).Cells(7).Value, DG2.Rows(j).Cells(7).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), DG2.Rows(j).Cells(7).Value * DG2.Rows(j).Cells(6).Value, DG2.Rows(j).Cells(7).Value * DG2.Rows(j).Cells(6).Value * ((DG2.Rows(j).Cells(11).Value / 100) + 1), 0, 0, DG2.Rows(j).Cells(11).Value, NewFID, My.Settings.App_user_id, Now(), dataen)
                             Catch ex As Exception
                                 MsgBox(ex.ToString)
-                                Exit Try
+                                snimanje_Greska = True
+                                Exit Select
                             End Try
                         End If
                     Next
