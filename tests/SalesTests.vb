@@ -910,6 +910,27 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' A journal line the database refuses (the customer's, the first) is shown once and ends the
+    ' posting there: no later line is written, so no one-sided order is left.
+    <Fact>
+    Public Sub PostingDialogStopsAtAJournalLineTheDatabaseRefuses()
+        Dim fid = "T6" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Sql("CREATE TRIGGER sales_line_refused BEFORE INSERT ON fin_stav FOR EACH ROW IF NEW.Fin_Stav_pershkrim = '" & fid & "' AND NEW.Fin_Stav_DP = 'D' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Try
+            Dim msgs = PostThroughTheDialog(fid, Nothing, "663550", "0", "663000", 118.0, Sub(d)
+                                                                                              d.txt_ProdVredBezDDV18.Value = 100.0
+                                                                                              d.txt_DDV18.Value = 18.0
+                                                                                              d.cmb_7_18.Value = "740018"
+                                                                                          End Sub)
+            Assert.True(msgs.Count = 1 AndAlso msgs(0).Contains("refused line"), String.Join(" // ", msgs))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+        Finally
+            Sql("DROP TRIGGER IF EXISTS sales_line_refused")
+            Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+            Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_FID = @p0", fid)
+        End Try
+    End Sub
+
     ' Outgoing invoice (RB16), posted by the bookkeeping edition for a firm of several work units:
     ' an invoice of a service alone posts the service's VAT to 230018, so the entry balances.
     <Fact>

@@ -108,12 +108,14 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
         End If
         ' 663550 is the normal invoice and 663552 the cancelling one. Any other document type does
         ' nothing and the form stays open.
+        nalog_Greska = False
         Select Case cmb_vrsta_Dok.Value
             Case "663550"
                 ' Old postings and the old header are removed before the new ones are written, so
                 ' saving an edited invoice replaces its earlier records instead of adding to them.
                 ' Each call opens its own connection and catches its own errors, so a failing step
-                ' shows its message; the later steps still run unless the header insert fails.
+                ' shows its message; the later steps still run unless the header insert or a
+                ' journal line fails.
                 Delete_Nagol_Old(Par_OldFID)
                 Delete_Findok_Old(Par_OldFID)
                 ' Both document types pass 1 as the item count and save under the new FID
@@ -121,6 +123,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, Par_FIDNgaStavki, 1, clen_32)
                 If Not fakturaZapishana Then Exit Sub
                 krijo_Nalog_DDVMK(txt_brdok.Text, Par_FIDNgaStavki)
+                If nalog_Greska Then Exit Sub
                 PrgTemp_KnigStavki(Par_FIDNgaStavki)
                 Me.Close()
             Case "663552"
@@ -129,6 +132,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
                 incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, Par_FIDNgaStavki, 1, clen_32)
                 If Not fakturaZapishana Then Exit Sub
                 krijo_Nalog_DDVMK_Storno(txt_brdok.Text, Par_FIDNgaStavki)
+                If nalog_Greska Then Exit Sub
                 PrgTemp_KnigStavki(Par_FIDNgaStavki)
                 Me.Close()
         End Select

@@ -5,11 +5,15 @@ Imports MySql.Data.MySqlClient
 Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
     Inherits System.Windows.Forms.Form
 
+    Private nalog_Greska As Boolean
+
     ''' <summary>
     ''' Writes one journal line to fin_stav. DP decides whether the amount goes to the debit (Dolzi)
     ''' or the credit (Pobaruva) column. Iznos always gets the full amount.
     ''' </summary>
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As Date, ByVal datumevd As Date, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, ByVal subanalitika As String, ByVal DatumValuta As String)
+        ' After a line that could not be written (nalog_Greska) no further line is written.
+        If nalog_Greska Then Exit Sub
         Try
             Using consMain As New MySqlConnection(My.Settings.DBConnStr)
             Dim Inskomanda As New MySqlCommand
@@ -84,9 +88,10 @@ Partial Public Class Mat_Izlezni_Fakturi_Par_PosleStavki
             End Using
 
         Catch ex As Exception
-            ' Any failure, including a failed insert, is shown in a message box and not rethrown.
-            ' The caller continues as if the row was written.
+            ' Any failure, including a failed insert, is shown in a message box and recorded in
+            ' nalog_Greska, so the save stops before the posting window and the close.
             MsgBox(ex.ToString)
+            nalog_Greska = True
         End Try
     End Sub
     ''' <summary>
