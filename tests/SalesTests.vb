@@ -984,37 +984,55 @@ Public Class SalesTests
         Dim klient = NewClient("SalesDec" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Dim konto = CStr(Scalar("SELECT Klient_Konto_Sub FROM klient WHERE Klient_ID = @p0", klient))
         Dim fid As String = ""
+        Dim mode = CStr(Scalar("SELECT @@GLOBAL.sql_mode"))
         Try
-            Dim msgs = OnUi(Sub()
-                     Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
-                     Jalvelix.My.Settings.Prg_llojProgrami = "KNIG"
-                     Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
-                     Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
-                     f.Par_llojForme = "Insert"
-                     f.Par_TipDok = "663550"
-                     f.Par_ProdaznoMesto = "663000"
-                     f.Par_MultiOE = 1
-                     f.Par_Kupuvac = konto
-                     f.Par_DatumOD = New Date(2001, 10, 11)
-                     f.Par_DatumDO = New Date(2001, 10, 26)
-                     f.Par_BrDok = 9904
-                     f.Par_FakturaBr = "990410/2001"
-                     f.Par_RokDena = 15
-                     f.Par_Opis = "SalesTest"
-                     f.Show()
-                     Application.DoEvents()
-                     OneLine(f, "T9204", "Sales decimal", 1)
-                     f.DG.Item(6, 0).Value = 2.95
-                     f.Matematika_DDVMK_4(0)
-                     f.DG.Item(33, 0).Value = "663000"
-                     f.mat_Shumat_Gjithsej()
-                     Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
-                 End Sub)
-            Assert.Empty(msgs)
-            fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto))
-            Assert.Equal(3.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
-            Assert.Equal("6/6", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+            ' Then on a server that refuses the work units' query (strict grouping): its error is shown and
+            ' the invoice posts no order rather than the customer's and VAT rows alone.
+            For Each strict In {False, True}
+                If strict Then
+                    Sql("SET GLOBAL sql_mode = 'ONLY_FULL_GROUP_BY,NO_ENGINE_SUBSTITUTION'")
+                    MySqlConnection.ClearAllPools()
+                End If
+                Dim msgs = OnUi(Sub()
+                         Jalvelix.My.Settings.Prg_Fin_Subanalitika = 1
+                         ' (strict: the edition without bookkeeping, whose save opens no order window of its own)
+                         Jalvelix.My.Settings.Prg_llojProgrami = If(strict, "DICX", "KNIG")
+                         Jalvelix.My.Settings.Prg_Fin_Nalozi = 1
+                         Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                         f.Par_llojForme = "Insert"
+                         f.Par_TipDok = "663550"
+                         f.Par_ProdaznoMesto = "663000"
+                         f.Par_MultiOE = 1
+                         f.Par_Kupuvac = konto
+                         f.Par_DatumOD = New Date(2001, 10, 11)
+                         f.Par_DatumDO = New Date(2001, 10, 26)
+                         f.Par_BrDok = If(strict, 9905, 9904)
+                         f.Par_FakturaBr = "990410/2001"
+                         f.Par_RokDena = 15
+                         f.Par_Opis = "SalesTest"
+                         f.Show()
+                         Application.DoEvents()
+                         OneLine(f, "T9204", "Sales decimal", 1)
+                         f.DG.Item(6, 0).Value = 2.95
+                         f.Matematika_DDVMK_4(0)
+                         f.DG.Item(33, 0).Value = "663000"
+                         f.mat_Shumat_Gjithsej()
+                         Answer(Of Jalvelix.Fin_NewLook_Stavki)(Sub() f.Btn_Snimi.PerformClick(), Sub(k) Return)
+                     End Sub)
+                fid = CStr(Scalar("SELECT MAX(Mat_Stavki_Out_FID) FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0 AND Mat_Stavki_Out_BrDok = @p1", konto, If(strict, 9905, 9904)))
+                If strict Then
+                    Assert.True(msgs.Count = 1 AndAlso msgs(0).Contains("GROUP BY"), String.Join(" // ", msgs))
+                    Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+                Else
+                    Assert.Empty(msgs)
+                    Assert.Equal(3.0, CDbl(Scalar("SELECT SUM(Fin_Stav_Pobaruva) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0 AND Fin_Stav_KonPlan_Anal_ID = '741018'", fid)), 2)
+                    Assert.Equal("6/6", CStr(Scalar("SELECT CONCAT(SUM(Fin_Stav_Dolzi), '/', SUM(Fin_Stav_Pobaruva)) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+                    Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
+                End If
+            Next
         Finally
+            Sql("SET GLOBAL sql_mode = @p0", mode)
+            MySqlConnection.ClearAllPools()
             Sql("DELETE FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)
             Sql("DELETE FROM mat_stavki_out WHERE Mat_Stavki_Out_Kupuvac = @p0", konto)
             Sql("DELETE FROM mat_findok_out WHERE Mat_FinDok_Out_Kupuvac = @p0", konto)

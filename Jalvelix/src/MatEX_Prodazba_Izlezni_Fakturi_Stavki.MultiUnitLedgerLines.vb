@@ -344,8 +344,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         " ORDER BY mat_stavki_out.Mat_Stavki_Out_Usluga ASC, mat_stavki_out.Mat_Stavki_Out_ProdMesto ASC;"
 
         ' The table is created before the Try, so the row count below still works when the query
-        ' fails. In that case a message box shows, and none of the per-sales-point lines are
-        ' added.
+        ' fails. In that case a message box shows, none of the per-sales-point lines are added
+        ' and the rows built above are dropped too, so the caller posts no one-sided journal.
         TmpTable1 = New DataTable
         Try
             conn = New MySqlConnection(My.Settings.DBConnStr)
@@ -359,6 +359,7 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             conn.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            dt_nalog_Fin_Mat.Rows.Clear()
         Finally
             If conn IsNot Nothing Then conn.Dispose()
         End Try

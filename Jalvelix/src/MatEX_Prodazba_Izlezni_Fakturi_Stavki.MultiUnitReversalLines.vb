@@ -313,7 +313,9 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             da.Fill(dtS)
             myConnection1.Close()
         Catch ex As Exception
+            ' The rows built above are dropped, so the caller posts no one-sided journal.
             MsgBox(ex.ToString)
+            dt_nalog_Fin_Mat.Rows.Clear()
         Finally
             If myConnection1 IsNot Nothing Then
                 myConnection1.Dispose()
