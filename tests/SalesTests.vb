@@ -1268,11 +1268,12 @@ Public Class SalesTests
     <Fact>
     Public Sub InvoicedDeliveryNoteBringsAllItsLines()
         Dim fid = "T9951FID" & New Random().Next(10000, 99999)
-        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9951', 'T9951', 'Sales fakturirana 1', 'KOM'), ('T9952', 'T9952', 'Sales fakturirana 2', 'KOM')")
-        Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_Opis_Faktura) VALUES (@p0, '663000', 1, 'T9951', 'Sales fakturirana 1', 1, NULL), (@p0, '663000', 2, 'T9952', 'Sales fakturirana 2', 2, NULL)", fid)
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9951', 'T9951', 'Sales fakturirana 1', 'KOM'), ('T9952', 'T9952', 'Sales fakturirana 2', 'KOM'), ('T9953', 'T9953', 'Sales fakturirana 3', 'KOM')")
+        Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina, Mat_Isprat_Out_Opis_Faktura, Mat_Isprat_Out_DDVStapka) VALUES (@p0, '663000', 1, 'T9951', 'Sales fakturirana 1', 1, NULL, 18), (@p0, '663000', 2, 'T9952', 'Sales fakturirana 2', 2, NULL, 18), (@p0, '663000', 3, 'T9953', 'Sales fakturirana 3', 3, NULL, 18)", fid)
         ' Grouped by article too, and opened to change, the note brings all its lines; opened to change, it costs
-        ' each line by its own article's method, the LIFO one at its supplier price.
+        ' each line by its own article's method, the LIFO one at its supplier price, the PLAN one at its planned price.
         Sql("UPDATE art SET Art_TipCena = 'LIFO', Art_Cmimi_Furnizues = 40, Art_Cmimi_Furnizues_DDV = 47.2 WHERE Art_ID = 'T9951'")
+        Sql("UPDATE art SET Art_TipCena = 'PLAN', Art_Cmimi_Plan_Furn = 30 WHERE Art_ID = 'T9953'")
         Try
             Dim loaded As New List(Of String()), tags As String() = Nothing, cena As String() = Nothing
             OnUi(Sub()
@@ -1297,13 +1298,14 @@ Public Class SalesTests
                      Jalvelix.My.Settings.Prg_IspToFakt_Grup = grup
                  End Sub)
             For Each lines In loaded
-                Assert.Equal({"T9951", "T9952"}, lines)
+                Assert.Equal({"T9951", "T9952", "T9953"}, lines)
             Next
-            Assert.Equal({"LIFO", "PROS"}, tags)
+            Assert.Equal({"LIFO", "PROS", "PLAN"}, tags)
             Assert.Equal(40.0, CDbl(cena(0)))
+            Assert.Equal(30.0, CDbl(cena(2)))
         Finally
             Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
-            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952')")
+            Sql("DELETE FROM art WHERE Art_ID IN ('T9951', 'T9952', 'T9953')")
         End Try
     End Sub
 
