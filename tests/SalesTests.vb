@@ -1309,6 +1309,50 @@ Public Class SalesTests
         End Try
     End Sub
 
+    ' An invoice grouped from delivery notes while another client builds one (its work table of the same
+    ' name held for five seconds): the build neither waits for it nor drops it, and brings its own line.
+    <Fact>
+    Public Sub InvoiceGroupedFromDeliveryNotesLeavesAnotherClientsWorkTable()
+        Dim fid = "T9961FID" & New Random().Next(10000, 99999)
+        Sql("INSERT INTO art (Art_ID, Art_NrIntern, Art_Emri, Art_Njesia) VALUES ('T9961', 'T9961', 'Sales grupna 1', 'KOM')")
+        Sql("INSERT INTO mat_stavki_isprat_out (Mat_Isprat_Out_FID, Mat_Isprat_Out_ProdMesto, Mat_Isprat_Out_Rbr, Mat_Isprat_Out_Sifra, Mat_Isprat_Out_Naziv, Mat_Isprat_Out_Kolicina) VALUES (@p0, '663000', 1, 'T9961', 'Sales grupna 1', 1)", fid)
+        Try
+            Dim lines As String() = Nothing
+            Using other As New MySqlConnection(Db)
+                other.Open()
+                Dim cmd As New MySqlCommand("CREATE OR REPLACE TABLE mat_stavki_isprat_temp (Mat_Isprat_Out_Sifra varchar(6)); INSERT INTO mat_stavki_isprat_temp VALUES ('T9962'); LOCK TABLES mat_stavki_isprat_temp READ", other)
+                cmd.ExecuteNonQuery()
+                Dim release = Tasks.Task.Delay(5000).ContinueWith(Sub(t)
+                                                                       cmd.CommandText = "UNLOCK TABLES"
+                                                                       cmd.ExecuteNonQuery()
+                                                                   End Sub)
+                Dim msgs = OnUi(Sub()
+                                    Jalvelix.My.Settings.Prg_IspToFakt_Grup = 1
+                                    Dim f As New Jalvelix.MatEX_Prodazba_Izlezni_Fakturi_Stavki
+                                    f.Par_llojForme = "faktura"
+                                    f.Par_IspFakt = {fid}
+                                    f.Par_TipDok = "663550"
+                                    f.Par_ProdaznoMesto = "663000"
+                                    f.Par_Kupuvac = ""
+                                    f.Par_DatumOD = New Date(2001, 10, 12)
+                                    f.Par_DatumDO = New Date(2001, 10, 12)
+                                    f.Show()
+                                    Application.DoEvents()
+                                    lines = Cells(f.DG, 1)
+                                    f.Close()
+                                End Sub)
+                release.Wait()
+                Assert.Empty(msgs)
+            End Using
+            Assert.Equal({"T9961"}, lines)
+            Assert.Equal("T9962", CStr(Scalar("SELECT Mat_Isprat_Out_Sifra FROM mat_stavki_isprat_temp")))
+        Finally
+            Sql("DROP TABLE IF EXISTS mat_stavki_isprat_temp")
+            Sql("DELETE FROM mat_stavki_isprat_out WHERE Mat_Isprat_Out_FID = @p0", fid)
+            Sql("DELETE FROM art WHERE Art_ID = 'T9961'")
+        End Try
+    End Sub
+
     ' The delivery-note list (RB17): a month picked while "today" is ticked is the period shown; the
     ' description item of the menu that a right-click opens is written to the note right-clicked, not to the
     ' note the grid's cursor is on.

@@ -21,12 +21,12 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Dim cmd As New MySqlCommand
 
 
-        ' The table is dropped and recreated on every call, so each run starts empty. It is an
-        ' ordinary table rather than TEMPORARY, so it survives the connection being closed and
-        ' reopened between the steps below. DROP and CREATE are sent as two statements in one
-        ' command.
-        Dim DROP_tbl As String = " DROP TABLE IF EXISTS mat_stavki_isprat_temp;" & _
-            "CREATE TABLE `mat_stavki_isprat_temp` (" & _
+        ' The table is dropped and recreated on every call, so each run starts empty. It is
+        ' TEMPORARY, so each connection has its own and two invoices built at the same time do not
+        ' meet in it; the connection stays open through the steps below. DROP and CREATE are sent
+        ' as two statements in one command.
+        Dim DROP_tbl As String = " DROP TEMPORARY TABLE IF EXISTS mat_stavki_isprat_temp;" & _
+            "CREATE TEMPORARY TABLE `mat_stavki_isprat_temp` (" & _
             "  `mat_Isprat_Out_ID` int(11) NOT NULL AUTO_INCREMENT," & _
             "  `Mat_Isprat_Out_Select` int(11) DEFAULT '0'," & _
             "  `Mat_Isprat_Out_ProdMesto` varchar(6) DEFAULT ''," & _
@@ -102,8 +102,8 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
             ") ENGINE=InnoDB AUTO_INCREMENT=2 DEFAULT CHARSET=utf8; "
 
 
-        ' One connection object is shared by every step and is opened and closed around each
-        ' statement.
+        ' One connection is opened here and shared by every step, as the temporary table lives
+        ' only on it; it is closed after the grouped read.
         conn = New MySqlConnection(My.Settings.DBConnStr)
         Try
             conn.Open()
@@ -112,7 +112,6 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                 .Connection = conn
                 .ExecuteNonQuery()
             End With
-            conn.Close()
 
         Catch ex As Exception
             ' A failed drop or create only shows a message; the inserts still run.
@@ -155,7 +154,6 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
 
             Try
 
-                conn.Open()
                 With cmd
                     .CommandText = tmp
                     .Connection = conn
@@ -165,14 +163,11 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
                     .Parameters.AddWithValue("@fid", Par_IspFakt(ii))
                     .ExecuteNonQuery()
                 End With
-                conn.Close()
 
             Catch ex As Exception
                 ' A failure for one FID only shows a message, and the loop continues with the next
                 ' FID.
                 MsgBox(ex.ToString)
-            Finally
-                conn.Close()
             End Try
 
         Next
@@ -195,7 +190,6 @@ Partial Public Class MatEX_Prodazba_Izlezni_Fakturi_Stavki
         Try
 
             dt = New DataTable
-            conn.Open()
             dt.Clear()
             adapter = New MySqlDataAdapter(tmp, conn)
             adapter.Fill(dt)
