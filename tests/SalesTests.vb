@@ -1127,17 +1127,30 @@ Public Class SalesTests
     ' stops there, so no order is posted for it.
     <Fact>
     Public Sub InvoiceWhoseRecordIsRefusedPostsNothing()
+        Dim fill As Action(Of Jalvelix.Mat_Izlezni_Fakturi_Par) = Sub(f)
+                                                                      f.cmb_7_18.Value = "740018"
+                                                                      f.txt_ProdVredBezDDV18.Value = 100
+                                                                      f.txt_DDV18.Value = 18
+                                                                      f.txt_IznosFaktura.Value = 118
+                                                                  End Sub
         Sql("CREATE TRIGGER sales_findok_refused BEFORE INSERT ON mat_findok_out FOR EACH ROW SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused invoice'")
         Try
-            KnigInvoice("663550", "663000", "120", Sub(f)
-                                                       f.cmb_7_18.Value = "740018"
-                                                       f.txt_ProdVredBezDDV18.Value = 100
-                                                       f.txt_DDV18.Value = 18
-                                                       f.txt_IznosFaktura.Value = 118
-                                                   End Sub,
+            KnigInvoice("663550", "663000", "120", fill,
                         Sub(fid) Assert.Equal("", fid), 1)
         Finally
             Sql("DROP TRIGGER IF EXISTS sales_findok_refused")
+        End Try
+        ' A journal line refused (the VAT line): shown once, the lines after it are not written and
+        ' the sales ledger gets no entry.
+        Sql("CREATE TRIGGER sales_line_refused BEFORE INSERT ON fin_stav FOR EACH ROW IF NEW.Fin_Stav_KonPlan_Anal_ID = '230018' THEN SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'refused line'; END IF")
+        Try
+            KnigInvoice("663550", "663000", "120", fill,
+                        Sub(fid)
+                            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM fin_stav WHERE Fin_Stav_pershkrim = @p0", fid)))
+                            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM mat_knig_etu WHERE Mat_Knig_FID = @p0", fid)))
+                        End Sub, 1)
+        Finally
+            Sql("DROP TRIGGER IF EXISTS sales_line_refused")
         End Try
     End Sub
 

@@ -11,6 +11,8 @@ Imports System.Drawing.Printing
 Partial Public Class Mat_Izlezni_Fakturi_Par
     Inherits System.Windows.Forms.Form
 
+    Private nalog_Greska As Boolean
+
     ''' <summary>
     ''' Writes one ledger line to fin_stav. "D" puts the amount in Dolzi and "P" in Pobaruva. Any
     ''' other DP leaves both at zero, while Fin_Stav_Iznos still gets the full amount. The posting
@@ -19,6 +21,9 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
     Public Sub Nalog_stavka(ByVal tipnal As Integer, ByVal tipnalemri As String, ByVal brnal As Integer, ByVal datumnal As DateTime, _
                             ByVal datumevd As DateTime, ByVal konto As String, ByVal Opis As String, ByVal iznos As Double, ByVal DP As String, ByVal Fidi As String, Optional ByVal SubAnalitika As String = "", Optional ByVal DatumValuta As String = "")
 
+        ' After a line that could not be written (nalog_Greska) no further line is written, and the
+        ' save stops before the sales ledger, the posting window and the close.
+        If nalog_Greska Then Exit Sub
         Try
 
             Using conn As MySqlConnection = New MySqlConnection(My.Settings.DBConnStr)
@@ -95,6 +100,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
 
         Catch myerror As Exception
             MsgBox(myerror.ToString)
+            nalog_Greska = True
         End Try
     End Sub
 

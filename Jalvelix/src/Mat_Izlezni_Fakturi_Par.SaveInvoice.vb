@@ -55,6 +55,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
         End If
 
         Dim chk_Clen32 As Byte
+        nalog_Greska = False
         ' Only "insert" and "update" do anything. Any other mode, or a document type other than
         ' "663550" or "663552", writes nothing and leaves the form open.
         Select Case Me.Par_llojforme
@@ -77,6 +78,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
                         If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK(txt_brdok.Text, PrgStavkiFID)
+                        If nalog_Greska Then Exit Sub
                         ' Option Compare Text makes these comparisons case-insensitive. Only
                         ' points of sale with prefix 663 or 633 go into the sales ledger.
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
@@ -98,6 +100,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
                         If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK_Storno(txt_brdok.Text, PrgStavkiFID)
+                        If nalog_Greska Then Exit Sub
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
                         End If
@@ -132,6 +135,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         incizo_Fin_Dok_Faktura_Out(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
                         If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK(txt_brdok.Text, PrgStavkiFID)
+                        If nalog_Greska Then Exit Sub
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
                         End If
@@ -158,6 +162,7 @@ Partial Public Class Mat_Izlezni_Fakturi_Par
                         incizo_Fin_Dok_Faktura_Out_Storno(txt_brdok.Text, PrgStavkiFID, 0, chk_Clen32)
                         If Not fakturaZapishana Then Exit Sub
                         krijo_Nalog_DDVMK_Storno(txt_brdok.Text, PrgStavkiFID)
+                        If nalog_Greska Then Exit Sub
                         If pr1_Tip = "663" Or pr1_Tip = "633" Then
                             PRG_Incizo_Mat_Knig_ETU(cmb_ProdMesto.Value, cmb_data.Value, cmb_vrsta_Dok.Value, txt_brdok.Value, txt_BrFakt.Value, cmb_data.Value, 0.00, 0.0, txt_IznosFaktura.Value, "", 0, 0, 0, PrgStavkiFID, 0)
                         End If
